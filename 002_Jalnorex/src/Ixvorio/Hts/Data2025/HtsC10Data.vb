@@ -1,0 +1,5 @@
+Namespace Ixvorio.Hts.Data2025
+Partial Class HtsC10Data
+
+End Class
+End Namespace

@@ -1,0 +1,2573 @@
+Option Strict Off
+Option Explicit On
+
+Imports Jalnorex.Ixvorio.Framework.Library
+
+Namespace Ixvorio.Hts.Data2025
+
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("HtsWB13x02Data"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Public Class HtsWB13x02Data
+    Inherits Global.System.Data.DataSet
+    
+    ' データセットID 
+    Public Const TypeDataSetId As String = "HtsWB13x02Data"
+    
+    Private tableM_HtsWB13x02 As M_HtsWB13x02DataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(False)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("M_HtsWB13x02")) Is Nothing) Then
+                MyBase.Tables.Add(New M_HtsWB13x02DataTable(ds.Tables("M_HtsWB13x02")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property M_HtsWB13x02() As M_HtsWB13x02DataTable
+        Get
+            Return Me.tableM_HtsWB13x02
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As HtsWB13x02Data = CType(MyBase.Clone,HtsWB13x02Data)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("M_HtsWB13x02")) Is Nothing) Then
+                MyBase.Tables.Add(New M_HtsWB13x02DataTable(ds.Tables("M_HtsWB13x02")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableM_HtsWB13x02 = CType(MyBase.Tables("M_HtsWB13x02"),M_HtsWB13x02DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableM_HtsWB13x02) Is Nothing) Then
+                Me.tableM_HtsWB13x02.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = TypeDataSetId
+        Me.Prefix = ""
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableM_HtsWB13x02 = New M_HtsWB13x02DataTable()
+        MyBase.Tables.Add(Me.tableM_HtsWB13x02)
+        Me.CaseSensitive = true
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeM_HtsWB13x02() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As HtsWB13x02Data = New HtsWB13x02Data()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub M_HtsWB13x02RowChangeEventHandler(ByVal sender As Object, ByVal e As M_HtsWB13x02RowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Public Class M_HtsWB13x02DataTable
+        Inherits Global.System.Data.TypedTableBase(Of M_HtsWB13x02Row)
+        
+        Private columnJimushoID As Global.System.Data.DataColumn
+        
+        Private columnNaibuID As Global.System.Data.DataColumn
+        
+        Private columnPageNumber As Global.System.Data.DataColumn
+        
+        Private columnNo01_From As Global.System.Data.DataColumn
+        
+        Private columnNo01_To As Global.System.Data.DataColumn
+        
+        Private columnNo02 As Global.System.Data.DataColumn
+        
+        Private columnNo03 As Global.System.Data.DataColumn
+        
+        Private columnNo04 As Global.System.Data.DataColumn
+        
+        Private columnNo05 As Global.System.Data.DataColumn
+        
+        Private columnNo06 As Global.System.Data.DataColumn
+        
+        Private columnNo07 As Global.System.Data.DataColumn
+        
+        Private columnNo08 As Global.System.Data.DataColumn
+        
+        Private columnNo09 As Global.System.Data.DataColumn
+        
+        Private columnNo10 As Global.System.Data.DataColumn
+        
+        Private columnNo11 As Global.System.Data.DataColumn
+        
+        Private columnNo12 As Global.System.Data.DataColumn
+        
+        Private columnNo13 As Global.System.Data.DataColumn
+        
+        Private columnNo14 As Global.System.Data.DataColumn
+        
+        Private columnNo15 As Global.System.Data.DataColumn
+        
+        Private columnNo16 As Global.System.Data.DataColumn
+        
+        Private columnNo17 As Global.System.Data.DataColumn
+        
+        Private columnNo18 As Global.System.Data.DataColumn
+        
+        Private columnNo19 As Global.System.Data.DataColumn
+        
+        Private columnNo20 As Global.System.Data.DataColumn
+        
+        Private columnNo21 As Global.System.Data.DataColumn
+        
+        Private columnNo22 As Global.System.Data.DataColumn
+        
+        Private columnNo23 As Global.System.Data.DataColumn
+        
+        Private columnNo24 As Global.System.Data.DataColumn
+        
+        Private columnNo25 As Global.System.Data.DataColumn
+        
+        Private columnNo26 As Global.System.Data.DataColumn
+        
+        Private columnNo27 As Global.System.Data.DataColumn
+        
+        Private columnNo28 As Global.System.Data.DataColumn
+        
+        Private columnNo29 As Global.System.Data.DataColumn
+        
+        Private columnNo30 As Global.System.Data.DataColumn
+        
+        Private columnNo31 As Global.System.Data.DataColumn
+        
+        Private columnNo32 As Global.System.Data.DataColumn
+        
+        Private columnNo33 As Global.System.Data.DataColumn
+        
+        Private columnNo34 As Global.System.Data.DataColumn
+        
+        Private columnNo35 As Global.System.Data.DataColumn
+        
+        Private columnRowVersion As Global.System.Data.DataColumn
+        
+        Private columnLastUpdateUserID As Global.System.Data.DataColumn
+        
+        Private columnLastUpdateTime As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "M_HtsWB13x02"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property JimushoIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJimushoID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NaibuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNaibuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PageNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPageNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No01_FromColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_From
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No01_ToColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_To
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No02Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo02
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No03Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo03
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No04Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo04
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No05Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo05
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No06Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo06
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No07Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo07
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No08Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo08
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No09Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo09
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo12
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No13Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo13
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No14Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo14
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No15Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo15
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No16Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo16
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No17Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo17
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No18Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo18
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No19Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo19
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No20Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo20
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No21Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo21
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No22Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo22
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No23Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo23
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No24Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo24
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No25Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo25
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No26Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo26
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No27Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo27
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No28Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo28
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No29Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo29
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No30Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo30
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No31Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo31
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No32Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo32
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No33Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo33
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No34Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo34
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property No35Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo35
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRowVersion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LastUpdateUserIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdateUserID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LastUpdateTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdateTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As M_HtsWB13x02Row
+            Get
+                Return CType(Me.Rows(index),M_HtsWB13x02Row)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_HtsWB13x02RowChanging As M_HtsWB13x02RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_HtsWB13x02RowChanged As M_HtsWB13x02RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_HtsWB13x02RowDeleting As M_HtsWB13x02RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_HtsWB13x02RowDeleted As M_HtsWB13x02RowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddM_HtsWB13x02Row(ByVal row As M_HtsWB13x02Row)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddM_HtsWB13x02Row(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal PageNumber As Integer, ByVal No01_From As Date, ByVal No01_To As Date, ByVal No02 As String, ByVal No03 As Decimal, ByVal No04 As Decimal, ByVal No05 As Decimal, ByVal No06 As Decimal, ByVal No07 As Decimal, ByVal No08 As Decimal, ByVal No09 As Decimal, ByVal No10 As Decimal, ByVal No11 As Decimal, ByVal No12 As Decimal, ByVal No13 As Decimal, ByVal No14 As Decimal, ByVal No15 As Decimal, ByVal No16 As Decimal, ByVal No17 As Decimal, ByVal No18 As Decimal, ByVal No19 As Decimal, ByVal No20 As Decimal, ByVal No21 As Decimal, ByVal No22 As Decimal, ByVal No23 As Decimal, ByVal No24 As Decimal, ByVal No25 As Decimal, ByVal No26 As Decimal, ByVal No27 As Decimal, ByVal No28 As Decimal, ByVal No29 As Decimal, ByVal No30 As Decimal, ByVal No31 As Decimal, ByVal No32 As Decimal, ByVal No33 As Decimal, ByVal No34 As Decimal, ByVal No35 As Decimal, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_HtsWB13x02Row
+            Dim rowM_HtsWB13x02Row As M_HtsWB13x02Row = CType(Me.NewRow,M_HtsWB13x02Row)
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, PageNumber, No01_From, No01_To, No02, No03, No04, No05, No06, No07, No08, No09, No10, No11, No12, No13, No14, No15, No16, No17, No18, No19, No20, No21, No22, No23, No24, No25, No26, No27, No28, No29, No30, No31, No32, No33, No34, No35, RowVersion, LastUpdateUserID, LastUpdateTime}
+            rowM_HtsWB13x02Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowM_HtsWB13x02Row)
+            Return rowM_HtsWB13x02Row
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDNaibuIDPageNumber(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal PageNumber As Integer) As M_HtsWB13x02Row
+            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID, PageNumber}),M_HtsWB13x02Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As M_HtsWB13x02DataTable = CType(MyBase.Clone,M_HtsWB13x02DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New M_HtsWB13x02DataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnJimushoID = MyBase.Columns("JimushoID")
+            Me.columnNaibuID = MyBase.Columns("NaibuID")
+            Me.columnPageNumber = MyBase.Columns("PageNumber")
+            Me.columnNo01_From = MyBase.Columns("No01_From")
+            Me.columnNo01_To = MyBase.Columns("No01_To")
+            Me.columnNo02 = MyBase.Columns("No02")
+            Me.columnNo03 = MyBase.Columns("No03")
+            Me.columnNo04 = MyBase.Columns("No04")
+            Me.columnNo05 = MyBase.Columns("No05")
+            Me.columnNo06 = MyBase.Columns("No06")
+            Me.columnNo07 = MyBase.Columns("No07")
+            Me.columnNo08 = MyBase.Columns("No08")
+            Me.columnNo09 = MyBase.Columns("No09")
+            Me.columnNo10 = MyBase.Columns("No10")
+            Me.columnNo11 = MyBase.Columns("No11")
+            Me.columnNo12 = MyBase.Columns("No12")
+            Me.columnNo13 = MyBase.Columns("No13")
+            Me.columnNo14 = MyBase.Columns("No14")
+            Me.columnNo15 = MyBase.Columns("No15")
+            Me.columnNo16 = MyBase.Columns("No16")
+            Me.columnNo17 = MyBase.Columns("No17")
+            Me.columnNo18 = MyBase.Columns("No18")
+            Me.columnNo19 = MyBase.Columns("No19")
+            Me.columnNo20 = MyBase.Columns("No20")
+            Me.columnNo21 = MyBase.Columns("No21")
+            Me.columnNo22 = MyBase.Columns("No22")
+            Me.columnNo23 = MyBase.Columns("No23")
+            Me.columnNo24 = MyBase.Columns("No24")
+            Me.columnNo25 = MyBase.Columns("No25")
+            Me.columnNo26 = MyBase.Columns("No26")
+            Me.columnNo27 = MyBase.Columns("No27")
+            Me.columnNo28 = MyBase.Columns("No28")
+            Me.columnNo29 = MyBase.Columns("No29")
+            Me.columnNo30 = MyBase.Columns("No30")
+            Me.columnNo31 = MyBase.Columns("No31")
+            Me.columnNo32 = MyBase.Columns("No32")
+            Me.columnNo33 = MyBase.Columns("No33")
+            Me.columnNo34 = MyBase.Columns("No34")
+            Me.columnNo35 = MyBase.Columns("No35")
+            Me.columnRowVersion = MyBase.Columns("RowVersion")
+            Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
+            Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnJimushoID = New Global.System.Data.DataColumn("JimushoID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJimushoID)
+            Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNaibuID)
+            Me.columnPageNumber = New Global.System.Data.DataColumn("PageNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPageNumber)
+            Me.columnNo01_From = New Global.System.Data.DataColumn("No01_From", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_From)
+            Me.columnNo01_To = New Global.System.Data.DataColumn("No01_To", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_To)
+            Me.columnNo02 = New Global.System.Data.DataColumn("No02", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo02)
+            Me.columnNo03 = New Global.System.Data.DataColumn("No03", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo03)
+            Me.columnNo04 = New Global.System.Data.DataColumn("No04", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo04)
+            Me.columnNo05 = New Global.System.Data.DataColumn("No05", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo05)
+            Me.columnNo06 = New Global.System.Data.DataColumn("No06", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo06)
+            Me.columnNo07 = New Global.System.Data.DataColumn("No07", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo07)
+            Me.columnNo08 = New Global.System.Data.DataColumn("No08", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo08)
+            Me.columnNo09 = New Global.System.Data.DataColumn("No09", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo09)
+            Me.columnNo10 = New Global.System.Data.DataColumn("No10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo10)
+            Me.columnNo11 = New Global.System.Data.DataColumn("No11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo11)
+            Me.columnNo12 = New Global.System.Data.DataColumn("No12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo12)
+            Me.columnNo13 = New Global.System.Data.DataColumn("No13", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo13)
+            Me.columnNo14 = New Global.System.Data.DataColumn("No14", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo14)
+            Me.columnNo15 = New Global.System.Data.DataColumn("No15", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo15)
+            Me.columnNo16 = New Global.System.Data.DataColumn("No16", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo16)
+            Me.columnNo17 = New Global.System.Data.DataColumn("No17", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo17)
+            Me.columnNo18 = New Global.System.Data.DataColumn("No18", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo18)
+            Me.columnNo19 = New Global.System.Data.DataColumn("No19", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo19)
+            Me.columnNo20 = New Global.System.Data.DataColumn("No20", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo20)
+            Me.columnNo21 = New Global.System.Data.DataColumn("No21", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo21)
+            Me.columnNo22 = New Global.System.Data.DataColumn("No22", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo22)
+            Me.columnNo23 = New Global.System.Data.DataColumn("No23", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo23)
+            Me.columnNo24 = New Global.System.Data.DataColumn("No24", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo24)
+            Me.columnNo25 = New Global.System.Data.DataColumn("No25", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo25)
+            Me.columnNo26 = New Global.System.Data.DataColumn("No26", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo26)
+            Me.columnNo27 = New Global.System.Data.DataColumn("No27", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo27)
+            Me.columnNo28 = New Global.System.Data.DataColumn("No28", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo28)
+            Me.columnNo29 = New Global.System.Data.DataColumn("No29", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo29)
+            Me.columnNo30 = New Global.System.Data.DataColumn("No30", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo30)
+            Me.columnNo31 = New Global.System.Data.DataColumn("No31", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo31)
+            Me.columnNo32 = New Global.System.Data.DataColumn("No32", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo32)
+            Me.columnNo33 = New Global.System.Data.DataColumn("No33", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo33)
+            Me.columnNo34 = New Global.System.Data.DataColumn("No34", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo34)
+            Me.columnNo35 = New Global.System.Data.DataColumn("No35", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo35)
+            Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRowVersion)
+            Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdateUserID)
+            Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnPageNumber}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnNaibuID.AllowDBNull = false
+            Me.columnPageNumber.AllowDBNull = false
+            Me.CaseSensitive = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewM_HtsWB13x02Row() As M_HtsWB13x02Row
+            Return CType(Me.NewRow,M_HtsWB13x02Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New M_HtsWB13x02Row(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(M_HtsWB13x02Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent M_HtsWB13x02RowChanged(Me, New M_HtsWB13x02RowChangeEvent(CType(e.Row,M_HtsWB13x02Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent M_HtsWB13x02RowChanging(Me, New M_HtsWB13x02RowChangeEvent(CType(e.Row,M_HtsWB13x02Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent M_HtsWB13x02RowDeleted(Me, New M_HtsWB13x02RowChangeEvent(CType(e.Row,M_HtsWB13x02Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent M_HtsWB13x02RowDeleting(Me, New M_HtsWB13x02RowChangeEvent(CType(e.Row,M_HtsWB13x02Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveM_HtsWB13x02Row(ByVal row As M_HtsWB13x02Row)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As HtsWB13x02Data = New HtsWB13x02Data()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "M_HtsWB13x02DataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class M_HtsWB13x02Row
+        Inherits Global.System.Data.DataRow
+        
+        Private tableM_HtsWB13x02 As M_HtsWB13x02DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableM_HtsWB13x02 = CType(Me.Table,M_HtsWB13x02DataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJimushoID() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.JimushoIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JimushoID() As String
+            Get
+                Return NullReplace.NStr(Me(Me.tableM_HtsWB13x02.JimushoIDColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNaibuID() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.NaibuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.NaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property NaibuID() As Integer
+            Get
+                Return NullReplace.NInt(Me(Me.tableM_HtsWB13x02.NaibuIDColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.NaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NPageNumber() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.PageNumberColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.PageNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property PageNumber() As Integer
+            Get
+                Return NullReplace.NInt(Me(Me.tableM_HtsWB13x02.PageNumberColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.PageNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo01_From() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No01_FromColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No01_FromColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No01_From() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableM_HtsWB13x02.No01_FromColumn.ColumnName),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No01_From' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No01_FromColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo01_To() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No01_ToColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No01_ToColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No01_To() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableM_HtsWB13x02.No01_ToColumn.ColumnName),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No01_To' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No01_ToColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo02() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No02Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No02Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No02() As String
+            Get
+                Try 
+                    Return NullReplace.NStr(Me(Me.tableM_HtsWB13x02.No02Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No02' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No02Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo03() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No03Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No03Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No03() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No03Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No03' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No03Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo04() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No04Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No04Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No04() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No04Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No04' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No04Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo05() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No05Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No05Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No05() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No05Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No05' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No05Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo06() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No06Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No06Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No06() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No06Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No06' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No06Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo07() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No07Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No07Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No07() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No07Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No07' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No07Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo08() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No08Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No08Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No08() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No08Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No08' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No08Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo09() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No09Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No09Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No09() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No09Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No09' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No09Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo10() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No10Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No10() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No10Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No10' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo11() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No11Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No11() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No11Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No11' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo12() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No12Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No12Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No12() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No12Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No12Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo13() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No13Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No13Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No13() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No13Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No13Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo14() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No14Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No14Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No14() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No14Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No14Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo15() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No15Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No15Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No15() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No15Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No15' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No15Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo16() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No16Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No16Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No16() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No16Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No16' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No16Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo17() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No17Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No17Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No17() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No17Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No17' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No17Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo18() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No18Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No18Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No18() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No18Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No18' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No18Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo19() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No19Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No19Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No19() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No19Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No19' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No19Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo20() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No20Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No20Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No20() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No20Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No20' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No20Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo21() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No21Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No21Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No21() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No21Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No21' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No21Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo22() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No22Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No22Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No22() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No22Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No22' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No22Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo23() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No23Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No23Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No23() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No23Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No23' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No23Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo24() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No24Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No24Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No24() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No24Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No24' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No24Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo25() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No25Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No25Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No25() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No25Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No25' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No25Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo26() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No26Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No26Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No26() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No26Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No26' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No26Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo27() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No27Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No27Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No27() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No27Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No27' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No27Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo28() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No28Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No28Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No28() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No28Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No28' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No28Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo29() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No29Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No29Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No29() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No29Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No29' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No29Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo30() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No30Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No30Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No30() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No30Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No30' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No30Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo31() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No31Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No31Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No31() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No31Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No31' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No31Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo32() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No32Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No32Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No32() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No32Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No32' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No32Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo33() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No33Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No33Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No33() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No33Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No33' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No33Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo34() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No34Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No34Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No34() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No34Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No34' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No34Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNo35() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.No35Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No35Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property No35() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableM_HtsWB13x02.No35Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'No35' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.No35Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NRowVersion() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.RowVersionColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.RowVersionColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property RowVersion() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableM_HtsWB13x02.RowVersionColumn.ColumnName),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'RowVersion' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.RowVersionColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NLastUpdateUserID() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.LastUpdateUserIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.LastUpdateUserIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property LastUpdateUserID() As String
+            Get
+                Try 
+                    Return NullReplace.NStr(Me(Me.tableM_HtsWB13x02.LastUpdateUserIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'LastUpdateUserID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.LastUpdateUserIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NLastUpdateTime() As Object
+            Get
+                Return Me(Me.tableM_HtsWB13x02.LastUpdateTimeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.LastUpdateTimeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property LastUpdateTime() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableM_HtsWB13x02.LastUpdateTimeColumn.ColumnName),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x02' にある列 'LastUpdateTime' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_HtsWB13x02.LastUpdateTimeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo01_FromNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No01_FromColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo01_FromNull()
+            Me(Me.tableM_HtsWB13x02.No01_FromColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo01_ToNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No01_ToColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo01_ToNull()
+            Me(Me.tableM_HtsWB13x02.No01_ToColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo02Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No02Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo02Null()
+            Me(Me.tableM_HtsWB13x02.No02Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo03Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No03Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo03Null()
+            Me(Me.tableM_HtsWB13x02.No03Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo04Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No04Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo04Null()
+            Me(Me.tableM_HtsWB13x02.No04Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo05Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No05Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo05Null()
+            Me(Me.tableM_HtsWB13x02.No05Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo06Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No06Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo06Null()
+            Me(Me.tableM_HtsWB13x02.No06Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo07Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No07Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo07Null()
+            Me(Me.tableM_HtsWB13x02.No07Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo08Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No08Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo08Null()
+            Me(Me.tableM_HtsWB13x02.No08Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo09Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No09Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo09Null()
+            Me(Me.tableM_HtsWB13x02.No09Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo10Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No10Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo10Null()
+            Me(Me.tableM_HtsWB13x02.No10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo11Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No11Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo11Null()
+            Me(Me.tableM_HtsWB13x02.No11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo12Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No12Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo12Null()
+            Me(Me.tableM_HtsWB13x02.No12Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo13Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No13Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo13Null()
+            Me(Me.tableM_HtsWB13x02.No13Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo14Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No14Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo14Null()
+            Me(Me.tableM_HtsWB13x02.No14Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo15Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No15Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo15Null()
+            Me(Me.tableM_HtsWB13x02.No15Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo16Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No16Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo16Null()
+            Me(Me.tableM_HtsWB13x02.No16Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo17Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No17Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo17Null()
+            Me(Me.tableM_HtsWB13x02.No17Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo18Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No18Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo18Null()
+            Me(Me.tableM_HtsWB13x02.No18Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo19Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No19Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo19Null()
+            Me(Me.tableM_HtsWB13x02.No19Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo20Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No20Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo20Null()
+            Me(Me.tableM_HtsWB13x02.No20Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo21Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No21Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo21Null()
+            Me(Me.tableM_HtsWB13x02.No21Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo22Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No22Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo22Null()
+            Me(Me.tableM_HtsWB13x02.No22Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo23Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No23Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo23Null()
+            Me(Me.tableM_HtsWB13x02.No23Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo24Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No24Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo24Null()
+            Me(Me.tableM_HtsWB13x02.No24Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo25Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No25Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo25Null()
+            Me(Me.tableM_HtsWB13x02.No25Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo26Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No26Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo26Null()
+            Me(Me.tableM_HtsWB13x02.No26Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo27Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No27Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo27Null()
+            Me(Me.tableM_HtsWB13x02.No27Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo28Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No28Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo28Null()
+            Me(Me.tableM_HtsWB13x02.No28Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo29Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No29Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo29Null()
+            Me(Me.tableM_HtsWB13x02.No29Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo30Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No30Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo30Null()
+            Me(Me.tableM_HtsWB13x02.No30Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo31Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No31Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo31Null()
+            Me(Me.tableM_HtsWB13x02.No31Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo32Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No32Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo32Null()
+            Me(Me.tableM_HtsWB13x02.No32Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo33Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No33Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo33Null()
+            Me(Me.tableM_HtsWB13x02.No33Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo34Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No34Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo34Null()
+            Me(Me.tableM_HtsWB13x02.No34Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNo35Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.No35Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNo35Null()
+            Me(Me.tableM_HtsWB13x02.No35Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRowVersionNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.RowVersionColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRowVersionNull()
+            Me(Me.tableM_HtsWB13x02.RowVersionColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLastUpdateUserIDNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.LastUpdateUserIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLastUpdateUserIDNull()
+            Me(Me.tableM_HtsWB13x02.LastUpdateUserIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLastUpdateTimeNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWB13x02.LastUpdateTimeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLastUpdateTimeNull()
+            Me(Me.tableM_HtsWB13x02.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class M_HtsWB13x02RowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As M_HtsWB13x02Row
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As M_HtsWB13x02Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As M_HtsWB13x02Row
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace Pap05.Hts.Data2025
+Partial Class HtsB10x08MeisaiData
+End Class
+End Namespace

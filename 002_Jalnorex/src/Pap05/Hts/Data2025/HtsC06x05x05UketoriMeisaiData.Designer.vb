@@ -1,0 +1,1257 @@
+Option Strict Off
+Option Explicit On
+
+Imports Jalnorex.Pap05.Framework.Library
+
+Namespace Pap05.Hts.Data2025
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("HtsC06x05x05UketoriMeisaiData"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class HtsC06x05x05UketoriMeisaiData
+    Inherits Global.System.Data.DataSet
+    
+    Public Const TypeDataSetId As String = "HtsC06x05x05UketoriMeisaiData"
+    
+    Private tableM_HtsC06x05x05UketoriMeisai As M_HtsC06x05x05UketoriMeisaiDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("M_HtsC06x05x05UketoriMeisai")) Is Nothing) Then
+                MyBase.Tables.Add(New M_HtsC06x05x05UketoriMeisaiDataTable(ds.Tables("M_HtsC06x05x05UketoriMeisai")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property M_HtsC06x05x05UketoriMeisai() As M_HtsC06x05x05UketoriMeisaiDataTable
+        Get
+            Return Me.tableM_HtsC06x05x05UketoriMeisai
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As HtsC06x05x05UketoriMeisaiData = CType(MyBase.Clone,HtsC06x05x05UketoriMeisaiData)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("M_HtsC06x05x05UketoriMeisai")) Is Nothing) Then
+                MyBase.Tables.Add(New M_HtsC06x05x05UketoriMeisaiDataTable(ds.Tables("M_HtsC06x05x05UketoriMeisai")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableM_HtsC06x05x05UketoriMeisai = CType(MyBase.Tables("M_HtsC06x05x05UketoriMeisai"),M_HtsC06x05x05UketoriMeisaiDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableM_HtsC06x05x05UketoriMeisai) Is Nothing) Then
+                Me.tableM_HtsC06x05x05UketoriMeisai.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = TypeDataSetId
+        Me.Prefix = ""
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableM_HtsC06x05x05UketoriMeisai = New M_HtsC06x05x05UketoriMeisaiDataTable()
+        MyBase.Tables.Add(Me.tableM_HtsC06x05x05UketoriMeisai)
+        Me.CaseSensitive = true
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeM_HtsC06x05x05UketoriMeisai() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As HtsC06x05x05UketoriMeisaiData = New HtsC06x05x05UketoriMeisaiData()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub M_HtsC06x05x05UketoriMeisaiRowChangeEventHandler(ByVal sender As Object, ByVal e As M_HtsC06x05x05UketoriMeisaiRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class M_HtsC06x05x05UketoriMeisaiDataTable
+        Inherits Global.System.Data.TypedTableBase(Of M_HtsC06x05x05UketoriMeisaiRow)
+        
+        Private columnJimushoID As Global.System.Data.DataColumn
+        
+        Private columnNaibuID As Global.System.Data.DataColumn
+        
+        Private columnJigyoYoshikiKbn As Global.System.Data.DataColumn
+        
+        Private columnMeisaiID As Global.System.Data.DataColumn
+        
+        Private columnTochiYoto As Global.System.Data.DataColumn
+        
+        Private columnTochiAddress As Global.System.Data.DataColumn
+        
+        Private columnKarinushiName As Global.System.Data.DataColumn
+        
+        Private columnKarinushiAddress As Global.System.Data.DataColumn
+        
+        Private columnKeiyakuKikanDateFrom As Global.System.Data.DataColumn
+        
+        Private columnKeiyakuKikanDateTo As Global.System.Data.DataColumn
+        
+        Private columnUketoriChinshakuGaku As Global.System.Data.DataColumn
+        
+        Private columnUketoriBiko As Global.System.Data.DataColumn
+        
+        Private columnRowVersion As Global.System.Data.DataColumn
+        
+        Private columnLastUpdateUserID As Global.System.Data.DataColumn
+        
+        Private columnLastUpdateTime As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "M_HtsC06x05x05UketoriMeisai"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property JimushoIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJimushoID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NaibuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNaibuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property JigyoYoshikiKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJigyoYoshikiKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MeisaiIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMeisaiID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TochiYotoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTochiYoto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TochiAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTochiAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarinushiNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarinushiName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarinushiAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarinushiAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeiyakuKikanDateFromColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeiyakuKikanDateFrom
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeiyakuKikanDateToColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeiyakuKikanDateTo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UketoriChinshakuGakuColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUketoriChinshakuGaku
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UketoriBikoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUketoriBiko
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRowVersion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LastUpdateUserIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdateUserID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LastUpdateTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdateTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As M_HtsC06x05x05UketoriMeisaiRow
+            Get
+                Return CType(Me.Rows(index),M_HtsC06x05x05UketoriMeisaiRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_HtsC06x05x05UketoriMeisaiRowChanging As M_HtsC06x05x05UketoriMeisaiRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_HtsC06x05x05UketoriMeisaiRowChanged As M_HtsC06x05x05UketoriMeisaiRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_HtsC06x05x05UketoriMeisaiRowDeleting As M_HtsC06x05x05UketoriMeisaiRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_HtsC06x05x05UketoriMeisaiRowDeleted As M_HtsC06x05x05UketoriMeisaiRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddM_HtsC06x05x05UketoriMeisaiRow(ByVal row As M_HtsC06x05x05UketoriMeisaiRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddM_HtsC06x05x05UketoriMeisaiRow( _
+                    ByVal JimushoID As String,  _
+                    ByVal NaibuID As Integer,  _
+                    ByVal JigyoYoshikiKbn As String,  _
+                    ByVal MeisaiID As Integer,  _
+                    ByVal TochiYoto As String,  _
+                    ByVal TochiAddress As String,  _
+                    ByVal KarinushiName As String,  _
+                    ByVal KarinushiAddress As String,  _
+                    ByVal KeiyakuKikanDateFrom As Date,  _
+                    ByVal KeiyakuKikanDateTo As Date,  _
+                    ByVal UketoriChinshakuGaku As Decimal,  _
+                    ByVal UketoriBiko As String,  _
+                    ByVal RowVersion() As Byte,  _
+                    ByVal LastUpdateUserID As String,  _
+                    ByVal LastUpdateTime As Date) As M_HtsC06x05x05UketoriMeisaiRow
+            Dim rowM_HtsC06x05x05UketoriMeisaiRow As M_HtsC06x05x05UketoriMeisaiRow = CType(Me.NewRow,M_HtsC06x05x05UketoriMeisaiRow)
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, TochiYoto, TochiAddress, KarinushiName, KarinushiAddress, KeiyakuKikanDateFrom, KeiyakuKikanDateTo, UketoriChinshakuGaku, UketoriBiko, RowVersion, LastUpdateUserID, LastUpdateTime}
+            rowM_HtsC06x05x05UketoriMeisaiRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowM_HtsC06x05x05UketoriMeisaiRow)
+            Return rowM_HtsC06x05x05UketoriMeisaiRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDNaibuIDJigyoYoshikiKbnMeisaiID(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal JigyoYoshikiKbn As String, ByVal MeisaiID As Integer) As M_HtsC06x05x05UketoriMeisaiRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID}),M_HtsC06x05x05UketoriMeisaiRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As M_HtsC06x05x05UketoriMeisaiDataTable = CType(MyBase.Clone,M_HtsC06x05x05UketoriMeisaiDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New M_HtsC06x05x05UketoriMeisaiDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnJimushoID = MyBase.Columns("JimushoID")
+            Me.columnNaibuID = MyBase.Columns("NaibuID")
+            Me.columnJigyoYoshikiKbn = MyBase.Columns("JigyoYoshikiKbn")
+            Me.columnMeisaiID = MyBase.Columns("MeisaiID")
+            Me.columnTochiYoto = MyBase.Columns("TochiYoto")
+            Me.columnTochiAddress = MyBase.Columns("TochiAddress")
+            Me.columnKarinushiName = MyBase.Columns("KarinushiName")
+            Me.columnKarinushiAddress = MyBase.Columns("KarinushiAddress")
+            Me.columnKeiyakuKikanDateFrom = MyBase.Columns("KeiyakuKikanDateFrom")
+            Me.columnKeiyakuKikanDateTo = MyBase.Columns("KeiyakuKikanDateTo")
+            Me.columnUketoriChinshakuGaku = MyBase.Columns("UketoriChinshakuGaku")
+            Me.columnUketoriBiko = MyBase.Columns("UketoriBiko")
+            Me.columnRowVersion = MyBase.Columns("RowVersion")
+            Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
+            Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnJimushoID = New Global.System.Data.DataColumn("JimushoID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJimushoID)
+            Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNaibuID)
+            Me.columnJigyoYoshikiKbn = New Global.System.Data.DataColumn("JigyoYoshikiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJigyoYoshikiKbn)
+            Me.columnMeisaiID = New Global.System.Data.DataColumn("MeisaiID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMeisaiID)
+            Me.columnTochiYoto = New Global.System.Data.DataColumn("TochiYoto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTochiYoto)
+            Me.columnTochiAddress = New Global.System.Data.DataColumn("TochiAddress", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTochiAddress)
+            Me.columnKarinushiName = New Global.System.Data.DataColumn("KarinushiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarinushiName)
+            Me.columnKarinushiAddress = New Global.System.Data.DataColumn("KarinushiAddress", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarinushiAddress)
+            Me.columnKeiyakuKikanDateFrom = New Global.System.Data.DataColumn("KeiyakuKikanDateFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeiyakuKikanDateFrom)
+            Me.columnKeiyakuKikanDateTo = New Global.System.Data.DataColumn("KeiyakuKikanDateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeiyakuKikanDateTo)
+            Me.columnUketoriChinshakuGaku = New Global.System.Data.DataColumn("UketoriChinshakuGaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUketoriChinshakuGaku)
+            Me.columnUketoriBiko = New Global.System.Data.DataColumn("UketoriBiko", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUketoriBiko)
+            Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRowVersion)
+            Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdateUserID)
+            Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnJigyoYoshikiKbn, Me.columnMeisaiID}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnNaibuID.AllowDBNull = false
+            Me.columnJigyoYoshikiKbn.AllowDBNull = false
+            Me.columnMeisaiID.AllowDBNull = false
+            Me.CaseSensitive = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewM_HtsC06x05x05UketoriMeisaiRow() As M_HtsC06x05x05UketoriMeisaiRow
+            Return CType(Me.NewRow,M_HtsC06x05x05UketoriMeisaiRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New M_HtsC06x05x05UketoriMeisaiRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(M_HtsC06x05x05UketoriMeisaiRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent M_HtsC06x05x05UketoriMeisaiRowChanged(Me, New M_HtsC06x05x05UketoriMeisaiRowChangeEvent(CType(e.Row,M_HtsC06x05x05UketoriMeisaiRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent M_HtsC06x05x05UketoriMeisaiRowChanging(Me, New M_HtsC06x05x05UketoriMeisaiRowChangeEvent(CType(e.Row,M_HtsC06x05x05UketoriMeisaiRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent M_HtsC06x05x05UketoriMeisaiRowDeleted(Me, New M_HtsC06x05x05UketoriMeisaiRowChangeEvent(CType(e.Row,M_HtsC06x05x05UketoriMeisaiRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent M_HtsC06x05x05UketoriMeisaiRowDeleting(Me, New M_HtsC06x05x05UketoriMeisaiRowChangeEvent(CType(e.Row,M_HtsC06x05x05UketoriMeisaiRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveM_HtsC06x05x05UketoriMeisaiRow(ByVal row As M_HtsC06x05x05UketoriMeisaiRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As HtsC06x05x05UketoriMeisaiData = New HtsC06x05x05UketoriMeisaiData()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "M_HtsC06x05x05UketoriMeisaiDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class M_HtsC06x05x05UketoriMeisaiRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableM_HtsC06x05x05UketoriMeisai As M_HtsC06x05x05UketoriMeisaiDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableM_HtsC06x05x05UketoriMeisai = CType(Me.Table,M_HtsC06x05x05UketoriMeisaiDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJimushoID() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.JimushoIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JimushoID() As String
+          Get
+            Return NullReplace.NStr(Me(Me.tableM_HtsC06x05x05UketoriMeisai.JimushoIDColumn.ColumnName))
+          End Get
+          Set(ByVal value As String)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.JimushoIDColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNaibuID() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.NaibuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.NaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property NaibuID() As Integer
+          Get
+            Return NullReplace.NInt(Me(Me.tableM_HtsC06x05x05UketoriMeisai.NaibuIDColumn.ColumnName))
+          End Get
+          Set(ByVal value As Integer)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.NaibuIDColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoYoshikiKbn() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.JigyoYoshikiKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.JigyoYoshikiKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoYoshikiKbn() As String
+          Get
+            Return NullReplace.NStr(Me(Me.tableM_HtsC06x05x05UketoriMeisai.JigyoYoshikiKbnColumn.ColumnName))
+          End Get
+          Set(ByVal value As String)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.JigyoYoshikiKbnColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NMeisaiID() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.MeisaiIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.MeisaiIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property MeisaiID() As Integer
+          Get
+            Return NullReplace.NInt(Me(Me.tableM_HtsC06x05x05UketoriMeisai.MeisaiIDColumn.ColumnName))
+          End Get
+          Set(ByVal value As Integer)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.MeisaiIDColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTochiYoto() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.TochiYotoColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.TochiYotoColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property TochiYoto() As String
+          Get
+            Try 
+              Return NullReplace.NStr(Me(Me.tableM_HtsC06x05x05UketoriMeisai.TochiYotoColumn.ColumnName))
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'TochiYoto' の値は DBNull です。", e)
+            End Try
+          End Get
+          Set(ByVal value As String)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.TochiYotoColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTochiAddress() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.TochiAddressColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.TochiAddressColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property TochiAddress() As String
+          Get
+            Try 
+              Return NullReplace.NStr(Me(Me.tableM_HtsC06x05x05UketoriMeisai.TochiAddressColumn.ColumnName))
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'TochiAddress' の値は DBNull です。", e)
+            End Try
+          End Get
+          Set(ByVal value As String)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.TochiAddressColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarinushiName() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarinushiName() As String
+          Get
+            Try 
+              Return NullReplace.NStr(Me(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiNameColumn.ColumnName))
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'KarinushiName' の値は DBNull です。", e)
+            End Try
+          End Get
+          Set(ByVal value As String)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiNameColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarinushiAddress() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiAddressColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiAddressColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarinushiAddress() As String
+          Get
+            Try 
+              Return NullReplace.NStr(Me(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiAddressColumn.ColumnName))
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'KarinushiAddress' の値は DBNull です。", e)
+            End Try
+          End Get
+          Set(ByVal value As String)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiAddressColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKeiyakuKikanDateFrom() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateFromColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateFromColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KeiyakuKikanDateFrom() As Date
+          Get
+            Try 
+              Return CType(Me(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateFromColumn.ColumnName),Date)
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'KeiyakuKikanDateFrom' の値は DBNu"& _ 
+                      "ll です。", e)
+            End Try
+          End Get
+          Set(ByVal value As Date)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateFromColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKeiyakuKikanDateTo() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateToColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateToColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KeiyakuKikanDateTo() As Date
+          Get
+            Try 
+              Return CType(Me(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateToColumn.ColumnName),Date)
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'KeiyakuKikanDateTo' の値は DBNul"& _ 
+                      "l です。", e)
+            End Try
+          End Get
+          Set(ByVal value As Date)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateToColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NUketoriChinshakuGaku() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriChinshakuGakuColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriChinshakuGakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property UketoriChinshakuGaku() As Decimal
+          Get
+            Try 
+              Return NullReplace.NDec(Me(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriChinshakuGakuColumn.ColumnName))
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'UketoriChinshakuGaku' の値は DBN"& _ 
+                      "ull です。", e)
+            End Try
+          End Get
+          Set(ByVal value As Decimal)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriChinshakuGakuColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NUketoriBiko() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriBikoColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriBikoColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property UketoriBiko() As String
+          Get
+            Try 
+              Return NullReplace.NStr(Me(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriBikoColumn.ColumnName))
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'UketoriBiko' の値は DBNull です"& _ 
+                      "。", e)
+            End Try
+          End Get
+          Set(ByVal value As String)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriBikoColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NRowVersion() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.RowVersionColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.RowVersionColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property RowVersion() As Byte()
+          Get
+            Try 
+              Return CType(Me(Me.tableM_HtsC06x05x05UketoriMeisai.RowVersionColumn.ColumnName),Byte())
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'RowVersion' の値は DBNull です。", e)
+            End Try
+          End Get
+          Set(ByVal value As Byte())
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.RowVersionColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NLastUpdateUserID() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateUserIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateUserIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property LastUpdateUserID() As String
+          Get
+            Try 
+              Return NullReplace.NStr(Me(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateUserIDColumn.ColumnName))
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'LastUpdateUserID' の値は DBNull "& _ 
+                      "です。", e)
+            End Try
+          End Get
+          Set(ByVal value As String)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateUserIDColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NLastUpdateTime() As Object
+            Get
+                Return Me(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateTimeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateTimeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property LastUpdateTime() As Date
+          Get
+            Try 
+              Return CType(Me(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateTimeColumn.ColumnName),Date)
+            Catch e As Global.System.InvalidCastException
+              Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05UketoriMeisai' にある列 'LastUpdateTime' の値は DBNull です"& _ 
+                      "。", e)
+            End Try
+          End Get
+          Set(ByVal value As Date)
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateTimeColumn.ColumnName) = value
+          End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTochiYotoNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.TochiYotoColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTochiYotoNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.TochiYotoColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTochiAddressNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.TochiAddressColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTochiAddressNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.TochiAddressColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarinushiNameNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarinushiNameNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarinushiAddressNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiAddressColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarinushiAddressNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.KarinushiAddressColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKeiyakuKikanDateFromNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateFromColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKeiyakuKikanDateFromNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateFromColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKeiyakuKikanDateToNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateToColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKeiyakuKikanDateToNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.KeiyakuKikanDateToColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsUketoriChinshakuGakuNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriChinshakuGakuColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetUketoriChinshakuGakuNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriChinshakuGakuColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsUketoriBikoNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriBikoColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetUketoriBikoNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.UketoriBikoColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRowVersionNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.RowVersionColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRowVersionNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.RowVersionColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLastUpdateUserIDNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateUserIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLastUpdateUserIDNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateUserIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLastUpdateTimeNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateTimeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLastUpdateTimeNull()
+            Me(Me.tableM_HtsC06x05x05UketoriMeisai.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class M_HtsC06x05x05UketoriMeisaiRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As M_HtsC06x05x05UketoriMeisaiRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As M_HtsC06x05x05UketoriMeisaiRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As M_HtsC06x05x05UketoriMeisaiRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class
+End Namespace

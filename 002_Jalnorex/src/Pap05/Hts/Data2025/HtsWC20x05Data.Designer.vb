@@ -1,0 +1,2423 @@
+Option Strict Off
+Option Explicit On
+
+Namespace Pap05.Hts.Data2025
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("HtsWC20x05Data"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class HtsWC20x05Data
+    Inherits Global.System.Data.DataSet
+
+    Public Const TypeDataSetId As String = "HtsWC20x05Data"
+
+    Private tableM_HtsWC20x05 As M_HtsWC20x05DataTable
+
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Sub New()
+        MyBase.New()
+        Me.BeginInit()
+        Me.InitClass()
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit()
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, False)
+
+        If (Me.IsBinarySerialized(info, context) = True) Then
+            Me.InitVars(False)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("M_HtsWC20x05")) Is Nothing) Then
+                MyBase.Tables.Add(New M_HtsWC20x05DataTable(ds.Tables("M_HtsWC20x05")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, False, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars()
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property M_HtsWC20x05() As M_HtsWC20x05DataTable
+        Get
+            Return Me.tableM_HtsWC20x05
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+     Global.System.ComponentModel.BrowsableAttribute(True), _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)> _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set(ByVal value As Global.System.Data.SchemaSerializationMode)
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)> _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)> _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit()
+        Me.InitClass()
+        Me.EndInit()
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+    Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As HtsWC20x05Data = CType(MyBase.Clone, HtsWC20x05Data)
+        cln.InitVars()
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset()
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("M_HtsWC20x05")) Is Nothing) Then
+                MyBase.Tables.Add(New M_HtsWC20x05DataTable(ds.Tables("M_HtsWC20x05")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, False, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars()
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars()
+        End If
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(True)
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+    Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableM_HtsWC20x05 = CType(MyBase.Tables("M_HtsWC20x05"), M_HtsWC20x05DataTable)
+        If (initTable = True) Then
+            If (Not (Me.tableM_HtsWC20x05) Is Nothing) Then
+                Me.tableM_HtsWC20x05.InitVars()
+            End If
+        End If
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Sub InitClass()
+        Me.DataSetName = TypeDataSetId ' "HtsWC20x05Data"
+        Me.Prefix = ""
+        Me.EnforceConstraints = True
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableM_HtsWC20x05 = New M_HtsWC20x05DataTable()
+        MyBase.Tables.Add(Me.tableM_HtsWC20x05)
+        Me.CaseSensitive = True
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializeM_HtsWC20x05() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars()
+        End If
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As HtsWC20x05Data = New HtsWC20x05Data()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current, Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+
+                        Do While ((s1.Position <> s1.Length) _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+
+
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close()
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close()
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Delegate Sub M_HtsWC20x05RowChangeEventHandler(ByVal sender As Object, ByVal e As M_HtsWC20x05RowChangeEvent)
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(), _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")> _
+    Partial Public Class M_HtsWC20x05DataTable
+        Inherits Global.System.Data.TypedTableBase(Of M_HtsWC20x05Row)
+
+        Private columnJimushoID As Global.System.Data.DataColumn
+
+        Private columnNaibuID As Global.System.Data.DataColumn
+
+        Private columnPageNumber As Global.System.Data.DataColumn
+
+        Private columnShikuchosonCode As Global.System.Data.DataColumn
+
+        Private columnTodofukenName As Global.System.Data.DataColumn
+
+        Private columnShichosonName As Global.System.Data.DataColumn
+
+        Private columnNo01_M1_Col1 As Global.System.Data.DataColumn
+
+        Private columnNo01_M1_Col2 As Global.System.Data.DataColumn
+
+        Private columnNo01_M1_Col3 As Global.System.Data.DataColumn
+
+        Private columnNo01_M1_Col4 As Global.System.Data.DataColumn
+
+        Private columnNo01_M2_Col1 As Global.System.Data.DataColumn
+
+        Private columnNo01_M2_Col2 As Global.System.Data.DataColumn
+
+        Private columnNo01_M2_Col3 As Global.System.Data.DataColumn
+
+        Private columnNo01_M2_Col4 As Global.System.Data.DataColumn
+
+        Private columnNo01_M3_Col1 As Global.System.Data.DataColumn
+
+        Private columnNo01_M3_Col2 As Global.System.Data.DataColumn
+
+        Private columnNo01_M3_Col3 As Global.System.Data.DataColumn
+
+        Private columnNo01_M3_Col4 As Global.System.Data.DataColumn
+
+        Private columnNo01_M4_Col1 As Global.System.Data.DataColumn
+
+        Private columnNo01_M4_Col2 As Global.System.Data.DataColumn
+
+        Private columnNo01_M4_Col3 As Global.System.Data.DataColumn
+
+        Private columnNo01_M4_Col4 As Global.System.Data.DataColumn
+
+        Private columnNo01_M5_Col1 As Global.System.Data.DataColumn
+
+        Private columnNo01_M5_Col2 As Global.System.Data.DataColumn
+
+        Private columnNo01_M5_Col3 As Global.System.Data.DataColumn
+
+        Private columnNo01_M5_Col4 As Global.System.Data.DataColumn
+
+        Private columnNo02 As Global.System.Data.DataColumn
+
+        Private columnNo03_Col1 As Global.System.Data.DataColumn
+
+        Private columnNo03_Col2 As Global.System.Data.DataColumn
+
+        Private columnNo04_Col1 As Global.System.Data.DataColumn
+
+        Private columnNo05 As Global.System.Data.DataColumn
+
+        Private columnNo06 As Global.System.Data.DataColumn
+
+        Private columnNo07 As Global.System.Data.DataColumn
+
+        Private columnNo08 As Global.System.Data.DataColumn
+
+        Private columnNo09 As Global.System.Data.DataColumn
+
+        Private columnRowVersion As Global.System.Data.DataColumn
+
+        Private columnLastUpdateUserID As Global.System.Data.DataColumn
+
+        Private columnLastUpdateTime As Global.System.Data.DataColumn
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub New()
+            MyBase.New()
+            Me.TableName = "M_HtsWC20x05"
+            Me.BeginInit()
+            Me.InitClass()
+            Me.EndInit()
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New()
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars()
+        End Sub
+
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property JimushoIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJimushoID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property NaibuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNaibuID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property PageNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPageNumber
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property ShikuchosonCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShikuchosonCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property TodofukenNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTodofukenName
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property ShichosonNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShichosonName
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M1_Col1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M1_Col1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M1_Col2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M1_Col2
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M1_Col3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M1_Col3
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M1_Col4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M1_Col4
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M2_Col1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M2_Col1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M2_Col2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M2_Col2
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M2_Col3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M2_Col3
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M2_Col4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M2_Col4
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M3_Col1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M3_Col1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M3_Col2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M3_Col2
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M3_Col3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M3_Col3
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M3_Col4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M3_Col4
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M4_Col1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M4_Col1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M4_Col2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M4_Col2
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M4_Col3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M4_Col3
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M4_Col4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M4_Col4
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M5_Col1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M5_Col1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M5_Col2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M5_Col2
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M5_Col3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M5_Col3
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No01_M5_Col4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo01_M5_Col4
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No02Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo02
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No03_Col1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo03_Col1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No03_Col2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo03_Col2
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No04_Col1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo04_Col1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No05Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo05
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No06Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo06
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No07Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo07
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No08Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo08
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property No09Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo09
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRowVersion
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property LastUpdateUserIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdateUserID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property LastUpdateTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdateTime
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+         Global.System.ComponentModel.Browsable(False)> _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As M_HtsWC20x05Row
+            Get
+                Return CType(Me.Rows(index), M_HtsWC20x05Row)
+            End Get
+        End Property
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event M_HtsWC20x05RowChanging As M_HtsWC20x05RowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event M_HtsWC20x05RowChanged As M_HtsWC20x05RowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event M_HtsWC20x05RowDeleting As M_HtsWC20x05RowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event M_HtsWC20x05RowDeleted As M_HtsWC20x05RowChangeEventHandler
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Overloads Sub AddM_HtsWC20x05Row(ByVal row As M_HtsWC20x05Row)
+            Me.Rows.Add(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Overloads Function AddM_HtsWC20x05Row( _
+                    ByVal JimushoID As String, _
+                    ByVal NaibuID As Integer, _
+                    ByVal PageNumber As Integer, _
+                    ByVal ShikuchosonCode As String, _
+                    ByVal TodofukenName As String, _
+                    ByVal ShichosonName As String, _
+                    ByVal No01_M1_Col1 As Date, _
+                    ByVal No01_M1_Col2 As String, _
+                    ByVal No01_M1_Col3 As String, _
+                    ByVal No01_M1_Col4 As Decimal, _
+                    ByVal No01_M2_Col1 As Date, _
+                    ByVal No01_M2_Col2 As String, _
+                    ByVal No01_M2_Col3 As String, _
+                    ByVal No01_M2_Col4 As Decimal, _
+                    ByVal No01_M3_Col1 As Date, _
+                    ByVal No01_M3_Col2 As String, _
+                    ByVal No01_M3_Col3 As String, _
+                    ByVal No01_M3_Col4 As Decimal, _
+                    ByVal No01_M4_Col1 As Date, _
+                    ByVal No01_M4_Col2 As String, _
+                    ByVal No01_M4_Col3 As String, _
+                    ByVal No01_M4_Col4 As Decimal, _
+                    ByVal No01_M5_Col1 As Date, _
+                    ByVal No01_M5_Col2 As String, _
+                    ByVal No01_M5_Col3 As String, _
+                    ByVal No01_M5_Col4 As Decimal, _
+                    ByVal No02 As Decimal, _
+                    ByVal No03_Col1 As Decimal, _
+                    ByVal No03_Col2 As Decimal, _
+                    ByVal No04_Col1 As Decimal, _
+                    ByVal No05 As Decimal, _
+                    ByVal No06 As Decimal, _
+                    ByVal No07 As Decimal, _
+                    ByVal No08 As Decimal, _
+                    ByVal No09 As Decimal, _
+                    ByVal RowVersion As Byte(), _
+                    ByVal LastUpdateUserID As String, _
+                    ByVal LastUpdateTime As Date) As M_HtsWC20x05Row
+            Dim rowM_HtsWC20x05Row As M_HtsWC20x05Row = CType(Me.NewRow, M_HtsWC20x05Row)
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, PageNumber, ShikuchosonCode, TodofukenName, ShichosonName, No01_M1_Col1, No01_M1_Col2, No01_M1_Col3, No01_M1_Col4, No01_M2_Col1, No01_M2_Col2, No01_M2_Col3, No01_M2_Col4, No01_M3_Col1, No01_M3_Col2, No01_M3_Col3, No01_M3_Col4, No01_M4_Col1, No01_M4_Col2, No01_M4_Col3, No01_M4_Col4, No01_M5_Col1, No01_M5_Col2, No01_M5_Col3, No01_M5_Col4, No02, No03_Col1, No03_Col2, No04_Col1, No05, No06, No07, No08, No09, RowVersion, LastUpdateUserID, LastUpdateTime}
+            rowM_HtsWC20x05Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowM_HtsWC20x05Row)
+            Return rowM_HtsWC20x05Row
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function FindByJimushoIDNaibuIDPageNumber(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal PageNumber As Integer) As M_HtsWC20x05Row
+            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID, PageNumber}), M_HtsWC20x05Row)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As M_HtsWC20x05DataTable = CType(MyBase.Clone, M_HtsWC20x05DataTable)
+            cln.InitVars()
+            Return cln
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New M_HtsWC20x05DataTable()
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub InitVars()
+            Me.columnJimushoID = MyBase.Columns("JimushoID")
+            Me.columnNaibuID = MyBase.Columns("NaibuID")
+            Me.columnPageNumber = MyBase.Columns("PageNumber")
+            Me.columnShikuchosonCode = MyBase.Columns("ShikuchosonCode")
+            Me.columnTodofukenName = MyBase.Columns("TodofukenName")
+            Me.columnShichosonName = MyBase.Columns("ShichosonName")
+            Me.columnNo01_M1_Col1 = MyBase.Columns("No01_M1_Col1")
+            Me.columnNo01_M1_Col2 = MyBase.Columns("No01_M1_Col2")
+            Me.columnNo01_M1_Col3 = MyBase.Columns("No01_M1_Col3")
+            Me.columnNo01_M1_Col4 = MyBase.Columns("No01_M1_Col4")
+            Me.columnNo01_M2_Col1 = MyBase.Columns("No01_M2_Col1")
+            Me.columnNo01_M2_Col2 = MyBase.Columns("No01_M2_Col2")
+            Me.columnNo01_M2_Col3 = MyBase.Columns("No01_M2_Col3")
+            Me.columnNo01_M2_Col4 = MyBase.Columns("No01_M2_Col4")
+            Me.columnNo01_M3_Col1 = MyBase.Columns("No01_M3_Col1")
+            Me.columnNo01_M3_Col2 = MyBase.Columns("No01_M3_Col2")
+            Me.columnNo01_M3_Col3 = MyBase.Columns("No01_M3_Col3")
+            Me.columnNo01_M3_Col4 = MyBase.Columns("No01_M3_Col4")
+            Me.columnNo01_M4_Col1 = MyBase.Columns("No01_M4_Col1")
+            Me.columnNo01_M4_Col2 = MyBase.Columns("No01_M4_Col2")
+            Me.columnNo01_M4_Col3 = MyBase.Columns("No01_M4_Col3")
+            Me.columnNo01_M4_Col4 = MyBase.Columns("No01_M4_Col4")
+            Me.columnNo01_M5_Col1 = MyBase.Columns("No01_M5_Col1")
+            Me.columnNo01_M5_Col2 = MyBase.Columns("No01_M5_Col2")
+            Me.columnNo01_M5_Col3 = MyBase.Columns("No01_M5_Col3")
+            Me.columnNo01_M5_Col4 = MyBase.Columns("No01_M5_Col4")
+            Me.columnNo02 = MyBase.Columns("No02")
+            Me.columnNo03_Col1 = MyBase.Columns("No03_Col1")
+            Me.columnNo03_Col2 = MyBase.Columns("No03_Col2")
+            Me.columnNo04_Col1 = MyBase.Columns("No04_Col1")
+            Me.columnNo05 = MyBase.Columns("No05")
+            Me.columnNo06 = MyBase.Columns("No06")
+            Me.columnNo07 = MyBase.Columns("No07")
+            Me.columnNo08 = MyBase.Columns("No08")
+            Me.columnNo09 = MyBase.Columns("No09")
+            Me.columnRowVersion = MyBase.Columns("RowVersion")
+            Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
+            Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Private Sub InitClass()
+            Me.columnJimushoID = New Global.System.Data.DataColumn("JimushoID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJimushoID)
+            Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNaibuID)
+            Me.columnPageNumber = New Global.System.Data.DataColumn("PageNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPageNumber)
+            Me.columnShikuchosonCode = New Global.System.Data.DataColumn("ShikuchosonCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShikuchosonCode)
+            Me.columnTodofukenName = New Global.System.Data.DataColumn("TodofukenName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTodofukenName)
+            Me.columnShichosonName = New Global.System.Data.DataColumn("ShichosonName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShichosonName)
+            Me.columnNo01_M1_Col1 = New Global.System.Data.DataColumn("No01_M1_Col1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M1_Col1)
+            Me.columnNo01_M1_Col2 = New Global.System.Data.DataColumn("No01_M1_Col2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M1_Col2)
+            Me.columnNo01_M1_Col3 = New Global.System.Data.DataColumn("No01_M1_Col3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M1_Col3)
+            Me.columnNo01_M1_Col4 = New Global.System.Data.DataColumn("No01_M1_Col4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M1_Col4)
+            Me.columnNo01_M2_Col1 = New Global.System.Data.DataColumn("No01_M2_Col1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M2_Col1)
+            Me.columnNo01_M2_Col2 = New Global.System.Data.DataColumn("No01_M2_Col2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M2_Col2)
+            Me.columnNo01_M2_Col3 = New Global.System.Data.DataColumn("No01_M2_Col3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M2_Col3)
+            Me.columnNo01_M2_Col4 = New Global.System.Data.DataColumn("No01_M2_Col4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M2_Col4)
+            Me.columnNo01_M3_Col1 = New Global.System.Data.DataColumn("No01_M3_Col1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M3_Col1)
+            Me.columnNo01_M3_Col2 = New Global.System.Data.DataColumn("No01_M3_Col2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M3_Col2)
+            Me.columnNo01_M3_Col3 = New Global.System.Data.DataColumn("No01_M3_Col3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M3_Col3)
+            Me.columnNo01_M3_Col4 = New Global.System.Data.DataColumn("No01_M3_Col4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M3_Col4)
+            Me.columnNo01_M4_Col1 = New Global.System.Data.DataColumn("No01_M4_Col1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M4_Col1)
+            Me.columnNo01_M4_Col2 = New Global.System.Data.DataColumn("No01_M4_Col2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M4_Col2)
+            Me.columnNo01_M4_Col3 = New Global.System.Data.DataColumn("No01_M4_Col3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M4_Col3)
+            Me.columnNo01_M4_Col4 = New Global.System.Data.DataColumn("No01_M4_Col4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M4_Col4)
+            Me.columnNo01_M5_Col1 = New Global.System.Data.DataColumn("No01_M5_Col1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M5_Col1)
+            Me.columnNo01_M5_Col2 = New Global.System.Data.DataColumn("No01_M5_Col2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M5_Col2)
+            Me.columnNo01_M5_Col3 = New Global.System.Data.DataColumn("No01_M5_Col3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M5_Col3)
+            Me.columnNo01_M5_Col4 = New Global.System.Data.DataColumn("No01_M5_Col4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo01_M5_Col4)
+            Me.columnNo02 = New Global.System.Data.DataColumn("No02", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo02)
+            Me.columnNo03_Col1 = New Global.System.Data.DataColumn("No03_Col1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo03_Col1)
+            Me.columnNo03_Col2 = New Global.System.Data.DataColumn("No03_Col2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo03_Col2)
+            Me.columnNo04_Col1 = New Global.System.Data.DataColumn("No04_Col1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo04_Col1)
+            Me.columnNo05 = New Global.System.Data.DataColumn("No05", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo05)
+            Me.columnNo06 = New Global.System.Data.DataColumn("No06", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo06)
+            Me.columnNo07 = New Global.System.Data.DataColumn("No07", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo07)
+            Me.columnNo08 = New Global.System.Data.DataColumn("No08", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo08)
+            Me.columnNo09 = New Global.System.Data.DataColumn("No09", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo09)
+            Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRowVersion)
+            Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdateUserID)
+            Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnPageNumber}, True))
+            Me.columnJimushoID.AllowDBNull = False
+            Me.columnNaibuID.AllowDBNull = False
+            Me.columnPageNumber.AllowDBNull = False
+            Me.CaseSensitive = True
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function NewM_HtsWC20x05Row() As M_HtsWC20x05Row
+            Return CType(Me.NewRow, M_HtsWC20x05Row)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New M_HtsWC20x05Row(builder)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(M_HtsWC20x05Row)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.M_HtsWC20x05RowChangedEvent) Is Nothing) Then
+                RaiseEvent M_HtsWC20x05RowChanged(Me, New M_HtsWC20x05RowChangeEvent(CType(e.Row, M_HtsWC20x05Row), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.M_HtsWC20x05RowChangingEvent) Is Nothing) Then
+                RaiseEvent M_HtsWC20x05RowChanging(Me, New M_HtsWC20x05RowChangeEvent(CType(e.Row, M_HtsWC20x05Row), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.M_HtsWC20x05RowDeletedEvent) Is Nothing) Then
+                RaiseEvent M_HtsWC20x05RowDeleted(Me, New M_HtsWC20x05RowChangeEvent(CType(e.Row, M_HtsWC20x05Row), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.M_HtsWC20x05RowDeletingEvent) Is Nothing) Then
+                RaiseEvent M_HtsWC20x05RowDeleting(Me, New M_HtsWC20x05RowChangeEvent(CType(e.Row, M_HtsWC20x05Row), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub RemoveM_HtsWC20x05Row(ByVal row As M_HtsWC20x05Row)
+            Me.Rows.Remove(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As HtsWC20x05Data = New HtsWC20x05Data()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "M_HtsWC20x05DataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current, Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+
+                            Do While ((s1.Position <> s1.Length) _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+
+
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close()
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close()
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class M_HtsWC20x05Row
+        Inherits Global.System.Data.DataRow
+
+        Private tableM_HtsWC20x05 As M_HtsWC20x05DataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableM_HtsWC20x05 = CType(Me.Table, M_HtsWC20x05DataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NJimushoID() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.JimushoIDColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property JimushoID() As String
+            Get
+                Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.JimushoIDColumn.ColumnName))
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNaibuID() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.NaibuIDColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.NaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property NaibuID() As Integer
+            Get
+                Return Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWC20x05.NaibuIDColumn.ColumnName))
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableM_HtsWC20x05.NaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NPageNumber() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.PageNumberColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.PageNumberColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property PageNumber() As Integer
+            Get
+                Return Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWC20x05.PageNumberColumn.ColumnName))
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableM_HtsWC20x05.PageNumberColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NShikuchosonCode() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.ShikuchosonCodeColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.ShikuchosonCodeColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property ShikuchosonCode() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.ShikuchosonCodeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'ShikuchosonCode' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.ShikuchosonCodeColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTodofukenName() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.TodofukenNameColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.TodofukenNameColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property TodofukenName() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.TodofukenNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'TodofukenName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.TodofukenNameColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NShichosonName() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.ShichosonNameColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.ShichosonNameColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property ShichosonName() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.ShichosonNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'ShichosonName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.ShichosonNameColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M1_Col1() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M1_Col1Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M1_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M1_Col1() As Date
+            Get
+                Try
+                    Return CType(Me(Me.tableM_HtsWC20x05.No01_M1_Col1Column.ColumnName), Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M1_Col1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Date)
+                Me(Me.tableM_HtsWC20x05.No01_M1_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M1_Col2() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M1_Col2Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M1_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M1_Col2() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.No01_M1_Col2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M1_Col2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.No01_M1_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M1_Col3() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M1_Col3Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M1_Col3Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M1_Col3() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.No01_M1_Col3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M1_Col3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.No01_M1_Col3Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M1_Col4() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M1_Col4Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M1_Col4Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M1_Col4() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No01_M1_Col4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M1_Col4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No01_M1_Col4Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M2_Col1() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M2_Col1Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M2_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M2_Col1() As Date
+            Get
+                Try
+                    Return CType(Me(Me.tableM_HtsWC20x05.No01_M2_Col1Column.ColumnName), Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M2_Col1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Date)
+                Me(Me.tableM_HtsWC20x05.No01_M2_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M2_Col2() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M2_Col2Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M2_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M2_Col2() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.No01_M2_Col2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M2_Col2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.No01_M2_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M2_Col3() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M2_Col3Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M2_Col3Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M2_Col3() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.No01_M2_Col3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M2_Col3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.No01_M2_Col3Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M2_Col4() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M2_Col4Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M2_Col4Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M2_Col4() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No01_M2_Col4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M2_Col4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No01_M2_Col4Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M3_Col1() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M3_Col1Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M3_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M3_Col1() As Date
+            Get
+                Try
+                    Return CType(Me(Me.tableM_HtsWC20x05.No01_M3_Col1Column.ColumnName), Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M3_Col1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Date)
+                Me(Me.tableM_HtsWC20x05.No01_M3_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M3_Col2() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M3_Col2Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M3_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M3_Col2() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.No01_M3_Col2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M3_Col2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.No01_M3_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M3_Col3() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M3_Col3Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M3_Col3Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M3_Col3() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.No01_M3_Col3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M3_Col3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.No01_M3_Col3Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M3_Col4() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M3_Col4Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M3_Col4Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M3_Col4() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No01_M3_Col4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M3_Col4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No01_M3_Col4Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M4_Col1() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M4_Col1Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M4_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M4_Col1() As Date
+            Get
+                Try
+                    Return CType(Me(Me.tableM_HtsWC20x05.No01_M4_Col1Column.ColumnName), Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M4_Col1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Date)
+                Me(Me.tableM_HtsWC20x05.No01_M4_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M4_Col2() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M4_Col2Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M4_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M4_Col2() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.No01_M4_Col2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M4_Col2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.No01_M4_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M4_Col3() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M4_Col3Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M4_Col3Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M4_Col3() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.No01_M4_Col3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M4_Col3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.No01_M4_Col3Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M4_Col4() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M4_Col4Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M4_Col4Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M4_Col4() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No01_M4_Col4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M4_Col4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No01_M4_Col4Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M5_Col1() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M5_Col1Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M5_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M5_Col1() As Date
+            Get
+                Try
+                    Return CType(Me(Me.tableM_HtsWC20x05.No01_M5_Col1Column.ColumnName), Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M5_Col1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Date)
+                Me(Me.tableM_HtsWC20x05.No01_M5_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M5_Col2() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M5_Col2Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M5_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M5_Col2() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.No01_M5_Col2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M5_Col2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.No01_M5_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M5_Col3() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M5_Col3Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M5_Col3Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M5_Col3() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.No01_M5_Col3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M5_Col3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.No01_M5_Col3Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo01_M5_Col4() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No01_M5_Col4Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No01_M5_Col4Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No01_M5_Col4() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No01_M5_Col4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No01_M5_Col4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No01_M5_Col4Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo02() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No02Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No02Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No02() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No02Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No02' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No02Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo03_Col1() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No03_Col1Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No03_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No03_Col1() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No03_Col1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No03_Col1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No03_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo03_Col2() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No03_Col2Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No03_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No03_Col2() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No03_Col2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No03_Col2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No03_Col2Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo04_Col1() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No04_Col1Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No04_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No04_Col1() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No04_Col1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No04_Col1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No04_Col1Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo05() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No05Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No05Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No05() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No05Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No05' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No05Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo06() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No06Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No06Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No06() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No06Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No06' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No06Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo07() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No07Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No07Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No07() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No07Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No07' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No07Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo08() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No08Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No08Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No08() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No08Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No08' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No08Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNo09() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.No09Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.No09Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property No09() As Decimal
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC20x05.No09Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'No09' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableM_HtsWC20x05.No09Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NRowVersion() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.RowVersionColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.RowVersionColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property RowVersion() As Byte()
+            Get
+                Try
+                    Return CType(Me(Me.tableM_HtsWC20x05.RowVersionColumn.ColumnName), Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'RowVersion' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Byte())
+                Me(Me.tableM_HtsWC20x05.RowVersionColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NLastUpdateUserID() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.LastUpdateUserIDColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.LastUpdateUserIDColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property LastUpdateUserID() As String
+            Get
+                Try
+                    Return Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC20x05.LastUpdateUserIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'LastUpdateUserID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableM_HtsWC20x05.LastUpdateUserIDColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NLastUpdateTime() As Object
+            Get
+                Return Me(Me.tableM_HtsWC20x05.LastUpdateTimeColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableM_HtsWC20x05.LastUpdateTimeColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property LastUpdateTime() As Date
+            Get
+                Try
+                    Return CType(Me(Me.tableM_HtsWC20x05.LastUpdateTimeColumn.ColumnName), Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC20x05' にある列 'LastUpdateTime' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Date)
+                Me(Me.tableM_HtsWC20x05.LastUpdateTimeColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsShikuchosonCodeNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.ShikuchosonCodeColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetShikuchosonCodeNull()
+            Me(Me.tableM_HtsWC20x05.ShikuchosonCodeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTodofukenNameNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.TodofukenNameColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTodofukenNameNull()
+            Me(Me.tableM_HtsWC20x05.TodofukenNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsShichosonNameNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.ShichosonNameColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetShichosonNameNull()
+            Me(Me.tableM_HtsWC20x05.ShichosonNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M1_Col1Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M1_Col1Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M1_Col1Null()
+            Me(Me.tableM_HtsWC20x05.No01_M1_Col1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M1_Col2Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M1_Col2Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M1_Col2Null()
+            Me(Me.tableM_HtsWC20x05.No01_M1_Col2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M1_Col3Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M1_Col3Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M1_Col3Null()
+            Me(Me.tableM_HtsWC20x05.No01_M1_Col3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M1_Col4Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M1_Col4Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M1_Col4Null()
+            Me(Me.tableM_HtsWC20x05.No01_M1_Col4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M2_Col1Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M2_Col1Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M2_Col1Null()
+            Me(Me.tableM_HtsWC20x05.No01_M2_Col1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M2_Col2Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M2_Col2Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M2_Col2Null()
+            Me(Me.tableM_HtsWC20x05.No01_M2_Col2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M2_Col3Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M2_Col3Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M2_Col3Null()
+            Me(Me.tableM_HtsWC20x05.No01_M2_Col3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M2_Col4Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M2_Col4Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M2_Col4Null()
+            Me(Me.tableM_HtsWC20x05.No01_M2_Col4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M3_Col1Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M3_Col1Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M3_Col1Null()
+            Me(Me.tableM_HtsWC20x05.No01_M3_Col1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M3_Col2Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M3_Col2Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M3_Col2Null()
+            Me(Me.tableM_HtsWC20x05.No01_M3_Col2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M3_Col3Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M3_Col3Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M3_Col3Null()
+            Me(Me.tableM_HtsWC20x05.No01_M3_Col3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M3_Col4Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M3_Col4Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M3_Col4Null()
+            Me(Me.tableM_HtsWC20x05.No01_M3_Col4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M4_Col1Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M4_Col1Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M4_Col1Null()
+            Me(Me.tableM_HtsWC20x05.No01_M4_Col1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M4_Col2Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M4_Col2Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M4_Col2Null()
+            Me(Me.tableM_HtsWC20x05.No01_M4_Col2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M4_Col3Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M4_Col3Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M4_Col3Null()
+            Me(Me.tableM_HtsWC20x05.No01_M4_Col3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M4_Col4Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M4_Col4Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M4_Col4Null()
+            Me(Me.tableM_HtsWC20x05.No01_M4_Col4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M5_Col1Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M5_Col1Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M5_Col1Null()
+            Me(Me.tableM_HtsWC20x05.No01_M5_Col1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M5_Col2Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M5_Col2Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M5_Col2Null()
+            Me(Me.tableM_HtsWC20x05.No01_M5_Col2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M5_Col3Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M5_Col3Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M5_Col3Null()
+            Me(Me.tableM_HtsWC20x05.No01_M5_Col3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo01_M5_Col4Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No01_M5_Col4Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo01_M5_Col4Null()
+            Me(Me.tableM_HtsWC20x05.No01_M5_Col4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo02Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No02Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo02Null()
+            Me(Me.tableM_HtsWC20x05.No02Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo03_Col1Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No03_Col1Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo03_Col1Null()
+            Me(Me.tableM_HtsWC20x05.No03_Col1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo03_Col2Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No03_Col2Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo03_Col2Null()
+            Me(Me.tableM_HtsWC20x05.No03_Col2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo04_Col1Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No04_Col1Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo04_Col1Null()
+            Me(Me.tableM_HtsWC20x05.No04_Col1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo05Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No05Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo05Null()
+            Me(Me.tableM_HtsWC20x05.No05Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo06Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No06Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo06Null()
+            Me(Me.tableM_HtsWC20x05.No06Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo07Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No07Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo07Null()
+            Me(Me.tableM_HtsWC20x05.No07Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo08Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No08Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo08Null()
+            Me(Me.tableM_HtsWC20x05.No08Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNo09Null() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.No09Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNo09Null()
+            Me(Me.tableM_HtsWC20x05.No09Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsRowVersionNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.RowVersionColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetRowVersionNull()
+            Me(Me.tableM_HtsWC20x05.RowVersionColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsLastUpdateUserIDNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.LastUpdateUserIDColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetLastUpdateUserIDNull()
+            Me(Me.tableM_HtsWC20x05.LastUpdateUserIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsLastUpdateTimeNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsWC20x05.LastUpdateTimeColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetLastUpdateTimeNull()
+            Me(Me.tableM_HtsWC20x05.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Class M_HtsWC20x05RowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As M_HtsWC20x05Row
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub New(ByVal row As M_HtsWC20x05Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New()
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Row() As M_HtsWC20x05Row
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class
+End Namespace

@@ -1,0 +1,43 @@
+Option Strict On
+
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
+Imports Jalnorex.Pap05.Hts.Data2025
+
+Namespace Pap05.Hts.UI.ServiceGateway2025
+
+    ''' <summary>
+    ''' HtsYoteiNofushoDofukenKakuteiOutputBusinessLogicGWクラス
+    ''' </summary>
+    Public Class HtsYoteiNofushoDofukenKakuteiOutputBusinessLogicGW
+        Inherits ServiceGatewayBase
+
+        ''' <summary>
+        ''' HtsYoteiNofushoDofukenKakuteiOutputResultDataを取得する  
+        ''' </summary>
+        ''' <param name="userContext">ログインユーザー情報</param>
+        Public Function GetData(ByVal userContext As UserContextData) As HtsYoteiNofushoDofukenKakuteiOutputResultData
+
+            ' The empty argument array means the request carries only userContext. DirectCast
+            ' throws unless the result is this result-data type or Nothing.
+            Return DirectCast(Invoke(userContext, "GetData", New Object() {}), HtsYoteiNofushoDofukenKakuteiOutputResultData)
+
+        End Function
+
+        ''' <summary>
+        ''' 帳票データ確定
+        ''' </summary>
+        ''' <param name="userContext">ログインユーザー情報</param>
+        ''' <param name="resultData">HtsYoteiNofushoDofukenKakuteiOutputResultData</param>
+        Public Sub SetData(ByVal userContext As UserContextData, ByVal resultData As HtsYoteiNofushoDofukenKakuteiOutputResultData)
+
+            ' Anything Invoke returns is dropped, so a failure surfaces only as an exception.
+            Invoke(userContext, "SetData", New Object() {resultData})
+
+            Return
+
+        End Sub
+
+    End Class
+
+End Namespace

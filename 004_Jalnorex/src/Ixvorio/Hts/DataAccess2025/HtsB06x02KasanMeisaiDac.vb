@@ -1,0 +1,149 @@
+Imports System.Data.SqlClient
+Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports System.Text
+
+Namespace Ixvorio.Hts.DataAccess2025
+    ''' <summary>
+    ''' ＨＴＳ－Ｂ０６ｘ０２(加算額の明細）のDAｸﾗｽ
+    ''' </summary>
+    <ClassVersion("11.4.0")> _
+    Public Class HtsB06x02KasanMeisaiDac
+        Inherits DacBase
+        Implements IHtsDac
+
+#Region "定数定義"
+
+        ' 使用テーブル
+        Private Const TableName As String = "M_HtsB06x02KasanMeisai"
+
+#End Region
+
+        ''' <summary>
+        ''' このDacが保持するDataSet名称をHmsDlClassVersion.xmlへのキーを取得します。
+        ''' </summary>
+        ''' <remarks>HmsDlClassVersion.xmlへはDataSet名称をキーにしてバージョン情報を登録します。</remarks>
+        Public ReadOnly Property TypeDataSetId() As String Implements IHtsDac.TypeDataSetId
+            Get
+                Return "HtsB06x02KasanMeisaiData"
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' ＨＴＳ－Ｂ０６ｘ０２(加算額の明細）を検索します。
+        ''' </summary>
+        ''' <param name="jimushoID">事務所ID</param>
+        ''' <param name="naibuID">内部ID</param>
+        ''' <param name="con">SqlConnectionオブジェクト</param>
+        ''' <param name="trans">SqlTransactionオブジェクト</param>
+        ''' <param name="dataVersion">データのVersion</param>
+        ''' <returns>検索されたDataSet</returns>
+        Public Function SelectInfo(ByVal jimushoID As String, ByVal naibuID As Integer _
+                , Optional ByVal con As SqlConnection = Nothing, Optional ByVal trans As SqlTransaction = Nothing _
+                , Optional ByVal dataVersion As Integer = 0) _
+                As DataSet Implements IHtsDac.SelectInfo
+
+            Dim pc As New DacBase.ParameterCollection
+            pc.Add("@JimushoID", jimushoID)
+            pc.Add("@NaibuID", naibuID)
+
+            ' The names added above must match those SelectSQL uses in its filter.
+            Dim selsql As String = SelectSQL()
+
+            If con Is Nothing Then
+                Return ExecSelect(selsql, pc, AddressOf GetHtsB06x02KasanMeisaiSet, dataVersion)
+            Else
+                Return ExecSelect(con, trans, selsql, pc, AddressOf GetHtsB06x02KasanMeisaiSet, dataVersion)
+            End If
+
+        End Function
+        ''' <summary>
+        ''' Factory handed to ExecSelect for the result container. CaseSensitive = True makes
+        ''' Select, Find and unique constraints on this table compare strings case-sensitively, so
+        ''' IDs that differ only in letter case are kept apart.
+        ''' </summary>
+        Private Function GetHtsB06x02KasanMeisaiSet() As DataSet
+            Dim ds As New HtsB06x02KasanMeisaiData
+            ds.M_HtsB06x02KasanMeisai.CaseSensitive = True
+            Return ds
+        End Function
+
+        ''' <summary>
+        ''' ＨＴＳ－Ｂ０６ｘ０２(加算額の明細）を追加します。
+        ''' </summary>
+        ''' <param name="ds">追加するDataSet</param>
+        ''' <param name="con">SqlConnectionオブジェクト</param>
+        ''' <param name="trans">SqlTransactionオブジェクト</param>
+        ''' <param name="dataVersion">データのVersion</param>
+        Public Function InsertInfo(ByVal ds As DataSet _
+                , Optional ByVal con As SqlConnection = Nothing, Optional ByVal trans As SqlTransaction = Nothing _
+                , Optional ByVal dataVersion As Integer = 0, Optional ByVal userId As String = "") _
+                As Integer Implements IHtsDac.InsertInfo
+
+            ' The caller's DataSet is stamped in place before the insert. A missing table of this
+            ' name gives Nothing from ds.Tables, and the loop then throws.
+            For Each dr As DataRow In ds.Tables(TableName).Rows
+                dr("LastUpdateUserID") = userId
+                ' Now is read per row, so one call can write slightly different times across rows.
+                dr("LastUpdateTime") = Now
+            Next
+
+            If con Is Nothing Then
+                ' The %NENDO% token in the target name is passed on unchanged by this class.
+                Return ExecInsert(ds, TableName, "M_HtsB06x02KasanMeisai%NENDO%", dataVersion)
+            Else
+                Return ExecInsert(ds, TableName, "M_HtsB06x02KasanMeisai%NENDO%", con, trans, dataVersion)
+            End If
+
+        End Function
+
+        ''' <summary>
+        ''' ＨＴＳ－Ｂ０６ｘ０２(加算額の明細）を削除します。
+        ''' </summary>
+        ''' <param name="jimushoID">事務所ID</param>
+        ''' <param name="con">SqlConnectionオブジェクト</param>
+        ''' <param name="trans">SqlTransactionオブジェクト</param>
+        ''' <param name="dataVersion">データのVersion</param>
+        Public Function DeleteInfo(ByVal jimushoID As String, ByVal naibuID As Integer _
+                , Optional ByVal con As SqlConnection = Nothing, Optional ByVal trans As SqlTransaction = Nothing _
+                , Optional ByVal dataVersion As Integer = 0) _
+                As Integer Implements IHtsDac.DeleteInfo
+
+            Dim pc As New DacBase.ParameterCollection
+            pc.Add("@JimushoID", jimushoID)
+            pc.Add("@NaibuID", naibuID)
+
+            ' Deletes all rows for the office and internal ID pair, whatever their MeisaiID.
+            Dim delsql As String = GetDeleteSQL(TableName, pc)
+
+            If con Is Nothing Then
+                Return ExecDelete(delsql, pc, dataVersion)
+            Else
+                Return ExecDelete(con, trans, delsql, pc, dataVersion)
+            End If
+
+        End Function
+
+        ''' <summary>
+        ''' ＨＴＳ－Ｂ０６ｘ０２(加算額の明細）検索SQLを取得します。
+        ''' </summary>
+        Public Function SelectSQL() As String Implements IHtsDac.SelectSQL
+
+            Dim pc As New DacBase.ParameterCollection
+            ' No values here, because these names only build the WHERE clause that SelectInfo
+            ' later fills.
+            pc.Add("@JimushoID")
+            pc.Add("@NaibuID")
+
+            Dim selSql As New StringBuilder(GetSelectSQL(New HtsB06x02KasanMeisaiData, pc, TableName))
+            ' JimushoID and NaibuID are fixed by the filter, so the order is effectively by
+            ' MeisaiID.
+            selSql.Append(" ORDER BY JimushoID, NaibuID, MeisaiID")
+
+            Return selSql.ToString()
+
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,233 @@
+Imports System.Data.SqlClient
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+
+Namespace Pap05.Hts.DataAccess2025
+
+
+    ''' <summary>
+    ''' M_HtsB11x02テーブルのデータアクセスオブジェクトです。
+    ''' </summary>
+    <ClassVersion("11.3.0")> _
+    Public Class HtsB11x02Dac
+        Inherits DacBase
+        Implements IHtsDac
+
+        ''' <summary>
+        ''' TableName
+        ''' </summary>
+        Const TableName As String = "M_HtsB11x02"
+
+        ''' <summary>
+        ''' データセットのクラスIDを取得します。
+        ''' </summary>
+        Public ReadOnly Property TypeDataSetId() As String Implements IHtsDac.TypeDataSetId
+            Get
+                ' This ID matches the name of the HtsB11x02Data class that SelectSQL builds its
+                ' query from.
+                Return "HtsB11x02Data"
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' 指定番号内部番号に一致するデータを検索します。
+        ''' </summary>
+        ''' <param name="JimushoID">事務所名</param>
+        ''' <param name="NaibuID">内部番号</param>
+        ''' <param name="con">使用するコネクション</param>
+        ''' <param name="trans">使用するトランザクション</param>
+        ''' <param name="DataVersion">取得するデータのバージョン。0を指定すると、通常データが検索されます。</param>
+        Public Function SelectInfo(ByVal JimushoID As String, ByVal NaibuID As Integer, _
+                                   Optional ByVal con As SqlConnection = Nothing, _
+                                   Optional ByVal trans As SqlTransaction = Nothing, _
+                                   Optional ByVal DataVersion As Integer = 0) As DataSet _
+                                   Implements IHtsDac.SelectInfo
+            Dim sql As String
+            Dim prms As DacBase.ParameterCollection
+
+
+            ' パラメータをセット
+            sql = SelectSQL()
+            prms = New DacBase.ParameterCollection
+            prms.Add("@JimushoID", JimushoID)
+            ' These names must match the ones SelectSQL passes to GetSelectSQL.
+            prms.Add("@NaibuID", NaibuID)
+
+            ' SQLを実行
+            If con Is Nothing Then
+
+                Return ExecSelect(sql, prms, AddressOf GetHtsB11x02x, DataVersion)
+
+            Else
+
+                Return ExecSelect(con, trans, sql, prms, AddressOf GetHtsB11x02x, DataVersion)
+
+            End If
+
+        End Function
+
+        ''' <summary>
+        ''' データセットにテーブル名を設定します。
+        ''' </summary>
+        Private Function GetHtsB11x02x() As DataSet
+
+            ' データセットを生成
+            Dim ds As New DataSet
+            ' TableName is shared by the data set, GetInsertSQL and GetColumnInfos. Only the SQL
+            ' text refers to the stored table, which has an x appended.
+            ds.Tables.Add(TableName)
+
+            Return ds
+
+        End Function
+
+        ''' <summary>
+        ''' M_HtsB11x02(訴訟提起前概要)テーブルにデータを追加します。
+        ''' </summary>
+        ''' <param name="ds">追加するデータ</param>
+        ''' <param name="con">使用するコネクション</param>
+        ''' <param name="trans">使用するトランザクション</param>
+        ''' <param name="DataVersion">追加するデータのバージョン。0を指定すると、通常データに追加されます。</param>
+        ''' <returns>追加件数</returns>
+        Public Function InsertInfo(ByVal ds As DataSet, _
+                                   Optional ByVal con As SqlConnection = Nothing, _
+                                   Optional ByVal trans As SqlTransaction = Nothing, _
+                                   Optional ByVal DataVersion As Integer = 0, _
+                                   Optional ByVal UserID As String = "") As Integer _
+                                   Implements IHtsDac.InsertInfo
+            Dim sql As String
+            Dim prms As New DacBase.ParameterCollection
+            Dim cols As ArrayList
+            Dim count As Integer
+
+            '-----------------------------------------------------
+            ' INSERT文を生成してパラメータ項目を作成
+            '-----------------------------------------------------
+
+            ' INSERT文を取得
+            sql = GetInsertSQL(ds, TableName)
+
+            ' This literal repeats TableName plus %NENDO%. If TableName changes, this search
+            ' string must change with it, or the INSERT stays aimed at the name without the x.
+            sql = sql.Replace("M_HtsB11x02%NENDO%", "M_HtsB11x02x%NENDO%")
+
+            ' パラメータ設定
+            cols = GetColumnInfos(ds, False, TableName)
+            For Each col As String In cols
+                ' No parameter is created for LastUpdateTime, and the value loop below skips the
+                ' same name. Both checks must change together, or prms(col) is looked up for a
+                ' name that was never added.
+                If col.ToUpper <> "@LASTUPDATETIME" Then
+                    prms.Add(col)
+                End If
+            Next
+
+            '-----------------------------------------------------
+            ' データ行からパラメータ値を設定してSQLを実行
+            '-----------------------------------------------------
+            count = 0
+            ' One INSERT runs per row. An empty table runs no statement and returns 0.
+            For Each dr As DataRow In ds.Tables(TableName).Rows
+
+                ' The parameter objects are reused, so every value is overwritten on each pass.
+                For Each col As String In cols
+                    If col.ToUpper = "@LASTUPDATEUSERID" Then
+                        ' The user ID comes from the argument, not from the row, and the row is
+                        ' left unchanged.
+                        prms(col).Value = UserID
+                    ElseIf col.ToUpper = "@LASTUPDATETIME" Then
+                    Else
+                        ' The row column is found by dropping the "@"; for example, "@NaibuID"
+                        ' reads dr("NaibuID").
+                        prms(col).Value = dr(col.Replace("@", ""))
+                    End If
+                Next
+
+                ' SQLを実行
+                If con Is Nothing Then
+
+                    count += ExecInsert(sql, prms, DataVersion)
+
+                Else
+
+                    ' A failing row stops the loop. Rows already inserted are not undone here;
+                    ' that is left to the caller's transaction.
+                    count += ExecInsert(con, trans, sql, prms, DataVersion)
+
+                End If
+
+            Next
+
+            Return count
+
+        End Function
+
+        ''' <summary>
+        ''' 指定番号内部番号に一致するデータを削除します。
+        ''' </summary>
+        ''' <param name="JimushoID">事務所名</param>
+        ''' <param name="NaibuID">内部番号</param>
+        ''' <param name="con">使用するコネクション</param>
+        ''' <param name="trans">使用するトランザクション</param>
+        ''' <param name="DataVersion">削除するデータのバージョン。0を指定すると、通常データが削除されます。</param>
+        Public Function DeleteInfo(ByVal JimushoID As String, ByVal NaibuID As Integer, _
+                                   Optional ByVal con As SqlConnection = Nothing, _
+                                   Optional ByVal trans As SqlTransaction = Nothing, _
+                                   Optional ByVal DataVersion As Integer = 0) As Integer _
+                                   Implements IHtsDac.DeleteInfo
+
+            Dim sql As String
+            Dim prms As New DacBase.ParameterCollection()
+
+            ' SQL文を生成
+            sql = ""
+            ' This is the same x table that InsertInfo writes to.
+            sql &= "DELETE FROM M_HtsB11x02x%NENDO% "
+            sql &= "WHERE (JimushoID = @JimushoID) AND (NaibuID = @NaibuID) "
+
+            ' パラメータ設定
+            prms.Add("@JimushoID", JimushoID)
+            prms.Add("@NaibuID", NaibuID)
+
+            ' SQLを実行
+            If con Is Nothing Then
+
+                Return ExecDelete(sql, prms, DataVersion)
+
+            Else
+
+                Return ExecDelete(con, trans, sql, prms, DataVersion)
+
+            End If
+
+        End Function
+
+        ''' <summary>
+        ''' このオブジェクトの機能(検索・更新・追加など)で使用するSQL文を取得します。
+        ''' </summary>
+        ''' <returns>SQL文</returns>
+        ''' <remarks>検索するSQL文の場合、データセットに生成されるすべてのフィールドが取得されます。</remarks>
+        Public Function SelectSQL() As String
+            Dim sql As String
+            Dim prms As New DacBase.ParameterCollection()
+
+            ' パラメータ設定
+            prms.Add("@JimushoID")
+            prms.Add("@NaibuID")
+
+            ' 自動生成されたSELECT文をベースにSQL文を生成
+            sql = GetSelectSQL(New HtsB11x02Data(), prms, TableName)
+
+            ' No ORDER BY is appended, so SQL Server returns rows in no guaranteed order. The
+            ' replace points the query at the x table.
+            sql = sql.Replace("M_HtsB11x02%NENDO%", "M_HtsB11x02x%NENDO%")
+
+            Return sql
+
+        End Function
+
+    End Class
+
+
+End Namespace

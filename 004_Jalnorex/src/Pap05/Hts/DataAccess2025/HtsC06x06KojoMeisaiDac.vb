@@ -1,0 +1,144 @@
+Option Explicit On 
+
+Imports System.Text
+Imports System.Data.SqlClient
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Hts.Data2025
+
+Namespace Pap05.Hts.DataAccess2025
+Public Class HtsC06x06KojoMeisaiDac
+    Inherits DacBase
+    Implements IHtsDac
+
+#Region "定数"
+    Private Const TableName As String = "M_HtsC06x06KojoMeisai"
+
+#End Region
+
+
+#Region "プロパティ"
+    Public ReadOnly Property TypeDataSetId() As String Implements IHtsDac.TypeDataSetId
+        Get
+            Return "HtsC06x06KojoMeisaiData"
+        End Get
+    End Property
+#End Region
+
+#Region "データ取得"
+    ''' <summary>
+    ''' Reads the deduction detail rows for one office and internal record. The trans argument is
+    ''' passed on only when con is given.
+    ''' </summary>
+    Public Function SelectInfo(ByVal jimushoID As String, ByVal naibuID As Integer, _
+                               Optional ByVal con As SqlConnection = Nothing, _
+                               Optional ByVal trans As SqlTransaction = Nothing, _
+                               Optional ByVal dataVersion As Integer = 0) As System.Data.DataSet _
+                    Implements IHtsDac.SelectInfo
+        'SQL文取得
+        Dim sql As String = SelectSQL()
+
+        'パラメータコレクションインスタンス生成
+        Dim params As New ParameterCollection
+
+        'パラメータ設定
+        params.Add("@JimushoID", jimushoID)
+        params.Add("@NaibuID", naibuID)
+
+        If con Is Nothing Then
+            SelectInfo = MyBase.ExecSelect(sql, params, AddressOf GetStrongTypeDataSet, dataVersion)
+        Else
+            SelectInfo = MyBase.ExecSelect(con, trans, sql, params, AddressOf GetStrongTypeDataSet, dataVersion)
+        End If
+
+    End Function
+
+    ''' <summary>
+    ''' A new typed DataSet is created on each call. SelectSQL passes one to GetSelectSQL to build
+    ''' the statement text.
+    ''' </summary>
+    Private Function GetStrongTypeDataSet() As DataSet
+        Dim ds As New HtsC06x06KojoMeisaiData
+        Return ds
+    End Function
+#End Region
+
+#Region "データの挿入"
+    Public Function InsertInfo(ByVal ds As DataSet, _
+                               Optional ByVal con As SqlConnection = Nothing, _
+                               Optional ByVal trans As SqlTransaction = Nothing, _
+                               Optional ByVal dataVersion As Integer = 0, _
+                               Optional ByVal userId As String = "") As Integer Implements IHtsDac.InsertInfo
+
+        Dim dr As DataRow
+
+        ' The caller's rows are stamped before the insert, so they keep the editor and time even
+        ' if the insert fails. Now is read once per row.
+        For Each dr In ds.Tables(TableName).Rows
+            dr("LastUpdateUserID") = userId
+            dr("LastUpdateTime") = Now
+        Next
+
+        If con Is Nothing Then
+            ' The database name here is TableName plus the fiscal-year token, with no extra
+            ' suffix.
+            InsertInfo = Me.ExecInsert(ds, TableName, "M_HtsC06x06KojoMeisai%NENDO%", dataVersion)
+        Else
+            InsertInfo = Me.ExecInsert(ds, TableName, "M_HtsC06x06KojoMeisai%NENDO%", con, trans, dataVersion)
+        End If
+
+    End Function
+#End Region
+
+
+#Region "データの削除"
+    Public Function DeleteInfo(ByVal jimushoID As String, ByVal naibuID As Integer, _
+                               Optional ByVal con As SqlConnection = Nothing, _
+                               Optional ByVal trans As SqlTransaction = Nothing, _
+                               Optional ByVal dataVersion As Integer = 0) As Integer _
+                    Implements IHtsDac.DeleteInfo
+
+        'パラメータコレクションインスタンス生成
+        Dim params As New ParameterCollection
+
+        'パラメータ設定
+        params.Add("@JimushoID", jimushoID)
+        params.Add("@NaibuID", naibuID)
+        ' The generated text is used unchanged, because the database table has no suffix beyond
+        ' TableName.
+        Dim sql As String = MyBase.GetDeleteSQL(TableName, params)
+
+        If con Is Nothing Then
+            DeleteInfo = MyBase.ExecDelete(sql, params, dataVersion)
+        Else
+            DeleteInfo = MyBase.ExecDelete(con, trans, sql, params, dataVersion)
+        End If
+
+    End Function
+
+
+#End Region
+
+
+#Region "その他メソッド"
+    Public Function SelectSQL() As String Implements IHtsDac.SelectSQL
+        Dim sql As New StringBuilder(2000)
+        Dim parms As ParameterCollection
+
+        'パラメータコレクションインスタンス生成
+        parms = New ParameterCollection
+        ' These parameters carry names but no values.
+        parms.Add("@JimushoID")
+        parms.Add("@NaibuID")
+
+        sql.Append(MyBase.GetSelectSQL(Me.GetStrongTypeDataSet, parms, TableName))
+        ' Only the pair is ordered, so this statement does not fix the order of detail rows within
+        ' one pair. No separator is added before ORDER BY.
+        sql.Append("ORDER BY JimushoID, NaibuID")
+
+        'SQL文戻り
+        Return sql.ToString
+    End Function
+#End Region
+End Class
+End Namespace

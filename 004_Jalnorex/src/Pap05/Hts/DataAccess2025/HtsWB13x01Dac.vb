@@ -1,0 +1,103 @@
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports D = Jalnorex.Pap05.Hts.Data2025
+
+Namespace Pap05.Hts.DataAccess2025
+    ''' <summary>
+    ''' Reads, deletes and inserts one form's rows for an office ID and internal ID. The DataSet
+    ''' table name lacks the "x" that the database table has before the year token.
+    ''' </summary>
+    Public Class HtsWB13x01Dac
+        Inherits DacBase
+        Implements IHtsDac
+
+        ''' <summary>
+        ''' This is the DataSet table name. The database table is this name plus "x%NENDO%".
+        ''' </summary>
+        Private Const TableName = "M_HtsWB13x01"
+
+        Public ReadOnly Property TypeDataSetId As String Implements IHtsDac.TypeDataSetId
+            Get
+                Return "HtsWB13x01Data"
+            End Get
+        End Property
+
+        Public Function SelectInfo(ByVal jimushoID As String, ByVal naibuID As Integer, Optional ByVal con As SqlClient.SqlConnection = Nothing, Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, Optional ByVal dataVersion As Integer = 0) As System.Data.DataSet Implements IHtsDac.SelectInfo
+            Dim sql = Me.SelectSQL()
+            Dim paramList As ParameterCollection = New ParameterCollection()
+            paramList.Add("@JimushoID", jimushoID)
+            paramList.Add("@NaibuID", naibuID)
+
+            If con Is Nothing Then
+                ' With no connection, the overload without one is used. Otherwise the caller's
+                ' connection and transaction are forwarded as given.
+                Return ExecSelect(sql, paramList, AddressOf Me.GetStrongTypeDataSet, dataVersion)
+            Else
+                Return ExecSelect(con, trans, sql, paramList, AddressOf Me.GetStrongTypeDataSet, dataVersion)
+            End If
+        End Function
+
+        ''' <summary>
+        ''' Each call returns a new instance, so reads never share a DataSet.
+        ''' </summary>
+        Private Function GetStrongTypeDataSet() As System.Data.DataSet
+            Dim ds As System.Data.DataSet = New D.HtsWB13x01Data
+            Return ds
+        End Function
+
+        Public Function InsertInfo(ByVal ds As System.Data.DataSet, Optional ByVal con As SqlClient.SqlConnection = Nothing, Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, Optional ByVal dataVersion As Integer = 0, Optional ByVal userId As String = "") As Integer Implements IHtsDac.InsertInfo
+            ' This throws NullReferenceException if the table is missing from the DataSet. An
+            ' empty table still reaches ExecInsert.
+            For Each row As System.Data.DataRow In ds.Tables(TableName).Rows
+                row("LastUpdateUserID") = userId
+                ' Now is taken per row, so one save can produce slightly different times.
+                row("LastUpdateTime") = Now
+            Next
+
+            If con Is Nothing Then
+                Return ExecInsert(ds, TableName, "M_HtsWB13x01x%NENDO%", dataVersion)
+            Else
+                Return ExecInsert(ds, TableName, "M_HtsWB13x01x%NENDO%", con, trans, dataVersion)
+            End If
+        End Function
+
+
+        Public Function DeleteInfo(ByVal jimushoID As String, ByVal naibuID As Integer, Optional ByVal con As SqlClient.SqlConnection = Nothing, Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, Optional ByVal dataVersion As Integer = 0) As Integer Implements IHtsDac.DeleteInfo
+            ' パラメータ作成
+            Dim paramList As New ParameterCollection
+
+            ' パラメータ追加
+            paramList.Add("@JimushoID", jimushoID)
+            paramList.Add("@NaibuID", naibuID)
+
+            Dim strSql As String = Me.GetDeleteSQL(TableName, paramList)
+            ' This rewrites the generated token to the "x" table that InsertInfo writes. The
+            ' condition is only the two IDs, so all pages of the pair are deleted.
+            strSql = strSql.Replace("M_HtsWB13x01%NENDO%", "M_HtsWB13x01x%NENDO%")
+
+            If con Is Nothing Then
+                Return Me.ExecDelete(strSql, paramList, dataVersion)
+            Else
+                Return Me.ExecDelete(con, trans, strSql, paramList, dataVersion)
+            End If
+        End Function
+
+
+        Public Function SelectSQL() As String Implements IHtsDac.SelectSQL
+            Dim strSql As New System.Text.StringBuilder(2000)
+            Dim paramList = New ParameterCollection()
+            ' These are names only. SelectInfo binds values under the same names.
+            paramList.Add("@JimushoID")
+            paramList.Add("@NaibuID")
+            strSql.Append(Me.GetSelectSQL(Me.GetStrongTypeDataSet, paramList, TableName))
+            ' This returns each pair's rows in page order. There is no leading space, so the
+            ' generated text must end in whitespace.
+            strSql.Append("ORDER BY JimushoID, NaibuID, PageNumber")
+            ' A second pass changes nothing, because "...x%NENDO%" does not contain the search
+            ' text.
+            strSql = strSql.Replace("M_HtsWB13x01%NENDO%", "M_HtsWB13x01x%NENDO%")
+
+            Return strSql.ToString()
+        End Function
+
+    End Class
+End Namespace

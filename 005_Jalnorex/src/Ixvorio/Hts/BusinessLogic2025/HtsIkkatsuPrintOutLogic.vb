@@ -1,0 +1,39 @@
+Imports Jalnorex.Ixvorio.Framework.BusinessLogic
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Ixvorio.Hts.DataAccess2025
+
+Namespace Ixvorio.Hts.BusinessLogic2025
+    <ClassVersionAttribute("1.1.1")> _
+    Public Class HtsIkkatsuPrintOutLogic
+        Inherits BusinessLogicBase
+
+        ''' <summary>
+        ''' Group list for batch printing, read on its own.
+        ''' </summary>
+        Public Function GetGroupData(ByVal userContext As UserContextData) As HtsIkkatsuPrintOutData
+
+            Dim GetDac As New HtsIkkatsuPrintOutDac
+            Dim result As HtsIkkatsuPrintOutData = GetDac.SelectGroupData(userContext)
+
+            Return result
+
+        End Function
+
+        ''' <summary>
+        ''' Report data comes from a separate DAC call, so it is read independently of GetGroupData
+        ''' and can differ if data changes between the two calls.
+        ''' </summary>
+        Public Function GetData(ByVal userContext As UserContextData) As HtsReportResultData
+
+            Dim GetDac As New HtsIkkatsuPrintOutDac
+            Dim result As HtsReportResultData = GetDac.SelectData(userContext)
+
+            Return result
+
+        End Function
+
+
+    End Class
+End Namespace

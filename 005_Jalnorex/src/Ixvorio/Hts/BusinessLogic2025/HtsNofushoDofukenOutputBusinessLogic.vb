@@ -1,0 +1,49 @@
+#Region "Imports"
+
+Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Ixvorio.Hts.DataAccess2025
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.BusinessLogic
+
+#End Region
+
+Namespace Ixvorio.Hts.BusinessLogic2025
+''' <summary>
+''' Loads slip data per prefecture. Each call makes its own data access object, so nothing is kept
+''' between calls.
+''' </summary>
+<ClassVersion("1.0.0")> Public Class HtsNofushoDofukenOutputBusinessLogic
+    Inherits BusinessLogicBase
+
+#Region "Methods"
+
+    ''' <summary>
+    ''' データを取得する
+    ''' </summary>
+    ''' <param name="userContext">ユーザーコンテキスト</param>
+    Public Function GetData(userContext As UserContextData) As HtsNofushoDofukenOutputResultData
+        ' データアクセスオブジェクトの生成
+        Dim execDac = New HtsNofushoDofukenOutputDac()
+
+        ' 処理データ（結果）の取得
+        ' アクセス層の呼び出し
+        Dim resultData As HtsNofushoDofukenOutputResultData = execDac.SelectData(userContext)
+
+        ' Returned as the access layer built it, with no check or change here.
+        Return resultData
+    End Function
+
+    ''' <summary>
+    ''' データを更新する
+    ''' </summary>
+    ''' <param name="userContext">ユーザーコンテキスト</param>
+    ''' <param name="resultData">処理データクラス</param>
+    Public Sub SetData(userContext As UserContextData, resultData As HtsNoufuListOutputResultData)
+
+    End Sub
+
+#End Region
+
+End Class
+End Namespace

@@ -1,0 +1,35 @@
+Imports Jalnorex.Ixvorio.Framework.BusinessLogic
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Ixvorio.Hts.DataAccess2025
+Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Ixvorio.Framework.Library.Validation
+Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+
+Namespace Ixvorio.Hts.BusinessLogic2025
+    ''' <summary>
+    ''' Supplies the data for the prefectural payment slip printout.
+    ''' </summary>
+    <ClassVersion("1.0.0")> _
+    Public Class HtsYoteiNofushoDofukenKakuteiOutputBusinessLogic
+        Inherits BusinessLogicBase
+
+        ''' <summary>
+        ''' Returns the access-layer result as is. Nothing here filters or recalculates it.
+        ''' </summary>
+        Public Function GetData(ByVal userContext As UserContextData) As Jalnorex.Ixvorio.Hts.Data2025.HtsYoteiNofushoDofukenKakuteiOutputResultData
+            ' dataaccessž½ÄĐªÌÞ੶³½’†Ðކιï¼Þژø
+            Dim dac As HtsYoteiNofushoDofukenKakuteiOutputDac = New HtsYoteiNofushoDofukenKakuteiOutputDac()
+            ' result‚Ö‘ã“ü
+            Dim result As Jalnorex.Ixvorio.Hts.Data2025.HtsYoteiNofushoDofukenKakuteiOutputResultData = dac.SelectData(userContext)
+
+            Return result
+        End Function
+
+        Public Sub SetData(ByVal userContext As UserContextData, ByVal resultData As Jalnorex.Ixvorio.Hts.Data2025.HtsYoteiNofushoDofukenKakuteiOutputResultData)
+
+        End Sub
+
+    End Class
+End Namespace

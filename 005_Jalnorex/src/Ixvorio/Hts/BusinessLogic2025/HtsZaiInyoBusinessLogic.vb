@@ -1,0 +1,24 @@
+Imports Jalnorex.Ixvorio.Framework.BusinessLogic
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Ixvorio.Hts.DataAccess2025
+
+Namespace Ixvorio.Hts.BusinessLogic2025
+    <ClassVersionAttribute("1.0.0")> _
+    Public Class HtsZaiInyoBusinessLogic
+        Inherits BusinessLogicBase
+
+        Public Function ZaiInyo(ByVal UserContext As UserContextData, ByVal ds As DataSet) As DataSet
+
+            Dim htsAllCalcLogic As New HtsAllCalcLogic
+            ' The parameter is reassigned to whatever CalcControl returns, so callers should use
+            ' the returned set.
+            ds = htsAllCalcLogic.CalcControl(UserContext, ds)
+
+            Return ds
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,26 @@
+Imports Jalnorex.Ixvorio.Framework.BusinessLogic
+
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Ixvorio.Hts.DataAccess2025
+Imports Jalnorex.Ixvorio.Hts.Data2025
+
+Namespace Ixvorio.Hts.BusinessLogic2025
+    <ClassVersion("1.0.0")> Public Class HtsZeirituinputBusinessLogic
+        Inherits BusinessLogicBase
+
+        ''' <summary>
+        ''' Passes userContext through unchecked and returns the data-access result unchanged.
+        ''' </summary>
+        Public Function GetData(ByVal userContext As UserContextData) As HtsZeirituinputResultData
+
+            ' A new data-access object is created on each call, so no instance is shared between
+            ' calls.
+            Dim dac As New HtsZeirituinputDac
+            Dim result As HtsZeirituinputResultData = dac.SelectData(userContext)
+            Return result
+
+        End Function
+
+    End Class
+End Namespace

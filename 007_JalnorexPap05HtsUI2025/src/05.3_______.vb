@@ -1,0 +1,5 @@
+Partial Public Class CorporateTaxPage
+    Inherits frmHtsTreePageBase
+
+
+End Class

@@ -1,0 +1,12 @@
+Imports Jalnorex.Pap05.Framework.UI.Utility.Diagnostics
+Imports Jalnorex.Pap05.Framework.UI.Utility.Linq
+Imports Jalnorex.Pap05.Framework.UI.Utility.UI
+Imports Jalnorex.Pap05.Framework.Library
+
+Partial Public Class AssetBalanceForm
+    Inherits frmHtsTreePageBase
+
+#Region "コントロール変数"
+#End Region
+
+End Class

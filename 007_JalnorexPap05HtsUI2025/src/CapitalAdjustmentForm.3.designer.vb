@@ -1,0 +1,49 @@
+Partial Class CapitalAdjustmentForm
+    Inherits frmHtsTreePageBase
+
+    Friend WithEvents txtRenketsuShihonGensho As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents JalnorexLine7 As Framework.UI.JalnorexLine
+    Friend WithEvents txtKoyoShiKyuZokaGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKoyoShiKyuZokaGakuNo As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKoyoShiKyuZokaGaku As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShihonGassanKingaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShihonGassanKingaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblNum03 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine9 As Framework.UI.JalnorexLine
+    Friend WithEvents txtShihonGassanZokaGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtShihonGassanGenshoGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtShihonGassanKimatsuGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtShihonGassanKishuGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFukakachiGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine45 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine31 As Framework.UI.JalnorexLine
+    Friend WithEvents txtKariTotal As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKariTotalNo As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKariTotal2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKariTotal1 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKokunaiShunyuJugyoshaSu As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKokunaiShunyuJugyoshaSu2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKokunaiShunyuJugyoshaSu1 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKokunaiShotokuJugyoshaSu As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKokunaiShotokuJugyoshaSu2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKokunaiShotokuJugyoshaSu1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKokunaiJugyoshaSuTotal2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKokunaiJugyoshaSuTotal1 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKokunaiJugyoshaSuTotal As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKazeiHyojunShihonKingakuNo As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblKokunaiJugyoshaSuTotal5 As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblKokunaiJugyoshaSuTotal4 As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblKokunaiJugyoshaSuTotalNo As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblKokunaiShunyuJugyoshaSuNo As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblKokunaiShotokuJugyoshaSuNo As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents JalnorexLine46 As Framework.UI.JalnorexLine
+    Friend WithEvents lblKokunaiJugyoshaSuTotal3 As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblKokunaiTokuteiGasJugyoshaSuNo As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblKokunaiTokuteiGasJugyoshaSu2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKokunaiTokuteiGasJugyoshaSu1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyoYoshikiKbn As Framework.UI.JalnorexLabel
+    Friend WithEvents cboJigyoYoshikiKbn As Framework.UI.JalnorexComboEditor
+    Friend WithEvents lblKoyoShiKyuZokaGaku2 As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblKoyoShiKyuZokaGaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtRenketsuShihonZoka As Framework.UI.JalnorexResultNumericEditor
+End Class

@@ -1,0 +1,4 @@
+Partial Class CapitalCalculationForm
+    Inherits frmHtsTreePageBase
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class CapitalTaxPage
+    Inherits frmHtsTreePageBase
+
+End Class

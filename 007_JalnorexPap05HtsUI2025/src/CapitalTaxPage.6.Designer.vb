@@ -1,0 +1,59 @@
+Partial Public Class CapitalTaxPage
+    Inherits frmHtsTreePageBase
+
+    Friend WithEvents txtKingaku19a As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKingaku19b As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblKingaku13 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKingaku19 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKingaku47 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtToukiChihohoujin As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtTokiChihohojinUp As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents TaxAmountInput54 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtZeigaku47b As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtZeigaku47a As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKingaku21 As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKanpuchukanNofuGaku As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblNofusubekiTokubetsuzeigaku As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShunyuwariChihoSpecialZei As Framework.UI.JalnorexLabel
+    Friend WithEvents lblZeirishiName1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblZeirishiName2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lbKaisaniDate As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKaisaniDate As Framework.UI.JalnorexDateTimeEditor
+    Friend WithEvents txtZanyoZaisamBumpaiDate As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents lblZanyoZaisamBumpaiDate1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblHeadKaisanShihonKingaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblHeadKaisanShihonKingaku3 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtHeadKaisanShihonKingaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEltaxTeishutsusaki As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtEltaxTeishutsusakiGuide As Framework.UI.JalnorexTextEditor
+    Friend WithEvents guiEltaxTeishutsusaki As Framework.UI.JalnorexGuide
+    Friend WithEvents lblKingaku06Calc2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuGaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblHojinShotokuGaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtHiChushoHojinKbn As Framework.UI.JalnorexTextEditor
+    Friend WithEvents lblHiChushoHojinKbn1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblHiChushoHojinKbn2 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine26 As Framework.UI.JalnorexLine
+    Friend WithEvents lblEltaxTeishutsusaki1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblEltaxTeishutsusaki2 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtShinkokuKisoKbn As Framework.UI.JalnorexTextEditor
+    Friend WithEvents lblShinkokuKisoKbn As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShinkokuKisoDate As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShinkokuDateDay As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShinkokuDateMonth As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShinkokuDateYear As Framework.UI.JalnorexLabel
+    Friend WithEvents txtShinkokuKisoDateDay As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtShinkokuKisoDateMonth As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtShinkokuKisoDateYear As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblShinkokuKisoDateDay As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShinkokuKisoDateMonth As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShinkokuKisoDateYear As Framework.UI.JalnorexLabel
+    Friend WithEvents txtHeadTel As Framework.UI.JalnorexTelEditor
+    Friend WithEvents txtZeirishiTel As Framework.UI.JalnorexTelEditor
+    Friend WithEvents txtKeiriSekininshaFurigana As Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents JalnorexLine40 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine38 As Framework.UI.JalnorexLine
+    Friend WithEvents lblKimatsuShihonto1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKimatsuShihonto2 As Framework.UI.JalnorexLabel
+
+End Class

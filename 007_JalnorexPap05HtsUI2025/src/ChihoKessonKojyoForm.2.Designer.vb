@@ -1,0 +1,57 @@
+Partial Class ChihoKessonKojyoForm
+    Inherits frmHtsTreePageBase
+
+    Friend WithEvents txtKessonKingaku01 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblYen1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine18 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents txtKessonKingaku02 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblBack As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtJigyoNendo011 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo031 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo022 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo021 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo012 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo092 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo091 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo082 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo081 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo072 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo071 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo062 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo061 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo052 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo051 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo042 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo041 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtJigyoNendo032 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents JalnorexLine20 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents txtKuriKingaku02 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKuriKingaku03 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKuriKingaku04 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKuriKingaku05 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKuriKingaku06 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKuriKingaku07 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKuriKingaku08 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKuriKingaku09 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents JalnorexLine14 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine29 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine33 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine34 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine35 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine36 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine38 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine40 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine41 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblYen6 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblYen7 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtSaigaiStopDate As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor
+    Friend WithEvents txtTokiKessonGaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine63 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine58 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine59 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine60 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine61 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine62 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine57 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine55 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+End Class

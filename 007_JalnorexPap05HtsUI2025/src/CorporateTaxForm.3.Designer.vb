@@ -1,0 +1,49 @@
+Partial Class CorporateTaxForm
+    Inherits frmHtsTreePageBase
+
+    Friend WithEvents txtJimuJigyoShozaiti2 As Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents txtJimuJigyoShozaiti1 As Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents txtSeiriNo As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtJimusho As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtHojinNo As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtShinkokuKbn As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtShozaiti1 As Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents txtShozaiti2 As Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents txtShinkokusho As Framework.UI.JalnorexTextEditor
+    Friend WithEvents lblKouzaBango As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKessanKakuteiDate As Framework.UI.JalnorexLabel
+    Friend WithEvents lblTelNo2 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtJigyoNendoFrom As Framework.UI.JalnorexDateTimeEditor
+    Friend WithEvents txtJigyoNendoTo As Framework.UI.JalnorexDateTimeEditor
+    Friend WithEvents txtCalcKikanFrom As Framework.UI.JalnorexDateTimeEditor
+    Friend WithEvents txtCalcKikanTo As Framework.UI.JalnorexDateTimeEditor
+    Friend WithEvents YenLabel4 As Framework.UI.JalnorexLabel
+    Friend WithEvents YenLabel3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblHito4 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblHito3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblHito2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblHito1 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtHojinShinkokuShurui As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtShinkokuKigenEntyoShobunUmu As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtShitoHitokuKingaku1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtNofuToukiKintoWarigaku1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtNofuToukiHojinzeiWarigaku1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSashihiki As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtMikomiNofugaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtNofuKintoWarigaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtNofuToukiKintoWarigaku2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtNofuHojinzeiWarigaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtNofuToukiHojinzeiWarigaku2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSashihikiHojizeiWarigaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKasoKeiriHojinzeiKojo As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtGaikokuHojinzeiKojo As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKanpuHojinzeigakuKojo As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtHojinzeigakuTokubetsuKojo As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtShitoHitokuKingaku2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblFormTitle As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKanyoZeirishi As Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents JalnorexLine142 As Framework.UI.JalnorexLine
+    Friend WithEvents txtGinko As Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents txtShiten As Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents txtKouzaBango As Framework.UI.JalnorexResultTextEditor
+End Class

@@ -1,0 +1,51 @@
+Partial Public Class CorporateTaxForm
+    Inherits Pap05.Hts.UI2025.frmHtsTreePageBase
+
+    Friend WithEvents lblShinkokuKisoDateMonth As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShinkokuKisoDateYear As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtTelNo1 As Pap05.Framework.UI.JalnorexTelEditor
+    Friend WithEvents txtTelNo2 As Pap05.Framework.UI.JalnorexTelEditor
+    Friend WithEvents JalnorexLine158 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine159 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblHeadKimatsuKobetsuShihonKingaku1 As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtHeadKimatsuKobetsuShihonKingaku As Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine160 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine162 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine161 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblKeiriSekininshaFurigana As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKeiriSekininshaFurigana As Pap05.Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents JalnorexLine163 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblKimatsuShihonto2 As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKimatsuShihonto1 As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine127 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblKimatsuShihonGassan2 As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKimatsuShihonGassan1 As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKimatsuShihonGassan As Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKimatsuShihonto As Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtHojinNumber As Pap05.Framework.UI.JalnorexTextEditor
+    Friend WithEvents lblHojinNumber As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtJimushoName As Pap05.Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents txtShichosonTokuteiKifuKojoGaku As Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine34 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine35 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblShichosonTokuteiKifuKojoGaku As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblFukinitsuTaishoMsg As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine124 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents txtForeignShotokuKojoGaku As Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblForeignShotokuKojoGakuNo As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine134 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine164 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblNo20 As Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblForeignShotokuKojoGaku As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine165 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine166 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine167 As Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblZeigakuKojoCyokaGakuNo As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblZeigakuKojoCyokaGaku As Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblMikomiNofugakuNo As Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblSashihiki3 As Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents btnShozichiTeisei As Pap05.Framework.UI.JalnorexButton
+    Friend WithEvents txtHojinNozeichiAddress2 As Pap05.Framework.UI.JalnorexMultiLineTextBox
+    Friend WithEvents cboYokukiTyukanShinkokuYohi As Pap05.Framework.UI.JalnorexResultComboEditor
+    Friend WithEvents picEtaxMark As Pap05.Framework.UI.JalnorexPictureBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class CorporateTaxPage
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
+
+    Friend WithEvents txtKataizei2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKataizei1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKataizei4 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKataizei5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKataizei3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin2_6 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin2_2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin2_1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin2_4 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin2_5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin2_3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaizei6 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaizei2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaizei1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaizei4 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaizei5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaizei3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKasan6 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKasan2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKasan1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKasan4 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKasan5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKasan3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace2Kin6 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace1Kin6 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin1_6 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtRishizei6 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace2Kin2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace2Kin1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace2Kin5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace2Kin3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace1Kin2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace1Kin1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace1Kin4 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace1Kin5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpace1Kin3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin1_2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin1_1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin1_4 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin1_5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtEntaiKin1_3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtRishizei4 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtRishizei5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtRishizei3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblSonekiSannyu As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKimatsuNozeiJyutokin2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKimatsuNozeiJyutokin1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKimatsuNozeiJyutokin As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblJigyozei2_2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyozei2_1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+End Class

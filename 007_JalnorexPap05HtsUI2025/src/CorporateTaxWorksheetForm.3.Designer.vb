@@ -1,0 +1,4 @@
+Partial Public Class CorporateTaxWorksheetForm
+    Inherits frmHtsTreePageBase
+
+End Class

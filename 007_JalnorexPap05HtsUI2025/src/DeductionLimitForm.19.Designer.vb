@@ -1,0 +1,4 @@
+Partial Class DeductionLimitForm
+    Inherits frmHtsTreePageBase
+
+End Class

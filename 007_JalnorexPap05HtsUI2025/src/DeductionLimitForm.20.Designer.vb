@@ -1,0 +1,4 @@
+Partial Public Class DeductionLimitForm
+    Inherits frmHtsTreePageBase
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class DeductionLimitForm2
+    Inherits frmHtsTreePageBase
+
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class DeductionLossAdjustmentForm
+    Inherits frmHtsTreePageBase
+
+End Class

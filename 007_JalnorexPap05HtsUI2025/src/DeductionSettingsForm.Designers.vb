@@ -1,0 +1,4 @@
+Partial Class DeductionSettingsForm
+    Inherits Hts.UI2025.frmHtsTreePageBase
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class DeductionSheetForm
+    Inherits frmHtsTreePageBase
+
+    Friend WithEvents txtSashihikiKei32 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtShotokuKessonGaku31 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtShotokuKessonGaku32 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents JalnorexLine109 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine110 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblOkinawaSpecialKokusaiSenryakuSonkinEkikinAsterisk As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtOkinawaSpecialKokusaiSenryakuSonkinEkikinSogaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblOkinawaSpecialKokusaiSenryakuSonkinEkikin4 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKojoShotokuZei5 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKojoShotokuZei3 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents JalnorexLine78 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine79 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine87 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine88 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine115 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine116 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblKansaiChubuSaitoshiJumbiKinSonkinsannyu1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNogyoJumbiKinAndNoyochiAsshukuSonkinsannyu2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtNogyoJumbiKinAndNoyochiAsshukuSonkinsannyuRyuho As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblNogyoJumbiKinAndNoyochiAsshukuSonkinsannyuMinus2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtNogyoJumbiKinAndNoyochiAsshukuSonkinsannyuSogaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblNogyoJumbiKinAndNoyochiAsshukuSonkinsannyuMinus1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNogyoJumbiKinAndNoyochiAsshukuSonkinsannyu3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNogyoJumbiKinAndNoyochiAsshukuSonkinsannyu1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKansaiChubuSaitoshiJumbiKinSonkinsannyu6 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine124 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine125 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblKanrenshaShiharaiRishiSonkinFusannyu1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKanrenshaShiharaiRishiSonkinFusannyu3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine126 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblKanrenshaShiharaiRishiSonkinFusannyuOther As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKanrenshaShiharaiRishiSonkinFusannyu1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKanrenshaShiharaiRishiSonkinFusannyu3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblChokaRishiSonkinSannyu1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblChokaRishiSonkinSannyu3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine127 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblChokaRishiSonkinSannyuAsterisk As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblChokaRishiSonkinSannyuMinus1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtChokaRishiSonkinSannyu1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblChokaRishiSonkinSannyuMinus2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtChokaRishiSonkinSannyu3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKansaiChubuSaitoshiJumbiKinSonkinsannyuMinus1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKansaiChubuSaitoshiJumbiKinSonkinsannyuSogaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKansaiChubuSaitoshiJumbiKinSonkinsannyuMinus2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKansaiChubuSaitoshiJumbiKinSonkinsannyuRyuho As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKariTotal22 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKariTotal21 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKariTotal22 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKariTotal2Asterisk As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKariTotal231 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKariTotal232 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKariTotal21 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtGaikokuHojinZei3 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+End Class

@@ -1,0 +1,4 @@
+Partial Class DisasterLossDeductionForm
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class DisasterLossDeductionForm
+    Inherits frmHtsTreePageBase
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class ExecutiveSalaryForm
+    Inherits frmHtsTreePageBase
+
+    Friend WithEvents txtTekikakuNenkinRyuhoIkanGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKigyoNenkinKobetsuHaraiGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents NoteLabel1 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKyuyoSubTotal As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents NoteLabel3 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtHaraiTotal As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents NoteLabel4 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtSashihikiTotal As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents NoteLabel2 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKakekinTotal As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents NoteLabel5 As Framework.UI.JalnorexLabel
+    Friend WithEvents NoteLabel6 As Framework.UI.JalnorexLabel
+    Friend WithEvents NoteLabel7 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine50 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine52 As Framework.UI.JalnorexLine
+    Friend WithEvents txtRodoHakenmotoShiharaiTotal As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtRodoshaShiharaiTotal As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine45 As Framework.UI.JalnorexLine
+    Friend WithEvents txtHoshuKyuyoTotal As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine26 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine24 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine29 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine28 As Framework.UI.JalnorexLine
+    Friend WithEvents dgdYakuinShiyoninKyuyo As Framework.UI.JalnorexMultiRowSheetEx
+    Friend WithEvents JalnorexLine7 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine32 As Framework.UI.JalnorexLine
+    Friend WithEvents lblKigyoNenkinKakoSaimuHaraiGaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKigyoNenkinKakoSaimuHaraiGakuNo As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine37 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine38 As Framework.UI.JalnorexLine
+    Friend WithEvents txtKigyoNenkinKakoSaimuHaraiGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblMaru9 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine35 As Framework.UI.JalnorexLine
+    Friend WithEvents linHouShuKyuyo As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine4 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine5 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine6 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine8 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine27 As Framework.UI.JalnorexLine
+    Friend WithEvents txtTekikakuTaishokuNennkinGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine42 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine3 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine2 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLabel1 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine9 As Framework.UI.JalnorexLine
+    Friend WithEvents pnlBase As Framework.UI.JalnorexPanel
+    Friend WithEvents lblKojinNenkinGakuNo As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine10 As Framework.UI.JalnorexLine
+    Friend WithEvents lblKojinNenkinGaku As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKojinNenkinGaku As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblJigyoYoshikiKbn As Framework.UI.JalnorexLabel
+    Friend WithEvents cboJigyoYoshikiKbn As Framework.UI.JalnorexComboEditor
+    Friend WithEvents lblKoteiGuide As Framework.UI.JalnorexTransparentLabel
+End Class

@@ -1,0 +1,4 @@
+Partial Class HikakuKoyoshaForm
+    Inherits frmHtsTreePageBase
+
+End Class

@@ -1,0 +1,93 @@
+Partial Class HtsB06x11Form
+    Inherits frmHtsTreePageBase
+
+
+#Region "Windows Form デザイナーで生成されたコード "
+    Friend WithEvents JalnorexLine41 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine114 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents pnlUriageMeisai As Jalnorex.Pap05.Framework.UI.JalnorexPanel
+    Friend WithEvents JalnorexLine115 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents ComparisonResearchCostLabel1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKingaku7Ari As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKingaku7Nashi As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtTokiZeigakuKijun As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKenkyuhiZokagaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblSpecialKenkyuKojoWariai3 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblSpecialKenkyuKojoWariai5 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblSpecialKenkyuKojoWariai4 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblSpecialKenkyuKojoWariai2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKingaku7Ari2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKenkyuhiSogakuKojoGendogaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblUnder10Per6 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblOver10Per As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNumber22 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNumber21 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNumber19 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNumber18 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNumber17 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNumber16 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents ComparisonResearchCostLabel2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblSpecialKenkyuKojoGendogaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblSpecialKenkyuKojoGendogaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtSpecialKenkyuKojoGendogaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblSpecialKenkyuKojoWariai1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNumber15 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine107 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblSpelcialKenkyuhiGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKingaku7Ari1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNumber14 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKingaku7Nashi1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKingaku7Nashi2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNumber13 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtHikakuKenkyuhigaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblZeigakuGendo2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKenkyuhiZokaKojoGendogaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKenkyuhiZokaKojoGendogaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKenkyuhiZokaKojoGendogaku4 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblKenkyuhiZokaKojoGendogaku5 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKenkyuhiZokaKojoGendogaku3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKenkyuhiZokaKojoGendogaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents ResearchCostIncreaseLabel1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents ResearchCostIncreaseLabel2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents ResearchCostIncreaseLabel3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKenkyuhiSogakuKojoGendogaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKenkyuhiSogakuKojoGendogaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblUnder10Per3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblUnder10Per4 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblUnder10Per5 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKaiteiKenkyuhigaku2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiKenkyuhigaku3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiKenkyuhigaku4 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiKenkyuhigaku6 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiKenkyuhigaku5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSikenKenkyuhigaku2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSikenKenkyuhigaku3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSikenKenkyuhigaku4 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSikenKenkyuhigaku5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSikenKenkyuhigaku6 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents grpKoteiGuide As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents lblKoteiGuide As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblZenkiChokaYokenKenkyuhigaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents YenLabel12 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents YenLabel10 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents YenLabel9 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents YenLabel8 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents YenLabel11 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents YenLabel13 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents YenLabel14 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents YenLabel15 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents YenLabel3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNumber20 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKijunSikenKenkyuhi As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine106 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine120 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents txtKaiteiKenkyuhiTotal As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiTokiUriage As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtSpecialKenkyuKojoWariai As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtTokiKojoSogaku1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtTokiKojoTokubetsu1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtTokiKojoSogaku2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtTokiKojoTokubetsu2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+#End Region
+
+End Class

@@ -1,0 +1,52 @@
+Partial Public Class HtsB06x11Form
+    Inherits frmHtsTreePageBase
+
+    Friend WithEvents txtChoseiKin4 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiKaiteiShikenGaku3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiJigyoNendo3To As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtChoseiJigyoNendo3From As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtChoseiTogaiGetsusu3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiRenketsuGetsusu3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiKin3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiKaiteiShikenGaku2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiJigyoNendo2To As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtChoseiJigyoNendo2From As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtChoseiTogaiGetsusu2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiRenketsuGetsusu2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiKin2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiKaiteiShikenGaku1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiJigyoNendo1To As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtChoseiJigyoNendo1From As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtChoseiTogaiGetsusu1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiRenketsuGetsusu1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtChoseiKin1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiUriageKei As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiUriageToki As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiUriage6 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtUriageJigyoNendo6To As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtUriageJigyoNendo6From As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtUriageTogaiGetsusu6 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtRenketsuGetsusu6 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtUriageKin6 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiUriage5 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtUriageJigyoNendo5To As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtUriageJigyoNendo5From As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtUriageTogaiGetsusu5 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtRenketsuGetsusu5 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtUriageKin5 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiUriage4 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtUriageJigyoNendo4To As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtUriageJigyoNendo4From As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtUriageTogaiGetsusu4 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtRenketsuGetsusu4 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtUriageKin4 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiUriage3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtUriageJigyoNendo3To As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtUriageJigyoNendo3From As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtUriageTogaiGetsusu3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtRenketsuGetsusu3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtUriageKin3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKaiteiUriage2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtUriageJigyoNendo2To As Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents txtUriageJigyoNendo2From As Framework.UI.JalnorexDateTimeEditor3
+End Class

@@ -1,0 +1,4 @@
+Partial Class HtsB16x08Form
+    Inherits frmHtsTreePageBase
+
+End Class

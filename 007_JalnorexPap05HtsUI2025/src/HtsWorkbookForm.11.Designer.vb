@@ -1,0 +1,4 @@
+Partial Class HtsWorkbookForm
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase3
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class HtsWorkbookForm2
+    Inherits frmHtsTreePageBase3
+End Class

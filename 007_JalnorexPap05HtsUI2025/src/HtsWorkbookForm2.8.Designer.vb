@@ -1,0 +1,160 @@
+Partial Class HtsWorkbookForm2
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase3
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart8()
+        Me.txtM22_No42.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1, GrapeCity.Win.Input.KeyActions), CType(2, GrapeCity.Win.Input.KeyActions)})
+        Me.txtM22_No42.Size = New System.Drawing.Size(93, 14)
+        Me.txtM22_No42.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.Automatic, System.Windows.Forms.FlatStyle.System)
+        Me.txtM22_No42.TabIndex = 96
+        Me.txtM22_No42.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        Me.txtM22_No42.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtM22_No42.Value = Nothing
+        Me.txtM11_No42.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtM11_No42.ClearAction = GrapeCity.Win.Input.ClearAction.PressEscape
+        Me.txtM11_No42.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtM11_No42.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.Automatic, System.Windows.Forms.FlatStyle.System)
+        Me.txtM11_No42.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtM11_No42.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtM11_No42.Location = New System.Drawing.Point(369, 1058)
+        Me.txtM11_No42.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
+        Me.txtM11_No42.MinValue = New Decimal(New Integer() {1215752191, 23, 0, -2147483648})
+        Me.txtM11_No42.Name = "txtM11_No42"
+        Me.txtM11_No42.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1, GrapeCity.Win.Input.KeyActions), CType(2, GrapeCity.Win.Input.KeyActions)})
+        Me.txtM11_No42.Size = New System.Drawing.Size(93, 14)
+        Me.txtM11_No42.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.Automatic, System.Windows.Forms.FlatStyle.System)
+        Me.txtM11_No42.TabIndex = 87
+        Me.txtM11_No42.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        Me.txtM11_No42.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtM11_No42.Value = Nothing
+        Me.txtKei_No40.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtKei_No40.ClearAction = GrapeCity.Win.Input.ClearAction.PressEscape
+        Me.txtKei_No40.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtKei_No40.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.Automatic, System.Windows.Forms.FlatStyle.System)
+        Me.txtKei_No40.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtKei_No40.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtKei_No40.Location = New System.Drawing.Point(656, 1006)
+        Me.txtKei_No40.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
+        Me.txtKei_No40.MinValue = New Decimal(New Integer() {1215752191, 23, 0, -2147483648})
+        Me.txtKei_No40.Name = "txtKei_No40"
+        Me.txtKei_No40.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1, GrapeCity.Win.Input.KeyActions), CType(2, GrapeCity.Win.Input.KeyActions)})
+        Me.txtKei_No40.Size = New System.Drawing.Size(93, 14)
+        Me.txtKei_No40.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.Automatic, System.Windows.Forms.FlatStyle.System)
+        Me.txtKei_No40.TabIndex = 116
+        Me.txtKei_No40.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        Me.txtKei_No40.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtKei_No40.Value = Nothing
+        '
+        'HtsWorkbookForm2
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Name = "frmHtsWB12x13"
+        Me.PageTypeDataSetID = "HtsWB12x13Data"
+        Me.ReportClassName = "HtsWB12x13Edit"
+        Me.pnlMain.ResumeLayout(False)
+        CType(Me.txtKomonsakiName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtJigyoNendoTo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtJigyoNendoFrom, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo01, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo02, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo03, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo04, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo05, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo06, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo07, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo08, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo09, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNo21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM1_No22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM1_No23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM1_No24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM1_No25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM1_No26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM2_No26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM2_No25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM2_No24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM2_No23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM2_No22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM2_No27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM3_No27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM3_No26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM3_No25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM3_No24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM3_No23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM3_No22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM4_No27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM4_No26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM4_No25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM4_No24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM4_No23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM4_No22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM5_No27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM5_No26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM5_No25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM5_No24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM5_No23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM5_No22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM6_No27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM6_No26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM6_No25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM6_No24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM6_No23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM6_No22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtToki_No22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtToki_No27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM11_No30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM22_No30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM33_No30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No31, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM33_No31, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM22_No31, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM11_No31, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM33_No32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM22_No32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM11_No32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM33_No33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM22_No33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM11_No33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No34, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No35, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No36, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No37, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No38, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No39, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM33_No39, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM22_No39, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM11_No39, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM33_No41, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM22_No41, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM11_No41, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No42, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM33_No42, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM22_No42, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtM11_No42, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKei_No40, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

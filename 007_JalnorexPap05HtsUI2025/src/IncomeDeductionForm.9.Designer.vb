@@ -1,0 +1,4 @@
+Partial Class IncomeDeductionForm
+    Inherits frmHtsTreePageBase
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class IndustrialCompetitivenessDeductionForm
+    Inherits frmHtsTreePageBase
+
+End Class

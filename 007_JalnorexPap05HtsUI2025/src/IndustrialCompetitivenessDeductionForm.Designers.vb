@@ -1,0 +1,4 @@
+Partial Class IndustrialCompetitivenessDeductionForm
+    Inherits frmHtsTreePageBase
+
+End Class

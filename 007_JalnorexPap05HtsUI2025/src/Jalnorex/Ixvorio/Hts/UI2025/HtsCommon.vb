@@ -1,0 +1,301 @@
+Imports Jalnorex.Pap05.Hts.UI2025
+Imports System.Data
+
+Imports GrapeCity.Win.MultiRow
+Imports GrapeCity.Win.BaseGrid
+Imports GrapeCity.Win.WorkBook
+Imports GrapeCity.Win.Input
+
+Imports Jalnorex.Ixvorio.Common.UI
+Imports Jalnorex.Ixvorio.Common2.UI
+Imports Jalnorex.Ixvorio.Common2.Data
+Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Ixvorio.Framework.Library.Data
+Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Gsk.Data
+Imports Jalnorex.Ixvorio.Gsk.UI.ServiceGateway
+Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025
+
+Imports Infragistics.Win.UltraWinMaskedEdit
+Imports Infragistics.Win.UltraWinEditors
+
+
+Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Partial Public Class HtsCommon
+
+    ''' <summary>
+    ''' Builds a new DataSet from every table of a scheduled prefectural and municipal return. Each
+    ''' table is copied, so edits made through the result never reach shinkokushoYoteiData. Every
+    ''' ...Data member and its M_ table must be non-Nothing. A missing one throws
+    ''' NullReferenceException at its Copy call, and no DataSet is returned.
+    ''' </summary>
+    Friend Shared Function ToDataSetShinkokushoData(ByVal shinkokushoYoteiData As HtsShinkokushoYoteiInputResultData) As DataSet
+
+        ' DataSetName is left at its default of "NewDataSet". XML written from this set uses that
+        ' root element name.
+        Dim dataSet As New DataSet()
+
+        ' Tables.Add rejects a table that already belongs to a DataSet. The copy belongs to none,
+        ' so this works whatever owns the source table. The copy keeps the TableName, columns,
+        ' primary key, rows and each row's RowState. Deleted source rows therefore come along
+        ' still marked Deleted, and reading their current values throws
+        ' DeletedRowInaccessibleException.
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmKomonsakiKeiriTantoshaData.M_CmmKomonsakiKeiriTantosha, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmTodofukenCodeData.M_CmmTodofukenCode, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmTodofukenZeiJimushoData.M_CmmTodofukenZeiJimusho, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmShikuchosonYakubaData.M_CmmShikuchosonYakuba, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmJimushoInfoData.M_CmmJimushoInfo, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.DssELtaxChihoKokyoData.M_DssELtaxChihoKokyo, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.DssELtaxZeimuJimushoData.M_DssELtaxZeimuJimusho, DataTable).Copy)
+        ' Table names must be unique in this set. A second table with the same TableName and
+        ' Namespace makes Tables.Add throw DuplicateNameException. The Merge calls in
+        ' ToDataSetNofushoData combine such tables instead.
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsBasicInfoData.M_HtsBasicInfo, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsJigyoshoInfoData.M_HtsJigyoshoInfo, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsChihoBasicInfoData.M_HtsChihoBasicInfo, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC06Data.M_HtsC06, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC06Sono2Data.M_HtsC06Sono2, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC06x04x03Data.M_HtsC06x04x03, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC10Data.M_HtsC10, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC10xSeizoData.M_HtsC10xSeizo, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC10xHiSeizoData.M_HtsC10xHiSeizo, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC20MeisaiData.M_HtsC20Meisai, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisai, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC22x02Data.M_HtsC22x02, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC22x02MeisaiData.M_HtsC22x02Meisai, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsYoteiDofukenData.M_HtsYoteiDofuken, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsYoteiDofukenSono2Data.M_HtsYoteiDofukenSono2, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsYoteiDofukenSono2JiyoData.M_HtsYoteiDofukenSono2Jiyo, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC20x03Data.M_HtsC20x03, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsC20x03MeisaiData.M_HtsC20x03Meisai, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsY06x04x03Data.M_HtsY06x04x03, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.HtsB010CommonData.M_HtsB010Common, DataTable).Copy)
+        ' The tax rate tables come last. Adding a table above them shifts their positions in
+        ' Tables.
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmZeiritsuShiHojinData.M_CmmZeiritsuShiHojin, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmZeiritsuShiKintoData.M_CmmZeiritsuShiKinto, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmZeiritsuKenHojinData.M_CmmZeiritsuKenHojin, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmZeiritsuKenKintoData.M_CmmZeiritsuKenKinto, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmZeiritsuTokubetsukuKintoData.M_CmmZeiritsuTokubetsukuKinto, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmZeiritsuGaikeiGaiData.M_CmmZeiritsuGaikeiGai, DataTable).Copy)
+        dataSet.Tables.Add(CType(shinkokushoYoteiData.CmmZeiritsuGaikeiData.M_CmmZeiritsuGaikei, DataTable).Copy)
+
+        ' Tables keeps insertion order, so the 35 tables sit at indexes 0 to 34. Index 0 is the
+        ' copy of M_CmmKomonsakiInfo and index 34 is the copy of M_CmmZeiritsuGaikei. Inserting or
+        ' moving a line changes the index of every later table. No DataRelation is added, and
+        ' DataTable.Copy carries none, so readers must join tables on their key columns.
+        Return dataSet
+
+    End Function
+
+    ''' <summary>
+    ''' Builds a new DataSet from every table behind the payment slips. Each Merge into a set
+    ''' without a table of that name creates one with the source schema, then imports the rows. The
+    ''' source table itself is never attached, so the result can be edited without touching
+    ''' nofushoData. A Nothing member throws before the DataSet is returned. With Copy, the error is
+    ''' NullReferenceException. Without Copy, Merge receives Nothing and throws
+    ''' ArgumentNullException.
+    ''' </summary>
+    Friend Shared Function ToDataSetNofushoData(ByVal nofushoData As HtsNofushoOutputResultData) As DataSet
+
+        Dim dataSet As New DataSet()
+
+        ' Unlike Tables.Add, Merge does not fail on a repeated TableName and Namespace. It folds
+        ' the rows into the existing table instead. Rows whose primary key matches an existing row
+        ' overwrite it, and the rest are appended. Call order then decides which values survive.
+        ' Columns with the same name but a different type make Merge throw.
+        dataSet.Merge(CType(nofushoData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo, DataTable).Copy)
+        ' Tables appear in call order, 172 in all. M_CmmKomonsakiInfo is at index 0 and
+        ' M_CmmZeiritsuGaikei at index 171.
+        dataSet.Merge(CType(nofushoData.HtsNoufuListData.M_HtsNoufuList, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsNoufuListMeisaiData.M_HtsNoufuListMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsJigyoListData.M_HtsJigyoList, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsJigyoListMeisaiData.M_HtsJigyoListMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsShityoListData.M_HtsShityoList, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsShityoListMeisaiData.M_HtsShityoListMeisai, DataTable).Copy)
+        ' M_HtsBasicInfo, M_HtsJigyoshoInfo and M_HtsB010Common are taken from nofushoData here.
+        ' They are not shared with the set built by ToDataSetShinkokushoData.
+        dataSet.Merge(CType(nofushoData.HtsBasicInfoData.M_HtsBasicInfo, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsInyoKamokuData.M_HtsInyoKamoku, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsBeppyoRelationData.M_HtsBeppyoRelation, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsBeppyoAutoTenkiData.M_HtsBeppyoAutoTenki, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsJigyoshoInfoData.M_HtsJigyoshoInfo, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB010CommonData.M_HtsB010Common, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB01Data.M_HtsB01, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB02xData.M_HtsB02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB02MeisaiData.M_HtsB02Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB03x01XData.M_HtsB03x01, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB04xData.M_HtsB04, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB04KasanMeisaiData.M_HtsB04KasanMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB04GenzanMeisaiData.M_HtsB04GenzanMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB05x01xData.M_HtsB05x01, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB05x01MeisaiData.M_HtsB05x01Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB05x01fxData.M_HtsB05x01f, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB05x01fMeisaiData.M_HtsB05x01fMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB05x02xData.M_HtsB05x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x01xData.M_HtsB06x01, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x01OtherMeisaiData.M_HtsB06x01OtherMeisai, DataTable).Copy)
+        ' These calls pass the source table without Copy. Merge only reads it and imports its
+        ' rows, so the source stays in its owner unchanged, the same as for the copied tables.
+        ' Merged rows keep their RowState, including Deleted.
+        dataSet.Merge(CType(nofushoData.HtsB06x02Data.M_HtsB06x02, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x02KasanMeisaiData.M_HtsB06x02KasanMeisai, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x02GenzanMeisaiData.M_HtsB06x02GenzanMeisai, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x02x02Data.M_HtsB06x02x02, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x03Data.M_HtsB06x03, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x03MeisaiData.M_HtsB06x03Meisai, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x03fx01Data.M_HtsB06x03fx01, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x03fx01MeisaiData.M_HtsB06x03fx01Meisai, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x04Data.M_HtsB06x04, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x04MeisaiData.M_HtsB06x04Meisai, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x07Data.M_HtsB06x07, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x09xData.M_HtsB06x09, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x10Data.M_HtsB06x10, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x11Data.M_HtsB06x11, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x11xUriageMeisaiData.M_HtsB06x11xUriageMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x11xShikenMeisaiData.M_HtsB06x11xShikenMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x12Data.M_HtsB06x12, DataTable).Copy)
+        ' Passed without Copy like the B06x02 to B06x04 tables above. Merge leaves the source
+        ' table unchanged.
+        dataSet.Merge(CType(nofushoData.HtsB06x12Meisai2Data.M_HtsB06x12Meisai2, DataTable))
+        dataSet.Merge(CType(nofushoData.HtsB06x15Data.M_HtsB06x15, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x15MeisaiData.M_HtsB06x15Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x23Data.M_HtsB06x23, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x23MeisaiData.M_HtsB06x23Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x24Data.M_HtsB06x24, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x24f1Data.M_HtsB06x24f1, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB06x24f1MeisaiData.M_HtsB06x24f1Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsTokubetsuKojoMeisaiData.M_HtsTokubetsuKojoMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsChokaKoseigakuMeisaiData.M_HtsChokaKoseigakuMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB07x01xData.M_HtsB07x01, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB07x01MeisaiData.M_HtsB07x01Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB07x03Data.M_HtsB07x03, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB07x03MeisaiData.M_HtsB07x03Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB07x04Data.M_HtsB07x04, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB07x04MeisaiData.M_HtsB07x04Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB08x01Data.M_HtsB08x01, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB08x01RenketsuMeisaiData.M_HtsB08x01RenketsuMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB08x01KankeiMeisaiData.M_HtsB08x01KankeiMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB08x01OtherMeisaiData.M_HtsB08x01OtherMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB08x01HishihaiMeisaiData.M_HtsB08x01HishihaiMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB10x08xData.M_HtsB10x08, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB10x08MeisaiData.M_HtsB10x08Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB11x01xData.M_HtsB11x01, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB11x01MeisaiData.M_HtsB11x01Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB11x01x02xData.M_HtsB11x01x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB11x01x02MeisaiData.M_HtsB11x01x02Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB11x02xData.M_HtsB11x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB14x02xData.M_HtsB14x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB14x02MeisaiData.M_HtsB14x02Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB14x06Data.M_HtsB14x06, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB14x06MeisaiData.M_HtsB14x06Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB14x09Data.M_HtsB14x09, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB15xData.M_HtsB15, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB15MeisaiData.M_HtsB15Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x01xData.M_HtsB16x01, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x01MeisaiData.M_HtsB16x01Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x02xData.M_HtsB16x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x02MeisaiData.M_HtsB16x02Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x04xData.M_HtsB16x04, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x04MeisaiData.M_HtsB16x04Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x06xData.M_HtsB16x06, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x06KintoMeisaiData.M_HtsB16x06KintoMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x06IchijiMeisaiData.M_HtsB16x06IchijiMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x07xData.M_HtsB16x07, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x07MeisaiData.M_HtsB16x07Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x08xData.M_HtsB16x08, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x10xData.M_HtsB16x10, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsB16x10MeisaiData.M_HtsB16x10Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsKampuSeikyushoData.M_HtsKampuSeikyusho, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsTekiyogakuMeisaiKyotsuData.M_HtsTekiyogakuMeisaiKyotsu, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsTekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsSaigaiKampuSeikyuCommonData.M_HtsSaigaiKampuSeikyuCommon, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsSaigaiKampuSeikyuData.M_HtsSaigaiKampuSeikyu, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsSaigaiKessonData.M_HtsSaigaiKesson, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsSaigaiSonkinData.M_HtsSaigaiSonkin, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsSaigaiSonkinMeisaiData.M_HtsSaigaiSonkinMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsSaigaiSonshitsuData.M_HtsSaigaiSonshitsu, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsSaigaiEkikinData.M_HtsSaigaiEkikin, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsSaigaiEkikinMeisaiData.M_HtsSaigaiEkikinMeisai, DataTable).Copy)
+        ' The local tax tables start here. Several share names with tables in
+        ' ToDataSetShinkokushoData, but each set is built separately, so no rows mix between them.
+        dataSet.Merge(CType(nofushoData.HtsChihoBasicInfoData.M_HtsChihoBasicInfo, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06xData.M_HtsC06, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06Sono2Data.M_HtsC06Sono2, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x02x05Data.M_HtsC06x02x05, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x02x05MeisaiData.M_HtsC06x02x05Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x04x03xData.M_HtsC06x04x03, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05xData.M_HtsC06x05, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x02xData.M_HtsC06x05x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x02x02xData.M_HtsC06x05x02x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x02x03xData.M_HtsC06x05x02x03, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x02x04xData.M_HtsC06x05x02x04, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x02x04ZenkiMeisaiData.M_HtsC06x05x02x04ZenkiMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x02x04ToukiMeisaiData.M_HtsC06x05x02x04ToukiMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x03xData.M_HtsC06x05x03, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x03MeisaiData.M_HtsC06x05x03Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x03x02xData.M_HtsC06x05x03x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x03x02HihakenMeisaiData.M_HtsC06x05x03x02HihakenMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x03x02HakenMeisaiData.M_HtsC06x05x03x02HakenMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x04xData.M_HtsC06x05x04, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x04ShiharaiMeisaiData.M_HtsC06x05x04ShiharaiMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x04UketoriMeisaiData.M_HtsC06x05x04UketoriMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x05xData.M_HtsC06x05x05, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x05UketoriMeisaiData.M_HtsC06x05x05UketoriMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x05ShiharaiMeisaiData.M_HtsC06x05x05ShiharaiMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x05x06x03Data.M_HtsC06x05x06x03, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x06Data.M_HtsC06x06, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x06KojoMeisaiData.M_HtsC06x06KojoMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x06ShunyuMeisaiData.M_HtsC06x06ShunyuMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x09xData.M_HtsC06x09, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x09MeisaiData.M_HtsC06x09Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x11xData.M_HtsC06x11, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x11MeisaiData.M_HtsC06x11Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC06x14xData.M_HtsC06x14, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC07x02Data.M_HtsC07x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC07x02MeisaiData.M_HtsC07x02Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC07x02Sono1MeisaiData.M_HtsC07x02Sono1Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC07x02Sono2MeisaiData.M_HtsC07x02Sono2Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC07x02x01Data.M_HtsC07x02x01, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC07x02x01MeisaiData.M_HtsC07x02x01Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC07x02x02Data.M_HtsC07x02x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC07x02x02MeisaiData.M_HtsC07x02x02Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC10xData.M_HtsC10, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC10xSeizoData.M_HtsC10xSeizo, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC10xHiSeizoData.M_HtsC10xHiSeizo, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC20MeisaiData.M_HtsC20Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC22x02xData.M_HtsC22x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC22x02MeisaiData.M_HtsC22x02Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsYoteiDofukenData.M_HtsYoteiDofuken, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsYoteiDofukenSono2Data.M_HtsYoteiDofukenSono2, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsYoteiDofukenSono2JiyoData.M_HtsYoteiDofukenSono2Jiyo, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC20x03xData.M_HtsC20x03, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC20x03xMeisaiData.M_HtsC20x03Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC20x04MeisaiData.M_HtsC20x04Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC20x04x02Data.M_HtsC20x04x02, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsC20x04x02MeisaiData.M_HtsC20x04x02Meisai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsIryoHojinKeisanshoData.M_HtsIryoHojinKeisansho, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.HtsY06x04x03xData.M_HtsY06x04x03, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.CmmZeiritsuShiHojinData.M_CmmZeiritsuShiHojin, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.CmmZeiritsuShiKintoData.M_CmmZeiritsuShiKinto, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.CmmZeiritsuKenHojinData.M_CmmZeiritsuKenHojin, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.CmmZeiritsuKenKintoData.M_CmmZeiritsuKenKinto, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.CmmZeiritsuTokubetsukuKintoData.M_CmmZeiritsuTokubetsukuKinto, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.CmmZeiritsuGaikeiGaiData.M_CmmZeiritsuGaikeiGai, DataTable).Copy)
+        dataSet.Merge(CType(nofushoData.CmmZeiritsuGaikeiData.M_CmmZeiritsuGaikei, DataTable).Copy)
+
+        ' The returned set has no DataRelation between its tables, because Merge(DataTable) brings
+        ' only that table's schema and rows. Readers must join on key columns.
+        Return dataSet
+
+    End Function
+
+End Class
+End Namespace

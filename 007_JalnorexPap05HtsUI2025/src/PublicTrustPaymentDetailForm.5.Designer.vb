@@ -1,0 +1,7 @@
+Partial Public Class PublicTrustPaymentDetailForm
+    Inherits frmHtsTreePageBase
+
+    Friend WithEvents txtOtherSonkinSannyuGaku As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtOtherSonkinFusannyuGaku As Framework.UI.JalnorexResultNumericEditor
+
+End Class

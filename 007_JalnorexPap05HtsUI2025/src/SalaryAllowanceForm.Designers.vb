@@ -1,0 +1,4 @@
+Partial Class SalaryAllowanceForm
+    Inherits frmHtsTreePageBase
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class SpecialDeductionForm
+    Inherits frmHtsTreePageBase
+
+End Class

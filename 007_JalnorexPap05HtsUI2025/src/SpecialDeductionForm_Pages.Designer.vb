@@ -1,0 +1,4 @@
+Partial Class SpecialDeductionForm
+    Inherits frmHtsTreePageBase
+
+End Class

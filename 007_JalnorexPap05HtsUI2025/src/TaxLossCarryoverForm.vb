@@ -1,0 +1,16 @@
+Partial Public Class TaxLossCarryoverForm
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
+
+#Region "NumericEditor宣言"
+
+#End Region
+
+#Region "UserControl宣言"
+
+#Region "Label"
+
+#End Region
+
+#End Region
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmHtsB04Kani
+    Inherits frmHtsTreePageBase
+
+    Friend WithEvents lblGensanKurimodoshiKanpuKin4 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuKessonGaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuKessonGaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblSashihikiKei3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblSashihikiKei1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblItenShisanJoto3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblSokei2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblSokei1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGokei2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGokei1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGaikokuHojinZei3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKifuFusannyugaku3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKariKei2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKariKei1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGensanShokei1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGensanJigyoZeigaku3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGensanFusannyugaku4 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGensanForeign4 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGensanKagonoKanpuKin3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGensanShokei2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKasanFusannyugaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtYakuinKyuyoFusannyugaku3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents shtGensan As Framework.UI.JalnorexSheetEx
+    Friend WithEvents txtSashihikiKei3 As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtSashihikiKei32 As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtShotokuKessonGaku31 As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtShotokuKessonGaku32 As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblKojoShotokuZei5 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKojoShotokuZei3 As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents JalnorexLine95 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine96 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine97 As Framework.UI.JalnorexLine
+    Friend WithEvents lblKariTotal21 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKariTotal232 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKariTotal231 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKariTotal2Asterisk As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKariTotal22 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKariTotal21 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKariTotal22 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtChokaRishiSonkinSannyu3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblChokaRishiSonkinSannyuMinus2 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtChokaRishiSonkinSannyu1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblChokaRishiSonkinSannyuMinus1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblChokaRishiSonkinSannyuAsterisk As Framework.UI.JalnorexLabel
+    Friend WithEvents lblChokaRishiSonkinSannyu3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblChokaRishiSonkinSannyu1 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine127 As Framework.UI.JalnorexLine
+    Friend WithEvents txtKanrenshaShiharaiRishiSonkinFusannyu3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKanrenshaShiharaiRishiSonkinFusannyu1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKanrenshaShiharaiRishiSonkinFusannyuOther As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKanrenshaShiharaiRishiSonkinFusannyu3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKanrenshaShiharaiRishiSonkinFusannyu1 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine126 As Framework.UI.JalnorexLine
+End Class

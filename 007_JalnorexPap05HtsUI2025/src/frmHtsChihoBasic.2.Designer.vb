@@ -1,0 +1,53 @@
+Partial Class frmHtsChihoBasic
+    Inherits frmHtsTreePageBase
+
+    Friend WithEvents optShinkokuEnchoHojinKbn1 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents gpbShinkokuEnchoJigyoKbn As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents lblShinkokuEnchoJigyoKbn As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents optShinkokuEnchoJigyoKbn0 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShinkokuEnchoJigyoKbn1 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents lblKazeiStandardHojinSashihikiTotalNo8 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKazeiStandardKampuKojoGakuNo4 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKazeiStandardSpecialKojoGakuNo2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKazeiStandardZeigakuNo1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblTokiKakuteiGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShunyuGakuNo43 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblHojinShotokuGakuNo71 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuSashihikiTotalNo70 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuToukiKojoGakuNo69 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuGaikokuHojinZeiNo68 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuToshiModoshiGakuNo67 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuToshiKuriireGakuNo66 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuKasanShotokuZeiNo65 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents gpbKokugaiKanrenshaKbn As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents lblKokugaiKanrenshaKbn As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents optKokugaiKanrenshaKbn0 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optKokugaiKanrenshaKbn1 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents gpbChoshuYuyoTekiyoKbn As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents gpbYokukiChukanShinkokuKbn As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents txtKampuKinyuKozaNumber As Jalnorex.Pap05.Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtShotokuGaku As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblShotokuGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuKasanShotokuZeiNo As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuToshiKuriireGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuToshiModoshiGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuGaikokuHojinZeiNo As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuToukiKojoGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblShotokuSashihikiTotalNo As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblHojinShotokuGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKazeiStandardKampuKojoGaku As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKazeiStandardSpecialKojoGaku As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents gpbShoriJiko As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents txtShinkokuKisoDate As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3
+    Friend WithEvents optShinkokuKisoKbn0 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShinkokuKisoKbn1 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShinkokuKisoKbn2 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShinkokuKisoKbn3 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShinkokuKisoKbn4 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents lblShinkokuKisoDate As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents pnlShinkokuKisoKbn As Jalnorex.Pap05.Framework.UI.JalnorexPanel
+    Friend WithEvents lblShinkokuKisoKbn As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents chkKampuKinyuOutputKbn As Jalnorex.Pap05.Framework.UI.JalnorexCheckEditor
+    Friend WithEvents lblShunyuGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtShotokuGaikokuHojinZei As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+End Class

@@ -1,0 +1,426 @@
+Partial Class frmHtsJigyoList
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsNoufuListTreePageBase
+
+    '''<summary>
+    '''コンポーネント デザイナーで必要です。
+    '''</summary>
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart4()
+        Dim Appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance33 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance58 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance67 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance41 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim SheetToolTipDataCollection As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsJigyoList))
+        Dim Appearance42 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Appearance9.TextHAlignAsString = "Center"
+        Appearance9.TextVAlignAsString = "Middle"
+        Me.lblShinkokuNofugaku2.Appearance = Appearance9
+        Me.lblShinkokuNofugaku2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblShinkokuNofugaku2.JustifyFull = True
+        Me.lblShinkokuNofugaku2.JustifyPaddingLeft = 10
+        Me.lblShinkokuNofugaku2.JustifyPaddingRight = 10
+        Me.lblShinkokuNofugaku2.Location = New System.Drawing.Point(361, 3)
+        Me.lblShinkokuNofugaku2.Name = "lblShinkokuNofugaku2"
+        Me.lblShinkokuNofugaku2.Size = New System.Drawing.Size(115, 17)
+        Me.lblShinkokuNofugaku2.TabIndex = 1920
+        Me.lblShinkokuNofugaku2.Text = "申告納付額"
+        Appearance33.TextHAlignAsString = "Center"
+        Appearance33.TextVAlignAsString = "Middle"
+        Me.lblTyukanNofugaku2.Appearance = Appearance33
+        Me.lblTyukanNofugaku2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblTyukanNofugaku2.JustifyFull = True
+        Me.lblTyukanNofugaku2.JustifyPaddingLeft = 10
+        Me.lblTyukanNofugaku2.JustifyPaddingRight = 10
+        Me.lblTyukanNofugaku2.Location = New System.Drawing.Point(245, 3)
+        Me.lblTyukanNofugaku2.Name = "lblTyukanNofugaku2"
+        Me.lblTyukanNofugaku2.Size = New System.Drawing.Size(115, 17)
+        Me.lblTyukanNofugaku2.TabIndex = 1919
+        Me.lblTyukanNofugaku2.Text = "中間納付額"
+        Appearance58.TextHAlignAsString = "Center"
+        Appearance58.TextVAlignAsString = "Middle"
+        Me.lblNenzeigaku2.Appearance = Appearance58
+        Me.lblNenzeigaku2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblNenzeigaku2.JustifyFull = True
+        Me.lblNenzeigaku2.JustifyPaddingLeft = 10
+        Me.lblNenzeigaku2.JustifyPaddingRight = 10
+        Me.lblNenzeigaku2.Location = New System.Drawing.Point(129, 3)
+        Me.lblNenzeigaku2.Name = "lblNenzeigaku2"
+        Me.lblNenzeigaku2.Size = New System.Drawing.Size(115, 17)
+        Me.lblNenzeigaku2.TabIndex = 1918
+        Me.lblNenzeigaku2.Text = "年税額"
+        Appearance67.TextHAlignAsString = "Center"
+        Appearance67.TextVAlignAsString = "Middle"
+        Me.lblUtiwake.Appearance = Appearance67
+        Me.lblUtiwake.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblUtiwake.JustifyFull = True
+        Me.lblUtiwake.JustifyPaddingLeft = 10
+        Me.lblUtiwake.JustifyPaddingRight = 10
+        Me.lblUtiwake.Location = New System.Drawing.Point(3, 3)
+        Me.lblUtiwake.Name = "lblUtiwake"
+        Me.lblUtiwake.Size = New System.Drawing.Size(125, 17)
+        Me.lblUtiwake.TabIndex = 1916
+        Me.lblUtiwake.Text = "内訳"
+        Me.JalnorexLine9.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalLine
+        Me.JalnorexLine9.Location = New System.Drawing.Point(128, 3)
+        Me.JalnorexLine9.Name = "JalnorexLine9"
+        Me.JalnorexLine9.Size = New System.Drawing.Size(1, 210)
+        Me.JalnorexLine9.TabIndex = 476
+        Me.JalnorexLine9.TabStop = False
+        Me.JalnorexLine8.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalLine
+        Me.JalnorexLine8.Location = New System.Drawing.Point(244, 3)
+        Me.JalnorexLine8.Name = "JalnorexLine8"
+        Me.JalnorexLine8.Size = New System.Drawing.Size(1, 210)
+        Me.JalnorexLine8.TabIndex = 475
+        Me.JalnorexLine8.TabStop = False
+        Me.txtJigyozei1.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtJigyozei1.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtJigyozei1.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtJigyozei1.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtJigyozei1.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtJigyozei1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.5!)
+        Me.txtJigyozei1.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###", "", "", "-", "", "0", "")
+        Me.txtJigyozei1.Location = New System.Drawing.Point(131, 22)
+        Me.txtJigyozei1.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
+        Me.txtJigyozei1.MinValue = New Decimal(New Integer() {1215752191, 23, 0, -2147483648})
+        Me.txtJigyozei1.Name = "txtJigyozei1"
+        Me.txtJigyozei1.ReadOnly = True
+        Me.txtJigyozei1.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextLine, GrapeCity.Win.Input.KeyActions.PrevLine})
+        Me.txtJigyozei1.Size = New System.Drawing.Size(111, 21)
+        Me.txtJigyozei1.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtJigyozei1.TabIndex = 1
+        Me.txtJigyozei1.TabStop = False
+        Me.txtJigyozei1.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        Me.txtJigyozei1.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtJigyozei1.Value = Nothing
+        Me.txtJigyozei2.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtJigyozei2.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtJigyozei2.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtJigyozei2.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtJigyozei2.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtJigyozei2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.5!)
+        Me.txtJigyozei2.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###", "", "", "-", "", "0", "")
+        Me.txtJigyozei2.Location = New System.Drawing.Point(247, 22)
+        Me.txtJigyozei2.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
+        Me.txtJigyozei2.MinValue = New Decimal(New Integer() {1215752191, 23, 0, -2147483648})
+        Me.txtJigyozei2.Name = "txtJigyozei2"
+        Me.txtJigyozei2.ReadOnly = True
+        Me.txtJigyozei2.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextLine, GrapeCity.Win.Input.KeyActions.PrevLine})
+        Me.txtJigyozei2.Size = New System.Drawing.Size(111, 21)
+        Me.txtJigyozei2.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtJigyozei2.TabIndex = 2
+        Me.txtJigyozei2.TabStop = False
+        Me.txtJigyozei2.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        Me.txtJigyozei2.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtJigyozei2.Value = Nothing
+        Me.JalnorexLine7.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalLine
+        Me.JalnorexLine7.Location = New System.Drawing.Point(360, 3)
+        Me.JalnorexLine7.Name = "JalnorexLine7"
+        Me.JalnorexLine7.Size = New System.Drawing.Size(1, 210)
+        Me.JalnorexLine7.TabIndex = 472
+        Me.JalnorexLine7.TabStop = False
+        Me.txtJigyozei3.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtJigyozei3.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtJigyozei3.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtJigyozei3.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtJigyozei3.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtJigyozei3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.5!)
+        Me.txtJigyozei3.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###", "", "", "-", "", "0", "")
+        Me.txtJigyozei3.Location = New System.Drawing.Point(363, 22)
+        Me.txtJigyozei3.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
+        Me.txtJigyozei3.MinValue = New Decimal(New Integer() {1215752191, 23, 0, -2147483648})
+        Me.txtJigyozei3.Name = "txtJigyozei3"
+        Me.txtJigyozei3.ReadOnly = True
+        Me.txtJigyozei3.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextLine, GrapeCity.Win.Input.KeyActions.PrevLine})
+        Me.txtJigyozei3.Size = New System.Drawing.Size(111, 21)
+        Me.txtJigyozei3.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtJigyozei3.TabIndex = 3
+        Me.txtJigyozei3.TabStop = False
+        Me.txtJigyozei3.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        Me.txtJigyozei3.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtJigyozei3.Value = Nothing
+        Me.txtJigyozei4.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtJigyozei4.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtJigyozei4.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtJigyozei4.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtJigyozei4.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtJigyozei4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.5!)
+        Me.txtJigyozei4.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###", "", "", "-", "", "0", "")
+        Me.txtJigyozei4.Location = New System.Drawing.Point(479, 22)
+        Me.txtJigyozei4.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
+        Me.txtJigyozei4.MinValue = New Decimal(New Integer() {1215752191, 23, 0, -2147483648})
+        Me.txtJigyozei4.Name = "txtJigyozei4"
+        Me.txtJigyozei4.ReadOnly = True
+        Me.txtJigyozei4.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextLine, GrapeCity.Win.Input.KeyActions.PrevLine})
+        Me.txtJigyozei4.Size = New System.Drawing.Size(111, 21)
+        Me.txtJigyozei4.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtJigyozei4.TabIndex = 4
+        Me.txtJigyozei4.TabStop = False
+        Me.txtJigyozei4.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        Me.txtJigyozei4.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtJigyozei4.Value = Nothing
+        Me.JalnorexLine6.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalLine
+        Me.JalnorexLine6.Location = New System.Drawing.Point(476, 3)
+        Me.JalnorexLine6.Name = "JalnorexLine6"
+        Me.JalnorexLine6.Size = New System.Drawing.Size(1, 210)
+        Me.JalnorexLine6.TabIndex = 469
+        Me.JalnorexLine6.TabStop = False
+        Me.JalnorexLine5.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalLine
+        Me.JalnorexLine5.Location = New System.Drawing.Point(592, 3)
+        Me.JalnorexLine5.Name = "JalnorexLine5"
+        Me.JalnorexLine5.Size = New System.Drawing.Size(1, 210)
+        Me.JalnorexLine5.TabIndex = 468
+        Me.JalnorexLine5.TabStop = False
+        Me.txtJigyozei5.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtJigyozei5.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtJigyozei5.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtJigyozei5.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtJigyozei5.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtJigyozei5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.5!)
+        Me.txtJigyozei5.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###", "", "", "-", "", "0", "")
+        Me.txtJigyozei5.Location = New System.Drawing.Point(595, 22)
+        Me.txtJigyozei5.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
+        Me.txtJigyozei5.MinValue = New Decimal(New Integer() {1215752191, 23, 0, -2147483648})
+        Me.txtJigyozei5.Name = "txtJigyozei5"
+        Me.txtJigyozei5.ReadOnly = True
+        Me.txtJigyozei5.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextLine, GrapeCity.Win.Input.KeyActions.PrevLine})
+        Me.txtJigyozei5.Size = New System.Drawing.Size(111, 21)
+        Me.txtJigyozei5.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtJigyozei5.TabIndex = 5
+        Me.txtJigyozei5.TabStop = False
+        Me.txtJigyozei5.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        Me.txtJigyozei5.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtJigyozei5.Value = Nothing
+        Me.JalnorexLine4.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalLine
+        Me.JalnorexLine4.Location = New System.Drawing.Point(708, 3)
+        Me.JalnorexLine4.Name = "JalnorexLine4"
+        Me.JalnorexLine4.Size = New System.Drawing.Size(1, 210)
+        Me.JalnorexLine4.TabIndex = 466
+        Me.JalnorexLine4.TabStop = False
+        Me.JalnorexLine3.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalLine
+        Me.JalnorexLine3.LineWidth = 2
+        Me.JalnorexLine3.Location = New System.Drawing.Point(824, 1)
+        Me.JalnorexLine3.Name = "JalnorexLine3"
+        Me.JalnorexLine3.Size = New System.Drawing.Size(2, 212)
+        Me.JalnorexLine3.TabIndex = 464
+        Me.JalnorexLine3.TabStop = False
+        Me.JalnorexLine2.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalLine
+        Me.JalnorexLine2.LineWidth = 2
+        Me.JalnorexLine2.Location = New System.Drawing.Point(1, 1)
+        Me.JalnorexLine2.Name = "JalnorexLine2"
+        Me.JalnorexLine2.Size = New System.Drawing.Size(2, 212)
+        Me.JalnorexLine2.TabIndex = 463
+        Me.JalnorexLine2.TabStop = False
+        Me.JalnorexLine1.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.HorizontalLine
+        Me.JalnorexLine1.LineWidth = 2
+        Me.JalnorexLine1.Location = New System.Drawing.Point(1, 1)
+        Me.JalnorexLine1.Name = "JalnorexLine1"
+        Me.JalnorexLine1.Size = New System.Drawing.Size(823, 2)
+        Me.JalnorexLine1.TabIndex = 430
+        Me.JalnorexLine1.TabStop = False
+        Me.JalnorexLine10.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.HorizontalLine
+        Me.JalnorexLine10.Location = New System.Drawing.Point(3, 20)
+        Me.JalnorexLine10.Name = "JalnorexLine10"
+        Me.JalnorexLine10.Size = New System.Drawing.Size(821, 1)
+        Me.JalnorexLine10.TabIndex = 1917
+        Me.JalnorexLine10.TabStop = False
+        Me.JalnorexLine27.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.HorizontalLine
+        Me.JalnorexLine27.LineWidth = 2
+        Me.JalnorexLine27.Location = New System.Drawing.Point(1, 212)
+        Me.JalnorexLine27.Name = "JalnorexLine27"
+        Me.JalnorexLine27.Size = New System.Drawing.Size(825, 2)
+        Me.JalnorexLine27.TabIndex = 1977
+        Me.JalnorexLine27.TabStop = False
+        Me.gpbKoteiGuide.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gpbKoteiGuide.BackColorInternal = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(217, Byte), Integer), CType(CType(182, Byte), Integer))
+        Me.gpbKoteiGuide.Controls.Add(Me.lblKoteiGuide)
+        Appearance41.ForeColor = System.Drawing.Color.Blue
+        Me.gpbKoteiGuide.HeaderAppearance = Appearance41
+        Me.gpbKoteiGuide.Location = New System.Drawing.Point(8, 520)
+        Me.gpbKoteiGuide.Name = "gpbKoteiGuide"
+        Me.gpbKoteiGuide.Size = New System.Drawing.Size(724, 74)
+        Me.gpbKoteiGuide.TabIndex = 111
+        Me.lblKoteiGuide.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblKoteiGuide.BackColor = System.Drawing.SystemColors.Control
+        Me.lblKoteiGuide.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblKoteiGuide.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblKoteiGuide.Location = New System.Drawing.Point(3, 2)
+        Me.lblKoteiGuide.Name = "lblKoteiGuide"
+        Me.lblKoteiGuide.Size = New System.Drawing.Size(724, 74)
+        Me.lblKoteiGuide.TabIndex = 84
+        Me.lblKoteiGuide.TabStop = False
+        Me.lblKoteiGuide.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblTitle.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.lblTitle.Location = New System.Drawing.Point(8, 8)
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Size = New System.Drawing.Size(390, 18)
+        Me.lblTitle.TabIndex = 112
+        Me.lblTitle.Text = "事業税・特別法人事業税・道府県民税の内訳明細書"
+        Me.pnlJigyozeiTodofukenminzeiUtiwake1.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(190, Byte), Integer))
+        Me.pnlJigyozeiTodofukenminzeiUtiwake1.Controls.Add(Me.JalnorexLine51)
+        Me.pnlJigyozeiTodofukenminzeiUtiwake1.Controls.Add(Me.JalnorexLine52)
+        Me.pnlJigyozeiTodofukenminzeiUtiwake1.Controls.Add(Me.JalnorexLine53)
+        Me.pnlJigyozeiTodofukenminzeiUtiwake1.Controls.Add(Me.dgdJigyozeiTodofukenminzeiUtiwake)
+        Me.pnlJigyozeiTodofukenminzeiUtiwake1.Location = New System.Drawing.Point(4, 56)
+        Me.pnlJigyozeiTodofukenminzeiUtiwake1.Name = "pnlJigyozeiTodofukenminzeiUtiwake1"
+        Me.pnlJigyozeiTodofukenminzeiUtiwake1.Size = New System.Drawing.Size(845, 140)
+        Me.pnlJigyozeiTodofukenminzeiUtiwake1.TabIndex = 113
+        Me.JalnorexLine51.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalLine
+        Me.JalnorexLine51.LineWidth = 2
+        Me.JalnorexLine51.Location = New System.Drawing.Point(824, 1)
+        Me.JalnorexLine51.Name = "JalnorexLine51"
+        Me.JalnorexLine51.Size = New System.Drawing.Size(2, 143)
+        Me.JalnorexLine51.TabIndex = 464
+        Me.JalnorexLine51.TabStop = False
+        Me.JalnorexLine52.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalLine
+        Me.JalnorexLine52.LineWidth = 2
+        Me.JalnorexLine52.Location = New System.Drawing.Point(1, 1)
+        Me.JalnorexLine52.Name = "JalnorexLine52"
+        Me.JalnorexLine52.Size = New System.Drawing.Size(2, 138)
+        Me.JalnorexLine52.TabIndex = 463
+        Me.JalnorexLine52.TabStop = False
+        Me.JalnorexLine53.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.HorizontalLine
+        Me.JalnorexLine53.Location = New System.Drawing.Point(1, 1)
+        Me.JalnorexLine53.Name = "JalnorexLine53"
+        Me.JalnorexLine53.Size = New System.Drawing.Size(823, 1)
+        Me.JalnorexLine53.TabIndex = 430
+        Me.JalnorexLine53.TabStop = False
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.AutoScroll = True
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.CustomToolTipInfo = SheetToolTipDataCollection
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.Data = CType(resources.GetObject("dgdJigyozeiTodofukenminzeiUtiwake.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.EditType = GrapeCity.Win.ElTabelle.EditType.Overwrite
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.ExitOnArrows = True
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.MultiRowSheetHelpKind.FullCell
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.HighlightEditText = True
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.KeepHighlighted = False
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.Location = New System.Drawing.Point(4, 2)
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.MaxMRows = 0
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.Name = "dgdJigyozeiTodofukenminzeiUtiwake"
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.RowFooters.MaxMFooters = 0
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.RowHeaders.MaxMHeaders = 0
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.SelectionType = GrapeCity.Win.ElTabelle.SelectionType.Range
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.Size = New System.Drawing.Size(838, 136)
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.TabIndex = 1978
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.TabStop = False
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.ToolTipDisplayPositionLowerRate = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.dgdJigyozeiTodofukenminzeiUtiwake.ViewMode = GrapeCity.Win.ElTabelle.MViewMode.Free
+        Me.JalnorexLine58.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.HorizontalLine
+        Me.JalnorexLine58.LineWidth = 2
+        Me.JalnorexLine58.Location = New System.Drawing.Point(1, 40)
+        Me.JalnorexLine58.Name = "JalnorexLine58"
+        Me.JalnorexLine58.Size = New System.Drawing.Size(825, 2)
+        Me.JalnorexLine58.TabIndex = 1977
+        Me.JalnorexLine58.TabStop = False
+        Me.pnlMeisaiNo.Controls.Add(Me.txtMeisaiNo)
+        Me.pnlMeisaiNo.Controls.Add(Me.lblMeisaiNo)
+        Me.pnlMeisaiNo.Location = New System.Drawing.Point(8, 244)
+        Me.pnlMeisaiNo.Name = "pnlMeisaiNo"
+        Me.pnlMeisaiNo.Size = New System.Drawing.Size(90, 26)
+        Me.pnlMeisaiNo.TabIndex = 114
+        Me.txtMeisaiNo.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtMeisaiNo.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtMeisaiNo.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtMeisaiNo.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtMeisaiNo.DisabledForeColor = System.Drawing.Color.Black
+        Me.txtMeisaiNo.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtMeisaiNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtMeisaiNo.ImeMode = System.Windows.Forms.ImeMode.Off
+        Me.txtMeisaiNo.Location = New System.Drawing.Point(61, 2)
+        Me.txtMeisaiNo.MaxHistoryCount = 20
+        Me.txtMeisaiNo.MaxLength = 2
+        Me.txtMeisaiNo.Name = "txtMeisaiNo"
+        Me.txtMeisaiNo.ReadOnly = True
+        Me.txtMeisaiNo.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.NextLine, GrapeCity.Win.Input.KeyActions.PrevLine})
+        Me.txtMeisaiNo.Size = New System.Drawing.Size(21, 21)
+        Me.txtMeisaiNo.TabIndex = 1980
+        Me.txtMeisaiNo.TabStop = False
+        Me.txtMeisaiNo.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Center
+        Me.txtMeisaiNo.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Appearance42.TextVAlignAsString = "Middle"
+        Me.lblMeisaiNo.Appearance = Appearance42
+        Me.lblMeisaiNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblMeisaiNo.JustifyPaddingLeft = 5
+        Me.lblMeisaiNo.JustifyPaddingRight = 5
+        Me.lblMeisaiNo.Location = New System.Drawing.Point(2, 4)
+        Me.lblMeisaiNo.Name = "lblMeisaiNo"
+        Me.lblMeisaiNo.Size = New System.Drawing.Size(86, 17)
+        Me.lblMeisaiNo.TabIndex = 1981
+        Me.lblMeisaiNo.Text = "明細№"
+        Me.pnlGokei.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine50)
+        Me.pnlGokei.Controls.Add(Me.txtGokei5_2)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine49)
+        Me.pnlGokei.Controls.Add(Me.txtGokei3_2)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine48)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine37)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine36)
+        Me.pnlGokei.Controls.Add(Me.txtGokei6)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine35)
+        Me.pnlGokei.Controls.Add(Me.txtGokei5_1)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine34)
+        Me.pnlGokei.Controls.Add(Me.txtGokei4)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine33)
+        Me.pnlGokei.Controls.Add(Me.txtGokei3_1)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine32)
+        Me.pnlGokei.Controls.Add(Me.txtGokei2)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine31)
+        Me.pnlGokei.Controls.Add(Me.lblGokei)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine30)
+        Me.pnlGokei.Controls.Add(Me.txtGokei1)
+        Me.pnlGokei.Controls.Add(Me.JalnorexLine58)
+        Me.pnlGokei.Location = New System.Drawing.Point(4, 193)
+        Me.pnlGokei.Name = "pnlGokei"
+        Me.pnlGokei.Size = New System.Drawing.Size(826, 43)
+        Me.pnlGokei.TabIndex = 115
+        Me.JalnorexLine50.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.HorizontalLine
+        Me.JalnorexLine50.Location = New System.Drawing.Point(3, 0)
+        Me.JalnorexLine50.Name = "JalnorexLine50"
+        Me.JalnorexLine50.Size = New System.Drawing.Size(822, 1)
+        Me.JalnorexLine50.TabIndex = 1983
+        Me.JalnorexLine50.TabStop = False
+        Me.txtGokei5_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtGokei5_2.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtGokei5_2.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtGokei5_2.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtGokei5_2.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtGokei5_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtGokei5_2.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###", "", "", "-", "", "0", "")
+        Me.txtGokei5_2.Location = New System.Drawing.Point(594, 22)
+        Me.txtGokei5_2.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
+        Me.txtGokei5_2.MinValue = New Decimal(New Integer() {1215752191, 23, 0, -2147483648})
+        Me.txtGokei5_2.Name = "txtGokei5_2"
+        Me.txtGokei5_2.ReadOnly = True
+        Me.txtGokei5_2.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextPrimary, GrapeCity.Win.Input.KeyActions.NextLine, GrapeCity.Win.Input.KeyActions.PrevLine})
+        Me.txtGokei5_2.Size = New System.Drawing.Size(111, 17)
+        Me.txtGokei5_2.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtGokei5_2.TabIndex = 1982
+        Me.txtGokei5_2.TabStop = False
+        Me.txtGokei5_2.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        Me.txtGokei5_2.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtGokei5_2.Value = Nothing
+        Me.JalnorexLine49.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.HorizontalLine
+        Me.JalnorexLine49.Location = New System.Drawing.Point(592, 20)
+        Me.JalnorexLine49.Name = "JalnorexLine49"
+        Me.JalnorexLine49.Size = New System.Drawing.Size(115, 1)
+        Me.JalnorexLine49.TabIndex = 1981
+        Me.JalnorexLine49.TabStop = False
+        Me.txtGokei3_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtGokei3_2.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtGokei3_2.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtGokei3_2.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtGokei3_2.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, False, GrapeCity.Win.Input.Visibility.Empty, System.Windows.Forms.FlatStyle.System)
+        Me.txtGokei3_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtGokei3_2.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###", "", "", "-", "", "0", "")
+        Me.txtGokei3_2.Location = New System.Drawing.Point(362, 22)
+        Me.txtGokei3_2.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
+        Me.txtGokei3_2.MinValue = New Decimal(New Integer() {1215752191, 23, 0, -2147483648})
+        Me.txtGokei3_2.Name = "txtGokei3_2"
+        Me.txtGokei3_2.ReadOnly = True
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmHtsPreviewMenu
+    Inherits frmHtsTreePageBase
+
+End Class

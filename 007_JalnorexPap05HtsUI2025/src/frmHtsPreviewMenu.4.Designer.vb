@@ -1,0 +1,4 @@
+Partial Public Class frmHtsPreviewMenu
+    Inherits frmHtsTreePageBase
+
+End Class

@@ -1,0 +1,120 @@
+Partial Class frmHtsShinkokushoInput
+    Inherits frmHtsTreeInputBase
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents UclHtsHeader1 As Jalnorex.Pap05.Hts.UI2025.uclHtsHeader
+    Friend WithEvents btnHtsTekiyogakumeisaiInput As Framework.UI.JalnorexButton
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim Override1 As Infragistics.Win.UltraWinTree.Override = New Infragistics.Win.UltraWinTree.Override
+        Me.UclHtsHeader1 = New Jalnorex.Pap05.Hts.UI2025.uclHtsHeader
+        Me.btnHtsTekiyogakumeisaiInput = New Jalnorex.Pap05.Framework.UI.JalnorexButton
+        Me.pnlBaseFixedArea.SuspendLayout()
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkBaseMoveItem, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlBaseTree.SuspendLayout()
+        CType(Me.treBase, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'JalnorexGroupBox1
+        '
+        'JalnorexGroupBox1.ContentPadding
+        '
+        Me.JalnorexGroupBox1.ContentPadding.Bottom = 3
+        Me.JalnorexGroupBox1.ContentPadding.Left = 3
+        Me.JalnorexGroupBox1.ContentPadding.Right = 3
+        Me.JalnorexGroupBox1.ContentPadding.Top = 3
+        '
+        'pnlBaseTree
+        '
+        Me.pnlBaseTree.Controls.Add(Me.btnHtsTekiyogakumeisaiInput)
+        Me.pnlBaseTree.Controls.SetChildIndex(Me.treBase, 0)
+        Me.pnlBaseTree.Controls.SetChildIndex(Me.btnHtsTekiyogakumeisaiInput, 0)
+        '
+        'uclBaseHeader
+        '
+        Me.uclBaseHeader.IsDisplayBtnTodokede = True
+        '
+        'uclBaseFunction
+        '
+        Me.uclBaseFunction.SF1KeyText = "分割表示"
+        '
+        'treBase
+        '
+        Override1.SelectionType = Infragistics.Win.UltraWinTree.SelectType.None
+        Me.treBase.Override = Override1
+        '
+        'pnlBaseUser1
+        '
+        Me.pnlBaseUser1.Location = New System.Drawing.Point(0, 0)
+        '
+        'pnlBaseUser2
+        '
+        Me.pnlBaseUser2.Location = New System.Drawing.Point(0, 0)
+        Me.pnlBaseUser2.Size = New System.Drawing.Size(1016, 0)
+        '
+        'UclHtsHeader1
+        '
+        Me.UclHtsHeader1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.UclHtsHeader1.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.UclHtsHeader1.Location = New System.Drawing.Point(855, 38)
+        Me.UclHtsHeader1.Name = "UclHtsHeader1"
+        Me.UclHtsHeader1.Size = New System.Drawing.Size(160, 26)
+        Me.UclHtsHeader1.TabIndex = 8
+        Me.UclHtsHeader1.TabStop = False
+        '
+        'btnHtsTekiyogakumeisaiInput
+        '
+        Me.btnHtsTekiyogakumeisaiInput.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.btnHtsTekiyogakumeisaiInput.BackColorInternal = System.Drawing.SystemColors.ControlLight
+        Me.btnHtsTekiyogakumeisaiInput.ExecuteEnterClick = False
+        Me.btnHtsTekiyogakumeisaiInput.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.btnHtsTekiyogakumeisaiInput.Location = New System.Drawing.Point(26, 536)
+        Me.btnHtsTekiyogakumeisaiInput.MoveShiftEnter = True
+        Me.btnHtsTekiyogakumeisaiInput.Name = "btnHtsTekiyogakumeisaiInput"
+        Me.btnHtsTekiyogakumeisaiInput.Size = New System.Drawing.Size(89, 32)
+        Me.btnHtsTekiyogakumeisaiInput.TabIndex = 1202
+        Me.btnHtsTekiyogakumeisaiInput.TabStop = False
+        Me.btnHtsTekiyogakumeisaiInput.Text = "適用額明細書"
+        Me.btnHtsTekiyogakumeisaiInput.UseHotTracking = Infragistics.Win.DefaultableBoolean.[True]
+        '
+        'frmHtsShinkokushoInput
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(1016, 696)
+        Me.Controls.Add(Me.UclHtsHeader1)
+        Me.Name = "frmHtsShinkokushoInput"
+        Me.Text = "申告書入力：普通法人、医療法人"
+        Me.Controls.SetChildIndex(Me.pnlBaseUser1, 0)
+        Me.Controls.SetChildIndex(Me.pnlBaseUser2, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexStatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.uclBaseFunction, 0)
+        Me.Controls.SetChildIndex(Me.uclBaseHeader, 0)
+        Me.Controls.SetChildIndex(Me.pnlBaseTree, 0)
+        Me.Controls.SetChildIndex(Me.treBaseSplitter, 0)
+        Me.Controls.SetChildIndex(Me.pnlBaseFixedArea, 0)
+        Me.Controls.SetChildIndex(Me.pnlBaseApp, 0)
+        Me.Controls.SetChildIndex(Me.UclHtsHeader1, 0)
+        Me.pnlBaseFixedArea.ResumeLayout(False)
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkBaseMoveItem, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlBaseTree.ResumeLayout(False)
+        CType(Me.treBase, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+End Class

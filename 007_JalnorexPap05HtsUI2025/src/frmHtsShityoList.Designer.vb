@@ -1,0 +1,69 @@
+Partial Class frmHtsShityoList
+    Inherits frmHtsNoufuListTreePageBase
+
+    Friend WithEvents lblHojinzeiWarigaku As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKei6 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKei5_2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKei5_1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKei4 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKei3_2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKei3_1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKei1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKei2 As Framework.UI.JalnorexNumericEditor
+
+    Friend WithEvents txtKintoWarigaku6 As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKintoWarigaku1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKintoWarigaku2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKintoWarigaku3 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtHojinzeiWarigaku6 As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtHojinzeiWarigaku1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtHojinzeiWarigaku2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtHojinzeiWarigaku3 As Framework.UI.JalnorexNumericEditor
+
+    Friend WithEvents JalnorexLine38 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine39 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine40 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine41 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine42 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine43 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine44 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine45 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine46 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine47 As Framework.UI.JalnorexLine
+    Friend WithEvents lblNenzeigaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblNenzeigaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShinkokuNoufugaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblTyukanNofugaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShinkokuNoufugaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblTyukanNofugaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblShityoson As Framework.UI.JalnorexLabel
+    Friend WithEvents lblNo As Framework.UI.JalnorexLabel
+    Friend WithEvents lblSashihikiNofugaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblMikomiNofugaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblSashihikiNofugaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblMikomiNofugaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblRaikiYoteiNofugaku2 As Framework.UI.JalnorexLabel
+    Friend WithEvents pnlHeader As Framework.UI.JalnorexPanel
+    Friend WithEvents lblRaikiYoteiNofugaku1 As Framework.UI.JalnorexLabel
+    Friend WithEvents pnlGokei As Framework.UI.JalnorexPanel
+    Friend WithEvents txtGokei5_2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine49 As Framework.UI.JalnorexLine
+    Friend WithEvents txtGokei3_2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine48 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine37 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine36 As Framework.UI.JalnorexLine
+    Friend WithEvents txtGokei6 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine35 As Framework.UI.JalnorexLine
+    Friend WithEvents txtGokei5_1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine34 As Framework.UI.JalnorexLine
+    Friend WithEvents txtGokei4 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine33 As Framework.UI.JalnorexLine
+    Friend WithEvents txtGokei3_1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine32 As Framework.UI.JalnorexLine
+    Friend WithEvents txtGokei2 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine31 As Framework.UI.JalnorexLine
+    Friend WithEvents lblGokei As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine30 As Framework.UI.JalnorexLine
+    Friend WithEvents txtGokei1 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine58 As Framework.UI.JalnorexLine
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmHtsWB08x02
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase3
+
+End Class

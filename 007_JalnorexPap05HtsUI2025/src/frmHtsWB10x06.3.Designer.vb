@@ -1,0 +1,4 @@
+Partial Class frmHtsWB10x06
+    Inherits frmHtsTreePageBase3
+
+End Class

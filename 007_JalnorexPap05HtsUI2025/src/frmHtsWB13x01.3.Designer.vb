@@ -1,0 +1,4 @@
+Partial Class frmHtsWB13x01
+    Inherits frmHtsTreePageBase3
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmHtsYoteiDofukenSono2
+    Inherits frmHtsShinkokushoYoteiInputTreePageBase
+
+    Friend WithEvents JalnorexLine69 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents txtHeadZenKimatsuShihonGassan As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtHeadZenKimatsuShihonKingaku1 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblHeadZenKimatsuShihonGassan2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine53 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblHeadZenKimatsuShihonKingaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine68 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents txtHeadZenKimatsuShihonKingaku2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine52 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine28 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblBikou As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine67 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblHeadZenKimatsuShihonGassan1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblHeadZenKimatsuShihonKingaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine64 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine60 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine59 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents txtChoshuYuyoZeiGaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblChoshuYuyoZeiGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblChoshuYuyoZeiGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine98 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblYoteiShinkokuZeigaku18 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblYoteiShinkokuZeigaku16 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblYoteiShinkokuZeigaku14 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblYoteiShinkokuZeigaku12 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblYoteiShinkokuZeigaku19 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblYoteiShinkokuZeigaku17 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblYoteiShinkokuZeigaku15 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblYoteiShinkokuZeigaku13 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents txtD1ShotokuWarigaku As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents JalnorexLine97 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine99 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents txtD3ShunyuWarigaku As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblD3ShunyuWarigaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtD3ShunyuWarigakuZenTsukisu As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblD3ShunyuWarigaku3 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD3ShunyuWarigaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD3ShunyuWarigakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD3ShihonWarigaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD3ShihonWarigaku3 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD3ShihonWarigaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD3ShihonWarigakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD3FukakachiWrigaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD3FukakachiWrigaku3 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD3FukakachiWrigaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD3FukakachiWrigakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents txtD3ShotokuWarigakuZenTsukisu As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblD3ShotokuWarigaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+End Class

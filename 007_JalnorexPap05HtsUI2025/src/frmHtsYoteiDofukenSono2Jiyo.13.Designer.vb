@@ -1,0 +1,73 @@
+Imports Jalnorex.Pap05.Framework.UI
+
+Partial Class frmHtsYoteiDofukenSono2Jiyo
+    Inherits frmHtsShinkokushoYoteiInputTreePageBase
+
+    Friend WithEvents ldlToDoFuKenSerect As JalnorexLabel
+    Friend WithEvents grpKoteiGuide As JalnorexGroupBox
+    Friend WithEvents lblKoteiGuide As JalnorexTransparentLabel
+    Friend WithEvents lblFormTitle As JalnorexLabel
+    Friend WithEvents cboToDoFuKen As JalnorexComboEditor
+    Friend WithEvents pnlScroll As JalnorexPanel
+    Friend WithEvents pnlHtsYoteiDofukenSono2Jiyo As JalnorexPanel
+    Friend WithEvents JalnorexLine40 As JalnorexLine
+    Friend WithEvents txtD3ZennenShunyuwariZeigaku As JalnorexResultNumericEditor
+    Friend WithEvents txtD3ZennenShotokuwariShotokuZeigaku As JalnorexResultNumericEditor
+    Friend WithEvents txtD3ZennenShotokuwariZeiritsu As JalnorexNumericEditor
+    Friend WithEvents lblD3ZennenShotokuwariZeiritsu As JalnorexLabel
+    Friend WithEvents lblTotalChihoHojin6 As JalnorexLabel
+    Friend WithEvents lblTotalChihoHojin7 As JalnorexTransparentLabel
+    Friend WithEvents lblZennenTotalJigyozei16 As JalnorexTransparentLabel
+    Friend WithEvents lblZennenTotalJigyozei14 As JalnorexTransparentLabel
+    Friend WithEvents lblZennenTotalJigyozei12 As JalnorexTransparentLabel
+    Friend WithEvents lblZennenTotalJigyozei10 As JalnorexTransparentLabel
+    Friend WithEvents lblZennenTotalJigyozei8 As JalnorexTransparentLabel
+    Friend WithEvents lblZennenTotalJigyozei6 As JalnorexTransparentLabel
+    Friend WithEvents lblZennenTotalJigyozei4 As JalnorexTransparentLabel
+    Friend WithEvents lblZennenTotalJigyozei2 As JalnorexTransparentLabel
+    Friend WithEvents lblZennenTotalJigyozei15 As JalnorexLabel
+    Friend WithEvents lblZennenTotalJigyozei13 As JalnorexLabel
+    Friend WithEvents lblZennenTotalJigyozei11 As JalnorexLabel
+    Friend WithEvents lblZennenTotalJigyozei9 As JalnorexLabel
+    Friend WithEvents lblZennenTotalJigyozei7 As JalnorexLabel
+    Friend WithEvents lblZennenTotalJigyozei5 As JalnorexLabel
+    Friend WithEvents lblZennenTotalJigyozei3 As JalnorexLabel
+    Friend WithEvents JalnorexLine86 As JalnorexLine
+    Friend WithEvents JalnorexLine76 As JalnorexLine
+    Friend WithEvents JalnorexLine75 As JalnorexLine
+    Friend WithEvents lblD3ShotokuwariKazei2 As JalnorexLabel
+    Friend WithEvents txtD3ShotokuwariZeigaku As JalnorexNumericEditor
+    Friend WithEvents lblD3ShotokuwariZeiritsu As JalnorexLabel
+    Friend WithEvents txtD3ShotokuwariZeiritsu As JalnorexNumericEditor
+    Friend WithEvents txtD3ShotokuwariKazei As JalnorexNumericEditor
+    Friend WithEvents lblD3ShotokuwariKazei1 As JalnorexLabel
+    Friend WithEvents lblD3ShotokuwariKazeiNo As JalnorexTransparentLabel
+    Friend WithEvents JalnorexLine42 As JalnorexLine
+    Friend WithEvents lblD2ShotokuwariKazei2 As JalnorexLabel
+    Friend WithEvents lblD1ShotokuwariKazei2 As JalnorexLabel
+    Friend WithEvents JalnorexLine48 As JalnorexLine
+    Friend WithEvents JalnorexLine59 As JalnorexLine
+    Friend WithEvents JalnorexLine61 As JalnorexLine
+    Friend WithEvents JalnorexLine62 As JalnorexLine
+    Friend WithEvents JalnorexLine63 As JalnorexLine
+    Friend WithEvents txtD3NofuJigyoZeiShunyuGaku As JalnorexNumericEditor
+    Friend WithEvents txtD3NofuJigyoZeiShotokuwariGaku As JalnorexNumericEditor
+    Friend WithEvents lblD3NofuJigyoZeiShunyuGaku As JalnorexLabel
+    Friend WithEvents lblD3NofuJigyoZeiShotokuwariGaku As JalnorexLabel
+    Friend WithEvents lblD3NofuJigyoZeiFukakachiGaku As JalnorexLabel
+    Friend WithEvents JalnorexLine72 As JalnorexLine
+    Friend WithEvents lblD3NofuJigyoZeiShunyuGakuNo As JalnorexTransparentLabel
+    Friend WithEvents lblD3NofuJigyoZeiShihonGakuNo As JalnorexTransparentLabel
+    Friend WithEvents lblD3NofuJigyoZeiFukakachiGakuNo As JalnorexTransparentLabel
+    Friend WithEvents lblD3NofuJigyoZeiShotokuwariGakuNo As JalnorexTransparentLabel
+    Friend WithEvents lblD3NofuJigyoZeiShihonGaku As JalnorexLabel
+    Friend WithEvents lblUchiTitleD3 As JalnorexLabel
+    Friend WithEvents JalnorexLine41 As JalnorexLine
+    Friend WithEvents JalnorexLine37 As JalnorexLine
+    Friend WithEvents JalnorexLine36 As JalnorexLine
+    Friend WithEvents lblUchiTitleD2 As JalnorexLabel
+    Friend WithEvents JalnorexLine14 As JalnorexLine
+    Friend WithEvents JalnorexLine15 As JalnorexLine
+    Friend WithEvents JalnorexLine35 As JalnorexLine
+    Friend WithEvents txtD3ZennenShunyuwariZeiritsu As JalnorexNumericEditor
+End Class

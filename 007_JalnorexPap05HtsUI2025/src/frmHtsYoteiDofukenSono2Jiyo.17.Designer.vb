@@ -1,0 +1,66 @@
+Partial Class frmHtsYoteiDofukenSono2Jiyo
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsShinkokushoYoteiInputTreePageBase
+
+    Friend WithEvents lblD1ZennenShihonwariZeiritsu As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD1ZennenFukakachiwariZeiritsu As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD1NofuJigyoZeiShunyuGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD1NofuJigyoZeiShihonGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD1NofuJigyoZeiFukakachiGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD1NofuJigyoZeiShotokuwariGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblZennenNofuJigyozeiNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblZennenSozeiJoyakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD1ZennenShihonwariTotalNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblZennenTotalJigyozeiNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD2ZennenShunyuwariKazeiNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD2ZennenShunyuwariTotalNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD2Shunyuwari As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD1Shihonwari As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD1Fukakachiwari As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine60 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine58 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine57 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine56 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblD2ZennenShunyuwariKazei As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD2ZennenShunyuwariTotal As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD1ZennenFukakachiwariKazei As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD1ZennenFukakachiwariTotal As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine55 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine54 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblD1ZennenShihonwariKazeiNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblD1ZennenShotokuwariShotokuGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine47 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine46 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine45 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine44 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblD1Shotokuwari As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblZeigaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblZeiritsu As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKazeiHyojun As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine20 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine19 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine174 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine179 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine205 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine175 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine176 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine97 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine98 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine99 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblTotalChihoHojin2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblD1NofuJigyoZeiShihonGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine18 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblZennenMeisaiTokubetsuTorimodoshiKojoGaku2 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents JalnorexLine91 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine92 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine103 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine110 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine112 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine113 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblZegakuKojoTyokagakuSotogakuKasangaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblZegakuKojoTyokagakuSotogakuKasangakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblZennenMeisaiNoufuHojinzei14 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblZennenMeisaiNoufuHojinzei13 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblZennenMeisaiSashihikiHojinzeigaku6 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblZennenMeisaiSashihikiHojinzeigaku5 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+
+End Class
