@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC07x02Data
     Inherits Global.System.Data.DataSet
     
@@ -24,7 +24,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialShichosonKojoForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialShichosonKojoForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialShichosonKojoForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialShichosonKojoForeignZei' の値は DBNull です。", e)
                 End Try
@@ -48,7 +48,7 @@ Partial Public Class HtsC07x02Data
         Public Property TotalTodofukenJugyoshaSu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalTodofukenJugyoshaSuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalTodofukenJugyoshaSuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TotalTodofukenJugyoshaSu' の値は DBNull です。", e)
                 End Try
@@ -72,7 +72,7 @@ Partial Public Class HtsC07x02Data
         Public Property TotalShichosonJugyoshaSu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalShichosonJugyoshaSuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalShichosonJugyoshaSuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TotalShichosonJugyoshaSu' の値は DBNull です。", e)
                 End Try
@@ -96,7 +96,7 @@ Partial Public Class HtsC07x02Data
         Public Property TotalTodofukenKojoSubekiForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalTodofukenKojoSubekiForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalTodofukenKojoSubekiForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TotalTodofukenKojoSubekiForeignZei' の値は "& _ 
                             "DBNull です。", e)
@@ -121,7 +121,7 @@ Partial Public Class HtsC07x02Data
         Public Property TotalShichosonKojoSubekiForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalShichosonKojoSubekiForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalShichosonKojoSubekiForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TotalShichosonKojoSubekiForeignZei' の値は "& _ 
                             "DBNull です。", e)
@@ -146,7 +146,7 @@ Partial Public Class HtsC07x02Data
         Public Property TotalTodofukenHojinzeiWarigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalTodofukenHojinzeiWarigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalTodofukenHojinzeiWarigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TotalTodofukenHojinzeiWarigaku' の値は DBNu"& _ 
                             "ll です。", e)
@@ -171,7 +171,7 @@ Partial Public Class HtsC07x02Data
         Public Property TotalShichosonHojinzeiWarigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalShichosonHojinzeiWarigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalShichosonHojinzeiWarigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TotalShichosonHojinzeiWarigaku' の値は DBNu"& _ 
                             "ll です。", e)
@@ -196,7 +196,7 @@ Partial Public Class HtsC07x02Data
         Public Property TotalTodofukenKojoForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalTodofukenKojoForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalTodofukenKojoForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TotalTodofukenKojoForeignZei' の値は DBNu"& _ 
                             "ll です。", e)
@@ -221,7 +221,7 @@ Partial Public Class HtsC07x02Data
         Public Property TotalShichosonKojoForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalShichosonKojoForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TotalShichosonKojoForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TotalShichosonKojoForeignZei' の値は DBNu"& _ 
                             "ll です。", e)
@@ -246,7 +246,7 @@ Partial Public Class HtsC07x02Data
         Public Property KojoMisaiKurikoshigakuTodofuken() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiKurikoshigakuTodofukenColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiKurikoshigakuTodofukenColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'KojoMisaiKurikoshigakuTodofuken' の値は "& _ 
                             "DBNull です。", e)
@@ -271,7 +271,7 @@ Partial Public Class HtsC07x02Data
         Public Property KojoMisaiKurikoshigakuShichoson() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiKurikoshigakuShichosonColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiKurikoshigakuShichosonColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'KojoMisaiKurikoshigakuShichoson' の値は D"& _ 
                             "BNull です。", e)
@@ -320,7 +320,7 @@ Partial Public Class HtsC07x02Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02.LastUpdateUserIDColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

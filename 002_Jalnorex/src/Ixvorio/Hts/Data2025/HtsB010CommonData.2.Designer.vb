@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB010CommonData
     Inherits Global.System.Data.DataSet
     
@@ -26,7 +26,7 @@ Partial Public Class HtsB010CommonData
         Public Property KampuKinyuShitenKbn() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuShitenKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuShitenKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'KampuKinyuShitenKbn' の値は DBNull です。", e)
                 End Try
@@ -50,7 +50,7 @@ Partial Public Class HtsB010CommonData
         Public Property KampuKinyuYokinName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuYokinNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuYokinNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'KampuKinyuYokinName' の値は DBNull です。", e)
                 End Try
@@ -74,7 +74,7 @@ Partial Public Class HtsB010CommonData
         Public Property KampuKinyuKozaNumber() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuKozaNumberColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuKozaNumberColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'KampuKinyuKozaNumber' の値は DBNull です。", e)
                 End Try
@@ -98,7 +98,7 @@ Partial Public Class HtsB010CommonData
         Public Property KampuKinyuYubinName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuYubinNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuYubinNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'KampuKinyuYubinName' の値は DBNull です。", e)
                 End Try
@@ -122,7 +122,7 @@ Partial Public Class HtsB010CommonData
         Public Property KampuKinyuYubinChokinNumberF() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuYubinChokinNumberFColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuYubinChokinNumberFColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'KampuKinyuYubinChokinNumberF' の値は DBNull です"& _ 
                             "。", e)
@@ -147,7 +147,7 @@ Partial Public Class HtsB010CommonData
         Public Property KampuKinyuYubinChokinNumberR() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuYubinChokinNumberRColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.KampuKinyuYubinChokinNumberRColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'KampuKinyuYubinChokinNumberR' の値は DBNull です"& _ 
                             "。", e)
@@ -172,7 +172,7 @@ Partial Public Class HtsB010CommonData
         Public Property RangaiUnderUp() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.RangaiUnderUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.RangaiUnderUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'RangaiUnderUp' の値は DBNull です。", e)
                 End Try
@@ -196,7 +196,7 @@ Partial Public Class HtsB010CommonData
         Public Property RangaiUnderDown() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.RangaiUnderDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.RangaiUnderDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'RangaiUnderDown' の値は DBNull です。", e)
                 End Try
@@ -220,7 +220,7 @@ Partial Public Class HtsB010CommonData
         Public Property HtsJimushoName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.HtsJimushoNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.HtsJimushoNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'HtsJimushoName' の値は DBNull です。", e)
                 End Try
@@ -244,7 +244,7 @@ Partial Public Class HtsB010CommonData
         Public Property HtsJimushoNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.HtsJimushoNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.HtsJimushoNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'HtsJimushoNameKbn' の値は DBNull です。", e)
                 End Try
@@ -268,7 +268,7 @@ Partial Public Class HtsB010CommonData
         Public Property ZeirishiName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.ZeirishiNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.ZeirishiNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'ZeirishiName' の値は DBNull です。", e)
                 End Try
@@ -292,7 +292,7 @@ Partial Public Class HtsB010CommonData
         Public Property ZeirishiNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.ZeirishiNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.ZeirishiNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'ZeirishiNameKbn' の値は DBNull です。", e)
                 End Try
@@ -316,7 +316,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoNofushoNumber() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoNofushoNumberColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoNofushoNumberColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoNofushoNumber' の値は DBNull です。", e)
                 End Try
@@ -340,7 +340,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoZeimokuNumber() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoZeimokuNumberColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoZeimokuNumberColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoZeimokuNumber' の値は DBNull です。", e)
                 End Try
@@ -364,7 +364,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoZeimushoName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoZeimushoNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoZeimushoNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoZeimushoName' の値は DBNull です。", e)
                 End Try
@@ -388,7 +388,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoZeimushoNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.NofushoZeimushoNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.NofushoZeimushoNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoZeimushoNameKbn' の値は DBNull です。", e)
                 End Try
@@ -412,7 +412,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoZeimushoNumber() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoZeimushoNumberColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoZeimushoNumberColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoZeimushoNumber' の値は DBNull です。", e)
                 End Try
@@ -436,7 +436,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoZeimushoNumberKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.NofushoZeimushoNumberKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.NofushoZeimushoNumberKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoZeimushoNumberKbn' の値は DBNull です。"& _ 
                             "", e)
@@ -461,7 +461,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoSeiriNumber() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoSeiriNumberColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoSeiriNumberColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoSeiriNumber' の値は DBNull です。", e)
                 End Try
@@ -485,7 +485,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoSeiriNumberKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.NofushoSeiriNumberKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.NofushoSeiriNumberKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoSeiriNumberKbn' の値は DBNull です。", e)
                 End Try
@@ -509,7 +509,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoZeimokuName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoZeimokuNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB010Common.NofushoZeimokuNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoZeimokuName' の値は DBNull です。", e)
                 End Try
@@ -533,7 +533,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoHonzeiKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB010Common.NofushoHonzeiKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB010Common.NofushoHonzeiKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoHonzeiKingaku' の値は DBNull です。", e)
                 End Try
@@ -557,7 +557,7 @@ Partial Public Class HtsB010CommonData
         Public Property NofushoHonzeiKingakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.NofushoHonzeiKingakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB010Common.NofushoHonzeiKingakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB010Common' にある列 'NofushoHonzeiKingakuKbn' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB01Data
     Inherits Global.System.Data.DataSet
     
@@ -21,7 +21,7 @@ Partial Public Class HtsB01Data
         Public Property ChihoShuseiKakuteiHojinZeiJiyo() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoShuseiKakuteiHojinZeiJiyoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoShuseiKakuteiHojinZeiJiyoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB01' にある列 'ChihoShuseiKakuteiHojinZeiJiyo' の値は DBNull " & _ 
                             "です。", e)
@@ -46,7 +46,7 @@ Partial Public Class HtsB01Data
         Public Property ChihoShuseiChukanKampuJiyo() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoShuseiChukanKampuJiyoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoShuseiChukanKampuJiyoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB01' にある列 'ChihoShuseiChukanKampuJiyo' の値は DBNull です"& _ 
                             "。", e)
@@ -71,7 +71,7 @@ Partial Public Class HtsB01Data
         Public Property ChihoShuseiKampuJiyo() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoShuseiKampuJiyoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoShuseiKampuJiyoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB01' にある列 'ChihoShuseiKampuJiyo' の値は DBNull です。"& _ 
                             "", e)
@@ -96,7 +96,7 @@ Partial Public Class HtsB01Data
         Public Property ChihoShuseiNofuZeiJiyo() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoShuseiNofuZeiJiyoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoShuseiNofuZeiJiyoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB01' にある列 'ChihoShuseiNofuZeiJiyo' の値は DBNull で"& _ 
                             "す。", e)
@@ -121,7 +121,7 @@ Partial Public Class HtsB01Data
         Public Property ChihoShuseiNofuZeiJiyoKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB01.ChihoShuseiNofuZeiJiyoKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB01.ChihoShuseiNofuZeiJiyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB01' にある列 'ChihoShuseiNofuZeiJiyoKbn' の値は DBNull "& _ 
                             "です。", e)
@@ -146,7 +146,7 @@ Partial Public Class HtsB01Data
         Public Property ChihoGaikokuZeiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoGaikokuZeiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoGaikokuZeiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB01' にある列 'ChihoGaikokuZeiGaku' の値は DBNull です。",e)
                 End Try
@@ -170,7 +170,7 @@ Partial Public Class HtsB01Data
         Public Property ChihoGaikokuKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoGaikokuKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoGaikokuKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB01' にある列 'ChihoGaikokuKojoGaku' の値は DBNull です。"& _ 
                             "", e)
@@ -195,7 +195,7 @@ Partial Public Class HtsB01Data
         Public Property ChihoKojoRemainderKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoKojoRemainderKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.ChihoKojoRemainderKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB01' にある列 'ChihoKojoRemainderKingaku' の値は DBNull "& _ 
                             "です。", e)
@@ -220,7 +220,7 @@ Partial Public Class HtsB01Data
         Public Property JoyoRiekiHaito() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.JoyoRiekiHaitoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB01.JoyoRiekiHaitoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB01' にある列 'JoyoRiekiHaito' の値は DBNull です。", e)
                 End Try
@@ -268,7 +268,7 @@ Partial Public Class HtsB01Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB01.LastUpdateUserIDColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB01.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB01' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

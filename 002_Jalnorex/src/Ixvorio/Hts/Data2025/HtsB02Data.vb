@@ -6,9 +6,9 @@ Imports System.Data
 Imports System.Runtime.Serialization
 Imports System.Xml
 Imports System.Xml.Schema
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 
 	''' <summary>
 	''' Typed DataSet with exactly one table, M_HtsB02, whose rows are keyed by JimushoID plus
@@ -748,7 +748,7 @@ Namespace Ixvorio.Hts.Data2025
 				Get
 					' No Try block here or on NaibuID. Both columns reject DBNull once the row is
 					' in the table, so they also have no IsNull or SetNull pair.
-					Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.JimushoIDColumn.ColumnName))
+					Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.JimushoIDColumn.ColumnName))
 				End Get
 				Set(ByVal value As String)
 					Me(Me.tableM_HtsB02.JimushoIDColumn.ColumnName) = value
@@ -766,7 +766,7 @@ Namespace Ixvorio.Hts.Data2025
 
 			Public Property NaibuID() As Integer
 				Get
-					Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.NaibuIDColumn.ColumnName))
+					Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.NaibuIDColumn.ColumnName))
 				End Get
 				Set(ByVal value As Integer)
 					Me(Me.tableM_HtsB02.NaibuIDColumn.ColumnName) = value
@@ -789,7 +789,7 @@ Namespace Ixvorio.Hts.Data2025
 						' Only an InvalidCastException is rewrapped as StrongTypingException, with
 						' the original kept as the inner exception. Any other exception passes
 						' through unchanged.
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.KimatsuKabushikiSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.KimatsuKabushikiSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -813,7 +813,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property KimatsuKabushikiSuUchi() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.KimatsuKabushikiSuUchiColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.KimatsuKabushikiSuUchiColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -835,7 +835,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property KimatsuKabushikiTani() As String
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.KimatsuKabushikiTaniColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.KimatsuKabushikiTaniColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -857,7 +857,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property KabunushiShusshikin() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.KabunushiShusshikinColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.KabunushiShusshikinColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -879,7 +879,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property KabunushiShusshikinTani() As String
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.KabunushiShusshikinTaniColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.KabunushiShusshikinTaniColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -901,7 +901,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property DozokuHanteiRateKabushikiSu() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.DozokuHanteiRateKabushikiSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.DozokuHanteiRateKabushikiSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -923,7 +923,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property KimatsuGiketukenSu() As Integer
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.KimatsuGiketukenSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.KimatsuGiketukenSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -945,7 +945,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property KimatsuGiketsukenSuUchi() As Integer
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.KimatsuGiketsukenSuUchiColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.KimatsuGiketsukenSuUchiColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -967,7 +967,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property KimatsuGiketukenSuSoto() As Integer
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.KimatsuGiketukenSuSotoColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.KimatsuGiketukenSuSotoColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -989,7 +989,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property KabunushiGiketsukenSu() As Integer
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.KabunushiGiketsukenSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.KabunushiGiketsukenSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1013,7 +1013,7 @@ Namespace Ixvorio.Hts.Data2025
 					Try
 						' NBool reads the stored flag. KabunushiGiketsukenSuKbn and
 						' SonotaKabunushiGiketsukenSuKbn are the only Boolean columns.
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB02.KabunushiGiketsukenSuKbnColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB02.KabunushiGiketsukenSuKbnColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1035,7 +1035,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property DozokuHanteiRateGiketsukenSu() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.DozokuHanteiRateGiketsukenSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.DozokuHanteiRateGiketsukenSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1057,7 +1057,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property KimatsuShainSuTotal() As Integer
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.KimatsuShainSuTotalColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.KimatsuShainSuTotalColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1079,7 +1079,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property ShainDozokuTotalMax() As Integer
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.ShainDozokuTotalMaxColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.ShainDozokuTotalMaxColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1101,7 +1101,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property DozokuHanteiRateShainSu() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.DozokuHanteiRateShainSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.DozokuHanteiRateShainSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1123,7 +1123,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property DozokuHanteiRate() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.DozokuHanteiRateColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.DozokuHanteiRateColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1145,7 +1145,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property SonotaKabunushiKabusikiSu() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.SonotaKabunushiKabusikiSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.SonotaKabunushiKabusikiSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1167,7 +1167,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property SonotaKabunushiKabusikiSuTani() As String
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.SonotaKabunushiKabusikiSuTaniColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.SonotaKabunushiKabusikiSuTaniColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1189,7 +1189,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property TokuteiHanteiRateKabushikiSu() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.TokuteiHanteiRateKabushikiSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.TokuteiHanteiRateKabushikiSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1211,7 +1211,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property SonotaKabunushiGiketsukenSu() As Integer
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.SonotaKabunushiGiketsukenSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.SonotaKabunushiGiketsukenSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1233,7 +1233,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property SonotaKabunushiGiketsukenSuKbn() As Boolean
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB02.SonotaKabunushiGiketsukenSuKbnColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB02.SonotaKabunushiGiketsukenSuKbnColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1255,7 +1255,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property TokuteiHanteiRateGiketsukenSu() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.TokuteiHanteiRateGiketsukenSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.TokuteiHanteiRateGiketsukenSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1277,7 +1277,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property SonotaKabunushiDozokuTotalMax() As Integer
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.SonotaKabunushiDozokuTotalMaxColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB02.SonotaKabunushiDozokuTotalMaxColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1299,7 +1299,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property TokuteiHanteiRateShainSu() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.TokuteiHanteiRateShainSuColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.TokuteiHanteiRateShainSuColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1321,7 +1321,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property TokuteiHanteiRate() As Decimal
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.TokuteiHanteiRateColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB02.TokuteiHanteiRateColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1343,7 +1343,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property HanteiResult() As String
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.HanteiResultColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.HanteiResultColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try
@@ -1392,7 +1392,7 @@ Namespace Ixvorio.Hts.Data2025
 			Public Property LastUpdateUserID() As String
 				Get
 					Try
-						Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.LastUpdateUserIDColumn.ColumnName))
+						Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB02.LastUpdateUserIDColumn.ColumnName))
 					Catch e As InvalidCastException
 						Throw New StrongTypingException("列は DBNull に設定されています。", e)
 					End Try

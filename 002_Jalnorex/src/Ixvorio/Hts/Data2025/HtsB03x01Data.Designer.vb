@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB03x01Data
     Inherits Global.System.Data.DataSet
     
@@ -10,7 +10,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuForeignEkikinFusannyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuForeignEkikinFusannyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuForeignEkikinFusannyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuForeignEkikinFusannyuGaku' の値は DBNull です。", e)
                 End Try
@@ -34,7 +34,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuForeignEkikinFusannyuGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB03x01.ShotokuForeignEkikinFusannyuGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB03x01.ShotokuForeignEkikinFusannyuGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuForeignEkikinFusannyuGakuKbn' の値は DBNull"& _ 
                             " です。", e)
@@ -59,7 +59,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuJuzoEkikinFusannyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuJuzoEkikinFusannyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuJuzoEkikinFusannyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuJuzoEkikinFusannyuGaku' の値は DBNull です。", e)
                 End Try
@@ -83,7 +83,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuKampuKin() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuKampuKinColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuKampuKinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuKampuKin' の値は DBNull です。", e)
                 End Try
@@ -107,7 +107,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuKessonkinTokikojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuKessonkinTokikojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuKessonkinTokikojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuKessonkinTokikojoGaku' の値は DBNull です。", e)
                 End Try
@@ -131,7 +131,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuChukanSaigaiKessonEkikinSannyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuChukanSaigaiKessonEkikinSannyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuChukanSaigaiKessonEkikinSannyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuChukanSaigaiKessonEkikinSannyuGaku' の値は DB"& _ 
                             "Null です。", e)
@@ -156,7 +156,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuTankoKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuTankoKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuTankoKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuTankoKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -180,7 +180,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuShipSonkinSannyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuShipSonkinSannyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuShipSonkinSannyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuShipSonkinSannyuGaku' の値は DBNull です。", e)
                 End Try
@@ -204,7 +204,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuShipSonkinSannyuGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB03x01.ShotokuShipSonkinSannyuGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB03x01.ShotokuShipSonkinSannyuGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuShipSonkinSannyuGakuKbn' の値は DBNull で"& _ 
                             "す。", e)
@@ -229,7 +229,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuShipEkikinSannyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuShipEkikinSannyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuShipEkikinSannyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuShipEkikinSannyuGaku' の値は DBNull です。", e)
                 End Try
@@ -253,7 +253,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuShipEkikinSannyuGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB03x01.ShotokuShipEkikinSannyuGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB03x01.ShotokuShipEkikinSannyuGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuShipEkikinSannyuGakuKbn' の値は DBNull で"& _ 
                             "す。", e)
@@ -278,7 +278,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuPatentJotoSpecialKojo() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuPatentJotoSpecialKojoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuPatentJotoSpecialKojoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuPatentJotoSpecialKojo' の値は DBNull です。", e)
                 End Try
@@ -302,7 +302,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuTokubetsuKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuTokubetsuKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuTokubetsuKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuTokubetsuKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -326,7 +326,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuChoseiEkikinSannyugaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuChoseiEkikinSannyugakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuChoseiEkikinSannyugakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuChoseiEkikinSannyugaku' の値は DBNull です"& _ 
                             "。", e)
@@ -351,7 +351,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuShuyoKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuShuyoKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuShuyoKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuShuyoKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -375,7 +375,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokSpecialKanjokuriireSonkinSannyugaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokSpecialKanjokuriireSonkinSannyugakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokSpecialKanjokuriireSonkinSannyugakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokSpecialKanjokuriireSonkinSannyugaku' の値"& _ 
                             "は DBNull です。", e)
@@ -400,7 +400,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokSpecialKanjoTorikuzushiEkikinSannyugaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokSpecialKanjoTorikuzushiEkikinSannyugakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokSpecialKanjoTorikuzushiEkikinSannyugakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokSpecialKanjoTorikuzushiEkikinSannyugaku' の"& _ 
                             "値は DBNull です。", e)
@@ -425,7 +425,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuBeefKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuBeefKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuBeefKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuBeefKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -449,7 +449,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuBeefKojoGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB03x01.ShotokuBeefKojoGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB03x01.ShotokuBeefKojoGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuBeefKojoGakuKbn' の値は DBNull です。", e)
                 End Try
@@ -473,7 +473,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuRyuhoSonkinSannyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuRyuhoSonkinSannyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuRyuhoSonkinSannyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuRyuhoSonkinSannyuGaku' の値は DBNull です"& _ 
                             "。", e)
@@ -498,7 +498,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuRyuhoEkikinSannyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuRyuhoEkikinSannyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuRyuhoEkikinSannyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuRyuhoEkikinSannyuGaku' の値は DBNull です"& _ 
                             "。", e)

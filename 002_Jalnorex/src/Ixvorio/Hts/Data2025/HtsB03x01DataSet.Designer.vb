@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB03x01Data
     Inherits Global.System.Data.DataSet
     
@@ -8,7 +8,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuSubTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuSubTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuSubTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuSubTotal' の値は DBNull です。", e)
                 End Try
@@ -32,7 +32,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuKijunGakuRate() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuKijunGakuRateColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuKijunGakuRateColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuKijunGakuRate' の値は DBNull です。", e)
                 End Try
@@ -56,7 +56,7 @@ Partial Public Class HtsB03x01Data
         Public Property ShotokuKijunGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuKijunGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.ShotokuKijunGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'ShotokuKijunGaku' の値は DBNull です。", e)
                 End Try
@@ -80,7 +80,7 @@ Partial Public Class HtsB03x01Data
         Public Property RyuhoKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.RyuhoKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.RyuhoKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'RyuhoKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -104,7 +104,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoKin() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoKinColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoKinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoKin' の値は DBNull です。", e)
                 End Try
@@ -128,7 +128,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoKin3000UnderGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoKin3000UnderGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoKin3000UnderGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoKin3000UnderGaku' の値は DBNull です。", e)
                 End Try
@@ -152,7 +152,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoKinOkuUnderGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoKinOkuUnderGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoKinOkuUnderGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoKinOkuUnderGaku' の値は DBNull です。", e)
                 End Try
@@ -176,7 +176,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoKinOkuOverGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoKinOkuOverGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoKinOkuOverGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoKinOkuOverGaku' の値は DBNull です。", e)
                 End Try
@@ -200,7 +200,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoKinTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoKinTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoKinTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoKinTotal' の値は DBNull です。", e)
                 End Try
@@ -224,7 +224,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoZei3000UnderRate() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZei3000UnderRateColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZei3000UnderRateColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoZei3000UnderRate' の値は DBNull で"& _ 
                             "す。", e)
@@ -249,7 +249,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoZei3000UnderPercentGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZei3000UnderPercentGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZei3000UnderPercentGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoZei3000UnderPercentGaku' の値は DBN"& _ 
                             "ull です。", e)
@@ -274,7 +274,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoZeiOkuUnderRate() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZeiOkuUnderRateColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZeiOkuUnderRateColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoZeiOkuUnderRate' の値は DBNull で"& _ 
                             "す。", e)
@@ -299,7 +299,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoZeiOkuUnderPercentGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZeiOkuUnderPercentGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZeiOkuUnderPercentGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoZeiOkuUnderPercentGaku' の値は DB"& _ 
                             "Null です。", e)
@@ -324,7 +324,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoZeiOkuOverRate() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZeiOkuOverRateColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZeiOkuOverRateColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoZeiOkuOverRate' の値は DBNull で"& _ 
                             "す。", e)
@@ -349,7 +349,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoZeiOkuOverPercentGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZeiOkuOverPercentGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZeiOkuOverPercentGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoZeiOkuOverPercentGaku' の値は DB"& _ 
                             "Null です。", e)
@@ -374,7 +374,7 @@ Partial Public Class HtsB03x01Data
         Public Property KazeiRyuhoZeiTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZeiTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB03x01.KazeiRyuhoZeiTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'KazeiRyuhoZeiTotal' の値は DBNull です。", e)
                 End Try
@@ -422,7 +422,7 @@ Partial Public Class HtsB03x01Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB03x01.LastUpdateUserIDColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB03x01.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB03x01' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

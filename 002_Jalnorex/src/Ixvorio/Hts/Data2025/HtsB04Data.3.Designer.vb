@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB04Data
     Inherits Global.System.Data.DataSet
     
@@ -12,7 +12,7 @@ Partial Public Class HtsB04Data
         Public Property TokuteiMokutekiShiharaihaitoSonkinsannyuShagaiKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.TokuteiMokutekiShiharaihaitoSonkinsannyuShagaiKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.TokuteiMokutekiShiharaihaitoSonkinsannyuShagaiKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'TokuteiMokutekiShiharaihaitoSonkinsannyuShagaiKingaku'"& _ 
                             " の値は DBNull です。", e)
@@ -37,7 +37,7 @@ Partial Public Class HtsB04Data
         Public Property ChukanKurimodoshiKampuSaigaiKessonEkikinSogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.ChukanKurimodoshiKampuSaigaiKessonEkikinSogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.ChukanKurimodoshiKampuSaigaiKessonEkikinSogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'ChukanKurimodoshiKampuSaigaiKessonEkikinSogak"& _ 
                             "u' の値は DBNull です。", e)
@@ -62,7 +62,7 @@ Partial Public Class HtsB04Data
         Public Property ChukanKurimodoshiKampuSaigaiKessonEkikinShagaiKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.ChukanKurimodoshiKampuSaigaiKessonEkikinShagaiKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.ChukanKurimodoshiKampuSaigaiKessonEkikinShagaiKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'ChukanKurimodoshiKampuSaigaiKessonEkikinShagai"& _ 
                             "Kingaku' の値は DBNull です。", e)
@@ -87,7 +87,7 @@ Partial Public Class HtsB04Data
         Public Property ChukanKurimodoshiKampuSaigaiKessonEkikinShagaiKingakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB04.ChukanKurimodoshiKampuSaigaiKessonEkikinShagaiKingakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB04.ChukanKurimodoshiKampuSaigaiKessonEkikinShagaiKingakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'ChukanKurimodoshiKampuSaigaiKessonEkikinShagai"& _ 
                             "KingakuKbn' の値は DBNull です。", e)
@@ -112,7 +112,7 @@ Partial Public Class HtsB04Data
         Public Property ItenShisanJotoRiekiSogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.ItenShisanJotoRiekiSogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.ItenShisanJotoRiekiSogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'ItenShisanJotoRiekiSogaku' の値は DBNull です。"& _ 
                             "", e)
@@ -137,7 +137,7 @@ Partial Public Class HtsB04Data
         Public Property ItenShisanJotoRiekiShagaiKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.ItenShisanJotoRiekiShagaiKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.ItenShisanJotoRiekiShagaiKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'ItenShisanJotoRiekiShagaiKingaku' の値は DBNul"& _ 
                             "l です。", e)
@@ -162,7 +162,7 @@ Partial Public Class HtsB04Data
         Public Property SashihikiTotalSogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.SashihikiTotalSogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.SashihikiTotalSogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'SashihikiTotalSogaku' の値は DBNull です。", e)
                 End Try
@@ -186,7 +186,7 @@ Partial Public Class HtsB04Data
         Public Property SashihikiTotalRyuho() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.SashihikiTotalRyuhoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.SashihikiTotalRyuhoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'SashihikiTotalRyuho' の値は DBNull です。", e)
                 End Try
@@ -210,7 +210,7 @@ Partial Public Class HtsB04Data
         Public Property SashihikiTotalShagaiKingakuSotogaki() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.SashihikiTotalShagaiKingakuSotogakiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.SashihikiTotalShagaiKingakuSotogakiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'SashihikiTotalShagaiKingakuSotogaki' の値は DBNu"& _ 
                             "ll です。", e)
@@ -235,7 +235,7 @@ Partial Public Class HtsB04Data
         Public Property SashihikiTotalShagaiKingakuSotogakiKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB04.SashihikiTotalShagaiKingakuSotogakiKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB04.SashihikiTotalShagaiKingakuSotogakiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'SashihikiTotalShagaiKingakuSotogakiKbn' の値は "& _ 
                             "DBNull です。", e)
@@ -260,7 +260,7 @@ Partial Public Class HtsB04Data
         Public Property SashihikiTotalShagaiKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.SashihikiTotalShagaiKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.SashihikiTotalShagaiKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'SashihikiTotalShagaiKingaku' の値は DBNull です。"& _ 
                             "", e)
@@ -285,7 +285,7 @@ Partial Public Class HtsB04Data
         Public Property SashihikiTotalShagaiKingakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB04.SashihikiTotalShagaiKingakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB04.SashihikiTotalShagaiKingakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'SashihikiTotalShagaiKingakuKbn' の値は DBNull "& _ 
                             "です。", e)
@@ -310,7 +310,7 @@ Partial Public Class HtsB04Data
         Public Property KessonKinSonkinSannyugaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSonkinSannyugakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSonkinSannyugakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'KessonKinSonkinSannyugaku' の値は DBNull です。"& _ 
                             "", e)
@@ -335,7 +335,7 @@ Partial Public Class HtsB04Data
         Public Property KessonKinSonkinSannyugakuShagaiKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSonkinSannyugakuShagaiKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSonkinSannyugakuShagaiKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'KessonKinSonkinSannyugakuShagaiKingaku' の値は "& _ 
                             "DBNull です。", e)
@@ -360,7 +360,7 @@ Partial Public Class HtsB04Data
         Public Property KessonKinSashihikiTotalSogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSashihikiTotalSogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSashihikiTotalSogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'KessonKinSashihikiTotalSogaku' の値は DBNull で"& _ 
                             "す。", e)
@@ -385,7 +385,7 @@ Partial Public Class HtsB04Data
         Public Property KessonKinSashihikiTotalRyuho() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSashihikiTotalRyuhoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSashihikiTotalRyuhoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'KessonKinSashihikiTotalRyuho' の値は DBNull で"& _ 
                             "す。", e)
@@ -410,7 +410,7 @@ Partial Public Class HtsB04Data
         Public Property KessonKinSashihikiTotalShagaiKingakuSotogaki() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSashihikiTotalShagaiKingakuSotogakiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSashihikiTotalShagaiKingakuSotogakiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'KessonKinSashihikiTotalShagaiKingakuSotogaki' の"& _ 
                             "値は DBNull です。", e)
@@ -435,7 +435,7 @@ Partial Public Class HtsB04Data
         Public Property KessonKinSashihikiTotalShagaiKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSashihikiTotalShagaiKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinSashihikiTotalShagaiKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'KessonKinSashihikiTotalShagaiKingaku' の値は DB"& _ 
                             "Null です。", e)
@@ -460,7 +460,7 @@ Partial Public Class HtsB04Data
         Public Property KessonKinTokiKojogakuSogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinTokiKojogakuSogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinTokiKojogakuSogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'KessonKinTokiKojogakuSogaku' の値は DBNull で"& _ 
                             "す。", e)
@@ -485,7 +485,7 @@ Partial Public Class HtsB04Data
         Public Property KessonKinTokiKojogakuShagaiKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinTokiKojogakuShagaiKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.KessonKinTokiKojogakuShagaiKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'KessonKinTokiKojogakuShagaiKingaku' の値は DBNu"& _ 
                             "ll です。", e)
@@ -510,7 +510,7 @@ Partial Public Class HtsB04Data
         Public Property NogyoJumbiKinAndNoyochiAsshukuSonkinsannyuSogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.NogyoJumbiKinAndNoyochiAsshukuSonkinsannyuSogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB04.NogyoJumbiKinAndNoyochiAsshukuSonkinsannyuSogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB04' にある列 'NogyoJumbiKinAndNoyochiAsshukuSonkinsannyuSogaku"& _ 
                             "' の値は DBNull です。", e)

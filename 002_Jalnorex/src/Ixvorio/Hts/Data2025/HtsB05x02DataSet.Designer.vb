@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB05x02Data
     Inherits Global.System.Data.DataSet
     
@@ -11,7 +11,7 @@ Partial Public Class HtsB05x02Data
         Public Property Hojin2KishuMinouZeiKampu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KishuMinouZeiKampuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KishuMinouZeiKampuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'Hojin2KishuMinouZeiKampu' の値は DBNull で"& _ 
                             "す。", e)
@@ -36,7 +36,7 @@ Partial Public Class HtsB05x02Data
         Public Property Hojin2KishuMinouZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KishuMinouZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KishuMinouZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'Hojin2KishuMinouZei' の値は DBNull です。", e)
                 End Try
@@ -61,7 +61,7 @@ Partial Public Class HtsB05x02Data
         Public Property Hojin2JutoTorikuzushiNofuKampu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2JutoTorikuzushiNofuKampuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2JutoTorikuzushiNofuKampuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'Hojin2JutoTorikuzushiNofuKampu' の値は DB"& _ 
                             "Null です。", e)
@@ -87,7 +87,7 @@ Partial Public Class HtsB05x02Data
         Public Property Hojin2JutoTorikuzushiNofu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2JutoTorikuzushiNofuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2JutoTorikuzushiNofuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'Hojin2JutoTorikuzushiNofu' の値は DBNull "& _ 
                             "です。", e)
@@ -113,7 +113,7 @@ Partial Public Class HtsB05x02Data
         Public Property Hojin2KaribaraiKeiriNofuKampu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KaribaraiKeiriNofuKampuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KaribaraiKeiriNofuKampuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'Hojin2KaribaraiKeiriNofuKampu' の値は DBNu"& _ 
                             "ll です。", e)
@@ -139,7 +139,7 @@ Partial Public Class HtsB05x02Data
         Public Property Hojin2KaribaraiKeiriNofu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KaribaraiKeiriNofuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KaribaraiKeiriNofuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'Hojin2KaribaraiKeiriNofu' の値は DBNull で"& _ 
                             "す。", e)
@@ -165,7 +165,7 @@ Partial Public Class HtsB05x02Data
         Public Property Hojin2SonkinKeiriNofuKampu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2SonkinKeiriNofuKampuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2SonkinKeiriNofuKampuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'Hojin2SonkinKeiriNofuKampu' の値は DBNul"& _ 
                             "l です。", e)
@@ -191,7 +191,7 @@ Partial Public Class HtsB05x02Data
         Public Property Hojin2SonkinKeiriNofu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2SonkinKeiriNofuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2SonkinKeiriNofuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'Hojin2SonkinKeiriNofu' の値は DBNull で"& _ 
                             "す。", e)
@@ -216,7 +216,7 @@ Partial Public Class HtsB05x02Data
         Public Property Hojin2KimatsuMinouZeiKampu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KimatsuMinouZeiKampuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KimatsuMinouZeiKampuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'Hojin2KimatsuMinouZeiKampu' の値は DBNu"& _ 
                             "ll です。", e)
@@ -242,7 +242,7 @@ Partial Public Class HtsB05x02Data
         Public Property Hojin2KimatsuMinouZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KimatsuMinouZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.Hojin2KimatsuMinouZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'Hojin2KimatsuMinouZei' の値は DB"& _ 
                             "Null です。", e)
@@ -268,7 +268,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinChukanToukiHasseiZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanToukiHasseiZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanToukiHasseiZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinChukanToukiHasseiZei' の値は DBNu"& _ 
                             "ll です。", e)
@@ -294,7 +294,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinChukanToukiHasseiZeiKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB05x02.HojinChukanToukiHasseiZeiKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB05x02.HojinChukanToukiHasseiZeiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinChukanToukiHasseiZeiKbn' の値は DBN"& _ 
                             "ull です。", e)
@@ -320,7 +320,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinChukanToukiHasseiZeiHojin() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanToukiHasseiZeiHojinColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanToukiHasseiZeiHojinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinChukanToukiHasseiZeiHojin' の値は DB"& _ 
                             "Null です。", e)
@@ -346,7 +346,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinChukanToukiHasseiZeiChihoHojin() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanToukiHasseiZeiChihoHojinColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanToukiHasseiZeiChihoHojinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinChukanToukiHasseiZeiChihoHojin' の値"& _ 
                             "は DBNull です。", e)
@@ -372,7 +372,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinChukanJutoTorikuzushiNofu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanJutoTorikuzushiNofuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanJutoTorikuzushiNofuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinChukanJutoTorikuzushiNofu' の値は DB"& _ 
                             "Null です。", e)
@@ -398,7 +398,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinChukanKaribaraiKeiriNofu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanKaribaraiKeiriNofuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanKaribaraiKeiriNofuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinChukanKaribaraiKeiriNofu' の値は DBNu"& _ 
                             "ll です。", e)
@@ -424,7 +424,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinChukanSonkinKeiriNofu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanSonkinKeiriNofuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanSonkinKeiriNofuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinChukanSonkinKeiriNofu' の値は DBNull"& _ 
                             " です。", e)
@@ -450,7 +450,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinChukanKimatsuMinouZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanKimatsuMinouZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinChukanKimatsuMinouZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinChukanKimatsuMinouZei' の値は DBN"& _ 
                             "ull です。", e)
@@ -476,7 +476,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinKakuteiToukiHasseiZeiKampu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinKakuteiToukiHasseiZeiKampuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinKakuteiToukiHasseiZeiKampuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinKakuteiToukiHasseiZeiKampu' の値は "& _ 
                             "DBNull です。", e)
@@ -502,7 +502,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinKakuteiToukiHasseiZeiKampuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB05x02.HojinKakuteiToukiHasseiZeiKampuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB05x02.HojinKakuteiToukiHasseiZeiKampuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinKakuteiToukiHasseiZeiKampuKbn' の値"& _ 
                             "は DBNull です。", e)
@@ -528,7 +528,7 @@ Partial Public Class HtsB05x02Data
         Public Property HojinKakuteiToukiHasseiZeiHojinKampu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinKakuteiToukiHasseiZeiHojinKampuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB05x02.HojinKakuteiToukiHasseiZeiHojinKampuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB05x02' にある列 'HojinKakuteiToukiHasseiZeiHojinKampu' の値"& _ 
                             "は DBNull です。", e)

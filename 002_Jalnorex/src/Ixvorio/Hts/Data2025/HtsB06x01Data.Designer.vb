@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1158,7 +1158,7 @@ Partial Public Class HtsB06x01Data
         
         Public Property JimushoID() As String
             Get
-                Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me.NJimushoID),String)
+                Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me.NJimushoID),String)
             End Get
             Set
                 Me.NJimushoID = value
@@ -1178,7 +1178,7 @@ Partial Public Class HtsB06x01Data
         
         Public Property NaibuID() As Integer
             Get
-                Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me.NNaibuID),Integer)
+                Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me.NNaibuID),Integer)
             End Get
             Set
                 Me.NNaibuID = value
@@ -1199,7 +1199,7 @@ Partial Public Class HtsB06x01Data
         Public Property KoshasaiYochokinShunyuKin1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NKoshasaiYochokinShunyuKin1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NKoshasaiYochokinShunyuKin1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'KoshasaiYochokinShunyuKin1' の値は DBNu"& _ 
                             "ll です。", e)
@@ -1224,7 +1224,7 @@ Partial Public Class HtsB06x01Data
         Public Property KoshasaiYochokinKazeiShotokuZei1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NKoshasaiYochokinKazeiShotokuZei1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NKoshasaiYochokinKazeiShotokuZei1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'KoshasaiYochokinKazeiShotokuZei1' の値は DBN"& _ 
                             "ull です。", e)
@@ -1249,7 +1249,7 @@ Partial Public Class HtsB06x01Data
         Public Property KoshasaiYochokinKojoShotokuZei1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NKoshasaiYochokinKojoShotokuZei1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NKoshasaiYochokinKojoShotokuZei1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'KoshasaiYochokinKojoShotokuZei1' の値は DBN"& _ 
                             "ull です。", e)
@@ -1274,7 +1274,7 @@ Partial Public Class HtsB06x01Data
         Public Property ReikiHaitoShunyu1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NReikiHaitoShunyu1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NReikiHaitoShunyu1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ReikiHaitoShunyu1' の値は DBNull です。", e)
                 End Try
@@ -1298,7 +1298,7 @@ Partial Public Class HtsB06x01Data
         Public Property ReikiHaitoShunyu1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NReikiHaitoShunyu1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NReikiHaitoShunyu1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ReikiHaitoShunyu1Kbn' の値は DBNull です。", e)
                 End Try
@@ -1322,7 +1322,7 @@ Partial Public Class HtsB06x01Data
         Public Property ReikiHaitoKazeiShotoku1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NReikiHaitoKazeiShotoku1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NReikiHaitoKazeiShotoku1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ReikiHaitoKazeiShotoku1' の値は DBNull です。", e)
                 End Try
@@ -1346,7 +1346,7 @@ Partial Public Class HtsB06x01Data
         Public Property ReikiHaitoKazeiShotoku1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NReikiHaitoKazeiShotoku1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NReikiHaitoKazeiShotoku1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ReikiHaitoKazeiShotoku1Kbn' の値は DBNull"& _ 
                             " です。", e)
@@ -1371,7 +1371,7 @@ Partial Public Class HtsB06x01Data
         Public Property ReikiHaitoKojoShotoku1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NReikiHaitoKojoShotoku1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NReikiHaitoKojoShotoku1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ReikiHaitoKojoShotoku1' の値は DBNull です。", e)
                 End Try
@@ -1395,7 +1395,7 @@ Partial Public Class HtsB06x01Data
         Public Property ReikiHaitoKojoShotoku1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NReikiHaitoKojoShotoku1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NReikiHaitoKojoShotoku1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ReikiHaitoKojoShotoku1Kbn' の値は DBNull です。", e)
                 End Try
@@ -1419,7 +1419,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiShunyuUchi1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiShunyuUchi1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiShunyuUchi1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiShunyuUchi1' の値は DBNull です。", e)
                 End Try
@@ -1443,7 +1443,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiShunyuUchi1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiShunyuUchi1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiShunyuUchi1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiShunyuUchi1Kbn' の値は DBNull"& _ 
                             " です。", e)
@@ -1468,7 +1468,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiShunyu1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiShunyu1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiShunyu1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiShunyu1' の値は DBNull です。", e)
                 End Try
@@ -1492,7 +1492,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiShunyu1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiShunyu1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiShunyu1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiShunyu1Kbn' の値は DBNull です"& _ 
                             "。", e)
@@ -1517,7 +1517,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiKazeiShotokuUchi1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiKazeiShotokuUchi1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiKazeiShotokuUchi1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiKazeiShotokuUchi1' の値は DBNu"& _ 
                             "ll です。", e)
@@ -1542,7 +1542,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiKazeiShotokuUchi1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiKazeiShotokuUchi1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiKazeiShotokuUchi1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiKazeiShotokuUchi1Kbn' の値は DB"& _ 
                             "Null です。", e)
@@ -1567,7 +1567,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiKazeiShotoku1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiKazeiShotoku1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiKazeiShotoku1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiKazeiShotoku1' の値は DBNull "& _ 
                             "です。", e)
@@ -1592,7 +1592,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiKazeiShotoku1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiKazeiShotoku1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiKazeiShotoku1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiKazeiShotoku1Kbn' の値は DBNu"& _ 
                             "ll です。", e)
@@ -1617,7 +1617,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiKojoShotokuUchi1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiKojoShotokuUchi1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiKojoShotokuUchi1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiKojoShotokuUchi1' の値は DBNu"& _ 
                             "ll です。", e)
@@ -1642,7 +1642,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiKojoShotokuUchi1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiKojoShotokuUchi1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiKojoShotokuUchi1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiKojoShotokuUchi1Kbn' の値は DB"& _ 
                             "Null です。", e)
@@ -1667,7 +1667,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiKojoShotoku1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiKojoShotoku1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NShintakuShuekiKojoShotoku1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiKojoShotoku1' の値は DBNull "& _ 
                             "です。", e)
@@ -1692,7 +1692,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShintakuShuekiKojoShotoku1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiKojoShotoku1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NShintakuShuekiKojoShotoku1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShintakuShuekiKojoShotoku1Kbn' の値は DBNu"& _ 
                             "ll です。", e)
@@ -1717,7 +1717,7 @@ Partial Public Class HtsB06x01Data
         Public Property WaribikisaiShunyu1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NWaribikisaiShunyu1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NWaribikisaiShunyu1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'WaribikisaiShunyu1' の値は DBNull です。", e)
                 End Try
@@ -1741,7 +1741,7 @@ Partial Public Class HtsB06x01Data
         Public Property WaribikisaiShunyu1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NWaribikisaiShunyu1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NWaribikisaiShunyu1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'WaribikisaiShunyu1Kbn' の値は DBNull です。", e)
                 End Try
@@ -1765,7 +1765,7 @@ Partial Public Class HtsB06x01Data
         Public Property WaribikisaiKazeiShotoku1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NWaribikisaiKazeiShotoku1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NWaribikisaiKazeiShotoku1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'WaribikisaiKazeiShotoku1' の値は DBNull で"& _ 
                             "す。", e)
@@ -1790,7 +1790,7 @@ Partial Public Class HtsB06x01Data
         Public Property WaribikisaiKazeiShotoku1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NWaribikisaiKazeiShotoku1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NWaribikisaiKazeiShotoku1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'WaribikisaiKazeiShotoku1Kbn' の値は DBNull"& _ 
                             " です。", e)
@@ -1815,7 +1815,7 @@ Partial Public Class HtsB06x01Data
         Public Property WaribikisaiKojoShotoku1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NWaribikisaiKojoShotoku1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NWaribikisaiKojoShotoku1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'WaribikisaiKojoShotoku1' の値は DBNull で"& _ 
                             "す。", e)
@@ -1840,7 +1840,7 @@ Partial Public Class HtsB06x01Data
         Public Property WaribikisaiKojoShotoku1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NWaribikisaiKojoShotoku1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NWaribikisaiKojoShotoku1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'WaribikisaiKojoShotoku1Kbn' の値は DBNull"& _ 
                             " です。", e)
@@ -1865,7 +1865,7 @@ Partial Public Class HtsB06x01Data
         Public Property OtherShunyu1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NOtherShunyu1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NOtherShunyu1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'OtherShunyu1' の値は DBNull です。", e)
                 End Try
@@ -1889,7 +1889,7 @@ Partial Public Class HtsB06x01Data
         Public Property OtherShunyu1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NOtherShunyu1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NOtherShunyu1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'OtherShunyu1Kbn' の値は DBNull です。", e)
                 End Try
@@ -1913,7 +1913,7 @@ Partial Public Class HtsB06x01Data
         Public Property OtherKazeiShotoku1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NOtherKazeiShotoku1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NOtherKazeiShotoku1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'OtherKazeiShotoku1' の値は DBNull です。", e)
                 End Try
@@ -1937,7 +1937,7 @@ Partial Public Class HtsB06x01Data
         Public Property OtherKazeiShotoku1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NOtherKazeiShotoku1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NOtherKazeiShotoku1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'OtherKazeiShotoku1Kbn' の値は DBNull です。", e)
                 End Try
@@ -1961,7 +1961,7 @@ Partial Public Class HtsB06x01Data
         Public Property OtherKojoShotoku1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NOtherKojoShotoku1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NOtherKojoShotoku1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'OtherKojoShotoku1' の値は DBNull です。", e)
                 End Try
@@ -1985,7 +1985,7 @@ Partial Public Class HtsB06x01Data
         Public Property OtherKojoShotoku1Kbn() As Boolean
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me.NOtherKojoShotoku1Kbn),Boolean)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me.NOtherKojoShotoku1Kbn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'OtherKojoShotoku1Kbn' の値は DBNull です。", e)
                 End Try
@@ -2009,7 +2009,7 @@ Partial Public Class HtsB06x01Data
         Public Property ShunyuTotal1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NShunyuTotal1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NShunyuTotal1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'ShunyuTotal1' の値は DBNull です。", e)
                 End Try
@@ -2033,7 +2033,7 @@ Partial Public Class HtsB06x01Data
         Public Property KazeiShotokuTotal1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NKazeiShotokuTotal1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NKazeiShotokuTotal1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'KazeiShotokuTotal1' の値は DBNull です。", e)
                 End Try
@@ -2057,7 +2057,7 @@ Partial Public Class HtsB06x01Data
         Public Property KojoShotokuTotal1Uchi() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NKojoShotokuTotal1Uchi),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NKojoShotokuTotal1Uchi),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'KojoShotokuTotal1Uchi' の値は DBNull です。", e)
                 End Try
@@ -2081,7 +2081,7 @@ Partial Public Class HtsB06x01Data
         Public Property KojoShotokuTotal1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NKojoShotokuTotal1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NKojoShotokuTotal1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'KojoShotokuTotal1' の値は DBNull です。", e)
                 End Try
@@ -2105,7 +2105,7 @@ Partial Public Class HtsB06x01Data
         Public Property OtherMeisaiShunyuTotal1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NOtherMeisaiShunyuTotal1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NOtherMeisaiShunyuTotal1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'OtherMeisaiShunyuTotal1' の値は DBNull です"& _ 
                             "。", e)
@@ -2130,7 +2130,7 @@ Partial Public Class HtsB06x01Data
         Public Property OtherShotokuTotal1() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me.NOtherShotokuTotal1),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me.NOtherShotokuTotal1),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'OtherShotokuTotal1' の値は DBNull です。", e)
                 End Try
@@ -2178,7 +2178,7 @@ Partial Public Class HtsB06x01Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me.NLastUpdateUserID),String)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me.NLastUpdateUserID),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x01' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Class HtsB06x01Data
 End Class
 Namespace HtsB06x01DataTableAdapters

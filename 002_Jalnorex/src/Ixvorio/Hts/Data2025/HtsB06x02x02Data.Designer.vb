@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1046,7 +1046,7 @@ Partial Public Class HtsB06x02x02Data
         
         Public Property JimushoID() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x02x02.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x02x02.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsB06x02x02.JimushoIDColumn.ColumnName) = value
@@ -1066,7 +1066,7 @@ Partial Public Class HtsB06x02x02Data
         
         Public Property NaibuID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB06x02x02.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB06x02x02.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsB06x02x02.NaibuIDColumn.ColumnName) = value
@@ -1087,7 +1087,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property NofuKojoForeignHojinZei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.NofuKojoForeignHojinZeiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.NofuKojoForeignHojinZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'NofuKojoForeignHojinZei' の値は DBNull です。", e)
                 End Try
@@ -1111,7 +1111,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property NofuKojoForeignHojinZeiKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x02x02.NofuKojoForeignHojinZeiKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x02x02.NofuKojoForeignHojinZeiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'NofuKojoForeignHojinZeiKbn' の値は DBNull です。", e)
                 End Try
@@ -1135,7 +1135,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property NofuRishiKojoForeignHojinZei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.NofuRishiKojoForeignHojinZeiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.NofuRishiKojoForeignHojinZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'NofuRishiKojoForeignHojinZei' の値は DBNull です。", e)
                 End Try
@@ -1159,7 +1159,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property MinashiKojoForeignHojinZei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.MinashiKojoForeignHojinZeiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.MinashiKojoForeignHojinZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'MinashiKojoForeignHojinZei' の値は DBNull です。", e)
                 End Try
@@ -1183,7 +1183,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property MinashiKojoForeignHojinZeiKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x02x02.MinashiKojoForeignHojinZeiKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x02x02.MinashiKojoForeignHojinZeiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'MinashiKojoForeignHojinZeiKbn' の値は DBNull です。", e)
                 End Try
@@ -1207,7 +1207,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property MinashiRishiKojoForeignHojinZei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.MinashiRishiKojoForeignHojinZeiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.MinashiRishiKojoForeignHojinZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'MinashiRishiKojoForeignHojinZei' の値は DBNull です。", e)
                 End Try
@@ -1231,7 +1231,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property TokiNofu1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiNofu1Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiNofu1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'TokiNofu1' の値は DBNull です。", e)
                 End Try
@@ -1255,7 +1255,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property SpecialKojoForeignHojinZei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.SpecialKojoForeignHojinZeiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.SpecialKojoForeignHojinZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'SpecialKojoForeignHojinZei' の値は DBNull です。", e)
                 End Try
@@ -1279,7 +1279,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property NofuKojoForeignHojinZeiTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.NofuKojoForeignHojinZeiTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.NofuKojoForeignHojinZeiTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'NofuKojoForeignHojinZeiTotal' の値は DBNull です。", e)
                 End Try
@@ -1303,7 +1303,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property MinashiKojoForeignHojinZeiTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.MinashiKojoForeignHojinZeiTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.MinashiKojoForeignHojinZeiTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'MinashiKojoForeignHojinZeiTotal' の値は DBNull です。", e)
                 End Try
@@ -1327,7 +1327,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property TokiNofu2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiNofu2Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiNofu2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'TokiNofu2' の値は DBNull です。", e)
                 End Try
@@ -1351,7 +1351,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property TokiGengakuNofuGengaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiGengakuNofuGengakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiGengakuNofuGengakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'TokiGengakuNofuGengaku' の値は DBNull です。", e)
                 End Try
@@ -1375,7 +1375,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property TokiGengakuMinashiGengaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiGengakuMinashiGengakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiGengakuMinashiGengakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'TokiGengakuMinashiGengaku' の値は DBNull です。", e)
                 End Try
@@ -1399,7 +1399,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property TokiGengakuSpecialGengaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiGengakuSpecialGengakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiGengakuSpecialGengakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'TokiGengakuSpecialGengaku' の値は DBNull です。", e)
                 End Try
@@ -1423,7 +1423,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property TokiGengakuTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiGengakuTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiGengakuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'TokiGengakuTotal' の値は DBNull です。", e)
                 End Try
@@ -1495,7 +1495,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property ZenkiGengaku1Ki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.ZenkiGengaku1KiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.ZenkiGengaku1KiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'ZenkiGengaku1Ki' の値は DBNull です。", e)
                 End Try
@@ -1567,7 +1567,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property ZenkiGengaku2Ki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.ZenkiGengaku2KiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.ZenkiGengaku2KiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'ZenkiGengaku2Ki' の値は DBNull です。", e)
                 End Try
@@ -1639,7 +1639,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property ZenkiGengaku3Ki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.ZenkiGengaku3KiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.ZenkiGengaku3KiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'ZenkiGengaku3Ki' の値は DBNull です。", e)
                 End Try
@@ -1711,7 +1711,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property ZenkiGengaku4Ki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.ZenkiGengaku4KiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.ZenkiGengaku4KiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'ZenkiGengaku4Ki' の値は DBNull です。", e)
                 End Try
@@ -1735,7 +1735,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property ZenkiGengakuTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.ZenkiGengakuTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.ZenkiGengakuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'ZenkiGengakuTotal' の値は DBNull です。", e)
                 End Try
@@ -1759,7 +1759,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property TokiZenkiGengakuTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiZenkiGengakuTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiZenkiGengakuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'TokiZenkiGengakuTotal' の値は DBNull です。", e)
                 End Try
@@ -1783,7 +1783,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property GengakuForeignHojinZeigakuCalc() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.GengakuForeignHojinZeigakuCalcColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.GengakuForeignHojinZeigakuCalcColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'GengakuForeignHojinZeigakuCalc' の値は DBNull です。", e)
                 End Try
@@ -1807,7 +1807,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property TokiKojoForeignHojinZeigakuCalc() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiKojoForeignHojinZeigakuCalcColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x02x02.TokiKojoForeignHojinZeigakuCalcColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'TokiKojoForeignHojinZeigakuCalc' の値は DBNull です。", e)
                 End Try
@@ -1855,7 +1855,7 @@ Partial Public Class HtsB06x02x02Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x02x02.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x02x02.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x02x02' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-Imports Jalnorex.Ixvorio.Framework.Library
-Namespace Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB06x03Data
     Inherits Global.System.Data.DataSet
     

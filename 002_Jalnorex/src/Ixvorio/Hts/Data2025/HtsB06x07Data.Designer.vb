@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB06x07Data
     Inherits Global.System.Data.DataSet
     
@@ -273,7 +273,7 @@ Partial Public Class HtsB06x07Data
         
         Public Property JimushoID() As String
             Get
-                Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x07.JimushoIDColumn.ColumnName)),String)
+                Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x07.JimushoIDColumn.ColumnName)),String)
             End Get
             Set
                 Me(Me.tableM_HtsB06x07.JimushoIDColumn.ColumnName) = value
@@ -293,7 +293,7 @@ Partial Public Class HtsB06x07Data
         
         Public Property NaibuID() As Integer
             Get
-                Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB06x07.NaibuIDColumn.ColumnName)),Integer)
+                Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB06x07.NaibuIDColumn.ColumnName)),Integer)
             End Get
             Set
                 Me(Me.tableM_HtsB06x07.NaibuIDColumn.ColumnName) = value
@@ -314,7 +314,7 @@ Partial Public Class HtsB06x07Data
         Public Property KeizokuKoyoKyuyoShikyuGaku() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x07.KeizokuKoyoKyuyoShikyuGakuColumn.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x07.KeizokuKoyoKyuyoShikyuGakuColumn.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x07' にある列 'KeizokuKoyoKyuyoShikyuGaku' の値は DBNull です。",e)
                 End Try
@@ -338,7 +338,7 @@ Partial Public Class HtsB06x07Data
         Public Property KeizokuKoyoHikakuKyuyoShikyuGaku() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x07.KeizokuKoyoHikakuKyuyoShikyuGakuColumn.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x07.KeizokuKoyoHikakuKyuyoShikyuGakuColumn.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x07' にある列 'KeizokuKoyoHikakuKyuyoShikyuGaku' の値は DBNull " & _ 
                             "です。",e)
@@ -363,7 +363,7 @@ Partial Public Class HtsB06x07Data
         Public Property KimatsuShihonkinGaku() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x07.KimatsuShihonkinGakuColumn.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x07.KimatsuShihonkinGakuColumn.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x07' にある列 'KimatsuShihonkinGaku' の値は DBNull です。",e)
                 End Try
@@ -387,7 +387,7 @@ Partial Public Class HtsB06x07Data
         Public Property KimatsujugyoinSu() As Integer
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB06x07.KimatsujugyoinSuColumn.ColumnName)),Integer)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB06x07.KimatsujugyoinSuColumn.ColumnName)),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x07' にある列 'KimatsujugyoinSu' の値は DBNull です。",e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -669,7 +669,7 @@ Public Class HtsB06x11Data
         
         Public Property JimushoID() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x11.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x11.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsB06x11.JimushoIDColumn.ColumnName) = value
@@ -689,7 +689,7 @@ Public Class HtsB06x11Data
         
         Public Property NaibuID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB06x11.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB06x11.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsB06x11.NaibuIDColumn.ColumnName) = value
@@ -710,7 +710,7 @@ Public Class HtsB06x11Data
         Public Property KaiteiUriageToki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x11.KaiteiUriageTokiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x11.KaiteiUriageTokiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x11' にある列 'KaiteiUriageToki' の値は DBNull です。", e)
                 End Try
@@ -734,7 +734,7 @@ Public Class HtsB06x11Data
         Public Property KaiteiUriageKei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x11.KaiteiUriageKeiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x11.KaiteiUriageKeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x11' にある列 'KaiteiUriageKei' の値は DBNull です。", e)
                 End Try
@@ -758,7 +758,7 @@ Public Class HtsB06x11Data
         Public Property HeikinUriage() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x11.HeikinUriageColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x11.HeikinUriageColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x11' にある列 'HeikinUriage' の値は DBNull です。", e)
                 End Try
@@ -782,7 +782,7 @@ Public Class HtsB06x11Data
         Public Property ChoseiKaiteiShikenGakuKei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x11.ChoseiKaiteiShikenGakuKeiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x11.ChoseiKaiteiShikenGakuKeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x11' にある列 'ChoseiKaiteiShikenGakuKei' の値は DBNull です。", e)
                 End Try
@@ -806,7 +806,7 @@ Public Class HtsB06x11Data
         Public Property ChoseiHikakuShikenGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x11.ChoseiHikakuShikenGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x11.ChoseiHikakuShikenGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x11' にある列 'ChoseiHikakuShikenGaku' の値は DBNull です。", e)
                 End Try
@@ -854,7 +854,7 @@ Public Class HtsB06x11Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x11.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x11.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x11' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
     '''<summary>
     '''Represents a strongly typed in-memory cache of data.
     '''</summary>
@@ -1217,7 +1217,7 @@ Namespace Ixvorio.Hts.Data2025
             
             Public Property JimushoID() As String
                 Get
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x23.JimushoIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x23.JimushoIDColumn.ColumnName))
                 End Get
                 Set
                     Me(Me.tableM_HtsB06x23.JimushoIDColumn.ColumnName) = value 
@@ -1237,7 +1237,7 @@ Namespace Ixvorio.Hts.Data2025
             
             Public Property NaibuID() As Integer
                 Get
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB06x23.NaibuIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB06x23.NaibuIDColumn.ColumnName))
                 End Get
                 Set
                     Me(Me.tableM_HtsB06x23.NaibuIDColumn.ColumnName) = value 
@@ -1258,7 +1258,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiShutokugakuTotal() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiShutokugakuTotalColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiShutokugakuTotalColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiShutokugakuTotal' の値は DBNull です。", e)
                     End Try
@@ -1282,7 +1282,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiTatemonoGaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiTatemonoGakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiTatemonoGakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiTatemonoGaku' の値は DBNull です。", e)
                     End Try
@@ -1306,7 +1306,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiTatemonoIgaiGaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiTatemonoIgaiGakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiTatemonoIgaiGakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiTatemonoIgaiGaku' の値は DBNull です。", e)
                     End Try
@@ -1330,7 +1330,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokuteiChushoKigyosha() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokuteiChushoKigyoshaColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokuteiChushoKigyoshaColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokuteiChushoKigyosha' の値は DBNull "& _ 
                                 "です。", e)
@@ -1355,7 +1355,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiKojoLimitBunshi() As String
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x23.HojinTokiKojoLimitBunshiColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x23.HojinTokiKojoLimitBunshiColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiKojoLimitBunshi' の値は DBNull です"& _ 
                                 "。", e)
@@ -1380,7 +1380,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiKojoLimit() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiKojoLimitColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiKojoLimitColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiKojoLimit' の値は DBNull です。", e)
                     End Try
@@ -1404,7 +1404,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiKojoLimitKbn() As Boolean
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.HojinTokiKojoLimitKbnColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.HojinTokiKojoLimitKbnColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiKojoLimitKbn' の値は DBNull です。", e)
                     End Try
@@ -1428,7 +1428,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiShotokuHojinzeigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiShotokuHojinzeigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiShotokuHojinzeigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiShotokuHojinzeigaku' の値は DBNu"& _ 
                                 "ll です。", e)
@@ -1453,7 +1453,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiShotokuHojinzeigakuKbn() As Boolean
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.HojinTokiShotokuHojinzeigakuKbnColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.HojinTokiShotokuHojinzeigakuKbnColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiShotokuHojinzeigakuKbn' の値は D"& _ 
                                 "BNull です。", e)
@@ -1478,7 +1478,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiKijungaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiKijungakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiKijungakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiKijungaku' の値は DBNull です。", e)
                     End Try
@@ -1502,7 +1502,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokizeiKojoKanogaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokizeiKojoKanogakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokizeiKojoKanogakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokizeiKojoKanogaku' の値は DBNull で"& _ 
                                 "す。", e)
@@ -1527,7 +1527,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiZeiChokaKoseigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiZeiChokaKoseigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiZeiChokaKoseigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiZeiChokaKoseigaku' の値は DBNull "& _ 
                                 "です。", e)
@@ -1552,7 +1552,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinTokiSpecialKojogaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiSpecialKojogakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinTokiSpecialKojogakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinTokiSpecialKojogaku' の値は DBNull で"& _ 
                                 "す。", e)
@@ -1577,7 +1577,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinZenkiSashihikiKijunzangaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinZenkiSashihikiKijunzangakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinZenkiSashihikiKijunzangakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinZenkiSashihikiKijunzangaku' の値は DB"& _ 
                                 "Null です。", e)
@@ -1602,7 +1602,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinZenkiKurikoshiKojoLimitgaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinZenkiKurikoshiKojoLimitgakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinZenkiKurikoshiKojoLimitgakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinZenkiKurikoshiKojoLimitgaku' の値は D"& _ 
                                 "BNull です。", e)
@@ -1627,7 +1627,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinZenkiTokikurikoshiKojoKanogaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinZenkiTokikurikoshiKojoKanogakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinZenkiTokikurikoshiKojoKanogakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinZenkiTokikurikoshiKojoKanogaku' の値"& _ 
                                 "は DBNull です。", e)
@@ -1652,7 +1652,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinZenkiZeiChokaKoseigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinZenkiZeiChokaKoseigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinZenkiZeiChokaKoseigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinZenkiZeiChokaKoseigaku' の値は DBN"& _ 
                                 "ull です。", e)
@@ -1677,7 +1677,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinZenkiSpecialKojogaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinZenkiSpecialKojogakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinZenkiSpecialKojogakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinZenkiSpecialKojogaku' の値は DBNull "& _ 
                                 "です。", e)
@@ -1702,7 +1702,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property HojinSpecialKojogaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinSpecialKojogakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.HojinSpecialKojogakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'HojinSpecialKojogaku' の値は DBNull です"& _ 
                                 "。", e)
@@ -1776,7 +1776,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Yokuki1ZenkiKurikoshigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki1ZenkiKurikoshigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki1ZenkiKurikoshigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'Yokuki1ZenkiKurikoshigaku' の値は DBNull"& _ 
                                 " です。", e)
@@ -1801,7 +1801,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Yokuki1TokiKojoKanogaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki1TokiKojoKanogakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki1TokiKojoKanogakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'Yokuki1TokiKojoKanogaku' の値は DBNull で"& _ 
                                 "す。", e)
@@ -1875,7 +1875,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Yokuki2ZenkiKurikoshigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki2ZenkiKurikoshigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki2ZenkiKurikoshigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'Yokuki2ZenkiKurikoshigaku' の値は DBNull"& _ 
                                 " です。", e)
@@ -1900,7 +1900,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Yokuki2TokiKojoKanogaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki2TokiKojoKanogakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki2TokiKojoKanogakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'Yokuki2TokiKojoKanogaku' の値は DBNull で"& _ 
                                 "す。", e)
@@ -1925,7 +1925,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Yokuki2YokukiKurikoshigakuSoto() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki2YokukiKurikoshigakuSotoColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki2YokukiKurikoshigakuSotoColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'Yokuki2YokukiKurikoshigakuSoto' の値は DBNu"& _ 
                                 "ll です。", e)
@@ -1950,7 +1950,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Yokuki2YokukiKurikoshigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki2YokukiKurikoshigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.Yokuki2YokukiKurikoshigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'Yokuki2YokukiKurikoshigaku' の値は DBNull "& _ 
                                 "です。", e)
@@ -1975,7 +1975,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property YokukiSubTotalZenkiKurikoshigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiSubTotalZenkiKurikoshigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiSubTotalZenkiKurikoshigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'YokukiSubTotalZenkiKurikoshigaku' の値は DB"& _ 
                                 "Null です。", e)
@@ -2000,7 +2000,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property YokukiSubTotalTokiKojoKanogaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiSubTotalTokiKojoKanogakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiSubTotalTokiKojoKanogakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'YokukiSubTotalTokiKojoKanogaku' の値は D"& _ 
                                 "BNull です。", e)
@@ -2025,7 +2025,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property YokukiSubTotaYokukiKurikoshigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiSubTotaYokukiKurikoshigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiSubTotaYokukiKurikoshigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'YokukiSubTotaYokukiKurikoshigaku' の値は"& _ 
                                 " DBNull です。", e)
@@ -2050,7 +2050,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property YokukiTokiZenkiKurikoshigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiTokiZenkiKurikoshigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiTokiZenkiKurikoshigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'YokukiTokiZenkiKurikoshigaku' の値は DBNu"& _ 
                                 "ll です。", e)
@@ -2075,7 +2075,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property YokukiTokiTokiKojoKanogaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiTokiTokiKojoKanogakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiTokiTokiKojoKanogakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'YokukiTokiTokiKojoKanogaku' の値は DBNu"& _ 
                                 "ll です。", e)
@@ -2100,7 +2100,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property YokukiTokiYokukiKurikoshigakuSoto() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiTokiYokukiKurikoshigakuSotoColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiTokiYokukiKurikoshigakuSotoColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'YokukiTokiYokukiKurikoshigakuSoto' の値は "& _ 
                                 "DBNull です。", e)
@@ -2125,7 +2125,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property YokukiTokiYokukiKurikoshigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiTokiYokukiKurikoshigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiTokiYokukiKurikoshigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'YokukiTokiYokukiKurikoshigaku' の値は DB"& _ 
                                 "Null です。", e)
@@ -2150,7 +2150,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property YokukiTotalYokukiKurikoshigaku() As Decimal
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiTotalYokukiKurikoshigakuColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x23.YokukiTotalYokukiKurikoshigakuColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'YokukiTotalYokukiKurikoshigaku' の値は DB"& _ 
                                 "Null です。", e)
@@ -2175,7 +2175,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property SetsubiGaiyo() As String
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x23.SetsubiGaiyoColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x23.SetsubiGaiyoColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'SetsubiGaiyo' の値は DBNull です。", e)
                     End Try
@@ -2199,7 +2199,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property TeikyoGaku00603Kbn() As Boolean
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGaku00603KbnColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGaku00603KbnColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'TeikyoGaku00603Kbn' の値は DBNull です。", e)
                     End Try
@@ -2223,7 +2223,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property TeikyoGaku00720Kbn() As Boolean
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGaku00720KbnColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGaku00720KbnColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'TeikyoGaku00720Kbn' の値は DBNull です。", e)
                     End Try
@@ -2247,7 +2247,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property TeikyoGaku00721Kbn() As Boolean
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGaku00721KbnColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGaku00721KbnColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'TeikyoGaku00721Kbn' の値は DBNull です。", e)
                     End Try
@@ -2271,7 +2271,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property TeikyoGaku00722Kbn() As Boolean
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGaku00722KbnColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGaku00722KbnColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'TeikyoGaku00722Kbn' の値は DBNull です。", e)
                     End Try
@@ -2295,7 +2295,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property TeikyoGaku00723Kbn() As Boolean
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGaku00723KbnColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGaku00723KbnColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'TeikyoGaku00723Kbn' の値は DBNull です。", e)
                     End Try
@@ -2319,7 +2319,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property TeikyoGakuKonzaiKbn() As Boolean
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGakuKonzaiKbnColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x23.TeikyoGakuKonzaiKbnColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'TeikyoGakuKonzaiKbn' の値は DBNull です。", e)
                     End Try
@@ -2367,7 +2367,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property LastUpdateUserID() As String
                 Get
                     Try 
-                        Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x23.LastUpdateUserIDColumn.ColumnName))
+                        Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x23.LastUpdateUserIDColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x23' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                     End Try

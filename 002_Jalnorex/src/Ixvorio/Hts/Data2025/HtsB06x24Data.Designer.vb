@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB06x24Data
     Inherits Global.System.Data.DataSet
     
@@ -13,7 +13,7 @@ Partial Public Class HtsB06x24Data
         Public Property HojinZeugakuChoseimaeHojinzeiGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x24.HojinZeugakuChoseimaeHojinzeiGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB06x24.HojinZeugakuChoseimaeHojinzeiGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'HojinZeugakuChoseimaeHojinzeiGakuKbn' の値は DBNu"& _ 
                             "ll です。", e)
@@ -38,7 +38,7 @@ Partial Public Class HtsB06x24Data
         Public Property HojinTokiKijungaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.HojinTokiKijungakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.HojinTokiKijungakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'HojinTokiKijungaku' の値は DBNull です。", e)
                 End Try
@@ -62,7 +62,7 @@ Partial Public Class HtsB06x24Data
         Public Property HojinTokizeiKojoKanogakuResult() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.HojinTokizeiKojoKanogakuResultColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.HojinTokizeiKojoKanogakuResultColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'HojinTokizeiKojoKanogakuResult' の値は DBNu"& _ 
                             "ll です。", e)
@@ -87,7 +87,7 @@ Partial Public Class HtsB06x24Data
         Public Property HojinZeiChokaKoseiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.HojinZeiChokaKoseiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.HojinZeiChokaKoseiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'HojinZeiChokaKoseiGaku' の値は DBNull で"& _ 
                             "す。", e)
@@ -112,7 +112,7 @@ Partial Public Class HtsB06x24Data
         Public Property TokiZeigakuKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.TokiZeigakuKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.TokiZeigakuKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'TokiZeigakuKojoGaku' の値は DBNull です。"& _ 
                             "", e)
@@ -137,7 +137,7 @@ Partial Public Class HtsB06x24Data
         Public Property ZenkiSashihikiTokiZeigakuKijyunZangaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.ZenkiSashihikiTokiZeigakuKijyunZangakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.ZenkiSashihikiTokiZeigakuKijyunZangakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'ZenkiSashihikiTokiZeigakuKijyunZangaku' の"& _ 
                             "値は DBNull です。", e)
@@ -162,7 +162,7 @@ Partial Public Class HtsB06x24Data
         Public Property ZenkiKurikoshiZeigakuKojoGendoChokaGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.ZenkiKurikoshiZeigakuKojoGendoChokaGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.ZenkiKurikoshiZeigakuKojoGendoChokaGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'ZenkiKurikoshiZeigakuKojoGendoChokaGaku'"& _ 
                             " の値は DBNull です。", e)
@@ -187,7 +187,7 @@ Partial Public Class HtsB06x24Data
         Public Property ZenkiKurikoshiZeigakukojoKanoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.ZenkiKurikoshiZeigakukojoKanoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.ZenkiKurikoshiZeigakukojoKanoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'ZenkiKurikoshiZeigakukojoKanoGaku' の値は"& _ 
                             " DBNull です。", e)
@@ -212,7 +212,7 @@ Partial Public Class HtsB06x24Data
         Public Property ZenkiChoseimaeHojinZeigakuChokaKoseiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.ZenkiChoseimaeHojinZeigakuChokaKoseiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.ZenkiChoseimaeHojinZeigakuChokaKoseiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'ZenkiChoseimaeHojinZeigakuChokaKoseiGaku'"& _ 
                             " の値は DBNull です。", e)
@@ -237,7 +237,7 @@ Partial Public Class HtsB06x24Data
         Public Property ZenkiTokiKurikoshiZeigakuKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.ZenkiTokiKurikoshiZeigakuKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.ZenkiTokiKurikoshiZeigakuKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'ZenkiTokiKurikoshiZeigakuKojoGaku' の値は"& _ 
                             " DBNull です。", e)
@@ -262,7 +262,7 @@ Partial Public Class HtsB06x24Data
         Public Property HojinSpecialKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.HojinSpecialKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB06x24.HojinSpecialKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'HojinSpecialKojoGaku' の値は DBNull です。"& _ 
                             "", e)
@@ -311,7 +311,7 @@ Partial Public Class HtsB06x24Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x24.LastUpdateUserIDColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB06x24.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB06x24' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

@@ -3,9 +3,9 @@ Option Strict Off
 
 Imports System
 Imports System.Data
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB06x24Data
     Inherits DataSet
     

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1204,7 +1204,7 @@ Public Class HtsB07x03Data
             Get
                 ' The value passes through NullReplace.NStr with no catch, so anything that call
                 ' raises reaches the caller unchanged.
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB07x03.JimushoIDColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB07x03.JimushoIDColumn.ColumnName))
             End Get
             Set
                 ' Changing JimushoID or NaibuID on an attached row changes its key, and a clash
@@ -1229,7 +1229,7 @@ Public Class HtsB07x03Data
             Get
                 ' The value passes through NullReplace.NInt with no catch. An exception from that
                 ' call is not wrapped, unlike the amount properties.
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB07x03.NaibuIDColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB07x03.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsB07x03.NaibuIDColumn.ColumnName) = value
@@ -1250,7 +1250,7 @@ Public Class HtsB07x03Data
         Public Property SelectKbn() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB07x03.SelectKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB07x03.SelectKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     ' Only InvalidCastException is turned into StrongTypingException, with the
                     ' original exception kept as the inner one. Any other exception from the
@@ -1283,7 +1283,7 @@ Public Class HtsB07x03Data
         Public Property KoseiSaimuMenjoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiSaimuMenjoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiSaimuMenjoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiSaimuMenjoGaku' の値は DBNull です。", e)
                 End Try
@@ -1309,7 +1309,7 @@ Public Class HtsB07x03Data
         Public Property KoseiShizaiTeikyoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiShizaiTeikyoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiShizaiTeikyoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiShizaiTeikyoGaku' の値は DBNull です。", e)
                 End Try
@@ -1336,7 +1336,7 @@ Public Class HtsB07x03Data
         Public Property KoseiShizaiTeikyoOtherGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiShizaiTeikyoOtherGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiShizaiTeikyoOtherGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiShizaiTeikyoOtherGaku' の値は DBNull です。", e)
                 End Try
@@ -1360,7 +1360,7 @@ Public Class HtsB07x03Data
         Public Property KoseiShisanHyokaEkiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiShisanHyokaEkiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiShisanHyokaEkiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiShisanHyokaEkiGaku' の値は DBNull です。", e)
                 End Try
@@ -1384,7 +1384,7 @@ Public Class HtsB07x03Data
         Public Property KoseiShisanHyokaSonGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiShisanHyokaSonGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiShisanHyokaSonGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiShisanHyokaSonGaku' の値は DBNull です。", e)
                 End Try
@@ -1411,7 +1411,7 @@ Public Class HtsB07x03Data
         Public Property KoseiJunHyokaEkiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiJunHyokaEkiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiJunHyokaEkiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiJunHyokaEkiGaku' の値は DBNull です。", e)
                 End Try
@@ -1435,7 +1435,7 @@ Public Class HtsB07x03Data
         Public Property KoseiRiekiTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiRiekiTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiRiekiTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiRiekiTotal' の値は DBNull です。", e)
                 End Try
@@ -1459,7 +1459,7 @@ Public Class HtsB07x03Data
         Public Property KoseiKurikoshiKessonGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiKurikoshiKessonGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiKurikoshiKessonGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiKurikoshiKessonGaku' の値は DBNull です。", e)
                 End Try
@@ -1483,7 +1483,7 @@ Public Class HtsB07x03Data
         Public Property KoseiKessonGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiKessonGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiKessonGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiKessonGaku' の値は DBNull です。", e)
                 End Try
@@ -1507,7 +1507,7 @@ Public Class HtsB07x03Data
         Public Property KoseiSashihikiKessonGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiSashihikiKessonGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiSashihikiKessonGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiSashihikiKessonGaku' の値は DBNull です。", e)
                 End Try
@@ -1531,7 +1531,7 @@ Public Class HtsB07x03Data
         Public Property KoseiTokiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiTokiKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiTokiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiTokiKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -1555,7 +1555,7 @@ Public Class HtsB07x03Data
         Public Property KoseiKessonJogaiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiKessonJogaiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KoseiKessonJogaiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KoseiKessonJogaiGaku' の値は DBNull です。", e)
                 End Try
@@ -1584,7 +1584,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiSaimuMenjoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiSaimuMenjoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiSaimuMenjoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiSaimuMenjoGaku' の値は DBNull です。", e)
                 End Try
@@ -1608,7 +1608,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiShizaiTeikyoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiShizaiTeikyoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiShizaiTeikyoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiShizaiTeikyoGaku' の値は DBNull です。", e)
                 End Try
@@ -1636,7 +1636,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiShizaiTeikyoOtherGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiShizaiTeikyoOtherGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiShizaiTeikyoOtherGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiShizaiTeikyoOtherGaku' の値は DBNull です。", e)
                 End Try
@@ -1660,7 +1660,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiShisanHyokaEkiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiShisanHyokaEkiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiShisanHyokaEkiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiShisanHyokaEkiGaku' の値は DBNull です。", e)
                 End Try
@@ -1684,7 +1684,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiShisanHyokaSonGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiShisanHyokaSonGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiShisanHyokaSonGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiShisanHyokaSonGaku' の値は DBNull です。", e)
                 End Try
@@ -1712,7 +1712,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiRiekiTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiRiekiTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiRiekiTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiRiekiTotal' の値は DBNull です。", e)
                 End Try
@@ -1736,7 +1736,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiKurikoshiKessonGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiKurikoshiKessonGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiKurikoshiKessonGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiKurikoshiKessonGaku' の値は DBNull です。", e)
                 End Try
@@ -1760,7 +1760,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiKessonGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiKessonGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiKessonGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiKessonGaku' の値は DBNull です。", e)
                 End Try
@@ -1784,7 +1784,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiSashihikiKessonGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiSashihikiKessonGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiSashihikiKessonGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiSashihikiKessonGaku' の値は DBNull です。", e)
                 End Try
@@ -1811,7 +1811,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiShotokuSashihikiTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiShotokuSashihikiTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiShotokuSashihikiTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiShotokuSashihikiTotal' の値は DBNull です。", e)
                 End Try
@@ -1839,7 +1839,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiShotokuSashihikiTotalKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB07x03.SaiseiShotokuSashihikiTotalKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB07x03.SaiseiShotokuSashihikiTotalKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     ' The message is split across two lines and joined with &. The text follows
                     ' the same form as the other columns' messages.
@@ -1866,7 +1866,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiTokiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiTokiKojoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiTokiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiTokiKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -1890,7 +1890,7 @@ Public Class HtsB07x03Data
         Public Property SaiseiKessonJogaiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiKessonJogaiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SaiseiKessonJogaiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SaiseiKessonJogaiGaku' の値は DBNull です。", e)
                 End Try
@@ -1918,7 +1918,7 @@ Public Class HtsB07x03Data
         Public Property ChoseimaeKojoMisaiKessonGakuTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.ChoseimaeKojoMisaiKessonGakuTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.ChoseimaeKojoMisaiKessonGakuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'ChoseimaeKojoMisaiKessonGakuTotal' の値は DBNu"& _ 
                             "ll です。", e)
@@ -1943,7 +1943,7 @@ Public Class HtsB07x03Data
         Public Property KessonJogaiGakuTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KessonJogaiGakuTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.KessonJogaiGakuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'KessonJogaiGakuTotal' の値は DBNull です。", e)
                 End Try
@@ -1967,7 +1967,7 @@ Public Class HtsB07x03Data
         Public Property SashihikiKojoMisaiKessonGakuTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SashihikiKojoMisaiKessonGakuTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB07x03.SashihikiKojoMisaiKessonGakuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'SashihikiKojoMisaiKessonGakuTotal' の値は DB"& _ 
                             "Null です。", e)
@@ -2027,7 +2027,7 @@ Public Class HtsB07x03Data
                 Try 
                     ' The value passes through NullReplace.NStr, and only an InvalidCastException
                     ' from that call is wrapped.
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB07x03.LastUpdateUserIDColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB07x03.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB07x03' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

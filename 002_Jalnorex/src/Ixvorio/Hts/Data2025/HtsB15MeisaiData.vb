@@ -1,6 +1,6 @@
-Imports Jalnorex.Ixvorio.Framework.Library.NullReplace
+Imports Jalnorex.Pap05.Framework.Library.NullReplace
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''*****************************************************************************
 '''** DataSet             : HtsB15Meisai
 '''** 

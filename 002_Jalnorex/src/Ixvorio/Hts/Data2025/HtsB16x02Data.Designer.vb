@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB16x02Data
     Inherits Global.System.Data.DataSet
     
@@ -282,7 +282,7 @@ Partial Public Class HtsB16x02Data
         
         Public Property JimushoID() As String
             Get
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB16x02.JimushoIDColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsB16x02.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsB16x02.JimushoIDColumn.ColumnName) = value
@@ -302,7 +302,7 @@ Partial Public Class HtsB16x02Data
         
         Public Property NaibuID() As Integer
             Get
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB16x02.NaibuIDColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB16x02.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsB16x02.NaibuIDColumn.ColumnName) = value
@@ -323,7 +323,7 @@ Partial Public Class HtsB16x02Data
         Public Property ShutokuGakuSoto() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02.ShutokuGakuSotoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02.ShutokuGakuSotoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02' にある列 'ShutokuGakuSoto' の値は DBNull です。", e)
                 End Try
@@ -347,7 +347,7 @@ Partial Public Class HtsB16x02Data
         Public Property ShutokuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02.ShutokuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02.ShutokuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02' にある列 'ShutokuGaku' の値は DBNull です。", e)
                 End Try
@@ -371,7 +371,7 @@ Partial Public Class HtsB16x02Data
         Public Property AsshukuTsumitateGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02.AsshukuTsumitateGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02.AsshukuTsumitateGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02' にある列 'AsshukuTsumitateGaku' の値は DBNull です。", e)
                 End Try
@@ -395,7 +395,7 @@ Partial Public Class HtsB16x02Data
         Public Property SashihikiShutokuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02.SashihikiShutokuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02.SashihikiShutokuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02' にある列 'SashihikiShutokuGaku' の値は DBNull です。", e)
                 End Try
@@ -419,7 +419,7 @@ Partial Public Class HtsB16x02Data
         Public Property SashihikiShutokuGakuUchi() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02.SashihikiShutokuGakuUchiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02.SashihikiShutokuGakuUchiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02' にある列 'SashihikiShutokuGakuUchi' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB16x02MeisaiData
     Inherits Global.System.Data.DataSet
     
@@ -24,7 +24,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property KyuNormalShokyakuLimitKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.KyuNormalShokyakuLimitKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.KyuNormalShokyakuLimitKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'KyuNormalShokyakuLimitKbn' の値は DB"& _ 
                             "Null です。", e)
@@ -49,7 +49,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property KyuSanshutsuGaku2() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.KyuSanshutsuGaku2Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.KyuSanshutsuGaku2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'KyuSanshutsuGaku2' の値は DBNull で"& _ 
                             "す。", e)
@@ -74,7 +74,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property KyuSanshutsuGaku2Kbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.KyuSanshutsuGaku2KbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.KyuSanshutsuGaku2KbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'KyuSanshutsuGaku2Kbn' の値は DBNu"& _ 
                             "ll です。", e)
@@ -99,7 +99,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ShokyakuRitsuKakko() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ShokyakuRitsuKakkoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ShokyakuRitsuKakkoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ShokyakuRitsuKakko' の値は DBNull"& _ 
                             " です。", e)
@@ -124,7 +124,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ShokyakuRitsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ShokyakuRitsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ShokyakuRitsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ShokyakuRitsu' の値は DBNull です"& _ 
                             "。", e)
@@ -149,7 +149,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ChoseimaeShokyakuGakuKakko() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ChoseimaeShokyakuGakuKakkoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ChoseimaeShokyakuGakuKakkoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ChoseimaeShokyakuGakuKakko' の値は "& _ 
                             "DBNull です。", e)
@@ -174,7 +174,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ChoseimaeShokyakuGakuKakkoKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.ChoseimaeShokyakuGakuKakkoKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.ChoseimaeShokyakuGakuKakkoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ChoseimaeShokyakuGakuKakkoKbn' の"& _ 
                             "値は DBNull です。", e)
@@ -199,7 +199,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ChoseimaeShokyakuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ChoseimaeShokyakuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ChoseimaeShokyakuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ChoseimaeShokyakuGaku' の値は DBNu"& _ 
                             "ll です。", e)
@@ -224,7 +224,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ChoseimaeShokyakuGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.ChoseimaeShokyakuGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.ChoseimaeShokyakuGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ChoseimaeShokyakuGakuKbn' の値は D"& _ 
                             "BNull です。", e)
@@ -249,7 +249,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property HoshoRitsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.HoshoRitsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.HoshoRitsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'HoshoRitsu' の値は DBNull です。"& _ 
                             "", e)
@@ -274,7 +274,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ShokyakuHoshoRitsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ShokyakuHoshoRitsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ShokyakuHoshoRitsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ShokyakuHoshoRitsu' の値は DBNull"& _ 
                             " です。", e)
@@ -299,7 +299,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ShokyakuHoshoRitsuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.ShokyakuHoshoRitsuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.ShokyakuHoshoRitsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ShokyakuHoshoRitsuKbn' の値は DBNu"& _ 
                             "ll です。", e)
@@ -324,7 +324,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property KaiteiShutokuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.KaiteiShutokuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.KaiteiShutokuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'KaiteiShutokuGaku' の値は DBNull "& _ 
                             "です。", e)
@@ -349,7 +349,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property KaiteiShokyakuRitsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.KaiteiShokyakuRitsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.KaiteiShokyakuRitsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'KaiteiShokyakuRitsu' の値は DBNull"& _ 
                             " です。", e)
@@ -374,7 +374,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property KaiteiShokyakuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.KaiteiShokyakuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.KaiteiShokyakuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'KaiteiShokyakuGaku' の値は DBNull "& _ 
                             "です。", e)
@@ -399,7 +399,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property KaiteiShokyakuGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.KaiteiShokyakuGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.KaiteiShokyakuGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'KaiteiShokyakuGakuKbn' の値は DBN"& _ 
                             "ull です。", e)
@@ -424,7 +424,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ZokaRitsu() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB16x02Meisai.ZokaRitsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsB16x02Meisai.ZokaRitsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ZokaRitsu' の値は DBNull です。"& _ 
                             "", e)
@@ -449,7 +449,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ZokaGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ZokaGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.ZokaGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ZokaGaku' の値は DBNull です。"& _ 
                             "", e)
@@ -474,7 +474,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property ZokaGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.ZokaGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.ZokaGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'ZokaGakuKbn' の値は DBNull です"& _ 
                             "。", e)
@@ -499,7 +499,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property NormalShokyakuLimit() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.NormalShokyakuLimitColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsB16x02Meisai.NormalShokyakuLimitColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'NormalShokyakuLimit' の値は DBNu"& _ 
                             "ll です。", e)
@@ -524,7 +524,7 @@ Partial Public Class HtsB16x02MeisaiData
         Public Property NormalShokyakuLimitKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.NormalShokyakuLimitKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsB16x02Meisai.NormalShokyakuLimitKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsB16x02Meisai' にある列 'NormalShokyakuLimitKbn' の値は DB"& _ 
                             "Null です。", e)

@@ -1,9 +1,9 @@
 Imports System.Data.SqlClient
-Imports Jalnorex.Ixvorio.Common2.Data
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Common2.Data
+Imports Jalnorex.Pap05.Framework.Library
 
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsB16x10Data
 
     Partial Public Class M_HtsB16x10DataTable

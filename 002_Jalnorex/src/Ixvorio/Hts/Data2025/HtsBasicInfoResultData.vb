@@ -1,10 +1,10 @@
 Option Strict Off
 Option Explicit On
 
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Data
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 
     ''' <summary>
     ''' 基本情報

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC06Data
     Inherits Global.System.Data.DataSet
     
@@ -8,7 +8,7 @@ Partial Public Class HtsC06Data
         Public Property ShotokuwariZeiritsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ShotokuwariZeiritsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ShotokuwariZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'ShotokuwariZeiritsu' の値は DBNull です。", e)
                 End Try
@@ -32,7 +32,7 @@ Partial Public Class HtsC06Data
         Public Property ShotokuwariZeiritsuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06.ShotokuwariZeiritsuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06.ShotokuwariZeiritsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'ShotokuwariZeiritsuKbn' の値は DBNull です。", e)
                 End Try
@@ -56,7 +56,7 @@ Partial Public Class HtsC06Data
         Public Property ShotokuwariZeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ShotokuwariZeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ShotokuwariZeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'ShotokuwariZeigaku' の値は DBNull です。", e)
                 End Try
@@ -80,7 +80,7 @@ Partial Public Class HtsC06Data
         Public Property ShunyuwariKazei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ShunyuwariKazeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ShunyuwariKazeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'ShunyuwariKazei' の値は DBNull です。", e)
                 End Try
@@ -104,7 +104,7 @@ Partial Public Class HtsC06Data
         Public Property ShunyuwariZeiritsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ShunyuwariZeiritsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ShunyuwariZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'ShunyuwariZeiritsu' の値は DBNull です。", e)
                 End Try
@@ -128,7 +128,7 @@ Partial Public Class HtsC06Data
         Public Property ShunyuwariZeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ShunyuwariZeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ShunyuwariZeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'ShunyuwariZeigaku' の値は DBNull です。", e)
                 End Try
@@ -152,7 +152,7 @@ Partial Public Class HtsC06Data
         Public Property TotalChihohojin() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.TotalChihohojinColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.TotalChihohojinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'TotalChihohojin' の値は DBNull です。", e)
                 End Try
@@ -176,7 +176,7 @@ Partial Public Class HtsC06Data
         Public Property KasokeiriKojogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.KasokeiriKojogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.KasokeiriKojogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'KasokeiriKojogaku' の値は DBNull です。", e)
                 End Try
@@ -200,7 +200,7 @@ Partial Public Class HtsC06Data
         Public Property SashihikiTokubetsuZeiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.SashihikiTokubetsuZeiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.SashihikiTokubetsuZeiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'SashihikiTokubetsuZeiGaku' の値は DBNull です"& _ 
                             "。", e)
@@ -225,7 +225,7 @@ Partial Public Class HtsC06Data
         Public Property TokiChihohojinUp() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.TokiChihohojinUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.TokiChihohojinUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'TokiChihohojinUp' の値は DBNull です。", e)
                 End Try
@@ -249,7 +249,7 @@ Partial Public Class HtsC06Data
         Public Property TokiChihohojin() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.TokiChihohojinColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.TokiChihohojinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'TokiChihohojin' の値は DBNull です。", e)
                 End Try
@@ -273,7 +273,7 @@ Partial Public Class HtsC06Data
         Public Property SozeiJoyakuKojogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.SozeiJoyakuKojogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.SozeiJoyakuKojogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'SozeiJoyakuKojogaku' の値は DBNull です。", e)
                 End Try
@@ -297,7 +297,7 @@ Partial Public Class HtsC06Data
         Public Property NofusubekiTokubetsuzeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.NofusubekiTokubetsuzeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.NofusubekiTokubetsuzeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'NofusubekiTokubetsuzeigaku' の値は DBNull です"& _ 
                             "。", e)
@@ -322,7 +322,7 @@ Partial Public Class HtsC06Data
         Public Property MikomiNofuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.MikomiNofuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.MikomiNofuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'MikomiNofuGaku' の値は DBNull です。", e)
                 End Try
@@ -346,7 +346,7 @@ Partial Public Class HtsC06Data
         Public Property Sashihiki() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.SashihikiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.SashihikiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'Sashihiki' の値は DBNull です。", e)
                 End Try
@@ -370,7 +370,7 @@ Partial Public Class HtsC06Data
         Public Property ChoshuYuyoZeiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ChoshuYuyoZeiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.ChoshuYuyoZeiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'ChoshuYuyoZeiGaku' の値は DBNull です。", e)
                 End Try
@@ -394,7 +394,7 @@ Partial Public Class HtsC06Data
         Public Property KanpuchukanNofuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.KanpuchukanNofuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06.KanpuchukanNofuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'KanpuchukanNofuGaku' の値は DBNull です。", e)
                 End Try
@@ -418,7 +418,7 @@ Partial Public Class HtsC06Data
         Public Property KanpuchukanNofuGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06.KanpuchukanNofuGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06.KanpuchukanNofuGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'KanpuchukanNofuGakuKbn' の値は DBNull です。", e)
                 End Try
@@ -442,7 +442,7 @@ Partial Public Class HtsC06Data
         Public Property KampuKinyuBankName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06.KampuKinyuBankNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06.KampuKinyuBankNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'KampuKinyuBankName' の値は DBNull です。", e)
                 End Try
@@ -466,7 +466,7 @@ Partial Public Class HtsC06Data
         Public Property KampuKinyuBankNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06.KampuKinyuBankNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06.KampuKinyuBankNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'KampuKinyuBankNameKbn' の値は DBNull です。", e)
                 End Try
@@ -490,7 +490,7 @@ Partial Public Class HtsC06Data
         Public Property KampuKinyuShitenName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06.KampuKinyuShitenNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06.KampuKinyuShitenNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'KampuKinyuShitenName' の値は DBNull です。", e)
                 End Try
@@ -514,7 +514,7 @@ Partial Public Class HtsC06Data
         Public Property KampuKinyuShitenNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06.KampuKinyuShitenNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06.KampuKinyuShitenNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'KampuKinyuShitenNameKbn' の値は DBNull です。", e)
                 End Try
@@ -538,7 +538,7 @@ Partial Public Class HtsC06Data
         Public Property KampuKinyuYokinName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06.KampuKinyuYokinNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06.KampuKinyuYokinNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06' にある列 'KampuKinyuYokinName' の値は DBNull です。", e)
                 End Try

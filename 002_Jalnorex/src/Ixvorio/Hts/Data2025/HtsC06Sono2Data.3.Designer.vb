@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC06Sono2Data
     Inherits Global.System.Data.DataSet
     
@@ -22,7 +22,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D1NofuJigyoZeiShihonGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D1NofuJigyoZeiShihonGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D1NofuJigyoZeiShihonGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D1NofuJigyoZeiShihonGakuKbn' の値は DBNull で"& _ 
                             "す。", e)
@@ -47,7 +47,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D1NofuJigyoZeiShunyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.D1NofuJigyoZeiShunyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.D1NofuJigyoZeiShunyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D1NofuJigyoZeiShunyuGaku' の値は DBNull で"& _ 
                             "す。", e)
@@ -72,7 +72,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D1NofuJigyoZeiShunyuGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D1NofuJigyoZeiShunyuGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D1NofuJigyoZeiShunyuGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D1NofuJigyoZeiShunyuGakuKbn' の値は DBNul"& _ 
                             "l です。", e)
@@ -97,7 +97,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D3NofuJigyoZeiShotokuwariGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShotokuwariGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShotokuwariGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D3NofuJigyoZeiShotokuwariGaku' の値は DBNu"& _ 
                             "ll です。", e)
@@ -122,7 +122,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D3NofuJigyoZeiShotokuwariGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShotokuwariGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShotokuwariGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D3NofuJigyoZeiShotokuwariGakuKbn' の値は DB"& _ 
                             "Null です。", e)
@@ -147,7 +147,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D3NofuJigyoZeiFukakachiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiFukakachiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiFukakachiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D3NofuJigyoZeiFukakachiGaku' の値は DBNu"& _ 
                             "ll です。", e)
@@ -172,7 +172,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D3NofuJigyoZeiFukakachiGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiFukakachiGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiFukakachiGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D3NofuJigyoZeiFukakachiGakuKbn' の値は DB"& _ 
                             "Null です。", e)
@@ -197,7 +197,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D3NofuJigyoZeiShihonGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShihonGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShihonGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D3NofuJigyoZeiShihonGaku' の値は DBNull"& _ 
                             " です。", e)
@@ -222,7 +222,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D3NofuJigyoZeiShihonGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShihonGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShihonGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D3NofuJigyoZeiShihonGakuKbn' の値は DBNu"& _ 
                             "ll です。", e)
@@ -247,7 +247,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D3NofuJigyoZeiShunyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShunyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShunyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D3NofuJigyoZeiShunyuGaku' の値は DBNull"& _ 
                             " です。", e)
@@ -272,7 +272,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property D3NofuJigyoZeiShunyuGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShunyuGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.D3NofuJigyoZeiShunyuGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'D3NofuJigyoZeiShunyuGakuKbn' の値は DBNu"& _ 
                             "ll です。", e)
@@ -297,7 +297,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoZeiMikomiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoZeiMikomiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoZeiMikomiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoZeiMikomiGaku' の値は DBNull です"& _ 
                             "。", e)
@@ -322,7 +322,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property SashihikiJigyoZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.SashihikiJigyoZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.SashihikiJigyoZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'SashihikiJigyoZei' の値は DBNull です。", e)
                 End Try
@@ -346,7 +346,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property ShotokuwariKazei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShotokuwariKazeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShotokuwariKazeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'ShotokuwariKazei' の値は DBNull です。", e)
                 End Try
@@ -370,7 +370,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property ShotokuwariZeiritsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShotokuwariZeiritsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShotokuwariZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'ShotokuwariZeiritsu' の値は DBNull です。", e)
                 End Try
@@ -394,7 +394,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property ShotokuwariZeiritsuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.ShotokuwariZeiritsuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.ShotokuwariZeiritsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'ShotokuwariZeiritsuKbn' の値は DBNull で"& _ 
                             "す。", e)
@@ -419,7 +419,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property ShotokuwariZeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShotokuwariZeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShotokuwariZeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'ShotokuwariZeigaku' の値は DBNull です。", e)
                 End Try
@@ -443,7 +443,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property ShunyuwariKazei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShunyuwariKazeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShunyuwariKazeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'ShunyuwariKazei' の値は DBNull です。", e)
                 End Try
@@ -467,7 +467,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property ShunyuwariZeiritsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShunyuwariZeiritsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShunyuwariZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'ShunyuwariZeiritsu' の値は DBNull です。", e)
                 End Try
@@ -491,7 +491,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property ShunyuwariZeiritsuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.ShunyuwariZeiritsuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.ShunyuwariZeiritsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'ShunyuwariZeiritsuKbn' の値は DBNull で"& _ 
                             "す。", e)
@@ -516,7 +516,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property ShunyuwariZeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShunyuwariZeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.ShunyuwariZeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'ShunyuwariZeigaku' の値は DBNull です。", e)
                 End Try

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC06Sono2Data
     Inherits Global.System.Data.DataSet
     
@@ -11,7 +11,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuKanriNumberKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuKanriNumberKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuKanriNumberKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuKanriNumberKbn' の値は DBNull です。", e)
                 End Try
@@ -35,7 +35,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofudofuHojinzei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofudofuHojinzeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofudofuHojinzeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofudofuHojinzei' の値は DBNull です。", e)
                 End Try
@@ -59,7 +59,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofudofuHojinzeiKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofudofuHojinzeiKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofudofuHojinzeiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofudofuHojinzeiKbn' の値は DBNull です。", e)
                 End Try
@@ -83,7 +83,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofudofuKintowari() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofudofuKintowariColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofudofuKintowariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofudofuKintowari' の値は DBNull です。", e)
                 End Try
@@ -107,7 +107,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofudofuKintowariKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofudofuKintowariKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofudofuKintowariKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofudofuKintowariKbn' の値は DBNull です。", e)
                 End Try
@@ -131,7 +131,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofudofuEntaikin() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofudofuEntaikinColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofudofuEntaikinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofudofuEntaikin' の値は DBNull です。", e)
                 End Try
@@ -155,7 +155,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofudofuTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofudofuTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofudofuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofudofuTotal' の値は DBNull です。", e)
                 End Try
@@ -179,7 +179,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoShotokuwari() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoShotokuwariColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoShotokuwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoShotokuwari' の値は DBNull です。", e)
                 End Try
@@ -203,7 +203,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoShotokuwariKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuJigyoShotokuwariKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuJigyoShotokuwariKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoShotokuwariKbn' の値は DBNull です。", e)
                 End Try
@@ -227,7 +227,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoFukakatiwari() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoFukakatiwariColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoFukakatiwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoFukakatiwari' の値は DBNull です。", e)
                 End Try
@@ -251,7 +251,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoFukakatiwariKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuJigyoFukakatiwariKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuJigyoFukakatiwariKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoFukakatiwariKbn' の値は DBNull です。", e)
                 End Try
@@ -275,7 +275,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoShihonwari() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoShihonwariColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoShihonwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoShihonwari' の値は DBNull です。", e)
                 End Try
@@ -299,7 +299,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoShihonwariKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuJigyoShihonwariKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuJigyoShihonwariKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoShihonwariKbn' の値は DBNull です。", e)
                 End Try
@@ -323,7 +323,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoShunyuwari() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoShunyuwariColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoShunyuwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoShunyuwari' の値は DBNull です。", e)
                 End Try
@@ -347,7 +347,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoShunyuwariKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuJigyoShunyuwariKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuJigyoShunyuwariKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoShunyuwariKbn' の値は DBNull です。", e)
                 End Try
@@ -371,7 +371,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoChihohojintokubetsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoChihohojintokubetsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoChihohojintokubetsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoChihohojintokubetsu' の値は DBNull で" & _ 
                             "す。", e)
@@ -396,7 +396,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoChihohojintokubetsuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuJigyoChihohojintokubetsuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.NofuJigyoChihohojintokubetsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoChihohojintokubetsuKbn' の値は DBNul" & _ 
                             "l です。", e)
@@ -421,7 +421,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoChihohojintokubetsuTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoChihohojintokubetsuTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoChihohojintokubetsuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoChihohojintokubetsuTotal' の値は DB" & _ 
                             "Null です。", e)
@@ -446,7 +446,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoEntaikin() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoEntaikinColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoEntaikinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoEntaikin' の値は DBNull です。", e)
                 End Try
@@ -470,7 +470,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoKashoshinkokuKasan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoKashoshinkokuKasanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoKashoshinkokuKasanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoKashoshinkokuKasan' の値は DBNull で" & _ 
                             "す。", e)
@@ -495,7 +495,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoFushinkokuKasan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoFushinkokuKasanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoFushinkokuKasanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoFushinkokuKasan' の値は DBNull で" & _ 
                             "す。", e)
@@ -520,7 +520,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property NofuJigyoJukasan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoJukasanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06Sono2.NofuJigyoJukasanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'NofuJigyoJukasan' の値は DBNull です。", e)
                 End Try

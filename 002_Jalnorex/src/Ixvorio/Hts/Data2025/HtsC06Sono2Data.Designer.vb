@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC06Sono2Data
     Inherits Global.System.Data.DataSet
     
@@ -13,7 +13,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property HontenAddress() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.HontenAddressColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.HontenAddressColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'HontenAddress' の値は DBNull です。", e)
                 End Try
@@ -37,7 +37,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property HontenAddressJigyosyoRendo() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.HontenAddressJigyosyoRendoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.HontenAddressJigyosyoRendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'HontenAddressJigyosyoRendo' の値は DBNull です。"& _ 
                             "", e)
@@ -65,7 +65,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property HontenAddressKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.HontenAddressKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.HontenAddressKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'HontenAddressKbn' の値は DBNull です。", e)
                 End Try
@@ -89,7 +89,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property TelShigai() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelShigaiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelShigaiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'TelShigai' の値は DBNull です。", e)
                 End Try
@@ -113,7 +113,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property TelShinai() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelShinaiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelShinaiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'TelShinai' の値は DBNull です。", e)
                 End Try
@@ -137,7 +137,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property TelBango() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelBangoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelBangoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'TelBango' の値は DBNull です。", e)
                 End Try
@@ -164,7 +164,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property TelKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.TelKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.TelKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'TelKbn' の値は DBNull です。", e)
                 End Try
@@ -188,7 +188,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property TelShigaiRendo() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelShigaiRendoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelShigaiRendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'TelShigaiRendo' の値は DBNull です。", e)
                 End Try
@@ -212,7 +212,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property TelShinaiRendo() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelShinaiRendoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelShinaiRendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'TelShinaiRendo' の値は DBNull です。", e)
                 End Try
@@ -236,7 +236,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property TelBangoRendo() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelBangoRendoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.TelBangoRendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'TelBangoRendo' の値は DBNull です。", e)
                 End Try
@@ -260,7 +260,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property HojinName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.HojinNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.HojinNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'HojinName' の値は DBNull です。", e)
                 End Try
@@ -287,7 +287,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property HojinNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.HojinNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.HojinNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'HojinNameKbn' の値は DBNull です。", e)
                 End Try
@@ -311,7 +311,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property HojinFurigana() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.HojinFuriganaColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.HojinFuriganaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'HojinFurigana' の値は DBNull です。", e)
                 End Try
@@ -338,7 +338,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property HojinFuriganaKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.HojinFuriganaKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.HojinFuriganaKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'HojinFuriganaKbn' の値は DBNull です。", e)
                 End Try
@@ -362,7 +362,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property DaihyoshaName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.DaihyoshaNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.DaihyoshaNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'DaihyoshaName' の値は DBNull です。", e)
                 End Try
@@ -389,7 +389,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property DaihyoshaNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.DaihyoshaNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.DaihyoshaNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'DaihyoshaNameKbn' の値は DBNull です。", e)
                 End Try
@@ -413,7 +413,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property DaihyoshaFurigana() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.DaihyoshaFuriganaColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.DaihyoshaFuriganaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'DaihyoshaFurigana' の値は DBNull です。", e)
                 End Try
@@ -440,7 +440,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property DaihyoshaFuriganaKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.DaihyoshaFuriganaKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.DaihyoshaFuriganaKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'DaihyoshaFuriganaKbn' の値は DBNull です。", e)
                 End Try
@@ -464,7 +464,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property KeiriSekininshaName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.KeiriSekininshaNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.KeiriSekininshaNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'KeiriSekininshaName' の値は DBNull です。", e)
                 End Try
@@ -491,7 +491,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property KeiriSekininshaNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.KeiriSekininshaNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.KeiriSekininshaNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'KeiriSekininshaNameKbn' の値は DBNull です。", e)
                 End Try
@@ -515,7 +515,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property KeiriSekininshaFurigana() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.KeiriSekininshaFuriganaColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.KeiriSekininshaFuriganaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'KeiriSekininshaFurigana' の値は DBNull です。", e)
                 End Try
@@ -542,7 +542,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property KeiriSekininshaFuriganaKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.KeiriSekininshaFuriganaKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06Sono2.KeiriSekininshaFuriganaKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'KeiriSekininshaFuriganaKbn' の値は DBNull です。", e)
                 End Try
@@ -566,7 +566,7 @@ Partial Public Class HtsC06Sono2Data
         Public Property JigyoShumoku() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.JigyoShumokuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06Sono2.JigyoShumokuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06Sono2' にある列 'JigyoShumoku' の値は DBNull です。", e)
                 End Try

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -917,7 +917,7 @@ Public Class HtsC06x02x05Data
         
         Public Property JimushoID() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x02x05.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x02x05.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x02x05.JimushoIDColumn.ColumnName) = value
@@ -937,7 +937,7 @@ Public Class HtsC06x02x05Data
         
         Public Property NaibuID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x02x05.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x02x05.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x02x05.NaibuIDColumn.ColumnName) = value
@@ -958,7 +958,7 @@ Public Class HtsC06x02x05Data
         Public Property SubTotalKojoKampuHojinZei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.SubTotalKojoKampuHojinZeiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.SubTotalKojoKampuHojinZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'SubTotalKojoKampuHojinZei' の値は DBNull です。"& _ 
                             "", e)
@@ -983,7 +983,7 @@ Public Class HtsC06x02x05Data
         Public Property SubTotalKiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.SubTotalKiKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.SubTotalKiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'SubTotalKiKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -1007,7 +1007,7 @@ Public Class HtsC06x02x05Data
         Public Property SubTotalKojoMisaiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.SubTotalKojoMisaiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.SubTotalKojoMisaiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'SubTotalKojoMisaiGaku' の値は DBNull です。", e)
                 End Try
@@ -1031,7 +1031,7 @@ Public Class HtsC06x02x05Data
         Public Property SubTotalTokiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.SubTotalTokiKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.SubTotalTokiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'SubTotalTokiKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -1055,7 +1055,7 @@ Public Class HtsC06x02x05Data
         Public Property SubTotalYokukiKurikoshiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.SubTotalYokukiKurikoshiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.SubTotalYokukiKurikoshiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'SubTotalYokukiKurikoshiGaku' の値は DBNull で"& _ 
                             "す。", e)
@@ -1080,7 +1080,7 @@ Public Class HtsC06x02x05Data
         Public Property TokiKojoKampuHojinZei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TokiKojoKampuHojinZeiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TokiKojoKampuHojinZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TokiKojoKampuHojinZei' の値は DBNull です。"& _ 
                             "", e)
@@ -1105,7 +1105,7 @@ Public Class HtsC06x02x05Data
         Public Property TokiKojoKampuHojinZeiKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x02x05.TokiKojoKampuHojinZeiKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x02x05.TokiKojoKampuHojinZeiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TokiKojoKampuHojinZeiKbn' の値は DBNull です。", e)
                 End Try
@@ -1129,7 +1129,7 @@ Public Class HtsC06x02x05Data
         Public Property TokiKojoMisaiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TokiKojoMisaiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TokiKojoMisaiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TokiKojoMisaiGaku' の値は DBNull です。", e)
                 End Try
@@ -1153,7 +1153,7 @@ Public Class HtsC06x02x05Data
         Public Property TokiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TokiKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TokiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TokiKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -1177,7 +1177,7 @@ Public Class HtsC06x02x05Data
         Public Property TokiYokukiKurikoshiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TokiYokukiKurikoshiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TokiYokukiKurikoshiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TokiYokukiKurikoshiGaku' の値は DBNull です"& _ 
                             "。", e)
@@ -1202,7 +1202,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalKojoKampuHojinZeiDojo() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoKampuHojinZeiDojoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoKampuHojinZeiDojoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalKojoKampuHojinZeiDojo' の値は DBNull で"& _ 
                             "す。", e)
@@ -1227,7 +1227,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalKojoMisaiGakuDojo() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoMisaiGakuDojoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoMisaiGakuDojoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalKojoMisaiGakuDojo' の値は DBNull です。", e)
                 End Try
@@ -1251,7 +1251,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalTokiKojoGakuDojo() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalTokiKojoGakuDojoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalTokiKojoGakuDojoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalTokiKojoGakuDojo' の値は DBNull です。", e)
                 End Try
@@ -1275,7 +1275,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalYokukiKurikoshiGakuDojo() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalYokukiKurikoshiGakuDojoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalYokukiKurikoshiGakuDojoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalYokukiKurikoshiGakuDojo' の値は DBNull "& _ 
                             "です。", e)
@@ -1300,7 +1300,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalKojoKampuHojinZeiDojoSoto() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoKampuHojinZeiDojoSotoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoKampuHojinZeiDojoSotoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalKojoKampuHojinZeiDojoSoto' の値は DBNu"& _ 
                             "ll です。", e)
@@ -1325,7 +1325,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalKojoMisaiGakuDojoSoto() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoMisaiGakuDojoSotoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoMisaiGakuDojoSotoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalKojoMisaiGakuDojoSoto' の値は DBNull "& _ 
                             "です。", e)
@@ -1350,7 +1350,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalYokukiKurikoshiGakuDojoSoto() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalYokukiKurikoshiGakuDojoSotoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalYokukiKurikoshiGakuDojoSotoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalYokukiKurikoshiGakuDojoSoto' の値は DB"& _ 
                             "Null です。", e)
@@ -1375,7 +1375,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalKojoKampuHojinZei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoKampuHojinZeiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoKampuHojinZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalKojoKampuHojinZei' の値は DBNull です。"& _ 
                             "", e)
@@ -1400,7 +1400,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalKiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKiKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalKiKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -1424,7 +1424,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalKojoMisaiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoMisaiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalKojoMisaiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalKojoMisaiGaku' の値は DBNull です。", e)
                 End Try
@@ -1448,7 +1448,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalTokiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalTokiKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalTokiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalTokiKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -1472,7 +1472,7 @@ Public Class HtsC06x02x05Data
         Public Property TotalYokukiKurikoshiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalYokukiKurikoshiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x02x05.TotalYokukiKurikoshiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'TotalYokukiKurikoshiGaku' の値は DBNull です"& _ 
                             "。", e)
@@ -1521,7 +1521,7 @@ Public Class HtsC06x02x05Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x02x05.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x02x05.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x02x05' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC06x04x03Data
     Inherits Global.System.Data.DataSet
     
@@ -8,7 +8,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JugyoshaTotal14() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal14Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JugyoshaTotal14' の値は DBNull です。", e)
                 End Try
@@ -32,7 +32,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoName15() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName15Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName15Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoName15' の値は DBNull です。", e)
                 End Try
@@ -56,7 +56,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoKasho15() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho15Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho15Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoKasho15' の値は DBNull です。", e)
                 End Try
@@ -80,7 +80,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property Tsuki15() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki15Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki15Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'Tsuki15' の値は DBNull です。", e)
                 End Try
@@ -104,7 +104,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JugyoshaTotal15() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal15Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal15Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JugyoshaTotal15' の値は DBNull です。", e)
                 End Try
@@ -128,7 +128,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoName16() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName16Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoName16' の値は DBNull です。", e)
                 End Try
@@ -152,7 +152,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoKasho16() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho16Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoKasho16' の値は DBNull です。", e)
                 End Try
@@ -176,7 +176,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property Tsuki16() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki16Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'Tsuki16' の値は DBNull です。", e)
                 End Try
@@ -200,7 +200,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JugyoshaTotal16() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal16Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JugyoshaTotal16' の値は DBNull です。", e)
                 End Try
@@ -224,7 +224,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoName17() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName17Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName17Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoName17' の値は DBNull です。", e)
                 End Try
@@ -248,7 +248,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoKasho17() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho17Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho17Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoKasho17' の値は DBNull です。", e)
                 End Try
@@ -272,7 +272,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property Tsuki17() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki17Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki17Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'Tsuki17' の値は DBNull です。", e)
                 End Try
@@ -296,7 +296,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JugyoshaTotal17() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal17Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal17Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JugyoshaTotal17' の値は DBNull です。", e)
                 End Try
@@ -320,7 +320,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoName18() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName18Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoName18' の値は DBNull です。", e)
                 End Try
@@ -344,7 +344,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoKasho18() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho18Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoKasho18' の値は DBNull です。", e)
                 End Try
@@ -368,7 +368,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property Tsuki18() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki18Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'Tsuki18' の値は DBNull です。", e)
                 End Try
@@ -392,7 +392,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JugyoshaTotal18() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal18Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JugyoshaTotal18' の値は DBNull です。", e)
                 End Try
@@ -416,7 +416,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoName19() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName19Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoName19' の値は DBNull です。", e)
                 End Try
@@ -440,7 +440,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoKasho19() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho19Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoKasho19' の値は DBNull です。", e)
                 End Try
@@ -464,7 +464,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property Tsuki19() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki19Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'Tsuki19' の値は DBNull です。", e)
                 End Try
@@ -488,7 +488,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JugyoshaTotal19() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal19Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.JugyoshaTotal19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JugyoshaTotal19' の値は DBNull です。", e)
                 End Try
@@ -512,7 +512,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoName20() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName20Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x04x03.JimushoName20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoName20' の値は DBNull です。", e)
                 End Try
@@ -536,7 +536,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property JimushoKasho20() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho20Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.JimushoKasho20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'JimushoKasho20' の値は DBNull です。", e)
                 End Try
@@ -560,7 +560,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property Tsuki20() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki20Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.Tsuki20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'Tsuki20' の値は DBNull です。", e)
                 End Try

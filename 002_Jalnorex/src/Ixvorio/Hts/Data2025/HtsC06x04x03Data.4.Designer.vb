@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC06x04x03Data
     Inherits Global.System.Data.DataSet
     
@@ -11,7 +11,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuOverNengakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuOverNengakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuOverNengakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuOverNengakuKbn' の値は DBNull です。", e)
                 End Try
@@ -35,7 +35,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuOverTsukiUp() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuOverTsukiUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuOverTsukiUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuOverTsukiUp' の値は DBNull です。", e)
                 End Try
@@ -59,7 +59,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuOverKuUp() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuOverKuUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuOverKuUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuOverKuUp' の値は DBNull です。", e)
                 End Try
@@ -83,7 +83,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuOverCalcUp() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.SpecialJuOverCalcUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.SpecialJuOverCalcUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuOverCalcUp' の値は DBNull です。", e)
                 End Try
@@ -107,7 +107,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuOverCalcUpKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuOverCalcUpKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuOverCalcUpKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuOverCalcUpKbn' の値は DBNull です。", e)
                 End Try
@@ -131,7 +131,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuOverTsukiDown() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuOverTsukiDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuOverTsukiDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuOverTsukiDown' の値は DBNull です。", e)
                 End Try
@@ -155,7 +155,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuOverKuDown() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuOverKuDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuOverKuDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuOverKuDown' の値は DBNull です。", e)
                 End Try
@@ -179,7 +179,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuOverCalcDown() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.SpecialJuOverCalcDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.SpecialJuOverCalcDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuOverCalcDown' の値は DBNull です。", e)
                 End Try
@@ -203,7 +203,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuOverCalcDownKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuOverCalcDownKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuOverCalcDownKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuOverCalcDownKbn' の値は DBNull です。", e)
                 End Try
@@ -227,7 +227,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuUnderNengaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderNengakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderNengakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuUnderNengaku' の値は DBNull です。", e)
                 End Try
@@ -251,7 +251,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuUnderNengakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderNengakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderNengakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuUnderNengakuKbn' の値は DBNull です。", e)
                 End Try
@@ -275,7 +275,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuUnderTsukiUp() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderTsukiUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderTsukiUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuUnderTsukiUp' の値は DBNull です。", e)
                 End Try
@@ -299,7 +299,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuUnderKuUp() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderKuUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderKuUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuUnderKuUp' の値は DBNull です。", e)
                 End Try
@@ -323,7 +323,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuUnderCalcUp() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderCalcUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderCalcUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuUnderCalcUp' の値は DBNull です。", e)
                 End Try
@@ -347,7 +347,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuUnderCalcUpKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderCalcUpKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderCalcUpKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuUnderCalcUpKbn' の値は DBNull です。", e)
                 End Try
@@ -371,7 +371,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuUnderTsukiDown() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderTsukiDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderTsukiDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuUnderTsukiDown' の値は DBNull です。", e)
                 End Try
@@ -395,7 +395,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuUnderKuDown() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderKuDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderKuDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuUnderKuDown' の値は DBNull です。", e)
                 End Try
@@ -419,7 +419,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuUnderCalcDown() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderCalcDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderCalcDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuUnderCalcDown' の値は DBNull です。", e)
                 End Try
@@ -443,7 +443,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property SpecialJuUnderCalcDownKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderCalcDownKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.SpecialJuUnderCalcDownKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'SpecialJuUnderCalcDownKbn' の値は DBNull です。", e)
                 End Try
@@ -467,7 +467,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property OtherDofukenNengaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.OtherDofukenNengakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x04x03.OtherDofukenNengakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'OtherDofukenNengaku' の値は DBNull です。", e)
                 End Try
@@ -491,7 +491,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property OtherDofukenNengakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.OtherDofukenNengakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x04x03.OtherDofukenNengakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'OtherDofukenNengakuKbn' の値は DBNull です。", e)
                 End Try
@@ -515,7 +515,7 @@ Partial Public Class HtsC06x04x03Data
         Public Property OtherDofukenTsuki() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.OtherDofukenTsukiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x04x03.OtherDofukenTsukiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x04x03' にある列 'OtherDofukenTsuki' の値は DBNull です。", e)
                 End Try

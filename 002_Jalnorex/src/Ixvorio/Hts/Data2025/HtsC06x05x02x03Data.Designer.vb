@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
@@ -1176,7 +1176,7 @@ Public Class HtsC06x05x02x03Data
         
         Public Property JimushoID() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x02x03.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x02x03.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x02x03.JimushoIDColumn.ColumnName) = value
@@ -1196,7 +1196,7 @@ Public Class HtsC06x05x02x03Data
         
         Public Property NaibuID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x02x03.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x02x03.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x02x03.NaibuIDColumn.ColumnName) = value
@@ -1217,7 +1217,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ShunyuShihonkin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ShunyuShihonkinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ShunyuShihonkinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ShunyuShihonkin' の値は DBNull です。", e)
                 End Try
@@ -1241,7 +1241,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ShunyuShihonkinKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x05x02x03.ShunyuShihonkinKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x05x02x03.ShunyuShihonkinKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ShunyuShihonkinKbn' の値は DBNull です。", e)
                 End Try
@@ -1265,7 +1265,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ShunyuOtherShihonkin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ShunyuOtherShihonkinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ShunyuOtherShihonkinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ShunyuOtherShihonkin' の値は DBNull です。", e)
                 End Try
@@ -1289,7 +1289,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ShunyuOtherKimatsuJigyosha() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ShunyuOtherKimatsuJigyoshaColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ShunyuOtherKimatsuJigyoshaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ShunyuOtherKimatsuJigyosha' の値は DBNull です。", e)
                 End Try
@@ -1313,7 +1313,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ShunyuKimatsuJigyoshaTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ShunyuKimatsuJigyoshaTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ShunyuKimatsuJigyoshaTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ShunyuKimatsuJigyoshaTotal' の値は DBNull です。", e)
                 End Try
@@ -1337,7 +1337,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokuteiAmbunShihonkin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokuteiAmbunShihonkinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokuteiAmbunShihonkinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokuteiAmbunShihonkin' の値は DBNull です。", e)
                 End Try
@@ -1361,7 +1361,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokuteiKogaishaKabushikiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokuteiKogaishaKabushikiKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokuteiKogaishaKabushikiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokuteiKogaishaKabushikiKojoGaku' の値は D"& _ 
                             "BNull です。", e)
@@ -1386,7 +1386,7 @@ Public Class HtsC06x05x02x03Data
         Public Property SashihikiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.SashihikiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.SashihikiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'SashihikiGaku' の値は DBNull です。", e)
                 End Try
@@ -1410,7 +1410,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokuteiForeignJigyoKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokuteiForeignJigyoKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokuteiForeignJigyoKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokuteiForeignJigyoKojoGaku' の値は DBNull"& _ 
                             " です。", e)
@@ -1435,7 +1435,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ReSashihikiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ReSashihikiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ReSashihikiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ReSashihikiGaku' の値は DBNull です。", e)
                 End Try
@@ -1459,7 +1459,7 @@ Public Class HtsC06x05x02x03Data
         Public Property HikazeiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.HikazeiKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.HikazeiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'HikazeiKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -1483,7 +1483,7 @@ Public Class HtsC06x05x02x03Data
         Public Property KazeiStandardTokureiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.KazeiStandardTokureiKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.KazeiStandardTokureiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'KazeiStandardTokureiKojoGaku' の値は DBNu"& _ 
                             "ll です。", e)
@@ -1508,7 +1508,7 @@ Public Class HtsC06x05x02x03Data
         Public Property KojoTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.KojoTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.KojoTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'KojoTotal' の値は DBNull です。", e)
                 End Try
@@ -1532,7 +1532,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokuteiFukakachiRate() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x02x03.TokuteiFukakachiRateColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x02x03.TokuteiFukakachiRateColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokuteiFukakachiRate' の値は DBNull です。", e)
                 End Try
@@ -1556,7 +1556,7 @@ Public Class HtsC06x05x02x03Data
         Public Property HikazeiJigyoKimatsuJugyosha() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.HikazeiJigyoKimatsuJugyoshaColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.HikazeiJigyoKimatsuJugyoshaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'HikazeiJigyoKimatsuJugyosha' の値は DBNu"& _ 
                             "ll です。", e)
@@ -1581,7 +1581,7 @@ Public Class HtsC06x05x02x03Data
         Public Property HikazeiKimatsuJugyosha() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.HikazeiKimatsuJugyoshaColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.HikazeiKimatsuJugyoshaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'HikazeiKimatsuJugyosha' の値は DBNull です"& _ 
                             "。", e)
@@ -1606,7 +1606,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiShihonkin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShihonkinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShihonkinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiShihonkin' の値は DBNull です。", e)
                 End Try
@@ -1630,7 +1630,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiHoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiHoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiHoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiHoGaku' の値は DBNull です。", e)
                 End Try
@@ -1654,7 +1654,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiShihonkinEtc() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShihonkinEtcColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShihonkinEtcColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiShihonkinEtc' の値は DBNull です。", e)
                 End Try
@@ -1678,7 +1678,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiHoKasan() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiHoKasanColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiHoKasanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiHoKasan' の値は DBNull です。", e)
                 End Try
@@ -1702,7 +1702,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiHouKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiHouKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiHouKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiHouKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -1726,7 +1726,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiSashihikiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiSashihikiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiSashihikiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiSashihikiGaku' の値は DBNull です"& _ 
                             "。", e)
@@ -1751,7 +1751,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiShihonkinGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShihonkinGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShihonkinGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiShihonkinGaku' の値は DBNull です"& _ 
                             "。", e)
@@ -1776,7 +1776,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiShihonJunbikinGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShihonJunbikinGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShihonJunbikinGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiShihonJunbikinGaku' の値は DBNull "& _ 
                             "です。", e)
@@ -1801,7 +1801,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiKariTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiKariTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiKariTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiKariTotal' の値は DBNull です。", e)
                 End Try
@@ -1825,7 +1825,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiShihonkintoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShihonkintoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShihonkintoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiShihonkintoGaku' の値は DBNull で"& _ 
                             "す。", e)
@@ -1850,7 +1850,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiAmbunShihonkin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiAmbunShihonkinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiAmbunShihonkinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiAmbunShihonkin' の値は DBNull です"& _ 
                             "。", e)
@@ -1875,7 +1875,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiKojoRateBunshi() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x02x03.TokureiKojoRateBunshiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x02x03.TokureiKojoRateBunshiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiKojoRateBunshi' の値は DBNull で"& _ 
                             "す。", e)
@@ -1900,7 +1900,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiKojoRateBunbo() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x02x03.TokureiKojoRateBunboColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x02x03.TokureiKojoRateBunboColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiKojoRateBunbo' の値は DBNull で"& _ 
                             "す。", e)
@@ -1925,7 +1925,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiChoboGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiChoboGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiChoboGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiChoboGaku' の値は DBNull です。", e)
                 End Try
@@ -1949,7 +1949,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiShisanGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShisanGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiShisanGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiShisanGaku' の値は DBNull です。", e)
                 End Try
@@ -1973,7 +1973,7 @@ Public Class HtsC06x05x02x03Data
         Public Property TokureiKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.TokureiKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'TokureiKojoGaku' の値は DBNull です。", e)
                 End Try
@@ -1997,7 +1997,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ForeignAmbunShihonkin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignAmbunShihonkinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignAmbunShihonkinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ForeignAmbunShihonkin' の値は DBNull です"& _ 
                             "。", e)
@@ -2022,7 +2022,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ForeignJigyoKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignJigyoKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignJigyoKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ForeignJigyoKojoGaku' の値は DBNull です"& _ 
                             "。", e)
@@ -2047,7 +2047,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ForeignSashihikiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignSashihikiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignSashihikiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ForeignSashihikiGaku' の値は DBNull です"& _ 
                             "。", e)
@@ -2072,7 +2072,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ForeignHikazeiJigyoKojoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignHikazeiJigyoKojoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignHikazeiJigyoKojoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ForeignHikazeiJigyoKojoGaku' の値は DBNu"& _ 
                             "ll です。", e)
@@ -2097,7 +2097,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ForeignKojoTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignKojoTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignKojoTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ForeignKojoTotal' の値は DBNull です。", e)
                 End Try
@@ -2121,7 +2121,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ForeignJigyoKimatsuJugyosha() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignJigyoKimatsuJugyoshaColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignJigyoKimatsuJugyoshaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ForeignJigyoKimatsuJugyosha' の値は DBN"& _ 
                             "ull です。", e)
@@ -2146,7 +2146,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ForeignJigyoKimatsuJugyoshaTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignJigyoKimatsuJugyoshaTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignJigyoKimatsuJugyoshaTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ForeignJigyoKimatsuJugyoshaTotal' の値は D"& _ 
                             "BNull です。", e)
@@ -2171,7 +2171,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ForeignKokunaiHikazeiJigyoKimatsuJugyosha() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignKokunaiHikazeiJigyoKimatsuJugyoshaColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignKokunaiHikazeiJigyoKimatsuJugyoshaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ForeignKokunaiHikazeiJigyoKimatsuJugyosha' の値は DBNull です。", e)
                 End Try
@@ -2195,7 +2195,7 @@ Public Class HtsC06x05x02x03Data
         Public Property ForeignKokunaiJigyoKimatsuJugyosha() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignKokunaiJigyoKimatsuJugyoshaColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x02x03.ForeignKokunaiJigyoKimatsuJugyoshaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'ForeignKokunaiJigyoKimatsuJugyosha' の値は"& _ 
                             " DBNull です。", e)
@@ -2244,7 +2244,7 @@ Public Class HtsC06x05x02x03Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x02x03.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x02x03.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x02x03' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -737,7 +737,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         
         Public Property JimushoID() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x03x02HakenMeisai.JimushoIDColumn.ColumnName) = value
@@ -757,7 +757,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         
         Public Property NaibuID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x03x02HakenMeisai.NaibuIDColumn.ColumnName) = value
@@ -777,7 +777,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         
         Public Property JigyoYoshikiKbn() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.JigyoYoshikiKbnColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.JigyoYoshikiKbnColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x03x02HakenMeisai.JigyoYoshikiKbnColumn.ColumnName) = value
@@ -797,7 +797,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         
         Public Property MeisaiID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.MeisaiIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.MeisaiIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x03x02HakenMeisai.MeisaiIDColumn.ColumnName) = value
@@ -818,7 +818,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         Public Property HakensakiName() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiNameColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x03x02HakenMeisai' にある列 'HakensakiName' の値は DBNull です。", e)
                 End Try
@@ -842,7 +842,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         Public Property HakensakiAddress() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiAddressColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiAddressColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x03x02HakenMeisai' にある列 'HakensakiAddress' の値は DBNu"& _ 
                             "ll です。", e)
@@ -867,7 +867,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         Public Property HakensakiRodoHoshuKyuyoGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiRodoHoshuKyuyoGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiRodoHoshuKyuyoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x03x02HakenMeisai' にある列 'HakensakiRodoHoshuKyuyoGa"& _ 
                             "ku' の値は DBNull です。", e)
@@ -892,7 +892,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         Public Property HakensakiShiharaiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiShiharaiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiShiharaiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x03x02HakenMeisai' にある列 'HakensakiShiharaiGaku' の値は"& _ 
                             " DBNull です。", e)
@@ -917,7 +917,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         Public Property HakensakiRodoNin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiRodoNinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiRodoNinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x03x02HakenMeisai' にある列 'HakensakiRodoNin' の値は D"& _ 
                             "BNull です。", e)
@@ -942,7 +942,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         Public Property HakensakiRodoTime() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiRodoTimeColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.HakensakiRodoTimeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x03x02HakenMeisai' にある列 'HakensakiRodoTime' の値は "& _ 
                             "DBNull です。", e)
@@ -967,7 +967,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         Public Property Biko() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.BikoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.BikoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x03x02HakenMeisai' にある列 'Biko' の値は DBNull です。", e)
                 End Try
@@ -1016,7 +1016,7 @@ Public Class HtsC06x05x03x02HakenMeisaiData
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x03x02HakenMeisai.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x03x02HakenMeisai' にある列 'LastUpdateUserID' の値は"& _ 
                             " DBNull です。", e)

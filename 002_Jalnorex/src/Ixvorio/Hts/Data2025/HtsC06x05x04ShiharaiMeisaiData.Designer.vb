@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -723,7 +723,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         
         Public Property JimushoID() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.JimushoIDColumn.ColumnName) = value
@@ -743,7 +743,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         
         Public Property NaibuID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.NaibuIDColumn.ColumnName) = value
@@ -763,7 +763,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         
         Public Property JigyoYoshikiKbn() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.JigyoYoshikiKbnColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.JigyoYoshikiKbnColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.JigyoYoshikiKbnColumn.ColumnName) = value
@@ -783,7 +783,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         
         Public Property MeisaiID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.MeisaiIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.MeisaiIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.MeisaiIDColumn.ColumnName) = value
@@ -804,7 +804,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         Public Property ShiharaiKbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.ShiharaiKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.ShiharaiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x04ShiharaiMeisai' にある列 'ShiharaiKbn' の値は DBNull "& _ 
                             "です。", e)
@@ -829,7 +829,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         Public Property KariireName() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.KariireNameColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.KariireNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x04ShiharaiMeisai' にある列 'KariireName' の値は DBNu"& _ 
                             "ll です。", e)
@@ -854,7 +854,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         Public Property KariireAddress() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.KariireAddressColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.KariireAddressColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x04ShiharaiMeisai' にある列 'KariireAddress' の値は DB"& _ 
                             "Null です。", e)
@@ -879,7 +879,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         Public Property ShiharaiRishiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.ShiharaiRishiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.ShiharaiRishiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x04ShiharaiMeisai' にある列 'ShiharaiRishiGaku' の値"& _ 
                             "は DBNull です。", e)
@@ -904,7 +904,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         Public Property KariireKimatsuGenzaiGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.KariireKimatsuGenzaiGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.KariireKimatsuGenzaiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x04ShiharaiMeisai' にある列 'KariireKimatsuGenzaiGaku'"& _ 
                             " の値は DBNull です。", e)
@@ -929,7 +929,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         Public Property Biko() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.BikoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.BikoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x04ShiharaiMeisai' にある列 'Biko' の値は DBNull で"& _ 
                             "す。", e)
@@ -979,7 +979,7 @@ Public Class HtsC06x05x04ShiharaiMeisaiData
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x04ShiharaiMeisai.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x04ShiharaiMeisai' にある列 'LastUpdateUserID' の値は D"& _ 
                             "BNull です。", e)

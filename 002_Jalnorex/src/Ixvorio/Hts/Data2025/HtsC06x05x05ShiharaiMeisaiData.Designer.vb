@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -736,7 +736,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         
         Public Property JimushoID() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.JimushoIDColumn.ColumnName) = value
@@ -756,7 +756,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         
         Public Property NaibuID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.NaibuIDColumn.ColumnName) = value
@@ -776,7 +776,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         
         Public Property JigyoYoshikiKbn() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.JigyoYoshikiKbnColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.JigyoYoshikiKbnColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.JigyoYoshikiKbnColumn.ColumnName) = value
@@ -796,7 +796,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         
         Public Property MeisaiID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.MeisaiIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.MeisaiIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.MeisaiIDColumn.ColumnName) = value
@@ -817,7 +817,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         Public Property TochiYoto() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.TochiYotoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.TochiYotoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05ShiharaiMeisai' にある列 'TochiYoto' の値は DBNull です。", e)
                 End Try
@@ -841,7 +841,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         Public Property TochiAddress() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.TochiAddressColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.TochiAddressColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05ShiharaiMeisai' にある列 'TochiAddress' の値は DBNull です。", e)
                 End Try
@@ -865,7 +865,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         Public Property KashinushiName() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.KashinushiNameColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.KashinushiNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05ShiharaiMeisai' にある列 'KashinushiName' の値は DBNull です。", e)
                 End Try
@@ -889,7 +889,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         Public Property KashinushiAddress() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.KashinushiAddressColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.KashinushiAddressColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05ShiharaiMeisai' にある列 'KashinushiAddress' の値は DBNull です。", e)
                 End Try
@@ -961,7 +961,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         Public Property ShiharaiChinshakuGaku() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.ShiharaiChinshakuGakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.ShiharaiChinshakuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05ShiharaiMeisai' にある列 'ShiharaiChinshakuGaku' の値は DB"& _ 
                             "Null です。", e)
@@ -986,7 +986,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         Public Property ShiharaiBiko() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.ShiharaiBikoColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.ShiharaiBikoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05ShiharaiMeisai' にある列 'ShiharaiBiko' の値は DBNull です"& _ 
                             "。", e)
@@ -1035,7 +1035,7 @@ Public Class HtsC06x05x05ShiharaiMeisaiData
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x05x05ShiharaiMeisai.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x05ShiharaiMeisai' にある列 'LastUpdateUserID' の値は DBNull "& _ 
                             "です。", e)

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC06x05x06x03Data
     Inherits Global.System.Data.DataSet
     
@@ -24,7 +24,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property KyuyoShiharaiKinGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.KyuyoShiharaiKinGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.KyuyoShiharaiKinGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'KyuyoShiharaiKinGaku' の値は DBNul"& _ 
                             "l です。", e)
@@ -49,7 +49,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property KoyoAnteiJoseiKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.KoyoAnteiJoseiKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.KoyoAnteiJoseiKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'KoyoAnteiJoseiKingaku' の値は DB"& _ 
                             "Null です。", e)
@@ -74,7 +74,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property KoyoshaKyuyoShikyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.KoyoshaKyuyoShikyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.KoyoshaKyuyoShikyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'KoyoshaKyuyoShikyuGaku' の値は DB"& _ 
                             "Null です。", e)
@@ -99,7 +99,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property ChoseiKoyoshaKyuyoShikyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.ChoseiKoyoshaKyuyoShikyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.ChoseiKoyoshaKyuyoShikyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'ChoseiKoyoshaKyuyoShikyuGaku' の"& _ 
                             "値は DBNull です。", e)
@@ -174,7 +174,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property HikakuKokunaiKyuyoShikyuGakuSoto() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKokunaiKyuyoShikyuGakuSotoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKokunaiKyuyoShikyuGakuSotoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'HikakuKokunaiKyuyoShikyuGakuSoto'"& _ 
                             " の値は DBNull です。", e)
@@ -199,7 +199,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property HikakuKokunaiKyuyoShikyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKokunaiKyuyoShikyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKokunaiKyuyoShikyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'HikakuKokunaiKyuyoShikyuGaku' の値"& _ 
                             "は DBNull です。", e)
@@ -224,7 +224,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property HikakuKyuyoShiharaiKinGakuSoto() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKyuyoShiharaiKinGakuSotoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKyuyoShiharaiKinGakuSotoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'HikakuKyuyoShiharaiKinGakuSoto' の"& _ 
                             "値は DBNull です。", e)
@@ -249,7 +249,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property HikakuKyuyoShiharaiKinGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKyuyoShiharaiKinGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKyuyoShiharaiKinGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'HikakuKyuyoShiharaiKinGaku' の値は D"& _ 
                             "BNull です。", e)
@@ -274,7 +274,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property HikakuKoyoAnteiJoseiKingakuSoto() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKoyoAnteiJoseiKingakuSotoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKoyoAnteiJoseiKingakuSotoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'HikakuKoyoAnteiJoseiKingakuSoto' "& _ 
                             "の値は DBNull です。", e)
@@ -299,7 +299,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property HikakuKoyoAnteiJoseiKingaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKoyoAnteiJoseiKingakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKoyoAnteiJoseiKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'HikakuKoyoAnteiJoseiKingaku' の値"& _ 
                             "は DBNull です。", e)
@@ -324,7 +324,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property HikakuJigyoTsukisu() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x06x03.HikakuJigyoTsukisuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x05x06x03.HikakuJigyoTsukisuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'HikakuJigyoTsukisu' の値は DBNull "& _ 
                             "です。", e)
@@ -349,7 +349,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property HikakuKoyoshaKyuyoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKoyoshaKyuyoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.HikakuKoyoshaKyuyoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'HikakuKoyoshaKyuyoGaku' の値は DB"& _ 
                             "Null です。", e)
@@ -374,7 +374,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property HikakuKoyoshaKyuyoGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x05x06x03.HikakuKoyoshaKyuyoGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x05x06x03.HikakuKoyoshaKyuyoGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'HikakuKoyoshaKyuyoGakuKbn' の値は "& _ 
                             "DBNull です。", e)
@@ -399,7 +399,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property KeizokuKoyoshaHikakuKyuyoGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.KeizokuKoyoshaHikakuKyuyoGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.KeizokuKoyoshaHikakuKyuyoGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'KeizokuKoyoshaHikakuKyuyoGaku' の"& _ 
                             "値は DBNull です。", e)
@@ -424,7 +424,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property KeizokuKoyoshaHikakuKyuyoGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x05x06x03.KeizokuKoyoshaHikakuKyuyoGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x05x06x03.KeizokuKoyoshaHikakuKyuyoGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'KeizokuKoyoshaHikakuKyuyoGakuKbn'"& _ 
                             " の値は DBNull です。", e)
@@ -449,7 +449,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property TekiyoKoyoshaKyuyoShikyuGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.TekiyoKoyoshaKyuyoShikyuGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.TekiyoKoyoshaKyuyoShikyuGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'TekiyoKoyoshaKyuyoShikyuGaku' の値"& _ 
                             "は DBNull です。", e)
@@ -474,7 +474,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property TekiyoKyuyoTashaShiharaiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.TekiyoKyuyoTashaShiharaiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.TekiyoKyuyoTashaShiharaiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'TekiyoKyuyoTashaShiharaiGaku' の値"& _ 
                             "は DBNull です。", e)
@@ -499,7 +499,7 @@ Partial Public Class HtsC06x05x06x03Data
         Public Property TekiyoKoyoAnteiJoseiGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.TekiyoKoyoAnteiJoseiGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x05x06x03.TekiyoKoyoAnteiJoseiGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x05x06x03' にある列 'TekiyoKoyoAnteiJoseiGaku' の値は "& _ 
                             "DBNull です。", e)

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC06x05x06x03Data
     Inherits Global.System.Data.DataSet
     

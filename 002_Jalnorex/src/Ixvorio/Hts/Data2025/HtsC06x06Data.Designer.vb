@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -777,7 +777,7 @@ Public Class HtsC06x06Data
         
         Public Property JimushoID() As String
             Get
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x06.JimushoIDColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x06.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x06.JimushoIDColumn.ColumnName) = value
@@ -797,7 +797,7 @@ Public Class HtsC06x06Data
         
         Public Property NaibuID() As Integer
             Get
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x06.NaibuIDColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x06.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x06.NaibuIDColumn.ColumnName) = value
@@ -818,7 +818,7 @@ Public Class HtsC06x06Data
         Public Property ShunyuSubTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.ShunyuSubTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.ShunyuSubTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'ShunyuSubTotal' の値は DBNull です。", e)
                 End Try
@@ -842,7 +842,7 @@ Public Class HtsC06x06Data
         Public Property KojoSubTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.KojoSubTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.KojoSubTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'KojoSubTotal' の値は DBNull です。", e)
                 End Try
@@ -866,7 +866,7 @@ Public Class HtsC06x06Data
         Public Property SashihikiTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.SashihikiTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.SashihikiTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'SashihikiTotal' の値は DBNull です。", e)
                 End Try
@@ -890,7 +890,7 @@ Public Class HtsC06x06Data
         Public Property Fusoku9Jo8KoKojogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo8KoKojogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo8KoKojogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'Fusoku9Jo8KoKojogaku' の値は DBNull です。", e)
                 End Try
@@ -914,7 +914,7 @@ Public Class HtsC06x06Data
         Public Property Fusoku9Jo8KoKojogakuShunyuKingakuOnly() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo8KoKojogakuShunyuKingakuOnlyColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo8KoKojogakuShunyuKingakuOnlyColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'Fusoku9Jo8KoKojogakuShunyuKingakuOnly' " & _ 
                             "の値は DBNull です。", e)
@@ -939,7 +939,7 @@ Public Class HtsC06x06Data
         Public Property Fusoku9Jo10KoKojogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo10KoKojogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo10KoKojogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'Fusoku9Jo10KoKojogaku' の値は DBNull です" & _ 
                             "。", e)
@@ -964,7 +964,7 @@ Public Class HtsC06x06Data
         Public Property Fusoku9Jo19KoKojogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo19KoKojogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo19KoKojogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'Fusoku9Jo19KoKojogaku' の値は DBNull です" & _ 
                             "。", e)
@@ -989,7 +989,7 @@ Public Class HtsC06x06Data
         Public Property Fusoku9Jo20KoKojogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo20KoKojogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo20KoKojogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'Fusoku9Jo20KoKojogaku' の値は DBNull です" & _ 
                             "。", e)
@@ -1014,7 +1014,7 @@ Public Class HtsC06x06Data
         Public Property Fusoku9Jo21KoKojogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo21KoKojogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo21KoKojogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'Fusoku9Jo21KoKojogaku' の値は DBNull です" & _ 
                             "。", e)
@@ -1039,7 +1039,7 @@ Public Class HtsC06x06Data
         Public Property Fusoku9Jo22KoKojogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo22KoKojogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo22KoKojogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'Fusoku9Jo22KoKojogaku' の値は DBNull です" & _ 
                             "。", e)
@@ -1064,7 +1064,7 @@ Public Class HtsC06x06Data
         Public Property Fusoku9Jo24KoKojogaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo24KoKojogakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.Fusoku9Jo24KoKojogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'Fusoku9Jo24KoKojogaku' の値は DBNull です" & _ 
                             "。", e)
@@ -1089,7 +1089,7 @@ Public Class HtsC06x06Data
         Public Property KojoTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.KojoTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x06.KojoTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'KojoTotal' の値は DBNull です。", e)
                 End Try
@@ -1137,7 +1137,7 @@ Public Class HtsC06x06Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x06.LastUpdateUserIDColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x06.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x06' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

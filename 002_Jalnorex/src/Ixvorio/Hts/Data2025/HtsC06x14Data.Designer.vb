@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1033,7 +1033,7 @@ Partial Public Class HtsC06x14Data
         
         Public Property JimushoID() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x14.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x14.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x14.JimushoIDColumn.ColumnName) = value
@@ -1053,7 +1053,7 @@ Partial Public Class HtsC06x14Data
         
         Public Property NaibuID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x14.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC06x14.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x14.NaibuIDColumn.ColumnName) = value
@@ -1073,7 +1073,7 @@ Partial Public Class HtsC06x14Data
         
         Public Property TodofukenCode() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x14.TodofukenCodeColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x14.TodofukenCodeColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC06x14.TodofukenCodeColumn.ColumnName) = value
@@ -1094,7 +1094,7 @@ Partial Public Class HtsC06x14Data
         Public Property TodofukenName() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x14.TodofukenNameColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x14.TodofukenNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'TodofukenName' の値は DBNull です。", e)
                 End Try
@@ -1118,7 +1118,7 @@ Partial Public Class HtsC06x14Data
         Public Property ShotokuGakuTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShotokuGakuTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShotokuGakuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'ShotokuGakuTotal' の値は DBNull です。", e)
                 End Try
@@ -1142,7 +1142,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen400ikaShotokuwari() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen400ikaShotokuwariColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen400ikaShotokuwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen400ikaShotokuwari' の値は DBNull です。", e)
                 End Try
@@ -1166,7 +1166,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen400ikaZeiritsu() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen400ikaZeiritsuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen400ikaZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen400ikaZeiritsu' の値は DBNull です。", e)
                 End Try
@@ -1190,7 +1190,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen400ikaZeiritsuKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x14.Nen400ikaZeiritsuKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x14.Nen400ikaZeiritsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen400ikaZeiritsuKbn' の値は DBNull です。", e)
                 End Try
@@ -1214,7 +1214,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen400ikaKijunhojin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen400ikaKijunhojinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen400ikaKijunhojinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen400ikaKijunhojin' の値は DBNull です。", e)
                 End Try
@@ -1238,7 +1238,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen800ikaShotokuwari() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ikaShotokuwariColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ikaShotokuwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen800ikaShotokuwari' の値は DBNull です。", e)
                 End Try
@@ -1262,7 +1262,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen800ikaZeiritsu() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ikaZeiritsuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ikaZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen800ikaZeiritsu' の値は DBNull です。", e)
                 End Try
@@ -1286,7 +1286,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen800ikaZeiritsuKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x14.Nen800ikaZeiritsuKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x14.Nen800ikaZeiritsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen800ikaZeiritsuKbn' の値は DBNull です。", e)
                 End Try
@@ -1310,7 +1310,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen800ikaKijunhojin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ikaKijunhojinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ikaKijunhojinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen800ikaKijunhojin' の値は DBNull です。", e)
                 End Try
@@ -1334,7 +1334,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen800ChoShotokuwari() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ChoShotokuwariColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ChoShotokuwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen800ChoShotokuwari' の値は DBNull です。", e)
                 End Try
@@ -1358,7 +1358,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen800ChoZeiritsu() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ChoZeiritsuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ChoZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen800ChoZeiritsu' の値は DBNull です。", e)
                 End Try
@@ -1382,7 +1382,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen800ChoZeiritsuKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x14.Nen800ChoZeiritsuKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x14.Nen800ChoZeiritsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen800ChoZeiritsuKbn' の値は DBNull です。", e)
                 End Try
@@ -1406,7 +1406,7 @@ Partial Public Class HtsC06x14Data
         Public Property Nen800ChoKijunhojin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ChoKijunhojinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.Nen800ChoKijunhojinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'Nen800ChoKijunhojin' の値は DBNull です。", e)
                 End Try
@@ -1430,7 +1430,7 @@ Partial Public Class HtsC06x14Data
         Public Property ShotokuwariTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShotokuwariTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShotokuwariTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'ShotokuwariTotal' の値は DBNull です。", e)
                 End Try
@@ -1454,7 +1454,7 @@ Partial Public Class HtsC06x14Data
         Public Property KijunhojinTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.KijunhojinTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.KijunhojinTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'KijunhojinTotal' の値は DBNull です。", e)
                 End Try
@@ -1478,7 +1478,7 @@ Partial Public Class HtsC06x14Data
         Public Property KeigenShotokuwari() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.KeigenShotokuwariColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.KeigenShotokuwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'KeigenShotokuwari' の値は DBNull です。", e)
                 End Try
@@ -1502,7 +1502,7 @@ Partial Public Class HtsC06x14Data
         Public Property KeigenZeiritsu() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.KeigenZeiritsuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.KeigenZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'KeigenZeiritsu' の値は DBNull です。", e)
                 End Try
@@ -1526,7 +1526,7 @@ Partial Public Class HtsC06x14Data
         Public Property KeigenZeiritsuKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x14.KeigenZeiritsuKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x14.KeigenZeiritsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'KeigenZeiritsuKbn' の値は DBNull です。", e)
                 End Try
@@ -1550,7 +1550,7 @@ Partial Public Class HtsC06x14Data
         Public Property KeigenKijunhojin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.KeigenKijunhojinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.KeigenKijunhojinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'KeigenKijunhojin' の値は DBNull です。", e)
                 End Try
@@ -1574,7 +1574,7 @@ Partial Public Class HtsC06x14Data
         Public Property ShunyugakuTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShunyugakuTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShunyugakuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'ShunyugakuTotal' の値は DBNull です。", e)
                 End Try
@@ -1598,7 +1598,7 @@ Partial Public Class HtsC06x14Data
         Public Property ShunyugakuShunyuwari() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShunyugakuShunyuwariColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShunyugakuShunyuwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'ShunyugakuShunyuwari' の値は DBNull です。", e)
                 End Try
@@ -1622,7 +1622,7 @@ Partial Public Class HtsC06x14Data
         Public Property ShunyugakuZeiritsu() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShunyugakuZeiritsuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShunyugakuZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'ShunyugakuZeiritsu' の値は DBNull です。", e)
                 End Try
@@ -1646,7 +1646,7 @@ Partial Public Class HtsC06x14Data
         Public Property ShunyugakuKijunhojin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShunyugakuKijunhojinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.ShunyugakuKijunhojinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'ShunyugakuKijunhojin' の値は DBNull です。", e)
                 End Try
@@ -1670,7 +1670,7 @@ Partial Public Class HtsC06x14Data
         Public Property JigyoShunyugakuTotal() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.JigyoShunyugakuTotalColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.JigyoShunyugakuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'JigyoShunyugakuTotal' の値は DBNull です。", e)
                 End Try
@@ -1694,7 +1694,7 @@ Partial Public Class HtsC06x14Data
         Public Property JigyoShunyugakuShunyuwari() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.JigyoShunyugakuShunyuwariColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.JigyoShunyugakuShunyuwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'JigyoShunyugakuShunyuwari' の値は DBNull です。", e)
                 End Try
@@ -1718,7 +1718,7 @@ Partial Public Class HtsC06x14Data
         Public Property JigyoShunyugakuZeiritsu() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.JigyoShunyugakuZeiritsuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.JigyoShunyugakuZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'JigyoShunyugakuZeiritsu' の値は DBNull です。", e)
                 End Try
@@ -1742,7 +1742,7 @@ Partial Public Class HtsC06x14Data
         Public Property JigyoShunyugakuZeiritsuKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x14.JigyoShunyugakuZeiritsuKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC06x14.JigyoShunyugakuZeiritsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'JigyoShunyugakuZeiritsuKbn' の値は DBNull です。", e)
                 End Try
@@ -1766,7 +1766,7 @@ Partial Public Class HtsC06x14Data
         Public Property JigyoShunyugakuKijunhojin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.JigyoShunyugakuKijunhojinColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC06x14.JigyoShunyugakuKijunhojinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'JigyoShunyugakuKijunhojin' の値は DBNull です。", e)
                 End Try
@@ -1814,7 +1814,7 @@ Partial Public Class HtsC06x14Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x14.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC06x14.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC06x14' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

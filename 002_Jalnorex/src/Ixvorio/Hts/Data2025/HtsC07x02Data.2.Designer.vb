@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC07x02Data
     Inherits Global.System.Data.DataSet
     
@@ -16,7 +16,7 @@ Partial Public Class HtsC07x02Data
         Public Property ToshoShinkokuZeiJodan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.ToshoShinkokuZeiJodanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.ToshoShinkokuZeiJodanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'ToshoShinkokuZeiJodan' の値は DBNull です。", e)
                 End Try
@@ -46,7 +46,7 @@ Partial Public Class HtsC07x02Data
         Public Property ToshoShinkokuZeiGedan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.ToshoShinkokuZeiGedanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.ToshoShinkokuZeiGedanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'ToshoShinkokuZeiGedan' の値は DBNull です。", e)
                 End Try
@@ -76,7 +76,7 @@ Partial Public Class HtsC07x02Data
         Public Property KojoMisaiForeignZeiJodan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiForeignZeiJodanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiForeignZeiJodanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'KojoMisaiForeignZeiJodan' の値は DBNull です。", e)
                 End Try
@@ -106,7 +106,7 @@ Partial Public Class HtsC07x02Data
         Public Property KojoMisaiForeignZeiGedan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiForeignZeiGedanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiForeignZeiGedanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'KojoMisaiForeignZeiGedan' の値は DBNull です。", e)
                 End Try
@@ -136,7 +136,7 @@ Partial Public Class HtsC07x02Data
         Public Property TokiHojinzeiWarigakuJodan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiHojinzeiWarigakuJodanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiHojinzeiWarigakuJodanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TokiHojinzeiWarigakuJodan' の値は DBNull です。", e)
                 End Try
@@ -166,7 +166,7 @@ Partial Public Class HtsC07x02Data
         Public Property TokiHojinzeiWarigakuJodanKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.TokiHojinzeiWarigakuJodanKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.TokiHojinzeiWarigakuJodanKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TokiHojinzeiWarigakuJodanKbn' の値は DBNull です。", e)
                 End Try
@@ -196,7 +196,7 @@ Partial Public Class HtsC07x02Data
         Public Property TokiHojinzeiWarigakuGedan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiHojinzeiWarigakuGedanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiHojinzeiWarigakuGedanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TokiHojinzeiWarigakuGedan' の値は DBNull です。", e)
                 End Try
@@ -223,7 +223,7 @@ Partial Public Class HtsC07x02Data
         Public Property TokiHojinzeiWarigakuGedanKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.TokiHojinzeiWarigakuGedanKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.TokiHojinzeiWarigakuGedanKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TokiHojinzeiWarigakuGedanKbn' の値は DBNull です。", e)
                 End Try
@@ -253,7 +253,7 @@ Partial Public Class HtsC07x02Data
         Public Property TokiKojoForeignZeiJodan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiKojoForeignZeiJodanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiKojoForeignZeiJodanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TokiKojoForeignZeiJodan' の値は DBNull です。", e)
                 End Try
@@ -283,7 +283,7 @@ Partial Public Class HtsC07x02Data
         Public Property TokiKojoForeignZeiGedan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiKojoForeignZeiGedanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiKojoForeignZeiGedanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TokiKojoForeignZeiGedan' の値は DBNull です。", e)
                 End Try
@@ -310,7 +310,7 @@ Partial Public Class HtsC07x02Data
         Public Property KojoMisaiForeignZeiKeiJodan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiForeignZeiKeiJodanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiForeignZeiKeiJodanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'KojoMisaiForeignZeiKeiJodan' の値は DBNull です。", e)
                 End Try
@@ -340,7 +340,7 @@ Partial Public Class HtsC07x02Data
         Public Property KojoMisaiForeignZeiKeiGedan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiForeignZeiKeiGedanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.KojoMisaiForeignZeiKeiGedanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'KojoMisaiForeignZeiKeiGedan' の値は DBNull です。", e)
                 End Try
@@ -370,7 +370,7 @@ Partial Public Class HtsC07x02Data
         Public Property TokiKojogakuKeiJodan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiKojogakuKeiJodanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiKojogakuKeiJodanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TokiKojogakuKeiJodan' の値は DBNull です。", e)
                 End Try
@@ -400,7 +400,7 @@ Partial Public Class HtsC07x02Data
         Public Property TokiKojogakuKeiGedan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiKojogakuKeiGedanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.TokiKojogakuKeiGedanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'TokiKojogakuKeiGedan' の値は DBNull です。", e)
                 End Try
@@ -430,7 +430,7 @@ Partial Public Class HtsC07x02Data
         Public Property Dai7go2YokukiKurikoshigakuKei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.Dai7go2YokukiKurikoshigakuKeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.Dai7go2YokukiKurikoshigakuKeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'Dai7go2YokukiKurikoshigakuKei' の値は DBNull です。", e)
                 End Try
@@ -460,7 +460,7 @@ Partial Public Class HtsC07x02Data
         Public Property Dai20go4YokukiKurikoshigakuKei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.Dai20go4YokukiKurikoshigakuKeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.Dai20go4YokukiKurikoshigakuKeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'Dai20go4YokukiKurikoshigakuKei' の値は DBNull です。", e)
                 End Try
@@ -490,7 +490,7 @@ Partial Public Class HtsC07x02Data
         Public Property YokukiKurikoshigakuKeiJodan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuKeiJodanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuKeiJodanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'YokukiKurikoshigakuKeiJodan' の値は DBNull です。", e)
                 End Try
@@ -520,7 +520,7 @@ Partial Public Class HtsC07x02Data
         Public Property YokukiKurikoshigakuKeiGedan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuKeiGedanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuKeiGedanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'YokukiKurikoshigakuKeiGedan' の値は DBNull です。", e)
                 End Try
@@ -550,7 +550,7 @@ Partial Public Class HtsC07x02Data
         Public Property YokukiKurikoshigakuTokiJodan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuTokiJodanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuTokiJodanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'YokukiKurikoshigakuTokiJodan' の値は DBNull です。", e)
                 End Try
@@ -580,7 +580,7 @@ Partial Public Class HtsC07x02Data
         Public Property YokukiKurikoshigakuTokiJodanKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuTokiJodanKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuTokiJodanKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'YokukiKurikoshigakuTokiJodanKbn' の値は DBNull です。", e)
                 End Try
@@ -610,7 +610,7 @@ Partial Public Class HtsC07x02Data
         Public Property YokukiKurikoshigakuTokiGedan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuTokiGedanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuTokiGedanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'YokukiKurikoshigakuTokiGedan' の値は DBNull です。", e)
                 End Try

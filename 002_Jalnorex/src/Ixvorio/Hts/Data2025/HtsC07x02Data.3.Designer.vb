@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC07x02Data
     Inherits Global.System.Data.DataSet
     
@@ -11,7 +11,7 @@ Partial Public Class HtsC07x02Data
         Public Property YokukiKurikoshigakuTokiGedanKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuTokiGedanKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuTokiGedanKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'YokukiKurikoshigakuTokiGedanKbn' の値は DBNu"& _ 
                             "ll です。", e)
@@ -36,7 +36,7 @@ Partial Public Class HtsC07x02Data
         Public Property YokukiKurikoshigakuYokukiKeiJodan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuYokukiKeiJodanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuYokukiKeiJodanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'YokukiKurikoshigakuYokukiKeiJodan' の値は DB"& _ 
                             "Null です。", e)
@@ -61,7 +61,7 @@ Partial Public Class HtsC07x02Data
         Public Property YokukiKurikoshigakuYokukiKeiGedan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuYokukiKeiGedanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.YokukiKurikoshigakuYokukiKeiGedanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'YokukiKurikoshigakuYokukiKeiGedan' の値は DB"& _ 
                             "Null です。", e)
@@ -86,7 +86,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialgaiShokeiTodofukenKojoSubekiForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiTodofukenKojoSubekiForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiTodofukenKojoSubekiForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialgaiShokeiTodofukenKojoSubekiForeignZei"& _ 
                             "' の値は DBNull です。", e)
@@ -111,7 +111,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialgaiShokeiShichosonKojoSubekiForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiShichosonKojoSubekiForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiShichosonKojoSubekiForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialgaiShokeiShichosonKojoSubekiForeignZei"& _ 
                             "' の値は DBNull です。", e)
@@ -136,7 +136,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialgaiShokeiTodofukenHojinzeiWarigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiTodofukenHojinzeiWarigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiTodofukenHojinzeiWarigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialgaiShokeiTodofukenHojinzeiWarigaku' "& _ 
                             "の値は DBNull です。", e)
@@ -161,7 +161,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialgaiShokeiShichosonHojinzeiWarigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiShichosonHojinzeiWarigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiShichosonHojinzeiWarigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialgaiShokeiShichosonHojinzeiWarigaku' "& _ 
                             "の値は DBNull です。", e)
@@ -186,7 +186,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialgaiShokeiTodofukenKojoForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiTodofukenKojoForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiTodofukenKojoForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialgaiShokeiTodofukenKojoForeignZei' の"& _ 
                             "値は DBNull です。", e)
@@ -211,7 +211,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialgaiShokeiShichosonKojoForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiShichosonKojoForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialgaiShokeiShichosonKojoForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialgaiShokeiShichosonKojoForeignZei' の"& _ 
                             "値は DBNull です。", e)
@@ -239,7 +239,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02.SpecialNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02.SpecialNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialName' の値は DBNull です。", e)
                 End Try
@@ -266,7 +266,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialNameKasho() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02.SpecialNameKashoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02.SpecialNameKashoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialNameKasho' の値は DBNull です。", e)
                 End Try
@@ -293,7 +293,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialAddress() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02.SpecialAddressColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02.SpecialAddressColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialAddress' の値は DBNull です。", e)
                 End Try
@@ -320,7 +320,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialTodofukenJugyoshaSu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialTodofukenJugyoshaSuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialTodofukenJugyoshaSuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialTodofukenJugyoshaSu' の値は DBNull "& _ 
                             "です。", e)
@@ -348,7 +348,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialShichosonJugyoshaSu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialShichosonJugyoshaSuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialShichosonJugyoshaSuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialShichosonJugyoshaSu' の値は DBNull "& _ 
                             "です。", e)
@@ -373,7 +373,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialTodofukenKojoSubekiForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialTodofukenKojoSubekiForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialTodofukenKojoSubekiForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialTodofukenKojoSubekiForeignZei' の値"& _ 
                             "は DBNull です。", e)
@@ -398,7 +398,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialShichosonKojoSubekiForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialShichosonKojoSubekiForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialShichosonKojoSubekiForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialShichosonKojoSubekiForeignZei' の値"& _ 
                             "は DBNull です。", e)
@@ -423,7 +423,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialTodofukenHojinzeiWarigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialTodofukenHojinzeiWarigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialTodofukenHojinzeiWarigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialTodofukenHojinzeiWarigaku' の値は DB"& _ 
                             "Null です。", e)
@@ -448,7 +448,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialTodofukenHojinzeiWarigakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.SpecialTodofukenHojinzeiWarigakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.SpecialTodofukenHojinzeiWarigakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialTodofukenHojinzeiWarigakuKbn' の値"& _ 
                             "は DBNull です。", e)
@@ -473,7 +473,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialShichosonHojinzeiWarigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialShichosonHojinzeiWarigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialShichosonHojinzeiWarigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialShichosonHojinzeiWarigaku' の値は D"& _ 
                             "BNull です。", e)
@@ -498,7 +498,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialShichosonHojinzeiWarigakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.SpecialShichosonHojinzeiWarigakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC07x02.SpecialShichosonHojinzeiWarigakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialShichosonHojinzeiWarigakuKbn' の値"& _ 
                             "は DBNull です。", e)
@@ -526,7 +526,7 @@ Partial Public Class HtsC07x02Data
         Public Property SpecialTodofukenKojoForeignZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialTodofukenKojoForeignZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02.SpecialTodofukenKojoForeignZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02' にある列 'SpecialTodofukenKojoForeignZei' の値は DBN"& _ 
                             "ull です。", e)

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -735,7 +735,7 @@ Public Class HtsC07x02Sono1MeisaiData
         
     Public Property JimushoID() As String
         Get
-            Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.JimushoIDColumn.ColumnName))
+            Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.JimushoIDColumn.ColumnName))
         End Get
         Set(value As String)
             Me(Me.tableM_HtsC07x02Sono1Meisai.JimushoIDColumn.ColumnName) = value
@@ -755,7 +755,7 @@ Public Class HtsC07x02Sono1MeisaiData
         
     Public Property NaibuID() As Integer
         Get
-            Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC07x02Sono1Meisai.NaibuIDColumn.ColumnName))
+            Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC07x02Sono1Meisai.NaibuIDColumn.ColumnName))
         End Get
         Set(value As Integer)
             Me(Me.tableM_HtsC07x02Sono1Meisai.NaibuIDColumn.ColumnName) = value
@@ -775,7 +775,7 @@ Public Class HtsC07x02Sono1MeisaiData
         
     Public Property MeisaiID() As Integer
         Get
-            Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC07x02Sono1Meisai.MeisaiIDColumn.ColumnName))
+            Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC07x02Sono1Meisai.MeisaiIDColumn.ColumnName))
         End Get
         Set(value As Integer)
             Me(Me.tableM_HtsC07x02Sono1Meisai.MeisaiIDColumn.ColumnName) = value
@@ -796,7 +796,7 @@ Public Class HtsC07x02Sono1MeisaiData
     Public Property TodofukenCode() As String
         Get
             Try 
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.TodofukenCodeColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.TodofukenCodeColumn.ColumnName))
             Catch e As Global.System.InvalidCastException
                 Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02Sono1Meisai' にある列 'TodofukenCode' の値は DBNull です。", e)
             End Try
@@ -820,7 +820,7 @@ Public Class HtsC07x02Sono1MeisaiData
     Public Property ShikuchosonCode() As String
         Get
             Try 
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.ShikuchosonCodeColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.ShikuchosonCodeColumn.ColumnName))
             Catch e As Global.System.InvalidCastException
                 Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02Sono1Meisai' にある列 'ShikuchosonCode' の値は DBNull です。", e)
             End Try
@@ -844,7 +844,7 @@ Public Class HtsC07x02Sono1MeisaiData
     Public Property Name() As String
         Get
             Try 
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.NameColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.NameColumn.ColumnName))
             Catch e As Global.System.InvalidCastException
                 Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02Sono1Meisai' にある列 'Name' の値は DBNull です。", e)
             End Try
@@ -868,7 +868,7 @@ Public Class HtsC07x02Sono1MeisaiData
     Public Property NameKasho() As String
         Get
             Try 
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.NameKashoColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.NameKashoColumn.ColumnName))
             Catch e As Global.System.InvalidCastException
                 Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02Sono1Meisai' にある列 'NameKasho' の値は DBNull です。", e)
             End Try
@@ -892,7 +892,7 @@ Public Class HtsC07x02Sono1MeisaiData
     Public Property Address() As String
         Get
             Try 
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.AddressColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.AddressColumn.ColumnName))
             Catch e As Global.System.InvalidCastException
                 Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02Sono1Meisai' にある列 'Address' の値は DBNull です。", e)
             End Try
@@ -916,7 +916,7 @@ Public Class HtsC07x02Sono1MeisaiData
     Public Property JugyoshaSu() As Decimal
         Get
             Try 
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02Sono1Meisai.JugyoshaSuColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02Sono1Meisai.JugyoshaSuColumn.ColumnName))
             Catch e As Global.System.InvalidCastException
                 Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02Sono1Meisai' にある列 'JugyoshaSu' の値は DBNull です。", e)
             End Try
@@ -940,7 +940,7 @@ Public Class HtsC07x02Sono1MeisaiData
     Public Property KojoSubekiForeignZei() As Decimal
         Get
             Try 
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02Sono1Meisai.KojoSubekiForeignZeiColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02Sono1Meisai.KojoSubekiForeignZeiColumn.ColumnName))
             Catch e As Global.System.InvalidCastException
                 Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02Sono1Meisai' にある列 'KojoSubekiForeignZei' の値は DBNull です。", e)
             End Try
@@ -964,7 +964,7 @@ Public Class HtsC07x02Sono1MeisaiData
     Public Property HojinzeiWarigaku() As Decimal
         Get
             Try 
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02Sono1Meisai.HojinzeiWarigakuColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02Sono1Meisai.HojinzeiWarigakuColumn.ColumnName))
             Catch e As Global.System.InvalidCastException
                 Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02Sono1Meisai' にある列 'HojinzeiWarigaku' の値は DBNull です。", e)
             End Try
@@ -988,7 +988,7 @@ Public Class HtsC07x02Sono1MeisaiData
     Public Property KojoForeignZei() As Decimal
         Get
             Try 
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02Sono1Meisai.KojoForeignZeiColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC07x02Sono1Meisai.KojoForeignZeiColumn.ColumnName))
             Catch e As Global.System.InvalidCastException
                 Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02Sono1Meisai' にある列 'KojoForeignZei' の値は DBNull です。", e)
             End Try
@@ -1036,7 +1036,7 @@ Public Class HtsC07x02Sono1MeisaiData
     Public Property LastUpdateUserID() As String
         Get
             Try 
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.LastUpdateUserIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC07x02Sono1Meisai.LastUpdateUserIDColumn.ColumnName))
             Catch e As Global.System.InvalidCastException
                 Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC07x02Sono1Meisai' にある列 'LastUpdateUserID' の値は DBNull です。", e)
             End Try

@@ -5,7 +5,7 @@ Imports System
 Imports System.Data
 
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC07x02x01Data
     Inherits Global.System.Data.DataSet
 

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC20MeisaiData
     Inherits Global.System.Data.DataSet
     
@@ -21,7 +21,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property KintoGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.KintoGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.KintoGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'KintoGakuKbn' の値は DBNull です。", e)
                 End Try
@@ -45,7 +45,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property KintoTsukiwariGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.KintoTsukiwariGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.KintoTsukiwariGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'KintoTsukiwariGaku' の値は DBNull です。", e)
                 End Try
@@ -69,7 +69,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property KintoTsukiwariGakuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.KintoTsukiwariGakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.KintoTsukiwariGakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'KintoTsukiwariGakuKbn' の値は DBNull です。", e)
                 End Try
@@ -93,7 +93,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property KintoKakuteiToukiHojinZeiwariGakuUchi() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.KintoKakuteiToukiHojinZeiwariGakuUchiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.KintoKakuteiToukiHojinZeiwariGakuUchiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'KintoKakuteiToukiHojinZeiwariGakuUchi' の値は " &
                             "DBNull です。", e)
@@ -118,7 +118,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property KintoKakuteiToukiHojinZeiwariGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.KintoKakuteiToukiHojinZeiwariGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.KintoKakuteiToukiHojinZeiwariGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'KintoKakuteiToukiHojinZeiwariGaku' の値は DBNu" &
                             "ll です。", e)
@@ -143,7 +143,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property KintoNofuHojinZeiwariGaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.KintoNofuHojinZeiwariGakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.KintoNofuHojinZeiwariGakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'KintoNofuHojinZeiwariGaku' の値は DBNull で" &
                             "す。", e)
@@ -168,7 +168,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property NofuShichosonZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.NofuShichosonZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.NofuShichosonZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'NofuShichosonZei' の値は DBNull です。", e)
                 End Try
@@ -192,7 +192,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property NofuShichosonZeiKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.NofuShichosonZeiKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.NofuShichosonZeiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'NofuShichosonZeiKbn' の値は DBNull です。"& _ 
                             "", e)
@@ -217,7 +217,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property NofuShichosonMikomiZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.NofuShichosonMikomiZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.NofuShichosonMikomiZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'NofuShichosonMikomiZei' の値は DBNull です。", e)
                 End Try
@@ -241,7 +241,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property SashihikiiShichosonZei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.SashihikiiShichosonZeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.SashihikiiShichosonZeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'SashihikiiShichosonZei' の値は DBNull です。"& _ 
                             "", e)
@@ -266,7 +266,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoName1() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoName1Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoName1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoName1' の値は DBNull です。", e)
                 End Try
@@ -290,7 +290,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoName1JigyosyoRendo() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoName1JigyosyoRendoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoName1JigyosyoRendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoName1JigyosyoRendo' の値は DBNull で"& _ 
                             "す。", e)
@@ -315,7 +315,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoName1Kbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.JigyoshoName1KbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.JigyoshoName1KbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoName1Kbn' の値は DBNull です。", e)
                 End Try
@@ -339,7 +339,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoAddress1() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoAddress1Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoAddress1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoAddress1' の値は DBNull です。", e)
                 End Try
@@ -363,7 +363,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoAddress1JigyosyoRendo() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoAddress1JigyosyoRendoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoAddress1JigyosyoRendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoAddress1JigyosyoRendo' の値は DBNull " & _ 
                             "です。", e)
@@ -388,7 +388,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoAddress1Kbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.JigyoshoAddress1KbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.JigyoshoAddress1KbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoAddress1Kbn' の値は DBNull です。", e)
                 End Try
@@ -412,7 +412,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoShichosonJugyo1() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.JigyoshoShichosonJugyo1Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.JigyoshoShichosonJugyo1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoShichosonJugyo1' の値は DBNull です。"& _ 
                             "", e)
@@ -437,7 +437,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoKintowariJugyo1() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.JigyoshoKintowariJugyo1Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20Meisai.JigyoshoKintowariJugyo1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoKintowariJugyo1' の値は DBNull です。"& _ 
                             "", e)
@@ -462,7 +462,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoName2() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoName2Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoName2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoName2' の値は DBNull です。", e)
                 End Try
@@ -486,7 +486,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoName2JigyosyoRendo() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoName2JigyosyoRendoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoName2JigyosyoRendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoName2JigyosyoRendo' の値は DBNull で"& _ 
                             "す。", e)
@@ -511,7 +511,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoName2Kbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.JigyoshoName2KbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20Meisai.JigyoshoName2KbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoName2Kbn' の値は DBNull です。", e)
                 End Try
@@ -535,7 +535,7 @@ Partial Public Class HtsC20MeisaiData
         Public Property JigyoshoAddress2() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoAddress2Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20Meisai.JigyoshoAddress2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20Meisai' にある列 'JigyoshoAddress2' の値は DBNull です。", e)
                 End Try

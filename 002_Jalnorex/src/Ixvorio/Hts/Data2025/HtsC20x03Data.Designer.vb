@@ -1,5 +1,5 @@
-Imports Jalnorex.Ixvorio.Framework.Library
-Namespace Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsC20x03Data
     Inherits Global.System.Data.DataSet
     

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -736,7 +736,7 @@ Public Class HtsC20x04x02Data
         Public Property JimushoID() As String
             Get
                 '文字列型は、DBNull.Value の場合、空文字を返すように修正
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20x04x02.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20x04x02.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC20x04x02.JimushoIDColumn.ColumnName) = value
@@ -757,7 +757,7 @@ Public Class HtsC20x04x02Data
         Public Property NaibuID() As Integer
             Get
                 '数値型は、DBNull.Value の場合、0 を返すように修正
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC20x04x02.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsC20x04x02.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsC20x04x02.NaibuIDColumn.ColumnName) = value
@@ -779,7 +779,7 @@ Public Class HtsC20x04x02Data
             '数値型は、DBNull.Value の場合、0 を返すように修正
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.HojinzeiKojoGendogakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.HojinzeiKojoGendogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20x04x02' にある列 'HojinzeiKojoGendogaku' の値は DBNull で"& _ 
                             "す。", e)
@@ -805,7 +805,7 @@ Public Class HtsC20x04x02Data
             '数値型は、DBNull.Value の場合、0 を返すように修正
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.JugyoshaSuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.JugyoshaSuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20x04x02' にある列 'JugyoshaSu' の値は DBNull です。", e)
                 End Try
@@ -830,7 +830,7 @@ Public Class HtsC20x04x02Data
             '数値型は、DBNull.Value の場合、0 を返すように修正
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.AnbunHojinzeiKojoGendogakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.AnbunHojinzeiKojoGendogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20x04x02' にある列 'AnbunHojinzeiKojoGendogaku' の値は DBNull で"& _ 
                             "す。", e)
@@ -856,7 +856,7 @@ Public Class HtsC20x04x02Data
             '数値型は、DBNull.Value の場合、0 を返すように修正
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.TokyoSpecialZeiritsuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.TokyoSpecialZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20x04x02' にある列 'TokyoSpecialZeiritsu' の値は DBNull で"& _ 
                             "す。", e)
@@ -881,7 +881,7 @@ Public Class HtsC20x04x02Data
         Public Property TokyoSpecialZeiritsuKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20x04x02.TokyoSpecialZeiritsuKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20x04x02.TokyoSpecialZeiritsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20x04x02' にある列 'TokyoSpecialZeiritsuKbn' の値は DBNu"& _ 
                             "ll です。", e)
@@ -907,7 +907,7 @@ Public Class HtsC20x04x02Data
             '数値型は、DBNull.Value の場合、0 を返すように修正
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.ShichosonZeiKojoGendogakuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.ShichosonZeiKojoGendogakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20x04x02' にある列 'ShichosonZeiKojoGendogaku' の値は DBNul"& _ 
                             "l です。", e)
@@ -933,7 +933,7 @@ Public Class HtsC20x04x02Data
             '数値型は、DBNull.Value の場合、0 を返すように修正
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.HoseigoJugyoshaSuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.HoseigoJugyoshaSuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20x04x02' にある列 'HoseigoJugyoshaSu' の値は DBNull で"& _ 
                             "す。", e)
@@ -959,7 +959,7 @@ Public Class HtsC20x04x02Data
             '数値型は、DBNull.Value の場合、0 を返すように修正
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.HoseigoJugyoshaSuCalcRitsuColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsC20x04x02.HoseigoJugyoshaSuCalcRitsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20x04x02' にある列 'HoseigoJugyoshaSuCalcRitsu' の値は DBNull"& _ 
                             " です。", e)
@@ -984,7 +984,7 @@ Public Class HtsC20x04x02Data
         Public Property HoseigoJugyoshaSuCalcRitsuKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20x04x02.HoseigoJugyoshaSuCalcRitsuKbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsC20x04x02.HoseigoJugyoshaSuCalcRitsuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20x04x02' にある列 'HoseigoJugyoshaSuCalcRitsuKbn' の値は DB"& _ 
                             "Null です。", e)
@@ -1034,7 +1034,7 @@ Public Class HtsC20x04x02Data
             '文字列型は、DBNull.Value の場合、空文字を返すように修正
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20x04x02.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsC20x04x02.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsC20x04x02' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

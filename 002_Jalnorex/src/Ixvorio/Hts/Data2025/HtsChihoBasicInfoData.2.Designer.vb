@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsChihoBasicInfoData
     Inherits Global.System.Data.DataSet
     
@@ -11,7 +11,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property KampuKinyuYokinName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsChihoBasicInfo.KampuKinyuYokinNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsChihoBasicInfo.KampuKinyuYokinNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'KampuKinyuYokinName' の値は DBN"& _ 
                             "ull です。", e)
@@ -36,7 +36,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property KampuKinyuKozaNumber() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsChihoBasicInfo.KampuKinyuKozaNumberColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsChihoBasicInfo.KampuKinyuKozaNumberColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'KampuKinyuKozaNumber' の値は D"& _ 
                             "BNull です。", e)
@@ -61,7 +61,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property ShinkokuKisoEra() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsChihoBasicInfo.ShinkokuKisoEraColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsChihoBasicInfo.ShinkokuKisoEraColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'ShinkokuKisoEra' の値は DBNull"& _ 
                             " です。", e)
@@ -86,7 +86,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property ShinkokuKisoYear() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsChihoBasicInfo.ShinkokuKisoYearColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsChihoBasicInfo.ShinkokuKisoYearColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'ShinkokuKisoYear' の値は DBNu"& _ 
                             "ll です。", e)
@@ -111,7 +111,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property ShinkokuKisoMonth() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsChihoBasicInfo.ShinkokuKisoMonthColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsChihoBasicInfo.ShinkokuKisoMonthColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'ShinkokuKisoMonth' の値は DBNu"& _ 
                             "ll です。", e)
@@ -136,7 +136,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property ShinkokuKisoDay() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsChihoBasicInfo.ShinkokuKisoDayColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsChihoBasicInfo.ShinkokuKisoDayColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'ShinkokuKisoDay' の値は DBNul"& _ 
                             "l です。", e)
@@ -161,7 +161,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property ShinkokuKisoKbn() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsChihoBasicInfo.ShinkokuKisoKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsChihoBasicInfo.ShinkokuKisoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'ShinkokuKisoKbn' の値は DBNu"& _ 
                             "ll です。", e)
@@ -186,7 +186,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofudofuHojinzei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofudofuHojinzeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofudofuHojinzeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofudofuHojinzei' の値は DBNul"& _ 
                             "l です。", e)
@@ -211,7 +211,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofudofuKintowari() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofudofuKintowariColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofudofuKintowariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofudofuKintowari' の値は DBNu"& _ 
                             "ll です。", e)
@@ -236,7 +236,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofudofuEntaikin() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofudofuEntaikinColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofudofuEntaikinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofudofuEntaikin' の値は DBNu"& _ 
                             "ll です。", e)
@@ -261,7 +261,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofudofuTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofudofuTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofudofuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofudofuTotal' の値は DBNull "& _ 
                             "です。", e)
@@ -286,7 +286,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoShotokuwari() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoShotokuwariColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoShotokuwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoShotokuwari' の値は D"& _ 
                             "BNull です。", e)
@@ -311,7 +311,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoFukakatiwari() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoFukakatiwariColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoFukakatiwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoFukakatiwari' の値は "& _ 
                             "DBNull です。", e)
@@ -336,7 +336,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoShihonwari() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoShihonwariColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoShihonwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoShihonwari' の値は D"& _ 
                             "BNull です。", e)
@@ -361,7 +361,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoShunyuwari() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoShunyuwariColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoShunyuwariColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoShunyuwari' の値は D"& _ 
                             "BNull です。", e)
@@ -386,7 +386,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoChihohojintokubetsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoChihohojintokubetsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoChihohojintokubetsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoChihohojintokubetsu'"& _ 
                             " の値は DBNull です。", e)
@@ -411,7 +411,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoChihohojintokubetsuTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoChihohojintokubetsuTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoChihohojintokubetsuTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoChihohojintokubetsuTot"& _ 
                             "al' の値は DBNull です。", e)
@@ -436,7 +436,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoEntaikin() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoEntaikinColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoEntaikinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoEntaikin' の値は DB"& _ 
                             "Null です。", e)
@@ -461,7 +461,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoKashoshinkokuKasan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoKashoshinkokuKasanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoKashoshinkokuKasanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoKashoshinkokuKasan' "& _ 
                             "の値は DBNull です。", e)
@@ -486,7 +486,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoFushinkokuKasan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoFushinkokuKasanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoFushinkokuKasanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoFushinkokuKasan' の値"& _ 
                             "は DBNull です。", e)
@@ -511,7 +511,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoJukasan() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoJukasanColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoJukasanColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoJukasan' の値は DBNu"& _ 
                             "ll です。", e)
@@ -536,7 +536,7 @@ Partial Public Class HtsChihoBasicInfoData
         Public Property NofuJigyoTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsChihoBasicInfo.NofuJigyoTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsChihoBasicInfo' にある列 'NofuJigyoTotal' の値は DBNull"& _ 
                             " です。", e)

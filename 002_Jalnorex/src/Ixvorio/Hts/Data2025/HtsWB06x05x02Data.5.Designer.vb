@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
     Partial Public Class HtsWB06x05x02Data
         Inherits Global.System.Data.DataSet
         
@@ -19,7 +19,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Kanben_M4_No21() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M4_No21Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M4_No21Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Kanben_M4_No21' の値は DBNull です。", e)
                     End Try
@@ -43,7 +43,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Kanben_M5_meigara() As String
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_meigaraColumn.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_meigaraColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Kanben_M5_meigara' の値は DBNull です。", e)
                     End Try
@@ -67,7 +67,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Kanben_M5_No15() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No15Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No15Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Kanben_M5_No15' の値は DBNull です。", e)
                     End Try
@@ -91,7 +91,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Kanben_M5_No16() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No16Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No16Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Kanben_M5_No16' の値は DBNull です。", e)
                     End Try
@@ -115,7 +115,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Kanben_M5_No17() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No17Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No17Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Kanben_M5_No17' の値は DBNull です。", e)
                     End Try
@@ -139,7 +139,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Kanben_M5_No18() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No18Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No18Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Kanben_M5_No18' の値は DBNull です。", e)
                     End Try
@@ -163,7 +163,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Kanben_M5_No19() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No19Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No19Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Kanben_M5_No19' の値は DBNull です。", e)
                     End Try
@@ -187,7 +187,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Kanben_M5_No20() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No20Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No20Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Kanben_M5_No20' の値は DBNull です。", e)
                     End Try
@@ -211,7 +211,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Kanben_M5_No21() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No21Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Kanben_M5_No21Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Kanben_M5_No21' の値は DBNull です。", e)
                     End Try
@@ -235,7 +235,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M1_HojinName() As String
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M1_HojinNameColumn.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M1_HojinNameColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M1_HojinName' の値は DBNull です。", e)
                     End Try
@@ -259,7 +259,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M1_Address() As String
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M1_AddressColumn.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M1_AddressColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M1_Address' の値は DBNull です。", e)
                     End Try
@@ -307,7 +307,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M1_No22() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Sonota_M1_No22Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Sonota_M1_No22Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M1_No22' の値は DBNull です。", e)
                     End Try
@@ -331,7 +331,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M1_No23() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Sonota_M1_No23Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Sonota_M1_No23Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M1_No23' の値は DBNull です。", e)
                     End Try
@@ -355,7 +355,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M1_Sanko() As String
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M1_SankoColumn.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M1_SankoColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M1_Sanko' の値は DBNull です。", e)
                     End Try
@@ -379,7 +379,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M2_HojinName() As String
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M2_HojinNameColumn.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M2_HojinNameColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M2_HojinName' の値は DBNull です。", e)
                     End Try
@@ -403,7 +403,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M2_Address() As String
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M2_AddressColumn.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M2_AddressColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M2_Address' の値は DBNull です。", e)
                     End Try
@@ -451,7 +451,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M2_No22() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Sonota_M2_No22Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Sonota_M2_No22Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M2_No22' の値は DBNull です。", e)
                     End Try
@@ -475,7 +475,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M2_No23() As Decimal
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Sonota_M2_No23Column.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.Sonota_M2_No23Column.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M2_No23' の値は DBNull です。", e)
                     End Try
@@ -499,7 +499,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M2_Sanko() As String
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M2_SankoColumn.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M2_SankoColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M2_Sanko' の値は DBNull です。", e)
                     End Try
@@ -523,7 +523,7 @@ Namespace Ixvorio.Hts.Data2025
             Public Property Sonota_M3_HojinName() As String
                 Get
                     Try 
-                        Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M3_HojinNameColumn.ColumnName))
+                        Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.Sonota_M3_HojinNameColumn.ColumnName))
                     Catch e As Global.System.InvalidCastException
                         Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'Sonota_M3_HojinName' の値は DBNull です。", e)
                     End Try

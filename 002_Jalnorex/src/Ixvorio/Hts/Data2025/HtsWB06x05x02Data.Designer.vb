@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB06x05x02Data
     Inherits Global.System.Data.DataSet
     
@@ -132,7 +132,7 @@ Partial Public Class HtsWB06x05x02Data
         
         Public Property JimushoID As String
             Get
-                Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.JimushoIDColumn.ColumnName)),String)
+                Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x05x02.JimushoIDColumn.ColumnName)),String)
             End Get
             Set
                 Me(Me.tableM_HtsWB06x05x02.JimushoIDColumn.ColumnName) = value
@@ -152,7 +152,7 @@ Partial Public Class HtsWB06x05x02Data
         
         Public Property NaibuID() As Integer
             Get
-                Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB06x05x02.NaibuIDColumn.ColumnName)),Integer)
+                Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB06x05x02.NaibuIDColumn.ColumnName)),Integer)
             End Get
             Set
                 Me(Me.tableM_HtsWB06x05x02.NaibuIDColumn.ColumnName) = value
@@ -172,7 +172,7 @@ Partial Public Class HtsWB06x05x02Data
         
         Public Property PageNumber() As Integer
             Get
-                Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB06x05x02.PageNumberColumn.ColumnName)),Integer)
+                Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB06x05x02.PageNumberColumn.ColumnName)),Integer)
             End Get
             Set
                 Me(Me.tableM_HtsWB06x05x02.PageNumberColumn.ColumnName) = value
@@ -193,7 +193,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No01_01() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No01_01Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No01_01Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No01_01' の値は DBNull です。", e)
                 End Try
@@ -217,7 +217,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No01_02() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No01_02Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No01_02Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No01_02' の値は DBNull です。", e)
                 End Try
@@ -241,7 +241,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No01_03() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No01_03Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No01_03Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No01_03' の値は DBNull です。", e)
                 End Try
@@ -265,7 +265,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No02_01() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No02_01Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No02_01Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No02_01' の値は DBNull です。", e)
                 End Try
@@ -289,7 +289,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No02_02() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No02_02Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No02_02Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No02_02' の値は DBNull です。", e)
                 End Try
@@ -313,7 +313,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No02_03() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No02_03Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No02_03Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No02_03' の値は DBNull です。", e)
                 End Try
@@ -337,7 +337,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No03_01() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No03_01Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No03_01Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No03_01' の値は DBNull です。", e)
                 End Try
@@ -361,7 +361,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No03_02() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No03_02Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No03_02Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No03_02' の値は DBNull です。", e)
                 End Try
@@ -385,7 +385,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No03_03() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No03_03Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No03_03Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No03_03' の値は DBNull です。", e)
                 End Try
@@ -409,7 +409,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No04_01() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No04_01Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No04_01Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No04_01' の値は DBNull です。", e)
                 End Try
@@ -433,7 +433,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No04_02() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No04_02Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No04_02Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No04_02' の値は DBNull です。", e)
                 End Try
@@ -457,7 +457,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No04_03() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No04_03Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No04_03Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No04_03' の値は DBNull です。", e)
                 End Try
@@ -481,7 +481,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No05_01() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No05_01Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No05_01Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No05_01' の値は DBNull です。", e)
                 End Try
@@ -505,7 +505,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No05_02() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No05_02Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No05_02Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No05_02' の値は DBNull です。", e)
                 End Try
@@ -529,7 +529,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No05_03() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No05_03Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No05_03Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No05_03' の値は DBNull です。", e)
                 End Try
@@ -553,7 +553,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No6() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No6Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No6Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No6' の値は DBNull です。", e)
                 End Try
@@ -577,7 +577,7 @@ Partial Public Class HtsWB06x05x02Data
         Public Property No7() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No7Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x05x02.No7Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x05x02' にある列 'No7' の値は DBNull です。", e)
                 End Try

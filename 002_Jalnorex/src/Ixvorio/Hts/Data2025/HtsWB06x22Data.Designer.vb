@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1178,7 +1178,7 @@ Partial Public Class HtsWB06x22Data
 
         Public Property JimushoID() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.JimushoIDColumn.ColumnName))
             End Get
             Set 
                 Me(Me.tableM_HtsWB06x22.JimushoIDColumn.ColumnName) = value
@@ -1198,7 +1198,7 @@ Partial Public Class HtsWB06x22Data
 
         Public Property NaibuID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB06x22.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB06x22.NaibuIDColumn.ColumnName))
             End Get
             Set 
                 Me(Me.tableM_HtsWB06x22.NaibuIDColumn.ColumnName) = value
@@ -1218,7 +1218,7 @@ Partial Public Class HtsWB06x22Data
 
         Public Property PageNumber() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB06x22.PageNumberColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB06x22.PageNumberColumn.ColumnName))
             End Get
             Set 
                 Me(Me.tableM_HtsWB06x22.PageNumberColumn.ColumnName) = value
@@ -1239,7 +1239,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No01() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No01Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No01Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No01' の値は DBNull です。", e)
                 End Try
@@ -1263,7 +1263,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No02() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No02Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No02Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No02' の値は DBNull です。", e)
                 End Try
@@ -1287,7 +1287,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No03() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No03Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No03Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No03' の値は DBNull です。", e)
                 End Try
@@ -1311,7 +1311,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No04() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No04Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No04' の値は DBNull です。", e)
                 End Try
@@ -1335,7 +1335,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No05() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No05Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No05Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No05' の値は DBNull です。", e)
                 End Try
@@ -1359,7 +1359,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No06() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No06Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No06Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No06' の値は DBNull です。", e)
                 End Try
@@ -1383,7 +1383,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No07() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No07Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No07Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No07' の値は DBNull です。", e)
                 End Try
@@ -1407,7 +1407,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No08() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No08Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No08Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No08' の値は DBNull です。", e)
                 End Try
@@ -1431,7 +1431,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No09() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No09Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No09Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No09' の値は DBNull です。", e)
                 End Try
@@ -1455,7 +1455,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No10() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No10Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No10' の値は DBNull です。", e)
                 End Try
@@ -1479,7 +1479,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No11() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No11Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No11' の値は DBNull です。", e)
                 End Try
@@ -1503,7 +1503,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No12() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No12Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No12' の値は DBNull です。", e)
                 End Try
@@ -1527,7 +1527,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No12_Kbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.No12_KbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.No12_KbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No12_Kbn' の値は DBNull です。", e)
                 End Try
@@ -1551,7 +1551,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No13() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No13Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No13' の値は DBNull です。", e)
                 End Try
@@ -1575,7 +1575,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No14() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No14Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No14' の値は DBNull です。", e)
                 End Try
@@ -1599,7 +1599,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No15_S_Moji() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.No15_S_MojiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.No15_S_MojiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No15_S_Moji' の値は DBNull です。", e)
                 End Try
@@ -1623,7 +1623,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No15_S() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No15_SColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No15_SColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No15_S' の値は DBNull です。", e)
                 End Try
@@ -1647,7 +1647,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No15() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No15Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No15Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No15' の値は DBNull です。", e)
                 End Try
@@ -1671,7 +1671,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No16() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No16Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No16' の値は DBNull です。", e)
                 End Try
@@ -1695,7 +1695,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No17() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No17Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No17Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No17' の値は DBNull です。", e)
                 End Try
@@ -1719,7 +1719,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No18_Kbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.No18_KbnColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.No18_KbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No18_Kbn' の値は DBNull です。", e)
                 End Try
@@ -1743,7 +1743,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No18() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No18Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No18' の値は DBNull です。", e)
                 End Try
@@ -1767,7 +1767,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No19() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No19Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No19' の値は DBNull です。", e)
                 End Try
@@ -1791,7 +1791,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No20() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No20Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No20' の値は DBNull です。", e)
                 End Try
@@ -1815,7 +1815,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No21() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No21Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No21Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No21' の値は DBNull です。", e)
                 End Try
@@ -1839,7 +1839,7 @@ Partial Public Class HtsWB06x22Data
         Public Property No22() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No22Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.No22Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'No22' の値は DBNull です。", e)
                 End Try
@@ -1887,7 +1887,7 @@ Partial Public Class HtsWB06x22Data
         Public Property M1_No02() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M1_No02Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M1_No02Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'M1_No02' の値は DBNull です。", e)
                 End Try
@@ -1911,7 +1911,7 @@ Partial Public Class HtsWB06x22Data
         Public Property M1_No03() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M1_No03Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M1_No03Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'M1_No03' の値は DBNull です。", e)
                 End Try
@@ -1935,7 +1935,7 @@ Partial Public Class HtsWB06x22Data
         Public Property M1_No04() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.M1_No04Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.M1_No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'M1_No04' の値は DBNull です。", e)
                 End Try
@@ -1983,7 +1983,7 @@ Partial Public Class HtsWB06x22Data
         Public Property M2_No02() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M2_No02Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M2_No02Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'M2_No02' の値は DBNull です。", e)
                 End Try
@@ -2007,7 +2007,7 @@ Partial Public Class HtsWB06x22Data
         Public Property M2_No03() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M2_No03Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M2_No03Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'M2_No03' の値は DBNull です。", e)
                 End Try
@@ -2031,7 +2031,7 @@ Partial Public Class HtsWB06x22Data
         Public Property M2_No04() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.M2_No04Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.M2_No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'M2_No04' の値は DBNull です。", e)
                 End Try
@@ -2079,7 +2079,7 @@ Partial Public Class HtsWB06x22Data
         Public Property M3_No02() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M3_No02Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M3_No02Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'M3_No02' の値は DBNull です。", e)
                 End Try
@@ -2103,7 +2103,7 @@ Partial Public Class HtsWB06x22Data
         Public Property M3_No03() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M3_No03Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.M3_No03Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'M3_No03' の値は DBNull です。", e)
                 End Try
@@ -2127,7 +2127,7 @@ Partial Public Class HtsWB06x22Data
         Public Property M3_No04() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.M3_No04Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.M3_No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'M3_No04' の値は DBNull です。", e)
                 End Try
@@ -2151,7 +2151,7 @@ Partial Public Class HtsWB06x22Data
         Public Property M4_No04() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.M4_No04Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB06x22.M4_No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'M4_No04' の値は DBNull です。", e)
                 End Try
@@ -2199,7 +2199,7 @@ Partial Public Class HtsWB06x22Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB06x22.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB06x22' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

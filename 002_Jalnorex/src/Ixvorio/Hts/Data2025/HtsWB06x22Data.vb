@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Class HtsWB06x22Data
 End Class
 End Namespace

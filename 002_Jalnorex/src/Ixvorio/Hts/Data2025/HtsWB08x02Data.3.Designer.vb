@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB08x02Data
     Inherits Global.System.Data.DataSet
     
@@ -10,7 +10,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No15_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No15_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No15_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No15_Under' の値は DBNull です。", e)
                 End Try
@@ -34,7 +34,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No16_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No16_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No16_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No16_Over' の値は DBNull です。", e)
                 End Try
@@ -58,7 +58,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No16_Over_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M3_No16_Over_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M3_No16_Over_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No16_Over_Tani' の値は DBNull です。", e)
                 End Try
@@ -82,7 +82,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No16_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No16_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No16_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No16_Under' の値は DBNull です。", e)
                 End Try
@@ -106,7 +106,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No17_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No17_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No17_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No17_Over' の値は DBNull です。", e)
                 End Try
@@ -130,7 +130,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No17_Over_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M3_No17_Over_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M3_No17_Over_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No17_Over_Tani' の値は DBNull です。", e)
                 End Try
@@ -154,7 +154,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No17_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No17_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No17_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No17_Under' の値は DBNull です。", e)
                 End Try
@@ -178,7 +178,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No18() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No18Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No18' の値は DBNull です。", e)
                 End Try
@@ -202,7 +202,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No19() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No19Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No19' の値は DBNull です。", e)
                 End Try
@@ -226,7 +226,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No20() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No20Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No20' の値は DBNull です。", e)
                 End Try
@@ -250,7 +250,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No21() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No21Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No21Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No21' の値は DBNull です。", e)
                 End Try
@@ -274,7 +274,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No22() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No22Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No22Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No22' の値は DBNull です。", e)
                 End Try
@@ -298,7 +298,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No23() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No23Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No23' の値は DBNull です。", e)
                 End Try
@@ -322,7 +322,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No24() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No24Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No24Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No24' の値は DBNull です。", e)
                 End Try
@@ -346,7 +346,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M3_No25() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No25Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M3_No25Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M3_No25' の値は DBNull です。", e)
                 End Try
@@ -370,7 +370,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M4_No01() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M4_No01Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M4_No01Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M4_No01' の値は DBNull です。", e)
                 End Try
@@ -394,7 +394,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M4_No02() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M4_No02Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M4_No02Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M4_No02' の値は DBNull です。", e)
                 End Try
@@ -418,7 +418,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M4_No03() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M4_No03Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M4_No03Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M4_No03' の値は DBNull です。", e)
                 End Try
@@ -442,7 +442,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M4_No04() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M4_No04Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M4_No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M4_No04' の値は DBNull です。", e)
                 End Try
@@ -466,7 +466,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M4_No05() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M4_No05Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M4_No05Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M4_No05' の値は DBNull です。", e)
                 End Try
@@ -490,7 +490,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M4_No06() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M4_No06Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M4_No06Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M4_No06' の値は DBNull です。", e)
                 End Try
@@ -538,7 +538,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M4_No08() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M4_No08Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB08x02.M4_No08Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M4_No08' の値は DBNull です。", e)
                 End Try
@@ -562,7 +562,7 @@ Partial Public Class HtsWB08x02Data
         Public Property M4_No09_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M4_No09_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB08x02.M4_No09_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB08x02' にある列 'M4_No09_Over' の値は DBNull です。", e)
                 End Try

@@ -4,9 +4,9 @@ Option Explicit On
 Imports System
 Imports System.Data
 
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB08x02Data
 	Inherits DataSet
 	

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB09x02Data
     Inherits Global.System.Data.DataSet
     
@@ -19,7 +19,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No43_2() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No43_2Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No43_2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No43_2' の値は DBNull です。", e)
                 End Try
@@ -43,7 +43,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No43_3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No43_3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No43_3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No43_3' の値は DBNull です。", e)
                 End Try
@@ -67,7 +67,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No43_4() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No43_4Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No43_4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No43_4' の値は DBNull です。", e)
                 End Try
@@ -91,7 +91,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No44_1() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No44_1Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No44_1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No44_1' の値は DBNull です。", e)
                 End Try
@@ -115,7 +115,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No44_3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No44_3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No44_3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No44_3' の値は DBNull です。", e)
                 End Try
@@ -139,7 +139,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No44_4() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No44_4Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No44_4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No44_4' の値は DBNull です。", e)
                 End Try
@@ -163,7 +163,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No45_1() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No45_1Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No45_1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No45_1' の値は DBNull です。", e)
                 End Try
@@ -187,7 +187,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No45_2() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No45_2Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No45_2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No45_2' の値は DBNull です。", e)
                 End Try
@@ -211,7 +211,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No45_3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No45_3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No45_3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No45_3' の値は DBNull です。", e)
                 End Try
@@ -235,7 +235,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No45_4() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No45_4Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No45_4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No45_4' の値は DBNull です。", e)
                 End Try
@@ -259,7 +259,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No46_1() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No46_1Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No46_1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No46_1' の値は DBNull です。", e)
                 End Try
@@ -283,7 +283,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No46_2() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No46_2Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No46_2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No46_2' の値は DBNull です。", e)
                 End Try
@@ -307,7 +307,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No46_3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No46_3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No46_3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No46_3' の値は DBNull です。", e)
                 End Try
@@ -331,7 +331,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No46_4() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No46_4Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No46_4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No46_4' の値は DBNull です。", e)
                 End Try
@@ -355,7 +355,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No47_1() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No47_1Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No47_1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No47_1' の値は DBNull です。", e)
                 End Try
@@ -379,7 +379,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No47_2() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No47_2Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No47_2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No47_2' の値は DBNull です。", e)
                 End Try
@@ -403,7 +403,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No47_3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No47_3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No47_3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No47_3' の値は DBNull です。", e)
                 End Try
@@ -427,7 +427,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No47_4() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No47_4Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No47_4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No47_4' の値は DBNull です。", e)
                 End Try
@@ -451,7 +451,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No48_1() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No48_1Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No48_1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No48_1' の値は DBNull です。", e)
                 End Try
@@ -475,7 +475,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No48_2() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No48_2Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No48_2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No48_2' の値は DBNull です。", e)
                 End Try
@@ -499,7 +499,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No48_3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No48_3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No48_3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No48_3' の値は DBNull です。", e)
                 End Try
@@ -523,7 +523,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No48_4() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No48_4Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No48_4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No48_4' の値は DBNull です。", e)
                 End Try
@@ -547,7 +547,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No49_1() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No49_1Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No49_1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No49_1' の値は DBNull です。", e)
                 End Try
@@ -571,7 +571,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No49_2() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No49_2Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No49_2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No49_2' の値は DBNull です。", e)
                 End Try
@@ -595,7 +595,7 @@ Partial Public Class HtsWB09x02Data
         Public Property No49_3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No49_3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB09x02.No49_3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB09x02' にある列 'No49_3' の値は DBNull です。", e)
                 End Try

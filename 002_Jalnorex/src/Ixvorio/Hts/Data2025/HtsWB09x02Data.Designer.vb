@@ -3,13 +3,13 @@ Option Explicit On
 
 Imports System
 Imports System.Data
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
 Imports System.Xml.Serialization
-Imports Jalnorex.Ixvorio.Framework.Common2.Data
+Imports Jalnorex.Pap05.Framework.Common2.Data
 
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB09x02Data
     Inherits DataSet
     

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB12x13Data
     Inherits Global.System.Data.DataSet
     
@@ -22,7 +22,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M1_No23() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M1_No23Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M1_No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M1_No23' の値は DBNull です。", e)
                 End Try
@@ -46,7 +46,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M1_No24() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M1_No24Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M1_No24Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M1_No24' の値は DBNull です。", e)
                 End Try
@@ -70,7 +70,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M1_No25() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M1_No25Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M1_No25Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M1_No25' の値は DBNull です。", e)
                 End Try
@@ -94,7 +94,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M1_No26() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M1_No26Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M1_No26Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M1_No26' の値は DBNull です。", e)
                 End Try
@@ -166,7 +166,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M2_No22() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No22Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No22Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M2_No22' の値は DBNull です。", e)
                 End Try
@@ -190,7 +190,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M2_No23() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No23Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M2_No23' の値は DBNull です。", e)
                 End Try
@@ -214,7 +214,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M2_No24() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No24Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No24Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M2_No24' の値は DBNull です。", e)
                 End Try
@@ -238,7 +238,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M2_No25() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No25Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No25Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M2_No25' の値は DBNull です。", e)
                 End Try
@@ -262,7 +262,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M2_No26() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No26Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No26Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M2_No26' の値は DBNull です。", e)
                 End Try
@@ -286,7 +286,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M2_No27() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No27Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M2_No27Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M2_No27' の値は DBNull です。", e)
                 End Try
@@ -358,7 +358,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M3_No22() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No22Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No22Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M3_No22' の値は DBNull です。", e)
                 End Try
@@ -382,7 +382,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M3_No23() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No23Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M3_No23' の値は DBNull です。", e)
                 End Try
@@ -406,7 +406,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M3_No24() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No24Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No24Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M3_No24' の値は DBNull です。", e)
                 End Try
@@ -430,7 +430,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M3_No25() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No25Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No25Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M3_No25' の値は DBNull です。", e)
                 End Try
@@ -454,7 +454,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M3_No26() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No26Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No26Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M3_No26' の値は DBNull です。", e)
                 End Try
@@ -478,7 +478,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M3_No27() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No27Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M3_No27Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M3_No27' の値は DBNull です。", e)
                 End Try
@@ -550,7 +550,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M4_No22() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M4_No22Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M4_No22Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M4_No22' の値は DBNull です。", e)
                 End Try
@@ -574,7 +574,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M4_No23() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M4_No23Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M4_No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M4_No23' の値は DBNull です。", e)
                 End Try
@@ -598,7 +598,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M4_No24() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M4_No24Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M4_No24Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M4_No24' の値は DBNull です。", e)
                 End Try

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB12x13Data
     Inherits Global.System.Data.DataSet
     
@@ -22,7 +22,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M33_No33() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M33_No33Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M33_No33Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M33_No33' の値は DBNull です。", e)
                 End Try
@@ -46,7 +46,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M33_No39() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M33_No39Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M33_No39Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M33_No39' の値は DBNull です。", e)
                 End Try
@@ -70,7 +70,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M33_No41() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M33_No41Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M33_No41Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M33_No41' の値は DBNull です。", e)
                 End Try
@@ -94,7 +94,7 @@ Partial Public Class HtsWB12x13Data
         Public Property M33_No42() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M33_No42Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.M33_No42Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'M33_No42' の値は DBNull です。", e)
                 End Try
@@ -118,7 +118,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No30() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No30Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No30Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No30' の値は DBNull です。", e)
                 End Try
@@ -142,7 +142,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No31() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No31Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No31Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No31' の値は DBNull です。", e)
                 End Try
@@ -166,7 +166,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No32() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No32Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No32Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No32' の値は DBNull です。", e)
                 End Try
@@ -190,7 +190,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No33() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No33Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No33Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No33' の値は DBNull です。", e)
                 End Try
@@ -214,7 +214,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No34() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No34Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No34Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No34' の値は DBNull です。", e)
                 End Try
@@ -238,7 +238,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No35() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No35Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No35Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No35' の値は DBNull です。", e)
                 End Try
@@ -262,7 +262,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No36() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No36Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No36Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No36' の値は DBNull です。", e)
                 End Try
@@ -286,7 +286,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No37() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No37Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No37Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No37' の値は DBNull です。", e)
                 End Try
@@ -310,7 +310,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No38() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No38Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No38Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No38' の値は DBNull です。", e)
                 End Try
@@ -334,7 +334,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No39() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No39Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No39Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No39' の値は DBNull です。", e)
                 End Try
@@ -358,7 +358,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No40() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No40Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No40Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No40' の値は DBNull です。", e)
                 End Try
@@ -382,7 +382,7 @@ Partial Public Class HtsWB12x13Data
         Public Property Kei_No42() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No42Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB12x13.Kei_No42Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'Kei_No42' の値は DBNull です。", e)
                 End Try
@@ -430,7 +430,7 @@ Partial Public Class HtsWB12x13Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB12x13.LastUpdateUserIDColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB12x13.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB12x13' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -988,7 +988,7 @@ Public Class HtsWB13x03Data
 
         Public Property JimushoID() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x03.JimushoIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x03.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsWB13x03.JimushoIDColumn.ColumnName) = value
@@ -1008,7 +1008,7 @@ Public Class HtsWB13x03Data
 
         Public Property NaibuID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB13x03.NaibuIDColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB13x03.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsWB13x03.NaibuIDColumn.ColumnName) = value
@@ -1028,7 +1028,7 @@ Public Class HtsWB13x03Data
 
         Public Property PageNumber() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB13x03.PageNumberColumn.ColumnName))
+                Return Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB13x03.PageNumberColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsWB13x03.PageNumberColumn.ColumnName) = value
@@ -1049,7 +1049,7 @@ Public Class HtsWB13x03Data
         Public Property No01() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x03.No01Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x03.No01Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No01' の値は DBNull です。", e)
                 End Try
@@ -1073,7 +1073,7 @@ Public Class HtsWB13x03Data
         Public Property No02() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x03.No02Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x03.No02Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No02' の値は DBNull です。", e)
                 End Try
@@ -1169,7 +1169,7 @@ Public Class HtsWB13x03Data
         Public Property No06() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No06Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No06Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No06' の値は DBNull です。", e)
                 End Try
@@ -1193,7 +1193,7 @@ Public Class HtsWB13x03Data
         Public Property No07() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No07Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No07Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No07' の値は DBNull です。", e)
                 End Try
@@ -1217,7 +1217,7 @@ Public Class HtsWB13x03Data
         Public Property No08() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No08Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No08Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No08' の値は DBNull です。", e)
                 End Try
@@ -1241,7 +1241,7 @@ Public Class HtsWB13x03Data
         Public Property No09() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No09Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No09Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No09' の値は DBNull です。", e)
                 End Try
@@ -1265,7 +1265,7 @@ Public Class HtsWB13x03Data
         Public Property No10() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No10Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No10' の値は DBNull です。", e)
                 End Try
@@ -1289,7 +1289,7 @@ Public Class HtsWB13x03Data
         Public Property No11() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No11Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No11' の値は DBNull です。", e)
                 End Try
@@ -1313,7 +1313,7 @@ Public Class HtsWB13x03Data
         Public Property No12() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No12Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No12' の値は DBNull です。", e)
                 End Try
@@ -1337,7 +1337,7 @@ Public Class HtsWB13x03Data
         Public Property No13() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No13Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No13' の値は DBNull です。", e)
                 End Try
@@ -1361,7 +1361,7 @@ Public Class HtsWB13x03Data
         Public Property No14() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No14Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No14' の値は DBNull です。", e)
                 End Try
@@ -1385,7 +1385,7 @@ Public Class HtsWB13x03Data
         Public Property No15() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No15Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No15Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No15' の値は DBNull です。", e)
                 End Try
@@ -1409,7 +1409,7 @@ Public Class HtsWB13x03Data
         Public Property No16() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No16Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No16' の値は DBNull です。", e)
                 End Try
@@ -1433,7 +1433,7 @@ Public Class HtsWB13x03Data
         Public Property No17() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No17Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No17Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No17' の値は DBNull です。", e)
                 End Try
@@ -1457,7 +1457,7 @@ Public Class HtsWB13x03Data
         Public Property No18() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No18Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No18' の値は DBNull です。", e)
                 End Try
@@ -1481,7 +1481,7 @@ Public Class HtsWB13x03Data
         Public Property No19() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No19Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No19' の値は DBNull です。", e)
                 End Try
@@ -1505,7 +1505,7 @@ Public Class HtsWB13x03Data
         Public Property No20() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No20Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No20' の値は DBNull です。", e)
                 End Try
@@ -1529,7 +1529,7 @@ Public Class HtsWB13x03Data
         Public Property No21() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No21Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No21Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No21' の値は DBNull です。", e)
                 End Try
@@ -1553,7 +1553,7 @@ Public Class HtsWB13x03Data
         Public Property No22() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No22Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No22Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No22' の値は DBNull です。", e)
                 End Try
@@ -1577,7 +1577,7 @@ Public Class HtsWB13x03Data
         Public Property No23() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No23Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No23' の値は DBNull です。", e)
                 End Try
@@ -1601,7 +1601,7 @@ Public Class HtsWB13x03Data
         Public Property No24() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No24Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No24Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No24' の値は DBNull です。", e)
                 End Try
@@ -1625,7 +1625,7 @@ Public Class HtsWB13x03Data
         Public Property No25() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No25Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No25Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No25' の値は DBNull です。", e)
                 End Try
@@ -1649,7 +1649,7 @@ Public Class HtsWB13x03Data
         Public Property No26() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No26Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x03.No26Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'No26' の値は DBNull です。", e)
                 End Try
@@ -1697,7 +1697,7 @@ Public Class HtsWB13x03Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x03.LastUpdateUserIDColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x03.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x03' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1327,7 +1327,7 @@ Partial Public Class HtsWB13x04Data
         
         Public Property JimushoID() As String
             Get
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.JimushoIDColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsWB13x04.JimushoIDColumn.ColumnName) = value
@@ -1347,7 +1347,7 @@ Partial Public Class HtsWB13x04Data
         
         Public Property NaibuID() As Integer
             Get
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB13x04.NaibuIDColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB13x04.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsWB13x04.NaibuIDColumn.ColumnName) = value
@@ -1367,7 +1367,7 @@ Partial Public Class HtsWB13x04Data
         
         Public Property PageNumber() As Integer
             Get
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB13x04.PageNumberColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWB13x04.PageNumberColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsWB13x04.PageNumberColumn.ColumnName) = value
@@ -1388,7 +1388,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No01() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.No01Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.No01Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No01' の値は DBNull です。", e)
                 End Try
@@ -1436,7 +1436,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No03() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.No03Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.No03Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No03' の値は DBNull です。", e)
                 End Try
@@ -1460,7 +1460,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No04() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No04Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No04' の値は DBNull です。", e)
                 End Try
@@ -1484,7 +1484,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No05() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No05Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No05Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No05' の値は DBNull です。", e)
                 End Try
@@ -1508,7 +1508,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No06() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No06Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No06Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No06' の値は DBNull です。", e)
                 End Try
@@ -1532,7 +1532,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No07() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No07Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No07Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No07' の値は DBNull です。", e)
                 End Try
@@ -1556,7 +1556,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No08() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No08Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No08Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No08' の値は DBNull です。", e)
                 End Try
@@ -1580,7 +1580,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No09() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No09Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No09Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No09' の値は DBNull です。", e)
                 End Try
@@ -1604,7 +1604,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No10() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No10Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No10' の値は DBNull です。", e)
                 End Try
@@ -1628,7 +1628,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No11() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No11Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No11' の値は DBNull です。", e)
                 End Try
@@ -1652,7 +1652,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No12() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No12Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No12' の値は DBNull です。", e)
                 End Try
@@ -1676,7 +1676,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No13() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No13Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No13' の値は DBNull です。", e)
                 End Try
@@ -1700,7 +1700,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No14() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No14Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No14' の値は DBNull です。", e)
                 End Try
@@ -1724,7 +1724,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No15() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No15Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No15Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No15' の値は DBNull です。", e)
                 End Try
@@ -1748,7 +1748,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No16() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No16Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No16' の値は DBNull です。", e)
                 End Try
@@ -1772,7 +1772,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No17() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No17Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No17Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No17' の値は DBNull です。", e)
                 End Try
@@ -1796,7 +1796,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No18() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No18Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No18' の値は DBNull です。", e)
                 End Try
@@ -1820,7 +1820,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No19() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No19Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No19' の値は DBNull です。", e)
                 End Try
@@ -1844,7 +1844,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No20() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No20Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No20' の値は DBNull です。", e)
                 End Try
@@ -1868,7 +1868,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No21() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No21Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No21Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No21' の値は DBNull です。", e)
                 End Try
@@ -1892,7 +1892,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No22() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No22Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No22Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No22' の値は DBNull です。", e)
                 End Try
@@ -1916,7 +1916,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No23() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No23Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No23' の値は DBNull です。", e)
                 End Try
@@ -1940,7 +1940,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No24() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.No24Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.No24Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No24' の値は DBNull です。", e)
                 End Try
@@ -1964,7 +1964,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No25() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No25Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No25Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No25' の値は DBNull です。", e)
                 End Try
@@ -1988,7 +1988,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No26() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No26Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No26Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No26' の値は DBNull です。", e)
                 End Try
@@ -2012,7 +2012,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No27() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No27Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No27Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No27' の値は DBNull です。", e)
                 End Try
@@ -2036,7 +2036,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No28() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No28Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No28Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No28' の値は DBNull です。", e)
                 End Try
@@ -2060,7 +2060,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No29() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No29Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No29Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No29' の値は DBNull です。", e)
                 End Try
@@ -2084,7 +2084,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No30() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No30Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No30Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No30' の値は DBNull です。", e)
                 End Try
@@ -2108,7 +2108,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No31() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No31Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No31Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No31' の値は DBNull です。", e)
                 End Try
@@ -2132,7 +2132,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No32() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No32Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No32Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No32' の値は DBNull です。", e)
                 End Try
@@ -2156,7 +2156,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No33() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No33Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No33Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No33' の値は DBNull です。", e)
                 End Try
@@ -2180,7 +2180,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No34() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No34Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No34Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No34' の値は DBNull です。", e)
                 End Try
@@ -2204,7 +2204,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No35() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No35Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No35Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No35' の値は DBNull です。", e)
                 End Try
@@ -2228,7 +2228,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No36() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No36Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No36Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No36' の値は DBNull です。", e)
                 End Try
@@ -2252,7 +2252,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No37() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No37Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No37Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No37' の値は DBNull です。", e)
                 End Try
@@ -2276,7 +2276,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No38() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No38Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No38Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No38' の値は DBNull です。", e)
                 End Try
@@ -2300,7 +2300,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No39() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No39Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No39Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No39' の値は DBNull です。", e)
                 End Try
@@ -2324,7 +2324,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No40() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No40Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No40Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No40' の値は DBNull です。", e)
                 End Try
@@ -2348,7 +2348,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No41() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No41Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No41Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No41' の値は DBNull です。", e)
                 End Try
@@ -2372,7 +2372,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No42() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.No42Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.No42Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No42' の値は DBNull です。", e)
                 End Try
@@ -2396,7 +2396,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No43() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No43Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No43Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No43' の値は DBNull です。", e)
                 End Try
@@ -2420,7 +2420,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No44() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No44Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No44Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No44' の値は DBNull です。", e)
                 End Try
@@ -2444,7 +2444,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No45() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No45Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No45Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No45' の値は DBNull です。", e)
                 End Try
@@ -2468,7 +2468,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No46() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No46Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No46Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No46' の値は DBNull です。", e)
                 End Try
@@ -2492,7 +2492,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No47() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No47Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No47Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No47' の値は DBNull です。", e)
                 End Try
@@ -2516,7 +2516,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No48() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No48Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No48Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No48' の値は DBNull です。", e)
                 End Try
@@ -2540,7 +2540,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No49() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No49Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No49Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No49' の値は DBNull です。", e)
                 End Try
@@ -2564,7 +2564,7 @@ Partial Public Class HtsWB13x04Data
         Public Property No50() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No50Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x04.No50Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'No50' の値は DBNull です。", e)
                 End Try
@@ -2612,7 +2612,7 @@ Partial Public Class HtsWB13x04Data
         Public Property LastUpdateUserID() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.LastUpdateUserIDColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x04.LastUpdateUserIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x04' にある列 'LastUpdateUserID' の値は DBNull です。", e)
                 End Try

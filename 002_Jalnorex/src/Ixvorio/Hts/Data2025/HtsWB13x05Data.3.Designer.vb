@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB13x05Data
     Inherits Global.System.Data.DataSet
     
@@ -46,7 +46,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No16() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No16Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No16' の値は DBNull です。", e)
                 End Try
@@ -142,7 +142,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No20() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No20Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No20' の値は DBNull です。", e)
                 End Try
@@ -166,7 +166,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No21() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No21Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No21Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No21' の値は DBNull です。", e)
                 End Try
@@ -190,7 +190,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No22() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No22Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No22Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No22' の値は DBNull です。", e)
                 End Try
@@ -214,7 +214,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No23() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No23Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No23' の値は DBNull です。", e)
                 End Try
@@ -238,7 +238,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No24() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No24Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No24Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No24' の値は DBNull です。", e)
                 End Try
@@ -262,7 +262,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No25() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No25Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No25Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No25' の値は DBNull です。", e)
                 End Try
@@ -286,7 +286,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No26() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No26Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No26Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No26' の値は DBNull です。", e)
                 End Try
@@ -310,7 +310,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No27() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No27Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No27Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No27' の値は DBNull です。", e)
                 End Try
@@ -334,7 +334,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No28() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No28Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No28Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No28' の値は DBNull です。", e)
                 End Try
@@ -358,7 +358,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No29() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No29Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No29Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No29' の値は DBNull です。", e)
                 End Try
@@ -382,7 +382,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No30() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No30Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No30Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No30' の値は DBNull です。", e)
                 End Try
@@ -406,7 +406,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M1_No31() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No31Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M1_No31Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M1_No31' の値は DBNull です。", e)
                 End Try
@@ -430,7 +430,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M2_No01() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M2_No01Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M2_No01Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M2_No01' の値は DBNull です。", e)
                 End Try
@@ -454,7 +454,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M2_No02() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M2_No02Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M2_No02Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M2_No02' の値は DBNull です。", e)
                 End Try
@@ -502,7 +502,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M2_No04() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M2_No04Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M2_No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M2_No04' の値は DBNull です。", e)
                 End Try
@@ -526,7 +526,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M2_No05() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M2_No05Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M2_No05Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M2_No05' の値は DBNull です。", e)
                 End Try
@@ -574,7 +574,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M2_No07() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M2_No07Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M2_No07Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M2_No07' の値は DBNull です。", e)
                 End Try
@@ -598,7 +598,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M2_No08() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M2_No08Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M2_No08Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M2_No08' の値は DBNull です。", e)
                 End Try

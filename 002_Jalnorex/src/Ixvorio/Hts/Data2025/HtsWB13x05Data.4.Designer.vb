@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB13x05Data
     Inherits Global.System.Data.DataSet
     
@@ -46,7 +46,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No04() As String
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M3_No04Column.ColumnName)),String)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M3_No04Column.ColumnName)),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No04' の値は DBNull です。", e)
                 End Try
@@ -70,7 +70,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No05() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No05Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No05Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No05' の値は DBNull です。", e)
                 End Try
@@ -118,7 +118,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No07() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No07Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No07Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No07' の値は DBNull です。", e)
                 End Try
@@ -142,7 +142,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No08() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No08Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No08Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No08' の値は DBNull です。", e)
                 End Try
@@ -166,7 +166,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No09() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No09Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No09Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No09' の値は DBNull です。", e)
                 End Try
@@ -190,7 +190,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No10() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No10Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No10Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No10' の値は DBNull です。", e)
                 End Try
@@ -214,7 +214,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No11() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No11Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No11Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No11' の値は DBNull です。", e)
                 End Try
@@ -238,7 +238,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No12() As String
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M3_No12Column.ColumnName)),String)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M3_No12Column.ColumnName)),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No12' の値は DBNull です。", e)
                 End Try
@@ -262,7 +262,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No13() As String
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M3_No13Column.ColumnName)),String)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M3_No13Column.ColumnName)),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No13' の値は DBNull です。", e)
                 End Try
@@ -286,7 +286,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No14() As String
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M3_No14Column.ColumnName)),String)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M3_No14Column.ColumnName)),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No14' の値は DBNull です。", e)
                 End Try
@@ -334,7 +334,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No16() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No16Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No16Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No16' の値は DBNull です。", e)
                 End Try
@@ -430,7 +430,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No20() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No20Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No20Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No20' の値は DBNull です。", e)
                 End Try
@@ -454,7 +454,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No21() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No21Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No21Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No21' の値は DBNull です。", e)
                 End Try
@@ -478,7 +478,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No22() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No22Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No22Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No22' の値は DBNull です。", e)
                 End Try
@@ -502,7 +502,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No23() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No23Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No23Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No23' の値は DBNull です。", e)
                 End Try
@@ -526,7 +526,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No24() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No24Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No24Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No24' の値は DBNull です。", e)
                 End Try
@@ -550,7 +550,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No25() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No25Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No25Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No25' の値は DBNull です。", e)
                 End Try
@@ -574,7 +574,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No26() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No26Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No26Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No26' の値は DBNull です。", e)
                 End Try
@@ -598,7 +598,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No27() As Decimal
             Get
                 Try 
-                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No27Column.ColumnName)),Decimal)
+                    Return CType(Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No27Column.ColumnName)),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No27' の値は DBNull です。", e)
                 End Try

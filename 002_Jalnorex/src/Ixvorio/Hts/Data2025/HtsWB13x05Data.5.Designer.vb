@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB13x05Data
     Inherits Global.System.Data.DataSet
     
@@ -19,7 +19,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No28() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No28Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No28Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No28' の値は DBNull です。", e)
                 End Try
@@ -43,7 +43,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No29() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No29Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No29Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No29' の値は DBNull です。", e)
                 End Try
@@ -67,7 +67,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No30() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No30Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No30Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No30' の値は DBNull です。", e)
                 End Try
@@ -91,7 +91,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M3_No31() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No31Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M3_No31Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M3_No31' の値は DBNull です。", e)
                 End Try
@@ -115,7 +115,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No01() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No01Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No01Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No01' の値は DBNull です。", e)
                 End Try
@@ -139,7 +139,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No02() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No02Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No02Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No02' の値は DBNull です。", e)
                 End Try
@@ -187,7 +187,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No04() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No04Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No04' の値は DBNull です。", e)
                 End Try
@@ -211,7 +211,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No05() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No05Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No05Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No05' の値は DBNull です。", e)
                 End Try
@@ -259,7 +259,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No07() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No07Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No07Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No07' の値は DBNull です。", e)
                 End Try
@@ -283,7 +283,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No08() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No08Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No08Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No08' の値は DBNull です。", e)
                 End Try
@@ -307,7 +307,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No09() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No09Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No09Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No09' の値は DBNull です。", e)
                 End Try
@@ -331,7 +331,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No10() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No10Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No10' の値は DBNull です。", e)
                 End Try
@@ -355,7 +355,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No11() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No11Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No11' の値は DBNull です。", e)
                 End Try
@@ -379,7 +379,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No12() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No12Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No12' の値は DBNull です。", e)
                 End Try
@@ -403,7 +403,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No13() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No13Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No13' の値は DBNull です。", e)
                 End Try
@@ -427,7 +427,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No14() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No14Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB13x05.M4_No14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No14' の値は DBNull です。", e)
                 End Try
@@ -475,7 +475,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No16() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No16Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No16' の値は DBNull です。", e)
                 End Try
@@ -571,7 +571,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No20() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No20Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No20' の値は DBNull です。", e)
                 End Try
@@ -595,7 +595,7 @@ Partial Public Class HtsWB13x05Data
         Public Property M4_No21() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No21Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB13x05.M4_No21Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB13x05' にある列 'M4_No21' の値は DBNull です。", e)
                 End Try

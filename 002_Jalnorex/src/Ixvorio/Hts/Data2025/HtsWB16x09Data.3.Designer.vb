@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB16x09Data
     Inherits Global.System.Data.DataSet
     
@@ -13,7 +13,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M3_No20() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No20Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M3_No20' の値は DBNull です。", e)
                 End Try
@@ -37,7 +37,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M3_No21() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No21Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No21Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M3_No21' の値は DBNull です。", e)
                 End Try
@@ -109,7 +109,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M3_No23() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No23Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M3_No23' の値は DBNull です。", e)
                 End Try
@@ -133,7 +133,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M3_No24() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No24Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No24Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M3_No24' の値は DBNull です。", e)
                 End Try
@@ -157,7 +157,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M3_No25() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No25Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No25Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M3_No25' の値は DBNull です。", e)
                 End Try
@@ -181,7 +181,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M3_No26() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No26Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No26Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M3_No26' の値は DBNull です。", e)
                 End Try
@@ -205,7 +205,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M3_No27() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No27Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No27Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M3_No27' の値は DBNull です。", e)
                 End Try
@@ -229,7 +229,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M3_No28() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No28Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M3_No28Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M3_No28' の値は DBNull です。", e)
                 End Try
@@ -253,7 +253,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No07() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No07Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No07Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No07' の値は DBNull です。", e)
                 End Try
@@ -277,7 +277,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No08() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No08Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No08Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No08' の値は DBNull です。", e)
                 End Try
@@ -301,7 +301,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No09_U_Moji() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB16x09.M4_No09_U_MojiColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB16x09.M4_No09_U_MojiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No09_U_Moji' の値は DBNull です。", e)
                 End Try
@@ -325,7 +325,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No09_U() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No09_UColumn.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No09_UColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No09_U' の値は DBNull です。", e)
                 End Try
@@ -349,7 +349,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No09() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No09Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No09Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No09' の値は DBNull です。", e)
                 End Try
@@ -373,7 +373,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No10() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No10Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No10' の値は DBNull です。", e)
                 End Try
@@ -397,7 +397,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No11() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No11Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No11' の値は DBNull です。", e)
                 End Try
@@ -421,7 +421,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No12() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No12Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No12' の値は DBNull です。", e)
                 End Try
@@ -445,7 +445,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No13() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No13Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No13' の値は DBNull です。", e)
                 End Try
@@ -469,7 +469,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No14() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No14Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No14' の値は DBNull です。", e)
                 End Try
@@ -493,7 +493,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No15() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No15Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No15Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No15' の値は DBNull です。", e)
                 End Try
@@ -517,7 +517,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No16() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No16Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No16' の値は DBNull です。", e)
                 End Try
@@ -541,7 +541,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No17() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No17Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No17Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No17' の値は DBNull です。", e)
                 End Try
@@ -565,7 +565,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No18() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No18Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No18' の値は DBNull です。", e)
                 End Try
@@ -589,7 +589,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M4_No19() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No19Column.ColumnName))
+                    Return Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M4_No19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M4_No19' の値は DBNull です。", e)
                 End Try

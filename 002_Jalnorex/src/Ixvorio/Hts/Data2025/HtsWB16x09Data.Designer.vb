@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB16x09Data
     Inherits Global.System.Data.DataSet
     
@@ -10,7 +10,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No06() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB16x09.M2_No06Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB16x09.M2_No06Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No06' の値は DBNull です。", e)
                 End Try
@@ -34,7 +34,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No07() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No07Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No07Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No07' の値は DBNull です。", e)
                 End Try
@@ -58,7 +58,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No08() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No08Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No08Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No08' の値は DBNull です。", e)
                 End Try
@@ -82,7 +82,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No09_U_Moji() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB16x09.M2_No09_U_MojiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB16x09.M2_No09_U_MojiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No09_U_Moji' の値は DBNull です。", e)
                 End Try
@@ -106,7 +106,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No09_U() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No09_UColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No09_UColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No09_U' の値は DBNull です。", e)
                 End Try
@@ -130,7 +130,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No09() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No09Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No09Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No09' の値は DBNull です。", e)
                 End Try
@@ -154,7 +154,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No10() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No10Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No10' の値は DBNull です。", e)
                 End Try
@@ -178,7 +178,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No11() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No11Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No11' の値は DBNull です。", e)
                 End Try
@@ -202,7 +202,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No12() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No12Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No12' の値は DBNull です。", e)
                 End Try
@@ -226,7 +226,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No13() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No13Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No13' の値は DBNull です。", e)
                 End Try
@@ -250,7 +250,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No14() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No14Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No14' の値は DBNull です。", e)
                 End Try
@@ -274,7 +274,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No15() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No15Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No15Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No15' の値は DBNull です。", e)
                 End Try
@@ -298,7 +298,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No16() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No16Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No16' の値は DBNull です。", e)
                 End Try
@@ -322,7 +322,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No17() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No17Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No17Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No17' の値は DBNull です。", e)
                 End Try
@@ -346,7 +346,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No18() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No18Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No18' の値は DBNull です。", e)
                 End Try
@@ -370,7 +370,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No19() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No19Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No19' の値は DBNull です。", e)
                 End Try
@@ -394,7 +394,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No20() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No20Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No20' の値は DBNull です。", e)
                 End Try
@@ -418,7 +418,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No21() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No21Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No21Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No21' の値は DBNull です。", e)
                 End Try
@@ -490,7 +490,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No23() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No23Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No23' の値は DBNull です。", e)
                 End Try
@@ -514,7 +514,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No24() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No24Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No24Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No24' の値は DBNull です。", e)
                 End Try
@@ -538,7 +538,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No25() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No25Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No25Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No25' の値は DBNull です。", e)
                 End Try
@@ -562,7 +562,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No26() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No26Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No26Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No26' の値は DBNull です。", e)
                 End Try
@@ -586,7 +586,7 @@ Partial Public Class HtsWB16x09Data
         Public Property M2_No27() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No27Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB16x09.M2_No27Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB16x09' にある列 'M2_No27' の値は DBNull です。", e)
                 End Try

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB17x04Data
     Inherits Global.System.Data.DataSet
     
@@ -24,7 +24,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No20_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No20_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No20_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No20_Under' の値は DBNull です。", e)
                 End Try
@@ -48,7 +48,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No21() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No21Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No21Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No21' の値は DBNull です。", e)
                 End Try
@@ -72,7 +72,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No22_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No22_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No22_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No22_Over' の値は DBNull です。", e)
                 End Try
@@ -96,7 +96,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No22_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No22_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No22_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No22_Under' の値は DBNull です。", e)
                 End Try
@@ -120,7 +120,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No23() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No23Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No23' の値は DBNull です。", e)
                 End Try
@@ -144,7 +144,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No24_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No24_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No24_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No24_Over' の値は DBNull です。", e)
                 End Try
@@ -168,7 +168,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No24_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No24_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No24_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No24_Under' の値は DBNull です。", e)
                 End Try
@@ -192,7 +192,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No25() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No25Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No25Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No25' の値は DBNull です。", e)
                 End Try
@@ -216,7 +216,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No26_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No26_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No26_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No26_Over' の値は DBNull です。", e)
                 End Try
@@ -240,7 +240,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No26_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No26_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No26_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No26_Under' の値は DBNull です。", e)
                 End Try
@@ -264,7 +264,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No27() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No27Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No27Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No27' の値は DBNull です。", e)
                 End Try
@@ -288,7 +288,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No28_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No28_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No28_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No28_Over' の値は DBNull です。", e)
                 End Try
@@ -312,7 +312,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No28_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No28_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No28_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No28_Under' の値は DBNull です。", e)
                 End Try
@@ -336,7 +336,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No29() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No29Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No29Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No29' の値は DBNull です。", e)
                 End Try
@@ -360,7 +360,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No30_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No30_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No30_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No30_Over' の値は DBNull です。", e)
                 End Try
@@ -384,7 +384,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No30_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No30_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No30_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No30_Under' の値は DBNull です。", e)
                 End Try
@@ -408,7 +408,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No31() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No31Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No31Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No31' の値は DBNull です。", e)
                 End Try
@@ -432,7 +432,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No32_Ari() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsWB17x04.M1_No32_AriColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsWB17x04.M1_No32_AriColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No32_Ari' の値は DBNull です。", e)
                 End Try
@@ -456,7 +456,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No32_Nashi() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsWB17x04.M1_No32_NashiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsWB17x04.M1_No32_NashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No32_Nashi' の値は DBNull です。", e)
                 End Try
@@ -480,7 +480,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M2_No01() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No01Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No01Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No01' の値は DBNull です。", e)
                 End Try
@@ -504,7 +504,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M2_No02() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No02Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No02Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No02' の値は DBNull です。", e)
                 End Try
@@ -528,7 +528,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M2_No03() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No03Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No03Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No03' の値は DBNull です。", e)
                 End Try
@@ -552,7 +552,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M2_No04() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No04Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No04' の値は DBNull です。", e)
                 End Try
@@ -576,7 +576,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M2_No05() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No05Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No05Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No05' の値は DBNull です。", e)
                 End Try

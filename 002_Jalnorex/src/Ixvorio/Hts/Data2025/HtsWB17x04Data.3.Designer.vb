@@ -1,13 +1,13 @@
 Option Strict Off
 Option Explicit On
 
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
 Imports System.Data.SqlClient
 Imports System.Data
-Imports Jalnorex.Ixvorio.Common2.Data
+Imports Jalnorex.Pap05.Common2.Data
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB17x04Data
     Inherits Global.System.Data.DataSet
 

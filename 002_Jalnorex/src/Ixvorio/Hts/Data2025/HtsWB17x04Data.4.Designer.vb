@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 	
 Partial Public Class HtsWB17x04Data
 	Inherits Global.System.Data.DataSet
@@ -24,7 +24,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No16_Under() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No16_UnderColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No16_UnderColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No16_Under' の値は DBNull です。", e)
 				End Try
@@ -48,7 +48,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No16_Under_Tani() As String
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No16_Under_TaniColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No16_Under_TaniColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No16_Under_Tani' の値は DBNull です。", e)
 				End Try
@@ -72,7 +72,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No17_Over() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No17_OverColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No17_OverColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No17_Over' の値は DBNull です。", e)
 				End Try
@@ -96,7 +96,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No17_Under() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No17_UnderColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No17_UnderColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No17_Under' の値は DBNull です。", e)
 				End Try
@@ -120,7 +120,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No17_Under_Tani() As String
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No17_Under_TaniColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No17_Under_TaniColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No17_Under_Tani' の値は DBNull です。", e)
 				End Try
@@ -144,7 +144,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No18_Over() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No18_OverColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No18_OverColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No18_Over' の値は DBNull です。", e)
 				End Try
@@ -168,7 +168,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No18_Under() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No18_UnderColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No18_UnderColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No18_Under' の値は DBNull です。", e)
 				End Try
@@ -192,7 +192,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No19() As String
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No19Column.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No19Column.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No19' の値は DBNull です。", e)
 				End Try
@@ -216,7 +216,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No20_Over() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No20_OverColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No20_OverColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No20_Over' の値は DBNull です。", e)
 				End Try
@@ -240,7 +240,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No20_Under() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No20_UnderColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No20_UnderColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No20_Under' の値は DBNull です。", e)
 				End Try
@@ -264,7 +264,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No21() As String
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No21Column.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No21Column.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No21' の値は DBNull です。", e)
 				End Try
@@ -288,7 +288,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No22_Over() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No22_OverColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No22_OverColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No22_Over' の値は DBNull です。", e)
 				End Try
@@ -312,7 +312,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No22_Under() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No22_UnderColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No22_UnderColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No22_Under' の値は DBNull です。", e)
 				End Try
@@ -336,7 +336,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No23() As String
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No23Column.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No23Column.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No23' の値は DBNull です。", e)
 				End Try
@@ -360,7 +360,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No24_Over() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No24_OverColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No24_OverColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No24_Over' の値は DBNull です。", e)
 				End Try
@@ -384,7 +384,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No24_Under() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No24_UnderColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No24_UnderColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No24_Under' の値は DBNull です。", e)
 				End Try
@@ -408,7 +408,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No25() As String
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No25Column.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No25Column.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No25' の値は DBNull です。", e)
 				End Try
@@ -432,7 +432,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No26_Over() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No26_OverColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No26_OverColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No26_Over' の値は DBNull です。", e)
 				End Try
@@ -456,7 +456,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No26_Under() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No26_UnderColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No26_UnderColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No26_Under' の値は DBNull です。", e)
 				End Try
@@ -480,7 +480,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No27() As String
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No27Column.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No27Column.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No27' の値は DBNull です。", e)
 				End Try
@@ -504,7 +504,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No28_Over() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No28_OverColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No28_OverColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No28_Over' の値は DBNull です。", e)
 				End Try
@@ -528,7 +528,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No28_Under() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No28_UnderColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No28_UnderColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No28_Under' の値は DBNull です。", e)
 				End Try
@@ -552,7 +552,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No29() As String
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No29Column.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No29Column.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No29' の値は DBNull です。", e)
 				End Try
@@ -576,7 +576,7 @@ Partial Public Class HtsWB17x04Data
 		Public Property M2_No30_Over() As Decimal
 			Get
 				Try
-					Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No30_OverColumn.ColumnName))
+					Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No30_OverColumn.ColumnName))
 				Catch e As Global.System.InvalidCastException
 					Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No30_Over' の値は DBNull です。", e)
 				End Try

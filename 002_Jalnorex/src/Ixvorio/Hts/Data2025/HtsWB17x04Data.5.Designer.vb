@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB17x04Data
     Inherits Global.System.Data.DataSet
     
@@ -19,7 +19,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M2_No30_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No30_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M2_No30_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No30_Under' の値は DBNull です。", e)
                 End Try
@@ -43,7 +43,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M2_No31() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No31Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M2_No31Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No31' の値は DBNull です。", e)
                 End Try
@@ -67,7 +67,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M2_No32_Ari() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsWB17x04.M2_No32_AriColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsWB17x04.M2_No32_AriColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No32_Ari' の値は DBNull です。", e)
                 End Try
@@ -91,7 +91,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M2_No32_Nashi() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsWB17x04.M2_No32_NashiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsWB17x04.M2_No32_NashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M2_No32_Nashi' の値は DBNull です。", e)
                 End Try
@@ -115,7 +115,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No01() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No01Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No01Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No01' の値は DBNull です。", e)
                 End Try
@@ -139,7 +139,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No02() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No02Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No02Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No02' の値は DBNull です。", e)
                 End Try
@@ -163,7 +163,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No03() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No03Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No03Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No03' の値は DBNull です。", e)
                 End Try
@@ -187,7 +187,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No04() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No04Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No04Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No04' の値は DBNull です。", e)
                 End Try
@@ -211,7 +211,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No05() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No05Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No05Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No05' の値は DBNull です。", e)
                 End Try
@@ -235,7 +235,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No06() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No06Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No06Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No06' の値は DBNull です。", e)
                 End Try
@@ -259,7 +259,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No06_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No06_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No06_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No06_Tani' の値は DBNull です。", e)
                 End Try
@@ -283,7 +283,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No07() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No07Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No07Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No07' の値は DBNull です。", e)
                 End Try
@@ -307,7 +307,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No08_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No08_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No08_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No08_Over' の値は DBNull です。", e)
                 End Try
@@ -331,7 +331,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No08_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No08_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No08_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No08_Under' の値は DBNull です。", e)
                 End Try
@@ -355,7 +355,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No09_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No09_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No09_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No09_Over' の値は DBNull です。", e)
                 End Try
@@ -379,7 +379,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No09_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No09_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No09_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No09_Under' の値は DBNull です。", e)
                 End Try
@@ -403,7 +403,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No10_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No10_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No10_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No10_Over' の値は DBNull です。", e)
                 End Try
@@ -427,7 +427,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No10_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No10_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No10_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No10_Under' の値は DBNull です。", e)
                 End Try
@@ -499,7 +499,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No12_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No12_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No12_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No12_Over' の値は DBNull です。", e)
                 End Try
@@ -523,7 +523,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No12_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No12_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No12_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No12_Under' の値は DBNull です。", e)
                 End Try
@@ -547,7 +547,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No12_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No12_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No12_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No12_Under_Tani' の値は DBNull です。", e)
                 End Try
@@ -571,7 +571,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No13_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No13_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No13_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No13_Over' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB17x04Data
     Inherits Global.System.Data.DataSet
     
@@ -19,7 +19,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No13_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No13_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No13_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No13_Under' の値は DBNull です。", e)
                 End Try
@@ -43,7 +43,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No13_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No13_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No13_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No13_Under_Tani' の値は DBNull です。", e)
                 End Try
@@ -67,7 +67,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No14_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No14_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No14_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No14_Over' の値は DBNull です。", e)
                 End Try
@@ -91,7 +91,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No14_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No14_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No14_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No14_Under' の値は DBNull です。", e)
                 End Try
@@ -115,7 +115,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No14_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No14_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No14_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No14_Under_Tani' の値は DBNull です。", e)
                 End Try
@@ -139,7 +139,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No15_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No15_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No15_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No15_Over' の値は DBNull です。", e)
                 End Try
@@ -163,7 +163,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No15_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No15_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No15_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No15_Under' の値は DBNull です。", e)
                 End Try
@@ -187,7 +187,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No15_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No15_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No15_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No15_Under_Tani' の値は DBNull です。", e)
                 End Try
@@ -211,7 +211,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No16_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No16_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No16_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No16_Over' の値は DBNull です。", e)
                 End Try
@@ -235,7 +235,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No16_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No16_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No16_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No16_Under' の値は DBNull です。", e)
                 End Try
@@ -259,7 +259,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No16_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No16_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No16_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No16_Under_Tani' の値は DBNull です。", e)
                 End Try
@@ -283,7 +283,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No17_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No17_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No17_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No17_Over' の値は DBNull です。", e)
                 End Try
@@ -307,7 +307,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No17_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No17_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No17_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No17_Under' の値は DBNull です。", e)
                 End Try
@@ -331,7 +331,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No17_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No17_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No17_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No17_Under_Tani' の値は DBNull です。", e)
                 End Try
@@ -355,7 +355,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No18_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No18_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No18_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No18_Over' の値は DBNull です。", e)
                 End Try
@@ -379,7 +379,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No18_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No18_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No18_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No18_Under' の値は DBNull です。", e)
                 End Try
@@ -403,7 +403,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No19() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No19Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No19' の値は DBNull です。", e)
                 End Try
@@ -427,7 +427,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No20_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No20_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No20_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No20_Over' の値は DBNull です。", e)
                 End Try
@@ -451,7 +451,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No20_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No20_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No20_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No20_Under' の値は DBNull です。", e)
                 End Try
@@ -475,7 +475,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No21() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No21Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No21Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No21' の値は DBNull です。", e)
                 End Try
@@ -499,7 +499,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No22_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No22_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No22_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No22_Over' の値は DBNull です。", e)
                 End Try
@@ -523,7 +523,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No22_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No22_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M3_No22_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No22_Under' の値は DBNull です。", e)
                 End Try
@@ -547,7 +547,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M3_No23() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No23Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M3_No23Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M3_No23' の値は DBNull です。", e)
                 End Try

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB17x04Data
     Inherits Global.System.Data.DataSet
     
@@ -59,7 +59,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No12_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No12_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No12_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No12_Over' の値は DBNull です。", e)
                 End Try
@@ -83,7 +83,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No12_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No12_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No12_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No12_Under' の値は DBNull です。", e)
                 End Try
@@ -107,7 +107,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No12_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No12_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No12_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No12_Under_Tani' の値は DBNull" & _ 
                             "です。", e)
@@ -132,7 +132,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No13_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No13_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No13_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No13_Over' の値は DBNull です。", e)
                 End Try
@@ -156,7 +156,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No13_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No13_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No13_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No13_Under' の値は DBNull です。", e)
                 End Try
@@ -180,7 +180,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No13_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No13_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No13_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No13_Under_Tani' の値は DBNull" & _ 
                             "です。", e)
@@ -205,7 +205,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No14_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No14_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No14_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No14_Over' の値は DBNull です。", e)
                 End Try
@@ -229,7 +229,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No14_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No14_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No14_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No14_Under' の値は DBNull です。", e)
                 End Try
@@ -253,7 +253,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No14_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No14_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No14_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No14_Under_Tani' の値は DBNull" & _ 
                             "です。", e)
@@ -278,7 +278,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No15_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No15_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No15_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No15_Over' の値は DBNull です。", e)
                 End Try
@@ -302,7 +302,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No15_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No15_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No15_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No15_Under' の値は DBNull です。", e)
                 End Try
@@ -326,7 +326,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No15_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No15_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No15_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No15_Under_Tani' の値は DBNull" & _ 
                             "です。", e)
@@ -351,7 +351,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No16_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No16_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No16_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No16_Over' の値は DBNull です。", e)
                 End Try
@@ -375,7 +375,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No16_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No16_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No16_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No16_Under' の値は DBNull です。", e)
                 End Try
@@ -399,7 +399,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No16_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No16_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No16_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No16_Under_Tani' の値は DBNull" & _ 
                             "です。", e)
@@ -424,7 +424,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No17_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No17_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No17_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No17_Over' の値は DBNull です。", e)
                 End Try
@@ -448,7 +448,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No17_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No17_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No17_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No17_Under' の値は DBNull です。", e)
                 End Try
@@ -472,7 +472,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No17_Under_Tani() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No17_Under_TaniColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No17_Under_TaniColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No17_Under_Tani' の値は DBNull" & _ 
                             "です。", e)
@@ -497,7 +497,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No18_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No18_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No18_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No18_Over' の値は DBNull です。", e)
                 End Try
@@ -521,7 +521,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No18_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No18_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No18_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No18_Under' の値は DBNull です。", e)
                 End Try
@@ -545,7 +545,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No19() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No19Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWB17x04.M1_No19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No19' の値は DBNull です。", e)
                 End Try
@@ -569,7 +569,7 @@ Partial Public Class HtsWB17x04Data
         Public Property M1_No20_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No20_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWB17x04.M1_No20_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWB17x04' にある列 'M1_No20_Over' の値は DBNull です。", e)
                 End Try

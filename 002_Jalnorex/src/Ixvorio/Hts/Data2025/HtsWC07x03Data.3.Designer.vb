@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWC07x03Data
     Inherits Global.System.Data.DataSet
     
@@ -22,7 +22,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No03_Col2_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No03_Col2_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No03_Col2_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No03_Col2_Over' の値は DBNull です。", e)
                 End Try
@@ -46,7 +46,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No03_Col2_Middle() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No03_Col2_MiddleColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No03_Col2_MiddleColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No03_Col2_Middle' の値は DBNull です。", e)
                 End Try
@@ -70,7 +70,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No03_Col2_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No03_Col2_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No03_Col2_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No03_Col2_Under' の値は DBNull です。", e)
                 End Try
@@ -94,7 +94,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No03_Col3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No03_Col3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No03_Col3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No03_Col3' の値は DBNull です。", e)
                 End Try
@@ -118,7 +118,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No03_Col4() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No03_Col4Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No03_Col4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No03_Col4' の値は DBNull です。", e)
                 End Try
@@ -142,7 +142,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No04_Col3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No04_Col3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No04_Col3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No04_Col3' の値は DBNull です。", e)
                 End Try
@@ -166,7 +166,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No04_Col4() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No04_Col4Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No04_Col4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No04_Col4' の値は DBNull です。", e)
                 End Try
@@ -190,7 +190,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No05_Col3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No05_Col3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No05_Col3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No05_Col3' の値は DBNull です。", e)
                 End Try
@@ -214,7 +214,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No05_Col4() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No05_Col4Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No05_Col4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No05_Col4' の値は DBNull です。", e)
                 End Try
@@ -238,7 +238,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No06_Col1_Over() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No06_Col1_OverColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No06_Col1_OverColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No06_Col1_Over' の値は DBNull です。", e)
                 End Try
@@ -262,7 +262,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No06_Col1_Under() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No06_Col1_UnderColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No06_Col1_UnderColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No06_Col1_Under' の値は DBNull です。", e)
                 End Try
@@ -286,7 +286,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No06_Col3() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No06_Col3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No06_Col3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No06_Col3' の値は DBNull です。", e)
                 End Try
@@ -310,7 +310,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No07() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No07Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No07Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No07' の値は DBNull です。", e)
                 End Try
@@ -334,7 +334,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No08() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No08Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No08Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No08' の値は DBNull です。", e)
                 End Try
@@ -358,7 +358,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No09() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No09Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No09Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No09' の値は DBNull です。", e)
                 End Try
@@ -382,7 +382,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No10() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No10Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No10' の値は DBNull です。", e)
                 End Try
@@ -406,7 +406,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No11() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No11Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No11' の値は DBNull です。", e)
                 End Try
@@ -430,7 +430,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No12() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No12Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No12' の値は DBNull です。", e)
                 End Try
@@ -454,7 +454,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No13() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No13Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No13' の値は DBNull です。", e)
                 End Try
@@ -478,7 +478,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No14() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No14Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No14' の値は DBNull です。", e)
                 End Try
@@ -502,7 +502,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No15() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No15Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No15Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No15' の値は DBNull です。", e)
                 End Try
@@ -526,7 +526,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No16() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No16Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No16Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No16' の値は DBNull です。", e)
                 End Try
@@ -550,7 +550,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No17() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No17Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No17Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No17' の値は DBNull です。", e)
                 End Try
@@ -574,7 +574,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No18() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No18Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No18Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No18' の値は DBNull です。", e)
                 End Try
@@ -598,7 +598,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No19() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No19Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsWC07x03.No19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No19' の値は DBNull です。", e)
                 End Try

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWC07x03Data
     Inherits Global.System.Data.DataSet
     
@@ -294,7 +294,7 @@ Partial Public Class HtsWC07x03Data
         
         Public Property JimushoID() As String
             Get
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC07x03.JimushoIDColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC07x03.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsWC07x03.JimushoIDColumn.ColumnName) = value
@@ -314,7 +314,7 @@ Partial Public Class HtsWC07x03Data
         
         Public Property NaibuID() As Integer
             Get
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWC07x03.NaibuIDColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWC07x03.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsWC07x03.NaibuIDColumn.ColumnName) = value
@@ -334,7 +334,7 @@ Partial Public Class HtsWC07x03Data
         
         Public Property PageNumber() As Integer
             Get
-                Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWC07x03.PageNumberColumn.ColumnName))
+                Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsWC07x03.PageNumberColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_HtsWC07x03.PageNumberColumn.ColumnName) = value
@@ -355,7 +355,7 @@ Partial Public Class HtsWC07x03Data
         Public Property TodofukenCode() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC07x03.TodofukenCodeColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC07x03.TodofukenCodeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'TodofukenCode' の値は DBNull です。", e)
                 End Try
@@ -379,7 +379,7 @@ Partial Public Class HtsWC07x03Data
         Public Property TodofukenName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC07x03.TodofukenNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC07x03.TodofukenNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'TodofukenName' の値は DBNull です。", e)
                 End Try
@@ -427,7 +427,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No01_M1_Col2() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC07x03.No01_M1_Col2Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC07x03.No01_M1_Col2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No01_M1_Col2' の値は DBNull です。", e)
                 End Try
@@ -451,7 +451,7 @@ Partial Public Class HtsWC07x03Data
         Public Property No01_M1_Col3() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC07x03.No01_M1_Col3Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsWC07x03.No01_M1_Col3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsWC07x03' にある列 'No01_M1_Col3' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsY06x04x03Data
     Inherits Global.System.Data.DataSet
     
@@ -8,7 +8,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JugyoshaTotal8() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal8Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal8Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JugyoshaTotal8' の値は DBNull です。", e)
                 End Try
@@ -32,7 +32,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoName9() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName9Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName9Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoName9' の値は DBNull です。", e)
                 End Try
@@ -56,7 +56,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoKasho9() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho9Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho9Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoKasho9' の値は DBNull です。", e)
                 End Try
@@ -80,7 +80,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property Tsuki9() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki9Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki9Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'Tsuki9' の値は DBNull です。", e)
                 End Try
@@ -104,7 +104,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JugyoshaTotal9() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal9Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal9Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JugyoshaTotal9' の値は DBNull です。", e)
                 End Try
@@ -128,7 +128,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoName10() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName10Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoName10' の値は DBNull です。", e)
                 End Try
@@ -152,7 +152,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoKasho10() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho10Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoKasho10' の値は DBNull です。", e)
                 End Try
@@ -176,7 +176,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property Tsuki10() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki10Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'Tsuki10' の値は DBNull です。", e)
                 End Try
@@ -200,7 +200,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JugyoshaTotal10() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal10Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JugyoshaTotal10' の値は DBNull です。", e)
                 End Try
@@ -224,7 +224,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoName11() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName11Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoName11' の値は DBNull です。", e)
                 End Try
@@ -248,7 +248,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoKasho11() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho11Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoKasho11' の値は DBNull です。", e)
                 End Try
@@ -272,7 +272,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property Tsuki11() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki11Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'Tsuki11' の値は DBNull です。", e)
                 End Try
@@ -296,7 +296,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JugyoshaTotal11() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal11Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JugyoshaTotal11' の値は DBNull です。", e)
                 End Try
@@ -320,7 +320,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoName12() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName12Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoName12' の値は DBNull です。", e)
                 End Try
@@ -344,7 +344,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoKasho12() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho12Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoKasho12' の値は DBNull です。", e)
                 End Try
@@ -368,7 +368,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property Tsuki12() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki12Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'Tsuki12' の値は DBNull です。", e)
                 End Try
@@ -392,7 +392,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JugyoshaTotal12() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal12Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JugyoshaTotal12' の値は DBNull です。", e)
                 End Try
@@ -416,7 +416,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoName13() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName13Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoName13' の値は DBNull です。", e)
                 End Try
@@ -440,7 +440,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoKasho13() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho13Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoKasho13' の値は DBNull です。", e)
                 End Try
@@ -464,7 +464,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property Tsuki13() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki13Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'Tsuki13' の値は DBNull です。", e)
                 End Try
@@ -488,7 +488,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JugyoshaTotal13() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal13Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.JugyoshaTotal13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JugyoshaTotal13' の値は DBNull です。", e)
                 End Try
@@ -512,7 +512,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoName14() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName14Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.JimushoName14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoName14' の値は DBNull です。", e)
                 End Try
@@ -536,7 +536,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property JimushoKasho14() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho14Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.JimushoKasho14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'JimushoKasho14' の値は DBNull です。", e)
                 End Try
@@ -560,7 +560,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property Tsuki14() As Integer
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki14Column.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.Tsuki14Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'Tsuki14' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsY06x04x03Data
     Inherits Global.System.Data.DataSet
 
@@ -8,7 +8,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property HaishiAddress() As String
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.HaishiAddressColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.HaishiAddressColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'HaishiAddress' の値は DBNull です。", e)
                 End Try
@@ -56,7 +56,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property OldTsuki() As Integer
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.OldTsukiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.OldTsukiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'OldTsuki' の値は DBNull です。", e)
                 End Try
@@ -80,7 +80,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property OldName() As String
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.OldNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.OldNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'OldName' の値は DBNull です。", e)
                 End Try
@@ -104,7 +104,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property OldAddress() As String
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.OldAddressColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsY06x04x03.OldAddressColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'OldAddress' の値は DBNull です。", e)
                 End Try
@@ -128,7 +128,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuOverNengaku() As Decimal
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuOverNengakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuOverNengakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuOverNengaku' の値は DBNull です。", e)
                 End Try
@@ -152,7 +152,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuOverNengakuKbn() As Boolean
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuOverNengakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuOverNengakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuOverNengakuKbn' の値は DBNu" & _
                             "ll です。", e)
@@ -177,7 +177,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuOverTsukiUp() As Integer
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.SpecialShuOverTsukiUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.SpecialShuOverTsukiUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuOverTsukiUp' の値は DBNull で" & _
                             "す。", e)
@@ -202,7 +202,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuOverCalcUp() As Decimal
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuOverCalcUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuOverCalcUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuOverCalcUp' の値は DBNull で" & _
                             "す。", e)
@@ -227,7 +227,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuOverCalcUpKbn() As Boolean
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuOverCalcUpKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuOverCalcUpKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuOverCalcUpKbn' の値は DBNu" & _
                             "ll です。", e)
@@ -252,7 +252,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuOverTsukiDown() As Integer
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.SpecialShuOverTsukiDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.SpecialShuOverTsukiDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuOverTsukiDown' の値は DBNu" & _
                             "ll です。", e)
@@ -277,7 +277,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuOverCalcDown() As Decimal
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuOverCalcDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuOverCalcDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuOverCalcDown' の値は DBNull" & _
                             " です。", e)
@@ -302,7 +302,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuOverCalcDownKbn() As Boolean
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuOverCalcDownKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuOverCalcDownKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuOverCalcDownKbn' の値は DBNu" & _
                             "ll です。", e)
@@ -327,7 +327,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuUnderNengaku() As Decimal
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderNengakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderNengakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuUnderNengaku' の値は DBNull " & _
                             "です。", e)
@@ -352,7 +352,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuUnderNengakuKbn() As Boolean
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderNengakuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderNengakuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuUnderNengakuKbn' の値は DBNu" & _
                             "ll です。", e)
@@ -377,7 +377,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuUnderTsukiUp() As Integer
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderTsukiUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderTsukiUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuUnderTsukiUp' の値は DBNull" & _
                             " です。", e)
@@ -402,7 +402,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuUnderCalcUp() As Decimal
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderCalcUpColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderCalcUpColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuUnderCalcUp' の値は DBNull" & _
                             " です。", e)
@@ -427,7 +427,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuUnderCalcUpKbn() As Boolean
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderCalcUpKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderCalcUpKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuUnderCalcUpKbn' の値は DBNu" & _
                             "ll です。", e)
@@ -452,7 +452,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuUnderTsukiDown() As Integer
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderTsukiDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NInt(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderTsukiDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuUnderTsukiDown' の値は DBNu" & _
                             "ll です。", e)
@@ -477,7 +477,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuUnderCalcDown() As Decimal
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderCalcDownColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderCalcDownColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuUnderCalcDown' の値は DBNull" & _
                             " です。", e)
@@ -502,7 +502,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialShuUnderCalcDownKbn() As Boolean
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderCalcDownKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsY06x04x03.SpecialShuUnderCalcDownKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialShuUnderCalcDownKbn' の値は DBNu" & _
                             "ll です。", e)
@@ -527,7 +527,7 @@ Partial Public Class HtsY06x04x03Data
         Public Property SpecialJuOverNengaku() As Decimal
             Get
                 Try
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialJuOverNengakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsY06x04x03.SpecialJuOverNengakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsY06x04x03' にある列 'SpecialJuOverNengaku' の値は DBNull で" & _
                             "す。", e)

@@ -1,6 +1,6 @@
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsY06x04x03Data
     Inherits Global.System.Data.DataSet
     

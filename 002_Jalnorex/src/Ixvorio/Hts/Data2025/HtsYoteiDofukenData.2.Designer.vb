@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsYoteiDofukenData
     Inherits Global.System.Data.DataSet
     
@@ -24,7 +24,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property HontenAddressKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.HontenAddressKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.HontenAddressKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'HontenAddressKbn' の値は DBNull です。", e)
                 End Try
@@ -48,7 +48,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property NozeichiTelShigai() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelShigaiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelShigaiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'NozeichiTelShigai' の値は DBNull です。", e)
                 End Try
@@ -72,7 +72,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property NozeichiTelShinai() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelShinaiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelShinaiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'NozeichiTelShinai' の値は DBNull です。", e)
                 End Try
@@ -96,7 +96,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property NozeichiTelBango() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelBangoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelBangoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'NozeichiTelBango' の値は DBNull です。", e)
                 End Try
@@ -120,7 +120,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property NozeichiTelKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'NozeichiTelKbn' の値は DBNull です。", e)
                 End Try
@@ -144,7 +144,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property NozeichiTelShigaiRendo() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelShigaiRendoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelShigaiRendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'NozeichiTelShigaiRendo' の値は DBNull です。", e)
                 End Try
@@ -168,7 +168,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property NozeichiTelShinaiRendo() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelShinaiRendoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelShinaiRendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'NozeichiTelShinaiRendo' の値は DBNull です。", e)
                 End Try
@@ -192,7 +192,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property NozeichiTelBangoRendo() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelBangoRendoColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.NozeichiTelBangoRendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'NozeichiTelBangoRendo' の値は DBNull です。", e)
                 End Try
@@ -216,7 +216,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property HojinName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.HojinNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.HojinNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'HojinName' の値は DBNull です。", e)
                 End Try
@@ -240,7 +240,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property HojinNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.HojinNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.HojinNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'HojinNameKbn' の値は DBNull です。", e)
                 End Try
@@ -264,7 +264,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property HojinFurigana() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.HojinFuriganaColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.HojinFuriganaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'HojinFurigana' の値は DBNull です。", e)
                 End Try
@@ -288,7 +288,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property HojinFuriganaKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.HojinFuriganaKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.HojinFuriganaKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'HojinFuriganaKbn' の値は DBNull です。", e)
                 End Try
@@ -312,7 +312,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property DaihyoshaName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.DaihyoshaNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.DaihyoshaNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'DaihyoshaName' の値は DBNull です。", e)
                 End Try
@@ -336,7 +336,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property DaihyoshaNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.DaihyoshaNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.DaihyoshaNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'DaihyoshaNameKbn' の値は DBNull です。", e)
                 End Try
@@ -360,7 +360,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property DaihyoshaFurigana() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.DaihyoshaFuriganaColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.DaihyoshaFuriganaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'DaihyoshaFurigana' の値は DBNull です。", e)
                 End Try
@@ -384,7 +384,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property DaihyoshaFuriganaKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.DaihyoshaFuriganaKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.DaihyoshaFuriganaKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'DaihyoshaFuriganaKbn' の値は DBNull です。", e)
                 End Try
@@ -408,7 +408,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property KeiriSekininshaName() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.KeiriSekininshaNameColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.KeiriSekininshaNameColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'KeiriSekininshaName' の値は DBNull です。", e)
                 End Try
@@ -432,7 +432,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property KeiriSekininshaNameKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.KeiriSekininshaNameKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.KeiriSekininshaNameKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'KeiriSekininshaNameKbn' の値は DBNull です。", e)
                 End Try
@@ -456,7 +456,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property KeiriSekininshaFurigana() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.KeiriSekininshaFuriganaColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.KeiriSekininshaFuriganaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'KeiriSekininshaFurigana' の値は DBNull です。", e)
                 End Try
@@ -480,7 +480,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property KeiriSekininshaFuriganaKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.KeiriSekininshaFuriganaKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.KeiriSekininshaFuriganaKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'KeiriSekininshaFuriganaKbn' の値は DBNull です。", e)
                 End Try
@@ -504,7 +504,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property JigyoShumoku() As String
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.JigyoShumokuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NStr(Me(Me.tableM_HtsYoteiDofuken.JigyoShumokuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'JigyoShumoku' の値は DBNull です。", e)
                 End Try
@@ -528,7 +528,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property JigyoShumokuKbn() As Boolean
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.JigyoShumokuKbnColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NBool(Me(Me.tableM_HtsYoteiDofuken.JigyoShumokuKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'JigyoShumokuKbn' の値は DBNull です。", e)
                 End Try

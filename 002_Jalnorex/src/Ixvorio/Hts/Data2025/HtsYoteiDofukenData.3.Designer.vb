@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace Ixvorio.Hts.Data2025
+Namespace Pap05.Hts.Data2025
 Partial Public Class HtsYoteiDofukenData
     Inherits Global.System.Data.DataSet
     
@@ -22,7 +22,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotoku400To800Kazei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotoku400To800KazeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotoku400To800KazeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotoku400To800Kazei' の値は " &  _
                             "DBNull です。", e)
@@ -47,7 +47,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotoku400To800ZeiRitsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotoku400To800ZeiRitsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotoku400To800ZeiRitsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotoku400To800ZeiRitsu' の値は " &  _
                             "DBNull です。", e)
@@ -72,7 +72,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotoku400To800Zeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotoku400To800ZeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotoku400To800ZeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotoku400To800Zeigaku' の値は " &  _
                             "DBNull です。", e)
@@ -97,7 +97,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotokuOver400Kazei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuOver400KazeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuOver400KazeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotokuOver400Kazei' の値は DBNu"& _ 
                             "ll です。", e)
@@ -122,7 +122,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotokuOver400ZeiRitsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuOver400ZeiRitsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuOver400ZeiRitsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotokuOver400ZeiRitsu' の値は DBN"& _ 
                             "ull です。", e)
@@ -147,7 +147,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotokuOver400Zeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuOver400ZeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuOver400ZeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotokuOver400Zeigaku' の値は DB"& _ 
                             "Null です。", e)
@@ -172,7 +172,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotokuTotalazei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuTotalazeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuTotalazeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotokuTotalazei' の値は DBNul"& _ 
                             "l です。", e)
@@ -197,7 +197,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotokuTotalZeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuTotalZeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuTotalZeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotokuTotalZeigaku' の値は DB"& _ 
                             "Null です。", e)
@@ -222,7 +222,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotokuKeigenZeiritsuKazei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuKeigenZeiritsuKazeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuKeigenZeiritsuKazeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotokuKeigenZeiritsuKazei' の値は D"& _ 
                             "BNull です。", e)
@@ -247,7 +247,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotokuKeigenZeiritsuZeiRitsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuKeigenZeiritsuZeiRitsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuKeigenZeiritsuZeiRitsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotokuKeigenZeiritsuZeiRitsu' の"& _ 
                             "値は DBNull です。", e)
@@ -272,7 +272,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShotokuKeigenZeiritsuZeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuKeigenZeiritsuZeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShotokuKeigenZeiritsuZeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShotokuKeigenZeiritsuZeigaku' の値"& _ 
                             "は DBNull です。", e)
@@ -297,7 +297,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenFukakachiwariTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenFukakachiwariTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenFukakachiwariTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenFukakachiwariTotal' の値は DBNul"& _ 
                             "l です。", e)
@@ -322,7 +322,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenFukakachiwariKazei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenFukakachiwariKazeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenFukakachiwariKazeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenFukakachiwariKazei' の値は DBNul"& _ 
                             "l です。", e)
@@ -347,7 +347,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenFukakachiwariZeiritsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenFukakachiwariZeiritsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenFukakachiwariZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenFukakachiwariZeiritsu' の値は DB"& _ 
                             "Null です。", e)
@@ -372,7 +372,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenFukakachiwariZeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenFukakachiwariZeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenFukakachiwariZeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenFukakachiwariZeigaku' の値は DB"& _ 
                             "Null です。", e)
@@ -397,7 +397,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShihonwariTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShihonwariTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShihonwariTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShihonwariTotal' の値は DBNull "& _ 
                             "です。", e)
@@ -422,7 +422,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShihonwariKazei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShihonwariKazeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShihonwariKazeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShihonwariKazei' の値は DBNull "& _ 
                             "です。", e)
@@ -447,7 +447,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShihonwariZeiritsu() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShihonwariZeiritsuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShihonwariZeiritsuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShihonwariZeiritsu' の値は DBNull"& _ 
                             " です。", e)
@@ -472,7 +472,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShihonwariZeigaku() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShihonwariZeigakuColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShihonwariZeigakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShihonwariZeigaku' の値は DBNull"& _ 
                             " です。", e)
@@ -497,7 +497,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShunyuwariTotal() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShunyuwariTotalColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShunyuwariTotalColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShunyuwariTotal' の値は DBNull "& _ 
                             "です。", e)
@@ -522,7 +522,7 @@ Partial Public Class HtsYoteiDofukenData
         Public Property ZennenShunyuwariKazei() As Decimal
             Get
                 Try 
-                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShunyuwariKazeiColumn.ColumnName))
+                    Return Global.Jalnorex.Pap05.Framework.Library.NullReplace.NDec(Me(Me.tableM_HtsYoteiDofuken.ZennenShunyuwariKazeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_HtsYoteiDofuken' にある列 'ZennenShunyuwariKazei' の値は DBNull "& _ 
                             "です。", e)

@@ -1,12 +1,12 @@
 Option Explicit On 
 Option Strict On
 
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 Imports System.Data
 Imports System.Data.SqlClient
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 
     ''' <summary>
     ''' Data access for the shared bank table M_CmmBank. The table has no office column, so every

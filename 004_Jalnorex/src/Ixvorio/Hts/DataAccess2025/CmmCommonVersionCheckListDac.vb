@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 Imports System.Data
 Imports System.Data.SqlClient
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 
     ''' <summary>
     ''' [Dac]共通契約先毎バージョンチェック対象一覧

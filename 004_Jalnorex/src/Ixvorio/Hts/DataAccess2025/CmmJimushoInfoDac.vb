@@ -1,10 +1,10 @@
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 Imports System.Data
 Imports System.Text
 Imports System.Data.SqlClient
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 
     ''' <summary>
     ''' [Dac]事務所情報データアクセスオブジェクトです

@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.DataAccess
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
     ''' <summary>
     ''' 項目ガイドマスタデータアクセスクラス
     ''' </summary>

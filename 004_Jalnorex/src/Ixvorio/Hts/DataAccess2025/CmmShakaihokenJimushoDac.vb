@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 	''' <summary>
 	''' Data access for M_CmmShakaihokenJimusho. The shared table is read and cleared as a whole.
 	''' </summary>

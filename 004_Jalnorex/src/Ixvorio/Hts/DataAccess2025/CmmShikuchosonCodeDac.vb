@@ -1,9 +1,9 @@
 Imports System.Data.SqlClient
 Imports System.Text
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 	''' <summary>
 	''' Data access for M_CmmShikuchosonCode. The column list for reading comes from
 	''' CmmShikuchosonCodeData rather than being written out here.
@@ -90,7 +90,7 @@ Namespace Ixvorio.Hts.DataAccess2025
 			Dim sSQL As StringBuilder = New StringBuilder(200)
 			' The selected columns follow CmmShikuchosonCodeData, so changing that type changes
 			' this query.
-			sSQL.Append(GetSelectSQL(New Jalnorex.Ixvorio.Hts.Data2025.CmmShikuchosonCodeData, "M_CmmShikuchosonCode"))
+			sSQL.Append(GetSelectSQL(New Jalnorex.Pap05.Hts.Data2025.CmmShikuchosonCodeData, "M_CmmShikuchosonCode"))
 			sSQL.Append("ORDER BY Todofuken, ShikuchosonName ")
 			' Removes a %NENDO% suffix if GetSelectSQL put one on the table name, so the query
 			' always reads the unsuffixed table.

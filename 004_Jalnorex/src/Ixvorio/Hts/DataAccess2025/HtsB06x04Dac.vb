@@ -1,12 +1,12 @@
 Imports System.Data.SqlClient
 
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Data2025
 
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 ''' <summary>
 ''' Loads, inserts and deletes M_HtsB06x04 rows for one JimushoID and NaibuID pair. The DataSet
 ''' keeps the name M_HtsB06x04, while the SQL targets the M_HtsB06x04x table.

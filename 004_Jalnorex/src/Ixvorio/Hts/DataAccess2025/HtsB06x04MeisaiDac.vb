@@ -1,12 +1,12 @@
 Imports System.Data.SqlClient
 
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Data2025
 
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 ''' <summary>
 ''' Loads, inserts and deletes M_HtsB06x04Meisai detail rows for one JimushoID and NaibuID pair.
 ''' Table names are used as generated, with no rewrite.

@@ -1,12 +1,12 @@
 Imports System.Data.SqlClient
 Imports System.Text
 
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Hts.Data2025
 
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 ''' <summary>
 ''' Loads, inserts and deletes the M_HtsB06x07 rows for one JimushoID and NaibuID pair. The DataSet
 ''' keeps the table name M_HtsB06x07, but every SQL statement is rewritten to target the

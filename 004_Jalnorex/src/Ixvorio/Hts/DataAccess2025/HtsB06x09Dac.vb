@@ -1,13 +1,13 @@
 Imports System.Data.SqlClient
 Imports System.Text
 
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Data2025
 
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 ''' <summary>
 ''' Follows the same pattern as the other form classes. The differences are that DeleteInfo writes
 ''' its SQL by hand and the load DataSet is untyped.

@@ -1,7 +1,7 @@
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 ''' <summary>
 ''' 試験適用時のデフォルト勘定科目のDAC
 ''' </summary>

@@ -1,8 +1,8 @@
-Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.DataAccess
 Imports System.Data.SqlClient
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
     ''' <summary>
     ''' M_HtsB06x24F1 データアクセスクラス
     ''' </summary>

@@ -1,10 +1,10 @@
 Imports System.Data.SqlClient
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
 
     ''' <summary>
     ''' Data access for the M_HtsB16x01 form table. The DataSet table is M_HtsB16x01, while all SQL

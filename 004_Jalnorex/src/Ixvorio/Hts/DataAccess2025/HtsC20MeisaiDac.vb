@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports System.Text
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
     ''' <summary>
     ''' 処理コード：HtsC20MeisaiDac
     ''' 処理名称：ＨＴＳ処理：ＣＳＶデータ出力__.ＣＳＶデータ出力( 総括表 ) : DAC

@@ -1,14 +1,14 @@
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports System.Data.SqlClient
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
     ''' <summary>
     ''' The DataSet table is M_HtsC20x04x02, but the database table is M_HtsC20x04x02x%NENDO%, so
     ''' each generated statement is renamed before it runs.
     ''' </summary>
     <ClassVersion("11.4.0")> Public Class HtsC20x04x02Dac
-        Inherits Jalnorex.Ixvorio.Framework.DataAccess.DacBase
+        Inherits Jalnorex.Pap05.Framework.DataAccess.DacBase
         Implements IHtsDac
 
 

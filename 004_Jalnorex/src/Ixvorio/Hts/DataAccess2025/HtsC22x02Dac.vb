@@ -1,13 +1,13 @@
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports System.Data.SqlClient
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
     ''' <summary>
     ''' The SQL is handwritten. The DataSet table is M_HtsC22x02, while the database table is
     ''' M_HtsC22x02x%NENDO%.
     ''' </summary>
     <ClassVersion("11.3.0")> Public Class HtsC22x02Dac
-        Inherits Jalnorex.Ixvorio.Framework.DataAccess.DacBase
+        Inherits Jalnorex.Pap05.Framework.DataAccess.DacBase
         Implements IHtsDac
 
         ''' <summary>データセットID</summary>

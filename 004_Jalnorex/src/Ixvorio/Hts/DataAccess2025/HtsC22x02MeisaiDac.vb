@@ -1,13 +1,13 @@
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports System.Data.SqlClient
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
     ''' <summary>
     ''' The SQL is handwritten against M_HtsC22x02Meisai%NENDO%, and the DataSet table name has no
     ''' suffix.
     ''' </summary>
     <ClassVersion("11.3.0")> Public Class HtsC22x02MeisaiDac
-        Inherits Jalnorex.Ixvorio.Framework.DataAccess.DacBase
+        Inherits Jalnorex.Pap05.Framework.DataAccess.DacBase
         Implements IHtsDac
 
         ''' <summary>データセットID</summary>

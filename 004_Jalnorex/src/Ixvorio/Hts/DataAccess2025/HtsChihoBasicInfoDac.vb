@@ -1,15 +1,15 @@
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports System.Text
 Imports System.Data.SqlClient
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
     ''' <summary>
     ''' SelectSQL is built from the typed HtsChihoBasicInfoData, but SelectInfo fills an untyped
     ''' DataSet.
     ''' </summary>
     <ClassVersion("11.3.0")> Public Class HtsChihoBasicInfoDac
-        Inherits Jalnorex.Ixvorio.Framework.DataAccess.DacBase
+        Inherits Jalnorex.Pap05.Framework.DataAccess.DacBase
         Implements IHtsDac
 
         ''' <summary>データセットID</summary>

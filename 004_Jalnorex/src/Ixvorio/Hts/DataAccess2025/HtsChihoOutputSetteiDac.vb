@@ -1,14 +1,14 @@
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports System.Text
 Imports System.Data.SqlClient
 
-Namespace Ixvorio.Hts.DataAccess2025
+Namespace Pap05.Hts.DataAccess2025
     ''' <summary>
     ''' The SQL is handwritten against M_HtsChihoOutputSettei%NENDO%, while InsertInfo passes the
     ''' rows to the base class instead.
     ''' </summary>
     <ClassVersion("11.3.0")> Public Class HtsChihoOutputSetteiDac
-        Inherits Jalnorex.Ixvorio.Framework.DataAccess.DacBase
+        Inherits Jalnorex.Pap05.Framework.DataAccess.DacBase
         Implements IHtsDac
 
         ''' <summary>データセットID</summary>

@@ -1,11 +1,11 @@
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 ''' <summary>
 ''' Top-level recalculation of the whole return. It runs the same sequence as
 ''' HtsAllNoLimitCheckCalcLogic and then one more step, the limit check. Each step's returned

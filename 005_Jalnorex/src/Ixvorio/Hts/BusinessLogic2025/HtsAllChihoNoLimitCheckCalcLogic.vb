@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library
-Namespace Ixvorio.Hts.BusinessLogic2025
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Namespace Pap05.Hts.BusinessLogic2025
 ''' <summary>
 ''' Local tax chain. Order matters: each step reads the DataSet returned by the step before. Several
 ''' schedules are run again after later schedules have updated the dataset. Where a Calc has a _3go

@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 ''' <summary>
 ''' Same sequence as HtsAllCalcLogic.CalcControl but without the final HtsLimitCheckLogic step. The
 ''' returned dataset has every calculation applied except the limit check.

@@ -1,21 +1,21 @@
 Option Explicit On
 Option Strict On
 
-Imports Jalnorex.Ixvorio.Framework
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Library.ApplicationBlocks.ExceptionManagement
-Imports Jalnorex.Ixvorio.Framework.Resources.Messages
-Imports Jalnorex.Ixvorio.Hts.Data2025.HtsDataTable
-Imports Jalnorex.Ixvorio.Hts.DataAccess2025
+Imports Jalnorex.Pap05.Framework
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library.ApplicationBlocks.ExceptionManagement
+Imports Jalnorex.Pap05.Framework.Resources.Messages
+Imports Jalnorex.Pap05.Hts.Data2025.HtsDataTable
+Imports Jalnorex.Pap05.Hts.DataAccess2025
 
-Imports Jalnorex.Ixvorio.Framework.Library.Utilities
-Imports Jalnorex.Ixvorio.Framework.Data.SqlDataProvider
-Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Library.Utilities
+Imports Jalnorex.Pap05.Framework.Data.SqlDataProvider
+Imports Jalnorex.Pap05.Framework.DataAccess
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 Partial Public Class HtsB04CalcLogic
     Inherits BusinessLogicBase
 

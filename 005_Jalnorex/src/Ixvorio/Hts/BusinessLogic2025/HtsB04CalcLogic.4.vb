@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 Partial Public Class HtsB04CalcLogic
     Inherits Framework.BusinessLogic.BusinessLogicBase
 

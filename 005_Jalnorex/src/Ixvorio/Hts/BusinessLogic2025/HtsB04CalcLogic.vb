@@ -1,13 +1,13 @@
 Imports System.Data.SqlTypes
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Hts.DataAccess2025
-Imports Jalnorex.Ixvorio.Common.Data
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Hts.DataAccess2025
+Imports Jalnorex.Pap05.Common.Data
 
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
     ''' <summary>
     ''' HtsB04CalcLogic の概要の説明です
 

@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Namespace Ixvorio.Hts.BusinessLogic2025
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Data2025
+Namespace Pap05.Hts.BusinessLogic2025
     ''' <summary>
     ''' Works out 別表六(一) from the header row and three detail tables, writing results into the same
     ''' DataSet.

@@ -1,6 +1,6 @@
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
     ''' <summary>
     '''[HtsB06x07CalcLogic]ロジッククラス
     ''' </summary>

@@ -1,10 +1,10 @@
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Library.Math
-Imports Jalnorex.Ixvorio.Framework.Library.NullReplace
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library.Math
+Imports Jalnorex.Pap05.Framework.Library.NullReplace
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 
     <ClassVersion("11.4.0")>
     Public Class HtsB06x15CalcLogic

@@ -1,17 +1,17 @@
-Imports Jalnorex.Ixvorio.Framework
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.NullReplace
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.NullReplace
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 ''' <summary>
 ''' Wage-increase tax credit: category, growth rates, credit rates, the 20% cap and carryover.
 ''' </summary>
 Public Class HtsB06x24CalcLogic
-    Inherits Jalnorex.Ixvorio.Framework.BusinessLogic.BusinessLogicBase
+    Inherits Jalnorex.Pap05.Framework.BusinessLogic.BusinessLogicBase
 
     ''' <summary>
     ''' Runs the same calculation as CalcBeppyo.

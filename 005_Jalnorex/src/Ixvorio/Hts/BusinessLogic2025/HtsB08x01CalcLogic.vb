@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 	'''<summary>
 	''' 受取配当等の益金不算入額の計算
 	''' </summary>

@@ -1,13 +1,13 @@
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Data.Database
-Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Data.Database
+Imports Jalnorex.Pap05.Framework.DataAccess
 Imports System.Data
-Imports Jalnorex.Ixvorio.Framework.Library.Math
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library.Math
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
     ''' <summary>
     ''' 申請情報算出ロジッククラス
     ''' </summary>

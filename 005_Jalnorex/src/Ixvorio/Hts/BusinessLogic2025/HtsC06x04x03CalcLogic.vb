@@ -1,15 +1,15 @@
-Imports Jalnorex.Ixvorio.Framework.Library.Math
-Imports Jalnorex.Ixvorio.Framework.Library.NullReplace
-Imports Jalnorex.Ixvorio.Framework.Library.Check
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Hts.DataAccess2025
-Imports Jalnorex.Ixvorio.Hts.BusinessLogic2025
+Imports Jalnorex.Pap05.Framework.Library.Math
+Imports Jalnorex.Pap05.Framework.Library.NullReplace
+Imports Jalnorex.Pap05.Framework.Library.Check
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Hts.DataAccess2025
+Imports Jalnorex.Pap05.Hts.BusinessLogic2025
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
     ''' <summary>
     ''' Calc only works on the first row of M_HtsC06x04x03, and it writes its results back into that
     ''' same row.

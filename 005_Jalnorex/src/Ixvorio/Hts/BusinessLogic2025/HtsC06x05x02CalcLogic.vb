@@ -1,8 +1,8 @@
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Namespace Ixvorio.Hts.BusinessLogic2025
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Namespace Pap05.Hts.BusinessLogic2025
     ''' <summary>
     ''' HtsC06x05x02計算ロジッククラス
     ''' </summary>

@@ -1,15 +1,15 @@
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Data
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 
     ''' <summary>
     ''' Fills M_HtsC06x05x02x02. Calc handles the row with JigyoYoshikiKbn "0" and Calc_3go the row
     ''' with "1", each from the matching rows of the x03, x04, x05 and M_HtsC06x05 tables.
     ''' </summary>
-    <Jalnorex.Ixvorio.Framework.Library.Attribute.ClassVersionAttribute("10.1.0")> _
+    <Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("10.1.0")> _
     Public Class HtsC06x05x02x02CalcLogic
-        Inherits Jalnorex.Ixvorio.Framework.BusinessLogic.BusinessLogicBase
+        Inherits Jalnorex.Pap05.Framework.BusinessLogic.BusinessLogicBase
 
 #Region "Method"
 

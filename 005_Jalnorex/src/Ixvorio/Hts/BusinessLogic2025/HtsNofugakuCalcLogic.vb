@@ -1,20 +1,20 @@
 Imports System.Data.SqlClient
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic.Validation
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic.Validation.ValidationUtility
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic.Parameter.Builder
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic.Parameter
-Imports Jalnorex.Ixvorio.Framework.Common
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Data.Common
-Imports Jalnorex.Ixvorio.Framework.Data.Database
-Imports Jalnorex.Ixvorio.Framework.Utility
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Hts.Common
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.BusinessLogic.Validation
+Imports Jalnorex.Pap05.Framework.BusinessLogic.Validation.ValidationUtility
+Imports Jalnorex.Pap05.Framework.BusinessLogic.Parameter.Builder
+Imports Jalnorex.Pap05.Framework.BusinessLogic.Parameter
+Imports Jalnorex.Pap05.Framework.Common
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Data.Common
+Imports Jalnorex.Pap05.Framework.Data.Database
+Imports Jalnorex.Pap05.Framework.Utility
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Common
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
     ''' <summary>
     ''' Computes the payment lists of a tax return DataSet. Each method reads the named tables of
     ''' the DataSet passed in, writes its results into them and returns the same DataSet. Each

@@ -2,17 +2,17 @@ Imports System
 Imports Microsoft.VisualBasic
 Imports System.Data
 Imports System.Data.SqlClient
-Imports Jalnorex.Ixvorio.Framework
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Common.Data
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.DataAccess2025
+Imports Jalnorex.Pap05.Framework
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Common.Data
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.DataAccess2025
 
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 <ClassVersionAttribute("11.4.0")> _
 Public Class HtsOtherCalcLogic
     Inherits BusinessLogicBase

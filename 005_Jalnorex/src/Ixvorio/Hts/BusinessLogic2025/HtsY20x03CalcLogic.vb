@@ -1,16 +1,16 @@
 Option Strict On
 Option Explicit On
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Library.NullReplace
-Imports Jalnorex.Ixvorio.Framework.Library.Math
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library.NullReplace
+Imports Jalnorex.Pap05.Framework.Library.Math
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 	'Class Name: HtsY20x03CalcLogic
-	<Jalnorex.Ixvorio.Framework.Library.Attribute.ClassVersionAttribute("11.4.0")> _
+	<Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.0")> _
 	Public Class HtsY20x03CalcLogic
-		Inherits Jalnorex.Ixvorio.Framework.BusinessLogic.BusinessLogicBase
+		Inherits Jalnorex.Pap05.Framework.BusinessLogic.BusinessLogicBase
 
 		''' <summary>
 		''' Constructor

@@ -1,12 +1,12 @@
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Validation
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Common.Data
-Namespace Ixvorio.Hts.BusinessLogic2025
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Validation
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Common.Data
+Namespace Pap05.Hts.BusinessLogic2025
     ''' <summary>
     ''' Works row by row on M_HtsYoteiDofukenSono2, with the row at the same index of
     ''' M_HtsYoteiDofukenSono2Jiyo holding the prior-year breakdown for it.

@@ -1,13 +1,13 @@
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.DataAccess2025
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Validation
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.DataAccess
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.DataAccess2025
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Validation
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
     ''' <summary>
     ''' Supplies the data for the prefectural payment slip printout.
     ''' </summary>
@@ -18,16 +18,16 @@ Namespace Ixvorio.Hts.BusinessLogic2025
         ''' <summary>
         ''' Returns the access-layer result as is. Nothing here filters or recalculates it.
         ''' </summary>
-        Public Function GetData(ByVal userContext As UserContextData) As Jalnorex.Ixvorio.Hts.Data2025.HtsYoteiNofushoDofukenKakuteiOutputResultData
+        Public Function GetData(ByVal userContext As UserContextData) As Jalnorex.Pap05.Hts.Data2025.HtsYoteiNofushoDofukenKakuteiOutputResultData
             ' dataaccessž½ÄĐªÌÞ੶³½’†Ðކιï¼Þژø
             Dim dac As HtsYoteiNofushoDofukenKakuteiOutputDac = New HtsYoteiNofushoDofukenKakuteiOutputDac()
             ' result‚Ö‘ã“ü
-            Dim result As Jalnorex.Ixvorio.Hts.Data2025.HtsYoteiNofushoDofukenKakuteiOutputResultData = dac.SelectData(userContext)
+            Dim result As Jalnorex.Pap05.Hts.Data2025.HtsYoteiNofushoDofukenKakuteiOutputResultData = dac.SelectData(userContext)
 
             Return result
         End Function
 
-        Public Sub SetData(ByVal userContext As UserContextData, ByVal resultData As Jalnorex.Ixvorio.Hts.Data2025.HtsYoteiNofushoDofukenKakuteiOutputResultData)
+        Public Sub SetData(ByVal userContext As UserContextData, ByVal resultData As Jalnorex.Pap05.Hts.Data2025.HtsYoteiNofushoDofukenKakuteiOutputResultData)
 
         End Sub
 

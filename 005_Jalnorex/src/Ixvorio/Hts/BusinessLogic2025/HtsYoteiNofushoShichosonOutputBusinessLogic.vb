@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.DataAccess2025
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.DataAccess2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Namespace Ixvorio.Hts.BusinessLogic2025
+Namespace Pap05.Hts.BusinessLogic2025
 
     ''' <summary>
     ''' 納付書送付先出力(内部での処理を行う)クラス

@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
     <ClassVersion("11.3.0")> _
     Public Class HtsB02Edit
         Inherits EditBase
@@ -190,7 +190,7 @@ Namespace Ixvorio.Hts.Report2025
                     ' On e-Tax, the relationship is cut down to a fixed list after spaces are
                     ' removed. Paper prints the stored text unchanged.
                     If ReportCommonInfo.Instance.Etax = True Then
-                        ReportText(report, "WA-B020-000-ZOKUGARA(" + i.ToString("00") + ")", ZokuHenkan(Jalnorex.Ixvorio.Framework.Library.Strings.RemoveSpace(.KabunushiZokugara)))
+                        ReportText(report, "WA-B020-000-ZOKUGARA(" + i.ToString("00") + ")", ZokuHenkan(Jalnorex.Pap05.Framework.Library.Strings.RemoveSpace(.KabunushiZokugara)))
                     Else
                         ReportText(report, "WA-B020-000-ZOKUGARA(" + i.ToString("00") + ")", .KabunushiZokugara)
                     End If
@@ -280,9 +280,9 @@ Namespace Ixvorio.Hts.Report2025
             ' e-Tax pages hold 13 rows on the first page and 12 after. For 30 rows, RoundUp((30 -
             ' 13) / 12) = 2, plus 1 gives 3 pages. Paper gives RoundUp(30 / 13) = 3.
             If ReportCommonInfo.Instance.Etax = True AndAlso MeisaiMaxCount > 13D Then
-                PageCount = Convert.ToInt32(Jalnorex.Ixvorio.Framework.Library.Math.RoundUp((MeisaiMaxCount - 13D) / 12D, 0)) + 1
+                PageCount = Convert.ToInt32(Jalnorex.Pap05.Framework.Library.Math.RoundUp((MeisaiMaxCount - 13D) / 12D, 0)) + 1
             Else
-                PageCount = Convert.ToInt32(Jalnorex.Ixvorio.Framework.Library.Math.RoundUp(MeisaiMaxCount / 13D, 0))
+                PageCount = Convert.ToInt32(Jalnorex.Pap05.Framework.Library.Math.RoundUp(MeisaiMaxCount / 13D, 0))
             End If
             ' An empty table gives 0 pages, so at least one page is still printed.
             If PageCount = 0 Then

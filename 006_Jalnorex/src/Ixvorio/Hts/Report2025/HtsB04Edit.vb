@@ -1,12 +1,12 @@
 Option Strict On
 Option Explicit On
 Imports System.Text
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
     '************************************************************************************************
     '機能：修正申告書(一表)(様式第七号（一）)ＢＤ編集ロジッククラス
     '

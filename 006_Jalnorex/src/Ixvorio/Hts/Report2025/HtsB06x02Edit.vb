@@ -1,10 +1,10 @@
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Data2025
 
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
     ''' <summary>
     ''' ＨｔｓＢ０６ｘ０．２の出力用EditBase実装クラス
     ''' </summary>

@@ -1,11 +1,11 @@
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Library.Strings
-Imports Jalnorex.Ixvorio.Framework.Library.NullReplace
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library.Strings
+Imports Jalnorex.Pap05.Framework.Library.NullReplace
+Imports Jalnorex.Pap05.Framework.Report.Engine
 
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 
 <ClassVersionAttribute("11.4.0")>
 Public Class HtsB06x03Edit

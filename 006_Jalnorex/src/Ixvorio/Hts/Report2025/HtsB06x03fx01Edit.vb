@@ -1,13 +1,13 @@
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.Public
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.ServiceGateway2025
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Public
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.ServiceGateway2025
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' Fills the per-office local tax deduction form with 25 slots per page. If all offices fit, they
 ''' fill one page. Otherwise page 1 holds 24 offices and a subtotal in slot 25, later pages continue

@@ -1,13 +1,13 @@
 Option Strict Off
 Option Explicit On
 
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
 
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' Fills form CORHT690 for the customer copy. The open, layer and close flow is the same as in the
 ''' wage-increase editor.

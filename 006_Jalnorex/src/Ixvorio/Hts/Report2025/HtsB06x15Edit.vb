@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
     ''' <summary>
     ''' Prints form CORHT06x15 with five detail rows per page, over as many pages as the detail rows
     ''' need. The totals appear only on the first page.

@@ -1,15 +1,15 @@
-Imports Strings = Jalnorex.Ixvorio.Framework.Library.Strings
+Imports Strings = Jalnorex.Pap05.Framework.Library.Strings
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' Fills form CORHT06x24 from the first row of the M_HtsB06x24, M_HtsB06x07 and M_HtsBasicInfo
 ''' tables. Rate and limit fields appear only for the values and credit type the code checks for.
 ''' </summary>
 Public Class HtsB06x24Edit
-    Inherits Jalnorex.Ixvorio.Framework.Report.Engine.EditBase
+    Inherits Jalnorex.Pap05.Framework.Report.Engine.EditBase
 
     ''' <summary>帳票出力イベント</summary>
-    ''' <param name="Report">帳票クラス用の<see cref="Jalnorex.Ixvorio.Framework.Report.Engine.EngineBase">EngineBase</see>オブジェクト</param>
+    ''' <param name="Report">帳票クラス用の<see cref="Jalnorex.Pap05.Framework.Report.Engine.EngineBase">EngineBase</see>オブジェクト</param>
     ''' <param name="info">データセット等の情報格納オブジェクト<see cref="OutputInfoItem">OutputInfoItem</see></param>
     ''' <remarks>帳票出力を行う処理をここに記述します</remarks>
     Public Overrides Sub OutputEdit(ByVal Report As Framework.Report.Engine.EngineBase, ByVal info As Framework.Report.Engine.OutputInfoItem)

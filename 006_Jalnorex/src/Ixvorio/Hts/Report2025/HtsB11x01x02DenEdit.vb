@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 	''' <summary>
 	''' Fills the bad-debt allowance schedule. The first page carries the header and totals, and
 	''' every page carries up to seven detail lines.

@@ -1,16 +1,16 @@
 Imports System.Math
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.Library.Strings
-Imports Jalnorex.Ixvorio.Framework.Library.NullReplace
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Library.Strings
+Imports Jalnorex.Pap05.Framework.Library.NullReplace
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 <ClassVersionAttribute("1.8.1")> _
 Public Class HtsB15Edit
-    Inherits Jalnorex.Ixvorio.Framework.Report.Engine.EditBase
+    Inherits Jalnorex.Pap05.Framework.Report.Engine.EditBase
     Private Const ClassName As String = "HtsB15Edit"
 
     Private KingakuFormatZeroNashi As String = "#,###,###,###,###"

@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 
     ''' <summary>
     ''' 別表１６の４ リース資産の償却額の計算に関する明細書 単独編集モジュール

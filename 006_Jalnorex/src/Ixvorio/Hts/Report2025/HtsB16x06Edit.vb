@@ -1,10 +1,10 @@
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.UI2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI2025
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 
 ''' <summary>
 ''' Fills the statement form four row slots per page. Detail rows of both tables print side by side
@@ -113,7 +113,7 @@ Public Class HtsB16x06Edit
                     ' pages, so every page prints on the same layer.
                     CheckDataSet(info.Data, common, b16x06, htsBasic, b16x06Kintomeisai, b16x06Ichijimeisai)
                     'レイヤーの設定
-                    If Jalnorex.Ixvorio.Framework.Report.Engine.ReportCommonInfo.Instance.PrintSyurui = Jalnorex.Ixvorio.Framework.Report.Engine.PrintSyurui.Shukusho Then
+                    If Jalnorex.Pap05.Framework.Report.Engine.ReportCommonInfo.Instance.PrintSyurui = Jalnorex.Pap05.Framework.Report.Engine.PrintSyurui.Shukusho Then
                         ' "A,C" is chosen only when every detail amount and every total lies
                         ' within the range set in IsShukushoLayer. A single value outside it
                         ' selects "B,C".
@@ -705,7 +705,7 @@ Public Class HtsB16x06Edit
         Next
 
         ' Only e-Tax output gets the fixed applicable-year text.
-        If Jalnorex.Ixvorio.Framework.Report.Engine.ReportCommonInfo.Instance.Etax Then
+        If Jalnorex.Pap05.Framework.Report.Engine.ReportCommonInfo.Instance.Etax Then
             report.Text("DEN-TEKIYONENDO", "令七・四・一")
         End If
     End Sub

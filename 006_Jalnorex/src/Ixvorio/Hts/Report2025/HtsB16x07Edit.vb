@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' 繰延資産に属する費用に関する付属資料(様式B16-07)の設定を行う
 ''' </summary>
@@ -22,8 +22,8 @@ Public Class HtsB16x07Edit
     ''' </summary>
     Public Overrides Sub OutputEdit(ByVal Report As EngineBase, ByVal info As OutputInfoItem)
 
-        Dim B16x07 As New Jalnorex.Ixvorio.Hts.Data2025.HtsB16x07Data
-        Dim B16x07Meisai As New Jalnorex.Ixvorio.Hts.Data2025.HtsB16x07MeisaiData
+        Dim B16x07 As New Jalnorex.Pap05.Hts.Data2025.HtsB16x07Data
+        Dim B16x07Meisai As New Jalnorex.Pap05.Hts.Data2025.HtsB16x07MeisaiData
 
         B16x07.Merge(info.Data.Tables("M_HtsB16x07"))
         B16x07Meisai.Merge(info.Data.Tables("M_HtsB16x07Meisai"))

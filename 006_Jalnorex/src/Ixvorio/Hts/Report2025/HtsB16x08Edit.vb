@@ -1,8 +1,8 @@
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' 特別償却額の累計額等の付属資料(様式B16-08)の設定を行う
 ''' </summary>
@@ -19,7 +19,7 @@ Public Class HtsB16x08Edit
     ''' </summary>
     Public Overrides Sub OutputEdit(ByVal Report As EngineBase, ByVal info As OutputInfoItem)
 
-        Dim b16x08 As New Jalnorex.Ixvorio.Hts.Data2025.HtsB16x08Data
+        Dim b16x08 As New Jalnorex.Pap05.Hts.Data2025.HtsB16x08Data
 
         b16x08.Merge(info.Data.Tables("M_HtsB16x08"))
 

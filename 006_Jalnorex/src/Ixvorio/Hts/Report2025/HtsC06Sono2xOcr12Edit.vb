@@ -1,13 +1,13 @@
 Option Explicit On
 
 Imports System.Text
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.Report.Engine.PrintOverlap
-Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Report.Engine.PrintOverlap
+Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
     ''' <summary>
     ''' 確定通知書
     ''' </summary>

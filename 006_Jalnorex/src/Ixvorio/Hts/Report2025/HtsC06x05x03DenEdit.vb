@@ -1,8 +1,8 @@
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
     ''' <summary>
     ''' HtsC06x05x03DenEdit の概要の説明です。
     ''' </summary>
@@ -228,7 +228,7 @@ Namespace Ixvorio.Hts.Report2025
 
 #Region "C-06x05"
 
-        Private Sub EditDataSetC06x05x03(ByVal report As Jalnorex.Ixvorio.Framework.Report.Engine.EngineBase, _
+        Private Sub EditDataSetC06x05x03(ByVal report As Jalnorex.Pap05.Framework.Report.Engine.EngineBase, _
                                 ByVal common As Hts.Data2025.CmmKomonsakiInfoData, _
                                 ByVal c06 As Hts.Data2025.HtsC06Data, _
                                 ByVal c06x05x03 As Hts.Data2025.HtsC06x05x03Data, _
@@ -343,7 +343,7 @@ Namespace Ixvorio.Hts.Report2025
         End Sub
 
 
-        Private Sub EditDataSetc06x05x03meisai(ByVal report As Jalnorex.Ixvorio.Framework.Report.Engine.EngineBase, _
+        Private Sub EditDataSetc06x05x03meisai(ByVal report As Jalnorex.Pap05.Framework.Report.Engine.EngineBase, _
                                                 ByVal c06x05x03 As Hts.Data2025.HtsC06x05x03Data, _
                                                 ByVal c06x05x03meisai As Hts.Data2025.HtsC06x05x03MeisaiData)
 
@@ -365,7 +365,7 @@ Namespace Ixvorio.Hts.Report2025
         End Sub
 
 
-        Private Sub ReportText(ByVal report As Jalnorex.Ixvorio.Framework.Report.Engine.EngineBase, _
+        Private Sub ReportText(ByVal report As Jalnorex.Pap05.Framework.Report.Engine.EngineBase, _
                   ByVal objname As String, ByVal value As Object)
 
             ' Every field write in this class goes through here, so a change to how values reach

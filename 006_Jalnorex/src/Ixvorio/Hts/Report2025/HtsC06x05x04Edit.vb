@@ -2,7 +2,7 @@
 ' * 制作日  ：20150304
 ' * 処理概要：サービス区分別証明書印刷
 ' ************************************************************************************************
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' This class fills the interest paid/received attachment once per applicable business form type.
 ''' It writes detail rows, totals, fiscal period, name, corporate number and copy label.

@@ -1,7 +1,7 @@
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' Fills the wage-increase credit schedule. One page is written per detail row, with row 0 on the
 ''' form 1 layout and row 1 on the form 3 layout.

@@ -1,10 +1,10 @@
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.Report.Definition
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Report
-Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Report.Definition
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Report
+Imports Jalnorex.Pap05.Framework.Data
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
     ''' <summary>
     ''' Fills one page of the loss carryforward schedule per form variant, picking the e-Tax or the
     ''' paper form.

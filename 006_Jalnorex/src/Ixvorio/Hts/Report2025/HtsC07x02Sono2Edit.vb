@@ -1,18 +1,18 @@
 Option Explicit On
 Option Strict On
 
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
 
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' This prints the second part of the C07x02 schedule. The first page carries the header amounts
 ''' and the business-year rows, and every page carries up to five offices outside the head-office
 ''' area.
 ''' </summary>
-<Global.Jalnorex.Ixvorio.Framework.Library.Attribute.ClassVersionAttribute("11.4.2")> _
+<Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.2")> _
 Public Class HtsC07x02Sono2Edit
     Inherits EditBase   'イベント出力処理のため、EditBaseクラスを継承する
 

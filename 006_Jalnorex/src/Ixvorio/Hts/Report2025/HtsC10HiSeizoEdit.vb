@@ -1,16 +1,16 @@
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.UI.ServiceGateway
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
     ''' <summary>
     '''HTSC10（読込用データに散乱データ無し）
     ''' </summary>
     <ClassVersion("11.4.0")> _
     Public Class HtsC10HiSeizoEdit
-        Inherits Jalnorex.Ixvorio.Framework.Report.Engine.EditBase
+        Inherits Jalnorex.Pap05.Framework.Report.Engine.EditBase
 #Region "定数"
         ''' <summary>
         '''クラス名

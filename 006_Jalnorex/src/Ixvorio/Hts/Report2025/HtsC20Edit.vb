@@ -1,12 +1,12 @@
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
 Imports System.Text
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Namespace Ixvorio.Hts.Report2025
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
+Imports Jalnorex.Pap05.Hts.Data2025
+Namespace Pap05.Hts.Report2025
 
 	''' <summary>
 	''' HtsC20Editクラス
@@ -965,7 +965,7 @@ Namespace Ixvorio.Hts.Report2025
 
 					' Only the back side opens a form: HTCKA000 for Uransyo and HTCK0000
 					' otherwise, followed by layers A to D.
-					Select Case Jalnorex.Ixvorio.Framework.Report.Engine.ReportCommonInfo.Instance.PrintSyurui
+					Select Case Jalnorex.Pap05.Framework.Report.Engine.ReportCommonInfo.Instance.PrintSyurui
 						Case PrintSyurui.Hyou
 
 						Case PrintSyurui.Ura

@@ -1,14 +1,14 @@
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
 
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports System.Text
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 <ClassVersionAttribute("11.4.1")>
 Public Class HtsC20x03Edit
     Inherits HtsEditBase
@@ -55,7 +55,7 @@ Public Class HtsC20x03Edit
     ''' <param name="Report">帳票エンジンオブジェクト</param>
     ''' <param name="info">帳票出力情報オブジェクト</param>
     ''' <remarks></remarks>
-    Public Overrides Sub OutputEdit(ByVal Report As Jalnorex.Ixvorio.Framework.Report.Engine.EngineBase,
+    Public Overrides Sub OutputEdit(ByVal Report As Jalnorex.Pap05.Framework.Report.Engine.EngineBase,
                             ByVal info As OutputInfoItem)
         Try
             Dim ReportDataSet As DataSet
@@ -120,7 +120,7 @@ Public Class HtsC20x03Edit
     ''' <param name="Report">帳票エンジンオブジェクト</param>
     ''' <param name="info">帳票出力情報オブジェクト</param>
     ''' <remarks></remarks>
-    Public Overrides Sub EditDataSet(ByVal Report As Jalnorex.Ixvorio.Framework.Report.Engine.EngineBase,
+    Public Overrides Sub EditDataSet(ByVal Report As Jalnorex.Pap05.Framework.Report.Engine.EngineBase,
                             ByVal info As OutputInfoItem)
 
         Dim CustomInfo As HtsReportDataHolderData

@@ -1,11 +1,11 @@
 Imports System.Text
-Imports Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.NullReplace
-Namespace Ixvorio.Hts.Report2025
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.NullReplace
+Namespace Pap05.Hts.Report2025
 <ClassVersionAttribute("11.4.0")> Public Class HtsC22x02Edit
     Inherits EditBase
 

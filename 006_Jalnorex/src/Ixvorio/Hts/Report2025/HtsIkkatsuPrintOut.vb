@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Report.Engine
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 
     ''' <summary>
     ''' Builds the batch print list for one client. GetGroupList2 decides which group codes apply
@@ -298,7 +298,7 @@ Namespace Ixvorio.Hts.Report2025
         ''' whatever userContext later calls pass. The local branch also narrows two of its tables
         ''' in place, so later calls see the narrowed rows.
         ''' </summary>
-        Private ikkatsuPrintOutData As Jalnorex.Ixvorio.Hts.Data2025.HtsIkkatsuPrintOutData
+        Private ikkatsuPrintOutData As Jalnorex.Pap05.Hts.Data2025.HtsIkkatsuPrintOutData
 
 #End Region
 
@@ -308,13 +308,13 @@ Namespace Ixvorio.Hts.Report2025
         ''' <param name="userContext">ログイン情報その他。</param>
         ''' <param name="param">任意のオブジェクト型の配列が渡される。</param>
         ''' <returns>帳票グループコードの配列</returns>
-        Public Function GetGroupList2(ByVal userContext As Jalnorex.Ixvorio.Framework.Data.UserContextData, ByVal param As System.Collections.ArrayList) As String() Implements Jalnorex.Ixvorio.Framework.Report.Engine.IIkkatsuPrintOutHojin.GetGroupList2
+        Public Function GetGroupList2(ByVal userContext As Jalnorex.Pap05.Framework.Data.UserContextData, ByVal param As System.Collections.ArrayList) As String() Implements Jalnorex.Pap05.Framework.Report.Engine.IIkkatsuPrintOutHojin.GetGroupList2
 
             '印刷用データクラス
             If IsNothing(ikkatsuPrintOutData) Then
                 ' Loaded only when nothing is cached yet. Nothing in this class clears the field,
                 ' so changed client data is picked up only by a new instance.
-                ikkatsuPrintOutData = New Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025.HtsIkkatsuPrintOutLogicGW().GetGroupData(userContext)
+                ikkatsuPrintOutData = New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsIkkatsuPrintOutLogicGW().GetGroupData(userContext)
             End If
 
             ' param(0) selects the list: 1 for corporate forms, 2 for local forms, 3 for the
@@ -328,7 +328,7 @@ Namespace Ixvorio.Hts.Report2025
         ''' moving an Add moves the form in the batch. Values missing from the source tables fall
         ''' back to the initial values of the locals declared here.
         ''' </summary>
-        Private Function CreateHojinGroupList(userContext As Jalnorex.Ixvorio.Framework.Data.UserContextData, conditionData As HtsIkkatsuPrintOutData, ByVal param As System.Collections.ArrayList) As String()
+        Private Function CreateHojinGroupList(userContext As Jalnorex.Pap05.Framework.Data.UserContextData, conditionData As HtsIkkatsuPrintOutData, ByVal param As System.Collections.ArrayList) As String()
 
             Dim HanteiResult As String = ""
 
@@ -511,8 +511,8 @@ Namespace Ixvorio.Hts.Report2025
                     Dim KampuKingaku As Decimal
                     Dim KampuTotal As Decimal
 
-                    Dim _treeBase As New Jalnorex.Ixvorio.Framework.UI.ServiceGateway.FwkTreeBaseLogicGW
-                    Dim aBuf() As Jalnorex.Ixvorio.Framework.Data.TreeBaseData = _treeBase.GetCheckState(userContext, "frmHtsShinkokushoInput")
+                    Dim _treeBase As New Jalnorex.Pap05.Framework.UI.ServiceGateway.FwkTreeBaseLogicGW
+                    Dim aBuf() As Jalnorex.Pap05.Framework.Data.TreeBaseData = _treeBase.GetCheckState(userContext, "frmHtsShinkokushoInput")
                     Dim FrmHtsB03x01Index As Integer = 0
                     For zz As Integer = 0 To (aBuf.Length - 1)
                         If aBuf(zz).NodeKey = "frmHtsB03x01" Then
@@ -2034,15 +2034,15 @@ Namespace Ixvorio.Hts.Report2025
         ''' separately from the cached data that GetGroupList2 uses. dataFolder carries the
         ''' submission year, month and day in entries 0 to 2 and the list selector in entry 3.
         ''' </summary>
-        Public Function GetPrintShijiDataInfo(userContext As Jalnorex.Ixvorio.Framework.Data.UserContextData, groupCode() As String, dataFolder As ArrayList) As PrintShijiDataInfo Implements IIkkatsuPrintOutHojin.GetPrintShijiDataInfo
+        Public Function GetPrintShijiDataInfo(userContext As Jalnorex.Pap05.Framework.Data.UserContextData, groupCode() As String, dataFolder As ArrayList) As PrintShijiDataInfo Implements IIkkatsuPrintOutHojin.GetPrintShijiDataInfo
             Dim Result As New PrintShijiDataInfo
-            Dim ReportDataHolder As New Jalnorex.Ixvorio.Hts.UI2025.HtsReportDataHolder
-            Dim ReportDataHolderData As New Jalnorex.Ixvorio.Hts.Data2025.HtsReportDataHolderData
-            Dim dataGetter As New Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025.HtsIkkatsuPrintOutLogicGW
+            Dim ReportDataHolder As New Jalnorex.Pap05.Hts.UI2025.HtsReportDataHolder
+            Dim ReportDataHolderData As New Jalnorex.Pap05.Hts.Data2025.HtsReportDataHolderData
+            Dim dataGetter As New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsIkkatsuPrintOutLogicGW
             ' Starts at 1. When dataFolder has fewer than four entries, the corporate mapping is
             ' used and the submission date is not filled into ReportDataHolderData.
             Dim NengappiGengou As Integer = 1
-            Dim reportData As New Jalnorex.Ixvorio.Hts.Data2025.HtsReportResultData
+            Dim reportData As New Jalnorex.Pap05.Hts.Data2025.HtsReportResultData
 
             reportData = dataGetter.GetData(userContext)
 
@@ -2352,7 +2352,7 @@ Namespace Ixvorio.Hts.Report2025
 
         ''' <summary>get reportlist</summary>       
         ''' <returns>report group code list</returns>
-        Public Function GetGroupList(ByVal userContext As Jalnorex.Ixvorio.Framework.Data.UserContextData) As String() Implements IIkkatsuPrintOutHojin.GetGroupList
+        Public Function GetGroupList(ByVal userContext As Jalnorex.Pap05.Framework.Data.UserContextData) As String() Implements IIkkatsuPrintOutHojin.GetGroupList
             '本機能はGetGroupList2へ置き換え
         End Function
 

@@ -1,6 +1,6 @@
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' Prints the business-tax list one form per page, four prefecture rows to a page, with the totals
 ''' only on the last page. Page state is kept in the fields below, so one instance prints one

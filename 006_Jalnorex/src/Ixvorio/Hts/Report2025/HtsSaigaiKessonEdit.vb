@@ -1,8 +1,8 @@
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
 
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' 災害欠損確認書出力用Edit
 ''' </summary>

@@ -1,11 +1,11 @@
-Imports Jalnorex.Ixvorio.Framework.Common.Utility
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Common
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Common.Utility
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Common
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI2025
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' Prints form WORHT10x06 as one page per row of table M_HtsWB10x06. Each page gets the client
 ''' header, that row's values and the e-filing year.

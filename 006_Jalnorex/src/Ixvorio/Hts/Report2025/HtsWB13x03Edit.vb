@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.Common
-Imports Jalnorex.Ixvorio.Hts.UI2025
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.Common
+Imports Jalnorex.Pap05.Hts.UI2025
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' Prints form WORHTD30 as one page per row of M_HtsWB13x03, on layers A and B.
 ''' </summary>

@@ -1,20 +1,20 @@
 Option Strict On
 
 
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 
 ''' <summary>
 ''' 納付額計算書編集
 ''' </summary>
 <ClassVersion("1.6.1")>
 Public Class HtsY06x04x03DenEdit
-    Inherits Jalnorex.Ixvorio.Framework.Report.Engine.EditBase
+    Inherits Jalnorex.Pap05.Framework.Report.Engine.EditBase
 
     Private Const ClassName As String = "HtsY06x04x03DenxEdit"
 

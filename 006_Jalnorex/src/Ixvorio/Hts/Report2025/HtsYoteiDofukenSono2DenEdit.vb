@@ -1,4 +1,4 @@
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 Public Class HtsYoteiDofukenSono2DenEdit
 
     Inherits Framework.Report.Engine.EditBase

@@ -1,9 +1,9 @@
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 
     Public Class HtsYoteiDofukenSono2Edit
         Inherits HtsEditBase

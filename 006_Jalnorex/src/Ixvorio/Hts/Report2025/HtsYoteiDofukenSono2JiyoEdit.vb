@@ -1,10 +1,10 @@
 Option Strict On
 
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
     ''' <summary>
     ''' Fills the interim prefectural tax statement, one page per prefecture row. It takes amounts
     ''' from the base table, the corporate name from M_HtsYoteiDofukenSono2 or the client info, and

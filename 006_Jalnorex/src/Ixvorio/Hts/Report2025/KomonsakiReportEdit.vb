@@ -1,16 +1,16 @@
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Data
 
 
-Namespace Ixvorio.Hts.Report2025
+Namespace Pap05.Hts.Report2025
 ''' <summary>
 ''' 帳票の編集ロジック
 ''' </summary>
 ''' <remarks>
 ''' </remarks>
-<Jalnorex.Ixvorio.Framework.Library.Attribute.ClassVersionAttribute("1.2.0")> _
+<Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("1.2.0")> _
 Public Class KomonsakiReportEdit
     Inherits EditBase
     Const ClassName As String = "HtsY06x04x03xEdit"

@@ -3,13 +3,13 @@
 Option Strict On
 Option Explicit On
 
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
-Imports Jalnorex.Ixvorio.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
+Imports Jalnorex.Pap05.Hts.Data2025
 
 #End Region
 
-Namespace Ixvorio.Hts.UI.ServiceGateway2025
+Namespace Pap05.Hts.UI.ServiceGateway2025
     '--------------------------------------------------------------------------*
     ' Project   : 新ゴール２具現化プロジェクト
     ' Class     : HtsMenuBusinessLogicGW

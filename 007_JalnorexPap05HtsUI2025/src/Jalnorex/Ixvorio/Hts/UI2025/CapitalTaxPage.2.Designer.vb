@@ -1,9 +1,9 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class CapitalTaxPage
-    Inherits Jalnorex.Ixvorio.Hts.UI2025.frmHtsTreePageBase
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _
   Private Sub InitializeComponentPart19()

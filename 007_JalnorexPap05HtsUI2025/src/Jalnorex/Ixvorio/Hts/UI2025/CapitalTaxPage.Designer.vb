@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Class CapitalTaxPage
-    Inherits Jalnorex.Ixvorio.Hts.UI2025.frmHtsTreePageBase
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  
@@ -278,7 +278,7 @@ Partial Class CapitalTaxPage
         '
         'JalnorexLine168
         '
-        Me.JalnorexLine168.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.横
+        Me.JalnorexLine168.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.横
         Me.JalnorexLine168.Location = New System.Drawing.Point(528, 1235)
         Me.JalnorexLine168.Name = "JalnorexLine168"
         Me.JalnorexLine168.Size = New System.Drawing.Size(296, 1)

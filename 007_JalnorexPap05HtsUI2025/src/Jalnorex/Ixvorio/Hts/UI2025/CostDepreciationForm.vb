@@ -1,24 +1,24 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.Core
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Framework.UI.Form
-Imports Jalnorex.Ixvorio.Framework.UI.Base
-Imports Jalnorex.Ixvorio.Hts.Data
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025
-Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Hts.UI2025.Biz
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Gsk.Data
+Imports Jalnorex.Pap05.Framework.Core
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI.Form
+Imports Jalnorex.Pap05.Framework.UI.Base
+Imports Jalnorex.Pap05.Hts.Data
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Hts.UI2025.Biz
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Gsk.Data
 Imports System.Windows.Forms
-Imports Jalnorex.Ixvorio.Framework.UI.Control
-Imports Jalnorex.Ixvorio.Framework.UI.Const
-Imports Jalnorex.Ixvorio.Framework.UI.Factory
+Imports Jalnorex.Pap05.Framework.UI.Control
+Imports Jalnorex.Pap05.Framework.UI.Const
+Imports Jalnorex.Pap05.Framework.UI.Factory
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class CostDepreciationForm
     Inherits frmHtsTreePageBase
 
@@ -26,8 +26,8 @@ Partial Public Class CostDepreciationForm
 
     Private redrawChaneCount As Integer
 
-    Friend WithEvents hsbGenkaShokyaku As Jalnorex.Ixvorio.Framework.UI.JalnorexScrollBar
-    Friend WithEvents shtGenkaShokyaku As Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx
+    Friend WithEvents hsbGenkaShokyaku As Jalnorex.Pap05.Framework.UI.JalnorexScrollBar
+    Friend WithEvents shtGenkaShokyaku As Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
 
 #Region "チェック処理"
     ''' <summary>

@@ -1,9 +1,9 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Class DeductionSettingsForm
-    Inherits Jalnorex.Ixvorio.Hts.UI2025.frmHtsTreePageBase
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
     'Windows フォーム デザイナを使用して変更できます。  
@@ -81,7 +81,7 @@ Partial Class DeductionSettingsForm
         Me.lblHikazeiGasKyokyugyoGaku1.Size = New System.Drawing.Size(246, 16)
         lblHikazeiGasKyokyugyoGaku1.TabIndex = 2455
         lblHikazeiGasKyokyugyoGaku1.Text = "⑫のうち特定ガス供給業に"
-        JalnorexLine112.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        JalnorexLine112.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine112.Location = New System.Drawing.Point(0, 496)
         JalnorexLine112.Name = "JalnorexLine112"
         Me.JalnorexLine112.Size = New System.Drawing.Size(820, 1)
@@ -175,7 +175,7 @@ Partial Class DeductionSettingsForm
         lblRodoshaHakenHakensakiShiharaiKingakuTotalNo.TabStop = False
         lblRodoshaHakenHakensakiShiharaiKingakuTotalNo.Text = "37"
         lblRodoshaHakenHakensakiShiharaiKingakuTotalNo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        JalnorexLine61.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        JalnorexLine61.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine61.Location = New System.Drawing.Point(1, 432)
         JalnorexLine61.Name = "JalnorexLine61"
         Me.JalnorexLine61.Size = New System.Drawing.Size(820, 1)

@@ -1,13 +1,13 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.UI
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Imports Jalnorex.Pap05.Framework.UI
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Class DeductionSettingsForm
     Inherits frmHtsTreePageBase
 
     Friend WithEvents linMiddle2Right As JalnorexLine
     Friend WithEvents JalnorexLine37 As JalnorexLine
-    Friend WithEvents linMiddle2Top As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine38 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents linMiddle2Top As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine38 As Jalnorex.Pap05.Framework.UI.JalnorexLine
     Friend WithEvents txtHikakuJigyoNendoTo As JalnorexDateTimeEditor3
     Friend WithEvents txtHikakuJigyoNendoFrom As JalnorexDateTimeEditor3
     Friend WithEvents JalnorexLine45 As JalnorexLine

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class DeductionSettingsForm
-    Inherits Jalnorex.Ixvorio.Hts.UI2025.frmHtsTreePageBase
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  
@@ -153,7 +153,7 @@ Partial Public Class DeductionSettingsForm
         'JalnorexLine43
         '
         Me.JalnorexLine43.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine43.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine43.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine43.Location = New System.Drawing.Point(680, 29)
         Me.JalnorexLine43.Name = "JalnorexLine43"
         Me.JalnorexLine43.Size = New System.Drawing.Size(1, 121)
@@ -163,7 +163,7 @@ Partial Public Class DeductionSettingsForm
         'JalnorexLine44
         '
         Me.JalnorexLine44.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine44.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine44.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine44.Location = New System.Drawing.Point(658, 29)
         Me.JalnorexLine44.Name = "JalnorexLine44"
         Me.JalnorexLine44.Size = New System.Drawing.Size(1, 121)
@@ -173,7 +173,7 @@ Partial Public Class DeductionSettingsForm
         'JalnorexLine41
         '
         Me.JalnorexLine41.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine41.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine41.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine41.Location = New System.Drawing.Point(410, 29)
         Me.JalnorexLine41.Name = "JalnorexLine41"
         Me.JalnorexLine41.Size = New System.Drawing.Size(1, 121)
@@ -182,7 +182,7 @@ Partial Public Class DeductionSettingsForm
         '
         'JalnorexLine34
         '
-        Me.JalnorexLine34.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine34.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine34.Location = New System.Drawing.Point(1, 87)
         Me.JalnorexLine34.Name = "JalnorexLine34"
         Me.JalnorexLine34.Size = New System.Drawing.Size(820, 1)
@@ -217,7 +217,7 @@ Partial Public Class DeductionSettingsForm
         '
         'JalnorexLine56
         '
-        Me.JalnorexLine56.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine56.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine56.Location = New System.Drawing.Point(270, 29)
         Me.JalnorexLine56.Name = "JalnorexLine56"
         Me.JalnorexLine56.Size = New System.Drawing.Size(1, 121)
@@ -226,7 +226,7 @@ Partial Public Class DeductionSettingsForm
         '
         'JalnorexLine85
         '
-        Me.JalnorexLine85.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine85.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine85.Location = New System.Drawing.Point(248, 29)
         Me.JalnorexLine85.Name = "JalnorexLine85"
         Me.JalnorexLine85.Size = New System.Drawing.Size(1, 121)

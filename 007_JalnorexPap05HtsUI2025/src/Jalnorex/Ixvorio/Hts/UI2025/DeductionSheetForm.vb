@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
     Partial Public Class DeductionSheetForm
         Inherits frmHtsTreePageBase
 
@@ -115,7 +115,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             '
             'JalnorexLine76
             '
-            Me.JalnorexLine76.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Holizontal
+            Me.JalnorexLine76.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Holizontal
             Me.JalnorexLine76.Location = New System.Drawing.Point(0, 1960)
             Me.JalnorexLine76.Name = "JalnorexLine76"
             Me.JalnorexLine76.Size = New System.Drawing.Size(828, 1)
@@ -152,7 +152,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             '
             'JalnorexLine75
             '
-            Me.JalnorexLine75.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Holizontal
+            Me.JalnorexLine75.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Holizontal
             Me.JalnorexLine75.Location = New System.Drawing.Point(0, 1597)
             Me.JalnorexLine75.Name = "JalnorexLine75"
             Me.JalnorexLine75.Size = New System.Drawing.Size(828, 1)

@@ -1,9 +1,9 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library
 Imports GrapeCity.Win.MultiRow
 Imports GrapeCity.Win.BaseGrid
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class DisasterLossDeductionForm
 
     Inherits frmHtsTreePageBase
@@ -255,7 +255,7 @@ Partial Public Class DisasterLossDeductionForm
         '
         'JalnorexLine16
         '
-        Me.JalnorexLine16.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine16.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine16.Location = New System.Drawing.Point(657, 765)
         Me.JalnorexLine16.Name = "JalnorexLine16"
         Me.JalnorexLine16.Size = New System.Drawing.Size(1, 528)
@@ -264,7 +264,7 @@ Partial Public Class DisasterLossDeductionForm
         '
         'JalnorexLine19
         '
-        Me.JalnorexLine19.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine19.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine19.Location = New System.Drawing.Point(321, 765)
         Me.JalnorexLine19.Name = "JalnorexLine19"
         Me.JalnorexLine19.Size = New System.Drawing.Size(1, 528)

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class DividendDetailForm
     Inherits frmHtsTreePageBase
 
@@ -26,15 +26,15 @@ Partial Public Class DividendDetailForm
         Dim Appearance16 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance17 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance18 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
-        Dim SheetToolTip1 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection()
+        Dim SheetToolTip1 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
         Dim ComponentResourceManager1 As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(DividendDetailForm))
-        Dim SheetToolTip2 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection()
+        Dim SheetToolTip2 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
         Dim Appearance19 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
-        Dim SheetToolTip3 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection()
-        Dim SheetToolTip4 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection()
+        Dim SheetToolTip3 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
+        Dim SheetToolTip4 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
         Dim Appearance20 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
-        Dim SheetToolTip5 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection()
-        Dim SheetToolTip6 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection()
+        Dim SheetToolTip5 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
+        Dim SheetToolTip6 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
         Dim Appearance21 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance22 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance23 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
@@ -46,7 +46,7 @@ Partial Public Class DividendDetailForm
         Dim Appearance29 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance30 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance31 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
-        Dim SheetToolTip7 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection()
+        Dim SheetToolTip7 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
         Dim Appearance32 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance33 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance34 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
@@ -67,120 +67,120 @@ Partial Public Class DividendDetailForm
         Dim Appearance49 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance50 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance51 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
-        Me.lblTitle = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.pnlHtsHojinUketoriHaitoEkiFusannyu = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
-        Me.JalnorexLine43 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine42 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine41 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.pnlRishiGakuCalcMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
-        Me.txtRishiKojoGakuCalcKbn = New Jalnorex.Ixvorio.Framework.UI.JalnorexTextEditor()
-        Me.lblShiharaiRishiTotal2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShiharaiRishiTotal1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblChokaSonkinSannyuGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblChokaSonkinSannyuGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblFusaiSonkinSannyuGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblFusaiSonkinSannyuGaku4 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblFusaiSonkinSannyuGaku3 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblFusaiSonkinSannyuGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtTokiShiharaiRishiGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblTokiShiharaiRishiGakuYen = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtShiharaiRishiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.JalnorexLine12 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.txtChokaSonkinSannyuGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.JalnorexLine11 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine10 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblChokaSonkinSannyuGakuYen = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtFusaiSonkinSannyuGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.JalnorexLine5 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine9 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblTokiShiharaiRishiGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine8 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine13 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine14 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblRishiKojoGakuCalc = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine15 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblRishiGakuCalcMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine18 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine24 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblTokiShiharaiRishiGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblFusaiSonkinSannyuGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblRishiKojoGakuCalcKbnNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblChokaSonkinSannyuGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShiharaiRishiTotalNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.pnlHishihaiMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
-        Me.dgdHishihaiMeisaiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx()
-        Me.dgdHishihaiMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx()
-        Me.JalnorexLine3 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblHishihaiMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.pnlOtherMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
-        Me.dgdOtherMeisaiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx()
-        Me.dgdOtherMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx()
-        Me.lblOtherMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine38 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.pnlKankeiMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
-        Me.dgdKankeiMeisaiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx()
-        Me.dgdKankeiMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx()
-        Me.JalnorexLine39 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblKankeiMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.pnlRenketsuMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
-        Me.lblRenketsuMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtRenketsuHaitoTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblRenketsuHaitoTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine108 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine107 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine106 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblRenketsuNameNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblRenketsuAddressNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblRenketsuHaitoKeisanKikanNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblRenketsuHaitoGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblRenketsuHaitoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine105 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblRenketsuHaitoKeisanKikan = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine104 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblRenketsuAddress = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine103 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine102 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblRenketsuName = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.dgdRenketsuMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx()
-        Me.JalnorexLine40 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblHaitouGakuMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblEkikinFusannyuGaku3 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblHishihaiHaitoGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblHishihaiHaitoGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtHishihaiHaitoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtEkikinFusannyuGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor()
-        Me.lblKogaishaHaitoGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine78 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine72 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine20 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblOtherHaitoGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblOtherHaitoGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblEkikinFusannyuGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblEkikinFusannyuGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKogaishaHaitoGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtKogaishaHaitoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtOtherHaitoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblEn2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblEkikinFusannyuGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblHishihaiHaitoGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblOtherHaitoGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtKanrenHojinHaitoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblKanrenHojinHaitoGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKanrenHojinHaitoGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblEn1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKogaishaHaitoGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine4 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine17 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine21 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine22 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine16 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine7 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine6 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblKanrenHojinHaitoGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.gpbKoteiGuide = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
-        Me.lblKoteiGuide = New Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel()
-        Me.btnHtsB06x01Inyo = New Jalnorex.Ixvorio.Framework.UI.JalnorexButton()
+        Me.lblTitle = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.pnlHtsHojinUketoriHaitoEkiFusannyu = New Jalnorex.Pap05.Framework.UI.JalnorexPanel()
+        Me.JalnorexLine43 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine42 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine41 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.pnlRishiGakuCalcMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexPanel()
+        Me.txtRishiKojoGakuCalcKbn = New Jalnorex.Pap05.Framework.UI.JalnorexTextEditor()
+        Me.lblShiharaiRishiTotal2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShiharaiRishiTotal1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblChokaSonkinSannyuGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblChokaSonkinSannyuGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblFusaiSonkinSannyuGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblFusaiSonkinSannyuGaku4 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblFusaiSonkinSannyuGaku3 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblFusaiSonkinSannyuGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtTokiShiharaiRishiGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblTokiShiharaiRishiGakuYen = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtShiharaiRishiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.JalnorexLine12 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.txtChokaSonkinSannyuGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.JalnorexLine11 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine10 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblChokaSonkinSannyuGakuYen = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtFusaiSonkinSannyuGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.JalnorexLine5 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine9 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblTokiShiharaiRishiGaku = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine8 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine13 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine14 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblRishiKojoGakuCalc = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine15 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblRishiGakuCalcMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine18 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine24 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblTokiShiharaiRishiGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblFusaiSonkinSannyuGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblRishiKojoGakuCalcKbnNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblChokaSonkinSannyuGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShiharaiRishiTotalNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.pnlHishihaiMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexPanel()
+        Me.dgdHishihaiMeisaiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexMultiRowSheetEx()
+        Me.dgdHishihaiMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexMultiRowSheetEx()
+        Me.JalnorexLine3 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblHishihaiMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.pnlOtherMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexPanel()
+        Me.dgdOtherMeisaiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexMultiRowSheetEx()
+        Me.dgdOtherMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexMultiRowSheetEx()
+        Me.lblOtherMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine38 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.pnlKankeiMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexPanel()
+        Me.dgdKankeiMeisaiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexMultiRowSheetEx()
+        Me.dgdKankeiMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexMultiRowSheetEx()
+        Me.JalnorexLine39 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblKankeiMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.pnlRenketsuMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexPanel()
+        Me.lblRenketsuMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtRenketsuHaitoTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblRenketsuHaitoTotal = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine108 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine107 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine106 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblRenketsuNameNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblRenketsuAddressNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblRenketsuHaitoKeisanKikanNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblRenketsuHaitoGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblRenketsuHaitoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine105 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblRenketsuHaitoKeisanKikan = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine104 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblRenketsuAddress = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine103 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine102 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblRenketsuName = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.dgdRenketsuMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexMultiRowSheetEx()
+        Me.JalnorexLine40 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblHaitouGakuMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblEkikinFusannyuGaku3 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblHishihaiHaitoGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblHishihaiHaitoGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtHishihaiHaitoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtEkikinFusannyuGaku = New Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor()
+        Me.lblKogaishaHaitoGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine78 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine72 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine20 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblOtherHaitoGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblOtherHaitoGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine1 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblEkikinFusannyuGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblEkikinFusannyuGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKogaishaHaitoGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtKogaishaHaitoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtOtherHaitoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblEn2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblEkikinFusannyuGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblHishihaiHaitoGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblOtherHaitoGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtKanrenHojinHaitoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblKanrenHojinHaitoGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKanrenHojinHaitoGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblEn1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKogaishaHaitoGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine4 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine17 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine21 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine22 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine16 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine7 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine6 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblKanrenHojinHaitoGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.gpbKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox()
+        Me.lblKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel()
+        Me.btnHtsB06x01Inyo = New Jalnorex.Pap05.Framework.UI.JalnorexButton()
         Me.pnlHtsHojinUketoriHaitoEkiFusannyu.SuspendLayout()
         Me.pnlRishiGakuCalcMeisai.SuspendLayout()
         CType(Me.txtRishiKojoGakuCalcKbn, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -280,7 +280,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine43
         '
-        Me.JalnorexLine43.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine43.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine43.LineWidth = 2
         Me.JalnorexLine43.Location = New System.Drawing.Point(0, 2208)
         Me.JalnorexLine43.Name = "JalnorexLine43"
@@ -290,7 +290,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine42
         '
-        Me.JalnorexLine42.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine42.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine42.LineWidth = 2
         Me.JalnorexLine42.Location = New System.Drawing.Point(819, 0)
         Me.JalnorexLine42.Name = "JalnorexLine42"
@@ -300,7 +300,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine41
         '
-        Me.JalnorexLine41.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine41.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine41.LineWidth = 2
         Me.JalnorexLine41.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine41.Name = "JalnorexLine41"
@@ -549,7 +549,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine12
         '
-        Me.JalnorexLine12.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine12.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine12.Location = New System.Drawing.Point(0, 246)
         Me.JalnorexLine12.Name = "JalnorexLine12"
         Me.JalnorexLine12.Size = New System.Drawing.Size(820, 1)
@@ -578,7 +578,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine11
         '
-        Me.JalnorexLine11.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine11.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine11.Location = New System.Drawing.Point(255, 78)
         Me.JalnorexLine11.Name = "JalnorexLine11"
         Me.JalnorexLine11.Size = New System.Drawing.Size(1, 169)
@@ -587,7 +587,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine10
         '
-        Me.JalnorexLine10.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine10.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine10.Location = New System.Drawing.Point(659, 24)
         Me.JalnorexLine10.Name = "JalnorexLine10"
         Me.JalnorexLine10.Size = New System.Drawing.Size(1, 223)
@@ -631,7 +631,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine5
         '
-        Me.JalnorexLine5.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine5.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine5.Location = New System.Drawing.Point(415, 78)
         Me.JalnorexLine5.Name = "JalnorexLine5"
         Me.JalnorexLine5.Size = New System.Drawing.Size(1, 169)
@@ -640,7 +640,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine9
         '
-        Me.JalnorexLine9.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine9.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine9.Location = New System.Drawing.Point(275, 78)
         Me.JalnorexLine9.Name = "JalnorexLine9"
         Me.JalnorexLine9.Size = New System.Drawing.Size(1, 169)
@@ -664,7 +664,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine8
         '
-        Me.JalnorexLine8.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine8.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine8.Location = New System.Drawing.Point(1, 132)
         Me.JalnorexLine8.Name = "JalnorexLine8"
         Me.JalnorexLine8.Size = New System.Drawing.Size(414, 1)
@@ -673,7 +673,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine13
         '
-        Me.JalnorexLine13.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine13.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine13.Location = New System.Drawing.Point(416, 162)
         Me.JalnorexLine13.Name = "JalnorexLine13"
         Me.JalnorexLine13.Size = New System.Drawing.Size(404, 1)
@@ -682,7 +682,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine14
         '
-        Me.JalnorexLine14.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine14.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine14.Location = New System.Drawing.Point(679, 24)
         Me.JalnorexLine14.Name = "JalnorexLine14"
         Me.JalnorexLine14.Size = New System.Drawing.Size(1, 223)
@@ -706,7 +706,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine15
         '
-        Me.JalnorexLine15.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine15.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine15.Location = New System.Drawing.Point(0, 78)
         Me.JalnorexLine15.Name = "JalnorexLine15"
         Me.JalnorexLine15.Size = New System.Drawing.Size(820, 1)
@@ -730,7 +730,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine18
         '
-        Me.JalnorexLine18.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine18.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine18.Location = New System.Drawing.Point(0, 24)
         Me.JalnorexLine18.Name = "JalnorexLine18"
         Me.JalnorexLine18.Size = New System.Drawing.Size(820, 1)
@@ -739,7 +739,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine24
         '
-        Me.JalnorexLine24.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine24.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine24.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine24.Name = "JalnorexLine24"
         Me.JalnorexLine24.Size = New System.Drawing.Size(820, 1)
@@ -831,7 +831,7 @@ Partial Public Class DividendDetailForm
         Me.dgdHishihaiMeisaiTotal.EditType = CType(2, GrapeCity.Win.ElTabelle.EditType)
         Me.dgdHishihaiMeisaiTotal.ExitOnArrows = True
         Me.dgdHishihaiMeisaiTotal.FreezeColumns = 1
-        Me.dgdHishihaiMeisaiTotal.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
+        Me.dgdHishihaiMeisaiTotal.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
         Me.dgdHishihaiMeisaiTotal.HighlightEditText = True
         Me.dgdHishihaiMeisaiTotal.KeepHighlighted = False
         Me.dgdHishihaiMeisaiTotal.Location = New System.Drawing.Point(33, 350)
@@ -858,7 +858,7 @@ Partial Public Class DividendDetailForm
         Me.dgdHishihaiMeisai.EditType = CType(1, GrapeCity.Win.ElTabelle.EditType)
         Me.dgdHishihaiMeisai.ExitOnArrows = True
         Me.dgdHishihaiMeisai.FreezeColumns = 1
-        Me.dgdHishihaiMeisai.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
+        Me.dgdHishihaiMeisai.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
         Me.dgdHishihaiMeisai.HighlightEditText = True
         Me.dgdHishihaiMeisai.KeepHighlighted = False
         Me.dgdHishihaiMeisai.Location = New System.Drawing.Point(33, 0)
@@ -875,7 +875,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine3
         '
-        Me.JalnorexLine3.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine3.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine3.Location = New System.Drawing.Point(32, -3)
         Me.JalnorexLine3.Name = "JalnorexLine3"
         Me.JalnorexLine3.Size = New System.Drawing.Size(1, 406)
@@ -919,7 +919,7 @@ Partial Public Class DividendDetailForm
         Me.dgdOtherMeisaiTotal.EditType = CType(2, GrapeCity.Win.ElTabelle.EditType)
         Me.dgdOtherMeisaiTotal.ExitOnArrows = True
         Me.dgdOtherMeisaiTotal.FreezeColumns = 1
-        Me.dgdOtherMeisaiTotal.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
+        Me.dgdOtherMeisaiTotal.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
         Me.dgdOtherMeisaiTotal.HighlightEditText = True
         Me.dgdOtherMeisaiTotal.KeepHighlighted = False
         Me.dgdOtherMeisaiTotal.Location = New System.Drawing.Point(33, 349)
@@ -943,7 +943,7 @@ Partial Public Class DividendDetailForm
         Me.dgdOtherMeisai.EditType = CType(1, GrapeCity.Win.ElTabelle.EditType)
         Me.dgdOtherMeisai.ExitOnArrows = True
         Me.dgdOtherMeisai.FreezeColumns = 1
-        Me.dgdOtherMeisai.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
+        Me.dgdOtherMeisai.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
         Me.dgdOtherMeisai.HighlightEditText = True
         Me.dgdOtherMeisai.KeepHighlighted = False
         Me.dgdOtherMeisai.Location = New System.Drawing.Point(33, 0)
@@ -973,7 +973,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine38
         '
-        Me.JalnorexLine38.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine38.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine38.Location = New System.Drawing.Point(32, 0)
         Me.JalnorexLine38.Name = "JalnorexLine38"
         Me.JalnorexLine38.Size = New System.Drawing.Size(1, 405)
@@ -1005,7 +1005,7 @@ Partial Public Class DividendDetailForm
         Me.dgdKankeiMeisaiTotal.EditType = CType(2, GrapeCity.Win.ElTabelle.EditType)
         Me.dgdKankeiMeisaiTotal.ExitOnArrows = True
         Me.dgdKankeiMeisaiTotal.FreezeColumns = 1
-        Me.dgdKankeiMeisaiTotal.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
+        Me.dgdKankeiMeisaiTotal.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
         Me.dgdKankeiMeisaiTotal.HighlightEditText = True
         Me.dgdKankeiMeisaiTotal.KeepHighlighted = False
         Me.dgdKankeiMeisaiTotal.Location = New System.Drawing.Point(33, 460)
@@ -1032,7 +1032,7 @@ Partial Public Class DividendDetailForm
         Me.dgdKankeiMeisai.EditType = CType(1, GrapeCity.Win.ElTabelle.EditType)
         Me.dgdKankeiMeisai.ExitOnArrows = True
         Me.dgdKankeiMeisai.FreezeColumns = 1
-        Me.dgdKankeiMeisai.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
+        Me.dgdKankeiMeisai.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
         Me.dgdKankeiMeisai.HighlightEditText = True
         Me.dgdKankeiMeisai.KeepHighlighted = False
         Me.dgdKankeiMeisai.Location = New System.Drawing.Point(33, 0)
@@ -1049,7 +1049,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine39
         '
-        Me.JalnorexLine39.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine39.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine39.Location = New System.Drawing.Point(32, -3)
         Me.JalnorexLine39.Name = "JalnorexLine39"
         Me.JalnorexLine39.Size = New System.Drawing.Size(1, 511)
@@ -1152,7 +1152,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine108
         '
-        Me.JalnorexLine108.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine108.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine108.Location = New System.Drawing.Point(540, 447)
         Me.JalnorexLine108.Name = "JalnorexLine108"
         Me.JalnorexLine108.Size = New System.Drawing.Size(1, 37)
@@ -1161,7 +1161,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine107
         '
-        Me.JalnorexLine107.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine107.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine107.Location = New System.Drawing.Point(799, 0)
         Me.JalnorexLine107.Name = "JalnorexLine107"
         Me.JalnorexLine107.Size = New System.Drawing.Size(1, 488)
@@ -1170,7 +1170,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine106
         '
-        Me.JalnorexLine106.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine106.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine106.Location = New System.Drawing.Point(33, 24)
         Me.JalnorexLine106.Name = "JalnorexLine106"
         Me.JalnorexLine106.Size = New System.Drawing.Size(767, 1)
@@ -1242,7 +1242,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine105
         '
-        Me.JalnorexLine105.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine105.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine105.Location = New System.Drawing.Point(540, 0)
         Me.JalnorexLine105.Name = "JalnorexLine105"
         Me.JalnorexLine105.Size = New System.Drawing.Size(1, 49)
@@ -1266,7 +1266,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine104
         '
-        Me.JalnorexLine104.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine104.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine104.Location = New System.Drawing.Point(370, 0)
         Me.JalnorexLine104.Name = "JalnorexLine104"
         Me.JalnorexLine104.Size = New System.Drawing.Size(1, 49)
@@ -1290,7 +1290,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine103
         '
-        Me.JalnorexLine103.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine103.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine103.Location = New System.Drawing.Point(32, 48)
         Me.JalnorexLine103.Name = "JalnorexLine103"
         Me.JalnorexLine103.Size = New System.Drawing.Size(792, 1)
@@ -1299,7 +1299,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine102
         '
-        Me.JalnorexLine102.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine102.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine102.Location = New System.Drawing.Point(202, 0)
         Me.JalnorexLine102.Name = "JalnorexLine102"
         Me.JalnorexLine102.Size = New System.Drawing.Size(1, 49)
@@ -1328,7 +1328,7 @@ Partial Public Class DividendDetailForm
         Me.dgdRenketsuMeisai.Data = CType(ComponentResourceManager1.GetObject("dgdRenketsuMeisai.Data"), GrapeCity.Win.ElTabelle.TemplateData)
         Me.dgdRenketsuMeisai.EditType = CType(1, GrapeCity.Win.ElTabelle.EditType)
         Me.dgdRenketsuMeisai.ExitOnArrows = True
-        Me.dgdRenketsuMeisai.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
+        Me.dgdRenketsuMeisai.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.MultiRowSheetHelpKind.SortHide
         Me.dgdRenketsuMeisai.HighlightEditText = True
         Me.dgdRenketsuMeisai.KeepHighlighted = False
         Me.dgdRenketsuMeisai.Location = New System.Drawing.Point(33, 48)
@@ -1345,7 +1345,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine40
         '
-        Me.JalnorexLine40.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine40.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine40.Location = New System.Drawing.Point(32, 0)
         Me.JalnorexLine40.Name = "JalnorexLine40"
         Me.JalnorexLine40.Size = New System.Drawing.Size(1, 504)
@@ -1472,7 +1472,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine78
         '
-        Me.JalnorexLine78.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine78.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine78.Location = New System.Drawing.Point(408, 52)
         Me.JalnorexLine78.Name = "JalnorexLine78"
         Me.JalnorexLine78.Size = New System.Drawing.Size(412, 1)
@@ -1481,7 +1481,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine72
         '
-        Me.JalnorexLine72.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine72.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine72.Location = New System.Drawing.Point(412, 146)
         Me.JalnorexLine72.Name = "JalnorexLine72"
         Me.JalnorexLine72.Size = New System.Drawing.Size(407, 1)
@@ -1490,7 +1490,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine20
         '
-        Me.JalnorexLine20.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine20.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine20.Location = New System.Drawing.Point(659, 1)
         Me.JalnorexLine20.Name = "JalnorexLine20"
         Me.JalnorexLine20.Size = New System.Drawing.Size(1, 145)
@@ -1528,7 +1528,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine1
         '
-        Me.JalnorexLine1.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine1.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine1.LineWidth = 2
         Me.JalnorexLine1.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine1.Name = "JalnorexLine1"
@@ -1755,7 +1755,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine4
         '
-        Me.JalnorexLine4.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine4.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine4.Location = New System.Drawing.Point(0, 52)
         Me.JalnorexLine4.Name = "JalnorexLine4"
         Me.JalnorexLine4.Size = New System.Drawing.Size(411, 1)
@@ -1764,7 +1764,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine17
         '
-        Me.JalnorexLine17.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine17.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine17.Location = New System.Drawing.Point(0, 99)
         Me.JalnorexLine17.Name = "JalnorexLine17"
         Me.JalnorexLine17.Size = New System.Drawing.Size(412, 1)
@@ -1773,7 +1773,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine21
         '
-        Me.JalnorexLine21.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine21.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine21.Location = New System.Drawing.Point(0, 146)
         Me.JalnorexLine21.Name = "JalnorexLine21"
         Me.JalnorexLine21.Size = New System.Drawing.Size(412, 1)
@@ -1782,7 +1782,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine22
         '
-        Me.JalnorexLine22.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine22.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine22.Location = New System.Drawing.Point(679, 1)
         Me.JalnorexLine22.Name = "JalnorexLine22"
         Me.JalnorexLine22.Size = New System.Drawing.Size(1, 145)
@@ -1791,7 +1791,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine16
         '
-        Me.JalnorexLine16.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine16.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine16.Location = New System.Drawing.Point(271, 1)
         Me.JalnorexLine16.Name = "JalnorexLine16"
         Me.JalnorexLine16.Size = New System.Drawing.Size(1, 145)
@@ -1800,7 +1800,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine7
         '
-        Me.JalnorexLine7.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine7.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine7.Location = New System.Drawing.Point(251, 1)
         Me.JalnorexLine7.Name = "JalnorexLine7"
         Me.JalnorexLine7.Size = New System.Drawing.Size(1, 145)
@@ -1809,7 +1809,7 @@ Partial Public Class DividendDetailForm
         '
         'JalnorexLine6
         '
-        Me.JalnorexLine6.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine6.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine6.Location = New System.Drawing.Point(411, 1)
         Me.JalnorexLine6.Name = "JalnorexLine6"
         Me.JalnorexLine6.Size = New System.Drawing.Size(1, 145)

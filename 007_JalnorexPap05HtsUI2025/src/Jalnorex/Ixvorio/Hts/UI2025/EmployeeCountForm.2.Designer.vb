@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class EmployeeCountForm
-    Inherits Jalnorex.Ixvorio.Hts.UI2025.frmHtsTreePageBase
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>
     '''デザイナー サポートに必要なメソッドです。

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class EmployeeCountForm
     Inherits frmHtsTreePageBase
 
@@ -108,7 +108,7 @@ Partial Public Class EmployeeCountForm
         '
         'JalnorexLine6
         '
-        Me.JalnorexLine6.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine6.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine6.Location = New System.Drawing.Point(268, 33)
         Me.JalnorexLine6.Name = "JalnorexLine6"
         Me.JalnorexLine6.Size = New System.Drawing.Size(1, 94)
@@ -117,7 +117,7 @@ Partial Public Class EmployeeCountForm
         '
         'JalnorexLine7
         '
-        Me.JalnorexLine7.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine7.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine7.Location = New System.Drawing.Point(337, 33)
         Me.JalnorexLine7.Name = "JalnorexLine7"
         Me.JalnorexLine7.Size = New System.Drawing.Size(1, 94)
@@ -219,7 +219,7 @@ Partial Public Class EmployeeCountForm
         '
         'JalnorexLine11
         '
-        Me.JalnorexLine11.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine11.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine11.Location = New System.Drawing.Point(96, 147)
         Me.JalnorexLine11.Name = "JalnorexLine11"
         Me.JalnorexLine11.Size = New System.Drawing.Size(1, 900)
@@ -411,7 +411,7 @@ Partial Public Class EmployeeCountForm
         '
         'JalnorexLine12
         '
-        Me.JalnorexLine12.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine12.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine12.Location = New System.Drawing.Point(299, 147)
         Me.JalnorexLine12.Name = "JalnorexLine12"
         Me.JalnorexLine12.Size = New System.Drawing.Size(1, 900)
@@ -420,7 +420,7 @@ Partial Public Class EmployeeCountForm
         '
         'JalnorexLine9
         '
-        Me.JalnorexLine9.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine9.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine9.Location = New System.Drawing.Point(4, 127)
         Me.JalnorexLine9.Name = "JalnorexLine9"
         Me.JalnorexLine9.Size = New System.Drawing.Size(394, 1)
@@ -429,7 +429,7 @@ Partial Public Class EmployeeCountForm
         '
         'JalnorexLine8
         '
-        Me.JalnorexLine8.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine8.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine8.Location = New System.Drawing.Point(4, 58)
         Me.JalnorexLine8.Name = "JalnorexLine8"
         Me.JalnorexLine8.Size = New System.Drawing.Size(394, 1)
@@ -438,7 +438,7 @@ Partial Public Class EmployeeCountForm
         '
         'JalnorexLine5
         '
-        Me.JalnorexLine5.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine5.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine5.Location = New System.Drawing.Point(4, 147)
         Me.JalnorexLine5.Name = "JalnorexLine5"
         Me.JalnorexLine5.Size = New System.Drawing.Size(394, 1)
@@ -447,7 +447,7 @@ Partial Public Class EmployeeCountForm
         '
         'JalnorexLine4
         '
-        Me.JalnorexLine4.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine4.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine4.Location = New System.Drawing.Point(4, 32)
         Me.JalnorexLine4.Name = "JalnorexLine4"
         Me.JalnorexLine4.Size = New System.Drawing.Size(394, 1)

@@ -1,21 +1,21 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Common.Data
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Common.UI
-Imports Jalnorex.Ixvorio.Hts.Biz.ServiceGateway2025
+Imports Jalnorex.Pap05.Common.Data
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Common.UI
+Imports Jalnorex.Pap05.Hts.Biz.ServiceGateway2025
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class EmployeeCountForm
     Inherits frmHtsTreePageBase
 
-    Friend WithEvents optShuKbn2 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
-    Friend WithEvents optShuKbn1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
-    Friend WithEvents LevelRadioButton3 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
-    Friend WithEvents LevelRadioButton2 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
-    Friend WithEvents LevelRadioButton1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShuKbn2 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShuKbn1 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents LevelRadioButton3 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents LevelRadioButton2 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents LevelRadioButton1 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
 
 #Region " Inner Class "
 #End Region ' Inner Class

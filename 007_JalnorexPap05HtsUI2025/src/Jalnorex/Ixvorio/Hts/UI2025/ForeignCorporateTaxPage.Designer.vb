@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class ForeignCorporateTaxPage
     Inherits frmHtsTreePageBase
 
@@ -10,7 +10,7 @@ Partial Public Class ForeignCorporateTaxPage
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ForeignCorporateTaxPage))
-        Dim SheetToolTipDataCollection22 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection()
+        Dim SheetToolTipDataCollection22 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
         Dim Appearance11 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance12 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance13 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
@@ -47,7 +47,7 @@ Partial Public Class ForeignCorporateTaxPage
         Me.shtKasan.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.shtKasan.CustomToolTipInfo = SheetToolTipDataCollection22
         Me.shtKasan.Data = CType(resources.GetObject("shtKasan.Data"), GrapeCity.Win.ElTabelle.SheetData)
-        Me.shtKasan.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.SheetHelpKind.CellHelp
+        Me.shtKasan.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.SheetHelpKind.CellHelp
         Me.shtKasan.HoldBackColor = System.Drawing.Color.Empty
         Me.shtKasan.HoldForeColor = System.Drawing.Color.Empty
         Me.shtKasan.Location = New System.Drawing.Point(0, 0)
@@ -321,7 +321,7 @@ Partial Public Class ForeignCorporateTaxPage
         '
         'JalnorexLine64
         '
-        Me.JalnorexLine64.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Thin
+        Me.JalnorexLine64.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Thin
         Me.JalnorexLine64.Location = New System.Drawing.Point(1, 1309)
         Me.JalnorexLine64.Name = "JalnorexLine64"
         Me.JalnorexLine64.Size = New System.Drawing.Size(821, 1)
@@ -330,7 +330,7 @@ Partial Public Class ForeignCorporateTaxPage
         '
         'JalnorexLine63
         '
-        Me.JalnorexLine63.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Thin
+        Me.JalnorexLine63.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Thin
         Me.JalnorexLine63.Location = New System.Drawing.Point(1, 1241)
         Me.JalnorexLine63.Name = "JalnorexLine63"
         Me.JalnorexLine63.Size = New System.Drawing.Size(821, 1)
@@ -339,7 +339,7 @@ Partial Public Class ForeignCorporateTaxPage
         '
         'JalnorexLine61
         '
-        Me.JalnorexLine61.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Thin
+        Me.JalnorexLine61.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Thin
         Me.JalnorexLine61.Location = New System.Drawing.Point(497, 1223)
         Me.JalnorexLine61.Name = "JalnorexLine61"
         Me.JalnorexLine61.Size = New System.Drawing.Size(30, 1)

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class ForeignFukakachiCalcForm
     Inherits frmHtsTreePageBase
 
@@ -70,7 +70,7 @@ Partial Public Class ForeignFukakachiCalcForm
         '
         'JalnorexLine2
         '
-        Me.JalnorexLine2.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.VerticalF
+        Me.JalnorexLine2.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalF
         Me.JalnorexLine2.Location = New System.Drawing.Point(680, 164)
         Me.JalnorexLine2.Name = "JalnorexLine2"
         Me.JalnorexLine2.Size = New System.Drawing.Size(1, 30)
@@ -79,7 +79,7 @@ Partial Public Class ForeignFukakachiCalcForm
         '
         'JalnorexLine6
         '
-        Me.JalnorexLine6.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.VerticalF
+        Me.JalnorexLine6.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalF
         Me.JalnorexLine6.Location = New System.Drawing.Point(412, 164)
         Me.JalnorexLine6.Name = "JalnorexLine6"
         Me.JalnorexLine6.Size = New System.Drawing.Size(1, 120)
@@ -88,7 +88,7 @@ Partial Public Class ForeignFukakachiCalcForm
         '
         'JalnorexLine7
         '
-        Me.JalnorexLine7.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.VerticalF
+        Me.JalnorexLine7.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalF
         Me.JalnorexLine7.Location = New System.Drawing.Point(281, 164)
         Me.JalnorexLine7.Name = "JalnorexLine7"
         Me.JalnorexLine7.Size = New System.Drawing.Size(1, 120)
@@ -97,7 +97,7 @@ Partial Public Class ForeignFukakachiCalcForm
         '
         'JalnorexLine9
         '
-        Me.JalnorexLine9.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine9.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine9.Location = New System.Drawing.Point(3, 224)
         Me.JalnorexLine9.Name = "JalnorexLine9"
         Me.JalnorexLine9.Size = New System.Drawing.Size(810, 1)
@@ -106,7 +106,7 @@ Partial Public Class ForeignFukakachiCalcForm
         '
         'JalnorexLine15
         '
-        Me.JalnorexLine15.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine15.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine15.Location = New System.Drawing.Point(3, 194)
         Me.JalnorexLine15.Name = "JalnorexLine15"
         Me.JalnorexLine15.Size = New System.Drawing.Size(810, 1)
@@ -116,7 +116,7 @@ Partial Public Class ForeignFukakachiCalcForm
         'JalnorexLine16
         '
         Me.JalnorexLine16.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine16.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Rectangle
+        Me.JalnorexLine16.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Rectangle
         Me.JalnorexLine16.LineWidth = 2
         Me.JalnorexLine16.Location = New System.Drawing.Point(3, 164)
         Me.JalnorexLine16.Name = "JalnorexLine16"
@@ -391,7 +391,7 @@ Partial Public Class ForeignFukakachiCalcForm
         '
         'JalnorexLine14
         '
-        Me.JalnorexLine14.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.VerticalF
+        Me.JalnorexLine14.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalF
         Me.JalnorexLine14.Location = New System.Drawing.Point(680, 22)
         Me.JalnorexLine14.Name = "JalnorexLine14"
         Me.JalnorexLine14.Size = New System.Drawing.Size(1, 60)
@@ -400,7 +400,7 @@ Partial Public Class ForeignFukakachiCalcForm
         '
         'JalnorexLine12
         '
-        Me.JalnorexLine12.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.VerticalF
+        Me.JalnorexLine12.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalF
         Me.JalnorexLine12.Location = New System.Drawing.Point(412, 22)
         Me.JalnorexLine12.Name = "JalnorexLine12"
         Me.JalnorexLine12.Size = New System.Drawing.Size(1, 90)
@@ -409,7 +409,7 @@ Partial Public Class ForeignFukakachiCalcForm
         '
         'JalnorexLine11
         '
-        Me.JalnorexLine11.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.VerticalF
+        Me.JalnorexLine11.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.VerticalF
         Me.JalnorexLine11.Location = New System.Drawing.Point(281, 22)
         Me.JalnorexLine11.Name = "JalnorexLine11"
         Me.JalnorexLine11.Size = New System.Drawing.Size(1, 90)
@@ -418,7 +418,7 @@ Partial Public Class ForeignFukakachiCalcForm
         '
         'JalnorexLine3
         '
-        Me.JalnorexLine3.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine3.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine3.Location = New System.Drawing.Point(4, 52)
         Me.JalnorexLine3.Name = "JalnorexLine3"
         Me.JalnorexLine3.Size = New System.Drawing.Size(809, 1)
@@ -437,7 +437,7 @@ Partial Public Class ForeignFukakachiCalcForm
         'JalnorexLine22
         '
         Me.JalnorexLine22.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine22.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.RightDown
+        Me.JalnorexLine22.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.RightDown
         Me.JalnorexLine22.Location = New System.Drawing.Point(406, 83)
         Me.JalnorexLine22.Name = "JalnorexLine22"
         Me.JalnorexLine22.Size = New System.Drawing.Size(405, 27)
@@ -447,7 +447,7 @@ Partial Public Class ForeignFukakachiCalcForm
         'JalnorexLine1
         '
         Me.JalnorexLine1.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine1.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Rectangle
+        Me.JalnorexLine1.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Rectangle
         Me.JalnorexLine1.LineWidth = 2
         Me.JalnorexLine1.Location = New System.Drawing.Point(3, 22)
         Me.JalnorexLine1.Name = "JalnorexLine1"

@@ -2,16 +2,16 @@ Option Explicit On
 Option Strict Off
 
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.UI.UIUtil
+Imports Jalnorex.Pap05.Framework.UI.UIUtil
 Imports system.Windows.Forms
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Framework.UI.ErrorHandling
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI.ErrorHandling
 Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Editors
 Imports GrapeCity.Win.Input
 Imports Infragistics.Win.Misc
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 ''' <summary>
 ''' 人事ライブラリー画面共通クラス
 ''' </summary>

@@ -1,11 +1,11 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Editors
 Imports System.Windows.Forms
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
     Partial Public Class HtsCommon
 
 #Region "入力補助(NDate)"

@@ -6,23 +6,23 @@ Imports GrapeCity.Win.BaseGrid
 Imports GrapeCity.Win.WorkBook
 Imports GrapeCity.Win.Input
 
-Imports Jalnorex.Ixvorio.Common.UI
-Imports Jalnorex.Ixvorio.Common2.UI
-Imports Jalnorex.Ixvorio.Common2.Data
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Data
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Gsk.Data
-Imports Jalnorex.Ixvorio.Gsk.UI.ServiceGateway
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025
+Imports Jalnorex.Pap05.Common.UI
+Imports Jalnorex.Pap05.Common2.UI
+Imports Jalnorex.Pap05.Common2.Data
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Data
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Gsk.Data
+Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
 Imports Infragistics.Win.UltraWinMaskedEdit
 Imports Infragistics.Win.UltraWinEditors
 
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class HtsCommon
 
     ''' <summary>

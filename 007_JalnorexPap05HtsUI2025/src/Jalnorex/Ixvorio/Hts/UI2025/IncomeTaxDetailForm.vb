@@ -1,8 +1,8 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.ElTabelle
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class IncomeTaxDetailForm
     Inherits frmHtsTreePageBase
 

@@ -4,10 +4,10 @@ Option Strict On
 Imports Jalnorex.Pap05.Hts.UI2025
 Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Editors
-Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI
 
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class KintoShokyakuForm
     Inherits frmHtsTreePageBase
 

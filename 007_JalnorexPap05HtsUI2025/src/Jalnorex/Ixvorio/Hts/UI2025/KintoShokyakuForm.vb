@@ -1,10 +1,10 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025.Health
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025
-Imports Jalnorex.Ixvorio.Gsk.UI.ServiceGateway
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025.Health
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
+Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway
 Imports GrapeCity.Win.ElTabelle
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class KintoShokyakuForm
     Inherits frmHtsTreePageBase

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Class MoveNoticeScheduleForm
-    Inherits Jalnorex.Ixvorio.Hts.UI2025.frmHtsShinkokushoYoteiInputTreePageBase
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsShinkokushoYoteiInputTreePageBase
 
     Friend WithEvents txtSpecialShuUnderCalcDown As Framework.UI.JalnorexResultNumericEditor
     Friend WithEvents txtSpecialJuOverCalcUp As Framework.UI.JalnorexResultNumericEditor

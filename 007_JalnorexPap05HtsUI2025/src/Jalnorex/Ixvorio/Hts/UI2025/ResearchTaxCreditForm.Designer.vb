@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Class ResearchTaxCreditForm
-    Inherits Jalnorex.Ixvorio.Hts.UI2025.frmHtsTreePageBase
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
     'Windows フォーム デザイナを使用して変更できます。  
@@ -177,7 +177,7 @@ Partial Class ResearchTaxCreditForm
         '
         'JalnorexLine26
         '
-        Me.JalnorexLine26.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine26.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine26.Location = New System.Drawing.Point(251, 0)
         Me.JalnorexLine26.Name = "JalnorexLine26"
         Me.JalnorexLine26.Size = New System.Drawing.Size(1, 1392)
@@ -188,7 +188,7 @@ Partial Class ResearchTaxCreditForm
         'JalnorexLine22
         '
         Me.JalnorexLine22.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine22.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine22.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine22.Location = New System.Drawing.Point(46, 143)
         Me.JalnorexLine22.Name = "JalnorexLine22"
         Me.JalnorexLine22.Size = New System.Drawing.Size(1, 472)
@@ -198,7 +198,7 @@ Partial Class ResearchTaxCreditForm
         'JalnorexLine31
         '
         Me.JalnorexLine31.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine31.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine31.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine31.Location = New System.Drawing.Point(0, 1027)
         Me.JalnorexLine31.Name = "JalnorexLine31"
         Me.JalnorexLine31.Size = New System.Drawing.Size(416, 1)
@@ -222,7 +222,7 @@ Partial Class ResearchTaxCreditForm
         'JalnorexLine13
         '
         Me.JalnorexLine13.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine13.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine13.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine13.Location = New System.Drawing.Point(44, 293)
         Me.JalnorexLine13.Name = "JalnorexLine13"
         Me.JalnorexLine13.Size = New System.Drawing.Size(374, 1)
@@ -231,7 +231,7 @@ Partial Class ResearchTaxCreditForm
         '
         'linJalnorexLine19
         '
-        Me.linJalnorexLine19.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.linJalnorexLine19.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.linJalnorexLine19.Location = New System.Drawing.Point(127, 377)
         Me.linJalnorexLine19.Name = "linJalnorexLine19"
         Me.linJalnorexLine19.Size = New System.Drawing.Size(32, 1)
@@ -240,7 +240,7 @@ Partial Class ResearchTaxCreditForm
         '
         'linJalnorexLine18
         '
-        Me.linJalnorexLine18.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.linJalnorexLine18.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.linJalnorexLine18.Location = New System.Drawing.Point(127, 209)
         Me.linJalnorexLine18.Name = "linJalnorexLine18"
         Me.linJalnorexLine18.Size = New System.Drawing.Size(32, 1)
@@ -249,7 +249,7 @@ Partial Class ResearchTaxCreditForm
         '
         'linJalnorexLine2
         '
-        Me.linJalnorexLine2.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.linJalnorexLine2.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.linJalnorexLine2.Location = New System.Drawing.Point(134, 528)
         Me.linJalnorexLine2.Name = "linJalnorexLine2"
         Me.linJalnorexLine2.Size = New System.Drawing.Size(32, 1)
@@ -485,7 +485,7 @@ Partial Class ResearchTaxCreditForm
         'JalnorexLine32
         '
         Me.JalnorexLine32.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine32.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine32.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine32.Location = New System.Drawing.Point(44, 463)
         Me.JalnorexLine32.Name = "JalnorexLine32"
         Me.JalnorexLine32.Size = New System.Drawing.Size(374, 1)

@@ -4,13 +4,13 @@ Imports GrapeCity.Win.BaseGrid
 Imports GrapeCity.Win.MultiRow
 Imports Infragistics.Win
 
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class ResearchTaxCreditForm
     Inherits frmHtsTreePageBase
 

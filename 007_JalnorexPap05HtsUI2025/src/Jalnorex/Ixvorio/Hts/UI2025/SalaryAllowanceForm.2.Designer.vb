@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class SalaryAllowanceForm
     Inherits frmHtsTreePageBase
 
@@ -68,7 +68,7 @@ Partial Public Class SalaryAllowanceForm
         Me.lblChoseiKoyoshaKyuyoGaku2.TabIndex = 0
         Me.lblChoseiKoyoshaKyuyoGaku2.Text = "(別表六(二十四)付表一「5」)"
         Me.JalnorexLine1.Dock = System.Windows.Forms.DockStyle.Left
-        Me.JalnorexLine1.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine1.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine1.LineWidth = 2
         Me.JalnorexLine1.Location = New System.Drawing.Point(0, 1)
         Me.JalnorexLine1.Name = "JalnorexLine1"
@@ -87,7 +87,7 @@ Partial Public Class SalaryAllowanceForm
         Me.lblShikyuZokaKoyoshaKyuyoZokaGaku3.TabIndex = 0
         Me.lblShikyuZokaKoyoshaKyuyoZokaGaku3.Text = "(マイナスの場合は０)"
         Me.JalnorexLine39.Dock = System.Windows.Forms.DockStyle.Top
-        Me.JalnorexLine39.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine39.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine39.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine39.Name = "JalnorexLine39"
         Me.JalnorexLine39.Size = New System.Drawing.Size(409, 1)
@@ -238,7 +238,7 @@ Partial Public Class SalaryAllowanceForm
         Me.lblHikakuKoyoShaKyuyoGakuNo.TabIndex = 0
         Me.lblHikakuKoyoShaKyuyoGakuNo.Text = "5"
         Me.JalnorexLine11.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.JalnorexLine11.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine11.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine11.LineWidth = 2
         Me.JalnorexLine11.Location = New System.Drawing.Point(0, 1423)
         Me.JalnorexLine11.Name = "JalnorexLine11"
@@ -254,7 +254,7 @@ Partial Public Class SalaryAllowanceForm
         Me.lblKoyoshaKyuyoGakuNo.Size = New System.Drawing.Size(20, 74)
         Me.lblKoyoshaKyuyoGakuNo.TabIndex = 0
         Me.lblKoyoshaKyuyoGakuNo.Text = "4"
-        Me.JalnorexLine8.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine8.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine8.Location = New System.Drawing.Point(248, 1)
         Me.JalnorexLine8.Name = "JalnorexLine8"
         Me.JalnorexLine8.Size = New System.Drawing.Size(1, 1423)
@@ -270,7 +270,7 @@ Partial Public Class SalaryAllowanceForm
         Me.lblKeizokuKoyoshaKyuyoShikyuZokaRateNo.TabIndex = 0
         Me.lblKeizokuKoyoshaKyuyoShikyuZokaRateNo.Text = "14"
         Me.JalnorexLine6.Dock = System.Windows.Forms.DockStyle.Right
-        Me.JalnorexLine6.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine6.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine6.Location = New System.Drawing.Point(409, 0)
         Me.JalnorexLine6.Name = "JalnorexLine6"
         Me.JalnorexLine6.Size = New System.Drawing.Size(1, 1425)

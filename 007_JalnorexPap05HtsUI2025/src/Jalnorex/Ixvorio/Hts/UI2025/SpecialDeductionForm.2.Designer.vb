@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class SpecialDeductionForm
 
     Inherits frmHtsTreePageBase
@@ -165,7 +165,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine11
         '
-        Me.JalnorexLine11.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine11.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine11.LineWidth = 2
         Me.JalnorexLine11.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine11.Name = "JalnorexLine11"
@@ -175,7 +175,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine35
         '
-        Me.JalnorexLine35.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Row
+        Me.JalnorexLine35.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Row
         Me.JalnorexLine35.Location = New System.Drawing.Point(327, 1020)
         Me.JalnorexLine35.Name = "JalnorexLine35"
         Me.JalnorexLine35.Size = New System.Drawing.Size(495, 1)
@@ -272,7 +272,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine34
         '
-        Me.JalnorexLine34.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Row
+        Me.JalnorexLine34.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Row
         Me.JalnorexLine34.Location = New System.Drawing.Point(327, 612)
         Me.JalnorexLine34.Name = "JalnorexLine34"
         Me.JalnorexLine34.Size = New System.Drawing.Size(495, 1)
@@ -281,7 +281,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine33
         '
-        Me.JalnorexLine33.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Row
+        Me.JalnorexLine33.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Row
         Me.JalnorexLine33.Location = New System.Drawing.Point(2, 561)
         Me.JalnorexLine33.Name = "JalnorexLine33"
         Me.JalnorexLine33.Size = New System.Drawing.Size(821, 1)

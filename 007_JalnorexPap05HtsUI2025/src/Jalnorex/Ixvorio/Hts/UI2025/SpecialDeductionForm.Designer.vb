@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class SpecialDeductionForm
     Inherits frmHtsTreePageBase
 
@@ -31,7 +31,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine41
         '
-        Me.JalnorexLine41.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
+        Me.JalnorexLine41.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
         Me.JalnorexLine41.Location = New System.Drawing.Point(2, 1122)
         Me.JalnorexLine41.Name = "JalnorexLine41"
         Me.JalnorexLine41.Size = New System.Drawing.Size(821, 1)
@@ -40,7 +40,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine40
         '
-        Me.JalnorexLine40.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
+        Me.JalnorexLine40.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
         Me.JalnorexLine40.Location = New System.Drawing.Point(327, 1071)
         Me.JalnorexLine40.Name = "JalnorexLine40"
         Me.JalnorexLine40.Size = New System.Drawing.Size(495, 1)
@@ -49,7 +49,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine39
         '
-        Me.JalnorexLine39.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
+        Me.JalnorexLine39.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
         Me.JalnorexLine39.Location = New System.Drawing.Point(2, 1428)
         Me.JalnorexLine39.Name = "JalnorexLine39"
         Me.JalnorexLine39.Size = New System.Drawing.Size(821, 1)
@@ -58,7 +58,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine38
         '
-        Me.JalnorexLine38.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
+        Me.JalnorexLine38.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
         Me.JalnorexLine38.Location = New System.Drawing.Point(245, 1377)
         Me.JalnorexLine38.Name = "JalnorexLine38"
         Me.JalnorexLine38.Size = New System.Drawing.Size(577, 1)
@@ -194,7 +194,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine97
         '
-        Me.JalnorexLine97.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
+        Me.JalnorexLine97.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
         Me.JalnorexLine97.Location = New System.Drawing.Point(2, 663)
         Me.JalnorexLine97.Name = "JalnorexLine97"
         Me.JalnorexLine97.Size = New System.Drawing.Size(821, 1)
@@ -292,7 +292,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine30
         '
-        Me.JalnorexLine30.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
+        Me.JalnorexLine30.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
         Me.JalnorexLine30.Location = New System.Drawing.Point(2, 816)
         Me.JalnorexLine30.Name = "JalnorexLine30"
         Me.JalnorexLine30.Size = New System.Drawing.Size(821, 1)
@@ -338,7 +338,7 @@ Partial Public Class SpecialDeductionForm
         '
         'JalnorexLine36
         '
-        Me.JalnorexLine36.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
+        Me.JalnorexLine36.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horz_Solid
         Me.JalnorexLine36.Location = New System.Drawing.Point(2, 969)
         Me.JalnorexLine36.Name = "JalnorexLine36"
         Me.JalnorexLine36.Size = New System.Drawing.Size(821, 1)

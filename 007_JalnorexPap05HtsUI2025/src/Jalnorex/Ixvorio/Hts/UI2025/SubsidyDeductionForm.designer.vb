@@ -1,8 +1,8 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Imports Infragistics.Win
 Imports Infragistics.Win.Misc
-Imports Jalnorex.Ixvorio.Framework.UI
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Imports Jalnorex.Pap05.Framework.UI
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Class SubsidyDeductionForm
     Inherits frmHtsTreePageBase
 
@@ -12,9 +12,9 @@ Partial Class SubsidyDeductionForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim Appearance24 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Dim SheetToolTipDataCollection1 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection
+        Dim SheetToolTipDataCollection1 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SubsidyDeductionForm))
-        Dim SheetToolTipDataCollection2 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection
+        Dim SheetToolTipDataCollection2 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
         Dim Appearance12 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
@@ -38,75 +38,75 @@ Partial Class SubsidyDeductionForm
         Dim Appearance11 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance13 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance23 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Me.gpbKoteiGuide = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
-        Me.lblKoteiGuide = New Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel()
-        Me.pnlBase = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
-        Me.txtZenkiJigyoNendoDateTo = New Jalnorex.Ixvorio.Framework.UI.JalnorexDateTimeEditor3()
-        Me.txtZenkiJigyoNendoDateFrom = New Jalnorex.Ixvorio.Framework.UI.JalnorexDateTimeEditor3()
-        Me.txtToukiJigyoNendoDateTo = New Jalnorex.Ixvorio.Framework.UI.JalnorexDateTimeEditor()
-        Me.txtToukiJigyoNendoDateFrom = New Jalnorex.Ixvorio.Framework.UI.JalnorexDateTimeEditor()
-        Me.dgdToukiMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx()
-        Me.dgdZenkiMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx()
-        Me.JalnorexLine23 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblMaru3 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine10 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblTokuteiKabuChoboRatePercent = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokuteiKabuChoboKojoGakuEn = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShisanChoboGakuEn2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShisanChoboGakuEn1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokuteiKabuChoboGaku3m = New Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel()
-        Me.lblTokuteiKabuChoboGaku3s = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokuteiKabuChoboGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShisanGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblZenkiJigyoNendoMidashi = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine33 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine13 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblToukiJigyoNendoMidashi = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokuKogaishaMeisai = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtTokuteiKabuChoboKojoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtTokuteiKabuChoboRate = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtZenkiTokuteiKabuChoboGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtToukiTokuteiKabuChoboGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtZenkiShisanGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtToukiShisanGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtZenkiShasaiGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtToukiShasaiGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtZenkiShisanChoboGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtToukiShisanChoboGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.JalnorexLine12 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblMaru10 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMaru9 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMaru8 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMaru7 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMaru6 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMaru5 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMaru4 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMaru2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMaru1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine11 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine9 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine8 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine7 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine6 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine5 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine4 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine3 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblTokuteiKabuChoboKojoGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokuteiKabuChoboKojoGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokuteiKabuChoboRate2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShasaiGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokuteiKabuChoboRate1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokuteiKabuChoboGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShisanGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShasaiGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShisanChoboGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblJigyoNendo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblZenkiJigyoNendo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblToukiJigyoNendo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKbn = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblTitle = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.gpbKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox()
+        Me.lblKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel()
+        Me.pnlBase = New Jalnorex.Pap05.Framework.UI.JalnorexPanel()
+        Me.txtZenkiJigyoNendoDateTo = New Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3()
+        Me.txtZenkiJigyoNendoDateFrom = New Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor3()
+        Me.txtToukiJigyoNendoDateTo = New Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor()
+        Me.txtToukiJigyoNendoDateFrom = New Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor()
+        Me.dgdToukiMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexMultiRowSheetEx()
+        Me.dgdZenkiMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexMultiRowSheetEx()
+        Me.JalnorexLine23 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblMaru3 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine10 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblTokuteiKabuChoboRatePercent = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokuteiKabuChoboKojoGakuEn = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShisanChoboGakuEn2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShisanChoboGakuEn1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokuteiKabuChoboGaku3m = New Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel()
+        Me.lblTokuteiKabuChoboGaku3s = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokuteiKabuChoboGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShisanGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblZenkiJigyoNendoMidashi = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine33 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine13 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblToukiJigyoNendoMidashi = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokuKogaishaMeisai = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtTokuteiKabuChoboKojoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtTokuteiKabuChoboRate = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtZenkiTokuteiKabuChoboGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtToukiTokuteiKabuChoboGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtZenkiShisanGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtToukiShisanGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtZenkiShasaiGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtToukiShasaiGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtZenkiShisanChoboGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtToukiShisanChoboGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.JalnorexLine12 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblMaru10 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMaru9 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMaru8 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMaru7 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMaru6 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMaru5 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMaru4 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMaru2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMaru1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine11 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine9 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine8 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine7 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine6 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine5 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine4 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine3 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine2 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblTokuteiKabuChoboKojoGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokuteiKabuChoboKojoGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokuteiKabuChoboRate2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShasaiGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokuteiKabuChoboRate1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokuteiKabuChoboGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShisanGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShasaiGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShisanChoboGaku = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblJigyoNendo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblZenkiJigyoNendo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblToukiJigyoNendo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKbn = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine1 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblTitle = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
         CType(Me.gpbKoteiGuide, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.gpbKoteiGuide.SuspendLayout()
         Me.pnlBase.SuspendLayout()
@@ -322,7 +322,7 @@ Partial Class SubsidyDeductionForm
         Me.dgdToukiMeisai.Data = CType(resources.GetObject("dgdToukiMeisai.Data"), GrapeCity.Win.ElTabelle.TemplateData)
         Me.dgdToukiMeisai.EditType = GrapeCity.Win.ElTabelle.EditType.OLE
         Me.dgdToukiMeisai.ExitOnArrows = True
-        Me.dgdToukiMeisai.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.MultiRowSheetHelpKind.Normal
+        Me.dgdToukiMeisai.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.MultiRowSheetHelpKind.Normal
         Me.dgdToukiMeisai.HighlightEditText = True
         Me.dgdToukiMeisai.KeepHighlighted = False
         Me.dgdToukiMeisai.Location = New System.Drawing.Point(6, 448)
@@ -346,7 +346,7 @@ Partial Class SubsidyDeductionForm
         Me.dgdZenkiMeisai.Data = CType(resources.GetObject("dgdZenkiMeisai.Data"), GrapeCity.Win.ElTabelle.TemplateData)
         Me.dgdZenkiMeisai.EditType = GrapeCity.Win.ElTabelle.EditType.OLE
         Me.dgdZenkiMeisai.ExitOnArrows = True
-        Me.dgdZenkiMeisai.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.MultiRowSheetHelpKind.Normal
+        Me.dgdZenkiMeisai.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.MultiRowSheetHelpKind.Normal
         Me.dgdZenkiMeisai.HighlightEditText = True
         Me.dgdZenkiMeisai.KeepHighlighted = False
         Me.dgdZenkiMeisai.Location = New System.Drawing.Point(6, 900)
@@ -364,7 +364,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine23
         '
-        Me.JalnorexLine23.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine23.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine23.Location = New System.Drawing.Point(144, 448)
         Me.JalnorexLine23.Name = "JalnorexLine23"
         Me.JalnorexLine23.Size = New System.Drawing.Size(1, 423)
@@ -382,7 +382,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine10
         '
-        Me.JalnorexLine10.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine10.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine10.Location = New System.Drawing.Point(387, 2)
         Me.JalnorexLine10.Name = "JalnorexLine10"
         Me.JalnorexLine10.Size = New System.Drawing.Size(1, 385)
@@ -525,7 +525,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine33
         '
-        Me.JalnorexLine33.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine33.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine33.Location = New System.Drawing.Point(3, 872)
         Me.JalnorexLine33.Name = "JalnorexLine33"
         Me.JalnorexLine33.Size = New System.Drawing.Size(810, 1)
@@ -534,7 +534,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine13
         '
-        Me.JalnorexLine13.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine13.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine13.Location = New System.Drawing.Point(3, 422)
         Me.JalnorexLine13.Name = "JalnorexLine13"
         Me.JalnorexLine13.Size = New System.Drawing.Size(810, 1)
@@ -793,7 +793,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine12
         '
-        Me.JalnorexLine12.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine12.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine12.Location = New System.Drawing.Point(3, 293)
         Me.JalnorexLine12.Name = "JalnorexLine12"
         Me.JalnorexLine12.Size = New System.Drawing.Size(810, 1)
@@ -884,7 +884,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine11
         '
-        Me.JalnorexLine11.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine11.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine11.Location = New System.Drawing.Point(600, 2)
         Me.JalnorexLine11.Name = "JalnorexLine11"
         Me.JalnorexLine11.Size = New System.Drawing.Size(1, 289)
@@ -893,7 +893,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine9
         '
-        Me.JalnorexLine9.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine9.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine9.LineWidth = 2
         Me.JalnorexLine9.Location = New System.Drawing.Point(3, 387)
         Me.JalnorexLine9.Name = "JalnorexLine9"
@@ -903,7 +903,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine8
         '
-        Me.JalnorexLine8.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine8.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine8.Location = New System.Drawing.Point(3, 339)
         Me.JalnorexLine8.Name = "JalnorexLine8"
         Me.JalnorexLine8.Size = New System.Drawing.Size(810, 1)
@@ -912,7 +912,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine7
         '
-        Me.JalnorexLine7.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine7.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine7.Location = New System.Drawing.Point(3, 291)
         Me.JalnorexLine7.Name = "JalnorexLine7"
         Me.JalnorexLine7.Size = New System.Drawing.Size(810, 1)
@@ -921,7 +921,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine6
         '
-        Me.JalnorexLine6.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine6.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine6.Location = New System.Drawing.Point(3, 243)
         Me.JalnorexLine6.Name = "JalnorexLine6"
         Me.JalnorexLine6.Size = New System.Drawing.Size(810, 1)
@@ -930,7 +930,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine5
         '
-        Me.JalnorexLine5.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine5.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine5.Location = New System.Drawing.Point(3, 195)
         Me.JalnorexLine5.Name = "JalnorexLine5"
         Me.JalnorexLine5.Size = New System.Drawing.Size(810, 1)
@@ -939,7 +939,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine4
         '
-        Me.JalnorexLine4.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine4.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine4.Location = New System.Drawing.Point(3, 147)
         Me.JalnorexLine4.Name = "JalnorexLine4"
         Me.JalnorexLine4.Size = New System.Drawing.Size(810, 1)
@@ -948,7 +948,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine3
         '
-        Me.JalnorexLine3.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine3.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine3.Location = New System.Drawing.Point(3, 101)
         Me.JalnorexLine3.Name = "JalnorexLine3"
         Me.JalnorexLine3.Size = New System.Drawing.Size(810, 1)
@@ -957,7 +957,7 @@ Partial Class SubsidyDeductionForm
         '
         'JalnorexLine2
         '
-        Me.JalnorexLine2.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine2.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine2.Location = New System.Drawing.Point(3, 51)
         Me.JalnorexLine2.Name = "JalnorexLine2"
         Me.JalnorexLine2.Size = New System.Drawing.Size(810, 1)
@@ -1158,7 +1158,7 @@ Partial Class SubsidyDeductionForm
         'JalnorexLine1
         '
         Me.JalnorexLine1.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine1.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.outline
+        Me.JalnorexLine1.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.outline
         Me.JalnorexLine1.LineWidth = 2
         Me.JalnorexLine1.Location = New System.Drawing.Point(3, 1)
         Me.JalnorexLine1.Name = "JalnorexLine1"

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Class TaxDeductionLimitForm
     Inherits frmHtsTreePageBase
 
@@ -35,7 +35,7 @@ Partial Class TaxDeductionLimitForm
         '
         'JalnorexLine6
         '
-        Me.JalnorexLine6.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Right
+        Me.JalnorexLine6.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Right
         Me.JalnorexLine6.Location = New System.Drawing.Point(697, 0)
         Me.JalnorexLine6.Name = "JalnorexLine6"
         Me.JalnorexLine6.Size = New System.Drawing.Size(1, 100)
@@ -44,7 +44,7 @@ Partial Class TaxDeductionLimitForm
         '
         'JalnorexLine5
         '
-        Me.JalnorexLine5.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Right
+        Me.JalnorexLine5.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Right
         Me.JalnorexLine5.LineWidth = 2
         Me.JalnorexLine5.Location = New System.Drawing.Point(834, 0)
         Me.JalnorexLine5.Name = "JalnorexLine5"
@@ -54,7 +54,7 @@ Partial Class TaxDeductionLimitForm
         '
         'JalnorexLine4
         '
-        Me.JalnorexLine4.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Right
+        Me.JalnorexLine4.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Right
         Me.JalnorexLine4.LineWidth = 2
         Me.JalnorexLine4.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine4.Name = "JalnorexLine4"
@@ -65,7 +65,7 @@ Partial Class TaxDeductionLimitForm
         'JalnorexLine3
         '
         Me.JalnorexLine3.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine3.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Bottom
+        Me.JalnorexLine3.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Bottom
         Me.JalnorexLine3.Location = New System.Drawing.Point(0, 65)
         Me.JalnorexLine3.Name = "JalnorexLine3"
         Me.JalnorexLine3.Size = New System.Drawing.Size(835, 1)

@@ -1,9 +1,9 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.ElTabelle.Editors
 Imports GrapeCity.Win.Input
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class TaxDeductionLimitForm2
     Inherits frmHtsTreePageBase
 
@@ -34,11 +34,11 @@ Partial Public Class TaxDeductionLimitForm2
 
 #Region " ページコントロール "
 
-    Private ReadOnly Property ShinkokushoInputData As Jalnorex.Ixvorio.Hts.Data2025.HtsShinkokushoInputData
+    Private ReadOnly Property ShinkokushoInputData As Jalnorex.Pap05.Hts.Data2025.HtsShinkokushoInputData
         Get
             ' DirectCast throws if HtsData is another type; Nothing passes through, which
             ' PageAfterSelect checks.
-            Return DirectCast(Me.HtsData, Jalnorex.Ixvorio.Hts.Data2025.HtsShinkokushoInputData)
+            Return DirectCast(Me.HtsData, Jalnorex.Pap05.Hts.Data2025.HtsShinkokushoInputData)
         End Get
     End Property
 

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class frmHtsB07x04
-    Inherits Jalnorex.Ixvorio.Hts.UI2025.frmHtsTreePageBase
+    Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  
@@ -63,112 +63,112 @@ Partial Public Class frmHtsB07x04
         Dim Appearance53 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim UltraGroupBox1_Appearance As Infragistics.Win.Appearance
         Dim resources As System.ComponentModel.ComponentResourceManager
-        Dim CustomToolTipData2 As Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection()
+        Dim CustomToolTipData2 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
         resources = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB07x04))
         UltraGroupBox1_Appearance = New Infragistics.Win.Appearance()
-        Me.lblTitle = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.pnlSonkinSannyu = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
-        Me.lblShotokuSashihikiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiKessonJogaiGaku6 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiSashihikKessonYokukiKurikoshiNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiKessonJogaiGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiChoseimaeKessonYokukiKurikoshiNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine19 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.txtSashihikKessonYokukiKurikoshiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtKessonJogaiGakuTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtChoseimaeKessonYokukiKurikoshiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblMeisaiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiJigyoNendoDate = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiSashihikKessonYokukiKurikoshi2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiSashihikKessonYokukiKurikoshi1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine14 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblMeisaiKessonJogaiGaku5 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiKessonJogaiGaku4 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiKessonJogaiGaku3 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiKessonJogaiGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiKessonJogaiGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiChoseimaeKessonYokukiKurikoshi2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblMeisaiChoseimaeKessonYokukiKurikoshi1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine13 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine12 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine11 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine10 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblKessonkinYokukiChosei = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblYen2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKessonJogaiGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblChoseimaeKessonYokukiKurikoshi2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtShotokuSashihikiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor()
-        Me.txtTokiKojoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtChoseimaeKessonYokukiKurikoshi = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblKurikoshiKessonGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokiKojoGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokiKojoGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKessonJogaiGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblChoseimaeKessonYokukiKurikoshiNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblTokiKojoGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShotokuSashihikiTotalNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtKessonJogaiGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblShotokuSashihikiTotal1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblChoseimaeKessonYokukiKurikoshi1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKessonJogaiGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine9 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine8 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblShizaiTeikyoOtherGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblRiekiTotal2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtRiekiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblRiekiTotalNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblRiekiTotal1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtShizaiTeikyoOtherGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblShizaiTeikyoOtherGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtShizaiTeikyoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtSaimuMenjoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblShizaiTeikyoGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShizaiTeikyoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblYen1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblSaimuMenjoGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblSaimuMenjoGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblSaimuMenjoRiekiUchiwake = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine7 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine6 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine5 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine4 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine3 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.txtShihonTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblShihonTotal3 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShihonTotal2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine47 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine56 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.txtKessonGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.JalnorexLine25 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine39 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblSashihikiKessonGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKessonGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtKurikoshiKessonGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblShihonTotalNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKurikoshiKessonGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtSashihikiKessonGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblSashihikiKessonGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblSashihikiKessonGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKessonGaku2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKessonGaku1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine49 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblKessonKingakuKeisan = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine52 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.lblKurikoshiKessonGakuNo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShihonTotal1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblShihonTotal4 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.JalnorexLine45 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine41 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine42 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
-        Me.JalnorexLine1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine()
+        Me.lblTitle = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.pnlSonkinSannyu = New Jalnorex.Pap05.Framework.UI.JalnorexPanel()
+        Me.lblShotokuSashihikiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiKessonJogaiGaku6 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiSashihikKessonYokukiKurikoshiNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiKessonJogaiGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiChoseimaeKessonYokukiKurikoshiNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine19 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.txtSashihikKessonYokukiKurikoshiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtKessonJogaiGakuTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtChoseimaeKessonYokukiKurikoshiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblMeisaiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiJigyoNendoDate = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiSashihikKessonYokukiKurikoshi2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiSashihikKessonYokukiKurikoshi1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine14 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblMeisaiKessonJogaiGaku5 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiKessonJogaiGaku4 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiKessonJogaiGaku3 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiKessonJogaiGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiKessonJogaiGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiChoseimaeKessonYokukiKurikoshi2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblMeisaiChoseimaeKessonYokukiKurikoshi1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine13 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine12 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine11 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine10 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblKessonkinYokukiChosei = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblYen2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKessonJogaiGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblChoseimaeKessonYokukiKurikoshi2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtShotokuSashihikiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor()
+        Me.txtTokiKojoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtChoseimaeKessonYokukiKurikoshi = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblKurikoshiKessonGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokiKojoGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokiKojoGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKessonJogaiGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblChoseimaeKessonYokukiKurikoshiNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblTokiKojoGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShotokuSashihikiTotalNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtKessonJogaiGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblShotokuSashihikiTotal1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblChoseimaeKessonYokukiKurikoshi1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKessonJogaiGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine9 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine8 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblShizaiTeikyoOtherGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblRiekiTotal2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtRiekiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblRiekiTotalNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblRiekiTotal1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtShizaiTeikyoOtherGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblShizaiTeikyoOtherGaku = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtShizaiTeikyoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtSaimuMenjoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblShizaiTeikyoGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShizaiTeikyoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblYen1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblSaimuMenjoGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblSaimuMenjoGaku = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblSaimuMenjoRiekiUchiwake = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine7 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine6 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine5 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine4 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine3 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine2 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.txtShihonTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblShihonTotal3 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShihonTotal2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine47 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine56 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.txtKessonGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.JalnorexLine25 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine39 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblSashihikiKessonGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKessonGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtKurikoshiKessonGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblShihonTotalNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKurikoshiKessonGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtSashihikiKessonGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblSashihikiKessonGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblSashihikiKessonGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKessonGaku2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKessonGaku1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine49 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblKessonKingakuKeisan = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine52 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.lblKurikoshiKessonGakuNo = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShihonTotal1 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblShihonTotal4 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.JalnorexLine45 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine41 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine42 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
+        Me.JalnorexLine1 = New Jalnorex.Pap05.Framework.UI.JalnorexLine()
         Me.dgdKessonkinYokukiChosei = New GrapeCity.Win.ElTabelle.WorkBook()
-        Me.shtKessonkinYokukiChosei = New Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx()
-        Me.pnlMinjiSaisei = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
-        Me.optKaisan = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
-        Me.optMinjiSaisei = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
-        Me.gpbKoteiGuide = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
-        Me.lblKoteiGuide = New Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel()
+        Me.shtKessonkinYokukiChosei = New Jalnorex.Pap05.Framework.UI.JalnorexSheetEx()
+        Me.pnlMinjiSaisei = New Jalnorex.Pap05.Framework.UI.JalnorexPanel()
+        Me.optKaisan = New Jalnorex.Pap05.Framework.UI.JalnorexRadioButton()
+        Me.optMinjiSaisei = New Jalnorex.Pap05.Framework.UI.JalnorexRadioButton()
+        Me.gpbKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox()
+        Me.lblKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel()
         Me.pnlSonkinSannyu.SuspendLayout()
         CType(Me.txtSashihikKessonYokukiKurikoshiTotal, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtKessonJogaiGakuTotal, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -373,7 +373,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine19
         '
-        Me.JalnorexLine19.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine19.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine19.Location = New System.Drawing.Point(173, 472)
         Me.JalnorexLine19.Name = "JalnorexLine19"
         Me.JalnorexLine19.Size = New System.Drawing.Size(624, 1)
@@ -499,7 +499,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine14
         '
-        Me.JalnorexLine14.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine14.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine14.Location = New System.Drawing.Point(0, 488)
         Me.JalnorexLine14.Name = "JalnorexLine14"
         Me.JalnorexLine14.Size = New System.Drawing.Size(797, 1)
@@ -594,7 +594,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine13
         '
-        Me.JalnorexLine13.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine13.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine13.Location = New System.Drawing.Point(589, 417)
         Me.JalnorexLine13.Name = "JalnorexLine13"
         Me.JalnorexLine13.Size = New System.Drawing.Size(1, 515)
@@ -603,7 +603,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine12
         '
-        Me.JalnorexLine12.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine12.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine12.Location = New System.Drawing.Point(381, 417)
         Me.JalnorexLine12.Name = "JalnorexLine12"
         Me.JalnorexLine12.Size = New System.Drawing.Size(1, 515)
@@ -612,7 +612,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine11
         '
-        Me.JalnorexLine11.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine11.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine11.Location = New System.Drawing.Point(173, 416)
         Me.JalnorexLine11.Name = "JalnorexLine11"
         Me.JalnorexLine11.Size = New System.Drawing.Size(1, 515)
@@ -621,7 +621,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine10
         '
-        Me.JalnorexLine10.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine10.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine10.Location = New System.Drawing.Point(0, 416)
         Me.JalnorexLine10.Name = "JalnorexLine10"
         Me.JalnorexLine10.Size = New System.Drawing.Size(797, 1)
@@ -886,7 +886,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine9
         '
-        Me.JalnorexLine9.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine9.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine9.Location = New System.Drawing.Point(628, 2)
         Me.JalnorexLine9.Name = "JalnorexLine9"
         Me.JalnorexLine9.Size = New System.Drawing.Size(1, 385)
@@ -895,7 +895,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine8
         '
-        Me.JalnorexLine8.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine8.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine8.Location = New System.Drawing.Point(647, 2)
         Me.JalnorexLine8.Name = "JalnorexLine8"
         Me.JalnorexLine8.Size = New System.Drawing.Size(1, 385)
@@ -1118,7 +1118,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine7
         '
-        Me.JalnorexLine7.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine7.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine7.Location = New System.Drawing.Point(30, 146)
         Me.JalnorexLine7.Name = "JalnorexLine7"
         Me.JalnorexLine7.Size = New System.Drawing.Size(384, 1)
@@ -1127,7 +1127,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine6
         '
-        Me.JalnorexLine6.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine6.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine6.Location = New System.Drawing.Point(30, 50)
         Me.JalnorexLine6.Name = "JalnorexLine6"
         Me.JalnorexLine6.Size = New System.Drawing.Size(384, 1)
@@ -1136,7 +1136,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine5
         '
-        Me.JalnorexLine5.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine5.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine5.Location = New System.Drawing.Point(30, 98)
         Me.JalnorexLine5.Name = "JalnorexLine5"
         Me.JalnorexLine5.Size = New System.Drawing.Size(767, 1)
@@ -1145,7 +1145,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine4
         '
-        Me.JalnorexLine4.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine4.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine4.Location = New System.Drawing.Point(414, 2)
         Me.JalnorexLine4.Name = "JalnorexLine4"
         Me.JalnorexLine4.Size = New System.Drawing.Size(1, 385)
@@ -1154,7 +1154,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine3
         '
-        Me.JalnorexLine3.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine3.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine3.Location = New System.Drawing.Point(30, 338)
         Me.JalnorexLine3.Name = "JalnorexLine3"
         Me.JalnorexLine3.Size = New System.Drawing.Size(384, 1)
@@ -1163,7 +1163,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine2
         '
-        Me.JalnorexLine2.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine2.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine2.Location = New System.Drawing.Point(0, 386)
         Me.JalnorexLine2.Name = "JalnorexLine2"
         Me.JalnorexLine2.Size = New System.Drawing.Size(797, 1)
@@ -1217,7 +1217,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine47
         '
-        Me.JalnorexLine47.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine47.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine47.Location = New System.Drawing.Point(30, 290)
         Me.JalnorexLine47.Name = "JalnorexLine47"
         Me.JalnorexLine47.Size = New System.Drawing.Size(767, 1)
@@ -1226,7 +1226,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine56
         '
-        Me.JalnorexLine56.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine56.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine56.Location = New System.Drawing.Point(30, 2)
         Me.JalnorexLine56.Name = "JalnorexLine56"
         Me.JalnorexLine56.Size = New System.Drawing.Size(1, 385)
@@ -1258,7 +1258,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine25
         '
-        Me.JalnorexLine25.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine25.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine25.Location = New System.Drawing.Point(246, 2)
         Me.JalnorexLine25.Name = "JalnorexLine25"
         Me.JalnorexLine25.Size = New System.Drawing.Size(1, 385)
@@ -1267,7 +1267,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine39
         '
-        Me.JalnorexLine39.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine39.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine39.Location = New System.Drawing.Point(265, 2)
         Me.JalnorexLine39.Name = "JalnorexLine39"
         Me.JalnorexLine39.Size = New System.Drawing.Size(1, 385)
@@ -1413,7 +1413,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine49
         '
-        Me.JalnorexLine49.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine49.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine49.Location = New System.Drawing.Point(30, 242)
         Me.JalnorexLine49.Name = "JalnorexLine49"
         Me.JalnorexLine49.Size = New System.Drawing.Size(384, 1)
@@ -1433,7 +1433,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine52
         '
-        Me.JalnorexLine52.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine52.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine52.Location = New System.Drawing.Point(0, 194)
         Me.JalnorexLine52.Name = "JalnorexLine52"
         Me.JalnorexLine52.Size = New System.Drawing.Size(797, 1)
@@ -1477,7 +1477,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine45
         '
-        Me.JalnorexLine45.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine45.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine45.LineWidth = 2
         Me.JalnorexLine45.Location = New System.Drawing.Point(0, 1)
         Me.JalnorexLine45.Name = "JalnorexLine45"
@@ -1487,7 +1487,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine41
         '
-        Me.JalnorexLine41.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine41.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine41.LineWidth = 2
         Me.JalnorexLine41.Location = New System.Drawing.Point(796, 1)
         Me.JalnorexLine41.Name = "JalnorexLine41"
@@ -1497,7 +1497,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine42
         '
-        Me.JalnorexLine42.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.タブ
+        Me.JalnorexLine42.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.タブ
         Me.JalnorexLine42.LineWidth = 2
         Me.JalnorexLine42.Location = New System.Drawing.Point(0, 1)
         Me.JalnorexLine42.Name = "JalnorexLine42"
@@ -1507,7 +1507,7 @@ Partial Public Class frmHtsB07x04
         '
         'JalnorexLine1
         '
-        Me.JalnorexLine1.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.単線
+        Me.JalnorexLine1.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.単線
         Me.JalnorexLine1.LineWidth = 2
         Me.JalnorexLine1.Location = New System.Drawing.Point(0, 931)
         Me.JalnorexLine1.Name = "JalnorexLine1"
@@ -1535,7 +1535,7 @@ Partial Public Class frmHtsB07x04
         Me.shtKessonkinYokukiChosei.AutoScroll = True
         Me.shtKessonkinYokukiChosei.CustomToolTipInfo = CustomToolTipData2
         Me.shtKessonkinYokukiChosei.Data = CType(resources.GetObject("shtKessonkinYokukiChosei.Data"), GrapeCity.Win.ElTabelle.SheetData)
-        Me.shtKessonkinYokukiChosei.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.SheetHelpKind.ポップアップ
+        Me.shtKessonkinYokukiChosei.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.SheetHelpKind.ポップアップ
         Me.shtKessonkinYokukiChosei.HoldBackColor = System.Drawing.Color.Empty
         Me.shtKessonkinYokukiChosei.HoldForeColor = System.Drawing.Color.Empty
         Me.shtKessonkinYokukiChosei.Location = New System.Drawing.Point(0, 0)

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Class frmHtsC06Sono2_Old
     Inherits frmHtsTreePageBase
 
@@ -298,7 +298,7 @@ Partial Class frmHtsC06Sono2_Old
         '
         'JalnorexLine139
         '
-        Me.JalnorexLine139.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine139.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine139.Location = New System.Drawing.Point(509, 688)
         Me.JalnorexLine139.Name = "JalnorexLine139"
         Me.JalnorexLine139.Size = New System.Drawing.Size(315, 1)
@@ -320,7 +320,7 @@ Partial Class frmHtsC06Sono2_Old
         '
         'JalnorexLine80
         '
-        Me.JalnorexLine80.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine80.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine80.Location = New System.Drawing.Point(509, 881)
         Me.JalnorexLine80.Name = "JalnorexLine80"
         Me.JalnorexLine80.Size = New System.Drawing.Size(315, 1)
@@ -342,7 +342,7 @@ Partial Class frmHtsC06Sono2_Old
         '
         'JalnorexLine214
         '
-        Me.JalnorexLine214.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine214.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
     End Sub
 End Class
 End Namespace

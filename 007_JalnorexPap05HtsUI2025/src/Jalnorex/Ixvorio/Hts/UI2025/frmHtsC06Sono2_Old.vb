@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Gsk.UI.ServiceGateway
+Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 
 
     Partial Public Class frmHtsC06Sono2_Old
@@ -47,7 +47,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
                 ' The exception is shown here and not rethrown, so the event ends normally.
                 ' Validated comes after validation and cannot cancel the focus change, so focus
                 ' still moves on and the entered value stays in the box.
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -77,7 +77,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -108,7 +108,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -138,7 +138,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -167,7 +167,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -197,7 +197,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -227,7 +227,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -257,7 +257,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -286,7 +286,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -316,7 +316,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -346,7 +346,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -377,7 +377,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -407,7 +407,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -440,7 +440,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -469,7 +469,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -499,7 +499,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -533,7 +533,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -562,7 +562,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -591,7 +591,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -620,7 +620,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -648,7 +648,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
         End Sub
@@ -679,7 +679,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -708,7 +708,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -737,7 +737,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -770,7 +770,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -800,7 +800,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -829,7 +829,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -858,7 +858,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -888,7 +888,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -916,7 +916,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
         End Sub
@@ -937,7 +937,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
         End Sub
@@ -959,7 +959,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
         End Sub
@@ -981,7 +981,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 
@@ -1005,7 +1005,7 @@ Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
             Catch ex As Exception
 
                 Dim errMsg As String = ex.Message
-                Call Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
+                Call Jalnorex.Pap05.Framework.UI.UIUtil.ShowErrorMessage(GetErrorMessage(errMsg, ex))
 
             End Try
 

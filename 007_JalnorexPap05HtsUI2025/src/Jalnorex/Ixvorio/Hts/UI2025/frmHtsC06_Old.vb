@@ -1,20 +1,20 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Framework.Library
 Imports Common2.Data
 Imports Common2.UI
 Imports Common2.Data.Common
 Imports Common2.UI.Common
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.Data2025.HtsC06
-Imports Jalnorex.Ixvorio.Hts.UI2025.HtsC00
-Imports Jalnorex.Ixvorio.Framework.UI.ScreenPattern
-Imports Jalnorex.Ixvorio.Framework.UI.MyChildForms
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.Data2025.HtsC06
+Imports Jalnorex.Pap05.Hts.UI2025.HtsC00
+Imports Jalnorex.Pap05.Framework.UI.ScreenPattern
+Imports Jalnorex.Pap05.Framework.UI.MyChildForms
 Imports Infragistics.Win
 
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class frmHtsC06_Old
     Inherits frmHtsTreePageBase
 
@@ -22,48 +22,48 @@ Partial Public Class frmHtsC06_Old
     ''' These four one-character boxes are read-only and skipped by Tab. Enter and Shift+Enter still
     ''' move focus forward and back.
     ''' </summary>
-    Friend WithEvents txtEnchoJigyoZei As Jalnorex.Ixvorio.Framework.UI.JalnorexTextEditor
-    Friend WithEvents txtEnchoHojinZei As Jalnorex.Ixvorio.Framework.UI.JalnorexTextEditor
-    Friend WithEvents txtKokugaiKanren As Jalnorex.Ixvorio.Framework.UI.JalnorexTextEditor
-    Friend WithEvents txtYokuChukan As Jalnorex.Ixvorio.Framework.UI.JalnorexTextEditor
-    Friend WithEvents lblKanpuchukanNofuGakuNo As Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents txtEnchoJigyoZei As Jalnorex.Pap05.Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtEnchoHojinZei As Jalnorex.Pap05.Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtKokugaiKanren As Jalnorex.Pap05.Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtYokuChukan As Jalnorex.Pap05.Framework.UI.JalnorexTextEditor
+    Friend WithEvents lblKanpuchukanNofuGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
     ''' <summary>
     ''' Read-only refund account number, capped at 13 characters with the IME turned off.
     ''' </summary>
-    Friend WithEvents txtKampuKinyuKozaNumber As Jalnorex.Ixvorio.Framework.UI.JalnorexResultTextEditor
-    Friend WithEvents JalnorexLine168 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-    Friend WithEvents lblKanpuSeikyu As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo27 As Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblNo26 As Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents txtKampuKinyuKozaNumber As Jalnorex.Pap05.Framework.UI.JalnorexResultTextEditor
+    Friend WithEvents JalnorexLine168 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblKanpuSeikyu As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblNo27 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblNo26 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
     ''' <summary>
     ''' The small circled "26" marks which item the rate beside it multiplies.
     ''' </summary>
-    Friend WithEvents lblKingaku27Calc26 As Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblKingaku27Calc26 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
     ''' <summary>
     ''' Rate for item 27, placed in the blank of lblKingaku27Calc's "×       /100". MaxValue is 9999
     ''' at scale 2 (131072 = 2 &lt;&lt; 16), so the range is 0 to 99.99. For example, 3.75 means
     ''' item 26 × 3.75/100.
     ''' </summary>
-    Friend WithEvents txtZeigaku27 As Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor
-    Friend WithEvents lblKingaku27Calc As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKingaku25Calc24 As Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents txtZeigaku27 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblKingaku27Calc As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKingaku25Calc24 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
     ''' <summary>
     ''' Same 0 to 99.99 rate range as txtZeigaku27, applied to item 24.
     ''' </summary>
-    Friend WithEvents txtZeigaku25 As Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor
-    Friend WithEvents lblKingaku25Calc As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine153 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine152 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-    Friend WithEvents lblCaseTokyo1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine150 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents txtZeigaku25 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblKingaku25Calc As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine153 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine152 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents lblCaseTokyo1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine150 As Jalnorex.Pap05.Framework.UI.JalnorexLine
     ''' <summary>
     ''' Starts empty and read-only. It shows the period end below txtCalcKikanFr, in Japanese era
     ''' format.
     ''' </summary>
-    Friend WithEvents txtCalcKikanTo As Jalnorex.Ixvorio.Framework.UI.JalnorexDateTimeEditor
-    Friend WithEvents txtCalcKikanFr As Jalnorex.Ixvorio.Framework.UI.JalnorexDateTimeEditor
-    Friend WithEvents JalnorexLine141 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine140 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents txtCalcKikanTo As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor
+    Friend WithEvents txtCalcKikanFr As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor
+    Friend WithEvents JalnorexLine141 As Jalnorex.Pap05.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine140 As Jalnorex.Pap05.Framework.UI.JalnorexLine
 
 #Region "初期化"
 
@@ -216,7 +216,7 @@ Partial Public Class frmHtsC06_Old
         '
         'JalnorexLine168
         '
-        Me.JalnorexLine168.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Wide
+        Me.JalnorexLine168.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Wide
         Me.JalnorexLine168.Location = New System.Drawing.Point(528, 1235)
         Me.JalnorexLine168.Name = "JalnorexLine168"
         Me.JalnorexLine168.Size = New System.Drawing.Size(296, 1)
@@ -389,7 +389,7 @@ Partial Public Class frmHtsC06_Old
         '
         'JalnorexLine153
         '
-        Me.JalnorexLine153.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Wide
+        Me.JalnorexLine153.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Wide
         Me.JalnorexLine153.Location = New System.Drawing.Point(528, 1203)
         Me.JalnorexLine153.Name = "JalnorexLine153"
         Me.JalnorexLine153.Size = New System.Drawing.Size(297, 1)
@@ -411,7 +411,7 @@ Partial Public Class frmHtsC06_Old
         '
         'JalnorexLine152
         '
-        Me.JalnorexLine152.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Wide
+        Me.JalnorexLine152.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Wide
         Me.JalnorexLine152.Location = New System.Drawing.Point(528, 1169)
         Me.JalnorexLine152.Name = "JalnorexLine152"
         Me.JalnorexLine152.Size = New System.Drawing.Size(297, 1)
@@ -460,7 +460,7 @@ Partial Public Class frmHtsC06_Old
         '
         'JalnorexLine150
         '
-        Me.JalnorexLine150.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Single
+        Me.JalnorexLine150.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Single
         Me.JalnorexLine150.Location = New System.Drawing.Point(528, 1139)
         Me.JalnorexLine150.Name = "JalnorexLine150"
         Me.JalnorexLine150.Size = New System.Drawing.Size(1, 130)
@@ -586,7 +586,7 @@ Partial Public Class frmHtsC06_Old
         '
         'JalnorexLine141
         '
-        Me.JalnorexLine141.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Single
+        Me.JalnorexLine141.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Single
         Me.JalnorexLine141.Location = New System.Drawing.Point(800, 1435)
         Me.JalnorexLine141.Name = "JalnorexLine141"
         Me.JalnorexLine141.Size = New System.Drawing.Size(1, 35)
@@ -595,7 +595,7 @@ Partial Public Class frmHtsC06_Old
         '
         'JalnorexLine140
         '
-        Me.JalnorexLine140.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Single
+        Me.JalnorexLine140.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Single
         Me.JalnorexLine140.Location = New System.Drawing.Point(742, 1435)
         Me.JalnorexLine140.Name = "JalnorexLine140"
         Me.JalnorexLine140.Size = New System.Drawing.Size(1, 35)

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class frmHtsC06x05x06x03_Old
     Inherits frmHtsTreePageBase
 
@@ -67,7 +67,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         'JalnorexLine53
         '
         Me.JalnorexLine53.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine53.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine53.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine53.Location = New System.Drawing.Point(270, 246)
         Me.JalnorexLine53.Name = "JalnorexLine53"
         Me.JalnorexLine53.Size = New System.Drawing.Size(1, 250)
@@ -77,7 +77,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         'JalnorexLine51
         '
         Me.JalnorexLine51.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine51.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine51.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine51.Location = New System.Drawing.Point(680, 246)
         Me.JalnorexLine51.Name = "JalnorexLine51"
         Me.JalnorexLine51.Size = New System.Drawing.Size(1, 250)
@@ -87,7 +87,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         'JalnorexLine50
         '
         Me.JalnorexLine50.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine50.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine50.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine50.Location = New System.Drawing.Point(680, 30)
         Me.JalnorexLine50.Name = "JalnorexLine50"
         Me.JalnorexLine50.Size = New System.Drawing.Size(1, 124)
@@ -96,7 +96,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine49
         '
-        Me.JalnorexLine49.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine49.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine49.Location = New System.Drawing.Point(270, 30)
         Me.JalnorexLine49.Name = "JalnorexLine49"
         Me.JalnorexLine49.Size = New System.Drawing.Size(1, 186)
@@ -105,7 +105,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine52
         '
-        Me.JalnorexLine52.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizon
+        Me.JalnorexLine52.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizon
         Me.JalnorexLine52.Location = New System.Drawing.Point(0, 370)
         Me.JalnorexLine52.Name = "JalnorexLine52"
         Me.JalnorexLine52.Size = New System.Drawing.Size(820, 1)
@@ -114,7 +114,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine32
         '
-        Me.JalnorexLine32.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizon
+        Me.JalnorexLine32.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizon
         Me.JalnorexLine32.Location = New System.Drawing.Point(0, 308)
         Me.JalnorexLine32.Name = "JalnorexLine32"
         Me.JalnorexLine32.Size = New System.Drawing.Size(820, 1)
@@ -124,7 +124,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         'JalnorexLine36
         '
         Me.JalnorexLine36.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine36.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine36.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine36.Location = New System.Drawing.Point(658, 246)
         Me.JalnorexLine36.Name = "JalnorexLine36"
         Me.JalnorexLine36.Size = New System.Drawing.Size(1, 250)
@@ -134,7 +134,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         'JalnorexLine35
         '
         Me.JalnorexLine35.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine35.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine35.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine35.Location = New System.Drawing.Point(410, 246)
         Me.JalnorexLine35.Name = "JalnorexLine35"
         Me.JalnorexLine35.Size = New System.Drawing.Size(1, 250)
@@ -144,7 +144,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         'JalnorexLine33
         '
         Me.JalnorexLine33.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine33.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine33.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine33.Location = New System.Drawing.Point(248, 246)
         Me.JalnorexLine33.Name = "JalnorexLine33"
         Me.JalnorexLine33.Size = New System.Drawing.Size(1, 250)
@@ -153,7 +153,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine31
         '
-        Me.JalnorexLine31.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizon
+        Me.JalnorexLine31.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizon
         Me.JalnorexLine31.Location = New System.Drawing.Point(1, 246)
         Me.JalnorexLine31.Name = "JalnorexLine31"
         Me.JalnorexLine31.Size = New System.Drawing.Size(820, 1)
@@ -162,7 +162,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine26
         '
-        Me.JalnorexLine26.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizon
+        Me.JalnorexLine26.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizon
         Me.JalnorexLine26.Location = New System.Drawing.Point(0, 154)
         Me.JalnorexLine26.Name = "JalnorexLine26"
         Me.JalnorexLine26.Size = New System.Drawing.Size(820, 1)
@@ -171,7 +171,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine25
         '
-        Me.JalnorexLine25.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizon
+        Me.JalnorexLine25.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizon
         Me.JalnorexLine25.Location = New System.Drawing.Point(0, 92)
         Me.JalnorexLine25.Name = "JalnorexLine25"
         Me.JalnorexLine25.Size = New System.Drawing.Size(820, 1)
@@ -181,7 +181,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         'JalnorexLine29
         '
         Me.JalnorexLine29.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.JalnorexLine29.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine29.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine29.Location = New System.Drawing.Point(658, 30)
         Me.JalnorexLine29.Name = "JalnorexLine29"
         Me.JalnorexLine29.Size = New System.Drawing.Size(1, 124)
@@ -190,7 +190,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine28
         '
-        Me.JalnorexLine28.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine28.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine28.Location = New System.Drawing.Point(410, 30)
         Me.JalnorexLine28.Name = "JalnorexLine28"
         Me.JalnorexLine28.Size = New System.Drawing.Size(1, 186)
@@ -199,7 +199,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine27
         '
-        Me.JalnorexLine27.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine27.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine27.Location = New System.Drawing.Point(248, 30)
         Me.JalnorexLine27.Name = "JalnorexLine27"
         Me.JalnorexLine27.Size = New System.Drawing.Size(1, 186)
@@ -208,7 +208,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine24
         '
-        Me.JalnorexLine24.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizon
+        Me.JalnorexLine24.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizon
         Me.JalnorexLine24.Location = New System.Drawing.Point(1, 30)
         Me.JalnorexLine24.Name = "JalnorexLine24"
         Me.JalnorexLine24.Size = New System.Drawing.Size(820, 1)
@@ -217,7 +217,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine30
         '
-        Me.JalnorexLine30.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizon
+        Me.JalnorexLine30.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizon
         Me.JalnorexLine30.Location = New System.Drawing.Point(0, 216)
         Me.JalnorexLine30.Name = "JalnorexLine30"
         Me.JalnorexLine30.Size = New System.Drawing.Size(820, 1)
@@ -226,7 +226,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine55
         '
-        Me.JalnorexLine55.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.CtlDropDown
+        Me.JalnorexLine55.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.CtlDropDown
         Me.JalnorexLine55.Location = New System.Drawing.Point(407, 155)
         Me.JalnorexLine55.Name = "JalnorexLine55"
         Me.JalnorexLine55.Size = New System.Drawing.Size(412, 61)
@@ -495,7 +495,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         '
         'JalnorexLine23
         '
-        Me.JalnorexLine23.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizon
+        Me.JalnorexLine23.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizon
         Me.JalnorexLine23.Location = New System.Drawing.Point(0, 152)
         Me.JalnorexLine23.Name = "JalnorexLine23"
         Me.JalnorexLine23.Size = New System.Drawing.Size(820, 1)

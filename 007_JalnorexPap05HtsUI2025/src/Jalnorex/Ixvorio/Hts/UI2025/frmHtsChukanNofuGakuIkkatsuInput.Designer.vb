@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Class frmHtsChukanNofuGakuIkkatsuInput
     Inherits frmHtsTreePageBase
 
@@ -9,16 +9,16 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
     '''</summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim dtFwkSheetToolTipInfoDofuken As New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection
+        Dim dtFwkSheetToolTipInfoDofuken As New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsChukanNofuGakuIkkatsuInput))
         Dim Appearance8 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance10 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance11 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance13 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Dim dtFwkSheetToolTipInfoShichoson As New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection
+        Dim dtFwkSheetToolTipInfoShichoson As New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
         Dim Appearance14 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Dim dtFwkSheetToolTipInfoDofukenKazeiHojin As New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection
+        Dim dtFwkSheetToolTipInfoDofukenKazeiHojin As New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
         Dim Appearance17 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance25 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance24 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
@@ -28,82 +28,82 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         Dim Appearance4 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance5 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance6 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Dim dtFwkSheetToolTipInfoDofukenSono2 As New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection
-        Dim dtFwkSheetToolTipInfoDofukenKazeiHojinSono2 As New Jalnorex.Ixvorio.Framework.Data.SheetToolTipDataCollection
-        Me.pnlGaikeiStandardKazeiHojinIgai = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
-        Me.JalnorexLine5 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine8 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine6 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine7 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+        Dim dtFwkSheetToolTipInfoDofukenSono2 As New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
+        Dim dtFwkSheetToolTipInfoDofukenKazeiHojinSono2 As New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
+        Me.pnlGaikeiStandardKazeiHojinIgai = New Jalnorex.Pap05.Framework.UI.JalnorexPanel
+        Me.JalnorexLine5 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine8 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine6 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine7 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
         Me.dgdChukanNofuGakuDofuken = New GrapeCity.Win.ElTabelle.WorkBook
-        Me.shtChukanNofuGakuDofuken = New Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx
-        Me.lblTitle = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.gpdGaido = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox
-        Me.lblKoteiGuide = New Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel
-        Me.lblTitleDofuken = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.lblTitleHojin = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.pnlHojin = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
-        Me.JalnorexLine9 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.lblHojinZei = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.txtHojinZei = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-        Me.JalnorexLine14 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.pnlShichoson = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
-        Me.JalnorexLine10 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine11 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine12 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine13 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+        Me.shtChukanNofuGakuDofuken = New Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
+        Me.lblTitle = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.gpdGaido = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+        Me.lblKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+        Me.lblTitleDofuken = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.lblTitleHojin = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.pnlHojin = New Jalnorex.Pap05.Framework.UI.JalnorexPanel
+        Me.JalnorexLine9 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.lblHojinZei = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.txtHojinZei = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+        Me.JalnorexLine14 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.pnlShichoson = New Jalnorex.Pap05.Framework.UI.JalnorexPanel
+        Me.JalnorexLine10 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine11 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine12 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine13 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
         Me.dgdChukanNofuGakuShichoson = New GrapeCity.Win.ElTabelle.WorkBook
-        Me.shtChukanNofuGakuShichoson = New Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx
-        Me.lblTitleShichoson = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.pnlGaikeiStandardKazeiHojin = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
-        Me.JalnorexLine1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine3 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine4 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+        Me.shtChukanNofuGakuShichoson = New Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
+        Me.lblTitleShichoson = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.pnlGaikeiStandardKazeiHojin = New Jalnorex.Pap05.Framework.UI.JalnorexPanel
+        Me.JalnorexLine1 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine2 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine3 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine4 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
         Me.dgdChukanNofuGakuDofukenKazeiHojin = New GrapeCity.Win.ElTabelle.WorkBook
-        Me.shtChukanNofuGakuDofukenKazeiHojin = New Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx
-        Me.JalnorexLine15 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.txtHojinZeiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-        Me.lblHojinZeiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.JalnorexLine16 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.pnlTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
-        Me.lblChihoHojinZeiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.txtChihoHojinZeiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-        Me.JalnorexLine23 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.lblAllTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.txtAllTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-        Me.lblShichosonZeiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.JalnorexLine19 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.txtShichosonZeiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-        Me.lblJigyoChihohojintokubetsuTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.JalnorexLine18 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.txtJigyoChihohojintokubetsuTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-        Me.lblDofukenZeiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.JalnorexLine17 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.txtDofukenZeiTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-        Me.JalnorexLine20 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.lblTitleTotal = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.pnlChihoHojin = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
-        Me.JalnorexLine21 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.lblChihoHojinZei = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.txtChihoHojinZei = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-        Me.JalnorexLine22 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.lblTitleChihoHojin = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-        Me.pnlGaikeiStandardKazeiHojinIgaiSono2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
-        Me.JalnorexLine26 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine24 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine25 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine27 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+        Me.shtChukanNofuGakuDofukenKazeiHojin = New Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
+        Me.JalnorexLine15 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.txtHojinZeiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+        Me.lblHojinZeiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.JalnorexLine16 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.pnlTotal = New Jalnorex.Pap05.Framework.UI.JalnorexPanel
+        Me.lblChihoHojinZeiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.txtChihoHojinZeiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+        Me.JalnorexLine23 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.lblAllTotal = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.txtAllTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+        Me.lblShichosonZeiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.JalnorexLine19 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.txtShichosonZeiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+        Me.lblJigyoChihohojintokubetsuTotal = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.JalnorexLine18 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.txtJigyoChihohojintokubetsuTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+        Me.lblDofukenZeiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.JalnorexLine17 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.txtDofukenZeiTotal = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+        Me.JalnorexLine20 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.lblTitleTotal = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.pnlChihoHojin = New Jalnorex.Pap05.Framework.UI.JalnorexPanel
+        Me.JalnorexLine21 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.lblChihoHojinZei = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.txtChihoHojinZei = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+        Me.JalnorexLine22 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.lblTitleChihoHojin = New Jalnorex.Pap05.Framework.UI.JalnorexLabel
+        Me.pnlGaikeiStandardKazeiHojinIgaiSono2 = New Jalnorex.Pap05.Framework.UI.JalnorexPanel
+        Me.JalnorexLine26 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine24 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine25 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine27 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
         Me.dgdChukanNofuGakuDofukenSono2 = New GrapeCity.Win.ElTabelle.WorkBook
-        Me.shtChukanNofuGakuDofukenSono2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx
-        Me.pnlGaikeiStandardKazeiHojinSono2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
-        Me.JalnorexLine32 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine28 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine29 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine30 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
-        Me.JalnorexLine31 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+        Me.shtChukanNofuGakuDofukenSono2 = New Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
+        Me.pnlGaikeiStandardKazeiHojinSono2 = New Jalnorex.Pap05.Framework.UI.JalnorexPanel
+        Me.JalnorexLine32 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine28 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine29 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine30 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
+        Me.JalnorexLine31 = New Jalnorex.Pap05.Framework.UI.JalnorexLine
         Me.dgdGaikeiStandardKazeiHojinSono2 = New GrapeCity.Win.ElTabelle.WorkBook
-        Me.shtChukanNofuGakuDofukenKazeiHojinSono2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx
+        Me.shtChukanNofuGakuDofukenKazeiHojinSono2 = New Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
         Me.pnlGaikeiStandardKazeiHojinIgai.SuspendLayout()
         Me.dgdChukanNofuGakuDofuken.SuspendLayout()
         CType(Me.shtChukanNofuGakuDofuken, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -154,7 +154,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine5
         '
-        Me.JalnorexLine5.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine5.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine5.LineWidth = 2
         Me.JalnorexLine5.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine5.Name = "JalnorexLine5"
@@ -166,7 +166,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine8.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.JalnorexLine8.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.JalnorexLine8.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine8.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine8.LineWidth = 2
         Me.JalnorexLine8.Location = New System.Drawing.Point(699, 0)
         Me.JalnorexLine8.Name = "JalnorexLine8"
@@ -176,7 +176,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine6
         '
-        Me.JalnorexLine6.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine6.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine6.LineWidth = 2
         Me.JalnorexLine6.Location = New System.Drawing.Point(0, 155)
         Me.JalnorexLine6.Name = "JalnorexLine6"
@@ -187,7 +187,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         'JalnorexLine7
         '
         Me.JalnorexLine7.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.JalnorexLine7.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine7.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine7.LineWidth = 2
         Me.JalnorexLine7.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine7.Name = "JalnorexLine7"
@@ -214,7 +214,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         Me.shtChukanNofuGakuDofuken.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.shtChukanNofuGakuDofuken.CustomToolTipInfo = dtFwkSheetToolTipInfoDofuken
         Me.shtChukanNofuGakuDofuken.Data = CType(resources.GetObject("shtChukanNofuGakuDofuken.Data"), GrapeCity.Win.ElTabelle.SheetData)
-        Me.shtChukanNofuGakuDofuken.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.SheetHelpKind.Normal
+        Me.shtChukanNofuGakuDofuken.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.SheetHelpKind.Normal
         Me.shtChukanNofuGakuDofuken.HoldBackColor = System.Drawing.Color.Empty
         Me.shtChukanNofuGakuDofuken.HoldForeColor = System.Drawing.Color.Empty
         Me.shtChukanNofuGakuDofuken.Location = New System.Drawing.Point(1, 1)
@@ -298,7 +298,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine9
         '
-        Me.JalnorexLine9.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine9.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine9.Location = New System.Drawing.Point(84, 0)
         Me.JalnorexLine9.Name = "JalnorexLine9"
         Me.JalnorexLine9.Size = New System.Drawing.Size(1, 32)
@@ -340,7 +340,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine14
         '
-        Me.JalnorexLine14.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Frame
+        Me.JalnorexLine14.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Frame
         Me.JalnorexLine14.LineWidth = 2
         Me.JalnorexLine14.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine14.Name = "JalnorexLine14"
@@ -363,7 +363,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine10
         '
-        Me.JalnorexLine10.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine10.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine10.LineWidth = 2
         Me.JalnorexLine10.Location = New System.Drawing.Point(0, 199)
         Me.JalnorexLine10.Name = "JalnorexLine10"
@@ -375,7 +375,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine11.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.JalnorexLine11.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.JalnorexLine11.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine11.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine11.LineWidth = 2
         Me.JalnorexLine11.Location = New System.Drawing.Point(552, 0)
         Me.JalnorexLine11.Name = "JalnorexLine11"
@@ -386,7 +386,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         'JalnorexLine12
         '
         Me.JalnorexLine12.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.JalnorexLine12.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine12.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine12.LineWidth = 2
         Me.JalnorexLine12.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine12.Name = "JalnorexLine12"
@@ -396,7 +396,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine13
         '
-        Me.JalnorexLine13.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine13.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine13.LineWidth = 2
         Me.JalnorexLine13.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine13.Name = "JalnorexLine13"
@@ -423,7 +423,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         Me.shtChukanNofuGakuShichoson.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.shtChukanNofuGakuShichoson.CustomToolTipInfo = dtFwkSheetToolTipInfoShichoson
         Me.shtChukanNofuGakuShichoson.Data = CType(resources.GetObject("shtChukanNofuGakuShichoson.Data"), GrapeCity.Win.ElTabelle.SheetData)
-        Me.shtChukanNofuGakuShichoson.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.SheetHelpKind.Normal
+        Me.shtChukanNofuGakuShichoson.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.SheetHelpKind.Normal
         Me.shtChukanNofuGakuShichoson.HoldBackColor = System.Drawing.Color.Empty
         Me.shtChukanNofuGakuShichoson.HoldForeColor = System.Drawing.Color.Empty
         Me.shtChukanNofuGakuShichoson.Location = New System.Drawing.Point(1, 1)
@@ -459,7 +459,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine1
         '
-        Me.JalnorexLine1.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine1.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine1.LineWidth = 2
         Me.JalnorexLine1.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine1.Name = "JalnorexLine1"
@@ -471,7 +471,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.JalnorexLine2.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.JalnorexLine2.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine2.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine2.LineWidth = 2
         Me.JalnorexLine2.Location = New System.Drawing.Point(817, 0)
         Me.JalnorexLine2.Name = "JalnorexLine2"
@@ -481,7 +481,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine3
         '
-        Me.JalnorexLine3.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine3.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine3.LineWidth = 2
         Me.JalnorexLine3.Location = New System.Drawing.Point(0, 155)
         Me.JalnorexLine3.Name = "JalnorexLine3"
@@ -492,7 +492,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         'JalnorexLine4
         '
         Me.JalnorexLine4.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.JalnorexLine4.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine4.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine4.LineWidth = 2
         Me.JalnorexLine4.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine4.Name = "JalnorexLine4"
@@ -519,7 +519,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         Me.shtChukanNofuGakuDofukenKazeiHojin.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.shtChukanNofuGakuDofukenKazeiHojin.CustomToolTipInfo = dtFwkSheetToolTipInfoDofukenKazeiHojin
         Me.shtChukanNofuGakuDofukenKazeiHojin.Data = CType(resources.GetObject("shtChukanNofuGakuDofukenKazeiHojin.Data"), GrapeCity.Win.ElTabelle.SheetData)
-        Me.shtChukanNofuGakuDofukenKazeiHojin.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.SheetHelpKind.Normal
+        Me.shtChukanNofuGakuDofukenKazeiHojin.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.SheetHelpKind.Normal
         Me.shtChukanNofuGakuDofukenKazeiHojin.HoldBackColor = System.Drawing.Color.Empty
         Me.shtChukanNofuGakuDofukenKazeiHojin.HoldForeColor = System.Drawing.Color.Empty
         Me.shtChukanNofuGakuDofukenKazeiHojin.Location = New System.Drawing.Point(1, 1)
@@ -532,7 +532,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine15.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
         Me.JalnorexLine15.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.JalnorexLine15.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Frame
+        Me.JalnorexLine15.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Frame
         Me.JalnorexLine15.LineWidth = 2
         Me.JalnorexLine15.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine15.Name = "JalnorexLine15"
@@ -585,7 +585,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine16.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(190, Byte), Integer))
         Me.JalnorexLine16.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.JalnorexLine16.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine16.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine16.Location = New System.Drawing.Point(0, 25)
         Me.JalnorexLine16.Name = "JalnorexLine16"
         Me.JalnorexLine16.Size = New System.Drawing.Size(253, 1)
@@ -663,7 +663,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine23.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(190, Byte), Integer))
         Me.JalnorexLine23.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.JalnorexLine23.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine23.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine23.Location = New System.Drawing.Point(1, 121)
         Me.JalnorexLine23.Name = "JalnorexLine23"
         Me.JalnorexLine23.Size = New System.Drawing.Size(253, 1)
@@ -731,7 +731,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine19.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(190, Byte), Integer))
         Me.JalnorexLine19.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.JalnorexLine19.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine19.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine19.Location = New System.Drawing.Point(1, 97)
         Me.JalnorexLine19.Name = "JalnorexLine19"
         Me.JalnorexLine19.Size = New System.Drawing.Size(253, 1)
@@ -783,7 +783,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine18.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(190, Byte), Integer))
         Me.JalnorexLine18.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.JalnorexLine18.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine18.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine18.Location = New System.Drawing.Point(1, 73)
         Me.JalnorexLine18.Name = "JalnorexLine18"
         Me.JalnorexLine18.Size = New System.Drawing.Size(253, 1)
@@ -835,7 +835,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine17.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(190, Byte), Integer))
         Me.JalnorexLine17.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.JalnorexLine17.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine17.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine17.Location = New System.Drawing.Point(1, 49)
         Me.JalnorexLine17.Name = "JalnorexLine17"
         Me.JalnorexLine17.Size = New System.Drawing.Size(253, 1)
@@ -871,7 +871,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine20.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(190, Byte), Integer))
         Me.JalnorexLine20.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.JalnorexLine20.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine20.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine20.Location = New System.Drawing.Point(125, 0)
         Me.JalnorexLine20.Name = "JalnorexLine20"
         Me.JalnorexLine20.Size = New System.Drawing.Size(1, 148)
@@ -903,7 +903,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine21
         '
-        Me.JalnorexLine21.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine21.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine21.Location = New System.Drawing.Point(84, 0)
         Me.JalnorexLine21.Name = "JalnorexLine21"
         Me.JalnorexLine21.Size = New System.Drawing.Size(1, 32)
@@ -945,7 +945,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine22
         '
-        Me.JalnorexLine22.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Frame
+        Me.JalnorexLine22.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Frame
         Me.JalnorexLine22.LineWidth = 2
         Me.JalnorexLine22.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine22.Name = "JalnorexLine22"
@@ -981,7 +981,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine26
         '
-        Me.JalnorexLine26.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine26.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine26.LineWidth = 2
         Me.JalnorexLine26.Location = New System.Drawing.Point(0, 155)
         Me.JalnorexLine26.Name = "JalnorexLine26"
@@ -991,7 +991,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         'JalnorexLine24
         '
-        Me.JalnorexLine24.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine24.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine24.LineWidth = 2
         Me.JalnorexLine24.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine24.Name = "JalnorexLine24"
@@ -1003,7 +1003,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine25.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.JalnorexLine25.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.JalnorexLine25.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine25.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine25.LineWidth = 2
         Me.JalnorexLine25.Location = New System.Drawing.Point(814, 0)
         Me.JalnorexLine25.Name = "JalnorexLine25"
@@ -1014,7 +1014,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         'JalnorexLine27
         '
         Me.JalnorexLine27.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.JalnorexLine27.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine27.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine27.LineWidth = 2
         Me.JalnorexLine27.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine27.Name = "JalnorexLine27"
@@ -1042,7 +1042,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         Me.shtChukanNofuGakuDofukenSono2.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.shtChukanNofuGakuDofukenSono2.CustomToolTipInfo = dtFwkSheetToolTipInfoDofukenSono2
         Me.shtChukanNofuGakuDofukenSono2.Data = CType(resources.GetObject("shtChukanNofuGakuDofukenSono2.Data"), GrapeCity.Win.ElTabelle.SheetData)
-        Me.shtChukanNofuGakuDofukenSono2.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.SheetHelpKind.Normal
+        Me.shtChukanNofuGakuDofukenSono2.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.SheetHelpKind.Normal
         Me.shtChukanNofuGakuDofukenSono2.HoldBackColor = System.Drawing.Color.Empty
         Me.shtChukanNofuGakuDofukenSono2.HoldForeColor = System.Drawing.Color.Empty
         Me.shtChukanNofuGakuDofukenSono2.Location = New System.Drawing.Point(1, 1)
@@ -1071,7 +1071,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine32.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.JalnorexLine32.Dock = System.Windows.Forms.DockStyle.Right
-        Me.JalnorexLine32.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine32.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine32.LineWidth = 2
         Me.JalnorexLine32.Location = New System.Drawing.Point(816, 2)
         Me.JalnorexLine32.Name = "JalnorexLine32"
@@ -1082,7 +1082,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         'JalnorexLine28
         '
         Me.JalnorexLine28.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.JalnorexLine28.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine28.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine28.LineWidth = 2
         Me.JalnorexLine28.Location = New System.Drawing.Point(2, 174)
         Me.JalnorexLine28.Name = "JalnorexLine28"
@@ -1093,7 +1093,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         'JalnorexLine29
         '
         Me.JalnorexLine29.Dock = System.Windows.Forms.DockStyle.Top
-        Me.JalnorexLine29.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Horizontal
+        Me.JalnorexLine29.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine29.LineWidth = 2
         Me.JalnorexLine29.Location = New System.Drawing.Point(2, 0)
         Me.JalnorexLine29.Name = "JalnorexLine29"
@@ -1105,7 +1105,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine30.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.JalnorexLine30.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.JalnorexLine30.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine30.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine30.LineWidth = 2
         Me.JalnorexLine30.Location = New System.Drawing.Point(823, 0)
         Me.JalnorexLine30.Name = "JalnorexLine30"
@@ -1117,7 +1117,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         '
         Me.JalnorexLine31.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.JalnorexLine31.Dock = System.Windows.Forms.DockStyle.Left
-        Me.JalnorexLine31.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine31.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
         Me.JalnorexLine31.LineWidth = 2
         Me.JalnorexLine31.Location = New System.Drawing.Point(0, 0)
         Me.JalnorexLine31.Name = "JalnorexLine31"
@@ -1147,7 +1147,7 @@ Partial Class frmHtsChukanNofuGakuIkkatsuInput
         Me.shtChukanNofuGakuDofukenKazeiHojinSono2.AutoScroll = True
         Me.shtChukanNofuGakuDofukenKazeiHojinSono2.CustomToolTipInfo = dtFwkSheetToolTipInfoDofukenKazeiHojinSono2
         Me.shtChukanNofuGakuDofukenKazeiHojinSono2.Data = CType(resources.GetObject("shtChukanNofuGakuDofukenKazeiHojinSono2.Data"), GrapeCity.Win.ElTabelle.SheetData)
-        Me.shtChukanNofuGakuDofukenKazeiHojinSono2.HelpKind = Jalnorex.Ixvorio.Framework.Data.FwkConst.SheetHelpKind.Normal
+        Me.shtChukanNofuGakuDofukenKazeiHojinSono2.HelpKind = Jalnorex.Pap05.Framework.Data.FwkConst.SheetHelpKind.Normal
         Me.shtChukanNofuGakuDofukenKazeiHojinSono2.HoldBackColor = System.Drawing.Color.Empty
         Me.shtChukanNofuGakuDofukenKazeiHojinSono2.HoldForeColor = System.Drawing.Color.Empty
         Me.shtChukanNofuGakuDofukenKazeiHojinSono2.Location = New System.Drawing.Point(1, 1)

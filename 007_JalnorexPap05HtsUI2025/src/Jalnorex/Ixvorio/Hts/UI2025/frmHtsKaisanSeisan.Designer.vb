@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
-<Global.Jalnorex.Ixvorio.Framework.Library.Attribute.ClassVersionAttribute("1.7.0")> _
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
+<Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("1.7.0")> _
 Partial Class frmHtsKaisanSeisan
     Inherits frmHtsBasicTreePageBase
 
@@ -31,30 +31,30 @@ Partial Class frmHtsKaisanSeisan
         Dim Appearance7 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance8 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Me.lblMainTitle = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.pnlKaisanSeisanKbn = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
-        Me.optKaisan = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
-        Me.optNormal = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
-        Me.optSeisan = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
-        Me.lblKaisanDate = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.gpbKoteiGuide = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
-        Me.lblKoteiGuide = New Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel()
-        Me.gpbKaisanSeisanKbn = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
-        Me.gpbKaisanInfo = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
-        Me.lblKaisanShihonkin = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtKaisanShihonkin = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtKaisanDate = New Jalnorex.Ixvorio.Framework.UI.JalnorexDateTimeEditor2()
+        Me.lblMainTitle = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.pnlKaisanSeisanKbn = New Jalnorex.Pap05.Framework.UI.JalnorexPanel()
+        Me.optKaisan = New Jalnorex.Pap05.Framework.UI.JalnorexRadioButton()
+        Me.optNormal = New Jalnorex.Pap05.Framework.UI.JalnorexRadioButton()
+        Me.optSeisan = New Jalnorex.Pap05.Framework.UI.JalnorexRadioButton()
+        Me.lblKaisanDate = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.gpbKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox()
+        Me.lblKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel()
+        Me.gpbKaisanSeisanKbn = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox()
+        Me.gpbKaisanInfo = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox()
+        Me.lblKaisanShihonkin = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtKaisanShihonkin = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtKaisanDate = New Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor2()
         Me.UclHtsHeader2 = New uclHtsHeader()
-        Me.gpbKaisanShihonkin = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
-        Me.txtKaisanShihonkin2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.txtKaisanShihonShihonJoyokinGassanGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblKaisanShihonShihonJoyokinGassanGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtKaisanShihonJoyokinGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor()
-        Me.lblKaisanShihonJoyokinGaku = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.lblKaisanShihonkin2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.gpbKaisanInfo2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
-        Me.lblKaisanDate2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
-        Me.txtKaisanDate2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexDateTimeEditor2()
+        Me.gpbKaisanShihonkin = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox()
+        Me.txtKaisanShihonkin2 = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.txtKaisanShihonShihonJoyokinGassanGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblKaisanShihonShihonJoyokinGassanGaku = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtKaisanShihonJoyokinGaku = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
+        Me.lblKaisanShihonJoyokinGaku = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.lblKaisanShihonkin2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.gpbKaisanInfo2 = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox()
+        Me.lblKaisanDate2 = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
+        Me.txtKaisanDate2 = New Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor2()
         Me.pnlKaisanSeisanKbn.SuspendLayout()
         CType(Me.gpbKoteiGuide, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.gpbKoteiGuide.SuspendLayout()
@@ -439,29 +439,29 @@ Partial Class frmHtsKaisanSeisan
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents lblKoteiGuide As Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblMainTitle As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents gpbKoteiGuide As Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox
-    Friend WithEvents optKaisan As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
-    Friend WithEvents optNormal As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
-    Friend WithEvents optSeisan As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
-    Friend WithEvents gpbKaisanSeisanKbn As Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox
-    Friend WithEvents lblKaisanDate As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents gpbKaisanInfo As Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox
-    Friend WithEvents txtKaisanShihonkin As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-    Friend WithEvents lblKaisanShihonkin As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents pnlKaisanSeisanKbn As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
-    Friend WithEvents txtKaisanDate As Jalnorex.Ixvorio.Framework.UI.JalnorexDateTimeEditor2
+    Friend WithEvents lblKoteiGuide As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblMainTitle As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents gpbKoteiGuide As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents optKaisan As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optNormal As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSeisan As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
+    Friend WithEvents gpbKaisanSeisanKbn As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents lblKaisanDate As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents gpbKaisanInfo As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents txtKaisanShihonkin As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKaisanShihonkin As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents pnlKaisanSeisanKbn As Jalnorex.Pap05.Framework.UI.JalnorexPanel
+    Friend WithEvents txtKaisanDate As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor2
     Friend WithEvents UclHtsHeader2 As uclHtsHeader
-    Friend WithEvents gpbKaisanShihonkin As Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox
-    Friend WithEvents txtKaisanShihonShihonJoyokinGassanGaku As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-    Friend WithEvents lblKaisanShihonShihonJoyokinGassanGaku As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents txtKaisanShihonJoyokinGaku As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-    Friend WithEvents lblKaisanShihonJoyokinGaku As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKaisanShihonkin2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents txtKaisanShihonkin2 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
-    Friend WithEvents gpbKaisanInfo2 As Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox
-    Friend WithEvents lblKaisanDate2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
-    Friend WithEvents txtKaisanDate2 As Jalnorex.Ixvorio.Framework.UI.JalnorexDateTimeEditor2
+    Friend WithEvents gpbKaisanShihonkin As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents txtKaisanShihonShihonJoyokinGassanGaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKaisanShihonShihonJoyokinGassanGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKaisanShihonJoyokinGaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKaisanShihonJoyokinGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKaisanShihonkin2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKaisanShihonkin2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents gpbKaisanInfo2 As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
+    Friend WithEvents lblKaisanDate2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKaisanDate2 As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor2
 End Class
 End Namespace

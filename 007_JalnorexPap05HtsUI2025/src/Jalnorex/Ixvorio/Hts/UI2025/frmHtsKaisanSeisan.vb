@@ -1,12 +1,12 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025
-Imports Jalnorex.Ixvorio.Gsk.Data
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
+Imports Jalnorex.Pap05.Gsk.Data
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Public Class frmHtsKaisanSeisan
     Inherits frmHtsBasicTreePageBase
 
@@ -359,10 +359,10 @@ Public Class frmHtsKaisanSeisan
     'R5.2.22 Ver8対応で、未使用ボタン無効化の抜けを修正
     '********************************************************************
     Private Sub InitFunctionButton()
-        Dim tF As Jalnorex.Ixvorio.Framework.UI.JalnorexFunctionControl
+        Dim tF As Jalnorex.Pap05.Framework.UI.JalnorexFunctionControl
         ' The function bar is found by control name. If it is not found, tF is Nothing and the
         ' first member access throws, which PageAfterSelect catches.
-        tF = Jalnorex.Ixvorio.Framework.UI.UIUtil.FindControl(Me.ParentForm, "uclBaseFunction")
+        tF = Jalnorex.Pap05.Framework.UI.UIUtil.FindControl(Me.ParentForm, "uclBaseFunction")
 
         With tF
             .F1Enabled = True

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Pap05.Framework.UI
 
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class frmHtsPreviewMenu
     Inherits frmHtsTreePageBase
 

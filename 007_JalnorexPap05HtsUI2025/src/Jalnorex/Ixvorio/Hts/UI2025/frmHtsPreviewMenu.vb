@@ -1,10 +1,10 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Imports GrapeCity.Win.MultiRow
-Imports Jalnorex.Ixvorio.Hts.Data2025
-Imports Jalnorex.Ixvorio.Hts.UI.ServiceGateway2025
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.UI
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.UI
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class frmHtsPreviewMenu
     Inherits frmHtsTreePageBase
 

@@ -1,8 +1,8 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Hts.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmHtsTreePageBase2
-    Inherits Jalnorex.Ixvorio.Framework.UI.TreePageBase2
+    Inherits Jalnorex.Pap05.Framework.UI.TreePageBase2
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
-Namespace Global.Jalnorex.Ixvorio.Selrevex.UI2025
+Namespace Global.Jalnorex.Pap05.Hts.UI2025
     Partial Public Class CorporateTaxPage
-        Inherits frmSelrevexTreePageBase
+        Inherits frmHtsTreePageBase
 
         <System.Diagnostics.DebuggerStepThrough()>
         Private Sub InitializeComponentPart16()

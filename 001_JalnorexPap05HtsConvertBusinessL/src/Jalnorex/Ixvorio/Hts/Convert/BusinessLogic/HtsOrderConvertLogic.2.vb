@@ -1,13 +1,13 @@
 Imports Jalnorex.Pap05.Hts.Convert.BusinessLogic
 Imports System.Text
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.NullReplace
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.NullReplace
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.DataAccess
 
-Namespace Global.Jalnorex.Ixvorio.Hts.Convert.BusinessLogic
+Namespace Global.Jalnorex.Pap05.Hts.Convert.BusinessLogic
     Partial Public Class HtsOrderConvertLogic
 
 #Region " Private メソッド群 "

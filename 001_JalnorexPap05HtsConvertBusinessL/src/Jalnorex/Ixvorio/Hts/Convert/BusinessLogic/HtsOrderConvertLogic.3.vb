@@ -1,11 +1,11 @@
 Imports Jalnorex.Pap05.Hts.Convert.BusinessLogic
 Imports System.Text
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.Library
 
-Namespace Global.Jalnorex.Ixvorio.Hts.Convert.BusinessLogic
+Namespace Global.Jalnorex.Pap05.Hts.Convert.BusinessLogic
     Partial Public Class HtsOrderConvertLogic
 
 #Region "2015.1"

@@ -1,10 +1,10 @@
 Imports Jalnorex.Pap05.Hts.Convert.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Library
-Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Framework.BusinessLogic
-Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.Library.Attribute
+Imports Jalnorex.Pap05.Framework.BusinessLogic
+Imports Jalnorex.Pap05.Framework.Data
 
-Namespace Global.Jalnorex.Ixvorio.Hts.Convert.BusinessLogic
+Namespace Global.Jalnorex.Pap05.Hts.Convert.BusinessLogic
     Partial Public Class HtsOrderConvertLogic
 
 #Region "バージョン更新 AppのVer3.4.xに相当 2018"
