@@ -1,0 +1,41 @@
+Imports System.Configuration
+Imports System.Globalization
+Imports Jalnorex.Pap05.Framework.Data
+
+''' <summary>
+''' The program's start. The suite's launcher, which signs the user in and picks the client, is not part of
+''' this repository: this start takes the office, user, client and fiscal year from the program's settings
+''' (App.config), builds the user context and shows the system menu frmHtsMenu.
+''' </summary>
+Public Module HtsStart
+
+    Private Const MenuClassName As String = "Jalnorex.Pap05.Hts.UI2025.frmHtsMenu"
+
+    <STAThread()>
+    Public Sub Main()
+        Application.EnableVisualStyles()
+        Dim menuType As Type = GetType(HtsStart).Assembly.GetType(MenuClassName)
+        If menuType Is Nothing Then
+            MessageBox.Show(MenuClassName & " is not in the build yet.", "Hts")
+            Console.Error.WriteLine(MenuClassName & " is not in the build yet.")
+            Return
+        End If
+        Dim menu As Object = Activator.CreateInstance(menuType)
+        menu.UserContext = CreateUserContext(ConfigurationManager.AppSettings)
+        Application.Run(CType(menu, Form))
+    End Sub
+
+    ''' <summary>The user context of the office, user, client and fiscal year that the settings name.</summary>
+    Public Function CreateUserContext(ByVal settings As Specialized.NameValueCollection) As UserContextData
+        Dim context As New UserContextData()
+        context.JimushoID = settings("JimushoID")
+        context.User.UserID = settings("UserID")
+        context.SubSystemID = settings("SubSystemID")
+        context.SubSystemVersion = CInt(settings("SubSystemVersion"))
+        context.Komonsaki.NaibuID = CInt(settings("NaibuID"))
+        context.Komonsaki.FromJigyoNendo = Date.ParseExact(settings("FromJigyoNendo"), "yyyy/MM/dd", CultureInfo.InvariantCulture)
+        context.Komonsaki.ToJigyoNendo = Date.ParseExact(settings("ToJigyoNendo"), "yyyy/MM/dd", CultureInfo.InvariantCulture)
+        Return context
+    End Function
+
+End Module
