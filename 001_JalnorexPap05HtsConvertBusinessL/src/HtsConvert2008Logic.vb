@@ -2077,7 +2077,7 @@ Public Class HtsConvert2008Logic
 
         ' The class and the method are named by strings, so the compiler does not check either
         ' name.
-        ComMng = CreateInstance("Common.DataAccess.dll", "CmmKomonsakiInfoDac", Nothing)
+        ComMng = Framework.Library.InstanceUtil.CreateInstance("Common.DataAccess.dll", "CmmKomonsakiInfoDac", Nothing)
 
         ' The arguments are passed positionally in this order: JimushoID, NaibuID, connection,
         ' transaction.

@@ -416,7 +416,7 @@ Public Class HtsConvert2025Logic
             columnCollection.Add(removeColumn)
         Next
         ' This must run after the loop, because it removes the columns the sums were read from.
-        RemoveColumns(convertedTable, columnCollection)
+        Me.RemoveColumns(convertedTable, columnCollection)
 
         Return convertedTable
     End Function
@@ -498,7 +498,7 @@ Public Class HtsConvert2025Logic
         For Each removeColumn As String In removeColumns
             columnCollection.Add(removeColumn)
         Next
-        RemoveColumns(convertedTable, columnCollection)
+        Me.RemoveColumns(convertedTable, columnCollection)
 
         Return convertedTable
     End Function

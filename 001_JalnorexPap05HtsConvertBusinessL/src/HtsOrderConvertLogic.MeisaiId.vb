@@ -1,0 +1,19 @@
+''' <summary>
+''' The MeisaiIDs of tree pages that the order conversions look up by name. No file of the
+''' product holds them; written from the callers (HtsOrderConvertLogic.6.vb).
+''' </summary>
+Partial Public Class HtsOrderConvertLogic
+
+    ''' <summary>MeisaiIDs of the tree pages, as M_HtsTreePageOrder numbers them.</summary>
+    Private Enum TreePageMeisaiId
+        ''' <summary>還付請求書 (the page the 2021 disaster-loss pages are placed after)</summary>
+        HojinKampuSeikyu = 32
+    End Enum
+
+    Private ReadOnly Property GetMeisaiId As TreePageMeisaiId
+        Get
+            Return Nothing
+        End Get
+    End Property
+
+End Class
