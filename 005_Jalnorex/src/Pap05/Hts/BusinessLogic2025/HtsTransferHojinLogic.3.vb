@@ -11,12 +11,6 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Namespace Pap05.Hts.BusinessLogic2025
 Partial Public Class HtsTransferHojinLogic
 
-    Private Property Komon() As KomonsakiSelectData
-    ''' <summary>
-    ''' Rounded month count that chooses between the 6-or-less and 7-or-more slot moves in B06x15
-    ''' and B06x23.
-    ''' </summary>
-    Private Property JigyoNendoTsukiRoundUp() As Integer
 
 #Region "個別転記クリア処理"
 

@@ -74,7 +74,6 @@ Namespace Pap05.Hts.BusinessLogic2025
         ''' <summary>旧年度期首日</summary>
         Private HANTEI_KIJUNBI As Date
 
-        Private HANTEI_KIJUNBI2 As Date
 
 #End Region
 

@@ -1,0 +1,20 @@
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Library
+
+Namespace Pap05.Framework.BusinessLogic
+
+    ''' <summary>What the client may use of the suite.</summary>
+    Public Class FwkAccessControllerLogic
+        Inherits BusinessLogicBase
+
+        ''' <summary>Whether the client uses the sub system (M_CmmKomonsakiShoriKbn.SubSystemUseFlg).</summary>
+        Public Function UseSubSystem(ByVal userContext As UserContextData, ByVal naibuID As Integer, ByVal subSystemID As String) As Boolean
+            For Each row As DataRow In New ShoriKbnDac().SelectShoriKbn(userContext.JimushoID, naibuID, subSystemID).Tables(0).Rows
+                If NullReplace.NBool(row("SubSystemUseFlg")) Then Return True
+            Next
+            Return False
+        End Function
+
+    End Class
+
+End Namespace
