@@ -19,7 +19,7 @@ Friend NotInheritable Class FontFiles
         "/usr/share/fonts/truetype/dejavu/DejaVuSans.ttf"}
 
     Private Shared _path As String
-    Private Shared _drawingFonts As PrivateFontCollection
+    Private Shared _drawingFamily As System.Drawing.FontFamily
 
     Private Shared ReadOnly Property FontPath As String
         Get
@@ -37,14 +37,19 @@ Friend NotInheritable Class FontFiles
         If TypeOf GlobalFontSettings.FontResolver IsNot FontFiles Then GlobalFontSettings.FontResolver = New FontFiles()
     End Sub
 
-    ''' <summary>The same font for System.Drawing (the preview).</summary>
+    ''' <summary>The same font for System.Drawing (the preview): the installed family of that name, else the file itself.</summary>
     Friend Shared ReadOnly Property DrawingFamily As System.Drawing.FontFamily
         Get
-            If _drawingFonts Is Nothing Then
-                _drawingFonts = New PrivateFontCollection()
-                _drawingFonts.AddFontFile(FontPath)
+            If _drawingFamily Is Nothing Then
+                Dim fonts As New PrivateFontCollection()
+                fonts.AddFontFile(FontPath)
+                Try
+                    _drawingFamily = New System.Drawing.FontFamily(fonts.Families(0).Name)
+                Catch ex As ArgumentException
+                    _drawingFamily = fonts.Families(0)
+                End Try
             End If
-            Return _drawingFonts.Families(0)
+            Return _drawingFamily
         End Get
     End Property
 
