@@ -241,7 +241,7 @@ Namespace Pap05.Hts.Report2025
         ''' <param name="report"></param>
         ''' <param name="chohyoData"></param>
         ''' <remarks></remarks>
-        Private Sub EditDataSet(ByVal report As EngineBase _
+        Private Overloads Sub EditDataSet(ByVal report As EngineBase _
                                  , ByVal common As CmmKomonsakiInfoData _
                                  , ByVal chohyoData As HtsB06x15Data _
                                  , ByVal chohyoMeisai As HtsB06x15MeisaiData _
