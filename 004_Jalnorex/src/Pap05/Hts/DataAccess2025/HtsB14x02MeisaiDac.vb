@@ -161,7 +161,7 @@ Namespace Pap05.Hts.DataAccess2025
         ''' </summary>
         ''' <returns>SQL文</returns>
         ''' <remarks>検索するSQL文の場合、データセットに生成されるすべてのフィールドが取得されます。</remarks>
-        Public Function SelectSQL() As String
+        Public Function SelectSQL() As String Implements IHtsDac.SelectSQL
 
             Dim sql As String = ""
             sql &= "SELECT JimushoID, NaibuID, "

@@ -106,7 +106,7 @@ Namespace Pap05.Hts.DataAccess2025
 #End Region
 
 #Region " SelectSQL "
-    Public Function SelectSQL() As String
+    Public Function SelectSQL() As String Implements IHtsDac.SelectSQL
         Dim sql As New StringBuilder
         ' Each fragment ends with a space because the fragments are joined with no separator.
         sql.Append("SELECT JimushoID, NaibuID, ")

@@ -126,7 +126,7 @@ Public Class HtsTokubetsuKojoMeisaiDac
 #End Region
 
 #Region " SelectSQL "
-    Public Function SelectSQL() As String
+    Public Function SelectSQL() As String Implements IHtsDac.SelectSQL
         Dim sql As New StringBuilder
         Dim pc As ParameterCollection = Nothing
         pc = New ParameterCollection
