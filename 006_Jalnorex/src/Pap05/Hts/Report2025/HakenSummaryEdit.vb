@@ -3,7 +3,7 @@ Namespace Pap05.Hts.Report2025
 	''' Prints the dispatched-worker summary once per form type: gyouBan 0 is form 1 and 1 is form
 	''' 3.
 	''' </summary>
-	<Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("1.0.1")> Public Class HakenSummaryEdit
+	<Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("1.0.1")> Public Class HtsC06x05x03x02Edit
 		Inherits Jalnorex.Pap05.Framework.Report.Engine.EditBase
 
 #Region " メンバ定数宣言 "

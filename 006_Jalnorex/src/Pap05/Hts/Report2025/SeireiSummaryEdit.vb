@@ -8,7 +8,7 @@ Namespace Pap05.Hts.Report2025
     ''' HTCK4010用Editクラス
     ''' </summary>
     <ClassVersionAttribute("11.4.1")> _
-    Public Class SeireiSummaryEdit
+    Public Class HtsC20x04x01Edit
         Inherits EditBase
         ''' <summary>
         ''' コンストラクタ
