@@ -1,0 +1,195 @@
+Imports System.Windows.Forms
+Imports Jalnorex.Pap05.Framework.Data
+
+Namespace Pap05.Framework.UI
+
+    ''' <summary>
+    ''' Base of every screen: the user context it works for, the data handed over by the screen that opened it,
+    ''' its header and its function-key bar. F1..F12 and Shift+F1..F12 (keys or bar buttons) are raised as the
+    ''' form's FnKeyDown / SFnKeyDown events; other screens are opened through FormController by their FormID.
+    ''' </summary>
+    Public Class FormBase
+        Inherits Form
+
+        Public Event F1KeyDown()
+        Public Event F2KeyDown()
+        Public Event F3KeyDown()
+        Public Event F4KeyDown()
+        Public Event F5KeyDown()
+        Public Event F6KeyDown()
+        Public Event F7KeyDown()
+        Public Event F8KeyDown()
+        Public Event F9KeyDown()
+        Public Event F10KeyDown()
+        Public Event F11KeyDown()
+        Public Event F12KeyDown()
+        Public Event SF1KeyDown()
+        Public Event SF2KeyDown()
+        Public Event SF3KeyDown()
+        Public Event SF4KeyDown()
+        Public Event SF5KeyDown()
+        Public Event SF6KeyDown()
+        Public Event SF7KeyDown()
+        Public Event SF8KeyDown()
+        Public Event SF9KeyDown()
+        Public Event SF10KeyDown()
+        Public Event SF11KeyDown()
+        Public Event SF12KeyDown()
+
+        Protected Friend WithEvents uclBaseHeader As JalnorexHeaderControl
+        Protected Friend WithEvents uclBaseFunction As JalnorexFunctionControl
+
+        ''' <summary>The function-key bar that drives the key events (a screen may place its own).</summary>
+        Private m_Function As JalnorexFunctionControl
+        Private m_FormID As String
+
+        Public Sub New()
+            MyBase.New()
+            Me.uclBaseHeader = New JalnorexHeaderControl()
+            Me.uclBaseFunction = New JalnorexFunctionControl()
+            Me.SuspendLayout()
+            Me.uclBaseHeader.Name = "uclBaseHeader"
+            Me.uclBaseHeader.Dock = DockStyle.Top
+            Me.uclBaseHeader.TabStop = False
+            Me.uclBaseFunction.Name = "uclBaseFunction"
+            Me.uclBaseFunction.Dock = DockStyle.Bottom
+            Me.uclBaseFunction.TabStop = False
+            Me.uclBaseFunction.F12KeyText = "終了"
+            Me.uclBaseFunction.SF12KeyText = "全終了"
+            Me.Controls.Add(Me.uclBaseFunction)
+            Me.Controls.Add(Me.uclBaseHeader)
+            Me.AutoScaleMode = AutoScaleMode.None
+            Me.ClientSize = New System.Drawing.Size(1016, 696)
+            Me.StartPosition = FormStartPosition.CenterScreen
+            Me.KeyPreview = True
+            Me.ResumeLayout(False)
+            UseFunctionControl(Me.uclBaseFunction)
+        End Sub
+
+        ''' <summary>Who works on which client and fiscal year.</summary>
+        Public Property UserContext As UserContextData
+
+        ''' <summary>The data handed over by the screen that opened this one.</summary>
+        Public Property DataHolder As DataHolder
+
+        ''' <summary>The screen's ID, by which FormController finds and opens it: its class name unless set.</summary>
+        Public Property FormID As String
+            Get
+                Return If(String.IsNullOrEmpty(m_FormID), Me.GetType().Name, m_FormID)
+            End Get
+            Set(ByVal value As String)
+                m_FormID = value
+            End Set
+        End Property
+
+        ''' <summary>Opens the screen of formID as a child of this screen, handing it holder.</summary>
+        Public Function NextFormOpen(ByVal formID As String, ByVal holder As DataHolder) As Boolean
+            Return FormController.Instance.OpenNew(formID, Me, holder)
+        End Function
+
+        ''' <summary>Called when a child screen opened by NextFormOpen/OpenAppend has closed.</summary>
+        Public Overridable Sub ChildFormClosed(ByVal childFormName As String)
+        End Sub
+
+        Public Sub CloseMe()
+            Me.Close()
+        End Sub
+
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            AdoptPlacedControls()
+            If Me.UserContext IsNot Nothing Then
+                FillHeader()
+            End If
+            FormController.Instance.Register(Me)
+            MyBase.OnLoad(e)
+        End Sub
+
+        ''' <summary>
+        ''' A screen whose designer places its own header or function bar uses those: the base ones are taken off
+        ''' and the key events follow the placed bar.
+        ''' </summary>
+        Private Sub AdoptPlacedControls()
+            For Each c As Control In Me.Controls.Cast(Of Control)().ToArray()
+                If TypeOf c Is JalnorexFunctionControl AndAlso c IsNot uclBaseFunction AndAlso Me.Controls.Contains(uclBaseFunction) Then
+                    Me.Controls.Remove(uclBaseFunction)
+                    UseFunctionControl(DirectCast(c, JalnorexFunctionControl))
+                ElseIf TypeOf c Is JalnorexHeaderControl AndAlso c IsNot uclBaseHeader AndAlso Me.Controls.Contains(uclBaseHeader) Then
+                    Me.Controls.Remove(uclBaseHeader)
+                End If
+            Next
+        End Sub
+
+        Private Sub FillHeader()
+            Dim header As JalnorexHeaderControl = Me.Controls.OfType(Of JalnorexHeaderControl)().FirstOrDefault()
+            If header Is Nothing Then Return
+            header.FormTitle = Me.Text
+            header.ActiveSubSystem = Me.UserContext.SubSystemID
+            header.KomonNumber = Me.UserContext.Komonsaki.KomonsakiID
+            header.KomonName = Me.UserContext.Komonsaki.Name
+            header.NendoFrom = Me.UserContext.Komonsaki.FromJigyoNendo.ToString("yyyy/MM/dd")
+            header.NendoTo = Me.UserContext.Komonsaki.ToJigyoNendo.ToString("yyyy/MM/dd")
+            header.IsKanendo = Me.UserContext.IsKanendo
+        End Sub
+
+        Private Sub UseFunctionControl(ByVal control As JalnorexFunctionControl)
+            If m_Function IsNot Nothing Then RemoveHandler m_Function.FunctionKeyDown, AddressOf Function_KeyDown
+            m_Function = control
+            AddHandler m_Function.FunctionKeyDown, AddressOf Function_KeyDown
+        End Sub
+
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+            Dim key As Keys = keyData And Keys.KeyCode
+            If key >= Keys.F1 AndAlso key <= Keys.F12 AndAlso (keyData And (Keys.Control Or Keys.Alt)) = Keys.None Then
+                If m_Function IsNot Nothing Then m_Function.PerformKey(key - Keys.F1 + 1, (keyData And Keys.Shift) = Keys.Shift)
+                Return True
+            End If
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            If m_Function IsNot Nothing Then m_Function.ShowShiftKeys(e.Shift)
+            MyBase.OnKeyDown(e)
+        End Sub
+
+        Protected Overrides Sub OnKeyUp(ByVal e As KeyEventArgs)
+            If m_Function IsNot Nothing Then m_Function.ShowShiftKeys(e.Shift)
+            MyBase.OnKeyUp(e)
+        End Sub
+
+        Private Sub Function_KeyDown(ByVal number As Integer, ByVal shift As Boolean)
+            If shift Then
+                Select Case number
+                    Case 1 : RaiseEvent SF1KeyDown()
+                    Case 2 : RaiseEvent SF2KeyDown()
+                    Case 3 : RaiseEvent SF3KeyDown()
+                    Case 4 : RaiseEvent SF4KeyDown()
+                    Case 5 : RaiseEvent SF5KeyDown()
+                    Case 6 : RaiseEvent SF6KeyDown()
+                    Case 7 : RaiseEvent SF7KeyDown()
+                    Case 8 : RaiseEvent SF8KeyDown()
+                    Case 9 : RaiseEvent SF9KeyDown()
+                    Case 10 : RaiseEvent SF10KeyDown()
+                    Case 11 : RaiseEvent SF11KeyDown()
+                    Case 12 : RaiseEvent SF12KeyDown()
+                End Select
+            Else
+                Select Case number
+                    Case 1 : RaiseEvent F1KeyDown()
+                    Case 2 : RaiseEvent F2KeyDown()
+                    Case 3 : RaiseEvent F3KeyDown()
+                    Case 4 : RaiseEvent F4KeyDown()
+                    Case 5 : RaiseEvent F5KeyDown()
+                    Case 6 : RaiseEvent F6KeyDown()
+                    Case 7 : RaiseEvent F7KeyDown()
+                    Case 8 : RaiseEvent F8KeyDown()
+                    Case 9 : RaiseEvent F9KeyDown()
+                    Case 10 : RaiseEvent F10KeyDown()
+                    Case 11 : RaiseEvent F11KeyDown()
+                    Case 12 : RaiseEvent F12KeyDown()
+                End Select
+            End If
+        End Sub
+
+    End Class
+
+End Namespace
