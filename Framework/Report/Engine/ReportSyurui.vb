@@ -349,10 +349,10 @@ Namespace Pap05.Framework.Report.Engine
     ''' <summary>Where a job goes. Preview kinds show the written file on screen; the others only write it.</summary>
     Public Enum OutputSyurui
         Preview = 0
+        PRINTER = 1 ' one copy where a screen hands it over as the number of copies (frmHtsShityoList)
         PreviewOnly
         PrintPreview
         F10
-        PRINTER
         Hard
         Pdf
         Excel
