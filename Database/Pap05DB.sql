@@ -878,9 +878,10 @@ CREATE TABLE M_FwkFolderSetting (
 );
 
 CREATE TABLE M_FwkMessageInfo (
-    MessageLevel NVARCHAR(255) NULL,
-    MessageContents NVARCHAR(255) NULL,
-    MessageID NVARCHAR(255) NULL
+    MessageID NVARCHAR(100) NOT NULL,
+    MessageLevel INT NULL,
+    MessageContents NVARCHAR(1000) NULL,
+    PRIMARY KEY (MessageID)
 );
 
 CREATE TABLE M_FwkPrintItemSetting (
@@ -9233,13 +9234,4 @@ CREATE TABLE T_FwkVersionControl (
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, SubSystemID, DataVersion)
-);
-
--- The message texts of the suite, by the IDs the screens and logic name (MessageLevel as in
--- Framework.Data.MessageLevel). A parameter of a message replaces the text of its name.
-CREATE TABLE M_FwkMessage (
-    MessageID NVARCHAR(100) NOT NULL,
-    MessageLevel INT NOT NULL,
-    MessageContents NVARCHAR(1000) NOT NULL,
-    PRIMARY KEY (MessageID)
 );
