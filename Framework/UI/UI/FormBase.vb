@@ -157,6 +157,18 @@ Namespace Pap05.Framework.UI
         End Sub
 
         Private Sub Function_KeyDown(ByVal number As Integer, ByVal shift As Boolean)
+            OnFunctionKeyDown(number, shift)
+        End Sub
+
+        ''' <summary>The function-key bar this screen's keys drive.</summary>
+        Friend ReadOnly Property FunctionControl As JalnorexFunctionControl
+            Get
+                Return m_Function
+            End Get
+        End Property
+
+        ''' <summary>Raises the event of key F(number) or Shift+F(number).</summary>
+        Friend Overridable Sub OnFunctionKeyDown(ByVal number As Integer, ByVal shift As Boolean)
             If shift Then
                 Select Case number
                     Case 1 : RaiseEvent SF1KeyDown()

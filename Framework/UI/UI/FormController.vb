@@ -131,17 +131,8 @@ Namespace Pap05.Framework.UI
 
         ''' <summary>The screen class named formID in the program's assemblies; Nothing (with a message) when it is not in the build.</summary>
         Private Shared Function CreateForm(ByVal formID As String) As FormBase
-            For Each asm As System.Reflection.Assembly In AppDomain.CurrentDomain.GetAssemblies()
-                If asm.IsDynamic Then Continue For
-                Dim types As Type()
-                Try
-                    types = asm.GetTypes()
-                Catch ex As System.Reflection.ReflectionTypeLoadException
-                    types = ex.Types.Where(Function(t) t IsNot Nothing).ToArray()
-                End Try
-                Dim found As Type = types.FirstOrDefault(Function(t) t.Name = formID AndAlso GetType(FormBase).IsAssignableFrom(t) AndAlso Not t.IsAbstract)
-                If found IsNot Nothing Then Return DirectCast(Activator.CreateInstance(found), FormBase)
-            Next
+            Dim found As Type = TypeFinder.Find(formID, GetType(FormBase), System.Reflection.Assembly.GetEntryAssembly())
+            If found IsNot Nothing Then Return DirectCast(Activator.CreateInstance(found), FormBase)
             UIUtil.ShowErrorMessage(String.Format("画面 {0} はこのビルドにまだ含まれていません。", formID), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, False)
             Return Nothing
         End Function

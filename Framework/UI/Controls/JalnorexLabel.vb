@@ -1,0 +1,72 @@
+Imports System.Drawing
+Imports System.Windows.Forms
+
+Namespace Pap05.Framework.UI
+
+    ''' <summary>
+    ''' The item label of the screens. JustifyFull spreads the characters evenly over the width (less
+    ''' JustifyPaddingLeft and JustifyPaddingRight), as the printed forms write item names.
+    ''' </summary>
+    Public Class JalnorexLabel
+        Inherits Infragistics.Win.Misc.UltraLabel
+
+        Private m_JustifyFull As Boolean
+        Private m_JustifyPaddingLeft As Integer
+        Private m_JustifyPaddingRight As Integer
+
+        Public Property JustifyFull As Boolean
+            Get
+                Return m_JustifyFull
+            End Get
+            Set(ByVal value As Boolean)
+                m_JustifyFull = value
+                Me.Invalidate()
+            End Set
+        End Property
+
+        Public Property JustifyPaddingLeft As Integer
+            Get
+                Return m_JustifyPaddingLeft
+            End Get
+            Set(ByVal value As Integer)
+                m_JustifyPaddingLeft = value
+                Me.Invalidate()
+            End Set
+        End Property
+
+        Public Property JustifyPaddingRight As Integer
+            Get
+                Return m_JustifyPaddingRight
+            End Get
+            Set(ByVal value As Integer)
+                m_JustifyPaddingRight = value
+                Me.Invalidate()
+            End Set
+        End Property
+
+        ''' <summary>The ground colour the designer recorded apart from BackColor (Empty: none).</summary>
+        Public Property BackColor_ As Color
+
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            Dim text As String = If(Me.Text, String.Empty)
+            If Not m_JustifyFull OrElse text.Length < 2 OrElse text.Contains(vbLf) Then
+                MyBase.OnPaint(e)
+                Return
+            End If
+            ' Each character gets an equal cell between the paddings.
+            Dim left As Integer = m_JustifyPaddingLeft
+            Dim width As Integer = Me.ClientSize.Width - m_JustifyPaddingLeft - m_JustifyPaddingRight
+            Dim color As Color = If(Me.Enabled, Me.ForeColor, SystemColors.GrayText)
+            Dim charWidths As Integer() = text.Select(Function(c) TextRenderer.MeasureText(e.Graphics, c.ToString(), Me.Font, Size.Empty, TextFormatFlags.NoPadding).Width).ToArray()
+            Dim gap As Single = If(text.Length > 1, CSng(width - charWidths.Sum()) / (text.Length - 1), 0)
+            Dim x As Single = left
+            For i As Integer = 0 To text.Length - 1
+                Dim cell As New Rectangle(CInt(x), 0, charWidths(i), Me.ClientSize.Height)
+                TextRenderer.DrawText(e.Graphics, text(i).ToString(), Me.Font, cell, color, TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPadding)
+                x += charWidths(i) + gap
+            Next
+        End Sub
+
+    End Class
+
+End Namespace
