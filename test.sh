@@ -5,7 +5,6 @@ set -uo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build Hts.slnx -nologo -clp:ErrorsOnly || exit 1
-dotnet build tests/Hts.Tests.vbproj -nologo -clp:ErrorsOnly || exit 1
 runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 log=$(mktemp)
 xvfb-run -a mono "$runner" bin/Hts.Tests.dll -noshadow -parallel none 2>&1 | tee "$log"

@@ -7,6 +7,7 @@ Imports Jalnorex.Pap05.Hts.DataAccess2025
 ''' delete of a client's rows in the database (the SQL Server stand-in, with Database/Pap05DB.sql loaded),
 ''' called as the logic classes call it.
 ''' </summary>
+<Collection("Database")>
 Public Class Part004Tests
 
     ''' <summary>Exposes the SQL builders of DacBase, which the Dac classes use from inside.</summary>
