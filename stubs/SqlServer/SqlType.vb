@@ -34,6 +34,7 @@ Friend Class SqlType
     Public Shared ReadOnly DefaultEncoding As Encoding = Encoding.GetEncoding(932)
 
     Private Shared ReadOnly Day0 As New System.DateTime(1900, 1, 1)
+    Private Shared ReadOnly StoredDate As New Text.RegularExpressions.Regex("^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$")
 
     Public Sub New(kind As SqlKind)
         Me.Kind = kind
@@ -86,7 +87,10 @@ Friend Class SqlType
     ''' <summary>The type of an expression column, from the values SQLite gave it (SQL Server's NULL literal is int).</summary>
     Public Shared Function Infer(values As IEnumerable(Of Object)) As SqlType
         Dim kind = SqlKind.Int
-        For Each v In values
+        Dim list = values.ToList()
+        ' GETDATE() and other dates computed in SQL come as text in the stored date form.
+        If list.Count > 0 AndAlso list.All(Function(v) TypeOf v Is String AndAlso StoredDate.IsMatch(CStr(v))) Then Return New SqlType(SqlKind.DateTime)
+        For Each v In list
             If TypeOf v Is String Then Return New SqlType(SqlKind.NVarChar) With {.Length = 4000}
             If TypeOf v Is Byte() Then Return New SqlType(SqlKind.VarBinary) With {.Length = 8000}
             If TypeOf v Is Double Then

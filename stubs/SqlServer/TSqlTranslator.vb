@@ -381,15 +381,16 @@ Friend Module TSqlTranslator
 
     ''' <summary>Table hints and index options, WITH (NOLOCK) or WITH (PAD_INDEX = OFF, ...), mean nothing to SQLite.</summary>
     Private Sub RemoveTableHints(t As List(Of Token))
-        For i = t.Count - 1 To 0 Step -1
-            If t(i).IsWord("WITH") Then
-                Dim nx = NextSig(t, i)
-                If nx < t.Count AndAlso t(nx).IsSymbol("(") Then t.RemoveRange(i, MatchParen(t, nx) - i + 1)
-            ElseIf t(i).IsWord("NOLOCK") AndAlso i > 0 AndAlso t(PrevSig(t, i)).IsSymbol("(") Then
-                Dim open = PrevSig(t, i)
-                t.RemoveRange(open, MatchParen(t, open) - open + 1)
+        Dim i = 0
+        While i < t.Count
+            Dim nx = NextSig(t, i)
+            If nx < t.Count AndAlso ((t(i).IsWord("WITH") AndAlso t(nx).IsSymbol("(")) OrElse (t(i).IsSymbol("(") AndAlso t(nx).IsWord("NOLOCK"))) Then
+                Dim open = If(t(i).IsSymbol("("), i, nx)
+                t.RemoveRange(i, MatchParen(t, open) - i + 1)
+            Else
+                i += 1
             End If
-        Next
+        End While
     End Sub
 
     Private Function IsStringOperand(t As List(Of Token), i As Integer) As Boolean
