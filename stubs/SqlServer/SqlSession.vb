@@ -281,7 +281,7 @@ Friend Class SqlSession
             Log.Write(ex.ToString())
         End If
         Log.Write("error " & number & ": " & text & " in: " & statement)
-        _out.Message(&HAA, number, 16, text)
+        _out.ErrorToken(number, text)
         ' SQLite ends the transaction itself on some errors; the client hears of it as SQL Server would tell it.
         If InTransaction AndAlso SQLitePCL.raw.sqlite3_get_autocommit(Connection.Handle) <> 0 Then
             _tranCount = 0

@@ -83,13 +83,13 @@ Friend Class TdsWriter
         End Get
     End Property
 
-    ''' <summary>ERROR (&amp;HAA) or INFO (&amp;HAB) token.</summary>
-    Public Sub Message(token As Byte, number As Integer, severity As Byte, text As String)
+    ''' <summary>ERROR token, severity 16: SqlClient throws it as SqlException with this number.</summary>
+    Public Sub ErrorToken(number As Integer, text As String)
         Const server As String = "SqlServerStandIn"
-        Bytes(token)
+        Bytes(&HAA)
         U16(4 + 1 + 1 + 2 + 2 * text.Length + 1 + 2 * server.Length + 1 + 4)
         I32(number)
-        Bytes(1, severity)
+        Bytes(1, 16)
         UsVarChar(text)
         BVarChar(server)
         BVarChar("")

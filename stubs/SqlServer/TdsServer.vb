@@ -11,7 +11,7 @@ Public Class TdsServer
     Private _listener As TcpListener
     Private _acceptThread As Thread
     Private _database As StandInDatabase
-    Private ReadOnly _sessions As New List(Of TdsSession)
+    Private ReadOnly _sessions As New Dictionary(Of TdsSession, Thread)
 
     ''' <summary>The port listened on (the one picked by the system when Start was given 0).</summary>
     Public ReadOnly Property Port As Integer
@@ -48,15 +48,15 @@ Public Class TdsServer
                 Dim client = _listener.AcceptTcpClient()
                 client.NoDelay = True
                 Dim session As New TdsSession(client, _database)
-                SyncLock _sessions
-                    _sessions.Add(session)
-                End SyncLock
                 Dim t As New Thread(Sub()
                                         session.Run()
                                         SyncLock _sessions
                                             _sessions.Remove(session)
                                         End SyncLock
                                     End Sub) With {.IsBackground = True}
+                SyncLock _sessions
+                    _sessions.Add(session, t)
+                End SyncLock
                 t.Start()
             Loop
         Catch ex As SocketException
@@ -69,11 +69,14 @@ Public Class TdsServer
         If _listener Is Nothing Then Return
         _listener.Stop()
         _acceptThread.Join()
+        Dim open As List(Of KeyValuePair(Of TdsSession, Thread))
         SyncLock _sessions
-            For Each s In _sessions.ToList()
-                s.Close()
-            Next
+            open = _sessions.ToList()
         End SyncLock
+        For Each s In open
+            s.Key.Close()
+            s.Value.Join(5000)
+        Next
         _listener = Nothing
         Log.Write("stopped")
     End Sub

@@ -39,7 +39,7 @@ Friend Class TdsSession
                     Case TdsPacketStream.TransactionManager : TransactionRequest(New TdsReader(message), w)
                     Case TdsPacketStream.Attention : w.Done(&HFD, TdsWriter.DoneAttention, 0, 0)
                     Case Else
-                        w.Message(&HAA, 4002, 16, "The incoming tabular data stream (TDS) message type " & type & " is not supported by the stand-in.")
+                        w.ErrorToken(4002, "The incoming tabular data stream (TDS) message type " & type & " is not supported by the stand-in.")
                         w.Done(&HFD, TdsWriter.DoneError, 0, 0)
                 End Select
                 _packets.WriteMessage(TdsPacketStream.TabularResult, w.ToArray())
@@ -51,12 +51,13 @@ Friend Class TdsSession
         Catch ex As Exception
             Log.Write("connection ended by " & ex.ToString())
         Finally
-            Close()
+            If _sql IsNot Nothing Then _sql.Dispose()
+            _client.Close()
         End Try
     End Sub
 
+    ''' <summary>Ends the connection from outside; Run then returns and closes its database connection.</summary>
     Public Sub Close()
-        If _sql IsNot Nothing Then _sql.Dispose()
         _client.Close()
     End Sub
 
@@ -134,7 +135,7 @@ Friend Class TdsSession
                 Next
                 ok = _sql.Run(CStr(values(0).Value), params, w, True, False)
             Else
-                w.Message(&HAA, 2812, 16, "Could not find stored procedure '" & procName & "'.")
+                w.ErrorToken(2812, "Could not find stored procedure '" & procName & "'.")
                 ok = False
             End If
             w.Bytes(&H79)
@@ -284,7 +285,7 @@ Friend Class TdsSession
             w.Done(&HFD, 0, 0, 0)
         Catch ex As Exception
             Dim number = If(TypeOf ex Is StandInSqlException, CType(ex, StandInSqlException).Number, 50000)
-            w.Message(&HAA, number, 16, ex.Message)
+            w.ErrorToken(number, ex.Message)
             w.Done(&HFD, TdsWriter.DoneError, 0, 0)
         End Try
     End Sub
