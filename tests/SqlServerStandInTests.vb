@@ -99,6 +99,16 @@ Public Class SqlServerStandInTests
         End Using
     End Sub
 
+    ''' <summary>A date the script wrote as text ('2025/04/01') is kept in one form, so a DateTime parameter finds it.</summary>
+    <Fact>
+    Public Sub DateWrittenAsText_IsFoundByADateParameter()
+        Using con = _db.Open()
+            Dim cmd As New SqlCommand("SELECT Id FROM T_StandIn WHERE Day = @Day", con)
+            cmd.Parameters.AddWithValue("@Day", New Date(2025, 4, 1))
+            Assert.Equal(1, CInt(cmd.ExecuteScalar()))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UnknownTable_ReachesTheCallerAsSqlException()
         Using con = _db.Open()

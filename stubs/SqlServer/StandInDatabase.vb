@@ -192,7 +192,13 @@ Friend Class StandInDatabase
             If _resultTypes.TryGetValue(sql, types) Then Return CType(types.Clone(), SqlType())
         End SyncLock
         types = New SqlType(reader.FieldCount - 1) {}
-        Dim schema = reader.GetSchemaTable()
+        Dim schema As DataTable
+        Try
+            schema = reader.GetSchemaTable()
+        Catch ex As SqliteException
+            ' No origins to be had: every column's type then follows from its values.
+            Return types
+        End Try
         For i = 0 To reader.FieldCount - 1
             Dim table = schema.Rows(i)("BaseTableName")
             Dim column = schema.Rows(i)("BaseColumnName")

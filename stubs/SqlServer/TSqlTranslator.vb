@@ -114,7 +114,7 @@ Friend Module TSqlTranslator
                 i += 1
                 If i < n AndAlso sql(i) = "@"c Then i += 1
                 While i < n AndAlso IsWordChar(sql(i)) : i += 1 : End While
-                kind = If(sql.Substring(start, 2) = "@@", TokenKind.Variable, TokenKind.Param)
+                kind = If(i - start > 1 AndAlso sql(start + 1) = "@"c, TokenKind.Variable, TokenKind.Param)
             ElseIf Char.IsDigit(c) OrElse (c = "."c AndAlso i + 1 < n AndAlso Char.IsDigit(sql(i + 1))) Then
                 While i < n AndAlso (Char.IsDigit(sql(i)) OrElse sql(i) = "."c) : i += 1 : End While
                 kind = TokenKind.Number
