@@ -48,7 +48,6 @@ Friend Class SqlSession
                 ok = False
                 WriteError(ex, String.Concat(statements(start).Select(Function(t) t.Text)))
                 If Not continueOnError Then Exit While
-                If i = start Then i += 1
             End Try
         End While
         Return ok
@@ -56,6 +55,7 @@ Friend Class SqlSession
 
     ''' <summary>One statement, or an IF with its branches, or a BEGIN ... END block; run only when active.</summary>
     Private Sub RunUnit(statements As List(Of List(Of Token)), ByRef i As Integer, active As Boolean)
+        If i >= statements.Count Then Throw New StandInSqlException(102, "Incorrect syntax near the end of the batch.")
         Dim s = statements(i)
         i += 1
         If s(0).IsWord("IF") Then
