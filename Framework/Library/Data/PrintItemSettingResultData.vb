@@ -16,8 +16,8 @@ Namespace Pap05.Framework.Data
         ''' </summary>
         Public Function PrintUmu(ByVal className As String, ByVal itemName As String, ByVal isTeishutsu As Boolean) As Boolean
             For Each row As DataRow In PrintItemSetting.Rows
-                If CStr(row("ClassName")) = className AndAlso CStr(row("ItemName")) = itemName Then
-                    Return CBool(row(If(isTeishutsu, "TeishutsuPrintUmu", "HikaePrintUmu")))
+                If Library.NullReplace.NStr(row("ClassName")) = className AndAlso Library.NullReplace.NStr(row("ItemName")) = itemName Then
+                    Return Library.NullReplace.NBool(row(If(isTeishutsu, "TeishutsuPrintUmu", "HikaePrintUmu")))
                 End If
             Next
             Return True
