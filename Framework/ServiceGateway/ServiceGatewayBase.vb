@@ -42,8 +42,7 @@ Namespace Pap05.Framework.UI.ServiceGateway
                 Dim found As Type = Nothing
                 If logicTypes.TryGetValue(gatewayType, found) Then Return found
 
-                Dim className As String = gatewayType.Namespace.Replace(".UI.ServiceGateway", ".BusinessLogic") & "." & _
-                                          gatewayType.Name.Substring(0, gatewayType.Name.Length - "GW".Length)
+                Dim className As String = gatewayType.FullName.Substring(0, gatewayType.FullName.Length - "GW".Length).Replace(".UI.ServiceGateway", ".BusinessLogic")
                 Dim assemblyName As String = gatewayType.Assembly.GetName().Name.Replace(".UI.ServiceGateway", ".BusinessLogic")
                 ' The framework's own logic may also sit beside its gateways.
                 found = If(Type.GetType(className & ", " & assemblyName, False), gatewayType.Assembly.GetType(className, False))
