@@ -10,8 +10,6 @@ Partial Public Class HtsB010CommonData
     Partial Public Class M_HtsB010CommonRow
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB010Common As M_HtsB010CommonDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKampuKinyuShitenKbn() As Object

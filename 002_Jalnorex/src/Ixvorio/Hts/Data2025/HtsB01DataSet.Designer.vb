@@ -5,8 +5,6 @@ Partial Public Class HtsB01Data
     Partial Public Class M_HtsB01Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB01 As M_HtsB01DataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NChihoShuseiKakuteiHojinZeiJiyo() As Object

@@ -5,8 +5,6 @@ Partial Public Class HtsB03x01Data
     Partial Public Class M_HtsB03x01Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB03x01 As M_HtsB03x01DataTable
-        
         Public Property ShotokuForeignEkikinFusannyuGaku() As Decimal
             Get
                 Try 

@@ -7,8 +7,6 @@ Partial Public Class HtsB04Data
     Partial Public Class M_HtsB04Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB04 As M_HtsB04DataTable
-        
         Public Property EkikinFusannyuUketorihaitoShagaiKingaku() As Decimal
             Get
                 Try 

@@ -8,8 +8,6 @@ Partial Public Class HtsB05x02Data
     Partial Public Class M_HtsB05x02Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB05x02 As M_HtsB05x02DataTable
-        
         Public Property Shichoson1SonkinKeiriNofu() As Decimal
             Get
                 Try 

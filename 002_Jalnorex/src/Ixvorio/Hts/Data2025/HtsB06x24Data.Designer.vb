@@ -8,8 +8,6 @@ Partial Public Class HtsB06x24Data
     Partial Public Class M_HtsB06x24Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB06x24 As M_HtsB06x24DataTable
-        
         Public Property HojinZeugakuChoseimaeHojinzeiGakuKbn() As Boolean
             Get
                 Try 

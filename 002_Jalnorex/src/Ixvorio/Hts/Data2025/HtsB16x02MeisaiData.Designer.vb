@@ -8,8 +8,6 @@ Partial Public Class HtsB16x02MeisaiData
     Partial Public Class M_HtsB16x02MeisaiRow
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB16x02Meisai As M_HtsB16x02MeisaiDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKyuNormalShokyakuLimitKbn() As Object

@@ -7,8 +7,6 @@ Partial Public Class HtsBasicInfoData
     Partial Public Class M_HtsBasicInfoRow
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsBasicInfo As M_HtsBasicInfoDataTable
-        
         Public Property B06x08Kbn() As String
             Get
                 Try 

@@ -8,8 +8,6 @@ Partial Public Class HtsC06Sono2Data
     Partial Public Class M_HtsC06Sono2Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsC06Sono2 As M_HtsC06Sono2DataTable
-        
         Public Property HontenAddress() As String
             Get
                 Try 

@@ -10,8 +10,6 @@ Partial Public Class HtsC06x04x03Data
     Partial Public Class M_HtsC06x04x03Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsC06x04x03 As M_HtsC06x04x03DataTable
-        
         Public Property JugyoshaTotal2() As Decimal
             Get
                 Try 

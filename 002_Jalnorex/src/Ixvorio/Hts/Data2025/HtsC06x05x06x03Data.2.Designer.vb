@@ -8,8 +8,6 @@ Partial Public Class HtsC06x05x06x03Data
     Partial Public Class M_HtsC06x05x06x03Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsC06x05x06x03 As M_HtsC06x05x06x03DataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKyuyoShiharaiKinGaku() As Object

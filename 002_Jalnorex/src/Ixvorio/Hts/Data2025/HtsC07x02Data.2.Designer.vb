@@ -8,8 +8,6 @@ Partial Public Class HtsC07x02Data
     Partial Public Class M_HtsC07x02Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsC07x02 As M_HtsC07x02DataTable
-        
         '''<summary>
         '''「登税額_上段」（decimal）の値を取得または設定します。
         '''</summary>

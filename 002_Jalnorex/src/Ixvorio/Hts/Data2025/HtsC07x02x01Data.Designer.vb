@@ -7,8 +7,6 @@ Partial Public Class HtsC07x02x01Data
     Partial Public Class M_HtsC07x02x01Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsC07x02x01 As M_HtsC07x02x01DataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKojoGendogakuDofukenZei() As Object

@@ -5,8 +5,6 @@ Partial Public Class HtsC20MeisaiData
     Partial Public Class M_HtsC20MeisaiRow
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsC20Meisai As M_HtsC20MeisaiDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKintoGakuKbn() As Object

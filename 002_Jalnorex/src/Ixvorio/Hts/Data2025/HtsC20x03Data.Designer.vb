@@ -6,8 +6,6 @@ Partial Public Class HtsC20x03Data
     Partial Public Class M_HtsC20x03Row
         Inherits Global.System.Data.DataRow
 
-        Private tableM_HtsC20x03 As M_HtsC20x03DataTable
-
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NZennenMeisaiHojinzeiGaku() As Object

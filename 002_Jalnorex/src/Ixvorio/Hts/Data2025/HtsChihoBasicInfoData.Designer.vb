@@ -10,8 +10,6 @@ Partial Public Class HtsChihoBasicInfoData
     Partial Public Class M_HtsChihoBasicInfoRow
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsChihoBasicInfo As M_HtsChihoBasicInfoDataTable
-        
         Public Property KazeiStandardSpecialKojoGaku() As Decimal
             Get
                 Try

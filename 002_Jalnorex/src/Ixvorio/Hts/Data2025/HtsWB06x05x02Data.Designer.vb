@@ -8,12 +8,6 @@ Partial Public Class HtsWB06x05x02Data
     Partial Public Class M_HtsWB06x05x02DataTable
         Inherits Global.System.Data.TypedTableBase(Of M_HtsWB06x05x02Row)
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event M_HtsWB06x05x02RowDeleting As M_HtsWB06x05x02RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event M_HtsWB06x05x02RowDeleted As M_HtsWB06x05x02RowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)

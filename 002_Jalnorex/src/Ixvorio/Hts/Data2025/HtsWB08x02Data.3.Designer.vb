@@ -5,8 +5,6 @@ Partial Public Class HtsWB08x02Data
     Partial Public Class M_HtsWB08x02Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsWB08x02 As M_HtsWB08x02DataTable
-        
         Public Property M3_No15_Under() As Decimal
             Get
                 Try 

@@ -838,18 +838,6 @@ Partial Public Class HtsWB08x02Data
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event M_HtsWB08x02RowChanging As M_HtsWB08x02RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event M_HtsWB08x02RowChanged As M_HtsWB08x02RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event M_HtsWB08x02RowDeleting As M_HtsWB08x02RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event M_HtsWB08x02RowDeleted As M_HtsWB08x02RowChangeEventHandler
-        
     End Class
     
 End Class

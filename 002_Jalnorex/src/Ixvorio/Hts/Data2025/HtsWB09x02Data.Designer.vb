@@ -16,8 +16,6 @@ Partial Public Class HtsWB09x02Data
     Partial Public Class M_HtsWB09x02Row
         Inherits DataRow
         
-        Private tableM_HtsWB09x02 As M_HtsWB09x02DataTable
-        
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NNo18_2() As Object

@@ -5,8 +5,6 @@ Partial Public Class HtsWB16x09Data
     Partial Public Class M_HtsWB16x09Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsWB16x09 As M_HtsWB16x09DataTable
-        
         Public Property M2_No06() As String
             Get
                 Try 

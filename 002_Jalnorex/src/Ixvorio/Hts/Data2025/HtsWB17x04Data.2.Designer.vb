@@ -8,8 +8,6 @@ Partial Public Class HtsWB17x04Data
     Partial Public Class M_HtsWB17x04Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsWB17x04 As M_HtsWB17x04DataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NM1_No20_Under() As Object

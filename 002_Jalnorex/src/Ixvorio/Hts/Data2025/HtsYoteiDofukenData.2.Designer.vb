@@ -8,8 +8,6 @@ Partial Public Class HtsYoteiDofukenData
     Partial Public Class M_HtsYoteiDofukenRow
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsYoteiDofuken As M_HtsYoteiDofukenDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NHontenAddressKbn() As Object

@@ -5,8 +5,6 @@ Partial Public Class HtsB06x03Data
     Partial Public Class M_HtsB06x03Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB06x03 As M_HtsB06x03DataTable
-        
         Public Property KojoGendogakuChihoHojinzeiKbn() As Boolean
             Get
                 Try 

@@ -8,8 +8,6 @@ Partial Public Class HtsB06x07Data
     Partial Public Class M_HtsB06x07Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB06x07 As M_HtsB06x07DataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NTekiyoKeizokuKoyoshaHikakuKyuyoShikyuGaku() As Object

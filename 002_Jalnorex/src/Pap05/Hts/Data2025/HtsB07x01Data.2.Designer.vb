@@ -10,8 +10,6 @@ Partial Public Class HtsB07x01Data
     Partial Public Class M_HtsB07x01Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB07x01 As M_HtsB07x01DataTable
-        
         Public Property ShotokuKojoGendoGaku() As Decimal
             Get
                 Try 

@@ -5,8 +5,6 @@ Partial Public Class HtsB16x02Data
     Partial Public Class M_HtsB16x02Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsB16x02 As M_HtsB16x02DataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKisoKimatsuKiso() As Object

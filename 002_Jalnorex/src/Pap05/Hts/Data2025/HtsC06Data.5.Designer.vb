@@ -10,8 +10,6 @@ Partial Public Class HtsC06Data
     Partial Public Class M_HtsC06Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsC06 As M_HtsC06DataTable
-        
         Public Property HontenAddressJigyosyoRendo() As String
             Get
                 Try 

@@ -5,8 +5,6 @@ Partial Public Class HtsWB13x05Data
     Partial Public Class M_HtsWB13x05Row
         Inherits Global.System.Data.DataRow
         
-        Private tableM_HtsWB13x05 As M_HtsWB13x05DataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NM2_No09() As Object

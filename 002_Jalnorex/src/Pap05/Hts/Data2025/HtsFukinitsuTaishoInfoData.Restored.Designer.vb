@@ -1,0 +1,19 @@
+' Members of the generated typed DataSet that none of its pieces holds, restored from its InitClass.
+Option Strict Off
+Option Explicit On
+
+Namespace Pap05.Hts.Data2025
+Partial Public Class HtsFukinitsuTaishoInfoData
+
+    Partial Public Class M_HtsFukinitsuTaishoInfoRow
+        Public Function IsShikuchosonCodeNull() As Boolean
+            Return Me.IsNull(Me.tableM_HtsFukinitsuTaishoInfo.ShikuchosonCodeColumn)
+        End Function
+
+        Public Sub SetShikuchosonCodeNull()
+            Me(Me.tableM_HtsFukinitsuTaishoInfo.ShikuchosonCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+End Class
+End Namespace
