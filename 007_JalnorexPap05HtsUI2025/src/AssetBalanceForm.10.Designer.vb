@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Infragistics.Win
 Imports GrapeCity.Win.Input
 
-Partial Public Class AssetBalanceForm
+Partial Public Class frmHtsB14x09
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -1,4 +1,4 @@
-Partial Public Class AssetBalanceForm
+Partial Public Class frmHtsB14x09
     Inherits frmHtsTreePageBase
 
     '''<summary>

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI.Utility.Linq
 Imports Jalnorex.Pap05.Framework.UI.Utility.UI
 Imports Jalnorex.Pap05.Framework.Library
 
-Partial Public Class AssetBalanceForm
+Partial Public Class frmHtsB14x09
     Inherits frmHtsTreePageBase
 
 #Region "コントロール変数"

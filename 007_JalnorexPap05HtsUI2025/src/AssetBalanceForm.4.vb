@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 Imports Jalnorex.Pap05.Framework.Library
 
-Partial Public Class AssetBalanceForm
+Partial Public Class frmHtsB14x09
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナで生成されたコード "

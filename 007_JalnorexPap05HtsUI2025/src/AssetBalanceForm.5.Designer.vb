@@ -1,4 +1,4 @@
-Partial Public Class AssetBalanceForm
+Partial Public Class frmHtsB14x09
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents NumberLabel43 As Jalnorex.Pap05.Framework.UI.JalnorexLabel

@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class AssetBalanceForm
+Partial Public Class frmHtsB14x09
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

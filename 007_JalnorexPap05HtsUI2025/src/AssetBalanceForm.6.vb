@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Gsk.Data
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class AssetBalanceForm
+Partial Public Class frmHtsB14x09
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     ''' <summary>

@@ -1,4 +1,4 @@
-Partial Class AssetBalanceForm
+Partial Class frmHtsB14x09
     Inherits frmHtsTreePageBase
 
     '''<summary>

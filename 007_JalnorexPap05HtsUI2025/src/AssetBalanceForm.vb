@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Common.UI
 Imports GrapeCity.Win.WorkBook
 
 <Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.3")> _
-Partial Public Class AssetBalanceForm
+Partial Public Class frmHtsB14x09
     Inherits frmHtsTreePageBase
 
     'コンポーネント デザイナで必要です。
