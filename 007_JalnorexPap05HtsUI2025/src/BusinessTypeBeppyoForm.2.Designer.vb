@@ -1,4 +1,4 @@
-Partial Class BusinessTypeBeppyoForm
+Partial Class frmHtsC06x05x03x02
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtHakensakiAddress5 As Framework.UI.JalnorexMultiLineTextBox

@@ -7,7 +7,7 @@ Imports Common2.UI
 Imports Infragistics.Win
 
 
-Partial Public Class BusinessTypeBeppyoForm
+Partial Public Class frmHtsC06x05x03x02
     Inherits frmHtsTreePageBase
 
 

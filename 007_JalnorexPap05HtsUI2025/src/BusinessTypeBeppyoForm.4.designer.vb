@@ -1,4 +1,4 @@
-Partial Public Class BusinessTypeBeppyoForm
+Partial Public Class frmHtsC06x05x03x02
     Inherits frmHtsTreePageBase
 
     '''<summary>

@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports GrapeCity.Win.Input
 
-Partial Public Class BusinessTypeBeppyoForm
+Partial Public Class frmHtsC06x05x03x02
     Inherits frmHtsTreePageBase
 
 #Region " フォームで使用するプロパティ "

@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports GrapeCity.Win.MultiRow
 Imports System.Data
 
-Partial Public Class BusinessTypeBeppyoForm
+Partial Public Class frmHtsC06x05x03x02
     Inherits frmHtsTreePageBase
 
 #Region "構造体定義"

@@ -1,4 +1,4 @@
-Partial Class BusinessTypeBeppyoForm
+Partial Class frmHtsC06x05x03x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '注釈: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -1,6 +1,6 @@
 Option Strict On
 
-Partial Public Class BusinessTypeBeppyoForm
+Partial Public Class frmHtsC06x05x03x02
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナーで必要です"

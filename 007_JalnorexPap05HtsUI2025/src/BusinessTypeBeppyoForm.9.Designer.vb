@@ -1,4 +1,4 @@
-Partial Class BusinessTypeBeppyoForm
+Partial Class frmHtsC06x05x03x02
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -2,7 +2,7 @@
 ''' 労働保険料算定申告書（様式第6号(5)－３の２）の入力画面を表します。
 ''' </summary>
 <Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("1.4.0")>
-Partial Public Class BusinessTypeBeppyoForm
+Partial Public Class frmHtsC06x05x03x02
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。
