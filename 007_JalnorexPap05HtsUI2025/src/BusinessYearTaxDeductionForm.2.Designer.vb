@@ -1,4 +1,4 @@
-Partial Class BusinessYearTaxDeductionForm
+Partial Class frmHtsC06x02x05
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents txtTotalTokiKojoGakuDojo As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor

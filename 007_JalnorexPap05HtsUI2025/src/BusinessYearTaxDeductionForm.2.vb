@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 
-Partial Public Class BusinessYearTaxDeductionForm
+Partial Public Class frmHtsC06x02x05
     Inherits frmHtsTreePageBase
 
     ''' <summary>

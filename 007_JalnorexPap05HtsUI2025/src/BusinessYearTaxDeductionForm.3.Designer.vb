@@ -1,4 +1,4 @@
-Partial Class BusinessYearTaxDeductionForm
+Partial Class frmHtsC06x02x05
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class BusinessYearTaxDeductionForm
+Partial Public Class frmHtsC06x02x05
     Inherits frmHtsTreePageBase
 
 #Region "控除還付法人税額明細書(M_C06x02x05)"

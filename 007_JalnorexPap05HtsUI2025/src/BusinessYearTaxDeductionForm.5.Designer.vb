@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class BusinessYearTaxDeductionForm
+Partial Public Class frmHtsC06x02x05
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class BusinessYearTaxDeductionForm
+Partial Public Class frmHtsC06x02x05
 	Inherits frmHtsTreePageBase
 	
 	'Windows フォーム デザイナで必要です。

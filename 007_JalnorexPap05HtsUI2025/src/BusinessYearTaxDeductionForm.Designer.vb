@@ -1,4 +1,4 @@
-Partial Class BusinessYearTaxDeductionForm
+Partial Class frmHtsC06x02x05
     Inherits frmHtsTreePageBase
 
     Public Sub New()

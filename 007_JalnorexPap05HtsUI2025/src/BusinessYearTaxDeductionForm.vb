@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Framework.Library
 
-Partial Public Class BusinessYearTaxDeductionForm
+Partial Public Class frmHtsC06x02x05
     Inherits frmHtsTreePageBase
 
 #Region "Form Designer"

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
 <Framework.Library.Attribute.ClassVersion("1.6.1")>
-Partial Class BusinessYearTaxDeductionForm
+Partial Class frmHtsC06x02x05
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。
