@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CapitalAdjustmentForm
+Partial Public Class frmHtsC06x05x02
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナーで生成されたコード"

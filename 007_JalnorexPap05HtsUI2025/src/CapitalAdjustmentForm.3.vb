@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class CapitalAdjustmentForm
+Partial Public Class frmHtsC06x05x02
     Inherits frmHtsTreePageBase
 
 #Region " フィールド変数 "

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.UI
 Imports Infragistics.Win.Misc
 
-Partial Public Class CapitalAdjustmentForm
+Partial Public Class frmHtsC06x05x02
   Inherits frmHtsTreePageBase
 
   'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CapitalAdjustmentForm
+Partial Public Class frmHtsC06x05x02
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Class CapitalAdjustmentForm
+Partial Class frmHtsC06x05x02
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナーで生成されたコード "

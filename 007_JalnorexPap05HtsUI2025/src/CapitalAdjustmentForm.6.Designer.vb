@@ -1,4 +1,4 @@
-Partial Class CapitalAdjustmentForm
+Partial Class frmHtsC06x05x02
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

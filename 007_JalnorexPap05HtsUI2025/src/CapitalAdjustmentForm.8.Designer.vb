@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Common.UI
 Imports Jalnorex.Pap05.Common.Data
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class CapitalAdjustmentForm
+Partial Public Class frmHtsC06x05x02
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナーによって生成されたコード "

@@ -1,4 +1,4 @@
-Partial Public Class CapitalAdjustmentForm
+Partial Public Class frmHtsC06x05x02
     Inherits frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナで必要です。

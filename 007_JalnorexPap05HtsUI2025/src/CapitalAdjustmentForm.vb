@@ -2,7 +2,7 @@
 ''' 法人事業概況説明書
 ''' </summary>
 <Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.0")>
-Partial Public Class CapitalAdjustmentForm
+Partial Public Class frmHtsC06x05x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     ''' <summary>
