@@ -1,4 +1,4 @@
-Partial Class CapitalCalculationForm
+Partial Class frmHtsC06x05x02x03
     Inherits frmHtsTreePageBase
 
     'NOTE: 以下のプロシージャは Windows フォーム デザイナーで必要です。

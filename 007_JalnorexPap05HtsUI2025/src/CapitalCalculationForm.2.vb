@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Gsk.Data
 
-Partial Public Class CapitalCalculationForm
+Partial Public Class frmHtsC06x05x02x03
     Inherits frmHtsTreePageBase
 
 #Region "Methods"

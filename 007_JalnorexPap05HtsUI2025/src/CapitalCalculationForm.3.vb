@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Framework.UI
 
 
-Partial Public Class CapitalCalculationForm
+Partial Public Class frmHtsC06x05x02x03
   Inherits frmHtsTreePageBase
 
 

@@ -1,4 +1,4 @@
-Partial Class CapitalCalculationForm
+Partial Class frmHtsC06x05x02x03
     Inherits frmHtsTreePageBase
 
 End Class

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class CapitalCalculationForm
+Partial Public Class frmHtsC06x05x02x03
     Inherits frmHtsTreePageBase
 
     ''' <summary>

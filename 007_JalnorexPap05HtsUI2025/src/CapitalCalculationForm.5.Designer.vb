@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.Library
 #Region "フォーム デザイナによって生成されたコード "
-Partial Class CapitalCalculationForm
+Partial Class frmHtsC06x05x02x03
     Inherits frmHtsTreePageBase
 
     '注意: 以下のプロシージャは、デザイナーから必要です。

@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Framework.Jalnorex5
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 
-Partial Public Class CapitalCalculationForm
+Partial Public Class frmHtsC06x05x02x03
     Inherits frmHtsTreePageBase
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Public Class CapitalCalculationForm
+Partial Public Class frmHtsC06x05x02x03
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CapitalCalculationForm
+Partial Public Class frmHtsC06x05x02x03
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

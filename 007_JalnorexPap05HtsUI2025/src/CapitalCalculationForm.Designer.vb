@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.UI
 
 <Jalnorex.Pap05.Framework.Library.Attribute.ClassVersion("11.4.2")>
-Partial Class CapitalCalculationForm
+Partial Class frmHtsC06x05x02x03
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。
