@@ -10,7 +10,7 @@ Imports System.Text
 Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Hts.Data2025.HtsB010CommonData
 Imports Jalnorex.Pap05.Hts.Data2025.HtsChihoBasicInfoData
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
 

@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
 #Region "コントロール"

@@ -1,4 +1,4 @@
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
 #Region "Windows 用フォーム デザイナで生成されたコード "
@@ -14,7 +14,7 @@ Partial Public Class CapitalTaxPage
         Dim appearance8 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim appearance10 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CapitalTaxPage))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsC06))
         Dim appearance11 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim appearance12 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim appearance13 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance

@@ -1,6 +1,6 @@
 Imports Infragistics.Win
 
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
 Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -12,7 +12,7 @@ Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Hts.Data2025
 
 
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 #Region "定数"
     ''' <summary>

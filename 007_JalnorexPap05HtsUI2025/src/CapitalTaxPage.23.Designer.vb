@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -1,4 +1,4 @@
-Partial Class CapitalTaxPage
+Partial Class frmHtsC06
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

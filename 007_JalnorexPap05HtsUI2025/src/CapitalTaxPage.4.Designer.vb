@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblHeadKimatsuKobetsuShihonKingaku1 As JalnorexLabel

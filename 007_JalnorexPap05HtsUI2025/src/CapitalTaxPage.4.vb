@@ -7,7 +7,7 @@ Imports GrapeCity.Win.Input
 Imports GrapeCity.Win.MultiRow
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class CapitalTaxPage : Inherits frmHtsTreePageBase
+Partial Public Class frmHtsC06 : Inherits frmHtsTreePageBase
 
 
 #Region "Windowsフォーム デザイナで生成されたコード "

@@ -1,4 +1,4 @@
-Partial Class CapitalTaxPage
+Partial Class frmHtsC06
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblShotokuToshiModoshiGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel

@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Framework.UI.UIUtil
 Imports Jalnorex.Pap05.Hts.Data2025
 
 ''' <summary>ＨＴＳシステム提出先情報入力画面C06クラスです</summary>
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
     ''' <summary>

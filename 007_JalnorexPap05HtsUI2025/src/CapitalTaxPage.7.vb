@@ -10,7 +10,7 @@ Imports Jalnorex.Pap05.Hts.Data2025.Dto.Reports
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports GrapeCity.Win.Input
 
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
 #Region "F5ボタン押下処理"

@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
 #Region "Bind"

@@ -1,7 +1,7 @@
 Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
 #Region " Windows フォーム デザイナで生成されたコード "

@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.Input
 Imports Infragistics.Win.Misc
 
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

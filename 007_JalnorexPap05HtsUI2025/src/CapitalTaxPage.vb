@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports GrapeCity.Win.Input
 
 <ClassVersionAttribute("11.4.2")>
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

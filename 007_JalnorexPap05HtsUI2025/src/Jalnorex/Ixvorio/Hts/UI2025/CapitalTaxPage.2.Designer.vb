@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Hts.UI2025
 Imports Jalnorex.Pap05.Framework.UI
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class CapitalTaxPage
+Partial Public Class frmHtsC06
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _
