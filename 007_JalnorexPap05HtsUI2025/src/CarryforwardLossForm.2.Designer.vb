@@ -1,4 +1,4 @@
-Partial Public Class CarryforwardLossForm
+Partial Public Class frmHtsC06x11
     Inherits frmHtsTreePageBase
 
 #Region "Windows Form Designer generated code "

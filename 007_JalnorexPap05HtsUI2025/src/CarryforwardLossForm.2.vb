@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class CarryforwardLossForm
+Partial Public Class frmHtsC06x11
     Inherits frmHtsTreePageBase
 
     Private ReadOnly Property ShinkokushoInputData() As HtsShinkokushoInputData

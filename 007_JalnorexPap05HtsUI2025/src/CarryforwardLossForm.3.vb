@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class CarryforwardLossForm
+Partial Public Class frmHtsC06x11
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -8,7 +8,7 @@ Imports Infragistics.Win.UltraWinEditors
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports GrapeCity.Win.ElTabelle
 
-Partial Class CarryforwardLossForm
+Partial Class frmHtsC06x11
     Inherits frmHtsTreePageBase
 
     'NOTE:  The following procedure is required by the Windows Form Designer
@@ -25,7 +25,7 @@ Partial Class CarryforwardLossForm
         Dim Appearance16 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance17 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim SheetToolTipDataCollection30 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CarryforwardLossForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsC06x11))
         Dim Appearance32 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance18 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()

@@ -1,4 +1,4 @@
-Partial Class CarryforwardLossForm
+Partial Class frmHtsC06x11
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblTitle As Jalnorex.Pap05.Framework.UI.JalnorexLabel

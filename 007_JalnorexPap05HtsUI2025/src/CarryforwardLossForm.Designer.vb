@@ -1,4 +1,4 @@
-Partial Class CarryforwardLossForm
+Partial Class frmHtsC06x11
     Inherits frmHtsTreePageBase
 
     '''<summary>

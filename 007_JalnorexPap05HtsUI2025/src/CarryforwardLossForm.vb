@@ -3,7 +3,7 @@ Imports System.Reflection.MethodBase
 Imports GrapeCity.Win.ElTabelle
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class CarryforwardLossForm
+Partial Public Class frmHtsC06x11
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。
