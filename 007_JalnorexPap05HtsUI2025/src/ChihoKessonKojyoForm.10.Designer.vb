@@ -1,4 +1,4 @@
-Partial Class ChihoKessonKojyoForm
+Partial Class frmHtsC06x09
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -1,4 +1,4 @@
-Partial Class ChihoKessonKojyoForm
+Partial Class frmHtsC06x09
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtKessonKingaku01 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor

@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Gsk.Data
 Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway.ComLogic
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class ChihoKessonKojyoForm
+Partial Public Class frmHtsC06x09
     Inherits frmHtsTreePageBase
 
     '**********************************

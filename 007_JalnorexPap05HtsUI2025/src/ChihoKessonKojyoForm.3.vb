@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports GrapeCity.Win.MultiRow
 Imports System.ComponentModel
 
-Partial Public Class ChihoKessonKojyoForm
+Partial Public Class frmHtsC06x09
     Inherits frmHtsTreePageBase
 
 #Region "private method"

@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class ChihoKessonKojyoForm
+Partial Public Class frmHtsC06x09
     Inherits frmHtsTreePageBase
 
 #Region "変数"

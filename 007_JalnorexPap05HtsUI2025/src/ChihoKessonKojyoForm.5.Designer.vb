@@ -1,4 +1,4 @@
-Partial Class ChihoKessonKojyoForm
+Partial Class frmHtsC06x09
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャはフォーム デザイナーで必要です。

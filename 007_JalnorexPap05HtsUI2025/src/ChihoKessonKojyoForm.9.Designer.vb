@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class ChihoKessonKojyoForm
+Partial Public Class frmHtsC06x09
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

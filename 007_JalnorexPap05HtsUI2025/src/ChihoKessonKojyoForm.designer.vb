@@ -1,4 +1,4 @@
-Partial Public Class ChihoKessonKojyoForm
+Partial Public Class frmHtsC06x09
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Public Sub New()

@@ -8,7 +8,7 @@ Imports GrapeCity.Win.MultiRow
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class ChihoKessonKojyoForm
+Partial Public Class frmHtsC06x09
     Inherits Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-<Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.1")> Partial Public Class ChihoKessonKojyoForm
+<Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.1")> Partial Public Class frmHtsC06x09
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     ''' <summary>
