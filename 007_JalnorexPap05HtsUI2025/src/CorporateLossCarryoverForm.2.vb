@@ -1,4 +1,4 @@
-Partial Public Class CorporateLossCarryoverForm
+Partial Public Class frmHtsB06x23
     Inherits frmHtsTreePageBase
 
     <DebuggerStepThrough()>

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CorporateLossCarryoverForm
+Partial Public Class frmHtsB06x23
     Inherits frmHtsTreePageBase
 
     '''<summary>

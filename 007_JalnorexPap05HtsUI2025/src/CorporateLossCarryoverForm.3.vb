@@ -3,7 +3,7 @@ Option Strict On
 
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CorporateLossCarryoverForm
+Partial Public Class frmHtsB06x23
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '================================================================================

@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.UIUtil
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class CorporateLossCarryoverForm
+Partial Public Class frmHtsB06x23
     Inherits frmHtsTreePageBase
 
 #Region "private member"

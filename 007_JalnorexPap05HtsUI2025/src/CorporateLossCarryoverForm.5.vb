@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Framework.UI.Const
 Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class CorporateLossCarryoverForm
+Partial Public Class frmHtsB06x23
     Inherits frmHtsTreePageBase
 
 

@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports GrapeCity.Win.ElTabelle
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class CorporateLossCarryoverForm
+Partial Public Class frmHtsB06x23
     Inherits frmHtsTreePageBase
 
     Private Sub GetDataBeppyo()

@@ -1,4 +1,4 @@
-Partial Class CorporateLossCarryoverForm
+Partial Class frmHtsB06x23
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

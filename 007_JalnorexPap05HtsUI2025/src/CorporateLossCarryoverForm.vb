@@ -8,7 +8,7 @@ Imports GrapeCity.Win.ElTabelle
 Imports System.ComponentModel
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class CorporateLossCarryoverForm
+Partial Public Class frmHtsB06x23
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'Windows フォーム デザイナで必要です。

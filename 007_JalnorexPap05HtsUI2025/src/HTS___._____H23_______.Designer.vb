@@ -1,4 +1,4 @@
-Partial Class CorporateLossCarryoverForm
+Partial Class frmHtsB06x23
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents grpKoteiGuide As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox

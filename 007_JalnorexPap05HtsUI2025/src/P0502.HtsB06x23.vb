@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Framework.Utilities
 Imports Jalnorex.Pap05.Gsk.Data
 Imports Jalnorex.Pap05.Framework.Library
 
-Partial Public Class CorporateLossCarryoverForm
+Partial Public Class frmHtsB06x23
     Inherits frmHtsTreePageBase
 
 #Region "画面設計ツールで追加したコントロール宣言"
