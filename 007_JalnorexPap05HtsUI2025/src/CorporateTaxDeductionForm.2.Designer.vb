@@ -1,4 +1,4 @@
-Partial Class CorporateTaxDeductionForm
+Partial Class frmHtsB06x15
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents shtMeisai As Framework.UI.JalnorexSheetEx

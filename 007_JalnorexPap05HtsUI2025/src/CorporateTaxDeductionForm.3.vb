@@ -1,4 +1,4 @@
-Partial Class CorporateTaxDeductionForm
+Partial Class frmHtsB06x15
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class CorporateTaxDeductionForm
+Partial Public Class frmHtsB06x15
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

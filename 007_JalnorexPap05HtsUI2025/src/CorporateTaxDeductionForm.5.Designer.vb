@@ -1,4 +1,4 @@
-Partial Public Class CorporateTaxDeductionForm
+Partial Public Class frmHtsB06x15
     Inherits frmHtsTreePageBase
 
     '''<remarks>

@@ -1,7 +1,7 @@
 Option Strict On
 
 Imports GrapeCity.Win.ElTabelle
-Partial Public Class CorporateTaxDeductionForm
+Partial Public Class frmHtsB06x15
     Inherits frmHtsTreePageBase
 
     '''<summary>
@@ -19,7 +19,7 @@ Partial Public Class CorporateTaxDeductionForm
         Dim Appearance4 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim sheetToolTipDataCollection4 As Framework.Data.SheetToolTipDataCollection = New Framework.Data.SheetToolTipDataCollection()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CorporateTaxDeductionForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB06x15))
         '
         'lblNo11
         '

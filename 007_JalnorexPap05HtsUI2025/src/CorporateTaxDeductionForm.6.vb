@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class CorporateTaxDeductionForm
+Partial Public Class frmHtsB06x15
     Inherits frmHtsTreePageBase
 
 #Region "変数宣言"

@@ -22,7 +22,7 @@ Imports Jalnorex.Pap05.Hts.Data2025.Common2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Fhd.UI.ServiceGateway
 
-Partial Public Class CorporateTaxDeductionForm
+Partial Public Class frmHtsB06x15
     Inherits frmHtsTreePageBase
 
 

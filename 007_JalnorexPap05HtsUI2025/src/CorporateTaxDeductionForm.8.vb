@@ -13,7 +13,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Infragistics.Win.Misc
 Imports Jalnorex.Pap05.Framework.UI.UIUtil
 
-Partial Public Class CorporateTaxDeductionForm
+Partial Public Class frmHtsB06x15
     Inherits frmHtsTreePageBase
 
     Private Enum MeisaiSheetRowIndex

@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Microsoft.Office.Interop
 
 <ClassVersion("11.4.1")>
-Partial Public Class CorporateTaxDeductionForm
+Partial Public Class frmHtsB06x15
     Inherits frmHtsTreePageBase
 
     ''' <summary>
