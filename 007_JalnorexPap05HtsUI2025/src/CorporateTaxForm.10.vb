@@ -15,7 +15,7 @@ Imports Jalnorex.Pap05.Hts.Data2025.HtsC20MeisaiData
 Imports Jalnorex.Pap05.Hts.Data2025.HtsC20Data
 
 Imports Jalnorex.Pap05.Framework.Library.Attribute
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
 #Region "初期化"

@@ -2,7 +2,7 @@
 ''' 別表一(一)
 ''' </summary>
 ''' <remarks></remarks>
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
 #Region "変数"

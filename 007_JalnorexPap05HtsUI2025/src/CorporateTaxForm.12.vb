@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Hts.Data2025.HtsCommonData
 Imports Jalnorex.Pap05.Hts.Data2025.HtsNozeichiKyusaiData
 Imports Jalnorex.Pap05.Hts.Data2025.ShichosonData
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
 #Region "データセット取得"

@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Framework.Library
 Imports GrapeCity.Win.Input
 
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
 #Region "Private Method(s)"

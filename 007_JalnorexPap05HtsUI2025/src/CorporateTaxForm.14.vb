@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
     ''' <summary>従業員数のコントロールを取得する</summary>

@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Common.ServiceModels
 Imports Jalnorex.Pap05.Common2.ServiceModels
 Imports Jalnorex.Pap05.Common2.Data
 
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
 #Region " 定数フィールド "

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
 	Inherits frmHtsTreePageBase
 
     Private selectedTodoufukenCode As String = ""  ''副検索画面で選択都道府県コード

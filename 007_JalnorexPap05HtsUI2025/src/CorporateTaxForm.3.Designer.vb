@@ -1,4 +1,4 @@
-Partial Class CorporateTaxForm
+Partial Class frmHtsC20
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtJimuJigyoShozaiti2 As Framework.UI.JalnorexResultTextEditor

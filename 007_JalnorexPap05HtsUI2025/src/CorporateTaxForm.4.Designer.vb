@@ -1,4 +1,4 @@
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtKouzaShurui As Framework.UI.JalnorexResultTextEditor

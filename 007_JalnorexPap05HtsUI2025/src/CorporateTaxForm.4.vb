@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.Report
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.Extensions
 
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
 	Inherits frmHtsTreePageBase
 
 

@@ -1,4 +1,4 @@
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblShinkokuKisoDateMonth As Pap05.Framework.UI.JalnorexLabel

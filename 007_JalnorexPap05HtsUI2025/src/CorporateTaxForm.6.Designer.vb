@@ -1,4 +1,4 @@
-Partial Class CorporateTaxForm
+Partial Class frmHtsC20
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

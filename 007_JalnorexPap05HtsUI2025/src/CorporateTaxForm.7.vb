@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
 	Inherits frmHtsTreePageBase
 #Region "Windows フォーム デザイナで生成されたコード "
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart11()

@@ -1,4 +1,4 @@
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
     ''' <summary>
@@ -16,7 +16,7 @@ Partial Public Class CorporateTaxForm
         Dim appearance11 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim appearance83 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim appearance10 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CorporateTaxForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsC20))
         Dim appearance7 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim appearance8 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()

@@ -15,7 +15,7 @@ Imports Jalnorex.Pap05.Hts.UI2025.frmHtsShinkokushoInput.ZeimokuChoboEntity.Zeim
 Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
 #Region "コントロールプロパティ"

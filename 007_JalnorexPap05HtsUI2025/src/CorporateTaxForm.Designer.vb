@@ -1,4 +1,4 @@
-Partial Class CorporateTaxForm
+Partial Class frmHtsC20
     Inherits frmHtsTreePageBase
 
     Friend WithEvents JalnorexLine70 As Jalnorex.Pap05.Framework.UI.JalnorexLine

@@ -1,7 +1,7 @@
 Imports GrapeCity.Win.Input
 
 <Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.2")> _
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナで必要です。

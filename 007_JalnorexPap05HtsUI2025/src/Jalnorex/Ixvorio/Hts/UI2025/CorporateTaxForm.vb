@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class CorporateTaxForm
+Partial Public Class frmHtsC20
     Inherits frmHtsTreePageBase
 
     ''' <summary>
