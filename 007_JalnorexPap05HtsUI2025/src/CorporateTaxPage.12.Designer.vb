@@ -3,7 +3,7 @@ Imports Infragistics.Win.UltraWinTree
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits frmHtsTreePageBase
 
     '''-------------------------------------------------------------------------------

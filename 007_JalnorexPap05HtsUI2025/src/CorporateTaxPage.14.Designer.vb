@@ -1,4 +1,4 @@
-Partial Class CorporateTaxPage
+Partial Class frmHtsB05x02
     Inherits frmHtsTreePageBase
 
     '''<summary>

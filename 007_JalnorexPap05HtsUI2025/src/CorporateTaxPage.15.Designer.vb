@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Class CorporateTaxPage
+Partial Class frmHtsB05x02
 	Inherits frmHtsTreePageBase
 
 	'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -1,4 +1,4 @@
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

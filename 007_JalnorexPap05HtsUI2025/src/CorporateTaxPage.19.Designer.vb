@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits frmHtsTreePageBase
 #Region " Windows フォーム デザイナで生成されたコード "
 

@@ -1,4 +1,4 @@
-Partial Class CorporateTaxPage
+Partial Class frmHtsB05x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
     Friend WithEvents txtHojinNendo1_2Kin4 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtHojinNendo1_2Kin5 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor

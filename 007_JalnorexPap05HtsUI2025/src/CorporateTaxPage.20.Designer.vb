@@ -1,4 +1,4 @@
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '* 注意: 以下のプロシージャは Windows フォーム デザイナーで必要です。

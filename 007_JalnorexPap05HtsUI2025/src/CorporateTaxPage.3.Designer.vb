@@ -1,4 +1,4 @@
-Partial Class CorporateTaxPage
+Partial Class frmHtsB05x02
 
     Inherits frmHtsTreePageBase
     Friend WithEvents txtDofukenNendo1_1Kin3 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 

@@ -1,4 +1,4 @@
-Partial Class CorporateTaxPage
+Partial Class frmHtsB05x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents txtKataizei2 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor

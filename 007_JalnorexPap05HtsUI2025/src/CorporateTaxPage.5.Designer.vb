@@ -1,4 +1,4 @@
-Partial Class CorporateTaxPage
+Partial Class frmHtsB05x02
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblHojinzeigakutou2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel

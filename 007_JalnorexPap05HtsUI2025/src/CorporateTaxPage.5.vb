@@ -1,7 +1,7 @@
 ''' <summary>
 ''' 都府県別(指定都市を除く)（経営別内訳）
 ''' </summary>
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits frmHtsTreePageBase
 
     '''************************************************************************************************

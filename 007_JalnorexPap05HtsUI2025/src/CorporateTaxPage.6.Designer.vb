@@ -1,4 +1,4 @@
-Partial Class CorporateTaxPage
+Partial Class frmHtsB05x02
 	Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents txtHojinKakutei6 As Framework.UI.JalnorexResultNumericEditor

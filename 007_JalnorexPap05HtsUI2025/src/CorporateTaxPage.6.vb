@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 '''  法人税額の計算[B05-2]
 ''' </summary>
 ''' <remarks></remarks>
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
 	Inherits frmHtsTreePageBase
 
 

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI.CustomControl
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits frmHtsTreePageBase
 
 #Region "表示処理"

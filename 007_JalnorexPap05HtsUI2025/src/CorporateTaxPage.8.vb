@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.Input
 
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
 	Inherits frmHtsTreePageBase
 
         'メモ: このプロシージャは Windows フォーム デザイナで必要です。

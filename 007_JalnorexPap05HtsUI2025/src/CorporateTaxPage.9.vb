@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Common2.Data
 Imports Jalnorex.Pap05.Common.UI
 
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits frmHtsTreePageBase
 
 #Region "メソッド"

@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 
 <ClassVersionAttribute("10.1.0")> _
-Partial Public Class CorporateTaxPage
+Partial Public Class frmHtsB05x02
     Inherits frmHtsTreePageBase
 
     'FormDesignerを操作するために必要です。

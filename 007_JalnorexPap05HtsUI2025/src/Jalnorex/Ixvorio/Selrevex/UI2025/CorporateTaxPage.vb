@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-    Partial Public Class CorporateTaxPage
+    Partial Public Class frmHtsB05x02
         Inherits frmHtsTreePageBase
 
         <System.Diagnostics.DebuggerStepThrough()>
