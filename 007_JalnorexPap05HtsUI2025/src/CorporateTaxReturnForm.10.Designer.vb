@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.UI.Util
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.Win.Controls
 
-Partial Public Class CorporateTaxReturnForm
+Partial Public Class frmHtsB01
 
     Inherits frmHtsTreePageBase
 

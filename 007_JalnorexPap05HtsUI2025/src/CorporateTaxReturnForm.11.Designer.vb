@@ -1,4 +1,4 @@
-Partial Public Class CorporateTaxReturnForm
+Partial Public Class frmHtsB01
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,4 +1,4 @@
-Partial Public Class CorporateTaxReturnForm
+Partial Public Class frmHtsB01
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CorporateTaxReturnForm
+Partial Public Class frmHtsB01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents JalnorexLine144 As JalnorexLine

@@ -1,4 +1,4 @@
-Partial Class CorporateTaxReturnForm
+Partial Class frmHtsB01
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtShotokuZeiTotal As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor

@@ -3,7 +3,7 @@ Option Strict On
 
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CorporateTaxReturnForm
+Partial Public Class frmHtsB01
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblChihoKazeiHojinZei_2 As JalnorexLabel

@@ -1,4 +1,4 @@
-Partial Public Class CorporateTaxReturnForm
+Partial Public Class frmHtsB01
     Inherits frmHtsTreePageBase
 
     Private m_IsEnableShuseiShinkoku As Boolean = True '訂正申告の項目を変更不可とするためのフォーカス制御のON/OFFスイッチ

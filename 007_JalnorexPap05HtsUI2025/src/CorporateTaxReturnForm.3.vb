@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class CorporateTaxReturnForm
+Partial Public Class frmHtsB01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>

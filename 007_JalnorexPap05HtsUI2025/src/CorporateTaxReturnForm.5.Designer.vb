@@ -1,4 +1,4 @@
-Partial Class CorporateTaxReturnForm
+Partial Class frmHtsB01
     Inherits frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナーで必要です。

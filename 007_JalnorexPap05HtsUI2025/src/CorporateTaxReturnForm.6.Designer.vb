@@ -1,4 +1,4 @@
-Partial Class CorporateTaxReturnForm
+Partial Class frmHtsB01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

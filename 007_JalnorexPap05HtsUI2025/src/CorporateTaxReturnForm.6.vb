@@ -8,7 +8,7 @@ Imports GrapeCity.Win.Input
 ''' <summary>
 ''' 法人税の申告書の作成画面(B01)
 ''' </summary>
-Partial Public Class CorporateTaxReturnForm
+Partial Public Class frmHtsB01
     Inherits frmHtsTreePageBase
 
     Private Sub resultNumeric_OverWriteCheckedChanged()

@@ -1,4 +1,4 @@
-Partial Class CorporateTaxReturnForm
+Partial Class frmHtsB01
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

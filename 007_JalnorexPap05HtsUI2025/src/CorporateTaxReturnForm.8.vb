@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 ''' <summary>
 ''' HtsB01
 ''' </summary>
-Partial Public Class CorporateTaxReturnForm
+Partial Public Class frmHtsB01
     Inherits frmHtsTreePageBase
 
 #Region "共通 - 連動の一括設定 - 結果入力用"

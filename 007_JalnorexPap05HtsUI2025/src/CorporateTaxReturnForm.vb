@@ -3,7 +3,7 @@ Imports GrapeCity.Win.Input
 
 <ClassVersion("11.4.2")> _
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class CorporateTaxReturnForm
+Partial Public Class frmHtsB01
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

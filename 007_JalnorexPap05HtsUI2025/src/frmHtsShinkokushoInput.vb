@@ -102,10 +102,10 @@ Public Class frmHtsShinkokushoInput
             ShinkokushoInputData.HtsTekiyogakuMeisaiMeisaiData = tekiyogakumeisaiInputHolder.ShinkokushoInputData.HtsTekiyogakuMeisaiMeisaiData
 
             ShinkokushoInputData.HtsB010CommonData.M_HtsB010Common(0).TekiyogakuTeishutsuKbn = tekiyogakumeisaiInputHolder.ShinkokushoInputData.HtsB010CommonData.M_HtsB010Common(0).TekiyogakuTeishutsuKbn
-            ' The current page is refreshed only when it is a CorporateTaxReturnForm. Other
+            ' The current page is refreshed only when it is a frmHtsB01. Other
             ' pages pick up the new flag when they next read it.
-            If TypeOf Me.CurrentPage Is CorporateTaxReturnForm Then
-                DirectCast(Me.CurrentPage, CorporateTaxReturnForm).SetTekiyogakuTeishutsuKbn()
+            If TypeOf Me.CurrentPage Is frmHtsB01 Then
+                DirectCast(Me.CurrentPage, frmHtsB01).SetTekiyogakuTeishutsuKbn()
             End If
 
             Me.isTekiyogakumeisaiInputOpen = False
