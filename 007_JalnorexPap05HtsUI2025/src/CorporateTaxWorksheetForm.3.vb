@@ -1,7 +1,7 @@
 ''' <summary>
 ''' 16号書式-1（別表三（一））Form
 ''' </summary>
-Partial Public Class CorporateTaxWorksheetForm
+Partial Public Class frmHtsB03x01
     Inherits frmHtsTreePageBase
 
 #Region "プロパティ"

@@ -1,4 +1,4 @@
-Partial Class CorporateTaxWorksheetForm
+Partial Class frmHtsB03x01
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class CorporateTaxWorksheetForm
+Partial Public Class frmHtsB03x01
     Inherits frmHtsTreePageBase
 
 #Region "#P フォーム デザイナー生成コード #P"

@@ -1,4 +1,4 @@
-Partial Public Class CorporateTaxWorksheetForm
+Partial Public Class frmHtsB03x01
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

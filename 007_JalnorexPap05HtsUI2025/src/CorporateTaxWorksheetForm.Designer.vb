@@ -1,5 +1,5 @@
 <Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.3")> _
-Partial Class CorporateTaxWorksheetForm
+Partial Class frmHtsB03x01
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナで必要です。

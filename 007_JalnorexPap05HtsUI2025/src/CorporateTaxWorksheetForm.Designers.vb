@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class CorporateTaxWorksheetForm
+Partial Public Class frmHtsB03x01
     Inherits frmHtsTreePageBase
 #Region "Windows フォーム デザイナで生成されたコード "
 

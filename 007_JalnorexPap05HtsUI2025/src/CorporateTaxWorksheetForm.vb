@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway
 
-Partial Public Class CorporateTaxWorksheetForm
+Partial Public Class frmHtsB03x01
     Inherits frmHtsTreePageBase
 
 #Region "InitializeComponent分割"
