@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports GrapeCity.Win.ElTabelle
-Partial Public Class CostDepreciationForm
+Partial Public Class frmHtsB16x02
     Inherits frmHtsTreePageBase
 
     Private Enum InputMethodKbn

@@ -4,7 +4,7 @@ Imports GrapeCity.Win.ElTabelle.Editors
 
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class CostDepreciationForm
+Partial Public Class frmHtsB16x02
     Inherits frmHtsTreePageBase
 
 #Region "＜コントロール定義＞"

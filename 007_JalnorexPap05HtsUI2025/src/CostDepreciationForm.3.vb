@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Editors
 
-Partial Public Class CostDepreciationForm
+Partial Public Class frmHtsB16x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 #Region "Sheetイベント処理"

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.BaseGrid
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class CostDepreciationForm
+Partial Public Class frmHtsB16x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
     ''' <summary>
     ''' 原価償却スクロールバー変更時処理

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class CostDepreciationForm
+Partial Public Class frmHtsB16x02
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -8,7 +8,7 @@ Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Editors
 
 
-Partial Public Class CostDepreciationForm
+Partial Public Class frmHtsB16x02
     Inherits frmHtsTreePageBase
 
 #Region "メソッド"

@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Framework.UI
 
 
 
-Partial Public Class CostDepreciationForm
+Partial Public Class frmHtsB16x02
 	Inherits frmHtsTreePageBase
 	
 #Region "シート変更処理"

@@ -24,7 +24,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
 Imports Jalnorex.Pap05.Framework.Data.FwkDaoCommandBase
 
-Partial Public Class CostDepreciationForm
+Partial Public Class frmHtsB16x02
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。
@@ -33,7 +33,7 @@ Partial Public Class CostDepreciationForm
         Me.components = New System.ComponentModel.Container()
         Dim Appearance18 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim SheetToolTipDataCollection1 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CostDepreciationForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB16x02))
         Dim SheetToolTipDataCollection2 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
         Dim Appearance131 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Me.gpdGaido = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox()
@@ -349,7 +349,7 @@ Partial Public Class CostDepreciationForm
         Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.gpdGaido)
         Me.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Name = "CostDepreciationForm"
+        Me.Name = "frmHtsB16x02"
         Me.ReportClassName = New String() {"HtsB16x02Edit"}
         Me.Controls.SetChildIndex(Me.gpdGaido, 0)
         Me.Controls.SetChildIndex(Me.lblTitle, 0)

@@ -14,7 +14,7 @@ Imports Jalnorex.Pap05.Common.Data
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025.ServiceAdapters
 
 <Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("10.0.1")>
-Partial Public Class CostDepreciationForm
+Partial Public Class frmHtsB16x02
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

@@ -19,7 +19,7 @@ Imports Jalnorex.Pap05.Framework.UI.Const
 Imports Jalnorex.Pap05.Framework.UI.Factory
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class CostDepreciationForm
+Partial Public Class frmHtsB16x02
     Inherits frmHtsTreePageBase
 
     '■フォーム変数定義
