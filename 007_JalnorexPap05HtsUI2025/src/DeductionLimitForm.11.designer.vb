@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Infragistics.Win
 Imports Jalnorex.Pap05.Framework.Data
 
-Partial Class DeductionLimitForm
+Partial Class frmHtsB06x03
     Inherits frmHtsTreePageBase
 
 #Region " Windows フォーム デザイナで生成されたコード "

@@ -1,4 +1,4 @@
-Partial Public Class DeductionLimitForm
+Partial Public Class frmHtsB06x03
     Inherits frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナーで必要です。

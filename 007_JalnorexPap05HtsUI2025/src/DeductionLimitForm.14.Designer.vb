@@ -1,4 +1,4 @@
-Partial Class DeductionLimitForm
+Partial Class frmHtsB06x03
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Partial Public Class DeductionLimitForm
+Partial Public Class frmHtsB06x03
     Inherits frmHtsTreePageBase
 
     '''<summary>

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Class DeductionLimitForm
+Partial Class frmHtsB06x03
     Inherits frmHtsTreePageBase
 
     '■<Windows フォーム デザイナーで必要です。

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Class DeductionLimitForm
+Partial Class frmHtsB06x03
     Inherits frmHtsTreePageBase
 
 End Class

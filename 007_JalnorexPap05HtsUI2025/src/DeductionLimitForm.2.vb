@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 
 #End Region
 
-Partial Public Class DeductionLimitForm
+Partial Public Class frmHtsB06x03
     Inherits frmHtsTreePageBase
 
 #Region "フィールド"

@@ -1,4 +1,4 @@
-Partial Class DeductionLimitForm
+Partial Class frmHtsB06x03
     Inherits frmHtsTreePageBase
 
 #Region " Windows フォーム デザイナで生成されたコード "

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.Input
 
-Partial Public Class DeductionLimitForm
+Partial Public Class frmHtsB06x03
     Inherits frmHtsTreePageBase
 
     '''<summary>

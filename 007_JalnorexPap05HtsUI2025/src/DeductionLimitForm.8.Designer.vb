@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class DeductionLimitForm
+Partial Public Class frmHtsB06x03
 	Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナで生成されたコード "

@@ -1,6 +1,6 @@
 <Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.1")> _
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class DeductionLimitForm
+Partial Class frmHtsB06x03
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class DeductionLimitForm
+Partial Public Class frmHtsB06x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 #Region "物件定義"
