@@ -1,4 +1,4 @@
-Partial Public Class DeductionLimitForm2
+Partial Public Class frmHtsC07x02x01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 End Class

@@ -1,4 +1,4 @@
-Partial Class DeductionLimitForm2
+Partial Class frmHtsC07x02x01
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

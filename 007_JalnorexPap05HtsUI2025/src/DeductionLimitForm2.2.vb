@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class DeductionLimitForm2
+Partial Public Class frmHtsC07x02x01
     Inherits frmHtsTreePageBase
 
     ''' <summary>

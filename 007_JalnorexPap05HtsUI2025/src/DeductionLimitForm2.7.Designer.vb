@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class DeductionLimitForm2
+Partial Public Class frmHtsC07x02x01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

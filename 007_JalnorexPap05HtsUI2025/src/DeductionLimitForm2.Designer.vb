@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 <Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.6")> _
-Partial Class DeductionLimitForm2
+Partial Class frmHtsC07x02x01
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナで必要です。

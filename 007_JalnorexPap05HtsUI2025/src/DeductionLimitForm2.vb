@@ -1,7 +1,7 @@
 Option Explicit On
 Option Strict On
 
-Partial Public Class DeductionLimitForm2
+Partial Public Class frmHtsC07x02x01
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _
