@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class DeductionLossAdjustmentForm
+Partial Public Class frmHtsB07x03
     Inherits frmHtsTreePageBase
 
 #Region "イベント処理"

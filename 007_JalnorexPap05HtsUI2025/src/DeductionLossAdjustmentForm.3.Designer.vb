@@ -1,4 +1,4 @@
-Partial Class DeductionLossAdjustmentForm
+Partial Class frmHtsB07x03
     Inherits frmHtsTreePageBase
 
 End Class

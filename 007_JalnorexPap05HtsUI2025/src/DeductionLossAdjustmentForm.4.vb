@@ -2,7 +2,7 @@ Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class DeductionLossAdjustmentForm
+Partial Public Class frmHtsB07x03
     Inherits frmHtsTreePageBase
 
     Private Sub frmHtsB07x03_Load(sender As Object, e As EventArgs) Handles MyBase.Load

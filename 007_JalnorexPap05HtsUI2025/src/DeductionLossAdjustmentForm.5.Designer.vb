@@ -1,4 +1,4 @@
-Partial Public Class DeductionLossAdjustmentForm
+Partial Public Class frmHtsB07x03
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

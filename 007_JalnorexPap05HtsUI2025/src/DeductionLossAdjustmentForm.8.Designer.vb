@@ -3,7 +3,7 @@ Imports GrapeCity.Win.BaseGrid
 Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.Data
-Partial Public Class DeductionLossAdjustmentForm
+Partial Public Class frmHtsB07x03
     Inherits frmHtsTreePageBase
 
     '**********************************************************************

@@ -1,5 +1,5 @@
 <Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("10.1.0")> _
-Partial Class DeductionLossAdjustmentForm
+Partial Class frmHtsB07x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

@@ -6,7 +6,7 @@ Imports Infragistics.Win
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class DeductionLossAdjustmentForm
+Partial Public Class frmHtsB07x03
     Inherits frmHtsTreePageBase
 
 #Region "コントロール初期化(Designer)"
