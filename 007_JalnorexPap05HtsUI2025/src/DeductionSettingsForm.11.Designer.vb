@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Common.Data
 
-Partial Public Class DeductionSettingsForm
+Partial Public Class frmHtsC06x05x06x03
     Inherits frmHtsTreePageBase
 
     '''<summary>

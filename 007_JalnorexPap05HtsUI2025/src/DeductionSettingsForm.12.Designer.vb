@@ -1,4 +1,4 @@
-Partial Class DeductionSettingsForm
+Partial Class frmHtsC06x05x06x03
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

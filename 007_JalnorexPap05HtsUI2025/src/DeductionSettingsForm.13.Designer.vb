@@ -1,4 +1,4 @@
-Partial Class DeductionSettingsForm
+Partial Class frmHtsC06x05x06x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.Input
-Partial Public Class DeductionSettingsForm
+Partial Public Class frmHtsC06x05x06x03
     Inherits frmHtsTreePageBase
 
 #Region "プライベート変数"

@@ -9,7 +9,7 @@ Imports GrapeCity.Win.BaseGrid
 Imports GrapeCity.Win.WorkBook
 
 
-Partial Public Class DeductionSettingsForm
+Partial Public Class frmHtsC06x05x06x03
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -12,7 +12,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 '作 成 日 付：09/09/2013
 '処理概要　：様式2-5_(6)_3 (ロ．当該年度の欠格事由審査で用いる従業者等の人数)
 '----------------------------------------------------------
-Partial Public Class DeductionSettingsForm
+Partial Public Class frmHtsC06x05x06x03
 
     Inherits frmHtsTreePageBase
 

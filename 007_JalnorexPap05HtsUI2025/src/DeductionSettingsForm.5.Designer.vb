@@ -1,4 +1,4 @@
-Partial Public Class DeductionSettingsForm
+Partial Public Class frmHtsC06x05x06x03
     Inherits frmHtsTreePageBase
 
 

@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class DeductionSettingsForm
+Partial Public Class frmHtsC06x05x06x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Hts.UI2025
 Imports Jalnorex.Pap05.Framework.UI
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Class DeductionSettingsForm
+Partial Class frmHtsC06x05x06x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

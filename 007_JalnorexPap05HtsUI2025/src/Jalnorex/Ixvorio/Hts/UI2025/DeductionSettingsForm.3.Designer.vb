@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Imports Jalnorex.Pap05.Framework.UI
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Class DeductionSettingsForm
+Partial Class frmHtsC06x05x06x03
     Inherits frmHtsTreePageBase
 
     Friend WithEvents linMiddle2Right As JalnorexLine
