@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.Library.[Structure]
 Imports Jalnorex.Pap05.Framework.Library.Utilities
 Imports Jalnorex.Pap05.Hts.UI2025.CommonWareki
 
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
 	Inherits frmHtsTreePageBase
 
 #Region " Windows フォーム デザイナで生成されたコード "

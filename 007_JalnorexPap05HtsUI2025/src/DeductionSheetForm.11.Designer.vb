@@ -1,7 +1,7 @@
 Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Report.Engine
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits frmHtsTreePageBase
 
     '''<summary>

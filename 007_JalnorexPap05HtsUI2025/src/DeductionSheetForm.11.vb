@@ -5,7 +5,7 @@ Imports GrapeCity.Win.ElTabelle
 Imports Infragistics.Win.UltraWinTree
 Imports Jalnorex.Pap05.Framework.Library
 
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナで必要です。"

@@ -1,4 +1,4 @@
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits frmHtsTreePageBase
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart10()

@@ -1,4 +1,4 @@
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Class DeductionSheetForm
+Partial Class frmHtsB04
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025.MultiRowEx
 Imports GrapeCity.Win.BaseGrid
 
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits frmHtsTreePageBase
 
 

@@ -1,4 +1,4 @@
-Partial Class DeductionSheetForm
+Partial Class frmHtsB04
     Inherits frmHtsTreePageBase
 
     Friend WithEvents JalnorexLine103 As Jalnorex.Pap05.Framework.UI.JalnorexLine

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits frmHtsTreePageBase
 
 #Region " InitializeComponent "

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
 
     Inherits frmHtsTreePageBase
 

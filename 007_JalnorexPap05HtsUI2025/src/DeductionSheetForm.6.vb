@@ -6,7 +6,7 @@ Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI2025.HtsConstants
 
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits frmHtsTreePageBase
 
 #Region "メンバー"

@@ -1,4 +1,4 @@
-Partial Class DeductionSheetForm
+Partial Class frmHtsB04
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtSpecialKanjokuriireSonkinSannyugakuRyuho As Framework.UI.JalnorexNumericEditor

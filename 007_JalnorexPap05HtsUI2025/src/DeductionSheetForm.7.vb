@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.Library
 ''' <summary>
 ''' 別表四（一）
 ''' </summary>
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits frmHtsTreePageBase
 
 

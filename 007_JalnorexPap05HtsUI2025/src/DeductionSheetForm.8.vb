@@ -13,7 +13,7 @@ Imports Gsk.UI.ServiceGateway
 ''' <summary>
 ''' 別表第四(一)に関する事項
 ''' </summary>
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits frmHtsTreePageBase
 
     ' 機能処理区分

@@ -1,6 +1,6 @@
 Imports GrapeCity.Win.Input
 
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits frmHtsTreePageBase
 
     ''' <summary>

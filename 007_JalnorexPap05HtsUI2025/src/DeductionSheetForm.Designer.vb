@@ -1,4 +1,4 @@
-Partial Class DeductionSheetForm
+Partial Class frmHtsB04
     Inherits frmHtsTreePageBase
 
     Private isFunctionShoriKbn As Boolean = False

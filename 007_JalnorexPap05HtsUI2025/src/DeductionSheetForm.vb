@@ -13,7 +13,7 @@ Imports GrapeCity.Win.MultiRow
 Imports GrapeCity.Win.ElTabelle
 
 <Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.1")> _
-Partial Public Class DeductionSheetForm
+Partial Public Class frmHtsB04
     Inherits frmHtsTreePageBase
 
 End Class

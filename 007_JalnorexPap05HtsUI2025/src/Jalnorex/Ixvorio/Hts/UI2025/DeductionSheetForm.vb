@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-    Partial Public Class DeductionSheetForm
+    Partial Public Class frmHtsB04
         Inherits frmHtsTreePageBase
 
 #Region "コントロール定義"
