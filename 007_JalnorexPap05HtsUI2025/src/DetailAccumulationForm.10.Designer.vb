@@ -1,6 +1,6 @@
 Option Strict Off
 
-Partial Public Class DetailAccumulationForm
+Partial Public Class frmHtsB05x01
     Inherits frmHtsTreePageBase
 
     'メモ:  以下のプロシージャは Windows フォーム デザイナで必要です。

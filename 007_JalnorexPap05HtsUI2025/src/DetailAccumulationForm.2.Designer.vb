@@ -1,4 +1,4 @@
-Partial Class DetailAccumulationForm
+Partial Class frmHtsB05x01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents JalnorexLine23 As Jalnorex.Pap05.Framework.UI.JalnorexLine

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Class DetailAccumulationForm
+Partial Class frmHtsB05x01
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtMinoTodofukenKakutei As JalnorexResultNumericEditor

@@ -5,7 +5,7 @@ Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Sheets
 Imports GrapeCity.Win.ElTabelle.ToolStripMenu
 
-Partial Class DetailAccumulationForm
+Partial Class frmHtsB05x01
     Inherits frmHtsTreePageBase
 
     'メモ : 以下のプロシージャは Windows フォーム デザイナーで必要です。
@@ -15,7 +15,7 @@ Partial Class DetailAccumulationForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim CustomToolTipInfo2 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(DetailAccumulationForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB05x01))
         Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()

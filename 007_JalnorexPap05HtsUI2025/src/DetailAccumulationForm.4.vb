@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.Library
 ''' <summary>
 ''' 法人税等の金額の計算に関する明細書(様式２_明細：利益積立金額に係る計算明細の付表)
 ''' </summary>
-Partial Public Class DetailAccumulationForm
+Partial Public Class frmHtsB05x01
     Inherits frmHtsTreePageBase
 
 #Region "Eventhandling(Form)"

@@ -1,4 +1,4 @@
-Partial Public Class DetailAccumulationForm
+Partial Public Class frmHtsB05x01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Hts.Data2025
 
 ''' <summary>利益積立金額の計算書</summary>
-Partial Public Class DetailAccumulationForm
+Partial Public Class frmHtsB05x01
     Inherits Hts.UI2025.frmHtsTreePageBase
 
 #Region "画面制御イベント"

@@ -1,4 +1,4 @@
-Partial Class DetailAccumulationForm
+Partial Class frmHtsB05x01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

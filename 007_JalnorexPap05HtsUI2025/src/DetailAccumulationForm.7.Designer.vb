@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class DetailAccumulationForm
+Partial Public Class frmHtsB05x01
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -2,7 +2,7 @@ Imports GrapeCity.Win.ElTabelle
 Imports Jalnorex.Pap05.Framework.UI.UIUtil
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
-Partial Public Class DetailAccumulationForm
+Partial Public Class frmHtsB05x01
     Inherits frmHtsTreePageBase
 
 #Region "定数"

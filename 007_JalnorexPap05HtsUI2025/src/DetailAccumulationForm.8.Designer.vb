@@ -1,4 +1,4 @@
-Partial Public Class DetailAccumulationForm
+Partial Public Class frmHtsB05x01
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Partial Public Class DetailAccumulationForm
+Partial Public Class frmHtsB05x01
     Inherits frmHtsTreePageBase
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Class DetailAccumulationForm
+Partial Class frmHtsB05x01
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtMinoTodofuken2 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor

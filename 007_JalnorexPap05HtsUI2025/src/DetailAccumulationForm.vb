@@ -10,7 +10,7 @@ Imports GrapeCity.Win.ElTabelle.Formula
 Imports Jalnorex.Pap05.Common2.Data
 
 <ClassVersion("1.8.0")> _
-Partial Public Class DetailAccumulationForm
+Partial Public Class frmHtsB05x01
     Inherits frmHtsTreePageBase
 
     ''' <summary>
