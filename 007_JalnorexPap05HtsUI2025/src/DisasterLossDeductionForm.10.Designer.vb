@@ -1,4 +1,4 @@
-Partial Class DisasterLossDeductionForm
+Partial Class frmHtsB07x01
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

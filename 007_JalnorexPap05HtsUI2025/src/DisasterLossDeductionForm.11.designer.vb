@@ -1,4 +1,4 @@
-Partial Public Class DisasterLossDeductionForm
+Partial Public Class frmHtsB07x01
     Inherits Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.UIUtil
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class DisasterLossDeductionForm
+Partial Public Class frmHtsB07x01
     Inherits frmHtsTreePageBase
 
 #Region "コントロール定義部"

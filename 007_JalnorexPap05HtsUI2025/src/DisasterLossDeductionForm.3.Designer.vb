@@ -1,4 +1,4 @@
-Partial Class DisasterLossDeductionForm
+Partial Class frmHtsB07x01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 End Class

@@ -11,7 +11,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class DisasterLossDeductionForm
+Partial Public Class frmHtsB07x01
     Inherits frmHtsTreePageBase
 
 #Region "スーパーV生産農業所得の設定画面"

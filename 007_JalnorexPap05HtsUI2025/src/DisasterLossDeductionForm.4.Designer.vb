@@ -1,4 +1,4 @@
-Partial Class DisasterLossDeductionForm
+Partial Class frmHtsB07x01
     Inherits frmHtsTreePageBase
 
 End Class

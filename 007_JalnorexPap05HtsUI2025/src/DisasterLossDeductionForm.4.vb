@@ -6,7 +6,7 @@ Imports GrapeCity.Win.MultiRow
 Imports GrapeCity.Win.ElTabelle
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class DisasterLossDeductionForm
+Partial Public Class frmHtsB07x01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 #Region " Windows フォーム デザイナで生成されたコード "

@@ -1,4 +1,4 @@
-Partial Public Class DisasterLossDeductionForm
+Partial Public Class frmHtsB07x01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -1,4 +1,4 @@
-Partial Public Class DisasterLossDeductionForm
+Partial Public Class frmHtsB07x01
     Inherits frmHtsTreePageBase
 
     '''<summary>
@@ -8,7 +8,7 @@ Partial Public Class DisasterLossDeductionForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         Dim SheetToolTipDataCollection1 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(DisasterLossDeductionForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB07x01))
         Dim Appearance47 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance12 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance42 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()

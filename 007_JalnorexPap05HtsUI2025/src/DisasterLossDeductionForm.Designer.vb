@@ -1,5 +1,5 @@
 <Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.0")> _
-Partial Public Class DisasterLossDeductionForm
+Partial Public Class frmHtsB07x01
     Inherits frmHtsTreePageBase
 #Region "Windows フォーム デザイナで生成されたコード "
 

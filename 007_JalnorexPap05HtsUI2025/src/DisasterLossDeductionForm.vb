@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports DataUtility = Jalnorex.Pap05.Framework.Library.Util.DataUtility
 
 
-Partial Public Class DisasterLossDeductionForm
+Partial Public Class frmHtsB07x01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 #Region " プロパティ"

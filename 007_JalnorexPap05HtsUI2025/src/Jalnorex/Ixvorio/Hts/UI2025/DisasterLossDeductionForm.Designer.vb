@@ -4,7 +4,7 @@ Imports GrapeCity.Win.MultiRow
 Imports GrapeCity.Win.BaseGrid
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class DisasterLossDeductionForm
+Partial Public Class frmHtsB07x01
 
     Inherits frmHtsTreePageBase
 
