@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class DividendDetailForm
+Partial Public Class frmHtsB08x01
     Inherits frmHtsTreePageBase
 
     ' 初期化済みがどうか

@@ -14,7 +14,7 @@ Imports Jalnorex.Pap05.Hts.Common2.ClassLibrary
 Imports Jalnorex.Pap05.Gsk.Data
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class DividendDetailForm
+Partial Public Class frmHtsB08x01
     Inherits frmHtsTreePageBase
 
 #Region "F6、F7、F8キー押下イベント"

@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Framework.Library
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class DividendDetailForm
+Partial Public Class frmHtsB08x01
     Inherits frmHtsTreePageBase
 
 #Region "▼データ設定処理"

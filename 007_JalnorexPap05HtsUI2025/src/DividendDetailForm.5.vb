@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class DividendDetailForm
+Partial Public Class frmHtsB08x01
     Inherits frmHtsTreePageBase
 
 #Region "定数"

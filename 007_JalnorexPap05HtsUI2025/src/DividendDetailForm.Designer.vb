@@ -1,4 +1,4 @@
-Partial Class DividendDetailForm
+Partial Class frmHtsB08x01
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblKogaishaHaitoGaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel

@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Hts.Data2025
 
 <ClassVersionAttribute("11.4.1")> _
-Partial Public Class DividendDetailForm
+Partial Public Class frmHtsB08x01
 
     Inherits frmHtsTreePageBase
 

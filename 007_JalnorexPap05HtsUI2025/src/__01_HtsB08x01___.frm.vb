@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Editors
 
-Partial Public Class DividendDetailForm
+Partial Public Class frmHtsB08x01
     Inherits frmHtsTreePageBase
 
     '  機能分岐区分がtrueの場合、「担保物件無・担保権」がチェックされている。

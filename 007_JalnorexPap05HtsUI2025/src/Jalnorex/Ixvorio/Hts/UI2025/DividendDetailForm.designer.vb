@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Class DividendDetailForm
+Partial Class frmHtsB08x01
     Inherits frmHtsTreePageBase
 
     Friend WithEvents dgdHishihaiMeisai As Framework.UI.JalnorexMultiRowSheetEx
