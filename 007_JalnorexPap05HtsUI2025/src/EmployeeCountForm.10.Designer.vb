@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 Imports Infragistics.Win
-Partial Public Class EmployeeCountForm
+Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォームデザイナで必要です。"

@@ -1,4 +1,4 @@
-Partial Class EmployeeCountForm
+Partial Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

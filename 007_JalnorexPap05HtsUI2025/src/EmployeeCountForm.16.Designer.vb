@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.Input
 
-Partial Public Class EmployeeCountForm
+Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナーで必要です。

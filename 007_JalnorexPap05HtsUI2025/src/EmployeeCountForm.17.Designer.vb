@@ -1,4 +1,4 @@
-Partial Class EmployeeCountForm
+Partial Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -20,7 +20,7 @@ Partial Class EmployeeCountForm
         Me.Controls.Add(Me.pnlMain)
         Me.Controls.Add(Me.grpKoteiGuide)
         Me.Controls.Add(Me.lblTitle)
-        Me.Name = "EmployeeCountForm"
+        Me.Name = "frmHtsC06x04x03"
         Me.ReportClassName = New String() {"HtsC06x04x03Edit"}
         Me.Controls.SetChildIndex(Me.lblTitle, 0)
         Me.Controls.SetChildIndex(Me.grpKoteiGuide, 0)

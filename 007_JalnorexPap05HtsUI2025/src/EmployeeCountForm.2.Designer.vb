@@ -1,4 +1,4 @@
-Partial Class EmployeeCountForm
+Partial Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblBiko As Jalnorex.Pap05.Framework.UI.JalnorexLabel

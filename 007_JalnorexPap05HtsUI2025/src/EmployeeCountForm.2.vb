@@ -7,7 +7,7 @@ Imports Common2.UI
 Imports GrapeCity.Win.BaseGrid
 Imports GrapeCity.Win.Input
 
-Partial Public Class EmployeeCountForm
+Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
 #Region "デザイナコード"

@@ -1,4 +1,4 @@
-Partial Class EmployeeCountForm
+Partial Class frmHtsC06x04x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblToshimaku As Framework.UI.JalnorexLabel

@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.Report.FileReport.Export
 Imports Jalnorex.Pap05.Framework.Report.FileReport.Attributes
 
-Partial Public Class EmployeeCountForm
+Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
 #Region " Windows フォーム デザイナで生成されたコード "

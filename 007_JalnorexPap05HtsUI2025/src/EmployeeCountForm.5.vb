@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025.HtsC06x04x03Data
 
-Partial Public Class EmployeeCountForm : Inherits frmHtsTreePageBase
+Partial Public Class frmHtsC06x04x03 : Inherits frmHtsTreePageBase
 
 #Region "データセット"
 

@@ -1,4 +1,4 @@
-Partial Class EmployeeCountForm
+Partial Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtTsuki12 As Framework.UI.JalnorexNumericEditor

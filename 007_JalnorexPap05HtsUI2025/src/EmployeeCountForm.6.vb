@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Framework.Data.Backup
 Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class EmployeeCountForm
+Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
     ''' <summary>

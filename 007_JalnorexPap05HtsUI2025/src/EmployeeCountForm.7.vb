@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class EmployeeCountForm
+Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
 #Region "施設種類・重度者区分ラジオボタン取得"

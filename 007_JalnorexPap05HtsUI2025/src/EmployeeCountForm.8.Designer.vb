@@ -4,7 +4,7 @@ Option Explicit On
 Imports Jalnorex.Pap05.Framework.UI
 Imports System.ComponentModel
 
-Partial Public Class EmployeeCountForm
+Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

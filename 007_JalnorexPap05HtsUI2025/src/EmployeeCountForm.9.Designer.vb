@@ -1,4 +1,4 @@
-Partial Public Class EmployeeCountForm
+Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
     '非ジェネレートによる追加  20240412    ここから

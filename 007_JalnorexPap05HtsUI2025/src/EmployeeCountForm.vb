@@ -1,5 +1,5 @@
 <Framework.Library.Attribute.ClassVersion("10.0.0")>
-Partial Public Class EmployeeCountForm
+Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
     ''' <summary>

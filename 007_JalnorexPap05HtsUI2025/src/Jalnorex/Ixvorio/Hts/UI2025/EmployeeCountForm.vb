@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Common.UI
 Imports Jalnorex.Pap05.Hts.Biz.ServiceGateway2025
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class EmployeeCountForm
+Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
     Friend WithEvents optShuKbn2 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
