@@ -1,4 +1,4 @@
-Partial Class EntertainmentExpenseForm
+Partial Class frmHtsB15
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナーで必要です。
@@ -8,7 +8,7 @@ Partial Class EntertainmentExpenseForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim SheetToolTipDataCollection1 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(EntertainmentExpenseForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB15))
         Dim Appearance44 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance91 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance26 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()

@@ -9,7 +9,7 @@ Imports GrapeCity.Win.ElTabelle.Editors
 Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class EntertainmentExpenseForm
+Partial Public Class frmHtsB15
     Inherits frmHtsTreePageBase
 
     Private ReadOnly Property ShinkokushoInputData() As HtsShinkokushoInputData

@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 ''' HTSB15入力画面
 ''' </summary>
 ''' <remarks></remarks>
-Partial Public Class EntertainmentExpenseForm
+Partial Public Class frmHtsB15
     Inherits frmHtsTreePageBase
 
     ''' <summary>

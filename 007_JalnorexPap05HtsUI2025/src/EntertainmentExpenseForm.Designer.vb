@@ -1,4 +1,4 @@
-Partial Class EntertainmentExpenseForm
+Partial Class frmHtsB15
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblSonkinFusannyuGakuNo As Framework.UI.JalnorexLabel

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.UI2025.ServiceGateway
 Imports Jalnorex.Pap05.Hts.UI2025.ServiceGateway.UI
 
-<ClassVersion("1.8.1")> Partial Public Class EntertainmentExpenseForm
+<ClassVersion("1.8.1")> Partial Public Class frmHtsB15
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナで生成されたコード "
