@@ -1,4 +1,4 @@
-Partial Class ExecutiveSalaryForm
+Partial Class frmHtsC06x05x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

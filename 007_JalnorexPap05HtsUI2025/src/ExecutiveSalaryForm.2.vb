@@ -1,7 +1,7 @@
 Option Explicit On
 Option Strict On
 
-Partial Public Class ExecutiveSalaryForm
+Partial Public Class frmHtsC06x05x03
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -1,4 +1,4 @@
-Partial Public Class ExecutiveSalaryForm
+Partial Public Class frmHtsC06x05x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.UI
 '*　プログラムID　：ExecutiveSalaryForm
 '*　機能概要　　　：大会社における使用人兼務役員給与計算表(総括表)
 '****************************************************************************************************
-Partial Public Class ExecutiveSalaryForm
+Partial Public Class frmHtsC06x05x03
     Inherits frmHtsTreePageBase
 
 #Region "プロパティ"

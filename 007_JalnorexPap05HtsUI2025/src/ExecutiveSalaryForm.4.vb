@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class ExecutiveSalaryForm
+Partial Public Class frmHtsC06x05x03
     Inherits frmHtsTreePageBase
 
 #Region "イベント"

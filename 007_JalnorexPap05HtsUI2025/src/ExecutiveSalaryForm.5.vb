@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class ExecutiveSalaryForm
+Partial Public Class frmHtsC06x05x03
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -1,4 +1,4 @@
-Partial Public Class ExecutiveSalaryForm
+Partial Public Class frmHtsC06x05x03
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -12,7 +12,7 @@ Partial Public Class ExecutiveSalaryForm
         Dim Appearance141 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance142 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim SheetToolTipDataCollection2 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ExecutiveSalaryForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsC06x05x03))
         Dim Appearance143 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance144 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Me.txtKigyoNenkinKobetsuHaraiGaku.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.DoCalculate, GrapeCity.Win.Input.KeyActions.DoCalculate, GrapeCity.Win.Input.KeyActions.DoCalculate, GrapeCity.Win.Input.KeyActions.DoCalculate, GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class ExecutiveSalaryForm
+Partial Public Class frmHtsC06x05x03
     Inherits Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

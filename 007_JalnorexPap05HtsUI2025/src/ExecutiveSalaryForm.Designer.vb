@@ -1,4 +1,4 @@
-Partial Class ExecutiveSalaryForm
+Partial Class frmHtsC06x05x03
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtTekikakuNenkinRyuhoIkanGaku As Framework.UI.JalnorexNumericEditor

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Data
 
-Partial Public Class ExecutiveSalaryForm
+Partial Public Class frmHtsC06x05x03
     Inherits frmHtsTreePageBase
 
 #Region "Constructor"

@@ -14,7 +14,7 @@ Namespace Global.Jalnorex.Pap05.Hts.UI2025
     ''' </summary>
     ''' <remarks></remarks>
     <ClassVersion("1.5.1")>
-    Partial Public Class ExecutiveSalaryForm
+    Partial Public Class frmHtsC06x05x03
         Inherits frmHtsTreePageBase
 
         ''' <summary>コンポーネント デザイナで必要です。</summary>
