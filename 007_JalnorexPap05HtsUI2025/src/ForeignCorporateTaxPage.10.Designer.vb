@@ -1,4 +1,4 @@
-Partial Class ForeignCorporateTaxPage
+Partial Class frmHtsB06x02
     Inherits frmHtsTreePageBase
 
     Friend WithEvents LineNumberLabel50 As Framework.UI.JalnorexLabel

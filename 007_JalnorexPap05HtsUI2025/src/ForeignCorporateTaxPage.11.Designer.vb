@@ -1,4 +1,4 @@
-Partial Class ForeignCorporateTaxPage
+Partial Class frmHtsB06x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblHo69jyo2KoKojoKingaku1 As Framework.UI.JalnorexLabel

@@ -1,4 +1,4 @@
-Partial Public Class ForeignCorporateTaxPage
+Partial Public Class frmHtsB06x02
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblKojoForeignHojin1 As Framework.UI.JalnorexLabel

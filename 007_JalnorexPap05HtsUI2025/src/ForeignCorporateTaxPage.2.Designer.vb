@@ -1,4 +1,4 @@
-Partial Public Class ForeignCorporateTaxPage
+Partial Public Class frmHtsB06x02
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -10,7 +10,7 @@ Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Formatting
 Imports GrapeCity.Win.ElTabelle.Designer
 
-Partial Public Class ForeignCorporateTaxPage
+Partial Public Class frmHtsB06x02
     Inherits frmHtsTreePageBase
 
 #Region "プロパティ"

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class ForeignCorporateTaxPage
+Partial Public Class frmHtsB06x02
     Inherits frmHtsTreePageBase
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Public Class ForeignCorporateTaxPage
+Partial Public Class frmHtsB06x02
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

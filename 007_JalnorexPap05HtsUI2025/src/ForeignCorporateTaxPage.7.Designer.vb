@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.ComponentModel
 
-Partial Public Class ForeignCorporateTaxPage
+Partial Public Class frmHtsB06x02
 	Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナによって生成されたコード "

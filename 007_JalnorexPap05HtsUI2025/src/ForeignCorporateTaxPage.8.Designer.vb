@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.Control
-Partial Class ForeignCorporateTaxPage
+Partial Class frmHtsB06x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 

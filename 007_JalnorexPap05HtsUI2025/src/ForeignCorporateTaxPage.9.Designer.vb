@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class ForeignCorporateTaxPage
+Partial Public Class frmHtsB06x02
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtUnionLossExcessSonkinSannyugaku As JalnorexNumericEditor

@@ -1,4 +1,4 @@
-Partial Class ForeignCorporateTaxPage
+Partial Class frmHtsB06x02
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

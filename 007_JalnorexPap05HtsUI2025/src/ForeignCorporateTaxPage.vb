@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Framework.UI
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 <ClassVersionAttribute("11.4.0")>
-Partial Public Class ForeignCorporateTaxPage
+Partial Public Class frmHtsB06x02
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。
