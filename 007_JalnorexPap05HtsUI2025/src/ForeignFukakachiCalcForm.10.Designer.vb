@@ -1,4 +1,4 @@
-Partial Class ForeignFukakachiCalcForm
+Partial Class frmHtsC06x05x02x02
     Inherits frmHtsTreePageBase
 
     'デザイナーのサポートに必要なメソッドです。

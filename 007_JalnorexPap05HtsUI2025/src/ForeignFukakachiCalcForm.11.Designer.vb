@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Class ForeignFukakachiCalcForm
+Partial Class frmHtsC06x05x02x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 

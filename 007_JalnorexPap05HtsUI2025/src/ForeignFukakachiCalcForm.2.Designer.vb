@@ -1,4 +1,4 @@
-Partial Class ForeignFukakachiCalcForm
+Partial Class frmHtsC06x05x02x02
 	Inherits frmHtsTreePageBase
 
 	Friend WithEvents lblNo17 As Framework.UI.JalnorexLabel

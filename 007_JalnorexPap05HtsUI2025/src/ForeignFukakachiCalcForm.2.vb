@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class ForeignFukakachiCalcForm
+Partial Public Class frmHtsC06x05x02x02
     Inherits frmHtsTreePageBase
 
 #Region "変数"

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Partial Public Class ForeignFukakachiCalcForm
+Partial Public Class frmHtsC06x05x02x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents txtSanteiJunShiharaiChinshakuGaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor

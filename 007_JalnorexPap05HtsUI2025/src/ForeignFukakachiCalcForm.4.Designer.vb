@@ -1,4 +1,4 @@
-Partial Class ForeignFukakachiCalcForm
+Partial Class frmHtsC06x05x02x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblSanteiJunShiharaiRishiPercentGakuMaru2 As Framework.UI.JalnorexTransparentLabel

@@ -1,5 +1,5 @@
 Option Explicit On
-Partial Public Class ForeignFukakachiCalcForm
+Partial Public Class frmHtsC06x05x02x02
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -1,4 +1,4 @@
-Partial Public Class ForeignFukakachiCalcForm
+Partial Public Class frmHtsC06x05x02x02
     Inherits Hts.UI2025.frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナで必要です。

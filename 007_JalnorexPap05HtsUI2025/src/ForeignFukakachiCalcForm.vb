@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
 
 <ClassVersion("1.6.2")>
-Partial Public Class ForeignFukakachiCalcForm
+Partial Public Class frmHtsC06x05x02x02
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Hts.UI2025
 Imports Jalnorex.Pap05.Framework.UI
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class ForeignFukakachiCalcForm
+Partial Public Class frmHtsC06x05x02x02
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
