@@ -1,4 +1,4 @@
-Partial Public Class ForeignTaxCreditForm : Inherits frmHtsTreePageBase
+Partial Public Class frmHtsC07x02 : Inherits frmHtsTreePageBase
 
     '''<summary>
     ''' デザイナー サポートに必要なメソッドです。

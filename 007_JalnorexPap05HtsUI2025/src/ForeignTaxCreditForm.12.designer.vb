@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 Imports Infragistics.Win
 Imports Infragistics.Win.Misc
 
-Partial Public Class ForeignTaxCreditForm
+Partial Public Class frmHtsC07x02
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

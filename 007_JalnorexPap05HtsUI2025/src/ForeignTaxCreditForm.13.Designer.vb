@@ -1,4 +1,4 @@
-Partial Class ForeignTaxCreditForm
+Partial Class frmHtsC07x02
     Inherits frmHtsTreePageBase
 
     ''' <summary>

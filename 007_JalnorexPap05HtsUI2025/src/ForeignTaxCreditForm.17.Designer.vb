@@ -1,4 +1,4 @@
-Partial Class ForeignTaxCreditForm
+Partial Class frmHtsC07x02
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblTokiKojoYoyugaku1x1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel

@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class ForeignTaxCreditForm
+Partial Public Class frmHtsC07x02
     Inherits frmHtsTreePageBase
 
     ''' <summary>測　定　調　整　計　算　書テーブル</summary>

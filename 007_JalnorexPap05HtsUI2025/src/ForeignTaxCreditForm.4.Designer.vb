@@ -1,4 +1,4 @@
-Partial Public Class ForeignTaxCreditForm
+Partial Public Class frmHtsC07x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナーで必要です。
@@ -15,7 +15,7 @@ Partial Public Class ForeignTaxCreditForm
         Dim Appearance7 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance8 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim SheetToolTipDataCollection3 As Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ForeignTaxCreditForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsC07x02))
         Me.txtSpecialShichosonKojoForeignZei.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtSpecialShichosonKojoForeignZei.ClearAction = GrapeCity.Win.Input.ClearAction.Value
         Me.txtSpecialShichosonKojoForeignZei.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))

@@ -11,7 +11,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Editors
 
-Partial Public Class ForeignTaxCreditForm
+Partial Public Class frmHtsC07x02
     Inherits frmHtsTreePageBase
 
 #Region "プロトタイプ宣言 ー 定数定義"

@@ -1,4 +1,4 @@
-Partial Public Class ForeignTaxCreditForm
+Partial Public Class frmHtsC07x02
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナによって生成されたコード "

@@ -1,4 +1,4 @@
-Partial Public Class ForeignTaxCreditForm
+Partial Public Class frmHtsC07x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -13,7 +13,7 @@ Imports Excel = Microsoft.Office.Interop.Excel
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 <ClassVersion("11.4.6")> _
-Partial Public Class ForeignTaxCreditForm
+Partial Public Class frmHtsC07x02
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナで必要です。
