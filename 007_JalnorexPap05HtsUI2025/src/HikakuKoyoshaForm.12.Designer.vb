@@ -1,4 +1,4 @@
-Partial Class HikakuKoyoshaForm
+Partial Class frmHtsB06x24f1
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -1,7 +1,7 @@
 Imports Infragistics.Win.UltraWinTree
 Imports Infragistics.Win
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class HikakuKoyoshaForm
+Partial Public Class frmHtsB06x24f1
     Inherits frmHtsTreePageBase
 
     'NOTE: The following procedure is required by the Windows Form Designer

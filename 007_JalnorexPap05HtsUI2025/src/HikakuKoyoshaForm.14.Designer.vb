@@ -3,7 +3,7 @@ Imports System.Runtime.InteropServices
 
 Imports Jalnorex.Pap05.Hts
 
-Partial Class HikakuKoyoshaForm
+Partial Class frmHtsB06x24f1
     Inherits frmHtsTreePageBase
 
     <DebuggerStepThrough()>

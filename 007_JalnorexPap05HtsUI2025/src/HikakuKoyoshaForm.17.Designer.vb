@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Class HikakuKoyoshaForm
+Partial Class frmHtsB06x24f1
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 End Class

@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class HikakuKoyoshaForm
+Partial Public Class frmHtsB06x24f1
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     ''' <summary>

@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.Data2025.HtsEntities
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsServiceGateway
 
-Partial Public Class HikakuKoyoshaForm
+Partial Public Class frmHtsB06x24f1
     Inherits frmHtsTreePageBase
 
 #Region "<項目チェック>"

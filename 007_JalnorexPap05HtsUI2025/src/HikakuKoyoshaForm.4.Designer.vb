@@ -1,4 +1,4 @@
-Partial Class HikakuKoyoshaForm
+Partial Class frmHtsB06x24f1
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Framework.Library
 
-Partial Class HikakuKoyoshaForm
+Partial Class frmHtsB06x24f1
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     ''' <summary>

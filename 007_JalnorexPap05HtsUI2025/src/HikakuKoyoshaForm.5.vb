@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class HikakuKoyoshaForm
+Partial Public Class frmHtsB06x24f1
     Inherits frmHtsTreePageBase
 
 #Region "GetData"

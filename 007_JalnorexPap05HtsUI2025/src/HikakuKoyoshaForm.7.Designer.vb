@@ -1,4 +1,4 @@
-Partial Public Class HikakuKoyoshaForm
+Partial Public Class frmHtsB06x24f1
     Inherits frmHtsTreePageBase
 
     '''<summary>

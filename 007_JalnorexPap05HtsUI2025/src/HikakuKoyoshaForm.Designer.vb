@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class HikakuKoyoshaForm
+Partial Class frmHtsB06x24f1
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。
