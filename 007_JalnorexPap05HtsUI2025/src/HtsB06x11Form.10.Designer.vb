@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class HtsB06x11Form
+Partial Public Class frmHtsB06x11
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class HtsB06x11Form
+Partial Public Class frmHtsB06x11
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナで生成されたコード "

@@ -1,4 +1,4 @@
-Partial Class HtsB06x11Form
+Partial Class frmHtsB06x11
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Public Class HtsB06x11Form
+Partial Public Class frmHtsB06x11
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblTokiBunSpecialKojo1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel

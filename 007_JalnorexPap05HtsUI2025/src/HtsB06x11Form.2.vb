@@ -1,4 +1,4 @@
-Partial Public Class HtsB06x11Form
+Partial Public Class frmHtsB06x11
     Inherits frmHtsTreePageBase
 
 #Region " イベント定義 " ' Version 11.4.0

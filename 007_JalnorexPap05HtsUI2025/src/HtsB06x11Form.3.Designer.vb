@@ -1,4 +1,4 @@
-Partial Class HtsB06x11Form
+Partial Class frmHtsB06x11
     Inherits frmHtsTreePageBase
 
 

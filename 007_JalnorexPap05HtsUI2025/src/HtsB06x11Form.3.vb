@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Framework.Report.Engine
 Imports GrapeCity.Win.BaseGrid
 Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.Library.Attribute
-Partial Public Class HtsB06x11Form
+Partial Public Class frmHtsB06x11
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -15,7 +15,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 ''' <summary>
 '''法人税・消費税　特別控除/納税充当金（B表）画面
 ''' </summary>
-Partial Public Class HtsB06x11Form
+Partial Public Class frmHtsB06x11
 
     Inherits frmHtsTreePageBase
 

@@ -1,4 +1,4 @@
-Partial Public Class HtsB06x11Form
+Partial Public Class frmHtsB06x11
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtChoseiKin4 As Framework.UI.JalnorexNumericEditor

@@ -1,4 +1,4 @@
-Partial Class HtsB06x11Form
+Partial Class frmHtsB06x11
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

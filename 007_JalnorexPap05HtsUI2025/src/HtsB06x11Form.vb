@@ -10,7 +10,7 @@ Imports Common2.Data.ExtensionMethods
 Imports Gsk.Data
 
 <ClassVersion("11.4.0")> _
-Partial Public Class HtsB06x11Form
+Partial Public Class frmHtsB06x11
     Inherits frmHtsTreePageBase
 
     ''' <summary>
