@@ -1,4 +1,4 @@
-Partial Public Class HtsB16x08Form
+Partial Public Class frmHtsB16x08
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

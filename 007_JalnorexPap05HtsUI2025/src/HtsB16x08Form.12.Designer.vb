@@ -1,4 +1,4 @@
-Partial Class HtsB16x08Form
+Partial Class frmHtsB16x08
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -10,7 +10,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
 Imports Jalnorex.Pap05.Hts.Data.Common
 
-Partial Public Class HtsB16x08Form
+Partial Public Class frmHtsB16x08
     Inherits frmHtsTreePageBase
 
 #Region "Property"

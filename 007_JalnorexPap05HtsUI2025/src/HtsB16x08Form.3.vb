@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway
 Imports Jalnorex.Pap05.Gsk.Data
 
-Partial Public Class HtsB16x08Form
+Partial Public Class frmHtsB16x08
     Inherits frmHtsTreePageBase
 
     ''' <summary>データセット⇒画面の編集</summary>

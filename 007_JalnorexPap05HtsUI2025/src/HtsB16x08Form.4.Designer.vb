@@ -1,4 +1,4 @@
-Partial Class HtsB16x08Form
+Partial Class frmHtsB16x08
     Inherits frmHtsTreePageBase
 
 End Class

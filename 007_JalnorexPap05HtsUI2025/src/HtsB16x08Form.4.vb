@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class HtsB16x08Form
+Partial Public Class frmHtsB16x08
 	Inherits frmHtsTreePageBase
 
 #Region "非編集項目"

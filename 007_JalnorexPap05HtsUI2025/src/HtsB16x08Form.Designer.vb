@@ -1,5 +1,5 @@
 <Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("1.4.0")>
-Partial Class HtsB16x08Form
+Partial Class frmHtsB16x08
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Private components As System.ComponentModel.IContainer
