@@ -1,7 +1,7 @@
 Option Strict On
 Option Explicit On
 
-Partial Public Class HtsPaymentDebitForm
+Partial Public Class frmHtsC06x05x04
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class HtsPaymentDebitForm
+Partial Public Class frmHtsC06x05x04
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents txtKashiBiko05 As JalnorexMultiLineTextBox

@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class HtsPaymentDebitForm
+Partial Public Class frmHtsC06x05x04
     Inherits frmHtsTreePageBase
 
 #Region "Windows Form デザイナで生成されたコード "

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Partial Public Class HtsPaymentDebitForm
+Partial Public Class frmHtsC06x05x04
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

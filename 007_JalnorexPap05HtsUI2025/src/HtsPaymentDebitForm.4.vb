@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports System.Data.SqlClient
 Imports Jalnorex.Pap05.Gsk.Data
 
-Partial Public Class HtsPaymentDebitForm
+Partial Public Class frmHtsC06x05x04
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -1,4 +1,4 @@
-Partial Class HtsPaymentDebitForm
+Partial Class frmHtsC06x05x04
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

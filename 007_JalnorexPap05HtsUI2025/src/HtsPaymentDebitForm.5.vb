@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports System.ComponentModel
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class HtsPaymentDebitForm
+Partial Public Class frmHtsC06x05x04
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     ''' <summary>

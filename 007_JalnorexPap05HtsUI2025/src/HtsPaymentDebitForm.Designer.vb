@@ -1,4 +1,4 @@
-Partial Public Class HtsPaymentDebitForm
+Partial Public Class frmHtsC06x05x04
     Inherits frmHtsTreePageBase
 
     Public Sub New()

@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Gsk.Data.Hts
 Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-<ClassVersionAttribute("1.5.0")> Partial Public Class HtsPaymentDebitForm
+<ClassVersionAttribute("1.5.0")> Partial Public Class frmHtsC06x05x04
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Hts.UI2025
 Imports Jalnorex.Pap05.Framework.UI
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Class HtsPaymentDebitForm
+Partial Class frmHtsC06x05x04
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _
