@@ -1,4 +1,4 @@
-Partial Class HtsWorkbookForm
+Partial Class frmHtsWB09x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase3
 
 End Class

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Class HtsWorkbookForm
+Partial Class frmHtsWB09x02
     Inherits frmHtsTreePageBase3
 
     '''<summary>
@@ -8,7 +8,7 @@ Partial Class HtsWorkbookForm
     '''</summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(HtsWorkbookForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsWB09x02))
         Me.txtNo04 = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
         Me.txtNo05 = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
         Me.cboNo06_Kbn = New Jalnorex.Pap05.Framework.UI.JalnorexComboEditor

@@ -1,4 +1,4 @@
-Partial Public Class HtsWorkbookForm
+Partial Public Class frmHtsWB09x02
     Inherits frmHtsTreePageBase3
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Public Class HtsWorkbookForm
+Partial Public Class frmHtsWB09x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase3
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Public Class HtsWorkbookForm
+Partial Public Class frmHtsWB09x02
     Inherits frmHtsTreePageBase3
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  

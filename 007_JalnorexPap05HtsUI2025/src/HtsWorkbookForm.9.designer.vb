@@ -1,4 +1,4 @@
-Partial Class HtsWorkbookForm
+Partial Class frmHtsWB09x02
     Inherits frmHtsTreePageBase3
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class HtsWorkbookForm
+Partial Class frmHtsWB09x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase3
 
     Public Sub New()

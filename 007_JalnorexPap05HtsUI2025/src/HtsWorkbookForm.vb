@@ -11,7 +11,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway
 Imports Grapecity.Win.MultiRow
 
 
-Partial Public Class HtsWorkbookForm
+Partial Public Class frmHtsWB09x02
     Inherits frmHtsTreePageBase3
 
     '<summary>
