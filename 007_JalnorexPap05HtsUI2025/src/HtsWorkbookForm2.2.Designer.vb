@@ -1,4 +1,4 @@
-Partial Public Class HtsWorkbookForm2
+Partial Public Class frmHtsWB12x13
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase3
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -1,3 +1,3 @@
-Partial Public Class HtsWorkbookForm2
+Partial Public Class frmHtsWB12x13
     Inherits frmHtsTreePageBase3
 End Class

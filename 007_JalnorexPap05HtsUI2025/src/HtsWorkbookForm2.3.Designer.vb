@@ -1,4 +1,4 @@
-Partial Public Class HtsWorkbookForm2
+Partial Public Class frmHtsWB12x13
     Inherits frmHtsTreePageBase3
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -1,4 +1,4 @@
-Partial Class HtsWorkbookForm2
+Partial Class frmHtsWB12x13
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase3
 
     '''<summary>

@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Hts.Data2025.Const
 Imports Jalnorex.Pap05.Common.Hts.Const
 
-Partial Public Class HtsWorkbookForm2
+Partial Public Class frmHtsWB12x13
     Inherits frmHtsTreePageBase3
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Class HtsWorkbookForm2
+Partial Class frmHtsWB12x13
     Inherits frmHtsTreePageBase3
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Class HtsWorkbookForm2
+Partial Class frmHtsWB12x13
     Inherits frmHtsTreePageBase3
 
     '''<summary>
@@ -6,7 +6,7 @@ Partial Class HtsWorkbookForm2
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(HtsWorkbookForm2))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsWB12x13))
         Me.txtNo01 = New Jalnorex.Pap05.Framework.UI.JalnorexTextEditor()
         Me.txtNo02 = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()
         Me.txtNo03 = New Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor()

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class HtsWorkbookForm2
+Partial Public Class frmHtsWB12x13
     Inherits frmHtsTreePageBase3
 
     'Windows フォーム デザイナで必要です。
