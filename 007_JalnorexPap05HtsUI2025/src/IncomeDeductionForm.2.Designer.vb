@@ -1,4 +1,4 @@
-Partial Class IncomeDeductionForm
+Partial Class frmHtsB03x01f
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

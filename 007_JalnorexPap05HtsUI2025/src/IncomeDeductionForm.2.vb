@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Framework.UI.UIUtil
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.Data2025.HtsB03x01Data
 
-Partial Public Class IncomeDeductionForm
+Partial Public Class frmHtsB03x01f
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナによって生成されたコード "

@@ -1,4 +1,4 @@
-Partial Public Class IncomeDeductionForm
+Partial Public Class frmHtsB03x01f
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -1,4 +1,4 @@
-Partial Class IncomeDeductionForm
+Partial Class frmHtsB03x01f
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>

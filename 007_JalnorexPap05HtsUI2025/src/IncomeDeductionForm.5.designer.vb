@@ -1,4 +1,4 @@
-Partial Class IncomeDeductionForm
+Partial Class frmHtsB03x01f
     Inherits frmHtsTreePageBase
 
   <System.Diagnostics.DebuggerStepThrough()> _

@@ -1,4 +1,4 @@
-Partial Public Class IncomeDeductionForm
+Partial Public Class frmHtsB03x01f
     Inherits frmHtsTreePageBase
 
     'メモ: フォームの修正には、Windows フォーム デザイナーを使用します。  

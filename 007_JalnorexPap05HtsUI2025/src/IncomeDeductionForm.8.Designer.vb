@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class IncomeDeductionForm
+Partial Public Class frmHtsB03x01f
     Inherits frmHtsTreePageBase
 
     'NOTE: The following procedure is required by the Windows Form Designer

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class IncomeDeductionForm
+Partial Class frmHtsB03x01f
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

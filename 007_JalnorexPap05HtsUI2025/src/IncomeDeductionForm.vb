@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class IncomeDeductionForm
+Partial Public Class frmHtsB03x01f
     Inherits frmHtsTreePageBase
 
 #Region "プロパティ"
