@@ -1,4 +1,4 @@
-Partial Public Class IncomeTaxDetailForm
+Partial Public Class frmHtsB06x01_2
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
@@ -12,7 +12,7 @@ Partial Public Class IncomeTaxDetailForm
         Dim appearance30 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim appearance35 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim SheetToolTipDataCollection2 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(IncomeTaxDetailForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB06x01_2))
         Dim appearance31 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim SheetToolTipDataCollection1 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
         Dim appearance26 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance

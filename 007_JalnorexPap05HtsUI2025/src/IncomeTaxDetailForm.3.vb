@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.ElTabelle
 
 Imports Jalnorex.Pap05.Hts.Data2025
-Partial Public Class IncomeTaxDetailForm
+Partial Public Class frmHtsB06x01_2
     Inherits frmHtsTreePageBase
 
 #Region "定数"

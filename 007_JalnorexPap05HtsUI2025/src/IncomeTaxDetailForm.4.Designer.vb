@@ -15,7 +15,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 #Region "フォームコード"
 
-Partial Public Class IncomeTaxDetailForm
+Partial Public Class frmHtsB06x01_2
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

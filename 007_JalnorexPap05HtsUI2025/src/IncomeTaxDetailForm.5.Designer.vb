@@ -1,4 +1,4 @@
-Partial Class IncomeTaxDetailForm
+Partial Class frmHtsB06x01_2
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents grpKoteiGuide As Framework.UI.JalnorexGroupBox

@@ -1,4 +1,4 @@
-Partial Class IncomeTaxDetailForm
+Partial Class frmHtsB06x01_2
     Inherits frmHtsTreePageBase
 
     Friend WithEvents shtKanbenHo1 As Framework.UI.JalnorexSheetEx

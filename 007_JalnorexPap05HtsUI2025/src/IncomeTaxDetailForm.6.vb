@@ -10,7 +10,7 @@ Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Editors
 Imports Gsk.Common.UI
 
-Partial Public Class IncomeTaxDetailForm
+Partial Public Class frmHtsB06x01_2
     Inherits frmHtsTreePageBase
 
 #Region "定数"

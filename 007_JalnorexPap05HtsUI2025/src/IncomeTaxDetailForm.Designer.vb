@@ -1,4 +1,4 @@
-Partial Public Class IncomeTaxDetailForm
+Partial Public Class frmHtsB06x01_2
     Inherits frmHtsTreePageBase
 
     '''<summary>

@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 <ClassVersionAttribute("11.4.0")> _
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class IncomeTaxDetailForm
+Partial Public Class frmHtsB06x01_2
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナで必要です。

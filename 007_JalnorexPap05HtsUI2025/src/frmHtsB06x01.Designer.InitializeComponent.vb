@@ -1,4 +1,4 @@
-Partial Public Class IncomeTaxDetailForm
+Partial Public Class frmHtsB06x01_2
     Inherits frmHtsTreePageBase
 
 #Region " Windows フォーム デザイナーで生成されたコード "
@@ -8,7 +8,7 @@ Partial Public Class IncomeTaxDetailForm
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart6()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(IncomeTaxDetailForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB06x01_2))
         Dim Appearance92 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance113 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance114 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()

@@ -4,7 +4,7 @@ Imports Infragistics.Win
 Imports Infragistics.Win.UltraWinTabControl
 Imports System.ComponentModel
 
-Partial Public Class IncomeTaxDetailForm
+Partial Public Class frmHtsB06x01_2
     Inherits frmHtsTreePageBase
 
 #Region "InitializeComponent"

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.ElTabelle
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class IncomeTaxDetailForm
+Partial Public Class frmHtsB06x01_2
     Inherits frmHtsTreePageBase
 
     'デフォルト行数
