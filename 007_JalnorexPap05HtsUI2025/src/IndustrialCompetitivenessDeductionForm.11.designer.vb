@@ -1,4 +1,4 @@
-Partial Public Class IndustrialCompetitivenessDeductionForm
+Partial Public Class frmHtsB06x06f
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

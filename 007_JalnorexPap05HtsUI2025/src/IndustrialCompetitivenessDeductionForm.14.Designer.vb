@@ -1,4 +1,4 @@
-Partial Public Class IndustrialCompetitivenessDeductionForm
+Partial Public Class frmHtsB06x06f
     Inherits frmHtsTreePageBase
 
     ''注意:  以下為 Windows Form 設計工具 所需的程序

@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway
 Imports Jalnorex.Pap05.Common.Data
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class IndustrialCompetitivenessDeductionForm
+Partial Public Class frmHtsB06x06f
     Inherits frmHtsTreePageBase
 
 #Region " フィールド"

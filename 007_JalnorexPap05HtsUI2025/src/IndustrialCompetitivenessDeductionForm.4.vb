@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI
 Imports GrapeCity.Win.BaseGrid
-Partial Public Class IndustrialCompetitivenessDeductionForm
+Partial Public Class frmHtsB06x06f
     Inherits frmHtsTreePageBase
 
 #Region "[データ設定]"

@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class IndustrialCompetitivenessDeductionForm
+Partial Public Class frmHtsB06x06f
     Inherits frmHtsTreePageBase
 
 #Region "Function"

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Partial Public Class IndustrialCompetitivenessDeductionForm
+Partial Public Class frmHtsB06x06f
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

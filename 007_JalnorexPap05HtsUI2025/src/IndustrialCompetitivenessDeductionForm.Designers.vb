@@ -1,4 +1,4 @@
-Partial Class IndustrialCompetitivenessDeductionForm
+Partial Class frmHtsB06x06f
     Inherits frmHtsTreePageBase
 
 End Class

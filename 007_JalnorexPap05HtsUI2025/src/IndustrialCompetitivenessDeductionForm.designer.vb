@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework
 <Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.2")>
-Partial Class IndustrialCompetitivenessDeductionForm
+Partial Class frmHtsB06x06f
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Private components As System.ComponentModel.IContainer
