@@ -1,4 +1,4 @@
-Partial Class KintoShokyakuForm
+Partial Class frmHtsB16x06_2
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblTitle As Jalnorex.Pap05.Framework.UI.JalnorexLabel

@@ -10,7 +10,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Hts.UI2025.HtsCommon
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class KintoShokyakuForm
+Partial Public Class frmHtsB16x06_2
     Inherits frmHtsTreePageBase
 
     Dim KubunNumberSub As List(Of Object)

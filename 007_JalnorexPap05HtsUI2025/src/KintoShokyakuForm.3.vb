@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports GrapeCity.Win.ElTabelle
-Partial Public Class KintoShokyakuForm
+Partial Public Class frmHtsB16x06_2
     Inherits frmHtsTreePageBase
 
 #Region "共通変数の宣言"

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI2025.HtsCommon
 Imports GrapeCity.Win.ElTabelle.Editors
 
-Partial Public Class KintoShokyakuForm
+Partial Public Class frmHtsB16x06_2
     Inherits frmHtsTreePageBase
 
 #Region "変数"

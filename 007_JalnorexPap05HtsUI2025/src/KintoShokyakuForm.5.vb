@@ -10,7 +10,7 @@ Imports Jalnorex.Pap05.Common.Share
 Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway
 Imports Jalnorex.Pap05.Gsk.Data
 
-Partial Public Class KintoShokyakuForm
+Partial Public Class frmHtsB16x06_2
     Inherits frmHtsTreePageBase
 
 #Region "定数定義"

@@ -1,7 +1,7 @@
 Imports GrapeCity.Win.ElTabelle
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
-Partial Public Class KintoShokyakuForm
+Partial Public Class frmHtsB16x06_2
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblNo26 As Jalnorex.Pap05.Framework.UI.JalnorexLabel

@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Framework.UI
 
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class KintoShokyakuForm
+Partial Public Class frmHtsB16x06_2
     Inherits frmHtsTreePageBase
 
 #Region "キー押下イベント"

@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway
 Imports GrapeCity.Win.ElTabelle
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class KintoShokyakuForm
+Partial Public Class frmHtsB16x06_2
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。
