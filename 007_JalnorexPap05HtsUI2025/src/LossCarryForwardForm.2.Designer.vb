@@ -1,4 +1,4 @@
-Partial Class LossCarryForwardForm
+Partial Class frmHtsB11x01x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Public Class LossCarryForwardForm
+Partial Public Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
 #Region " Windows フォーム デザイナーで生成されたコード "

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Partial Public Class LossCarryForwardForm
+Partial Public Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

@@ -13,7 +13,7 @@ Imports Infragistics.Win.UltraWinTree
 Imports Infragistics.Win.UltraWinTree.UltraTree
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 
-Partial Public Class LossCarryForwardForm
+Partial Public Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -1,4 +1,4 @@
-Partial Public Class LossCarryForwardForm
+Partial Public Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -6,7 +6,7 @@ Partial Public Class LossCarryForwardForm
         Dim Appearance97 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance154 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim SheetToolTipDataCollection11 As Framework.Data.SheetToolTipDataCollection = New Framework.Data.SheetToolTipDataCollection
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(LossCarryForwardForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB11x01x02))
         Dim Appearance96 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance94 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance95 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance

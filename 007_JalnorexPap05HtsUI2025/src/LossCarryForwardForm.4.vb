@@ -6,7 +6,7 @@ Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class LossCarryForwardForm
+Partial Public Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
     ''' <summary>申告書インプットデータプロパティ</summary>

@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Gsk.UI.ServiceGateway
 Imports Jalnorex.Pap05.Framework.Report.Engine
 Imports Jalnorex.Pap05.Framework.UI.Flip
 
-Partial Public Class LossCarryForwardForm
+Partial Public Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

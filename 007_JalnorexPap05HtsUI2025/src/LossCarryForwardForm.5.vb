@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class LossCarryForwardForm
+Partial Public Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
 #Region " メンバー定数宣言 "

@@ -16,7 +16,7 @@ Imports Jalnorex.Pap05.Common.Runtime.Xml
 '*********************************************************************************
 #End Region
 
-Partial Public Class LossCarryForwardForm
+Partial Public Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
 #Region "  Private 変数  "

@@ -1,4 +1,4 @@
-Partial Class LossCarryForwardForm
+Partial Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
     Private resulttextgaku(1) As Framework.UI.UIUtil.TextState

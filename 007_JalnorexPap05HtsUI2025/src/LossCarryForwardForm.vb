@@ -10,7 +10,7 @@ Imports Jalnorex.Pap05.Framework.Report.Engine
 Imports Jalnorex.Pap05.Hts.Data2025
 
 <ClassVersionAttribute("11.4.1")> _
-Partial Public Class LossCarryForwardForm
+Partial Public Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
     ''' <summary>

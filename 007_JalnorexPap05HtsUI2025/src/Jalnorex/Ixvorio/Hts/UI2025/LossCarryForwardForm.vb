@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class LossCarryForwardForm
+Partial Public Class frmHtsB11x01x02
     Inherits frmHtsTreePageBase
 
 #Region " コントロール定義 "
