@@ -1,4 +1,4 @@
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsShinkokushoYoteiInputTreePageBase
 
     Friend WithEvents lblBiko As Jalnorex.Pap05.Framework.UI.JalnorexLabel

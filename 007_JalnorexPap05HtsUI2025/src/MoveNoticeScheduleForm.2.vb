@@ -11,7 +11,7 @@ Imports Jalnorex.Pap05.Gsk.Data
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

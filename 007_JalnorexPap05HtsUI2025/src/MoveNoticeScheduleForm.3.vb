@@ -2,7 +2,7 @@ Imports GrapeCity.Win.Input
 Imports Jalnorex.Pap05.Framework.UI
 
 
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits Global.Jalnorex.Pap05.Hts.UI2025.frmHtsShinkokushoYoteiInputTreePageBase
 
 

@@ -1,4 +1,4 @@
-Partial Class MoveNoticeScheduleForm
+Partial Class frmHtsY06x04x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsShinkokushoYoteiInputTreePageBase
 
     Friend WithEvents lblJuJimushoKasho As Jalnorex.Pap05.Framework.UI.JalnorexLabel

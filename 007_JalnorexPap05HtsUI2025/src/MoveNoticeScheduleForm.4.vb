@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.UI.Event
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Library.Helper
 
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region "Componenets Designer"

@@ -1,4 +1,4 @@
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
     Friend WithEvents txtTsuki08 As Framework.UI.JalnorexNumericEditor

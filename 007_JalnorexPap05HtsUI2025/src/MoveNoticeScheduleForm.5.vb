@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 

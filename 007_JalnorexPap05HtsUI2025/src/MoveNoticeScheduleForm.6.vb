@@ -9,7 +9,7 @@ Imports CBUtil = Common2.Data.CommonBaseUtil
 Imports CBUI = Common2.UI.CommonBaseUI
 Imports Common2.Data
 
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region " 変数宣言 "

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナーで必要です。

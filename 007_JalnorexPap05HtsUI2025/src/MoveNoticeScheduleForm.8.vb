@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.Library.NullReplace
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
     Private Sub SetDataY06x04x03ShuKbn(optshuKbn As Object)

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsShinkokushoYoteiInputTreePageBase
 
 

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 <ClassVersionAttribute("10.0.0")> _
-Partial Public Class MoveNoticeScheduleForm
+Partial Public Class frmHtsY06x04x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
     ''' <summary>

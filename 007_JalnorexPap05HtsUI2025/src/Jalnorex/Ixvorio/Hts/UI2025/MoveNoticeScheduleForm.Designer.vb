@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Class MoveNoticeScheduleForm
+Partial Class frmHtsY06x04x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsShinkokushoYoteiInputTreePageBase
 
     Friend WithEvents txtSpecialShuUnderCalcDown As Framework.UI.JalnorexResultNumericEditor
