@@ -1,4 +1,4 @@
-Partial Public Class PaymentDetailPage
+Partial Public Class frmHtsC06x05x05
 	Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

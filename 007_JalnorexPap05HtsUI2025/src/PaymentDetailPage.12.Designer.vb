@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Class PaymentDetailPage
+Partial Class frmHtsC06x05x05
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナーで生成されたコード"
@@ -112,7 +112,7 @@ Partial Class PaymentDetailPage
         Me.Controls.Add(Me.pnlChinshakuCalc)
         Me.Controls.Add(Me.lblFrmTitle)
         Me.Controls.Add(Me.grpKoteiGuide)
-        Me.Name = "PaymentDetailPage"
+        Me.Name = "frmHtsC06x05x05"
         Me.ReportClassName = New String() {"HtsC06x05x05Edit"}
         Me.Size = New System.Drawing.Size(856, 595)
         Me.Controls.SetChildIndex(Me.grpKoteiGuide, 0)

@@ -1,4 +1,4 @@
-Partial Public Class PaymentDetailPage
+Partial Public Class frmHtsC06x05x05
   Inherits frmHtsTreePageBase
 
   Friend WithEvents txtShiYoto08 As Framework.UI.JalnorexMultiLineTextBox

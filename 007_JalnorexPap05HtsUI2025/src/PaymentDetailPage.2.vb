@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.UI.Control
 Imports GrapeCity.Win.MultiRow
 Imports Hts.UI.ServiceGateway2025
 
-Partial Public Class PaymentDetailPage
+Partial Public Class frmHtsC06x05x05
 	Inherits frmHtsTreePageBase
 
 #Region " Windows フォーム デザイナで生成されたコード "

@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class PaymentDetailPage
+Partial Public Class frmHtsC06x05x05
     Inherits frmHtsTreePageBase
 
 #Region " コントロール "

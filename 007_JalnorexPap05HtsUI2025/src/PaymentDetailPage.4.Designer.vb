@@ -5,7 +5,7 @@ Imports GrapeCity.Win.BaseGrid
 Imports GrapeCity.Win.Input
 Imports GrapeCity.Win.WorkBook
 
-Partial Class PaymentDetailPage
+Partial Class frmHtsC06x05x05
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtUketoriFrom04 As Framework.UI.JalnorexDateTimeEditor3

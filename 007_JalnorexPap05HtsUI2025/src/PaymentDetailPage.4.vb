@@ -9,7 +9,7 @@ Imports Microsoft.Office.Interop
 Imports Jalnorex.Pap05.Common2.UI
 Imports Jalnorex.Pap05.Common2.Data
 
-Partial Public Class PaymentDetailPage
+Partial Public Class frmHtsC06x05x05
     Inherits frmHtsTreePageBase
 
 #Region "プロパティ"

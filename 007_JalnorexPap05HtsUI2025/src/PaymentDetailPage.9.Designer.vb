@@ -1,4 +1,4 @@
-Partial Class PaymentDetailPage
+Partial Class frmHtsC06x05x05
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -1,4 +1,4 @@
-Partial Class PaymentDetailPage
+Partial Class frmHtsC06x05x05
     Inherits frmHtsTreePageBase
 
     Public Sub New()

@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.UI.Navigation
 Imports Jalnorex.Pap05.Framework.Library
 
 <Jalnorex.Pap05.Framework.Library.Attribute.ClassVersion("1.4.1")>
-Partial Public Class PaymentDetailPage
+Partial Public Class frmHtsC06x05x05
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。
