@@ -1,4 +1,4 @@
-Partial Class PublicTrustPaymentDetailForm
+Partial Class frmHtsB14x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>

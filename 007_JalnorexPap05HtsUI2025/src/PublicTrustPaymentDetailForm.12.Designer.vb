@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Partial Public Class PublicTrustPaymentDetailForm
+Partial Public Class frmHtsB14x02
 	Inherits frmHtsTreePageBase
 #Region "Windows フォーム デザイナで生成されたコード "
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart9()

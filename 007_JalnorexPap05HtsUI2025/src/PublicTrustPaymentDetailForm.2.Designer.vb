@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class PublicTrustPaymentDetailForm
+Partial Public Class frmHtsB14x02
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtOtherKokugaiKifuGaku As JalnorexNumericEditor

@@ -1,4 +1,4 @@
-Partial Class PublicTrustPaymentDetailForm
+Partial Class frmHtsB14x02
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblKoekiKifuGakuTotal2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel

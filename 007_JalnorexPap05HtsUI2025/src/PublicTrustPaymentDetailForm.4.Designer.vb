@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class PublicTrustPaymentDetailForm
+Partial Public Class frmHtsB14x02
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblKoekiSonkinFusannyuSashihikiTotalNo37 As JalnorexLabel

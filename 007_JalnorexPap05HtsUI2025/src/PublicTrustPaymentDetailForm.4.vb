@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Editors
 
-Partial Public Class PublicTrustPaymentDetailForm
+Partial Public Class frmHtsB14x02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 #Region "Plopertis"

@@ -1,4 +1,4 @@
-Partial Class PublicTrustPaymentDetailForm
+Partial Class frmHtsB14x02
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナで生成されたコード "

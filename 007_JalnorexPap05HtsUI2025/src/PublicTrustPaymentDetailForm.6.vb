@@ -12,7 +12,7 @@ Imports GrapeCity.Win.WorkBook
 Imports System.IO.MemoryStream
 Imports System.Runtime.InteropServices.Marshal
 
-Partial Public Class PublicTrustPaymentDetailForm
+Partial Public Class frmHtsB14x02
     Inherits frmHtsTreePageBase
 #Region "Private Property"
     ''' <summary>

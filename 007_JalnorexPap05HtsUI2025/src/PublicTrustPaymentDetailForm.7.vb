@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class PublicTrustPaymentDetailForm
+Partial Public Class frmHtsB14x02
     Inherits frmHtsTreePageBase
 
 #Region " Methods - SetData "

@@ -1,4 +1,4 @@
-Partial Public Class PublicTrustPaymentDetailForm
+Partial Public Class frmHtsB14x02
     Inherits frmHtsTreePageBase
 
     '''<summary>
@@ -17,7 +17,7 @@ Partial Public Class PublicTrustPaymentDetailForm
         Dim appearance8 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim SheetToolTipDataCollection1 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PublicTrustPaymentDetailForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB14x02))
         Dim appearance12 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim appearance10 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim appearance11 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()

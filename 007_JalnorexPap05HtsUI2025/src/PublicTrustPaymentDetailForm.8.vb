@@ -2,7 +2,7 @@ Imports GrapeCity.Win.ElTabelle
 Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class PublicTrustPaymentDetailForm
+Partial Public Class frmHtsB14x02
     Inherits frmHtsTreePageBase
 
 	Private Sub txtOtherSonkinFusannyuGaku_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOtherSonkinFusannyuGaku.Validated

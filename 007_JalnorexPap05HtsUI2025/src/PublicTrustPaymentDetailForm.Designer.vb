@@ -14,7 +14,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
 #End Region
 
-Partial Public Class PublicTrustPaymentDetailForm
+Partial Public Class frmHtsB14x02
     Inherits frmHtsTreePageBase
 
     Public Sub New()

@@ -12,7 +12,7 @@ Imports Jalnorex.Pap05.Framework.Data
 ''' 画面B14表B02
 ''' </summary>
 <ClassVersionAttribute("11.4.0")>
-Partial Public Class PublicTrustPaymentDetailForm
+Partial Public Class frmHtsB14x02
     Inherits frmHtsTreePageBase
 
     'コンポーネント デザイナのために必要です。
