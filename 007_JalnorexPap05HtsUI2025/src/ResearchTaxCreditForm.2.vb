@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports GrapeCity.Win.Input
 Imports GrapeCity.Win.MultiRow
 Imports System.ComponentModel
-Partial Public Class ResearchTaxCreditForm
+Partial Public Class frmHtsB06x09
     Inherits frmHtsTreePageBase
 
 #Region "Windowsフォーム デザイナーで生成されたコード "

@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class ResearchTaxCreditForm
+Partial Public Class frmHtsB06x09
     Inherits frmHtsTreePageBase
 
 #Region "クラス変数"

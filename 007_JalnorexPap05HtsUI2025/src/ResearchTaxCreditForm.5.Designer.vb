@@ -1,4 +1,4 @@
-Partial Class ResearchTaxCreditForm
+Partial Class frmHtsB06x09
     Inherits frmHtsTreePageBase
 
     Friend WithEvents pnlMain As Framework.UI.JalnorexPanel

@@ -1,4 +1,4 @@
-Partial Class ResearchTaxCreditForm
+Partial Class frmHtsB06x09
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblShikenKenkyuhiNo As Framework.UI.JalnorexLabel

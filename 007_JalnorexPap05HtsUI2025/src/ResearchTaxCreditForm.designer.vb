@@ -1,7 +1,7 @@
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class ResearchTaxCreditForm
+Partial Public Class frmHtsB06x09
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

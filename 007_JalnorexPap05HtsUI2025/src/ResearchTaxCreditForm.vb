@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 
 <ClassVersionAttribute("11.4.1")> _
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class ResearchTaxCreditForm
+Partial Public Class frmHtsB06x09
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

@@ -11,7 +11,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class ResearchTaxCreditForm
+Partial Public Class frmHtsB06x09
     Inherits frmHtsTreePageBase
 
 #Region " Windows Form Designer generated code "
