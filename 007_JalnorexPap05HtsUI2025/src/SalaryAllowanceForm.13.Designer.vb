@@ -1,4 +1,4 @@
-Partial Class SalaryAllowanceForm
+Partial Class frmHtsB06x24
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents lblDai3TekiyoZeigakuKojoGendoGaku2Yen As Jalnorex.Pap05.Framework.UI.JalnorexLabel

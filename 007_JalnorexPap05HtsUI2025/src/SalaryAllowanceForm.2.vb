@@ -7,7 +7,7 @@ Imports GrapeCity.Win.Input
 
 #End Region
 
-Partial Public Class SalaryAllowanceForm
+Partial Public Class frmHtsB06x24
     Inherits frmHtsTreePageBase
 
 #Region "プロパティ"

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
 
-Partial Public Class SalaryAllowanceForm
+Partial Public Class frmHtsB06x24
     Inherits frmHtsTreePageBase
 
     ' ********************************************************************************

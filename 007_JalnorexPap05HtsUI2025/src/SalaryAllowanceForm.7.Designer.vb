@@ -1,4 +1,4 @@
-Partial Class SalaryAllowanceForm
+Partial Class frmHtsB06x24
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -1,4 +1,4 @@
-Partial Public Class SalaryAllowanceForm
+Partial Public Class frmHtsB06x24
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナーで生成されたコード "

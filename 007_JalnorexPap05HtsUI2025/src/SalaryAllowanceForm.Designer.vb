@@ -1,4 +1,4 @@
-Partial Public Class SalaryAllowanceForm
+Partial Public Class frmHtsB06x24
     Inherits frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナーで必要です。

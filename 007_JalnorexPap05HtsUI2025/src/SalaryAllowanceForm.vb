@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.Common
 Imports Jalnorex.Pap05.Hts.Data2025
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class SalaryAllowanceForm
+Partial Public Class frmHtsB06x24
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class SalaryAllowanceForm
+Partial Public Class frmHtsB06x24
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>
