@@ -7,7 +7,7 @@ Imports GrapeCity.Win.ElTabelle
 ''' 法人税申告書の株主等の明細入力ページ
 ''' </summary>
 ''' <remarks></remarks>
-Partial Public Class ShareholderDetailForm
+Partial Public Class frmHtsB02
     Inherits frmHtsTreePageBase
 
     Private ReadOnly Property ShinkokushoInputData() As HtsShinkokushoInputData

@@ -1,4 +1,4 @@
-Partial Class ShareholderDetailForm
+Partial Class frmHtsB02
     Inherits Global.Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents txtDozokuShainHanteiRate As Framework.UI.JalnorexNumericEditor

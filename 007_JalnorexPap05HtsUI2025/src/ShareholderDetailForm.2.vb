@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.Extension
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class ShareholderDetailForm
+Partial Public Class frmHtsB02
     Inherits frmHtsTreePageBase
 
 #Region " メンバー変数 "

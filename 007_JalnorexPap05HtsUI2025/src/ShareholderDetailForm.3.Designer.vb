@@ -1,4 +1,4 @@
-Partial Public Class ShareholderDetailForm
+Partial Public Class frmHtsB02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>

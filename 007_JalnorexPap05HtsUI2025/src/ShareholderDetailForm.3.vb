@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.UIUtil
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class ShareholderDetailForm
+Partial Public Class frmHtsB02
     Inherits frmHtsTreePageBase
 
     Private Sub SetDataB02Meisaix(ByVal isPageSelect As Boolean)        '20250211メソッド名変更

@@ -1,4 +1,4 @@
-Partial Public Class ShareholderDetailForm
+Partial Public Class frmHtsB02
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>
@@ -16,7 +16,7 @@ Partial Public Class ShareholderDetailForm
         Dim appearance8 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim sheetToolTipDataCollection8 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ShareholderDetailForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB02))
         '
         'lblDozokuGiketsukenHanteiRate3
         '

@@ -1,4 +1,4 @@
-Partial Class ShareholderDetailForm
+Partial Class frmHtsB02
     Inherits frmHtsTreePageBase
 
     Friend WithEvents JalnorexLine1 As Jalnorex.Pap05.Framework.UI.JalnorexLine

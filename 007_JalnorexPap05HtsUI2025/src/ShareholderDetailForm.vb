@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 
 <ClassVersionAttribute("10.1.0")> _
-Partial Public Class ShareholderDetailForm
+Partial Public Class frmHtsB02
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Hts.UI2025
 Imports Jalnorex.Pap05.Framework.UI
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class ShareholderDetailForm
+Partial Public Class frmHtsB02
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
