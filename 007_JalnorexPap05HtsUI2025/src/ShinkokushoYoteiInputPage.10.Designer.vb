@@ -1,4 +1,4 @@
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsShinkokushoYoteiInputTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.UI2025.HtsCommon
 Imports GrapeCity.Win.MultiRow
 
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region "改修完了"

@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Hts.UI2025.HtsCommon
 ''' <summary>
 ''' 予定申告書入力
 ''' </summary>
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region "メンバー変数"

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Class ShinkokushoYoteiInputPage
+Partial Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region " Windows フォーム デザイナで生成されたコード "

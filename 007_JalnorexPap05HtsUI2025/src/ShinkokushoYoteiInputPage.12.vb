@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Hts.Data2025.HtsBasicInfoData
 Imports Jalnorex.Pap05.Hts.Data2025.HtsC20x03Data
 Imports Jalnorex.Pap05.Hts.Data2025.CmmKomonsakiInfoData
 
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region "イベント"

@@ -13,7 +13,7 @@ Imports Infragistics.Win
 ''' <summary>
 '''  別表二十の三画面
 ''' </summary>
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 

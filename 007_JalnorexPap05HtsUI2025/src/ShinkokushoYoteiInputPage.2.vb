@@ -26,7 +26,7 @@ Imports GrapeCity.Win.Input
 Imports GrapeCity.Win.BaseGrid
 Imports System.ComponentModel
 
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region "変数定義"

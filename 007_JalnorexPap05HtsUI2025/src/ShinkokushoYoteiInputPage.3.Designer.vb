@@ -1,4 +1,4 @@
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region " Windows フォーム デザイナーで生成されたコード "

@@ -10,7 +10,7 @@ Imports Jalnorex.Pap05.Hts.UI2025.Utilities
 Imports Jalnorex.Pap05.Hts.Common2025
 
 
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region "デザイナー"

@@ -1,4 +1,4 @@
-Partial Class ShinkokushoYoteiInputPage
+Partial Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region "Designerで管理するコントロール"

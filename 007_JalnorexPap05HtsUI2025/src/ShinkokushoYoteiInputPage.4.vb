@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.Report.Engine
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region " Windows フォーム デザイナで生成されたコード "

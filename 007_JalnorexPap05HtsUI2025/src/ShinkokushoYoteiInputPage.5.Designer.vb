@@ -1,4 +1,4 @@
-Partial Class ShinkokushoYoteiInputPage
+Partial Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
     Friend WithEvents txtJimushoTsukisu As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor

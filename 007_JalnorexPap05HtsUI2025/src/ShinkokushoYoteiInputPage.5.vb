@@ -1,7 +1,7 @@
 Option Strict On
 Option Explicit On
 
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
     <DebuggerStepThrough()>

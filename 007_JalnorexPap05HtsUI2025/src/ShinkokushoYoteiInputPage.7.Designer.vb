@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.Data
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 #Region "Windows フォーム デザイナで生成されたコード "
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()

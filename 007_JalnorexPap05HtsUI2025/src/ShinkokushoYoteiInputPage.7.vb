@@ -10,7 +10,7 @@ Imports Jalnorex.Pap05.Framework.UI.UIUtil
 Imports GrapeCity.Win.Input
 
 #Region "ShinkokushoYoteiInputPage のクラス宣言部"
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region "コンボボックスの操作"

@@ -1,4 +1,4 @@
-Partial Public Class ShinkokushoYoteiInputPage : Inherits frmHtsShinkokushoYoteiInputTreePageBase
+Partial Public Class frmHtsY20x03 : Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
     '''<summary>
     '''デザイナのサポートに必要なメソッドです。

@@ -16,7 +16,7 @@ Imports Microsoft.Office.Interop
 Imports Microsoft.Office.Interop.Excel
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsC21x04JuryogakuIkkatsuHoshuData2025TableAdapters
 
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
     '共通クラスの宣言

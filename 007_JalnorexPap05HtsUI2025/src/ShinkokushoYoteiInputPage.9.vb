@@ -17,7 +17,7 @@ Imports Common2.UI.GrapeCity
 Imports Common2.Data
 Imports Microsoft.Office.Interop
 
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region "内部メソッド"

@@ -3,7 +3,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI
 Imports Common2.UI
 
-Partial Class ShinkokushoYoteiInputPage
+Partial Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
     Friend WithEvents txtKeiriSekininshaName As Jalnorex.Pap05.Framework.UI.JalnorexResultTextEditor

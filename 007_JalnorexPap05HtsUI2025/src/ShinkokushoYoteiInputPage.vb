@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.Data2025
 
 <Global.Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.4.3")>
-Partial Public Class ShinkokushoYoteiInputPage
+Partial Public Class frmHtsY20x03
     Inherits frmHtsShinkokushoYoteiInputTreePageBase
 
 #Region "定数"
