@@ -1,4 +1,4 @@
-Partial Class ShuseiShinkokuTreePage
+Partial Class frmHtsB01Jiyo
     Inherits Global.Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports GrapeCity.Win.Input
 Imports GrapeCity.Win.MultiRow
 
-Partial Public Class ShuseiShinkokuTreePage
+Partial Public Class frmHtsB01Jiyo
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Private ReadOnly Property ResultData As HtsShinkokushoInputData

@@ -1,4 +1,4 @@
-Partial Public Class ShuseiShinkokuTreePage
+Partial Public Class frmHtsB01Jiyo
     Inherits frmHtsTreePageBase
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Public Class ShuseiShinkokuTreePage
+Partial Public Class frmHtsB01Jiyo
     Inherits frmHtsTreePageBase
 
     '注意: 以下のプロシージャは Windows フォーム デザイナに必要です。

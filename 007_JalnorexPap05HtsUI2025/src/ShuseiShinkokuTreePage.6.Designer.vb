@@ -1,4 +1,4 @@
-Partial Class ShuseiShinkokuTreePage
+Partial Class frmHtsB01Jiyo
     Inherits frmHtsTreePageBase
 
 #Region "Windows フォーム デザイナーで生成されたコード "

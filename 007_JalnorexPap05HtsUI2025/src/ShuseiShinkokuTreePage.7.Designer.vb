@@ -1,4 +1,4 @@
-Partial Public Class ShuseiShinkokuTreePage
+Partial Public Class frmHtsB01Jiyo
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Friend WithEvents gpbKoteiGuide As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox

@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Framework.Library
 ''' <remarks></remarks>
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 <Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("10.0.2")> _
-Partial Public Class ShuseiShinkokuTreePage
+Partial Public Class frmHtsB01Jiyo
     Inherits frmHtsTreePageBase
 
     'Windows フォーム デザイナで必要です。
