@@ -5,7 +5,7 @@ Imports Infragistics.Win
 Imports Jalnorex.Pap05.Framework.Library.ServiceGateway
 Imports Jalnorex.Pap05.Framework.Library
 
-Partial Public Class SpecialDeductionForm
+Partial Public Class frmHtsB06x06
     Inherits frmHtsTreePageBase
 
     '-----------------------------------------------------------------

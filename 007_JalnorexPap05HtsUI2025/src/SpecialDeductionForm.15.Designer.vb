@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework
 
-Partial Class SpecialDeductionForm
+Partial Class frmHtsB06x06
 	Inherits frmHtsTreePageBase
 
     '''<summary>

@@ -11,7 +11,7 @@ Imports Infragistics.Win.UltraWinTabControl
 Imports Infragistics.Win.UltraWinTree
 
 
-Partial Public Class SpecialDeductionForm
+Partial Public Class frmHtsB06x06
     Inherits frmHtsTreePageBase
 
 #Region "コントロールの初期化"

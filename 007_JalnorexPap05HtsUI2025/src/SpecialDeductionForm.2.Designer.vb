@@ -1,4 +1,4 @@
-Partial Class SpecialDeductionForm
+Partial Class frmHtsB06x06
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Public Sub New()

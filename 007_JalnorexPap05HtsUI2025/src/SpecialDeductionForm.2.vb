@@ -17,7 +17,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Common.UI2025
 Imports Jalnorex.Pap05.Conversion2025
 
-Partial Public Class SpecialDeductionForm
+Partial Public Class frmHtsB06x06
     Inherits frmHtsTreePageBase
 #Region " Windows フォーム デザイナによって生成されたコード "
 

@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Framework.Library
 '********************************************************************************
 '機能：申告税額の計算フォーム
 '********************************************************************************
-Partial Public Class SpecialDeductionForm
+Partial Public Class frmHtsB06x06
     Inherits frmHtsTreePageBase
 
 

@@ -9,7 +9,7 @@ Imports Jalnorex.Pap05.Framework.Library.DataObjectReference
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Hts.Data2025
 
-Partial Public Class SpecialDeductionForm
+Partial Public Class frmHtsB06x06
   Inherits frmHtsTreePageBase
 
   ''' <summary>

@@ -6,7 +6,7 @@ Imports Jalnorex.Pap05.Hts.UI2023
 Imports Infragistics.Win
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class SpecialDeductionForm
+Partial Public Class frmHtsB06x06
     Inherits frmHtsTreePageBase
 
 #Region " Get "

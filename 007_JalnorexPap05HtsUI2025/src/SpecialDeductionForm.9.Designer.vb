@@ -1,5 +1,5 @@
 Option Explicit On
-Partial Public Class SpecialDeductionForm
+Partial Public Class frmHtsB06x06
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

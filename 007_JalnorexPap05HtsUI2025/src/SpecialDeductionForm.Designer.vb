@@ -1,5 +1,5 @@
 <Jalnorex.Pap05.Framework.Library.Attribute.ClassVersion("11.4.1")>
-Partial Class SpecialDeductionForm
+Partial Class frmHtsB06x06
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 	'Windows フォーム デザイナで必要です。

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Partial Public Class SpecialDeductionForm
+Partial Public Class frmHtsB06x06
     Inherits frmHtsTreePageBase
 
     '''<summary>

@@ -1,4 +1,4 @@
-Partial Class SpecialDeductionForm
+Partial Class frmHtsB06x06
     Inherits frmHtsTreePageBase
 
 End Class

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class SpecialDeductionForm
+Partial Public Class frmHtsB06x06
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
