@@ -7,7 +7,7 @@ Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.Input
-Partial Public Class SubsidyDeductionForm
+Partial Public Class frmHtsC06x05x02x04
     Inherits frmHtsTreePageBase
 
 #Region "プロパティ"

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class SubsidyDeductionForm
+Partial Public Class frmHtsC06x05x02x04
     Inherits frmHtsTreePageBase
 
     '============================================================================

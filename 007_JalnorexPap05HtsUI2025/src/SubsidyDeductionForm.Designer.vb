@@ -1,4 +1,4 @@
-Partial Class SubsidyDeductionForm
+Partial Class frmHtsC06x05x02x04
     Inherits frmHtsTreePageBase
 
     Friend WithEvents lblTokuteiKabuChoboKojoGakuEn As Jalnorex.Pap05.Framework.UI.JalnorexLabel

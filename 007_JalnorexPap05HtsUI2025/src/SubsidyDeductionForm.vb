@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 
 <ClassVersionAttribute("11.1.0")>
-Partial Public Class SubsidyDeductionForm
+Partial Public Class frmHtsC06x05x02x04
     Inherits frmHtsTreePageBase
 
     ''' <summary>

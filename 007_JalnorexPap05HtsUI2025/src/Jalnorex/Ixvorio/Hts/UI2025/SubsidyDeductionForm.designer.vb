@@ -3,7 +3,7 @@ Imports Infragistics.Win
 Imports Infragistics.Win.Misc
 Imports Jalnorex.Pap05.Framework.UI
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Class SubsidyDeductionForm
+Partial Class frmHtsC06x05x02x04
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
@@ -13,7 +13,7 @@ Partial Class SubsidyDeductionForm
     Private Sub InitializeComponent()
         Dim Appearance24 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim SheetToolTipDataCollection1 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SubsidyDeductionForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsC06x05x02x04))
         Dim SheetToolTipDataCollection2 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection
         Dim Appearance12 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
