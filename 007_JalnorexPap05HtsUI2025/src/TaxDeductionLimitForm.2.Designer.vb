@@ -1,4 +1,4 @@
-Partial Class TaxDeductionLimitForm
+Partial Class frmHtsB06x12
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 'NOTE: 以下のプロシージャは Windows フォーム デザイナで必要です。

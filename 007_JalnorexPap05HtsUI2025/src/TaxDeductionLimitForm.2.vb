@@ -8,7 +8,7 @@ Imports GrapeCity.Win.ElTabelle
 'ソース名称/ SCREEN_ID             : TaxDeductionLimitForm
 'ソース名称/ SCREEN_NAME           : 特別試験研究費特定税額控除に関する計算書
 #End Region
-Partial Public Class TaxDeductionLimitForm
+Partial Public Class frmHtsB06x12
     Inherits frmHtsTreePageBase
 
 #Region "内部プロパティ"

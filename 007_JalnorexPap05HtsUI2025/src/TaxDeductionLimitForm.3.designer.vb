@@ -15,7 +15,7 @@ Imports Common.Libraries.CommonCodeUtils
 Imports Common.Libraries.CommonFunctions
 Imports Common.Libraries.JpBcCalendarUtils
 
-Partial Public Class TaxDeductionLimitForm
+Partial Public Class frmHtsB06x12
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

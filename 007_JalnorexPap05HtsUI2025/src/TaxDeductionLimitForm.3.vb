@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Hts.Data2025.HtsB06x12Meisai2Data
 Imports Jalnorex.Pap05.Hts.Data2025.HtsShinkokushoInputData
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Public Class TaxDeductionLimitForm
+Partial Public Class frmHtsB06x12
     Inherits frmHtsTreePageBase
 
     Private Sub txtTokiHojinzeigaku_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTokiHojinzeigaku.Enter

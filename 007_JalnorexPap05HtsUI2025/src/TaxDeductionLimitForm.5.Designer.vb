@@ -1,4 +1,4 @@
-Partial Public Class TaxDeductionLimitForm
+Partial Public Class frmHtsB06x12
     Inherits frmHtsTreePageBase
 
     Friend WithEvents pnlMain As Jalnorex.Pap05.Framework.UI.JalnorexPanel

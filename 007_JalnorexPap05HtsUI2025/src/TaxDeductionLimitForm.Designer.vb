@@ -1,5 +1,5 @@
 Imports Jalnorex.Pap05.Framework.UI
-Partial Public Class TaxDeductionLimitForm
+Partial Public Class frmHtsB06x12
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     '''<summary>
@@ -9,7 +9,7 @@ Partial Public Class TaxDeductionLimitForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim SheetToolTipDataCollection1 As Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection = New Jalnorex.Pap05.Framework.Data.SheetToolTipDataCollection()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TaxDeductionLimitForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHtsB06x12))
         Dim Appearance22 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance23 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance20 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()

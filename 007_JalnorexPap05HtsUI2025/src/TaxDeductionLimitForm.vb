@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class TaxDeductionLimitForm
+Partial Public Class frmHtsB06x12
     Inherits frmHtsTreePageBase
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。

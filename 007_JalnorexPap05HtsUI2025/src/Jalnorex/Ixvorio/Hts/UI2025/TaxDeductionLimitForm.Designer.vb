@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Class TaxDeductionLimitForm
+Partial Class frmHtsB06x12
     Inherits frmHtsTreePageBase
 
     '''<summary>
