@@ -1,4 +1,4 @@
-Partial Public Class TaxDeductionLimitForm2
+Partial Public Class frmHtsB10x08
     Inherits frmHtsTreePageBase
 
     Friend WithEvents txtShahoSonkinShahoKeihiGaku As Framework.UI.JalnorexNumericEditor

@@ -5,7 +5,7 @@ Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 ''' <summary>
 ''' 別表十(八)の画面クラスです
 ''' </summary>
-Partial Public Class TaxDeductionLimitForm2
+Partial Public Class frmHtsB10x08
     Inherits frmHtsTreePageBase
 
     ''' <summary>

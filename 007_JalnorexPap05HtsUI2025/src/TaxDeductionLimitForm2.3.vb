@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Hts.Data2025.HtsB10x08Data
 Imports GrapeCity.Win.ElTabelle
 
-Partial Public Class TaxDeductionLimitForm2
+Partial Public Class frmHtsB10x08
     Inherits frmHtsTreePageBase
 
     ''' <summary>

@@ -1,4 +1,4 @@
-Partial Class TaxDeductionLimitForm2
+Partial Class frmHtsB10x08
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()> _

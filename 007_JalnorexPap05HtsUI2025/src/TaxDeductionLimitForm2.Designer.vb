@@ -1,4 +1,4 @@
-Partial Public Class TaxDeductionLimitForm2
+Partial Public Class frmHtsB10x08
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Public Sub New()

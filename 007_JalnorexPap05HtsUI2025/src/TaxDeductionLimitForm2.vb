@@ -2,7 +2,7 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports GrapeCity.Win.ElTabelle
 
 <ClassVersion("11.4.0")> _
-Partial Public Class TaxDeductionLimitForm2
+Partial Public Class frmHtsB10x08
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'Windows フォーム デザイナーで必要です。

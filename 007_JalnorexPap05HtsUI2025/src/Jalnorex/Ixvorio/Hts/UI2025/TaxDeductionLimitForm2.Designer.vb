@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Hts.UI2025
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class TaxDeductionLimitForm2
+Partial Public Class frmHtsB10x08
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。

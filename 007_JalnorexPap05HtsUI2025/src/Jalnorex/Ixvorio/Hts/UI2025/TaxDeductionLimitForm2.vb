@@ -4,7 +4,7 @@ Imports GrapeCity.Win.ElTabelle.Editors
 Imports GrapeCity.Win.Input
 
 Namespace Global.Jalnorex.Pap05.Hts.UI2025
-Partial Public Class TaxDeductionLimitForm2
+Partial Public Class frmHtsB10x08
     Inherits frmHtsTreePageBase
 
 #Region " 定数 "
