@@ -1,4 +1,4 @@
-Partial Public Class TaxLossCarryoverForm
+Partial Public Class frmHtsB16x10
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です

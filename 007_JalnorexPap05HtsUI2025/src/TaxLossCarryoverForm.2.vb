@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Gsk.Data
 
-Partial Public Class TaxLossCarryoverForm
+Partial Public Class frmHtsB16x10
     Inherits frmHtsTreePageBase
 
 #Region " Windows Form Designer generated code "

@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.Library
 Imports Jalnorex.Pap05.Hts.Data2025
 Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
-Partial Public Class TaxLossCarryoverForm
+Partial Public Class frmHtsB16x10
     Inherits frmHtsTreePageBase
 
 #Region " 結果・ヘッダー・明細項目データセット "

@@ -1,6 +1,6 @@
 Imports Jalnorex.Pap05.Framework.UI
 
-Partial Class TaxLossCarryoverForm
+Partial Class frmHtsB16x10
     Inherits frmHtsTreePageBase
 
 End Class

@@ -1,4 +1,4 @@
-Partial Class TaxLossCarryoverForm
+Partial Class frmHtsB16x10
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 End Class

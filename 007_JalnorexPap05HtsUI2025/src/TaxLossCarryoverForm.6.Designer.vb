@@ -1,4 +1,4 @@
-Partial Public Class TaxLossCarryoverForm
+Partial Public Class frmHtsB16x10
     Inherits frmHtsTreePageBase
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。

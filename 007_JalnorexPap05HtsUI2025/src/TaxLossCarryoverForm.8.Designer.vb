@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class TaxLossCarryoverForm
+Partial Public Class frmHtsB16x10
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
 	'フォームは Windows フォーム デザイナで必要です。

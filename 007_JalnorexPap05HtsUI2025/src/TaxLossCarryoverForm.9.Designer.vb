@@ -1,4 +1,4 @@
-Partial Public Class TaxLossCarryoverForm
+Partial Public Class frmHtsB16x10
     Inherits frmHtsTreePageBase
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,5 +1,5 @@
 <Jalnorex.Pap05.Framework.Library.Attribute.ClassVersionAttribute("11.1.0")>
-Partial Public Class TaxLossCarryoverForm
+Partial Public Class frmHtsB16x10
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
     Private DataMeisaiNaibuIDList() As Integer
