@@ -47,19 +47,36 @@ Namespace Pap05.Framework.UI
         ''' <summary>The ground colour the designer recorded apart from BackColor (Empty: none).</summary>
         Public Property BackColor_ As Color
 
+        ''' <summary>True while the base paints ground and border, which the justified text is drawn over.</summary>
+        Private m_HidingText As Boolean
+
+        Public Overrides Property Text As String
+            Get
+                Return If(m_HidingText, String.Empty, MyBase.Text)
+            End Get
+            Set(ByVal value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            Dim text As String = If(Me.Text, String.Empty)
+            Dim text As String = If(MyBase.Text, String.Empty)
             If Not m_JustifyFull OrElse text.Length < 2 OrElse text.Contains(vbLf) Then
                 MyBase.OnPaint(e)
                 Return
             End If
-            ' Each character gets an equal cell between the paddings.
-            Dim left As Integer = m_JustifyPaddingLeft
+            m_HidingText = True
+            Try
+                MyBase.OnPaint(e)
+            Finally
+                m_HidingText = False
+            End Try
+            ' Each character gets its own width; the rest of the width is shared out between them.
             Dim width As Integer = Me.ClientSize.Width - m_JustifyPaddingLeft - m_JustifyPaddingRight
-            Dim color As Color = If(Me.Enabled, Me.ForeColor, SystemColors.GrayText)
+            Dim color As Color = PaintForeColor()
             Dim charWidths As Integer() = text.Select(Function(c) TextRenderer.MeasureText(e.Graphics, c.ToString(), Me.Font, Size.Empty, TextFormatFlags.NoPadding).Width).ToArray()
-            Dim gap As Single = If(text.Length > 1, CSng(width - charWidths.Sum()) / (text.Length - 1), 0)
-            Dim x As Single = left
+            Dim gap As Single = CSng(width - charWidths.Sum()) / (text.Length - 1)
+            Dim x As Single = m_JustifyPaddingLeft
             For i As Integer = 0 To text.Length - 1
                 Dim cell As New Rectangle(CInt(x), 0, charWidths(i), Me.ClientSize.Height)
                 TextRenderer.DrawText(e.Graphics, text(i).ToString(), Me.Font, cell, color, TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPadding)

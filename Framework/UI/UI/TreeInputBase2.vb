@@ -99,7 +99,7 @@ Namespace Pap05.Framework.UI
         ''' </summary>
         Protected Sub NodeAdd(ByVal key As String, ByVal name As String, ByVal tab1 As String, ByVal tab2 As String, ByVal tab3 As String, _
                               ByVal style As NodeStyle?, ByVal state As CheckState, ByVal parentKey As String, ByVal isChild As Boolean)
-            Dim parent As UltraTreeNode = If(isChild AndAlso Not String.IsNullOrEmpty(parentKey), FindNode(treBase.Nodes, parentKey), Nothing)
+            Dim parent As UltraTreeNode = If(isChild AndAlso Not String.IsNullOrEmpty(parentKey), treBase.GetNodeByKey(parentKey), Nothing)
             Dim nodes As TreeNodesCollection = If(parent Is Nothing, treBase.Nodes, parent.Nodes)
             Dim node As UltraTreeNode = nodes.Add(key, name)
             node.Tag = String.Join(",", {tab1, tab2, tab3})
@@ -142,23 +142,30 @@ Namespace Pap05.Framework.UI
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
-        Private Sub treBase_BeforeActivate(ByVal sender As Object, ByVal e As CancelableNodeEventArgs) Handles treBase.BeforeActivate
-            If m_CurrentPage Is Nothing OrElse PageClass(e.TreeNode) = String.Empty OrElse e.TreeNode.Key = CurrentKey() Then Return
+        Private Sub treBase_NodeMouseClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs) Handles treBase.NodeMouseClick
+            ' A click picks the node's page even where the tree's settings keep the mouse from selecting.
+            If e.Button = MouseButtons.Left AndAlso e.Node IsNot treBase.SelectedNode Then treBase.ActiveNode = TryCast(e.Node, UltraTreeNode)
+        End Sub
+
+        Private Sub treBase_BeforeSelect(ByVal sender As Object, ByVal e As TreeViewCancelEventArgs) Handles treBase.BeforeSelect
+            Dim node As UltraTreeNode = TryCast(e.Node, UltraTreeNode)
+            If m_CurrentPage Is Nothing OrElse PageClass(node) = String.Empty OrElse node.Key = CurrentKey() Then Return
             If Not m_CurrentPage.PageBeforeSelect() Then e.Cancel = True
         End Sub
 
-        Private Sub treBase_AfterActivate(ByVal sender As Object, ByVal e As NodeEventArgs) Handles treBase.AfterActivate
-            Dim className As String = PageClass(e.TreeNode)
-            If className = String.Empty OrElse e.TreeNode.Key = CurrentKey() Then Return
-            Dim page As TreePageBase2 = GetPage(e.TreeNode.Key, className)
+        Private Sub treBase_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles treBase.AfterSelect
+            Dim node As UltraTreeNode = TryCast(e.Node, UltraTreeNode)
+            Dim className As String = PageClass(node)
+            If className = String.Empty OrElse node.Key = CurrentKey() Then Return
+            Dim page As TreePageBase2 = GetPage(node.Key, className)
             If page Is Nothing Then Return
             Dim previous As TreePageBase2 = m_CurrentPage
             page.Visible = True
             page.BringToFront()
             m_CurrentPage = page
             If previous IsNot Nothing AndAlso previous IsNot page Then previous.Visible = False
-            m_Recent.Remove(e.TreeNode.Key)
-            m_Recent.Add(e.TreeNode.Key)
+            m_Recent.Remove(node.Key)
+            m_Recent.Add(node.Key)
             DropOldPages()
             page.PageAfterSelect()
         End Sub
@@ -214,15 +221,6 @@ Namespace Pap05.Framework.UI
         Private Shared Function PageClass(ByVal node As UltraTreeNode) As String
             If node Is Nothing OrElse node.Tag Is Nothing Then Return String.Empty
             Return CStr(node.Tag).Split(","c)(0).Trim()
-        End Function
-
-        Private Shared Function FindNode(ByVal nodes As TreeNodesCollection, ByVal key As String) As UltraTreeNode
-            For Each node As UltraTreeNode In nodes
-                If node.Key = key Then Return node
-                Dim found As UltraTreeNode = FindNode(node.Nodes, key)
-                If found IsNot Nothing Then Return found
-            Next
-            Return Nothing
         End Function
 
     End Class
