@@ -151,3 +151,72 @@ INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES (
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('ID_Msg_ShoriEnd', 0, '処理が終了しました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('MsgShuseishinkokuHenko', 0, '修正申告に変更します。よろしいですか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Zai_Err_DifferenceJigyoNendo', 4, '入力内容に誤りがあります。');
+
+-- ---------------------------------------------------------------------------------------------------
+-- The suite's other programs (stand-ins in stubs/) for the sample client: financial accounting (Zai),
+-- consumption tax (Shz) and depreciation (Gsk) hold the client in the same fiscal year.
+-- ---------------------------------------------------------------------------------------------------
+INSERT INTO M_CmmKomonsakiShoriKbn (JimushoID, NaibuID, SubSystemID, DataVersion, subsystemUseFlg, FromJigyoNendo, ToJigyoNendo, LastUpdateUserID, LastUpdateTime)
+VALUES ('0001', 1, 'Zai', 2025, 1, '2025-04-01', '2026-03-31', 'user01', '2025-04-01');
+INSERT INTO M_CmmKomonsakiShoriKbn (JimushoID, NaibuID, SubSystemID, DataVersion, subsystemUseFlg, FromJigyoNendo, ToJigyoNendo, LastUpdateUserID, LastUpdateTime)
+VALUES ('0001', 1, 'Shz', 2025, 1, '2025-04-01', '2026-03-31', 'user01', '2025-04-01');
+INSERT INTO M_CmmKomonsakiShoriKbn (JimushoID, NaibuID, SubSystemID, DataVersion, subsystemUseFlg, FromJigyoNendo, ToJigyoNendo, LastUpdateUserID, LastUpdateTime)
+VALUES ('0001', 1, 'Gsk', 2025, 1, '2025-04-01', '2026-03-31', 'user01', '2025-04-01');
+
+-- Financial accounting: the client's accounts (TaishakuKbn 0 debit side, 1 credit side; SonekiKbn 1 profit and loss)
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 111, '現金預金', '111', 1001, '正', 0, 0, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 132, '売掛金', '132', 1004, '正', 0, 0, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 136, '短期貸付金', '136', 1008, '正', 0, 0, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 211, '建物', '211', 1101, '正', 0, 0, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 311, '買掛金', '311', 2001, '正', 1, 0, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 341, '未払法人税等', '341', 2010, '正', 1, 0, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 521, '資本金', '521', 3001, '正', 1, 0, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 523, '資本準備金', '523', 3002, '正', 1, 0, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 531, '繰越利益剰余金', '531', 3010, '正', 1, 0, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 611, '売上高', '611', 4005, '正', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 612, '売上値引戻り高', '612', 4006, '負', 0, 1, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 621, '仕入高', '621', 4101, '正', 0, 1, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 721, '給料手当', '721', 4201, '正', 0, 1, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 730, '減価償却費', '730', 4201, '正', 0, 1, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 736, '貸倒引当金繰入額', '736', 4201, '正', 0, 1, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 747, '交際費', '747', 4201, '正', 0, 1, 'user01', '2025-04-01');
+INSERT INTO M_ZaiKamoku (JimushoID, NaibuID, KamokuCode, KamokuHyojiName, NaibuCode, ShukeiCode, SeifuKbn, TaishakuKbn, SonekiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 920, '法人税、住民税及び事業税', '920', 4901, '正', 0, 1, 'user01', '2025-04-01');
+
+-- Financial accounting: monthly totals; the balance-sheet accounts' opening balances stand in the month
+-- before the fiscal year, the profit-and-loss accounts are booked quarterly
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 111, '2025-03-01', 18000000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 132, '2025-03-01', 9500000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 136, '2025-03-01', 2000000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 211, '2025-03-01', 25000000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 311, '2025-03-01', 0, 6500000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 341, '2025-03-01', 0, 1800000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 521, '2025-03-01', 0, 10000000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 523, '2025-03-01', 0, 5000000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 531, '2025-03-01', 0, 31200000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 132, '2025-09-01', 31000000, 29500000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 132, '2026-03-01', 32000000, 31200000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 341, '2025-05-01', 1800000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 341, '2026-03-01', 0, 2300000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 611, '2025-06-01', 0, 29000000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 611, '2025-09-01', 0, 31000000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 611, '2025-12-01', 0, 30000000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 611, '2026-03-01', 0, 32000000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 612, '2025-12-01', 1200000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 621, '2025-06-01', 17000000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 621, '2025-09-01', 18500000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 621, '2025-12-01', 18000000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 621, '2026-03-01', 19500000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 721, '2025-06-01', 6000000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 721, '2025-09-01', 6000000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 721, '2025-12-01', 7500000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 721, '2026-03-01', 6000000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 730, '2026-03-01', 1450000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 211, '2026-03-01', 0, 1450000);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 736, '2026-03-01', 180000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 747, '2025-09-01', 620000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 747, '2026-03-01', 780000, 0);
+INSERT INTO T_ZaiGetsujiZandaka (JimushoID, NaibuID, KamokuCode, Tsuki, KarikataKingaku, KashikataKingaku) VALUES ('0001', 1, 920, '2026-03-01', 2300000, 0);
+
+-- Consumption tax: the sample client's taxable period (the fiscal year)
+INSERT INTO T_ShzKazeiKikan (JimushoID, NaibuID, FromKazeiKikan, ToKazeiKikan, KazeiHyojunGaku78, KazeiHyojunGaku624, KojoTaishoShiireZeigaku, ChukanNofuZeigaku, ChukanNofuJotoWarigaku, LastUpdateUserID, LastUpdateTime)
+VALUES ('0001', 1, '2025-04-01', '2026-03-31', 118400500, 2000300, 6240000, 1500000, 423000, 'user01', '2025-04-01');

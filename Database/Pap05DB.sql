@@ -9235,3 +9235,59 @@ CREATE TABLE T_FwkVersionControl (
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, SubSystemID, DataVersion)
 );
+
+-- ---------------------------------------------------------------------------------------------------
+-- Tables of the suite's other programs that the stand-ins in stubs/ read (the programs themselves are
+-- not part of this repository): financial accounting (Zai), consumption tax (Shz), depreciation (Gsk).
+-- ---------------------------------------------------------------------------------------------------
+
+-- Financial accounting: the client's accounts. NaibuCode is the suite-wide code of what an account is
+-- (521 capital, 132 accounts receivable, ...), ShukeiCode the statement line it is summed into, SeifuKbn
+-- its sign there (正 adds, 負 subtracts). TaishakuKbn 0: debit-side account, 1: credit-side account;
+-- SonekiKbn 1: profit-and-loss account, 0: balance-sheet account.
+CREATE TABLE M_ZaiKamoku (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    KamokuCode INT NOT NULL,
+    KamokuHyojiName NVARCHAR(40) NULL,
+    NaibuCode NVARCHAR(10) NULL,
+    ShukeiCode INT NULL,
+    SeifuKbn NVARCHAR(1) NULL,
+    TaishakuKbn INT NOT NULL,
+    SonekiKbn BIT NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, KamokuCode)
+);
+
+-- Financial accounting: debit and credit totals of an account in a month (Tsuki: the month's first day).
+-- A balance-sheet account's months before the fiscal year carry its opening balance.
+CREATE TABLE T_ZaiGetsujiZandaka (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    KamokuCode INT NOT NULL,
+    Tsuki DATETIME NOT NULL,
+    KarikataKingaku DECIMAL(19,4) NOT NULL,
+    KashikataKingaku DECIMAL(19,4) NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, KamokuCode, Tsuki)
+);
+
+-- Consumption tax: a client's figures of one taxable period: the tax bases at the standard (7.8 %) and
+-- reduced (6.24 %) rates, the deductible input tax, and the interim payments of consumption tax and of
+-- local consumption tax (transfer portion).
+CREATE TABLE T_ShzKazeiKikan (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    FromKazeiKikan DATETIME NOT NULL,
+    ToKazeiKikan DATETIME NOT NULL,
+    KazeiHyojunGaku78 DECIMAL(19,4) NULL,
+    KazeiHyojunGaku624 DECIMAL(19,4) NULL,
+    KojoTaishoShiireZeigaku DECIMAL(19,4) NULL,
+    ChukanNofuZeigaku DECIMAL(19,4) NULL,
+    ChukanNofuJotoWarigaku DECIMAL(19,4) NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, FromKazeiKikan)
+);
