@@ -141,8 +141,25 @@ Namespace Infragistics.Win.UltraWinTree
         End Property
     End Class
 
+    Public Class NodeEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property TreeNode As UltraTreeNode
+        Public Sub New(node As UltraTreeNode)
+            TreeNode = node
+        End Sub
+    End Class
+
+    Public Class CancelableNodeEventArgs
+        Inherits System.ComponentModel.CancelEventArgs
+        Public ReadOnly Property TreeNode As UltraTreeNode
+        Public Sub New(node As UltraTreeNode)
+            TreeNode = node
+        End Sub
+    End Class
+
     ''' <summary>
-    ''' Tree of nodes (a Windows Forms tree view): selecting a node raises BeforeSelect (cancellable) and AfterSelect;
+    ''' Tree of nodes (a Windows Forms tree view): making a node the active (selected) one raises BeforeActivate, which may
+    ''' cancel it, and AfterActivate;
     ''' nodes whose override asks for a check box show one; SelectType.None on the tree's override keeps the mouse from selecting.
     ''' </summary>
     Public Class UltraTree
@@ -153,6 +170,9 @@ Namespace Infragistics.Win.UltraWinTree
 
         Public Property NodeConnectorColor As Color
         Public Property ImageTransparentColor As Color
+
+        Public Event BeforeActivate As EventHandler(Of CancelableNodeEventArgs)
+        Public Event AfterActivate As EventHandler(Of NodeEventArgs)
 
         Public Sub New()
             HideSelection = False
@@ -191,7 +211,17 @@ Namespace Infragistics.Win.UltraWinTree
 
         Protected Overrides Sub OnBeforeSelect(e As TreeViewCancelEventArgs)
             If e.Action = TreeViewAction.ByMouse AndAlso _override.SelectionType = SelectType.None Then e.Cancel = True
+            If Not e.Cancel AndAlso TypeOf e.Node Is UltraTreeNode Then
+                Dim args As New CancelableNodeEventArgs(DirectCast(e.Node, UltraTreeNode))
+                RaiseEvent BeforeActivate(Me, args)
+                e.Cancel = args.Cancel
+            End If
             If Not e.Cancel Then MyBase.OnBeforeSelect(e)
+        End Sub
+
+        Protected Overrides Sub OnAfterSelect(e As TreeViewEventArgs)
+            MyBase.OnAfterSelect(e)
+            If TypeOf e.Node Is UltraTreeNode Then RaiseEvent AfterActivate(Me, New NodeEventArgs(DirectCast(e.Node, UltraTreeNode)))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -356,6 +386,35 @@ Namespace Infragistics.Win.UltraWinTabControl
 End Namespace
 
 Namespace Infragistics.Win.UltraWinEditors
+
+    ''' <summary>Picture box: shows Image (an Image, or Nothing) scaled into the box when ScaleImage asks for it.</summary>
+    Public Class UltraPictureBox
+        Inherits PictureBox
+
+        Private _scaleImage As ScaleImage
+
+        Public Property BorderShadowColor As Color
+        Public Property ImageTransparentColor As Color
+
+        Public Shadows Property Image As Object
+            Get
+                Return MyBase.Image
+            End Get
+            Set(value As Object)
+                MyBase.Image = TryCast(value, Image)
+            End Set
+        End Property
+
+        Public Property ScaleImage As ScaleImage
+            Get
+                Return _scaleImage
+            End Get
+            Set(value As ScaleImage)
+                _scaleImage = value
+                SizeMode = If(value = CType(0, ScaleImage), PictureBoxSizeMode.Normal, PictureBoxSizeMode.Zoom)
+            End Set
+        End Property
+    End Class
 
     ''' <summary>Check box (a Windows Forms check box) with an appearance.</summary>
     Public Class UltraCheckEditor

@@ -366,6 +366,21 @@ Namespace GrapeCity.Win.ElTabelle
         [Normal] = 1
     End Enum
 
+    Public Enum CellLocation
+        [BottomRight] = 0
+    End Enum
+
+    Public Enum CellInfo
+        [ColorAndPattern] = 0
+        [BackColor] = 1
+    End Enum
+
+    Public Enum AlignHorizontal
+        [Left] = 0
+        [Right] = 1
+        [Center] = 2
+    End Enum
+
 End Namespace
 
 Namespace GrapeCity.Win.ElTabelle.Editors

@@ -4,6 +4,7 @@ Imports System.Globalization
 Namespace GrapeCity.Win.Input
 
     ''' <summary>Number pattern (.NET custom pattern such as "##,###,##0") with sign texts, the text of zero and of no value.</summary>
+    <Serializable()>
     Public Class NumberFormat
         Public ReadOnly Property Digit As String
         Public ReadOnly Property PositivePrefix As String

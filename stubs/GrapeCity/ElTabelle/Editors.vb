@@ -1,0 +1,191 @@
+' Stand-in for the GrapeCity ElTabelle sheet library (GrapeCity.Win.ElTabelle.Editors): the cell types of a sheet.
+Imports System.Globalization
+
+Namespace GrapeCity.Win.ElTabelle.Editors
+
+    ''' <summary>Cell type: turns a cell value into the text shown and the typed text back into a value.</summary>
+    <Serializable()>
+    Public Class Editor
+        Public Property [ReadOnly] As Boolean
+        Public Property MaxLength As Integer
+        Public Property ImeMode As ImeMode = ImeMode.NoControl
+
+        ''' <summary>The edit box while the cell is being edited, else Nothing.</summary>
+        <NonSerialized()> Friend EditBox As TextBox
+
+        ''' <summary>Text in the edit box while the cell is being edited.</summary>
+        Public Property Text As String
+            Get
+                Return If(EditBox Is Nothing, "", EditBox.Text)
+            End Get
+            Set(value As String)
+                If EditBox IsNot Nothing Then EditBox.Text = value
+            End Set
+        End Property
+
+        Public Property CursorPosition As Integer
+            Get
+                Return If(EditBox Is Nothing, 0, EditBox.SelectionStart)
+            End Get
+            Set(value As Integer)
+                If EditBox IsNot Nothing Then EditBox.SelectionStart = value
+            End Set
+        End Property
+
+        Public Property SelectionLength As Integer
+            Get
+                Return If(EditBox Is Nothing, 0, EditBox.SelectionLength)
+            End Get
+            Set(value As Integer)
+                If EditBox IsNot Nothing Then EditBox.SelectionLength = value
+            End Set
+        End Property
+
+        Public Overridable Function DisplayText(value As Object) As String
+            Return If(value Is Nothing OrElse IsDBNull(value), "", value.ToString())
+        End Function
+
+        Public Overridable Function EditText(value As Object) As String
+            Return DisplayText(value)
+        End Function
+
+        ''' <summary>The value of the typed text; False when it can't be one.</summary>
+        Public Overridable Function TryParse(text As String, ByRef value As Object) As Boolean
+            If MaxLength > 0 AndAlso text.Length > MaxLength Then text = text.Substring(0, MaxLength)
+            value = If(text = "", Nothing, text)
+            Return True
+        End Function
+
+        Public Overridable ReadOnly Property IsRightAligned As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+    End Class
+
+    <Serializable()>
+    Public Class TextEditor
+        Inherits Editor
+    End Class
+
+    ''' <summary>Number pattern of a number cell; same parts as the input boxes' number pattern.</summary>
+    <Serializable()>
+    Public Class NumberFormat
+        Inherits GrapeCity.Win.Input.NumberFormat
+        Public Sub New(digit As String, positivePrefix As String, positiveSuffix As String, negativePrefix As String,
+                       negativeSuffix As String, zero As String, null As String)
+            MyBase.New(digit, positivePrefix, positiveSuffix, negativePrefix, negativeSuffix, zero, null)
+        End Sub
+    End Class
+
+    ''' <summary>Number cell: a Decimal shown in DisplayFormat (or Format), typed as a plain number within MinValue and MaxValue.</summary>
+    <Serializable()>
+    Public Class NumberEditor
+        Inherits Editor
+
+        Public Property Format As NumberFormat = New NumberFormat("#########0", "", "", "-", "", "", "")
+        Public Property DisplayFormat As NumberFormat
+        Public Property MaxValue As Decimal = 999999999999D
+        Public Property MinValue As Decimal = -999999999999D
+
+        Public Overrides Function DisplayText(value As Object) As String
+            If value Is Nothing OrElse IsDBNull(value) OrElse TypeOf value Is String AndAlso CStr(value) = "" Then Return If(DisplayFormat, Format).Format(Nothing)
+            Return If(DisplayFormat, Format).Format(Convert.ToDecimal(value, CultureInfo.InvariantCulture))
+        End Function
+
+        Public Overrides Function EditText(value As Object) As String
+            If value Is Nothing OrElse IsDBNull(value) OrElse TypeOf value Is String AndAlso CStr(value) = "" Then Return ""
+            Return Convert.ToDecimal(value, CultureInfo.InvariantCulture).ToString(CultureInfo.InvariantCulture)
+        End Function
+
+        Public Overrides Function TryParse(text As String, ByRef value As Object) As Boolean
+            Dim t = text.Replace(",", "").Trim()
+            If t = "" Then
+                value = Nothing
+                Return True
+            End If
+            Dim d As Decimal
+            If Not Decimal.TryParse(t, NumberStyles.Number, CultureInfo.InvariantCulture, d) Then Return False
+            value = Math.Round(Math.Max(MinValue, Math.Min(MaxValue, d)), Format.DecimalDigits, MidpointRounding.AwayFromZero)
+            Return True
+        End Function
+
+        Public Overrides ReadOnly Property IsRightAligned As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>Mask cell; the value is the text typed.</summary>
+    <Serializable()>
+    Public Class MaskEditor
+        Inherits Editor
+    End Class
+
+    ''' <summary>Check box cell: the value is True or False, toggled by Space.</summary>
+    <Serializable()>
+    Public Class CheckBoxEditor
+        Inherits Editor
+
+        Public Overrides Function DisplayText(value As Object) As String
+            Return If(value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso CBool(value), "☑", "☐")
+        End Function
+    End Class
+
+    ''' <summary>Item of a combo cell: the text shown and the value behind it.</summary>
+    <Serializable()>
+    Public Class ComboItem
+        Public Property Text As String
+        Public Property Value As Object
+        Public Property Description As String
+
+        Public Sub New(text As String)
+            Me.Text = text
+            Me.Value = text
+        End Sub
+
+        Public Overrides Function ToString() As String
+            Return Text
+        End Function
+    End Class
+
+    ''' <summary>Combo cell: typed text picks the item of that text; the cell value is the item's value.</summary>
+    <Serializable()>
+    Public Class ComboBoxEditor
+        Inherits Editor
+
+        Public ReadOnly Property Items As New List(Of ComboItem)
+        Public Property Editable As Boolean
+
+        Public Overrides Function DisplayText(value As Object) As String
+            Dim item = Items.FirstOrDefault(Function(i) Object.Equals(i.Value, value))
+            Return If(item IsNot Nothing, item.Text, MyBase.DisplayText(value))
+        End Function
+
+        Public Overrides Function TryParse(text As String, ByRef value As Object) As Boolean
+            Dim item = Items.FirstOrDefault(Function(i) i.Text = text)
+            If item IsNot Nothing Then
+                value = item.Value
+                Return True
+            End If
+            If Not Editable AndAlso text <> "" Then Return False
+            Return MyBase.TryParse(text, value)
+        End Function
+    End Class
+
+    <Serializable()>
+    Public Class SuperiorComboEditor
+        Inherits ComboBoxEditor
+
+        Public Property DropDownItemsStyle As DropDownItemsStyle
+        Public Property ItemHeight As Integer
+        Public Property ImageWidth As Integer
+        Public Property DescriptionWidth As Integer
+    End Class
+
+    Public Class DropOpenEventArgs
+        Inherits System.ComponentModel.CancelEventArgs
+    End Class
+
+End Namespace
