@@ -9291,3 +9291,38 @@ CREATE TABLE T_ShzKazeiKikan (
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, FromKazeiKikan)
 );
+
+-- Depreciation: the client's asset ledger as a fiscal year (FromJigyoNendo) opens, by the schedule 16 form the
+-- asset goes on (Beppyo 16x1 straight-line, 16x2 declining balance, 16x4 lease, 16x6 deferred asset, 16x7 small
+-- asset expensed at once, 16x8 lump-sum assets of one fiscal year). TaiyoNensu: useful life in years;
+-- KikanTsukisu: lease term or amortization period in months (none: a deferred asset amortized at will);
+-- ShokyakuRitsu, HoshoRitsu, KaiteiShokyakuRitsu: the rate, the guarantee rate and the revised rate of the
+-- declining-balance method, KaiteiShutokuGaku its revised cost once reached; KishuBokaGaku: book value at the
+-- year's start; TokiShokyakuGaku: depreciation booked in the year; ZenkiKurikoshiChokaGaku: excess
+-- depreciation carried from earlier years.
+CREATE TABLE M_GskShisan (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    FromJigyoNendo DATETIME NOT NULL,
+    ShisanNo INT NOT NULL,
+    Beppyo NVARCHAR(10) NOT NULL,
+    ShisanShuruiName NVARCHAR(40) NULL,
+    KozoName NVARCHAR(40) NULL,
+    SaimokuName NVARCHAR(40) NULL,
+    ShutokuDate DATETIME NOT NULL,
+    KyoyoDate DATETIME NULL,
+    ShutokuGaku DECIMAL(19,4) NOT NULL,
+    TaiyoNensu INT NULL,
+    KikanTsukisu INT NULL,
+    ShokyakuRitsu DECIMAL(9,5) NULL,
+    HoshoRitsu DECIMAL(9,5) NULL,
+    KaiteiShokyakuRitsu DECIMAL(9,5) NULL,
+    KaiteiShutokuGaku DECIMAL(19,4) NULL,
+    ZankaHoshoGaku DECIMAL(19,4) NULL,
+    KishuBokaGaku DECIMAL(19,4) NOT NULL,
+    TokiShokyakuGaku DECIMAL(19,4) NOT NULL,
+    ZenkiKurikoshiChokaGaku DECIMAL(19,4) NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, FromJigyoNendo, ShisanNo)
+);
