@@ -373,7 +373,7 @@ Namespace GrapeCity.Win.ElTabelle
             If Protect AndAlso IsLocked(col, row) Then Return False
             Dim d = DataAt(col, row, False)
             If d IsNot Nothing AndAlso Not d.CanActivate Then Return False
-            Return Not EffectiveEditor(col, row).ReadOnly AndAlso EditType <> EditType.None
+            Return Not EffectiveEditor(col, row).ReadOnly
         End Function
 
         Friend Sub SetValue(col As Integer, row As Integer, value As Object, byUser As Boolean)

@@ -117,16 +117,30 @@ Namespace GrapeCity.Win.Input
         End Sub
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
-            Dim action As KeyActions
-            If ShortcutsEnabled AndAlso Shortcuts IsNot Nothing AndAlso Shortcuts.Find(keyData, action) Then
-                Select Case action
-                    Case KeyActions.NextControl
-                        Return ExitByKey(If((keyData And Keys.Shift) = Keys.Shift, ExitKeys.ShiftEnter, ExitKeys.Enter), True)
-                    Case KeyActions.PreviousControl
-                        Return ExitByKey(If((keyData And Keys.Shift) = Keys.Shift, ExitKeys.ShiftEnter, ExitKeys.Enter), False)
-                End Select
+            Return DoShortcut(keyData) OrElse MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+        ''' <summary>A key no command processing took (where the key loop skips it) still starts its shortcut.</summary>
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If Not e.Handled AndAlso DoShortcut(e.KeyData) Then
+                e.Handled = True
+                e.SuppressKeyPress = True
             End If
-            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Sub
+
+        ''' <summary>Starts the action of the key's shortcut; True when it did one.</summary>
+        Private Function DoShortcut(keyData As Keys) As Boolean
+            Dim action As KeyActions
+            If Not ShortcutsEnabled OrElse Shortcuts Is Nothing OrElse Not Shortcuts.Find(keyData, action) Then Return False
+            Dim key = If((keyData And Keys.Shift) = Keys.Shift, ExitKeys.ShiftEnter, ExitKeys.Enter)
+            Select Case action
+                Case KeyActions.NextControl
+                    Return ExitByKey(key, True)
+                Case KeyActions.PreviousControl
+                    Return ExitByKey(key, False)
+            End Select
+            Return False
         End Function
 
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
