@@ -139,11 +139,21 @@ Namespace Pap05.Framework.UI
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
             Dim key As Keys = keyData And Keys.KeyCode
-            If key >= Keys.F1 AndAlso key <= Keys.F12 AndAlso (keyData And (Keys.Control Or Keys.Alt)) = Keys.None Then
+            If key >= Keys.F1 AndAlso key <= Keys.F12 AndAlso (keyData And (Keys.Control Or Keys.Alt)) = Keys.None AndAlso Not FocusedOwnsKey(keyData) Then
                 If m_Function IsNot Nothing Then m_Function.PerformKey(key - Keys.F1 + 1, (keyData And Keys.Shift) = Keys.Shift)
                 Return True
             End If
             Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+        ''' <summary>True when the focused control keeps this key for itself (a sheet's edit key).</summary>
+        Private Function FocusedOwnsKey(ByVal keyData As Keys) As Boolean
+            Dim active As Control = Me.ActiveControl
+            While TypeOf active Is ContainerControl AndAlso DirectCast(active, ContainerControl).ActiveControl IsNot Nothing
+                active = DirectCast(active, ContainerControl).ActiveControl
+            End While
+            Dim owner As IOwnKeys = TryCast(active, IOwnKeys)
+            Return owner IsNot Nothing AndAlso owner.OwnsKey(keyData)
         End Function
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
