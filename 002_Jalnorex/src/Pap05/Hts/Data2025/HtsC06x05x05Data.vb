@@ -1,0 +1,157 @@
+Imports Jalnorex.Pap05.Framework.Data
+
+Namespace Pap05.Hts.Data2025
+
+    ''' <summary>
+    ''' Typed DataSet of M_HtsC06x05x05, with the columns its callers and its Dac read and write.
+    ''' </summary>
+    <Serializable()>
+    Partial Public Class HtsC06x05x05Data
+        Inherits Global.System.Data.DataSet
+
+        Public Sub New()
+            MyBase.New("HtsC06x05x05Data")
+            Me.Tables.Add(New M_HtsC06x05x05DataTable())
+        End Sub
+
+        Public ReadOnly Property M_HtsC06x05x05() As M_HtsC06x05x05DataTable
+            Get
+                Return CType(Me.Tables("M_HtsC06x05x05"), M_HtsC06x05x05DataTable)
+            End Get
+        End Property
+
+        <Serializable()>
+        Public Class M_HtsC06x05x05DataTable
+            Inherits TypedDataTable(Of M_HtsC06x05x05Row)
+
+            Public Sub New()
+                MyBase.New("M_HtsC06x05x05")
+                Me.Columns.Add("JimushoID", GetType(String))
+                Me.Columns.Add("NaibuID", GetType(Integer))
+                Me.Columns.Add("JigyoYoshikiKbn", GetType(String))
+                Me.Columns.Add("ShiharaiChinshakuTotal", GetType(Decimal))
+                Me.Columns.Add("UketoriChinshakuTotal", GetType(Decimal))
+                Me.Columns.Add("SashihikiChinshakuTotal", GetType(Decimal))
+            End Sub
+
+            Public Function NewM_HtsC06x05x05Row() As M_HtsC06x05x05Row
+                Return CType(Me.NewRow(), M_HtsC06x05x05Row)
+            End Function
+
+            Public Sub AddM_HtsC06x05x05Row(ByVal row As M_HtsC06x05x05Row)
+                Me.Rows.Add(row)
+            End Sub
+
+        End Class
+
+        Public Class M_HtsC06x05x05Row
+            Inherits Global.System.Data.DataRow
+
+            Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+                MyBase.New(rb)
+            End Sub
+
+            Public Property JimushoID() As String
+                Get
+                    Return NStr(Me("JimushoID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
+            Public Property NJimushoID() As Object
+                Get
+                    Return Me("JimushoID")
+                End Get
+                Set(ByVal value As Object)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
+            Public Property NaibuID() As Integer
+                Get
+                    Return NInt(Me("NaibuID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property NNaibuID() As Object
+                Get
+                    Return Me("NaibuID")
+                End Get
+                Set(ByVal value As Object)
+                    Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property JigyoYoshikiKbn() As String
+                Get
+                    Return NStr(Me("JigyoYoshikiKbn"))
+                End Get
+                Set(ByVal value As String)
+                    Me("JigyoYoshikiKbn") = value
+                End Set
+            End Property
+
+            Public Property ShiharaiChinshakuTotal() As Decimal
+                Get
+                    Return NDec(Me("ShiharaiChinshakuTotal"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("ShiharaiChinshakuTotal") = value
+                End Set
+            End Property
+
+            Public Property NShiharaiChinshakuTotal() As Object
+                Get
+                    Return Me("ShiharaiChinshakuTotal")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ShiharaiChinshakuTotal") = value
+                End Set
+            End Property
+
+            Public Property UketoriChinshakuTotal() As Decimal
+                Get
+                    Return NDec(Me("UketoriChinshakuTotal"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("UketoriChinshakuTotal") = value
+                End Set
+            End Property
+
+            Public Property NUketoriChinshakuTotal() As Object
+                Get
+                    Return Me("UketoriChinshakuTotal")
+                End Get
+                Set(ByVal value As Object)
+                    Me("UketoriChinshakuTotal") = value
+                End Set
+            End Property
+
+            Public Property SashihikiChinshakuTotal() As Decimal
+                Get
+                    Return NDec(Me("SashihikiChinshakuTotal"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("SashihikiChinshakuTotal") = value
+                End Set
+            End Property
+
+            Public Property NSashihikiChinshakuTotal() As Object
+                Get
+                    Return Me("SashihikiChinshakuTotal")
+                End Get
+                Set(ByVal value As Object)
+                    Me("SashihikiChinshakuTotal") = value
+                End Set
+            End Property
+
+        End Class
+
+    End Class
+
+End Namespace

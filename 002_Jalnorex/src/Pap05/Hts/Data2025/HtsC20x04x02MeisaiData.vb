@@ -1,0 +1,167 @@
+Imports Jalnorex.Pap05.Framework.Data
+
+Namespace Pap05.Hts.Data2025
+
+    ''' <summary>
+    ''' Typed DataSet of M_HtsC20x04x02Meisai, with the columns its callers and its Dac read and write.
+    ''' </summary>
+    <Serializable()>
+    Partial Public Class HtsC20x04x02MeisaiData
+        Inherits Global.System.Data.DataSet
+
+        Public Sub New()
+            MyBase.New("HtsC20x04x02MeisaiData")
+            Me.Tables.Add(New M_HtsC20x04x02MeisaiDataTable())
+        End Sub
+
+        Public ReadOnly Property M_HtsC20x04x02Meisai() As M_HtsC20x04x02MeisaiDataTable
+            Get
+                Return CType(Me.Tables("M_HtsC20x04x02Meisai"), M_HtsC20x04x02MeisaiDataTable)
+            End Get
+        End Property
+
+        <Serializable()>
+        Public Class M_HtsC20x04x02MeisaiDataTable
+            Inherits TypedDataTable(Of M_HtsC20x04x02MeisaiRow)
+
+            Public Sub New()
+                MyBase.New("M_HtsC20x04x02Meisai")
+                Me.Columns.Add("ShikuchosonName", GetType(String))
+                Me.Columns.Add("JugyoshaSu", GetType(Decimal))
+                Me.Columns.Add("ShikuchosonCode", GetType(String))
+                Me.Columns.Add("AnbunKokuzeiKojoGendogaku", GetType(Decimal))
+                Me.Columns.Add("Zeiritsu", GetType(Decimal))
+                Me.Columns.Add("ShichosonZeiKojoGendogaku", GetType(Decimal))
+                Me.Columns.Add("HoseigoJugyoshaSu", GetType(Decimal))
+            End Sub
+
+            Public Function NewM_HtsC20x04x02MeisaiRow() As M_HtsC20x04x02MeisaiRow
+                Return CType(Me.NewRow(), M_HtsC20x04x02MeisaiRow)
+            End Function
+
+            Public Sub AddM_HtsC20x04x02MeisaiRow(ByVal row As M_HtsC20x04x02MeisaiRow)
+                Me.Rows.Add(row)
+            End Sub
+
+        End Class
+
+        Public Class M_HtsC20x04x02MeisaiRow
+            Inherits Global.System.Data.DataRow
+
+            Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+                MyBase.New(rb)
+            End Sub
+
+            Public Property ShikuchosonName() As String
+                Get
+                    Return NStr(Me("ShikuchosonName"))
+                End Get
+                Set(ByVal value As String)
+                    Me("ShikuchosonName") = value
+                End Set
+            End Property
+
+            Public Property JugyoshaSu() As Decimal
+                Get
+                    Return NDec(Me("JugyoshaSu"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("JugyoshaSu") = value
+                End Set
+            End Property
+
+            Public Property NJugyoshaSu() As Object
+                Get
+                    Return Me("JugyoshaSu")
+                End Get
+                Set(ByVal value As Object)
+                    Me("JugyoshaSu") = value
+                End Set
+            End Property
+
+            Public Property ShikuchosonCode() As String
+                Get
+                    Return NStr(Me("ShikuchosonCode"))
+                End Get
+                Set(ByVal value As String)
+                    Me("ShikuchosonCode") = value
+                End Set
+            End Property
+
+            Public Property AnbunKokuzeiKojoGendogaku() As Decimal
+                Get
+                    Return NDec(Me("AnbunKokuzeiKojoGendogaku"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("AnbunKokuzeiKojoGendogaku") = value
+                End Set
+            End Property
+
+            Public Property NAnbunKokuzeiKojoGendogaku() As Object
+                Get
+                    Return Me("AnbunKokuzeiKojoGendogaku")
+                End Get
+                Set(ByVal value As Object)
+                    Me("AnbunKokuzeiKojoGendogaku") = value
+                End Set
+            End Property
+
+            Public Property Zeiritsu() As Decimal
+                Get
+                    Return NDec(Me("Zeiritsu"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Zeiritsu") = value
+                End Set
+            End Property
+
+            Public Property NZeiritsu() As Object
+                Get
+                    Return Me("Zeiritsu")
+                End Get
+                Set(ByVal value As Object)
+                    Me("Zeiritsu") = value
+                End Set
+            End Property
+
+            Public Property ShichosonZeiKojoGendogaku() As Decimal
+                Get
+                    Return NDec(Me("ShichosonZeiKojoGendogaku"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("ShichosonZeiKojoGendogaku") = value
+                End Set
+            End Property
+
+            Public Property NShichosonZeiKojoGendogaku() As Object
+                Get
+                    Return Me("ShichosonZeiKojoGendogaku")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ShichosonZeiKojoGendogaku") = value
+                End Set
+            End Property
+
+            Public Property HoseigoJugyoshaSu() As Decimal
+                Get
+                    Return NDec(Me("HoseigoJugyoshaSu"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("HoseigoJugyoshaSu") = value
+                End Set
+            End Property
+
+            Public Property NHoseigoJugyoshaSu() As Object
+                Get
+                    Return Me("HoseigoJugyoshaSu")
+                End Get
+                Set(ByVal value As Object)
+                    Me("HoseigoJugyoshaSu") = value
+                End Set
+            End Property
+
+        End Class
+
+    End Class
+
+End Namespace

@@ -1,0 +1,182 @@
+Imports Jalnorex.Pap05.Framework.Data
+
+Namespace Pap05.Hts.Data2025
+
+    ''' <summary>
+    ''' Typed DataSet of M_HtsJigyoList, with the columns its callers and its Dac read and write.
+    ''' </summary>
+    <Serializable()>
+    Partial Public Class HtsJigyoListData
+        Inherits Global.System.Data.DataSet
+
+        Public Sub New()
+            MyBase.New("HtsJigyoListData")
+            Me.Tables.Add(New M_HtsJigyoListDataTable())
+        End Sub
+
+        Public ReadOnly Property M_HtsJigyoList() As M_HtsJigyoListDataTable
+            Get
+                Return CType(Me.Tables("M_HtsJigyoList"), M_HtsJigyoListDataTable)
+            End Get
+        End Property
+
+        <Serializable()>
+        Public Class M_HtsJigyoListDataTable
+            Inherits TypedDataTable(Of M_HtsJigyoListRow)
+
+            Public Sub New()
+                MyBase.New("M_HtsJigyoList")
+                Me.Columns.Add("JimushoID", GetType(String))
+                Me.Columns.Add("NaibuID", GetType(Integer))
+                Me.Columns.Add("GokeiNenzei", GetType(Decimal))
+                Me.Columns.Add("GokeiTyukanNofu", GetType(Decimal))
+                Me.Columns.Add("GokeiShinkokuNofuUp", GetType(Decimal))
+                Me.Columns.Add("GokeiShinkokuNofuDown", GetType(Decimal))
+                Me.Columns.Add("GokeiMikomiNofu", GetType(Decimal))
+                Me.Columns.Add("GokeiSashihikiNofuUp", GetType(Decimal))
+                Me.Columns.Add("GokeiSashihikiNofuDown", GetType(Decimal))
+                Me.Columns.Add("GokeiRaikiyoteiNofu", GetType(Decimal))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
+            End Sub
+
+            Public Function NewM_HtsJigyoListRow() As M_HtsJigyoListRow
+                Return CType(Me.NewRow(), M_HtsJigyoListRow)
+            End Function
+
+            Public Sub AddM_HtsJigyoListRow(ByVal row As M_HtsJigyoListRow)
+                Me.Rows.Add(row)
+            End Sub
+
+        End Class
+
+        Public Class M_HtsJigyoListRow
+            Inherits Global.System.Data.DataRow
+
+            Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+                MyBase.New(rb)
+            End Sub
+
+            Public Property JimushoID() As String
+                Get
+                    Return NStr(Me("JimushoID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
+            Public Property NaibuID() As Integer
+                Get
+                    Return NInt(Me("NaibuID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property GokeiNenzei() As Decimal
+                Get
+                    Return NDec(Me("GokeiNenzei"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("GokeiNenzei") = value
+                End Set
+            End Property
+
+            Public Property GokeiTyukanNofu() As Decimal
+                Get
+                    Return NDec(Me("GokeiTyukanNofu"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("GokeiTyukanNofu") = value
+                End Set
+            End Property
+
+            Public Property GokeiShinkokuNofuUp() As Decimal
+                Get
+                    Return NDec(Me("GokeiShinkokuNofuUp"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("GokeiShinkokuNofuUp") = value
+                End Set
+            End Property
+
+            Public Property GokeiShinkokuNofuDown() As Decimal
+                Get
+                    Return NDec(Me("GokeiShinkokuNofuDown"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("GokeiShinkokuNofuDown") = value
+                End Set
+            End Property
+
+            Public Property GokeiMikomiNofu() As Decimal
+                Get
+                    Return NDec(Me("GokeiMikomiNofu"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("GokeiMikomiNofu") = value
+                End Set
+            End Property
+
+            Public Property GokeiSashihikiNofuUp() As Decimal
+                Get
+                    Return NDec(Me("GokeiSashihikiNofuUp"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("GokeiSashihikiNofuUp") = value
+                End Set
+            End Property
+
+            Public Property GokeiSashihikiNofuDown() As Decimal
+                Get
+                    Return NDec(Me("GokeiSashihikiNofuDown"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("GokeiSashihikiNofuDown") = value
+                End Set
+            End Property
+
+            Public Property GokeiRaikiyoteiNofu() As Decimal
+                Get
+                    Return NDec(Me("GokeiRaikiyoteiNofu"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("GokeiRaikiyoteiNofu") = value
+                End Set
+            End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
+                End Set
+            End Property
+
+        End Class
+
+    End Class
+
+End Namespace

@@ -1,0 +1,392 @@
+Imports Jalnorex.Pap05.Framework.Data
+
+Namespace Pap05.Common2.Data
+
+    ''' <summary>
+    ''' Typed DataSet of M_CmmZeiritsuTokubetsukuKinto, with the columns its callers and its Dac read and write.
+    ''' </summary>
+    <Serializable()>
+    Partial Public Class CmmZeiritsuTokubetsukuKintoData
+        Inherits Global.System.Data.DataSet
+
+        Public Sub New()
+            MyBase.New("CmmZeiritsuTokubetsukuKintoData")
+            Me.Tables.Add(New M_CmmZeiritsuTokubetsukuKintoDataTable())
+        End Sub
+
+        Public ReadOnly Property M_CmmZeiritsuTokubetsukuKinto() As M_CmmZeiritsuTokubetsukuKintoDataTable
+            Get
+                Return CType(Me.Tables("M_CmmZeiritsuTokubetsukuKinto"), M_CmmZeiritsuTokubetsukuKintoDataTable)
+            End Get
+        End Property
+
+        <Serializable()>
+        Public Class M_CmmZeiritsuTokubetsukuKintoDataTable
+            Inherits TypedDataTable(Of M_CmmZeiritsuTokubetsukuKintoRow)
+
+            Public Sub New()
+                MyBase.New("M_CmmZeiritsuTokubetsukuKinto")
+                Me.Columns.Add("JimushoID", GetType(String))
+                Me.Columns.Add("MeisaiID", GetType(Integer))
+                Me.Columns.Add("TodofukenCode", GetType(String))
+                Me.Columns.Add("ShikuchosonCode", GetType(String))
+                Me.Columns.Add("TokubetsukuKbn", GetType(Boolean))
+                Me.Columns.Add("TekiyoZigyonendoFrom", GetType(Date))
+                Me.Columns.Add("TekiyoZigyonendoTo", GetType(Date))
+                Me.Columns.Add("TekiyoZigyonendoFromHani", GetType(Decimal))
+                Me.Columns.Add("Zeiritsu", GetType(Decimal))
+                Me.Columns.Add("Yoken1Hani", GetType(Decimal))
+                Me.Columns.Add("Yoken1Kingaku", GetType(Decimal))
+                Me.Columns.Add("Yoken1Shurui", GetType(String))
+                Me.Columns.Add("Yoken2Hani", GetType(Decimal))
+                Me.Columns.Add("Yoken2Kingaku", GetType(Decimal))
+                Me.Columns.Add("Yoken2Shurui", GetType(String))
+                Me.Columns.Add("Yoken3Hani", GetType(Decimal))
+                Me.Columns.Add("Yoken3Kingaku", GetType(Decimal))
+                Me.Columns.Add("Yoken3Shurui", GetType(String))
+                Me.Columns.Add("Yoken4Hani", GetType(Decimal))
+                Me.Columns.Add("Yoken4Kingaku", GetType(Decimal))
+                Me.Columns.Add("Yoken4Shurui", GetType(String))
+                Me.Columns.Add("YokenSetsuzokushi", GetType(String))
+                Me.Columns.Add("YokenSetsuzokushi2", GetType(String))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
+                Me.Columns.Add("ShihonkinZeiritsuKbn", GetType(Boolean))
+                Me.Columns.Add("TokubetsukuShutaru50Over", GetType(String))
+                Me.Columns.Add("TokubetsukuShutaru50Under", GetType(String))
+                Me.Columns.Add("TokubetsukuJutaru50Over", GetType(String))
+                Me.Columns.Add("TokubetsukuJutaru50Under", GetType(String))
+                Me.Columns.Add("ShichosonDofukenBun", GetType(String))
+                Me.Columns.Add("Shichoson50Over", GetType(String))
+                Me.Columns.Add("Shichoson50Under", GetType(String))
+            End Sub
+
+            Public Function NewM_CmmZeiritsuTokubetsukuKintoRow() As M_CmmZeiritsuTokubetsukuKintoRow
+                Return CType(Me.NewRow(), M_CmmZeiritsuTokubetsukuKintoRow)
+            End Function
+
+            Public Sub AddM_CmmZeiritsuTokubetsukuKintoRow(ByVal row As M_CmmZeiritsuTokubetsukuKintoRow)
+                Me.Rows.Add(row)
+            End Sub
+
+        End Class
+
+        Public Class M_CmmZeiritsuTokubetsukuKintoRow
+            Inherits Global.System.Data.DataRow
+
+            Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+                MyBase.New(rb)
+            End Sub
+
+            Public Property JimushoID() As String
+                Get
+                    Return NStr(Me("JimushoID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
+            Public Property MeisaiID() As Integer
+                Get
+                    Return NInt(Me("MeisaiID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("MeisaiID") = value
+                End Set
+            End Property
+
+            Public Property TodofukenCode() As String
+                Get
+                    Return NStr(Me("TodofukenCode"))
+                End Get
+                Set(ByVal value As String)
+                    Me("TodofukenCode") = value
+                End Set
+            End Property
+
+            Public Property ShikuchosonCode() As String
+                Get
+                    Return NStr(Me("ShikuchosonCode"))
+                End Get
+                Set(ByVal value As String)
+                    Me("ShikuchosonCode") = value
+                End Set
+            End Property
+
+            Public Property TokubetsukuKbn() As Boolean
+                Get
+                    Return NBool(Me("TokubetsukuKbn"))
+                End Get
+                Set(ByVal value As Boolean)
+                    Me("TokubetsukuKbn") = value
+                End Set
+            End Property
+
+            Public Property TekiyoZigyonendoFrom() As Date
+                Get
+                    Return CType(Me("TekiyoZigyonendoFrom"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("TekiyoZigyonendoFrom") = value
+                End Set
+            End Property
+
+            Public Property TekiyoZigyonendoTo() As Date
+                Get
+                    Return CType(Me("TekiyoZigyonendoTo"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("TekiyoZigyonendoTo") = value
+                End Set
+            End Property
+
+            Public Property TekiyoZigyonendoFromHani() As Decimal
+                Get
+                    Return NDec(Me("TekiyoZigyonendoFromHani"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("TekiyoZigyonendoFromHani") = value
+                End Set
+            End Property
+
+            Public Property Zeiritsu() As Decimal
+                Get
+                    Return NDec(Me("Zeiritsu"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Zeiritsu") = value
+                End Set
+            End Property
+
+            Public Property Yoken1Hani() As Decimal
+                Get
+                    Return NDec(Me("Yoken1Hani"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Yoken1Hani") = value
+                End Set
+            End Property
+
+            Public Property Yoken1Kingaku() As Decimal
+                Get
+                    Return NDec(Me("Yoken1Kingaku"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Yoken1Kingaku") = value
+                End Set
+            End Property
+
+            Public Property Yoken1Shurui() As String
+                Get
+                    Return NStr(Me("Yoken1Shurui"))
+                End Get
+                Set(ByVal value As String)
+                    Me("Yoken1Shurui") = value
+                End Set
+            End Property
+
+            Public Property Yoken2Hani() As Decimal
+                Get
+                    Return NDec(Me("Yoken2Hani"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Yoken2Hani") = value
+                End Set
+            End Property
+
+            Public Property Yoken2Kingaku() As Decimal
+                Get
+                    Return NDec(Me("Yoken2Kingaku"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Yoken2Kingaku") = value
+                End Set
+            End Property
+
+            Public Property Yoken2Shurui() As String
+                Get
+                    Return NStr(Me("Yoken2Shurui"))
+                End Get
+                Set(ByVal value As String)
+                    Me("Yoken2Shurui") = value
+                End Set
+            End Property
+
+            Public Property Yoken3Hani() As Decimal
+                Get
+                    Return NDec(Me("Yoken3Hani"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Yoken3Hani") = value
+                End Set
+            End Property
+
+            Public Property Yoken3Kingaku() As Decimal
+                Get
+                    Return NDec(Me("Yoken3Kingaku"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Yoken3Kingaku") = value
+                End Set
+            End Property
+
+            Public Property Yoken3Shurui() As String
+                Get
+                    Return NStr(Me("Yoken3Shurui"))
+                End Get
+                Set(ByVal value As String)
+                    Me("Yoken3Shurui") = value
+                End Set
+            End Property
+
+            Public Property Yoken4Hani() As Decimal
+                Get
+                    Return NDec(Me("Yoken4Hani"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Yoken4Hani") = value
+                End Set
+            End Property
+
+            Public Property Yoken4Kingaku() As Decimal
+                Get
+                    Return NDec(Me("Yoken4Kingaku"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Yoken4Kingaku") = value
+                End Set
+            End Property
+
+            Public Property Yoken4Shurui() As String
+                Get
+                    Return NStr(Me("Yoken4Shurui"))
+                End Get
+                Set(ByVal value As String)
+                    Me("Yoken4Shurui") = value
+                End Set
+            End Property
+
+            Public Property YokenSetsuzokushi() As String
+                Get
+                    Return NStr(Me("YokenSetsuzokushi"))
+                End Get
+                Set(ByVal value As String)
+                    Me("YokenSetsuzokushi") = value
+                End Set
+            End Property
+
+            Public Property YokenSetsuzokushi2() As String
+                Get
+                    Return NStr(Me("YokenSetsuzokushi2"))
+                End Get
+                Set(ByVal value As String)
+                    Me("YokenSetsuzokushi2") = value
+                End Set
+            End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
+                End Set
+            End Property
+
+            Public Property ShihonkinZeiritsuKbn() As Boolean
+                Get
+                    Return NBool(Me("ShihonkinZeiritsuKbn"))
+                End Get
+                Set(ByVal value As Boolean)
+                    Me("ShihonkinZeiritsuKbn") = value
+                End Set
+            End Property
+
+            Public Property TokubetsukuShutaru50Over() As String
+                Get
+                    Return NStr(Me("TokubetsukuShutaru50Over"))
+                End Get
+                Set(ByVal value As String)
+                    Me("TokubetsukuShutaru50Over") = value
+                End Set
+            End Property
+
+            Public Property TokubetsukuShutaru50Under() As String
+                Get
+                    Return NStr(Me("TokubetsukuShutaru50Under"))
+                End Get
+                Set(ByVal value As String)
+                    Me("TokubetsukuShutaru50Under") = value
+                End Set
+            End Property
+
+            Public Property TokubetsukuJutaru50Over() As String
+                Get
+                    Return NStr(Me("TokubetsukuJutaru50Over"))
+                End Get
+                Set(ByVal value As String)
+                    Me("TokubetsukuJutaru50Over") = value
+                End Set
+            End Property
+
+            Public Property TokubetsukuJutaru50Under() As String
+                Get
+                    Return NStr(Me("TokubetsukuJutaru50Under"))
+                End Get
+                Set(ByVal value As String)
+                    Me("TokubetsukuJutaru50Under") = value
+                End Set
+            End Property
+
+            Public Property ShichosonDofukenBun() As String
+                Get
+                    Return NStr(Me("ShichosonDofukenBun"))
+                End Get
+                Set(ByVal value As String)
+                    Me("ShichosonDofukenBun") = value
+                End Set
+            End Property
+
+            Public Property Shichoson50Over() As String
+                Get
+                    Return NStr(Me("Shichoson50Over"))
+                End Get
+                Set(ByVal value As String)
+                    Me("Shichoson50Over") = value
+                End Set
+            End Property
+
+            Public Property Shichoson50Under() As String
+                Get
+                    Return NStr(Me("Shichoson50Under"))
+                End Get
+                Set(ByVal value As String)
+                    Me("Shichoson50Under") = value
+                End Set
+            End Property
+
+        End Class
+
+    End Class
+
+End Namespace
