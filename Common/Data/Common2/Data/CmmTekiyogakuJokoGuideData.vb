@@ -119,6 +119,10 @@ Namespace Pap05.Common2.Data
                 End Set
             End Property
 
+            Public Function IsKubunNumberNull() As Boolean
+                Return Me.IsNull("KubunNumber")
+            End Function
+
             Public Property KubunNumberKbn() As Boolean
                 Get
                     Return NBool(Me("KubunNumberKbn"))
@@ -205,6 +209,15 @@ Namespace Pap05.Common2.Data
                     Return NStr(Me("KobanName"))
                 End Get
                 Set(ByVal value As String)
+                    Me("KobanName") = value
+                End Set
+            End Property
+
+            Public Property NKobanName() As Object
+                Get
+                    Return Me("KobanName")
+                End Get
+                Set(ByVal value As Object)
                     Me("KobanName") = value
                 End Set
             End Property

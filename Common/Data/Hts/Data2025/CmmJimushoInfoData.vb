@@ -119,6 +119,15 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NZeirishiName() As Object
+                Get
+                    Return Me("ZeirishiName")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ZeirishiName") = value
+                End Set
+            End Property
+
             Public Property Furigana() As String
                 Get
                     Return NStr(Me("Furigana"))
@@ -137,6 +146,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsZipCodeNull() As Boolean
+                Return Me.IsNull("ZipCode")
+            End Function
+
             Public Property Tel() As String
                 Get
                     Return NStr(Me("Tel"))
@@ -145,6 +158,19 @@ Namespace Pap05.Hts.Data2025
                     Me("Tel") = value
                 End Set
             End Property
+
+            Public Property NTel() As Object
+                Get
+                    Return Me("Tel")
+                End Get
+                Set(ByVal value As Object)
+                    Me("Tel") = value
+                End Set
+            End Property
+
+            Public Function IsTelNull() As Boolean
+                Return Me.IsNull("Tel")
+            End Function
 
             Public Property Fax() As String
                 Get
@@ -254,6 +280,15 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NZeimushoName() As Object
+                Get
+                    Return Me("ZeimushoName")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ZeimushoName") = value
+                End Set
+            End Property
+
             Public Property ZeirishiSelect() As String
                 Get
                     Return NStr(Me("ZeirishiSelect"))
@@ -299,11 +334,29 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NAddress1() As Object
+                Get
+                    Return Me("Address1")
+                End Get
+                Set(ByVal value As Object)
+                    Me("Address1") = value
+                End Set
+            End Property
+
             Public Property Address2() As String
                 Get
                     Return NStr(Me("Address2"))
                 End Get
                 Set(ByVal value As String)
+                    Me("Address2") = value
+                End Set
+            End Property
+
+            Public Property NAddress2() As Object
+                Get
+                    Return Me("Address2")
+                End Get
+                Set(ByVal value As Object)
                     Me("Address2") = value
                 End Set
             End Property

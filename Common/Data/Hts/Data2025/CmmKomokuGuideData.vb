@@ -98,6 +98,15 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NJimushoID() As Object
+                Get
+                    Return Me("JimushoID")
+                End Get
+                Set(ByVal value As Object)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
             Public Property KomokuGuideNumber() As String
                 Get
                     Return NStr(Me("KomokuGuideNumber"))

@@ -67,6 +67,9 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("HojinNozeichiTel2", GetType(String))
                 Me.Columns.Add("KanyoZeirishiTelKbn", GetType(Boolean))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
             End Sub
 
             Public Function NewM_CmmKomonsakiInfoRow() As M_CmmKomonsakiInfoRow
@@ -131,6 +134,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsKomonsakiNameNull() As Boolean
+                Return Me.IsNull("KomonsakiName")
+            End Function
+
             Public Property ZennenNaibuID() As Integer
                 Get
                     Return NInt(Me("ZennenNaibuID"))
@@ -157,6 +164,10 @@ Namespace Pap05.Hts.Data2025
                     Me("KomonsakiNameFurigana") = value
                 End Set
             End Property
+
+            Public Function IsKomonsakiNameFuriganaNull() As Boolean
+                Return Me.IsNull("KomonsakiNameFurigana")
+            End Function
 
             Public Property FromJigyoNendo() As Date
                 Get
@@ -273,6 +284,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsDaihyoshaNameNull() As Boolean
+                Return Me.IsNull("DaihyoshaName")
+            End Function
+
             Public Property DaihyoshaNameFurigana() As String
                 Get
                     Return NStr(Me("DaihyoshaNameFurigana"))
@@ -290,6 +305,10 @@ Namespace Pap05.Hts.Data2025
                     Me("DaihyoshaNameFurigana") = value
                 End Set
             End Property
+
+            Public Function IsDaihyoshaNameFuriganaNull() As Boolean
+                Return Me.IsNull("DaihyoshaNameFurigana")
+            End Function
 
             Public Property DaihyoshaZipCode() As String
                 Get
@@ -357,6 +376,10 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoShumoku") = value
                 End Set
             End Property
+
+            Public Function IsJigyoShumokuNull() As Boolean
+                Return Me.IsNull("JigyoShumoku")
+            End Function
 
             Public Property KanyoZeirishi() As String
                 Get
@@ -590,6 +613,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsHojinNumberNull() As Boolean
+                Return Me.IsNull("HojinNumber")
+            End Function
+
             Public Property HojinNozeichiAddress2Kbn() As Boolean
                 Get
                     Return NBool(Me("HojinNozeichiAddress2Kbn"))
@@ -604,6 +631,15 @@ Namespace Pap05.Hts.Data2025
                     Return NStr(Me("HojinNozeichiAddress2"))
                 End Get
                 Set(ByVal value As String)
+                    Me("HojinNozeichiAddress2") = value
+                End Set
+            End Property
+
+            Public Property NHojinNozeichiAddress2() As Object
+                Get
+                    Return Me("HojinNozeichiAddress2")
+                End Get
+                Set(ByVal value As Object)
                     Me("HojinNozeichiAddress2") = value
                 End Set
             End Property
@@ -626,6 +662,15 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NHojinNozeichiTel2() As Object
+                Get
+                    Return Me("HojinNozeichiTel2")
+                End Get
+                Set(ByVal value As Object)
+                    Me("HojinNozeichiTel2") = value
+                End Set
+            End Property
+
             Public Property KanyoZeirishiTelKbn() As Boolean
                 Get
                     Return NBool(Me("KanyoZeirishiTelKbn"))
@@ -635,12 +680,61 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NKanyoZeirishiTelKbn() As Object
+                Get
+                    Return Me("KanyoZeirishiTelKbn")
+                End Get
+                Set(ByVal value As Object)
+                    Me("KanyoZeirishiTelKbn") = value
+                End Set
+            End Property
+
+            Public Function IsKanyoZeirishiTelKbnNull() As Boolean
+                Return Me.IsNull("KanyoZeirishiTelKbn")
+            End Function
+
             Public Property MeisaiID() As Integer
                 Get
                     Return NInt(Me("MeisaiID"))
                 End Get
                 Set(ByVal value As Integer)
                     Me("MeisaiID") = value
+                End Set
+            End Property
+
+            Public Property NMeisaiID() As Object
+                Get
+                    Return Me("MeisaiID")
+                End Get
+                Set(ByVal value As Object)
+                    Me("MeisaiID") = value
+                End Set
+            End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
                 End Set
             End Property
 

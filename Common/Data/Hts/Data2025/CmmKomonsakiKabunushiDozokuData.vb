@@ -72,11 +72,29 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NJimushoID() As Object
+                Get
+                    Return Me("JimushoID")
+                End Get
+                Set(ByVal value As Object)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
             Public Property NaibuID() As Integer
                 Get
                     Return NInt(Me("NaibuID"))
                 End Get
                 Set(ByVal value As Integer)
+                    Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property NNaibuID() As Object
+                Get
+                    Return Me("NaibuID")
+                End Get
+                Set(ByVal value As Object)
                     Me("NaibuID") = value
                 End Set
             End Property

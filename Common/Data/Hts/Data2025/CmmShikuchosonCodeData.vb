@@ -32,6 +32,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
                 Me.Columns.Add("ShikuchosonKbn", GetType(Boolean))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
                 Me.SetPrimaryKey("Todofuken", "ShikuchosonName")
             End Sub
 
@@ -64,6 +65,10 @@ Namespace Pap05.Hts.Data2025
                     Me("ShikuchosonCode") = value
                 End Set
             End Property
+
+            Public Function IsShikuchosonCodeNull() As Boolean
+                Return Me.IsNull("ShikuchosonCode")
+            End Function
 
             Public Property ShikuchosonName() As String
                 Get
@@ -107,6 +112,15 @@ Namespace Pap05.Hts.Data2025
                 End Get
                 Set(ByVal value As Boolean)
                     Me("ShikuchosonKbn") = value
+                End Set
+            End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
                 End Set
             End Property
 

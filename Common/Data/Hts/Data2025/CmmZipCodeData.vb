@@ -100,6 +100,15 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NTel() As Object
+                Get
+                    Return Me("Tel")
+                End Get
+                Set(ByVal value As Object)
+                    Me("Tel") = value
+                End Set
+            End Property
+
             Public Property AddressCode() As String
                 Get
                     Return NStr(Me("AddressCode"))
@@ -114,6 +123,15 @@ Namespace Pap05.Hts.Data2025
                     Return NStr(Me("Address"))
                 End Get
                 Set(ByVal value As String)
+                    Me("Address") = value
+                End Set
+            End Property
+
+            Public Property NAddress() As Object
+                Get
+                    Return Me("Address")
+                End Get
+                Set(ByVal value As Object)
                     Me("Address") = value
                 End Set
             End Property

@@ -33,6 +33,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("ToriatsukaiShichoName", GetType(String))
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
             End Sub
 
             Public Function NewM_DssELtaxZeimuJimushoRow() As M_DssELtaxZeimuJimushoRow
@@ -112,6 +113,15 @@ Namespace Pap05.Hts.Data2025
                 End Get
                 Set(ByVal value As Date)
                     Me("LastUpdateTime") = value
+                End Set
+            End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
                 End Set
             End Property
 

@@ -28,6 +28,7 @@ Namespace Pap05.Hts.Data2025
                 MyBase.New("M_HtsB04KasanMeisai")
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
+                Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("KasanMeisaiRyuho", GetType(Decimal))
                 Me.Columns.Add("KasanMeisaiShagaiKingaku", GetType(Decimal))
                 Me.Columns.Add("KasanMeisaiSogaku", GetType(Decimal))
@@ -66,12 +67,37 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
                 End Get
                 Set(ByVal value As Date)
                     Me("LastUpdateTime") = value
+                End Set
+            End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property MeisaiID() As Integer
+                Get
+                    Return NInt(Me("MeisaiID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("MeisaiID") = value
                 End Set
             End Property
 
@@ -230,6 +256,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

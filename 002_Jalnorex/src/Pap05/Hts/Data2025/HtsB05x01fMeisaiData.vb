@@ -65,6 +65,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -73,6 +81,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JimushoID() As String
                 Get
@@ -182,6 +198,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Sub SetTokiGenshoNull()
+                Me("TokiGensho") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property TokiZoka() As Decimal
                 Get
                     Return NDec(Me("TokiZoka"))
@@ -199,6 +219,10 @@ Namespace Pap05.Hts.Data2025
                     Me("TokiZoka") = value
                 End Set
             End Property
+
+            Public Sub SetTokiZokaNull()
+                Me("TokiZoka") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property SashihikiShihon() As Decimal
                 Get
@@ -218,6 +242,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Sub SetSashihikiShihonNull()
+                Me("SashihikiShihon") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property RowVersion() As Byte()
                 Get
                     Return CType(Me("RowVersion"), Byte())
@@ -226,6 +254,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

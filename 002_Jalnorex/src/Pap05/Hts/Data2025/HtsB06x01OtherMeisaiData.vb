@@ -37,6 +37,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("Sanko", GetType(Decimal))
                 Me.Columns.Add("Address", GetType(String))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
             End Sub
 
             Public Function NewM_HtsB06x01OtherMeisaiRow() As M_HtsB06x01OtherMeisaiRow
@@ -83,6 +84,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -91,6 +100,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property ShunyuKin() As Decimal
                 Get
@@ -110,6 +127,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsShunyuKinNull() As Boolean
+                Return Me.IsNull("ShunyuKin")
+            End Function
+
+            Public Sub SetShunyuKinNull()
+                Me("ShunyuKin") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property KojoShotokuZei() As Decimal
                 Get
                     Return NDec(Me("KojoShotokuZei"))
@@ -127,6 +152,14 @@ Namespace Pap05.Hts.Data2025
                     Me("KojoShotokuZei") = value
                 End Set
             End Property
+
+            Public Function IsKojoShotokuZeiNull() As Boolean
+                Return Me.IsNull("KojoShotokuZei")
+            End Function
+
+            Public Sub SetKojoShotokuZeiNull()
+                Me("KojoShotokuZei") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property HojinName() As String
                 Get
@@ -146,6 +179,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsHojinNameNull() As Boolean
+                Return Me.IsNull("HojinName")
+            End Function
+
+            Public Sub SetHojinNameNull()
+                Me("HojinName") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property ShiharaiDate() As Date
                 Get
                     Return CType(Me("ShiharaiDate"), Date)
@@ -163,6 +204,10 @@ Namespace Pap05.Hts.Data2025
                     Me("ShiharaiDate") = value
                 End Set
             End Property
+
+            Public Sub SetShiharaiDateNull()
+                Me("ShiharaiDate") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property Sanko() As Decimal
                 Get
@@ -182,6 +227,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Sub SetSankoNull()
+                Me("Sanko") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property Address() As String
                 Get
                     Return NStr(Me("Address"))
@@ -200,12 +249,29 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsAddressNull() As Boolean
+                Return Me.IsNull("Address")
+            End Function
+
+            Public Sub SetAddressNull()
+                Me("Address") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property MeisaiID() As Integer
                 Get
                     Return NInt(Me("MeisaiID"))
                 End Get
                 Set(ByVal value As Integer)
                     Me("MeisaiID") = value
+                End Set
+            End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
                 End Set
             End Property
 

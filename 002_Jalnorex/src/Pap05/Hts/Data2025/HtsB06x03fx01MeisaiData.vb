@@ -26,16 +26,19 @@ Namespace Pap05.Hts.Data2025
 
             Public Sub New()
                 MyBase.New("M_HtsB06x03fx01Meisai")
-                Me.Columns.Add("KojoGendogakuDofukenZei", GetType(Decimal))
-                Me.Columns.Add("KojoGendogakuShichosonZei", GetType(Decimal))
-                Me.Columns.Add("KimatsuJugyoshaSu", GetType(Decimal))
-                Me.Columns.Add("ZeiritsuDofukenZei", GetType(Decimal))
-                Me.Columns.Add("ZeiritsuShichosonZei", GetType(Decimal))
-                Me.Columns.Add("JigyoshoName", GetType(String))
-                Me.Columns.Add("Address", GetType(String))
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("NaibuID", GetType(Integer))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
+                Me.Columns.Add("JigyoshoName", GetType(String))
+                Me.Columns.Add("Address", GetType(String))
+                Me.Columns.Add("KimatsuJugyoshaSu", GetType(Decimal))
+                Me.Columns.Add("ZeiritsuDofukenZei", GetType(Decimal))
+                Me.Columns.Add("ZeiritsuShichosonZei", GetType(Decimal))
+                Me.Columns.Add("KojoGendogakuDofukenZei", GetType(Decimal))
+                Me.Columns.Add("KojoGendogakuShichosonZei", GetType(Decimal))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
             End Sub
 
             Public Function NewM_HtsB06x03fx01MeisaiRow() As M_HtsB06x03fx01MeisaiRow
@@ -55,41 +58,84 @@ Namespace Pap05.Hts.Data2025
                 MyBase.New(rb)
             End Sub
 
-            Public Property KojoGendogakuDofukenZei() As Decimal
+            Public Property JimushoID() As String
                 Get
-                    Return NDec(Me("KojoGendogakuDofukenZei"))
+                    Return NStr(Me("JimushoID"))
                 End Get
-                Set(ByVal value As Decimal)
-                    Me("KojoGendogakuDofukenZei") = value
+                Set(ByVal value As String)
+                    Me("JimushoID") = value
                 End Set
             End Property
 
-            Public Property NKojoGendogakuDofukenZei() As Object
+            Public Property NaibuID() As Integer
                 Get
-                    Return Me("KojoGendogakuDofukenZei")
+                    Return NInt(Me("NaibuID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property MeisaiID() As Integer
+                Get
+                    Return NInt(Me("MeisaiID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("MeisaiID") = value
+                End Set
+            End Property
+
+            Public Property JigyoshoName() As String
+                Get
+                    Return NStr(Me("JigyoshoName"))
+                End Get
+                Set(ByVal value As String)
+                    Me("JigyoshoName") = value
+                End Set
+            End Property
+
+            Public Property NJigyoshoName() As Object
+                Get
+                    Return Me("JigyoshoName")
                 End Get
                 Set(ByVal value As Object)
-                    Me("KojoGendogakuDofukenZei") = value
+                    Me("JigyoshoName") = value
                 End Set
             End Property
 
-            Public Property KojoGendogakuShichosonZei() As Decimal
+            Public Function IsJigyoshoNameNull() As Boolean
+                Return Me.IsNull("JigyoshoName")
+            End Function
+
+            Public Sub SetJigyoshoNameNull()
+                Me("JigyoshoName") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property Address() As String
                 Get
-                    Return NDec(Me("KojoGendogakuShichosonZei"))
+                    Return NStr(Me("Address"))
                 End Get
-                Set(ByVal value As Decimal)
-                    Me("KojoGendogakuShichosonZei") = value
+                Set(ByVal value As String)
+                    Me("Address") = value
                 End Set
             End Property
 
-            Public Property NKojoGendogakuShichosonZei() As Object
+            Public Property NAddress() As Object
                 Get
-                    Return Me("KojoGendogakuShichosonZei")
+                    Return Me("Address")
                 End Get
                 Set(ByVal value As Object)
-                    Me("KojoGendogakuShichosonZei") = value
+                    Me("Address") = value
                 End Set
             End Property
+
+            Public Function IsAddressNull() As Boolean
+                Return Me.IsNull("Address")
+            End Function
+
+            Public Sub SetAddressNull()
+                Me("Address") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property KimatsuJugyoshaSu() As Decimal
                 Get
@@ -108,6 +154,14 @@ Namespace Pap05.Hts.Data2025
                     Me("KimatsuJugyoshaSu") = value
                 End Set
             End Property
+
+            Public Function IsKimatsuJugyoshaSuNull() As Boolean
+                Return Me.IsNull("KimatsuJugyoshaSu")
+            End Function
+
+            Public Sub SetKimatsuJugyoshaSuNull()
+                Me("KimatsuJugyoshaSu") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property ZeiritsuDofukenZei() As Decimal
                 Get
@@ -145,68 +199,100 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
-            Public Property JigyoshoName() As String
+            Public Property KojoGendogakuDofukenZei() As Decimal
                 Get
-                    Return NStr(Me("JigyoshoName"))
+                    Return NDec(Me("KojoGendogakuDofukenZei"))
                 End Get
-                Set(ByVal value As String)
-                    Me("JigyoshoName") = value
+                Set(ByVal value As Decimal)
+                    Me("KojoGendogakuDofukenZei") = value
                 End Set
             End Property
 
-            Public Property NJigyoshoName() As Object
+            Public Property NKojoGendogakuDofukenZei() As Object
                 Get
-                    Return Me("JigyoshoName")
+                    Return Me("KojoGendogakuDofukenZei")
                 End Get
                 Set(ByVal value As Object)
-                    Me("JigyoshoName") = value
+                    Me("KojoGendogakuDofukenZei") = value
                 End Set
             End Property
 
-            Public Property Address() As String
+            Public Sub SetKojoGendogakuDofukenZeiNull()
+                Me("KojoGendogakuDofukenZei") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property KojoGendogakuShichosonZei() As Decimal
                 Get
-                    Return NStr(Me("Address"))
+                    Return NDec(Me("KojoGendogakuShichosonZei"))
                 End Get
-                Set(ByVal value As String)
-                    Me("Address") = value
+                Set(ByVal value As Decimal)
+                    Me("KojoGendogakuShichosonZei") = value
                 End Set
             End Property
 
-            Public Property NAddress() As Object
+            Public Property NKojoGendogakuShichosonZei() As Object
                 Get
-                    Return Me("Address")
+                    Return Me("KojoGendogakuShichosonZei")
                 End Get
                 Set(ByVal value As Object)
-                    Me("Address") = value
+                    Me("KojoGendogakuShichosonZei") = value
                 End Set
             End Property
 
-            Public Property JimushoID() As String
+            Public Sub SetKojoGendogakuShichosonZeiNull()
+                Me("KojoGendogakuShichosonZei") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property RowVersion() As Byte()
                 Get
-                    Return NStr(Me("JimushoID"))
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
                 End Get
                 Set(ByVal value As String)
-                    Me("JimushoID") = value
+                    Me("LastUpdateUserID") = value
                 End Set
             End Property
 
-            Public Property NaibuID() As Integer
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property LastUpdateTime() As Date
                 Get
-                    Return NInt(Me("NaibuID"))
+                    Return CType(Me("LastUpdateTime"), Date)
                 End Get
-                Set(ByVal value As Integer)
-                    Me("NaibuID") = value
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
                 End Set
             End Property
 
-            Public Property MeisaiID() As Integer
-                Get
-                    Return NInt(Me("MeisaiID"))
-                End Get
-                Set(ByVal value As Integer)
-                    Me("MeisaiID") = value
-                End Set
-            End Property
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -34,6 +34,9 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("NaibuID", GetType(Integer))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
             End Sub
 
             Public Function NewM_HtsB06x11xShikenMeisaiRow() As M_HtsB06x11xShikenMeisaiRow
@@ -96,6 +99,10 @@ Namespace Pap05.Hts.Data2025
                     Me("ChoseiJigyoNendoTo") = value
                 End Set
             End Property
+
+            Public Function IsChoseiJigyoNendoToNull() As Boolean
+                Return Me.IsNull("ChoseiJigyoNendoTo")
+            End Function
 
             Public Sub SetChoseiJigyoNendoToNull()
                 Me("ChoseiJigyoNendoTo") = Global.System.Convert.DBNull
@@ -181,12 +188,57 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NJimushoID() As Object
+                Get
+                    Return Me("JimushoID")
+                End Get
+                Set(ByVal value As Object)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
             Public Property NaibuID() As Integer
                 Get
                     Return NInt(Me("NaibuID"))
                 End Get
                 Set(ByVal value As Integer)
                     Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property NNaibuID() As Object
+                Get
+                    Return Me("NaibuID")
+                End Get
+                Set(ByVal value As Object)
+                    Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
                 End Set
             End Property
 

@@ -26,9 +26,15 @@ Namespace Pap05.Hts.Data2025
 
             Public Sub New()
                 MyBase.New("M_HtsB06x12Meisai2")
+                Me.Columns.Add("JimushoID", GetType(String))
+                Me.Columns.Add("NaibuID", GetType(Integer))
+                Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("SohoGaitoKbn", GetType(String))
                 Me.Columns.Add("TokubetsuShikenKenkyuhiNaiyo", GetType(Decimal))
                 Me.Columns.Add("TokubetsuShikenKenkyuhiGaku", GetType(Decimal))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
             End Sub
 
             Public Function NewM_HtsB06x12Meisai2Row() As M_HtsB06x12Meisai2Row
@@ -47,6 +53,33 @@ Namespace Pap05.Hts.Data2025
             Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
                 MyBase.New(rb)
             End Sub
+
+            Public Property JimushoID() As String
+                Get
+                    Return NStr(Me("JimushoID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
+            Public Property NaibuID() As Integer
+                Get
+                    Return NInt(Me("NaibuID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property MeisaiID() As Integer
+                Get
+                    Return NInt(Me("MeisaiID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("MeisaiID") = value
+                End Set
+            End Property
 
             Public Property SohoGaitoKbn() As String
                 Get
@@ -109,6 +142,33 @@ Namespace Pap05.Hts.Data2025
             Public Sub SetTokubetsuShikenKenkyuhiGakuNull()
                 Me("TokubetsuShikenKenkyuhiGaku") = Global.System.Convert.DBNull
             End Sub
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
+                End Set
+            End Property
 
         End Class
 

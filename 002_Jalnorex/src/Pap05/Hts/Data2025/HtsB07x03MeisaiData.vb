@@ -96,6 +96,10 @@ Namespace Pap05.Hts.Data2025
                 Return Me.IsNull("JigyoNendoDateFrom")
             End Function
 
+            Public Sub SetJigyoNendoDateFromNull()
+                Me("JigyoNendoDateFrom") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoNendoDateTo() As Date
                 Get
                     Return CType(Me("JigyoNendoDateTo"), Date)
@@ -118,6 +122,10 @@ Namespace Pap05.Hts.Data2025
                 Return Me.IsNull("JigyoNendoDateTo")
             End Function
 
+            Public Sub SetJigyoNendoDateToNull()
+                Me("JigyoNendoDateTo") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property KessonJogaiGaku() As Decimal
                 Get
                     Return NDec(Me("KessonJogaiGaku"))
@@ -135,6 +143,14 @@ Namespace Pap05.Hts.Data2025
                     Me("KessonJogaiGaku") = value
                 End Set
             End Property
+
+            Public Function IsKessonJogaiGakuNull() As Boolean
+                Return Me.IsNull("KessonJogaiGaku")
+            End Function
+
+            Public Sub SetKessonJogaiGakuNull()
+                Me("KessonJogaiGaku") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property SashihikiKojoMisaiKessonGaku() As Decimal
                 Get
@@ -190,6 +206,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateUserID() As String
                 Get
                     Return NStr(Me("LastUpdateUserID"))
@@ -199,6 +223,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -207,6 +239,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -97,6 +97,9 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("ShihonSashihikiTsumitate1", GetType(Decimal))
                 Me.Columns.Add("ShihonSashihikiTsumitate2", GetType(Decimal))
                 Me.Columns.Add("SonotaKifuTotal", GetType(Decimal))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
             End Sub
 
             Public Function NewM_HtsB14x02Row() As M_HtsB14x02Row
@@ -1275,6 +1278,23 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NShihonShusshiSashihikiTsumitate() As Object
+                Get
+                    Return Me("ShihonShusshiSashihikiTsumitate")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ShihonShusshiSashihikiTsumitate") = value
+                End Set
+            End Property
+
+            Public Function IsShihonShusshiSashihikiTsumitateNull() As Boolean
+                Return Me.IsNull("ShihonShusshiSashihikiTsumitate")
+            End Function
+
+            Public Sub SetShihonShusshiSashihikiTsumitateNull()
+                Me("ShihonShusshiSashihikiTsumitate") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property ShihonReserveSashihikiTsumitate() As Decimal
                 Get
                     Return NDec(Me("ShihonReserveSashihikiTsumitate"))
@@ -1283,6 +1303,23 @@ Namespace Pap05.Hts.Data2025
                     Me("ShihonReserveSashihikiTsumitate") = value
                 End Set
             End Property
+
+            Public Property NShihonReserveSashihikiTsumitate() As Object
+                Get
+                    Return Me("ShihonReserveSashihikiTsumitate")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ShihonReserveSashihikiTsumitate") = value
+                End Set
+            End Property
+
+            Public Function IsShihonReserveSashihikiTsumitateNull() As Boolean
+                Return Me.IsNull("ShihonReserveSashihikiTsumitate")
+            End Function
+
+            Public Sub SetShihonReserveSashihikiTsumitateNull()
+                Me("ShihonReserveSashihikiTsumitate") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property ShihonSashihikiTsumitate1() As Decimal
                 Get
@@ -1293,6 +1330,23 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NShihonSashihikiTsumitate1() As Object
+                Get
+                    Return Me("ShihonSashihikiTsumitate1")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ShihonSashihikiTsumitate1") = value
+                End Set
+            End Property
+
+            Public Function IsShihonSashihikiTsumitate1Null() As Boolean
+                Return Me.IsNull("ShihonSashihikiTsumitate1")
+            End Function
+
+            Public Sub SetShihonSashihikiTsumitate1Null()
+                Me("ShihonSashihikiTsumitate1") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property ShihonSashihikiTsumitate2() As Decimal
                 Get
                     Return NDec(Me("ShihonSashihikiTsumitate2"))
@@ -1301,6 +1355,23 @@ Namespace Pap05.Hts.Data2025
                     Me("ShihonSashihikiTsumitate2") = value
                 End Set
             End Property
+
+            Public Property NShihonSashihikiTsumitate2() As Object
+                Get
+                    Return Me("ShihonSashihikiTsumitate2")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ShihonSashihikiTsumitate2") = value
+                End Set
+            End Property
+
+            Public Function IsShihonSashihikiTsumitate2Null() As Boolean
+                Return Me.IsNull("ShihonSashihikiTsumitate2")
+            End Function
+
+            Public Sub SetShihonSashihikiTsumitate2Null()
+                Me("ShihonSashihikiTsumitate2") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property SonotaKifuTotal() As Decimal
                 Get
@@ -1319,6 +1390,57 @@ Namespace Pap05.Hts.Data2025
                     Me("SonotaKifuTotal") = value
                 End Set
             End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
+                End Set
+            End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -38,6 +38,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("NaibuID", GetType(Integer))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
             End Sub
 
             Public Function NewM_HtsB16x07MeisaiRow() As M_HtsB16x07MeisaiRow
@@ -66,6 +67,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -74,6 +83,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property ShisanShurui() As String
                 Get
@@ -92,6 +109,10 @@ Namespace Pap05.Hts.Data2025
                     Me("ShisanShurui") = value
                 End Set
             End Property
+
+            Public Function IsShisanShuruiNull() As Boolean
+                Return Me.IsNull("ShisanShurui")
+            End Function
 
             Public Sub SetShisanShuruiNull()
                 Me("ShisanShurui") = Global.System.Convert.DBNull
@@ -137,6 +158,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsShisanSaimokuNull() As Boolean
+                Return Me.IsNull("ShisanSaimoku")
+            End Function
+
             Public Sub SetShisanSaimokuNull()
                 Me("ShisanSaimoku") = Global.System.Convert.DBNull
             End Sub
@@ -159,6 +184,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsShutokuDateNull() As Boolean
+                Return Me.IsNull("ShutokuDate")
+            End Function
+
             Public Sub SetShutokuDateNull()
                 Me("ShutokuDate") = Global.System.Convert.DBNull
             End Sub
@@ -180,6 +209,10 @@ Namespace Pap05.Hts.Data2025
                     Me("ShutokuGaku") = value
                 End Set
             End Property
+
+            Public Function IsShutokuGakuNull() As Boolean
+                Return Me.IsNull("ShutokuGaku")
+            End Function
 
             Public Sub SetShutokuGakuNull()
                 Me("ShutokuGaku") = Global.System.Convert.DBNull
@@ -225,6 +258,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsSashihikiShutokuGakuNull() As Boolean
+                Return Me.IsNull("SashihikiShutokuGaku")
+            End Function
+
             Public Sub SetSashihikiShutokuGakuNull()
                 Me("SashihikiShutokuGaku") = Global.System.Convert.DBNull
             End Sub
@@ -253,6 +290,15 @@ Namespace Pap05.Hts.Data2025
                 End Get
                 Set(ByVal value As Integer)
                     Me("MeisaiID") = value
+                End Set
+            End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
                 End Set
             End Property
 

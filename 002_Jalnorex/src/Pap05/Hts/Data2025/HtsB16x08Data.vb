@@ -49,6 +49,9 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("YokukiKurikoshiGakuKbn", GetType(Boolean))
                 Me.Columns.Add("ZenkiShokyakuGaku", GetType(Decimal))
                 Me.Columns.Add("ZenkiShokyakuTsuki", GetType(Integer))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
                 Me.SetPrimaryKey("JimushoID", "NaibuID", "MeisaiID")
             End Sub
 
@@ -122,6 +125,10 @@ Namespace Pap05.Hts.Data2025
                 Return Me.IsNull("RoundKbn")
             End Function
 
+            Public Sub SetRoundKbnNull()
+                Me("RoundKbn") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoNendoFrom() As Date
                 Get
                     Return CType(Me("JigyoNendoFrom"), Date)
@@ -166,6 +173,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoNendoToNull() As Boolean
+                Return Me.IsNull("JigyoNendoTo")
+            End Function
+
             Public Sub SetJigyoNendoToNull()
                 Me("JigyoNendoTo") = Global.System.Convert.DBNull
             End Sub
@@ -209,6 +220,10 @@ Namespace Pap05.Hts.Data2025
                     Me("TokiTsuki") = value
                 End Set
             End Property
+
+            Public Function IsTokiTsukiNull() As Boolean
+                Return Me.IsNull("TokiTsuki")
+            End Function
 
             Public Sub SetTokiTsukiNull()
                 Me("TokiTsuki") = Global.System.Convert.DBNull
@@ -392,6 +407,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsZenkiKurikoshiGakuNull() As Boolean
+                Return Me.IsNull("ZenkiKurikoshiGaku")
+            End Function
+
             Public Sub SetZenkiKurikoshiGakuNull()
                 Me("ZenkiKurikoshiGaku") = Global.System.Convert.DBNull
             End Sub
@@ -454,6 +473,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsYokukiKurikoshiGakuNull() As Boolean
+                Return Me.IsNull("YokukiKurikoshiGaku")
+            End Function
+
             Public Sub SetYokukiKurikoshiGakuNull()
                 Me("YokukiKurikoshiGaku") = Global.System.Convert.DBNull
             End Sub
@@ -476,6 +499,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsYokukiKurikoshiGakuKbnNull() As Boolean
+                Return Me.IsNull("YokukiKurikoshiGakuKbn")
+            End Function
+
+            Public Sub SetYokukiKurikoshiGakuKbnNull()
+                Me("YokukiKurikoshiGakuKbn") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property ZenkiShokyakuGaku() As Decimal
                 Get
                     Return NDec(Me("ZenkiShokyakuGaku"))
@@ -493,6 +524,10 @@ Namespace Pap05.Hts.Data2025
                     Me("ZenkiShokyakuGaku") = value
                 End Set
             End Property
+
+            Public Function IsZenkiShokyakuGakuNull() As Boolean
+                Return Me.IsNull("ZenkiShokyakuGaku")
+            End Function
 
             Public Sub SetZenkiShokyakuGakuNull()
                 Me("ZenkiShokyakuGaku") = Global.System.Convert.DBNull
@@ -519,6 +554,33 @@ Namespace Pap05.Hts.Data2025
             Public Sub SetZenkiShokyakuTsukiNull()
                 Me("ZenkiShokyakuTsuki") = Global.System.Convert.DBNull
             End Sub
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
+                End Set
+            End Property
 
         End Class
 

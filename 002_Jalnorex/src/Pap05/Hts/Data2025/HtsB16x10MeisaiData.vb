@@ -45,6 +45,9 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("KurinobeShohizegaku", GetType(Decimal))
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("NaibuID", GetType(Integer))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
                 Me.SetPrimaryKey("JimushoID", "NaibuID", "MeisaiID")
             End Sub
 
@@ -165,6 +168,10 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoNendoTo") = value
                 End Set
             End Property
+
+            Public Function IsJigyoNendoToNull() As Boolean
+                Return Me.IsNull("JigyoNendoTo")
+            End Function
 
             Public Sub SetJigyoNendoToNull()
                 Me("JigyoNendoTo") = Global.System.Convert.DBNull
@@ -384,6 +391,33 @@ Namespace Pap05.Hts.Data2025
                 End Get
                 Set(ByVal value As Integer)
                     Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
                 End Set
             End Property
 

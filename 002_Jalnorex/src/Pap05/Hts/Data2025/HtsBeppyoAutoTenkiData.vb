@@ -73,6 +73,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -82,6 +90,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property TenkiKbn() As Boolean
                 Get
                     Return NBool(Me("TenkiKbn"))
@@ -90,6 +106,14 @@ Namespace Pap05.Hts.Data2025
                     Me("TenkiKbn") = value
                 End Set
             End Property
+
+            Public Function IsTenkiKbnNull() As Boolean
+                Return Me.IsNull("TenkiKbn")
+            End Function
+
+            Public Sub SetTenkiKbnNull()
+                Me("TenkiKbn") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property ShotokuCalcName() As String
                 Get
@@ -207,6 +231,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -70,11 +70,29 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NJimushoID() As Object
+                Get
+                    Return Me("JimushoID")
+                End Get
+                Set(ByVal value As Object)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
             Public Property NaibuID() As Integer
                 Get
                     Return NInt(Me("NaibuID"))
                 End Get
                 Set(ByVal value As Integer)
+                    Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property NNaibuID() As Object
+                Get
+                    Return Me("NaibuID")
+                End Get
+                Set(ByVal value As Object)
                     Me("NaibuID") = value
                 End Set
             End Property
@@ -234,6 +252,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateUserID() As String
                 Get
                     Return NStr(Me("LastUpdateUserID"))
@@ -243,6 +269,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -251,6 +285,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -75,6 +75,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -83,6 +91,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property KogaishaName() As String
                 Get
@@ -323,6 +339,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -70,6 +70,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -78,6 +86,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JimushoID() As String
                 Get
@@ -142,6 +158,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Sub SetHakkoKabuNull()
+                Me("HakkoKabu") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property HoyuJikoKabu() As Decimal
                 Get
                     Return NDec(Me("HoyuJikoKabu"))
@@ -159,6 +179,10 @@ Namespace Pap05.Hts.Data2025
                     Me("HoyuJikoKabu") = value
                 End Set
             End Property
+
+            Public Sub SetHoyuJikoKabuNull()
+                Me("HoyuJikoKabu") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property KansetsuHoyuKabu() As Decimal
                 Get
@@ -178,6 +202,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Sub SetKansetsuHoyuKabuNull()
+                Me("KansetsuHoyuKabu") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property HoyuKabuChoboGaku() As Decimal
                 Get
                     Return NDec(Me("HoyuKabuChoboGaku"))
@@ -195,6 +223,10 @@ Namespace Pap05.Hts.Data2025
                     Me("HoyuKabuChoboGaku") = value
                 End Set
             End Property
+
+            Public Sub SetHoyuKabuChoboGakuNull()
+                Me("HoyuKabuChoboGaku") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property KashitsukeGaku() As Decimal
                 Get
@@ -214,6 +246,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Sub SetKashitsukeGakuNull()
+                Me("KashitsukeGaku") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property ShasaiGaku() As Decimal
                 Get
                     Return NDec(Me("ShasaiGaku"))
@@ -231,6 +267,10 @@ Namespace Pap05.Hts.Data2025
                     Me("ShasaiGaku") = value
                 End Set
             End Property
+
+            Public Sub SetShasaiGakuNull()
+                Me("ShasaiGaku") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property MochikabuRate() As Decimal
                 Get
@@ -294,6 +334,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

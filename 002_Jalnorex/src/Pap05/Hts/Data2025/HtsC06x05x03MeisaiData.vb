@@ -66,6 +66,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -74,6 +82,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property KyuyoGaku() As Decimal
                 Get
@@ -114,6 +130,10 @@ Namespace Pap05.Hts.Data2025
                     Me("Biko") = value
                 End Set
             End Property
+
+            Public Function IsBikoNull() As Boolean
+                Return Me.IsNull("Biko")
+            End Function
 
             Public Sub SetBikoNull()
                 Me("Biko") = Global.System.Convert.DBNull
@@ -191,6 +211,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoshoNameNull() As Boolean
+                Return Me.IsNull("JigyoshoName")
+            End Function
+
+            Public Sub SetJigyoshoNameNull()
+                Me("JigyoshoName") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property Address() As String
                 Get
                     Return NStr(Me("Address"))
@@ -209,6 +237,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsAddressNull() As Boolean
+                Return Me.IsNull("Address")
+            End Function
+
+            Public Sub SetAddressNull()
+                Me("Address") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property RowVersion() As Byte()
                 Get
                     Return CType(Me("RowVersion"), Byte())
@@ -217,6 +253,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

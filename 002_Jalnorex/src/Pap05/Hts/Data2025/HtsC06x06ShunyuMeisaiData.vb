@@ -31,6 +31,9 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("NaibuID", GetType(Integer))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
             End Sub
 
             Public Function NewM_HtsC06x06ShunyuMeisaiRow() As M_HtsC06x06ShunyuMeisaiRow
@@ -68,6 +71,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsTekiyoNull() As Boolean
+                Return Me.IsNull("Tekiyo")
+            End Function
+
+            Public Sub SetTekiyoNull()
+                Me("Tekiyo") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property Kingaku() As Decimal
                 Get
                     Return NDec(Me("Kingaku"))
@@ -85,6 +96,10 @@ Namespace Pap05.Hts.Data2025
                     Me("Kingaku") = value
                 End Set
             End Property
+
+            Public Sub SetKingakuNull()
+                Me("Kingaku") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JimushoID() As String
                 Get
@@ -110,6 +125,33 @@ Namespace Pap05.Hts.Data2025
                 End Get
                 Set(ByVal value As Integer)
                     Me("MeisaiID") = value
+                End Set
+            End Property
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
                 End Set
             End Property
 

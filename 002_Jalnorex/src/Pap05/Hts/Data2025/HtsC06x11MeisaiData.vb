@@ -26,11 +26,17 @@ Namespace Pap05.Hts.Data2025
 
             Public Sub New()
                 MyBase.New("M_HtsC06x11Meisai")
+                Me.Columns.Add("JimushoID", GetType(String))
+                Me.Columns.Add("NaibuID", GetType(Integer))
+                Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("JigyoNendoDateFrom", GetType(Date))
                 Me.Columns.Add("JigyoNendoDateTo", GetType(Date))
                 Me.Columns.Add("ChoseimaeKessonYokukiKurikoshi", GetType(Decimal))
                 Me.Columns.Add("KessonJogaiGaku", GetType(Decimal))
                 Me.Columns.Add("SashihikKessonYokukiKurikoshi", GetType(Decimal))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
             End Sub
 
             Public Function NewM_HtsC06x11MeisaiRow() As M_HtsC06x11MeisaiRow
@@ -50,6 +56,33 @@ Namespace Pap05.Hts.Data2025
                 MyBase.New(rb)
             End Sub
 
+            Public Property JimushoID() As String
+                Get
+                    Return NStr(Me("JimushoID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
+            Public Property NaibuID() As Integer
+                Get
+                    Return NInt(Me("NaibuID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("NaibuID") = value
+                End Set
+            End Property
+
+            Public Property MeisaiID() As Integer
+                Get
+                    Return NInt(Me("MeisaiID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("MeisaiID") = value
+                End Set
+            End Property
+
             Public Property JigyoNendoDateFrom() As Date
                 Get
                     Return CType(Me("JigyoNendoDateFrom"), Date)
@@ -67,6 +100,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoNendoDateFrom") = value
                 End Set
             End Property
+
+            Public Function IsJigyoNendoDateFromNull() As Boolean
+                Return Me.IsNull("JigyoNendoDateFrom")
+            End Function
+
+            Public Sub SetJigyoNendoDateFromNull()
+                Me("JigyoNendoDateFrom") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoNendoDateTo() As Date
                 Get
@@ -86,6 +127,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoNendoDateToNull() As Boolean
+                Return Me.IsNull("JigyoNendoDateTo")
+            End Function
+
+            Public Sub SetJigyoNendoDateToNull()
+                Me("JigyoNendoDateTo") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property ChoseimaeKessonYokukiKurikoshi() As Decimal
                 Get
                     Return NDec(Me("ChoseimaeKessonYokukiKurikoshi"))
@@ -103,6 +152,14 @@ Namespace Pap05.Hts.Data2025
                     Me("ChoseimaeKessonYokukiKurikoshi") = value
                 End Set
             End Property
+
+            Public Function IsChoseimaeKessonYokukiKurikoshiNull() As Boolean
+                Return Me.IsNull("ChoseimaeKessonYokukiKurikoshi")
+            End Function
+
+            Public Sub SetChoseimaeKessonYokukiKurikoshiNull()
+                Me("ChoseimaeKessonYokukiKurikoshi") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property KessonJogaiGaku() As Decimal
                 Get
@@ -122,6 +179,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsKessonJogaiGakuNull() As Boolean
+                Return Me.IsNull("KessonJogaiGaku")
+            End Function
+
+            Public Sub SetKessonJogaiGakuNull()
+                Me("KessonJogaiGaku") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property SashihikKessonYokukiKurikoshi() As Decimal
                 Get
                     Return NDec(Me("SashihikKessonYokukiKurikoshi"))
@@ -137,6 +202,41 @@ Namespace Pap05.Hts.Data2025
                 End Get
                 Set(ByVal value As Object)
                     Me("SashihikKessonYokukiKurikoshi") = value
+                End Set
+            End Property
+
+            Public Function IsSashihikKessonYokukiKurikoshiNull() As Boolean
+                Return Me.IsNull("SashihikKessonYokukiKurikoshi")
+            End Function
+
+            Public Sub SetSashihikKessonYokukiKurikoshiNull()
+                Me("SashihikKessonYokukiKurikoshi") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
                 End Set
             End Property
 

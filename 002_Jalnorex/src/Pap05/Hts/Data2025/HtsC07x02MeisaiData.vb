@@ -26,15 +26,18 @@ Namespace Pap05.Hts.Data2025
 
             Public Sub New()
                 MyBase.New("M_HtsC07x02Meisai")
-                Me.Columns.Add("DofukenKojoMisaiGaikokuzei", GetType(Decimal))
-                Me.Columns.Add("ShichosonKojoMisaiGaikokuzei", GetType(Decimal))
-                Me.Columns.Add("DofukenYokukiKurikoshigaku", GetType(Decimal))
-                Me.Columns.Add("ShichosonYokukiKurikoshigaku", GetType(Decimal))
-                Me.Columns.Add("DofukenTokiKojogaku", GetType(Decimal))
-                Me.Columns.Add("ShichosonTokiKojogaku", GetType(Decimal))
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("NaibuID", GetType(Integer))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
+                Me.Columns.Add("DofukenKojoMisaiGaikokuzei", GetType(Decimal))
+                Me.Columns.Add("DofukenTokiKojogaku", GetType(Decimal))
+                Me.Columns.Add("DofukenYokukiKurikoshigaku", GetType(Decimal))
+                Me.Columns.Add("ShichosonKojoMisaiGaikokuzei", GetType(Decimal))
+                Me.Columns.Add("ShichosonTokiKojogaku", GetType(Decimal))
+                Me.Columns.Add("ShichosonYokukiKurikoshigaku", GetType(Decimal))
+                Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Columns.Add("LastUpdateUserID", GetType(String))
+                Me.Columns.Add("LastUpdateTime", GetType(Date))
                 Me.SetPrimaryKey("JimushoID", "NaibuID", "MeisaiID")
             End Sub
 
@@ -58,130 +61,6 @@ Namespace Pap05.Hts.Data2025
             Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
                 MyBase.New(rb)
             End Sub
-
-            Public Property DofukenKojoMisaiGaikokuzei() As Decimal
-                Get
-                    Return NDec(Me("DofukenKojoMisaiGaikokuzei"))
-                End Get
-                Set(ByVal value As Decimal)
-                    Me("DofukenKojoMisaiGaikokuzei") = value
-                End Set
-            End Property
-
-            Public Property NDofukenKojoMisaiGaikokuzei() As Object
-                Get
-                    Return Me("DofukenKojoMisaiGaikokuzei")
-                End Get
-                Set(ByVal value As Object)
-                    Me("DofukenKojoMisaiGaikokuzei") = value
-                End Set
-            End Property
-
-            Public Sub SetDofukenKojoMisaiGaikokuzeiNull()
-                Me("DofukenKojoMisaiGaikokuzei") = Global.System.Convert.DBNull
-            End Sub
-
-            Public Property ShichosonKojoMisaiGaikokuzei() As Decimal
-                Get
-                    Return NDec(Me("ShichosonKojoMisaiGaikokuzei"))
-                End Get
-                Set(ByVal value As Decimal)
-                    Me("ShichosonKojoMisaiGaikokuzei") = value
-                End Set
-            End Property
-
-            Public Property NShichosonKojoMisaiGaikokuzei() As Object
-                Get
-                    Return Me("ShichosonKojoMisaiGaikokuzei")
-                End Get
-                Set(ByVal value As Object)
-                    Me("ShichosonKojoMisaiGaikokuzei") = value
-                End Set
-            End Property
-
-            Public Sub SetShichosonKojoMisaiGaikokuzeiNull()
-                Me("ShichosonKojoMisaiGaikokuzei") = Global.System.Convert.DBNull
-            End Sub
-
-            Public Property DofukenYokukiKurikoshigaku() As Decimal
-                Get
-                    Return NDec(Me("DofukenYokukiKurikoshigaku"))
-                End Get
-                Set(ByVal value As Decimal)
-                    Me("DofukenYokukiKurikoshigaku") = value
-                End Set
-            End Property
-
-            Public Property NDofukenYokukiKurikoshigaku() As Object
-                Get
-                    Return Me("DofukenYokukiKurikoshigaku")
-                End Get
-                Set(ByVal value As Object)
-                    Me("DofukenYokukiKurikoshigaku") = value
-                End Set
-            End Property
-
-            Public Sub SetDofukenYokukiKurikoshigakuNull()
-                Me("DofukenYokukiKurikoshigaku") = Global.System.Convert.DBNull
-            End Sub
-
-            Public Property ShichosonYokukiKurikoshigaku() As Decimal
-                Get
-                    Return NDec(Me("ShichosonYokukiKurikoshigaku"))
-                End Get
-                Set(ByVal value As Decimal)
-                    Me("ShichosonYokukiKurikoshigaku") = value
-                End Set
-            End Property
-
-            Public Property NShichosonYokukiKurikoshigaku() As Object
-                Get
-                    Return Me("ShichosonYokukiKurikoshigaku")
-                End Get
-                Set(ByVal value As Object)
-                    Me("ShichosonYokukiKurikoshigaku") = value
-                End Set
-            End Property
-
-            Public Sub SetShichosonYokukiKurikoshigakuNull()
-                Me("ShichosonYokukiKurikoshigaku") = Global.System.Convert.DBNull
-            End Sub
-
-            Public Property DofukenTokiKojogaku() As Decimal
-                Get
-                    Return NDec(Me("DofukenTokiKojogaku"))
-                End Get
-                Set(ByVal value As Decimal)
-                    Me("DofukenTokiKojogaku") = value
-                End Set
-            End Property
-
-            Public Property NDofukenTokiKojogaku() As Object
-                Get
-                    Return Me("DofukenTokiKojogaku")
-                End Get
-                Set(ByVal value As Object)
-                    Me("DofukenTokiKojogaku") = value
-                End Set
-            End Property
-
-            Public Property ShichosonTokiKojogaku() As Decimal
-                Get
-                    Return NDec(Me("ShichosonTokiKojogaku"))
-                End Get
-                Set(ByVal value As Decimal)
-                    Me("ShichosonTokiKojogaku") = value
-                End Set
-            End Property
-
-            Public Property NShichosonTokiKojogaku() As Object
-                Get
-                    Return Me("ShichosonTokiKojogaku")
-                End Get
-                Set(ByVal value As Object)
-                    Me("ShichosonTokiKojogaku") = value
-                End Set
-            End Property
 
             Public Property JimushoID() As String
                 Get
@@ -209,6 +88,181 @@ Namespace Pap05.Hts.Data2025
                     Me("MeisaiID") = value
                 End Set
             End Property
+
+            Public Property DofukenKojoMisaiGaikokuzei() As Decimal
+                Get
+                    Return NDec(Me("DofukenKojoMisaiGaikokuzei"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("DofukenKojoMisaiGaikokuzei") = value
+                End Set
+            End Property
+
+            Public Property NDofukenKojoMisaiGaikokuzei() As Object
+                Get
+                    Return Me("DofukenKojoMisaiGaikokuzei")
+                End Get
+                Set(ByVal value As Object)
+                    Me("DofukenKojoMisaiGaikokuzei") = value
+                End Set
+            End Property
+
+            Public Sub SetDofukenKojoMisaiGaikokuzeiNull()
+                Me("DofukenKojoMisaiGaikokuzei") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property DofukenTokiKojogaku() As Decimal
+                Get
+                    Return NDec(Me("DofukenTokiKojogaku"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("DofukenTokiKojogaku") = value
+                End Set
+            End Property
+
+            Public Property NDofukenTokiKojogaku() As Object
+                Get
+                    Return Me("DofukenTokiKojogaku")
+                End Get
+                Set(ByVal value As Object)
+                    Me("DofukenTokiKojogaku") = value
+                End Set
+            End Property
+
+            Public Property DofukenYokukiKurikoshigaku() As Decimal
+                Get
+                    Return NDec(Me("DofukenYokukiKurikoshigaku"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("DofukenYokukiKurikoshigaku") = value
+                End Set
+            End Property
+
+            Public Property NDofukenYokukiKurikoshigaku() As Object
+                Get
+                    Return Me("DofukenYokukiKurikoshigaku")
+                End Get
+                Set(ByVal value As Object)
+                    Me("DofukenYokukiKurikoshigaku") = value
+                End Set
+            End Property
+
+            Public Sub SetDofukenYokukiKurikoshigakuNull()
+                Me("DofukenYokukiKurikoshigaku") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property ShichosonKojoMisaiGaikokuzei() As Decimal
+                Get
+                    Return NDec(Me("ShichosonKojoMisaiGaikokuzei"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("ShichosonKojoMisaiGaikokuzei") = value
+                End Set
+            End Property
+
+            Public Property NShichosonKojoMisaiGaikokuzei() As Object
+                Get
+                    Return Me("ShichosonKojoMisaiGaikokuzei")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ShichosonKojoMisaiGaikokuzei") = value
+                End Set
+            End Property
+
+            Public Sub SetShichosonKojoMisaiGaikokuzeiNull()
+                Me("ShichosonKojoMisaiGaikokuzei") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property ShichosonTokiKojogaku() As Decimal
+                Get
+                    Return NDec(Me("ShichosonTokiKojogaku"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("ShichosonTokiKojogaku") = value
+                End Set
+            End Property
+
+            Public Property NShichosonTokiKojogaku() As Object
+                Get
+                    Return Me("ShichosonTokiKojogaku")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ShichosonTokiKojogaku") = value
+                End Set
+            End Property
+
+            Public Property ShichosonYokukiKurikoshigaku() As Decimal
+                Get
+                    Return NDec(Me("ShichosonYokukiKurikoshigaku"))
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("ShichosonYokukiKurikoshigaku") = value
+                End Set
+            End Property
+
+            Public Property NShichosonYokukiKurikoshigaku() As Object
+                Get
+                    Return Me("ShichosonYokukiKurikoshigaku")
+                End Get
+                Set(ByVal value As Object)
+                    Me("ShichosonYokukiKurikoshigaku") = value
+                End Set
+            End Property
+
+            Public Sub SetShichosonYokukiKurikoshigakuNull()
+                Me("ShichosonYokukiKurikoshigaku") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property RowVersion() As Byte()
+                Get
+                    Return CType(Me("RowVersion"), Byte())
+                End Get
+                Set(ByVal value As Byte())
+                    Me("RowVersion") = value
+                End Set
+            End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property LastUpdateUserID() As String
+                Get
+                    Return NStr(Me("LastUpdateUserID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("LastUpdateUserID") = value
+                End Set
+            End Property
+
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
+            Public Property LastUpdateTime() As Date
+                Get
+                    Return CType(Me("LastUpdateTime"), Date)
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastUpdateTime") = value
+                End Set
+            End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -66,6 +66,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -74,6 +82,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property BunkatsuKijunNin() As Decimal
                 Get
@@ -92,6 +108,14 @@ Namespace Pap05.Hts.Data2025
                     Me("MeisaiKbn") = value
                 End Set
             End Property
+
+            Public Function IsMeisaiKbnNull() As Boolean
+                Return Me.IsNull("MeisaiKbn")
+            End Function
+
+            Public Sub SetMeisaiKbnNull()
+                Me("MeisaiKbn") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JimushoID() As String
                 Get
@@ -129,6 +153,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoshoNameNull() As Boolean
+                Return Me.IsNull("JigyoshoName")
+            End Function
+
+            Public Sub SetJigyoshoNameNull()
+                Me("JigyoshoName") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property BunkatsuStandard() As Decimal
                 Get
                     Return NDec(Me("BunkatsuStandard"))
@@ -147,6 +179,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsShikuchosonCodeNull() As Boolean
+                Return Me.IsNull("ShikuchosonCode")
+            End Function
+
+            Public Sub SetShikuchosonCodeNull()
+                Me("ShikuchosonCode") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property Address() As String
                 Get
                     Return NStr(Me("Address"))
@@ -156,6 +196,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsAddressNull() As Boolean
+                Return Me.IsNull("Address")
+            End Function
+
+            Public Sub SetAddressNull()
+                Me("Address") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property RowVersion() As Byte()
                 Get
                     Return CType(Me("RowVersion"), Byte())
@@ -164,6 +212,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -69,6 +69,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -77,6 +85,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property MeisaiID() As Integer
                 Get
@@ -123,6 +139,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsTodofukenCodeNull() As Boolean
+                Return Me.IsNull("TodofukenCode")
+            End Function
+
+            Public Sub SetTodofukenCodeNull()
+                Me("TodofukenCode") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property ShikuchosonCode() As String
                 Get
                     Return NStr(Me("ShikuchosonCode"))
@@ -131,6 +155,14 @@ Namespace Pap05.Hts.Data2025
                     Me("ShikuchosonCode") = value
                 End Set
             End Property
+
+            Public Function IsShikuchosonCodeNull() As Boolean
+                Return Me.IsNull("ShikuchosonCode")
+            End Function
+
+            Public Sub SetShikuchosonCodeNull()
+                Me("ShikuchosonCode") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property TeishutsuBusu() As Decimal
                 Get
@@ -194,6 +226,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -65,6 +65,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -73,6 +81,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JimushoID() As String
                 Get
@@ -137,6 +153,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsInyoKamokuCode1Null() As Boolean
+                Return Me.IsNull("InyoKamokuCode1")
+            End Function
+
             Public Sub SetInyoKamokuCode1Null()
                 Me("InyoKamokuCode1") = Global.System.Convert.DBNull
             End Sub
@@ -158,6 +178,10 @@ Namespace Pap05.Hts.Data2025
                     Me("InyoKamokuCode2") = value
                 End Set
             End Property
+
+            Public Function IsInyoKamokuCode2Null() As Boolean
+                Return Me.IsNull("InyoKamokuCode2")
+            End Function
 
             Public Sub SetInyoKamokuCode2Null()
                 Me("InyoKamokuCode2") = Global.System.Convert.DBNull
@@ -211,6 +235,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -85,6 +85,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsGokeiNenzeiNull() As Boolean
+                Return Me.IsNull("GokeiNenzei")
+            End Function
+
             Public Property GokeiTyukanNofu() As Decimal
                 Get
                     Return NDec(Me("GokeiTyukanNofu"))
@@ -93,6 +97,10 @@ Namespace Pap05.Hts.Data2025
                     Me("GokeiTyukanNofu") = value
                 End Set
             End Property
+
+            Public Function IsGokeiTyukanNofuNull() As Boolean
+                Return Me.IsNull("GokeiTyukanNofu")
+            End Function
 
             Public Property GokeiShinkokuNofuUp() As Decimal
                 Get
@@ -103,6 +111,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsGokeiShinkokuNofuUpNull() As Boolean
+                Return Me.IsNull("GokeiShinkokuNofuUp")
+            End Function
+
             Public Property GokeiShinkokuNofuDown() As Decimal
                 Get
                     Return NDec(Me("GokeiShinkokuNofuDown"))
@@ -111,6 +123,10 @@ Namespace Pap05.Hts.Data2025
                     Me("GokeiShinkokuNofuDown") = value
                 End Set
             End Property
+
+            Public Function IsGokeiShinkokuNofuDownNull() As Boolean
+                Return Me.IsNull("GokeiShinkokuNofuDown")
+            End Function
 
             Public Property GokeiMikomiNofu() As Decimal
                 Get
@@ -121,6 +137,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsGokeiMikomiNofuNull() As Boolean
+                Return Me.IsNull("GokeiMikomiNofu")
+            End Function
+
             Public Property GokeiSashihikiNofuUp() As Decimal
                 Get
                     Return NDec(Me("GokeiSashihikiNofuUp"))
@@ -129,6 +149,10 @@ Namespace Pap05.Hts.Data2025
                     Me("GokeiSashihikiNofuUp") = value
                 End Set
             End Property
+
+            Public Function IsGokeiSashihikiNofuUpNull() As Boolean
+                Return Me.IsNull("GokeiSashihikiNofuUp")
+            End Function
 
             Public Property GokeiSashihikiNofuDown() As Decimal
                 Get
@@ -139,6 +163,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsGokeiSashihikiNofuDownNull() As Boolean
+                Return Me.IsNull("GokeiSashihikiNofuDown")
+            End Function
+
             Public Property GokeiRaikiyoteiNofu() As Decimal
                 Get
                     Return NDec(Me("GokeiRaikiyoteiNofu"))
@@ -147,6 +175,10 @@ Namespace Pap05.Hts.Data2025
                     Me("GokeiRaikiyoteiNofu") = value
                 End Set
             End Property
+
+            Public Function IsGokeiRaikiyoteiNofuNull() As Boolean
+                Return Me.IsNull("GokeiRaikiyoteiNofu")
+            End Function
 
             Public Property RowVersion() As Byte()
                 Get
@@ -157,6 +189,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateUserID() As String
                 Get
                     Return NStr(Me("LastUpdateUserID"))
@@ -166,6 +206,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -174,6 +222,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

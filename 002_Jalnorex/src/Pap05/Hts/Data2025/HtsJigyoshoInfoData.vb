@@ -109,6 +109,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -117,6 +125,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property Shurui() As String
                 Get
@@ -213,6 +229,15 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NJigyoshoName() As Object
+                Get
+                    Return Me("JigyoshoName")
+                End Get
+                Set(ByVal value As Object)
+                    Me("JigyoshoName") = value
+                End Set
+            End Property
+
             Public Function IsJigyoshoNameNull() As Boolean
                 Return Me.IsNull("JigyoshoName")
             End Function
@@ -282,11 +307,24 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsTelNull() As Boolean
+                Return Me.IsNull("Tel")
+            End Function
+
             Public Property Tsukisu() As Integer
                 Get
                     Return NInt(Me("Tsukisu"))
                 End Get
                 Set(ByVal value As Integer)
+                    Me("Tsukisu") = value
+                End Set
+            End Property
+
+            Public Property NTsukisu() As Object
+                Get
+                    Return Me("Tsukisu")
+                End Get
+                Set(ByVal value As Object)
                     Me("Tsukisu") = value
                 End Set
             End Property
@@ -307,6 +345,10 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoshosuKbn") = value
                 End Set
             End Property
+
+            Public Function IsJigyoshosuKbnNull() As Boolean
+                Return Me.IsNull("JigyoshosuKbn")
+            End Function
 
             Public Sub SetJigyoshosuKbnNull()
                 Me("JigyoshosuKbn") = Global.System.Convert.DBNull
@@ -347,6 +389,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJugyoshasu2Null() As Boolean
+                Return Me.IsNull("Jugyoshasu2")
+            End Function
+
             Public Sub SetJugyoshasu2Null()
                 Me("Jugyoshasu2") = Global.System.Convert.DBNull
             End Sub
@@ -386,6 +432,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoShotoku400UnderUpNull() As Boolean
+                Return Me.IsNull("JigyoShotoku400UnderUp")
+            End Function
+
+            Public Sub SetJigyoShotoku400UnderUpNull()
+                Me("JigyoShotoku400UnderUp") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoShotoku400UnderDown() As Decimal
                 Get
                     Return NDec(Me("JigyoShotoku400UnderDown"))
@@ -394,6 +448,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoShotoku400UnderDown") = value
                 End Set
             End Property
+
+            Public Function IsJigyoShotoku400UnderDownNull() As Boolean
+                Return Me.IsNull("JigyoShotoku400UnderDown")
+            End Function
+
+            Public Sub SetJigyoShotoku400UnderDownNull()
+                Me("JigyoShotoku400UnderDown") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoShotoku400UnderTotal() As Decimal
                 Get
@@ -404,6 +466,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoShotoku400UnderTotalNull() As Boolean
+                Return Me.IsNull("JigyoShotoku400UnderTotal")
+            End Function
+
+            Public Sub SetJigyoShotoku400UnderTotalNull()
+                Me("JigyoShotoku400UnderTotal") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoShotoku800UnderUp() As Decimal
                 Get
                     Return NDec(Me("JigyoShotoku800UnderUp"))
@@ -412,6 +482,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoShotoku800UnderUp") = value
                 End Set
             End Property
+
+            Public Function IsJigyoShotoku800UnderUpNull() As Boolean
+                Return Me.IsNull("JigyoShotoku800UnderUp")
+            End Function
+
+            Public Sub SetJigyoShotoku800UnderUpNull()
+                Me("JigyoShotoku800UnderUp") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoShotoku800UnderDown() As Decimal
                 Get
@@ -422,6 +500,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoShotoku800UnderDownNull() As Boolean
+                Return Me.IsNull("JigyoShotoku800UnderDown")
+            End Function
+
+            Public Sub SetJigyoShotoku800UnderDownNull()
+                Me("JigyoShotoku800UnderDown") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoShotoku800UnderTotal() As Decimal
                 Get
                     Return NDec(Me("JigyoShotoku800UnderTotal"))
@@ -430,6 +516,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoShotoku800UnderTotal") = value
                 End Set
             End Property
+
+            Public Function IsJigyoShotoku800UnderTotalNull() As Boolean
+                Return Me.IsNull("JigyoShotoku800UnderTotal")
+            End Function
+
+            Public Sub SetJigyoShotoku800UnderTotalNull()
+                Me("JigyoShotoku800UnderTotal") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoShotoku800OverUp() As Decimal
                 Get
@@ -440,6 +534,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoShotoku800OverUpNull() As Boolean
+                Return Me.IsNull("JigyoShotoku800OverUp")
+            End Function
+
+            Public Sub SetJigyoShotoku800OverUpNull()
+                Me("JigyoShotoku800OverUp") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoShotoku800OverDown() As Decimal
                 Get
                     Return NDec(Me("JigyoShotoku800OverDown"))
@@ -448,6 +550,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoShotoku800OverDown") = value
                 End Set
             End Property
+
+            Public Function IsJigyoShotoku800OverDownNull() As Boolean
+                Return Me.IsNull("JigyoShotoku800OverDown")
+            End Function
+
+            Public Sub SetJigyoShotoku800OverDownNull()
+                Me("JigyoShotoku800OverDown") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoShotoku800OverTotal() As Decimal
                 Get
@@ -458,6 +568,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoShotoku800OverTotalNull() As Boolean
+                Return Me.IsNull("JigyoShotoku800OverTotal")
+            End Function
+
+            Public Sub SetJigyoShotoku800OverTotalNull()
+                Me("JigyoShotoku800OverTotal") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoShotokuUp() As Decimal
                 Get
                     Return NDec(Me("JigyoShotokuUp"))
@@ -466,6 +584,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoShotokuUp") = value
                 End Set
             End Property
+
+            Public Function IsJigyoShotokuUpNull() As Boolean
+                Return Me.IsNull("JigyoShotokuUp")
+            End Function
+
+            Public Sub SetJigyoShotokuUpNull()
+                Me("JigyoShotokuUp") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoShotokuDown() As Decimal
                 Get
@@ -476,6 +602,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoShotokuDownNull() As Boolean
+                Return Me.IsNull("JigyoShotokuDown")
+            End Function
+
+            Public Sub SetJigyoShotokuDownNull()
+                Me("JigyoShotokuDown") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoShotokuTotal() As Decimal
                 Get
                     Return NDec(Me("JigyoShotokuTotal"))
@@ -484,6 +618,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoShotokuTotal") = value
                 End Set
             End Property
+
+            Public Function IsJigyoShotokuTotalNull() As Boolean
+                Return Me.IsNull("JigyoShotokuTotal")
+            End Function
+
+            Public Sub SetJigyoShotokuTotalNull()
+                Me("JigyoShotokuTotal") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoFukakachiUp() As Decimal
                 Get
@@ -494,6 +636,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoFukakachiUpNull() As Boolean
+                Return Me.IsNull("JigyoFukakachiUp")
+            End Function
+
+            Public Sub SetJigyoFukakachiUpNull()
+                Me("JigyoFukakachiUp") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoFukakachiDown() As Decimal
                 Get
                     Return NDec(Me("JigyoFukakachiDown"))
@@ -502,6 +652,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoFukakachiDown") = value
                 End Set
             End Property
+
+            Public Function IsJigyoFukakachiDownNull() As Boolean
+                Return Me.IsNull("JigyoFukakachiDown")
+            End Function
+
+            Public Sub SetJigyoFukakachiDownNull()
+                Me("JigyoFukakachiDown") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoFukakachiTotal() As Decimal
                 Get
@@ -512,6 +670,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoFukakachiTotalNull() As Boolean
+                Return Me.IsNull("JigyoFukakachiTotal")
+            End Function
+
+            Public Sub SetJigyoFukakachiTotalNull()
+                Me("JigyoFukakachiTotal") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoShihonkinUp() As Decimal
                 Get
                     Return NDec(Me("JigyoShihonkinUp"))
@@ -520,6 +686,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoShihonkinUp") = value
                 End Set
             End Property
+
+            Public Function IsJigyoShihonkinUpNull() As Boolean
+                Return Me.IsNull("JigyoShihonkinUp")
+            End Function
+
+            Public Sub SetJigyoShihonkinUpNull()
+                Me("JigyoShihonkinUp") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoShihonkinDown() As Decimal
                 Get
@@ -530,6 +704,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoShihonkinDownNull() As Boolean
+                Return Me.IsNull("JigyoShihonkinDown")
+            End Function
+
+            Public Sub SetJigyoShihonkinDownNull()
+                Me("JigyoShihonkinDown") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoShihonkinTotal() As Decimal
                 Get
                     Return NDec(Me("JigyoShihonkinTotal"))
@@ -538,6 +720,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoShihonkinTotal") = value
                 End Set
             End Property
+
+            Public Function IsJigyoShihonkinTotalNull() As Boolean
+                Return Me.IsNull("JigyoShihonkinTotal")
+            End Function
+
+            Public Sub SetJigyoShihonkinTotalNull()
+                Me("JigyoShihonkinTotal") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoShunyuUp() As Decimal
                 Get
@@ -548,6 +738,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoShunyuUpNull() As Boolean
+                Return Me.IsNull("JigyoShunyuUp")
+            End Function
+
+            Public Sub SetJigyoShunyuUpNull()
+                Me("JigyoShunyuUp") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoShunyuDown() As Decimal
                 Get
                     Return NDec(Me("JigyoShunyuDown"))
@@ -556,6 +754,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoShunyuDown") = value
                 End Set
             End Property
+
+            Public Function IsJigyoShunyuDownNull() As Boolean
+                Return Me.IsNull("JigyoShunyuDown")
+            End Function
+
+            Public Sub SetJigyoShunyuDownNull()
+                Me("JigyoShunyuDown") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoShunyuTotal() As Decimal
                 Get
@@ -566,6 +772,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoShunyuTotalNull() As Boolean
+                Return Me.IsNull("JigyoShunyuTotal")
+            End Function
+
+            Public Sub SetJigyoShunyuTotalNull()
+                Me("JigyoShunyuTotal") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property DofukenBunkatsuKijunNin() As Decimal
                 Get
                     Return NDec(Me("DofukenBunkatsuKijunNin"))
@@ -574,6 +788,14 @@ Namespace Pap05.Hts.Data2025
                     Me("DofukenBunkatsuKijunNin") = value
                 End Set
             End Property
+
+            Public Function IsDofukenBunkatsuKijunNinNull() As Boolean
+                Return Me.IsNull("DofukenBunkatsuKijunNin")
+            End Function
+
+            Public Sub SetDofukenBunkatsuKijunNinNull()
+                Me("DofukenBunkatsuKijunNin") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property DofukenBunkatsuStandard() As Decimal
                 Get
@@ -584,11 +806,28 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsDofukenBunkatsuStandardNull() As Boolean
+                Return Me.IsNull("DofukenBunkatsuStandard")
+            End Function
+
+            Public Sub SetDofukenBunkatsuStandardNull()
+                Me("DofukenBunkatsuStandard") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JimushoID() As String
                 Get
                     Return NStr(Me("JimushoID"))
                 End Get
                 Set(ByVal value As String)
+                    Me("JimushoID") = value
+                End Set
+            End Property
+
+            Public Property NJimushoID() As Object
+                Get
+                    Return Me("JimushoID")
+                End Get
+                Set(ByVal value As Object)
                     Me("JimushoID") = value
                 End Set
             End Property
@@ -602,11 +841,29 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NNaibuID() As Object
+                Get
+                    Return Me("NaibuID")
+                End Get
+                Set(ByVal value As Object)
+                    Me("NaibuID") = value
+                End Set
+            End Property
+
             Public Property Address() As String
                 Get
                     Return NStr(Me("Address"))
                 End Get
                 Set(ByVal value As String)
+                    Me("Address") = value
+                End Set
+            End Property
+
+            Public Property NAddress() As Object
+                Get
+                    Return Me("Address")
+                End Get
+                Set(ByVal value As Object)
                     Me("Address") = value
                 End Set
             End Property
@@ -658,6 +915,10 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyozeiKbnNull() As Boolean
+                Return Me.IsNull("JigyozeiKbn")
+            End Function
+
             Public Sub SetJigyozeiKbnNull()
                 Me("JigyozeiKbn") = Global.System.Convert.DBNull
             End Sub
@@ -670,6 +931,10 @@ Namespace Pap05.Hts.Data2025
                     Me("JuminzeiKbn") = value
                 End Set
             End Property
+
+            Public Function IsJuminzeiKbnNull() As Boolean
+                Return Me.IsNull("JuminzeiKbn")
+            End Function
 
             Public Sub SetJuminzeiKbnNull()
                 Me("JuminzeiKbn") = Global.System.Convert.DBNull
@@ -684,6 +949,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoBunkatsuKijunTotalUpNull() As Boolean
+                Return Me.IsNull("JigyoBunkatsuKijunTotalUp")
+            End Function
+
+            Public Sub SetJigyoBunkatsuKijunTotalUpNull()
+                Me("JigyoBunkatsuKijunTotalUp") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property JigyoBunkatsuKijunTotalDown() As Decimal
                 Get
                     Return NDec(Me("JigyoBunkatsuKijunTotalDown"))
@@ -692,6 +965,14 @@ Namespace Pap05.Hts.Data2025
                     Me("JigyoBunkatsuKijunTotalDown") = value
                 End Set
             End Property
+
+            Public Function IsJigyoBunkatsuKijunTotalDownNull() As Boolean
+                Return Me.IsNull("JigyoBunkatsuKijunTotalDown")
+            End Function
+
+            Public Sub SetJigyoBunkatsuKijunTotalDownNull()
+                Me("JigyoBunkatsuKijunTotalDown") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JigyoBunkatsuKijunTotal() As Decimal
                 Get
@@ -702,6 +983,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsJigyoBunkatsuKijunTotalNull() As Boolean
+                Return Me.IsNull("JigyoBunkatsuKijunTotal")
+            End Function
+
+            Public Sub SetJigyoBunkatsuKijunTotalNull()
+                Me("JigyoBunkatsuKijunTotal") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property RowVersion() As Byte()
                 Get
                     Return CType(Me("RowVersion"), Byte())
@@ -710,6 +999,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -88,6 +88,15 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Property NGuideItem() As Object
+                Get
+                    Return Me("GuideItem")
+                End Get
+                Set(ByVal value As Object)
+                    Me("GuideItem") = value
+                End Set
+            End Property
+
             Public Property LastUpdateUserID() As String
                 Get
                     Return NStr(Me("LastUpdateUserID"))
@@ -96,6 +105,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateUserID") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property RowVersion() As Byte()
                 Get
@@ -106,6 +123,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -114,6 +139,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

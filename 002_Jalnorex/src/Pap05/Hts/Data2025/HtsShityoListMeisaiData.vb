@@ -94,6 +94,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -102,6 +110,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property HojinRaikiyoteiNofu() As Decimal
                 Get
@@ -232,6 +248,10 @@ Namespace Pap05.Hts.Data2025
             Public Function IsShichosonChukanNofuNull() As Boolean
                 Return Me.IsNull("ShichosonChukanNofu")
             End Function
+
+            Public Sub SetShichosonChukanNofuNull()
+                Me("ShichosonChukanNofu") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property ShichosonShinkokuNofuUp() As Decimal
                 Get
@@ -376,6 +396,10 @@ Namespace Pap05.Hts.Data2025
                 Return Me.IsNull("TodofukenName")
             End Function
 
+            Public Sub SetTodofukenNameNull()
+                Me("TodofukenName") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property ShichosonName() As String
                 Get
                     Return NStr(Me("ShichosonName"))
@@ -388,6 +412,10 @@ Namespace Pap05.Hts.Data2025
             Public Function IsShichosonNameNull() As Boolean
                 Return Me.IsNull("ShichosonName")
             End Function
+
+            Public Sub SetShichosonNameNull()
+                Me("ShichosonName") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property JimushoID() As String
                 Get
@@ -424,6 +452,14 @@ Namespace Pap05.Hts.Data2025
                     Me("ShichosonCode") = value
                 End Set
             End Property
+
+            Public Function IsShichosonCodeNull() As Boolean
+                Return Me.IsNull("ShichosonCode")
+            End Function
+
+            Public Sub SetShichosonCodeNull()
+                Me("ShichosonCode") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property HojinMikomiNofu() As Decimal
                 Get
@@ -487,6 +523,14 @@ Namespace Pap05.Hts.Data2025
                     Me("RowVersion") = value
                 End Set
             End Property
+
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -28,6 +28,7 @@ Namespace Pap05.Hts.Data2025
                 MyBase.New("M_HtsTekiyogakuMeisaiKyotsu")
                 Me.Columns.Add("TeishutsuKbn", GetType(String))
                 Me.Columns.Add("JigyoshumokuKbn", GetType(Boolean))
+                Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("Jigyoshumoku", GetType(Decimal))
                 Me.Columns.Add("GyoshuNumber", GetType(String))
                 Me.Columns.Add("JimushoID", GetType(String))
@@ -69,6 +70,15 @@ Namespace Pap05.Hts.Data2025
                 End Get
                 Set(ByVal value As Boolean)
                     Me("JigyoshumokuKbn") = value
+                End Set
+            End Property
+
+            Public Property MeisaiID() As Integer
+                Get
+                    Return NInt(Me("MeisaiID"))
+                End Get
+                Set(ByVal value As Integer)
+                    Me("MeisaiID") = value
                 End Set
             End Property
 
@@ -139,6 +149,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateUserID() As String
                 Get
                     Return NStr(Me("LastUpdateUserID"))
@@ -148,6 +166,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -156,6 +182,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

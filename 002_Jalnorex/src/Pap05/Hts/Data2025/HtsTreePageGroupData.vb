@@ -80,6 +80,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsGroupNameNull() As Boolean
+                Return Me.IsNull("GroupName")
+            End Function
+
+            Public Sub SetGroupNameNull()
+                Me("GroupName") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property BeppyoName() As String
                 Get
                     Return NStr(Me("BeppyoName"))
@@ -88,6 +96,14 @@ Namespace Pap05.Hts.Data2025
                     Me("BeppyoName") = value
                 End Set
             End Property
+
+            Public Function IsBeppyoNameNull() As Boolean
+                Return Me.IsNull("BeppyoName")
+            End Function
+
+            Public Sub SetBeppyoNameNull()
+                Me("BeppyoName") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property TreeBeppyoName() As String
                 Get
@@ -107,6 +123,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateUserID() As String
                 Get
                     Return NStr(Me("LastUpdateUserID"))
@@ -116,6 +140,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -124,6 +156,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

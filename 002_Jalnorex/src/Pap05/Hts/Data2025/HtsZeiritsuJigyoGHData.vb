@@ -88,6 +88,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsTodofukenCodeNull() As Boolean
+                Return Me.IsNull("TodofukenCode")
+            End Function
+
+            Public Sub SetTodofukenCodeNull()
+                Me("TodofukenCode") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property TodofukenName() As String
                 Get
                     Return NStr(Me("TodofukenName"))
@@ -96,6 +104,14 @@ Namespace Pap05.Hts.Data2025
                     Me("TodofukenName") = value
                 End Set
             End Property
+
+            Public Function IsTodofukenNameNull() As Boolean
+                Return Me.IsNull("TodofukenName")
+            End Function
+
+            Public Sub SetTodofukenNameNull()
+                Me("TodofukenName") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property Zeiritsu1FukinitsuKbn() As Boolean
                 Get
@@ -286,6 +302,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property RowVersion() As Byte()
                 Get
                     Return CType(Me("RowVersion"), Byte())
@@ -295,6 +319,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -303,6 +335,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 

@@ -97,6 +97,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsShikuchosonCodeNull() As Boolean
+                Return Me.IsNull("ShikuchosonCode")
+            End Function
+
+            Public Sub SetShikuchosonCodeNull()
+                Me("ShikuchosonCode") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property TodofukenName() As String
                 Get
                     Return NStr(Me("TodofukenName"))
@@ -109,6 +117,10 @@ Namespace Pap05.Hts.Data2025
             Public Function IsTodofukenNameNull() As Boolean
                 Return Me.IsNull("TodofukenName")
             End Function
+
+            Public Sub SetTodofukenNameNull()
+                Me("TodofukenName") = Global.System.Convert.DBNull
+            End Sub
 
             Public Property ShikuchosonName() As String
                 Get
@@ -339,6 +351,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsRowVersionNull() As Boolean
+                Return Me.IsNull("RowVersion")
+            End Function
+
+            Public Sub SetRowVersionNull()
+                Me("RowVersion") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateUserID() As String
                 Get
                     Return NStr(Me("LastUpdateUserID"))
@@ -348,6 +368,14 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
+            Public Function IsLastUpdateUserIDNull() As Boolean
+                Return Me.IsNull("LastUpdateUserID")
+            End Function
+
+            Public Sub SetLastUpdateUserIDNull()
+                Me("LastUpdateUserID") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property LastUpdateTime() As Date
                 Get
                     Return CType(Me("LastUpdateTime"), Date)
@@ -356,6 +384,14 @@ Namespace Pap05.Hts.Data2025
                     Me("LastUpdateTime") = value
                 End Set
             End Property
+
+            Public Function IsLastUpdateTimeNull() As Boolean
+                Return Me.IsNull("LastUpdateTime")
+            End Function
+
+            Public Sub SetLastUpdateTimeNull()
+                Me("LastUpdateTime") = Global.System.Convert.DBNull
+            End Sub
 
         End Class
 
