@@ -42,14 +42,20 @@ Namespace Pap05.Framework.Data
             Public SystemToNendo As Date
             Public SubSystemID As String
             Public DetailesFuncID As String
-            Public ExclusionParameter As String
         End Structure
 
         Private ReadOnly m_Result As Boolean
 
+        ''' <summary>A result not yet answered (no lock granted); the caller keeps its lock parameters in it.</summary>
+        Public Sub New()
+        End Sub
+
         Public Sub New(ByVal result As Boolean)
             m_Result = result
         End Sub
+
+        ''' <summary>The parameters the lock was asked for, kept with the answer for its release.</summary>
+        Public Property ExclusionParameter As ExclusionParameters
 
         ''' <summary>True: the lock was granted (register) or is no longer held (check).</summary>
         Public Function CheckResult() As Boolean

@@ -49,6 +49,15 @@ Namespace Pap05.Framework.Library
             Return New ValueRange(min, max)
         End Function
 
+        Partial Public Class JapaneseEraInfo
+            ''' <summary>The key that picks the era (its abbreviation's letter).</summary>
+            Public ReadOnly Property Symbol As Char
+                Get
+                    Return Abbreviation(0)
+                End Get
+            End Property
+        End Class
+
         Private Shared Function EraIndex(ByVal eraName As String) As Integer
             For i As Integer = 0 To Eras.Length - 1
                 If Eras(i).Name = eraName Then Return i

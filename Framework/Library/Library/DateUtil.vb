@@ -4,7 +4,7 @@ Namespace Pap05.Framework.Library
     Partial Public Class DateUtil
 
         ''' <summary>One era: its number, name, abbreviation and first day.</summary>
-        Public Class JapaneseEraInfo
+        Partial Public Class JapaneseEraInfo
             Public Property EraNumber As Integer
             Public Property Name As String
             Public Property Abbreviation As String

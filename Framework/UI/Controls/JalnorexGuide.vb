@@ -110,6 +110,16 @@ Namespace Pap05.Framework.UI
             If m_List.Items.Count > 0 Then m_List.Items(0).Selected = True
         End Sub
 
+        ''' <summary>Adds row (an entry the user just added) to the list shown.</summary>
+        Public Sub AddGuideRow(ByVal row As GuideRowData)
+            If m_List Is Nothing OrElse row Is Nothing Then Return
+            Dim item As New ListViewItem(If(row.Code Is Nothing, String.Empty, CStr(row.Code)))
+            item.SubItems.Add(row.Name)
+            If IsViewConnect Then item.SubItems.Add(row.NarrowName)
+            item.Tag = row
+            m_List.Items.Add(item)
+        End Sub
+
         ''' <summary>Closes the guide without a choice.</summary>
         Public Sub DeleteGuide()
             If m_Window Is Nothing Then Return

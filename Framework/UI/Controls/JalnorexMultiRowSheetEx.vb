@@ -110,6 +110,16 @@ Namespace Pap05.Framework.UI
             m_Sheet(position).BackColor = ErrorMark.ErrorBackColor
         End Sub
 
+        Public Function IsCellError(ByVal position As MPosition) As Boolean
+            Dim s As CellState = Nothing
+            Return m_States.TryGetValue(position, s) AndAlso s.SavedBackColor.HasValue
+        End Function
+
+        ''' <summary>Sets the cell's value; DBNull or Nothing empties it.</summary>
+        Public Sub SetDBValue(ByVal position As MPosition, ByVal value As Object)
+            m_Sheet.SetDBValue(position, value)
+        End Sub
+
         Public Sub ClearCellError(ByVal position As MPosition)
             Dim s As CellState = Nothing
             If Not m_States.TryGetValue(position, s) OrElse Not s.SavedBackColor.HasValue Then Return

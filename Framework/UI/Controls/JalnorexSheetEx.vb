@@ -48,12 +48,10 @@ Namespace Pap05.Framework.UI
         Public Property DisabledBackColor As Color = UIUtil.InvalidBackColor
         Public Property DisabledForeColor As Color = SystemColors.GrayText
 
-        ''' <summary>The ground of an overwritten result cell.</summary>
-        Public ReadOnly Property UseOverWriteBackColor As Color
-            Get
-                Return OverWriteState.OverWriteBackColor
-            End Get
-        End Property
+        ''' <summary>The colours of a result cell the user has overwritten, and of a cell that always takes input.</summary>
+        Public Property OverWriteBackColor As Color = OverWriteState.OverWriteBackColor
+        Public Property UseOverWriteBackColor As Color = OverWriteState.OverWriteBackColor
+        Public Property UseOverWriteForeColor As Color = SystemColors.WindowText
 
         Public Function GetDBValue(ByVal position As Position) As Object
             Return Controller.GetDBValue(position)

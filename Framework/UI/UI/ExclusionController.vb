@@ -41,7 +41,7 @@ Namespace Pap05.Framework.UI
         End Function
 
         Private Shared Function LockFile(ByVal p As ExclusionResultData.ExclusionParameters) As String
-            Dim name As String = String.Join("_", {p.JimushoID, p.NaibuID.ToString(), p.SubSystemID, p.SystemFromNendo.ToString("yyyyMMdd"), p.SystemToNendo.ToString("yyyyMMdd"), p.DetailesFuncID, p.ExclusionParameter})
+            Dim name As String = String.Join("_", {p.JimushoID, p.NaibuID.ToString(), p.SubSystemID, p.SystemFromNendo.ToString("yyyyMMdd"), p.SystemToNendo.ToString("yyyyMMdd"), p.DetailesFuncID})
             For Each c As Char In Path.GetInvalidFileNameChars()
                 name = name.Replace(c, "-"c)
             Next
