@@ -71,6 +71,10 @@ Namespace Pap05.Common2.Data
                 Me.Rows.Add(row)
             End Sub
 
+            Public Sub RemoveM_CmmZeiritsuGaikeiGaiRow(ByVal row As M_CmmZeiritsuGaikeiGaiRow)
+                Me.Rows.Remove(row)
+            End Sub
+
         End Class
 
         Public Class M_CmmZeiritsuGaikeiGaiRow

@@ -62,6 +62,10 @@ Namespace Pap05.Common2.Data
                 Me.Rows.Add(row)
             End Sub
 
+            Public Sub RemoveM_CmmZeiritsuKenHojinRow(ByVal row As M_CmmZeiritsuKenHojinRow)
+                Me.Rows.Remove(row)
+            End Sub
+
         End Class
 
         Public Class M_CmmZeiritsuKenHojinRow

@@ -67,6 +67,10 @@ Namespace Pap05.Common2.Data
                 Me.Rows.Add(row)
             End Sub
 
+            Public Sub RemoveM_CmmZeiritsuKenKintoRow(ByVal row As M_CmmZeiritsuKenKintoRow)
+                Me.Rows.Remove(row)
+            End Sub
+
         End Class
 
         Public Class M_CmmZeiritsuKenKintoRow

@@ -62,6 +62,10 @@ Namespace Pap05.Common2.Data
                 Me.Rows.Add(row)
             End Sub
 
+            Public Sub RemoveM_CmmZeiritsuShiHojinRow(ByVal row As M_CmmZeiritsuShiHojinRow)
+                Me.Rows.Remove(row)
+            End Sub
+
         End Class
 
         Public Class M_CmmZeiritsuShiHojinRow

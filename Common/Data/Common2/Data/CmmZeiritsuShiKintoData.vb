@@ -71,6 +71,10 @@ Namespace Pap05.Common2.Data
                 Me.Rows.Add(row)
             End Sub
 
+            Public Sub RemoveM_CmmZeiritsuShiKintoRow(ByVal row As M_CmmZeiritsuShiKintoRow)
+                Me.Rows.Remove(row)
+            End Sub
+
         End Class
 
         Public Class M_CmmZeiritsuShiKintoRow

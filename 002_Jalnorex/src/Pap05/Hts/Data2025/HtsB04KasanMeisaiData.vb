@@ -49,6 +49,10 @@ Namespace Pap05.Hts.Data2025
                 Me.Rows.Add(row)
             End Sub
 
+            Public Sub RemoveM_HtsB04KasanMeisaiRow(ByVal row As M_HtsB04KasanMeisaiRow)
+                Me.Rows.Remove(row)
+            End Sub
+
         End Class
 
         Public Class M_HtsB04KasanMeisaiRow

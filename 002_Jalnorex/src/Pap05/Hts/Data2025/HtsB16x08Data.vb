@@ -63,6 +63,10 @@ Namespace Pap05.Hts.Data2025
                 Me.Rows.Add(row)
             End Sub
 
+            Public Sub RemoveM_HtsB16x08Row(ByVal row As M_HtsB16x08Row)
+                Me.Rows.Remove(row)
+            End Sub
+
             Public Function FindByJimushoIDNaibuIDMeisaiID(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal MeisaiID As Integer) As M_HtsB16x08Row
                 Return Me.FindRow(JimushoID, NaibuID, MeisaiID)
             End Function

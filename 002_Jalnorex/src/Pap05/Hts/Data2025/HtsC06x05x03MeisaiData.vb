@@ -48,6 +48,10 @@ Namespace Pap05.Hts.Data2025
                 Me.Rows.Add(row)
             End Sub
 
+            Public Sub RemoveM_HtsC06x05x03MeisaiRow(ByVal row As M_HtsC06x05x03MeisaiRow)
+                Me.Rows.Remove(row)
+            End Sub
+
         End Class
 
         Public Class M_HtsC06x05x03MeisaiRow

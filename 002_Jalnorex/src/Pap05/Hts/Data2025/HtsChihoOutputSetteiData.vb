@@ -51,6 +51,10 @@ Namespace Pap05.Hts.Data2025
                 Me.Rows.Add(row)
             End Sub
 
+            Public Sub RemoveM_HtsChihoOutputSetteiRow(ByVal row As M_HtsChihoOutputSetteiRow)
+                Me.Rows.Remove(row)
+            End Sub
+
         End Class
 
         Public Class M_HtsChihoOutputSetteiRow

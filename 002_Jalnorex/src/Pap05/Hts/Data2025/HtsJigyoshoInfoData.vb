@@ -87,6 +87,10 @@ Namespace Pap05.Hts.Data2025
                 Me.Rows.Add(row)
             End Sub
 
+            Public Sub RemoveM_HtsJigyoshoInfoRow(ByVal row As M_HtsJigyoshoInfoRow)
+                Me.Rows.Remove(row)
+            End Sub
+
             Public Function FindByJimushoIDNaibuIDJigyoshoNumber(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal JigyoshoNumber As Integer) As M_HtsJigyoshoInfoRow
                 Return Me.FindRow(JimushoID, NaibuID, JigyoshoNumber)
             End Function
