@@ -66,7 +66,6 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("HojinNozeichiTel2Kbn", GetType(Boolean))
                 Me.Columns.Add("HojinNozeichiTel2", GetType(String))
                 Me.Columns.Add("KanyoZeirishiTelKbn", GetType(Boolean))
-                Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
@@ -692,24 +691,6 @@ Namespace Pap05.Hts.Data2025
             Public Function IsKanyoZeirishiTelKbnNull() As Boolean
                 Return Me.IsNull("KanyoZeirishiTelKbn")
             End Function
-
-            Public Property MeisaiID() As Integer
-                Get
-                    Return NInt(Me("MeisaiID"))
-                End Get
-                Set(ByVal value As Integer)
-                    Me("MeisaiID") = value
-                End Set
-            End Property
-
-            Public Property NMeisaiID() As Object
-                Get
-                    Return Me("MeisaiID")
-                End Get
-                Set(ByVal value As Object)
-                    Me("MeisaiID") = value
-                End Set
-            End Property
 
             Public Property RowVersion() As Byte()
                 Get

@@ -28,7 +28,6 @@ Namespace Pap05.Hts.Data2025
                 MyBase.New("M_HtsB04KasanMeisai")
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
-                Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("KasanMeisaiRyuho", GetType(Decimal))
                 Me.Columns.Add("KasanMeisaiShagaiKingaku", GetType(Decimal))
                 Me.Columns.Add("KasanMeisaiSogaku", GetType(Decimal))
@@ -95,15 +94,6 @@ Namespace Pap05.Hts.Data2025
             Public Sub SetLastUpdateTimeNull()
                 Me("LastUpdateTime") = Global.System.Convert.DBNull
             End Sub
-
-            Public Property MeisaiID() As Integer
-                Get
-                    Return NInt(Me("MeisaiID"))
-                End Get
-                Set(ByVal value As Integer)
-                    Me("MeisaiID") = value
-                End Set
-            End Property
 
             Public Property KasanMeisaiRyuho() As Decimal
                 Get

@@ -28,7 +28,6 @@ Namespace Pap05.Hts.Data2025
                 MyBase.New("M_HtsTekiyogakuMeisaiKyotsu")
                 Me.Columns.Add("TeishutsuKbn", GetType(String))
                 Me.Columns.Add("JigyoshumokuKbn", GetType(Boolean))
-                Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("Jigyoshumoku", GetType(Decimal))
                 Me.Columns.Add("GyoshuNumber", GetType(String))
                 Me.Columns.Add("JimushoID", GetType(String))
@@ -70,15 +69,6 @@ Namespace Pap05.Hts.Data2025
                 End Get
                 Set(ByVal value As Boolean)
                     Me("JigyoshumokuKbn") = value
-                End Set
-            End Property
-
-            Public Property MeisaiID() As Integer
-                Get
-                    Return NInt(Me("MeisaiID"))
-                End Get
-                Set(ByVal value As Integer)
-                    Me("MeisaiID") = value
                 End Set
             End Property
 
