@@ -76,7 +76,7 @@ Namespace Pap05.Hts.Report2025
                         report.LayerSet("A,B")
                     Else
                         Select Case ReportCommonInfo.Instance.PrintSyurui
-                            Case 1
+                            Case CType(1, PrintSyurui)
                                 report.LayerSet("A,B")
                         End Select
                     End If

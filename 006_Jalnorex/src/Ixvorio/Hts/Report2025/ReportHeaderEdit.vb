@@ -40,7 +40,7 @@ Public Class ReportHeaderEdit
     End Sub
 
     Public Sub EditDataSet(ByVal Report As EngineBase, ByVal info As OutputInfoItem, ByVal MeisaiCount As Integer)
-        Dim c06x02x05Data As New Form06Data
+        Dim c06x02x05Data As New HtsC06x02x05Data
         Dim c06x02x05meisaiData As New HtsC06x02x05MeisaiData
         Dim b07x01MeisaiData As New HtsB07x01MeisaiData
 

@@ -68,7 +68,7 @@ Namespace Pap05.Hts.Report2025
                                ByVal info As OutputInfoItem, _
                                ByVal MeisaiCount As Integer)
 
-            Dim c06x02x05 As New Form06Data()
+            Dim c06x02x05 As New HtsC06x02x05Data()
             Dim c06x02x05Meisai As New HtsC06x02x05MeisaiData()
             Dim b07x01Meisai As New HtsB07x01MeisaiData()
             c06x02x05.Merge(info.Data.Tables("M_HtsC06x02x05"))
@@ -78,7 +78,7 @@ Namespace Pap05.Hts.Report2025
             ' A placeholder header row keyed to the current office and client keeps the row 0 read
             ' in EditDataSetc06x02x05 from failing on an empty table.
             If c06x02x05.M_HtsC06x02x05.Count = 0 Then
-                Dim row As Form06Data.M_HtsC06x02x05Row
+                Dim row As HtsC06x02x05Data.M_HtsC06x02x05Row
                 row = c06x02x05.M_HtsC06x02x05.NewM_HtsC06x02x05Row()
 
                 row.JimushoID = UserContext.JimushoID
@@ -165,8 +165,8 @@ Namespace Pap05.Hts.Report2025
         End Sub
 
         Friend Sub EditDataSetc06x02x05(ByVal report As EngineBase, _
-                                        ByVal c06x02x05 As Form06Data)
-            Dim JigyoZei As Form06Data.M_HtsC06x02x05Row
+                                        ByVal c06x02x05 As HtsC06x02x05Data)
+            Dim JigyoZei As HtsC06x02x05Data.M_HtsC06x02x05Row
             ' Only the first header row is read; any further rows are ignored.
             JigyoZei = c06x02x05.M_HtsC06x02x05(0)
 
@@ -306,7 +306,7 @@ Namespace Pap05.Hts.Report2025
             Const limitMaxVal As Decimal = 999999999999D
             Const limitMinVal As Decimal = -9999999999D
 
-            Dim c06x02x05 As New Form06Data()
+            Dim c06x02x05 As New HtsC06x02x05Data()
             c06x02x05.Merge(ds.Tables("M_HtsC06x02x05"))
             Dim c06x02x05Meisai As New HtsC06x02x05MeisaiData()
             c06x02x05Meisai.Merge(ds.Tables("M_HtsC06x02x05Meisai"))
@@ -332,9 +332,9 @@ Namespace Pap05.Hts.Report2025
         ''' Checks each amount column of the first header row against the limits and returns True at
         ''' the first one out of range.
         ''' </summary>
-        Private Function IsOutGakuLength(ByVal limitMaxVal As Decimal, ByVal limitMinVal As Decimal, ByVal rowHtsC06x02x05 As Form06Data) As Boolean
+        Private Function IsOutGakuLength(ByVal limitMaxVal As Decimal, ByVal limitMinVal As Decimal, ByVal rowHtsC06x02x05 As HtsC06x02x05Data) As Boolean
 
-            Dim row As Form06Data.M_HtsC06x02x05Row = rowHtsC06x02x05.M_HtsC06x02x05.Item(0)
+            Dim row As HtsC06x02x05Data.M_HtsC06x02x05Row = rowHtsC06x02x05.M_HtsC06x02x05.Item(0)
 
             If limitMaxVal < row.SubTotalKojoKampuHojinZei OrElse _
                 limitMinVal > row.SubTotalKojoKampuHojinZei Then

@@ -34,7 +34,7 @@ Public Class HtsNofuDofukenEdit
             chihoInfoData.Merge(info.Data.Tables("M_HtsChihoBasicInfo"))
             Dim NofuNewYoshikiSelectKbn = chihoInfoData.M_HtsChihoBasicInfo(0).NofuNewYoshikiSelectKbn
 
-            Dim nofuHts As String = HtsNofuDofukenEdit.getHts06xName(data)
+            Dim nofuHts As String = Me.getHts06xName(data)
 
             ' One form is opened and closed per row of the slip table, so an empty table prints
             ' nothing. CurrentPage must be set before EditDataSet runs, because EditDataSet reads
@@ -56,9 +56,9 @@ Public Class HtsNofuDofukenEdit
 
                 ' EditDataSet fills the fields before PositionSetting runs and before FormClose
                 ' ends the form.
-                HtsNofuDofukenEdit.EditDataSet(Report, info)
+                Me.EditDataSet(Report, info)
 
-                HtsNofuDofukenEdit.PositionSetting(Report, info)
+                Me.PositionSetting(Report, info)
 
                 Try
                     Report.FormClose()
@@ -83,7 +83,7 @@ Public Class HtsNofuDofukenEdit
         Dim infoHolder As HtsReportDataHolder
 
 
-        Dim nofuHts As String = HtsNofuDofukenEdit.getHts06xName(data)
+        Dim nofuHts As String = Me.getHts06xName(data)
 
 
         If Not IsNothing(info.Customize) Then

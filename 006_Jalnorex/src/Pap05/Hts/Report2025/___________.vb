@@ -25,9 +25,9 @@ Public Class HtsB06x01EditControl
         Else
             '別表一六(六)の一二葉～一五葉出力
             '紙別表出力の時
-            Dim kobetsuOutput As Boolean = If(5 < info.Data.Tables(HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiDataTable.TableName).Rows.Count, True, False)
-            Dim kambenOutput As Boolean = If(5 < info.Data.Tables(HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisaiDataTable.TableName).Rows.Count, True, False)
-            Dim otherOutput As Boolean = If(5 < info.Data.Tables(HtsB06x01OtherMeisaiData.M_HtsB06x01OtherMeisaiDataTable.TableName).Rows.Count, True, False)
+            Dim kobetsuOutput As Boolean = If(5 < info.Data.Tables(New HtsB06x01KobetsuMeisaiData().M_HtsB06x01KobetsuMeisai.TableName).Rows.Count, True, False)
+            Dim kambenOutput As Boolean = If(5 < info.Data.Tables(New HtsB06x01KambenMeisaiData().M_HtsB06x01KambenMeisai.TableName).Rows.Count, True, False)
+            Dim otherOutput As Boolean = If(5 < info.Data.Tables(New HtsB06x01OtherMeisaiData().M_HtsB06x01OtherMeisai.TableName).Rows.Count, True, False)
             ' The main sheet is told which sections go to separate pages and is printed first,
             ' then the individual, simplified and other continuation pages, in that order.
             Dim edit As New HtsB06x01_2Edit
@@ -77,7 +77,7 @@ Public Class HtsB06x01KambenEdit
         Dim kambenMeisai As New HtsB06x01KambenMeisaiData
         ' Select with an empty filter and the "MeisaiID" sort takes every row in ascending
         ' MeisaiID order, so pages follow that order and not the table's storage order.
-        kambenMeisai.Merge(info.Data.Tables(HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisaiDataTable.TableName).Select("", "MeisaiID"))
+        kambenMeisai.Merge(info.Data.Tables(New HtsB06x01KambenMeisaiData().M_HtsB06x01KambenMeisai.TableName).Select("", "MeisaiID"))
 
         ' Each pass prints one page of up to 45 rows, starting from the first row, not from the
         ' sixth. The detail call returns the index of the next unprinted row. For example, 100
@@ -260,7 +260,7 @@ Public Class HtsB06x01KobetsuEdit
 
         Dim kobetsuMeisaiID As Integer = 0
         Dim kobetsuMeisai As New HtsB06x01KobetsuMeisaiData
-        kobetsuMeisai.Merge(info.Data.Tables(HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiDataTable.TableName).Select("", "MeisaiID"))
+        kobetsuMeisai.Merge(info.Data.Tables(New HtsB06x01KobetsuMeisaiData().M_HtsB06x01KobetsuMeisai.TableName).Select("", "MeisaiID"))
 
         Do Until kobetsuMeisai.M_HtsB06x01KobetsuMeisai.Count - 1 < kobetsuMeisaiID
             report.FormOpen(FormID, False)
@@ -359,8 +359,8 @@ Public Class HtsB06x01SonotaEdit
         Dim otherMeisaiID As Integer = 0
         Dim otherMeisaiData As New HtsB06x01OtherMeisaiData
         Dim beppyo As New HtsB06x01Data
-        otherMeisaiData.Merge(info.Data.Tables(HtsB06x01OtherMeisaiData.M_HtsB06x01OtherMeisaiDataTable.TableName).Select("", "MeisaiID"))
-        beppyo.Merge(info.Data.Tables(HtsB06x01Data.M_HtsB06x01DataTable.TableName))
+        otherMeisaiData.Merge(info.Data.Tables(New HtsB06x01OtherMeisaiData().M_HtsB06x01OtherMeisai.TableName).Select("", "MeisaiID"))
+        beppyo.Merge(info.Data.Tables(New HtsB06x01Data().M_HtsB06x01.TableName))
 
         '集計別表から、集計行のデータ作成
         SetShokeiMeisaiData(beppyo, otherMeisaiData)
