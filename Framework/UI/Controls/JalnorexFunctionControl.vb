@@ -705,7 +705,8 @@ Namespace Pap05.Framework.UI
             For i As Integer = 0 To 11
                 Dim info As KeyInfo = If(m_ShiftShown, m_Shift(i), m_Plain(i))
                 Dim btn As Button = m_Buttons(i)
-                btn.Text = If(m_ShiftShown, "SF", "F") & (i + 1).ToString() & vbCrLf & info.Text
+                ' A two-line text shares its first line with the key's name.
+                btn.Text = If(m_ShiftShown, "SF", "F") & (i + 1).ToString() & If(info.Text.Contains(vbLf), " ", vbCrLf) & info.Text
                 btn.Enabled = info.Enabled AndAlso Not String.IsNullOrEmpty(info.Text)
                 m_ToolTip.SetToolTip(btn, info.ToolTipText)
             Next
@@ -713,6 +714,7 @@ Namespace Pap05.Framework.UI
 
         Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
             MyBase.OnLayout(e)
+            If m_Buttons.Contains(Nothing) Then Return
             ' Four groups of three keys, with a small gap between the groups.
             Dim gap As Integer = 6
             Dim width As Integer = Math.Max(1, (Me.ClientSize.Width - gap * 5) \ 12)

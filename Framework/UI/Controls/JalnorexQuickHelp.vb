@@ -72,6 +72,7 @@ Namespace Pap05.Framework.UI
 
         Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
             MyBase.OnLayout(e)
+            If m_Buttons.Contains(Nothing) Then Return
             Dim gap As Integer = 8
             Dim width As Integer = If(IsResizeItems, Math.Max(1, (Me.ClientSize.Width - gap * 5) \ 4), m_Buttons(0).Width)
             Dim height As Integer = If(IsResizeItems, Math.Max(1, Me.ClientSize.Height - gap * 2), m_Buttons(0).Height)
