@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
 Namespace Pap05.Framework.UI
 
     ''' <summary>Client-master look-ups of the screens.</summary>
-    Public Class FwkKomonsakiUtil
+    Partial Public Class FwkKomonsakiUtil
 
         ''' <summary>
         ''' The user context of the sub system subSystemID for the client's fiscal year that matches the one of
