@@ -15,6 +15,15 @@ Namespace Pap05.Framework.BusinessLogic
             Return False
         End Function
 
+        ''' <summary>
+        ''' Gives the users the same access to the copied client (newKomonsakiID) as to the client it was
+        ''' copied from. The suite's database here keeps no access rights per client (every user of the
+        ''' office may open every client), so there is nothing to carry over.
+        ''' </summary>
+        Public Sub SetCopyKomonsakiPermission(ByVal userContext As UserContextData, ByVal komonsakiID As String, ByVal newKomonsakiID As String, _
+                                              ByVal con As System.Data.SqlClient.SqlConnection, ByVal trans As System.Data.SqlClient.SqlTransaction)
+        End Sub
+
     End Class
 
 End Namespace

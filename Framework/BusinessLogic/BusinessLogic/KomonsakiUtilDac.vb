@@ -70,24 +70,37 @@ Namespace Pap05.Framework.DataAccess
             Return True
         End Function
 
-        ''' <summary>The names of the sub system's tables of the data version (M_Hts...2025).</summary>
-        Private Function GetTableNames(ByVal subSystemID As String, ByVal dataVersion As Integer, _
-                                       ByVal con As SqlConnection, ByVal trans As SqlTransaction) As List(Of String)
+        ''' <summary>
+        ''' The names of the sub system's tables of the data version: M_Hts...2025 for version 2025; for
+        ''' version 0 the tables without a year (M_Cmm...).
+        ''' </summary>
+        Friend Function GetTableNames(ByVal subSystemID As String, ByVal dataVersion As Integer, _
+                                      ByVal con As SqlConnection, ByVal trans As SqlTransaction) As List(Of String)
             Dim params As New ParameterCollection()
             params.Add("@Pattern", "M_" & subSystemID & "%")
-            Dim names As DataSet = ExecSelect(con, trans, "SELECT name FROM sys.objects WHERE type = 'U' AND name LIKE @Pattern", params, _
-                                              Function() New DataSet())
-            Dim suffix As String = dataVersion.ToString("0000")
+            Dim names As DataSet
+            Dim sql As String = "SELECT name FROM sys.objects WHERE type = 'U' AND name LIKE @Pattern"
+            If con Is Nothing Then
+                names = ExecSelect(sql, params, Function() New DataSet())
+            Else
+                names = ExecSelect(con, trans, sql, params, Function() New DataSet())
+            End If
             Dim found As New List(Of String)
             For Each row As DataRow In names.Tables(0).Rows
                 Dim name As String = CStr(row("name"))
-                If name.StartsWith("M_" & subSystemID, StringComparison.Ordinal) AndAlso name.EndsWith(suffix, StringComparison.Ordinal) Then found.Add(name)
+                If Not name.StartsWith("M_" & subSystemID, StringComparison.Ordinal) Then Continue For
+                Dim year As String = If(name.Length > 4, name.Substring(name.Length - 4), String.Empty)
+                Dim hasYear As Boolean = year.All(AddressOf Char.IsDigit) AndAlso year.Length = 4
+                If If(dataVersion = 0, Not hasYear, hasYear AndAlso year = dataVersion.ToString("0000")) Then found.Add(name)
             Next
             Return found
         End Function
 
-        Private Function GetColumns(ByVal tableName As String, ByVal con As SqlConnection, ByVal trans As SqlTransaction) As DataColumnCollection
-            Return ExecSelect(con, trans, String.Format("SELECT * FROM {0} WHERE 1 = 0", tableName), Nothing, Function() New DataSet()).Tables(0).Columns
+        ''' <summary>The columns of the table (read from an empty select).</summary>
+        Friend Function GetColumns(ByVal tableName As String, ByVal con As SqlConnection, ByVal trans As SqlTransaction) As DataColumnCollection
+            Dim sql As String = String.Format("SELECT * FROM {0} WHERE 1 = 0", tableName)
+            If con Is Nothing Then Return ExecSelect(sql, Nothing, Function() New DataSet()).Tables(0).Columns
+            Return ExecSelect(con, trans, sql, Nothing, Function() New DataSet()).Tables(0).Columns
         End Function
 
     End Class
