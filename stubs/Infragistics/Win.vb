@@ -10,7 +10,7 @@ Namespace Infragistics.Win
         Public Property StrikeoutAsString As String
     End Class
 
-    ''' <summary>Colours, alignment ("Left"/"Center"/"Right", "Top"/"Middle"/"Bottom") and images a control is drawn with.</summary>
+    ''' <summary>Colours, alignment (as HAlign/VAlign or as "Left"/"Center"/"Right", "Top"/"Middle"/"Bottom") and images a control is drawn with.</summary>
     Public Class AppearanceBase
         Public Property BackColor As Color = Color.Empty
         Public Property BackColorDisabled As Color = Color.Empty
@@ -19,6 +19,9 @@ Namespace Infragistics.Win
         Public Property BorderColor As Color = Color.Empty
         Public Property TextHAlignAsString As String = ""
         Public Property TextVAlignAsString As String = ""
+        Public Property TextHAlign As HAlign
+        Public Property TextVAlign As VAlign
+        Public Property BorderColor3DBase As Color = Color.Empty
         Public Property Image As Object
         Public Property ImageBackground As Image
         Public Property ImageHAlign As HAlign
@@ -28,12 +31,12 @@ Namespace Infragistics.Win
         ''' <summary>Text flags of the alignment, centred on each axis unless set.</summary>
         Public Function TextFlags() As TextFormatFlags
             Dim f = TextFormatFlags.WordBreak
-            Select Case TextHAlignAsString
+            Select Case If(TextHAlignAsString <> "", TextHAlignAsString, TextHAlign.ToString())
                 Case "Left" : f = f Or TextFormatFlags.Left
                 Case "Right" : f = f Or TextFormatFlags.Right
                 Case Else : f = f Or TextFormatFlags.HorizontalCenter
             End Select
-            Select Case TextVAlignAsString
+            Select Case If(TextVAlignAsString <> "", TextVAlignAsString, TextVAlign.ToString())
                 Case "Top" : f = f Or TextFormatFlags.Top
                 Case "Bottom" : f = f Or TextFormatFlags.Bottom
                 Case Else : f = f Or TextFormatFlags.VerticalCenter

@@ -610,6 +610,10 @@ Namespace GrapeCity.Win.ElTabelle
         Public Property TabStyle As TabStyle
         Public Property TabsAreaWidth As Integer
         Public Property ScrollBars As ScrollBars
+        Public Property ScrollOnThumbTrack As ScrollOnThumbTrack
+        Public Property ScrollBarStyle As ScrollBarStyle
+        Public Property SyncFormula As Boolean
+        Public Property SingleBorderColor As Color
 
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)

@@ -594,10 +594,6 @@ Namespace GrapeCity.Win.ElTabelle
                 Case Keys.Escape
                     CancelEdit()
                     e.Handled = True
-                Case Keys.Enter, Keys.Tab
-                    e.Handled = True
-                    e.SuppressKeyPress = True
-                    If CommitEdit() Then MoveNext(Not e.Shift)
                 Case Keys.Up, Keys.Down
                     e.Handled = True
                     If CommitEdit() Then MoveTo(ActiveCol, ActiveRow + If(e.KeyCode = Keys.Down, 1, -1), MoveStatus.NextCell)
@@ -606,10 +602,20 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
             Select Case keyData And Keys.KeyCode
-                Case Keys.Up, Keys.Down, Keys.Left, Keys.Right, Keys.Enter, Keys.Tab, Keys.Escape
+                Case Keys.Up, Keys.Down, Keys.Left, Keys.Right, Keys.Escape
                     Return True
             End Select
             Return MyBase.IsInputKey(keyData)
+        End Function
+
+        ''' <summary>Enter and Tab (with Shift: backwards) commit the edit and move to the next cell; past the last cell the focus leaves the sheet.</summary>
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            Select Case keyData
+                Case Keys.Enter, Keys.Tab, Keys.Enter Or Keys.Shift, Keys.Tab Or Keys.Shift
+                    If Not CommitEdit() Then Return True
+                    If MoveNext((keyData And Keys.Shift) <> Keys.Shift) Then Return True
+            End Select
+            Return MyBase.ProcessDialogKey(keyData)
         End Function
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
@@ -629,12 +635,6 @@ Namespace GrapeCity.Win.ElTabelle
                         SetValue(ActiveCol, ActiveRow, Not (v IsNot Nothing AndAlso CBool(v)), True)
                         e.SuppressKeyPress = True
                     End If
-                Case Keys.Enter, Keys.Tab
-                    If Not MoveNext(Not e.Shift) Then
-                        Dim container As Control = If(CType(FindForm(), Control), Parent)
-                        container?.SelectNextControl(Me, Not e.Shift, True, True, True)
-                    End If
-                    e.SuppressKeyPress = True
                 Case Else
                     Return
             End Select

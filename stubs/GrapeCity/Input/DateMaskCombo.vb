@@ -54,6 +54,25 @@ Namespace GrapeCity.Win.Input
             End Set
         End Property
 
+        ''' <summary>The text shown; setting it sets Value to the date it reads (no value when empty).</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(v As String)
+                If _format Is Nothing Then
+                    MyBase.Text = v
+                    Return
+                End If
+                Dim parsed = EraDate.Parse(v)
+                If parsed.HasValue Then
+                    Value = New DateTimeEx(parsed.Value)
+                ElseIf String.IsNullOrWhiteSpace(v) Then
+                    Value = Nothing
+                End If
+            End Set
+        End Property
+
         Private Shared Function DateOf(v As DateTimeEx) As Date?
             If v Is Nothing Then Return Nothing
             Return v.Value
@@ -215,6 +234,15 @@ Namespace GrapeCity.Win.Input
 
         Public Event KeyExit As KeyExitEventHandler
 
+        ''' <summary>Enter and Shift+Enter that no command processing took still move the focus.</summary>
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If Not e.Handled AndAlso DoShortcut(e.KeyData) Then
+                e.Handled = True
+                e.SuppressKeyPress = True
+            End If
+        End Sub
+
         Public Property Value As Object
             Get
                 Dim item = TryCast(SelectedItem, ListItemBase)
@@ -253,15 +281,17 @@ Namespace GrapeCity.Win.Input
         End Sub
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+            Return DoShortcut(keyData) OrElse MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+        Private Function DoShortcut(keyData As Keys) As Boolean
             Dim action As KeyActions
-            If Not DroppedDown AndAlso ShortcutsEnabled AndAlso Shortcuts IsNot Nothing AndAlso Shortcuts.Find(keyData, action) AndAlso
-               (action = KeyActions.NextControl OrElse action = KeyActions.PreviousControl) Then
-                Dim container As Control = If(CType(FindForm(), Control), Parent)
-                If container IsNot Nothing Then container.SelectNextControl(Me, action = KeyActions.NextControl, True, True, True)
-                RaiseEvent KeyExit(Me, New KeyExitEventArgs(If((keyData And Keys.Shift) = Keys.Shift, ExitKeys.ShiftEnter, ExitKeys.Enter)))
-                Return True
-            End If
-            Return MyBase.ProcessCmdKey(msg, keyData)
+            If DroppedDown OrElse Not ShortcutsEnabled OrElse Shortcuts Is Nothing OrElse Not Shortcuts.Find(keyData, action) OrElse
+               (action <> KeyActions.NextControl AndAlso action <> KeyActions.PreviousControl) Then Return False
+            Dim container As Control = If(CType(FindForm(), Control), Parent)
+            If container IsNot Nothing Then container.SelectNextControl(Me, action = KeyActions.NextControl, True, True, True)
+            RaiseEvent KeyExit(Me, New KeyExitEventArgs(If((keyData And Keys.Shift) = Keys.Shift, ExitKeys.ShiftEnter, ExitKeys.Enter)))
+            Return True
         End Function
     End Class
 

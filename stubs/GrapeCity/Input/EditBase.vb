@@ -38,6 +38,9 @@ Namespace GrapeCity.Win.Input
         Public Property Spin As Spin
         Public Property MaxLineCount As Integer
         Public Property AutoTab As Boolean
+        Public Property AutoTabTransition As Boolean
+        Public Property AutoHeight As Boolean
+        Public Property AutoDropDown As Boolean
 
         ''' <summary>True once the user changed the text; callers reset it.</summary>
         Public Shadows Property Modified As Boolean
@@ -235,6 +238,26 @@ Namespace GrapeCity.Win.Input
         Protected Overridable Sub OnValueChanged(e As EventArgs)
             RaiseEvent ValueChanged(Me, e)
         End Sub
+
+        ''' <summary>The text shown; setting it sets Value to the number it reads (no value when empty).</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(v As String)
+                If _format Is Nothing Then
+                    MyBase.Text = v
+                    Return
+                End If
+                Dim t = If(v, "").Replace(",", "").Trim()
+                Dim d As Decimal
+                If t = "" Then
+                    Value = Nothing
+                ElseIf Decimal.TryParse(t, NumberStyles.Number, CultureInfo.InvariantCulture, d) Then
+                    Value = d
+                End If
+            End Set
+        End Property
 
         ''' <summary>Empties the box as ClearAction says: Zero sets 0, every other action leaves no value.</summary>
         Public Shadows Sub Clear()

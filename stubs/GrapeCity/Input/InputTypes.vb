@@ -188,6 +188,9 @@ Namespace GrapeCity.Win.Input
         Public ReadOnly Property Increment As Integer
         Public ReadOnly Property Visible As Visibility
 
+        Public Sub New()
+        End Sub
+
         Public Sub New(value1 As Integer, increment As Integer, flag1 As Boolean, flag2 As Boolean, position As ButtonPosition,
                        flag3 As Boolean, visible As Visibility, style As FlatStyle)
             Me.Increment = increment
@@ -199,6 +202,9 @@ Namespace GrapeCity.Win.Input
     Public Class DropDown
         Public ReadOnly Property Position As ButtonPosition
         Public ReadOnly Property Visible As Visibility
+
+        Public Sub New()
+        End Sub
 
         Public Sub New(position As ButtonPosition, flag As Boolean, visible As Visibility, style As FlatStyle)
             Me.Position = position
@@ -214,9 +220,28 @@ Namespace GrapeCity.Win.Input
         End Sub
 
         Public Sub New(keyNames As String(), actions As KeyActions())
+            AddRange(keyNames, actions)
+        End Sub
+
+        ''' <summary>Keys written in one string, parted by "|".</summary>
+        Public Sub New(keyNames As String, actions As KeyActions())
+            AddRange(keyNames.Split("|"c), actions)
+        End Sub
+
+        Public Sub AddRange(keyNames As String(), actions As KeyActions())
             For i = 0 To Math.Min(keyNames.Length, actions.Length) - 1
                 map(ParseKeys(keyNames(i))) = actions(i)
             Next
+        End Sub
+
+        Public Sub AddRange(other As ShortcutCollection)
+            For Each kv In other.map
+                map(kv.Key) = kv.Value
+            Next
+        End Sub
+
+        Public Sub Add(other As ShortcutCollection)
+            AddRange(other)
         End Sub
 
         Public Function Find(keyData As Keys, ByRef action As KeyActions) As Boolean
