@@ -12,7 +12,7 @@ Namespace Pap05.Framework.Report.Engine
     ''' ReportStartCallingAuto turns a print order into the jobs of the forms and copies chosen and starts them.
     ''' F2 adds one copy of each shown kind to the current form, F3 clears the current form's copies.
     ''' </summary>
-    Public Class frmFwkPrintShijiBase
+    Partial Public Class frmFwkPrintShijiBase
         Inherits FormBase
 
         ''' <summary>The order in which the forms of a job are output.</summary>
