@@ -16,6 +16,21 @@ Namespace Pap05.Framework.UI.ServiceGateway
             Invoke(userContext, "CopyMyNumber", New Object() {fromKomonsakiID, toKomonsakiID})
         End Sub
 
+        ''' <summary>The name of the accounting office the client belongs to.</summary>
+        Public Function GetKomonsakiJimushoName(ByVal userContext As UserContextData) As String
+            Return CStr(Invoke(userContext, "GetKomonsakiJimushoName"))
+        End Function
+
+        ''' <summary>The name of the tax accountant who takes part in the client's returns.</summary>
+        Public Function GetKomonsakiZeirishiName(ByVal userContext As UserContextData) As String
+            Return CStr(Invoke(userContext, "GetKomonsakiZeirishiName"))
+        End Function
+
+        ''' <summary>The name of the tax accountant who signs the client's e-filings.</summary>
+        Public Function GetKomonsakiDssZeirishiName(ByVal userContext As UserContextData) As String
+            Return CStr(Invoke(userContext, "GetKomonsakiDssZeirishiName"))
+        End Function
+
     End Class
 
 End Namespace
