@@ -11,6 +11,7 @@ Namespace Pap05.Framework.UI
         Inherits Infragistics.Win.Misc.UltraLabel
 
         Private m_JustifyFull As Boolean
+        Private m_TextAlign As ContentAlignment = ContentAlignment.TopLeft
         Private m_JustifyPaddingLeft As Integer
         Private m_JustifyPaddingRight As Integer
 
@@ -40,6 +41,20 @@ Namespace Pap05.Framework.UI
             End Get
             Set(ByVal value As Integer)
                 m_JustifyPaddingRight = value
+                Me.Invalidate()
+            End Set
+        End Property
+
+        ''' <summary>Where the text sits (the appearance's alignment).</summary>
+        Public Property TextAlign As ContentAlignment
+            Get
+                Return m_TextAlign
+            End Get
+            Set(ByVal value As ContentAlignment)
+                m_TextAlign = value
+                Dim name As String = value.ToString()
+                Me.Appearance.TextHAlignAsString = If(name.EndsWith("Center"), "Center", If(name.EndsWith("Right"), "Right", "Left"))
+                Me.Appearance.TextVAlignAsString = If(name.StartsWith("Middle"), "Middle", If(name.StartsWith("Bottom"), "Bottom", "Top"))
                 Me.Invalidate()
             End Set
         End Property

@@ -53,6 +53,9 @@ Namespace Pap05.Framework.UI
         Public Property UseOverWriteBackColor As Color = OverWriteState.OverWriteBackColor
         Public Property UseOverWriteForeColor As Color = SystemColors.WindowText
 
+        ''' <summary>The result states of the cells (UIUtil.SetResultTextStateEX).</summary>
+        Friend ReadOnly Property CellStates As New Dictionary(Of Position, UIUtil.TextState)
+
         Public Function GetDBValue(ByVal position As Position) As Object
             Return Controller.GetDBValue(position)
         End Function
