@@ -82,6 +82,12 @@ Namespace Pap05.Framework.UI
             End Set
         End Property
 
+        ''' <summary>The help topic of the screen.</summary>
+        Public Property HelpID As String
+
+        ''' <summary>The screen opens as a dialog over its parent (NextFormOpen, OpenAppend wait until it closes).</summary>
+        Public Property IsModalDialog As Boolean
+
         ''' <summary>Opens the screen of formID as a child of this screen, handing it holder.</summary>
         Public Function NextFormOpen(ByVal formID As String, ByVal holder As DataHolder) As Boolean
             Return FormController.Instance.OpenNew(formID, Me, holder)

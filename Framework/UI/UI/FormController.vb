@@ -61,7 +61,12 @@ Namespace Pap05.Framework.UI
             Prepare(child, owner, holder)
             AddNode(child, owner)
             AddHandler child.FormClosed, AddressOf Form_Closed
-            child.Show(owner)
+            If child.IsModalDialog Then
+                child.ShowDialog(owner)
+                child.Dispose()
+            Else
+                child.Show(owner)
+            End If
             Return True
         End Function
 
