@@ -24,7 +24,7 @@ VALUES ('0001', 1, '1', '1', '0', '0', '20250901', 'user01', '2025-04-01');
 INSERT INTO M_HtsBeppyoRelation2025 (JimushoID, NaibuID, HojinKojinRendoKbn, TreePageOrderKbn, ShotokuCalcStyleKbn, LastUpdateUserID, LastUpdateTime)
 VALUES ('0001', 1, 0, 0, 0, 'user01', '2025-04-01');
 
-INSERT INTO M_HtsJigyoshoInfo2025 (JimushoID, NaibuID, MeisaiID, ShichosonCode, JigyoshoName, ShuJigyoshoKbn, Todoufuken, Address, Tsukisu, LastUpdateUserID, LastUpdateTime)
+INSERT INTO M_HtsJigyoshoInfo2025 (JimushoID, NaibuID, JigyoshoNumber, ShichosonCode, JigyoshoName, ShuJigyoshoKbn, Todoufuken, Address, Tsukisu, LastUpdateUserID, LastUpdateTime)
 VALUES ('0001', 1, 1, '131016', '本店', 1, '13', '東京都千代田区見本町二丁目2番2号', 12, 'user01', '2025-04-01');
 
 -- The tree of the return's pages in the office's own order: groups and the pages of each group

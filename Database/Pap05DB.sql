@@ -5,13 +5,15 @@
 -- for data version 2025. Columns follow the typed DataSets of part 002 (a table's Dac names which
 -- DataSet table it reads and writes) and, where a Dac writes its own SQL, the columns that SQL names.
 -- Columns without a DataSet take the type the same column name has elsewhere.
+-- Primary keys are the DataSets' keys. RowVersion is the database's own row stamp (TIMESTAMP), never
+-- written by the statements, except in the two e-filing tables whose Dacs write it themselves.
 
 CREATE TABLE M_CmmBank (
     BankName NVARCHAR(255) NULL,
     BankKyodoCode NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmCommonVersionCheckList (
@@ -20,9 +22,9 @@ CREATE TABLE M_CmmCommonVersionCheckList (
     TargetAssemblyFileName NVARCHAR(255) NULL,
     TargetAssemblyDisplayName NVARCHAR(255) NULL,
     SortNumber NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmHomukyoku (
@@ -30,23 +32,21 @@ CREATE TABLE M_CmmHomukyoku (
     HomukyokuName NVARCHAR(255) NULL,
     HomukyokuCode NVARCHAR(255) NULL,
     ZipCode NVARCHAR(255) NULL,
-    Address NVARCHAR(255) NULL,
     Tel NVARCHAR(255) NULL,
+    Address NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmJimushoInfo (
-    JimushoID NVARCHAR(10) NOT NULL,
     ZeirishiHoujinKbn BIT NULL,
+    JimushoName NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
     ShikibetsuNumber NVARCHAR(255) NULL,
     ZeirishiName NVARCHAR(255) NULL,
     Furigana NVARCHAR(255) NULL,
-    JimushoName NVARCHAR(255) NULL,
     ZipCode NVARCHAR(255) NULL,
-    Address1 NVARCHAR(255) NULL,
-    Address2 NVARCHAR(255) NULL,
     Tel NVARCHAR(255) NULL,
     Fax NVARCHAR(255) NULL,
     ContactAddress1 NVARCHAR(255) NULL,
@@ -64,9 +64,11 @@ CREATE TABLE M_CmmJimushoInfo (
     ZeirishiEntryKbn BIT NULL,
     KanryoHyojiKbn BIT NULL,
     ExportFolderPath NVARCHAR(255) NULL,
+    Address1 NVARCHAR(255) NULL,
+    Address2 NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL,
     PRIMARY KEY (JimushoID)
 );
 
@@ -74,34 +76,40 @@ CREATE TABLE M_CmmKintoGuideInfo (
     JimushoID NVARCHAR(10) NOT NULL,
     MeisaiID INT NOT NULL,
     GuideInfo NVARCHAR(1000) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, MeisaiID)
 );
 
 CREATE TABLE M_CmmKomokuGuide (
-    JimushoID NVARCHAR(10) NULL,
-    KomokuGuideNumber NVARCHAR(255) NULL,
-    GuideNumber NVARCHAR(255) NULL,
-    KomokuGuideName NVARCHAR(255) NULL,
-    GuideItem NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    KomokuGuideName NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    KomokuGuideNumber NVARCHAR(255) NOT NULL,
+    GuideNumber NVARCHAR(255) NOT NULL,
+    GuideItem NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    NarrowCode NVARCHAR(255) NULL,
+    NarrowName NVARCHAR(255) NULL,
+    Code NVARCHAR(255) NULL,
+    Name NVARCHAR(255) NULL,
+    PRIMARY KEY (JimushoID, KomokuGuideNumber, GuideNumber)
 );
 
 CREATE TABLE M_CmmKomonsakiBank (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    BankID NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    BankID NVARCHAR(255) NOT NULL,
     BankName NVARCHAR(255) NULL,
     ShitenName NVARCHAR(255) NULL,
-    YokinShubetsu DECIMAL(19,4) NULL,
+    YokinShubetsu NVARCHAR(255) NULL,
     KozaCode NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    PRIMARY KEY (JimushoID, NaibuID, BankID)
 );
 
 CREATE TABLE M_CmmKomonsakiBumonInfo (
@@ -109,15 +117,15 @@ CREATE TABLE M_CmmKomonsakiBumonInfo (
     NaibuID INT NULL,
     BumonCode NVARCHAR(255) NULL,
     BumonName NVARCHAR(255) NULL,
-    BumonLevel NVARCHAR(255) NULL,
+    BumonLevel INT NULL,
     CommonhiBumon NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmKomonsakiEigyoSeiseki (
-    KazeiShotoku DECIMAL(19,4) NULL,
+    KazeiShotoku NVARCHAR(255) NULL,
     HojinzeiShotokuzei DECIMAL(19,4) NULL,
     Jigyozei DECIMAL(19,4) NULL,
     Juminzei DECIMAL(19,4) NULL,
@@ -129,11 +137,11 @@ CREATE TABLE M_CmmKomonsakiEigyoSeiseki (
     Kisu DECIMAL(19,4) NULL,
     KishuHiduke DATETIME NULL,
     KimatsuHiduke DATETIME NULL,
-    Uriagedaka NVARCHAR(255) NULL,
+    Uriagedaka DECIMAL(19,4) NULL,
     UriageSorieki NVARCHAR(255) NULL,
-    EigyoRieki NVARCHAR(255) NULL,
-    YakuinHoshu NVARCHAR(255) NULL,
-    KeijoRieki NVARCHAR(255) NULL,
+    EigyoRieki DECIMAL(19,4) NULL,
+    YakuinHoshu DECIMAL(19,4) NULL,
+    KeijoRieki DECIMAL(19,4) NULL,
     ZeibikimaeTokirieki NVARCHAR(255) NULL,
     Shohizei DECIMAL(19,4) NULL,
     ShisanTotal DECIMAL(19,4) NULL,
@@ -142,20 +150,20 @@ CREATE TABLE M_CmmKomonsakiEigyoSeiseki (
     Shihonkin DECIMAL(19,4) NULL,
     Jugyoinsu DECIMAL(19,4) NULL,
     KazeiKbn BIT NULL,
-    JigyoKbn1 NVARCHAR(255) NULL,
-    JigyoKbn2 NVARCHAR(255) NULL,
-    JigyoKbn3 NVARCHAR(255) NULL,
-    JigyoKbn4 NVARCHAR(255) NULL,
-    JigyoKbn5 NVARCHAR(255) NULL,
-    KazeiUriage NVARCHAR(255) NULL,
+    JigyoKbn1 BIT NULL,
+    JigyoKbn2 BIT NULL,
+    JigyoKbn3 BIT NULL,
+    JigyoKbn4 BIT NULL,
+    JigyoKbn5 BIT NULL,
+    KazeiUriage DECIMAL(19,4) NULL,
     KariukeShohizei DECIMAL(19,4) NULL,
-    KazeiShiire NVARCHAR(255) NULL,
+    KazeiShiire DECIMAL(19,4) NULL,
     Setsubitoshi NVARCHAR(255) NULL,
     KaribaraiShohizei DECIMAL(19,4) NULL,
     ZeigakuHonsoku NVARCHAR(255) NULL,
     Zeigakukani NVARCHAR(255) NULL,
     TokkiJiko NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_CmmKomonsakiHenkoInfo (
@@ -169,9 +177,9 @@ CREATE TABLE M_CmmKomonsakiHenkoInfo (
     Field4 NVARCHAR(255) NULL,
     Field5 NVARCHAR(255) NULL,
     HenkoDate DATETIME NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmKomonsakiInfo (
@@ -179,43 +187,66 @@ CREATE TABLE M_CmmKomonsakiInfo (
     NaibuID INT NOT NULL,
     KomonsakiID NVARCHAR(255) NULL,
     KomonsakiName NVARCHAR(255) NULL,
+    ZennenNaibuID INT NULL,
+    KomonsakiNameFurigana NVARCHAR(255) NULL,
+    FromJigyoNendo DATETIME NULL,
+    ToJigyoNendo DATETIME NULL,
+    ZipCode NVARCHAR(255) NULL,
+    Address1 NVARCHAR(255) NULL,
+    Address2 NVARCHAR(255) NULL,
+    Tel1 NVARCHAR(255) NULL,
+    DaihyoshaName NVARCHAR(255) NULL,
+    DaihyoshaNameFurigana NVARCHAR(255) NULL,
+    DaihyoshaZipCode NVARCHAR(255) NULL,
+    DaihyoshaAddress1 NVARCHAR(255) NULL,
+    DaihyoshaAddress2 NVARCHAR(255) NULL,
+    JigyoShumoku NVARCHAR(255) NULL,
+    KanyoZeirishi NVARCHAR(255) NULL,
+    KanyoZeirishiTel NVARCHAR(255) NULL,
+    Kisu DECIMAL(19,4) NULL,
+    ShimebiMonth INT NULL,
+    ShimebiDay INT NULL,
+    JigyoTsukisu INT NULL,
+    Shihonkin DECIMAL(19,4) NULL,
+    ShihonTsumitatekin DECIMAL(19,4) NULL,
+    TeishutsusakiZeimushoName NVARCHAR(255) NULL,
+    SeiriCode NVARCHAR(255) NULL,
+    AoiroShinkokuKbn BIT NULL,
+    ChushoKigyoKbn BIT NULL,
+    KazeiKbn BIT NULL,
+    Zeirishiho30Jo BIT NULL,
+    Zeirishiho33Jo2 BIT NULL,
+    RiyoshaID NVARCHAR(255) NULL,
+    HojinNumber NVARCHAR(255) NULL,
+    HojinNozeichiAddress2Kbn BIT NULL,
+    HojinNozeichiAddress2 NVARCHAR(255) NULL,
+    HojinNozeichiTel2Kbn BIT NULL,
+    HojinNozeichiTel2 NVARCHAR(255) NULL,
+    KanyoZeirishiTelKbn BIT NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     HojinKojinKbn BIT NULL,
     FukushaKbn BIT NULL,
     ShuseishinkokuKbn BIT NULL,
     FukusuJigyoKbn BIT NULL,
     ParentKbn BIT NULL,
     ParentNaibuID NVARCHAR(255) NULL,
-    ZennenNaibuID NVARCHAR(255) NULL,
     GroupID NVARCHAR(255) NULL,
     HyojiName NVARCHAR(255) NULL,
-    KomonsakiNameFurigana NVARCHAR(255) NULL,
     Kensakukey NVARCHAR(255) NULL,
-    FromJigyoNendo DATETIME NULL,
-    ToJigyoNendo DATETIME NULL,
     Yago NVARCHAR(255) NULL,
     YagoFurigana NVARCHAR(255) NULL,
-    ZipCode NVARCHAR(255) NULL,
-    Address1 NVARCHAR(255) NULL,
-    Address2 NVARCHAR(255) NULL,
     AddressFurigana1 NVARCHAR(255) NULL,
     AddressFurigana2 NVARCHAR(255) NULL,
-    Tel1 NVARCHAR(255) NULL,
     Tel2 NVARCHAR(255) NULL,
     Fax NVARCHAR(255) NULL,
-    DaihyoshaName NVARCHAR(255) NULL,
-    DaihyoshaNameFurigana NVARCHAR(255) NULL,
-    DaihyoshaZipCode NVARCHAR(255) NULL,
-    DaihyoshaAddress1 NVARCHAR(255) NULL,
-    DaihyoshaAddress2 NVARCHAR(255) NULL,
     DaihyoshaAddressFurigana1 NVARCHAR(255) NULL,
     DaihyoshaAddressFurigana2 NVARCHAR(255) NULL,
     DaihyoshaTel NVARCHAR(255) NULL,
     DaihyoshaKeitaiTel NVARCHAR(255) NULL,
-    JigyoShumoku NVARCHAR(255) NULL,
     HomePageAddress NVARCHAR(255) NULL,
     MailAddress NVARCHAR(255) NULL,
-    KanyoZeirishi NVARCHAR(255) NULL,
-    KanyoZeirishiTel NVARCHAR(255) NULL,
     TantoshaID1 NVARCHAR(255) NULL,
     TantoshaName1 NVARCHAR(255) NULL,
     TantoshaID2 NVARCHAR(255) NULL,
@@ -225,29 +256,18 @@ CREATE TABLE M_CmmKomonsakiInfo (
     KanyoStartDate DATETIME NULL,
     KanyoEndDate DATETIME NULL,
     SetsuritsuDate DATETIME NULL,
-    Kisu DECIMAL(19,4) NULL,
     FromKazeiKikan NVARCHAR(255) NULL,
     ToKazeiKikan NVARCHAR(255) NULL,
-    ShimebiMonth NVARCHAR(255) NULL,
-    ShimebiDay NVARCHAR(255) NULL,
-    JigyoTsukisu INT NULL,
-    Shihonkin DECIMAL(19,4) NULL,
-    ShihonTsumitatekin DECIMAL(19,4) NULL,
     HakkoKabusu DECIMAL(19,4) NULL,
     HakkozumiKabusu DECIMAL(19,4) NULL,
     Todofuken NVARCHAR(255) NULL,
     ShikuchosonName NVARCHAR(255) NULL,
     ShikuchosonCode NVARCHAR(255) NULL,
     TeishutsusakiZeimushoCode NVARCHAR(255) NULL,
-    TeishutsusakiZeimushoName NVARCHAR(255) NULL,
-    SeiriCode NVARCHAR(255) NULL,
     TodofukenZeiJimushoCode NVARCHAR(255) NULL,
     TodofukenZeiJimushoName NVARCHAR(255) NULL,
     ShikuchosonYakubaCode NVARCHAR(255) NULL,
     ShikuchosonYakubaName NVARCHAR(255) NULL,
-    AoiroShinkokuKbn BIT NULL,
-    ChushoKigyoKbn BIT NULL,
-    KazeiKbn BIT NULL,
     ShohizeiShoriHoho NVARCHAR(255) NULL,
     ShirekojoAnbunKbn BIT NULL,
     ShohizeigakuHasuShori NVARCHAR(255) NULL,
@@ -284,13 +304,7 @@ CREATE TABLE M_CmmKomonsakiInfo (
     Tsudukigara NVARCHAR(255) NULL,
     KanyuGroupName NVARCHAR(255) NULL,
     ShinkokushoSofuKbn BIT NULL,
-    Zeirishiho30Jo BIT NULL,
-    Zeirishiho33Jo2 BIT NULL,
     ShikibetsuNumber NVARCHAR(255) NULL,
-    RiyoshaID NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
@@ -301,19 +315,19 @@ CREATE TABLE M_CmmKomonsakiJigyoshoInfo (
     JigyoshoName NVARCHAR(255) NULL,
     Todofuken NVARCHAR(255) NULL,
     ShikuchosonCode NVARCHAR(255) NULL,
-    Address1 NVARCHAR(255) NULL,
-    Address2 NVARCHAR(255) NULL,
     Tel NVARCHAR(255) NULL,
     JigyoNaiyo NVARCHAR(255) NULL,
     SekininshaName NVARCHAR(255) NULL,
-    Kankei DECIMAL(19,4) NULL,
+    Kankei NVARCHAR(255) NULL,
     TodofukenZeiJimushoCode NVARCHAR(255) NULL,
     TodofukenZeiJimushoName NVARCHAR(255) NULL,
     ShikuchosonYakubaCode NVARCHAR(255) NULL,
     ShikuchosonYakubaname NVARCHAR(255) NULL,
+    Address1 NVARCHAR(255) NULL,
+    Address2 NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmKomonsakiKabunushiDozoku (
@@ -322,24 +336,30 @@ CREATE TABLE M_CmmKomonsakiKabunushiDozoku (
     KabunushiCode NVARCHAR(255) NULL,
     KabunushiOrder INT NULL,
     KabunushiName NVARCHAR(255) NULL,
-    KabunushiKbn BIT NULL,
-    DozokuKaishaKbn BIT NULL,
+    KabunushiKbn NVARCHAR(255) NULL,
+    DozokuKaishaKbn NVARCHAR(255) NULL,
     Kingaku DECIMAL(19,4) NULL,
     Kabusu DECIMAL(19,4) NULL,
     ZipCode NVARCHAR(255) NULL,
-    Address1 NVARCHAR(255) NULL,
-    Address2 NVARCHAR(255) NULL,
     KyojuKbn BIT NULL,
     Tel NVARCHAR(255) NULL,
     Tsudukigara NVARCHAR(255) NULL,
+    Address1 NVARCHAR(255) NULL,
+    Address2 NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmKomonsakiKeiriTantosha (
     JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL
+    NaibuID INT NULL,
+    KeiriTantoshaNameFurigana NVARCHAR(255) NULL,
+    KeiriTantoshaName NVARCHAR(255) NULL,
+    KeiriTantoshaID INT NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmKomonsakiNozeishaKazoku (
@@ -348,12 +368,12 @@ CREATE TABLE M_CmmKomonsakiNozeishaKazoku (
     KazokuID NVARCHAR(255) NULL,
     Tsudukigara NVARCHAR(255) NULL,
     KazokuName NVARCHAR(255) NULL,
-    Birthday NVARCHAR(255) NULL,
+    Birthday DATETIME NULL,
     KinmusakiName NVARCHAR(255) NULL,
     JujiTsukisu INT NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmKomonsakiShohizeiTodokeInfo (
@@ -365,24 +385,24 @@ CREATE TABLE M_CmmKomonsakiShohizeiTodokeInfo (
     TekiyoDate DATETIME NULL,
     TantoshaName NVARCHAR(255) NULL,
     KakuninshaName NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmKomonsakiShoriKbn (
-    dataversion INT NULL,
+    FromJigyoNendo DATETIME NULL,
+    ToJigyoNendo DATETIME NULL,
     JimushoID NVARCHAR(10) NOT NULL,
     NaibuID INT NOT NULL,
     SubSystemID NVARCHAR(255) NOT NULL,
-    subsystemUseFlg BIT NULL,
-    FromJigyoNendo DATETIME NULL,
-    ToJigyoNendo DATETIME NULL,
+    SubSystemUseFlg BIT NULL,
+    DataVersion INT NULL,
     ShorijokyoKbn BIT NULL,
     ConvertKbn BIT NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL,
     PRIMARY KEY (JimushoID, NaibuID, SubSystemID)
 );
 
@@ -391,18 +411,18 @@ CREATE TABLE M_CmmKomonsakiSoshikizuInfo (
     NaibuID INT NULL,
     BumonCode NVARCHAR(255) NULL,
     KoBumon NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmMylinkDefaultInfo (
     Renban INT NULL,
     MylinkTitle NVARCHAR(255) NULL,
     MylinkHomeAddress NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmShakaihokenJimusho (
@@ -412,18 +432,20 @@ CREATE TABLE M_CmmShakaihokenJimusho (
     ZipCode NVARCHAR(255) NULL,
     Address NVARCHAR(255) NULL,
     Tel NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmShikuchosonCode (
-    Todofuken NVARCHAR(255) NULL,
-    ShikuchosonName NVARCHAR(255) NULL,
     ShikuchosonCode NVARCHAR(255) NULL,
+    ShikuchosonName NVARCHAR(255) NOT NULL,
+    Todofuken NVARCHAR(255) NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
-    ShikuchosonKbn BIT NULL
+    ShikuchosonKbn BIT NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    PRIMARY KEY (Todofuken, ShikuchosonName)
 );
 
 CREATE TABLE M_CmmShikuchosonYakuba (
@@ -433,9 +455,9 @@ CREATE TABLE M_CmmShikuchosonYakuba (
     ZipCode NVARCHAR(255) NULL,
     Address NVARCHAR(255) NULL,
     Tel NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmShokuinInfo (
@@ -444,7 +466,7 @@ CREATE TABLE M_CmmShokuinInfo (
     UserID NVARCHAR(255) NULL,
     ZeirishiKbn BIT NULL,
     ShokuinName NVARCHAR(255) NULL,
-    BirthDay NVARCHAR(255) NULL,
+    BirthDay INT NULL,
     Seibetsu DECIMAL(19,4) NULL,
     ZipCode NVARCHAR(255) NULL,
     Address NVARCHAR(255) NULL,
@@ -454,9 +476,9 @@ CREATE TABLE M_CmmShokuinInfo (
     SaiyoDate DATETIME NULL,
     TaishokuDate DATETIME NULL,
     Tekiyo NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmTekiyogakuJokoGuide (
@@ -464,7 +486,7 @@ CREATE TABLE M_CmmTekiyogakuJokoGuide (
     MeisaiID INT NOT NULL,
     GuideVersion INT NOT NULL,
     KubunNumber NVARCHAR(255) NULL,
-    KubunNumberKbn NVARCHAR(255) NULL,
+    KubunNumberKbn BIT NULL,
     NaibuKubunNumber NVARCHAR(255) NULL,
     FixKubunNumber NVARCHAR(255) NULL,
     BeppyoNumber NVARCHAR(255) NULL,
@@ -481,23 +503,23 @@ CREATE TABLE M_CmmTekiyogakuJokoGuide (
     TekiyoJokoKoGo NVARCHAR(255) NULL,
     TekiyojokoGo NVARCHAR(255) NULL,
     TekiyojokoGoIko NVARCHAR(255) NULL,
-    InyoCalcKbn NVARCHAR(255) NULL,
+    InyoCalcKbn BIT NULL,
     InyoTableName NVARCHAR(255) NULL,
     InyoColName NVARCHAR(255) NULL,
     KubunNumberSub INT NULL,
-    ShiyoKaisu INT NULL,
-    RowVersion VARBINARY(8) NULL,
+    ShiyoKaisu DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, GuideVersion, MeisaiID)
 );
 
 CREATE TABLE M_CmmTodofukenCode (
-    TodofukenName NVARCHAR(255) NULL,
     TodofukenCode NVARCHAR(255) NULL,
+    TodofukenName NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmTodofukenZeiJimusho (
@@ -505,23 +527,24 @@ CREATE TABLE M_CmmTodofukenZeiJimusho (
     ToriatsukaiShichoName NVARCHAR(255) NULL,
     ToriatsukaiShichoCode NVARCHAR(255) NULL,
     ZipCode NVARCHAR(255) NULL,
-    Address NVARCHAR(255) NULL,
     Tel NVARCHAR(255) NULL,
+    Address NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmZaimuInyoKomonsaki (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    Renban INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    Renban INT NOT NULL,
     PapwinID NVARCHAR(255) NULL,
     PapwinUnit NVARCHAR(255) NULL,
     KomonsakiName NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    PRIMARY KEY (JimushoID, NaibuID, Renban)
 );
 
 CREATE TABLE M_CmmZeimusho (
@@ -529,11 +552,11 @@ CREATE TABLE M_CmmZeimusho (
     ZeimushoName NVARCHAR(255) NULL,
     ZeimushoCode NVARCHAR(255) NULL,
     ZipCode NVARCHAR(255) NULL,
-    Address NVARCHAR(255) NULL,
     Tel NVARCHAR(255) NULL,
+    Address NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmZeirishiInfo (
@@ -544,9 +567,9 @@ CREATE TABLE M_CmmZeirishiInfo (
     Furigana NVARCHAR(255) NULL,
     Tel NVARCHAR(255) NULL,
     ZeirishiNumber NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_CmmZeiritsuGaikei (
@@ -554,28 +577,37 @@ CREATE TABLE M_CmmZeiritsuGaikei (
     MeisaiID INT NOT NULL,
     TodofukenCode NVARCHAR(2) NULL,
     ShikuchosonCode NVARCHAR(6) NULL,
-    TokubetsukuKbn NVARCHAR(1) NULL,
+    TokubetsukuKbn BIT NULL,
     TekiyoZigyonendoFrom DATETIME NULL,
     TekiyoZigyonendoTo DATETIME NULL,
-    TekiyoZigyonendoFromHani NVARCHAR(1) NULL,
+    TekiyoZigyonendoFromHani DECIMAL(19,4) NULL,
     Zeiritsu DECIMAL(19,4) NULL,
-    Yoken1Hani NVARCHAR(1) NULL,
+    Yoken1Hani DECIMAL(19,4) NULL,
     Yoken1Kingaku DECIMAL(19,4) NULL,
     Yoken1Shurui NVARCHAR(20) NULL,
-    Yoken2Hani NVARCHAR(1) NULL,
+    Yoken2Hani DECIMAL(19,4) NULL,
     Yoken2Kingaku DECIMAL(19,4) NULL,
     Yoken2Shurui NVARCHAR(20) NULL,
-    Yoken3Hani NVARCHAR(1) NULL,
+    Yoken3Hani DECIMAL(19,4) NULL,
     Yoken3Kingaku DECIMAL(19,4) NULL,
     Yoken3Shurui NVARCHAR(20) NULL,
-    Yoken4Hani NVARCHAR(1) NULL,
+    Yoken4Hani DECIMAL(19,4) NULL,
     Yoken4Kingaku DECIMAL(19,4) NULL,
     Yoken4Shurui NVARCHAR(20) NULL,
     YokenSetsuzokushi NVARCHAR(1) NULL,
     YokenSetsuzokushi2 NVARCHAR(1) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
+    Shotokuwari400Under NVARCHAR(255) NULL,
+    Shotokuwari800Under NVARCHAR(255) NULL,
+    Shotokuwari800Over NVARCHAR(255) NULL,
+    ShotokuwariKeigenFutekiyo NVARCHAR(255) NULL,
+    Fukakachiwari DECIMAL(19,4) NULL,
+    Shihonwari DECIMAL(19,4) NULL,
+    DenkiFukakachiwari DECIMAL(19,4) NULL,
+    DenkiShihonwari DECIMAL(19,4) NULL,
+    DenkiShunyuwari DECIMAL(19,4) NULL,
     PRIMARY KEY (JimushoID, MeisaiID)
 );
 
@@ -584,28 +616,37 @@ CREATE TABLE M_CmmZeiritsuGaikeiGai (
     MeisaiID INT NOT NULL,
     TodofukenCode NVARCHAR(2) NULL,
     ShikuchosonCode NVARCHAR(6) NULL,
-    TokubetsukuKbn NVARCHAR(1) NULL,
+    TokubetsukuKbn BIT NULL,
     TekiyoZigyonendoFrom DATETIME NULL,
     TekiyoZigyonendoTo DATETIME NULL,
-    TekiyoZigyonendoFromHani NVARCHAR(1) NULL,
+    TekiyoZigyonendoFromHani DECIMAL(19,4) NULL,
     Zeiritsu DECIMAL(19,4) NULL,
-    Yoken1Hani NVARCHAR(1) NULL,
+    Yoken1Hani DECIMAL(19,4) NULL,
     Yoken1Kingaku DECIMAL(19,4) NULL,
     Yoken1Shurui NVARCHAR(20) NULL,
-    Yoken2Hani NVARCHAR(1) NULL,
+    Yoken2Hani DECIMAL(19,4) NULL,
     Yoken2Kingaku DECIMAL(19,4) NULL,
     Yoken2Shurui NVARCHAR(20) NULL,
-    Yoken3Hani NVARCHAR(1) NULL,
+    Yoken3Hani DECIMAL(19,4) NULL,
     Yoken3Kingaku DECIMAL(19,4) NULL,
     Yoken3Shurui NVARCHAR(20) NULL,
-    Yoken4Hani NVARCHAR(1) NULL,
+    Yoken4Hani DECIMAL(19,4) NULL,
     Yoken4Kingaku DECIMAL(19,4) NULL,
     Yoken4Shurui NVARCHAR(20) NULL,
     YokenSetsuzokushi NVARCHAR(1) NULL,
     YokenSetsuzokushi2 NVARCHAR(1) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
+    Tokubetsu400Under NVARCHAR(255) NULL,
+    Tokubetsu400Over NVARCHAR(255) NULL,
+    TokubetsuKeigenFutekiyo NVARCHAR(255) NULL,
+    Futsu400Under NVARCHAR(255) NULL,
+    Futsu800Under NVARCHAR(255) NULL,
+    Futsu800Over NVARCHAR(255) NULL,
+    FutsuKeigenFutekiyo NVARCHAR(255) NULL,
+    DenkiShotokuwari DECIMAL(19,4) NULL,
+    DenkiShunyuwari DECIMAL(19,4) NULL,
     PRIMARY KEY (JimushoID, MeisaiID)
 );
 
@@ -614,26 +655,26 @@ CREATE TABLE M_CmmZeiritsuKenHojin (
     MeisaiID INT NOT NULL,
     TodofukenCode NVARCHAR(2) NULL,
     ShikuchosonCode NVARCHAR(6) NULL,
-    TokubetsukuKbn NVARCHAR(1) NULL,
+    TokubetsukuKbn BIT NULL,
     TekiyoZigyonendoFrom DATETIME NULL,
     TekiyoZigyonendoTo DATETIME NULL,
-    TekiyoZigyonendoFromHani NVARCHAR(1) NULL,
+    TekiyoZigyonendoFromHani DECIMAL(19,4) NULL,
     Zeiritsu DECIMAL(19,4) NULL,
-    Yoken1Hani NVARCHAR(1) NULL,
+    Yoken1Hani DECIMAL(19,4) NULL,
     Yoken1Kingaku DECIMAL(19,4) NULL,
     Yoken1Shurui NVARCHAR(20) NULL,
-    Yoken2Hani NVARCHAR(1) NULL,
+    Yoken2Hani DECIMAL(19,4) NULL,
     Yoken2Kingaku DECIMAL(19,4) NULL,
     Yoken2Shurui NVARCHAR(20) NULL,
-    Yoken3Hani NVARCHAR(1) NULL,
+    Yoken3Hani DECIMAL(19,4) NULL,
     Yoken3Kingaku DECIMAL(19,4) NULL,
     Yoken3Shurui NVARCHAR(20) NULL,
-    Yoken4Hani NVARCHAR(1) NULL,
+    Yoken4Hani DECIMAL(19,4) NULL,
     Yoken4Kingaku DECIMAL(19,4) NULL,
     Yoken4Shurui NVARCHAR(20) NULL,
     YokenSetsuzokushi NVARCHAR(1) NULL,
     YokenSetsuzokushi2 NVARCHAR(1) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, MeisaiID)
@@ -644,28 +685,33 @@ CREATE TABLE M_CmmZeiritsuKenKinto (
     MeisaiID INT NOT NULL,
     TodofukenCode NVARCHAR(2) NULL,
     ShikuchosonCode NVARCHAR(6) NULL,
-    TokubetsukuKbn NVARCHAR(1) NULL,
+    TokubetsukuKbn BIT NULL,
     TekiyoZigyonendoFrom DATETIME NULL,
     TekiyoZigyonendoTo DATETIME NULL,
-    TekiyoZigyonendoFromHani NVARCHAR(1) NULL,
+    TekiyoZigyonendoFromHani DECIMAL(19,4) NULL,
     Zeiritsu DECIMAL(19,4) NULL,
-    Yoken1Hani NVARCHAR(1) NULL,
+    Yoken1Hani DECIMAL(19,4) NULL,
     Yoken1Kingaku DECIMAL(19,4) NULL,
     Yoken1Shurui NVARCHAR(20) NULL,
-    Yoken2Hani NVARCHAR(1) NULL,
+    Yoken2Hani DECIMAL(19,4) NULL,
     Yoken2Kingaku DECIMAL(19,4) NULL,
     Yoken2Shurui NVARCHAR(20) NULL,
-    Yoken3Hani NVARCHAR(1) NULL,
+    Yoken3Hani DECIMAL(19,4) NULL,
     Yoken3Kingaku DECIMAL(19,4) NULL,
     Yoken3Shurui NVARCHAR(20) NULL,
-    Yoken4Hani NVARCHAR(1) NULL,
+    Yoken4Hani DECIMAL(19,4) NULL,
     Yoken4Kingaku DECIMAL(19,4) NULL,
     Yoken4Shurui NVARCHAR(20) NULL,
     YokenSetsuzokushi NVARCHAR(1) NULL,
     YokenSetsuzokushi2 NVARCHAR(1) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
+    Dai1goZeiritsu DECIMAL(19,4) NULL,
+    Dai2goZeiritsu DECIMAL(19,4) NULL,
+    Dai3goZeiritsu DECIMAL(19,4) NULL,
+    Dai4goZeiritsu DECIMAL(19,4) NULL,
+    Dai5goZeiritsu DECIMAL(19,4) NULL,
     PRIMARY KEY (JimushoID, MeisaiID)
 );
 
@@ -674,26 +720,26 @@ CREATE TABLE M_CmmZeiritsuShiHojin (
     MeisaiID INT NOT NULL,
     TodofukenCode NVARCHAR(2) NULL,
     ShikuchosonCode NVARCHAR(6) NULL,
-    TokubetsukuKbn NVARCHAR(1) NULL,
+    TokubetsukuKbn BIT NULL,
     TekiyoZigyonendoFrom DATETIME NULL,
     TekiyoZigyonendoTo DATETIME NULL,
-    TekiyoZigyonendoFromHani NVARCHAR(1) NULL,
+    TekiyoZigyonendoFromHani DECIMAL(19,4) NULL,
     Zeiritsu DECIMAL(19,4) NULL,
-    Yoken1Hani NVARCHAR(1) NULL,
+    Yoken1Hani DECIMAL(19,4) NULL,
     Yoken1Kingaku DECIMAL(19,4) NULL,
     Yoken1Shurui NVARCHAR(20) NULL,
-    Yoken2Hani NVARCHAR(1) NULL,
+    Yoken2Hani DECIMAL(19,4) NULL,
     Yoken2Kingaku DECIMAL(19,4) NULL,
     Yoken2Shurui NVARCHAR(20) NULL,
-    Yoken3Hani NVARCHAR(1) NULL,
+    Yoken3Hani DECIMAL(19,4) NULL,
     Yoken3Kingaku DECIMAL(19,4) NULL,
     Yoken3Shurui NVARCHAR(20) NULL,
-    Yoken4Hani NVARCHAR(1) NULL,
+    Yoken4Hani DECIMAL(19,4) NULL,
     Yoken4Kingaku DECIMAL(19,4) NULL,
     Yoken4Shurui NVARCHAR(20) NULL,
     YokenSetsuzokushi NVARCHAR(1) NULL,
     YokenSetsuzokushi2 NVARCHAR(1) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, MeisaiID)
@@ -717,7 +763,7 @@ CREATE TABLE M_CmmZeiritsuShiHojinGenpon (
     Yoken2Shurui NVARCHAR(255) NULL,
     Yoken2Kingaku DECIMAL(19,4) NULL,
     Yoken2Hani NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL
 );
@@ -727,28 +773,37 @@ CREATE TABLE M_CmmZeiritsuShiKinto (
     MeisaiID INT NOT NULL,
     TodofukenCode NVARCHAR(2) NULL,
     ShikuchosonCode NVARCHAR(6) NULL,
-    TokubetsukuKbn NVARCHAR(1) NULL,
+    TokubetsukuKbn BIT NULL,
     TekiyoZigyonendoFrom DATETIME NULL,
     TekiyoZigyonendoTo DATETIME NULL,
-    TekiyoZigyonendoFromHani NVARCHAR(1) NULL,
+    TekiyoZigyonendoFromHani DECIMAL(19,4) NULL,
     Zeiritsu DECIMAL(19,4) NULL,
-    Yoken1Hani NVARCHAR(1) NULL,
+    Yoken1Hani DECIMAL(19,4) NULL,
     Yoken1Kingaku DECIMAL(19,4) NULL,
     Yoken1Shurui NVARCHAR(20) NULL,
-    Yoken2Hani NVARCHAR(1) NULL,
+    Yoken2Hani DECIMAL(19,4) NULL,
     Yoken2Kingaku DECIMAL(19,4) NULL,
     Yoken2Shurui NVARCHAR(20) NULL,
-    Yoken3Hani NVARCHAR(1) NULL,
+    Yoken3Hani DECIMAL(19,4) NULL,
     Yoken3Kingaku DECIMAL(19,4) NULL,
     Yoken3Shurui NVARCHAR(20) NULL,
-    Yoken4Hani NVARCHAR(1) NULL,
+    Yoken4Hani DECIMAL(19,4) NULL,
     Yoken4Kingaku DECIMAL(19,4) NULL,
     Yoken4Shurui NVARCHAR(20) NULL,
     YokenSetsuzokushi NVARCHAR(1) NULL,
     YokenSetsuzokushi2 NVARCHAR(1) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
+    Dai1goZeiritsu DECIMAL(19,4) NULL,
+    Dai2goZeiritsu DECIMAL(19,4) NULL,
+    Dai3goZeiritsu DECIMAL(19,4) NULL,
+    Dai4goZeiritsu DECIMAL(19,4) NULL,
+    Dai5goZeiritsu DECIMAL(19,4) NULL,
+    Dai6goZeiritsu DECIMAL(19,4) NULL,
+    Dai7goZeiritsu DECIMAL(19,4) NULL,
+    Dai8goZeiritsu DECIMAL(19,4) NULL,
+    Dai9goZeiritsu DECIMAL(19,4) NULL,
     PRIMARY KEY (JimushoID, MeisaiID)
 );
 
@@ -757,28 +812,36 @@ CREATE TABLE M_CmmZeiritsuTokubetsukuKinto (
     MeisaiID INT NOT NULL,
     TodofukenCode NVARCHAR(2) NULL,
     ShikuchosonCode NVARCHAR(6) NULL,
-    TokubetsukuKbn NVARCHAR(1) NULL,
+    TokubetsukuKbn BIT NULL,
     TekiyoZigyonendoFrom DATETIME NULL,
     TekiyoZigyonendoTo DATETIME NULL,
-    TekiyoZigyonendoFromHani NVARCHAR(1) NULL,
+    TekiyoZigyonendoFromHani DECIMAL(19,4) NULL,
     Zeiritsu DECIMAL(19,4) NULL,
-    Yoken1Hani NVARCHAR(1) NULL,
+    Yoken1Hani DECIMAL(19,4) NULL,
     Yoken1Kingaku DECIMAL(19,4) NULL,
     Yoken1Shurui NVARCHAR(20) NULL,
-    Yoken2Hani NVARCHAR(1) NULL,
+    Yoken2Hani DECIMAL(19,4) NULL,
     Yoken2Kingaku DECIMAL(19,4) NULL,
     Yoken2Shurui NVARCHAR(20) NULL,
-    Yoken3Hani NVARCHAR(1) NULL,
+    Yoken3Hani DECIMAL(19,4) NULL,
     Yoken3Kingaku DECIMAL(19,4) NULL,
     Yoken3Shurui NVARCHAR(20) NULL,
-    Yoken4Hani NVARCHAR(1) NULL,
+    Yoken4Hani DECIMAL(19,4) NULL,
     Yoken4Kingaku DECIMAL(19,4) NULL,
     Yoken4Shurui NVARCHAR(20) NULL,
     YokenSetsuzokushi NVARCHAR(1) NULL,
     YokenSetsuzokushi2 NVARCHAR(1) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
+    ShihonkinZeiritsuKbn BIT NULL,
+    TokubetsukuShutaru50Over NVARCHAR(255) NULL,
+    TokubetsukuShutaru50Under NVARCHAR(255) NULL,
+    TokubetsukuJutaru50Over NVARCHAR(255) NULL,
+    TokubetsukuJutaru50Under NVARCHAR(255) NULL,
+    ShichosonDofukenBun NVARCHAR(255) NULL,
+    Shichoson50Over NVARCHAR(255) NULL,
+    Shichoson50Under NVARCHAR(255) NULL,
     PRIMARY KEY (JimushoID, MeisaiID)
 );
 
@@ -786,13 +849,13 @@ CREATE TABLE M_CmmZipCode (
     Renban INT NULL,
     ZipCode NVARCHAR(255) NULL,
     Todofuken NVARCHAR(255) NULL,
-    AddressCode NVARCHAR(255) NULL,
-    Address NVARCHAR(255) NULL,
     FuriganaAddress NVARCHAR(255) NULL,
     Tel NVARCHAR(255) NULL,
+    AddressCode NVARCHAR(255) NULL,
+    Address NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_DssELtaxChihoKokyo (
@@ -800,9 +863,9 @@ CREATE TABLE M_DssELtaxChihoKokyo (
     ChihoKokyoCode NVARCHAR(255) NULL,
     TodofukenCode NVARCHAR(255) NULL,
     ShikuchosonName NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_DssELtaxNozeishaZeimokuInfo (
@@ -841,7 +904,7 @@ CREATE TABLE M_DssELtaxTMORG2 (
     Tel NVARCHAR(255) NULL,
     ORG3Name NVARCHAR(255) NULL,
     RptFlg BIT NULL,
-    UpdateDay NVARCHAR(255) NULL,
+    UpdateDay INT NULL,
     DeleteFlg BIT NULL,
     RowVersion VARBINARY(8) NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
@@ -855,7 +918,8 @@ CREATE TABLE M_DssELtaxZeimuJimusho (
     Todofuken NVARCHAR(255) NULL,
     ToriatsukaiShichoName NVARCHAR(255) NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_DssELtaxZeimuJimusho2 (
@@ -865,7 +929,7 @@ CREATE TABLE M_DssELtaxZeimuJimusho2 (
     ZeimokuKbn BIT NULL,
     Todofuken NVARCHAR(255) NULL,
     ToriatsukaiShichoName NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL
 );
@@ -1026,15 +1090,15 @@ CREATE TABLE M_HtsB010Common2025 (
     ChihoNofushoFurigana NVARCHAR(255) NULL,
     ChihoNofushoFuriganaKbn BIT NULL,
     EtaxKampukinTuchiKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB01x2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
     ShotokuGaku DECIMAL(19,4) NULL,
     HojinZei DECIMAL(19,4) NULL,
     HojinZeiSpecialKojo DECIMAL(19,4) NULL,
@@ -1131,34 +1195,36 @@ CREATE TABLE M_HtsB01x2025 (
     ChihoGaikokuKojoGaku DECIMAL(19,4) NULL,
     ChihoKojoRemainderKingaku DECIMAL(19,4) NULL,
     JoyoRiekiHaito DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB02Meisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
     KabunushiCode NVARCHAR(255) NULL,
-    JuniKabushikiSu DECIMAL(19,4) NULL,
-    JuniGiketsukenSu DECIMAL(19,4) NULL,
+    JuniKabushikiSu INT NULL,
+    JuniGiketsukenSu INT NULL,
     KabunushiAddress NVARCHAR(255) NULL,
     KabunushiName NVARCHAR(255) NULL,
     KabunushiZokugara NVARCHAR(255) NULL,
     HiShihaiHojinShusshiKingaku DECIMAL(19,4) NULL,
-    HiShihaiHojinGiketsukenSu DECIMAL(19,4) NULL,
+    HiShihaiHojinGiketsukenSu INT NULL,
     SonotaKabunushiShusshiKingaku DECIMAL(19,4) NULL,
     SonotaKabunushiGiketsukenSu INT NULL,
-    SonotaKabunushiGiketsukenSuSoto DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    SonotaKabunushiGiketsukenSuSoto INT NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB02x2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
     KimatsuKabushikiSu DECIMAL(19,4) NULL,
     KimatsuKabushikiSuUchi DECIMAL(19,4) NULL,
     KimatsuKabushikiTani NVARCHAR(255) NULL,
@@ -1185,9 +1251,10 @@ CREATE TABLE M_HtsB02x2025 (
     TokuteiHanteiRateShainSu DECIMAL(19,4) NULL,
     TokuteiHanteiRate DECIMAL(19,4) NULL,
     HanteiResult NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB03x01x2025 (
@@ -1268,40 +1335,41 @@ CREATE TABLE M_HtsB03x01x2025 (
     KazeiRyuhoZeiOkuOverRate DECIMAL(19,4) NULL,
     KazeiRyuhoZeiOkuOverPercentGaku DECIMAL(19,4) NULL,
     KazeiRyuhoZeiTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB04GenzanMeisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    GenzanMeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    GenzanMeisaiID INT NOT NULL,
     GenzanMeisaiKbn NVARCHAR(255) NULL,
     GenzanMeisaiSogaku DECIMAL(19,4) NULL,
     GenzanMeisaiRyuho DECIMAL(19,4) NULL,
     GenzanMeisaiShagaiKbn NVARCHAR(255) NULL,
     GenzanMeisaiShagaiKingaku DECIMAL(19,4) NULL,
     GenzanMeisaiTenkiKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, GenzanMeisaiID)
 );
 
 CREATE TABLE M_HtsB04KasanMeisai2025 (
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    KasanMeisaiRyuho DECIMAL(19,4) NULL,
+    KasanMeisaiShagaiKingaku DECIMAL(19,4) NULL,
+    KasanMeisaiSogaku DECIMAL(19,4) NULL,
+    KasanMeisaiShagaiKbn NVARCHAR(255) NULL,
+    KasanMeisaiKbn BIT NULL,
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
-    KasanMeisaiID NVARCHAR(255) NULL,
-    KasanMeisaiKbn BIT NULL,
-    KasanMeisaiSogaku DECIMAL(19,4) NULL,
-    KasanMeisaiRyuho DECIMAL(19,4) NULL,
-    KasanMeisaiShagaiKbn BIT NULL,
-    KasanMeisaiShagaiKingaku DECIMAL(19,4) NULL,
+    KasanMeisaiID INT NULL,
     KasanMeisaiTenkiKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_HtsB04x2025 (
@@ -1444,25 +1512,25 @@ CREATE TABLE M_HtsB04x2025 (
     ShotokuKingakuShagaiKingakuSotogakiKbn BIT NULL,
     ShotokuKingakuShagaiKingaku DECIMAL(19,4) NULL,
     ShotokuKingakuShagaiKingakuiKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB05x01Meisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
-    KbnName NVARCHAR(255) NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     KishuTsumitate DECIMAL(19,4) NULL,
+    KbnName NVARCHAR(255) NULL,
     KichuGensho DECIMAL(19,4) NULL,
     KichuZoka DECIMAL(19,4) NULL,
     SashihikiTsumitate DECIMAL(19,4) NULL,
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
     TenkiKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_HtsB05x01f2025 (
@@ -1473,28 +1541,28 @@ CREATE TABLE M_HtsB05x01f2025 (
     TokiZokaTotal DECIMAL(19,4) NULL,
     SashihikiShihonTotal DECIMAL(19,4) NULL,
     Biko NVARCHAR(255) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
-);
-
-CREATE TABLE M_HtsB05x01fMeisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
-    KabuShurui NVARCHAR(255) NULL,
-    KishuShihon NVARCHAR(255) NULL,
-    TokiGensho DECIMAL(19,4) NULL,
-    TokiZoka DECIMAL(19,4) NULL,
-    SashihikiShihon NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL
 );
 
-CREATE TABLE M_HtsB05x01x2025 (
+CREATE TABLE M_HtsB05x01fMeisai2025 (
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
+    MeisaiID INT NULL,
+    KabuShurui DECIMAL(19,4) NULL,
+    KishuShihon DECIMAL(19,4) NULL,
+    TokiGensho DECIMAL(19,4) NULL,
+    TokiZoka DECIMAL(19,4) NULL,
+    SashihikiShihon DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL
+);
+
+CREATE TABLE M_HtsB05x01x2025 (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
     RiekiReserveKishuTsumitate DECIMAL(19,4) NULL,
     RiekiReserveKichuGensho DECIMAL(19,4) NULL,
     RiekiReserveKichuZoka DECIMAL(19,4) NULL,
@@ -1564,9 +1632,10 @@ CREATE TABLE M_HtsB05x01x2025 (
     ShihonSashihikiTsumitate DECIMAL(19,4) NULL,
     KensaKekkaSagaku1 DECIMAL(19,4) NULL,
     KensaKekkaSagaku2 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB05x02x2025 (
@@ -1810,7 +1879,7 @@ CREATE TABLE M_HtsB05x02x2025 (
     TorikuzushiTotal DECIMAL(19,4) NULL,
     KimatsuNozeiJutoKin DECIMAL(19,4) NULL,
     JigyoZei DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -1835,16 +1904,16 @@ CREATE TABLE M_HtsB06x01KambenMeisai2025 (
     KojoShotokuZei DECIMAL(19,4) NULL,
     KojoShotokuZeiKbn BIT NULL,
     InyoKbn NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB06x01KobetsuMeisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
     ShotokuKbn NVARCHAR(255) NULL,
     MeigaraName NVARCHAR(255) NULL,
     ShunyuKin DECIMAL(19,4) NULL,
@@ -1855,14 +1924,25 @@ CREATE TABLE M_HtsB06x01KobetsuMeisai2025 (
     KojoShotokuZei DECIMAL(19,4) NULL,
     KojoShotokuZeiKbn BIT NULL,
     InyoKbn NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB06x01OtherMeisai2025 (
     JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL
+    NaibuID INT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    ShunyuKin DECIMAL(19,4) NULL,
+    KojoShotokuZei DECIMAL(19,4) NULL,
+    HojinName NVARCHAR(255) NULL,
+    ShiharaiDate DATETIME NULL,
+    Sanko DECIMAL(19,4) NULL,
+    Address NVARCHAR(255) NULL,
+    MeisaiID INT NULL,
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_HtsB06x01x2025 (
@@ -1907,7 +1987,7 @@ CREATE TABLE M_HtsB06x01x2025 (
     KojoShotokuTotal1 DECIMAL(19,4) NULL,
     OtherMeisaiShunyuTotal1 DECIMAL(19,4) NULL,
     OtherShotokuTotal1 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -1967,7 +2047,7 @@ CREATE TABLE M_HtsB06x02x2025 (
     ChihoKojoGaku DECIMAL(19,4) NULL,
     ChihoToshoShinkokuKojoGaku DECIMAL(19,4) NULL,
     ChihoForeignZeiKojogaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2007,7 +2087,7 @@ CREATE TABLE M_HtsB06x02x02x2025 (
     TokiZenkiGengakuTotal DECIMAL(19,4) NULL,
     GengakuForeignHojinZeigakuCalc DECIMAL(19,4) NULL,
     TokiKojoForeignHojinZeigakuCalc DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2032,7 +2112,7 @@ CREATE TABLE M_HtsB06x03Meisai2025 (
     KojoGendogakuOverTokiShiyogakuSoto DECIMAL(19,4) NULL,
     KojoGendogakuOverTokiShiyogaku DECIMAL(19,4) NULL,
     KojoGendogakuOverYokukiKurikoshigaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -2048,7 +2128,7 @@ CREATE TABLE M_HtsB06x03fx01x2025 (
     TotalKimatsuJugyoshaSuKbn BIT NULL,
     TotalDofukenZei DECIMAL(19,4) NULL,
     TotalShichosonZei DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2106,7 +2186,7 @@ CREATE TABLE M_HtsB06x03x2025 (
     TokiKojoGendogakuOverTokishiyogakuSoto DECIMAL(19,4) NULL,
     TokiKojoGendogakuOverTokishiyogaku DECIMAL(19,4) NULL,
     TokiKojoGendogakuOverYokukiKurikoshigaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2162,7 +2242,7 @@ CREATE TABLE M_HtsB06x04Meisai2025 (
     ForeignIdoMinashiZogenKingakuCalc2Up DECIMAL(19,4) NULL,
     ForeignIdoMinashiZogenKingakuCalc2UpKbn BIT NULL,
     ForeignIdoMinashiZogenKingakuCalc2Down DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -2178,7 +2258,7 @@ CREATE TABLE M_HtsB06x04x2025 (
     MinashiKojoForeignHojinZeigakuKbn BIT NULL,
     GengakuNofuKojoForeignHojinZeigaku DECIMAL(19,4) NULL,
     GengakuMinashiKojoForeignHojinZeigaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2233,7 +2313,7 @@ CREATE TABLE M_HtsB06x07x2025 (
     SonEkiGenkaShokyakuhi DECIMAL(19,4) NULL,
     TokubetsuShokyakuJumbikinTsumitateGaku DECIMAL(19,4) NULL,
     GenkaShokyakuhiTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2266,7 +2346,7 @@ CREATE TABLE M_HtsB06x09x2025 (
     SogakuTokiKojoGaku DECIMAL(19,4) NULL,
     SetsuritsuJigyonendoKbn BIT NULL,
     VentureCompanyKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2294,7 +2374,7 @@ CREATE TABLE M_HtsB06x10x2025 (
     SogakuKojoKanogaku DECIMAL(19,4) NULL,
     SogakuChokaKoseigaku DECIMAL(19,4) NULL,
     SogakuTokiKojoGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2308,7 +2388,7 @@ CREATE TABLE M_HtsB06x11x2025 (
     HeikinUriage DECIMAL(19,4) NULL,
     ChoseiKaiteiShikenGakuKei DECIMAL(19,4) NULL,
     ChoseiHikakuShikenGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2333,7 +2413,7 @@ CREATE TABLE M_HtsB06x12x2025 (
     SpecialShikenKenkyuhiGakuTotal2 DECIMAL(19,4) NULL,
     SpecialShikenKenkyuhiGakuDai1GoTotal DECIMAL(19,4) NULL,
     SpecialShikenKenkyuhiGakuDai2GoTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2355,7 +2435,7 @@ CREATE TABLE M_HtsB06x15Meisai2025 (
     KaiteiShutokuGakuKbn BIT NULL,
     KaiteiShutokuGaku DECIMAL(19,4) NULL,
     KaiteiShutokuGakuUwagakiKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -2400,7 +2480,7 @@ CREATE TABLE M_HtsB06x15x2025 (
     YokukiChokaToukiShutokuYokukiKurikoshiSoto DECIMAL(19,4) NULL,
     YokukiChokaTotalYokukiKurikoshi DECIMAL(19,4) NULL,
     MachineGaiyo NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2423,7 +2503,7 @@ CREATE TABLE M_HtsB06x23Meisai2025 (
     AsshukuTsumitatekin DECIMAL(19,4) NULL,
     KaiteiShutokuGaku DECIMAL(19,4) NULL,
     KaiteiShutokuGakuKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -2476,7 +2556,7 @@ CREATE TABLE M_HtsB06x23x2025 (
     TeikyoGaku00722Kbn BIT NULL,
     TeikyoGaku00723Kbn BIT NULL,
     TeikyoGakuKonzaiKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2493,7 +2573,7 @@ CREATE TABLE M_HtsB06x24f1Meisai2025 (
     KojoKanoGaku DECIMAL(19,4) NULL,
     YokukiKurikoshiGakuSoto DECIMAL(19,4) NULL,
     YokukiKurikoshiGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -2540,7 +2620,7 @@ CREATE TABLE M_HtsB06x24f1x2025 (
     TokiYokukiKurikoshiGakuSoto DECIMAL(19,4) NULL,
     TokiYokukiKurikoshiGaku DECIMAL(19,4) NULL,
     TotalYokukiKurikoshiGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2603,7 +2683,7 @@ CREATE TABLE M_HtsB06x24x2025 (
     ZenkiChoseimaeHojinZeigakuChokaKoseiGaku DECIMAL(19,4) NULL,
     ZenkiTokiKurikoshiZeigakuKojoGaku DECIMAL(19,4) NULL,
     HojinSpecialKojoGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2628,7 +2708,7 @@ CREATE TABLE M_HtsB07x01Meisai2025 (
     AoiroSaigaiYokukiKojoGakuKbn BIT NULL,
     AoiroSaigaiYokukiKojoGakuAoiro DECIMAL(19,4) NULL,
     AoiroSaigaiYokukiKojoGakuSaigai DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -2691,22 +2771,22 @@ CREATE TABLE M_HtsB07x01x2025 (
     ChukanSaigaiSonshitsuKurimodoshiTotal DECIMAL(19,4) NULL,
     KurimodoshiSaigaiSonshitsuTotal DECIMAL(19,4) NULL,
     KurikoshiKojoSonshitsuTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB07x03Meisai2025 (
+    ChoseimaeKojoMisaiKessonGaku DECIMAL(19,4) NULL,
+    JigyoNendoDateFrom DATETIME NULL,
+    JigyoNendoDateTo DATETIME NULL,
+    KessonJogaiGaku DECIMAL(19,4) NULL,
+    SashihikiKojoMisaiKessonGaku DECIMAL(19,4) NULL,
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
     MeisaiID INT NULL,
-    JigyoNendoDateFrom DATETIME NULL,
-    JigyoNendoDateTo DATETIME NULL,
-    ChoseimaeKojoMisaiKessonGaku DECIMAL(19,4) NULL,
-    KessonJogaiGaku DECIMAL(19,4) NULL,
-    SashihikiKojoMisaiKessonGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL
 );
@@ -2743,7 +2823,7 @@ CREATE TABLE M_HtsB07x03x2025 (
     ChoseimaeKojoMisaiKessonGakuTotal DECIMAL(19,4) NULL,
     KessonJogaiGakuTotal DECIMAL(19,4) NULL,
     SashihikiKojoMisaiKessonGakuTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2758,15 +2838,15 @@ CREATE TABLE M_HtsB07x04Meisai2025 (
     ChoseimaeKessonYokukiKurikoshi DECIMAL(19,4) NULL,
     KessonJogaiGaku DECIMAL(19,4) NULL,
     SashihikKessonYokukiKurikoshi DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB07x04x2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
     MinjiKaisanKbn NVARCHAR(255) NULL,
     SaimuMenjoGaku DECIMAL(19,4) NULL,
     ShizaiTeikyoGaku DECIMAL(19,4) NULL,
@@ -2785,9 +2865,10 @@ CREATE TABLE M_HtsB07x04x2025 (
     ChoseimaeKessonYokukiKurikoshiTotal DECIMAL(19,4) NULL,
     KessonJogaiGakuTotal DECIMAL(19,4) NULL,
     SashihikKessonYokukiKurikoshiTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB08x01HishihaiMeisai2025 (
@@ -2801,7 +2882,7 @@ CREATE TABLE M_HtsB08x01HishihaiMeisai2025 (
     HishihaiHaitoGaku DECIMAL(19,4) NULL,
     HishihaiEkiSannyuGaku DECIMAL(19,4) NULL,
     HishihaiEkiFusannyuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -2823,39 +2904,40 @@ CREATE TABLE M_HtsB08x01KankeiMeisai2025 (
     KankeiEkiFusannyuGakuRate DECIMAL(19,4) NULL,
     KankeiRishiSotoGaku DECIMAL(19,4) NULL,
     KankeiRishiKojoHaitoGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB08x01OtherMeisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
     OtherName NVARCHAR(255) NULL,
     OtherAddress NVARCHAR(255) NULL,
     OtherHoyuRate NVARCHAR(255) NULL,
     OtherHaitoGaku DECIMAL(19,4) NULL,
     OtherEkiSannyuGaku DECIMAL(19,4) NULL,
     OtherEkiFusannyuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB08x01RenketsuMeisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
-    RenketsuName NVARCHAR(255) NULL,
-    RenketsuAddress NVARCHAR(255) NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     RenketsuHaitoKeisanKikanFrom DATETIME NULL,
     RenketsuHaitoKeisanKikanTo DATETIME NULL,
     RenketsuHaitoGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    RenketsuName NVARCHAR(255) NULL,
+    RenketsuAddress NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_HtsB08x01x2025 (
@@ -2886,13 +2968,13 @@ CREATE TABLE M_HtsB08x01x2025 (
     FusaiSonkinSannyuGaku DECIMAL(19,4) NULL,
     ChokaSonkinSannyuGaku DECIMAL(19,4) NULL,
     ShiharaiRishiTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
-CREATE TABLE M_HtsB10x082025 (
+CREATE TABLE M_HtsB10x08x2025 (
     JimushoID NVARCHAR(10) NOT NULL,
     NaibuID INT NOT NULL,
     ShahoShinryoGaku DECIMAL(19,4) NULL,
@@ -2917,7 +2999,7 @@ CREATE TABLE M_HtsB10x082025 (
     NogyoKojoShuekiGaku DECIMAL(19,4) NULL,
     NogyoKojoGenkaGaku DECIMAL(19,4) NULL,
     NogyoTokuKojoGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -2933,7 +3015,7 @@ CREATE TABLE M_HtsB10x08Meisai2025 (
     TokuteiKikinKokujiNumber NVARCHAR(255) NULL,
     TokuteiKikinFutanGaku DECIMAL(19,4) NULL,
     TokuteiKikinSonkinGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -2970,7 +3052,7 @@ CREATE TABLE M_HtsB11x01Meisai2025 (
     ZenkiKobetsuUrikakeTokiKashidaoreGaku DECIMAL(19,4) NULL,
     ZenkiKobetsuUrikakeTokiTaishoGaku DECIMAL(19,4) NULL,
     SelectGaku23Or24 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -2992,7 +3074,7 @@ CREATE TABLE M_HtsB11x01x2025 (
     ZenkiKobetsuUrikakeTokiKashidaoreTotal DECIMAL(19,4) NULL,
     ZenkiKobetsuUrikakeTokiTaishoTotal DECIMAL(19,4) NULL,
     Select23Or24Total DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -3012,7 +3094,7 @@ CREATE TABLE M_HtsB11x01x02Meisai2025 (
     KimatsuIkkatsuGaku DECIMAL(19,4) NULL,
     SaikenHininGaku DECIMAL(19,4) NULL,
     SashihikiIkkatsuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -3055,7 +3137,7 @@ CREATE TABLE M_HtsB11x01x02x2025 (
     SaikenKojoTotalTo120331 DECIMAL(19,4) NULL,
     SaikenKojoRate DECIMAL(19,4) NULL,
     SaikenKojoTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -3079,37 +3161,109 @@ CREATE TABLE M_HtsB11x02x2025 (
     KuriireLimitUriageKijunTotal DECIMAL(19,4) NULL,
     KuriireLimitUriageKijunLimitGaku DECIMAL(19,4) NULL,
     KuriireLimitChokaGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB14x02Meisai2025 (
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    ShiteiKifuOrShishutsuDate DATETIME NULL,
+    KifuGaku DECIMAL(19,4) NULL,
+    SohoGaitoKbn BIT NULL,
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
     MeisaiID INT NULL,
     MeisaiKbn NVARCHAR(255) NULL,
-    ShiteiKifuOrShishutsuDate DATETIME NULL,
     ShiteiKifusakiOrJutakushaName NVARCHAR(255) NULL,
-    SohoGaitoKbn BIT NULL,
     ShiteiAddress NVARCHAR(255) NULL,
     ShiteiShitoOrShintakuName NVARCHAR(255) NULL,
-    KifuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL
+);
+
+CREATE TABLE M_HtsB14x02x2025 (
+    OtherShiteiKifuGaku1 DECIMAL(19,4) NULL,
+    OtherTokuteiHojinKifuGaku DECIMAL(19,4) NULL,
+    OtherOtherKifuGaku DECIMAL(19,4) NULL,
+    OtherKifuGakuSubTotal DECIMAL(19,4) NULL,
+    OtherRenketsuHojinKifuGaku DECIMAL(19,4) NULL,
+    OtherKifuGakuTotal DECIMAL(19,4) NULL,
+    OtherShotokuKariTotal DECIMAL(19,4) NULL,
+    OtherShotokuKariTotalKbn BIT NULL,
+    OtherShishutsumaeShotokuPercentGakuBunshiKbn BIT NULL,
+    OtherShishutsumaeShotokuGaku DECIMAL(19,4) NULL,
+    OtherShishutsumaeShotokuPercentGaku DECIMAL(19,4) NULL,
+    OtherShihonTukiAmbunGaku DECIMAL(19,4) NULL,
+    OtherShihonTukiAmbunGakuSub DECIMAL(19,4) NULL,
+    OtherSonkinSannyuLimitGaku DECIMAL(19,4) NULL,
+    OtherSonkinSannyuLimitGakuBumboKbn BIT NULL,
+    OtherShishutsumaeShotokuGakuSub DECIMAL(19,4) NULL,
+    OtherShishutsumaeShotokuGakuSubBunshiKbn BIT NULL,
+    OtherShihonTsukiAmbunGakuSub1 DECIMAL(19,4) NULL,
+    OtherShihonTsukiAmbunGakuSub1BunshiKbn BIT NULL,
+    OtherSpecialSonkinSannyuGaku DECIMAL(19,4) NULL,
+    OtherSonkinSannyuGaku DECIMAL(19,4) NULL,
+    OtherSonkinSannyuGakuKbn BIT NULL,
+    OtherSonkinSannyuGakuDelLineKbn1 BIT NULL,
+    OtherSonkinSannyuGakuDelLineKbn2 BIT NULL,
+    OtherShiteiKifuGaku2 DECIMAL(19,4) NULL,
+    OtherKokugaiKifuGaku DECIMAL(19,4) NULL,
+    OtherKokugaiIgaiKifuGaku DECIMAL(19,4) NULL,
+    OtherSonkinFusannyuGaku DECIMAL(19,4) NULL,
+    OtherSonkinFusannyuGakuKbn BIT NULL,
+    OtherSonkinFusannyuKokugaiKifuGaku DECIMAL(19,4) NULL,
+    OtherSonkinFusannyuRenketsuHojinKifuGaku DECIMAL(19,4) NULL,
+    OtherSonkinFusannyuSashihikiTotal DECIMAL(19,4) NULL,
+    KoekiRishiKuriireGaku DECIMAL(19,4) NULL,
+    KoekiMinashiKifuGaku DECIMAL(19,4) NULL,
+    KoekiOtherKifuGaku DECIMAL(19,4) NULL,
+    KoekiKifuGakuTotal DECIMAL(19,4) NULL,
+    KoekiShotokuKariTotal DECIMAL(19,4) NULL,
+    KoekiShotokuKariTotalKbn BIT NULL,
+    KoekiShishutsumaeShotokuGaku DECIMAL(19,4) NULL,
+    KoekiPrintDelLineKbnLeft BIT NULL,
+    KoekiPrintDelLineKbnRight BIT NULL,
+    KoekiShishutsumaeShotokuPercentKbn BIT NULL,
+    KoekiShishutsumaeShotokuPercentGaku DECIMAL(19,4) NULL,
+    KoekiShishutsumaeShotokuPercentGakuKbn BIT NULL,
+    KoekiSpecialGendoGaku DECIMAL(19,4) NULL,
+    KoekiYushiGaku DECIMAL(19,4) NULL,
+    KoekiSonkinSannyuLimitGaku DECIMAL(19,4) NULL,
+    KoekiSonkinSannyuLimitGakuKbn BIT NULL,
+    KoekiShiteiKifuGaku2 DECIMAL(19,4) NULL,
+    KoekiKokugaiKifuGaku DECIMAL(19,4) NULL,
+    KoekiKokugaiIgaiKifuGaku DECIMAL(19,4) NULL,
+    KoekiSonkinFusannyuGaku DECIMAL(19,4) NULL,
+    KoekiSonkinFusannyuKokugaiKifuGaku DECIMAL(19,4) NULL,
+    KoekiSonkinFusannyuSashihikiTotal DECIMAL(19,4) NULL,
+    OtherShishutsumaeShotokuPercentGakuBunshi DECIMAL(19,4) NULL,
+    OtherSonkinSannyuLimitGakuBumbo DECIMAL(19,4) NULL,
+    OtherShishutsumaeShotokuGakuSubBunshi DECIMAL(19,4) NULL,
+    OtherShihonTsukiAmbunGakuSub1Bunshi DECIMAL(19,4) NULL,
+    KoekiNinteiTokuteiKbn BIT NULL,
+    OtherShihonGaku DECIMAL(19,4) NULL,
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    OtherShishutsumaeShotokuPercentGakuDelLineKbn1 BIT NULL,
+    OtherShishutsumaeShotokuPercentGakuDelLineKbn2 BIT NULL,
+    ShiteiKifuTotal DECIMAL(19,4) NULL,
+    TokuteiKifuTotal DECIMAL(19,4) NULL,
+    ShihonShusshiSashihikiTsumitate DECIMAL(19,4) NULL,
+    ShihonReserveSashihikiTsumitate DECIMAL(19,4) NULL,
+    ShihonSashihikiTsumitate1 DECIMAL(19,4) NULL,
+    ShihonSashihikiTsumitate2 DECIMAL(19,4) NULL,
+    SonotaKifuTotal DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL
 );
 
-CREATE TABLE M_HtsB14x02x2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL
-);
-
 CREATE TABLE M_HtsB14x06Meisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
     YuzuriukeHojinName NVARCHAR(255) NULL,
     JotoShisanShurui NVARCHAR(255) NULL,
     JotoDate DATETIME NULL,
@@ -3138,14 +3292,15 @@ CREATE TABLE M_HtsB14x06Meisai2025 (
     KambenKurinobeTokiTsukisu INT NULL,
     KambenKurinobeTokiEkikinSannyuGaku DECIMAL(19,4) NULL,
     KambenKurinobeTokiSonkinSannyuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB14x06x2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
     TokiSonkinSannyuGaku DECIMAL(19,4) NULL,
     TokiEkikinSannyuGaku DECIMAL(19,4) NULL,
     RiekiChoseiKishuEkikinFusannyuGaku DECIMAL(19,4) NULL,
@@ -3154,9 +3309,10 @@ CREATE TABLE M_HtsB14x06x2025 (
     SonshitsuChoseiKishuSonkinFusannyuGaku DECIMAL(19,4) NULL,
     SonshitsuChoseiTokiSonkinSannyuGaku DECIMAL(19,4) NULL,
     SonshitsuChoseiYokukiSonkinSannyuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB14x09x2025 (
@@ -3216,24 +3372,25 @@ CREATE TABLE M_HtsB14x09x2025 (
     GyoyoMisaiCalcTokiEkikinSannyuGaku DECIMAL(19,4) NULL,
     GyoyoMisaiCalcTokiEkikinSannyuGakuKbn BIT NULL,
     GyoyoMisaiCalcKimatsuShutokuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB15Meisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
     KamokuName NVARCHAR(255) NULL,
     ShishutsuGaku DECIMAL(19,4) NULL,
     KojoGaku DECIMAL(19,4) NULL,
     SashihikiGaku DECIMAL(19,4) NULL,
     KosaihiSettaiInshokuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB15x2025 (
@@ -3260,7 +3417,7 @@ CREATE TABLE M_HtsB15x2025 (
     KojoTotal DECIMAL(19,4) NULL,
     SashihikiTotal DECIMAL(19,4) NULL,
     SettaiInshokuGakuTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -3358,15 +3515,15 @@ CREATE TABLE M_HtsB16x01Meisai2025 (
     FusokuYokukiKurikoshiTokiGakuKbn BIT NULL,
     MergerSpecialShokyakuFusokuGaku DECIMAL(19,4) NULL,
     Tekiyo NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB16x01x2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
     ShutokuGakuSoto DECIMAL(19,4) NULL,
     ShutokuGaku DECIMAL(19,4) NULL,
     AsshukuTsumitateGaku DECIMAL(19,4) NULL,
@@ -3416,9 +3573,10 @@ CREATE TABLE M_HtsB16x01x2025 (
     FusokuYokukiKurikoshiTokiGaku DECIMAL(19,4) NULL,
     MergerSpecialShokyakuFusokuGaku DECIMAL(19,4) NULL,
     Tekiyo NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsB16x02Meisai2025 (
@@ -3519,7 +3677,7 @@ CREATE TABLE M_HtsB16x02Meisai2025 (
     FusokuYokukiKurikoshiTokiGakuKbn BIT NULL,
     MergerSpecialShokyakuFusokuGaku DECIMAL(19,4) NULL,
     Tekiyo NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -3574,7 +3732,7 @@ CREATE TABLE M_HtsB16x04Meisai2025 (
     ChokaTokiNinyoTsumitateGaku DECIMAL(19,4) NULL,
     ChokaYokukiKurikoshiGaku DECIMAL(19,4) NULL,
     Tekiyo NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -3591,16 +3749,16 @@ CREATE TABLE M_HtsB16x06IchijiMeisai2025 (
     TokiShokyakuGaku DECIMAL(19,4) NULL,
     TokiShokyakuGakuKbn BIT NULL,
     KimatsuChoboGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
-CREATE TABLE M_HtsB16x06KintoMeisaix2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
+CREATE TABLE M_HtsB16x06KintoMeisai2025 (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
     InputMethodKbn BIT NULL,
     RoundKbn NVARCHAR(255) NULL,
     ShisanShurui NVARCHAR(255) NULL,
@@ -3637,40 +3795,45 @@ CREATE TABLE M_HtsB16x06KintoMeisaix2025 (
     GappeiShokyakuFusokuGaku DECIMAL(19,4) NULL,
     ZenkiShokyakuGaku DECIMAL(19,4) NULL,
     ZenkiShokyakuTuki INT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB16x07x2025 (
     JimushoID NVARCHAR(10) NULL,
+    ChihoKokyoCode NVARCHAR(255) NULL,
+    ZeimuJimushoCode NVARCHAR(255) NULL,
+    Todofuken NVARCHAR(255) NULL,
+    ToriatsukaiShichoName NVARCHAR(255) NULL,
     NaibuID INT NULL,
     TokiShutokuGakuTotal DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsB16x07xMeisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     ShisanShurui NVARCHAR(255) NULL,
-    ShisanKozou NVARCHAR(255) NULL,
+    ShisanKozou DECIMAL(19,4) NULL,
     ShisanSaimoku NVARCHAR(255) NULL,
     ShutokuDate DATETIME NULL,
     ShutokuGaku DECIMAL(19,4) NULL,
     AsshukuHikiateGaku DECIMAL(19,4) NULL,
     SashihikiShutokuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
-);
-
-CREATE TABLE M_HtsB16x08x2025 (
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
     MeisaiID INT NULL,
+    RowVersion TIMESTAMP NOT NULL
+);
+
+CREATE TABLE M_HtsB16x08x2025 (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
     RoundKbn NVARCHAR(255) NULL,
     JigyoNendoFrom DATETIME NULL,
     JigyoNendoTo DATETIME NULL,
@@ -3691,9 +3854,10 @@ CREATE TABLE M_HtsB16x08x2025 (
     YokukiKurikoshiGakuKbn BIT NULL,
     ZenkiShokyakuGaku DECIMAL(19,4) NULL,
     ZenkiShokyakuTsuki INT NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsB16x10x2025 (
@@ -3710,7 +3874,7 @@ CREATE TABLE M_HtsB16x10x2025 (
     DojyoSpecialKazeishireKojoTaishogai DECIMAL(19,4) NULL,
     Dojyo20perMimanKojoTaishogai DECIMAL(19,4) NULL,
     TokiKurikoshiShohizeigaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -3823,27 +3987,28 @@ CREATE TABLE M_HtsBasicInfo2025 (
     GyoseikuErrorFlg BIT NULL,
     AutoCreateZeiritsuHenkoFlg BIT NULL,
     GaikeiKaiseiInfoFlg BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsBeppyoAutoTenki2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
-    KomokuName NVARCHAR(255) NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     TenkiKbn BIT NULL,
     ShotokuCalcName NVARCHAR(255) NULL,
+    RiekiTsumitateName NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
+    KomokuName NVARCHAR(255) NULL,
     ShotokuCalcKagenKbn BIT NULL,
     ShotokuCalcShoriKbn BIT NULL,
     ShotokuCalcKbn BIT NULL,
-    RiekiTsumitateName NVARCHAR(255) NULL,
     RiekiTsumitateShoriKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    RowVersion TIMESTAMP NOT NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsBeppyoRelation2025 (
@@ -3851,7 +4016,7 @@ CREATE TABLE M_HtsBeppyoRelation2025 (
     NaibuID INT NULL,
     HojinKojinRendoKbn BIT NULL,
     TreePageOrderKbn BIT NULL,
-    ShotokuCalcStyleKbn BIT NULL,
+    ShotokuCalcStyleKbn NVARCHAR(255) NULL,
     ShotokuCalcGskKbn BIT NULL,
     ShotokuCalcNozeiJutoKbn BIT NULL,
     RiekiTsumitateMinouZeiKbn BIT NULL,
@@ -3860,9 +4025,9 @@ CREATE TABLE M_HtsBeppyoRelation2025 (
     RiekiTsumitateKampuDofukenName NVARCHAR(255) NULL,
     RiekiTsumitateKampuShichosonName NVARCHAR(255) NULL,
     SozeiKokaJuminzeiSosaiKbn BIT NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsC06Sono2x2025 (
@@ -4107,7 +4272,7 @@ CREATE TABLE M_HtsC06Sono2x2025 (
     NofuShitenName NVARCHAR(255) NULL,
     NofuTorimatomeZipCode NVARCHAR(255) NULL,
     NofuTorimatome NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, TodofukenCode)
@@ -4324,7 +4489,7 @@ CREATE TABLE M_HtsC06x2025 (
     NofuShitenName NVARCHAR(255) NULL,
     NofuTorimatomeZipCode NVARCHAR(255) NULL,
     NofuTorimatome NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, TodofukenCode)
@@ -4347,7 +4512,7 @@ CREATE TABLE M_HtsC06x02x05Meisai2025 (
     KojoMisaiGaku DECIMAL(19,4) NULL,
     TokiKojoGaku DECIMAL(19,4) NULL,
     YokukiKurikoshiGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -4378,7 +4543,7 @@ CREATE TABLE M_HtsC06x02x05x2025 (
     TotalKojoMisaiGaku DECIMAL(19,4) NULL,
     TotalTokiKojoGaku DECIMAL(19,4) NULL,
     TotalYokukiKurikoshiGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -4566,7 +4731,7 @@ CREATE TABLE M_HtsC06x04x03x2025 (
     OtherSpecialUnderCalcDownKbn BIT NULL,
     KintowariGaku DECIMAL(19,4) NULL,
     Biko NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -4636,16 +4801,16 @@ CREATE TABLE M_HtsC06x05x2025 (
     SaikutsuKobutsuGaku DECIMAL(19,4) NULL,
     SaikutsuJigyoShotokuGaku DECIMAL(19,4) NULL,
     Biko NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn)
 );
 
 CREATE TABLE M_HtsC06x05x02x2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    JigyoYoshikiKbn NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    JigyoYoshikiKbn NVARCHAR(255) NOT NULL,
     HoshuKyuyoGaku DECIMAL(19,4) NULL,
     JunShiharaiRishiGaku DECIMAL(19,4) NULL,
     JunShiharaiChinshakuGaku DECIMAL(19,4) NULL,
@@ -4690,9 +4855,10 @@ CREATE TABLE M_HtsC06x05x02x2025 (
     ShihonZokaTotalKbn BIT NULL,
     ShihonKimatsuTotal DECIMAL(19,4) NULL,
     BikoZogen NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn)
 );
 
 CREATE TABLE M_HtsC06x05x02x02x2025 (
@@ -4738,7 +4904,7 @@ CREATE TABLE M_HtsC06x05x02x02x2025 (
     HoshuKyuyoGaku DECIMAL(19,4) NULL,
     JunShiharaiRishiGaku DECIMAL(19,4) NULL,
     JunShiharaiChinshakuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn)
@@ -4788,48 +4954,49 @@ CREATE TABLE M_HtsC06x05x02x03x2025 (
     ForeignJigyoKimatsuJugyoshaTotal DECIMAL(19,4) NULL,
     ForeignKokunaiHikazeiJigyoKimatsuJugyosha DECIMAL(19,4) NULL,
     ForeignKokunaiJigyoKimatsuJugyosha DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsC06x05x02x04ToukiMeisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     KogaishaName NVARCHAR(255) NULL,
     KogaishaAddress NVARCHAR(255) NULL,
-    HakkoKabu NVARCHAR(255) NULL,
-    HoyuJikoKabu NVARCHAR(255) NULL,
-    KansetsuHoyuKabu NVARCHAR(255) NULL,
-    MochikabuRate DECIMAL(19,4) NULL,
+    HakkoKabu DECIMAL(19,4) NULL,
+    HoyuJikoKabu DECIMAL(19,4) NULL,
+    KansetsuHoyuKabu DECIMAL(19,4) NULL,
     HoyuKabuChoboGaku DECIMAL(19,4) NULL,
     KashitsukeGaku DECIMAL(19,4) NULL,
     ShasaiGaku DECIMAL(19,4) NULL,
+    MochikabuRate DECIMAL(19,4) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
     KashitukeShasaiGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    RowVersion TIMESTAMP NOT NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsC06x05x02x04ZenkiMeisai2025 (
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
     KogaishaName NVARCHAR(255) NULL,
     KogaishaAddress NVARCHAR(255) NULL,
-    HakkoKabu NVARCHAR(255) NULL,
-    HoyuJikoKabu NVARCHAR(255) NULL,
-    KansetsuHoyuKabu NVARCHAR(255) NULL,
-    MochikabuRate DECIMAL(19,4) NULL,
+    HakkoKabu DECIMAL(19,4) NULL,
+    HoyuJikoKabu DECIMAL(19,4) NULL,
+    KansetsuHoyuKabu DECIMAL(19,4) NULL,
     HoyuKabuChoboGaku DECIMAL(19,4) NULL,
     KashitsukeGaku DECIMAL(19,4) NULL,
     ShasaiGaku DECIMAL(19,4) NULL,
+    MochikabuRate DECIMAL(19,4) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
     KashitukeShasaiGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_HtsC06x05x02x04x2025 (
@@ -4859,30 +5026,30 @@ CREATE TABLE M_HtsC06x05x02x04x2025 (
     ZenkiKashitsukeTotal DECIMAL(19,4) NULL,
     ZenkiShasaiTotal DECIMAL(19,4) NULL,
     ZenkiKashitukeShasaiTotal DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsC06x05x03Meisai2025 (
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    KyuyoGaku DECIMAL(19,4) NULL,
+    Biko NVARCHAR(255) NULL,
+    KimatsuJugyosha DECIMAL(19,4) NULL,
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
     JigyoYoshikiKbn NVARCHAR(255) NULL,
     MeisaiID INT NULL,
     JigyoshoName NVARCHAR(255) NULL,
     Address NVARCHAR(255) NULL,
-    KimatsuJugyosha DECIMAL(19,4) NULL,
-    KyuyoGaku DECIMAL(19,4) NULL,
-    Biko NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_HtsC06x05x03x2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    JigyoYoshikiKbn NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    JigyoYoshikiKbn NVARCHAR(255) NOT NULL,
     KyuyoSubShokei DECIMAL(19,4) NULL,
     KyuyoKagenzanGaku DECIMAL(19,4) NULL,
     KyuyoSubTotal DECIMAL(19,4) NULL,
@@ -4913,9 +5080,10 @@ CREATE TABLE M_HtsC06x05x03x2025 (
     RodoHakensakiShiharaiTotal DECIMAL(19,4) NULL,
     RodoHakensakiShiharaiPercentGaku DECIMAL(19,4) NULL,
     HoshuKyuyoTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn)
 );
 
 CREATE TABLE M_HtsC06x05x03x02HakenMeisai2025 (
@@ -4930,7 +5098,7 @@ CREATE TABLE M_HtsC06x05x03x02HakenMeisai2025 (
     HakensakiRodoNin DECIMAL(19,4) NULL,
     HakensakiRodoTime DECIMAL(19,4) NULL,
     Biko NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID)
@@ -4947,7 +5115,7 @@ CREATE TABLE M_HtsC06x05x03x02HihakenMeisai2025 (
     HakenmotoRodoNin DECIMAL(19,4) NULL,
     HakenmotoRodoTime DECIMAL(19,4) NULL,
     HakenmotoBiko2 NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID)
@@ -4960,9 +5128,9 @@ CREATE TABLE M_HtsC06x05x03x02x2025 (
     HakenmotoShiharaiTotal DECIMAL(19,4) NULL,
     HakensakiRodoHoshuKyuyoTotal DECIMAL(19,4) NULL,
     HakensakiShiharaiTotal DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsC06x05x04ShiharaiMeisai2025 (
@@ -4976,13 +5144,16 @@ CREATE TABLE M_HtsC06x05x04ShiharaiMeisai2025 (
     ShiharaiRishiGaku DECIMAL(19,4) NULL,
     KariireKimatsuGenzaiGaku DECIMAL(19,4) NULL,
     Biko NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID)
 );
 
 CREATE TABLE M_HtsC06x05x04UketoriMeisai2025 (
+    UketoriRishiGaku DECIMAL(19,4) NULL,
+    KashitsukeKimatsuGenzaiGaku DECIMAL(19,4) NULL,
+    UketoriBiko NVARCHAR(255) NULL,
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
     JigyoYoshikiKbn NVARCHAR(255) NULL,
@@ -4990,10 +5161,7 @@ CREATE TABLE M_HtsC06x05x04UketoriMeisai2025 (
     UketoriKbn BIT NULL,
     KashitsukeName NVARCHAR(255) NULL,
     KashitsukeAddress NVARCHAR(255) NULL,
-    UketoriRishiGaku DECIMAL(19,4) NULL,
-    KashitsukeKimatsuGenzaiGaku DECIMAL(19,4) NULL,
-    UketoriBiko NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL
 );
@@ -5005,9 +5173,9 @@ CREATE TABLE M_HtsC06x05x04x2025 (
     ShiharaiRishiTotal DECIMAL(19,4) NULL,
     UketoriRishiTotal DECIMAL(19,4) NULL,
     SashihikiRishiTotal DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsC06x05x05ShiharaiMeisai2025 (
@@ -5023,7 +5191,7 @@ CREATE TABLE M_HtsC06x05x05ShiharaiMeisai2025 (
     KeiyakuKikanDateTo DATETIME NULL,
     ShiharaiChinshakuGaku DECIMAL(19,4) NULL,
     ShiharaiBiko NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID)
@@ -5036,9 +5204,9 @@ CREATE TABLE M_HtsC06x05x05x2025 (
     ShiharaiChinshakuTotal DECIMAL(19,4) NULL,
     UketoriChinshakuTotal DECIMAL(19,4) NULL,
     SashihikiChinshakuTotal DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsC06x05x05xUketoriMeisai2025 (
@@ -5054,7 +5222,7 @@ CREATE TABLE M_HtsC06x05x05xUketoriMeisai2025 (
     KeiyakuKikanDateTo DATETIME NULL,
     UketoriChinshakuGaku DECIMAL(19,4) NULL,
     UketoriBiko NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID)
@@ -5138,7 +5306,7 @@ CREATE TABLE M_HtsC06x05x06x03x2025 (
     KoyoAnteiKojogakuChoseiRateBunbo DECIMAL(19,4) NULL,
     FukakachiKojogaku DECIMAL(19,4) NULL,
     FukakachiKojogakuKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn)
@@ -5159,7 +5327,7 @@ CREATE TABLE M_HtsC06x06x2025 (
     Fusoku9Jo22KoKojogaku DECIMAL(19,4) NULL,
     Fusoku9Jo24KoKojogaku DECIMAL(19,4) NULL,
     KojoTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -5179,7 +5347,7 @@ CREATE TABLE M_HtsC06x09Meisai2025 (
     ToukiKojoGakuKbn BIT NULL,
     YokukiKurikoshiGaku DECIMAL(19,4) NULL,
     YokukiKurikoshiGakuKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID)
@@ -5209,7 +5377,7 @@ CREATE TABLE M_HtsC06x09x2025 (
     HokenKingaku DECIMAL(19,4) NULL,
     SashihikiSaigaiSonshitsuGaku DECIMAL(19,4) NULL,
     KurikoshiKojoSonshitsuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn)
@@ -5237,7 +5405,7 @@ CREATE TABLE M_HtsC06x11x2025 (
     ChoseimaeKessonYokukiKurikoshiTotal DECIMAL(19,4) NULL,
     KessonJogaiGakuTotal DECIMAL(19,4) NULL,
     SashihikKessonYokukiKurikoshiTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn)
@@ -5276,7 +5444,7 @@ CREATE TABLE M_HtsC06x14x2025 (
     JigyoShunyugakuZeiritsu DECIMAL(19,4) NULL,
     JigyoShunyugakuZeiritsuKbn BIT NULL,
     JigyoShunyugakuKijunhojin DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, TodofukenCode)
@@ -5295,7 +5463,7 @@ CREATE TABLE M_HtsC07x02Sono1Meisai2025 (
     KojoSubekiForeignZei DECIMAL(19,4) NULL,
     HojinzeiWarigaku DECIMAL(19,4) NULL,
     KojoForeignZei DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -5320,7 +5488,7 @@ CREATE TABLE M_HtsC07x02Sono2Meisai2025 (
     ShichosonHojinzeiWarigaku DECIMAL(19,4) NULL,
     ShichosonHojinzeiWarigakuKbn BIT NULL,
     ShichosonKojoForeignZei DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -5398,7 +5566,7 @@ CREATE TABLE M_HtsC07x02x2025 (
     TotalShichosonKojoForeignZei DECIMAL(19,4) NULL,
     KojoMisaiKurikoshigakuTodofuken DECIMAL(19,4) NULL,
     KojoMisaiKurikoshigakuShichoson DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -5420,7 +5588,7 @@ CREATE TABLE M_HtsC07x02x01Meisai2025 (
     KojoGendogakuOverZenkikurikoshigaku DECIMAL(19,4) NULL,
     KojoGendogakuOverTokiMinashigaku DECIMAL(19,4) NULL,
     KojoGendogakuOverYokukiKurikoshigaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -5475,7 +5643,7 @@ CREATE TABLE M_HtsC07x02x01x2025 (
     Zen3nenKojoGendogakuOverDofukenZei DECIMAL(19,4) NULL,
     Zen3nenKojoGendogakuOverShichosonZei DECIMAL(19,4) NULL,
     Zen3nenKojoGendogakuOverKei DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -5493,7 +5661,7 @@ CREATE TABLE M_HtsC07x02x02Meisai2025 (
     Zeiritsu DECIMAL(19,4) NULL,
     DofukenZeiKojoGendogaku DECIMAL(19,4) NULL,
     HoseigoJugyoshaSu DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -5511,7 +5679,7 @@ CREATE TABLE M_HtsC07x02x02x2025 (
     HoseigoJugyoshaSu DECIMAL(19,4) NULL,
     HoseigoJugyoshaSuCalcRitsu DECIMAL(19,4) NULL,
     HoseigoJugyoshaSuCalcRitsuKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -5556,7 +5724,7 @@ CREATE TABLE M_HtsC10x2025 (
     JigyoShunyuTotal DECIMAL(19,4) NULL,
     DofukenBunkatsuKijunNinTotal DECIMAL(19,4) NULL,
     DofukenBunkatsuStandardTotal DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn)
@@ -5598,7 +5766,7 @@ CREATE TABLE M_HtsC10xHiSeizo2025 (
     JigyoShunyuTotal DECIMAL(19,4) NULL,
     DofukenBunkatsuKijunNin DECIMAL(19,4) NULL,
     DofukenBunkatsuStandard DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID)
@@ -5625,7 +5793,7 @@ CREATE TABLE M_HtsC10xSeizo2025 (
     JigyoShunyu DECIMAL(19,4) NULL,
     DofukenBunkatsuKijunNin DECIMAL(19,4) NULL,
     DofukenBunkatsuStandard DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID)
@@ -5642,7 +5810,7 @@ CREATE TABLE M_HtsC20JigyoshoMeisai2025 (
     Jugyosha DECIMAL(19,4) NULL,
     KintowariGaku DECIMAL(19,4) NULL,
     KintowariGakuKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, ShikuchosonCode, MeisaiID)
@@ -5784,7 +5952,7 @@ CREATE TABLE M_HtsC20Meisai2025 (
     NofuShikuchosonCodeKbn BIT NULL,
     NofuShichosonName NVARCHAR(255) NULL,
     NofuShichosonNameKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, ShikuchosonCode)
@@ -5900,7 +6068,7 @@ CREATE TABLE M_HtsC20x03x2025 (
     NofuShikuchosonCodeKbn BIT NULL,
     NofuShichosonName NVARCHAR(255) NULL,
     NofuShichosonNameKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, ShikuchosonCode)
@@ -5917,7 +6085,7 @@ CREATE TABLE M_HtsC20x03xMeisai2025 (
     Jugyosha DECIMAL(19,4) NULL,
     KintowariGaku DECIMAL(19,4) NULL,
     KintowariGakuKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, ShikuchosonCode, MeisaiID)
@@ -5935,7 +6103,7 @@ CREATE TABLE M_HtsC20x04Meisai2025 (
     KojoSubekiForeignZei DECIMAL(19,4) NULL,
     HojinzeiWarigaku DECIMAL(19,4) NULL,
     KojoForeignZei DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -5953,25 +6121,25 @@ CREATE TABLE M_HtsC20x04x02x2025 (
     HoseigoJugyoshaSu DECIMAL(19,4) NULL,
     HoseigoJugyoshaSuCalcRitsu DECIMAL(19,4) NULL,
     HoseigoJugyoshaSuCalcRitsuKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsC22x02Meisai2025 (
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    BunkatsuKijunNin DECIMAL(19,4) NULL,
+    MeisaiKbn NVARCHAR(255) NULL,
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
     MeisaiID INT NULL,
-    MeisaiKbn NVARCHAR(255) NULL,
-    ShikuchosonCode NVARCHAR(255) NULL,
     JigyoshoName NVARCHAR(255) NULL,
+    BunkatsuStandard DECIMAL(19,4) NULL,
+    ShikuchosonCode NVARCHAR(255) NULL,
     Address NVARCHAR(255) NULL,
-    BunkatsuKijunNin DECIMAL(19,4) NULL,
-    BunkatsuStandard NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_HtsC22x02x2025 (
@@ -5979,9 +6147,9 @@ CREATE TABLE M_HtsC22x02x2025 (
     NaibuID INT NULL,
     BunkatsuKijunJugyoshaTotal DECIMAL(19,4) NULL,
     BunkatsuStandardTotal DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsChihoBasicInfo2025 (
@@ -6108,28 +6276,28 @@ CREATE TABLE M_HtsChihoBasicInfo2025 (
     JyuminzeiBunkatuKijyunSoninzu INT NULL,
     TokubetukuNinzu INT NULL,
     TokubetukuIgaiNinzu INT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsChihoOutputSettei2025 (
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    MeisaiID INT NULL,
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
-    MeisaiID INT NULL,
     GroupCode NVARCHAR(255) NULL,
     TodofukenCode NVARCHAR(255) NULL,
     ShikuchosonCode NVARCHAR(255) NULL,
     TeishutsuBusu DECIMAL(19,4) NULL,
     HikaeBusu DECIMAL(19,4) NULL,
+    JimushoHikaeBusu DECIMAL(19,4) NULL,
     JumenBusu DECIMAL(19,4) NULL,
     Etc1Busu DECIMAL(19,4) NULL,
     Etc2Busu DECIMAL(19,4) NULL,
-    JimushoHikaeBusu DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_HtsChokaKoseigakuMeisai2025 (
@@ -6270,7 +6438,7 @@ CREATE TABLE M_HtsChokaKoseigakuMeisai2025 (
     FukkoSangyoKikaiShutokuChokaKoseigaku4 DECIMAL(19,4) NULL,
     FukkoSangyoKikaiShutokuKojoKanogakuZenkiKei DECIMAL(19,4) NULL,
     FukkoSangyoKikaiShutokuChokaKoseigakuZenkiKei DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -6292,17 +6460,17 @@ CREATE TABLE M_HtsExcelHojinBeppyoMap2025 (
     TokubetsuShoriKbn BIT NULL,
     FukusuMeisaiFieldName NVARCHAR(255) NULL,
     FukusuMeisaiKeyValue NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, BeppyoID, YoshikiVersion)
 );
 
 CREATE TABLE M_HtsExcelIOSettei2025 (
-    JimushoID NVARCHAR(10) NULL,
-    BeppyoID INT NULL,
-    YoshikiVersion NVARCHAR(255) NULL,
-    Renban INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    BeppyoID INT NOT NULL,
+    YoshikiVersion NVARCHAR(255) NOT NULL,
+    Renban INT NOT NULL,
     ItemName NVARCHAR(255) NULL,
     ZokuseiCode INT NULL,
     TableName NVARCHAR(255) NULL,
@@ -6314,9 +6482,10 @@ CREATE TABLE M_HtsExcelIOSettei2025 (
     KaigyoKbn BIT NULL,
     Koteichi NVARCHAR(255) NULL,
     Selection NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, BeppyoID, YoshikiVersion, Renban)
 );
 
 CREATE TABLE M_HtsFixGuideMap2025 (
@@ -6330,24 +6499,24 @@ CREATE TABLE M_HtsFukinitsuTaishoInfo2025 (
     ShikuchosonCode NVARCHAR(255) NOT NULL,
     ShichosonName NVARCHAR(255) NULL,
     FukinitsuTaishoKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, ShikuchosonCode)
 );
 
 CREATE TABLE M_HtsInyoKamoku2025 (
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
     MeisaiID INT NULL,
-    InyoChohyoKbn BIT NULL,
-    InyoKamokuCode1 NVARCHAR(255) NULL,
-    InyoKamokuCode2 NVARCHAR(255) NULL,
+    InyoChohyoKbn NVARCHAR(255) NULL,
+    InyoKamokuCode1 DECIMAL(19,4) NULL,
+    InyoKamokuCode2 DECIMAL(19,4) NULL,
     InyokamokuName NVARCHAR(255) NULL,
     InyokamokuKingaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    RowVersion TIMESTAMP NOT NULL
 );
 
 CREATE TABLE M_HtsIryoHojinKeisansho2025 (
@@ -6416,7 +6585,7 @@ CREATE TABLE M_HtsIryoHojinKeisansho2025 (
     SonotaZigyoKingaku DECIMAL(19,4) NULL,
     SonotaZigyoKei DECIMAL(19,4) NULL,
     SoshunyuKingaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoYoshikiKbn)
@@ -6433,9 +6602,9 @@ CREATE TABLE M_HtsJigyoList2025 (
     GokeiSashihikiNofuUp DECIMAL(19,4) NULL,
     GokeiSashihikiNofuDown DECIMAL(19,4) NULL,
     GokeiRaikiyoteiNofu DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsJigyoListMeisai2025 (
@@ -6496,38 +6665,29 @@ CREATE TABLE M_HtsJigyoListMeisai2025 (
     JigyoDofuSashihikiNofuUp DECIMAL(19,4) NULL,
     JigyoDofuSashihikiNofuDown DECIMAL(19,4) NULL,
     JigyoDofuRaikiyoteiNofu DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsJigyoshoInfo2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    ShichosonCode NVARCHAR(255) NULL,
-    JigyoshoNumber NVARCHAR(255) NULL,
-    MeisaiID INT NULL,
-    JigyoshoName NVARCHAR(255) NULL,
-    ShuJigyoshoKbn BIT NULL,
-    Todoufuken NVARCHAR(255) NULL,
-    Shichoson DECIMAL(19,4) NULL,
-    Address NVARCHAR(255) NULL,
-    Tel NVARCHAR(255) NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     Shurui NVARCHAR(255) NULL,
-    Tsukisu INT NULL,
-    MatsujitsuKbn BIT NULL,
+    Todoufuken NVARCHAR(255) NULL,
+    Shichoson NVARCHAR(255) NULL,
+    ShichosonCode NVARCHAR(255) NULL,
+    JigyoshoNumber INT NOT NULL,
+    JigyoshoName NVARCHAR(255) NULL,
+    Juminzei DECIMAL(19,4) NULL,
     Jugyoshasu DECIMAL(19,4) NULL,
+    Tel NVARCHAR(255) NULL,
+    Tsukisu INT NULL,
+    JigyoshosuKbn BIT NULL,
+    Jigyoshosu DECIMAL(19,4) NULL,
     Jugyoshasu2 NVARCHAR(255) NULL,
     Jigyozei DECIMAL(19,4) NULL,
-    JigyozeiKbn BIT NULL,
-    Jigyoshosu DECIMAL(19,4) NULL,
-    JigyoshosuKbn BIT NULL,
-    Juminzei DECIMAL(19,4) NULL,
-    JuminzeiKbn BIT NULL,
-    JigyoBunkatsuKijunTotalUp DECIMAL(19,4) NULL,
-    JigyoBunkatsuKijunTotalDown DECIMAL(19,4) NULL,
-    JigyoBunkatsuKijunTotal DECIMAL(19,4) NULL,
     JigyoShotoku400UnderUp DECIMAL(19,4) NULL,
     JigyoShotoku400UnderDown DECIMAL(19,4) NULL,
     JigyoShotoku400UnderTotal DECIMAL(19,4) NULL,
@@ -6551,9 +6711,19 @@ CREATE TABLE M_HtsJigyoshoInfo2025 (
     JigyoShunyuTotal DECIMAL(19,4) NULL,
     DofukenBunkatsuKijunNin DECIMAL(19,4) NULL,
     DofukenBunkatsuStandard DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    Address NVARCHAR(255) NULL,
+    MatsujitsuKbn BIT NULL,
+    ShuJigyoshoKbn BIT NULL,
+    JigyozeiKbn BIT NULL,
+    JuminzeiKbn BIT NULL,
+    JigyoBunkatsuKijunTotalUp DECIMAL(19,4) NULL,
+    JigyoBunkatsuKijunTotalDown DECIMAL(19,4) NULL,
+    JigyoBunkatsuKijunTotal DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    MeisaiID INT NULL,
+    PRIMARY KEY (JimushoID, NaibuID, JigyoshoNumber)
 );
 
 CREATE TABLE M_HtsKampuSeikyusho2025 (
@@ -6588,7 +6758,7 @@ CREATE TABLE M_HtsKampuSeikyusho2025 (
     KampuKinyuYuchoNumber NVARCHAR(255) NULL,
     KampuKinyuYubinName NVARCHAR(255) NULL,
     EtaxKampukinTuchiKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -6598,16 +6768,57 @@ CREATE TABLE M_HtsKomokuGuide2025 (
     JimushoID NVARCHAR(10) NULL,
     KomokuGuideNumber NVARCHAR(255) NULL,
     GuideNumber NVARCHAR(255) NULL,
-    GuideItem NVARCHAR(255) NULL,
+    GuideItem DECIMAL(19,4) NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateTime DATETIME NULL,
-    Method NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL
+    Method NVARCHAR(255) NULL
 );
 
 CREATE TABLE M_HtsNoufuList2025 (
     JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL
+    NaibuID INT NULL,
+    ShohizeiNofu12 DECIMAL(19,4) NULL,
+    ShohizeiNofu4 DECIMAL(19,4) NULL,
+    ShohizeiNofu2 DECIMAL(19,4) NULL,
+    ShohizeiNofu2Optional DECIMAL(19,4) NULL,
+    ShohizeiNofu2OptionalKbn BIT NULL,
+    RaikiyoteiNofuShokei DECIMAL(19,4) NULL,
+    RaikiyoteiNofuTotal DECIMAL(19,4) NULL,
+    KakuteishinkokuNofukigen DECIMAL(19,4) NULL,
+    RaikiYoteishinkokuNofukigen DECIMAL(19,4) NULL,
+    RaikiYoteishinkokuNofukigenShohizei DECIMAL(19,4) NULL,
+    ShinkokuNofuTotalUp DECIMAL(19,4) NULL,
+    ShinkokuNofuTotalDown DECIMAL(19,4) NULL,
+    YoteiChukanNofuShotoku DECIMAL(19,4) NULL,
+    ShinkokuNofuShotoku DECIMAL(19,4) NULL,
+    SashihikiNofuShotoku DECIMAL(19,4) NULL,
+    YoteiChukanNofuNengaku DECIMAL(19,4) NULL,
+    ShinkokuNofuNengaku DECIMAL(19,4) NULL,
+    SashihikiNofuNengaku DECIMAL(19,4) NULL,
+    YoteiChukanNofuShihon DECIMAL(19,4) NULL,
+    ShinkokuNofuShihon DECIMAL(19,4) NULL,
+    SashihikiNofuShihon DECIMAL(19,4) NULL,
+    YoteiChukanNofuShunyu DECIMAL(19,4) NULL,
+    ShinkokuNofuShunyu DECIMAL(19,4) NULL,
+    SashihikiNofuShunyu DECIMAL(19,4) NULL,
+    NenzeiShokei DECIMAL(19,4) NULL,
+    YoteiChukanNofuShokei DECIMAL(19,4) NULL,
+    ShinkokuNofuShokeiUp DECIMAL(19,4) NULL,
+    ShinkokuNofuShokeiDown DECIMAL(19,4) NULL,
+    MikomiNofuShokei DECIMAL(19,4) NULL,
+    SashihikiNofuShokeiUp DECIMAL(19,4) NULL,
+    SashihikiNofuShokeiDown DECIMAL(19,4) NULL,
+    MeisaiZeimoku DECIMAL(19,4) NULL,
+    NenzeiTotal DECIMAL(19,4) NULL,
+    YoteichukanNofuTotal DECIMAL(19,4) NULL,
+    MikomiNofuTotal DECIMAL(19,4) NULL,
+    SashihikiNofuTotalUp DECIMAL(19,4) NULL,
+    SashihikiNofuTotalDown DECIMAL(19,4) NULL,
+    RangaiNofu DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsNoufuListMeisai2025 (
@@ -6627,7 +6838,7 @@ CREATE TABLE M_HtsNoufuListMeisai2025 (
     SashihikiNofuDownKbn BIT NULL,
     RaikiyoteiNofu DECIMAL(19,4) NULL,
     RaikiyoteiNofuKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -6659,16 +6870,16 @@ CREATE TABLE M_HtsSaigaiEkikin2025 (
     ZenkiEkikinSannyuGaku DECIMAL(19,4) NULL,
     TokiEkikinSannyuGaku DECIMAL(19,4) NULL,
     KimatsuSaigaiTokubetsuZandaka DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
 );
 
 CREATE TABLE M_HtsSaigaiEkikinMeisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
     HisaiShisanName NVARCHAR(255) NULL,
     HisaiShisanAddless NVARCHAR(255) NULL,
     HisaiShisanSaimoku NVARCHAR(255) NULL,
@@ -6677,9 +6888,10 @@ CREATE TABLE M_HtsSaigaiEkikinMeisai2025 (
     ShuzenDateTo DATETIME NULL,
     ShuzenHiyouKingaku DECIMAL(19,4) NULL,
     ToukiSonkinSannyuGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsSaigaiKampuSeikyu2025 (
@@ -6710,7 +6922,7 @@ CREATE TABLE M_HtsSaigaiKampuSeikyu2025 (
     KampuKingaku DECIMAL(19,4) NULL,
     LimitDate DATETIME NULL,
     ShinkokushoDate DATETIME NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -6729,7 +6941,7 @@ CREATE TABLE M_HtsSaigaiKampuSeikyuCommon2025 (
     KampuKinyuYuchoNumber NVARCHAR(255) NULL,
     KampuKinyuYubinName NVARCHAR(255) NULL,
     EtaxKampukinTuchiKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -6746,7 +6958,7 @@ CREATE TABLE M_HtsSaigaiKesson2025 (
     KurimodoshiKampuNendo2From DATETIME NULL,
     KurimodoshiKampuNendo2To DATETIME NULL,
     KurimodoshiKessonKingaku2 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -6770,7 +6982,7 @@ CREATE TABLE M_HtsSaigaiSonkinMeisai2025 (
     SashihikiMitsumoriGaku DECIMAL(19,4) NULL,
     HiyouMitsumoriGaku DECIMAL(19,4) NULL,
     YokuHokenKin DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -6788,7 +7000,7 @@ CREATE TABLE M_HtsSaigaiSonshitsuMeisai2025 (
     HigaiBoshiGaku DECIMAL(19,4) NULL,
     SonshitsuGakuTotal DECIMAL(19,4) NULL,
     HokenKinOrSongaiBaishoKinGaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
@@ -6805,36 +7017,22 @@ CREATE TABLE M_HtsShityoList2025 (
     GokeiSashihikiNofuUp DECIMAL(19,4) NULL,
     GokeiSashihikiNofuDown DECIMAL(19,4) NULL,
     GokeiRaikiyoteiNofu DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsShityoListMeisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
-    ShichosonCode NVARCHAR(255) NULL,
-    TodofukenName NVARCHAR(255) NULL,
-    ShichosonName NVARCHAR(255) NULL,
-    HojinNofuGaku DECIMAL(19,4) NULL,
-    HojinChukanNofu DECIMAL(19,4) NULL,
-    HojinShinkokuNofuUp DECIMAL(19,4) NULL,
-    HojinShinkokuNofuDown DECIMAL(19,4) NULL,
-    HojinMikomiNofu DECIMAL(19,4) NULL,
-    HojinSashihikiNofuUp DECIMAL(19,4) NULL,
-    HojinSashihikiNofuDown DECIMAL(19,4) NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
     HojinRaikiyoteiNofu DECIMAL(19,4) NULL,
     HojinRaikiyoteiNofuKbn BIT NULL,
-    KintoNofuGaku DECIMAL(19,4) NULL,
-    KintoChukanNofu DECIMAL(19,4) NULL,
-    KintoShinkokuNofuUp DECIMAL(19,4) NULL,
-    KintoShinkokuNofuDown DECIMAL(19,4) NULL,
-    KintoMikomiNofu DECIMAL(19,4) NULL,
-    KintoSashihikiNofuUp DECIMAL(19,4) NULL,
-    KintoSashihikiNofuDown DECIMAL(19,4) NULL,
     KintoRaikiyoteiNofu DECIMAL(19,4) NULL,
     KintoRaikiyoteiNofuKbn BIT NULL,
+    HojinShinkokuNofuUp DECIMAL(19,4) NULL,
+    HojinShinkokuNofuDown DECIMAL(19,4) NULL,
+    KintoShinkokuNofuUp DECIMAL(19,4) NULL,
+    KintoShinkokuNofuDown DECIMAL(19,4) NULL,
     ShichosonNenzei DECIMAL(19,4) NULL,
     ShichosonChukanNofu DECIMAL(19,4) NULL,
     ShichosonShinkokuNofuUp DECIMAL(19,4) NULL,
@@ -6843,27 +7041,42 @@ CREATE TABLE M_HtsShityoListMeisai2025 (
     ShichosonSashihikiNofuUp DECIMAL(19,4) NULL,
     ShichosonSashihikiNofuDown DECIMAL(19,4) NULL,
     ShichosonRaikiyoteiNofu DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    HojinNofuGaku DECIMAL(19,4) NULL,
+    HojinChukanNofu DECIMAL(19,4) NULL,
+    KintoNofuGaku DECIMAL(19,4) NULL,
+    KintoChukanNofu DECIMAL(19,4) NULL,
+    TodofukenName NVARCHAR(255) NULL,
+    ShichosonName NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
+    ShichosonCode NVARCHAR(255) NULL,
+    HojinMikomiNofu DECIMAL(19,4) NULL,
+    HojinSashihikiNofuUp DECIMAL(19,4) NULL,
+    HojinSashihikiNofuDown DECIMAL(19,4) NULL,
+    KintoMikomiNofu DECIMAL(19,4) NULL,
+    KintoSashihikiNofuUp DECIMAL(19,4) NULL,
+    KintoSashihikiNofuDown DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
+);
+
+CREATE TABLE M_HtsTekiyogakuMeisaiKyotsu2025 (
+    TeishutsuKbn NVARCHAR(255) NULL,
+    JigyoshumokuKbn BIT NULL,
+    Jigyoshumoku DECIMAL(19,4) NULL,
+    GyoshuNumber NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL
 );
 
-CREATE TABLE M_HtsTekiyogakuMeisaiKyotsu2025 (
-    TeishutsuKbn BIT NULL,
-    LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    GyoshuNumber NVARCHAR(255) NULL,
-    Jigyoshumoku NVARCHAR(255) NULL,
-    JigyoshumokuKbn BIT NULL,
-    RowVersion VARBINARY(8) NULL
-);
-
 CREATE TABLE M_HtsTekiyogakuMeisaiMeisai2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    MeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
     SochihoName NVARCHAR(255) NULL,
     TekiyojokoJoMae NVARCHAR(255) NULL,
     TekiyojokoJo NVARCHAR(255) NULL,
@@ -6883,9 +7096,10 @@ CREATE TABLE M_HtsTekiyogakuMeisaiMeisai2025 (
     TekiyoMeisaiID INT NULL,
     NaibuKubunNumber NVARCHAR(255) NULL,
     KubunNumberSub INT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );
 
 CREATE TABLE M_HtsTokubetsuKojoMeisai2025 (
@@ -6989,7 +7203,7 @@ CREATE TABLE M_HtsTokubetsuKojoMeisai2025 (
     TotalKojoKanogaku DECIMAL(19,4) NULL,
     TotalChokaKoseigaku DECIMAL(19,4) NULL,
     TotalSpecialKojogaku DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -7001,14 +7215,14 @@ CREATE TABLE M_HtsTreePageGroup2025 (
     GroupName NVARCHAR(255) NULL,
     BeppyoName NVARCHAR(255) NULL,
     TreeBeppyoName NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    LastUpdateTime DATETIME NULL
 );
 
 CREATE TABLE M_HtsTreePageOrder2025 (
-    JimushoID NVARCHAR(10) NULL,
-    MeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    MeisaiID INT NOT NULL,
     ReleaseVersion INT NULL,
     DefaultOrder INT NULL,
     CustomOrder INT NULL,
@@ -7016,9 +7230,10 @@ CREATE TABLE M_HtsTreePageOrder2025 (
     GroupName NVARCHAR(255) NULL,
     DisplayGroupName NVARCHAR(255) NULL,
     ToolTip NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, MeisaiID)
 );
 
 CREATE TABLE M_HtsWB06x05x02x2025 (
@@ -7151,7 +7366,7 @@ CREATE TABLE M_HtsWB06x05x02x2025 (
     Sonota_M5_Sanko NVARCHAR(255) NULL,
     Sonota_Kei_No22 DECIMAL(19,4) NULL,
     Sonota_Kei_No23 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -7200,7 +7415,7 @@ CREATE TABLE M_HtsWB06x22x2025 (
     M3_No03 NVARCHAR(255) NULL,
     M3_No04 DECIMAL(19,4) NULL,
     M4_No04 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -7378,7 +7593,7 @@ CREATE TABLE M_HtsWB08x02x2025 (
     M4_No25 DECIMAL(19,4) NULL,
     No26 DECIMAL(19,4) NULL,
     No27 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -7401,7 +7616,7 @@ CREATE TABLE M_HtsWB09x01x2025 (
     No11 DECIMAL(19,4) NULL,
     No12 DECIMAL(19,4) NULL,
     No13 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -7538,7 +7753,7 @@ CREATE TABLE M_HtsWB09x02x2025 (
     No50_4 DECIMAL(19,4) NULL,
     No51_1 DECIMAL(19,4) NULL,
     No51_4 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -7601,7 +7816,7 @@ CREATE TABLE M_HtsWB10x06x2025 (
     No50 DECIMAL(19,4) NULL,
     No51 DECIMAL(19,4) NULL,
     No52 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -7726,7 +7941,7 @@ CREATE TABLE M_HtsWB12x13x2025 (
     Kei_No39 DECIMAL(19,4) NULL,
     Kei_No40 DECIMAL(19,4) NULL,
     Kei_No42 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -7785,7 +8000,7 @@ CREATE TABLE M_HtsWB13x01x2025 (
     No47 DECIMAL(19,4) NULL,
     No48 DECIMAL(19,4) NULL,
     No49 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -7831,7 +8046,7 @@ CREATE TABLE M_HtsWB13x02x2025 (
     No33 DECIMAL(19,4) NULL,
     No34 DECIMAL(19,4) NULL,
     No35 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -7867,7 +8082,7 @@ CREATE TABLE M_HtsWB13x03x2025 (
     No24 DECIMAL(19,4) NULL,
     No25 DECIMAL(19,4) NULL,
     No26 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -7927,16 +8142,16 @@ CREATE TABLE M_HtsWB13x04x2025 (
     No48 DECIMAL(19,4) NULL,
     No49 DECIMAL(19,4) NULL,
     No50 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
 );
 
 CREATE TABLE M_HtsWB13x05x2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    PageNumber INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    PageNumber INT NOT NULL,
     Gou NVARCHAR(255) NULL,
     No29_Kbn NVARCHAR(255) NULL,
     M1_No01 NVARCHAR(255) NULL,
@@ -8101,9 +8316,10 @@ CREATE TABLE M_HtsWB13x05x2025 (
     No45 DECIMAL(19,4) NULL,
     No46 DECIMAL(19,4) NULL,
     Sonota NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, PageNumber)
 );
 
 CREATE TABLE M_HtsWB16x09x2025 (
@@ -8235,7 +8451,7 @@ CREATE TABLE M_HtsWB16x09x2025 (
     M4_No26 DECIMAL(19,4) NULL,
     M4_No27 DECIMAL(19,4) NULL,
     M4_No28 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -8417,7 +8633,7 @@ CREATE TABLE M_HtsWB17x04x2025 (
     M3_No31 NVARCHAR(255) NULL,
     M3_No32_Ari BIT NULL,
     M3_No32_Nashi BIT NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
@@ -8482,16 +8698,16 @@ CREATE TABLE M_HtsWC07x03x2025 (
     No18 DECIMAL(19,4) NULL,
     No19 DECIMAL(19,4) NULL,
     No20 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, PageNumber)
 );
 
 CREATE TABLE M_HtsWC20x05x2025 (
-    JimushoID NVARCHAR(10) NULL,
-    NaibuID INT NULL,
-    PageNumber INT NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    PageNumber INT NOT NULL,
     ShikuchosonCode NVARCHAR(255) NULL,
     TodofukenName NVARCHAR(255) NULL,
     ShichosonName NVARCHAR(255) NULL,
@@ -8524,9 +8740,10 @@ CREATE TABLE M_HtsWC20x05x2025 (
     No07 DECIMAL(19,4) NULL,
     No08 DECIMAL(19,4) NULL,
     No09 DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
-    LastUpdateTime DATETIME NULL
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, PageNumber)
 );
 
 CREATE TABLE M_HtsWordProcessorOutputInfo2025 (
@@ -8534,7 +8751,7 @@ CREATE TABLE M_HtsWordProcessorOutputInfo2025 (
     NaibuID INT NOT NULL,
     ReportClassName NVARCHAR(255) NOT NULL,
     OutputKbn NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, ReportClassName)
@@ -8722,7 +8939,7 @@ CREATE TABLE M_HtsY06x04x03x2025 (
     OtherSpecialUnderCalcDownKbn BIT NULL,
     KintowariGaku DECIMAL(19,4) NULL,
     Biko NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID)
@@ -8899,7 +9116,7 @@ CREATE TABLE M_HtsYoteiDofuken2025 (
     NofuShitenName NVARCHAR(255) NULL,
     NofuTorimatomeZipCode NVARCHAR(255) NULL,
     NofuTorimatome NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, TodofukenCode)
@@ -8978,7 +9195,7 @@ CREATE TABLE M_HtsYoteiDofukenSono2Jiyo2025 (
     KasokeiriKojogaku DECIMAL(19,4) NULL,
     SozeiKojogaku DECIMAL(19,4) NULL,
     NofuChihoHojin DECIMAL(19,4) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, TodofukenCode)
@@ -9102,113 +9319,117 @@ CREATE TABLE M_HtsYoteiDofukenSono2x2025 (
     NofuShitenName NVARCHAR(255) NULL,
     NofuTorimatomeZipCode NVARCHAR(255) NULL,
     NofuTorimatome NVARCHAR(255) NULL,
-    RowVersion VARBINARY(8) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     PRIMARY KEY (JimushoID, NaibuID, TodofukenCode)
 );
 
 CREATE TABLE M_HtsZeiritsuJigyo (
-    JimushoID NVARCHAR(10) NULL,
-    TodofukenCode NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    TodofukenCode NVARCHAR(255) NOT NULL,
     TodofukenName NVARCHAR(255) NULL,
     Zeiritsu1FukinitsuKbn BIT NULL,
-    Zeiritsu1 NVARCHAR(255) NULL,
+    Zeiritsu1 DECIMAL(19,4) NULL,
     Zeiritsu2FukinitsuKbn BIT NULL,
-    Zeiritsu2 NVARCHAR(255) NULL,
+    Zeiritsu2 DECIMAL(19,4) NULL,
     Zeiritsu3FukinitsuKbn BIT NULL,
-    Zeiritsu3 NVARCHAR(255) NULL,
+    Zeiritsu3 DECIMAL(19,4) NULL,
     Zeiritsu4FukinitsuKbn BIT NULL,
-    Zeiritsu4 NVARCHAR(255) NULL,
+    Zeiritsu4 DECIMAL(19,4) NULL,
     Zeiritsu5FukinitsuKbn BIT NULL,
-    Zeiritsu5 NVARCHAR(255) NULL,
+    Zeiritsu5 DECIMAL(19,4) NULL,
     Zeiritsu6FukinitsuKbn BIT NULL,
-    Zeiritsu6 NVARCHAR(255) NULL,
+    Zeiritsu6 DECIMAL(19,4) NULL,
     Zeiritsu7FukinitsuKbn BIT NULL,
-    Zeiritsu7 NVARCHAR(255) NULL,
-    FromTekiyokikan NVARCHAR(255) NULL,
-    ToTekiyokikan NVARCHAR(255) NULL,
+    Zeiritsu7 DECIMAL(19,4) NULL,
+    FromTekiyokikan DATETIME NULL,
+    ToTekiyokikan DATETIME NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    PRIMARY KEY (JimushoID, TodofukenCode)
 );
 
 CREATE TABLE M_HtsZeiritsuJigyoGH (
-    JimushoID NVARCHAR(10) NULL,
-    TodofukenCode NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    TodofukenCode NVARCHAR(255) NOT NULL,
     TodofukenName NVARCHAR(255) NULL,
     Zeiritsu1FukinitsuKbn BIT NULL,
-    Zeiritsu1 NVARCHAR(255) NULL,
+    Zeiritsu1 DECIMAL(19,4) NULL,
     Zeiritsu2FukinitsuKbn BIT NULL,
-    Zeiritsu2 NVARCHAR(255) NULL,
+    Zeiritsu2 DECIMAL(19,4) NULL,
     Zeiritsu3FukinitsuKbn BIT NULL,
-    Zeiritsu3 NVARCHAR(255) NULL,
+    Zeiritsu3 DECIMAL(19,4) NULL,
     Zeiritsu4FukinitsuKbn BIT NULL,
-    Zeiritsu4 NVARCHAR(255) NULL,
+    Zeiritsu4 DECIMAL(19,4) NULL,
     Zeiritsu5FukinitsuKbn BIT NULL,
-    Zeiritsu5 NVARCHAR(255) NULL,
+    Zeiritsu5 DECIMAL(19,4) NULL,
     Zeiritsu6FukinitsuKbn BIT NULL,
-    Zeiritsu6 NVARCHAR(255) NULL,
-    FromTekiyokikan NVARCHAR(255) NULL,
-    ToTekiyokikan NVARCHAR(255) NULL,
+    Zeiritsu6 DECIMAL(19,4) NULL,
+    FromTekiyokikan DATETIME NULL,
+    ToTekiyokikan DATETIME NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    PRIMARY KEY (JimushoID, TodofukenCode)
 );
 
 CREATE TABLE M_HtsZeiritsuShiChoson (
-    JimushoID NVARCHAR(10) NULL,
-    ShikuchosonCode NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    ShikuchosonCode NVARCHAR(255) NOT NULL,
     TodofukenName NVARCHAR(255) NULL,
     ShikuchosonName NVARCHAR(255) NULL,
     HojinzeiwariFukinitsuKbn BIT NULL,
-    Hojinzeiwari NVARCHAR(255) NULL,
+    Hojinzeiwari DECIMAL(19,4) NULL,
     Hojinkintowari1FukinitsuKbn BIT NULL,
-    Hojinkintowari1 NVARCHAR(255) NULL,
+    Hojinkintowari1 DECIMAL(19,4) NULL,
     Hojinkintowari2FukinitsuKbn BIT NULL,
-    Hojinkintowari2 NVARCHAR(255) NULL,
+    Hojinkintowari2 DECIMAL(19,4) NULL,
     Hojinkintowari3FukinitsuKbn BIT NULL,
-    Hojinkintowari3 NVARCHAR(255) NULL,
+    Hojinkintowari3 DECIMAL(19,4) NULL,
     Hojinkintowari4FukinitsuKbn BIT NULL,
-    Hojinkintowari4 NVARCHAR(255) NULL,
+    Hojinkintowari4 DECIMAL(19,4) NULL,
     Hojinkintowari5FukinitsuKbn BIT NULL,
-    Hojinkintowari5 NVARCHAR(255) NULL,
+    Hojinkintowari5 DECIMAL(19,4) NULL,
     Hojinkintowari6FukinitsuKbn BIT NULL,
-    Hojinkintowari6 NVARCHAR(255) NULL,
+    Hojinkintowari6 DECIMAL(19,4) NULL,
     Hojinkintowari7FukinitsuKbn BIT NULL,
-    Hojinkintowari7 NVARCHAR(255) NULL,
+    Hojinkintowari7 DECIMAL(19,4) NULL,
     Hojinkintowari8FukinitsuKbn BIT NULL,
-    Hojinkintowari8 NVARCHAR(255) NULL,
+    Hojinkintowari8 DECIMAL(19,4) NULL,
     Hojinkintowari9FukinitsuKbn BIT NULL,
-    Hojinkintowari9 NVARCHAR(255) NULL,
-    FromTekiyokikan NVARCHAR(255) NULL,
-    ToTekiyokikan NVARCHAR(255) NULL,
+    Hojinkintowari9 DECIMAL(19,4) NULL,
+    FromTekiyokikan DATETIME NULL,
+    ToTekiyokikan DATETIME NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    PRIMARY KEY (JimushoID, ShikuchosonCode)
 );
 
 CREATE TABLE M_HtsZeiritsuTodofuken (
-    JimushoID NVARCHAR(10) NULL,
-    TodofukenCode NVARCHAR(255) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    TodofukenCode NVARCHAR(255) NOT NULL,
     TodofukenName NVARCHAR(255) NULL,
     HojinzeiwariFukinitsuKbn BIT NULL,
-    Hojinzeiwari NVARCHAR(255) NULL,
+    Hojinzeiwari DECIMAL(19,4) NULL,
     Hojinwari1FukinitsuKbn BIT NULL,
-    Hojinwari1 NVARCHAR(255) NULL,
+    Hojinwari1 DECIMAL(19,4) NULL,
     Hojinwari2FukinitsuKbn BIT NULL,
-    Hojinwari2 NVARCHAR(255) NULL,
+    Hojinwari2 DECIMAL(19,4) NULL,
     Hojinwari3FukinitsuKbn BIT NULL,
-    Hojinwari3 NVARCHAR(255) NULL,
+    Hojinwari3 DECIMAL(19,4) NULL,
     Hojinwari4FukinitsuKbn BIT NULL,
-    Hojinwari4 NVARCHAR(255) NULL,
+    Hojinwari4 DECIMAL(19,4) NULL,
     Hojinwari5FukinitsuKbn BIT NULL,
-    Hojinwari5 NVARCHAR(255) NULL,
-    FromTekiyokikan NVARCHAR(255) NULL,
-    ToTekiyokikan NVARCHAR(255) NULL,
+    Hojinwari5 DECIMAL(19,4) NULL,
+    FromTekiyokikan DATETIME NULL,
+    ToTekiyokikan DATETIME NULL,
+    RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
-    RowVersion VARBINARY(8) NULL
+    PRIMARY KEY (JimushoID, TodofukenCode)
 );
 
 CREATE TABLE T_FwkMyNumberUnlock (
@@ -9236,10 +9457,421 @@ CREATE TABLE T_FwkVersionControl (
     PRIMARY KEY (JimushoID, SubSystemID, DataVersion)
 );
 
--- ---------------------------------------------------------------------------------------------------
--- Tables of the suite's other programs that the stand-ins in stubs/ read (the programs themselves are
--- not part of this repository): financial accounting (Zai), consumption tax (Shz), depreciation (Gsk).
--- ---------------------------------------------------------------------------------------------------
+CREATE TABLE M_CmmKomonsakiYakuinInfo (
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    YakuinID NVARCHAR(255) NULL,
+    YakuinName NVARCHAR(255) NULL,
+    PostName NVARCHAR(255) NULL,
+    Ninki NVARCHAR(255) NULL,
+    ShuninDate DATETIME NULL,
+    NinkiManryoDate DATETIME NULL,
+    MochiKabusu DECIMAL(19,4) NULL,
+    Haitokin DECIMAL(19,4) NULL,
+    YakuinHoshu DECIMAL(19,4) NULL,
+    YakuinShoyo DECIMAL(19,4) NULL,
+    TantoGyomu NVARCHAR(255) NULL,
+    Kankei NVARCHAR(255) NULL,
+    ZipCode NVARCHAR(255) NULL,
+    Address NVARCHAR(255) NULL,
+    Tel NVARCHAR(255) NULL,
+    KeitaiTel NVARCHAR(255) NULL,
+    Birthday DATETIME NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_CmmKomonsakiZeiShinkokuInfo (
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    Kisu DECIMAL(19,4) NULL,
+    KishuHiduke DATETIME NULL,
+    KimatsuHiduke DATETIME NULL,
+    KazeiKbn BIT NULL,
+    KazeiUriagedaka DECIMAL(19,4) NULL,
+    Shohizei DECIMAL(19,4) NULL,
+    Todokedesho1 NVARCHAR(255) NULL,
+    TeishutsuDate1 DATETIME NULL,
+    TekiyoStartDate1 DATETIME NULL,
+    Todokedesho2 NVARCHAR(255) NULL,
+    TeishutsuDate2 DATETIME NULL,
+    TekiyoStartDate2 DATETIME NULL,
+    Todokedesho3 NVARCHAR(255) NULL,
+    TeishutsuDate3 DATETIME NULL,
+    TekiyoStartDate3 DATETIME NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_CmmKoshoninYakuba (
+    Todofuken NVARCHAR(255) NULL,
+    KoshoninYakubaName NVARCHAR(255) NULL,
+    KoshoninYakubaCode NVARCHAR(255) NULL,
+    ZipCode NVARCHAR(255) NULL,
+    Address NVARCHAR(255) NULL,
+    Tel NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_CmmMylink (
+    JimushoID NVARCHAR(10) NULL,
+    UserID NVARCHAR(255) NULL,
+    Renban INT NULL,
+    MylinkTitle NVARCHAR(255) NULL,
+    MylinkHomeAddress NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_HtsB06x02GenzanMeisai2025 (
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
+    Kbn NVARCHAR(255) NULL,
+    ForeignShotoku DECIMAL(19,4) NULL,
+    HikazeiShotoku DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_HtsB06x02KasanMeisai2025 (
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
+    Kbn NVARCHAR(255) NULL,
+    ForeignShotoku DECIMAL(19,4) NULL,
+    HikazeiShotoku DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_HtsB06x03fx01Meisai2025 (
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
+    JigyoshoName NVARCHAR(255) NULL,
+    Address NVARCHAR(255) NULL,
+    KimatsuJugyoshaSu DECIMAL(19,4) NULL,
+    ZeiritsuDofukenZei DECIMAL(19,4) NULL,
+    ZeiritsuShichosonZei DECIMAL(19,4) NULL,
+    KojoGendogakuDofukenZei DECIMAL(19,4) NULL,
+    KojoGendogakuShichosonZei DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_HtsB06x11xShikenMeisai2025 (
+    ChoseiJigyoNendoFrom DATETIME NULL,
+    ChoseiJigyoNendoTo DATETIME NULL,
+    ChoseiKin DECIMAL(19,4) NULL,
+    ChoseiRenketsuGetsusu DECIMAL(19,4) NULL,
+    ChoseiKaiteiShikenGaku DECIMAL(19,4) NULL,
+    MeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_HtsB06x11xUriageMeisai2025 (
+    UriageJigyoNendoFrom DATETIME NULL,
+    UriageJigyoNendoTo DATETIME NULL,
+    UriageKin DECIMAL(19,4) NULL,
+    RenketsuGetsusu DECIMAL(19,4) NULL,
+    KaiteiUriage DECIMAL(19,4) NULL,
+    MeisaiID INT NULL,
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_HtsB06x12Meisai2x2025 (
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
+    SohoGaitoKbn NVARCHAR(255) NULL,
+    TokubetsuShikenKenkyuhiNaiyo DECIMAL(19,4) NULL,
+    TokubetsuShikenKenkyuhiGaku DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_HtsB16x02x2025 (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    ShutokuGakuSoto DECIMAL(19,4) NULL,
+    ShutokuGaku DECIMAL(19,4) NULL,
+    AsshukuTsumitateGaku DECIMAL(19,4) NULL,
+    SashihikiShutokuGaku DECIMAL(19,4) NULL,
+    SashihikiShutokuGakuUchi DECIMAL(19,4) NULL,
+    KisoKimatsuKiso DECIMAL(19,4) NULL,
+    KisoKimatsuTsumitate DECIMAL(19,4) NULL,
+    KisoTsumitateTorikuzushi DECIMAL(19,4) NULL,
+    KisoSashihikiKisoSoto DECIMAL(19,4) NULL,
+    KisoSashihikiKiso DECIMAL(19,4) NULL,
+    KisoSonkinKeijo DECIMAL(19,4) NULL,
+    KisoZenkiKurikoshiSoto DECIMAL(19,4) NULL,
+    KisoZenkiKurikoshi DECIMAL(19,4) NULL,
+    KisoTotal DECIMAL(19,4) NULL,
+    KisoZenkiKurikoshiSpecialUchi DECIMAL(19,4) NULL,
+    KisoZenkiKurikoshiSpecial DECIMAL(19,4) NULL,
+    KisoShokyakuGakuKiso DECIMAL(19,4) NULL,
+    KyuSashihikiShutoku DECIMAL(19,4) NULL,
+    KyuSanshutsuGaku1 DECIMAL(19,4) NULL,
+    KyuZokaGaku DECIMAL(19,4) NULL,
+    KyuNormalShokyakuLimit DECIMAL(19,4) NULL,
+    KyuNormalPrintDelLineKbnLeft BIT NULL,
+    KyuNormalPrintDelLineKbnRight BIT NULL,
+    KyuSanshutsuGaku2 DECIMAL(19,4) NULL,
+    ChoseimaeShokyakuGakuKakko DECIMAL(19,4) NULL,
+    ChoseimaeShokyakuGaku DECIMAL(19,4) NULL,
+    ShokyakuHoshoRitsu DECIMAL(19,4) NULL,
+    KaiteiShutokuGaku DECIMAL(19,4) NULL,
+    KaiteiShokyakuGaku DECIMAL(19,4) NULL,
+    ZokaGaku DECIMAL(19,4) NULL,
+    NormalShokyakuLimit DECIMAL(19,4) NULL,
+    TokiNormalShokyakuLimit DECIMAL(19,4) NULL,
+    SpecialShokyakuLimitSoto DECIMAL(19,4) NULL,
+    SpecialShokyakuLimit DECIMAL(19,4) NULL,
+    ZenkiFusokuGakuUchi DECIMAL(19,4) NULL,
+    ZenkiFusokuGaku DECIMAL(19,4) NULL,
+    TokiAllShokyakuLimitTotal DECIMAL(19,4) NULL,
+    TokiShokyakuGaku DECIMAL(19,4) NULL,
+    SashihikiShokyakuGakuFusoku DECIMAL(19,4) NULL,
+    SashihikiShokyakuGakuChoka DECIMAL(19,4) NULL,
+    ChokaZenkiKurikoshiGakuSoto DECIMAL(19,4) NULL,
+    ChokaZenkiKurikoshiGaku DECIMAL(19,4) NULL,
+    ChokaTokiNinyoFusokuGaku DECIMAL(19,4) NULL,
+    ChokaTokiNinyoTsumitateGaku DECIMAL(19,4) NULL,
+    ChokaYokukiKurikoshiGaku DECIMAL(19,4) NULL,
+    FusokuYokukiKurikoshiFusokuGaku DECIMAL(19,4) NULL,
+    FusokuTokiRoundGaku DECIMAL(19,4) NULL,
+    FusokuYokukiKurikoshiGaku DECIMAL(19,4) NULL,
+    FusokuYokukiKurikoshiZenkiGaku DECIMAL(19,4) NULL,
+    FusokuYokukiKurikoshiTokiGaku DECIMAL(19,4) NULL,
+    MergerSpecialShokyakuFusokuGaku DECIMAL(19,4) NULL,
+    Tekiyo NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
+);
+
+CREATE TABLE M_HtsB16x04x2025 (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    KyuKokugaiLeaseShutokuGakuSoto DECIMAL(19,4) NULL,
+    KyuKokugaiLeaseShutokuGaku DECIMAL(19,4) NULL,
+    KyuKokugaiLeaseAsshukuTsumitateGaku DECIMAL(19,4) NULL,
+    KyuKokugaiLeaseSashihikiShutokuGaku DECIMAL(19,4) NULL,
+    KyuKokugaiLeaseMitumoriZanzonGaku DECIMAL(19,4) NULL,
+    KyuKokugaiLeaseCalcBaseGaku DECIMAL(19,4) NULL,
+    KyuLeaseShutokuGakuSoto DECIMAL(19,4) NULL,
+    KyuLeaseShutokuGaku DECIMAL(19,4) NULL,
+    KyuLeaseJigyoNendoSonkinGaku DECIMAL(19,4) NULL,
+    KyuLeaseSashihikiShutokuGaku DECIMAL(19,4) NULL,
+    KyuLeaseZankaHoshoGaku DECIMAL(19,4) NULL,
+    KyuLeaseCalcBaseGaku DECIMAL(19,4) NULL,
+    LeaseShutokuGakuSoto DECIMAL(19,4) NULL,
+    LeaseShutokuGaku DECIMAL(19,4) NULL,
+    LeaseZankaHoshoGaku DECIMAL(19,4) NULL,
+    LeaseCalcBaseGaku DECIMAL(19,4) NULL,
+    ChoboKimatsuChobo DECIMAL(19,4) NULL,
+    ChoboKimatsuTsumitate DECIMAL(19,4) NULL,
+    ChoboTsumitateTorikuzushi DECIMAL(19,4) NULL,
+    ChoboSashihikiChoboSoto DECIMAL(19,4) NULL,
+    ChoboSashihikiChobo DECIMAL(19,4) NULL,
+    TokiNormalShokyakuLimit DECIMAL(19,4) NULL,
+    TokiShokyakuGaku DECIMAL(19,4) NULL,
+    SashihikiShokyakuGakuFusoku DECIMAL(19,4) NULL,
+    SashihikiShokyakuGakuChoka DECIMAL(19,4) NULL,
+    ChokaZenkiKurikoshiGakuSoto DECIMAL(19,4) NULL,
+    ChokaZenkiKurikoshiGaku DECIMAL(19,4) NULL,
+    ChokaTokiNinyoFusokuGaku DECIMAL(19,4) NULL,
+    ChokaTokiNinyoTsumitateGaku DECIMAL(19,4) NULL,
+    ChokaYokukiKurikoshiGaku DECIMAL(19,4) NULL,
+    Tekiyo NVARCHAR(255) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
+);
+
+CREATE TABLE M_HtsB16x06x2025 (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    KintoShishutsuTotal DECIMAL(19,4) NULL,
+    KintoTokiShokyakuLimitTotal DECIMAL(19,4) NULL,
+    KintoSpecialShokyakuLimitGakuTotalSoto DECIMAL(19,4) NULL,
+    KintoSpecialShokyakuLimitGakuTotal DECIMAL(19,4) NULL,
+    KintoZenkiKurikoshiFusokuGakuTotal DECIMAL(19,4) NULL,
+    KintoTokiShokyakuLimitGakuTotalTotal DECIMAL(19,4) NULL,
+    KintoTokiShokyakuTotal DECIMAL(19,4) NULL,
+    KintoShokyakuFusokuTotal DECIMAL(19,4) NULL,
+    KintoShokyakuChokaTotal DECIMAL(19,4) NULL,
+    KintoZenkiKurikoshiTotalSoto DECIMAL(19,4) NULL,
+    KintoZenkiKurikoshiTotal DECIMAL(19,4) NULL,
+    KintoTokiKurikoshiTotal DECIMAL(19,4) NULL,
+    KintoYokukiKurikoshiTotal DECIMAL(19,4) NULL,
+    KintoYokukiKurikoshiFusokuGakuTotal DECIMAL(19,4) NULL,
+    KintoTokiKirisuteFusokuGakuTotal DECIMAL(19,4) NULL,
+    KintoSashihikiYokukiKurikoshiGakuTotal DECIMAL(19,4) NULL,
+    KintoYokukiKurikoshiFusokuGakuZenkiTotal DECIMAL(19,4) NULL,
+    KintoYokukiKurikoshiFusokuGakuTokiTotal DECIMAL(19,4) NULL,
+    KintoGappeiShokyakuFusokuGakuTotal DECIMAL(19,4) NULL,
+    IchijiShishutsuTotal DECIMAL(19,4) NULL,
+    IchijiZenkiShokyakuTotalSoto DECIMAL(19,4) NULL,
+    IchijiZenkiShokyakuTotal DECIMAL(19,4) NULL,
+    IchijiTokiShokyakuTotal DECIMAL(19,4) NULL,
+    IchijiKimatsuChoboTotal DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
+);
+
+CREATE TABLE M_HtsB16x10Meisai2025 (
+    SashihikiSonkinSanyuChokagaku DECIMAL(19,4) NULL,
+    SonkinChokaNinyogaku DECIMAL(19,4) NULL,
+    MeisaiID INT NOT NULL,
+    JigyoNendoFrom DATETIME NULL,
+    JigyoNendoTo DATETIME NULL,
+    SonkinChokaZenkiKurikoshigaku DECIMAL(19,4) NULL,
+    ZenkiSonkinSanyuGaku DECIMAL(19,4) NULL,
+    TokiSonkinSanyuGendogaku DECIMAL(19,4) NULL,
+    TokiSonkinKeirigaku DECIMAL(19,4) NULL,
+    SashihikiSonkinSanyuFusokugaku DECIMAL(19,4) NULL,
+    SonkinChokaYokukiKurikoshigaku DECIMAL(19,4) NULL,
+    TokiSonkinSanyuGendogakuKbn BIT NULL,
+    SashihikiSonkinSanyuFusokugakuKbn BIT NULL,
+    SashihikiSonkinSanyuChokagakuKbn BIT NULL,
+    SonkinChokaNinyogakuKbn BIT NULL,
+    SonkinChokaYokukiKurikoshigakuKbn BIT NULL,
+    KurinobeShohizegaku DECIMAL(19,4) NULL,
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
+);
+
+CREATE TABLE M_HtsC06x06KojoMeisai2025 (
+    Tekiyo NVARCHAR(255) NULL,
+    Kingaku DECIMAL(19,4) NULL,
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_HtsC06x06ShunyuMeisai2025 (
+    Tekiyo NVARCHAR(255) NULL,
+    Kingaku DECIMAL(19,4) NULL,
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_HtsC06x11Meisai2025 (
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
+    JigyoNendoDateFrom DATETIME NULL,
+    JigyoNendoDateTo DATETIME NULL,
+    ChoseimaeKessonYokukiKurikoshi DECIMAL(19,4) NULL,
+    KessonJogaiGaku DECIMAL(19,4) NULL,
+    SashihikKessonYokukiKurikoshi DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    JigyoYoshikiKbn NVARCHAR(255) NULL
+);
+
+CREATE TABLE M_HtsC07x02Meisai2025 (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    MeisaiID INT NOT NULL,
+    DofukenKojoMisaiGaikokuzei DECIMAL(19,4) NULL,
+    DofukenTokiKojogaku DECIMAL(19,4) NULL,
+    DofukenYokukiKurikoshigaku DECIMAL(19,4) NULL,
+    ShichosonKojoMisaiGaikokuzei DECIMAL(19,4) NULL,
+    ShichosonTokiKojogaku DECIMAL(19,4) NULL,
+    ShichosonYokukiKurikoshigaku DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
+);
+
+CREATE TABLE M_HtsC20x04x02Meisai2025 (
+    JimushoID NVARCHAR(10) NULL,
+    NaibuID INT NULL,
+    MeisaiID INT NULL,
+    TodofukenCode NVARCHAR(255) NULL,
+    ShikuchosonCode NVARCHAR(255) NULL,
+    ShikuchosonName NVARCHAR(255) NULL,
+    JugyoshaSu DECIMAL(19,4) NULL,
+    AnbunKokuzeiKojoGendogaku DECIMAL(19,4) NULL,
+    Zeiritsu DECIMAL(19,4) NULL,
+    ShichosonZeiKojoGendogaku DECIMAL(19,4) NULL,
+    HoseigoJugyoshaSu DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL
+);
+
+CREATE TABLE M_HtsSaigaiSonkin2025 (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    SaigaiDate DATETIME NULL,
+    MitsumoriTotal DECIMAL(19,4) NULL,
+    HokenKinTotal DECIMAL(19,4) NULL,
+    NounyuLimitGaku DECIMAL(19,4) NULL,
+    TokiKuriireGaku DECIMAL(19,4) NULL,
+    KuriireLimitGaku DECIMAL(19,4) NULL,
+    KuriireLimitOverGaku DECIMAL(19,4) NULL,
+    KimatsuSaigaiSonshitsuZandaka DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
+);
+
+CREATE TABLE M_HtsSaigaiSonshitsu2025 (
+    JimushoID NVARCHAR(10) NOT NULL,
+    NaibuID INT NOT NULL,
+    HigaiKaifukuGakuTokubetsuKanjoJodan DECIMAL(19,4) NULL,
+    HigaiKaifukuGakuTokubetsuKanjoGedan DECIMAL(19,4) NULL,
+    TokubetsuKanjoTotalJodan DECIMAL(19,4) NULL,
+    TokubetsuKanjoTotalGedan DECIMAL(19,4) NULL,
+    ShisanMesshitsuGakuTotal DECIMAL(19,4) NULL,
+    HigaiKaifukuHiyouGakuTotal DECIMAL(19,4) NULL,
+    HigaiBoshiGakuTotal DECIMAL(19,4) NULL,
+    SonshitsuGakuTotal DECIMAL(19,4) NULL,
+    HokenKinOrSongaiBaishoKinTotal DECIMAL(19,4) NULL,
+    RowVersion TIMESTAMP NOT NULL,
+    LastUpdateUserID NVARCHAR(80) NULL,
+    LastUpdateTime DATETIME NULL,
+    PRIMARY KEY (JimushoID, NaibuID)
+);
 
 -- Financial accounting: the client's accounts. NaibuCode is the suite-wide code of what an account is
 -- (521 capital, 132 accounts receivable, ...), ShukeiCode the statement line it is summed into, SeifuKbn

@@ -32,18 +32,18 @@ Namespace Pap05.Framework.DataAccess
         ''' <summary>
         ''' The named parameters of a statement ("@JimushoID"). A parameter may be added without a value and
         ''' given one later through Items(name).Value; Nothing is sent as NULL. Names are matched without
-        ''' regard to case, as the database does.
+        ''' regard to case, as the database does, and without spaces around them.
         ''' </summary>
         Public Class ParameterCollection
 
             Private ReadOnly _parameters As New List(Of SqlParameter)()
 
             Public Sub Add(ByVal name As String)
-                _parameters.Add(New SqlParameter() With {.ParameterName = name})
+                _parameters.Add(New SqlParameter() With {.ParameterName = name.Trim()})
             End Sub
 
             Public Sub Add(ByVal name As String, ByVal value As Object)
-                _parameters.Add(New SqlParameter() With {.ParameterName = name, .Value = value})
+                _parameters.Add(New SqlParameter() With {.ParameterName = name.Trim(), .Value = value})
             End Sub
 
             Public Sub Clear()
@@ -53,7 +53,7 @@ Namespace Pap05.Framework.DataAccess
             Public ReadOnly Property Items(ByVal name As String) As SqlParameter
                 Get
                     For Each parameter As SqlParameter In _parameters
-                        If String.Equals(parameter.ParameterName, name, StringComparison.OrdinalIgnoreCase) Then Return parameter
+                        If String.Equals(parameter.ParameterName, name.Trim(), StringComparison.OrdinalIgnoreCase) Then Return parameter
                     Next
                     Throw New KeyNotFoundException(String.Format("The parameter {0} has not been added.", name))
                 End Get

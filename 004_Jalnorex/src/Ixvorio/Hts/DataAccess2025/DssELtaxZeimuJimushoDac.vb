@@ -97,7 +97,7 @@ Namespace Pap05.Hts.DataAccess2025
             ' One parameter set serves every row. All seven values are rewritten before each
             ' execute, so nothing carries over from the previous row.
             Dim RecordCount As Integer = 0
-            For Each dr As DataRow In ds.Tables("M_HtsB16x07").Rows
+            For Each dr As DataRow In ds.Tables("M_DssELtaxZeimuJimusho").Rows
                 P("@JimushoID").Value = dr("JimushoID")
                 P("@ChihoKokyoCode").Value = dr("ChihoKokyoCode")
                 P("@ZeimuJimushoCode").Value = dr("ZeimuJimushoCode")

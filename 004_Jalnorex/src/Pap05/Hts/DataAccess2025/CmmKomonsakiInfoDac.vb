@@ -124,7 +124,7 @@ Namespace Pap05.Hts.DataAccess2025
 			Dim sql As New StringBuilder
 			'Insert文字列生成
 			Dim sqlstr As String
-			sqlstr = GetInsertSQL(ds, "M_CmmKomonsakiInfo")
+			sqlstr = GetInsertSQL(ds, "M_CmmKomonsakiInfo").Replace("M_CmmKomonsakiInfo%NENDO%", "M_CmmKomonsakiInfo")
 
 			'項目情報取得
 			Dim cols As ArrayList

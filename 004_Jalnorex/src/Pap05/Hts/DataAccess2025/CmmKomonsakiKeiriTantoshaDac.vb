@@ -71,7 +71,7 @@ Public Class CmmKomonsakiKeiriTantoshaDac
         Dim col As String
         Dim effect As Integer
 
-        sql = GetInsertSQL(ds, "M_CmmKomonsakiKeiriTantosha")
+        sql = GetInsertSQL(ds, "M_CmmKomonsakiKeiriTantosha").Replace("M_CmmKomonsakiKeiriTantosha%NENDO%", "M_CmmKomonsakiKeiriTantosha")
         ' Names carry an "@" prefix, which is stripped below to find the row column. For example,
         ' "@KeiriTantoshaID" reads column KeiriTantoshaID.
         paramName = GetColumnInfos(ds, False, "M_CmmKomonsakiKeiriTantosha")
