@@ -128,4 +128,31 @@ Public Class Part004Tests
         Assert.Equal(0, dac.SelectInfo(jimushoID, naibuID, Nothing, Nothing, 2025).Tables(0).Rows.Count)
     End Sub
 
+    ''' <summary>
+    ''' The client master is one table for all years (no %NENDO%): what the Dac inserts its select reads back, with
+    ''' the row stamp the database gives (RowVersion is never written by the insert).
+    ''' </summary>
+    <Fact>
+    Public Sub KeiriTantoshaDac_WritesTheClientMasterTableTheSelectReads()
+        Dim dac As New CmmKomonsakiKeiriTantoshaDac()
+
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Dim trans As SqlTransaction = con.BeginTransaction()
+            Dim ds As DataSet = dac.SelectInfo("0001", 1, con, trans, 2025)
+            Dim row As DataRow = ds.Tables(0).NewRow()
+            row("JimushoID") = "0001"
+            row("NaibuID") = 1
+            row("KeiriTantoshaID") = 1
+            row("KeiriTantoshaName") = "経理 花子"
+            ds.Tables(0).Rows.Add(row)
+            Assert.Equal(1, dac.InsertInfo(ds, con, trans, 2025, "user01"))
+
+            Dim stored As DataTable = dac.SelectInfo("0001", 1, con, trans, 2025).Tables(0)
+            Assert.Equal("経理 花子", CStr(stored.Rows.Cast(Of DataRow)().Single()("KeiriTantoshaName")))
+            Assert.Equal(8, CType(stored.Rows(0)("RowVersion"), Byte()).Length)
+            trans.Rollback()
+        End Using
+    End Sub
+
 End Class
