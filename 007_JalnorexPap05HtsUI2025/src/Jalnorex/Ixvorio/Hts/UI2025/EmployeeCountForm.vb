@@ -11,12 +11,6 @@ Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class frmHtsC06x04x03
     Inherits frmHtsTreePageBase
 
-    Friend WithEvents optShuKbn2 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
-    Friend WithEvents optShuKbn1 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
-    Friend WithEvents LevelRadioButton3 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
-    Friend WithEvents LevelRadioButton2 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
-    Friend WithEvents LevelRadioButton1 As Jalnorex.Pap05.Framework.UI.JalnorexRadioButton
-
 #Region " Inner Class "
 #End Region ' Inner Class
 
