@@ -6,16 +6,6 @@ Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class frmHtsB06x01_2
     Inherits frmHtsTreePageBase
 
-    'デフォルト行数
-    Private Const KambenDefultRows As Integer = 16
-
-    ''' <summary>
-    ''' WithEvents is needed for the Handles clauses below to attach these handlers.
-    ''' </summary>
-    Friend WithEvents shtKanbenHo1 As JalnorexSheetEx
-    Friend WithEvents shtSonota1 As JalnorexSheetEx
-    Friend WithEvents shtKobetsuHo1 As JalnorexSheetEx
-
 #Region "イベント"
 
 #Region "EnteredCell"
