@@ -311,7 +311,7 @@ Partial Public Class frmHtsB16x02
     ''' <param name="SelectData">選択された行のデータ</param>
     ''' <param name="IsOKClose">OKで閉じた場合、True</param>
     ''' <remarks></remarks>
-    Private Sub guiKouzou_GuideClose(SelectData As JalnorexGuide.GuideRowData, IsOKClose As Boolean) Handles guiKouzou.GuideClose
+    Private Sub guiKouzou_GuideClose(SelectData As JalnorexGuide.GuideRowData, IsOKClose As Boolean) Handles KouzouGuide.GuideClose
         Try
             'マウスクリックで選択されたセルで編集モードにさせてしまう事の回避
             Me.shtGenkaShokyaku.KeyAction(KeyAction.StopEdit)

@@ -22,13 +22,6 @@ Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class frmHtsB16x02
     Inherits frmHtsTreePageBase
 
-    '■フォーム変数定義
-
-    Private redrawChaneCount As Integer
-
-    Friend WithEvents hsbGenkaShokyaku As Jalnorex.Pap05.Framework.UI.JalnorexScrollBar
-    Friend WithEvents shtGenkaShokyaku As Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
-
 #Region "チェック処理"
     ''' <summary>
     ''' データ存在チェック(B16x02)
