@@ -6,8 +6,6 @@ Partial Public Class frmHtsB08x01
 
 #Region "定数"
 
-    ''' <summary>取得時のソート順</summary>
-    Private Const Sort As [String] = "MeisaiID"
 #End Region
 
 #Region "列インデックス定義"
