@@ -103,9 +103,10 @@ Public Class FormDocument
         AddNote(OpenState(), String.Format("-- rows {0} to {1} deleted", startRow, startRow + count - 1))
     End Sub
 
-    ''' <summary>Closes the open form and lays its visible objects out into pages.</summary>
+    ''' <summary>Closes the open form and lays its visible objects out into pages; with no form open there is nothing to close.</summary>
     Public Sub CloseForm()
-        Dim state As FormState = OpenState()
+        Dim state As FormState = _form
+        If state Is Nothing Then Return
         _form = Nothing
 
         Dim heading As String = state.FormId
