@@ -5,30 +5,6 @@ Namespace Global.Jalnorex.Pap05.Hts.UI2025
 Partial Public Class frmHtsPreviewMenu
     Inherits frmHtsTreePageBase
 
-    ''' <summary>
-    ''' WithEvents is what lets the Handles clauses below attach to these buttons. Without it those
-    ''' handlers no longer compile. Each field here is a button on this menu page, and each button
-    ''' opens one editing or report screen.
-    ''' </summary>
-    Friend WithEvents btnHtsB06x04 As JalnorexButton
-    Friend WithEvents btnHtsB16x10 As JalnorexButton
-    Friend WithEvents btnHtsB16x08 As JalnorexButton
-    Friend WithEvents btnHtsB16x07 As JalnorexButton
-    Friend WithEvents btnHtsB14x06 As JalnorexButton
-    Friend WithEvents btnHtsB16x06 As JalnorexButton
-    Friend WithEvents btnHtsB14x09 As JalnorexButton
-    Friend WithEvents btnHtsB16x04 As JalnorexButton
-    Friend WithEvents btnHtsB14x02 As JalnorexButton
-    Friend WithEvents btnHtsB16x02 As JalnorexButton
-    Friend WithEvents btnHtsB16x01 As JalnorexButton
-    Friend WithEvents btnHtsB15 As JalnorexButton
-    Friend WithEvents btnHtsB11x01x02 As JalnorexButton
-    Friend WithEvents btnHtsB11x02 As JalnorexButton
-    Friend WithEvents btnHtsB11x01 As JalnorexButton
-    Friend WithEvents btnHtsB07x04 As JalnorexButton
-    Friend WithEvents btnHtsB07x03 As JalnorexButton
-    Friend WithEvents btnHtsB07x01 As JalnorexButton
-
     Private Sub btnHtsB06x03fx01_Click(sender As Object, e As EventArgs) Handles btnHtsB06x03fx01.Click
 
         Try
