@@ -7,12 +7,6 @@ Partial Public Class frmHtsC06_Old
     Friend WithEvents lblKingaku23Calc21 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblKingaku22Calc21 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblKingaku08Calc As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKanpuSeikyu As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKingaku27Calc26 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblKingaku27Calc As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKingaku25Calc24 As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblKingaku25Calc As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblCaseTokyo1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblGensan As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblKasan As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblShotokuKingakuCalc As Jalnorex.Pap05.Framework.UI.JalnorexLabel
@@ -55,12 +49,6 @@ Partial Public Class frmHtsC06_Old
     Friend WithEvents txtZeiritsu36 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
     Friend WithEvents txtZeiritsu35 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
     Friend WithEvents txtHojinShinkokuShurui As Jalnorex.Pap05.Framework.UI.JalnorexTextEditor
-    Friend WithEvents txtEnchoJigyoZei As Jalnorex.Pap05.Framework.UI.JalnorexTextEditor
-    Friend WithEvents txtEnchoHojinZei As Jalnorex.Pap05.Framework.UI.JalnorexTextEditor
-    Friend WithEvents txtKokugaiKanren As Jalnorex.Pap05.Framework.UI.JalnorexTextEditor
-    Friend WithEvents txtYokuChukan As Jalnorex.Pap05.Framework.UI.JalnorexTextEditor
-    Friend WithEvents txtCalcKikanTo As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor
-    Friend WithEvents txtCalcKikanFr As Jalnorex.Pap05.Framework.UI.JalnorexDateTimeEditor
     Friend WithEvents txtKazeiKin33 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtZeigaku34 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtKazeiKin34 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor

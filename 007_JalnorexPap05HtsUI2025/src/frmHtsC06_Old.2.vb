@@ -27,18 +27,6 @@ Partial Public Class frmHtsC06_Old
     ' okボタンを押してからの処理の有無.
     Dim isPageAfterSelect As Boolean = False
 
-    ''' <summary>
-    ''' Each name field has its own Ime instance, so settings made on one do not carry over to the
-    ''' others.
-    ''' </summary>
-    Private HojinFurigana As New Ime
-    Private DaihyoFurigana As New Ime
-
-    ''' <summary>
-    ''' This instance is separate from the two above, in the same way.
-    ''' </summary>
-    Private KeiriSekininshaFurigana As New Ime
-
 #End Region
 
     ''' <summary>

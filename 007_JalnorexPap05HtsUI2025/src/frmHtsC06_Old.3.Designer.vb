@@ -17,8 +17,6 @@ Partial Public Class frmHtsC06_Old
     Friend WithEvents txtKingaku06 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtKingaku04 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtKingaku02 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
-    Friend WithEvents txtZeigaku27 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
-    Friend WithEvents txtZeigaku25 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
     Friend WithEvents txtTsukiSu17 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtKingaku18 As Jalnorex.Pap05.Framework.UI.JalnorexResultNumericEditor
     Friend WithEvents txtKingaku14 As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor

@@ -1,7 +1,6 @@
 Partial Class frmHtsC06_Old
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
-    Friend WithEvents txtKampuKinyuKozaNumber As Jalnorex.Pap05.Framework.UI.JalnorexResultTextEditor
     Friend WithEvents JalnorexLine8 As Framework.UI.JalnorexLine
     Friend WithEvents pnlHeadNew As Framework.UI.JalnorexPanel
     Friend WithEvents JalnorexLine34 As Framework.UI.JalnorexLine

@@ -9,7 +9,6 @@ Partial Public Class frmHtsC06_Old
     Friend WithEvents txtShotokuToshiKuriireGaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtShotokuKasanShotokuZei As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtShotokuGaku As Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
-    Friend WithEvents lblKanpuchukanNofuGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblChoshuYuyoZeiGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblChoshuYuyoZeiGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblHojinShotokuGakuNo As Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel

@@ -64,8 +64,6 @@ Partial Public Class frmHtsC06_Old
     Friend WithEvents lblNo35 As Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblNo34 As Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblNo33 As Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblNo27 As Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblNo26 As Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblNo25 As Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblNo24 As Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblNo23 As Framework.UI.JalnorexTransparentLabel

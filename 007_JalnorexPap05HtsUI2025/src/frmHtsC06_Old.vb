@@ -76,13 +76,7 @@ Partial Public Class frmHtsC06_Old
     Friend WithEvents JalnorexLine124 As JalnorexLine
     Friend WithEvents JalnorexLine125 As JalnorexLine
     Friend WithEvents JalnorexLine129 As JalnorexLine
-    Friend WithEvents JalnorexLine140 As JalnorexLine
-    Friend WithEvents JalnorexLine141 As JalnorexLine
-    Friend WithEvents JalnorexLine150 As JalnorexLine
-    Friend WithEvents JalnorexLine152 As JalnorexLine
-    Friend WithEvents JalnorexLine153 As JalnorexLine
     Friend WithEvents JalnorexLine154 As JalnorexLine
-    Friend WithEvents JalnorexLine168 As JalnorexLine
     Friend WithEvents JalnorexLine173 As JalnorexLine
     Friend WithEvents JalnorexLine181 As JalnorexLine
     Friend WithEvents lblNo12 As JalnorexTransparentLabel
@@ -258,12 +252,12 @@ Partial Public Class frmHtsC06_Old
 #End Region
 
     ''' <summary>法人フリガナ入力 IME</summary>
-    Friend WithEvents HojinFurigana As GrapeCity.Win.Input.Ime
+    Friend WithEvents HojinFurigana As New GrapeCity.Win.Input.Ime
 
     ''' <summary>代表者フリガナ入力 IME</summary>
-    Friend WithEvents DaihyoFurigana As GrapeCity.Win.Input.Ime
+    Friend WithEvents DaihyoFurigana As New GrapeCity.Win.Input.Ime
 
     ''' <summary>経理責任者フリガナ入力 IME</summary>
-    Friend WithEvents KeiriSekininshaFurigana As GrapeCity.Win.Input.Ime
+    Friend WithEvents KeiriSekininshaFurigana As New GrapeCity.Win.Input.Ime
 
 End Class
