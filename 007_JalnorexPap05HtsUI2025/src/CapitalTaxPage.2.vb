@@ -34,13 +34,6 @@ Partial Public Class frmHtsC06
     ''' Starts False for every new page instance.
     ''' </summary>
     Private isPageAfterSelect As Boolean = False
-    ''' <summary>
-    ''' Dim at class level gives Private fields, the same access as the ones above. Each name field
-    ''' has its own Ime instance, so none shares an object with another.
-    ''' </summary>
-    Dim HojinFurigana As New Ime
-    Dim DaihyoFurigana As New Ime
-    Dim KeiriSekininshaFurigana As New Ime
 #End Region
 
     ''' <summary>

@@ -308,16 +308,16 @@ Partial Public Class frmHtsC06
     ''' component's events. Each of the three Ime fields is a separate instance, so a handler bound
     ''' to one field fires only for that instance.
     ''' </summary>
-    Friend WithEvents HojinFurigana As GrapeCity.Win.Input.Ime
+    Friend WithEvents HojinFurigana As New GrapeCity.Win.Input.Ime
     ''' <summary>
     ''' This is a separate Ime instance from HojinFurigana. Its handlers do not receive events
     ''' raised by the other two instances.
     ''' </summary>
-    Friend WithEvents DaihyoFurigana As GrapeCity.Win.Input.Ime
+    Friend WithEvents DaihyoFurigana As New GrapeCity.Win.Input.Ime
     ''' <summary>
     ''' This is a separate Ime instance as well. Replacing or clearing this field moves or drops
     ''' only the handlers bound to this field.
     ''' </summary>
-    Friend WithEvents KeiriSekininshaFurigana As GrapeCity.Win.Input.Ime
+    Friend WithEvents KeiriSekininshaFurigana As New GrapeCity.Win.Input.Ime
 
 End Class
