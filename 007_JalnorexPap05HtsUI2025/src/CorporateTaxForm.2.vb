@@ -10,9 +10,9 @@ Partial Public Class frmHtsC20
     ''' constructor body, so they already exist when InitializeComponent runs. Each reading field
     ''' has its own instance rather than one shared object.
     ''' </summary>
-    Private HojinFurigana As GrapeCity.Win.Input.Ime = New GrapeCity.Win.Input.Ime  ''法人名（フリガナ）変換フラグ
-    Private DaihyoFurigana As GrapeCity.Win.Input.Ime = New GrapeCity.Win.Input.Ime  ''代表者名（フリガナ）変換フラグ
-    Private KeiriSekininshaFurigana As GrapeCity.Win.Input.Ime = New GrapeCity.Win.Input.Ime  ''経理責任者名（フリガナ）変換フラグ
+    Friend WithEvents HojinFurigana As GrapeCity.Win.Input.Ime = New GrapeCity.Win.Input.Ime  ''法人名（フリガナ）変換フラグ
+    Friend WithEvents DaihyoFurigana As GrapeCity.Win.Input.Ime = New GrapeCity.Win.Input.Ime  ''代表者名（フリガナ）変換フラグ
+    Friend WithEvents KeiriSekininshaFurigana As GrapeCity.Win.Input.Ime = New GrapeCity.Win.Input.Ime  ''経理責任者名（フリガナ）変換フラグ
 
     ''' <summary>
     ''' The control fields below are declared without New and hold Nothing until assigned, so no

@@ -304,15 +304,4 @@ Partial Public Class frmHtsC20
     '''   自治体業務で選択された提出先_変換後種別
     ''' </summary>
     Private selectedTeishutsusaki As teishutsusakiType
-
-#Region "フリガナ"
-    ''' <summary>
-    ''' These three Ime fields are WithEvents too, so the rebinding rule above applies to them.
-    ''' Their type is written without a namespace, unlike every other member type in this class, and
-    ''' resolves through the imports in effect.
-    ''' </summary>
-    Friend WithEvents HojinFurigana As Ime
-    Friend WithEvents DaihyoFurigana As Ime
-    Friend WithEvents KeiriSekininshaFurigana As Ime
-#End Region
 End Class
