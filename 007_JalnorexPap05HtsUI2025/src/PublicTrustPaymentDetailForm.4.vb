@@ -565,7 +565,7 @@ Partial Public Class frmHtsB14x02
     ''' <summary>
     ''' Changing this option changes the totals, so they are worked out again right away.
     ''' </summary>
-    Private Sub opt20_CheckedChanged(sender As Object, e As EventArgs) Handles opt20.CheckedChanged
+    Private Sub opt20_CheckedChanged(sender As Object, e As EventArgs) Handles Option20Button.CheckedChanged
         Try
             If Me.IsSettingData Then
                 Exit Sub
