@@ -115,14 +115,12 @@ Namespace Pap05.Framework.UI
         ''' and the key events follow the placed bar.
         ''' </summary>
         Private Sub AdoptPlacedControls()
-            For Each c As Control In Me.Controls.Cast(Of Control)().ToArray()
-                If TypeOf c Is JalnorexFunctionControl AndAlso c IsNot uclBaseFunction AndAlso Me.Controls.Contains(uclBaseFunction) Then
-                    Me.Controls.Remove(uclBaseFunction)
-                    UseFunctionControl(DirectCast(c, JalnorexFunctionControl))
-                ElseIf TypeOf c Is JalnorexHeaderControl AndAlso c IsNot uclBaseHeader AndAlso Me.Controls.Contains(uclBaseHeader) Then
-                    Me.Controls.Remove(uclBaseHeader)
-                End If
-            Next
+            Dim placedFunction As JalnorexFunctionControl = Me.Controls.OfType(Of JalnorexFunctionControl)().FirstOrDefault(Function(c) c IsNot uclBaseFunction)
+            If placedFunction IsNot Nothing Then
+                Me.Controls.Remove(uclBaseFunction)
+                UseFunctionControl(placedFunction)
+            End If
+            If Me.Controls.OfType(Of JalnorexHeaderControl)().Any(Function(c) c IsNot uclBaseHeader) Then Me.Controls.Remove(uclBaseHeader)
         End Sub
 
         Private Sub FillHeader()
