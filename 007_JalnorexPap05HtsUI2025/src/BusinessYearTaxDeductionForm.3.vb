@@ -757,12 +757,11 @@ Partial Public Class frmHtsC06x02x05
 #Region "入力チェック"
 
     '事業年度(From)
-    Default Private ReadOnly Property txtJigyoNendoFrom(ByVal index As Integer) As JalnorexDateTimeEditor3
+    Private ReadOnly Property txtJigyoNendoFrom(ByVal index As Integer) As JalnorexDateTimeEditor3
         Get
             ' Builds the control name from the row index, padded to two digits by "0#", with 1 for
             ' From and 2 for To. For example, index 0 gives "txtJigyoNendo011" and index 9 gives
-            ' "txtJigyoNendo101". Because this property is Default, Me(i) on the form also
-            ' resolves to this From editor.
+            ' "txtJigyoNendo101".
             Return DirectCast(UIUtil.FindControl(Me.pnlMeisai, "txtJigyoNendo" + (index + 1).ToString("0#") + "1"), JalnorexDateTimeEditor3)
         End Get
     End Property
