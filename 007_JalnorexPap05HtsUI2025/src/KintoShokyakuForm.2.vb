@@ -13,8 +13,6 @@ Imports GrapeCity.Win.ElTabelle
 Partial Public Class frmHtsB16x06_2
     Inherits frmHtsTreePageBase
 
-    Dim KubunNumberSub As List(Of Object)
-
     ''' <summary>
     ''' データセット処理
     ''' </summary>

@@ -5,8 +5,6 @@ Partial Public Class frmHtsB16x06_2
 
 #Region "共通変数の宣言"
 
-    Private IsInsertColumn As Boolean
-
 #End Region
 
 #Region " 長期画面 "

@@ -4,67 +4,6 @@ Imports Jalnorex.Pap05.Hts.Data2025
 Partial Public Class frmHtsB16x06_2
     Inherits Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase
 
-    Friend WithEvents lblNo26 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo27 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblSubTitle2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents shtKintoShokyakuGokei As Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
-    Friend WithEvents JalnorexLine59 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine57 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine56 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine55 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine54 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine53 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine52 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine51 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine50 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents lblTokiShokyakuLimitGakuTotal2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblZenkiKurikoshiFusokuGaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblTokiShokyakuLimitGakuTotal1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblZenkiKurikoshiFusokuGaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo10 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo9 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo8 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo7 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblTokiShokyakuLimit As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblTekiyoJoKo As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblSpecialShokyakuLimitGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblYokukiKurikoshiUchiwake3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblYokukiKurikoshiUchiwake2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblYokukiKurikoshiUchiwake1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblTokiShokyakuFusoku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo22 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo21 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo20 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo19 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo18 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNo17 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine73 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine72 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine71 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine70 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine69 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine68 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine67 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine66 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine65 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine64 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine63 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine62 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine61 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine60 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents KintoYokukiKurikoshiFusokuGakuZenki2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents KintoYokukiKurikoshiFusokuGakuZenki1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblYokukiKurikoshiFusokuGakuToki As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblGappeiShokyakuFusokuGaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblGappeiShokyakuFusokuGaku3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblSashihikiYokukiKurikoshiGaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblYokukiKurikoshiFusokuGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblTokiKirisuteFusokuGaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblTokiKirisuteFusokuGaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblSashihikiYokukiKurikoshiGaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblGappeiShokyakuFusokuGaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents shtKintoShokyaku As Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
-
     ''' <summary>
     ''' Casts the shared page data to the return input data; a value of any other type throws
     ''' InvalidCastException here.

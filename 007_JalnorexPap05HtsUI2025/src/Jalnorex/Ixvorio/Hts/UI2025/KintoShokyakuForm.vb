@@ -176,12 +176,6 @@ Partial Public Class frmHtsB16x06_2
     Friend WithEvents lblGappeiShokyakuFusokuGaku1 As JalnorexLabel
     Friend WithEvents shtKintoShokyaku As JalnorexSheetEx
 
-#Region "列・行Index定数(ScrollBar1)"
-    Private Const ScrollMidUeValue As Integer = 410
-    Private Const ScrollMidShitaValue As Integer = 800
-    Private Const ScrollMaxValue As Integer = 1000
-#End Region
-
 #Region "定数"
     Private Const MeisaiColumnCount As Integer = 5
     Private Const DefaultColumns As Integer = 3
