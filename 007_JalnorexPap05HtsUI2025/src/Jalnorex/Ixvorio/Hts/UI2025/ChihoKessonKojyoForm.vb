@@ -255,15 +255,7 @@ Namespace Global.Jalnorex.Pap05.Hts.UI2025
     Friend WithEvents cboJigyoYoshikiKbn As Jalnorex.Pap05.Framework.UI.JalnorexComboEditor
     Friend WithEvents lblSaigaiStopDate As Jalnorex.Pap05.Framework.UI.JalnorexLabel
 
-    ''' <summary>
-    ''' Declared without an initializer, so it reads False until some code sets it. The same holds
-    ''' for isPageAfterSelect.
-    ''' </summary>
-    Private IsRendoCheck As Boolean
-
 #Region "Declare"
-
-    Private nowJigyoYoshikiKbn As strJigyoYoshikiKbn
 
     ''' <summary>
     ''' These codes are strings, not numbers. A stored value must be exactly "0" or "1" to match; a
@@ -282,13 +274,6 @@ Namespace Global.Jalnorex.Pap05.Hts.UI2025
 
 #End Region
 
-#Region "2025/12/16 Add"
-    ''' <summary>
-    ''' Starts as False when the page is constructed. Any code that relies on it being True must run
-    ''' only after something has set it.
-    ''' </summary>
-    Private isPageAfterSelect As Boolean
-#End Region
 
 End Class
 End Namespace
