@@ -12,10 +12,6 @@ Partial Public Class frmHtsC06x05x03
     Private Structure strJigyoYoshikiKbn
         Public editRow As Integer
     End Structure
-    Private nowJigyoYoshikiKbn As strJigyoYoshikiKbn
-
-    Private isPageAfterSelect As Boolean
-    Private isCboSelectedIndexChanged As Boolean
 
     Private Sub txtKoseiKikinDaikoGaku_Validated(sender As Object, e As System.EventArgs) Handles txtKoseiKikinDaikoGaku.Validated
         ' Validated fires on every focus loss, so recalculation runs only for an edited value. The
