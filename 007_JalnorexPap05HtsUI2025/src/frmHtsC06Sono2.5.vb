@@ -60,9 +60,6 @@ Partial Public Class frmHtsC06Sono2
     Friend WithEvents JalnorexLine178 As Jalnorex.Pap05.Framework.UI.JalnorexLine
     Friend WithEvents JalnorexLine180 As Jalnorex.Pap05.Framework.UI.JalnorexLine
     Friend WithEvents JalnorexLine181 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents HojinFurigana As GrapeCity.Win.Input.Ime
-    Friend WithEvents DaihyoFurigana As GrapeCity.Win.Input.Ime
-    Friend WithEvents KeiriSekininshaFurigana As GrapeCity.Win.Input.Ime
 
     ''' <summary>
     ''' 情報取得

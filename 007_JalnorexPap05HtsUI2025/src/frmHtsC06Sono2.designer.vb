@@ -5,9 +5,9 @@ Partial Public Class frmHtsC06Sono2
     Private guideResult As New Jalnorex.Pap05.Framework.Data.GuideResultData()
     Private selectedTodoufukenCode As String = ""
     Private isPageAfterSelect As Boolean = False
-    Private HojinFurigana As New GrapeCity.Win.Input.Ime()
-    Private DaihyoFurigana As New GrapeCity.Win.Input.Ime()
-    Private KeiriSekininshaFurigana As New GrapeCity.Win.Input.Ime()
+    Friend WithEvents HojinFurigana As New GrapeCity.Win.Input.Ime()
+    Friend WithEvents DaihyoFurigana As New GrapeCity.Win.Input.Ime()
+    Friend WithEvents KeiriSekininshaFurigana As New GrapeCity.Win.Input.Ime()
 
     Public Sub New()
         InitializeComponent()

@@ -20,108 +20,6 @@ Partial Public Class frmHtsC06Sono2
     ''' Friend makes each field reachable from anywhere in the assembly, so renaming or removing one
     ''' can break references outside this form.
     ''' </summary>
-    Friend WithEvents grpKoteiGuide As Jalnorex.Pap05.Framework.UI.JalnorexGroupBox
-    ''' <summary>
-    ''' This field is Public, not Friend, so code outside the assembly can reach it. Narrowing it to
-    ''' Friend breaks any such reference.
-    ''' </summary>
-    Public WithEvents lblFormTitle As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKingaku42 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKingaku41 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKingaku02 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblToDoFuKenSerect As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblPlate3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblYokuChukanShinkoku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKokugaiKanrensha As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lbKaisaniDate As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKessanKakuteiDate As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblHeadKimatsuKobetsuShihonKingaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKozaBango As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKanpuShiharai As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKanpuchukanNofuGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblChoshuYuyoZeiGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblShotokuGaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblMikomiNofuGaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNofusubekiTokubetsuzeigaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    ''' <summary>
-    ''' Framework.UI is a partial name, so it is looked up outward from Jalnorex.Pap05.Hts.UI2025
-    ''' through the enclosing namespaces. A namespace called Framework added under
-    ''' Jalnorex.Pap05.Hts or Jalnorex.Pap05.Hts.UI2025 would capture this and every other
-    ''' short-form declaration on the page. The fully qualified Jalnorex.Pap05.Framework.UI
-    ''' declarations would not be affected.
-    ''' </summary>
-    Friend WithEvents lblNofusubekiTokubetsuzeigakuCalc3 As Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblNofusubekiTokubetsuzeigaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNofusubekiTokubetsuzeigakuCalc4 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNofusubekiTokubetsuzeigakuCalc5 As Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblNofusubekiTokubetsuzeigakuCalc6 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNofusubekiTokubetsuzeigakuCalc7 As Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblSozeiJoyakuKoujogaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblSozeiJoyakuKoujogaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblToukiChihohoujin As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblToukiChihohoujin2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblSashihikiTokubetsuZeiGaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKasoukeiriKojogaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKasoukeiriKojogaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblShunyuwariKazei2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblShunyuwariKazei1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKingaku65b As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKingaku65a As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblShotokuwariKazei1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblZeigaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblZeiritsu2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNofuJigyoZeiMikomiGaku2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblNofuJigyoZeiGaku1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblSashihikiJigyoZeiGaku3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblJigyoZeiTotal1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblJigyoZeiTotal2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblPct40 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblPct46 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine149 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine20 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine137 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine138 As Framework.UI.JalnorexLine
-    Friend WithEvents lblKojoChokaKasanGakuNo As Framework.UI.JalnorexTransparentLabel
-    ''' <summary>
-    ''' This is a plain JalnorexNumericEditor, unlike txtForeignHojinKojoGaku, which is a
-    ''' JalnorexResultNumericEditor.
-    ''' </summary>
-    Friend WithEvents txtForeignShotokuKojoGaku As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents lblForeignShotokuKojoGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblEltaxTeishutsusaki1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblEltaxTeishutsusaki2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    ''' <summary>
-    ''' This field is Public like lblFormTitle, so it stays visible outside the assembly.
-    ''' </summary>
-    Public WithEvents lblHeadTel As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKintowariKakuteiKintowari As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblKakuteiToukiHojinZeiwari As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblPlate1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine66 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine65 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine64 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine63 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine29 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine30 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine183 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine179 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine174 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents lblPlate2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine1 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine11 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine92 As Framework.UI.JalnorexLine
-    Friend WithEvents lblHeadAddress2 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblHeadAddress As Framework.UI.JalnorexLabel
-    Friend WithEvents txtHeadShinkokuKbn As Framework.UI.JalnorexTextEditor
-    Friend WithEvents JalnorexLine2 As Framework.UI.JalnorexLine
-    Friend WithEvents txtHeadJimusho As Framework.UI.JalnorexTextEditor
-    Friend WithEvents lblHeadShori1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblHeadJimusho As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblHeadKbn As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblHeadShinkokuKbn As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine5 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine12 As Framework.UI.JalnorexLine
-    Friend WithEvents lblHeadTono As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblHeadKiso As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblHeadShinkokuYMD As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents JalnorexLine4 As Framework.UI.JalnorexLine
@@ -277,10 +175,6 @@ Partial Public Class frmHtsC06Sono2
     Friend WithEvents txtSashihikiHojinZeiwariGaku As Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtKintowariNofuKintowariGaku As Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtSashihikiDofukenminZei As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents txtTokyoSpecialKazeiGaku As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents txtTokyoSpecialKazeiZei As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents txtTokyoshichosonKazeiGaku As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents txtTokyoshichosonlKazeiZei As Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtMikomiNofuZei As Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtKintowariNenKintowariGaku As Framework.UI.JalnorexResultNumericEditor
     Friend WithEvents lblNo01 As Framework.UI.JalnorexTransparentLabel
@@ -292,7 +186,6 @@ Partial Public Class frmHtsC06Sono2
     Friend WithEvents pnlKoban2New As Framework.UI.JalnorexPanel
     Friend WithEvents lblKazeiStandardSpecialKojoGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents JalnorexLine146 As Framework.UI.JalnorexLine
-    Friend WithEvents txtHeadZeiJimusho As Framework.UI.JalnorexTextEditor
     Friend WithEvents JalnorexLine83 As Framework.UI.JalnorexLine
     Friend WithEvents JalnorexLine91 As Framework.UI.JalnorexLine
     Friend WithEvents JalnorexLine93 As Framework.UI.JalnorexLine
@@ -304,58 +197,12 @@ Partial Public Class frmHtsC06Sono2
     Friend WithEvents lblCaseTokyo6 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblCaseTokyo5 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents txtNofuDofukenminZei As Framework.UI.JalnorexResultNumericEditor
-    Friend WithEvents txtEltaxTeishutsusaki As Framework.UI.JalnorexTextEditor
     Friend WithEvents JalnorexLine13 As Framework.UI.JalnorexLine
-    Friend WithEvents txtEltaxTeishutsusakiGuide As Framework.UI.JalnorexTextEditor
     Friend WithEvents lblKazeiHojinZeiCalc2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblShinkokuKisoDateMonth As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblShinkokuKisoDateDay As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents txtShinkokuKisoDateYear As Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtShinkokuKisoDateMonth As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents txtShinkokuKisoDateDay As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents lblShinkokuDateYear As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblShinkokuDateMonth As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblShinkokuDateDay As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    ''' <summary>
-    ''' These three fields are Public, unlike the Friend controls around them. Changing their access
-    ''' or names affects callers outside the assembly.
-    ''' </summary>
-    Public WithEvents lblShinkokuKisoDate As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Public WithEvents lblShinkokuKisoKbn As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Public WithEvents txtShinkokuKisoKbn As Framework.UI.JalnorexTextEditor
-    ''' <summary>
-    ''' This is a phone-specific editor type, as is txtZeirishiTel, not a general text editor.
-    ''' </summary>
-    Friend WithEvents txtHeadTel As Framework.UI.JalnorexTelEditor
-    Friend WithEvents JalnorexLine38 As Framework.UI.JalnorexLine
-    Friend WithEvents lblHeadSendDate As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine40 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine14 As Framework.UI.JalnorexLine
-    Friend WithEvents lblHeadSeiri As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents txtHeadSeiri As Framework.UI.JalnorexTextEditor
-    Friend WithEvents JalnorexLine3 As Framework.UI.JalnorexLine
-
-    Friend WithEvents txtHojinNumber As Framework.UI.JalnorexTextEditor
-    Friend WithEvents lblHojinNumber As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents txtTokuteiKifuKojoGaku As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents lblTokuteiKifuKojoGaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine154 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine33 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine10 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine19 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine76 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine77 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine127 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine128 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine7 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine117 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine90 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine134 As Jalnorex.Pap05.Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine135 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine18 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine96 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine42 As Framework.UI.JalnorexLine
-    Friend WithEvents lblD3Shotokuwari As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents JalnorexLine50 As Framework.UI.JalnorexLine
     Friend WithEvents lblD3ShotokuwariSogaku As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblD3Fukakachiwari As Jalnorex.Pap05.Framework.UI.JalnorexLabel
@@ -513,9 +360,6 @@ Partial Public Class frmHtsC06Sono2
     Friend WithEvents txtShunyuwariZeigaku As Framework.UI.JalnorexNumericEditor
     Friend WithEvents JalnorexLine195 As Framework.UI.JalnorexLine
     Friend WithEvents lblTotalChihohojin1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblTotalChihohojin2 As Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblTotalChihohojin4 As Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents lblTotalChihohojin6 As Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblTotalChihohojin5 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblTotalChihohojin3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents JalnorexLine196 As Framework.UI.JalnorexLine
@@ -696,10 +540,6 @@ Partial Public Class frmHtsC06Sono2
     Friend WithEvents lblSashihiki2 As Framework.UI.JalnorexTransparentLabel
     Friend WithEvents lblSashihiki3 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
     Friend WithEvents lblSashihiki4 As Framework.UI.JalnorexTransparentLabel
-    Friend WithEvents txtKakuteiToukiJigyoZeiGaku As Framework.UI.JalnorexResultNumericEditor
-    Friend WithEvents cboToDoFuKen As Framework.UI.JalnorexComboEditor
-    Friend WithEvents ZeimuJimushoGuide As Framework.UI.JalnorexGuide
-    Friend WithEvents guiEltaxTeishutsusaki As Framework.UI.JalnorexGuide
     Friend WithEvents txtKakuteiToukiHojinZeiwariChukanGaku As Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtKintowariKakuteiKintowariChukanGaku As Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtKintowariKakuteiKintowariGaku As Framework.UI.JalnorexNumericEditor
@@ -779,66 +619,8 @@ Partial Public Class frmHtsC06Sono2
     Friend WithEvents txtKaisanShihonShihonJoyokinGassanGaku As Framework.UI.JalnorexNumericEditor
     Friend WithEvents txtShihonShihonJoyokinGassanGaku As Framework.UI.JalnorexNumericEditor
     Friend WithEvents JalnorexLine32 As Framework.UI.JalnorexLine
-    Friend WithEvents txtHeadKaisanShihonKingaku As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents lblHeadKaisanShihonKingaku3 As Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine6 As Framework.UI.JalnorexLine
-    Friend WithEvents txtKimatsuShihonGassan As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents JalnorexLine26 As Framework.UI.JalnorexLine
-    Friend WithEvents lblHeadKimatsuShihonKingaku2 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblKimatsuShihonGassan1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblHeadKimatsuShihonKingaku1 As Framework.UI.JalnorexLabel
-    Friend WithEvents txtHiChushoHojinKbn As Framework.UI.JalnorexTextEditor
-    Friend WithEvents lblKimatsuShihonGassan2 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine17 As Framework.UI.JalnorexLine
-    Friend WithEvents txtHeadKimatsuShihonKingaku As Framework.UI.JalnorexNumericEditor
-    Friend WithEvents lblHiChushoHojinKbn1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblHiChushoHojinKbn2 As Framework.UI.JalnorexLabel
-    Friend WithEvents txtKimatsuShihonto As Framework.UI.JalnorexResultNumericEditor
-    Friend WithEvents lblHeadKeiriKana As Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine114 As Framework.UI.JalnorexLine
-    Friend WithEvents lblKimatsuShihonto1 As Jalnorex.Pap05.Framework.UI.JalnorexLabel
-    Friend WithEvents lblHeadKeiriName As Framework.UI.JalnorexLabel
-    Friend WithEvents txtKeiriSekininshaFurigana As Framework.UI.JalnorexResultTextEditor
-    Friend WithEvents txtHeadKeiriName As Framework.UI.JalnorexResultTextEditor
-    Friend WithEvents JalnorexLine35 As Framework.UI.JalnorexLine
-    Friend WithEvents txtHeadShumoku As Framework.UI.JalnorexResultTextEditor
-    Friend WithEvents lblHeadShumoku As Framework.UI.JalnorexLabel
-    Friend WithEvents lblKaisanShihonShihonJoyokinGassanGaku2 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblShihonShihonJoyokinGassanGaku2 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblShihonShihonJoyokinGassanGaku1 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblHeadKaisanShihonKingaku1 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblKaisanShihonShihonJoyokinGassanGaku1 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblKimatsuShihonto2 As Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine36 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine8 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine16 As Framework.UI.JalnorexLine
-    Friend WithEvents pnlShihonkin As Framework.UI.JalnorexPanel
-    Friend WithEvents txtZenkiGaikeiKazeiKbn As Framework.UI.JalnorexTextEditor
-    Friend WithEvents JalnorexLine148 As Framework.UI.JalnorexLine
-    Friend WithEvents lblZenkiGaikeiKazeiKbn1 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblZenkiGaikeiKazeiKbn2 As Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine25 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine48 As Framework.UI.JalnorexLine
-    Friend WithEvents lblShihonJoyokinGaika1 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblShihonJoyokinGaika2 As Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine62 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine71 As Framework.UI.JalnorexLine
-    Friend WithEvents lblShihonJumbikinGaika1 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblShihonJumbikinGaika2 As Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine108 As Framework.UI.JalnorexLine
-    Friend WithEvents lblShihonkinGaika1 As Framework.UI.JalnorexLabel
-    Friend WithEvents lblShihonkinGaika2 As Framework.UI.JalnorexLabel
-    Friend WithEvents JalnorexLine130 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine175 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine177 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine178 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine180 As Framework.UI.JalnorexLine
-    Friend WithEvents JalnorexLine181 As Framework.UI.JalnorexLine
 
 #Region "定数"
-    ''' <summary>適用:東京都</summary>
-    Private Const Syuto As String = "東京都"
-
     ''' <summary>
     ''' This is guide title text only. Keeping it in one constant means every place that shows it
     ''' uses the same wording.
@@ -889,12 +671,6 @@ Partial Public Class frmHtsC06Sono2
     ''' <summary> 清算法人以外：清算区分_清算中 </summary>
     Private Const SeisanKbnSeisan As String = "2"
 
-    ''' <summary>
-    ''' This fixed code is kept as text, like the other codes, so it can be compared with string
-    ''' values without conversion. Change it only together with whatever data it is matched against.
-    ''' </summary>
-    Private Const ZeimokuKbn As String = "102"
-
     ''' <summary> 非中小法人等 </summary>
     Private Const HiChushoHojin As String = "1"
 
@@ -905,41 +681,5 @@ Partial Public Class frmHtsC06Sono2
     Private Const IniKakageruHojin As String = "イに掲げる法人"
 
 #End Region
-
-#Region "Private変数"
-    ''' <summary>現在の区分を保持する</summary>
-    Private nowToDoFuKen As toDoFuKenType
-
-    ''' <summary>
-    ''' This holds the current jigyosyoType value alongside nowToDoFuKen. It keeps its last value
-    ''' until it is assigned again.
-    ''' </summary>
-    Private nowjigyosyo As jigyosyoType
-    ' チェック処理でふりがなコード取得用
-    Private tmpFurigana As String
-
-    Private guideResult As GuideResultData
-    ''' <summary>地方税の確定申告書が選定している提出先が変更時に他項目に反映する</summary>
-    Private guiTeishutsusakiObserver As HtsGuideObserver
-    ''' <summary>選択した都道府県のコード</summary>
-    Private selectedTodoufukenCode As String
-    ''' <summary>選択した提出先</summary>
-    Private selectedTeishutsusaki As teishutsusakiType
-    ''' <summary>当ページから、遷移した判定フラグ</summary>
-    Private isPageAfterSelect As Boolean
-#End Region
-
-#If SIZE_AUTO Then
-#Else
-    ''' <summary>
-    ''' These three fields exist only when the SIZE_AUTO compilation constant is not defined. Any
-    ''' code that uses them must sit under the same #If, or the SIZE_AUTO build will not compile.
-    ''' Dim at class level makes them Private. They are Nothing until assigned, and a Handles clause
-    ''' for one of them takes effect only once an instance is assigned.
-    ''' </summary>
-    Dim WithEvents HojinFurigana As Ime
-    Dim WithEvents DaihyoFurigana As Ime
-    Dim WithEvents KeiriSekininshaFurigana As Ime
-#End If
 
 End Class
