@@ -140,9 +140,10 @@ Namespace GrapeCity.Win.ElTabelle.Editors
         Public Property Value As Object
         Public Property Description As String
 
-        Public Sub New(text As String)
+        Public Sub New(imageIndex As Integer, image As Object, text As String, description As String, value As Object)
             Me.Text = text
-            Me.Value = text
+            Me.Description = description
+            Me.Value = value
         End Sub
 
         Public Overrides Function ToString() As String

@@ -308,7 +308,8 @@ Namespace GrapeCity.Win.Input
         End Sub
 
         Public Sub New(imageIndex As Integer, image As Object, text As String, description As Object, value As Object,
-                       backColor As Color, enabled As Boolean, foreColor As Color, tag As Object, visible As Boolean)
+                       Optional backColor As Color = Nothing, Optional enabled As Boolean = True, Optional foreColor As Color = Nothing,
+                       Optional tag As Object = Nothing, Optional visible As Boolean = True)
             Me.Text = text
             Me.Value = value
         End Sub
