@@ -59,6 +59,12 @@ Namespace Pap05.Framework.Data
             [Standard]
         End Enum
 
+        ''' <summary>Whether a user may use a licensed function.</summary>
+        Public Enum LicenceFuncPermissionKbn
+            NotPermitted
+            Permitted
+        End Enum
+
     End Class
 
 End Namespace

@@ -34,7 +34,7 @@ Namespace Pap05.Framework.UI
         Public Property Format As String
 
         ''' <summary>The index of the item (after startIndex) whose value, or text, equals value; -1 for none.</summary>
-        Public Function FindObject(ByVal value As Object, ByVal startIndex As Integer, ByVal target As TargetMember) As Integer
+        Public Function FindObject(ByVal value As Object, Optional ByVal startIndex As Integer = -1, Optional ByVal target As TargetMember = TargetMember.Value) As Integer
             If value Is Nothing OrElse IsDBNull(value) Then Return -1
             Return Me.FindStringExact(CStr(value), startIndex, target)
         End Function

@@ -136,6 +136,48 @@ Namespace Pap05.Framework.UI
             m_Sheet.TopLeft = New MPosition(top, m_Sheet.TopLeft.Column, m_Sheet.TopLeft.Row)
         End Sub
 
+        ''' <summary>Adds a record at the end.</summary>
+        Public Sub AddLine()
+            m_Sheet.MaxMRows += 1
+        End Sub
+
+        ''' <summary>Inserts an empty record before record mRow; the records below move down with their states.</summary>
+        Public Sub InsertLine(ByVal mRow As Integer)
+            Dim last As Integer = m_Sheet.MaxMRows
+            m_Sheet.MaxMRows = last + 1
+            For record As Integer = last - 1 To mRow Step -1
+                m_Sheet.Copy(RecordRange(record), New MPosition(record + 1, 0, 0))
+            Next
+            m_Sheet.Clear(RecordRange(mRow))
+            MoveStates(Function(p) p.MRow >= mRow, Function(p) New MPosition(p.MRow + 1, p.Column, p.Row))
+        End Sub
+
+        ''' <summary>Deletes record mRow; the records below move up with their states.</summary>
+        Public Sub DeleteLine(ByVal mRow As Integer)
+            For record As Integer = mRow To m_Sheet.MaxMRows - 2
+                m_Sheet.Copy(RecordRange(record + 1), New MPosition(record, 0, 0))
+            Next
+            m_Sheet.MaxMRows -= 1
+            For Each p As MPosition In m_States.Keys.Where(Function(k) k.MRow = mRow).ToArray()
+                m_States.Remove(p)
+            Next
+            MoveStates(Function(p) p.MRow > mRow, Function(p) New MPosition(p.MRow - 1, p.Column, p.Row))
+        End Sub
+
+        Private Function RecordRange(ByVal record As Integer) As MRange
+            Return New MRange(record, 0, 0, record, m_Sheet.MaxColumns - 1, m_Sheet.GetMRow(0).MaxRows - 1)
+        End Function
+
+        Private Sub MoveStates(ByVal selector As Func(Of MPosition, Boolean), ByVal target As Func(Of MPosition, MPosition))
+            Dim moving As KeyValuePair(Of MPosition, CellState)() = m_States.Where(Function(kv) selector(kv.Key)).ToArray()
+            For Each kv As KeyValuePair(Of MPosition, CellState) In moving
+                m_States.Remove(kv.Key)
+            Next
+            For Each kv As KeyValuePair(Of MPosition, CellState) In moving
+                m_States(target(kv.Key)) = kv.Value
+            Next
+        End Sub
+
         Private Sub ShowResult(ByVal position As MPosition)
             Dim s As CellState = State(position)
             If Not s.IsResult OrElse s.SavedBackColor.HasValue Then Return

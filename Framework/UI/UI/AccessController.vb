@@ -14,6 +14,17 @@ Namespace Pap05.Framework.UI
             Return New FwkAccessControllerLogicGW().UseSubSystem(userContext, naibuID, subSystemID)
         End Function
 
+        ''' <summary>
+        ''' Whether the user userID of the office may use the My Number functions: permitted while the office's My Number
+        ''' lock is open for the user (T_FwkMyNumberUnlock).
+        ''' </summary>
+        Public Function HasMyNumberLicenceFuncPermission(ByVal userContext As UserContextData, ByVal userID As String) As FwkConst.LicenceFuncPermissionKbn
+            Dim context As UserContextData = FormController.Instance.Copy2NewUserContext(userContext)
+            context.User.UserID = userID
+            Dim status As FwkConst.MyNumberLockStatus = New FwkMyNumberUtilLogicGW().GetMyNumberLockStatus(context)
+            Return If(status = FwkConst.MyNumberLockStatus.Unlocked, FwkConst.LicenceFuncPermissionKbn.Permitted, FwkConst.LicenceFuncPermissionKbn.NotPermitted)
+        End Function
+
         ''' <summary>True when the program runs as the suite's cloud edition (setting IsCloud).</summary>
         Public Function isCloud() As Boolean
             Dim setting As String = ConfigurationManager.AppSettings("IsCloud")
