@@ -121,6 +121,12 @@ Namespace Pap05.Framework.UI
             If index >= 0 AndAlso index + 1 < nodes.Count Then treBase.ActiveNode = nodes(index + 1)
         End Sub
 
+        ''' <summary>Picks the node key and shows its page (as a click on the node would).</summary>
+        Protected Sub treeActiveControl(ByVal key As String)
+            Dim node As UltraTreeNode = treBase.GetNodeByKey(key)
+            If node IsNot Nothing Then treBase.ActiveNode = node
+        End Sub
+
         ''' <summary>True when no page node follows the node of page.</summary>
         Friend Function IsLastPage(ByVal page As TreePageBase2) As Boolean
             Dim key As String = m_Pages.FirstOrDefault(Function(p) p.Value Is page).Key
