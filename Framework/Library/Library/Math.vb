@@ -7,6 +7,9 @@ Namespace Pap05.Framework.Library
         Private Sub New()
         End Sub
 
+        ''' <summary>Digits of RoundDown/RoundUp that cut an amount to the hundreds (切捨TABLE).</summary>
+        Public Const enm100 As Integer = -2
+
         ''' <summary>Cuts the value toward zero at the digit position.</summary>
         Public Shared Function RoundDown(ByVal value As Decimal, ByVal digits As Integer) As Decimal
             Dim scale As Decimal = Scale10(digits)

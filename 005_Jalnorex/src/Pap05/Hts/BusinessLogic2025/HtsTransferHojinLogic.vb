@@ -523,7 +523,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             Dim c06x09to As List(Of HtsC06x09MeisaiData.M_HtsC06x09MeisaiRow)
 
             Dim shukeikb() As String = {"0", "1"}
-            For Each str In shukeikb
+            For Each str As String In shukeikb
 
                 'c06x09toをシークエンスでなくリスト型とする
                 c06x09to = (From row In c06x09.M_HtsC06x09Meisai Where row.NShukeiKb = str Order By row.NJunNo).ToList
