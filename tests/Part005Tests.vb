@@ -110,6 +110,31 @@ Public Class Part005Tests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The menu's load: a client saved before the 2025 revision (UpdateVersion 20250601) is found to need
+    ''' conversion, converted inside one transaction through Hts.Convert.BusinessLogic.dll, stamped
+    ''' 20250901 with ConvertFlg set, and then needs none.
+    ''' </summary>
+    <Fact>
+    Public Sub MenuLoad_ConvertsClientSavedBeforeTheRevision()
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Execute(con, "INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, UpdateVersion, ConvertFlg) VALUES ('0001', 905, '1', '1', '20250601', 0)")
+        End Using
+        Dim userContext As New UserContextData() With {.JimushoID = "0001", .SubSystemID = "Hts", .SubSystemVersion = 2025}
+        userContext.User.UserID = "user01"
+        userContext.Komonsaki.NaibuID = 905
+        Dim menu As New HtsMenuBusinessLogicGW()
+
+        Assert.True(menu.CheckUpdateVersion(userContext))
+        menu.ExecConvert(userContext)
+
+        Assert.False(menu.CheckUpdateVersion(userContext))
+        Dim basicInfo As DataRow = menu.GetData(userContext).HtsBasicInfoData.M_HtsBasicInfo(0)
+        Assert.Equal("20250901", basicInfo("UpdateVersion"))
+        Assert.True(CBool(basicInfo("ConvertFlg")))
+    End Sub
+
     Private Shared Sub Execute(ByVal con As SqlConnection, ByVal sql As String)
         Using command As New SqlCommand(sql, con)
             command.ExecuteNonQuery()
