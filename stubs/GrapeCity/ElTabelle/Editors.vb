@@ -185,6 +185,21 @@ Namespace GrapeCity.Win.ElTabelle.Editors
         Public Property DescriptionWidth As Integer
     End Class
 
+    ''' <summary>Cell that only shows its value.</summary>
+    <Serializable()>
+    Public Class LabelEditor
+        Inherits Editor
+        Public Sub New()
+            [ReadOnly] = True
+        End Sub
+    End Class
+
+    ''' <summary>Cell of option buttons; its value is the chosen one.</summary>
+    <Serializable()>
+    Public Class RadioGroupEditor
+        Inherits Editor
+    End Class
+
     Public Class DropOpenEventArgs
         Inherits System.ComponentModel.CancelEventArgs
     End Class

@@ -166,6 +166,8 @@ Namespace GrapeCity.Win.ElTabelle
         Public Value As Object
         Public Lock As Boolean
         Public CanActivate As Boolean = True
+        Public Enabled As Boolean = True
+        <NonSerialized()> Public Font As Font
         Public BackColor As Color = Color.Empty
         Public ForeColor As Color = Color.Empty
         Public Editor As Editors.Editor

@@ -226,6 +226,22 @@ Namespace GrapeCity.Win.ElTabelle
             ActivePosition = position
         End Sub
 
+        ''' <summary>Value of a formula over the sheet; the formulas written are "=SUM(A1:C9)" (empty and text cells count 0).</summary>
+        Public Function CalculateExpression(expression As String) As Decimal
+            Dim m = System.Text.RegularExpressions.Regex.Match(expression.Trim().ToUpperInvariant(), "^=SUM\((\w+(:\w+)?)\)$")
+            If Not m.Success Then Throw New NotSupportedException("Formula not supported: " & expression)
+            Dim r As New Range(m.Groups(1).Value)
+            Dim total As Decimal = 0D
+            For row = r.TopRow To Math.Min(r.BottomRow, RowCount - 1)
+                For col = r.LeftColumn To Math.Min(r.RightColumn, ColumnCount - 1)
+                    Dim v = DataAt(col, row, False)?.Value
+                    Dim d As Decimal
+                    If v IsNot Nothing AndAlso Decimal.TryParse(Convert.ToString(v, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, d) Then total += d
+                Next
+            Next
+            Return total
+        End Function
+
         Public Sub Sort(keys As SortItem())
             SortRows(keys)
         End Sub

@@ -89,6 +89,27 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
+        ''' <summary>False greys the cell and keeps it from being edited.</summary>
+        Public Property Enabled As Boolean
+            Get
+                Return If(grid.DataAt(col, rowIndex, False)?.Enabled, True)
+            End Get
+            Set(v As Boolean)
+                Data.Enabled = v
+                grid.Invalidate()
+            End Set
+        End Property
+
+        Public Property Font As Font
+            Get
+                Return If(grid.DataAt(col, rowIndex, False)?.Font, grid.Font)
+            End Get
+            Set(v As Font)
+                Data.Font = v
+                grid.Invalidate()
+            End Set
+        End Property
+
         Public Property ImeMode As ImeMode
             Get
                 Return Editor.ImeMode
@@ -372,7 +393,7 @@ Namespace GrapeCity.Win.ElTabelle
             If col < 0 OrElse row < 0 OrElse col >= ColumnCount OrElse row >= RowCount Then Return False
             If Protect AndAlso IsLocked(col, row) Then Return False
             Dim d = DataAt(col, row, False)
-            If d IsNot Nothing AndAlso Not d.CanActivate Then Return False
+            If d IsNot Nothing AndAlso (Not d.CanActivate OrElse Not d.Enabled) Then Return False
             Return Not EffectiveEditor(col, row).ReadOnly
         End Function
 
@@ -435,6 +456,7 @@ Namespace GrapeCity.Win.ElTabelle
                 If CopiesValue(mode) Then target.Value = t.Item3.Value
                 If CopiesFormat(mode) Then
                     target.Editor = t.Item3.Editor : target.Lock = t.Item3.Lock : target.CanActivate = t.Item3.CanActivate
+                    target.Enabled = t.Item3.Enabled : target.Font = t.Item3.Font
                     target.BackColor = t.Item3.BackColor : target.ForeColor = t.Item3.ForeColor
                     target.Border = t.Item3.Border : target.BorderColor = t.Item3.BorderColor
                 End If
@@ -852,11 +874,11 @@ Namespace GrapeCity.Win.ElTabelle
             End Using
             g.DrawRectangle(gridPen, rect)
             Dim editor = EffectiveEditor(c, r)
-            Dim fore = If(d IsNot Nothing AndAlso d.ForeColor <> Color.Empty, d.ForeColor, ForeColor)
+            Dim fore = If(d IsNot Nothing AndAlso Not d.Enabled, SystemColors.GrayText, If(d IsNot Nothing AndAlso d.ForeColor <> Color.Empty, d.ForeColor, ForeColor))
             Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis Or
                         If(editor.IsRightAligned OrElse columnList(c).AlignHorizontal.ToString() = "Right", TextFormatFlags.Right,
                            If(columnList(c).AlignHorizontal.ToString() = "Center", TextFormatFlags.HorizontalCenter, TextFormatFlags.Left))
-            TextRenderer.DrawText(g, editor.DisplayText(d?.Value), Font, Rectangle.Inflate(rect, -2, 0), fore, flags)
+            TextRenderer.DrawText(g, editor.DisplayText(d?.Value), If(d?.Font, Font), Rectangle.Inflate(rect, -2, 0), fore, flags)
             If d IsNot Nothing AndAlso d.Border <> CType(0, Borders) Then
                 Using p As New Pen(d.BorderColor)
                     Dim name = d.Border.ToString()

@@ -226,8 +226,8 @@ Namespace GrapeCity.Win.Input
         Public Property TextHAlign As AlignHorizontal
         Public Property ControlEffect As ControlEffect
         Public Property HighlightText As HighlightText
-        Public Property DropDown As DropDown
-        Public Property Spin As Spin
+        Public Property DropDown As New DropDown()
+        Public Property Spin As New Spin()
         Public Property DescriptionAutoFit As Boolean
         Public Property AutoDropDown As Boolean
         Public Property Modified As Boolean

@@ -34,8 +34,8 @@ Namespace GrapeCity.Win.Input
         Public Property DisabledForeColor As Color = SystemColors.GrayText
         Public Property DisabledBackColor As Color = SystemColors.Control
         Public Property HighlightText As Boolean
-        Public Property DropDown As DropDown
-        Public Property Spin As Spin
+        Public Property DropDown As New DropDown()
+        Public Property Spin As New Spin()
         Public Property MaxLineCount As Integer
         Public Property AutoTab As Boolean
         Public Property AutoTabTransition As Boolean
@@ -210,8 +210,12 @@ Namespace GrapeCity.Win.Input
             End Set
         End Property
 
+        ''' <summary>Format shown while the box has no focus; at first a copy of Format.</summary>
         Public Property DisplayFormat As NumberDisplayFormat
             Get
+                If _displayFormat Is Nothing Then
+                    _displayFormat = New NumberDisplayFormat(_format.Digit, _format.PositivePrefix, _format.PositiveSuffix, _format.NegativePrefix, _format.NegativeSuffix, _format.Zero, _format.Null)
+                End If
                 Return _displayFormat
             End Get
             Set(value As NumberDisplayFormat)

@@ -6,13 +6,35 @@ Namespace GrapeCity.Win.Input
     ''' <summary>Number pattern (.NET custom pattern such as "##,###,##0") with sign texts, the text of zero and of no value.</summary>
     <Serializable()>
     Public Class NumberFormat
-        Public ReadOnly Property Digit As String
-        Public ReadOnly Property PositivePrefix As String
-        Public ReadOnly Property PositiveSuffix As String
-        Public ReadOnly Property NegativePrefix As String
-        Public ReadOnly Property NegativeSuffix As String
-        Public ReadOnly Property Zero As String
-        Public ReadOnly Property Null As String
+        Public Property Digit As String
+        Public Property PositivePrefix As String
+        Public Property PositiveSuffix As String
+        Public Property NegativePrefix As String
+        Public Property NegativeSuffix As String
+        Public Property Zero As String
+        Public Property Null As String
+
+        Public Property ZeroText As String
+            Get
+                Return Zero
+            End Get
+            Set(value As String)
+                Zero = value
+            End Set
+        End Property
+
+        Public Property NullText As String
+            Get
+                Return Null
+            End Get
+            Set(value As String)
+                Null = value
+            End Set
+        End Property
+
+        Public Function Clone() As NumberFormat
+            Return DirectCast(MemberwiseClone(), NumberFormat)
+        End Function
 
         Public Sub New(pattern As String, positivePrefix As String, positiveSuffix As String, negativePrefix As String,
                        negativeSuffix As String, zeroText As String, nullText As String)
@@ -185,8 +207,12 @@ Namespace GrapeCity.Win.Input
 
     ''' <summary>Up/down buttons of a box: their step and whether they show.</summary>
     Public Class Spin
-        Public ReadOnly Property Increment As Integer
-        Public ReadOnly Property Visible As Visibility
+        Public Property Increment As Integer
+        Public Property Visibility As Visibility
+        Public Property ButtonPosition As ButtonPosition
+        Public Property ButtonSize As Integer
+        Public Property Enabled As Boolean
+        Public Property SpinOnArrowKeys As Boolean
 
         Public Sub New()
         End Sub
@@ -194,21 +220,23 @@ Namespace GrapeCity.Win.Input
         Public Sub New(value1 As Integer, increment As Integer, flag1 As Boolean, flag2 As Boolean, position As ButtonPosition,
                        flag3 As Boolean, visible As Visibility, style As FlatStyle)
             Me.Increment = increment
-            Me.Visible = visible
+            Me.Visibility = visible
+            Me.ButtonPosition = position
         End Sub
     End Class
 
     ''' <summary>Drop-down button of a box.</summary>
     Public Class DropDown
-        Public ReadOnly Property Position As ButtonPosition
-        Public ReadOnly Property Visible As Visibility
+        Public Property ButtonPosition As ButtonPosition
+        Public Property Visibility As Visibility
+        Public Property ButtonSize As Integer
 
         Public Sub New()
         End Sub
 
         Public Sub New(position As ButtonPosition, flag As Boolean, visible As Visibility, style As FlatStyle)
-            Me.Position = position
-            Me.Visible = visible
+            Me.ButtonPosition = position
+            Me.Visibility = visible
         End Sub
     End Class
 
@@ -304,6 +332,19 @@ Namespace GrapeCity.Win.Input
     Public Class ComboItem
         Inherits ListItemBase
 
+        Public Property Description As Object
+        Public Property Enabled As Boolean = True
+
+        ''' <summary>The text shown, as Text.</summary>
+        Public Property Content As String
+            Get
+                Return Text
+            End Get
+            Set(value As String)
+                Text = value
+            End Set
+        End Property
+
         Public Sub New()
         End Sub
 
@@ -311,7 +352,9 @@ Namespace GrapeCity.Win.Input
                        Optional backColor As Color = Nothing, Optional enabled As Boolean = True, Optional foreColor As Color = Nothing,
                        Optional tag As Object = Nothing, Optional visible As Boolean = True)
             Me.Text = text
+            Me.Description = description
             Me.Value = value
+            Me.Enabled = enabled
         End Sub
 
         Public Overrides Function Equals(obj As Object) As Boolean
