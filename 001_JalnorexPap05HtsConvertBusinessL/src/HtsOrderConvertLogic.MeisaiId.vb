@@ -10,6 +10,7 @@ Partial Public Class HtsOrderConvertLogic
         HojinKampuSeikyu = 32
     End Enum
 
+    ''' <summary>Carries the IDs' type: callers read an ID as its member (Me.GetMeisaiId.HojinKampuSeikyu).</summary>
     Private ReadOnly Property GetMeisaiId As TreePageMeisaiId
         Get
             Return Nothing
