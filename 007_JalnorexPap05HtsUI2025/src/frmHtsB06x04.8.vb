@@ -226,6 +226,50 @@ Partial Public Class frmHtsB06x04
         ''' 二重課税の範囲内 みなし額（外貨）の外国税額の控除額2下段額
         ''' </summary>
         ForeignIdoMinashiZogenKingakuCalc2Down
+        ''' <summary>
+        ''' 日付の行（元号・年・月・日を入力する行）：納付確定日
+        ''' </summary>
+        Nen = NofuKakuteibi
+        ''' <summary>
+        ''' 日付の行：事業年度・課税期間（開始日）
+        ''' </summary>
+        Tsuki = JigyoNendoCalcKikanFrom
+        ''' <summary>
+        ''' 日付の行：事業年度・課税期間（終了日）
+        ''' </summary>
+        Hi = JigyoNendoCalcKikanTo
+        ''' <summary>
+        ''' 通貨単位（ガイド入力の行）
+        ''' </summary>
+        TsukaTani = NofuForeignKazeiHyojunCurrencyName
+        ''' <summary>
+        ''' 通貨単位で表した金額（納付額(外貨)に対する課税標準金額）
+        ''' </summary>
+        TsukaTaniKingaku = NofuForeignKazeiHyojun
+        ''' <summary>
+        ''' 上書き入力できる計算結果の行：納付額(外貨)に対する税額
+        ''' </summary>
+        KojoTaishoForeignNofuCalc = NofuForeignZeigaku
+        ''' <summary>
+        ''' 上書き入力できる計算結果の行：みなし納付額(外貨)に対する税額
+        ''' </summary>
+        KojoMinashiTaishoForeign = MinashiForeignZeigaku
+        ''' <summary>
+        ''' 上書き入力できる計算結果の行：課税標準額に対する法人税の額
+        ''' </summary>
+        KojoMinashiTaishoTokteiInvest = KojoTaishoForeignKojoHojinzeiGaku
+        ''' <summary>
+        ''' 上書き区分を持つセルの行（区分は各金額のセルの状態で持つ）
+        ''' </summary>
+        NofuForeignZeigakuKbn = NofuForeignZeigaku
+        MinashiForeignZeigakuKbn = MinashiForeignZeigaku
+        KojoTaishoForeignKojoHojinzeiGakuKbn = KojoTaishoForeignKojoHojinzeiGaku
+        KojoTaishoForeignNofuUpKbn = KojoTaishoForeignNofuUp
+        KojoTaishoForeignMinashiUpKbn = KojoTaishoForeignMinashiUp
+        ForeignIdoNofuZogenKingakuCalc1UpKbn = ForeignIdoNofuZogenKingakuCalc1Up
+        ForeignIdoNofuZogenKingakuCalc2UpKbn = ForeignIdoNofuZogenKingakuCalc2Up
+        ForeignIdoMinashiZogenKingakuCalc1UpKbn = ForeignIdoMinashiZogenKingakuCalc1Up
+        ForeignIdoMinashiZogenKingakuCalc2UpKbn = ForeignIdoMinashiZogenKingakuCalc2Up
     End Enum
 
 #End Region
