@@ -165,6 +165,9 @@ Public Class HtsGuideObserver
         ShotokuShurui = 16
         Zeishumoku = 17
         TsukaTani = 18
+        所得の種類項目 = ShotokuShurui
+        税目項目 = Zeishumoku
+        通貨単位項目 = TsukaTani
     End Enum
 
 
