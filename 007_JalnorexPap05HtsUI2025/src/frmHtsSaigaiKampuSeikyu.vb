@@ -10,7 +10,6 @@ Imports Ctrl = Jalnorex.Pap05.Common.UI.Util.ControlUtil
 Imports sys = Jalnorex.Pap05.Framework.Common.Utility.StringUtil
 Imports gc = GrapeCity.Win.MultiRow
 Imports utl = Jalnorex.Pap05.Common.UI.Util.ValidateUtil
-Imports Common = Jalnorex.Pap05.Framework.Common
 Imports Jalnorex.Pap05.Framework.Data.VO
 Imports AppConstant = Jalnorex.Pap05.Hts.UI2025.Constant
 Imports LabelMessage = Jalnorex.Pap05.Hts.Data2025.Constant.LabelMessage
