@@ -1,5 +1,7 @@
 Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
 
 ''' <summary>
 ''' Part 003 (UI.ServiceGateway): a gateway XxxGW calls, in this process, the method of its logic class Xxx
@@ -40,6 +42,15 @@ Public Class Part003Tests
         userContext.Komonsaki.ToJigyoNendo = #3/31/2026#
         Return userContext
     End Function
+
+    ''' <summary>The menu's call reaches HtsMenuBusinessLogic and reads the client's basic info of the return (master data).</summary>
+    <Fact>
+    Public Sub MenuGetData_ReturnsTheClientsBasicInfoFromTheDatabase()
+        Dim menu As HtsMenuResultData = New HtsMenuBusinessLogicGW().GetData(SampleClient())
+        Dim basicInfo As HtsBasicInfoData.M_HtsBasicInfoRow = menu.HtsBasicInfoData.M_HtsBasicInfo.Single()
+        Assert.Equal(1, basicInfo.NaibuID)
+        Assert.Equal("20250901", basicInfo.UpdateVersion)
+    End Sub
 
     <Fact>
     Public Sub Invoke_CallsTheLogicWithTheUserContextFirst()
