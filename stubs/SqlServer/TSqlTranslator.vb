@@ -219,6 +219,7 @@ Friend Module TSqlTranslator
         RemoveDboPrefix(t)
         RemoveTableHints(t)
         If isDdl Then TranslateDdl(t)
+        If t(0).IsWord("INSERT") AndAlso Not t(NextSig(t, 0)).IsWord("INTO") Then t.Insert(1, New Token(TokenKind.Word, " INTO"))
         Dim i = 0
         While i < t.Count
             Dim tok = t(i)
