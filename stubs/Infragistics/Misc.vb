@@ -110,6 +110,56 @@ Namespace Infragistics.Win.Misc
         Inherits UltraButtonBase
     End Class
 
+    ''' <summary>Space kept inside a group box's frame; changing a side re-lays the box out.</summary>
+    Public Class GroupBoxPadding
+        Private ReadOnly owner As Control
+        Private _left, _top, _right, _bottom As Integer
+
+        Friend Sub New(owner As Control)
+            Me.owner = owner
+        End Sub
+
+        Public Property Left As Integer
+            Get
+                Return _left
+            End Get
+            Set(value As Integer)
+                _left = value : Apply()
+            End Set
+        End Property
+
+        Public Property Top As Integer
+            Get
+                Return _top
+            End Get
+            Set(value As Integer)
+                _top = value : Apply()
+            End Set
+        End Property
+
+        Public Property Right As Integer
+            Get
+                Return _right
+            End Get
+            Set(value As Integer)
+                _right = value : Apply()
+            End Set
+        End Property
+
+        Public Property Bottom As Integer
+            Get
+                Return _bottom
+            End Get
+            Set(value As Integer)
+                _bottom = value : Apply()
+            End Set
+        End Property
+
+        Private Sub Apply()
+            owner.Padding = New Padding(_left, _top, _right, _bottom)
+        End Sub
+    End Class
+
     ''' <summary>Group box: a frame with its caption at the top, holding controls.</summary>
     Public Class UltraGroupBox
         Inherits ControlBase
@@ -119,10 +169,12 @@ Namespace Infragistics.Win.Misc
         Public Property BorderStyle As GroupBoxBorderStyle
         Public Property ViewStyle As GroupBoxViewStyle
         Public Property UseMnemonic As Boolean = True
+        Public ReadOnly Property ContentPadding As GroupBoxPadding
 
         Public Sub New()
             TabStop = False
             SetStyle(ControlStyles.ContainerControl, True)
+            ContentPadding = New GroupBoxPadding(Me)
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)

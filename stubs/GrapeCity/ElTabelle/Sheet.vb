@@ -185,7 +185,7 @@ Namespace GrapeCity.Win.ElTabelle
             Copy(Me, range, target, mode)
         End Sub
 
-        Public Sub Copy(source As Sheet, range As Range, target As Position, mode As DataTransferMode)
+        Public Sub Copy(source As Sheet, range As Range, target As Position, Optional mode As DataTransferMode = DataTransferMode.All)
             CopyBlock(source, range.LeftColumn, range.TopRow, range.RightColumn, range.BottomRow, target.Column, target.Row, mode)
         End Sub
 
@@ -507,6 +507,12 @@ Namespace GrapeCity.Win.ElTabelle
         Default Public ReadOnly Property Item(position As MPosition) As Cell
             Get
                 Return CellAt(position.Column, Flat(position))
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(mRow As Integer, column As Integer, row As Integer) As Cell
+            Get
+                Return Item(New MPosition(mRow, column, row))
             End Get
         End Property
 

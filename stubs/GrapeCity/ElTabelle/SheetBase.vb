@@ -227,7 +227,7 @@ Namespace GrapeCity.Win.ElTabelle
 
     ''' <summary>Header (or footer) band of a sheet: its captions, shown when Visible.</summary>
     Public Class HeaderBand
-        Private ReadOnly captions As New Dictionary(Of Integer, HeaderCell)
+        Private ReadOnly captions As New Dictionary(Of Long, HeaderCell)
 
         Public Property Visible As Boolean
         Public Property Highlight As Boolean
@@ -237,8 +237,16 @@ Namespace GrapeCity.Win.ElTabelle
 
         Default Public ReadOnly Property Item(index As Integer) As HeaderCell
             Get
-                If Not captions.ContainsKey(index) Then captions(index) = New HeaderCell()
-                Return captions(index)
+                Return Item(index, 0)
+            End Get
+        End Property
+
+        ''' <summary>Header cell of a band with several rows.</summary>
+        Default Public ReadOnly Property Item(index As Integer, row As Integer) As HeaderCell
+            Get
+                Dim key = CLng(row) << 20 Or index
+                If Not captions.ContainsKey(key) Then captions(key) = New HeaderCell()
+                Return captions(key)
             End Get
         End Property
     End Class

@@ -14,6 +14,16 @@ Namespace GrapeCity.Win.Input
         Public Property Zero As String
         Public Property Null As String
 
+        ''' <summary>The number pattern, as Digit.</summary>
+        Public Property CustomFormat As String
+            Get
+                Return Digit
+            End Get
+            Set(value As String)
+                Digit = value
+            End Set
+        End Property
+
         Public Property ZeroText As String
             Get
                 Return Zero
