@@ -166,7 +166,7 @@ Namespace Infragistics.Win.Misc
 
         Public Property HeaderAppearance As AppearanceBase = New Appearance()
         Public Property ContentAreaAppearance As AppearanceBase = New Appearance()
-        Public Property BorderStyle As GroupBoxBorderStyle
+        Public Property BorderStyle As GroupBoxBorderStyle = GroupBoxBorderStyle.Etched
         Public Property ViewStyle As GroupBoxViewStyle
         Public Property UseMnemonic As Boolean = True
         Public ReadOnly Property ContentPadding As GroupBoxPadding
