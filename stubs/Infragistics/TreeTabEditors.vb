@@ -1,5 +1,4 @@
 ' Stand-in for the Infragistics control library (Infragistics.Win.UltraWinTree, .UltraWinTabControl, .UltraWinEditors): tree, tab control, check box.
-Imports System.ComponentModel
 
 Namespace Infragistics.Win.UltraWinTree
 

@@ -1,5 +1,4 @@
 ' Stand-in for the Infragistics control library (Infragistics.Win): appearances and the common base of its controls.
-Imports System.ComponentModel
 
 Namespace Infragistics.Win
 

@@ -1,5 +1,4 @@
 ' Stand-in for the GrapeCity ElTabelle sheet library (GrapeCity.Win.ElTabelle.Editors): the cell types of a sheet.
-Imports System.Globalization
 
 Namespace GrapeCity.Win.ElTabelle.Editors
 

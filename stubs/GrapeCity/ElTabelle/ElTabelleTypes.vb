@@ -1,5 +1,4 @@
 ' Stand-in for the GrapeCity ElTabelle sheet library (GrapeCity.Win.ElTabelle): positions, ranges, lines, layout data and event arguments.
-Imports System.Text.RegularExpressions
 
 Namespace GrapeCity.Win.ElTabelle
 

@@ -1,6 +1,4 @@
 ' Stand-in for the GrapeCity ElTabelle sheet library (GrapeCity.Win.ElTabelle): the sheet, the multi-row sheet and the workbook holding them.
-Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
 
 Namespace GrapeCity.Win.ElTabelle
 

@@ -1,5 +1,4 @@
 ' Stand-in for the GrapeCity ElTabelle sheet library (GrapeCity.Win.ElTabelle): the grid both sheets share (cells, painting, editing, moving).
-Imports System.ComponentModel
 
 Namespace GrapeCity.Win.ElTabelle
 

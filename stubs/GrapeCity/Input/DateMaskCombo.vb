@@ -1,5 +1,4 @@
 ' Stand-in for the GrapeCity input control library (GrapeCity.Win.Input): the era date box, the mask box, the combo box and the IME reading component.
-Imports System.ComponentModel
 
 Namespace GrapeCity.Win.Input
 

@@ -1,6 +1,4 @@
 ' Stand-in for the GrapeCity input control library (GrapeCity.Win.Input): the text box base, the text box and the number box.
-Imports System.ComponentModel
-Imports System.Globalization
 
 Namespace GrapeCity.Win.Input
 

@@ -1,5 +1,4 @@
 ' Stand-in for the GrapeCity input control library (GrapeCity.Win.Input): the format, button and item classes the designers build.
-Imports System.Globalization
 
 Namespace GrapeCity.Win.Input
 
