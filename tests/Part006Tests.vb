@@ -1,0 +1,85 @@
+Imports System.IO
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Hts.DataAccess2025
+Imports UglyToad.PdfPig
+
+''' <summary>
+''' Part 006 (Report): an edit class fills its form from a client's schedule saved in the database (the SQL
+''' Server stand-in), and ReportController writes the job into the output folder.
+''' </summary>
+<Collection("Database")>
+Public Class Part006Tests
+
+    Private Shared Function Client() As UserContextData
+        Dim user As New UserContextData With {.JimushoID = "0001", .SubSystemID = "Hts", .SubSystemVersion = 2025}
+        user.Komonsaki.NaibuID = 1
+        user.Komonsaki.Name = "Sample Trading"
+        user.Komonsaki.FromJigyoNendo = #4/1/2025#
+        user.Komonsaki.ToJigyoNendo = #3/31/2026#
+        Return user
+    End Function
+
+    ''' <summary>The lines of a written file: the words that share a baseline, left to right.</summary>
+    Private Shared Function PageLines(ByVal file As String) As List(Of String)
+        Using pdf As PdfDocument = PdfDocument.Open(file)
+            Return pdf.GetPages().SelectMany(
+                Function(page) page.GetWords() _
+                    .GroupBy(Function(word) Math.Round(word.BoundingBox.Bottom)) _
+                    .OrderByDescending(Function(line) line.Key) _
+                    .Select(Function(line) String.Join(" ", line.OrderBy(Function(word) word.BoundingBox.Left).Select(Function(word) word.Text)))).ToList()
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' A page of the word-processor schedule WB13(1), saved for the client and read back, is printed as its
+    ''' page previews it (one entry of HtsWB13x01Edit): the form WORHTD10 is written with the client's figures
+    ''' in the form's formats, and an amount left empty is not printed at all.
+    ''' </summary>
+    <Fact>
+    Public Sub ScheduleIsWrittenWithTheClientsFigures()
+        Dim user As UserContextData = Client()
+        Dim dac As New HtsWB13x01Dac()
+        dac.DeleteInfo(user.JimushoID, user.Komonsaki.NaibuID, Nothing, Nothing, 2025)
+        Dim saved As DataSet = dac.SelectInfo(user.JimushoID, user.Komonsaki.NaibuID, Nothing, Nothing, 2025)
+        Dim row As DataRow = saved.Tables("M_HtsWB13x01").NewRow()
+        row("JimushoID") = user.JimushoID
+        row("NaibuID") = user.Komonsaki.NaibuID
+        row("PageNumber") = 1
+        row("No01") = "ABC-1"
+        row("No04") = 1234567D
+        row("No32") = 0.25D
+        saved.Tables("M_HtsWB13x01").Rows.Add(row)
+        dac.InsertInfo(saved, Nothing, Nothing, 2025, "user01")
+
+        Dim reportData As New DataSet()
+        reportData.Tables.Add(dac.SelectInfo(user.JimushoID, user.Komonsaki.NaibuID, Nothing, Nothing, 2025).Tables("M_HtsWB13x01").Copy())
+        dac.DeleteInfo(user.JimushoID, user.Komonsaki.NaibuID, Nothing, Nothing, 2025)
+        Dim jobs As New OutputInfoCollection()
+        jobs.Add(user, "HtsWB13x01Edit", 1, ReportSyurui.PageReport, reportData, Nothing)
+
+        Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "output")
+        Dim before As New HashSet(Of String)(If(Directory.Exists(folder), Directory.GetFiles(folder), New String() {}))
+        Call New ReportController().ReportStart(user, OutputSyurui.UserOuputStorage, PrintSyurui.PreView, False, jobs, False, False)
+
+        Dim written As String = Directory.GetFiles(folder, "*_0001_1_HtsWB13x01Edit.pdf").Single(Function(file) Not before.Contains(file))
+        Dim lines As List(Of String) = PageLines(written)
+        Assert.Equal("WORHTD10 layers: A,B position: HtsWB13x01Edit", lines(0))
+        Assert.Contains("KomonsakiName Sample Trading", lines)
+        Assert.Contains("No01 ABC-1", lines)
+        Assert.Contains("No04 1,234,567", lines)
+        Assert.Contains("No32 0.250", lines)
+        Assert.DoesNotContain(lines, Function(line) line.StartsWith("No05"))
+    End Sub
+
+    ''' <summary>An entry whose edit class no part holds stops the job with the engine's exception.</summary>
+    <Fact>
+    Public Sub UnknownEditClassIsReported()
+        Dim jobs As New OutputInfoCollection()
+        jobs.Add(Client(), "HtsNoSuchFormEdit", 1, ReportSyurui.Teishutsu, New DataSet(), Nothing)
+        Dim failure = Assert.Throws(Of Jalnorex.Pap05.Framework.Report.Pap05ReportCOReportsException)(
+            Sub() Call New ReportController().ReportStart(Client(), OutputSyurui.Pdf, PrintSyurui.Normal, False, jobs, False, False))
+        Assert.Contains("HtsNoSuchFormEdit", failure.Message)
+    End Sub
+
+End Class
