@@ -76,6 +76,7 @@ CREATE TABLE M_CmmKintoGuideInfo (
     JimushoID NVARCHAR(10) NOT NULL,
     MeisaiID INT NOT NULL,
     GuideInfo NVARCHAR(1000) NULL,
+    GuideID NVARCHAR(255) NULL,
     RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,

@@ -358,7 +358,7 @@ Partial Public Class HtsCommon
     Friend Shared Function HasDifferenceHtsC06(ByVal ds1 As HtsC06Data, ByVal ds2 As HtsC06Data) As Boolean
 
         ' A difference in row count is reported at once. Rows are then matched only from ds1
-        ' into ds2, by the three key columns.
+        ' into ds2, by the prefecture code (the table's key within one client).
         If ds1.M_HtsC06.Count <> ds2.M_HtsC06.Count Then
             Return True
         End If
@@ -366,12 +366,10 @@ Partial Public Class HtsCommon
         Dim result = False
 
         For Each row1 As HtsC06Data.M_HtsC06Row In ds1.M_HtsC06
-            ' Of the ds2 rows sharing the three key values, only the first is compared.
+            ' Of the ds2 rows with that prefecture code, only the first is compared.
             Dim row2 As HtsC06Data.M_HtsC06Row = (
                 From row In ds2.M_HtsC06
-                Where row.KazeiKubunNumber = row1.KazeiKubunNumber _
-                AndAlso row.HojinZeiKazeiKubun = row1.HojinZeiKazeiKubun _
-                AndAlso row.KaishanaiKubunNumber = row1.KaishanaiKubunNumber
+                Where row.TodofukenCode = row1.TodofukenCode
                 Select row).FirstOrDefault
 
             If row2 Is Nothing Then
@@ -415,13 +413,11 @@ Partial Public Class HtsCommon
         Dim result = False
 
         For Each row1 As HtsC06Sono2Data.M_HtsC06Sono2Row In ds1.M_HtsC06Sono2
-            ' Matches on the same three key columns as HasDifferenceHtsC06, but compares the
+            ' Matches on the same key as HasDifferenceHtsC06, but compares the
             ' column set of this table.
             Dim row2 As HtsC06Sono2Data.M_HtsC06Sono2Row = (
                 From row In ds2.M_HtsC06Sono2
-                Where row.KazeiKubunNumber = row1.KazeiKubunNumber _
-                AndAlso row.HojinZeiKazeiKubun = row1.HojinZeiKazeiKubun _
-                AndAlso row.KaishanaiKubunNumber = row1.KaishanaiKubunNumber
+                Where row.TodofukenCode = row1.TodofukenCode
                 Select row).FirstOrDefault
 
             If row2 Is Nothing Then
@@ -464,13 +460,11 @@ Partial Public Class HtsCommon
         Dim result = False
 
         For Each row1 As HtsC06x04x03Data.M_HtsC06x04x03Row In ds1.M_HtsC06x04x03
-            ' Matches on the same three key columns, comparing only the annual amount and
+            ' One row per client: matches on NaibuID, comparing only the annual amount and
             ' calculation columns listed below.
             Dim row2 As HtsC06x04x03Data.M_HtsC06x04x03Row = (
                 From row In ds2.M_HtsC06x04x03
-                Where row.KazeiKubunNumber = row1.KazeiKubunNumber _
-                AndAlso row.HojinZeiKazeiKubun = row1.HojinZeiKazeiKubun _
-                AndAlso row.KaishanaiKubunNumber = row1.KaishanaiKubunNumber
+                Where row.NaibuID = row1.NaibuID
                 Select row).FirstOrDefault
 
             If row2 Is Nothing Then

@@ -28,12 +28,10 @@ Partial Public Class HtsCommon
 
         ' 各レコードの項目を比較する
         For Each row1 In ds1.M_HtsC20Meisai
-            ' The key is ShichosonCode, SetaiCode and MeisaiKubun. FirstOrDefault takes only
+            ' The key is ShikuchosonCode. FirstOrDefault takes only
             ' the first ds2 row with that key, and Nothing means ds1 has a row that ds2 lacks.
             Dim row2 = ds2.M_HtsC20Meisai.Where(Function(dsOfDest) _
-                                                     dsOfDest.ShichosonCode = row1.ShichosonCode AndAlso _
-                                                     dsOfDest.SetaiCode = row1.SetaiCode AndAlso _
-                                                     dsOfDest.MeisaiKubun = row1.MeisaiKubun).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
+                                                     dsOfDest.ShikuchosonCode = row1.ShikuchosonCode).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
 
             ' 存在しない場合は差異有り
             If row2 Is Nothing Then
@@ -73,11 +71,10 @@ Partial Public Class HtsCommon
         ' 各レコードの項目を比較する
         For Each row1 In ds1.M_HtsC20JigyoshoMeisai
 
-            ' Here the key is JigyoshoNo instead of SetaiCode.
+            ' Here the key is ShikuchosonCode and MeisaiID.
             Dim row2 = ds2.M_HtsC20JigyoshoMeisai.Where(Function(dsOfDest) _
-                                                        dsOfDest.ShichosonCode = row1.ShichosonCode AndAlso _
-                                                        dsOfDest.JigyoshoNo = row1.JigyoshoNo AndAlso _
-                                                        dsOfDest.MeisaiKubun = row1.MeisaiKubun).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
+                                                        dsOfDest.ShikuchosonCode = row1.ShikuchosonCode AndAlso _
+                                                        dsOfDest.MeisaiID = row1.MeisaiID).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
 
             ' 存在しない場合は差異有り
             If row2 Is Nothing Then
@@ -111,11 +108,10 @@ Partial Public Class HtsCommon
 
         For Each row1 In ds1.M_HtsY06x04x03
 
-            ' Rows are paired on ShichosonCode and SetaiCode only. Each ds1 row scans all of
+            ' One row per client: rows are paired on NaibuID. Each ds1 row scans all of
             ' ds2, so the cost grows with the product of the two row counts.
             Dim row2 = ds2.M_HtsY06x04x03.Where(Function(dsOfDest) _
-                                                 dsOfDest.ShichosonCode = row1.ShichosonCode AndAlso _
-                                                 dsOfDest.SetaiCode = row1.SetaiCode).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
+                                                 dsOfDest.NaibuID = row1.NaibuID).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
 
             If row2 Is Nothing Then
                 ret = True
@@ -155,8 +151,7 @@ Partial Public Class HtsCommon
         For Each row1 In ds1.M_HtsYoteiDofuken
 
             Dim row2 = ds2.M_HtsYoteiDofuken.Where(Function(dsOfDest) _
-                                                 dsOfDest.ShichosonCode = row1.ShichosonCode AndAlso _
-                                                 dsOfDest.SetaiCode = row1.SetaiCode).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
+                                                 dsOfDest.TodofukenCode = row1.TodofukenCode).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
 
             If row2 Is Nothing Then
                 ret = True
@@ -190,8 +185,7 @@ Partial Public Class HtsCommon
         For Each row1 In ds1.M_HtsYoteiDofukenSono2
 
             Dim row2 = ds2.M_HtsYoteiDofukenSono2.Where(Function(dsOfDest) _
-                                                 dsOfDest.ShichosonCode = row1.ShichosonCode AndAlso _
-                                                 dsOfDest.SetaiCode = row1.SetaiCode).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
+                                                 dsOfDest.TodofukenCode = row1.TodofukenCode).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
 
             If row2 Is Nothing Then
                 ret = True
@@ -247,8 +241,7 @@ Partial Public Class HtsCommon
         For Each row1 In ds1.M_HtsC20x03
 
             Dim row2 = ds2.M_HtsC20x03.Where(Function(dsOfDest) _
-                                                        dsOfDest.ShichosonCode = row1.ShichosonCode AndAlso _
-                                                        dsOfDest.SetaiCode = row1.SetaiCode).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
+                                                        dsOfDest.ShikuchosonCode = row1.ShikuchosonCode).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
 
             ' 存在しない場合は差異有り
             If row2 Is Nothing Then
@@ -285,13 +278,11 @@ Partial Public Class HtsCommon
         ' 各レコードの項目を比較する
         For Each row1 In ds1.M_HtsC20x03Meisai
 
-            ' DailyKey is part of the key, so detail rows that differ only by DailyKey are
+            ' MeisaiID is part of the key, so detail rows that differ only by MeisaiID are
             ' paired separately.
             Dim row2 = ds2.M_HtsC20x03Meisai.Where(Function(dsOfDest) _
-                                                         dsOfDest.ShichosonCode = row1.ShichosonCode AndAlso _
-                                                         dsOfDest.SetaiCode = row1.SetaiCode AndAlso _
-                                                         dsOfDest.MeisaiKubun = row1.MeisaiKubun AndAlso _
-                                                         dsOfDest.DailyKey = row1.DailyKey).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
+                                                         dsOfDest.ShikuchosonCode = row1.ShikuchosonCode AndAlso _
+                                                         dsOfDest.MeisaiID = row1.MeisaiID).Select(Function(dsOfDest) dsOfDest).FirstOrDefault
 
             ' 存在しない場合は差異有り
             If row2 Is Nothing Then
@@ -335,11 +326,11 @@ Partial Public Class HtsCommon
 
         Dim FukinitsuShichosonList As New List(Of String)
 
-        ' Each detail row is checked against the target list by ShichosonCode. Every matching
+        ' Each detail row is checked against the target list by ShikuchosonCode. Every matching
         ' row adds its name to the list.
         For Each rMeisai As HtsC20MeisaiData.M_HtsC20MeisaiRow In shinkokushoData.HtsC20MeisaiData.M_HtsC20Meisai.Rows
             If shinkokushoData.HtsFukinitsuTaishoInfoData.M_HtsFukinitsuTaishoInfo.AsEnumerable.Any(Function(r1) _
-                                                                                                  r1.ShichosonCode = rMeisai.ShichosonCode) Then
+                                                                                                  r1.ShikuchosonCode = rMeisai.ShikuchosonCode) Then
                 ' Trim removes only leading and trailing spaces from the name.
                 FukinitsuShichosonList.Add(Trim(rMeisai.ShichosonName))
             End If

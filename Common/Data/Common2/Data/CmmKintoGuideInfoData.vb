@@ -29,6 +29,7 @@ Namespace Pap05.Common2.Data
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("GuideInfo", GetType(String))
+                Me.Columns.Add("GuideID", GetType(String))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
@@ -75,6 +76,16 @@ Namespace Pap05.Common2.Data
                 End Get
                 Set(ByVal value As String)
                     Me("GuideInfo") = value
+                End Set
+            End Property
+
+            ''' <summary>Which guide the text is for ("Todofuken", "Shichoson2": the rate screens ask by this name).</summary>
+            Public Property GuideID() As String
+                Get
+                    Return NStr(Me("GuideID"))
+                End Get
+                Set(ByVal value As String)
+                    Me("GuideID") = value
                 End Set
             End Property
 

@@ -482,6 +482,10 @@ Namespace Pap05.Hts.Data2025
                 Return Me.IsNull("Shihonkin")
             End Function
 
+            Public Sub SetShihonkinNull()
+                Me("Shihonkin") = Global.System.Convert.DBNull
+            End Sub
+
             Public Property ShihonTsumitatekin() As Decimal
                 Get
                     Return NDec(Me("ShihonTsumitatekin"))

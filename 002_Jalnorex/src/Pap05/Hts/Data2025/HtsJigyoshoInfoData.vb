@@ -215,6 +215,20 @@ Namespace Pap05.Hts.Data2025
                 Me("ShichosonCode") = Global.System.Convert.DBNull
             End Sub
 
+            ''' <summary>
+            ''' 1 when the office lies in Tokyo's special wards (特別区: municipality code "131..."),
+            ''' Shurui "3" excepted as in the closing logic, else 0. It follows ShichosonCode: null with it.
+            ''' </summary>
+            Public ReadOnly Property Tokubetsuku() As Integer
+                Get
+                    Return If(ShichosonCode.StartsWith("131") AndAlso Shurui <> "3", 1, 0)
+                End Get
+            End Property
+
+            Public Function IsTokubetsukuNull() As Boolean
+                Return IsShichosonCodeNull()
+            End Function
+
             Public Property JigyoshoNumber() As Integer
                 Get
                     Return NInt(Me("JigyoshoNumber"))
