@@ -6,6 +6,8 @@ Imports Jalnorex.Pap05.Hts.Data2025
 
 #End Region
 
+Namespace Pap05.Hts.UI2025
+
 ''' <summary>
 ''' Fromから帳票選択[HtsReport]へ渡すデータクラス
 ''' </summary>
@@ -587,3 +589,5 @@ Public Class HtsReportDataHolder
 #End Region
 
 End Class
+
+End Namespace
