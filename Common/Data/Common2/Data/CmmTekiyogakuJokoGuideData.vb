@@ -47,7 +47,7 @@ Namespace Pap05.Common2.Data
                 Me.Columns.Add("TekiyoJokoKoGo", GetType(String))
                 Me.Columns.Add("TekiyojokoGo", GetType(String))
                 Me.Columns.Add("TekiyojokoGoIko", GetType(String))
-                Me.Columns.Add("InyoCalcKbn", GetType(Boolean))
+                Me.Columns.Add("InyoCalcKbn", GetType(String))
                 Me.Columns.Add("InyoTableName", GetType(String))
                 Me.Columns.Add("InyoColName", GetType(String))
                 Me.Columns.Add("KubunNumberSub", GetType(Integer))
@@ -384,11 +384,11 @@ Namespace Pap05.Common2.Data
                 End Set
             End Property
 
-            Public Property InyoCalcKbn() As Boolean
+            Public Property InyoCalcKbn() As String
                 Get
-                    Return NBool(Me("InyoCalcKbn"))
+                    Return NStr(Me("InyoCalcKbn"))
                 End Get
-                Set(ByVal value As Boolean)
+                Set(ByVal value As String)
                     Me("InyoCalcKbn") = value
                 End Set
             End Property

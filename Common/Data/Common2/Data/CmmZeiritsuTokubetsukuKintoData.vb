@@ -33,18 +33,18 @@ Namespace Pap05.Common2.Data
                 Me.Columns.Add("TokubetsukuKbn", GetType(Boolean))
                 Me.Columns.Add("TekiyoZigyonendoFrom", GetType(Date))
                 Me.Columns.Add("TekiyoZigyonendoTo", GetType(Date))
-                Me.Columns.Add("TekiyoZigyonendoFromHani", GetType(Decimal))
+                Me.Columns.Add("TekiyoZigyonendoFromHani", GetType(String))
                 Me.Columns.Add("Zeiritsu", GetType(Decimal))
-                Me.Columns.Add("Yoken1Hani", GetType(Decimal))
+                Me.Columns.Add("Yoken1Hani", GetType(String))
                 Me.Columns.Add("Yoken1Kingaku", GetType(Decimal))
                 Me.Columns.Add("Yoken1Shurui", GetType(String))
-                Me.Columns.Add("Yoken2Hani", GetType(Decimal))
+                Me.Columns.Add("Yoken2Hani", GetType(String))
                 Me.Columns.Add("Yoken2Kingaku", GetType(Decimal))
                 Me.Columns.Add("Yoken2Shurui", GetType(String))
-                Me.Columns.Add("Yoken3Hani", GetType(Decimal))
+                Me.Columns.Add("Yoken3Hani", GetType(String))
                 Me.Columns.Add("Yoken3Kingaku", GetType(Decimal))
                 Me.Columns.Add("Yoken3Shurui", GetType(String))
-                Me.Columns.Add("Yoken4Hani", GetType(Decimal))
+                Me.Columns.Add("Yoken4Hani", GetType(String))
                 Me.Columns.Add("Yoken4Kingaku", GetType(Decimal))
                 Me.Columns.Add("Yoken4Shurui", GetType(String))
                 Me.Columns.Add("YokenSetsuzokushi", GetType(String))
@@ -52,7 +52,7 @@ Namespace Pap05.Common2.Data
                 Me.Columns.Add("RowVersion", GetType(Byte()))
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
-                Me.Columns.Add("ShihonkinZeiritsuKbn", GetType(Boolean))
+                Me.Columns.Add("ShihonkinZeiritsuKbn", GetType(String))
                 Me.Columns.Add("TokubetsukuShutaru50Over", GetType(String))
                 Me.Columns.Add("TokubetsukuShutaru50Under", GetType(String))
                 Me.Columns.Add("TokubetsukuJutaru50Over", GetType(String))
@@ -142,11 +142,11 @@ Namespace Pap05.Common2.Data
                 End Set
             End Property
 
-            Public Property TekiyoZigyonendoFromHani() As Decimal
+            Public Property TekiyoZigyonendoFromHani() As String
                 Get
-                    Return NDec(Me("TekiyoZigyonendoFromHani"))
+                    Return NStr(Me("TekiyoZigyonendoFromHani"))
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("TekiyoZigyonendoFromHani") = value
                 End Set
             End Property
@@ -160,11 +160,11 @@ Namespace Pap05.Common2.Data
                 End Set
             End Property
 
-            Public Property Yoken1Hani() As Decimal
+            Public Property Yoken1Hani() As String
                 Get
-                    Return NDec(Me("Yoken1Hani"))
+                    Return NStr(Me("Yoken1Hani"))
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("Yoken1Hani") = value
                 End Set
             End Property
@@ -187,11 +187,11 @@ Namespace Pap05.Common2.Data
                 End Set
             End Property
 
-            Public Property Yoken2Hani() As Decimal
+            Public Property Yoken2Hani() As String
                 Get
-                    Return NDec(Me("Yoken2Hani"))
+                    Return NStr(Me("Yoken2Hani"))
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("Yoken2Hani") = value
                 End Set
             End Property
@@ -214,11 +214,11 @@ Namespace Pap05.Common2.Data
                 End Set
             End Property
 
-            Public Property Yoken3Hani() As Decimal
+            Public Property Yoken3Hani() As String
                 Get
-                    Return NDec(Me("Yoken3Hani"))
+                    Return NStr(Me("Yoken3Hani"))
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("Yoken3Hani") = value
                 End Set
             End Property
@@ -241,11 +241,11 @@ Namespace Pap05.Common2.Data
                 End Set
             End Property
 
-            Public Property Yoken4Hani() As Decimal
+            Public Property Yoken4Hani() As String
                 Get
-                    Return NDec(Me("Yoken4Hani"))
+                    Return NStr(Me("Yoken4Hani"))
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("Yoken4Hani") = value
                 End Set
             End Property
@@ -313,11 +313,11 @@ Namespace Pap05.Common2.Data
                 End Set
             End Property
 
-            Public Property ShihonkinZeiritsuKbn() As Boolean
+            Public Property ShihonkinZeiritsuKbn() As String
                 Get
-                    Return NBool(Me("ShihonkinZeiritsuKbn"))
+                    Return NStr(Me("ShihonkinZeiritsuKbn"))
                 End Get
-                Set(ByVal value As Boolean)
+                Set(ByVal value As String)
                     Me("ShihonkinZeiritsuKbn") = value
                 End Set
             End Property

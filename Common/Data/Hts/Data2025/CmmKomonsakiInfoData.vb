@@ -46,7 +46,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("JigyoShumoku", GetType(String))
                 Me.Columns.Add("KanyoZeirishi", GetType(String))
                 Me.Columns.Add("KanyoZeirishiTel", GetType(String))
-                Me.Columns.Add("Kisu", GetType(Decimal))
+                Me.Columns.Add("Kisu", GetType(Integer))
                 Me.Columns.Add("ShimebiMonth", GetType(Integer))
                 Me.Columns.Add("ShimebiDay", GetType(Integer))
                 Me.Columns.Add("JigyoTsukisu", GetType(Integer))
@@ -420,11 +420,11 @@ Namespace Pap05.Hts.Data2025
                 Return Me.IsNull("KanyoZeirishiTel")
             End Function
 
-            Public Property Kisu() As Decimal
+            Public Property Kisu() As Integer
                 Get
-                    Return NDec(Me("Kisu"))
+                    Return NInt(Me("Kisu"))
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As Integer)
                     Me("Kisu") = value
                 End Set
             End Property

@@ -32,7 +32,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("KasanMeisaiShagaiKingaku", GetType(Decimal))
                 Me.Columns.Add("KasanMeisaiSogaku", GetType(Decimal))
                 Me.Columns.Add("KasanMeisaiShagaiKbn", GetType(String))
-                Me.Columns.Add("KasanMeisaiKbn", GetType(Boolean))
+                Me.Columns.Add("KasanMeisaiKbn", GetType(String))
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("NaibuID", GetType(Integer))
                 Me.Columns.Add("KasanMeisaiID", GetType(Integer))
@@ -175,11 +175,11 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
-            Public Property KasanMeisaiKbn() As Boolean
+            Public Property KasanMeisaiKbn() As String
                 Get
-                    Return NBool(Me("KasanMeisaiKbn"))
+                    Return NStr(Me("KasanMeisaiKbn"))
                 End Get
-                Set(ByVal value As Boolean)
+                Set(ByVal value As String)
                     Me("KasanMeisaiKbn") = value
                 End Set
             End Property

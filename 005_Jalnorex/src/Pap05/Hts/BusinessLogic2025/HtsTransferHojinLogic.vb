@@ -526,7 +526,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             For Each str As String In shukeikb
 
                 'c06x09toをシークエンスでなくリスト型とする
-                c06x09to = (From row In c06x09.M_HtsC06x09Meisai Where row.NShukeiKb = str Order By row.NJunNo).ToList
+                c06x09to = (From row In c06x09.M_HtsC06x09Meisai Where row.JigyoYoshikiKbn = str Order By row.MeisaiID).ToList
 
                 ' B07x01 must have at least as many rows as the larger group, or the indexing
                 ' throws.
