@@ -4,7 +4,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 
 Namespace Pap05.Hts.Report2025
 <ClassVersionAttribute("1.6.1")>
-Public Class ReportHeaderEdit
+Public Class HtsC20x02x05Edit
     Inherits EditBase
 
     Private C06x02x05Edit As New HtsC06x02x05Edit
