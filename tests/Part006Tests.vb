@@ -1,6 +1,9 @@
+Imports System.Data.SqlClient
 Imports System.IO
 Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.DataAccess
 Imports Jalnorex.Pap05.Framework.Report.Engine
+Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Hts.DataAccess2025
 Imports UglyToad.PdfPig
 
@@ -80,6 +83,37 @@ Public Class Part006Tests
         Dim failure = Assert.Throws(Of Jalnorex.Pap05.Framework.Report.Pap05ReportCOReportsException)(
             Sub() Call New ReportController().ReportStart(Client(), OutputSyurui.Pdf, PrintSyurui.Normal, False, jobs, False, False))
         Assert.Contains("HtsNoSuchFormEdit", failure.Message)
+    End Sub
+
+    ''' <summary>
+    ''' The office and tax-accountant names the return forms print (FwkKomonsakiUtil, as the edit classes call it):
+    ''' the client's own tax accountant before the office's, and for e-filing the accountant registered under the
+    ''' office's e-filing ID.
+    ''' </summary>
+    <Fact>
+    Public Sub OfficeAndTaxAccountantNamesComeFromTheMasters()
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            For Each sql As String In New String() {
+                "INSERT INTO M_CmmJimushoInfo (JimushoID, JimushoName, ZeirishiName, ShikibetsuNumber) VALUES ('T006', 'Office Six', 'Head Accountant', '1234')",
+                "INSERT INTO M_CmmKomonsakiInfo (JimushoID, NaibuID, KomonsakiID) VALUES ('T006', 1, '000001')",
+                "INSERT INTO M_CmmKomonsakiInfo (JimushoID, NaibuID, KomonsakiID, KanyoZeirishi) VALUES ('T006', 2, '000002', 'Client Accountant')",
+                "INSERT INTO M_CmmZeirishiInfo (JimushoID, Renban, ShikibetsuNumber, ZeirishiName) VALUES ('T006', 1, '9999', 'Other Accountant')",
+                "INSERT INTO M_CmmZeirishiInfo (JimushoID, Renban, ShikibetsuNumber, ZeirishiName) VALUES ('T006', 2, '1234', 'Filing Accountant')"}
+                Using command As New SqlCommand(sql, con)
+                    command.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        Dim first As New UserContextData With {.JimushoID = "T006"}
+        first.Komonsaki.NaibuID = 1
+        Dim second As New UserContextData With {.JimushoID = "T006"}
+        second.Komonsaki.NaibuID = 2
+
+        Assert.Equal("Office Six", FwkKomonsakiUtil.GetKomonsakiJimushoName(first))
+        Assert.Equal("Head Accountant", FwkKomonsakiUtil.GetKomonsakiZeirishiName(first))
+        Assert.Equal("Client Accountant", FwkKomonsakiUtil.GetKomonsakiZeirishiName(second))
+        Assert.Equal("Filing Accountant", FwkKomonsakiUtil.GetKomonsakiDssZeirishiName(second))
     End Sub
 
 End Class
