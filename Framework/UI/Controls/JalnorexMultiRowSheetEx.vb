@@ -13,7 +13,7 @@ Namespace Pap05.Framework.UI
         Inherits MultiRowSheet
 
         ''' <summary>Raised when a result cell is switched between its result and the user's own figure.</summary>
-        Public Event OverWriteCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event OverWriteCheckedChanged(ByVal cellPosition As MPosition)
 
         Public Sub New()
             Me.Controller = New MultiRowSheetController(Me)
@@ -45,7 +45,7 @@ Namespace Pap05.Framework.UI
             Dim position As MPosition = Me.ActivePosition
             If Not Controller.IsResultCell(position) Then Return
             Controller.SetCellWriteOnly(position, Not Controller.IsCellWriteOnly(position))
-            RaiseEvent OverWriteCheckedChanged(Me, EventArgs.Empty)
+            RaiseEvent OverWriteCheckedChanged(position)
         End Sub
 
         Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean

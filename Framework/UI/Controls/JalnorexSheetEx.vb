@@ -22,7 +22,7 @@ Namespace Pap05.Framework.UI
         End Enum
 
         ''' <summary>Raised when a result cell is switched between its result and the user's own figure.</summary>
-        Public Event OverWriteCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event OverWriteCheckedChanged(ByVal cellPosition As Position)
 
         Public Sub New()
             Me.Controller = New SheetController(Me)
@@ -83,7 +83,7 @@ Namespace Pap05.Framework.UI
             Dim position As Position = Me.ActivePosition
             If Not Controller.IsResultCell(position) Then Return
             Controller.SetCellWriteOnly(position, Not Controller.IsCellWriteOnly(position))
-            RaiseEvent OverWriteCheckedChanged(Me, EventArgs.Empty)
+            RaiseEvent OverWriteCheckedChanged(position)
         End Sub
 
         Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean

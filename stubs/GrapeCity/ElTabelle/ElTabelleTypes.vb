@@ -230,6 +230,14 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
     End Class
 
+    Public Class LeaveEditEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property Position As Position
+        Public Sub New(position As Position)
+            Me.Position = position
+        End Sub
+    End Class
+
     Public Class BlockSelectedEventArgs
         Inherits EventArgs
         Public ReadOnly Property Range As Range

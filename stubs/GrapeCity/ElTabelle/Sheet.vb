@@ -15,7 +15,7 @@ Namespace GrapeCity.Win.ElTabelle
         Public Event CellDoubleClick As EventHandler(Of ClickEventArgs)
         Public Event ValueChanged As EventHandler(Of ValueChangedEventArgs)
         Public Event EnterEdit As EventHandler(Of EnterEditEventArgs)
-        Public Event LeaveEdit As EventHandler
+        Public Event LeaveEdit As EventHandler(Of LeaveEditEventArgs)
         Public Event BlockSelected As EventHandler(Of BlockSelectedEventArgs)
         Public Event Scroll As EventHandler
 
@@ -294,6 +294,10 @@ Namespace GrapeCity.Win.ElTabelle
             RaiseEvent EnterEdit(Me, e)
             Return Not e.Cancel
         End Function
+
+        Protected Overrides Sub OnLeftEdit(col As Integer, row As Integer)
+            RaiseEvent LeaveEdit(Me, New LeaveEditEventArgs(New Position(col, row)))
+        End Sub
     End Class
 
     ''' <summary>Layout of one record of a multi-row sheet: its columns, its rows and the cell types of its cells.</summary>

@@ -616,6 +616,11 @@ Namespace GrapeCity.Win.ElTabelle
             editingCell = Nothing
             editBox.Visible = False
             If ContainsFocus Then Focus()
+            OnLeftEdit(ActiveCol, ActiveRow)
+        End Sub
+
+        ''' <summary>After the edit box of a cell has closed.</summary>
+        Protected Overridable Sub OnLeftEdit(col As Integer, row As Integer)
         End Sub
 
         Private Sub EditBoxKeyDown(sender As Object, e As KeyEventArgs)
