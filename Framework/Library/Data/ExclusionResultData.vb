@@ -12,6 +12,7 @@ Namespace Pap05.Framework.Data
         Public Enum ExclusionLevel
             Undefined
             None
+            [Nothing]
             Read
             User
             System

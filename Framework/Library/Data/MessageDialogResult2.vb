@@ -7,6 +7,8 @@ Namespace Pap05.Framework.Data
         Cancel
         Yes
         No
+        ''' <summary>The message's print button (a message that offers the printing of its details).</summary>
+        Printing
     End Enum
 
 End Namespace

@@ -2,6 +2,11 @@ Namespace Pap05.Framework.Library
 
     Partial Public NotInheritable Class DecimalUtil
 
+        ''' <summary>value kept within the amounts a number field takes by default (12 digits either side of zero).</summary>
+        Public Shared Function CutDecimal(ByVal value As Decimal) As Decimal
+            Return CutDecimal(value, 999999999999D, -999999999999D)
+        End Function
+
         ''' <summary>value cut to the decimals of the number pattern digit (e.g. "#,##0.0" keeps one), then kept between minValue and maxValue.</summary>
         Public Shared Function CutDecimal(ByVal value As Decimal, ByVal maxValue As Decimal, ByVal minValue As Decimal, ByVal digit As String) As Decimal
             Dim point As Integer = If(digit, String.Empty).IndexOf("."c)

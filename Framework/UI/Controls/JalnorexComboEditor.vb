@@ -66,18 +66,19 @@ Namespace Pap05.Framework.UI
     ''' <summary>A list field that shows a taken-over choice, which the user may overwrite (keys and the list are shut while not overwritten).</summary>
     Public Class JalnorexResultComboEditor
         Inherits JalnorexComboEditor
+        Implements JalnorexControlBase
 
         Private ReadOnly m_OverWrite As OverWriteState
         Private m_Locked As Boolean
 
-        Public Event OverWriteCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event OverWriteCheckedChanged()
 
         Public Sub New()
-            m_OverWrite = New OverWriteState(Me, Sub(editable) m_Locked = Not editable, Sub() RaiseEvent OverWriteCheckedChanged(Me, EventArgs.Empty))
+            m_OverWrite = New OverWriteState(Me, Sub(editable) m_Locked = Not editable, Sub() RaiseEvent OverWriteCheckedChanged())
             m_OverWrite.Show()
         End Sub
 
-        Public Property IsOverWrite As Boolean
+        Public Property IsOverWrite As Boolean Implements JalnorexControlBase.IsOverWrite
             Get
                 Return m_OverWrite.IsOverWrite
             End Get

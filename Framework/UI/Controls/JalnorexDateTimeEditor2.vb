@@ -23,6 +23,8 @@ Namespace Pap05.Framework.UI
             Heisei
             Reiwa
             令和
+            FromJigyoNendo
+            ToJigyoNendo
         End Enum
 
         Public ReadOnly cmbEra As New JalnorexComboEditor()
@@ -180,6 +182,12 @@ Namespace Pap05.Framework.UI
                     EraNumber = 5
                 Case DefaultEraSetting.Current, DefaultEraSetting.CurrentEra
                     EraNumber = New DateUtil().ToJapaneseEra(Date.Today).EraNumber
+                Case DefaultEraSetting.FromJigyoNendo, DefaultEraSetting.ToJigyoNendo
+                    ' The era of the first or last day of the client's fiscal year, once the screen knows it.
+                    Dim screen As FormBase = TryCast(Me.FindForm(), FormBase)
+                    If screen Is Nothing OrElse screen.UserContext Is Nothing Then Return
+                    Dim day As Date = If(m_DefaultEra = DefaultEraSetting.FromJigyoNendo, screen.UserContext.Komonsaki.FromJigyoNendo, screen.UserContext.Komonsaki.ToJigyoNendo)
+                    If day > Date.MinValue Then EraNumber = New DateUtil().ToJapaneseEra(day).EraNumber
             End Select
         End Sub
 
@@ -261,17 +269,18 @@ Namespace Pap05.Framework.UI
     ''' <summary>An era date that shows a taken-over date, which the user may overwrite.</summary>
     Public Class JalnorexResultDateTimeEditor2
         Inherits JalnorexDateTimeEditor2
+        Implements JalnorexControlBase
 
         Private ReadOnly m_OverWrite As OverWriteState
 
-        Public Event OverWriteCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event OverWriteCheckedChanged()
 
         Public Sub New()
-            m_OverWrite = New OverWriteState(Me, AddressOf SetEditable, Sub() RaiseEvent OverWriteCheckedChanged(Me, EventArgs.Empty))
+            m_OverWrite = New OverWriteState(Me, AddressOf SetEditable, Sub() RaiseEvent OverWriteCheckedChanged())
             m_OverWrite.Show()
         End Sub
 
-        Public Property IsOverWrite As Boolean
+        Public Property IsOverWrite As Boolean Implements JalnorexControlBase.IsOverWrite
             Get
                 Return m_OverWrite.IsOverWrite
             End Get
@@ -300,17 +309,18 @@ Namespace Pap05.Framework.UI
     ''' <summary>An era date with set widths that shows a taken-over date, which the user may overwrite; each list has its own colour and lock.</summary>
     Public Class JalnorexResultDateTimeEditor3
         Inherits JalnorexDateTimeEditor3
+        Implements JalnorexControlBase
 
         Private ReadOnly m_OverWrite As OverWriteState
 
-        Public Event OverWriteCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event OverWriteCheckedChanged()
 
         Public Sub New()
-            m_OverWrite = New OverWriteState(Me, AddressOf SetEditable, Sub() RaiseEvent OverWriteCheckedChanged(Me, EventArgs.Empty))
+            m_OverWrite = New OverWriteState(Me, AddressOf SetEditable, Sub() RaiseEvent OverWriteCheckedChanged())
             m_OverWrite.Show()
         End Sub
 
-        Public Property IsOverWrite As Boolean
+        Public Property IsOverWrite As Boolean Implements JalnorexControlBase.IsOverWrite
             Get
                 Return m_OverWrite.IsOverWrite
             End Get

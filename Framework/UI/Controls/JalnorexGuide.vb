@@ -73,7 +73,7 @@ Namespace Pap05.Framework.UI
         Public Property Code As Object
         Public Property Name As String
 
-        Public Property ParentForm As Form
+        Public Property ParentForm As FormBase
         Public Property TargetControl As Control
         Public Property TargetWorkSheet As JalnorexSheetEx
         Public Property TargetWorkSheetPosition As Position = New Position(0, 0)

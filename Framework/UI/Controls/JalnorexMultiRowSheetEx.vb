@@ -36,7 +36,15 @@ Namespace Pap05.Framework.UI
             Return value
         End Function
 
-        Public Sub SetDBValue(ByVal position As MPosition, ByVal value As Object)
+        ''' <summary>Sets the cell's value (DBNull or Nothing empties it); the further arguments are those of JalnorexSheetEx.SetDBValue.</summary>
+        Public Sub SetDBValue(ByVal position As MPosition, ByVal value As Object, Optional ByVal checkRange As Boolean = False, Optional ByVal showError As Boolean = False, Optional ByVal overflowMessage As String = "")
+            If checkRange AndAlso value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsNumeric(value) Then
+                Dim editor As Editors.NumberEditor = TryCast(Me(position).Editor, Editors.NumberEditor)
+                If editor IsNot Nothing AndAlso (CDec(value) > editor.MaxValue OrElse CDec(value) < editor.MinValue) Then
+                    If showError AndAlso overflowMessage <> String.Empty Then UIUtil.ShowWarningMessage(overflowMessage)
+                    value = System.Math.Max(editor.MinValue, System.Math.Min(editor.MaxValue, CDec(value)))
+                End If
+            End If
             Me(position).Value = If(value Is Nothing OrElse IsDBNull(value), Nothing, value)
         End Sub
 
@@ -126,6 +134,13 @@ Namespace Pap05.Framework.UI
             m_Sheet(position).BackColor = s.SavedBackColor.Value
             s.SavedBackColor = Nothing
             ShowResult(position)
+        End Sub
+
+        ''' <summary>Shows the cell's full text as a tool tip under it.</summary>
+        Public Sub ShowTip(ByVal position As MPosition)
+            Dim text As String = CStr(If(m_Sheet(position).Text, String.Empty))
+            If text = String.Empty Then Return
+            Call New System.Windows.Forms.ToolTip().Show(text, m_Sheet, m_Sheet.PointToClient(System.Windows.Forms.Cursor.Position), 3000)
         End Sub
 
         ''' <summary>Scrolls one screenful of records down (True) or up (False).</summary>

@@ -55,21 +55,25 @@ Namespace Pap05.Framework.UI
         Public Property MenuLeftEnabled As Boolean
         Public Property MenuCenterEnabled As Boolean
 
-        Public Sub SetNumProperty()
-            SetAmount("###,###,###,##0", 999999999999D)
+        ''' <summary>An amount of intlen integer digits (separated by thousands) and parsen decimals, with header before it; plusOnly refuses negative figures.</summary>
+        Public Sub SetNumProperty(Optional ByVal header As String = Nothing, Optional ByVal parsen As Integer = 0, Optional ByVal intlen As Integer = 12, Optional ByVal plusOnly As Boolean = False)
+            Dim integerPart As String = New String("#"c, System.Math.Max(0, intlen - 1)) & "0"
+            ' Thousands separators every three digits from the right.
+            For i As Integer = integerPart.Length - 3 To 1 Step -3
+                integerPart = integerPart.Insert(i, ",")
+            Next
+            Dim pattern As String = integerPart & If(parsen > 0, "." & New String("0"c, parsen), String.Empty)
+            Dim limit As Decimal = CDec(System.Math.Pow(10, intlen)) - CDec(System.Math.Pow(10, -parsen))
+            Me.Format = New NumberFormat(pattern, If(header, ""), "", "-", "", "", "")
+            Me.DisplayFormat = New NumberDisplayFormat(pattern, If(header, ""), "", "-", "", "", "")
+            Me.MaxValue = limit
+            Me.MinValue = If(plusOnly, 0D, -limit)
+            Me.TextHAlign = AlignHorizontal.Right
+            Me.Shortcuts = New ShortcutCollection(New String() {"Enter", "Shift+Enter"}, New KeyActions() {KeyActions.NextControl, KeyActions.PreviousControl})
         End Sub
 
         Public Sub SetNumPropertyWide()
-            SetAmount("###,###,###,###,##0", 999999999999999D)
-        End Sub
-
-        Private Sub SetAmount(ByVal pattern As String, ByVal limit As Decimal)
-            Me.Format = New NumberFormat(pattern, "", "", "-", "", "", "")
-            Me.DisplayFormat = New NumberDisplayFormat(pattern, "", "", "-", "", "", "")
-            Me.MaxValue = limit
-            Me.MinValue = -limit
-            Me.TextHAlign = AlignHorizontal.Right
-            Me.Shortcuts = New ShortcutCollection(New String() {"Enter", "Shift+Enter"}, New KeyActions() {KeyActions.NextControl, KeyActions.PreviousControl})
+            SetNumProperty(intlen:=15)
         End Sub
 
         Public Sub SetError() Implements IErrorField.SetError
@@ -85,17 +89,18 @@ Namespace Pap05.Framework.UI
     ''' <summary>A number field that shows a calculated result, which the user may overwrite.</summary>
     Public Class JalnorexResultNumericEditor
         Inherits JalnorexNumericEditor
+        Implements JalnorexControlBase
 
         Private ReadOnly m_OverWrite As OverWriteState
 
-        Public Event OverWriteCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event OverWriteCheckedChanged()
 
         Public Sub New()
-            m_OverWrite = New OverWriteState(Me, Sub(editable) Me.ReadOnly = Not editable, Sub() RaiseEvent OverWriteCheckedChanged(Me, EventArgs.Empty))
+            m_OverWrite = New OverWriteState(Me, Sub(editable) Me.ReadOnly = Not editable, Sub() RaiseEvent OverWriteCheckedChanged())
             m_OverWrite.Show()
         End Sub
 
-        Public Property IsOverWrite As Boolean
+        Public Property IsOverWrite As Boolean Implements JalnorexControlBase.IsOverWrite
             Get
                 Return m_OverWrite.IsOverWrite
             End Get

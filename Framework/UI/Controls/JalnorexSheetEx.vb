@@ -11,7 +11,7 @@ Namespace Pap05.Framework.UI
     ''' (GetDBValue / SetDBValue), and on which Enter moves as EnterMoveDirection says.
     ''' </summary>
     Public Class JalnorexSheetEx
-        Inherits Sheet
+        Inherits JalnorexSheet
         Implements IOwnKeys
 
         ''' <summary>Where Enter moves the active cell.</summary>
@@ -56,22 +56,19 @@ Namespace Pap05.Framework.UI
         ''' <summary>The result states of the cells (UIUtil.SetResultTextStateEX).</summary>
         Friend ReadOnly Property CellStates As New Dictionary(Of Position, UIUtil.TextState)
 
-        Public Function GetDBValue(ByVal position As Position) As Object
-            Return Controller.GetDBValue(position)
-        End Function
-
-        Public Sub SetDBValue(ByVal position As Position, ByVal value As Object)
+        ''' <summary>
+        ''' Sets the cell's value (DBNull or Nothing empties it). With checkRange a figure beyond the cell's number format is
+        ''' cut to its limit, and with showError overflowMessage tells the user so.
+        ''' </summary>
+        Public Sub SetDBValue(ByVal position As Position, ByVal value As Object, Optional ByVal checkRange As Boolean = False, Optional ByVal showError As Boolean = False, Optional ByVal overflowMessage As String = "")
+            If checkRange AndAlso value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsNumeric(value) Then
+                Dim editor As Editors.NumberEditor = TryCast(Me(position).Editor, Editors.NumberEditor)
+                If editor IsNot Nothing AndAlso (CDec(value) > editor.MaxValue OrElse CDec(value) < editor.MinValue) Then
+                    If showError AndAlso overflowMessage <> String.Empty Then UIUtil.ShowWarningMessage(overflowMessage)
+                    value = System.Math.Max(editor.MinValue, System.Math.Min(editor.MaxValue, CDec(value)))
+                End If
+            End If
             Controller.SetDBValue(position, value)
-        End Sub
-
-        ''' <summary>The cell's figure, 0 when it holds none.</summary>
-        Public Function GetNValue(ByVal position As Position) As Decimal
-            Return Controller.GetCalculateValue(position)
-        End Function
-
-        ''' <summary>Sets the cell's value; DBNull or Nothing empties it.</summary>
-        Public Sub SetNValue(ByVal position As Position, ByVal value As Object)
-            Me(position).Value = If(value Is Nothing OrElse IsDBNull(value), Nothing, value)
         End Sub
 
         Friend Function OwnsKey(ByVal keyData As Keys) As Boolean Implements IOwnKeys.OwnsKey

@@ -10,7 +10,7 @@ Namespace Pap05.Framework.UI
     ''' </summary>
     Public Class JalnorexTelEditor
         Inherits UserControl
-        Implements IErrorField
+        Implements IErrorField, JalnorexControlBase
 
         Public ReadOnly txtTel1 As New JalnorexTextEditor()
         Public ReadOnly txtTel2 As New JalnorexTextEditor()
@@ -22,7 +22,7 @@ Namespace Pap05.Framework.UI
         Private ReadOnly m_OverWrite As OverWriteState
         Private m_ReadOnlyAll As Boolean
 
-        Public Event OverWriteCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event OverWriteCheckedChanged()
 
         Public Sub New()
             For Each txt As JalnorexTextEditor In {txtTel1, txtTel2, txtTel3}
@@ -33,7 +33,7 @@ Namespace Pap05.Framework.UI
             Next
             Me.Controls.AddRange(New Control() {txtTel1, lblHyphen1, txtTel2, lblHyphen2, txtTel3})
             Me.Size = New Size(160, 20)
-            m_OverWrite = New OverWriteState(Me, AddressOf SetEditable, Sub() RaiseEvent OverWriteCheckedChanged(Me, EventArgs.Empty))
+            m_OverWrite = New OverWriteState(Me, AddressOf SetEditable, Sub() RaiseEvent OverWriteCheckedChanged())
             m_OverWrite.Show()
         End Sub
 
@@ -117,7 +117,7 @@ Namespace Pap05.Framework.UI
             End Set
         End Property
 
-        Public Property IsOverWrite As Boolean
+        Public Property IsOverWrite As Boolean Implements JalnorexControlBase.IsOverWrite
             Get
                 Return m_OverWrite.IsOverWrite
             End Get

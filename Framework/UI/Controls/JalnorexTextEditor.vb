@@ -95,17 +95,18 @@ Namespace Pap05.Framework.UI
     ''' <summary>A text field that shows a calculated or taken-over text, which the user may overwrite.</summary>
     Public Class JalnorexResultTextEditor
         Inherits JalnorexTextEditor
+        Implements JalnorexControlBase
 
         Private ReadOnly m_OverWrite As OverWriteState
 
-        Public Event OverWriteCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event OverWriteCheckedChanged()
 
         Public Sub New()
-            m_OverWrite = New OverWriteState(Me, Sub(editable) Me.ReadOnly = Not editable, Sub() RaiseEvent OverWriteCheckedChanged(Me, EventArgs.Empty))
+            m_OverWrite = New OverWriteState(Me, Sub(editable) Me.ReadOnly = Not editable, Sub() RaiseEvent OverWriteCheckedChanged())
             m_OverWrite.Show()
         End Sub
 
-        Public Property IsOverWrite As Boolean
+        Public Property IsOverWrite As Boolean Implements JalnorexControlBase.IsOverWrite
             Get
                 Return m_OverWrite.IsOverWrite
             End Get
@@ -155,17 +156,18 @@ Namespace Pap05.Framework.UI
     ''' <summary>A text area that shows a taken-over text, which the user may overwrite.</summary>
     Public Class JalnorexResultMultiLineTextBox
         Inherits JalnorexMultiLineTextBox
+        Implements JalnorexControlBase
 
         Private ReadOnly m_OverWrite As OverWriteState
 
-        Public Event OverWriteCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event OverWriteCheckedChanged()
 
         Public Sub New()
-            m_OverWrite = New OverWriteState(Me, Sub(editable) Me.ReadOnly = Not editable, Sub() RaiseEvent OverWriteCheckedChanged(Me, EventArgs.Empty))
+            m_OverWrite = New OverWriteState(Me, Sub(editable) Me.ReadOnly = Not editable, Sub() RaiseEvent OverWriteCheckedChanged())
             m_OverWrite.Show()
         End Sub
 
-        Public Property IsOverWrite As Boolean
+        Public Property IsOverWrite As Boolean Implements JalnorexControlBase.IsOverWrite
             Get
                 Return m_OverWrite.IsOverWrite
             End Get

@@ -25,6 +25,11 @@ Namespace Pap05.Framework.UI
             Return If(status = FwkConst.MyNumberLockStatus.Unlocked, FwkConst.LicenceFuncPermissionKbn.Permitted, FwkConst.LicenceFuncPermissionKbn.NotPermitted)
         End Function
 
+        ''' <summary>True when the program runs in a remote desktop session.</summary>
+        Public Function isRemote() As Boolean
+            Return System.Windows.Forms.SystemInformation.TerminalServerSession
+        End Function
+
         ''' <summary>True when the program runs as the suite's cloud edition (setting IsCloud).</summary>
         Public Function isCloud() As Boolean
             Dim setting As String = ConfigurationManager.AppSettings("IsCloud")

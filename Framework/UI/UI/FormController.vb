@@ -40,7 +40,7 @@ Namespace Pap05.Framework.UI
         End Sub
 
         ''' <summary>Shows form modally over owner, with owner's user context and holder; the child stays in the tree while open.</summary>
-        Public Function ShowDialog(ByVal form As Form, ByVal owner As FormBase, ByVal holder As DataHolder) As DialogResult
+        Public Function ShowDialog(ByVal form As Form, ByVal owner As FormBase, Optional ByVal holder As DataHolder = Nothing) As DialogResult
             Dim node As FormNode = Nothing
             Dim child As FormBase = TryCast(form, FormBase)
             If child IsNot Nothing Then

@@ -23,6 +23,7 @@ Namespace Pap05.Framework.UI
         Protected Friend WithEvents treBase As UltraTree
         Protected Friend WithEvents treBaseSplitter As Splitter
         Protected Friend WithEvents pnlBaseApp As JalnorexPanel
+        Protected Friend WithEvents JalnorexStatusBar1 As JalnorexStatusBar
 
         Private m_CurrentPage As TreePageBase2
         Private ReadOnly m_Pages As New Dictionary(Of String, TreePageBase2)
@@ -40,6 +41,7 @@ Namespace Pap05.Framework.UI
             Me.treBase = New UltraTree()
             Me.treBaseSplitter = New Splitter()
             Me.pnlBaseApp = New JalnorexPanel()
+            Me.JalnorexStatusBar1 = New JalnorexStatusBar() With {.Name = "JalnorexStatusBar1", .Dock = DockStyle.Bottom}
             Me.SuspendLayout()
             Me.pnlBaseUser1.Name = "pnlBaseUser1"
             Me.pnlBaseUser1.Dock = DockStyle.Top
@@ -74,6 +76,7 @@ Namespace Pap05.Framework.UI
             Me.Controls.Add(Me.pnlBaseTree)
             Me.Controls.Add(Me.pnlBaseUser2)
             Me.Controls.Add(Me.pnlBaseUser1)
+            Me.Controls.Add(Me.JalnorexStatusBar1)
             ' The header and the function bar keep the outer edges.
             Me.Controls.SetChildIndex(Me.uclBaseHeader, Me.Controls.Count - 1)
             Me.Controls.SetChildIndex(Me.uclBaseFunction, Me.Controls.Count - 1)
@@ -97,8 +100,8 @@ Namespace Pap05.Framework.UI
         ''' Adds the node key (text name) for the page class tab1 (tab2, tab3 are kept in its Tag) under the node
         ''' parentKey when isChild, else at the top; style and state give its check box.
         ''' </summary>
-        Protected Sub NodeAdd(ByVal key As String, ByVal name As String, ByVal tab1 As String, ByVal tab2 As String, ByVal tab3 As String, _
-                              ByVal style As NodeStyle?, ByVal state As CheckState, ByVal parentKey As String, ByVal isChild As Boolean)
+        Protected Sub NodeAdd(ByVal key As String, ByVal name As String, ByVal tab1 As String, Optional ByVal tab2 As String = Nothing, Optional ByVal tab3 As String = Nothing, _
+                              Optional ByVal style As NodeStyle? = Nothing, Optional ByVal state As CheckState = CheckState.Unchecked, Optional ByVal parentKey As String = Nothing, Optional ByVal isChild As Boolean = False)
             Dim parent As UltraTreeNode = If(isChild AndAlso Not String.IsNullOrEmpty(parentKey), treBase.GetNodeByKey(parentKey), Nothing)
             Dim nodes As TreeNodesCollection = If(parent Is Nothing, treBase.Nodes, parent.Nodes)
             Dim node As UltraTreeNode = nodes.Add(key, name)

@@ -17,6 +17,8 @@ Namespace Pap05.Framework.UI
             [Result]
             [Calculated]
             [Invalid]
+            [AllInput]
+            [Nothing]
             [OverWriteBox]
             [MustInput]
             [Active]

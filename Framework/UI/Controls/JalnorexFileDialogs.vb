@@ -1,0 +1,118 @@
+Imports System.Windows.Forms
+
+Namespace Pap05.Framework.UI
+
+    ''' <summary>The save dialog of the screens for users on a remote client (the standard dialog, owned by the active screen).</summary>
+    Public Class JalnorexSaveFileDialog
+        Implements IDisposable
+
+        Private ReadOnly m_Dialog As New SaveFileDialog()
+
+        Public Property DefaultExt As String
+            Get
+                Return m_Dialog.DefaultExt
+            End Get
+            Set(ByVal value As String)
+                m_Dialog.DefaultExt = value
+            End Set
+        End Property
+
+        Public Property FileName As String
+            Get
+                Return m_Dialog.FileName
+            End Get
+            Set(ByVal value As String)
+                m_Dialog.FileName = value
+            End Set
+        End Property
+
+        Public Property Filter As String
+            Get
+                Return m_Dialog.Filter
+            End Get
+            Set(ByVal value As String)
+                m_Dialog.Filter = value
+            End Set
+        End Property
+
+        Public Property InitialDirectory As String
+            Get
+                Return m_Dialog.InitialDirectory
+            End Get
+            Set(ByVal value As String)
+                m_Dialog.InitialDirectory = value
+            End Set
+        End Property
+
+        Public Property Title As String
+            Get
+                Return m_Dialog.Title
+            End Get
+            Set(ByVal value As String)
+                m_Dialog.Title = value
+            End Set
+        End Property
+
+        Public Function ShowDialog() As DialogResult
+            Return m_Dialog.ShowDialog(Form.ActiveForm)
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            m_Dialog.Dispose()
+        End Sub
+
+    End Class
+
+    ''' <summary>The open dialog of the screens for users on a remote client (the standard dialog, owned by the active screen).</summary>
+    Public Class JalnorexOpenFileDialog
+        Implements IDisposable
+
+        Private ReadOnly m_Dialog As New OpenFileDialog()
+
+        Public Property FileName As String
+            Get
+                Return m_Dialog.FileName
+            End Get
+            Set(ByVal value As String)
+                m_Dialog.FileName = value
+            End Set
+        End Property
+
+        Public Property Filter As String
+            Get
+                Return m_Dialog.Filter
+            End Get
+            Set(ByVal value As String)
+                m_Dialog.Filter = value
+            End Set
+        End Property
+
+        Public Property InitialDirectory As String
+            Get
+                Return m_Dialog.InitialDirectory
+            End Get
+            Set(ByVal value As String)
+                m_Dialog.InitialDirectory = value
+            End Set
+        End Property
+
+        Public Property Title As String
+            Get
+                Return m_Dialog.Title
+            End Get
+            Set(ByVal value As String)
+                m_Dialog.Title = value
+            End Set
+        End Property
+
+        Public Function ShowDialog() As DialogResult
+            Return m_Dialog.ShowDialog(Form.ActiveForm)
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            m_Dialog.Dispose()
+        End Sub
+
+    End Class
+
+End Namespace
