@@ -184,8 +184,10 @@ Namespace Pap05.Framework.Report.Engine
                 shtReportList(ColName, row).Value = info.FormName
                 shtReportList(ColUra, row).Value = info.ClassNameUra
                 Dim uses As Boolean() = {info.TeishutsuUse, info.JumenUse, info.Etc1Use, info.Etc2Use, info.HikaeUse, info.JimushoHikaeUse}
+                Dim saved As Decimal() = SavedBusu(info.ClassNameOmote)
                 For i As Integer = 0 To CopyKinds - 1
-                    shtReportList(ColFirstCopy + i, row).Value = If(uses(i), CObj(1D), Nothing)
+                    Dim copies As Object = If(saved IsNot Nothing, If(saved(i) > 0D, CObj(saved(i)), Nothing), If(uses(i), CObj(1D), Nothing))
+                    shtReportList(ColFirstCopy + i, row).Value = If(uses(i), copies, Nothing)
                     shtReportList(ColFirstCopy + i, row).CanActivate = uses(i)
                 Next
             Next
@@ -382,6 +384,40 @@ Namespace Pap05.Framework.Report.Engine
 #End Region
 
 #Region " Copies "
+
+        ''' <summary>The user's copies saved last (BusuSave) for this screen's forms: one file per screen in the user's settings folder.</summary>
+        Private ReadOnly Property BusuFile As String
+            Get
+                Dim folder As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Jalnorex", "PrintBusu")
+                Return System.IO.Path.Combine(folder, Me.FormID & ".txt")
+            End Get
+        End Property
+
+        ''' <summary>Keeps the copies of every listed form for the next time the screen lists it.</summary>
+        Public Sub BusuSave()
+            Dim lines As New List(Of String)
+            For row As Integer = 0 To shtReportList.MaxRows - 1
+                Dim copies As New List(Of String) From {CStr(shtReportList(ColKey, row).Value)}
+                For i As Integer = 0 To CopyKinds - 1
+                    copies.Add(Framework.Library.NullReplace.NDec(shtReportList(ColFirstCopy + i, row).Value).ToString(Globalization.CultureInfo.InvariantCulture))
+                Next
+                lines.Add(String.Join(vbTab, copies))
+            Next
+            System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(BusuFile))
+            System.IO.File.WriteAllLines(BusuFile, lines)
+        End Sub
+
+        ''' <summary>The copies saved for the form of className, or Nothing.</summary>
+        Private Function SavedBusu(ByVal className As String) As Decimal()
+            If Not System.IO.File.Exists(BusuFile) Then Return Nothing
+            For Each line As String In System.IO.File.ReadAllLines(BusuFile)
+                Dim parts As String() = line.Split(ControlChars.Tab)
+                If parts.Length = CopyKinds + 1 AndAlso parts(0) = className Then
+                    Return parts.Skip(1).Select(Function(p) Decimal.Parse(p, Globalization.CultureInfo.InvariantCulture)).ToArray()
+                End If
+            Next
+            Return Nothing
+        End Function
 
         Private Sub btnAllSelect_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAllSelect.Click
             For row As Integer = 0 To shtReportList.MaxRows - 1

@@ -97,10 +97,10 @@ Namespace Pap05.Framework.UI
         End Property
 
         ''' <summary>
-        ''' Adds the node key (text name) for the page class tab1 (tab2, tab3 are kept in its Tag) under the node
+        ''' Adds the node key (text name) for the page class tab1 (without tab1 a heading node; tab2, tab3 are kept in its Tag) under the node
         ''' parentKey when isChild, else at the top; style and state give its check box.
         ''' </summary>
-        Protected Sub NodeAdd(ByVal key As String, ByVal name As String, ByVal tab1 As String, Optional ByVal tab2 As String = Nothing, Optional ByVal tab3 As String = Nothing, _
+        Protected Sub NodeAdd(ByVal key As String, ByVal name As String, Optional ByVal tab1 As String = Nothing, Optional ByVal tab2 As String = Nothing, Optional ByVal tab3 As String = Nothing, _
                               Optional ByVal style As NodeStyle? = Nothing, Optional ByVal state As CheckState = CheckState.Unchecked, Optional ByVal parentKey As String = Nothing, Optional ByVal isChild As Boolean = False)
             Dim parent As UltraTreeNode = If(isChild AndAlso Not String.IsNullOrEmpty(parentKey), treBase.GetNodeByKey(parentKey), Nothing)
             Dim nodes As TreeNodesCollection = If(parent Is Nothing, treBase.Nodes, parent.Nodes)
