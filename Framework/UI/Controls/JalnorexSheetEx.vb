@@ -71,6 +71,16 @@ Namespace Pap05.Framework.UI
             Controller.SetDBValue(position, value)
         End Sub
 
+        ''' <summary>The cell's value; DBNull when the cell is empty.</summary>
+        Public Function GetNValue(ByVal position As Position) As Object
+            Return GetDBValue(position)
+        End Function
+
+        ''' <summary>Sets the cell's value; DBNull or Nothing empties it.</summary>
+        Public Sub SetNValue(ByVal position As Position, ByVal value As Object)
+            SetDBValue(position, value)
+        End Sub
+
         Friend Function OwnsKey(ByVal keyData As Keys) As Boolean Implements IOwnKeys.OwnsKey
             Return ShortCuts.Contains(keyData)
         End Function
