@@ -3,35 +3,50 @@ Imports System.Runtime.InteropServices
 
 Namespace Microsoft.Office.Interop.Excel
 
-    ''' <summary>The program's Excel: its open workbooks and the range last copied.</summary>
-    Public Class Application
+    ''' <summary>The program's Excel: its open workbooks (an interface, as in Excel's interop, made by ApplicationClass).</summary>
+    Public Interface Application
 
-        Public Sub New()
-            Workbooks = New Workbooks(Me)
-        End Sub
-
-        Public ReadOnly Property Workbooks As Workbooks
+        ReadOnly Property Workbooks As Workbooks
 
         ''' <summary>Whether Excel would ask before closing or deleting; nothing is ever asked here.</summary>
-        Public Property DisplayAlerts As Boolean = True
+        Property DisplayAlerts As Boolean
 
         ''' <summary>Whether Excel's window shows; there is no window here.</summary>
-        Public Property Visible As Boolean
+        Property Visible As Boolean
+
+        ''' <summary>Closes every workbook without saving.</summary>
+        Sub Quit()
+
+    End Interface
+
+    ''' <summary>The class that Excel.Application names (ProgID Excel.Application): the workbooks and the range last copied.</summary>
+    <ProgId("Excel.Application")>
+    Public Class ApplicationClass
+        Implements Application
+
+        Private ReadOnly _workbooks As WorkbookList
+
+        Public Sub New()
+            _workbooks = New WorkbookList(Me)
+        End Sub
+
+        Public ReadOnly Property Workbooks As Workbooks Implements Application.Workbooks
+            Get
+                Return _workbooks
+            End Get
+        End Property
+
+        Public Property DisplayAlerts As Boolean = True Implements Application.DisplayAlerts
+
+        Public Property Visible As Boolean Implements Application.Visible
 
         ''' <summary>The range that Range.Copy put on the clipboard, for Range.Insert.</summary>
         Friend Property CopiedRange As Range
 
-        ''' <summary>Closes every workbook without saving.</summary>
-        Public Sub Quit()
-            Workbooks.Close()
+        Public Sub Quit() Implements Application.Quit
+            _workbooks.Close()
         End Sub
 
-    End Class
-
-    ''' <summary>The class that Excel.Application names (ProgID Excel.Application).</summary>
-    <ProgId("Excel.Application")>
-    Public Class ApplicationClass
-        Inherits Application
     End Class
 
 End Namespace

@@ -3,41 +3,52 @@
 Namespace Microsoft.Office.Interop.Excel
 
     ''' <summary>An open workbook file.</summary>
-    Public Class Workbook
+    Public Interface Workbook
 
-        Private ReadOnly _application As Application
+        ''' <summary>The worksheets in their order in the workbook.</summary>
+        ReadOnly Property Sheets As Sheets
+
+        ''' <summary>Writes the workbook back to its file; a workbook opened read-only can't be.</summary>
+        Sub Save()
+
+        ''' <summary>Closes the workbook, saving it first when saveChanges is True.</summary>
+        Sub Close(Optional ByVal SaveChanges As Object = Nothing)
+
+    End Interface
+
+    Friend Class WorkbookFile
+        Implements Workbook
+
+        Private ReadOnly _application As ApplicationClass
         Private ReadOnly _readOnly As Boolean
         Friend ReadOnly Book As XLWorkbook
 
-        Friend Sub New(ByVal application As Application, ByVal fileName As String, ByVal isReadOnly As Boolean)
+        Friend Sub New(ByVal application As ApplicationClass, ByVal fileName As String, ByVal isReadOnly As Boolean)
             _application = application
             _readOnly = isReadOnly
             Book = New XLWorkbook(fileName)
         End Sub
 
-        Friend ReadOnly Property Application As Application
+        Friend ReadOnly Property Application As ApplicationClass
             Get
                 Return _application
             End Get
         End Property
 
-        ''' <summary>The worksheets in their order in the workbook.</summary>
-        Public ReadOnly Property Sheets As Sheets
+        Public ReadOnly Property Sheets As Sheets Implements Workbook.Sheets
             Get
                 Return New Sheets(Me)
             End Get
         End Property
 
-        ''' <summary>Writes the workbook back to its file; a workbook opened read-only can't be.</summary>
-        Public Sub Save()
+        Public Sub Save() Implements Workbook.Save
             If _readOnly Then Throw New InvalidOperationException("The workbook was opened read-only.")
             Book.Save()
         End Sub
 
-        ''' <summary>Closes the workbook, saving it first when saveChanges is True.</summary>
-        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
+        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing) Implements Workbook.Close
             If TypeOf SaveChanges Is Boolean AndAlso CBool(SaveChanges) Then Save()
-            _application.Workbooks.Remove(Me)
+            DirectCast(_application.Workbooks, WorkbookList).Remove(Me)
             Book.Dispose()
         End Sub
 
@@ -47,9 +58,9 @@ Namespace Microsoft.Office.Interop.Excel
     Public Class Sheets
         Implements IEnumerable
 
-        Private ReadOnly _workbook As Workbook
+        Private ReadOnly _workbook As WorkbookFile
 
-        Friend Sub New(ByVal workbook As Workbook)
+        Friend Sub New(ByVal workbook As WorkbookFile)
             _workbook = workbook
         End Sub
 

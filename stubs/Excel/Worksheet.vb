@@ -5,10 +5,10 @@ Namespace Microsoft.Office.Interop.Excel
     ''' <summary>A worksheet of an open workbook.</summary>
     Public Class Worksheet
 
-        Private ReadOnly _workbook As Workbook
+        Private ReadOnly _workbook As WorkbookFile
         Private ReadOnly _sheet As IXLWorksheet
 
-        Friend Sub New(ByVal workbook As Workbook, ByVal sheet As IXLWorksheet)
+        Friend Sub New(ByVal workbook As WorkbookFile, ByVal sheet As IXLWorksheet)
             _workbook = workbook
             _sheet = sheet
         End Sub
@@ -61,10 +61,10 @@ Namespace Microsoft.Office.Interop.Excel
     ''' <summary>A range of cells of a worksheet.</summary>
     Public Class Range
 
-        Private ReadOnly _application As Application
+        Private ReadOnly _application As ApplicationClass
         Private ReadOnly _range As IXLRange
 
-        Friend Sub New(ByVal application As Application, ByVal range As IXLRange)
+        Friend Sub New(ByVal application As ApplicationClass, ByVal range As IXLRange)
             _application = application
             _range = range
         End Sub
