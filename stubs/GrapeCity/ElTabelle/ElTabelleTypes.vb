@@ -46,6 +46,11 @@ Namespace GrapeCity.Win.ElTabelle
             Me.Row = row
         End Sub
 
+        ''' <summary>The first row of the record's column.</summary>
+        Public Sub New(mRow As Integer, column As Integer)
+            Me.New(mRow, column, 0)
+        End Sub
+
         Public Overrides Function Equals(obj As Object) As Boolean
             Dim p = TryCast(obj, MPosition)
             Return p IsNot Nothing AndAlso p.MRow = MRow AndAlso p.Column = Column AndAlso p.Row = Row
@@ -54,6 +59,14 @@ Namespace GrapeCity.Win.ElTabelle
         Public Overrides Function GetHashCode() As Integer
             Return (MRow * 256 + Row) * 256 Xor Column
         End Function
+
+        Public Shared Operator =(a As MPosition, b As MPosition) As Boolean
+            Return Object.Equals(a, b)
+        End Operator
+
+        Public Shared Operator <>(a As MPosition, b As MPosition) As Boolean
+            Return Not Object.Equals(a, b)
+        End Operator
     End Class
 
     ''' <summary>Block of cells from (LeftColumn, TopRow) to (RightColumn, BottomRow); also written "A1:C3".</summary>
@@ -169,6 +182,8 @@ Namespace GrapeCity.Win.ElTabelle
         <NonSerialized()> Public Font As Font
         Public BackColor As Color = Color.Empty
         Public ForeColor As Color = Color.Empty
+        Public DisabledBackColor As Color = Color.Empty
+        Public DisabledForeColor As Color = Color.Empty
         Public Editor As Editors.Editor
         Public Border As Borders
         Public BorderColor As Color
@@ -184,20 +199,22 @@ Namespace GrapeCity.Win.ElTabelle
         Public ReadOnly Property Position As Position
         Public ReadOnly Property Name As CellNotifyEvents
         Public Sub New(position As Position, name As CellNotifyEvents)
+            Me.New(position, name, EventArgs.Empty)
+        End Sub
+        ''' <summary>cellEvent: the arguments of the cell type's own event (a combo's DropOpenEventArgs, that a handler may cancel).</summary>
+        Public Sub New(position As Position, name As CellNotifyEvents, cellEvent As EventArgs)
             Me.Position = position
             Me.Name = name
+            Me.CellEvent = cellEvent
         End Sub
-        Public ReadOnly Property CellEvent As CellNotifyEvents
-            Get
-                Return Name
-            End Get
-        End Property
+        Public ReadOnly Property CellEvent As EventArgs
     End Class
 
     Public Class LeaveCellEventArgs
         Inherits System.ComponentModel.CancelEventArgs
         Public ReadOnly Property Position As Position
-        Public ReadOnly Property NewPosition As Position
+        ''' <summary>Where the active cell goes; a handler may send it elsewhere.</summary>
+        Public Property NewPosition As Position
         Public ReadOnly Property MoveStatus As MoveStatus
         Public Sub New(position As Position, newPosition As Position, moveStatus As MoveStatus)
             Me.Position = position
@@ -259,7 +276,8 @@ Namespace GrapeCity.Win.ElTabelle
     Public Class MLeaveCellEventArgs
         Inherits System.ComponentModel.CancelEventArgs
         Public ReadOnly Property Position As MPosition
-        Public ReadOnly Property NewPosition As MPosition
+        ''' <summary>Where the active cell goes; a handler may send it elsewhere.</summary>
+        Public Property NewPosition As MPosition
         Public ReadOnly Property MoveStatus As MoveStatus
         Public Sub New(position As MPosition, newPosition As MPosition, moveStatus As MoveStatus)
             Me.Position = position

@@ -271,9 +271,11 @@ Namespace GrapeCity.Win.ElTabelle
             RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(col, row), CellNotifyEvents.ValueChanged))
         End Sub
 
-        Protected Overrides Function OnLeavingCell(col As Integer, row As Integer, newCol As Integer, newRow As Integer, status As MoveStatus) As Boolean
+        Protected Overrides Function OnLeavingCell(col As Integer, row As Integer, ByRef newCol As Integer, ByRef newRow As Integer, status As MoveStatus) As Boolean
             Dim e As New LeaveCellEventArgs(New Position(col, row), New Position(newCol, newRow), status)
             RaiseEvent LeaveCell(Me, e)
+            newCol = e.NewPosition.Column
+            newRow = e.NewPosition.Row
             Return Not e.Cancel
         End Function
 
@@ -594,9 +596,11 @@ Namespace GrapeCity.Win.ElTabelle
             RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(col, row), CellNotifyEvents.ValueChanged))
         End Sub
 
-        Protected Overrides Function OnLeavingCell(col As Integer, row As Integer, newCol As Integer, newRow As Integer, status As MoveStatus) As Boolean
+        Protected Overrides Function OnLeavingCell(col As Integer, row As Integer, ByRef newCol As Integer, ByRef newRow As Integer, status As MoveStatus) As Boolean
             Dim e As New MLeaveCellEventArgs(ToMPosition(col, row), ToMPosition(newCol, newRow), status)
             RaiseEvent LeaveCell(Me, e)
+            newCol = e.NewPosition.Column
+            newRow = Flat(e.NewPosition)
             Return Not e.Cancel
         End Function
 
@@ -624,7 +628,7 @@ Namespace GrapeCity.Win.ElTabelle
     End Class
 
     ''' <summary>Workbook: holds sheets (as child controls) and shows the first; tabs to switch between them when ShowTabs.</summary>
-    Public Class WorkBook
+    Partial Public Class WorkBook
         Inherits Panel
 
         Public Property AllowTabsResize As Boolean

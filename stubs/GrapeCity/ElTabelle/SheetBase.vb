@@ -3,7 +3,7 @@
 Namespace GrapeCity.Win.ElTabelle
 
     ''' <summary>Cell of a sheet: value, cell type (Editor), lock and colours.</summary>
-    Public Class Cell
+    Partial Public Class Cell
         Private ReadOnly grid As SheetBase
         Private ReadOnly col As Integer
         Private ReadOnly rowIndex As Integer
@@ -420,7 +420,7 @@ Namespace GrapeCity.Win.ElTabelle
         Protected MustOverride Sub OnCellValueChanged(col As Integer, row As Integer)
 
         ''' <summary>Asks before the active cell moves; False keeps it where it is.</summary>
-        Protected MustOverride Function OnLeavingCell(col As Integer, row As Integer, newCol As Integer, newRow As Integer, status As MoveStatus) As Boolean
+        Protected MustOverride Function OnLeavingCell(col As Integer, row As Integer, ByRef newCol As Integer, ByRef newRow As Integer, status As MoveStatus) As Boolean
 
         Protected MustOverride Sub OnEnteredCell()
 
@@ -556,6 +556,8 @@ Namespace GrapeCity.Win.ElTabelle
             If Not CommitEdit() Then Return False
             If col = ActiveCol AndAlso row = ActiveRow Then Return True
             If Not OnLeavingCell(ActiveCol, ActiveRow, col, row, status) Then Return False
+            col = Math.Max(0, Math.Min(col, ColumnCount - 1))
+            row = Math.Max(0, Math.Min(row, RowCount - 1))
             ActiveCol = col
             ActiveRow = row
             EnsureVisible()
@@ -879,6 +881,7 @@ Namespace GrapeCity.Win.ElTabelle
         Private Sub PaintCell(g As Graphics, gridPen As Pen, c As Integer, r As Integer, rect As Rectangle)
             Dim d = DataAt(c, r, False)
             Dim back = If(d IsNot Nothing AndAlso d.BackColor <> Color.Empty, d.BackColor, If(rowList(r).BackColor <> Color.Empty, rowList(r).BackColor, BackColor))
+            If d IsNot Nothing AndAlso Not d.Enabled AndAlso d.DisabledBackColor <> Color.Empty Then back = d.DisabledBackColor
             Dim isActive = c = ActiveCol AndAlso r = ActiveRow
             If isActive AndAlso FocusBackColor <> Color.Empty AndAlso Focused Then back = FocusBackColor
             Using b As New SolidBrush(back)
@@ -886,7 +889,7 @@ Namespace GrapeCity.Win.ElTabelle
             End Using
             g.DrawRectangle(gridPen, rect)
             Dim editor = EffectiveEditor(c, r)
-            Dim fore = If(d IsNot Nothing AndAlso Not d.Enabled, SystemColors.GrayText, If(d IsNot Nothing AndAlso d.ForeColor <> Color.Empty, d.ForeColor, ForeColor))
+            Dim fore = If(d IsNot Nothing AndAlso Not d.Enabled, If(d.DisabledForeColor <> Color.Empty, d.DisabledForeColor, SystemColors.GrayText), If(d IsNot Nothing AndAlso d.ForeColor <> Color.Empty, d.ForeColor, ForeColor))
             Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis Or
                         If(editor.IsRightAligned OrElse columnList(c).AlignHorizontal.ToString() = "Right", TextFormatFlags.Right,
                            If(columnList(c).AlignHorizontal.ToString() = "Center", TextFormatFlags.HorizontalCenter, TextFormatFlags.Left))
