@@ -66,7 +66,7 @@ Partial Public Class frmHtsC06x09
 
         For i As Integer = 0 To Me.ShinkokushoInputData.HtsB07x01MeisaiData.M_HtsB07x01Meisai.Count - 1
             With Me.ShinkokushoInputData.HtsB07x01MeisaiData.M_HtsB07x01Meisai(i)
-                Call SetNValue(Me(i), .NJigyoNendoDateFrom)
+                Call SetNValue(Me.txtJigyoNendoFrom(i), .NJigyoNendoDateFrom)
                 Call SetNValue(Me.txtJigyoNendoTo(i), .NJigyoNendoDateTo)
             End With
         Next i
@@ -193,7 +193,7 @@ Partial Public Class frmHtsC06x09
     Private Sub GetDataB07x01Meisai()
         For i As Integer = 0 To Me.ShinkokushoInputData.HtsB07x01MeisaiData.M_HtsB07x01Meisai.Count - 1
             With Me.ShinkokushoInputData.HtsB07x01MeisaiData.M_HtsB07x01Meisai(i)
-                .NJigyoNendoDateFrom = GetNValue(Me(i))
+                .NJigyoNendoDateFrom = GetNValue(Me.txtJigyoNendoFrom(i))
                 .NJigyoNendoDateTo = GetNValue(Me.txtJigyoNendoTo(i))
             End With
         Next i
@@ -235,7 +235,7 @@ Partial Public Class frmHtsC06x09
 
         'エラーを初期化する
         For i As Integer = 0 To Me.ShinkokushoInputData.HtsB07x01MeisaiData.M_HtsB07x01Meisai.Count - 1
-            Me(i).ClearError()
+            Me.txtJigyoNendoFrom(i).ClearError()
             Me.txtJigyoNendoTo(i).ClearError()
         Next i
 

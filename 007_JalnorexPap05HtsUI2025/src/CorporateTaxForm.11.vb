@@ -200,7 +200,7 @@ Partial Public Class frmHtsC20
         Dim i As Integer
         ' Eight display slots, 0–7, are blanked before refilling. Slots left unmatched stay empty.
         For i = 0 To 7
-            Me(i).Text = ""
+            Me.txtKbn(i).Text = ""
             txtKuCode(i).Text = ""
             txtGetsusu(i).Text = ""
             txtJugyoinsu(i).Text = ""
@@ -218,7 +218,7 @@ Partial Public Class frmHtsC20
                     ' 1. The clear loop above covers only slots 0–7.
                     If .M_HtsC20JigyoshoMeisai(cnt).ShikuchosonCode = code Then
                         With .M_HtsC20JigyoshoMeisai(cnt)
-                            HtsCommon.SetNValue(Me(jugyosyoCnt), .NKuName)
+                            HtsCommon.SetNValue(Me.txtKbn(jugyosyoCnt), .NKuName)
                             HtsCommon.SetNValue(txtKuCode(jugyosyoCnt), .NKuCode)
                             HtsCommon.SetNValue(txtGetsusu(jugyosyoCnt), .NTsuki)
                             HtsCommon.SetNValue(txtJugyoinsu(jugyosyoCnt), .NJugyosha)

@@ -23,9 +23,9 @@ Partial Public Class frmHtsB06x02
     Friend WithEvents txtKojoGendoCalcChoseiForeignJigyoshoShotoku As JalnorexNumericEditor
     Friend WithEvents txtTokiHojinzeigaku As JalnorexNumericEditor
     Friend WithEvents dgdGenzan As GrapeCity.Win.ElTabelle.WorkBook
-    Friend WithEvents shtGensan As GrapeCity.Win.ElTabelle.Sheet
+    Friend WithEvents shtGensan As JalnorexSheetEx
     Friend WithEvents dgdKasan As GrapeCity.Win.ElTabelle.WorkBook
-    Friend WithEvents shtKasan As GrapeCity.Win.ElTabelle.Sheet
+    Friend WithEvents shtKasan As JalnorexSheetEx
     Friend WithEvents txtChihoSashihikiKojoForeignHojinZei As JalnorexNumericEditor
     Friend WithEvents txtChihoHojinzeiKojoGendogaku As JalnorexNumericEditor
     Friend WithEvents txtTokiKojoKingaku As JalnorexNumericEditor

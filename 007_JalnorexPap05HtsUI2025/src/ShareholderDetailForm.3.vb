@@ -90,7 +90,7 @@ Partial Public Class frmHtsB02
 
     Private Sub GetData(ByVal isPageSelect As Boolean)
         ' Nothing is copied back while IsSettingData returns True.
-        If IsSettingData() Then
+        If IsSettingData Then
             Exit Sub
         End If
 

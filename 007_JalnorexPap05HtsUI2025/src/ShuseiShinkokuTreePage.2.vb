@@ -259,7 +259,7 @@ Partial Public Class frmHtsB01Jiyo
         SaveData()
         ' PageSave uses CalcControl, while edits on the page use CalcBeppyo.
         Dim hts_calc As HtsB01CalcLogicGW = New HtsB01CalcLogicGW()
-        Dim res As HtsShinkokushoCalcResult = hts_calc.CalcControl(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(Me.ResultData))
+        Dim res As DataSet = hts_calc.CalcControl(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(Me.ResultData))
         HtsCommon.SetCalcData(res, Me.ResultData)
         ' This always returns False.
         Return False
@@ -442,7 +442,7 @@ Partial Public Class frmHtsB01Jiyo
         ' ShowData then shows the calculated results.
         SaveData()
         Dim hts_calc As HtsB01CalcLogicGW = New HtsB01CalcLogicGW()
-        Dim res As HtsShinkokushoCalcResult = hts_calc.CalcBeppyo(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(Me.ResultData))
+        Dim res As DataSet = hts_calc.CalcBeppyo(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(Me.ResultData))
         HtsCommon.SetCalcData(res, Me.ResultData)
         ShowData()
     End Sub

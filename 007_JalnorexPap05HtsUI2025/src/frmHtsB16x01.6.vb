@@ -149,7 +149,7 @@ Partial Public Class frmHtsB16x01
             ' Committing the open cell and validating here, before dataIndex takes the new bar
             ' value, makes the Validating handler check and store the edit against the column
             ' groups that were on screen before the scroll.
-            shtGenkaShokyaku.KeyAction(KeyAction.ExitCell)
+            shtGenkaShokyaku.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.ExitCell)
             Me.Validate()
 
             ' dataIndex follows the bar, so it is the group shown in the leftmost seven
@@ -329,7 +329,7 @@ Partial Public Class frmHtsB16x01
         Handles guiShurui.GuideClose
 
         Try
-            shtGenkaShokyaku.KeyAction(KeyAction.ExitCell)
+            shtGenkaShokyaku.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.ExitCell)
             ' The position is read after ExitCell. The code cell is this column, and the
             ' chosen name goes one column to the right.
             Dim leftOriginPosition As Position = shtGenkaShokyaku.ActivePosition
@@ -403,7 +403,7 @@ Partial Public Class frmHtsB16x01
         Handles guiKouzou.GuideClose
 
         Try
-            shtGenkaShokyaku.KeyAction(KeyAction.ExitCell)
+            shtGenkaShokyaku.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.ExitCell)
 
             Dim leftOriginPosition As Position = shtGenkaShokyaku.ActivePosition
             Dim guideResult = guiKouzouObserver.GetGuideCloseInfo(SelectData, IsOKClose)

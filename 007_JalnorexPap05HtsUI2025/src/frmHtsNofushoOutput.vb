@@ -126,7 +126,7 @@ Public Class frmHtsNofushoOutput
             prgDialog.Show()
 
             '全フォーム終了
-            If IsAllCloseFlag() = True Then
+            If IsAllCloseFlag = True Then
                 ' Returning here skips the save, but Finally still closes the dialog and releases
                 ' the lock.
                 Return

@@ -610,7 +610,7 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
             Dim businessLogic As New HtsChihoPrintSetBusinessLogicGW()
             ' tblHtsChihoBasicInfo is replaced by a fresh read from the service after the dialog;
             ' HtsNofushoOutputData receives it on the next PageBeforeSelect.
-            Dim ResultData As HtsChihoPrintSetData = businessLogic.GetData(Me.UserContext())
+            Dim ResultData As HtsChihoPrintSetData = businessLogic.GetData(Me.UserContext)
             'データの受け渡し（地方公共団体データ）
             tblHtsChihoBasicInfo = ResultData.HtsChihoBasicInfoData
         Catch ue As Exception
