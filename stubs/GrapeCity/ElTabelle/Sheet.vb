@@ -423,6 +423,10 @@ Namespace GrapeCity.Win.ElTabelle
 
         Public Property ViewMode As MViewMode
 
+        Public Sub New()
+            RowHeaders.RecordRows = Function() RowsPerRecord
+        End Sub
+
         Friend ReadOnly Property RowsPerRecord As Integer
             Get
                 Return Math.Max(1, _template.MaxRows)

@@ -225,7 +225,7 @@ Namespace GrapeCity.Win.ElTabelle
     End Class
 
     ''' <summary>Header (or footer) band of a sheet: its captions, shown when Visible.</summary>
-    Public Class HeaderBand
+    Partial Public Class HeaderBand
         Private ReadOnly captions As New Dictionary(Of Long, HeaderCell)
 
         Public Property Visible As Boolean

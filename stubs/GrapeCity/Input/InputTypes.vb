@@ -226,6 +226,11 @@ Namespace GrapeCity.Win.Input
         Public Sub New()
         End Sub
 
+        ''' <summary>Spin without a button of its own (the arrow keys step the value).</summary>
+        Public Sub New(value1 As Integer, increment As Integer, flag1 As Boolean, flag2 As Boolean)
+            Me.Increment = increment
+        End Sub
+
         Public Sub New(value1 As Integer, increment As Integer, flag1 As Boolean, flag2 As Boolean, position As ButtonPosition,
                        flag3 As Boolean, visible As Visibility, style As FlatStyle)
             Me.Increment = increment
@@ -241,6 +246,11 @@ Namespace GrapeCity.Win.Input
         Public Property ButtonSize As Integer
 
         Public Sub New()
+        End Sub
+
+        ''' <summary>Drop-down on that side whose button is not shown.</summary>
+        Public Sub New(position As ButtonPosition, flag As Boolean)
+            Me.ButtonPosition = position
         End Sub
 
         Public Sub New(position As ButtonPosition, flag As Boolean, visible As Visibility, style As FlatStyle)
