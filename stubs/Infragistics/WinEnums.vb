@@ -45,8 +45,8 @@ Namespace Infragistics.Win.Misc
 
     Public Enum GroupBoxBorderStyle
         [None] = 0
-        [Etched] = 1
-        [RectangularSolid] = 2
+        [RectangularSolid] = 1
+        [Etched] = 2
     End Enum
 
     Public Enum GroupBoxViewStyle
@@ -58,9 +58,9 @@ End Namespace
 Namespace Infragistics.Win.UltraWinTree
 
     Public Enum NodeStyle
-        [CheckBox] = 0
+        [Standard] = 0
         [Default] = 1
-        [Standard] = 2
+        [CheckBox] = 2
     End Enum
 
     Public Enum SelectType

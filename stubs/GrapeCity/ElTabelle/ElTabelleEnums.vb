@@ -4,201 +4,203 @@
 Namespace GrapeCity.Win.ElTabelle
 
     Public Enum KeyAction
-        [Escape] = 0
-        [ColumnHome] = 1
-        [Next] = 2
-        [Priv] = 3
-        [MoveToPreviousCell] = 4
-        [MoveToNextCell] = 5
-        [CellClear] = 6
-        [Right] = 7
-        [Left] = 8
-        [ShiftTab] = 9
-        [Tab] = 10
-        [EndEdit] = 11
-        [StartEdit] = 12
-        [NextColumnWrap] = 13
-        [PreviousColumnWrap] = 14
-        [PreviousRowWrap] = 15
-        [NextRowWrap] = 16
-        [StopEdit] = 17
-        [CellDown] = 18
-        [CellUp] = 19
-        [ExitCellEdit] = 20
-        [NextCell] = 21
-        [LeaveCell] = 22
-        [CancelCurrentCell] = 23
-        [ExitCell] = 24
-        [MoveUp] = 25
-        [MoveDown] = 26
-        [GoToActiveCell] = 27
-        [CurrentCell] = 28
-        [CancelEditing] = 29
-        [InsertRow] = 30
-        [EnterKey] = 31
-        [VerticalNext] = 32
-        [VerticalPrevious] = 33
-        [CellSelect] = 34
-        [Enter] = 35
-        [UndoEnter] = 36
-        [PreviousCell] = 37
-        [AddRow] = 38
-        [ActiveCellPrev] = 39
-        [ControlEnd] = 40
-        [EditMoveFocus] = 41
-        [EnterCell] = 42
-        [LeaveControl] = 43
-        [Cancel] = 44
-        [RangeScrollLastColumn] = 45
-        [TabRight] = 46
-        [TabLeft] = 47
-        [ExitEdit] = 48
-        [MoveNext] = 49
-        [MovePrevious] = 50
-        [ReselectCell] = 51
-        [MoveLeft] = 52
-        [MoveRight] = 53
-        [ClearCell] = 54
-        [PrevCharacter] = 55
-        [NextCharacter] = 56
-        [PrevCell] = 57
-        [CursorMoveUp] = 58
-        [CursorMoveDown] = 59
-        [ColumnFirst] = 60
-        [RecalcAll] = 61
-        [ToggleDropDown] = 62
-        [NextRow] = 63
-        [PreviousColumn] = 64
-        [SelectNone] = 65
-        [PreviousRow] = 66
-        [FirstRow] = 67
-        [CtrlHome] = 68
-        [LastCell] = 69
-        [RightCell] = 70
-        [LeftCell] = 71
-        [UpCell] = 72
-        [DownCell] = 73
-        [CancelCurrentMode] = 74
-        [ColumnLastCell] = 75
-        [CommitEditing] = 76
-        [SelectNextSheet] = 77
-        [SelectLastCellInPreviousRow] = 78
-        [ChangeLastEdit] = 79
-        [CancelMode] = 80
-        [EndEditMode] = 81
-        [NextCellNoSelect] = 82
-        [PrevCellNoSelect] = 83
-        [CellEditEndMoveDown] = 84
+        [Right] = 0
+        [Left] = 1
+        [ShiftTab] = 2
+        [Tab] = 3
+        [EndEdit] = 4
+        [EnterCell] = 5
+        [RightCell] = 6
+        [LeftCell] = 7
+        [UpCell] = 8
+        [DownCell] = 9
+        [CancelCurrentMode] = 10
+        [ColumnLastCell] = 11
+        [ToggleDropDown] = 12
+        [NextCell] = 13
+        [NextRow] = 14
+        [PreviousCell] = 15
+        [PreviousColumn] = 16
+        [LeaveCell] = 17
+        [StopEdit] = 18
+        [ActiveCellNextTab] = 19
+        [LastCell] = 20
+        [VerticalNext] = 21
+        [VerticalPrevious] = 22
+        [CellEditEndMoveDown] = 23
+        [PrevCell] = 24
+        [SelectNextSheet] = 25
+        [SelectLastCellInPreviousRow] = 26
+        [ActiveCellPrev] = 27
+        [CursorMoveUp] = 28
+        [CursorMoveDown] = 29
+        [RecalcAll] = 30
+        [ColumnFirst] = 31
+        [CellDown] = 32
+        [CellUp] = 33
+        [EditMoveFocus] = 34
+        [MoveNext] = 35
+        [MovePrevious] = 36
+        [PrevCharacter] = 37
+        [NextCharacter] = 38
+        [InsertRow] = 39
+        [StartEdit] = 40
+        [EndEditMode] = 41
+        [CellSelect] = 42
+        [CancelEdit] = 43
+        [ControlEnd] = 44
+        [FirstRow] = 45
+        [CommitEditing] = 46
+        [CurrentCell] = 47
+        [AddRow] = 48
+        [LeaveControl] = 49
+        [CancelEditing] = 50
+        [MoveUp] = 51
+        [MoveDown] = 52
+        [NextCellNoSelect] = 53
+        [PrevCellNoSelect] = 54
+        [Escape] = 55
+        [SelectNone] = 56
+        [PreviousRow] = 57
+        [ExitCell] = 58
+        [CancelCurrentCell] = 59
+        [MoveLeft] = 60
+        [MoveRight] = 61
+        [Cancel] = 62
+        [ExitCellEdit] = 63
+        [ReselectCell] = 64
+        [ShiftEnter] = 65
+        [Enter] = 66
+        [Insert] = 67
+        [TabRight] = 68
+        [TabLeft] = 69
+        [MoveToPreviousCell] = 70
+        [MoveToNextCell] = 71
+        [EnterKey] = 72
+        [CtrlHome] = 73
+        [CellClear] = 74
+        [UndoEnter] = 75
+        [ColumnHome] = 76
+        [NextColumnWrap] = 77
+        [PreviousColumnWrap] = 78
+        [PreviousRowWrap] = 79
+        [NextRowWrap] = 80
+        [RangeScrollLastColumn] = 81
+        [GoToActiveCell] = 82
+        [CancelMode] = 83
+        [ExitEdit] = 84
         [FieldEnter] = 85
-        [CancelEdit] = 86
-        [ActiveCellNextTab] = 87
-        [ShiftEnter] = 88
-        [Insert] = 89
+        [Next] = 86
+        [Priv] = 87
+        [ChangeLastEdit] = 88
+        [ClearCell] = 89
         [BackSpace] = 90
-        [ShiftEnterAction] = 91
-        [EnterAction] = 92
-        [DeleteLineAction] = 93
-        [PreviousCellWithWrap] = 94
-        [NextCellWithWrap] = 95
-        [Up] = 96
-        [Down] = 97
-        [ClearSelect] = 98
-        [TabOut] = 99
-        [MoveLast] = 100
-        [MovePrev] = 101
-        [ToggleInsertMode] = 102
-        [PrevCol] = 103
-        [NextCol] = 104
+        [PreviousCellWithWrap] = 91
+        [NextCellWithWrap] = 92
+        [Up] = 93
+        [Down] = 94
+        [ClearSelect] = 95
+        [TabOut] = 96
+        [ShiftEnterAction] = 97
+        [EnterAction] = 98
+        [DeleteLineAction] = 99
+        [PrevCol] = 100
+        [NextCol] = 101
+        [MoveLast] = 102
+        [MovePrev] = 103
+        [ToggleInsertMode] = 104
+        [NormalEnter] = 105
     End Enum
 
     Public Enum MoveStatus
         [MouseClick] = 0
         [PrevCell] = 1
         [NextCell] = 2
-        [HorizontalWrap] = 3
-        [HorizontalWrapReverse] = 4
-        [MoveStatusMouseClick] = 5
-        [MoveStatusPrevCell] = 6
-        [MoveStatusNextCell] = 7
-        [MoveToPrevious] = 8
-        [MoveToNext] = 9
-        [Prev] = 10
-        [Next] = 11
-        [PreviousCell] = 12
-        [BackTab] = 13
-        [Tab] = 14
-        [ClickMove] = 15
-        [PreviousMove] = 16
-        [NextMove] = 17
-        [Click] = 18
-        [Mouse] = 19
-        [ShiftTab] = 20
-        [ByMouse] = 21
-        [ByShiftTabOrShiftEnter] = 22
-        [ByTabOrEnter] = 23
+        [Mouse] = 3
+        [ShiftTab] = 4
+        [Tab] = 5
+        [ClickMove] = 6
+        [PreviousMove] = 7
+        [NextMove] = 8
+        [MoveToPrevious] = 9
+        [MoveToNext] = 10
+        [PreviousCell] = 11
+        [BackTab] = 12
+        [Click] = 13
+        [Prev] = 14
+        [MoveStatusMouseClick] = 15
+        [MoveStatusPrevCell] = 16
+        [MoveStatusNextCell] = 17
+        [ByMouse] = 18
+        [ByShiftTabOrShiftEnter] = 19
+        [ByTabOrEnter] = 20
+        [Next] = 21
+        [HorizontalWrap] = 22
+        [HorizontalWrapReverse] = 23
     End Enum
 
     Public Enum DataTransferMode
-        [All] = 0
-        [Values] = 1
+        [InsRowCol] = 0
+        [All] = 1
         [Value] = 2
-        [InsRowCol] = 3
-        [RangeInfo] = 4
-        [StyleInfo] = 5
-        [Cells] = 6
-        [Formula] = 7
-        [Text] = 8
-        [DataOnly] = 9
-        [FormattingOnly] = 10
-        [Data] = 11
-        [Cell] = 12
-        [CellContents] = 13
-        [InsertRowsWithBorders] = 14
-        [CellBlock] = 15
-        [Entry] = 16
-        [Everything] = 17
-        [Format] = 18
-        [Move] = 19
-        [Formulas] = 20
-        [Formats] = 21
-        [FormatOnly] = 22
-        [BlockSize] = 23
-        [ValuesAndFormulas] = 24
-        [CopyPaste] = 25
-        [Formatted] = 26
-        [ValuesAndFormats] = 27
+        [ValuesAndFormulas] = 3
+        [ValuesAndFormats] = 4
+        [Formatted] = 5
+        [Values] = 6
+        [Formats] = 7
+        [Formula] = 8
+        [Move] = 9
+        [Format] = 10
+        [Entry] = 11
+        [Cells] = 12
+        [Formulas] = 13
+        [Everything] = 14
+        [BlockSize] = 15
+        [DataOnly] = 16
+        [CellBlock] = 17
+        [FormattingOnly] = 18
+        [Cell] = 19
+        [CellContents] = 20
+        [Data] = 21
+        [Text] = 22
+        [InsertRowsWithBorders] = 23
+        [CopyPaste] = 24
+        [FormatOnly] = 25
+        [RangeInfo] = 26
+        [StyleInfo] = 27
     End Enum
 
     Public Enum MKeyAction
-        [GotoLastData] = 0
-        [PreviousRow] = 1
-        [PreviousCellBySpreadSheetCompatibility] = 2
-        [NextRow] = 3
-        [NextCellBySpreadSheetCompatibility] = 4
-        [CellContentsClear] = 5
-        [LeaveCell] = 6
-        [NextCell] = 7
-        [PrevCell] = 8
-        [Cancel] = 9
-        [ComplementCurrent] = 10
-        [CancelEdit] = 11
-        [LeftCell] = 12
-        [RightCellOrFirstNextRow] = 13
-        [Right] = 14
-        [Enter] = 15
-        [EditMoveFocus] = 16
-        [LastColumn] = 17
-        [EndEdit] = 18
-        [MoveNextRow] = 19
-        [MovePreviousRow] = 20
-        [ChangeLastEdit] = 21
-        [Up] = 22
-        [Down] = 23
-        [PrevColumn] = 24
-        [MRowDown] = 25
+        [PreviousRow] = 0
+        [PreviousCellBySpreadSheetCompatibility] = 1
+        [NextRow] = 2
+        [NextCellBySpreadSheetCompatibility] = 3
+        [CellContentsClear] = 4
+        [Enter] = 5
+        [PrevColumn] = 6
+        [ComplementCurrent] = 7
+        [MRowDown] = 8
+        [EditMoveFocus] = 9
+        [EndEdit] = 10
+        [MoveNextRow] = 11
+        [MovePreviousRow] = 12
+        [LastColumn] = 13
+        [CancelEdit] = 14
+        [LeftCell] = 15
+        [RightCellOrFirstNextRow] = 16
+        [LeaveCell] = 17
+        [Right] = 18
+        [Up] = 19
+        [Down] = 20
+        [GotoLastData] = 21
+        [NextCell] = 22
+        [PrevCell] = 23
+        [Cancel] = 24
+        [ChangeLastEdit] = 25
         [PreviousCellWithWrap] = 26
         [NextCellWithWrap] = 27
         [TabOut] = 28
+        [obsoleteEnterWraped] = 29
     End Enum
 
     Public Enum CellNotifyEvents
@@ -206,37 +208,37 @@ Namespace GrapeCity.Win.ElTabelle
         [CloseUp] = 1
         [Query] = 2
         [Change] = 3
-        [CellContentsCheckOnChanged] = 4
+        [ValueChanged] = 4
         [TextChanged] = 5
-        [EndEdit] = 6
-        [DataChanged] = 7
-        [CellValidated] = 8
-        [BeginEdit] = 9
+        [EditorGotFoucs] = 6
+        [EditorLostFoucs] = 7
+        [ActiveCellChanged] = 8
+        [CheckBoxChanged] = 9
         [MouseClick] = 10
         [LeaveCell] = 11
-        [SetData] = 12
-        [CellValueChanged] = 13
-        [CurrentCellChanged] = 14
-        [EditModeOff] = 15
-        [DropOpen] = 16
-        [Enter] = 17
-        [Validating] = 18
-        [EditControlDropDown] = 19
-        [EditControlCloseUp] = 20
-        [ActiveCellChanged] = 21
-        [AfterCellEdit] = 22
-        [ValueChanged] = 23
-        [LostFocus] = 24
-        [DropDownOpened] = 25
-        [DropDownClosed] = 26
-        [CheckChanged] = 27
-        [EditorGotFoucs] = 28
-        [EditorLostFoucs] = 29
-        [CheckBoxChanged] = 30
-        [EnterCell] = 31
-        [CloseEditor] = 32
-        [EraseContents] = 33
-        [PasteContents] = 34
+        [CellContentsCheckOnChanged] = 12
+        [DropOpen] = 13
+        [Enter] = 14
+        [Validating] = 15
+        [DataChanged] = 16
+        [CellValidated] = 17
+        [LostFocus] = 18
+        [EraseContents] = 19
+        [PasteContents] = 20
+        [EnterCell] = 21
+        [CloseEditor] = 22
+        [DropDownOpened] = 23
+        [DropDownClosed] = 24
+        [CheckChanged] = 25
+        [SetData] = 26
+        [EditControlDropDown] = 27
+        [EditControlCloseUp] = 28
+        [AfterCellEdit] = 29
+        [CellValueChanged] = 30
+        [EndEdit] = 31
+        [CurrentCellChanged] = 32
+        [EditModeOff] = 33
+        [BeginEdit] = 34
         [SelectionChanged] = 35
         [TextInput] = 36
         [EnterEditMode] = 37
@@ -245,73 +247,76 @@ Namespace GrapeCity.Win.ElTabelle
 
     Public Enum EditType
         [None] = 0
-        [StringEdit] = 1
-        [KeyAndMouse] = 2
-        [Logical] = 3
-        [MultiCell] = 4
-        [Drop] = 5
-        [SingleCell] = 6
-        [Select] = 7
-        [User1] = 8
-        [ReadOnly] = 9
-        [EditOnInput] = 10
-        [GridEdit] = 11
-        [ComboBox] = 12
-        [ImageEditor] = 13
-        [Editor] = 14
-        [AdvancedClear] = 15
-        [LinesCells] = 16
-        [Protected] = 17
-        [Overwrite] = 18
+        [ReadOnly] = 1
+        [EditOnInput] = 2
+        [LinesCells] = 3
+        [Editor] = 4
+        [AdvancedClear] = 5
+        [ComboBox] = 6
+        [GridEdit] = 7
+        [Drop] = 8
+        [Protected] = 9
+        [Overwrite] = 10
+        [KeyAndMouse] = 11
+        [User1] = 12
+        [StringEdit] = 13
+        [MultiCell] = 14
+        [SingleCell] = 15
+        [ImageEditor] = 16
+        [Select] = 17
+        [Logical] = 18
         [OLE] = 19
+        [obsoleteReadOnly] = 20
+        [obsoleteEditOnly] = 21
+        [SimpleEditAppend] = 22
     End Enum
 
     Public Enum DirectionMode
-        [NoneDirection] = 0
-        [None] = 1
+        [None] = 0
+        [NoneDirection] = 1
     End Enum
 
     Public Enum BorderLineStyle
-        [ThinSolid] = 0
-        [Hair] = 1
+        [Hair] = 0
+        [Dash] = 1
         [Thin] = 2
-        [Solid] = 3
-        [Empty] = 4
-        [Double] = 5
-        [Dotted] = 6
-        [Dash] = 7
-        [Thick] = 8
+        [Thick] = 3
+        [Double] = 4
+        [Dotted] = 5
+        [Solid] = 6
+        [Empty] = 7
+        [ThinSolid] = 8
     End Enum
 
     Public Enum RangeStyle
-        [Values] = 0
-        [Plugins] = 1
-        [Standard] = 2
-        [Cells] = 3
-        [Style] = 4
-        [Sheet] = 5
-        [NoFill] = 6
-        [ColumnHeader] = 7
+        [NoFill] = 0
+        [Standard] = 1
+        [ColumnHeader] = 2
+        [Sheet] = 3
+        [Cells] = 4
+        [Values] = 5
+        [Plugins] = 6
+        [Style] = 7
     End Enum
 
     Public Enum Borders
-        [All] = 0
+        [AllBorder] = 0
         [Horizontal] = 1
-        [Bottom] = 2
-        [AllBorder] = 3
-        [DiagonalDown] = 4
+        [DiagonalDown] = 2
+        [Bottom] = 3
+        [All] = 4
     End Enum
 
     Public Enum ScrollOnThumbTrack
-        [None] = 0
-        [HorizontalAndVertical] = 1
-        [Both] = 2
+        [Both] = 0
+        [None] = 1
+        [HorizontalAndVertical] = 2
     End Enum
 
     Public Enum TabStyle
-        [Single] = 0
-        [Office2007] = 1
-        [None] = 2
+        [None] = 0
+        [Single] = 1
+        [Office2007] = 2
     End Enum
 
     Public Enum SortOrder
@@ -320,33 +325,33 @@ Namespace GrapeCity.Win.ElTabelle
     End Enum
 
     Public Enum SelectableArea
-        [AllCell] = 0
-        [Cell] = 1
+        [Cell] = 0
+        [AllCell] = 1
         [None] = 2
     End Enum
 
     Public Enum SelectionType
-        [Cell] = 0
-        [MultipleRange] = 1
-        [Range] = 2
+        [Range] = 0
+        [Cell] = 1
+        [MultipleRange] = 2
     End Enum
 
     Public Enum MViewMode
-        [Page] = 0
-        [Free] = 1
+        [Free] = 0
+        [Page] = 1
     End Enum
 
     Public Enum UIAction
         [Copy] = 0
-        [SelectRange] = 1
-        [RangeSelect] = 2
+        [RangeSelect] = 1
+        [SelectRange] = 2
     End Enum
 
     Public Enum BlocksType
-        [CellRanges] = 0
-        [Row] = 1
+        [Row] = 0
+        [SelectBlocks] = 1
         [Selection] = 2
-        [SelectBlocks] = 3
+        [CellRanges] = 3
     End Enum
 
     Public Enum GridLineStyle
@@ -371,8 +376,8 @@ Namespace GrapeCity.Win.ElTabelle
     End Enum
 
     Public Enum CellInfo
-        [ColorAndPattern] = 0
-        [BackColor] = 1
+        [BackColor] = 0
+        [ColorAndPattern] = 1
     End Enum
 
     Public Enum AlignHorizontal
