@@ -41,9 +41,9 @@ Namespace Pap05.Framework.UI
 
         ''' <summary>The row the user picked.</summary>
         Public Class GuideRowData
-            Public Property Code As Object
+            Public Property Code As String
             Public Property Name As String = String.Empty
-            Public Property NarrowCode As Object
+            Public Property NarrowCode As String
             Public Property NarrowName As String = String.Empty
         End Class
 
@@ -97,7 +97,7 @@ Namespace Pap05.Framework.UI
                     Dim item As New ListViewItem(Column(row, "Code"))
                     item.SubItems.Add(Column(row, "Name"))
                     If IsViewConnect Then item.SubItems.Add(Column(row, "NarrowName"))
-                    item.Tag = New GuideRowData With {.Code = Value(row, "Code"), .Name = Column(row, "Name"), .NarrowCode = Value(row, "NarrowCode"), .NarrowName = Column(row, "NarrowName")}
+                    item.Tag = New GuideRowData With {.Code = CStr(Value(row, "Code")), .Name = Column(row, "Name"), .NarrowCode = CStr(Value(row, "NarrowCode")), .NarrowName = Column(row, "NarrowName")}
                     m_List.Items.Add(item)
                 Next
             End If
