@@ -15,6 +15,9 @@ Namespace Infragistics.Win.Misc
         Public Property HotTrackAppearance As AppearanceBase
         Public Property ImageTransparentColor As Color
 
+        ''' <summary>Space kept between the border and the text: Width on the left and right, Height above and below.</summary>
+        Public Shadows Property Padding As Size
+
         Public Sub New()
             TabStop = False
         End Sub
@@ -28,7 +31,8 @@ Namespace Infragistics.Win.Misc
             End If
             Dim img = TryCast(Appearance.ImageBackground, Image)
             If img IsNot Nothing Then e.Graphics.DrawImage(img, ClientRectangle)
-            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, PaintForeColor(), Appearance.TextFlags())
+            Dim textArea = Rectangle.Inflate(ClientRectangle, -Padding.Width, -Padding.Height)
+            TextRenderer.DrawText(e.Graphics, Text, Font, textArea, PaintForeColor(), Appearance.TextFlags())
             Dim border = If(Appearance.BorderColor <> Color.Empty, Appearance.BorderColor, SystemColors.ControlDark)
             If BorderStyleOuter = UIElementBorderStyle.Solid OrElse BorderStyleInner = UIElementBorderStyle.Solid Then
                 ControlPaint.DrawBorder(e.Graphics, ClientRectangle, border, ButtonBorderStyle.Solid)
