@@ -137,8 +137,8 @@ Partial Public Class frmHtsSaigaiEkikin
     ''' <returns></returns>
     ''' <remarks></remarks>
     Protected Overrides Function PageSave() As Boolean
-        MyBase.GetData(True)
-        MyBase.CalcControl()
+        Me.GetData(True)
+        Me.CalcControl()
     End Function
     ''' <summary>
     ''' ダイアログキー処理
