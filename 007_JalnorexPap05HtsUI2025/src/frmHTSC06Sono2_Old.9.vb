@@ -263,15 +263,15 @@ Partial Public Class frmHtsC06Sono2_Old
         ' calculation there alone.
         If Trim(cboToDoFuKen.Text) = Syuto Then
             '貴社計算欄の設定
-            SetEnable(txtTokyoSpecialKazeiGaku, True, UIUtil.TextState.ResultCalc)
-            SetEnable(txtTokyoSpecialKazeiZei, True, UIUtil.TextState.ResultCalc)
-            SetEnable(txtTokyoshichosonKazeiGaku, True, UIUtil.TextState.ResultCalc)
-            SetEnable(txtTokyoshichosonlKazeiZei, True, UIUtil.TextState.ResultCalc)
+            UIUtil.SetEnable(txtTokyoSpecialKazeiGaku, True, UIUtil.TextState.ResultCalc)
+            UIUtil.SetEnable(txtTokyoSpecialKazeiZei, True, UIUtil.TextState.ResultCalc)
+            UIUtil.SetEnable(txtTokyoshichosonKazeiGaku, True, UIUtil.TextState.ResultCalc)
+            UIUtil.SetEnable(txtTokyoshichosonlKazeiZei, True, UIUtil.TextState.ResultCalc)
         Else
-            SetEnable(txtTokyoSpecialKazeiGaku, False, UIUtil.TextState.Normal)
-            SetEnable(txtTokyoSpecialKazeiZei, False, UIUtil.TextState.Normal)
-            SetEnable(txtTokyoshichosonKazeiGaku, False, UIUtil.TextState.Normal)
-            SetEnable(txtTokyoshichosonlKazeiZei, False, UIUtil.TextState.Normal)
+            UIUtil.SetEnable(txtTokyoSpecialKazeiGaku, False, UIUtil.TextState.Normal)
+            UIUtil.SetEnable(txtTokyoSpecialKazeiZei, False, UIUtil.TextState.Normal)
+            UIUtil.SetEnable(txtTokyoshichosonKazeiGaku, False, UIUtil.TextState.Normal)
+            UIUtil.SetEnable(txtTokyoshichosonlKazeiZei, False, UIUtil.TextState.Normal)
             ' The values are cleared after disabling so a figure entered while Tokyo was selected
             ' does not stay on the form for another prefecture.
             SetNValue(txtTokyoSpecialKazeiGaku, DBNull.Value)
@@ -290,9 +290,9 @@ Partial Public Class frmHtsC06Sono2_Old
         SetNValue(txtHojinZeiwariRitsu, DBNull.Value)
         '貴社計算欄の設定
         If Trim(cboToDoFuKen.Text) = Syuto Then
-            SetEnable(txtHojinZeiwariRitsu, True, UIUtil.TextState.ResultCalc)
+            UIUtil.SetEnable(txtHojinZeiwariRitsu, True, UIUtil.TextState.ResultCalc)
         Else
-            SetEnable(txtHojinZeiwariRitsu, True, UIUtil.TextState.ResultDeemSet)
+            UIUtil.SetEnable(txtHojinZeiwariRitsu, True, UIUtil.TextState.ResultDeemSet)
         End If
     End Sub
 
@@ -305,15 +305,15 @@ Partial Public Class frmHtsC06Sono2_Old
         SetNValue(txtTokyoshichosonlKazeiRitsu, DBNull.Value)
         '貴社計算欄の設定
         If Trim(cboToDoFuKen.Text) = Syuto Then
-            SetEnable(txtTokyoSpecialKazeiRitsu, True, UIUtil.TextState.ResultDeemSet)
-            SetEnable(txtTokyoshichosonlKazeiRitsu, True, UIUtil.TextState.ResultDeemSet)
+            UIUtil.SetEnable(txtTokyoSpecialKazeiRitsu, True, UIUtil.TextState.ResultDeemSet)
+            UIUtil.SetEnable(txtTokyoshichosonlKazeiRitsu, True, UIUtil.TextState.ResultDeemSet)
         Else
             ' For each field the enabling call is followed by a disabling one, so both rate fields
             ' end disabled in the Normal state.
-            SetEnable(txtTokyoSpecialKazeiRitsu, True, UIUtil.TextState.Normal)
-            SetEnable(txtTokyoSpecialKazeiRitsu, False, UIUtil.TextState.Normal)
-            SetEnable(txtTokyoshichosonlKazeiRitsu, True, UIUtil.TextState.Normal)
-            SetEnable(txtTokyoshichosonlKazeiRitsu, False, UIUtil.TextState.Normal)
+            UIUtil.SetEnable(txtTokyoSpecialKazeiRitsu, True, UIUtil.TextState.Normal)
+            UIUtil.SetEnable(txtTokyoSpecialKazeiRitsu, False, UIUtil.TextState.Normal)
+            UIUtil.SetEnable(txtTokyoshichosonlKazeiRitsu, True, UIUtil.TextState.Normal)
+            UIUtil.SetEnable(txtTokyoshichosonlKazeiRitsu, False, UIUtil.TextState.Normal)
         End If
     End Sub
 

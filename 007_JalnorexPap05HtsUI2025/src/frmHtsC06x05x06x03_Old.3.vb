@@ -133,13 +133,13 @@ Partial Public Class frmHtsC06x05x06x03_Old
 
             ' Gas-supply rows 1 and 2 follow SetEnable. Rows 3, 4 and the No labels are
             ' disabled on every page entry.
-            SetEnable(Me.lblHikazeiGasKyokyugyoGaku1)
-            SetEnable(Me.lblHikazeiGasKyokyugyoGaku2)
+            UIUtil.SetEnable(Me.lblHikazeiGasKyokyugyoGaku1)
+            UIUtil.SetEnable(Me.lblHikazeiGasKyokyugyoGaku2)
             Me.lblHikazeiGasKyokyugyoGaku3.Enabled = False
             Me.lblHikazeiGasKyokyugyoGaku4.Enabled = False
             Me.lblHikazeiGasKyokyugyoGakuNo.Enabled = False
-            SetEnable(Me.lblHikazeiGasKyokyugyoJyugyoshasu1)
-            SetEnable(Me.lblHikazeiGasKyokyugyoJyugyoshasu2)
+            UIUtil.SetEnable(Me.lblHikazeiGasKyokyugyoJyugyoshasu1)
+            UIUtil.SetEnable(Me.lblHikazeiGasKyokyugyoJyugyoshasu2)
             Me.lblHikazeiGasKyokyugyoJyugyoshasuNo.Enabled = False
 
             'フォーカスセット

@@ -529,7 +529,7 @@ Public Class frmHtsChiho
             txtBunkatsuKijunTani2.DBValue = TblHtsBasicInfo.M_HtsBasicInfo(0).NBunkatsuKijunTani2
 
             '外形標準課税対象 自動判断区分
-            cboGaikeiKazeiAutoKbn.SelectedIndex = cboGaikeiKazeiAutoKbn.FindStringExact(TblHtsBasicInfo.M_HtsBasicInfo(0).GaikeiKazeiAutoKbn, -1, TargetMember.Value)
+            cboGaikeiKazeiAutoKbn.SelectedIndex = cboGaikeiKazeiAutoKbn.FindStringExact(TblHtsBasicInfo.M_HtsBasicInfo(0).GaikeiKazeiAutoKbn, -1, GrapeCity.Win.Input.TargetMember.Value)
 
             '外形標準課税対象 判定結果
             If TblHtsBasicInfo.M_HtsBasicInfo(0).GaikeiKazeiKbn = False Then

@@ -192,9 +192,9 @@ Partial Public Class frmHtsKampuSeikyu
         ' leave the colour as it is.
         If IsSettingData = True Then
             If isOverWrite = False Then
-                SetResultTextState(resultControl, UIUtil.TextState.Blue)
+                UIUtil.SetResultTextState(resultControl, UIUtil.TextState.Blue)
             Else
-                SetResultTextState(resultControl, UIUtil.TextState.Black)
+                UIUtil.SetResultTextState(resultControl, UIUtil.TextState.Black)
             End If
         End If
     End Sub
