@@ -6,7 +6,6 @@ Imports Jalnorex.Pap05.Framework.Library.ServiceGateway
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.ServiceGateway
-Imports Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
 Imports Jalnorex.Pap05.Framework.UI.JalnorexTextBoxEx
 Imports Jalnorex.Pap05.Framework.UI.JalnorexNumericEditor
 Imports Jalnorex.Pap05.Framework.UI.UIUtil

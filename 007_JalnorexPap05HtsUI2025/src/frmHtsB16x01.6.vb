@@ -1,5 +1,4 @@
 Imports Jalnorex.Pap05.Framework.UI
-Imports Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
 Imports Jalnorex.Pap05.Framework.UI.UIUtil
 Imports Jalnorex.Pap05.Framework.Library.Attribute
 Imports Jalnorex.Pap05.Hts.Data2025

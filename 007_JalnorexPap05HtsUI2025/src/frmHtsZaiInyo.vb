@@ -14,7 +14,6 @@ Imports GrapeCity.Win.ElTabelle.WinAppearance
 
 Imports Jalnorex.Pap05.Framework.UI
 Imports Jalnorex.Pap05.Framework.UI.FunctionButtonInfo
-Imports Jalnorex.Pap05.Framework.UI.JalnorexSheetEx
 
 Imports Jalnorex.Pap05.Framework.Const.Const
 Imports Jalnorex.Pap05.Framework.Const.Const.Color
