@@ -215,7 +215,7 @@ Namespace GrapeCity.Win.Input
     End Class
 
     ''' <summary>Combo box with ComboItem items; Value is the selected item's value.</summary>
-    Public Class Combo
+    Partial Public Class Combo
         Inherits ComboBox
 
         Public Property Shortcuts As New ShortcutCollection()

@@ -1,0 +1,67 @@
+' Stand-in for GrapeCity InputMan (GrapeCity.Win.Input): the item list of a combo box.
+
+Namespace GrapeCity.Win.Input
+
+    Partial Public Class Combo
+
+        Private _items As ComboItemCollection
+
+        ''' <summary>The items shown in the list.</summary>
+        Public Shadows ReadOnly Property Items As ComboItemCollection
+            Get
+                If _items Is Nothing Then _items = New ComboItemCollection(MyBase.Items)
+                Return _items
+            End Get
+        End Property
+
+    End Class
+
+    ''' <summary>The items of a combo box: objects or ComboItems, also added as (description, text, value).</summary>
+    Public Class ComboItemCollection
+        Implements IEnumerable
+
+        Private ReadOnly inner As ComboBox.ObjectCollection
+
+        Friend Sub New(ByVal inner As ComboBox.ObjectCollection)
+            Me.inner = inner
+        End Sub
+
+        Default Public Property Item(ByVal index As Integer) As Object
+            Get
+                Return inner(index)
+            End Get
+            Set(ByVal value As Object)
+                inner(index) = value
+            End Set
+        End Property
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return inner.Count
+            End Get
+        End Property
+
+        Public Function Add(ByVal item As Object) As Integer
+            Return inner.Add(item)
+        End Function
+
+        ''' <summary>Adds an item showing text whose value is value.</summary>
+        Public Function Add(ByVal description As Object, ByVal text As String, ByVal value As Object) As Integer
+            Return inner.Add(New ComboItem(0, Nothing, text, description, value))
+        End Function
+
+        Public Sub AddRange(ByVal items As Object())
+            inner.AddRange(items)
+        End Sub
+
+        Public Sub Clear()
+            inner.Clear()
+        End Sub
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return inner.GetEnumerator()
+        End Function
+
+    End Class
+
+End Namespace
