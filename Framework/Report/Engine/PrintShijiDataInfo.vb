@@ -14,7 +14,7 @@ Namespace Pap05.Framework.Report.Engine
     Public Class PrintShijiDataInfo
         Inherits List(Of PrintShijiData)
 
-        Public Overloads Sub Add(ByVal className As String, ByVal data As DataSet, ByVal customize As Object)
+        Public Overloads Sub Add(ByVal className As String, ByVal data As DataSet, Optional ByVal customize As Object = Nothing)
             Add(New PrintShijiData With {.ClassName = className, .Data = data, .Customize = customize})
         End Sub
     End Class
