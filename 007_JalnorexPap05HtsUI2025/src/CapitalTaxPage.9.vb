@@ -343,8 +343,8 @@ Partial Public Class frmHtsC06
 
             HtsCommon.SetNValue(txtChukanShihonGaku, record.NChukanShihonGaku)
         Else
-            txtChukanFukakachiGaku.Value = DBNull.Value
-            txtChukanShihonGaku.Value = DBNull.Value
+            txtChukanFukakachiGaku.Value = Nothing
+            txtChukanShihonGaku.Value = Nothing
         End If
         HtsCommon.SetNValue(txtChukanShunyuGaku, record.NChukanShunyuGaku)
 
