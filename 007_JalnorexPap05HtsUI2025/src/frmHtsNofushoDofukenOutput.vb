@@ -159,7 +159,7 @@ Partial Public Class frmHtsNofushoDofukenOutput
         Me.optPreview.Checked = True
         GetReportList({"KktFurikaeNozei"})
         AllRowHidden()
-        set_RowHidden(className, False)
+        RowHidden(className) = False
         JimushoHikaeVisible = False
         HikaeVisible = False
         Dim DtInfo As New PrintShijiDataInfo
@@ -171,7 +171,7 @@ Partial Public Class frmHtsNofushoDofukenOutput
     ''' <remarks></remarks>
     <Obsolete("<10.0.0>時点で使用していない。")>
     Private Sub AllRowHidden()
-        set_RowHidden(m_HtsNofuHojinEdit, True)
+        RowHidden(m_HtsNofuHojinEdit) = True
     End Sub
 
     ''' <summary>

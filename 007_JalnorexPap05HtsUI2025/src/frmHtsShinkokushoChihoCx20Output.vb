@@ -569,7 +569,7 @@ Public Class frmHtsShinkokushoChihoCx20Output
         AllRowHidden()
 
         ' 指定された行だけ表示
-        set_RowHidden(className, False)
+        RowHidden(className) = False
 
         ' The copy columns are hidden for automatic output.
         Me.JimushoHikaeVisible = False
@@ -588,7 +588,7 @@ Public Class frmHtsShinkokushoChihoCx20Output
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub AllRowHidden()
-        set_RowHidden(m_EditClassName, True)
+        RowHidden(m_EditClassName) = True
     End Sub
 
     '2021/09/20 add 自動出力対応　e
