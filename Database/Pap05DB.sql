@@ -957,6 +957,24 @@ CREATE TABLE M_FwkPrintItemSetting (
     JimushoID NVARCHAR(10) NULL
 );
 
+-- The print-order master: the forms each print-order group (GroupCode) lists on the print-order screens,
+-- in SortOrder, with the edit classes of front and back page and the copy kinds the form offers.
+CREATE TABLE M_FwkPrintShijiManualSetting (
+    GroupCode NVARCHAR(255) NOT NULL,
+    SortOrder INT NOT NULL,
+    FormName NVARCHAR(255) NULL,
+    ClassNameOmote NVARCHAR(255) NOT NULL,
+    ClassNameUra NVARCHAR(255) NULL,
+    TeishutsuUse BIT NOT NULL,
+    JumenUse BIT NOT NULL,
+    Etc1Use BIT NOT NULL,
+    Etc2Use BIT NOT NULL,
+    HikaeUse BIT NOT NULL,
+    JimushoHikaeUse BIT NOT NULL,
+    IsActiveReports BIT NOT NULL,
+    PRIMARY KEY (GroupCode, SortOrder)
+);
+
 CREATE TABLE M_HtsB010Common2025 (
     JimushoID NVARCHAR(10) NOT NULL,
     NaibuID INT NOT NULL,
