@@ -9,9 +9,26 @@ Namespace Pap05.Framework.Report.Engine
             GetReportList(groupCodes, False)
         End Sub
 
-        ''' <summary>Lists the forms of the print-order groups groupCodes, adding them to the list when append.</summary>
-        Public Sub GetReportList(ByVal groupCodes As String(), ByVal append As Boolean)
-            GetReportList(New FwkPrintShijiLogicGW().GetPrintShijiManualSettingInfo(Me.UserContext, groupCodes), append)
+        ''' <summary>
+        ''' Lists the forms of the print-order groups groupCodes (strings), adding them to the list when append. Typed Array,
+        ''' as screens hand ArrayList.ToArray(GetType(String)) on.
+        ''' </summary>
+        Public Sub GetReportList(ByVal groupCodes As Array, ByVal append As Boolean)
+            GetReportList(New FwkPrintShijiLogicGW().GetPrintShijiManualSettingInfo(Me.UserContext, CType(groupCodes, String())), append)
+        End Sub
+
+        ''' <summary>
+        ''' Lists the forms of the print-order groups that groupCodes (text items, as an ArrayList's ToArray gives
+        ''' them) names, adding them to the list when append.
+        ''' </summary>
+        Public Sub GetReportList(ByVal groupCodes As Array, ByVal append As Boolean)
+            Dim codes As New List(Of String)
+            If groupCodes IsNot Nothing Then
+                For Each code As Object In groupCodes
+                    If code IsNot Nothing Then codes.Add(code.ToString())
+                Next
+            End If
+            GetReportList(codes.ToArray(), append)
         End Sub
 
     End Class
