@@ -9,12 +9,9 @@ Namespace Pap05.Framework.Report.Engine
             GetReportList(groupCodes, False)
         End Sub
 
-        ''' <summary>
-        ''' Lists the forms of the print-order groups groupCodes (strings), adding them to the list when append. Typed Array,
-        ''' as screens hand ArrayList.ToArray(GetType(String)) on.
-        ''' </summary>
-        Public Sub GetReportList(ByVal groupCodes As Array, ByVal append As Boolean)
-            GetReportList(New FwkPrintShijiLogicGW().GetPrintShijiManualSettingInfo(Me.UserContext, CType(groupCodes, String())), append)
+        ''' <summary>Lists the forms of the print-order groups groupCodes, adding them to the list when append.</summary>
+        Public Sub GetReportList(ByVal groupCodes As String(), ByVal append As Boolean)
+            GetReportList(New FwkPrintShijiLogicGW().GetPrintShijiManualSettingInfo(Me.UserContext, groupCodes), append)
         End Sub
 
         ''' <summary>
