@@ -9,20 +9,12 @@ Imports Jalnorex.Pap05.Framework.Data
 ''' </summary>
 Public Module HtsStart
 
-    Private Const MenuClassName As String = "Jalnorex.Pap05.Hts.UI2025.frmHtsMenu"
-
     <STAThread()>
     Public Sub Main()
         Application.EnableVisualStyles()
-        Dim menuType As Type = GetType(HtsStart).Assembly.GetType(MenuClassName)
-        If menuType Is Nothing Then
-            MessageBox.Show(MenuClassName & " is not in the build yet.", "Hts")
-            Console.Error.WriteLine(MenuClassName & " is not in the build yet.")
-            Return
-        End If
-        Dim menu As Object = Activator.CreateInstance(menuType)
+        Dim menu As New frmHtsMenu()
         menu.UserContext = CreateUserContext(ConfigurationManager.AppSettings)
-        Application.Run(CType(menu, Form))
+        Application.Run(menu)
     End Sub
 
     ''' <summary>The user context of the office, user, client and fiscal year that the settings name.</summary>
