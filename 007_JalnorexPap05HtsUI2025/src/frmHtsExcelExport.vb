@@ -71,7 +71,7 @@ Public Class frmHtsExcelExport
 
             ' Only looks up the registered ProgID without starting Excel; Nothing means Excel is
             ' not registered on this machine.
-            If Type.GetTypeFromProgID("Excel.Application") Is Nothing Then
+            If ComUtil.GetTypeFromProgID("Excel.Application") Is Nothing Then
 
                 ' 「Cmm_Err_NoExcelInstall」 「エクセルがインストールがされていません。」
                 UIUtil.ShowMessage(Me.UserContext, "Cmm_Err_NoExcelInstall", "", "", "", "", "", "")

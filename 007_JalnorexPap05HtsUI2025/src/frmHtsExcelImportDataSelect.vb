@@ -76,7 +76,7 @@ Public Class frmHtsExcelImportDataSelect
 
             ' The ProgID lookup only checks that Excel is registered, without starting it. When it
             ' is missing the form closes before InitializeForm or GetData run.
-            If Type.GetTypeFromProgID("Excel.Application") Is Nothing Then
+            If ComUtil.GetTypeFromProgID("Excel.Application") Is Nothing Then
                 UIUtil.ShowMessage(UserContext, "Cmm_Err_NoExcelInstall", "", "", "", "", "", "")
                 Me.Close()
                 Return
