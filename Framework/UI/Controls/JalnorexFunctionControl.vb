@@ -72,7 +72,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(0).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(0).Text = value
+                m_Plain(0).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -92,7 +92,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(1).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(1).Text = value
+                m_Plain(1).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -112,7 +112,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(2).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(2).Text = value
+                m_Plain(2).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -132,7 +132,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(3).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(3).Text = value
+                m_Plain(3).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -152,7 +152,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(4).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(4).Text = value
+                m_Plain(4).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -172,7 +172,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(5).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(5).Text = value
+                m_Plain(5).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -192,7 +192,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(6).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(6).Text = value
+                m_Plain(6).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -212,7 +212,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(7).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(7).Text = value
+                m_Plain(7).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -232,7 +232,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(8).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(8).Text = value
+                m_Plain(8).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -252,7 +252,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(9).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(9).Text = value
+                m_Plain(9).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -272,7 +272,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(10).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(10).Text = value
+                m_Plain(10).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -292,7 +292,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(11).Text
             End Get
             Set(ByVal value As String)
-                m_Plain(11).Text = value
+                m_Plain(11).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -312,7 +312,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(0).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(0).ToolTipText = value
+                m_Plain(0).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -322,7 +322,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(1).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(1).ToolTipText = value
+                m_Plain(1).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -332,7 +332,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(2).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(2).ToolTipText = value
+                m_Plain(2).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -342,7 +342,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(3).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(3).ToolTipText = value
+                m_Plain(3).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -352,7 +352,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(4).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(4).ToolTipText = value
+                m_Plain(4).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -362,7 +362,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(5).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(5).ToolTipText = value
+                m_Plain(5).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -372,7 +372,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(6).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(6).ToolTipText = value
+                m_Plain(6).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -382,7 +382,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(7).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(7).ToolTipText = value
+                m_Plain(7).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -392,7 +392,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(8).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(8).ToolTipText = value
+                m_Plain(8).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -402,7 +402,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(9).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(9).ToolTipText = value
+                m_Plain(9).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -412,7 +412,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(10).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(10).ToolTipText = value
+                m_Plain(10).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -422,7 +422,7 @@ Namespace Pap05.Framework.UI
                 Return m_Plain(11).ToolTipText
             End Get
             Set(ByVal value As String)
-                m_Plain(11).ToolTipText = value
+                m_Plain(11).ToolTipText = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -432,7 +432,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(0).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(0).Text = value
+                m_Shift(0).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -452,7 +452,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(1).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(1).Text = value
+                m_Shift(1).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -472,7 +472,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(2).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(2).Text = value
+                m_Shift(2).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -492,7 +492,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(3).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(3).Text = value
+                m_Shift(3).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -512,7 +512,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(4).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(4).Text = value
+                m_Shift(4).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -532,7 +532,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(5).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(5).Text = value
+                m_Shift(5).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -552,7 +552,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(6).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(6).Text = value
+                m_Shift(6).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -572,7 +572,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(7).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(7).Text = value
+                m_Shift(7).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -592,7 +592,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(8).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(8).Text = value
+                m_Shift(8).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -612,7 +612,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(9).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(9).Text = value
+                m_Shift(9).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -632,7 +632,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(10).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(10).Text = value
+                m_Shift(10).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -652,7 +652,7 @@ Namespace Pap05.Framework.UI
                 Return m_Shift(11).Text
             End Get
             Set(ByVal value As String)
-                m_Shift(11).Text = value
+                m_Shift(11).Text = If(value, String.Empty)
                 RefreshButtons()
             End Set
         End Property
@@ -705,10 +705,12 @@ Namespace Pap05.Framework.UI
             For i As Integer = 0 To 11
                 Dim info As KeyInfo = If(m_ShiftShown, m_Shift(i), m_Plain(i))
                 Dim btn As Button = m_Buttons(i)
+                ' The designers set unused keys' texts to Nothing: an empty key.
+                Dim text As String = If(info.Text, String.Empty)
                 ' A two-line text shares its first line with the key's name.
-                btn.Text = If(m_ShiftShown, "SF", "F") & (i + 1).ToString() & If(info.Text.Contains(vbLf), " ", vbCrLf) & info.Text
-                btn.Enabled = info.Enabled AndAlso Not String.IsNullOrEmpty(info.Text)
-                m_ToolTip.SetToolTip(btn, info.ToolTipText)
+                btn.Text = If(m_ShiftShown, "SF", "F") & (i + 1).ToString() & If(text.Contains(vbLf), " ", vbCrLf) & text
+                btn.Enabled = info.Enabled AndAlso text <> String.Empty
+                m_ToolTip.SetToolTip(btn, If(info.ToolTipText, String.Empty))
             Next
         End Sub
 

@@ -9,6 +9,14 @@ Namespace Pap05.Framework.UI
     ''' </summary>
     Public Class JalnorexScrollBar
         Inherits HScrollBar
+        Implements System.ComponentModel.ISupportInitialize
+
+        ''' <summary>The designers bracket their settings with BeginInit/EndInit (as the InputMan controls take them); nothing waits for them here.</summary>
+        Private Sub ISupportInitialize_BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Private Sub ISupportInitialize_EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         ''' <summary>The behaviour settings of the bar.</summary>
         Public Class ScrollBarSettings

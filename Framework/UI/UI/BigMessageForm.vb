@@ -22,6 +22,8 @@ Namespace Pap05.Framework.UI
             txtMessage.Multiline = True
             txtMessage.ReadOnly = True
             txtMessage.ScrollBars = ScrollBars.Vertical
+            ' Enter goes to the default button, not into the text.
+            txtMessage.TabStop = False
             txtMessage.Text = If(info.MessageContents, "").Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
             txtMessage.SetBounds(12, 12, 536, 280)
             chkNoMore.Text = "次回から表示しない"
@@ -33,25 +35,34 @@ Namespace Pap05.Framework.UI
             Dim buttons As MessageBoxButtons
             Dim icon As MessageBoxIcon
             UIUtil.GetStyle(info.MessageLevel, buttons, icon)
+            ' Right to left: the default button (Yes or OK) is placed last, left of No.
             If buttons = MessageBoxButtons.YesNo Then
                 AddButton("いいえ", DialogResult.No)
-                AddButton("はい", DialogResult.Yes)
+                Me.AcceptButton = AddButton("はい", DialogResult.Yes)
             Else
-                AddButton("OK", DialogResult.OK)
+                Me.AcceptButton = AddButton("OK", DialogResult.OK)
             End If
             Me.Controls.AddRange(New Control() {txtMessage, chkNoMore, pnlButtons})
         End Sub
 
-        Private Sub AddButton(ByVal text As String, ByVal result As DialogResult)
+        Private Function AddButton(ByVal text As String, ByVal result As DialogResult) As Button
             Dim btn As New Button With {.Text = text, .DialogResult = result, .Width = 90}
             pnlButtons.Controls.Add(btn)
-            If Me.AcceptButton Is Nothing Then Me.AcceptButton = btn
+            Return btn
+        End Function
+
+        Protected Overrides Sub OnShown(ByVal e As EventArgs)
+            MyBase.OnShown(e)
+            DirectCast(Me.AcceptButton, Button).Focus()
         End Sub
 
         Friend Shared Function ShowMessage(ByVal info As MessageInfoData, ByVal withCheckBox As Boolean) As MessageInfoResultData
             Using dialog As New BigMessageForm(info, withCheckBox)
                 Dim result As New MessageInfoResultData()
-                result.DialogResult = dialog.ShowDialog(Form.ActiveForm)
+                Dim owner As Form = Form.ActiveForm
+                ' Before the first screen shows there is no window to center on.
+                If owner Is Nothing OrElse Not owner.Visible Then dialog.StartPosition = FormStartPosition.CenterScreen
+                result.DialogResult = dialog.ShowDialog(owner)
                 result.IsCheckBox = dialog.chkNoMore.Checked
                 Return result
             End Using
