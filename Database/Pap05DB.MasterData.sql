@@ -17,15 +17,127 @@ INSERT INTO T_FwkVersionControl (JimushoID, SubSystemID, DataVersion, Revision, 
 VALUES ('0001', 'Hts', 2025, '37.1.0', 'user01', '2025-04-01');
 
 -- The client's basic info of the return; UpdateVersion is the stamp of the current conversion, so the
--- menu finds nothing to convert
-INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, HiChushoHojinKbn, SeisanHojinKbn, UpdateVersion, LastUpdateUserID, LastUpdateTime)
-VALUES ('0001', 1, '1', '1', '0', '0', '20250901', 'user01', '2025-04-01');
+-- menu finds nothing to convert (and has no conversion or rate-update notice left to show); a fiscal year
+-- of 12 months; an ordinary company (HojinKbn '0') filing its final return (ShinkokuKbn '0')
+INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, HiChushoHojinKbn, SeisanHojinKbn, JigyoNendoTsukiRoundUp, ConvertFlg, ConvertFlg2, DateIkoUmuKbn, AutoCreateZeiritsuHenkoFlg, GyoseikuErrorFlg, UpdateVersion, LastUpdateUserID, LastUpdateTime)
+VALUES ('0001', 1, '0', '0', '0', '0', 12, 0, 1, 0, 1, 0, '20250901', 'user01', '2025-04-01');
 
 INSERT INTO M_HtsBeppyoRelation2025 (JimushoID, NaibuID, HojinKojinRendoKbn, TreePageOrderKbn, ShotokuCalcStyleKbn, LastUpdateUserID, LastUpdateTime)
 VALUES ('0001', 1, 0, 0, 0, 'user01', '2025-04-01');
 
-INSERT INTO M_HtsJigyoshoInfo2025 (JimushoID, NaibuID, JigyoshoNumber, ShichosonCode, JigyoshoName, ShuJigyoshoKbn, Todoufuken, Address, Tsukisu, LastUpdateUserID, LastUpdateTime)
-VALUES ('0001', 1, 1, '131016', '本店', 1, '13', '東京都千代田区見本町二丁目2番2号', 12, 'user01', '2025-04-01');
+-- The client's one office: its head office (Shurui '0') in Chiyoda ward, 10 employees all year
+INSERT INTO M_HtsJigyoshoInfo2025 (JimushoID, NaibuID, JigyoshoNumber, Shurui, Todoufuken, Shichoson, ShichosonCode, JigyoshoName, ShuJigyoshoKbn, Address, Tel, Jugyoshasu, Tsukisu, JigyoshosuKbn, JigyozeiKbn, JuminzeiKbn, MatsujitsuKbn, MeisaiID, LastUpdateUserID, LastUpdateTime)
+VALUES ('0001', 1, 1, '0', '東京都', '千代田区', '131016', '本店', 1, '東京都千代田区見本町二丁目2番2号', '03-0000-0002', 10, 12, 0, 0, 0, 1, 1, 'user01', '2025-04-01');
+
+-- The pages of the client's return, each one row and still empty (figures are entered on the pages);
+-- the local-tax forms that have an ordinary and a special-rate version one row for each form type (JigyoYoshikiKbn '0' and '1')
+INSERT INTO M_HtsB010Common2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB03x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB04x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB05x01f2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB05x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB05x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x02x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x03fx01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x03x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x04x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x07x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x09x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x10x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x11x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x12x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x15x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x23x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x24f1x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x24x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB07x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB07x03x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB07x04x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB08x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB10x08x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB11x01x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB11x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB11x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB14x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB14x06x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB14x09x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB15x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB16x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB16x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB16x04x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB16x06x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB16x07x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB16x10x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x02x05x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x04x03x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x02x03x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x02x04x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x06x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC07x02x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC07x02x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC07x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC20x04x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC22x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsChihoBasicInfo2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsChokaKoseigakuMeisai2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsJigyoList2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsKampuSeikyusho2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuList2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsSaigaiEkikin2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsSaigaiKampuSeikyuCommon2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsSaigaiKesson2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsSaigaiSonkin2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsSaigaiSonshitsu2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsShityoList2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsTokubetsuKojoMeisai2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsY06x04x03x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x02x02x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x02x02x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x03x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x03x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x09x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x09x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x11x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x11x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsC10x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC10x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+
+-- The disaster-loss refund claim: the two lines of its page, one row each
+INSERT INTO M_HtsSaigaiKampuSeikyu2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsSaigaiKampuSeikyu2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2, 'user01', '2025-04-01');
+
+-- The settings of the schedules' automatic transfers, read by position: items 1-23 of the transfer screen
+-- (MeisaiID = item; 10 and 11 are gone, 4, 5, 8 and 9 are no longer shown). ShotokuCalcKagenKbn '0' adds the
+-- amount on schedule 4 and '1' deducts it; ShotokuCalcShoriKbn '0' retains it, '1' is an outflow of kind
+-- ShotokuCalcKbn; RiekiTsumitateShoriKbn '1' posts an increase and '2' a decrease on schedule 5(1). Transfer is
+-- on for the screen's presets (items 1-3, 6-7, 12-13) and for the disaster items 22-23 (as the 2021 conversion adds them)
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, '仮払法人税等認定損', 1, '仮払税金認容', '1', '0', NULL, '仮払税金', '2', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2, '貸倒引当金繰入超過額', 1, '貸倒引当金繰入超過額', '0', '0', NULL, '貸倒引当金繰入超過額', '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 3, '返品調整引当金繰入超過額', 1, '返品調整引当金繰入超過額', '0', '0', NULL, '返品調整引当金繰入超過額', '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 4, NULL, 0, NULL, '0', '0', NULL, NULL, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 5, NULL, 0, NULL, '0', '0', NULL, NULL, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 6, '繰延資産償却超過額', 1, '繰延資産償却超過額', '0', '0', NULL, '繰延資産償却超過額', '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 7, '繰延資産償却超過額認容額', 1, '繰延資産償却超過額認容額', '1', '0', NULL, '繰延資産償却超過額', '2', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 8, NULL, 0, NULL, '0', '0', NULL, NULL, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 9, NULL, 0, NULL, '0', '0', NULL, NULL, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 12, '一括償却資産償却超過額', 1, '一括償却資産損金算入超過', '0', '0', NULL, '一括償却資産損金算入限度超過額', '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 13, '一括償却資産償却超過額認容額', 1, '一括償却資産損金算入認容', '1', '0', NULL, '一括償却資産損金算入限度超過額', '2', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 14, '譲渡損益調整資産の損金算入額', 0, '譲渡損益調整資産損金算入', '1', '0', NULL, '譲渡損益調整資産', '2', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 15, '譲渡損益調整資産の益金算入額', 0, '譲渡損益調整資産益金算入', '0', '0', NULL, '譲渡損益調整資産', '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 16, '譲渡損益調整資産認容額', 0, '譲渡損益調整資産認容', '1', '0', NULL, '譲渡損益調整資産', '2', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 17, '譲渡損益調整資産否認額', 0, '譲渡損益調整資産否認', '0', '0', NULL, '譲渡損益調整資産', '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 18, '社会保険診療報酬損金算入額', 0, '社会保険診療報酬の損金算入額', '1', '1', '※', NULL, NULL, 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 19, '肉用牛売却所得特別控除額', 0, '肉用牛売却所得の特別控除額', '1', '1', '※', NULL, NULL, 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 20, '控除対象外消費税損金超過', 0, '控除対象外消費税損金算入超過', '0', '0', NULL, '控除対象外消費税', '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 21, '控除対象外消費税損金認容', 0, '控除対象外消費税損金算入認容', '1', '0', NULL, '控除対象外消費税', '2', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 22, '災害損失特別勘定取崩不足額', 1, '災害損失特別勘定取崩不足', '0', '0', NULL, '災害損失特別勘定', '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsBeppyoAutoTenki2025 (JimushoID, NaibuID, MeisaiID, KomokuName, TenkiKbn, ShotokuCalcName, ShotokuCalcKagenKbn, ShotokuCalcShoriKbn, ShotokuCalcKbn, RiekiTsumitateName, RiekiTsumitateShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 23, '災害損失特別勘定取崩超過額', 1, '災害損失特別勘定取崩超過', '1', '0', NULL, '災害損失特別勘定', '2', 'user01', '2025-04-01');
 
 -- The tree of the return's pages in the office's own order: groups and the pages of each group
 
@@ -42,13 +154,14 @@ INSERT INTO M_HtsFixGuideMap2025 (FormID, GuideID, GuideInfo) VALUES ('frmHtsBas
 INSERT INTO M_HtsFixGuideMap2025 (FormID, GuideID, GuideInfo) VALUES ('frmHtsShinkokushoInput', '1', '左のツリーから入力する別表を選びます。');
 INSERT INTO M_HtsFixGuideMap2025 (FormID, GuideID, GuideInfo) VALUES ('frmHtsJigyoshoInfoEntry', '1', '事業所ごとの従業者数と月数を入力します。');
 
--- Prefectures and municipalities of the sample
+-- Prefectures and municipalities of the sample (a municipality names its prefecture by name, as the office
+-- screen lists and finds them)
 INSERT INTO M_CmmTodofukenCode (TodofukenCode, TodofukenName, LastUpdateUserID, LastUpdateTime) VALUES ('13', '東京都', 'user01', '2025-04-01');
 INSERT INTO M_CmmTodofukenCode (TodofukenCode, TodofukenName, LastUpdateUserID, LastUpdateTime) VALUES ('14', '神奈川県', 'user01', '2025-04-01');
 INSERT INTO M_CmmTodofukenCode (TodofukenCode, TodofukenName, LastUpdateUserID, LastUpdateTime) VALUES ('27', '大阪府', 'user01', '2025-04-01');
-INSERT INTO M_CmmShikuchosonCode (Todofuken, ShikuchosonCode, ShikuchosonName, ShikuchosonKbn, LastUpdateUserID, LastUpdateTime) VALUES ('13', '131016', '千代田区', '1', 'user01', '2025-04-01');
-INSERT INTO M_CmmShikuchosonCode (Todofuken, ShikuchosonCode, ShikuchosonName, ShikuchosonKbn, LastUpdateUserID, LastUpdateTime) VALUES ('14', '141003', '横浜市', '0', 'user01', '2025-04-01');
-INSERT INTO M_CmmShikuchosonCode (Todofuken, ShikuchosonCode, ShikuchosonName, ShikuchosonKbn, LastUpdateUserID, LastUpdateTime) VALUES ('27', '271004', '大阪市', '0', 'user01', '2025-04-01');
+INSERT INTO M_CmmShikuchosonCode (Todofuken, ShikuchosonCode, ShikuchosonName, ShikuchosonKbn, LastUpdateUserID, LastUpdateTime) VALUES ('東京都', '131016', '千代田区', '1', 'user01', '2025-04-01');
+INSERT INTO M_CmmShikuchosonCode (Todofuken, ShikuchosonCode, ShikuchosonName, ShikuchosonKbn, LastUpdateUserID, LastUpdateTime) VALUES ('神奈川県', '141003', '横浜市', '0', 'user01', '2025-04-01');
+INSERT INTO M_CmmShikuchosonCode (Todofuken, ShikuchosonCode, ShikuchosonName, ShikuchosonKbn, LastUpdateUserID, LastUpdateTime) VALUES ('大阪府', '271004', '大阪市', '0', 'user01', '2025-04-01');
 
 -- Tax offices
 INSERT INTO M_CmmZeimusho (Todofuken, ZeimushoCode, ZeimushoName, ZipCode, Address, Tel, LastUpdateUserID, LastUpdateTime) VALUES ('13', '01001', '見本', '100-0003', '東京都千代田区見本町三丁目3番3号', '03-0000-0003', 'user01', '2025-04-01');

@@ -4022,10 +4022,10 @@ CREATE TABLE M_HtsBeppyoAutoTenki2025 (
     NaibuID INT NOT NULL,
     MeisaiID INT NOT NULL,
     KomokuName NVARCHAR(255) NULL,
-    ShotokuCalcKagenKbn BIT NULL,
-    ShotokuCalcShoriKbn BIT NULL,
-    ShotokuCalcKbn BIT NULL,
-    RiekiTsumitateShoriKbn BIT NULL,
+    ShotokuCalcKagenKbn NVARCHAR(255) NULL,
+    ShotokuCalcShoriKbn NVARCHAR(255) NULL,
+    ShotokuCalcKbn NVARCHAR(255) NULL,
+    RiekiTsumitateShoriKbn NVARCHAR(255) NULL,
     RowVersion TIMESTAMP NOT NULL,
     PRIMARY KEY (JimushoID, NaibuID, MeisaiID)
 );

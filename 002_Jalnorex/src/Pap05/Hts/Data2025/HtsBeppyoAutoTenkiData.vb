@@ -35,10 +35,10 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("NaibuID", GetType(Integer))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("KomokuName", GetType(String))
-                Me.Columns.Add("ShotokuCalcKagenKbn", GetType(Boolean))
-                Me.Columns.Add("ShotokuCalcShoriKbn", GetType(Boolean))
-                Me.Columns.Add("ShotokuCalcKbn", GetType(Boolean))
-                Me.Columns.Add("RiekiTsumitateShoriKbn", GetType(Boolean))
+                Me.Columns.Add("ShotokuCalcKagenKbn", GetType(String))
+                Me.Columns.Add("ShotokuCalcShoriKbn", GetType(String))
+                Me.Columns.Add("ShotokuCalcKbn", GetType(String))
+                Me.Columns.Add("RiekiTsumitateShoriKbn", GetType(String))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
                 Me.SetPrimaryKey("JimushoID", "NaibuID", "MeisaiID")
             End Sub
@@ -187,38 +187,38 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
-            Public Property ShotokuCalcKagenKbn() As Boolean
+            Public Property ShotokuCalcKagenKbn() As String
                 Get
-                    Return NBool(Me("ShotokuCalcKagenKbn"))
+                    Return NStr(Me("ShotokuCalcKagenKbn"))
                 End Get
-                Set(ByVal value As Boolean)
+                Set(ByVal value As String)
                     Me("ShotokuCalcKagenKbn") = value
                 End Set
             End Property
 
-            Public Property ShotokuCalcShoriKbn() As Boolean
+            Public Property ShotokuCalcShoriKbn() As String
                 Get
-                    Return NBool(Me("ShotokuCalcShoriKbn"))
+                    Return NStr(Me("ShotokuCalcShoriKbn"))
                 End Get
-                Set(ByVal value As Boolean)
+                Set(ByVal value As String)
                     Me("ShotokuCalcShoriKbn") = value
                 End Set
             End Property
 
-            Public Property ShotokuCalcKbn() As Boolean
+            Public Property ShotokuCalcKbn() As String
                 Get
-                    Return NBool(Me("ShotokuCalcKbn"))
+                    Return NStr(Me("ShotokuCalcKbn"))
                 End Get
-                Set(ByVal value As Boolean)
+                Set(ByVal value As String)
                     Me("ShotokuCalcKbn") = value
                 End Set
             End Property
 
-            Public Property RiekiTsumitateShoriKbn() As Boolean
+            Public Property RiekiTsumitateShoriKbn() As String
                 Get
-                    Return NBool(Me("RiekiTsumitateShoriKbn"))
+                    Return NStr(Me("RiekiTsumitateShoriKbn"))
                 End Get
-                Set(ByVal value As Boolean)
+                Set(ByVal value As String)
                     Me("RiekiTsumitateShoriKbn") = value
                 End Set
             End Property
