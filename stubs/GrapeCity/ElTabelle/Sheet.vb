@@ -113,7 +113,7 @@ Namespace GrapeCity.Win.ElTabelle
             End Get
         End Property
 
-        ''' <summary>Layout of the sheet: its size and cells. Nothing leaves the sheet as it is.</summary>
+        ''' <summary>Layout of the sheet: its size and cells. Nothing (no layout) leaves the sheet as it is, growing to the cells the page addresses.</summary>
         Public Property Data As SheetData
             Get
                 Dim d As New SheetData With {.MaxColumns = MaxColumns, .MaxRows = MaxRows}
@@ -126,6 +126,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Return d
             End Get
             Set(value As SheetData)
+                LayoutMissing = value Is Nothing
                 If value Is Nothing Then Return
                 MaxColumns = value.MaxColumns
                 MaxRows = value.MaxRows
@@ -444,12 +445,13 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
-        ''' <summary>Layout from the designer; Nothing leaves the sheet as it is.</summary>
+        ''' <summary>Layout from the designer; Nothing (no layout) leaves the sheet as it is, its records growing to the rows and columns the page addresses.</summary>
         Public Property Data As TemplateData
             Get
                 Return New TemplateData With {.MaxColumns = _template.MaxColumns, .MaxRows = _template.MaxRows}
             End Get
             Set(value As TemplateData)
+                LayoutMissing = value Is Nothing
                 If value Is Nothing Then Return
                 _template.MaxColumns = value.MaxColumns
                 _template.MaxRows = value.MaxRows
@@ -504,6 +506,14 @@ Namespace GrapeCity.Win.ElTabelle
             Return ColumnAt(column).Width
         End Function
 
+        ''' <summary>Gives each record count rows, keeping every cell in its record and row.</summary>
+        Private Sub SetRowsPerRecord(count As Integer)
+            Dim old = RowsPerRecord
+            Dim records = Math.Max(_maxMRows, (RowCount + old - 1) \ old)
+            _template.MaxRows = count
+            RemapRows(Function(r) (r \ old) * count + r Mod old, records * count)
+        End Sub
+
         Private Function Flat(p As MPosition) As Integer
             Return p.MRow * RowsPerRecord + p.Row
         End Function
@@ -514,6 +524,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Default Public ReadOnly Property Item(position As MPosition) As Cell
             Get
+                If LayoutMissing AndAlso position.Row >= RowsPerRecord Then SetRowsPerRecord(position.Row + 1)
                 Return CellAt(position.Column, Flat(position))
             End Get
         End Property

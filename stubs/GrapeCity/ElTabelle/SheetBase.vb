@@ -353,11 +353,32 @@ Namespace GrapeCity.Win.ElTabelle
             LayoutChanged()
         End Sub
 
+        ''' <summary>True when the designer gave no layout (Data = Nothing): the sheet then grows to hold the columns, rows and cells the page addresses.</summary>
+        Friend LayoutMissing As Boolean
+
+        Private Sub GrowTo(col As Integer, row As Integer)
+            If Not LayoutMissing Then Return
+            If col >= ColumnCount Then SetColumnCount(col + 1)
+            If row >= RowCount Then SetRowCount(row + 1)
+        End Sub
+
+        ''' <summary>Moves every cell to the row map gives it and sets the row count (a multi-row sheet whose records got more rows).</summary>
+        Friend Sub RemapRows(map As Func(Of Integer, Integer), count As Integer)
+            Dim moved = cells.ToList()
+            cells.Clear()
+            For Each kv In moved
+                cells(Key(CInt(kv.Key And &HFFFFF), map(CInt(kv.Key >> 20)))) = kv.Value
+            Next
+            SetRowCount(count)
+        End Sub
+
         Friend Function ColumnAt(index As Integer) As Column
+            GrowTo(index, -1)
             Return columnList(index)
         End Function
 
         Friend Function RowAt(index As Integer) As Row
+            GrowTo(-1, index)
             Return rowList(index)
         End Function
 
@@ -375,6 +396,7 @@ Namespace GrapeCity.Win.ElTabelle
         End Function
 
         Friend Function CellAt(col As Integer, row As Integer) As Cell
+            If col >= 0 AndAlso row >= 0 Then GrowTo(col, row)
             If col < 0 OrElse row < 0 OrElse col >= ColumnCount OrElse row >= RowCount Then Throw New ArgumentOutOfRangeException(NameOf(col), String.Format("No cell ({0}, {1}).", col, row))
             Return New Cell(Me, col, row)
         End Function
