@@ -23,6 +23,8 @@ Namespace Pap05.Framework.UI
         Private m_NendoFrom As String = String.Empty
         Private m_NendoTo As String = String.Empty
         Private m_IsDisplayKomonInfo As Boolean = True
+        Private m_ShowChangeKomon As Boolean
+        Private m_ShowTodokede As Boolean
 
         Public Sub New()
             For Each lbl As Label In New Label() {lblSubSystem, lblTitle, lblKomon, lblNendo}
@@ -147,19 +149,23 @@ Namespace Pap05.Framework.UI
 
         Public Property IsDisplayBtnChangeKomon As Boolean
             Get
-                Return btnChangeKomon.Visible
+                Return m_ShowChangeKomon
             End Get
             Set(ByVal value As Boolean)
+                m_ShowChangeKomon = value
                 btnChangeKomon.Visible = value
+                PerformLayout()
             End Set
         End Property
 
         Public Property IsDisplayBtnTodokede As Boolean
             Get
-                Return btnTodokede.Visible
+                Return m_ShowTodokede
             End Get
             Set(ByVal value As Boolean)
+                m_ShowTodokede = value
                 btnTodokede.Visible = value
+                PerformLayout()
             End Set
         End Property
 
@@ -201,10 +207,15 @@ Namespace Pap05.Framework.UI
             lblSubSystem.SetBounds(2, 0, 120, h)
             lblTitle.SetBounds(124, 0, 300, h)
             picKanendo.SetBounds(426, 2, 40, Math.Max(1, h - 4))
-            lblKomon.SetBounds(470, 0, 260, h)
-            lblNendo.SetBounds(732, 0, 200, h)
             btnTodokede.SetBounds(Me.ClientSize.Width - 60, 4, 56, Math.Max(1, h - 8))
-            btnChangeKomon.SetBounds(Me.ClientSize.Width - 150, 4, 86, Math.Max(1, h - 8))
+            btnChangeKomon.SetBounds(Me.ClientSize.Width - 156, 4, 92, Math.Max(1, h - 8))
+            ' The period ends where the shown buttons begin (labels lie above the buttons).
+            Dim right As Integer = Me.ClientSize.Width
+            If m_ShowTodokede Then right = btnTodokede.Left
+            If m_ShowChangeKomon Then right = btnChangeKomon.Left
+            Dim nendoLeft As Integer = Math.Min(732, right - 2 - 190)
+            lblNendo.SetBounds(nendoLeft, 0, Math.Max(1, right - 2 - nendoLeft), h)
+            lblKomon.SetBounds(470, 0, Math.Max(1, nendoLeft - 472), h)
         End Sub
 
     End Class
