@@ -113,14 +113,12 @@ Namespace Pap05.Framework.Report.Engine
                 shtReportList.Columns(ColFirstCopy + i).Width = 56
                 shtReportList.Columns(ColFirstCopy + i).Editor = New Editors.NumberEditor With {.MaxValue = 99D, .MinValue = 0D}
             Next
-            btnAllSelect = New JalnorexButton With {.Name = "btnAllSelect", .Text = "全選択", .Size = New Size(88, 26), .Dock = DockStyle.Left}
-            btnAllClear = New JalnorexButton With {.Name = "btnAllClear", .Text = "全解除", .Size = New Size(88, 26), .Dock = DockStyle.Left}
-            Dim buttons As New Panel With {.Dock = DockStyle.Bottom, .Height = 28}
-            buttons.Controls.Add(btnAllClear)
-            buttons.Controls.Add(btnAllSelect)
-            JalnorexPanel2 = New JalnorexPanel With {.Name = "JalnorexPanel2", .Location = New Point(24, 48), .Size = New Size(524, 255)}
+            ' The screens' designers order the two buttons among the form's own controls (SetChildIndex): they lie on
+            ' the form, below the list.
+            btnAllSelect = New JalnorexButton With {.Name = "btnAllSelect", .Text = "全選択", .Location = New Point(24, 278), .Size = New Size(88, 26)}
+            btnAllClear = New JalnorexButton With {.Name = "btnAllClear", .Text = "全解除", .Location = New Point(116, 278), .Size = New Size(88, 26)}
+            JalnorexPanel2 = New JalnorexPanel With {.Name = "JalnorexPanel2", .Location = New Point(24, 48), .Size = New Size(524, 226)}
             JalnorexPanel2.Controls.Add(shtReportList)
-            JalnorexPanel2.Controls.Add(buttons)
 
             pnlOutputShurui = OptionPanel("pnlOutputShurui", 330, lblOutput, lblOutputColon, "出力", optPrintOut, "印刷", optPreview, "プレビュー", optPdf, "PDF", optExcel, "Excel")
             pnlPrintShurui = OptionPanel("pnlPrintShurui", 362, lblPrint, lblPrintColon, "印刷方法", optDirectPrint, "白紙印刷", optFormPrint, "用紙印刷", optDirectPrintA3, "白紙A3印刷", Nothing, Nothing)
@@ -134,7 +132,7 @@ Namespace Pap05.Framework.Report.Engine
             pnlMyNumber = New JalnorexPanel With {.Name = "pnlMyNumber", .Location = New Point(32, 458), .Size = New Size(500, 28)}
             JalnorexGroupBox1 = New JalnorexGroupBox With {.Name = "JalnorexGroupBox1", .Text = "出力方法", .Location = New Point(24, 312), .Size = New Size(524, 184)}
 
-            Me.Controls.AddRange(New Control() {JalnorexPanel2, pnlOutputShurui, pnlPrintShurui, JalnorexPanel1, pnlDuplex, pnlMyNumber, JalnorexGroupBox1, uclHeader, JalnorexStatusBar1, uclFunction})
+            Me.Controls.AddRange(New Control() {JalnorexPanel2, btnAllSelect, btnAllClear, pnlOutputShurui, pnlPrintShurui, JalnorexPanel1, pnlDuplex, pnlMyNumber, JalnorexGroupBox1, uclHeader, JalnorexStatusBar1, uclFunction})
             Me.ResumeLayout(False)
             ShowColumns()
         End Sub
