@@ -3274,6 +3274,9 @@ CREATE TABLE M_HtsB14x02x2025 (
     ShihonSashihikiTsumitate1 DECIMAL(19,4) NULL,
     ShihonSashihikiTsumitate2 DECIMAL(19,4) NULL,
     SonotaKifuTotal DECIMAL(19,4) NULL,
+    ShiteiKifuSubTotal DECIMAL(19,4) NULL,
+    TokuteiKifuSubTotal DECIMAL(19,4) NULL,
+    SonotaKifuSubTotal DECIMAL(19,4) NULL,
     RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL
