@@ -444,7 +444,7 @@ CREATE TABLE M_CmmShikuchosonCode (
     Todofuken NVARCHAR(255) NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
-    ShikuchosonKbn BIT NULL,
+    ShikuchosonKbn NVARCHAR(1) NULL,
     RowVersion TIMESTAMP NOT NULL,
     PRIMARY KEY (Todofuken, ShikuchosonName)
 );

@@ -31,7 +31,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("Todofuken", GetType(String))
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
-                Me.Columns.Add("ShikuchosonKbn", GetType(Boolean))
+                Me.Columns.Add("ShikuchosonKbn", GetType(String))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
                 Me.SetPrimaryKey("Todofuken", "ShikuchosonName")
             End Sub
@@ -106,11 +106,11 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
-            Public Property ShikuchosonKbn() As Boolean
+            Public Property ShikuchosonKbn() As String
                 Get
-                    Return NBool(Me("ShikuchosonKbn"))
+                    Return NStr(Me("ShikuchosonKbn"))
                 End Get
-                Set(ByVal value As Boolean)
+                Set(ByVal value As String)
                     Me("ShikuchosonKbn") = value
                 End Set
             End Property

@@ -9,8 +9,10 @@ Namespace Pap05.Hts.Data2025
     Partial Public Class HtsJigyoshoInfoData
         Inherits Global.System.Data.DataSet
 
+        Public Const TypeDataSetId As String = "HtsJigyoshoInfoData"
+
         Public Sub New()
-            MyBase.New("HtsJigyoshoInfoData")
+            MyBase.New(TypeDataSetId)
             Me.Tables.Add(New M_HtsJigyoshoInfoDataTable())
         End Sub
 

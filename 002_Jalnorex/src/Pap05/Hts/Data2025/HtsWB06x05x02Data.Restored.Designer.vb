@@ -5,6 +5,8 @@ Option Explicit On
 Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB06x05x02Data
 
+    Public Const TypeDataSetId As String = "HtsWB06x05x02Data"
+
     Private tableM_HtsWB06x05x02 As M_HtsWB06x05x02DataTable
 
     Public Sub New()

@@ -5,6 +5,8 @@ Option Explicit On
 Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB09x02Data
 
+    Public Const TypeDataSetId As String = "HtsWB09x02Data"
+
     Private tableM_HtsWB09x02 As M_HtsWB09x02DataTable
 
     Public Sub New()

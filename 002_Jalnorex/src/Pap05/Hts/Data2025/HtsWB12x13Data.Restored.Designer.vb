@@ -5,6 +5,8 @@ Option Explicit On
 Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB12x13Data
 
+    Public Const TypeDataSetId As String = "HtsWB12x13Data"
+
     Private tableM_HtsWB12x13 As M_HtsWB12x13DataTable
 
     Public Sub New()

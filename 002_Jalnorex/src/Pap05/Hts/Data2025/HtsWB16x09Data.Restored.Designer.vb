@@ -5,6 +5,8 @@ Option Explicit On
 Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWB16x09Data
 
+    Public Const TypeDataSetId As String = "HtsWB16x09Data"
+
     Private tableM_HtsWB16x09 As M_HtsWB16x09DataTable
 
     Public Sub New()

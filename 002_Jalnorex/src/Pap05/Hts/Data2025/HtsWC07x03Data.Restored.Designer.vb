@@ -5,6 +5,8 @@ Option Explicit On
 Namespace Pap05.Hts.Data2025
 Partial Public Class HtsWC07x03Data
 
+    Public Const TypeDataSetId As String = "HtsWC07x03Data"
+
     Private tableM_HtsWC07x03 As M_HtsWC07x03DataTable
 
     Public Sub New()
