@@ -104,6 +104,8 @@ INSERT INTO M_HtsC06x11x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUse
 INSERT INTO M_HtsC06x11x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
 INSERT INTO M_HtsC10x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsC10x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsIryoHojinKeisansho2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsIryoHojinKeisansho2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
 
 -- The disaster-loss refund claim: the two lines of its page, one row each
 INSERT INTO M_HtsSaigaiKampuSeikyu2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
