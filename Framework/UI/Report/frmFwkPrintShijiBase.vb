@@ -115,33 +115,61 @@ Namespace Pap05.Framework.Report.Engine
             Next
             ' The screens' designers order the two buttons among the form's own controls (SetChildIndex): they lie on
             ' the form, below the list.
-            btnAllSelect = New JalnorexButton With {.Name = "btnAllSelect", .Text = "全選択", .Location = New Point(24, 278), .Size = New Size(88, 26)}
-            btnAllClear = New JalnorexButton With {.Name = "btnAllClear", .Text = "全解除", .Location = New Point(116, 278), .Size = New Size(88, 26)}
-            JalnorexPanel2 = New JalnorexPanel With {.Name = "JalnorexPanel2", .Location = New Point(24, 48), .Size = New Size(524, 226)}
+            ' Unless a designer places them, OnLoad puts them under the list's right end.
+            btnAllSelect = New JalnorexButton With {.Name = "btnAllSelect", .Text = "全選択", .Location = Point.Empty, .Size = New Size(88, 26)}
+            btnAllClear = New JalnorexButton With {.Name = "btnAllClear", .Text = "全解除", .Location = Point.Empty, .Size = New Size(88, 26)}
+            ' The list stands on the right; the output choices and the screen's own settings on the left (x 5 to 485,
+            ' where the screens' designers place their panels).
+            JalnorexPanel2 = New JalnorexPanel With {.Name = "JalnorexPanel2", .Location = New Point(484, 44), .Size = New Size(527, 552)}
             JalnorexPanel2.Controls.Add(shtReportList)
 
-            pnlOutputShurui = OptionPanel("pnlOutputShurui", 330, lblOutput, lblOutputColon, "出力", optPrintOut, "印刷", optPreview, "プレビュー", optPdf, "PDF", optExcel, "Excel")
-            pnlPrintShurui = OptionPanel("pnlPrintShurui", 362, lblPrint, lblPrintColon, "印刷方法", optDirectPrint, "白紙印刷", optFormPrint, "用紙印刷", optDirectPrintA3, "白紙A3印刷", Nothing, Nothing)
+            pnlOutputShurui = OptionPanel("pnlOutputShurui", 112, lblOutput, lblOutputColon, "出力", optPrintOut, "印刷", optPreview, "プレビュー", optPdf, "PDF", optExcel, "Excel")
+            pnlPrintShurui = OptionPanel("pnlPrintShurui", 176, lblPrint, lblPrintColon, "印刷方法", optDirectPrint, "白紙印刷", optFormPrint, "用紙印刷", optDirectPrintA3, "白紙A3印刷", Nothing, Nothing)
             Dim none As JalnorexRadioButton = Nothing
-            JalnorexPanel1 = OptionPanel("JalnorexPanel1", 394, lblMultiPage, lblMultiPageColon, "ページ", optSinglePage, "1ページ", optMultiPage, "複数ページ", none, Nothing, none, Nothing)
-            pnlDuplex = OptionPanel("pnlDuplex", 426, lblDuplex, lblDuplexColon, "両面", optSimplex, "片面", optAutoDuplex, "自動両面", optManualDuplex, "手動両面", none, Nothing)
+            JalnorexPanel1 = OptionPanel("JalnorexPanel1", 144, lblMultiPage, lblMultiPageColon, "ページ", optSinglePage, "1ページ", optMultiPage, "複数ページ", none, Nothing, none, Nothing)
+            pnlDuplex = OptionPanel("pnlDuplex", 208, lblDuplex, lblDuplexColon, "両面", optSimplex, "片面", optAutoDuplex, "自動両面", optManualDuplex, "手動両面", none, Nothing)
             optPreview.Checked = True
             optDirectPrint.Checked = True
             optSinglePage.Checked = True
             optSimplex.Checked = True
-            pnlMyNumber = New JalnorexPanel With {.Name = "pnlMyNumber", .Location = New Point(32, 458), .Size = New Size(500, 28)}
-            JalnorexGroupBox1 = New JalnorexGroupBox With {.Name = "JalnorexGroupBox1", .Text = "出力方法", .Location = New Point(24, 312), .Size = New Size(524, 184)}
+            ' Nothing of this program fills the My Number choice or the frame; they stay hidden.
+            pnlMyNumber = New JalnorexPanel With {.Name = "pnlMyNumber", .Location = New Point(5, 240), .Size = New Size(480, 28), .Visible = False}
+            JalnorexGroupBox1 = New JalnorexGroupBox With {.Name = "JalnorexGroupBox1", .Text = "出力方法", .Location = New Point(2, 104), .Size = New Size(486, 140), .Visible = False}
 
             Me.Controls.AddRange(New Control() {JalnorexPanel2, btnAllSelect, btnAllClear, pnlOutputShurui, pnlPrintShurui, JalnorexPanel1, pnlDuplex, pnlMyNumber, JalnorexGroupBox1, uclHeader, JalnorexStatusBar1, uclFunction})
             Me.ResumeLayout(False)
             ShowColumns()
         End Sub
 
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            PlaceListButtons()
+            MyBase.OnLoad(e)
+        End Sub
+
+        ''' <summary>
+        ''' The select-all and clear buttons under the list's right end (the list gives up height when the form has
+        ''' no room below it), unless the screen's designer placed them.
+        ''' </summary>
+        Private Sub PlaceListButtons()
+            If btnAllSelect.Location <> Point.Empty OrElse btnAllClear.Location <> Point.Empty Then Return
+            Dim bottomLimit As Integer = Me.ClientSize.Height - 2
+            For Each bar As Control In New Control() {uclFunction, JalnorexStatusBar1}
+                If bar IsNot Nothing AndAlso bar.Parent Is Me AndAlso bar.Dock = DockStyle.Bottom Then bottomLimit -= bar.Height
+            Next
+            Dim h As Integer = Math.Max(btnAllSelect.Height, btnAllClear.Height)
+            If JalnorexPanel2.Bottom + 4 + h > bottomLimit Then
+                JalnorexPanel2.Height = Math.Max(60, bottomLimit - h - 4 - JalnorexPanel2.Top)
+            End If
+            Dim top As Integer = JalnorexPanel2.Bottom + 4
+            btnAllClear.Location = New Point(JalnorexPanel2.Right - btnAllClear.Width, top)
+            btnAllSelect.Location = New Point(btnAllClear.Left - 4 - btnAllSelect.Width, top)
+        End Sub
+
         ''' <summary>A row of output choices: its caption, a colon and up to four option buttons.</summary>
         Private Shared Function OptionPanel(ByVal name As String, ByVal top As Integer, ByRef caption As JalnorexLabel, ByRef colon As JalnorexLabel, ByVal captionText As String,
                                             ByRef option1 As JalnorexRadioButton, ByVal text1 As String, ByRef option2 As JalnorexRadioButton, ByVal text2 As String,
                                             ByRef option3 As JalnorexRadioButton, ByVal text3 As String, ByRef option4 As JalnorexRadioButton, ByVal text4 As String) As JalnorexPanel
-            Dim panel As New JalnorexPanel With {.Name = name, .Location = New Point(32, top), .Size = New Size(500, 28)}
+            Dim panel As New JalnorexPanel With {.Name = name, .Location = New Point(5, top), .Size = New Size(480, 28)}
             caption = New JalnorexLabel With {.Text = captionText, .Location = New Point(0, 4), .Size = New Size(80, 20)}
             colon = New JalnorexLabel With {.Text = "：", .Location = New Point(80, 4), .Size = New Size(14, 20)}
             panel.Controls.Add(caption)
