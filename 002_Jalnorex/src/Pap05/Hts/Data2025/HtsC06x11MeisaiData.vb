@@ -37,6 +37,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("RowVersion", GetType(Byte()))
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
+                Me.Columns.Add("JigyoYoshikiKbn", GetType(String))
             End Sub
 
             Public Function NewM_HtsC06x11MeisaiRow() As M_HtsC06x11MeisaiRow
