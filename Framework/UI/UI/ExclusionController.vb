@@ -6,7 +6,8 @@ Namespace Pap05.Framework.UI
     ''' <summary>
     ''' Exclusive locks on a client's data: a lock is a file in the shared lock folder, named after office, client,
     ''' sub system, fiscal year and function, that holds the GUID and process of its holder. A second screen (or
-    ''' program) asking for the same lock is refused while the holder lives.
+    ''' program) asking for the same lock is refused while the holder lives. Locks are kept per database (server
+    ''' and catalog of the connection "Pap05DB"), as the data they guard.
     ''' </summary>
     Public Class ExclusionController
 
@@ -45,7 +46,19 @@ Namespace Pap05.Framework.UI
             For Each c As Char In Path.GetInvalidFileNameChars()
                 name = name.Replace(c, "-"c)
             Next
-            Return Path.Combine(Path.GetTempPath(), "Jalnorex.Pap05.Exclusion", name & ".lock")
+            Return Path.Combine(Path.GetTempPath(), "Jalnorex.Pap05.Exclusion", DatabaseFolder(), name & ".lock")
+        End Function
+
+        ''' <summary>The lock folder's name for the database of the connection "Pap05DB" (server and catalog).</summary>
+        Private Shared Function DatabaseFolder() As String
+            Dim setting As System.Configuration.ConnectionStringSettings = System.Configuration.ConfigurationManager.ConnectionStrings("Pap05DB")
+            If setting Is Nothing Then Return "_"
+            Dim cs As New System.Data.SqlClient.SqlConnectionStringBuilder(setting.ConnectionString)
+            Dim name As String = cs.DataSource & "_" & cs.InitialCatalog
+            For Each c As Char In Path.GetInvalidFileNameChars()
+                name = name.Replace(c, "-"c)
+            Next
+            Return name
         End Function
 
         Private Shared Function ReadHolder(ByVal file As String) As String()

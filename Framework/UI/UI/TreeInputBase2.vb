@@ -65,13 +65,15 @@ Namespace Pap05.Framework.UI
             Me.pnlBaseTree.Dock = DockStyle.Left
             Me.pnlBaseTree.Width = 184
             Me.pnlBaseTree.Controls.Add(Me.treBase)
-            Me.pnlBaseTree.Controls.Add(Me.pnlBaseFixedArea)
             Me.treBaseSplitter.Name = "treBaseSplitter"
             Me.treBaseSplitter.Dock = DockStyle.Left
             Me.pnlBaseApp.Name = "pnlBaseApp"
             Me.pnlBaseApp.Dock = DockStyle.Fill
             Me.pnlBaseApp.AutoScroll = True
             Me.Controls.Add(Me.pnlBaseApp)
+            ' The fixed area lies on the form, above the page and right of the tree (the screens' designers order it among
+            ' the form's own controls).
+            Me.Controls.Add(Me.pnlBaseFixedArea)
             Me.Controls.Add(Me.treBaseSplitter)
             Me.Controls.Add(Me.pnlBaseTree)
             Me.Controls.Add(Me.pnlBaseUser2)
