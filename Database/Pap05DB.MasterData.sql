@@ -18,9 +18,10 @@ VALUES ('0001', 'Hts', 2025, '37.1.0', 'user01', '2025-04-01');
 
 -- The client's basic info of the return; UpdateVersion is the stamp of the current conversion, so the
 -- menu finds nothing to convert (and has no conversion or rate-update notice left to show); a fiscal year
--- of 12 months; an ordinary company (HojinKbn '0') filing its final return (ShinkokuKbn '0')
-INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, HiChushoHojinKbn, SeisanHojinKbn, JigyoNendoTsukiRoundUp, ConvertFlg, ConvertFlg2, DateIkoUmuKbn, AutoCreateZeiritsuHenkoFlg, GyoseikuErrorFlg, UpdateVersion, LastUpdateUserID, LastUpdateTime)
-VALUES ('0001', 1, '0', '0', '0', '0', 12, 0, 1, 0, 1, 0, '20250901', 'user01', '2025-04-01');
+-- of 12 months; an ordinary company (HojinKbn '0') filing its final return (ShinkokuKbn '0'),
+-- on the ordinary business form (JigyoYoshikiKbn '0', as the 2022 conversion sets it), no electricity or gas supply
+INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, HiChushoHojinKbn, SeisanHojinKbn, JigyoNendoTsukiRoundUp, ConvertFlg, ConvertFlg2, DateIkoUmuKbn, AutoCreateZeiritsuHenkoFlg, GyoseikuErrorFlg, JigyoYoshikiKbn, DenkiKyokyuGyoKbn, UpdateVersion, LastUpdateUserID, LastUpdateTime)
+VALUES ('0001', 1, '0', '0', '0', '0', 12, 0, 1, 0, 1, 0, '0', 0, '20250901', 'user01', '2025-04-01');
 
 INSERT INTO M_HtsBeppyoRelation2025 (JimushoID, NaibuID, HojinKojinRendoKbn, TreePageOrderKbn, ShotokuCalcStyleKbn, LastUpdateUserID, LastUpdateTime)
 VALUES ('0001', 1, 0, 0, 0, 'user01', '2025-04-01');
@@ -204,6 +205,9 @@ INSERT INTO M_CmmZeiritsuGaikeiGai (JimushoID, MeisaiID, TodofukenCode, Shikucho
 
 -- Message texts by the IDs the screens and logic name (MessageLevel: 0 information, 2 confirm, 3 warning, 4 error;
 -- %Name% is replaced by the text the caller gives for the parameter Name)
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Con_ZaiReSelection', 2, '財務会計のデータを読み込めませんでした。法人名／事業所を選択し直しますか？');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Koj_Err_PAPWinInstall', 4, '財務会計のインストール先が見つかりません。');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Koj_Err_PGChushutsu', 4, '財務会計データの抽出プログラムを実行できませんでした。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Cmm_Err_NoExcelInstall', 4, 'Excelがインストールされていません。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Cmm_Err_NotExistsFilePath', 4, '指定したファイルがありません。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Cmm_Err_NotExistsImportSheet', 4, '取込むシートがありません。');
@@ -215,8 +219,10 @@ INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES (
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Con_C20Zero', 2, '処理を続けます。よろしいですか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Con_ChihoKampuOver', 2, '処理を続けます。よろしいですか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Con_ChokaKoseigaku4', 2, '処理を続けます。よろしいですか？');
-INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Con_Gyoseiku1', 2, '処理を続けます。よろしいですか？');
-INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Con_Gyoseiku2', 2, '処理を続けます。よろしいですか？');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Con_Gyoseiku1', 2, '次の事業所の市町村が区（行政区）で登録されています。事業所情報を修正しますか？
+%JigyoshoName%');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Con_Gyoseiku2', 2, '次の事業所の市町村が区（行政区）で登録されています。修正に戻りますか？
+%JigyoshoName%');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Con_GyoshuNumber', 2, '処理を続けます。よろしいですか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Con_Kessonkin', 2, '処理を続けます。よろしいですか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Con_KokuzeiInyo', 2, '処理を続けます。よろしいですか？');

@@ -18,10 +18,12 @@ Namespace Pap05.Framework.Library
 
         ''' <summary>
         ''' The part of the text from byte position start (1 = first) that fits in length bytes. A
-        ''' two-byte character that would be split at either end is left out.
+        ''' two-byte character that would be split at either end is left out. A length of 0 takes the
+        ''' rest of the text (the office screen takes a municipality's name after its 6-byte code so).
         ''' </summary>
         Public Shared Function MidB(ByVal text As String, ByVal start As Integer, ByVal length As Integer) As String
-            If String.IsNullOrEmpty(text) OrElse length <= 0 Then Return String.Empty
+            If String.IsNullOrEmpty(text) OrElse length < 0 Then Return String.Empty
+            If length = 0 Then length = Integer.MaxValue
             Dim result As New StringBuilder()
             Dim position As Integer = 1
             Dim used As Integer = 0

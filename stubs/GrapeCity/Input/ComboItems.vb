@@ -14,6 +14,24 @@ Namespace GrapeCity.Win.Input
             End Get
         End Property
 
+        Private _lastIndex As Integer = -1
+
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            _lastIndex = SelectedIndex
+            MyBase.OnEnter(e)
+        End Sub
+
+        ''' <summary>A pick of a hidden item (Visible False) goes back to the item picked before.</summary>
+        Protected Overrides Sub OnSelectionChangeCommitted(e As EventArgs)
+            Dim item = TryCast(SelectedItem, ComboItem)
+            If item IsNot Nothing AndAlso Not item.Visible Then
+                SelectedIndex = _lastIndex
+                Return
+            End If
+            _lastIndex = SelectedIndex
+            MyBase.OnSelectionChangeCommitted(e)
+        End Sub
+
     End Class
 
     ''' <summary>The items of a combo box: objects or ComboItems, also added as (description, text, value).</summary>

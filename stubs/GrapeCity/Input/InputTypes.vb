@@ -353,6 +353,8 @@ Namespace GrapeCity.Win.Input
 
         Public Property Description As Object
         Public Property Enabled As Boolean = True
+        ''' <summary>False keeps the item out of the user's choice (the combo takes back a pick of it).</summary>
+        Public Property Visible As Boolean = True
 
         ''' <summary>The text shown, as Text.</summary>
         Public Property Content As String
@@ -374,6 +376,7 @@ Namespace GrapeCity.Win.Input
             Me.Description = description
             Me.Value = value
             Me.Enabled = enabled
+            Me.Visible = visible
         End Sub
 
         Public Overrides Function Equals(obj As Object) As Boolean
