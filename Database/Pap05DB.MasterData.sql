@@ -95,8 +95,18 @@ INSERT INTO M_HtsTokubetsuKojoMeisai2025 (JimushoID, NaibuID, LastUpdateUserID, 
 INSERT INTO M_HtsY06x04x03x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x05x02x02x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x05x02x02x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x02x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x02x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x03x02x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x03x02x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x05x03x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x05x03x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x04x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x04x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x05x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x05x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x06x03x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsC06x05x06x03x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x05x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x05x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x09x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
