@@ -212,6 +212,14 @@ INSERT INTO M_CmmZeiritsuKenKinto (JimushoID, MeisaiID, TodofukenCode, Shikuchos
 INSERT INTO M_CmmZeiritsuTokubetsukuKinto (JimushoID, MeisaiID, TodofukenCode, ShikuchosonCode, TokubetsukuKbn, TekiyoZigyonendoFrom, TekiyoZigyonendoFromHani, Zeiritsu, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '13', '131016', '1', '2019-10-01', '0', 70000, 'user01', '2025-04-01');
 INSERT INTO M_CmmZeiritsuGaikei (JimushoID, MeisaiID, TodofukenCode, ShikuchosonCode, TekiyoZigyonendoFrom, TekiyoZigyonendoFromHani, Zeiritsu, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '13', '000000', '2022-04-01', '0', 1.18, 'user01', '2025-04-01');
 INSERT INTO M_CmmZeiritsuGaikeiGai (JimushoID, MeisaiID, TodofukenCode, ShikuchosonCode, TekiyoZigyonendoFrom, TekiyoZigyonendoFromHani, Zeiritsu, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '13', '000000', '2019-10-01', '0', 7.0, 'user01', '2025-04-01');
+-- The standard rates (prefecture code '00', municipality code '000000') that the rate look-up (HtsZeiritsuInyo)
+-- takes as the base where a prefecture or municipality has no rate of its own: corporation-tax share 1.0 % and
+-- 6.0 %, per capita by class 1-5, business tax of an ordinary company 3.5 / 5.3 / 7.0 % (7.0 % without the
+-- reduced brackets) and of a special company 3.5 / 4.9 % (4.9 %), from 2019/10/01 on
+INSERT INTO M_CmmZeiritsuKenHojin (JimushoID, MeisaiID, TodofukenCode, ShikuchosonCode, TekiyoZigyonendoFrom, TekiyoZigyonendoFromHani, Zeiritsu, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 2, '00', '000000', '2019-10-01', '0', 1.0, 'user01', '2025-04-01');
+INSERT INTO M_CmmZeiritsuShiKinto (JimushoID, MeisaiID, TodofukenCode, ShikuchosonCode, TokubetsukuKbn, TekiyoZigyonendoFrom, TekiyoZigyonendoFromHani, Zeiritsu, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 2, '00', '000000', 0, '2019-10-01', '0', 50000, 'user01', '2025-04-01');
+INSERT INTO M_CmmZeiritsuKenKinto (JimushoID, MeisaiID, TodofukenCode, ShikuchosonCode, TekiyoZigyonendoFrom, TekiyoZigyonendoFromHani, Zeiritsu, Dai1goZeiritsu, Dai2goZeiritsu, Dai3goZeiritsu, Dai4goZeiritsu, Dai5goZeiritsu, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 2, '00', '000000', '2019-10-01', '0', 20000, 20000, 50000, 130000, 540000, 800000, 'user01', '2025-04-01');
+INSERT INTO M_CmmZeiritsuGaikeiGai (JimushoID, MeisaiID, TodofukenCode, ShikuchosonCode, TekiyoZigyonendoFrom, TekiyoZigyonendoFromHani, Zeiritsu, Futsu400Under, Futsu800Under, Futsu800Over, FutsuKeigenFutekiyo, Tokubetsu400Under, Tokubetsu400Over, TokubetsuKeigenFutekiyo, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 2, '00', '000000', '2019-10-01', '0', 7.0, '3.5', '5.3', '7.0', '7.0', '3.5', '4.9', '4.9', 'user01', '2025-04-01');
 
 -- Message texts by the IDs the screens and logic name (MessageLevel: 0 information, 2 confirm, 3 warning, 4 error;
 -- %Name% is replaced by the text the caller gives for the parameter Name)
