@@ -122,6 +122,29 @@ INSERT INTO M_HtsIryoHojinKeisansho2025 (JimushoID, NaibuID, JigyoYoshikiKbn, La
 INSERT INTO M_HtsSaigaiKampuSeikyu2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsSaigaiKampuSeikyu2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2, 'user01', '2025-04-01');
 
+-- The list of tax payable: its lines 01-21 (01 the total), one row each, still empty
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '01', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '02', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '03', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '04', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '05', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '06', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '07', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '08', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '09', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '10', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '11', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '12', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '13', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '14', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '15', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '16', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '17', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '18', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '19', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '20', 'user01', '2025-04-01');
+INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '21', 'user01', '2025-04-01');
+
 -- The settings of the schedules' automatic transfers, read by position: items 1-23 of the transfer screen
 -- (MeisaiID = item; 10 and 11 are gone, 4, 5, 8 and 9 are no longer shown). ShotokuCalcKagenKbn '0' adds the
 -- amount on schedule 4 and '1' deducts it; ShotokuCalcShoriKbn '0' retains it, '1' is an outflow of kind
