@@ -24,7 +24,7 @@ INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, HiChu
 VALUES ('0001', 1, '0', '0', '0', '0', 12, 0, 1, 0, 1, 0, '0', 0, '20250901', 'user01', '2025-04-01');
 
 INSERT INTO M_HtsBeppyoRelation2025 (JimushoID, NaibuID, HojinKojinRendoKbn, TreePageOrderKbn, ShotokuCalcStyleKbn, LastUpdateUserID, LastUpdateTime)
-VALUES ('0001', 1, 0, 0, 0, 'user01', '2025-04-01');
+VALUES ('0001', 1, 0, '0', 0, 'user01', '2025-04-01');
 
 -- The client's one office: its head office (Shurui '0') in Chiyoda ward, 10 employees all year
 INSERT INTO M_HtsJigyoshoInfo2025 (JimushoID, NaibuID, JigyoshoNumber, Shurui, Todoufuken, Shichoson, ShichosonCode, JigyoshoName, ShuJigyoshoKbn, Address, Tel, Jugyoshasu, Tsukisu, JigyoshosuKbn, JigyozeiKbn, JuminzeiKbn, MatsujitsuKbn, MeisaiID, LastUpdateUserID, LastUpdateTime)

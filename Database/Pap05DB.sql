@@ -4037,7 +4037,7 @@ CREATE TABLE M_HtsBeppyoRelation2025 (
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
     HojinKojinRendoKbn BIT NULL,
-    TreePageOrderKbn BIT NULL,
+    TreePageOrderKbn NVARCHAR(1) NULL,
     ShotokuCalcStyleKbn NVARCHAR(255) NULL,
     ShotokuCalcGskKbn BIT NULL,
     ShotokuCalcNozeiJutoKbn BIT NULL,

@@ -29,7 +29,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("NaibuID", GetType(Integer))
                 Me.Columns.Add("HojinKojinRendoKbn", GetType(Boolean))
-                Me.Columns.Add("TreePageOrderKbn", GetType(Boolean))
+                Me.Columns.Add("TreePageOrderKbn", GetType(String))
                 Me.Columns.Add("ShotokuCalcStyleKbn", GetType(String))
                 Me.Columns.Add("ShotokuCalcGskKbn", GetType(Boolean))
                 Me.Columns.Add("ShotokuCalcNozeiJutoKbn", GetType(Boolean))
@@ -110,11 +110,11 @@ Namespace Pap05.Hts.Data2025
                 Return Me.IsNull("HojinKojinRendoKbn")
             End Function
 
-            Public Property TreePageOrderKbn() As Boolean
+            Public Property TreePageOrderKbn() As String
                 Get
-                    Return NBool(Me("TreePageOrderKbn"))
+                    Return NStr(Me("TreePageOrderKbn"))
                 End Get
-                Set(ByVal value As Boolean)
+                Set(ByVal value As String)
                     Me("TreePageOrderKbn") = value
                 End Set
             End Property
