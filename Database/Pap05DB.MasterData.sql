@@ -6,8 +6,8 @@
 INSERT INTO M_CmmJimushoInfo (JimushoID, ZeirishiHoujinKbn, ZeirishiName, JimushoName, ZipCode, Address1, Tel, Todofuken, ZeimushoCode, ZeimushoName, LastUpdateUserID, LastUpdateTime)
 VALUES ('0001', '0', '見本 太郎', '見本会計事務所', '100-0001', '東京都千代田区見本町一丁目1番1号', '03-0000-0001', '13', '01001', '見本', 'user01', '2025-04-01');
 
-INSERT INTO M_CmmKomonsakiInfo (JimushoID, NaibuID, KomonsakiID, KomonsakiName, HojinKojinKbn, FukushaKbn, FromJigyoNendo, ToJigyoNendo, ZipCode, Address1, Tel1, DaihyoshaName, LastUpdateUserID, LastUpdateTime)
-VALUES ('0001', 1, '000001', '見本商事株式会社', '0', '0', '2025-04-01', '2026-03-31', '100-0002', '東京都千代田区見本町二丁目2番2号', '03-0000-0002', '見本 一郎', 'user01', '2025-04-01');
+INSERT INTO M_CmmKomonsakiInfo (JimushoID, NaibuID, KomonsakiID, KomonsakiName, HojinKojinKbn, FukushaKbn, FromJigyoNendo, ToJigyoNendo, ZipCode, Address1, Tel1, DaihyoshaName, Shihonkin, LastUpdateUserID, LastUpdateTime)
+VALUES ('0001', 1, '000001', '見本商事株式会社', '0', '0', '2025-04-01', '2026-03-31', '100-0002', '東京都千代田区見本町二丁目2番2号', '03-0000-0002', '見本 一郎', 10000000, 'user01', '2025-04-01');
 
 INSERT INTO M_CmmKomonsakiShoriKbn (JimushoID, NaibuID, SubSystemID, DataVersion, subsystemUseFlg, FromJigyoNendo, ToJigyoNendo, LastUpdateUserID, LastUpdateTime)
 VALUES ('0001', 1, 'Hts', 2025, 1, '2025-04-01', '2026-03-31', 'user01', '2025-04-01');

@@ -195,7 +195,8 @@ Namespace Pap05.Framework.Report.Engine
 
     ''' <summary>
     ''' How a job prints. 1 is 印刷, the printing of the forms (what a preview shows too): the names the edit
-    ''' classes give that print case share it (PDF forms included). 縮小 and Shukusho name Syukusho, ＰＤＦ names Pdf; every other kind
+    ''' classes give that print case share it (PDF forms included; the return form's NormalYoushikiPrint, its form printed
+    ''' whole, as against JRPrint). 縮小 and Shukusho name Syukusho, ＰＤＦ names Pdf; every other kind
     ''' has a value of its own.
     ''' </summary>
     Public Enum PrintSyurui
@@ -208,6 +209,7 @@ Namespace Pap05.Framework.Report.Engine
         ShinkokushoShu = 1
         SCANDATA = 1
         Pdf = 1
+        NormalYoushikiPrint = 1
         DenShinkokuHyouji = 2
         Touhen = 3
         Midhen = 4
@@ -290,7 +292,6 @@ Namespace Pap05.Framework.Report.Engine
         Mode_Print = 81
         Mode_CSV = 82
         JRPrint = 83
-        NormalYoushikiPrint = 84
         Gozen = 85
         Gogo = 86
         List = 87
