@@ -3840,7 +3840,7 @@ CREATE TABLE M_HtsB16x07xMeisai2025 (
     LastUpdateUserID NVARCHAR(80) NULL,
     LastUpdateTime DATETIME NULL,
     ShisanShurui NVARCHAR(255) NULL,
-    ShisanKozou DECIMAL(19,4) NULL,
+    ShisanKozou NVARCHAR(255) NULL,
     ShisanSaimoku NVARCHAR(255) NULL,
     ShutokuDate DATETIME NULL,
     ShutokuGaku DECIMAL(19,4) NULL,

@@ -29,7 +29,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
                 Me.Columns.Add("ShisanShurui", GetType(String))
-                Me.Columns.Add("ShisanKozou", GetType(Decimal))
+                Me.Columns.Add("ShisanKozou", GetType(String))
                 Me.Columns.Add("ShisanSaimoku", GetType(String))
                 Me.Columns.Add("ShutokuDate", GetType(Date))
                 Me.Columns.Add("ShutokuGaku", GetType(Decimal))
@@ -118,11 +118,11 @@ Namespace Pap05.Hts.Data2025
                 Me("ShisanShurui") = Global.System.Convert.DBNull
             End Sub
 
-            Public Property ShisanKozou() As Decimal
+            Public Property ShisanKozou() As String
                 Get
-                    Return NDec(Me("ShisanKozou"))
+                    Return NStr(Me("ShisanKozou"))
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("ShisanKozou") = value
                 End Set
             End Property
