@@ -397,7 +397,7 @@ Imports Jalnorex.Pap05.Hts.Data2025
 
         End If
 
-        Return True
+        Return False
 
     End Function
 

@@ -7,7 +7,7 @@ Namespace Pap05.Framework.UI
     ''' <summary>
     ''' Base of the tree input screens: a tree of pages on the left (treBase) and the current page on the right
     ''' (pnlBaseApp). A node's Tag names its page class ("class,tab2,tab3"); picking the node asks the shown page
-    ''' to check and save (PageBeforeSelect), then shows the picked page (created on first use; at most
+    ''' to check and save (PageBeforeSelect; True keeps it shown), then shows the picked page (created on first use; at most
     ''' MaxInstancePage pages are kept). The screen's function keys also reach the current page.
     ''' </summary>
     Public Class TreeInputBase2
@@ -161,7 +161,7 @@ Namespace Pap05.Framework.UI
         Private Sub treBase_BeforeSelect(ByVal sender As Object, ByVal e As TreeViewCancelEventArgs) Handles treBase.BeforeSelect
             Dim node As UltraTreeNode = TryCast(e.Node, UltraTreeNode)
             If m_CurrentPage Is Nothing OrElse PageClass(node) = String.Empty OrElse node.Key = CurrentKey() Then Return
-            If Not m_CurrentPage.PageBeforeSelect() Then e.Cancel = True
+            If m_CurrentPage.PageBeforeSelect() Then e.Cancel = True
         End Sub
 
         Private Sub treBase_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles treBase.AfterSelect

@@ -73,19 +73,24 @@ Namespace Pap05.Framework.UI
             End Get
         End Property
 
-        ''' <summary>Checks the page's input; False keeps the page shown.</summary>
+        ''' <summary>Checks the page's input; True when there is an error (the page stays shown), as the pages' overrides use it.</summary>
         Protected Friend Overridable Function PageCheck() As Boolean
-            Return Me.Validate()
+            Return Not Me.Validate()
         End Function
 
-        ''' <summary>Writes the page's input into the screen's data; False keeps the page shown.</summary>
+        ''' <summary>Writes the page's input into the screen's data.</summary>
         Protected Friend Overridable Function PageSave() As Boolean
             Return True
         End Function
 
-        ''' <summary>Called before another page is picked: check, then save. False cancels the change.</summary>
+        ''' <summary>
+        ''' Called before another page is picked (and when the screen closes): check, then save. True keeps the page
+        ''' shown (the change or close is cancelled), as the pages' overrides use it; their PageSave result is not a check.
+        ''' </summary>
         Protected Friend Overridable Function PageBeforeSelect() As Boolean
-            Return PageCheck() AndAlso PageSave()
+            If PageCheck() Then Return True
+            PageSave()
+            Return False
         End Function
 
         ''' <summary>Called after the page has been picked and shown.</summary>

@@ -1,0 +1,86 @@
+Imports System.Configuration
+Imports System.Windows.Forms
+Imports Jalnorex.Pap05.Hts.UI2025
+
+''' <summary>
+''' The return input (menu 21): a page's typed amount is recalculated and saved through the page's own path when the screen closes.
+''' </summary>
+<Collection("Database")>
+Public Class ReturnInputTests
+
+    Private Shared Function Member(ByVal target As Object, ByVal name As String) As Object
+        Dim t As Type = target.GetType()
+        While t IsNot Nothing
+            Const flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly
+            Dim f = t.GetField(name, flags)
+            If f IsNot Nothing Then Return f.GetValue(target)
+            Dim p = t.GetProperty(name, flags)
+            If p IsNot Nothing Then Return p.GetValue(target)
+            t = t.BaseType
+        End While
+        Throw New MissingMemberException(name)
+    End Function
+
+    Private Shared Sub Pump(ByVal times As Integer)
+        For i As Integer = 1 To times
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Schedule 4 (frmHtsB04) picked in the tree, 123,456 typed as its dividend addition (txtKeiyakuHaito2): the page recalculates
+    ''' it into the schedule's income total; closing the return input (the check-result window answered "no, do not re-check",
+    ''' the other questions closed) is not refused, and the saved schedule 4, read back through HtsB04Dac, holds the amount and the
+    ''' total.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule4Amount_IsRecalculatedAndSavedWhenTheReturnInputCloses()
+        Dim screen As New frmHtsShinkokushoInput()
+        Dim watcher As New Timer With {.Interval = 200}
+        AddHandler watcher.Tick, Sub()
+                                      For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
+                                          Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
+                                          If no.Length > 0 Then CType(no(0), IButtonControl).PerformClick() Else other.Close()
+                                      Next
+                                  End Sub
+        watcher.Start()
+        Dim before As Decimal, after As Decimal
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            tree.ActiveNode = tree.GetNodeByKey("frmHtsB04")
+            Pump(20)
+            Dim page As Object = screen.CurrentPage
+            Assert.Equal("frmHtsB04", page.GetType().Name)
+            Dim row As Object = Member(page, "ShinkokushoInputData").HtsB04Data.M_HtsB04(0)
+            before = If(IsDBNull(row("ShotokuKingakuSogaku")), 0D, CDec(row("ShotokuKingakuSogaku")))
+            Dim box As Object = Member(page, "txtKeiyakuHaito2")
+            box.Focus()
+            Pump(2)
+            box.Value = 123456D
+            box.Modified = True
+            Member(page, "txtShiharaiHaito2").Focus()
+            Pump(5)
+            ' The recalculation refills the page's data, so its row is taken again.
+            row = Member(page, "ShinkokushoInputData").HtsB04Data.M_HtsB04(0)
+            Assert.Equal(123456D, CDec(row("EkikinsannyuKeiyakuHaitoSogaku")))
+            after = CDec(row("ShotokuKingakuSogaku"))
+            Assert.Equal(before + 123456D, after)
+            screen.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
+        End Try
+
+        Assert.True(screen.IsDisposed)
+        Dim saved As DataSet = New Jalnorex.Pap05.Hts.DataAccess2025.HtsB04Dac().SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID)
+        Dim savedRow As DataRow = saved.Tables(0).Rows(0)
+        Assert.Equal(123456D, CDec(savedRow("EkikinsannyuKeiyakuHaitoSogaku")))
+        Assert.Equal(after, CDec(savedRow("ShotokuKingakuSogaku")))
+    End Sub
+
+End Class
