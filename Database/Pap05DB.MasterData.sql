@@ -85,6 +85,7 @@ INSERT INTO M_HtsChokaKoseigakuMeisai2025 (JimushoID, NaibuID, LastUpdateUserID,
 INSERT INTO M_HtsJigyoList2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsKampuSeikyusho2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsNoufuList2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsTekiyogakuMeisaiKyotsu2025 (TeishutsuKbn, JigyoshumokuKbn, Jigyoshumoku, GyoshuNumber, JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0', 0, NULL, NULL, '0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsSaigaiEkikin2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsSaigaiKampuSeikyuCommon2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsSaigaiKesson2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
@@ -304,9 +305,10 @@ INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES (
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_Chukanshinkoku_Check1', 0, '処理を行いました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_Chukanshinkoku_Check2', 0, '処理を行いました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_Convert', 2, '前のバージョンのデータを変換しました。');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_Ver5.0_UpDate', 0, 'バージョン5.0への更新に伴い、税率変更に対応するデータの自動作成を連携しました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_DenTeishutsusaki', 0, '処理を行いました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_FukinitsuKazei', 0, '処理を行いました。');
-INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_Gaikei20250401', 0, '処理を行いました。');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_Gaikei20250401', 1, '2025年4月1日以後開始の事業年度から外形標準課税の対象法人の判定が改正されました。基本情報（地方税）を確認しますか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_InyoEnd', 0, '引用が終了しました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_InyoFinished', 0, '引用は完了しています。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_InyoFinished2', 0, '処理を行いました。');
