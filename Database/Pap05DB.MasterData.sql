@@ -32,7 +32,7 @@ VALUES ('0001', 1, 1, '0', '東京都', '千代田区', '131016', '本店', 1, '
 
 -- The pages of the client's return, each one row and still empty (figures are entered on the pages);
 -- the local-tax forms that have an ordinary and a special-rate version one row for each form type (JigyoYoshikiKbn '0' and '1')
-INSERT INTO M_HtsB010Common2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB010Common2025 (JimushoID, NaibuID, KampuKinyuBankKbn, KampuKinyuShitenKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsB01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB03x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
@@ -52,7 +52,7 @@ INSERT INTO M_HtsB06x10x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTi
 INSERT INTO M_HtsB06x11x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB06x12x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB06x15x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
-INSERT INTO M_HtsB06x23x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x23x2025 (JimushoID, NaibuID, HojinTokiKojoLimitBunshi, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsB06x24f1x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB06x24x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB07x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
@@ -60,7 +60,7 @@ INSERT INTO M_HtsB07x03x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTi
 INSERT INTO M_HtsB07x04x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB08x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB10x08x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
-INSERT INTO M_HtsB11x01x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB11x01x02x2025 (JimushoID, NaibuID, ShoriKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsB11x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB11x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB14x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
@@ -83,11 +83,11 @@ INSERT INTO M_HtsC07x02x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdat
 INSERT INTO M_HtsC20x04x02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsChokaKoseigakuMeisai2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsJigyoList2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
-INSERT INTO M_HtsKampuSeikyusho2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsKampuSeikyusho2025 (JimushoID, NaibuID, KampuKinyuBankKbn, KampuKinyuShitenKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsNoufuList2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsTekiyogakuMeisaiKyotsu2025 (TeishutsuKbn, JigyoshumokuKbn, Jigyoshumoku, GyoshuNumber, JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0', 0, NULL, NULL, '0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsSaigaiEkikin2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
-INSERT INTO M_HtsSaigaiKampuSeikyuCommon2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsSaigaiKampuSeikyuCommon2025 (JimushoID, NaibuID, KampuKinyuBankKbn, KampuKinyuShitenKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsSaigaiKesson2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsSaigaiSonkin2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsSaigaiSonshitsu2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
@@ -122,6 +122,25 @@ INSERT INTO M_HtsIryoHojinKeisansho2025 (JimushoID, NaibuID, JigyoYoshikiKbn, La
 -- The disaster-loss refund claim: the two lines of its page, one row each
 INSERT INTO M_HtsSaigaiKampuSeikyu2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsSaigaiKampuSeikyu2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2, 'user01', '2025-04-01');
+
+-- Fixed detail lines that the pages read by position: schedule 6(3) and form 7-2 annex 1 six years each, schedule 10(8) five funds
+INSERT INTO M_HtsB06x03Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 0, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x03Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x03Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x03Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 3, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x03Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 4, 'user01', '2025-04-01');
+INSERT INTO M_HtsB06x03Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 5, 'user01', '2025-04-01');
+INSERT INTO M_HtsB10x08Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 0, 'user01', '2025-04-01');
+INSERT INTO M_HtsB10x08Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB10x08Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2, 'user01', '2025-04-01');
+INSERT INTO M_HtsB10x08Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 3, 'user01', '2025-04-01');
+INSERT INTO M_HtsB10x08Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 4, 'user01', '2025-04-01');
+INSERT INTO M_HtsC07x02x01Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 0, 'user01', '2025-04-01');
+INSERT INTO M_HtsC07x02x01Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsC07x02x01Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2, 'user01', '2025-04-01');
+INSERT INTO M_HtsC07x02x01Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 3, 'user01', '2025-04-01');
+INSERT INTO M_HtsC07x02x01Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 4, 'user01', '2025-04-01');
+INSERT INTO M_HtsC07x02x01Meisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 5, 'user01', '2025-04-01');
 
 -- The list of tax payable: its lines 01-21 (01 the total), one row each, still empty
 INSERT INTO M_HtsNoufuListMeisai2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '01', 'user01', '2025-04-01');

@@ -614,6 +614,7 @@ Partial Class frmHtsC07x02
         Me.pnlMain.Controls.Add(Me.txtTokiKojoForeignZeiGedan)
         Me.pnlMain.Controls.Add(Me.txtTokiKojoForeignZeiJodan)
         Me.pnlMain.Controls.Add(Me.txtKojoMisaiForeignZeiGedan)
+        Me.InitializeComponentPart12()
         Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
@@ -624,7 +625,6 @@ Partial Class frmHtsC07x02
         Me.InitializeComponentPart9()
         Me.InitializeComponentPart10()
         Me.InitializeComponentPart11()
-        Me.InitializeComponentPart12()
         Me.InitializeComponentPart13()
         Me.InitializeComponentPart14()
     End Sub

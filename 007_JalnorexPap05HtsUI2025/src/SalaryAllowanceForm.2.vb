@@ -114,7 +114,7 @@ Partial Public Class frmHtsB06x24
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub MyLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MyLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             'コントロールの使用可、非可を設定
@@ -174,7 +174,7 @@ Partial Public Class frmHtsB06x24
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub MyDisposed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MyDisposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Disposed
         Try
             Me.m_NumericEditors = Nothing
             Me.m_NumericEditorsReadOnly = Nothing

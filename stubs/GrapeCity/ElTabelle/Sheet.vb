@@ -87,12 +87,13 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
-        ''' <summary>First cell shown at the top left.</summary>
+        ''' <summary>First cell shown at the top left; Scroll is raised when it moves.</summary>
         Public Property TopLeft As Position
             Get
                 Return New Position(FirstCol, FirstRow)
             End Get
             Set(value As Position)
+                If value.Column = FirstCol AndAlso value.Row = FirstRow Then Return
                 FirstCol = value.Column
                 FirstRow = value.Row
                 LayoutChanged()
@@ -371,7 +372,9 @@ Namespace GrapeCity.Win.ElTabelle
             f.Serialize(stream, template)
         End Sub
 
+        ''' <summary>Reads the template that the stream holds from its start (the pages save and load through one stream).</summary>
         Public Shared Function Load(stream As Stream) As Template
+            If stream.CanSeek Then stream.Position = 0
             Dim f As New BinaryFormatter()
             Return DirectCast(f.Deserialize(stream), Template)
         End Function
@@ -559,6 +562,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Return ToMPosition(FirstCol, FirstRow)
             End Get
             Set(value As MPosition)
+                If value.Column = FirstCol AndAlso Flat(value) = FirstRow Then Return
                 FirstCol = value.Column
                 FirstRow = Flat(value)
                 LayoutChanged()

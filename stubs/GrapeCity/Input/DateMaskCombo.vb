@@ -274,8 +274,9 @@ Namespace GrapeCity.Win.Input
             SelectedIndex = -1
         End Sub
 
+        ''' <summary>A choice made in the focused list counts as the user's change (Modified); the pages' own settings of the index do not.</summary>
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
-            Modified = True
+            If ContainsFocus Then Modified = True
             MyBase.OnSelectedIndexChanged(e)
         End Sub
 

@@ -758,8 +758,9 @@ Namespace GrapeCity.Win.Input
         [Integer] = 0
     End Enum
 
+    ' The pages pass Value as CType(2, TargetMember) where their twins name it (CapitalTaxPage.9 / frmHtsC06Sono2.9).
     Public Enum TargetMember
-        [Value] = 0
+        [Value] = 2
         [ValueMember] = 1
     End Enum
 
