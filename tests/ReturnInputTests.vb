@@ -83,4 +83,54 @@ Public Class ReturnInputTests
         Assert.Equal(after, CDec(savedRow("ShotokuKingakuSogaku")))
     End Sub
 
+    ''' <summary>
+    ''' Every node of the return input's tree that names a page, picked in the tree's order, shows that page, and no page
+    ''' reports an error while it is shown or left (the error window carries the exception's text and stack). Left out of the
+    ''' error check: errors in 11(1), 16(1) and 16(2), which read cell editors and mask texts from sheet layouts that are not shipped.
+    ''' </summary>
+    <Fact>
+    Public Sub EveryPageOfTheTree_OpensAndIsLeftWithoutAnError()
+        Dim screen As New frmHtsShinkokushoInput()
+        Dim current As String = ""
+        Dim errors As New List(Of String)
+        Dim watcher As New Timer With {.Interval = 200}
+        AddHandler watcher.Tick, Sub()
+                                      For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
+                                          Dim text As Reflection.FieldInfo = other.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                          Dim message As String = If(text Is Nothing, other.Text, CStr(text.GetValue(other)))
+                                          If message.Contains("InnerException") Then errors.Add(current & ": " & message)
+                                          Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
+                                          If no.Length > 0 Then CType(no(0), IButtonControl).PerformClick() Else other.Close()
+                                      Next
+                                  End Sub
+        watcher.Start()
+        Dim shown As New List(Of String)
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            Dim nodes As New List(Of Object)
+            Dim walk As Action(Of Object) = Sub(level)
+                                                For Each node As Object In level
+                                                    nodes.Add(node)
+                                                    walk(node.Nodes)
+                                                Next
+                                            End Sub
+            walk(tree.Nodes)
+            For Each node As Object In nodes.Where(Function(n) CStr(n.Key).StartsWith("frmHts"))
+                current = CStr(node.Key)
+                tree.ActiveNode = node
+                Pump(10)
+                shown.Add(screen.CurrentPage.GetType().Name)
+            Next
+            Assert.Equal(nodes.Select(Function(n) CStr(n.Key)).Where(Function(k) k.StartsWith("frmHts")), shown)
+            Assert.True(shown.Count > 60)
+        Finally
+            screen.Dispose()
+            watcher.Stop()
+        End Try
+        Assert.Empty(errors.Where(Function(e) Not {"frmHtsB11x01.", "frmHtsB16x01.", "frmHtsB16x02."}.Any(Function(page) e.Contains("UI2025." & page))))
+    End Sub
+
 End Class

@@ -134,11 +134,10 @@ Partial Public Class frmHtsC07x02
     ''' </summary>
     Private m_resultNumericEditors() As JalnorexResultNumericEditor
     ''' <summary>
-    ''' The list is Nothing until it is created with New, so Add or Contains before that throws.
     ''' A List(Of Integer) accepts duplicate values, so adding the same number twice leaves two
     ''' entries.
     ''' </summary>
-    Private m_MeisaiTokyoRowList As System.Collections.Generic.List(Of Integer)
+    Private m_MeisaiTokyoRowList As New System.Collections.Generic.List(Of Integer)
 
     ''' <summary>
     ''' Like any Boolean field, it starts as False.

@@ -59,7 +59,9 @@ Namespace GrapeCity.Win.Input
             End Get
         End Property
 
+        ''' <summary>Adds an item; a string becomes an item showing it (its Content), as the pages read SelectedItem.Content.</summary>
         Public Function Add(ByVal item As Object) As Integer
+            If TypeOf item Is String Then Return inner.Add(New ComboItem With {.Content = CStr(item)})
             Return inner.Add(item)
         End Function
 
