@@ -28,6 +28,21 @@ Public Class ReturnInputTests
         Next
     End Sub
 
+    ''' <summary>Every 200 ms, each window opened over the screen is shown to seen, then answered: the check-result window with
+    ''' "no, do not re-check", the other questions closed.</summary>
+    Private Shared Function AnswerDialogs(ByVal screen As Form, ByVal seen As Action(Of Form)) As Timer
+        Dim watcher As New Timer With {.Interval = 200}
+        AddHandler watcher.Tick, Sub()
+                                      For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
+                                          seen(other)
+                                          Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
+                                          If no.Length > 0 Then CType(no(0), IButtonControl).PerformClick() Else other.Close()
+                                      Next
+                                  End Sub
+        watcher.Start()
+        Return watcher
+    End Function
+
     ''' <summary>
     ''' Schedule 4 (frmHtsB04) picked in the tree, 123,456 typed as its dividend addition (txtKeiyakuHaito2): the page recalculates
     ''' it into the schedule's income total; closing the return input (the check-result window answered "no, do not re-check",
@@ -37,14 +52,8 @@ Public Class ReturnInputTests
     <Fact>
     Public Sub Schedule4Amount_IsRecalculatedAndSavedWhenTheReturnInputCloses()
         Dim screen As New frmHtsShinkokushoInput()
-        Dim watcher As New Timer With {.Interval = 200}
-        AddHandler watcher.Tick, Sub()
-                                      For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
-                                          Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
-                                          If no.Length > 0 Then CType(no(0), IButtonControl).PerformClick() Else other.Close()
-                                      Next
-                                  End Sub
-        watcher.Start()
+        Dim watcher As Timer = AnswerDialogs(screen, Sub(other)
+                                                        End Sub)
         Dim before As Decimal, after As Decimal
         Try
             screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
@@ -93,17 +102,11 @@ Public Class ReturnInputTests
         Dim screen As New frmHtsShinkokushoInput()
         Dim current As String = ""
         Dim errors As New List(Of String)
-        Dim watcher As New Timer With {.Interval = 200}
-        AddHandler watcher.Tick, Sub()
-                                      For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
-                                          Dim text As Reflection.FieldInfo = other.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                          Dim message As String = If(text Is Nothing, other.Text, CStr(text.GetValue(other)))
-                                          If message.Contains("InnerException") Then errors.Add(current & ": " & message)
-                                          Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
-                                          If no.Length > 0 Then CType(no(0), IButtonControl).PerformClick() Else other.Close()
-                                      Next
-                                  End Sub
-        watcher.Start()
+        Dim watcher As Timer = AnswerDialogs(screen, Sub(other)
+                                                        Dim text As Reflection.FieldInfo = other.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                        Dim message As String = If(text Is Nothing, other.Text, CStr(text.GetValue(other)))
+                                                        If message.Contains("InnerException") Then errors.Add(current & ": " & message)
+                                                    End Sub)
         Dim shown As New List(Of String)
         Try
             screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
@@ -118,13 +121,14 @@ Public Class ReturnInputTests
                                                 Next
                                             End Sub
             walk(tree.Nodes)
-            For Each node As Object In nodes.Where(Function(n) CStr(n.Key).StartsWith("frmHts"))
+            Dim pages As List(Of Object) = nodes.Where(Function(n) CStr(n.Key).StartsWith("frmHts")).ToList()
+            For Each node As Object In pages
                 current = CStr(node.Key)
                 tree.ActiveNode = node
                 Pump(10)
                 shown.Add(screen.CurrentPage.GetType().Name)
             Next
-            Assert.Equal(nodes.Select(Function(n) CStr(n.Key)).Where(Function(k) k.StartsWith("frmHts")), shown)
+            Assert.Equal(pages.Select(Function(n) CStr(n.Key)), shown)
             Assert.True(shown.Count > 60)
         Finally
             screen.Dispose()
