@@ -38,6 +38,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("KasanMeisaiID", GetType(Integer))
                 Me.Columns.Add("KasanMeisaiTenkiKbn", GetType(Boolean))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.Columns("JimushoID"), Me.Columns("NaibuID"), Me.Columns("KasanMeisaiID")}, True))
             End Sub
 
             Public Function NewM_HtsB04KasanMeisaiRow() As M_HtsB04KasanMeisaiRow

@@ -38,6 +38,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("TenkiKbn", GetType(Boolean))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.Columns("JimushoID"), Me.Columns("NaibuID"), Me.Columns("MeisaiID")}, True))
             End Sub
 
             Public Function NewM_HtsB05x01MeisaiRow() As M_HtsB05x01MeisaiRow

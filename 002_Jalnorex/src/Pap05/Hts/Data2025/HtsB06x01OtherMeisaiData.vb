@@ -38,6 +38,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("Address", GetType(String))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.Columns("JimushoID"), Me.Columns("NaibuID"), Me.Columns("MeisaiID")}, True))
             End Sub
 
             Public Function NewM_HtsB06x01OtherMeisaiRow() As M_HtsB06x01OtherMeisaiRow

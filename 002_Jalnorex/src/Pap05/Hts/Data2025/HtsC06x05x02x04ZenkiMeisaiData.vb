@@ -42,6 +42,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("KashitukeShasaiGaku", GetType(Decimal))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.Columns("JimushoID"), Me.Columns("NaibuID"), Me.Columns("MeisaiID")}, True))
             End Sub
 
             Public Function NewM_HtsC06x05x02x04ZenkiMeisaiRow() As M_HtsC06x05x02x04ZenkiMeisaiRow

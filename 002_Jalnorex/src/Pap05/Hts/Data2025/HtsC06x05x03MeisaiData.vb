@@ -38,6 +38,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("JigyoshoName", GetType(String))
                 Me.Columns.Add("Address", GetType(String))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.Columns("JimushoID"), Me.Columns("NaibuID"), Me.Columns("JigyoYoshikiKbn"), Me.Columns("MeisaiID")}, True))
             End Sub
 
             Public Function NewM_HtsC06x05x03MeisaiRow() As M_HtsC06x05x03MeisaiRow

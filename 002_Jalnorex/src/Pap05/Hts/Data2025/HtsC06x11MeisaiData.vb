@@ -38,6 +38,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
                 Me.Columns.Add("JigyoYoshikiKbn", GetType(String))
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.Columns("JimushoID"), Me.Columns("NaibuID"), Me.Columns("JigyoYoshikiKbn"), Me.Columns("MeisaiID")}, True))
             End Sub
 
             Public Function NewM_HtsC06x11MeisaiRow() As M_HtsC06x11MeisaiRow

@@ -69,6 +69,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("RowVersion", GetType(Byte()))
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.Columns("JimushoID"), Me.Columns("NaibuID")}, True))
             End Sub
 
             Public Function NewM_HtsNoufuListRow() As M_HtsNoufuListRow
