@@ -273,6 +273,9 @@ INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES (
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Cmm_Err_NotExistsFilePath', 4, '指定したファイルがありません。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Cmm_Err_NotExistsImportSheet', 4, '取込むシートがありません。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Cmm_Err_NotSelectImportFile', 4, '取込むファイルを選択してください。');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Cmm_FileHaitaWrn', 3, 'ファイルが他で使用されているため書き込めませんでした。ファイルを閉じてからやり直してください。');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Cmm_NmbFukushaCon', 2, 'マイナンバーは複写せずに処理を続けます。よろしいですか？');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Cmm_NmbKomonsakiFukushaNumberLockCon', 2, 'マイナンバーがロックされているため、マイナンバーは複写せずに処理を続けます。よろしいですか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Exclusion_Err_Komonsaki', 4, 'この顧問先は他の端末で処理中です。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Exclusion_Err_Submenu', 4, 'この処理は他の端末で実行中です。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('HTS_Err_SeireiCityName', 4, '入力内容に誤りがあります。');
@@ -335,6 +338,7 @@ INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES (
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_Lease', 0, '処理を行いました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_ShzInyo', 0, '処理を行いました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_ZeiritsuChange', 0, '税率が変更されました。');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Kanpusaki_Nashi2', 2, '還付先が入力されていません。%BeppyoName%を確認してください。入力に戻りますか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_ChukanToKakutei', 0, '中間申告のデータを確定申告に移行します。よろしいですか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_ImportErrorSheets', 0, '取込めなかったシートがあります。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_KakuteiToShusei', 0, '確定申告のデータを修正申告に複写します。よろしいですか？');
@@ -350,7 +354,7 @@ INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES (
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('ID_Err_NotPrintData', 4, '印刷するデータがありません。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('ID_Msg_InyoEnd', 0, '引用が終了しました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('ID_Msg_ShoriEnd', 0, '処理が終了しました。');
-INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('MsgShuseishinkokuHenko', 0, '修正申告に変更します。よろしいですか？');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('MsgShuseishinkokuHenko', 2, '修正申告に変更します。確定申告のデータは顧問先コード%Data%に控えます。よろしいですか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Zai_Err_DifferenceJigyoNendo', 4, '入力内容に誤りがあります。');
 
 -- ---------------------------------------------------------------------------------------------------
