@@ -1,0 +1,129 @@
+Imports System.Configuration
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports Jalnorex.Pap05.Framework.Data
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Hts.Data2025
+Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
+Imports Jalnorex.Pap05.Hts.UI2025
+
+''' <summary>
+''' Menus 61 (amended return, frmHtsShuseiShinkoku) and 62 (interim to final, frmHtsTyukankakuteiiko), opened from the
+''' system menu's buttons for the sample client of the settings and run by their F10.
+''' </summary>
+<Collection("Database")>
+Public Class AmendedAndInterimTests
+
+    Private Shared Sub Pump(ByVal times As Integer)
+        For i As Integer = 1 To times
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    Private Shared Function MessageText(ByVal window As Form) As String
+        Dim text As Reflection.FieldInfo = window.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(text Is Nothing, window.Text, CStr(text.GetValue(window)))
+    End Function
+
+    ''' <summary>
+    ''' Every 200 ms: the job's screen, once open, gets its F10; a message window over it is noted and answered Yes
+    ''' (a question) or closed; one over the menu before the job's screen opens (the menu's notices) is closed.
+    ''' </summary>
+    Private Shared Function DriveJob(Of TScreen As FormBase)(ByVal messages As List(Of String)) As Timer
+        Dim pressed As Boolean = False
+        Dim watcher As New Timer With {.Interval = 200}
+        AddHandler watcher.Tick, Sub()
+                                      For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                          If TypeOf window Is TScreen Then
+                                              If Not pressed AndAlso window.Visible Then
+                                                  pressed = True
+                                                  CType(window.Controls.Find("uclBaseFunction", True).Concat(window.Controls.Find("JalnorexFunctionControl1", True)).First(), JalnorexFunctionControl).PerformKey(10, False)
+                                              End If
+                                          ElseIf window.Modal AndAlso Not TypeOf window Is FormBase Then
+                                              If Not pressed Then
+                                                  window.Close()
+                                                  Continue For
+                                              End If
+                                              messages.Add(MessageText(window))
+                                              Dim yes As Button = window.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes")
+                                              If yes IsNot Nothing Then yes.PerformClick() Else window.Close()
+                                          End If
+                                      Next
+                                  End Sub
+        watcher.Start()
+        Return watcher
+    End Function
+
+    ''' <summary>Opens the system menu for the client of the context and clicks the named job button.</summary>
+    Private Shared Sub ClickMenuButton(ByVal context As UserContextData, ByVal button As String)
+        Dim menu As New frmHtsMenu()
+        Try
+            menu.UserContext = context
+            menu.Show()
+            Pump(20)
+            Dim target As Object = menu.Controls.Find(button, True).Single()
+            Assert.True(target.Enabled, button & " is not enabled")
+            target.PerformClick()
+            Pump(10)
+        Finally
+            menu.Close()
+            menu.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        Using connection As New SqlConnection(ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString)
+            connection.Open()
+            Using command As New SqlCommand(sql, connection)
+                For i As Integer = 0 To values.Length - 1
+                    command.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The sample client's return set to interim (basic info ShinkokuKbn '2', as menu 01 saves it): menu 62's button opens
+    ''' the move, its F10 moves the return to final (ShinkokuKbn '0') with no error, and every table of the move holds as many
+    ''' rows for the client as before (the calculated tables merged back by key, not appended and saved twice). The client's
+    ''' data is put back afterwards through the move's own save.
+    ''' </summary>
+    <Fact>
+    Public Sub InterimToFinal_MovesTheReturnToFinalWithOneRowPerKey()
+        Dim context As UserContextData = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim gw As New HtsTyukankakuteiikoBusinessLogicGW()
+        Dim before As HtsTyukankakuteiikoData = gw.GetData(context)
+        Dim messages As New List(Of String)
+        Dim after As HtsTyukankakuteiikoData
+        Execute("UPDATE M_HtsBasicInfo2025 SET ShinkokuKbn = '2', ChukanCalcDateFrom = @p2, ChukanCalcDateTo = @p3 WHERE JimushoID = @p0 AND NaibuID = @p1",
+                context.JimushoID, context.Komonsaki.NaibuID, New Date(2025, 4, 1), New Date(2025, 9, 30))
+        Dim watcher As Timer = DriveJob(Of frmHtsTyukankakuteiiko)(messages)
+        Try
+            ClickMenuButton(context, "btnHtsTyukankakuteiiko")
+            after = gw.GetData(context)
+        Finally
+            watcher.Stop()
+            gw.SetData(context, before)
+        End Try
+
+        Assert.Empty(messages)
+        Assert.Equal("0", after.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn)
+        Dim rowsBefore As New Dictionary(Of String, Integer)
+        Dim rowsAfter As New Dictionary(Of String, Integer)
+        For Each data As DataSet In before.GetType().GetProperties().Where(Function(p) GetType(DataSet).IsAssignableFrom(p.PropertyType)).Select(Function(p) CType(p.GetValue(before), DataSet))
+            For Each table As DataTable In data.Tables
+                rowsBefore(table.TableName) = table.Rows.Count
+            Next
+        Next
+        For Each data As DataSet In after.GetType().GetProperties().Where(Function(p) GetType(DataSet).IsAssignableFrom(p.PropertyType)).Select(Function(p) CType(p.GetValue(after), DataSet))
+            For Each table As DataTable In data.Tables
+                rowsAfter(table.TableName) = table.Rows.Count
+            Next
+        Next
+        Assert.True(rowsBefore.Count > 100)
+        Assert.Equal(rowsBefore.Where(Function(t) t.Value > 0).OrderBy(Function(t) t.Key), rowsAfter.Where(Function(t) t.Value > 0).OrderBy(Function(t) t.Key))
+    End Sub
+
+End Class
