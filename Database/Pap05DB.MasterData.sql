@@ -9,6 +9,11 @@ VALUES ('0001', '0', '見本 太郎', '見本会計事務所', '100-0001', '東�
 INSERT INTO M_CmmKomonsakiInfo (JimushoID, NaibuID, KomonsakiID, KomonsakiName, HojinKojinKbn, FukushaKbn, FromJigyoNendo, ToJigyoNendo, ZipCode, Address1, Tel1, DaihyoshaName, Shihonkin, LastUpdateUserID, LastUpdateTime)
 VALUES ('0001', 1, '000001', '見本商事株式会社', '0', '0', '2025-04-01', '2026-03-31', '100-0002', '東京都千代田区見本町二丁目2番2号', '03-0000-0002', '見本 一郎', 10000000, 'user01', '2025-04-01');
 
+-- The client's offices in the client master, which menu 02 cites (prefecture by name, Address1 the municipality, Address2
+-- the rest): its head office in Chiyoda ward and a branch in Yokohama, Kanagawa
+INSERT INTO M_CmmKomonsakiJigyoshoInfo (JimushoID, NaibuID, JigyoshoCode, JigyoshoName, Todofuken, ShikuchosonCode, Tel, Address1, Address2, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', '本店', '東京都', '131016', '03-0000-0002', '千代田区', '見本町二丁目2番2号', 'user01', '2025-04-01');
+INSERT INTO M_CmmKomonsakiJigyoshoInfo (JimushoID, NaibuID, JigyoshoCode, JigyoshoName, Todofuken, ShikuchosonCode, Tel, Address1, Address2, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '2', '横浜支店', '神奈川県', '141003', '045-000-0002', '横浜市', '見本区二丁目2番', 'user01', '2025-04-01');
+
 INSERT INTO M_CmmKomonsakiShoriKbn (JimushoID, NaibuID, SubSystemID, DataVersion, subsystemUseFlg, FromJigyoNendo, ToJigyoNendo, LastUpdateUserID, LastUpdateTime)
 VALUES ('0001', 1, 'Hts', 2025, 1, '2025-04-01', '2026-03-31', 'user01', '2025-04-01');
 
@@ -19,9 +24,11 @@ VALUES ('0001', 'Hts', 2025, '37.1.0', 'user01', '2025-04-01');
 -- The client's basic info of the return; UpdateVersion is the stamp of the current conversion, so the
 -- menu finds nothing to convert (and has no conversion or rate-update notice left to show); a fiscal year
 -- of 12 months; an ordinary company (HojinKbn '0') filing its final return (ShinkokuKbn '0'),
--- on the ordinary business form (JigyoYoshikiKbn '0', as the 2022 conversion sets it), no electricity or gas supply
-INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, HiChushoHojinKbn, SeisanHojinKbn, JigyoNendoTsukiRoundUp, ConvertFlg, ConvertFlg2, DateIkoUmuKbn, AutoCreateZeiritsuHenkoFlg, GyoseikuErrorFlg, JigyoYoshikiKbn, DenkiKyokyuGyoKbn, UpdateVersion, LastUpdateUserID, LastUpdateTime)
-VALUES ('0001', 1, '0', '0', '0', '0', 12, 0, 1, 0, 1, 0, '0', 0, '20250901', 'user01', '2025-04-01');
+-- on the ordinary business form (JigyoYoshikiKbn '0', as the 2022 conversion sets it), no electricity or gas supply;
+-- business tax apportioned by employees (TekiyoJigyoBunkatsuKijunKbn '0', as the return input's default row sets it)
+-- and external-standard taxation judged automatically (GaikeiKazeiAutoKbn '1', as the 2025 conversion sets it)
+INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, HiChushoHojinKbn, SeisanHojinKbn, JigyoNendoTsukiRoundUp, ConvertFlg, ConvertFlg2, DateIkoUmuKbn, AutoCreateZeiritsuHenkoFlg, GyoseikuErrorFlg, JigyoYoshikiKbn, DenkiKyokyuGyoKbn, TekiyoJigyoBunkatsuKijunKbn, GaikeiKazeiAutoKbn, GaikeiKazeiKbn, ZenkiGaikeiKazeiKbn, UpdateVersion, LastUpdateUserID, LastUpdateTime)
+VALUES ('0001', 1, '0', '0', '0', '0', 12, 0, 1, 0, 1, 0, '0', 0, '0', '1', 0, 0, '20250901', 'user01', '2025-04-01');
 
 INSERT INTO M_HtsBeppyoRelation2025 (JimushoID, NaibuID, HojinKojinRendoKbn, TreePageOrderKbn, ShotokuCalcStyleKbn, LastUpdateUserID, LastUpdateTime)
 VALUES ('0001', 1, 0, '0', 0, 'user01', '2025-04-01');
@@ -118,6 +125,41 @@ INSERT INTO M_HtsC10x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID
 INSERT INTO M_HtsC10x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
 INSERT INTO M_HtsIryoHojinKeisansho2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsIryoHojinKeisansho2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
+
+-- The return input in word-processor form (menu 24): each form's output setting (OutputKbn '0' printed) and its page 1,
+-- keys only with its check boxes off, as the conversions that add these forms give them
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB06x05x02Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB06x22Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB08x02Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB09x01Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB09x02Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB10x06Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB12x13Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB13x01Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB13x02Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB13x03Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB13x04Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB13x05Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB16x09Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWB17x04Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWC07x03Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'HtsWC20x05Edit', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsWB06x05x02x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB06x22x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB08x02x2025 (JimushoID, NaibuID, PageNumber, M1_No11_Ari, M1_No11_Nashi, M1_No12_Ari, M1_No12_Nashi, M2_No11_Ari, M2_No11_Nashi, M2_No12_Ari, M2_No12_Nashi, M3_No11_Ari, M3_No11_Nashi, M3_No12_Ari, M3_No12_Nashi, M4_No11_Ari, M4_No11_Nashi, M4_No12_Ari, M4_No12_Nashi, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB09x01x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB09x02x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB10x06x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB12x13x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB13x01x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB13x02x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB13x03x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB13x04x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB13x05x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB16x09x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWB17x04x2025 (JimushoID, NaibuID, PageNumber, M1_No32_Ari, M1_No32_Nashi, M2_No32_Ari, M2_No32_Nashi, M3_No32_Ari, M3_No32_Nashi, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 0, 0, 0, 0, 0, 0, 'user01', '2025-04-01');
+INSERT INTO M_HtsWC07x03x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsWC20x05x2025 (JimushoID, NaibuID, PageNumber, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
 
 -- The disaster-loss refund claim: the two lines of its page, one row each
 INSERT INTO M_HtsSaigaiKampuSeikyu2025 (JimushoID, NaibuID, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, 'user01', '2025-04-01');
@@ -227,6 +269,21 @@ INSERT INTO M_HtsTreePageGroup2025 (JimushoID, MeisaiID, GroupName, BeppyoName, 
 INSERT INTO M_HtsFixGuideMap2025 (FormID, GuideID, GuideInfo) VALUES ('frmHtsBasicInfo', '1', '申告の基本情報を入力します。');
 INSERT INTO M_HtsFixGuideMap2025 (FormID, GuideID, GuideInfo) VALUES ('frmHtsShinkokushoInput', '1', '左のツリーから入力する別表を選びます。');
 INSERT INTO M_HtsFixGuideMap2025 (FormID, GuideID, GuideInfo) VALUES ('frmHtsJigyoshoInfoEntry', '1', '事業所ごとの従業者数と月数を入力します。');
+
+-- The office's item guides: the industries of the statement of applied special measures (menu 22's industry number,
+-- M_HtsKomokuGuide2025 guide 1: number and name) and the items schedule 4 adds (guide 9) and deducts (guide 10)
+INSERT INTO M_HtsKomokuGuide2025 (JimushoID, KomokuGuideNumber, GuideNumber, GuideItem, LastUpdateUserID, LastUpdateTime) VALUES ('0001', '1', '1', '製造業', 'user01', '2025-04-01');
+INSERT INTO M_HtsKomokuGuide2025 (JimushoID, KomokuGuideNumber, GuideNumber, GuideItem, LastUpdateUserID, LastUpdateTime) VALUES ('0001', '1', '2', '卸売業', 'user01', '2025-04-01');
+INSERT INTO M_HtsKomokuGuide2025 (JimushoID, KomokuGuideNumber, GuideNumber, GuideItem, LastUpdateUserID, LastUpdateTime) VALUES ('0001', '1', '3', '小売業', 'user01', '2025-04-01');
+INSERT INTO M_CmmKomokuGuide (JimushoID, KomokuGuideNumber, GuideNumber, KomokuGuideName, GuideItem, LastUpdateUserID, LastUpdateTime) VALUES ('0001', '9', '1', '加算項目', '貸倒引当金繰入限度超過額', 'user01', '2025-04-01');
+INSERT INTO M_CmmKomokuGuide (JimushoID, KomokuGuideNumber, GuideNumber, KomokuGuideName, GuideItem, LastUpdateUserID, LastUpdateTime) VALUES ('0001', '9', '2', '加算項目', '賞与引当金繰入額', 'user01', '2025-04-01');
+INSERT INTO M_CmmKomokuGuide (JimushoID, KomokuGuideNumber, GuideNumber, KomokuGuideName, GuideItem, LastUpdateUserID, LastUpdateTime) VALUES ('0001', '10', '1', '減算項目', '貸倒引当金繰入限度超過額認容', 'user01', '2025-04-01');
+INSERT INTO M_CmmKomokuGuide (JimushoID, KomokuGuideNumber, GuideNumber, KomokuGuideName, GuideItem, LastUpdateUserID, LastUpdateTime) VALUES ('0001', '10', '2', '減算項目', '賞与引当金繰入額認容', 'user01', '2025-04-01');
+
+-- The office's guide of the special measures that menu 22 offers (guide version 2025): the measure's number (kept with
+-- its leading zeros), its law and clause and the schedule line it is taken from; amounts are entered by hand (InyoCalcKbn '0')
+INSERT INTO M_CmmTekiyogakuJokoGuide (JimushoID, MeisaiID, GuideVersion, KubunNumber, KubunNumberKbn, BeppyoNumber, Koban, KobanName, BeppyoName, SochihoName, TekiyojokoJo, TekiyojokoJoKo, TekiyoJokoKo, InyoCalcKbn, KubunNumberSub, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2025, '00277', 0, '別表六(九)', '10', '税額控除限度額', '一般試験研究費の額に係る法人税額の特別控除に関する明細書', '租税特別措置法', '42', 'の4', '1', '0', 0, 'user01', '2025-04-01');
+INSERT INTO M_CmmTekiyogakuJokoGuide (JimushoID, MeisaiID, GuideVersion, KubunNumber, KubunNumberKbn, BeppyoNumber, Koban, KobanName, BeppyoName, SochihoName, TekiyojokoJo, TekiyojokoJoKo, TekiyoJokoKo, InyoCalcKbn, KubunNumberSub, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 2, 2025, '00168', 0, '別表六(十七)', '20', '税額控除限度額', '給与等の支給額が増加した場合の法人税額の特別控除に関する明細書', '租税特別措置法', '42', 'の12の5', '3', '0', 0, 'user01', '2025-04-01');
 
 -- Prefectures and municipalities of the sample (a municipality names its prefecture by name, as the office
 -- screen lists and finds them)

@@ -6790,7 +6790,7 @@ CREATE TABLE M_HtsKomokuGuide2025 (
     JimushoID NVARCHAR(10) NULL,
     KomokuGuideNumber NVARCHAR(255) NULL,
     GuideNumber NVARCHAR(255) NULL,
-    GuideItem DECIMAL(19,4) NULL,
+    GuideItem NVARCHAR(255) NULL,
     LastUpdateUserID NVARCHAR(80) NULL,
     RowVersion TIMESTAMP NOT NULL,
     LastUpdateTime DATETIME NULL,

@@ -29,7 +29,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("KomokuGuideNumber", GetType(String))
                 Me.Columns.Add("GuideNumber", GetType(String))
-                Me.Columns.Add("GuideItem", GetType(Decimal))
+                Me.Columns.Add("GuideItem", GetType(String))
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
                 Me.Columns.Add("LastUpdateTime", GetType(Date))
@@ -79,11 +79,11 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
-            Public Property GuideItem() As Decimal
+            Public Property GuideItem() As String
                 Get
-                    Return NDec(Me("GuideItem"))
+                    Return NStr(Me("GuideItem"))
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("GuideItem") = value
                 End Set
             End Property
