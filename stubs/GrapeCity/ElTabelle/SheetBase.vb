@@ -719,7 +719,7 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overrides Sub OnMouseDoubleClick(e As MouseEventArgs)
             MyBase.OnMouseDoubleClick(e)
             Dim c, r As Integer
-            If HitTest(e.Location, c, r) AndAlso c = ActiveCol AndAlso r = ActiveRow Then
+            If Not IsDisposed AndAlso HitTest(e.Location, c, r) AndAlso c = ActiveCol AndAlso r = ActiveRow Then
                 OnCellClicked(c, r, True)
                 BeginEdit(Nothing)
             End If
