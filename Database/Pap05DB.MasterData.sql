@@ -32,7 +32,7 @@ VALUES ('0001', 1, 1, '0', '東京都', '千代田区', '131016', '本店', 1, '
 
 -- The pages of the client's return, each one row and still empty (figures are entered on the pages);
 -- the local-tax forms that have an ordinary and a special-rate version one row for each form type (JigyoYoshikiKbn '0' and '1')
-INSERT INTO M_HtsB010Common2025 (JimushoID, NaibuID, KampuKinyuBankKbn, KampuKinyuShitenKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', '0', 'user01', '2025-04-01');
+INSERT INTO M_HtsB010Common2025 (JimushoID, NaibuID, HojinzeiShinkokusho, HojinzeiShinkokushoKbn, ChihoHojinzeiShinkokusho, ChihoHojinzeiShinkokushoKbn, KampuKinyuBankKbn, KampuKinyuShitenKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, ' 確  定 ', 0, ' 確  定 ', 0, '0', '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsB01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB02x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB03x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
@@ -438,7 +438,7 @@ INSERT INTO M_GskShisan (JimushoID, NaibuID, FromJigyoNendo, ShisanNo, Beppyo, S
 -- with the edit class (part 006) that fills each form. Forms of returns offer the copies for filing, the two
 -- further kinds, the client's and the office's copy; payment slips and lists offer a plain copy count (Etc1).
 INSERT INTO M_FwkPrintShijiManualSetting (GroupCode, SortOrder, FormName, ClassNameOmote, ClassNameUra, TeishutsuUse, JumenUse, Etc1Use, Etc2Use, HikaeUse, JimushoHikaeUse, IsActiveReports) VALUES ('HtsHojinB01', 10, '別表一 各事業年度の所得に係る申告書', 'HtsB01Edit', '', 1, 0, 1, 1, 1, 1, 0);
-INSERT INTO M_FwkPrintShijiManualSetting (GroupCode, SortOrder, FormName, ClassNameOmote, ClassNameUra, TeishutsuUse, JumenUse, Etc1Use, Etc2Use, HikaeUse, JimushoHikaeUse, IsActiveReports) VALUES ('HtsHojinB01Jiyo', 20, '法人事業概況説明書', 'HtsB01JiyoEdit', '', 1, 0, 1, 1, 1, 1, 0);
+INSERT INTO M_FwkPrintShijiManualSetting (GroupCode, SortOrder, FormName, ClassNameOmote, ClassNameUra, TeishutsuUse, JumenUse, Etc1Use, Etc2Use, HikaeUse, JimushoHikaeUse, IsActiveReports) VALUES ('HtsHojinB01Jiyo', 20, '別表一(次葉) 各事業年度の所得に係る申告書', 'HtsB01JiyoEdit', '', 1, 0, 1, 1, 1, 1, 0);
 INSERT INTO M_FwkPrintShijiManualSetting (GroupCode, SortOrder, FormName, ClassNameOmote, ClassNameUra, TeishutsuUse, JumenUse, Etc1Use, Etc2Use, HikaeUse, JimushoHikaeUse, IsActiveReports) VALUES ('HtsHojinB02', 30, '別表二 同族会社等の判定に関する明細書', 'HtsB02Edit', '', 1, 0, 1, 1, 1, 1, 0);
 INSERT INTO M_FwkPrintShijiManualSetting (GroupCode, SortOrder, FormName, ClassNameOmote, ClassNameUra, TeishutsuUse, JumenUse, Etc1Use, Etc2Use, HikaeUse, JimushoHikaeUse, IsActiveReports) VALUES ('HtsHojinB03x01', 40, '別表三(一) 特定同族会社の留保金額に対する税額の計算に関する明細書', 'HtsB03x01Edit', '', 1, 0, 1, 1, 1, 1, 0);
 INSERT INTO M_FwkPrintShijiManualSetting (GroupCode, SortOrder, FormName, ClassNameOmote, ClassNameUra, TeishutsuUse, JumenUse, Etc1Use, Etc2Use, HikaeUse, JimushoHikaeUse, IsActiveReports) VALUES ('HtsHojinB03x01f', 50, '別表三(一)付表 留保金額の計算に関する明細書', 'HtsB03x01fEdit', '', 1, 0, 1, 1, 1, 1, 0);
