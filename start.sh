@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Starts the program: the SQL Server stand-in (stubs/SqlServer) on this machine, then the system menu
-# with Mono, on the current display or else under Xvfb. The stand-in stops when the program ends.
+# (or the program named as the argument, e.g. bin/EfilingCaller.exe) with Mono, on the current display or
+# else under Xvfb. The stand-in stops when the program ends.
 set -uo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
@@ -10,7 +11,7 @@ mono bin/SqlServerStandIn.exe & server=$!
 trap 'kill $server 2>/dev/null' EXIT
 for _ in $(seq 100); do (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null && break; sleep 0.2; done
 if [ -n "${DISPLAY:-}" ]; then
-  mono bin/Jalnorex.Pap05.Hts.UI2025.exe
+  mono "${1:-bin/Jalnorex.Pap05.Hts.UI2025.exe}"
 else
-  xvfb-run -a mono bin/Jalnorex.Pap05.Hts.UI2025.exe
+  xvfb-run -a mono "${1:-bin/Jalnorex.Pap05.Hts.UI2025.exe}"
 fi
