@@ -343,8 +343,8 @@ Partial Public Class frmHtsC06
 
             HtsCommon.SetNValue(txtChukanShihonGaku, record.NChukanShihonGaku)
         Else
-            txtChukanFukakachiGaku.Value = Nothing
-            txtChukanShihonGaku.Value = Nothing
+            txtChukanFukakachiGaku.Value = DBNull.Value
+            txtChukanShihonGaku.Value = DBNull.Value
         End If
         HtsCommon.SetNValue(txtChukanShunyuGaku, record.NChukanShunyuGaku)
 

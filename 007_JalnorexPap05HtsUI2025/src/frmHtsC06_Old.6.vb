@@ -316,8 +316,8 @@ Partial Public Class frmHtsC06_Old
             HtsCommon.SetNValue(txtChukanFukakachiGaku, B06Row.NChukanFukakachiGaku)          '別表五（一） 45
             HtsCommon.SetNValue(txtChukanShihonGaku, B06Row.NChukanShihonGaku)          '別表五（一） 45
         Else
-            txtChukanFukakachiGaku.Value = Nothing          '別表五（一） 46
-            txtChukanShihonGaku.Value = Nothing          '別表五（一） 46
+            txtChukanFukakachiGaku.Value = DBNull.Value          '別表五（一） 46
+            txtChukanShihonGaku.Value = DBNull.Value          '別表五（一） 46
         End If
         HtsCommon.SetNValue(txtChukanShunyuGaku, B06Row.NChukanShunyuGaku)          '別表十 41
         HtsCommon.SetNValue(txtZeigaku55, B06Row.NSashihikiJigyoZei)          '39の名称

@@ -245,7 +245,7 @@ Partial Public Class frmHtsJigyoshoInfoEntry
                                                                 99999999999D, _
                                                                 -99999999999D)
                 Else
-                    txtShihonkin.Value = Nothing
+                    txtShihonkin.Value = DBNull.Value
                 End If
             End If
             If TblCmmTodofukenCode.M_CmmTodofukenCode.Count > 0 Then

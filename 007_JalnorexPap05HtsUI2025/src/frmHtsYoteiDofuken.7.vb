@@ -107,7 +107,7 @@ Partial Public Class frmHtsYoteiDofuken
                             txtZenJigyoZeiMonth.Value = Nothing
                         End If
                     Else
-                        txtZenJigyoZeiMonth.Value = Nothing
+                        txtZenJigyoZeiMonth.Value = DBNull.Value
                     End If
 
 

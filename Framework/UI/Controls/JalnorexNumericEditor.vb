@@ -23,7 +23,7 @@ Namespace Pap05.Framework.UI
 
         Public Property DBValue As Object
             Get
-                Return If(Me.Value.HasValue, CObj(Me.Value.Value), DBNull.Value)
+                Return If(Me.Value, DBNull.Value)
             End Get
             Set(ByVal value As Object)
                 If value Is Nothing OrElse IsDBNull(value) Then

@@ -222,14 +222,16 @@ Namespace GrapeCity.Win.Input
             End Set
         End Property
 
+        ''' <summary>The number (a Decimal), or Nothing when the box is empty; Nothing and DBNull.Value empty it.</summary>
         <Bindable(True)>
-        Public Property Value As Decimal?
+        Public Property Value As Object
             Get
                 If editing Then CommitText()
-                Return _value
+                Return If(_value.HasValue, CObj(_value.Value), Nothing)
             End Get
-            Set(v As Decimal?)
-                If v.HasValue Then v = Math.Max(MinValue, Math.Min(MaxValue, v.Value))
+            Set(value As Object)
+                Dim v As Decimal? = Nothing
+                If value IsNot Nothing AndAlso Not IsDBNull(value) Then v = Math.Max(MinValue, Math.Min(MaxValue, CDec(value)))
                 Dim changed = Not Nullable.Equals(_value, v)
                 _value = v
                 ShowValue()
@@ -263,7 +265,7 @@ Namespace GrapeCity.Win.Input
 
         ''' <summary>Empties the box as ClearAction says: Zero sets 0, every other action leaves no value.</summary>
         Public Shadows Sub Clear()
-            Value = If(ClearAction = ClearAction.Zero, 0D, CType(Nothing, Decimal?))
+            Value = If(ClearAction = ClearAction.Zero, CObj(0D), Nothing)
         End Sub
 
         Private Sub ShowValue()
