@@ -10,14 +10,6 @@ Namespace Pap05.Framework.UI
     Public Class JalnorexComboEditor
         Inherits Combo
         Implements IErrorField
-        Implements System.ComponentModel.ISupportInitialize
-
-        ''' <summary>The designers bracket their settings with BeginInit/EndInit (as the InputMan controls take them); nothing waits for them here.</summary>
-        Private Sub ISupportInitialize_BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Private Sub ISupportInitialize_EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-        End Sub
 
         Private ReadOnly m_Error As New ErrorMark()
 

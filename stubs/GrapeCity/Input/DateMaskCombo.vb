@@ -49,7 +49,7 @@ Namespace GrapeCity.Win.Input
                 Dim changed = Not Object.Equals(DateOf(_value), DateOf(v))
                 _value = v
                 ShowValue()
-                If changed Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                If changed AndAlso Not Initializing Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -217,6 +217,26 @@ Namespace GrapeCity.Win.Input
     ''' <summary>Combo box with ComboItem items; Value is the selected item's value.</summary>
     Partial Public Class Combo
         Inherits ComboBox
+        Implements ISupportInitialize
+
+        ''' <summary>True while the designer sets the list up (between BeginInit and EndInit): it raises no change events then.</summary>
+        Protected ReadOnly Property Initializing As Boolean
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _Initializing = True
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _Initializing = False
+        End Sub
+
+        Protected Overrides Sub OnSelectedValueChanged(e As EventArgs)
+            If Not Initializing Then MyBase.OnSelectedValueChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If Not Initializing Then MyBase.OnTextChanged(e)
+        End Sub
 
         Public Property Shortcuts As New ShortcutCollection()
         Public Property ShortcutsEnabled As Boolean = True
@@ -276,6 +296,7 @@ Namespace GrapeCity.Win.Input
 
         ''' <summary>A choice made in the focused list counts as the user's change (Modified); the pages' own settings of the index do not.</summary>
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            If Initializing Then Return
             If ContainsFocus Then Modified = True
             MyBase.OnSelectedIndexChanged(e)
         End Sub

@@ -8,6 +8,7 @@ Namespace GrapeCity.Win.Input
     ''' </summary>
     Public Class EditBase
         Inherits TextBox
+        Implements ISupportInitialize
 
         Private settingText As Boolean
         Private enabledBackColor As Color = Color.Empty
@@ -74,6 +75,17 @@ Namespace GrapeCity.Win.Input
             End Set
         End Property
 
+        ''' <summary>True while the designer sets the box up (between BeginInit and EndInit): it raises no change events then.</summary>
+        Protected ReadOnly Property Initializing As Boolean
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _Initializing = True
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _Initializing = False
+        End Sub
+
         ''' <summary>Sets the shown text without counting it as the user's change.</summary>
         Protected Sub SetTextSilently(value As String)
             settingText = True
@@ -85,6 +97,7 @@ Namespace GrapeCity.Win.Input
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If Initializing Then Return
             If Not settingText Then Modified = True
             MyBase.OnTextChanged(e)
         End Sub
@@ -240,6 +253,7 @@ Namespace GrapeCity.Win.Input
         End Property
 
         Protected Overridable Sub OnValueChanged(e As EventArgs)
+            If Initializing Then Return
             RaiseEvent ValueChanged(Me, e)
         End Sub
 
