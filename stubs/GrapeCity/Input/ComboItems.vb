@@ -65,9 +65,10 @@ Namespace GrapeCity.Win.Input
             Return inner.Add(item)
         End Function
 
-        ''' <summary>Adds an item showing text whose value is value.</summary>
-        Public Function Add(ByVal description As Object, ByVal text As String, ByVal value As Object) As Integer
-            Return inner.Add(New ComboItem(0, Nothing, text, description, value))
+        ''' <summary>Adds an item (image, text shown, description), as ComboItem's arguments run; the description (a code the
+        ''' callers read back as Items(i).Description) is also the value the list finds the item by (FindObject).</summary>
+        Public Function Add(ByVal image As Object, ByVal text As String, ByVal description As Object) As Integer
+            Return inner.Add(New ComboItem(0, image, text, description, description))
         End Function
 
         Public Sub AddRange(ByVal items As Object())
