@@ -6708,7 +6708,7 @@ CREATE TABLE M_HtsJigyoshoInfo2025 (
     Tsukisu INT NULL,
     JigyoshosuKbn BIT NULL,
     Jigyoshosu DECIMAL(19,4) NULL,
-    Jugyoshasu2 NVARCHAR(255) NULL,
+    Jugyoshasu2 DECIMAL(19,4) NULL,
     Jigyozei DECIMAL(19,4) NULL,
     JigyoShotoku400UnderUp DECIMAL(19,4) NULL,
     JigyoShotoku400UnderDown DECIMAL(19,4) NULL,

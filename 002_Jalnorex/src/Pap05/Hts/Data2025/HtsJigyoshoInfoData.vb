@@ -42,7 +42,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("Tsukisu", GetType(Integer))
                 Me.Columns.Add("JigyoshosuKbn", GetType(Boolean))
                 Me.Columns.Add("Jigyoshosu", GetType(Decimal))
-                Me.Columns.Add("Jugyoshasu2", GetType(String))
+                Me.Columns.Add("Jugyoshasu2", GetType(Decimal))
                 Me.Columns.Add("Jigyozei", GetType(Decimal))
                 Me.Columns.Add("JigyoShotoku400UnderUp", GetType(Decimal))
                 Me.Columns.Add("JigyoShotoku400UnderDown", GetType(Decimal))
@@ -400,11 +400,11 @@ Namespace Pap05.Hts.Data2025
                 Me("Jigyoshosu") = Global.System.Convert.DBNull
             End Sub
 
-            Public Property Jugyoshasu2() As String
+            Public Property Jugyoshasu2() As Decimal
                 Get
-                    Return NStr(Me("Jugyoshasu2"))
+                    Return NDec(Me("Jugyoshasu2"))
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("Jugyoshasu2") = value
                 End Set
             End Property
