@@ -15,7 +15,7 @@ Namespace Pap05.Framework.UI
 
         Public Property DBValue As Object
             Get
-                If Me.SelectedIndex >= 0 Then Return If(Me.Value, DBNull.Value)
+                If Me.SelectedIndex >= 0 Then Return If(If(TryCast(Me.SelectedItem, ListItemBase)?.Value, Me.SelectedItem), DBNull.Value)
                 If Me.DropDownStyle <> ComboBoxStyle.DropDownList AndAlso Me.Text <> String.Empty Then Return Me.Text
                 Return DBNull.Value
             End Get
@@ -25,7 +25,7 @@ Namespace Pap05.Framework.UI
                     If Me.DropDownStyle <> ComboBoxStyle.DropDownList Then Me.Text = String.Empty
                     Return
                 End If
-                Me.Value = value
+                Me.SelectedIndex = Me.FindObject(value)
                 If Me.SelectedIndex < 0 AndAlso Me.DropDownStyle <> ComboBoxStyle.DropDownList Then Me.Text = CStr(value)
             End Set
         End Property

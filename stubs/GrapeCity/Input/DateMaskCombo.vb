@@ -262,16 +262,17 @@ Namespace GrapeCity.Win.Input
             End If
         End Sub
 
+        ''' <summary>The text of the selected item, as the screens set and test it (cboShurui.Value = "本社", cboChohyoOutput.Value.Equals("しない"));
+        ''' setting it selects the item showing that text. The item's own value is SelectedItem.Value.</summary>
         Public Property Value As Object
             Get
                 Dim item = TryCast(SelectedItem, ListItemBase)
-                If item IsNot Nothing Then Return item.Value
+                If item IsNot Nothing Then Return item.Text
                 Return If(SelectedIndex < 0, Nothing, SelectedValue)
             End Get
             Set(v As Object)
                 For i = 0 To Items.Count - 1
-                    Dim item = TryCast(Items(i), ListItemBase)
-                    If item IsNot Nothing AndAlso Object.Equals(CStr(item.Value), CStr(v)) Then
+                    If GetItemText(Items(i)) = CStr(v) Then
                         SelectedIndex = i
                         Return
                     End If
@@ -279,6 +280,11 @@ Namespace GrapeCity.Win.Input
                 SelectedIndex = -1
             End Set
         End Property
+
+        ''' <summary>Index of the first item whose value is exactly the string: the screens look their stored codes up ("0", "1").</summary>
+        Public Overloads Function FindStringExact(s As String) As Integer
+            Return FindStringExact(s, -1, TargetMember.Value)
+        End Function
 
         ''' <summary>Index of the item whose text (or, with TargetMember.Value, value) is exactly the string, searched after startIndex.</summary>
         Public Overloads Function FindStringExact(s As String, startIndex As Integer, target As TargetMember) As Integer
