@@ -10,7 +10,7 @@ Namespace Pap05.Framework.UI
     ''' A guide: a small list window beside an input field (TargetControl) or a sheet cell (TargetWorkSheet /
     ''' TargetMRowSheet at their positions) offering the rows of a GuideResultData (columns Code, Name and, when
     ''' narrowed, NarrowCode, NarrowName). Picking a row (Enter, double-click) closes it with GuideClose(row, True);
-    ''' Escape closes it with GuideClose(Nothing, False). With IsAddGuide the typed text may be added as a new row (AddGuide).
+    ''' Escape closes it with GuideClose(a row with no code, False), whose Code the pages' close handlers read. With IsAddGuide the typed text may be added as a new row (AddGuide).
     ''' </summary>
     Public Class JalnorexGuide
         Inherits Component
@@ -144,7 +144,7 @@ Namespace Pap05.Framework.UI
                     Pick()
                 Case Keys.Escape
                     DeleteGuide()
-                    RaiseEvent GuideClose(Nothing, False)
+                    RaiseEvent GuideClose(New GuideRowData(), False)
                 Case Keys.Insert
                     If IsAddGuide AndAlso TargetControl IsNot Nothing AndAlso TargetControl.Text <> String.Empty Then
                         Dim added As New GuideRowData With {.Name = TargetControl.Text}
