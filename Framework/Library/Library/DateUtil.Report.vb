@@ -16,11 +16,16 @@ Namespace Pap05.Framework.Library
             End Get
         End Property
 
-        ''' <summary>The Western date of year, month and day of the era with that number.</summary>
+        ''' <summary>The Western date of year, month and day of the era with that number; FormatException when no such date
+        ''' exists (an unknown era, or 令和8/4/31), as the callers catch it.</summary>
         Public Function ToChristianEra(ByVal eraNumber As Integer, ByVal year As Integer, ByVal month As Integer, ByVal day As Integer) As Date
             Dim era As JapaneseEraInfo = Eras.FirstOrDefault(Function(e) e.EraNumber = eraNumber)
-            If era Is Nothing Then Throw New ArgumentOutOfRangeException("eraNumber", eraNumber, "No era has this number.")
-            Return New Date(era.StartDate.Year + year - 1, month, day)
+            If era Is Nothing Then Throw New FormatException("No era has the number " & eraNumber & ".")
+            Try
+                Return New Date(era.StartDate.Year + year - 1, month, day)
+            Catch ex As ArgumentOutOfRangeException
+                Throw New FormatException(String.Format("{0} {1}/{2}/{3} is no date.", era.Name, year, month, day), ex)
+            End Try
         End Function
 
     End Class

@@ -120,7 +120,7 @@ Namespace Pap05.Framework.UI
                 If EraNumber = 0 OrElse y = 0 OrElse m = 0 OrElse d = 0 Then Return Date.MinValue
                 Try
                     Return New DateUtil().ToChristianEra(EraNumber, y, m, d)
-                Catch ex As ArgumentException
+                Catch ex As FormatException
                     Return Date.MinValue
                 End Try
             End Get
