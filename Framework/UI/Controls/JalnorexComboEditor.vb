@@ -10,20 +10,12 @@ Namespace Pap05.Framework.UI
     Public Class JalnorexComboEditor
         Inherits Combo
         Implements IErrorField
-        Implements System.ComponentModel.ISupportInitialize
-
-        ''' <summary>The designers bracket their settings with BeginInit/EndInit (as the InputMan controls take them); nothing waits for them here.</summary>
-        Private Sub ISupportInitialize_BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Private Sub ISupportInitialize_EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-        End Sub
 
         Private ReadOnly m_Error As New ErrorMark()
 
         Public Property DBValue As Object
             Get
-                If Me.SelectedIndex >= 0 Then Return If(Me.Value, DBNull.Value)
+                If Me.SelectedIndex >= 0 Then Return If(If(TryCast(Me.SelectedItem, ListItemBase)?.Value, Me.SelectedItem), DBNull.Value)
                 If Me.DropDownStyle <> ComboBoxStyle.DropDownList AndAlso Me.Text <> String.Empty Then Return Me.Text
                 Return DBNull.Value
             End Get
@@ -33,7 +25,7 @@ Namespace Pap05.Framework.UI
                     If Me.DropDownStyle <> ComboBoxStyle.DropDownList Then Me.Text = String.Empty
                     Return
                 End If
-                Me.Value = value
+                Me.SelectedIndex = Me.FindObject(value)
                 If Me.SelectedIndex < 0 AndAlso Me.DropDownStyle <> ComboBoxStyle.DropDownList Then Me.Text = CStr(value)
             End Set
         End Property

@@ -49,7 +49,7 @@ Namespace GrapeCity.Win.Input
                 Dim changed = Not Object.Equals(DateOf(_value), DateOf(v))
                 _value = v
                 ShowValue()
-                If changed Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                If changed AndAlso Not Initializing Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -217,6 +217,26 @@ Namespace GrapeCity.Win.Input
     ''' <summary>Combo box with ComboItem items; Value is the selected item's value.</summary>
     Partial Public Class Combo
         Inherits ComboBox
+        Implements ISupportInitialize
+
+        ''' <summary>True while the designer sets the list up (between BeginInit and EndInit): it raises no change events then.</summary>
+        Protected ReadOnly Property Initializing As Boolean
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _Initializing = True
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _Initializing = False
+        End Sub
+
+        Protected Overrides Sub OnSelectedValueChanged(e As EventArgs)
+            If Not Initializing Then MyBase.OnSelectedValueChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If Not Initializing Then MyBase.OnTextChanged(e)
+        End Sub
 
         Public Property Shortcuts As New ShortcutCollection()
         Public Property ShortcutsEnabled As Boolean = True
@@ -242,16 +262,17 @@ Namespace GrapeCity.Win.Input
             End If
         End Sub
 
+        ''' <summary>The text of the selected item, as the screens set and test it (cboShurui.Value = "本社", cboChohyoOutput.Value.Equals("しない"));
+        ''' setting it selects the item showing that text. The item's own value is SelectedItem.Value.</summary>
         Public Property Value As Object
             Get
                 Dim item = TryCast(SelectedItem, ListItemBase)
-                If item IsNot Nothing Then Return item.Value
+                If item IsNot Nothing Then Return item.Text
                 Return If(SelectedIndex < 0, Nothing, SelectedValue)
             End Get
             Set(v As Object)
                 For i = 0 To Items.Count - 1
-                    Dim item = TryCast(Items(i), ListItemBase)
-                    If item IsNot Nothing AndAlso Object.Equals(CStr(item.Value), CStr(v)) Then
+                    If GetItemText(Items(i)) = CStr(v) Then
                         SelectedIndex = i
                         Return
                     End If
@@ -259,6 +280,11 @@ Namespace GrapeCity.Win.Input
                 SelectedIndex = -1
             End Set
         End Property
+
+        ''' <summary>Index of the first item whose value is exactly the string: the screens look their stored codes up ("0", "1").</summary>
+        Public Overloads Function FindStringExact(s As String) As Integer
+            Return FindStringExact(s, -1, TargetMember.Value)
+        End Function
 
         ''' <summary>Index of the item whose text (or, with TargetMember.Value, value) is exactly the string, searched after startIndex.</summary>
         Public Overloads Function FindStringExact(s As String, startIndex As Integer, target As TargetMember) As Integer
@@ -276,6 +302,7 @@ Namespace GrapeCity.Win.Input
 
         ''' <summary>A choice made in the focused list counts as the user's change (Modified); the pages' own settings of the index do not.</summary>
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            If Initializing Then Return
             If ContainsFocus Then Modified = True
             MyBase.OnSelectedIndexChanged(e)
         End Sub

@@ -8,6 +8,7 @@ Namespace GrapeCity.Win.Input
     ''' </summary>
     Public Class EditBase
         Inherits TextBox
+        Implements ISupportInitialize
 
         Private settingText As Boolean
         Private enabledBackColor As Color = Color.Empty
@@ -74,6 +75,17 @@ Namespace GrapeCity.Win.Input
             End Set
         End Property
 
+        ''' <summary>True while the designer sets the box up (between BeginInit and EndInit): it raises no change events then.</summary>
+        Protected ReadOnly Property Initializing As Boolean
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _Initializing = True
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _Initializing = False
+        End Sub
+
         ''' <summary>Sets the shown text without counting it as the user's change.</summary>
         Protected Sub SetTextSilently(value As String)
             settingText = True
@@ -85,6 +97,7 @@ Namespace GrapeCity.Win.Input
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If Initializing Then Return
             If Not settingText Then Modified = True
             MyBase.OnTextChanged(e)
         End Sub
@@ -222,14 +235,16 @@ Namespace GrapeCity.Win.Input
             End Set
         End Property
 
+        ''' <summary>The number (a Decimal), or Nothing when the box is empty; Nothing and DBNull.Value empty it.</summary>
         <Bindable(True)>
-        Public Property Value As Decimal?
+        Public Property Value As Object
             Get
                 If editing Then CommitText()
-                Return _value
+                Return If(_value.HasValue, CObj(_value.Value), Nothing)
             End Get
-            Set(v As Decimal?)
-                If v.HasValue Then v = Math.Max(MinValue, Math.Min(MaxValue, v.Value))
+            Set(value As Object)
+                Dim v As Decimal? = Nothing
+                If value IsNot Nothing AndAlso Not IsDBNull(value) Then v = Math.Max(MinValue, Math.Min(MaxValue, CDec(value)))
                 Dim changed = Not Nullable.Equals(_value, v)
                 _value = v
                 ShowValue()
@@ -238,6 +253,7 @@ Namespace GrapeCity.Win.Input
         End Property
 
         Protected Overridable Sub OnValueChanged(e As EventArgs)
+            If Initializing Then Return
             RaiseEvent ValueChanged(Me, e)
         End Sub
 
@@ -263,7 +279,7 @@ Namespace GrapeCity.Win.Input
 
         ''' <summary>Empties the box as ClearAction says: Zero sets 0, every other action leaves no value.</summary>
         Public Shadows Sub Clear()
-            Value = If(ClearAction = ClearAction.Zero, 0D, CType(Nothing, Decimal?))
+            Value = If(ClearAction = ClearAction.Zero, CObj(0D), Nothing)
         End Sub
 
         Private Sub ShowValue()
