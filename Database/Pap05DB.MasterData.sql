@@ -335,12 +335,12 @@ INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES (
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_Lease', 0, '処理を行いました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_ShzInyo', 0, '処理を行いました。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Inf_ZeiritsuChange', 0, '税率が変更されました。');
-INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_ChukanToKakutei', 0, '中間申告のデータを確定申告に移行します。よろしいですか？');
-INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_ImportErrorSheets', 0, '取込めなかったシートがあります。');
-INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_KakuteiToShusei', 0, '確定申告のデータを修正申告に複写します。よろしいですか？');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_ChukanToKakutei', 1, '中間申告から確定申告に変更します。中間申告のデータを確定申告に移行する中間→確定へのデータ移行処理へ進みますか？[Button1:データ移行処理へ進む][Button2:申告区分のみ変更する][Button3:中間申告に戻す]');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_ImportErrorSheets', 3, '次のシートは取込めませんでした。<br>%SHEETLIST%<br>エラーの内容は印刷して確認できます。[Printing:印刷][OK:閉じる]');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_KakuteiToShusei', 1, '確定申告から修正申告に変更します。確定申告のデータを修正申告に複写する修正申告処理へ進みますか？[Button1:修正申告処理へ進む][Button2:申告区分のみ変更する][Button3:確定申告に戻す]');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_StartImport', 0, '取込みを開始します。よろしいですか？');
-INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_TekiyoGakuCheck', 0, '処理を行いました。');
-INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Wrn_TodofukenShichosonNameChange', 3, '確認が必要な項目があります。');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Msg_TekiyoGakuCheck', 1, '%name%の税額控除額と適用額明細書の適用額が一致しないか、適用額が0の明細があります。適用額明細書を入力しますか？');
+INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Wrn_TodofukenShichosonNameChange', 3, '%1%が変更されました。%2%の%1%名も変わります。変更してよろしいですか？[Yes:はい][No:いいえ]');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('Hts_Wrn_WordProcessorInputRunning', 3, 'ワープロ入力を実行中です。');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('ID_Con_JigyoNendoFuicchi', 2, '処理を続けます。よろしいですか？');
 INSERT INTO M_FwkMessageInfo (MessageID, MessageLevel, MessageContents) VALUES ('ID_Con_KomonsakiSelect', 2, '処理を続けます。よろしいですか？');

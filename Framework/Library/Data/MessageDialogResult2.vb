@@ -9,6 +9,10 @@ Namespace Pap05.Framework.Data
         No
         ''' <summary>The message's print button (a message that offers the printing of its details).</summary>
         Printing
+        ''' <summary>The first, second and third of the choices a message names (its callers test 11, 12 and 13).</summary>
+        Button1 = 11
+        Button2 = 12
+        Button3 = 13
     End Enum
 
 End Namespace

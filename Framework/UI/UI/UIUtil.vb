@@ -1,3 +1,4 @@
+Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 Imports Jalnorex.Pap05.Framework.Data
 Imports Jalnorex.Pap05.Framework.Library
@@ -60,15 +61,29 @@ Namespace Pap05.Framework.UI
             Return ShowInfo(messageID, New FwkMessageInfoLogicGW().GetMessageInfoEX(userContext, messageID, parameters))
         End Function
 
-        ''' <summary>ShowMessage whose answer is given as MessageDialogResult2.</summary>
+        ''' <summary>
+        ''' ShowMessage whose answer is given as MessageDialogResult2. A message may name its own choices in its text, each as
+        ''' [Name:label] with Name a member of MessageDialogResult2 (Button1..Button3 answer 11..13, Printing its print button):
+        ''' then those buttons are shown, and closing the window without a choice answers None (0).
+        ''' </summary>
         Public Shared Function ShowMessage2(ByVal userContext As UserContextData, ByVal messageID As String, Optional ByVal param1 As String = "", Optional ByVal text1 As String = "", Optional ByVal param2 As String = "", Optional ByVal text2 As String = "", Optional ByVal param3 As String = "", Optional ByVal text3 As String = "") As MessageDialogResult2
-            Select Case ShowMessage(userContext, messageID, param1, text1, param2, text2, param3, text3)
+            Dim info As MessageInfoData = Found(messageID, New FwkMessageInfoLogicGW().GetMessageInfo(userContext, messageID, param1, text1, param2, text2, param3, text3))
+            Dim choices As New List(Of KeyValuePair(Of String, MessageDialogResult2))
+            info.MessageContents = ChoicePattern.Replace(If(info.MessageContents, ""), Function(m As Match)
+                                                                                   If Not [Enum].IsDefined(GetType(MessageDialogResult2), m.Groups(1).Value) Then Return m.Value
+                                                                                   choices.Add(New KeyValuePair(Of String, MessageDialogResult2)(m.Groups(2).Value, CType([Enum].Parse(GetType(MessageDialogResult2), m.Groups(1).Value), MessageDialogResult2)))
+                                                                                   Return String.Empty
+                                                                               End Function)
+            If choices.Count > 0 Then Return BigMessageForm.ShowChoices(info, choices)
+            Select Case ShowInfo(messageID, info)
                 Case DialogResult.Yes : Return MessageDialogResult2.Yes
                 Case DialogResult.No : Return MessageDialogResult2.No
                 Case DialogResult.OK : Return MessageDialogResult2.OK
                 Case Else : Return MessageDialogResult2.Cancel
             End Select
         End Function
+
+        Private Shared ReadOnly ChoicePattern As New Regex("\[(\w+):([^\[\]]+)\]")
 
         ''' <summary>A message too long for a message box, shown in a scrolling window.</summary>
         Public Shared Function ShowBigMessage(ByVal userContext As UserContextData, ByVal messageID As String, Optional ByVal param1 As String = "", Optional ByVal text1 As String = "", Optional ByVal param2 As String = "", Optional ByVal text2 As String = "", Optional ByVal param3 As String = "", Optional ByVal text3 As String = "") As MessageInfoResultData
