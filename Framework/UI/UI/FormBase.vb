@@ -121,6 +121,12 @@ Namespace Pap05.Framework.UI
                 UseFunctionControl(placedFunction)
             End If
             If Me.Controls.OfType(Of JalnorexHeaderControl)().Any(Function(c) c IsNot uclBaseHeader) Then Me.Controls.Remove(uclBaseHeader)
+            ' A base bar that would cover a control the screen's designer placed (not docked) is taken off too: such a screen
+            ' (a small dialog, as the return input's check window frmHtsKenzan) lays its own buttons where the bar would lie.
+            Me.PerformLayout()
+            For Each bar As Control In New Control() {uclBaseHeader, uclBaseFunction}
+                If Me.Controls.Contains(bar) AndAlso Me.Controls.Cast(Of Control)().Any(Function(c) c IsNot bar AndAlso c.Dock = DockStyle.None AndAlso c.Bounds.IntersectsWith(bar.Bounds)) Then Me.Controls.Remove(bar)
+            Next
         End Sub
 
         Private Sub FillHeader()
