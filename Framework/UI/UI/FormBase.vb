@@ -147,6 +147,37 @@ Namespace Pap05.Framework.UI
             AddHandler m_Function.FunctionKeyDown, AddressOf Function_KeyDown
         End Sub
 
+        Private m_WmClose As Boolean
+
+        ''' <summary>
+        ''' A dialog closed by setting its DialogResult in code tells FormClosing CloseReason.None, a close by Close or the
+        ''' window's close box UserClosing, as the screens tell them apart (menu 72's second screen turns a user close into OK,
+        ''' which closes its parent too, and keeps F2's Cancel, back to the parent). Mono reports UserClosing for both.
+        ''' </summary>
+        Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+            If Not (Me.Modal AndAlso Not m_WmClose AndAlso e.CloseReason = CloseReason.UserClosing) Then
+                MyBase.OnFormClosing(e)
+                Return
+            End If
+            Dim byCode As New FormClosingEventArgs(CloseReason.None, e.Cancel)
+            MyBase.OnFormClosing(byCode)
+            e.Cancel = byCode.Cancel
+        End Sub
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Const WM_CLOSE As Integer = &H10
+            If m.Msg <> WM_CLOSE Then
+                MyBase.WndProc(m)
+                Return
+            End If
+            m_WmClose = True
+            Try
+                MyBase.WndProc(m)
+            Finally
+                m_WmClose = False
+            End Try
+        End Sub
+
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
             Dim key As Keys = keyData And Keys.KeyCode
             If key >= Keys.F1 AndAlso key <= Keys.F12 AndAlso (keyData And (Keys.Control Or Keys.Alt)) = Keys.None AndAlso Not FocusedOwnsKey(keyData) Then
