@@ -171,6 +171,7 @@ Namespace Pap05.Framework.UI
             Dim page As TreePageBase2 = GetPage(node.Key, className)
             If page Is Nothing Then Return
             Dim previous As TreePageBase2 = m_CurrentPage
+            pnlBaseApp.AutoScrollMinSize = page.MinimumSize
             page.Visible = True
             page.BringToFront()
             m_CurrentPage = page
@@ -191,6 +192,8 @@ Namespace Pap05.Framework.UI
                 Return Nothing
             End If
             page = DirectCast(Activator.CreateInstance(pageType), TreePageBase2)
+            ' The page fills the page area but keeps at least the size its designer gave it: a larger page scrolls inside the area.
+            page.MinimumSize = page.Size
             page.Dock = DockStyle.Fill
             page.Visible = False
             pnlBaseApp.Controls.Add(page)
