@@ -121,6 +121,12 @@ Namespace Pap05.Framework.UI
                 UseFunctionControl(placedFunction)
             End If
             If Me.Controls.OfType(Of JalnorexHeaderControl)().Any(Function(c) c IsNot uclBaseHeader) Then Me.Controls.Remove(uclBaseHeader)
+            ' A base bar that would cover a control the screen's designer placed (not docked) is taken off too: such a screen
+            ' (a small dialog, as the return input's check window frmHtsKenzan) lays its own buttons where the bar would lie.
+            Me.PerformLayout()
+            For Each bar As Control In New Control() {uclBaseHeader, uclBaseFunction}
+                If Me.Controls.Contains(bar) AndAlso Me.Controls.Cast(Of Control)().Any(Function(c) c IsNot bar AndAlso c.Dock = DockStyle.None AndAlso c.Bounds.IntersectsWith(bar.Bounds)) Then Me.Controls.Remove(bar)
+            Next
         End Sub
 
         Private Sub FillHeader()
@@ -139,6 +145,37 @@ Namespace Pap05.Framework.UI
             If m_Function IsNot Nothing Then RemoveHandler m_Function.FunctionKeyDown, AddressOf Function_KeyDown
             m_Function = control
             AddHandler m_Function.FunctionKeyDown, AddressOf Function_KeyDown
+        End Sub
+
+        Private m_WmClose As Boolean
+
+        ''' <summary>
+        ''' A dialog closed by setting its DialogResult in code tells FormClosing CloseReason.None, a close by Close or the
+        ''' window's close box UserClosing, as the screens tell them apart (menu 72's second screen turns a user close into OK,
+        ''' which closes its parent too, and keeps F2's Cancel, back to the parent). Mono reports UserClosing for both.
+        ''' </summary>
+        Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+            If Not (Me.Modal AndAlso Not m_WmClose AndAlso e.CloseReason = CloseReason.UserClosing) Then
+                MyBase.OnFormClosing(e)
+                Return
+            End If
+            Dim byCode As New FormClosingEventArgs(CloseReason.None, e.Cancel)
+            MyBase.OnFormClosing(byCode)
+            e.Cancel = byCode.Cancel
+        End Sub
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Const WM_CLOSE As Integer = &H10
+            If m.Msg <> WM_CLOSE Then
+                MyBase.WndProc(m)
+                Return
+            End If
+            m_WmClose = True
+            Try
+                MyBase.WndProc(m)
+            Finally
+                m_WmClose = False
+            End Try
         End Sub
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
