@@ -194,10 +194,13 @@ Namespace Pap05.Framework.Report.Engine
     End Enum
 
     ''' <summary>
-    ''' How a job prints. 1 is 印刷, the printing of the forms (what a preview shows too): the names the edit
-    ''' classes give that print case share it (PDF forms included; the return form's NormalYoushikiPrint, its form printed
-    ''' whole, as against JRPrint). 縮小 and Shukusho name Syukusho, ＰＤＦ names Pdf; every other kind
-    ''' has a value of its own.
+    ''' How a job prints. 1 is 印刷, the printing of the forms (what a preview shows too), as the print-order screens'
+    ''' フォーム印刷 gives it: the names the edit classes give that print case share it (PDF forms included; the return
+    ''' form's NormalYoushikiPrint, its form printed whole; the local-tax form 6's 標準用紙; the OCR forms' Hyouji and
+    ''' Midhen, their frames printed with the figures). The screens' ダイレクト印刷, the figures alone printed onto
+    ''' pre-printed (OCR) forms, is Direct, and the names of that case share it (the return form's JRPrint, the
+    ''' OCR forms' Ocr and Touhen). 縮小 and Shukusho name Syukusho, ＰＤＦ names Pdf; every other kind has a value
+    ''' of its own.
     ''' </summary>
     Public Enum PrintSyurui
         Print = 1
@@ -211,8 +214,6 @@ Namespace Pap05.Framework.Report.Engine
         Pdf = 1
         NormalYoushikiPrint = 1
         DenShinkokuHyouji = 2
-        Touhen = 3
-        Midhen = 4
         NormalSignBlank = 5
         Shoto = 6
         Fukumen = 7
@@ -245,8 +246,6 @@ Namespace Pap05.Framework.Report.Engine
         SansyoZyoho = 34
         KinsyuKyoyu = 35
         PdfNotLayer = 36
-        Ocr = 37
-        Hyouji = 38
         Filing = 39
         NoInsatsu = 40
         Return_ = 41
@@ -277,7 +276,6 @@ Namespace Pap05.Framework.Report.Engine
         Dankumen = 66
         Edit = 67
         納税者控用 = 68
-        標準用紙 = 69
         JYOHOU = 70
         URA = 71
         Hyou = 72
@@ -296,7 +294,6 @@ Namespace Pap05.Framework.Report.Engine
         Gogo = 86
         List = 87
         Kiritori = 88
-        Direct = 89
         A9 = 90
         A3S = 91
         Orijinal = 92
@@ -349,6 +346,12 @@ Namespace Pap05.Framework.Report.Engine
         縮小 = Syukusho
         Shukusho = Syukusho
         ＰＤＦ = Pdf
+        標準用紙 = Print
+        Hyouji = Print
+        Midhen = Print
+        Direct = JRPrint
+        Ocr = JRPrint
+        Touhen = JRPrint
     End Enum
 
     ''' <summary>Where a job goes. Preview kinds show the written file on screen; the others only write it.</summary>

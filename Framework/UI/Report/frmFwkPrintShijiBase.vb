@@ -124,7 +124,7 @@ Namespace Pap05.Framework.Report.Engine
             JalnorexPanel2.Controls.Add(shtReportList)
 
             pnlOutputShurui = OptionPanel("pnlOutputShurui", 112, lblOutput, lblOutputColon, "出力", optPrintOut, "印刷", optPreview, "プレビュー", optPdf, "PDF", optExcel, "Excel")
-            pnlPrintShurui = OptionPanel("pnlPrintShurui", 176, lblPrint, lblPrintColon, "印刷方法", optDirectPrint, "白紙印刷", optFormPrint, "用紙印刷", optDirectPrintA3, "白紙A3印刷", Nothing, Nothing)
+            pnlPrintShurui = OptionPanel("pnlPrintShurui", 176, lblPrint, lblPrintColon, "印刷の種類", optDirectPrint, "ダイレクト印刷", optFormPrint, "フォーム印刷", optDirectPrintA3, "ダイレクトA3印刷", Nothing, Nothing)
             Dim none As JalnorexRadioButton = Nothing
             JalnorexPanel1 = OptionPanel("JalnorexPanel1", 144, lblMultiPage, lblMultiPageColon, "ページ", optSinglePage, "1ページ", optMultiPage, "複数ページ", none, Nothing, none, Nothing)
             pnlDuplex = OptionPanel("pnlDuplex", 208, lblDuplex, lblDuplexColon, "両面", optSimplex, "片面", optAutoDuplex, "自動両面", optManualDuplex, "手動両面", none, Nothing)
@@ -176,10 +176,14 @@ Namespace Pap05.Framework.Report.Engine
             panel.Controls.Add(colon)
             Dim texts As String() = {text1, text2, text3, text4}
             Dim options As JalnorexRadioButton() = New JalnorexRadioButton(3) {}
+            ' Each option as wide as its text, every 100 pixels or after the one before (the screens' designers move some:
+            ' a fixed width let an option cover the next one's button and text).
+            Dim x As Integer = 100
             For i As Integer = 0 To 3
                 If texts(i) Is Nothing Then Continue For
-                options(i) = New JalnorexRadioButton With {.Text = texts(i), .Location = New Point(100 + i * 100, 4), .Size = New Size(96, 20)}
+                options(i) = New JalnorexRadioButton With {.Text = texts(i), .AutoSize = True, .Location = New Point(x, 4)}
                 panel.Controls.Add(options(i))
+                x = Math.Max(x + 100, options(i).Right + 8)
             Next
             option1 = options(0) : option2 = options(1)
             If options(2) IsNot Nothing Then option3 = options(2)
@@ -403,7 +407,8 @@ Namespace Pap05.Framework.Report.Engine
                 Return
             End If
             Dim output As OutputSyurui = If(optPdf.Checked, OutputSyurui.Pdf, If(optExcel.Checked, OutputSyurui.Excel, If(optPrintOut.Checked, OutputSyurui.PRINTER, OutputSyurui.Preview)))
-            Dim print As PrintSyurui = If(optFormPrint.Checked, PrintSyurui.Normal, PrintSyurui.Print)
+            ' フォーム印刷 prints the forms whole; ダイレクト印刷 (and its A3 kind) the figures onto pre-printed forms.
+            Dim print As PrintSyurui = If(optFormPrint.Checked, PrintSyurui.Normal, If(optDirectPrintA3.Checked, PrintSyurui.A3S, PrintSyurui.Direct))
             Call New ReportController(Me).ReportStart(Me.UserContext, output, print, True, info)
         End Sub
 
