@@ -18,6 +18,11 @@ Partial Public Class frmHtsChihoPrintSet
     Protected IsExclusionError As Boolean = False
     Dim ChihoPrintSetData As HtsChihoPrintSetData
 
+    ''' <summary>The designer's controls are created here (nothing else calls InitializeComponent).</summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Private Sub frmHtsChihoPrintSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim businessLogic As HtsChihoPrintSetBusinessLogicGW
 

@@ -181,7 +181,8 @@ Namespace Pap05.Framework.Report.Engine
             Dim x As Integer = 100
             For i As Integer = 0 To 3
                 If texts(i) Is Nothing Then Continue For
-                options(i) = New JalnorexRadioButton With {.Text = texts(i), .AutoSize = True, .Location = New Point(x, 4)}
+                options(i) = New JalnorexRadioButton With {.Text = texts(i), .Location = New Point(x, 4)}
+                options(i).Size = New Size(TextRenderer.MeasureText(texts(i), options(i).Font).Width + 24, 20)
                 panel.Controls.Add(options(i))
                 x = Math.Max(x + 100, options(i).Right + 8)
             Next
@@ -200,13 +201,17 @@ Namespace Pap05.Framework.Report.Engine
             End Get
         End Property
 
-        ''' <summary>Lists the forms of infos (replacing the list, or adding to it when append).</summary>
+        ''' <summary>
+        ''' Lists the forms of infos (replacing the list, or adding to it when append). A form is listed once: one already
+        ''' listed keeps its row and the copies typed there.
+        ''' </summary>
         Public Sub GetReportList(ByVal infos As PrintShijiManualSettingInfo(), ByVal append As Boolean)
             If Not append Then
                 shtReportList.MaxRows = 0
                 m_Hidden.Clear()
             End If
             For Each info As PrintShijiManualSettingInfo In infos
+                If FindRow(info.ClassNameOmote) >= 0 Then Continue For
                 Dim row As Integer = shtReportList.MaxRows
                 shtReportList.MaxRows = row + 1
                 shtReportList(ColKey, row).Value = info.ClassNameOmote

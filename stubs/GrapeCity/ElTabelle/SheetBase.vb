@@ -887,6 +887,7 @@ Namespace GrapeCity.Win.ElTabelle
         Private Sub PaintColumnHeaders(g As Graphics)
             Dim x = HeaderWidth
             For c = FirstCol To ColumnCount - 1
+                If columnList(c).Width = 0 Then Continue For ' a hidden column draws no caption over its neighbours
                 Dim hr As New Rectangle(x, 0, columnList(c).Width, HeaderHeight)
                 g.FillRectangle(SystemBrushes.Control, hr)
                 g.DrawRectangle(SystemPens.ControlDark, hr)
