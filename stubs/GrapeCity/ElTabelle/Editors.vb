@@ -40,6 +40,13 @@ Namespace GrapeCity.Win.ElTabelle.Editors
             End Set
         End Property
 
+        ''' <summary>A cell type of the same settings, for another cell (a layout gives each cell its own).</summary>
+        Friend Function CopyOf() As Editor
+            Dim e = DirectCast(MemberwiseClone(), Editor)
+            e.EditBox = Nothing
+            Return e
+        End Function
+
         Public Overridable Function DisplayText(value As Object) As String
             Return If(value Is Nothing OrElse IsDBNull(value), "", value.ToString())
         End Function
@@ -116,10 +123,47 @@ Namespace GrapeCity.Win.ElTabelle.Editors
         End Property
     End Class
 
-    ''' <summary>Mask cell; the value is the text typed.</summary>
+    ''' <summary>Mask cell; the value is the text typed. Format (from the layout) is the text with a "_" at each place to type:
+    ''' an empty cell shows it, typed text fills its places in order and keeps its other characters.</summary>
     <Serializable()>
     Public Class MaskEditor
         Inherits Editor
+
+        Public Property Format As String = ""
+
+        Public Overrides Function DisplayText(value As Object) As String
+            Dim s = MyBase.DisplayText(value)
+            Return If(s = "", Format, s)
+        End Function
+
+        Public Overrides Function TryParse(text As String, ByRef value As Object) As Boolean
+            If Format = "" Then Return MyBase.TryParse(text, value)
+            If text = "" OrElse text = Format Then
+                value = Nothing
+                Return True
+            End If
+            Dim places = Format.Count(Function(ch) ch = "_"c)
+            Dim typed As String
+            If text.Length = Format.Length AndAlso Enumerable.Range(0, text.Length).All(Function(i) Format(i) = "_"c OrElse Format(i) = text(i)) Then
+                typed = New String(Enumerable.Range(0, text.Length).Where(Function(i) Format(i) = "_"c).Select(Function(i) text(i)).ToArray())
+            ElseIf text.Length <= places Then
+                typed = text.PadRight(places, "_"c)
+            Else
+                Return False
+            End If
+            Dim sb As New System.Text.StringBuilder()
+            Dim k = 0
+            For Each ch In Format
+                If ch = "_"c Then
+                    sb.Append(typed(k))
+                    k += 1
+                Else
+                    sb.Append(ch)
+                End If
+            Next
+            value = If(sb.ToString() = Format, Nothing, sb.ToString())
+            Return True
+        End Function
     End Class
 
     ''' <summary>Check box cell: the value is True or False, toggled by Space.</summary>

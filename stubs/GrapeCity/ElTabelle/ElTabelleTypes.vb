@@ -159,12 +159,20 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
     End Class
 
-    ''' <summary>Saved layout of a sheet (size and cells); a sheet takes it through Data.</summary>
+    ''' <summary>Saved layout of a sheet (size, columns, rows and cells); a sheet takes it through Data. The screens' resource
+    ''' sets hold it as text (SheetDataConverter).</summary>
     <Serializable()>
+    <TypeConverter(GetType(SheetDataConverter))>
     Public Class SheetData
         Public Property MaxColumns As Integer
         Public Property MaxRows As Integer
         Friend Cells As New Dictionary(Of Long, CellData)
+        Friend Columns As New Dictionary(Of Integer, ColumnData)
+        Friend RowHeights As New Dictionary(Of Integer, Integer)
+        Friend RowLocks As New HashSet(Of Integer)
+        Friend RowCaptions As New Dictionary(Of Integer, String)
+        Friend ColumnHeadersVisible As Boolean
+        Friend RowHeadersVisible As Boolean
     End Class
 
     ''' <summary>Saved layout of a multi-row sheet, as the designer gives it.</summary>

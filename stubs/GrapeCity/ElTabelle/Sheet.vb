@@ -134,9 +134,28 @@ Namespace GrapeCity.Win.ElTabelle
                 For Each kv In value.Cells
                     Dim target = DataAt(CInt(kv.Key And &HFFFFF), CInt(kv.Key >> 20), True)
                     Dim src = kv.Value
-                    target.Value = src.Value : target.Editor = src.Editor : target.Lock = src.Lock : target.CanActivate = src.CanActivate
+                    target.Value = src.Value : target.Editor = src.Editor?.CopyOf() : target.Lock = src.Lock : target.CanActivate = src.CanActivate
                     target.BackColor = src.BackColor : target.ForeColor = src.ForeColor
                 Next
+                For Each kv In value.Columns
+                    If kv.Key >= MaxColumns Then Continue For
+                    Dim col = Columns(kv.Key)
+                    If kv.Value.Width >= 0 Then col.Width = kv.Value.Width
+                    col.Hidden = kv.Value.Hidden : col.Lock = kv.Value.Lock
+                    If kv.Value.Caption IsNot Nothing Then col.Caption = kv.Value.Caption
+                    If kv.Value.AlignHorizontal IsNot Nothing Then col.AlignHorizontal = CType([Enum].Parse(GetType(AlignHorizontal), kv.Value.AlignHorizontal, True), AlignHorizontal)
+                Next
+                For Each kv In value.RowHeights
+                    If kv.Key < MaxRows Then Rows(kv.Key).Height = kv.Value
+                Next
+                For Each r In value.RowLocks
+                    If r < MaxRows Then Rows(r).Lock = True
+                Next
+                For Each kv In value.RowCaptions
+                    If kv.Key < MaxRows Then RowHeaders(kv.Key).Caption = kv.Value
+                Next
+                If value.ColumnHeadersVisible Then ColumnHeaders.Visible = True
+                If value.RowHeadersVisible Then RowHeaders.Visible = True
                 Invalidate()
             End Set
         End Property

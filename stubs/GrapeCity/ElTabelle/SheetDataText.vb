@@ -1,0 +1,192 @@
+' Stand-in for the GrapeCity ElTabelle sheet library (GrapeCity.Win.ElTabelle): a sheet's layout (SheetData) read from the
+' text the screens' resource sets hold, through a TypeConverter, so that CType(resources.GetObject("x.Data"), SheetData) gets it.
+
+Namespace GrapeCity.Win.ElTabelle
+
+    ''' <summary>Layout of one column: width, hidden, lock, caption and the cell type its cells get.</summary>
+    <Serializable()>
+    Friend Class ColumnData
+        Public Width As Integer = -1
+        Public Hidden As Boolean
+        Public Lock As Boolean
+        Public Caption As String
+        Public AlignHorizontal As String
+    End Class
+
+    ''' <summary>
+    ''' Reads a sheet's layout, one statement a line (blank lines and lines starting with ' are skipped):
+    ''' <code>
+    ''' Size columns rows
+    ''' Headers Column|Row|None         (which header bands show; none unless named)
+    ''' Column c  [Width=n] [Hidden] [Lock] [Caption=text] [Align=Left|Center|Right] [cell settings]
+    ''' Row r     [Height=n] [Lock] [Caption=text] [cell settings]
+    ''' Cell c r  [cell settings]
+    ''' </code>
+    ''' c and r are an index or a span "a-b", "a-b/step" taking every step-th. Cell settings: [Value=text] [Lock] [NoActivate]
+    ''' [Editor=Text|Number|Mask|CheckBox|Combo|Label] and the editor's own: MaxLength=n; Number: Format=digits,
+    ''' DisplayFormat=digits, Min=n, Max=n, Negative=prefix, Zero=text; Mask: Format=text with "_" at each place
+    ''' to type (an empty cell shows it); Combo: Items=value:text|value:text, Editable. Values with blanks go in double quotes.
+    ''' Every cell a statement names gets an editor of its own.
+    ''' </summary>
+    Public Class SheetDataConverter
+        Inherits TypeConverter
+
+        Public Overrides Function CanConvertFrom(context As ITypeDescriptorContext, sourceType As Type) As Boolean
+            Return sourceType Is GetType(String) OrElse MyBase.CanConvertFrom(context, sourceType)
+        End Function
+
+        Public Overrides Function ConvertFrom(context As ITypeDescriptorContext, culture As CultureInfo, value As Object) As Object
+            If TypeOf value Is String Then Return Parse(CStr(value))
+            Return MyBase.ConvertFrom(context, culture, value)
+        End Function
+
+        Public Shared Function Parse(text As String) As SheetData
+            Dim d As New SheetData()
+            Dim n = 0
+            For Each rawLine In text.Split({vbLf}, StringSplitOptions.None)
+                n += 1
+                Dim line = rawLine.Trim()
+                If line = "" OrElse line.StartsWith("'") Then Continue For
+                Dim t = Tokens(line)
+                Try
+                    Select Case t(0).ToLowerInvariant()
+                        Case "size"
+                            d.MaxColumns = CInt(t(1)) : d.MaxRows = CInt(t(2))
+                        Case "headers"
+                            For Each h In t.Skip(1)
+                                If h.Equals("Column", StringComparison.OrdinalIgnoreCase) Then d.ColumnHeadersVisible = True
+                                If h.Equals("Row", StringComparison.OrdinalIgnoreCase) Then d.RowHeadersVisible = True
+                            Next
+                        Case "column"
+                            Dim s = Settings(t, 2)
+                            For Each c In Span(t(1), d.MaxColumns)
+                                Dim cd As ColumnData = Nothing
+                                If Not d.Columns.TryGetValue(c, cd) Then cd = New ColumnData() : d.Columns(c) = cd
+                                If s.ContainsKey("width") Then cd.Width = CInt(s("width"))
+                                If s.ContainsKey("hidden") Then cd.Hidden = True
+                                If s.ContainsKey("lock") Then cd.Lock = True
+                                If s.ContainsKey("caption") Then cd.Caption = s("caption")
+                                If s.ContainsKey("align") Then cd.AlignHorizontal = s("align")
+                                For r = 0 To d.MaxRows - 1
+                                    ApplyCell(d, c, r, s, False)
+                                Next
+                            Next
+                        Case "row"
+                            Dim s = Settings(t, 2)
+                            For Each r In Span(t(1), d.MaxRows)
+                                If s.ContainsKey("height") Then d.RowHeights(r) = CInt(s("height"))
+                                If s.ContainsKey("lock") Then d.RowLocks.Add(r)
+                                If s.ContainsKey("caption") Then d.RowCaptions(r) = s("caption")
+                                For c = 0 To d.MaxColumns - 1
+                                    ApplyCell(d, c, r, s, False)
+                                Next
+                            Next
+                        Case "cell"
+                            Dim s = Settings(t, 3)
+                            For Each r In Span(t(2), d.MaxRows)
+                                For Each c In Span(t(1), d.MaxColumns)
+                                    ApplyCell(d, c, r, s, True)
+                                Next
+                            Next
+                        Case Else
+                            Throw New FormatException("Unknown statement " & t(0))
+                    End Select
+                Catch ex As Exception
+                    Throw New FormatException(String.Format("Line {0} of a sheet layout: {1} ({2})", n, line, ex.Message), ex)
+                End Try
+            Next
+            Return d
+        End Function
+
+        ''' <summary>Splits a line at blanks outside double quotes; quotes are taken off.</summary>
+        Private Shared Function Tokens(line As String) As List(Of String)
+            Dim list As New List(Of String)
+            Dim sb As New Text.StringBuilder()
+            Dim quoted = False, any = False
+            For Each ch In line
+                If ch = """"c Then
+                    quoted = Not quoted : any = True
+                ElseIf Char.IsWhiteSpace(ch) AndAlso Not quoted Then
+                    If any Then list.Add(sb.ToString())
+                    sb.Clear() : any = False
+                Else
+                    sb.Append(ch) : any = True
+                End If
+            Next
+            If any Then list.Add(sb.ToString())
+            Return list
+        End Function
+
+        Private Shared Function Settings(t As List(Of String), first As Integer) As Dictionary(Of String, String)
+            Dim s As New Dictionary(Of String, String)
+            For i = first To t.Count - 1
+                Dim p = t(i).IndexOf("="c)
+                If p < 0 Then s(t(i).ToLowerInvariant()) = "" Else s(t(i).Substring(0, p).ToLowerInvariant()) = t(i).Substring(p + 1)
+            Next
+            Return s
+        End Function
+
+        ''' <summary>"n", "a-b" or "a-b/step"; "*" is every index below count.</summary>
+        Private Shared Function Span(text As String, count As Integer) As IEnumerable(Of Integer)
+            If text = "*" Then Return Enumerable.Range(0, count)
+            Dim m = Regex.Match(text, "^(\d+)(?:-(\d+))?(?:/(\d+))?$")
+            If Not m.Success Then Throw New FormatException("Not an index or span: " & text)
+            Dim a = CInt(m.Groups(1).Value)
+            Dim b = If(m.Groups(2).Success, CInt(m.Groups(2).Value), a)
+            Dim stepBy = If(m.Groups(3).Success, CInt(m.Groups(3).Value), 1)
+            Return Enumerable.Range(0, (b - a) \ stepBy + 1).Select(Function(i) a + i * stepBy)
+        End Function
+
+        Private Shared Sub ApplyCell(d As SheetData, c As Integer, r As Integer, s As Dictionary(Of String, String), lockCell As Boolean)
+            Dim needed = s.ContainsKey("editor") OrElse s.ContainsKey("value") OrElse s.ContainsKey("noactivate") OrElse (lockCell AndAlso s.ContainsKey("lock"))
+            If Not needed Then Return
+            Dim key = CLng(r) << 20 Or c
+            Dim cd As CellData = Nothing
+            If Not d.Cells.TryGetValue(key, cd) Then cd = New CellData() : d.Cells(key) = cd
+            If s.ContainsKey("editor") Then cd.Editor = MakeEditor(s)
+            If s.ContainsKey("value") Then cd.Value = s("value")
+            If s.ContainsKey("noactivate") Then cd.CanActivate = False
+            If lockCell AndAlso s.ContainsKey("lock") Then cd.Lock = True
+        End Sub
+
+        Private Shared Function MakeEditor(s As Dictionary(Of String, String)) As Editors.Editor
+            Dim e As Editors.Editor
+            Select Case s("editor").ToLowerInvariant()
+                Case "text"
+                    e = New Editors.TextEditor()
+                Case "number"
+                    Dim ne As New Editors.NumberEditor()
+                    Dim neg = If(s.ContainsKey("negative"), s("negative"), "-")
+                    Dim zero = If(s.ContainsKey("zero"), s("zero"), "")
+                    If s.ContainsKey("format") Then ne.Format = New Editors.NumberFormat(s("format"), "", "", neg, "", zero, "")
+                    If s.ContainsKey("displayformat") Then ne.DisplayFormat = New Editors.NumberFormat(s("displayformat"), "", "", neg, "", zero, "")
+                    If s.ContainsKey("min") Then ne.MinValue = Decimal.Parse(s("min"), CultureInfo.InvariantCulture)
+                    If s.ContainsKey("max") Then ne.MaxValue = Decimal.Parse(s("max"), CultureInfo.InvariantCulture)
+                    e = ne
+                Case "mask"
+                    Dim me1 As New Editors.MaskEditor()
+                    If s.ContainsKey("format") Then me1.Format = s("format")
+                    e = me1
+                Case "checkbox"
+                    e = New Editors.CheckBoxEditor()
+                Case "combo"
+                    Dim ce As New Editors.ComboBoxEditor() With {.Editable = s.ContainsKey("editable")}
+                    If s.ContainsKey("items") Then
+                        For Each item In s("items").Split("|"c)
+                            Dim p = item.IndexOf(":"c)
+                            ce.Items.Add(New Editors.ComboItem(-1, Nothing, item.Substring(p + 1), "", item.Substring(0, p)))
+                        Next
+                    End If
+                    e = ce
+                Case "label"
+                    e = New Editors.LabelEditor()
+                Case Else
+                    Throw New FormatException("Unknown editor " & s("editor"))
+            End Select
+            If s.ContainsKey("maxlength") Then e.MaxLength = CInt(s("maxlength"))
+            If s.ContainsKey("readonly") Then e.ReadOnly = True
+            Return e
+        End Function
+    End Class
+
+End Namespace

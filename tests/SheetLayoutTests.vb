@@ -1,0 +1,104 @@
+Imports System.Configuration
+Imports System.Windows.Forms
+Imports Jalnorex.Pap05.Hts.UI2025
+
+''' <summary>
+''' The sheets' layouts, read from the screens' resource sets: the jobs that rest on a sheet's size, cell types and masks.
+''' </summary>
+<Collection("Database")>
+Public Class SheetLayoutTests
+
+    Private Shared Function Member(ByVal target As Object, ByVal name As String) As Object
+        Dim t As Type = target.GetType()
+        While t IsNot Nothing
+            Const flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly
+            Dim f = t.GetField(name, flags)
+            If f IsNot Nothing Then Return f.GetValue(target)
+            Dim p = t.GetProperty(name, flags)
+            If p IsNot Nothing Then Return p.GetValue(target)
+            t = t.BaseType
+        End While
+        Throw New MissingMemberException(name)
+    End Function
+
+    Private Shared Sub Pump(ByVal times As Integer)
+        For i As Integer = 1 To times
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    ''' <summary>Closes every window opened over the screen (the check-result window answered "no, do not re-check").</summary>
+    Private Shared Function AnswerDialogs(ByVal screen As Form) As Timer
+        Dim watcher As New Timer With {.Interval = 200}
+        AddHandler watcher.Tick, Sub()
+                                      For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
+                                          Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
+                                          If no.Length > 0 Then CType(no(0), IButtonControl).PerformClick() Else other.Close()
+                                      Next
+                                  End Sub
+        watcher.Start()
+        Return watcher
+    End Function
+
+    ''' <summary>Opens the return input (menu 21) on the page of the tree's node key, runs work on the page, then closes the
+    ''' screen (which saves the page).</summary>
+    Private Shared Function OnReturnInputPage(ByVal key As String, ByVal work As Action(Of Object)) As frmHtsShinkokushoInput
+        Dim screen As New frmHtsShinkokushoInput()
+        Dim watcher As Timer = AnswerDialogs(screen)
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            tree.ActiveNode = tree.GetNodeByKey(key)
+            Pump(20)
+            Assert.Equal(key, screen.CurrentPage.GetType().Name)
+            work(screen.CurrentPage)
+            screen.Close()
+            Pump(20)
+            Assert.True(screen.IsDisposed)
+        Finally
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
+        End Try
+        Return screen
+    End Function
+
+    ''' <summary>
+    ''' Schedule 7(1): its sheet of losses carried forward has ten years of two rows; two blue-return losses typed (era, year,
+    ''' month, day of the year's start and end, the mark and the amount) are saved when the return input closes, each as a detail of its year.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule7x1_TakesTwoLossesCarriedForwardAndSavesThem()
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB07x01MeisaiDac()
+        Dim screen As frmHtsShinkokushoInput = Nothing
+        Try
+            screen = OnReturnInputPage("frmHtsB07x01", Sub(page)
+                                                           Dim sheet As Object = Member(page, "shtSonkinSannyu")
+                                                           Assert.Equal(20, CInt(sheet.MaxRows))
+                                                           Dim typeYear = Sub(row As Integer, year As Integer, month As Integer, day As Integer)
+                                                                              sheet(0, row).Value = "R"
+                                                                              sheet(1, row).Text = year.ToString()
+                                                                              sheet(3, row).Text = month.ToString()
+                                                                              sheet(5, row).Text = day.ToString()
+                                                                          End Sub
+                                                           typeYear(0, 5, 4, 1) : typeYear(1, 6, 3, 31)
+                                                           sheet(7, 0).Value = True
+                                                           sheet(8, 0).Text = "1,200,000"
+                                                           typeYear(2, 6, 4, 1) : typeYear(3, 7, 3, 31)
+                                                           sheet(7, 2).Value = True
+                                                           sheet(8, 2).Text = "350000"
+                                                           sheet.Modified = True
+                                                       End Sub)
+            Dim saved As DataTable = dac.SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0)
+            Dim losses = saved.Rows.Cast(Of DataRow)().Where(Function(r) Not IsDBNull(r("AoiroSaigaiKessonAoiro")) AndAlso CBool(r("AoiroSaigaiKessonAoiro"))).OrderBy(Function(r) CInt(r("MeisaiID"))).ToList()
+            Assert.Equal({1200000D, 350000D}, losses.Select(Function(r) CDec(r("AoiroSaigaiKojoMisaiAoiro"))))
+            Assert.Equal({#4/1/2023#, #4/1/2024#}, losses.Select(Function(r) CDate(r("JigyoNendoDateFrom"))))
+            Assert.Equal({#3/31/2024#, #3/31/2025#}, losses.Select(Function(r) CDate(r("JigyoNendoDateTo"))))
+        Finally
+            If screen IsNot Nothing Then dac.DeleteInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID)
+        End Try
+    End Sub
+
+End Class
