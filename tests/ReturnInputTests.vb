@@ -94,8 +94,7 @@ Public Class ReturnInputTests
 
     ''' <summary>
     ''' Every node of the return input's tree that names a page, picked in the tree's order, shows that page, and no page
-    ''' reports an error while it is shown or left (the error window carries the exception's text and stack). Left out of the
-    ''' error check: errors in 11(1), 16(1) and 16(2), which read cell editors and mask texts from sheet layouts that are not shipped.
+    ''' reports an error while it is shown or left (the error window carries the exception's text and stack).
     ''' </summary>
     <Fact>
     Public Sub EveryPageOfTheTree_OpensAndIsLeftWithoutAnError()
@@ -130,11 +129,14 @@ Public Class ReturnInputTests
             Next
             Assert.Equal(pages.Select(Function(n) CStr(n.Key)), shown)
             Assert.True(shown.Count > 60)
+            ' Closed as a user closes it, so that the screen gives the client's lock back for the tests after this one.
+            screen.Close()
+            Pump(20)
         Finally
             screen.Dispose()
             watcher.Stop()
         End Try
-        Assert.Empty(errors.Where(Function(e) Not {"frmHtsB11x01.", "frmHtsB16x01.", "frmHtsB16x02."}.Any(Function(page) e.Contains("UI2025." & page))))
+        Assert.Empty(errors)
     End Sub
 
 End Class

@@ -72,6 +72,8 @@ Public Class SheetLayoutTests
     <Fact>
     Public Sub Schedule7x1_TakesTwoLossesCarriedForwardAndSavesThem()
         Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB07x01MeisaiDac()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim before As DataSet = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
         Dim screen As frmHtsShinkokushoInput = Nothing
         Try
             screen = OnReturnInputPage("frmHtsB07x01", Sub(page)
@@ -97,7 +99,8 @@ Public Class SheetLayoutTests
             Assert.Equal({#4/1/2023#, #4/1/2024#}, losses.Select(Function(r) CDate(r("JigyoNendoDateFrom"))))
             Assert.Equal({#3/31/2024#, #3/31/2025#}, losses.Select(Function(r) CDate(r("JigyoNendoDateTo"))))
         Finally
-            If screen IsNot Nothing Then dac.DeleteInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID)
+            dac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            dac.InsertInfo(before, UserID:="user01")
         End Try
     End Sub
 

@@ -26,7 +26,8 @@ Namespace GrapeCity.Win.ElTabelle
     ''' [Editor=Text|Number|Mask|CheckBox|Combo|Label] and the editor's own: MaxLength=n; Number: Format=digits,
     ''' DisplayFormat=digits, Min=n, Max=n, Negative=prefix, Zero=text; Mask: Format=text with "_" at each place
     ''' to type (an empty cell shows it); Combo: Items=value:text|value:text, Editable. Values with blanks go in double quotes.
-    ''' Every cell a statement names gets an editor of its own.
+    ''' Every cell a statement names gets an editor of its own; a statement that names an editor sets the cell anew (open to
+    ''' typing unless it says Lock or NoActivate), so a layout may first lock a block and then open its input cells.
     ''' </summary>
     Public Class SheetDataConverter
         Inherits TypeConverter
@@ -143,7 +144,11 @@ Namespace GrapeCity.Win.ElTabelle
             Dim key = CLng(r) << 20 Or c
             Dim cd As CellData = Nothing
             If Not d.Cells.TryGetValue(key, cd) Then cd = New CellData() : d.Cells(key) = cd
-            If s.ContainsKey("editor") Then cd.Editor = MakeEditor(s)
+            If s.ContainsKey("editor") Then
+                cd.Editor = MakeEditor(s)
+                cd.CanActivate = True
+                cd.Lock = False
+            End If
             If s.ContainsKey("value") Then cd.Value = s("value")
             If s.ContainsKey("noactivate") Then cd.CanActivate = False
             If lockCell AndAlso s.ContainsKey("lock") Then cd.Lock = True
