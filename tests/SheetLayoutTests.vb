@@ -104,4 +104,38 @@ Public Class SheetLayoutTests
         End Try
     End Sub
 
+    ''' <summary>Clicks a sheet's cell with the left button, as a user does.</summary>
+    Private Shared Sub ClickCell(ByVal sheet As Control, ByVal x As Integer, ByVal y As Integer)
+        Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        onMouseDown.Invoke(sheet, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        Pump(2)
+    End Sub
+
+    ''' <summary>
+    ''' Menu 71 (frmHtsExcelExport): its list of the sample client's two schedules shows a tick column and no schedule IDs or form
+    ''' versions; after "clear all", a click on the second row's tick cell and two on the first's (ticked, then not) leave the
+    ''' second schedule the only one the export takes.
+    ''' </summary>
+    <Fact>
+    Public Sub ExcelExport_ExportsTheRowsTickedByClicks()
+        Using screen As New frmHtsExcelExport()
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Dim sheet As Object = Member(screen, "shtList")
+            Assert.Equal(2, CInt(sheet.MaxRows))
+            Assert.True(CBool(sheet.Columns(2).Hidden) AndAlso CBool(sheet.Columns(3).Hidden))
+            Member(screen, "btnAllClear").PerformClick()
+            Pump(5)
+            Dim tickX As Integer = CInt(sheet.Columns(0).Width) + CInt(sheet.Columns(1).Width) \ 2
+            Dim rowY = Function(row As Integer) 20 + row * CInt(sheet.Rows(0).Height) + CInt(sheet.Rows(0).Height) \ 2
+            ClickCell(CType(sheet, Control), tickX, rowY(0))
+            ClickCell(CType(sheet, Control), tickX, rowY(0))
+            ClickCell(CType(sheet, Control), tickX, rowY(1))
+            Dim selected As Dictionary(Of Integer, String) = CType(screen.GetType().GetMethod("GetSheetSelectedBeppyoKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, Nothing), Dictionary(Of Integer, String))
+            Assert.Equal({CInt(sheet(2, 1).Value)}, selected.Keys)
+            Assert.Equal({CStr(sheet(3, 1).Value)}, selected.Values)
+        End Using
+    End Sub
+
 End Class

@@ -142,6 +142,7 @@ Namespace GrapeCity.Win.ElTabelle
                     Dim col = Columns(kv.Key)
                     If kv.Value.Width >= 0 Then col.Width = kv.Value.Width
                     col.Hidden = kv.Value.Hidden : col.Lock = kv.Value.Lock
+                    If kv.Value.Editor IsNot Nothing Then col.Editor = kv.Value.Editor.CopyOf()
                     If kv.Value.Caption IsNot Nothing Then col.Caption = kv.Value.Caption
                     If kv.Value.AlignHorizontal IsNot Nothing Then col.AlignHorizontal = CType([Enum].Parse(GetType(AlignHorizontal), kv.Value.AlignHorizontal, True), AlignHorizontal)
                 Next

@@ -712,7 +712,14 @@ Namespace GrapeCity.Win.ElTabelle
             Focus()
             Dim c, r As Integer
             If HitTest(e.Location, c, r) Then
-                If MoveTo(c, r, MoveStatus.MouseClick) Then OnCellClicked(c, r, False)
+                If MoveTo(c, r, MoveStatus.MouseClick) Then
+                    ' A click on a check box ticks it or takes the tick off, as Space does.
+                    If TypeOf EffectiveEditor(c, r) Is Editors.CheckBoxEditor AndAlso CanEdit(c, r) Then
+                        Dim v = DataAt(c, r, False)?.Value
+                        SetValue(c, r, Not (v IsNot Nothing AndAlso CBool(v)), True)
+                    End If
+                    OnCellClicked(c, r, False)
+                End If
             End If
         End Sub
 

@@ -11,6 +11,7 @@ Namespace GrapeCity.Win.ElTabelle
         Public Lock As Boolean
         Public Caption As String
         Public AlignHorizontal As String
+        Public Editor As Editors.Editor
     End Class
 
     ''' <summary>
@@ -26,7 +27,7 @@ Namespace GrapeCity.Win.ElTabelle
     ''' [Editor=Text|Number|Mask|CheckBox|Combo|Label] and the editor's own: MaxLength=n; Number: Format=digits,
     ''' DisplayFormat=digits, Min=n, Max=n, Negative=prefix, Zero=text; Mask: Format=text with "_" at each place
     ''' to type (an empty cell shows it); Combo: Items=value:text|value:text, Editable. Values with blanks go in double quotes.
-    ''' Every cell a statement names gets an editor of its own; a statement that names an editor sets the cell anew (open to
+    ''' A column's editor is also the one of the rows a page adds. Every cell a statement names gets an editor of its own; a statement that names an editor sets the cell anew (open to
     ''' typing unless it says Lock or NoActivate), so a layout may first lock a block and then open its input cells.
     ''' </summary>
     Public Class SheetDataConverter
@@ -68,6 +69,7 @@ Namespace GrapeCity.Win.ElTabelle
                                 If s.ContainsKey("lock") Then cd.Lock = True
                                 If s.ContainsKey("caption") Then cd.Caption = s("caption")
                                 If s.ContainsKey("align") Then cd.AlignHorizontal = s("align")
+                                If s.ContainsKey("editor") Then cd.Editor = MakeEditor(s)
                                 For r = 0 To d.MaxRows - 1
                                     ApplyCell(d, c, r, s, False)
                                 Next
