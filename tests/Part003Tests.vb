@@ -68,7 +68,7 @@ Public Class Part003Tests
     Public Sub GetMessageInfo_FillsTheNamedPlaceholder()
         Dim gateway As New FwkMessageInfoLogicGW()
         Dim info As MessageInfoData = gateway.GetMessageInfo(SampleClient(), "Hts_Con_ZeiritsuCheck", "BeppyoName", "第六号様式", "", "", "", "")
-        Assert.Equal("第六号様式の税率を確認してください。よろしいですか？", info.MessageContents)
+        Assert.Equal("第六号様式に税率が入力されていない行があります。入力に戻りますか？", info.MessageContents)
         Assert.Equal(MessageLevel.Confirm, info.MessageLevel)
         Assert.Null(gateway.GetMessageInfo(SampleClient(), "Hts_No_Such_Message"))
     End Sub
