@@ -36,7 +36,7 @@ Namespace Pap05.Framework.UI
         Public Event SF11KeyDown()
         Public Event SF12KeyDown()
 
-        ''' <summary>The confirm button: the next page, or closing on the last page.</summary>
+        ''' <summary>The confirm button: the next page, or closing on the last page. It keeps to the page's bottom right corner as the page grows.</summary>
         Protected Friend WithEvents btnAffirmation As JalnorexButton
 
         Public Sub New()
@@ -46,6 +46,7 @@ Namespace Pap05.Framework.UI
             Me.btnAffirmation.Text = "確認"
             Me.btnAffirmation.Location = New Point(736, 540)
             Me.btnAffirmation.Size = New Size(88, 32)
+            Me.btnAffirmation.Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
             Me.Controls.Add(Me.btnAffirmation)
             Me.Size = New Size(832, 580)
             Me.ResumeLayout(False)
