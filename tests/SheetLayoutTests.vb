@@ -138,4 +138,34 @@ Public Class SheetLayoutTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Menu 11 (frmHtsZaiInyo): the account-code cells of the tax-payment-reserve sheet show the sample client's saved code
+    ''' (set by the page as the text of a decimal) as 920, refuse letters (the cell keeps its code or stays empty) and take a code.
+    ''' </summary>
+    <Fact>
+    Public Sub FinancialAccountingCite_CodeCellsTakeNumbersOnly()
+        Dim screen As New frmHtsZaiInyo()
+        Dim watcher As Timer = AnswerDialogs(screen)
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.DataHolder = New HtsShinkokushoInputDataHolder With {.InyoMotoKbn = False}
+            screen.Show()
+            Pump(5)
+            Dim sheet As Object = Member(screen, "shtZaiNozeiJutoKin")
+            ' The sample client's saved code, set by the page as the text of a decimal.
+            Assert.Equal(920D, CDec(sheet(0, 0).Value))
+            Assert.Equal("920", CStr(sheet(0, 0).Text))
+            sheet(0, 0).Text = "abc"
+            Assert.Equal(920D, CDec(sheet(0, 0).Value))
+            sheet(1, 0).Text = "a1"
+            Assert.Null(sheet(1, 0).Value)
+            sheet(1, 0).Text = "921"
+            Assert.Equal(921D, CDec(sheet(1, 0).Value))
+        Finally
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Close()
+            Pump(5)
+        End Try
+    End Sub
+
 End Class
