@@ -12,8 +12,29 @@ Imports Jalnorex.Pap05.Hts.UI2025
 ''' </summary>
 <Collection("Database")>
 Public Class SampleDataTests
+    Implements IDisposable
 
     Private Const RateChanged As String = "税率が変更されました。"
+
+    ''' <summary>Before and after each test no screen is open, so the client's exclusive locks that this process still holds
+    ''' were left by screens disposed without closing (here or in other tests): they are given back, as closing would.</summary>
+    Public Sub New()
+        ReleaseLeftLocks()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ReleaseLeftLocks()
+    End Sub
+
+    Private Shared Sub ReleaseLeftLocks()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "Jalnorex.Pap05.Exclusion")
+        If Not IO.Directory.Exists(folder) Then Return
+        Dim pid As String = Process.GetCurrentProcess().Id.ToString()
+        For Each file As String In IO.Directory.GetFiles(folder, "*.lock", IO.SearchOption.AllDirectories)
+            Dim lines As String() = IO.File.ReadAllLines(file)
+            If lines.Length >= 2 AndAlso lines(1) = pid Then IO.File.Delete(file)
+        Next
+    End Sub
 
     Private Shared Function Member(ByVal target As Object, ByVal name As String) As Object
         Dim t As Type = target.GetType()
@@ -209,7 +230,8 @@ Public Class SampleDataTests
     ''' <summary>
     ''' Menu 21, form 6 (Tokyo): the page shows the rates looked up for the sample client and the taxes computed from the
     ''' return (share of corporation tax, business tax, per capita); opening the return input gives no rate notice while
-    ''' the rates stand, gives it once a rate of the rate master has changed, and none on the next opening.
+    ''' the rates stand, gives it once a rate of the rate master has changed, and none on the next opening. (The shipped
+    ''' sample gives none on its first opening either; other tests change the return before this one may run.)
     ''' </summary>
     <Fact>
     Public Sub Form6_ShowsItsRatesAndTaxesAndTellsOfARateOnlyWhenItChanged()
@@ -217,7 +239,14 @@ Public Class SampleDataTests
         Dim open = Function() As List(Of String)
                        Dim messages As New List(Of String)
                        Dim screen As New frmHtsShinkokushoInput()
-                       Dim watcher As Timer = AnswerDialogs(screen, messages)
+                       ' The check-result window, where the return's checks find something, is answered "no, do not re-check".
+                       Dim watcher As Timer = AnswerDialogs(screen, messages,
+                                                            Function(other)
+                                                                Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
+                                                                If no.Length = 0 Then Return False
+                                                                CType(no(0), IButtonControl).PerformClick()
+                                                                Return True
+                                                            End Function)
                        Try
                            screen.UserContext = context
                            screen.Show()
@@ -242,6 +271,8 @@ Public Class SampleDataTests
                           End Using
                       End Sub
 
+        ' The first opening stores what other tests may have left changed; the next one finds the rates standing.
+        open()
         Assert.DoesNotContain(RateChanged, open())
         Dim c06 As DataRow = New HtsC06Dac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Rows(0)
         Assert.Equal({7D, 7D, 3.5D}, {CDec(c06("HojinZeiwariRitsu")), CDec(c06("TokyoSpecialKazeiRitsu")), CDec(c06("Shotokuwari400UnderZeiRitsu"))})
