@@ -28,17 +28,24 @@ Public Class AmendedAndInterimTests
 
     ''' <summary>
     ''' Every 200 ms: the job's screen, once open, gets its F10; a message window over it is noted and answered Yes
-    ''' (a question) or closed; one over the menu before the job's screen opens (the menu's notices) is closed.
+    ''' (a question) or closed; one over the menu before the job's screen opens (the menu's notices) is closed. A job screen
+    ''' still open 10 s after its F10 (the job failed and stayed) is closed.
     ''' </summary>
     Private Shared Function DriveJob(Of TScreen As FormBase)(ByVal messages As List(Of String)) As Timer
         Dim pressed As Boolean = False
+        Dim ticks As Integer = 0
         Dim watcher As New Timer With {.Interval = 200}
         AddHandler watcher.Tick, Sub()
                                       For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                           If TypeOf window Is TScreen Then
                                               If Not pressed AndAlso window.Visible Then
                                                   pressed = True
-                                                  CType(window.Controls.Find("uclBaseFunction", True).Concat(window.Controls.Find("JalnorexFunctionControl1", True)).First(), JalnorexFunctionControl).PerformKey(10, False)
+                                                  Dim keys As JalnorexFunctionControl = CType(window.Controls.Find("uclBaseFunction", True).Concat(window.Controls.Find("JalnorexFunctionControl1", True)).First(), JalnorexFunctionControl)
+                                                  ' Pressed after this tick returns, so the timer goes on answering the job's questions.
+                                                  window.BeginInvoke(Sub() keys.PerformKey(10, False))
+                                              ElseIf pressed Then
+                                                  ticks += 1
+                                                  If ticks > 50 Then window.Close()
                                               End If
                                           ElseIf window.Modal AndAlso Not TypeOf window Is FormBase Then
                                               If Not pressed Then
@@ -84,6 +91,17 @@ Public Class AmendedAndInterimTests
         End Using
     End Function
 
+    ''' <summary>The number of rows of each table of the data, by table name.</summary>
+    Private Shared Function RowCounts(ByVal data As HtsTyukankakuteiikoData) As Dictionary(Of String, Integer)
+        Dim counts As New Dictionary(Of String, Integer)
+        For Each part As DataSet In data.GetType().GetProperties().Where(Function(p) GetType(DataSet).IsAssignableFrom(p.PropertyType)).Select(Function(p) CType(p.GetValue(data), DataSet))
+            For Each table As DataTable In part.Tables
+                counts(table.TableName) = table.Rows.Count
+            Next
+        Next
+        Return counts
+    End Function
+
     ''' <summary>
     ''' The sample client's return set to interim (basic info ShinkokuKbn '2', as menu 01 saves it): menu 62's button opens
     ''' the move, its F10 moves the return to final (ShinkokuKbn '0') with no error, and every table of the move holds as many
@@ -110,20 +128,77 @@ Public Class AmendedAndInterimTests
 
         Assert.Empty(messages)
         Assert.Equal("0", after.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn)
-        Dim rowsBefore As New Dictionary(Of String, Integer)
-        Dim rowsAfter As New Dictionary(Of String, Integer)
-        For Each data As DataSet In before.GetType().GetProperties().Where(Function(p) GetType(DataSet).IsAssignableFrom(p.PropertyType)).Select(Function(p) CType(p.GetValue(before), DataSet))
-            For Each table As DataTable In data.Tables
-                rowsBefore(table.TableName) = table.Rows.Count
-            Next
-        Next
-        For Each data As DataSet In after.GetType().GetProperties().Where(Function(p) GetType(DataSet).IsAssignableFrom(p.PropertyType)).Select(Function(p) CType(p.GetValue(after), DataSet))
-            For Each table As DataTable In data.Tables
-                rowsAfter(table.TableName) = table.Rows.Count
-            Next
-        Next
+        Dim rowsBefore As Dictionary(Of String, Integer) = RowCounts(before)
+        Dim rowsAfter As Dictionary(Of String, Integer) = RowCounts(after)
         Assert.True(rowsBefore.Count > 100)
         Assert.Equal(rowsBefore.Where(Function(t) t.Value > 0).OrderBy(Function(t) t.Key), rowsAfter.Where(Function(t) t.Value > 0).OrderBy(Function(t) t.Key))
+    End Sub
+
+    ''' <summary>
+    ''' Menu 61's button for the sample client (a final return), its F10 and the questions answered Yes: the client is copied
+    ''' to a backup client under the client code the question names, and the return becomes amended (ShinkokuKbn '1'). The
+    ''' start opened on the backup client (the settings' NaibuID set to it) shows the copied client and figures, and its menu
+    ''' offers the jobs the original's did (menus 11 and 12 by the copied subsystem use). The original's data is put back
+    ''' afterwards through the program's own save; the backup client stays (no other test reads it).
+    ''' </summary>
+    <Fact>
+    Public Sub AmendedReturn_BacksTheClientUpAndSetsTheReturnToAmended()
+        Dim context As UserContextData = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim gw As New HtsTyukankakuteiikoBusinessLogicGW()
+        Dim before As HtsTyukankakuteiikoData = gw.GetData(context)
+        Dim messages As New List(Of String)
+        Dim after As HtsTyukankakuteiikoData
+        Dim watcher As Timer = DriveJob(Of frmHtsShuseiShinkoku)(messages)
+        Try
+            ClickMenuButton(context, "btnHtsShuseiShinkoku")
+            after = gw.GetData(context)
+        Finally
+            watcher.Stop()
+            gw.SetData(context, before)
+        End Try
+
+        Dim backupCode As String = "9" & context.Komonsaki.KomonsakiID.Substring(1, 4)
+        Assert.True(messages.Count = 2, String.Join(" | ", messages)) ' the question naming the backup code, then the My Number lock question
+        Assert.Contains(backupCode, messages(0))
+        Assert.Equal("1", after.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn)
+        Dim backupNaibuID As Integer = CInt(Execute("SELECT NaibuID FROM M_CmmKomonsakiInfo WHERE JimushoID = @p0 AND KomonsakiID = @p1", context.JimushoID, backupCode))
+        Assert.NotEqual(context.Komonsaki.NaibuID, backupNaibuID)
+
+        Dim settings As New Specialized.NameValueCollection(ConfigurationManager.AppSettings)
+        settings("NaibuID") = backupNaibuID.ToString()
+        Dim backup As UserContextData = HtsStart.CreateUserContext(settings)
+        Assert.Equal(backupCode, backup.Komonsaki.KomonsakiID)
+        Assert.Equal(context.Komonsaki.Name, backup.Komonsaki.Name)
+        Dim copied As HtsTyukankakuteiikoData = gw.GetData(backup)
+        Assert.Equal(RowCounts(before).Where(Function(t) t.Value > 0).OrderBy(Function(t) t.Key), RowCounts(copied).Where(Function(t) t.Value > 0).OrderBy(Function(t) t.Key))
+        Assert.Equal(before.HtsB04Data.M_HtsB04(0)("ShotokuKingakuSogaku"), copied.HtsB04Data.M_HtsB04(0)("ShotokuKingakuSogaku"))
+        Assert.Equal(before.HtsB01Data.M_HtsB01(0)("KakuteiHojinZei"), copied.HtsB01Data.M_HtsB01(0)("KakuteiHojinZei"))
+        Assert.Equal("0", copied.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn)
+        Dim offered = Function(c As UserContextData) As Boolean()
+                          Dim menu As New frmHtsMenu()
+                          Try
+                              menu.UserContext = c
+                              menu.Show()
+                              Pump(20)
+                              Return {"btnHtsZaiInyoEpap", "btnHtsGskInyo"}.Select(Function(b) CBool(CObj(menu.Controls.Find(b, True).Single()).Enabled)).ToArray()
+                          Finally
+                              menu.Close()
+                              menu.Dispose()
+                          End Try
+                      End Function
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                     For Each window As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                         window.Close()
+                                     Next
+                                 End Sub
+        closer.Start()
+        Try
+            Assert.Equal({True, True}, offered(context))
+            Assert.Equal({True, True}, offered(backup))
+        Finally
+            closer.Stop()
+        End Try
     End Sub
 
 End Class
