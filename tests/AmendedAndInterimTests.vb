@@ -201,4 +201,35 @@ Public Class AmendedAndInterimTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Menu 62's merge of the calculated tables (frmHtsTyukankakuteiiko.SetCalcData) updates the client's rows of every table
+    ''' the move saves, also those the sample client has no rows in: each table given one row of the client, the move's own
+    ''' copy of the data (ToDataSetTyukankakuteiikoData) merged back leaves one row in every Hts table, not two. (The client
+    ''' master and rate tables, M_Cmm*, are only read by the move and not saved.)
+    ''' </summary>
+    <Fact>
+    Public Sub InterimToFinalMerge_UpdatesTheClientsRowInEveryTable()
+        Dim data As New HtsTyukankakuteiikoData()
+        Dim parts As List(Of DataSet) = data.GetType().GetProperties().Where(Function(p) GetType(DataSet).IsAssignableFrom(p.PropertyType)).Select(Function(p) CType(p.GetValue(data), DataSet)).ToList()
+        For Each table As DataTable In parts.SelectMany(Function(d) d.Tables.Cast(Of DataTable)())
+            Dim row As DataRow = table.NewRow()
+            For Each column As DataColumn In table.Columns
+                If column.DataType Is GetType(String) Then
+                    row(column) = If(column.ColumnName = "JimushoID", "0001", "0")
+                ElseIf column.DataType IsNot GetType(Byte()) AndAlso column.DataType IsNot GetType(Object) Then
+                    row(column) = If(column.DataType Is GetType(Date), CObj(New Date(2025, 4, 1)), Convert.ChangeType(If(column.ColumnName = "NaibuID", 1, 0), column.DataType))
+                End If
+            Next
+            table.Rows.Add(row)
+        Next
+        Dim move As Type = GetType(frmHtsTyukankakuteiiko)
+        Const flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static
+        Dim copy As DataSet = CType(move.GetMethod("ToDataSetTyukankakuteiikoData", flags).Invoke(Nothing, {data}), DataSet)
+        move.GetMethod("SetCalcData", flags).Invoke(Nothing, {copy, data})
+
+        Assert.True(copy.Tables.Count > 100)
+        Dim doubled As String() = copy.Tables.Cast(Of DataTable)().Select(Function(t) t.TableName).Where(Function(name) name.StartsWith("M_Hts") AndAlso parts.Single(Function(d) d.Tables.Contains(name)).Tables(name).Rows.Count <> 1).ToArray()
+        Assert.True(doubled.Length = 0, String.Join(", ", doubled))
+    End Sub
+
 End Class
