@@ -24,7 +24,7 @@ INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, HiChu
 VALUES ('0001', 1, '0', '0', '0', '0', 12, 0, 1, 0, 1, 0, '0', 0, '20250901', 'user01', '2025-04-01');
 
 INSERT INTO M_HtsBeppyoRelation2025 (JimushoID, NaibuID, HojinKojinRendoKbn, TreePageOrderKbn, ShotokuCalcStyleKbn, LastUpdateUserID, LastUpdateTime)
-VALUES ('0001', 1, 0, '0', 0, 'user01', '2025-04-01');
+VALUES ('0001', 1, 1, '0', 0, 'user01', '2025-04-01');
 
 -- The client's one office: its head office (Shurui '0') in Chiyoda ward, 10 employees all year
 INSERT INTO M_HtsJigyoshoInfo2025 (JimushoID, NaibuID, JigyoshoNumber, Shurui, Todoufuken, Shichoson, ShichosonCode, JigyoshoName, ShuJigyoshoKbn, Address, Tel, Jugyoshasu, Tsukisu, JigyoshosuKbn, JigyozeiKbn, JuminzeiKbn, MatsujitsuKbn, MeisaiID, LastUpdateUserID, LastUpdateTime)
@@ -113,25 +113,7 @@ INSERT INTO M_HtsC06x05x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUse
 INSERT INTO M_HtsC06x09x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x09x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 0, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 1, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 2, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 3, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 4, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 5, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 6, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 7, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 8, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 9, 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 0, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 1, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 2, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 3, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 4, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 5, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 6, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 7, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 8, 'user01', '2025-04-01');
-INSERT INTO M_HtsC06x09Meisai2025 (JimushoID, NaibuID, JigyoYoshikiKbn, MeisaiID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 9, 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x11x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsC06x11x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '1', 'user01', '2025-04-01');
 INSERT INTO M_HtsC10x2025 (JimushoID, NaibuID, JigyoYoshikiKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
