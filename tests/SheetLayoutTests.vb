@@ -135,6 +135,9 @@ Public Class SheetLayoutTests
             Dim selected As Dictionary(Of Integer, String) = CType(screen.GetType().GetMethod("GetSheetSelectedBeppyoKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, Nothing), Dictionary(Of Integer, String))
             Assert.Equal({CInt(sheet(2, 1).Value)}, selected.Keys)
             Assert.Equal({CStr(sheet(3, 1).Value)}, selected.Values)
+            ' Closed as a user closes it, so that the screen gives the client's lock back for the tests after this one.
+            screen.Close()
+            Pump(5)
         End Using
     End Sub
 
