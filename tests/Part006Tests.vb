@@ -43,6 +43,7 @@ Public Class Part006Tests
     Public Sub ScheduleIsWrittenWithTheClientsFigures()
         Dim user As UserContextData = Client()
         Dim dac As New HtsWB13x01Dac()
+        Dim kept As DataSet = dac.SelectInfo(user.JimushoID, user.Komonsaki.NaibuID, Nothing, Nothing, 2025)
         dac.DeleteInfo(user.JimushoID, user.Komonsaki.NaibuID, Nothing, Nothing, 2025)
         Dim saved As DataSet = dac.SelectInfo(user.JimushoID, user.Komonsaki.NaibuID, Nothing, Nothing, 2025)
         Dim row As DataRow = saved.Tables("M_HtsWB13x01").NewRow()
@@ -58,6 +59,8 @@ Public Class Part006Tests
         Dim reportData As New DataSet()
         reportData.Tables.Add(dac.SelectInfo(user.JimushoID, user.Komonsaki.NaibuID, Nothing, Nothing, 2025).Tables("M_HtsWB13x01").Copy())
         dac.DeleteInfo(user.JimushoID, user.Komonsaki.NaibuID, Nothing, Nothing, 2025)
+        ' The client's own page (the sample's empty page 1) is put back.
+        dac.InsertInfo(kept, Nothing, Nothing, 2025, "user01")
         Dim jobs As New OutputInfoCollection()
         jobs.Add(user, "HtsWB13x01Edit", 1, ReportSyurui.PageReport, reportData, Nothing)
 
