@@ -1,0 +1,361 @@
+Imports System.Configuration
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports GrapeCity.Win.ElTabelle
+Imports Jalnorex.Pap05.Framework.Library
+Imports Jalnorex.Pap05.Framework.UI
+Imports Jalnorex.Pap05.Hts.UI2025
+
+''' <summary>
+''' Entry screens as a user drives them, for the sample client of the settings: menu 03's offices, menu 24's header,
+''' schedule 4's item guide, menu 42's submission date.
+''' </summary>
+<Collection("Database")>
+Public Class EntryScreenTests
+
+    Private Shared Function Member(ByVal target As Object, ByVal name As String) As Object
+        Dim t As Type = target.GetType()
+        While t IsNot Nothing
+            Const flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly
+            Dim f = t.GetField(name, flags)
+            If f IsNot Nothing Then Return f.GetValue(target)
+            Dim p = t.GetProperty(name, flags)
+            If p IsNot Nothing Then Return p.GetValue(target)
+            t = t.BaseType
+        End While
+        Throw New MissingMemberException(name)
+    End Function
+
+    Private Shared Sub Invoke(ByVal target As Object, ByVal name As String, ByVal ParamArray args As Object())
+        Dim t As Type = target.GetType()
+        While t IsNot Nothing
+            Dim m = t.GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly)
+            If m IsNot Nothing Then
+                m.Invoke(target, args)
+                Return
+            End If
+            t = t.BaseType
+        End While
+        Throw New MissingMethodException(name)
+    End Sub
+
+    Private Shared Sub Pump(ByVal times As Integer)
+        For i As Integer = 1 To times
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    ''' <summary>Every 200 ms each modal window over the screen is noted in messages (its text) and answered: the return
+    ''' input's check window with "no, do not re-check", a row's deletion with OK, the others closed.</summary>
+    Private Shared Function AnswerDialogs(ByVal screen As Form, ByVal messages As List(Of String)) As Timer
+        Dim watcher As New Timer With {.Interval = 200}
+        AddHandler watcher.Tick, Sub()
+                                      For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
+                                          Dim text As Reflection.FieldInfo = other.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                          Dim message As String = If(text Is Nothing, other.Text, CStr(text.GetValue(other)))
+                                          messages.Add(message)
+                                          Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
+                                          If no.Length > 0 Then
+                                              CType(no(0), IButtonControl).PerformClick()
+                                          ElseIf message = "行を削除します。" Then
+                                              other.DialogResult = DialogResult.OK
+                                          Else
+                                              other.Close()
+                                          End If
+                                      Next
+                                  End Sub
+        watcher.Start()
+        Return watcher
+    End Function
+
+    Private Shared Function Query(ByVal sql As String, ByVal context As Jalnorex.Pap05.Framework.Data.UserContextData, ByVal ParamArray more As Object()) As DataTable
+        Using connection As New SqlConnection(ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString),
+              command As New SqlCommand(sql, connection)
+            command.Parameters.AddWithValue("@JimushoID", context.JimushoID)
+            command.Parameters.AddWithValue("@NaibuID", context.Komonsaki.NaibuID)
+            For i As Integer = 0 To more.Length - 1 Step 2
+                command.Parameters.AddWithValue(CStr(more(i)), more(i + 1))
+            Next
+            connection.Open()
+            Dim table As New DataTable()
+            Using reader = command.ExecuteReader()
+                table.Load(reader)
+            End Using
+            Return table
+        End Using
+    End Function
+
+    ''' <summary>Menu 03 opened, its office sheet's row picked as a click picks it (the sheet's EnteredCell).</summary>
+    Private Shared Sub PickOfficeRow(ByVal screen As frmHtsJigyoshoInfoEntry, ByVal row As Integer)
+        Dim sheet As Object = Member(screen, "shtJigyoshoInfo")
+        sheet.ActivePosition = New MPosition(row, 0, 0)
+        Invoke(screen, "shtJigyoshoInfo_EnteredCell", sheet, EventArgs.Empty)
+        Pump(5)
+    End Sub
+
+    ''' <summary>
+    ''' Menu 03 (frmHtsJigyoshoInfoEntry) opens without a message (its designer's list settings raise no change events
+    ''' before the screen has loaded); a second office typed into the free row, its municipality picked from the list the
+    ''' prefecture fills (千代田区), is taken by the confirm button, and closing saves it with that municipality's code.
+    ''' The office is then deleted again through the screen (F8) and the screen closed, as the sample client had it.
+    ''' </summary>
+    <Fact>
+    Public Sub OfficeScreen_OpensTakesASecondOfficeAndSavesItOnClose()
+        Dim messages As New List(Of String)
+        ' Answered from before the screen is made: its designer's settings run in the constructor.
+        Dim watcher As Timer = AnswerDialogs(Nothing, messages)
+        Dim screen As frmHtsJigyoshoInfoEntry = Nothing
+        Dim opened As New List(Of String)
+        Try
+            screen = New frmHtsJigyoshoInfoEntry()
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            opened.AddRange(messages)
+            PickOfficeRow(screen, 1)
+            CType(Member(screen, "txtJigyoshoName"), Control).Text = "第二営業所"
+            Dim municipality As JalnorexComboEditor = CType(Member(screen, "cboShichoson"), JalnorexComboEditor)
+            municipality.SelectedIndex = municipality.FindStringExact("千代田区", -1, GrapeCity.Win.Input.TargetMember.ValueMember)
+            CType(Member(screen, "txtAddress"), Control).Text = "見本町三丁目3番3号"
+            Member(screen, "txtTsukisu").Value = 12D
+            Member(screen, "txtJugyoshasu").Value = 3D
+            CType(Member(screen, "btnAffirmation"), IButtonControl).PerformClick()
+            Pump(5)
+            screen.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            If screen IsNot Nothing AndAlso Not screen.IsDisposed Then screen.Dispose()
+        End Try
+
+        Assert.Empty(opened)
+        Assert.True(screen.IsDisposed)
+        Assert.DoesNotContain(messages, Function(m) m.Contains("エラー") OrElse m.Contains("Exception"))
+        Dim saved As DataTable = Query("SELECT Shichoson, ShichosonCode, Shurui FROM M_HtsJigyoshoInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND JigyoshoName = @Name",
+                                       screen.UserContext, "@Name", "第二営業所")
+        Assert.NotEmpty(saved.Rows)
+        Assert.Equal("千代田区", CStr(saved.Rows(0)("Shichoson")))
+        Assert.Equal("131016", CStr(saved.Rows(0)("ShichosonCode")))
+        Assert.Equal("1", CStr(saved.Rows(0)("Shurui")))
+
+        ' The sample client's one office again: the added rows deleted through the screen.
+        Dim again As New frmHtsJigyoshoInfoEntry()
+        messages.Clear()
+        watcher = AnswerDialogs(again, messages)
+        Try
+            again.UserContext = screen.UserContext
+            again.Show()
+            Pump(20)
+            For i As Integer = 1 To saved.Rows.Count
+                PickOfficeRow(again, 1)
+                Invoke(again, "frmHtsJigyoshoInfoEntry_F8KeyDown")
+                Pump(5)
+            Next
+            again.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            If Not again.IsDisposed Then again.Dispose()
+        End Try
+        Assert.Equal(1, Query("SELECT JigyoshoNumber FROM M_HtsJigyoshoInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", screen.UserContext).Rows.Count)
+    End Sub
+
+    ''' <summary>
+    ''' Menu 24 (frmHtsWordProcessorInput): schedule 9(1)'s page shows its stored output choice in the header (しない for
+    ''' "0", the page's input shut), takes する, keeps it when the page is left and picked again, and closing saves "1".
+    ''' The master rows the screen reads (the output row of each page's form, the page's first page) are added where the
+    ''' database lacks them, and taken away again; the stored choice is put back.
+    ''' </summary>
+    <Fact>
+    Public Sub WordProcessorHeader_KeepsItsChoiceAndIsSavedOnClose()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim forms As String() = {"HtsWB06x05x02Edit", "HtsWB06x22Edit", "HtsWB08x02Edit", "HtsWB09x01Edit", "HtsWB09x02Edit", "HtsWB10x06Edit", "HtsWB12x13Edit", "HtsWB13x01Edit",
+                                 "HtsWB13x02Edit", "HtsWB13x03Edit", "HtsWB13x04Edit", "HtsWB13x05Edit", "HtsWB16x09Edit", "HtsWB17x04Edit", "HtsWC07x03Edit", "HtsWC20x05Edit"}
+        Dim added As New List(Of String)
+        For Each name As String In forms
+            If Query("SELECT OutputKbn FROM M_HtsWordProcessorOutputInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ReportClassName = @Name", context, "@Name", name).Rows.Count = 0 Then
+                Query("INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn) VALUES (@JimushoID, @NaibuID, @Name, '0')", context, "@Name", name)
+                added.Add(name)
+            End If
+        Next
+        Dim pageAdded As Boolean = Query("SELECT PageNumber FROM M_HtsWB09x01x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", context).Rows.Count = 0
+        If pageAdded Then Query("INSERT INTO M_HtsWB09x01x2025 (JimushoID, NaibuID, PageNumber) VALUES (@JimushoID, @NaibuID, 1)", context)
+        Dim original As Object = Query("SELECT OutputKbn FROM M_HtsWordProcessorOutputInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ReportClassName = 'HtsWB09x01Edit'", context).Rows(0)("OutputKbn")
+        Query("UPDATE M_HtsWordProcessorOutputInfo2025 SET OutputKbn = '0' WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ReportClassName = 'HtsWB09x01Edit'", context)
+
+        Dim messages As New List(Of String)
+        Dim screen As New frmHtsWordProcessorInput()
+        Dim watcher As Timer = AnswerDialogs(screen, messages)
+        Dim shownFirst As String = Nothing, panelFirst As Boolean, shownAgain As String = Nothing
+        Try
+            screen.UserContext = context
+            screen.Show()
+            Pump(20)
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            tree.ActiveNode = tree.GetNodeByKey("frmHtsWB09x01")
+            Pump(10)
+            Dim page As Object = screen.CurrentPage
+            Dim header As JalnorexComboEditor = CType(Member(page, "cboChohyoOutput"), JalnorexComboEditor)
+            shownFirst = header.Text
+            panelFirst = CType(Member(page, "pnlMain"), Control).Enabled
+            header.SelectedIndex = header.FindStringExact("1")
+            Pump(2)
+            Dim other As Object = Nothing
+            For Each level As Object In tree.Nodes
+                For Each node As Object In level.Nodes
+                    If other Is Nothing AndAlso CStr(node.Key) <> "frmHtsWB09x01" Then other = node
+                Next
+            Next
+            tree.ActiveNode = other
+            Pump(10)
+            tree.ActiveNode = tree.GetNodeByKey("frmHtsWB09x01")
+            Pump(10)
+            shownAgain = CType(Member(screen.CurrentPage, "cboChohyoOutput"), JalnorexComboEditor).Text
+            screen.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
+            Dim saved As DataTable = Query("SELECT OutputKbn FROM M_HtsWordProcessorOutputInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ReportClassName = 'HtsWB09x01Edit'", context)
+            If saved.Rows.Count > 0 Then shownAgain &= "/" & CStr(saved.Rows(0)("OutputKbn"))
+            For Each name As String In added
+                Query("DELETE FROM M_HtsWordProcessorOutputInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ReportClassName = @Name", context, "@Name", name)
+            Next
+            Query("UPDATE M_HtsWordProcessorOutputInfo2025 SET OutputKbn = @Kind WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ReportClassName = 'HtsWB09x01Edit'", context, "@Kind", original)
+            If pageAdded Then Query("DELETE FROM M_HtsWB09x01x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", context)
+        End Try
+
+        Assert.Empty(messages)
+        Assert.Equal("しない", shownFirst)
+        Assert.False(panelFirst)
+        Assert.Equal("する/1", shownAgain)
+    End Sub
+
+    ''' <summary>
+    ''' Schedule 4 (frmHtsB04) in the return input: the item guide, which opens as the addition sheet (shtKasan) is entered
+    ''' on its item column, closed with Escape goes without an error window from the page's close handler.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule4ItemGuide_ClosesOnEscapeWithoutAnError()
+        Dim messages As New List(Of String)
+        Dim screen As New frmHtsShinkokushoInput()
+        Dim watcher As Timer = AnswerDialogs(screen, messages)
+        Dim guideShown As Boolean, guideLeft As Boolean
+        Dim onPage As New List(Of String)
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            tree.ActiveNode = tree.GetNodeByKey("frmHtsB04")
+            Pump(20)
+            messages.Clear()
+            Dim page As Object = screen.CurrentPage
+            Dim sheet As Object = Member(page, "shtKasan")
+            Member(page, "txtKeiyakuHaito2").Focus()
+            Pump(2)
+            sheet.Focus()
+            Pump(5)
+            Dim guide As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not f.Modal AndAlso TypeOf f.Controls.Cast(Of Control)().FirstOrDefault() Is ListView)
+            guideShown = guide IsNot Nothing
+            If guideShown Then
+                Dim keyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                keyDown.Invoke(guide, New Object() {New KeyEventArgs(Keys.Escape)})
+                Pump(5)
+                guideLeft = guide.IsDisposed
+            End If
+            onPage.AddRange(messages)
+            screen.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
+        End Try
+
+        Assert.True(guideShown)
+        Assert.True(guideLeft)
+        Assert.Empty(onPage)
+    End Sub
+
+    ''' <summary>
+    ''' The return input enlarged to 1270x1000: on schedules 1, 5(1) and 7(1), picked in the tree, the page's confirm button
+    ''' (btnAffirmation) lies over none of the page's other controls (it floated over their panels' right-hand column).
+    ''' </summary>
+    <Fact>
+    Public Sub ReturnInputEnlarged_ConfirmButtonCoversNoPageControl()
+        Dim messages As New List(Of String)
+        Dim screen As New frmHtsShinkokushoInput()
+        Dim watcher As Timer = AnswerDialogs(screen, messages)
+        Dim covered As New List(Of String)
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            screen.Size = New Drawing.Size(1270, 1000)
+            Pump(20)
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            For Each key As String In {"frmHtsB01", "frmHtsB05x01", "frmHtsB07x01"}
+                tree.ActiveNode = tree.GetNodeByKey(key)
+                Pump(10)
+                Dim page As Control = CType(screen.CurrentPage, Control)
+                Dim button As Control = CType(Member(page, "btnAffirmation"), Control)
+                covered.AddRange(page.Controls.Cast(Of Control)().Where(Function(c) c IsNot button AndAlso c.Visible AndAlso c.Bounds.IntersectsWith(button.Bounds)).Select(Function(c) key & "." & c.Name))
+            Next
+            screen.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
+        End Try
+
+        Assert.Empty(covered)
+    End Sub
+
+    ''' <summary>
+    ''' Menu 42 (frmHtsShinkokushoYoteiOutput): F9 with a submission date that does not exist (令和8/4/31) shows the
+    ''' date message (Hts_Err_Date's text) and prints nothing; the screen's general F9 error does not come.
+    ''' </summary>
+    <Fact>
+    Public Sub EstimatedReturnOutput_ImpossibleSubmissionDateShowsTheDateMessage()
+        Dim messages As New List(Of String)
+        Dim screen As New frmHtsShinkokushoYoteiOutput()
+        Dim watcher As Timer = AnswerDialogs(screen, messages)
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            messages.Clear()
+            Member(screen, "txtTeishutsuYear").Value = 8D
+            Member(screen, "txtTeishutsuMonth").Value = 4D
+            Member(screen, "txtTeishutsuDay").Value = 31D
+            CType(screen.Controls.Find("uclFunction", True).Single(), JalnorexFunctionControl).PerformKey(9, False)
+            Pump(20)
+        Finally
+            watcher.Stop()
+            screen.Close()
+            Pump(10)
+            If Not screen.IsDisposed Then screen.Dispose()
+        End Try
+
+        Assert.Equal({"日付が正しくありません。"}, messages)
+    End Sub
+
+    ''' <summary>DateUtil.ToChristianEra: an era date that exists is its Western date; one that does not (day 31 of a
+    ''' 30-day month, 29 February of a common year, month 13, an era number no era has) is a FormatException, as the
+    ''' output screens catch it.</summary>
+    <Theory>
+    <InlineData(5, 8, 4, 30, "2026-04-30")>
+    <InlineData(4, 31, 4, 30, "2019-04-30")>
+    <InlineData(5, 8, 4, 31, Nothing)>
+    <InlineData(5, 7, 2, 29, Nothing)>
+    <InlineData(5, 8, 13, 1, Nothing)>
+    <InlineData(9, 1, 1, 1, Nothing)>
+    Public Sub ToChristianEra_ImpossibleDateIsAFormatException(ByVal era As Integer, ByVal year As Integer, ByVal month As Integer, ByVal day As Integer, ByVal expected As String)
+        If expected Is Nothing Then
+            Assert.Throws(Of FormatException)(Function() New DateUtil().ToChristianEra(era, year, month, day))
+        Else
+            Assert.Equal(Date.Parse(expected), New DateUtil().ToChristianEra(era, year, month, day))
+        End If
+    End Sub
+
+End Class
