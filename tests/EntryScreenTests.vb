@@ -340,6 +340,39 @@ Public Class EntryScreenTests
         Assert.Equal({"日付が正しくありません。"}, messages)
     End Sub
 
+    ''' <summary>
+    ''' Menu 41 (frmHtsShinkokushoYoteiInput): the prefectural estimated return's page (frmHtsYoteiDofuken), for the sample
+    ''' client's row without last year's month count (ZenTsukisu), empties that number box with DBNull.Value as the page does:
+    ''' the page shows without an error window and the box is empty.
+    ''' </summary>
+    <Fact>
+    Public Sub EstimatedReturnPage_EmptiesANumberBoxWithDBNull()
+        Dim messages As New List(Of String)
+        Dim screen As New frmHtsShinkokushoYoteiInput()
+        Dim watcher As Timer = AnswerDialogs(screen, messages)
+        Dim shown As String = Nothing, value As Object = 0D
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            tree.ActiveNode = tree.GetNodeByKey("frmHtsYoteiDofuken")
+            Pump(10)
+            Dim box As Object = Member(screen.CurrentPage, "txtZenJigyoZeiMonth")
+            shown = box.Text
+            value = box.Value
+            screen.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
+        End Try
+
+        Assert.DoesNotContain(messages, Function(m) m.Contains("エラー") OrElse m.Contains("Exception"))
+        Assert.Equal("", shown)
+        Assert.Null(value)
+    End Sub
+
     ''' <summary>DateUtil.ToChristianEra: an era date that exists is its Western date; one that does not (day 31 of a
     ''' 30-day month, 29 February of a common year, month 13, an era number no era has) is a FormatException, as the
     ''' output screens catch it.</summary>
