@@ -26,19 +26,6 @@ Public Class EntryScreenTests
         Throw New MissingMemberException(name)
     End Function
 
-    Private Shared Sub Invoke(ByVal target As Object, ByVal name As String, ByVal ParamArray args As Object())
-        Dim t As Type = target.GetType()
-        While t IsNot Nothing
-            Dim m = t.GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly)
-            If m IsNot Nothing Then
-                m.Invoke(target, args)
-                Return
-            End If
-            t = t.BaseType
-        End While
-        Throw New MissingMethodException(name)
-    End Sub
-
     Private Shared Sub Pump(ByVal times As Integer)
         For i As Integer = 1 To times
             Application.DoEvents()
@@ -86,18 +73,17 @@ Public Class EntryScreenTests
         End Using
     End Function
 
-    ''' <summary>Menu 03 opened, its office sheet's row picked as a click picks it (the sheet's EnteredCell).</summary>
+    ''' <summary>Menu 03's office sheet moved to the row (the screen shows the row entered in its editors).</summary>
     Private Shared Sub PickOfficeRow(ByVal screen As frmHtsJigyoshoInfoEntry, ByVal row As Integer)
-        Dim sheet As Object = Member(screen, "shtJigyoshoInfo")
-        sheet.ActivePosition = New MPosition(row, 0, 0)
-        Invoke(screen, "shtJigyoshoInfo_EnteredCell", sheet, EventArgs.Empty)
+        Member(screen, "shtJigyoshoInfo").ActivePosition = New MPosition(row, 0, 0)
         Pump(5)
     End Sub
 
     ''' <summary>
     ''' Menu 03 (frmHtsJigyoshoInfoEntry) opens without a message (its designer's list settings raise no change events
     ''' before the screen has loaded); a second office typed into the free row, its municipality picked from the list the
-    ''' prefecture fills (千代田区), is taken by the confirm button, and closing saves it with that municipality's code.
+    ''' prefecture fills (千代田区), is taken by the confirm button (the editors move on to the next, empty record), and
+    ''' closing saves it, once, with that municipality's code.
     ''' The office is then deleted again through the screen (F8) and the screen closed, as the sample client had it.
     ''' </summary>
     <Fact>
@@ -134,7 +120,7 @@ Public Class EntryScreenTests
         Assert.DoesNotContain(messages, Function(m) m.Contains("エラー") OrElse m.Contains("Exception"))
         Dim saved As DataTable = Query("SELECT Shichoson, ShichosonCode, Shurui FROM M_HtsJigyoshoInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND JigyoshoName = @Name",
                                        screen.UserContext, "@Name", "第二営業所")
-        Assert.NotEmpty(saved.Rows)
+        Assert.Single(saved.Rows)
         Assert.Equal("千代田区", CStr(saved.Rows(0)("Shichoson")))
         Assert.Equal("131016", CStr(saved.Rows(0)("ShichosonCode")))
         Assert.Equal("1", CStr(saved.Rows(0)("Shurui")))
@@ -149,7 +135,7 @@ Public Class EntryScreenTests
             Pump(20)
             For i As Integer = 1 To saved.Rows.Count
                 PickOfficeRow(again, 1)
-                Invoke(again, "frmHtsJigyoshoInfoEntry_F8KeyDown")
+                CType(Member(again, "uclBaseFunction"), JalnorexFunctionControl).PerformKey(8, False)
                 Pump(5)
             Next
             again.Close()

@@ -544,16 +544,20 @@ Namespace GrapeCity.Win.ElTabelle
             End Get
         End Property
 
+        ''' <summary>The active cell; moving it raises EnteredCell, as the screens show the record entered (menu 03's office
+        ''' editors follow the record the confirm button moves to).</summary>
         Public Property ActivePosition As MPosition
             Get
                 Return ToMPosition(ActiveCol, ActiveRow)
             End Get
             Set(value As MPosition)
                 CommitEdit()
+                Dim before As MPosition = ActivePosition
                 ActiveCol = Math.Max(0, Math.Min(value.Column, ColumnCount - 1))
                 ActiveRow = Math.Max(0, Math.Min(Flat(value), RowCount - 1))
                 EnsureVisible()
                 Invalidate()
+                If Not ActivePosition.Equals(before) Then OnEnteredCell()
             End Set
         End Property
 
