@@ -220,7 +220,7 @@ Public Class EntryScreenTests
 
     ''' <summary>
     ''' Schedule 4 (frmHtsB04) in the return input: the item guide, which opens as the addition sheet (shtKasan) is entered
-    ''' on its item column, closed with Escape goes without an error window from the page's close handler.
+    ''' on its item column, closes on Escape in its list without an error window from the page's close handler.
     ''' </summary>
     <Fact>
     Public Sub Schedule4ItemGuide_ClosesOnEscapeWithoutAnError()

@@ -10,7 +10,8 @@ Namespace Pap05.Framework.UI
     ''' A guide: a small list window beside an input field (TargetControl) or a sheet cell (TargetWorkSheet /
     ''' TargetMRowSheet at their positions) offering the rows of a GuideResultData (columns Code, Name and, when
     ''' narrowed, NarrowCode, NarrowName). Picking a row (Enter, double-click) closes it with GuideClose(row, True);
-    ''' Escape closes it with GuideClose(a row with no code, False), whose Code the pages' close handlers read. With IsAddGuide the typed text may be added as a new row (AddGuide).
+    ''' Escape, in the list or in the target that keeps the focus while the guide shows, closes it with GuideClose(a row
+    ''' with no code, False), whose Code the pages' close handlers read (HtsGuideObserver: "closed by ESC, target focused"). With IsAddGuide the typed text may be added as a new row (AddGuide).
     ''' </summary>
     Public Class JalnorexGuide
         Inherits Component
@@ -52,6 +53,7 @@ Namespace Pap05.Framework.UI
 
         Private m_Window As Form
         Private m_List As ListView
+        Private m_Target As Control
 
         Public Sub New()
         End Sub
@@ -108,6 +110,8 @@ Namespace Pap05.Framework.UI
             Dim owner As Form = If(ParentForm, If(TargetControl IsNot Nothing, TargetControl.FindForm(), Nothing))
             m_Window.Show(owner)
             If m_List.Items.Count > 0 Then m_List.Items(0).Selected = True
+            m_Target = If(TargetControl, If(CType(TargetWorkSheet, Control), TargetMRowSheet))
+            If m_Target IsNot Nothing Then AddHandler m_Target.KeyDown, AddressOf Target_KeyDown
         End Sub
 
         ''' <summary>Adds row (an entry the user just added) to the list shown.</summary>
@@ -123,6 +127,8 @@ Namespace Pap05.Framework.UI
         ''' <summary>Closes the guide without a choice.</summary>
         Public Sub DeleteGuide()
             If m_Window Is Nothing Then Return
+            If m_Target IsNot Nothing Then RemoveHandler m_Target.KeyDown, AddressOf Target_KeyDown
+            m_Target = Nothing
             m_Window.Dispose()
             m_Window = Nothing
             m_List = Nothing
@@ -154,6 +160,11 @@ Namespace Pap05.Framework.UI
                     Return
             End Select
             e.Handled = True
+        End Sub
+
+        ''' <summary>Escape in the target closes the guide as Escape in the list does.</summary>
+        Private Sub Target_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+            If e.KeyCode = Keys.Escape Then Window_KeyDown(sender, e)
         End Sub
 
         Private Sub Pick()
