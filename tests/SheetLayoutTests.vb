@@ -28,13 +28,20 @@ Public Class SheetLayoutTests
         Next
     End Sub
 
-    ''' <summary>Closes every window opened over the screen (the check-result window answered "no, do not re-check").</summary>
-    Private Shared Function AnswerDialogs(ByVal screen As Form) As Timer
+    ''' <summary>Answers every window opened over the screen: the check-result window "no, do not re-check", the others closed
+    ''' or, with accept, given their default answer (a screen that asks before it closes then closes).</summary>
+    Private Shared Function AnswerDialogs(ByVal screen As Form, Optional ByVal accept As Boolean = False) As Timer
         Dim watcher As New Timer With {.Interval = 200}
         AddHandler watcher.Tick, Sub()
                                       For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
                                           Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
-                                          If no.Length > 0 Then CType(no(0), IButtonControl).PerformClick() Else other.Close()
+                                          If no.Length > 0 Then
+                                              CType(no(0), IButtonControl).PerformClick()
+                                          ElseIf accept AndAlso other.AcceptButton IsNot Nothing Then
+                                              other.AcceptButton.PerformClick()
+                                          Else
+                                              other.Close()
+                                          End If
                                       Next
                                   End Sub
         watcher.Start()
@@ -135,6 +142,9 @@ Public Class SheetLayoutTests
             Dim selected As Dictionary(Of Integer, String) = CType(screen.GetType().GetMethod("GetSheetSelectedBeppyoKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, Nothing), Dictionary(Of Integer, String))
             Assert.Equal({CInt(sheet(2, 1).Value)}, selected.Keys)
             Assert.Equal({CStr(sheet(3, 1).Value)}, selected.Values)
+            ' Closed as a user closes it, so that the screen gives the client's lock back.
+            screen.Close()
+            Pump(5)
         End Using
     End Sub
 
@@ -162,9 +172,46 @@ Public Class SheetLayoutTests
             sheet(1, 0).Text = "921"
             Assert.Equal(921D, CDec(sheet(1, 0).Value))
         Finally
-            watcher.Stop()
             If Not screen.IsDisposed Then screen.Close()
-            Pump(5)
+            Pump(20)
+            watcher.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Amounts show in their forms' format: schedule 15's sample accounts with thousands separators and no decimals (a typed
+    ''' amount of 0 blank), and schedule 5(1)'s and menu 22's typed amounts likewise; 5(1)'s rows' sort flag hidden.
+    ''' </summary>
+    <Fact>
+    Public Sub Amounts_ShowInTheirFormsFormat()
+        OnReturnInputPage("frmHtsB15", Sub(page)
+                                           Dim sheet As Object = Member(page, "shtKosaihiMeisai")
+                                           Assert.Equal({"交際費", "1,200,000", "", "1,200,000", "600,000"}, Enumerable.Range(1, 5).Select(Function(c) CStr(sheet(c, 1).Text)))
+                                           Assert.Equal({"会議費", "300,000", "100,000", "200,000", "200,000"}, Enumerable.Range(1, 5).Select(Function(c) CStr(sheet(c, 2).Text)))
+                                       End Sub)
+        OnReturnInputPage("frmHtsB05x01", Sub(page)
+                                              Dim sheet As Object = Member(page, "shtRiekiTsumitateKeisanMeisaisho")
+                                              Assert.True(CBool(sheet.Columns(7).Hidden))
+                                              sheet(3, 0).Text = "1234567"
+                                              Assert.Equal("1,234,567", CStr(sheet(3, 0).Text))
+                                              sheet(3, 0).Text = ""
+                                          End Sub)
+        Dim menu22 As New frmHtsTekiyogakumeisaiInput()
+        Dim watcher As Timer = AnswerDialogs(menu22, True)
+        Try
+            menu22.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            menu22.Show()
+            Pump(20)
+            Dim sheet As Object = Member(menu22, "dgdTekiyogakumeisai")
+            Dim amount As Object = sheet(New GrapeCity.Win.ElTabelle.MPosition(0, 2, 0))
+            amount.Text = "500000"
+            Assert.Equal("500,000", CStr(amount.Text))
+            amount.Text = ""
+            menu22.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            If Not menu22.IsDisposed Then menu22.Dispose()
         End Try
     End Sub
 

@@ -175,8 +175,9 @@ Namespace GrapeCity.Win.ElTabelle
         Friend RowHeadersVisible As Boolean
     End Class
 
-    ''' <summary>Saved layout of a multi-row sheet, as the designer gives it.</summary>
+    ''' <summary>Saved layout of a multi-row sheet, as the designer gives it (the screens' resource sets hold it as text).</summary>
     <Serializable()>
+    <TypeConverter(GetType(TemplateDataConverter))>
     Public Class TemplateData
         Inherits Template
     End Class

@@ -328,6 +328,8 @@ Namespace GrapeCity.Win.ElTabelle
     <Serializable()>
     Public Class Template
         Private ReadOnly editors As New Dictionary(Of Long, Editors.Editor)
+        ''' <summary>Widths, hidden and locked columns of a layout.</summary>
+        Friend ReadOnly Columns As New Dictionary(Of Integer, ColumnData)
 
         Public Property MaxColumns As Integer
         Public Property MaxRows As Integer = 1
@@ -478,7 +480,21 @@ Namespace GrapeCity.Win.ElTabelle
                 If value Is Nothing Then Return
                 _template.MaxColumns = value.MaxColumns
                 _template.MaxRows = value.MaxRows
+                For r = 0 To value.MaxRows - 1
+                    For c = 0 To value.MaxColumns - 1
+                        Dim e = value.EditorAt(c, r)
+                        If e IsNot Nothing Then _template.SetEditor(CLng(r) << 20 Or c, e.CopyOf())
+                    Next
+                Next
                 Template = _template
+                For Each kv In value.Columns
+                    If kv.Key >= MaxColumns Then Continue For
+                    Dim col = ColumnAt(kv.Key)
+                    If kv.Value.Width >= 0 Then col.Width = kv.Value.Width
+                    col.Hidden = kv.Value.Hidden : col.Lock = kv.Value.Lock
+                    If kv.Value.Caption IsNot Nothing Then col.Caption = kv.Value.Caption
+                    If kv.Value.AlignHorizontal IsNot Nothing Then col.AlignHorizontal = CType([Enum].Parse(GetType(AlignHorizontal), kv.Value.AlignHorizontal, True), AlignHorizontal)
+                Next
             End Set
         End Property
 

@@ -500,7 +500,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private Shared Function CopiesFormat(mode As DataTransferMode) As Boolean
             Dim name = mode.ToString()
-            Return Not (name.StartsWith("Value") OrElse name.StartsWith("Data") OrElse name = "Text" OrElse name = "Cells" OrElse name = "CellContents")
+            Return Not (name.StartsWith("Value") OrElse name.StartsWith("Data") OrElse name = "Text" OrElse name = "Cells" OrElse name = "CellContents" OrElse name.StartsWith("Formula"))
         End Function
 
         Friend Sub InsertRowAt(row As Integer)

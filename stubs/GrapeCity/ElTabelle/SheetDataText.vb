@@ -24,7 +24,7 @@ Namespace GrapeCity.Win.ElTabelle
     ''' Cell c r  [cell settings]
     ''' </code>
     ''' c and r are an index or a span "a-b", "a-b/step" taking every step-th. Cell settings: [Value=text] [Lock] [NoActivate]
-    ''' [Editor=Text|Number|Mask|CheckBox|Combo|Label] and the editor's own: MaxLength=n; Number: Format=digits,
+    ''' [Editor=Text|Number|Mask|CheckBox|Combo|Label] and the editor's own: MaxLength=n, ReadOnly; Number: Format=digits,
     ''' DisplayFormat=digits, Min=n, Max=n, Negative=prefix, Zero=text; Mask: Format=text with "_" at each place
     ''' to type (an empty cell shows it); Combo: Items=value:text|value:text, Editable. Values with blanks go in double quotes.
     ''' A column's editor is also the one of the rows a page adds. Every cell a statement names gets an editor of its own; a statement that names an editor sets the cell anew (open to
@@ -156,6 +156,18 @@ Namespace GrapeCity.Win.ElTabelle
             If lockCell AndAlso s.ContainsKey("lock") Then cd.Lock = True
         End Sub
 
+        ''' <summary>The layout of one record of a multi-row sheet: Size gives its columns and rows, cells their types.</summary>
+        Friend Shared Function ToTemplate(d As SheetData) As TemplateData
+            Dim t As New TemplateData With {.MaxColumns = d.MaxColumns, .MaxRows = Math.Max(1, d.MaxRows)}
+            For Each kv In d.Cells
+                If kv.Value.Editor IsNot Nothing Then t.SetEditor(kv.Key, kv.Value.Editor)
+            Next
+            For Each kv In d.Columns
+                t.Columns(kv.Key) = kv.Value
+            Next
+            Return t
+        End Function
+
         Private Shared Function MakeEditor(s As Dictionary(Of String, String)) As Editors.Editor
             Dim e As Editors.Editor
             Select Case s("editor").ToLowerInvariant()
@@ -193,6 +205,16 @@ Namespace GrapeCity.Win.ElTabelle
             If s.ContainsKey("maxlength") Then e.MaxLength = CInt(s("maxlength"))
             If s.ContainsKey("readonly") Then e.ReadOnly = True
             Return e
+        End Function
+    End Class
+
+    ''' <summary>Reads the layout of a multi-row sheet's record from the same text as SheetDataConverter.</summary>
+    Public Class TemplateDataConverter
+        Inherits SheetDataConverter
+
+        Public Overrides Function ConvertFrom(context As ITypeDescriptorContext, culture As CultureInfo, value As Object) As Object
+            If TypeOf value Is String Then Return ToTemplate(Parse(CStr(value)))
+            Return MyBase.ConvertFrom(context, culture, value)
         End Function
     End Class
 
