@@ -323,7 +323,7 @@ Public Class EntryScreenTests
             If Not screen.IsDisposed Then screen.Dispose()
         End Try
 
-        Assert.Equal({"日付が正しくありません。"}, messages)
+        Assert.Equal({"提出年月日が正しくありません。"}, messages)
     End Sub
 
     ''' <summary>
