@@ -111,6 +111,9 @@ Public Class EntryScreenTests
             screen.Close()
             Pump(20)
         Finally
+            ' A screen the test left open (it failed on the way) is closed as a user closes it, its questions still answered, so
+            ' that it gives the client's lock back (disposed unclosed, it kept the lock and the next screens were refused).
+            If screen IsNot Nothing AndAlso Not screen.IsDisposed Then screen.Close() : Pump(20)
             watcher.Stop()
             If screen IsNot Nothing AndAlso Not screen.IsDisposed Then screen.Dispose()
         End Try
@@ -141,6 +144,7 @@ Public Class EntryScreenTests
             again.Close()
             Pump(20)
         Finally
+            If Not again.IsDisposed Then again.Close() : Pump(20)
             watcher.Stop()
             If Not again.IsDisposed Then again.Dispose()
         End Try
@@ -201,6 +205,7 @@ Public Class EntryScreenTests
             screen.Close()
             Pump(20)
         Finally
+            If Not screen.IsDisposed Then screen.Close() : Pump(20)
             watcher.Stop()
             If Not screen.IsDisposed Then screen.Dispose()
             Dim saved As DataTable = Query("SELECT OutputKbn FROM M_HtsWordProcessorOutputInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ReportClassName = 'HtsWB09x01Edit'", context)
@@ -255,6 +260,7 @@ Public Class EntryScreenTests
             screen.Close()
             Pump(20)
         Finally
+            If Not screen.IsDisposed Then screen.Close() : Pump(20)
             watcher.Stop()
             If Not screen.IsDisposed Then screen.Dispose()
         End Try
@@ -290,6 +296,7 @@ Public Class EntryScreenTests
             screen.Close()
             Pump(20)
         Finally
+            If Not screen.IsDisposed Then screen.Close() : Pump(20)
             watcher.Stop()
             If Not screen.IsDisposed Then screen.Dispose()
         End Try
@@ -317,9 +324,9 @@ Public Class EntryScreenTests
             CType(screen.Controls.Find("uclFunction", True).Single(), JalnorexFunctionControl).PerformKey(9, False)
             Pump(20)
         Finally
-            watcher.Stop()
             screen.Close()
             Pump(10)
+            watcher.Stop()
             If Not screen.IsDisposed Then screen.Dispose()
         End Try
 
@@ -350,6 +357,7 @@ Public Class EntryScreenTests
             screen.Close()
             Pump(20)
         Finally
+            If Not screen.IsDisposed Then screen.Close() : Pump(20)
             watcher.Stop()
             If Not screen.IsDisposed Then screen.Dispose()
         End Try

@@ -25,6 +25,9 @@ Public Class ExcelTests
         Dim maps = exportData.ExcelHojinBeppyoMapData.M_HtsExcelHojinBeppyoMap.Where(Function(r) exportData.IsExistShinkokushoMeisaiData(r.BeppyoID, r.YoshikiVersion)).ToList()
         Assert.NotEmpty(maps)
 
+        ' The export offers its file in the client's export folder, shared by every run on this machine: a file left there
+        ' (by a run that was stopped) is removed first, or the save dialog would wait on its question to overwrite it.
+        File.Delete(Path.Combine(New Jalnorex.Pap05.Framework.UI.ServiceGateway.FwkFolderSettingLogicGW().GetFolderPath(userContext, "ExportFolderPath"), userContext.Komonsaki.KomonsakiID, "法人税別表明細.xlsx"))
         Using screen As New Form()
             screen.Show()
             Dim filePath As String = AnsweringDialogs(screen, Function() HtsExcelExportImportUtil.CreateExportFile(userContext, maps.ToDictionary(Function(r) r.BeppyoID, Function(r) r.YoshikiVersion), exportData, screen))
