@@ -24,6 +24,9 @@ Public Class MessageTests
         Dim screen As New frmHtsExcelImportDataSelect()
         Dim questions As New List(Of String)
         Dim filePath As String
+        ' A file left in the client's export folder (shared by every run on this machine) by a stopped run is removed first, or
+        ' the save dialog would ask to overwrite it.
+        File.Delete(Path.Combine(New Jalnorex.Pap05.Framework.UI.ServiceGateway.FwkFolderSettingLogicGW().GetFolderPath(userContext, "ExportFolderPath"), userContext.Komonsaki.KomonsakiID, "法人税別表明細.xlsx"))
         Using owner As New Form()
             owner.Show()
             filePath = Answering(owner, Function() HtsExcelExportImportUtil.CreateExportFile(userContext, New Dictionary(Of Integer, String) From {{1500, "1.0"}}, exportData, owner), New List(Of String))
@@ -51,6 +54,8 @@ Public Class MessageTests
             Dim saved As DataTable = New Jalnorex.Pap05.Hts.DataAccess2025.HtsB15MeisaiDac().SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID).Tables(0)
             Assert.Contains("会議費（取込）", saved.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("KamokuName"))))
         Finally
+            ' Closed as a user closes it (giving the client's lock back) where the import left it open.
+            If Not screen.IsDisposed Then screen.Close()
             If Not screen.IsDisposed Then screen.Dispose()
             File.Delete(filePath)
             gw.SetImportData(userContext, original.ShinkokushoInputData)

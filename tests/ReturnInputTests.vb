@@ -81,6 +81,8 @@ Public Class ReturnInputTests
             screen.Close()
             Pump(20)
         Finally
+            ' Left open by a failure on the way: closed as a user closes it (its questions answered), giving the client's lock back.
+            If Not screen.IsDisposed Then screen.Close() : Pump(20)
             watcher.Stop()
             If Not screen.IsDisposed Then screen.Dispose()
         End Try
@@ -133,6 +135,7 @@ Public Class ReturnInputTests
             screen.Close()
             Pump(20)
         Finally
+            If Not screen.IsDisposed Then screen.Close() : Pump(20)
             screen.Dispose()
             watcher.Stop()
         End Try
