@@ -93,6 +93,10 @@ Public Class EntryScreenTests
         Dim watcher As Timer = AnswerDialogs(Nothing, messages)
         Dim screen As frmHtsJigyoshoInfoEntry = Nothing
         Dim opened As New List(Of String)
+        ' The return as it was: each close recalculates it for the changed offices and saves it (form 6's rates left empty,
+        ' which the tests after this one read), so it is put back through the program's own save once the office is gone.
+        Dim returnGW As New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsTyukankakuteiikoBusinessLogicGW()
+        Dim returnData = returnGW.GetData(HtsStart.CreateUserContext(ConfigurationManager.AppSettings))
         Try
             screen = New frmHtsJigyoshoInfoEntry()
             screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
@@ -147,6 +151,7 @@ Public Class EntryScreenTests
             If Not again.IsDisposed Then again.Close() : Pump(20)
             watcher.Stop()
             If Not again.IsDisposed Then again.Dispose()
+            returnGW.SetData(again.UserContext, returnData)
         End Try
         Assert.Equal(1, Query("SELECT JigyoshoNumber FROM M_HtsJigyoshoInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", screen.UserContext).Rows.Count)
     End Sub
