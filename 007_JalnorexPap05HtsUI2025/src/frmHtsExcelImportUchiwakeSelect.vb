@@ -293,7 +293,7 @@ Public Class frmHtsExcelImportUchiwakeSelect
                 Dim srcRow As Integer = Me.shtList.Rows(0).Height
                 Dim srcRng As New GrapeCity.Win.ElTabelle.Range(1, 0, Me.shtList.Columns.Count - 1, 0, GrapeCity.Win.ElTabelle.RangeStyle.Values Or GrapeCity.Win.ElTabelle.RangeStyle.Plugins)
                 For i As Integer = 1 To rowCount - 1
-                    Me.shtList.Copy(srcRng, New GrapeCity.Win.ElTabelle.Position(0, i))
+                    Me.shtList.Copy(srcRng, New GrapeCity.Win.ElTabelle.Position(1, i))
                     Me.shtList.Rows(i).Height = srcRow
                 Next
                 Me.shtList.Rows.SetAllRowsHeight(Me.shtList.Rows(0).Height)
