@@ -9,9 +9,28 @@ Namespace GrapeCity.Win.Input
         ''' <summary>The items shown in the list.</summary>
         Public Shadows ReadOnly Property Items As ComboItemCollection
             Get
-                If _items Is Nothing Then _items = New ComboItemCollection(MyBase.Items)
+                If _items Is Nothing Then _items = New ComboItemCollection(Me, MyBase.Items)
                 Return _items
             End Get
+        End Property
+
+        ''' <summary>A combo bound to a data source lists ComboItems made from its rows: the text of DisplayMember, the value
+        ''' of ValueMember (the pages read Items(0).Value and select with SelectedItem = Items(0)).</summary>
+        Friend Function BoundItem(ByVal row As Object) As ComboItem
+            Return New BoundComboItem With {.Text = GetItemText(row), .Value = FilterItemOnProperty(row, ValueMember), .Row = row}
+        End Function
+
+        ''' <summary>The selected item (of a bound list, its ComboItem: SelectedItem.Content); an item of a bound list
+        ''' (Items(i)) selects its row.</summary>
+        Public Shadows Property SelectedItem As Object
+            Get
+                If DataSource IsNot Nothing AndAlso MyBase.SelectedItem IsNot Nothing AndAlso Not TypeOf MyBase.SelectedItem Is ListItemBase Then Return BoundItem(MyBase.SelectedItem)
+                Return MyBase.SelectedItem
+            End Get
+            Set(ByVal value As Object)
+                Dim bound = TryCast(value, BoundComboItem)
+                MyBase.SelectedItem = If(bound Is Nothing, value, bound.Row)
+            End Set
         End Property
 
         Private _lastIndex As Integer = -1
@@ -38,14 +57,17 @@ Namespace GrapeCity.Win.Input
     Public Class ComboItemCollection
         Implements IEnumerable
 
+        Private ReadOnly owner As Combo
         Private ReadOnly inner As ComboBox.ObjectCollection
 
-        Friend Sub New(ByVal inner As ComboBox.ObjectCollection)
+        Friend Sub New(ByVal owner As Combo, ByVal inner As ComboBox.ObjectCollection)
+            Me.owner = owner
             Me.inner = inner
         End Sub
 
         Default Public Property Item(ByVal index As Integer) As Object
             Get
+                If owner.DataSource IsNot Nothing AndAlso Not TypeOf inner(index) Is ListItemBase Then Return owner.BoundItem(inner(index))
                 Return inner(index)
             End Get
             Set(ByVal value As Object)
@@ -83,6 +105,12 @@ Namespace GrapeCity.Win.Input
             Return inner.GetEnumerator()
         End Function
 
+    End Class
+
+    ''' <summary>An item of a bound combo's list, with the data row it stands for.</summary>
+    Friend Class BoundComboItem
+        Inherits ComboItem
+        Public Property Row As Object
     End Class
 
 End Namespace

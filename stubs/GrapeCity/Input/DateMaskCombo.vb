@@ -266,7 +266,7 @@ Namespace GrapeCity.Win.Input
         ''' setting it selects the item showing that text. The item's own value is SelectedItem.Value.</summary>
         Public Property Value As Object
             Get
-                Dim item = TryCast(SelectedItem, ListItemBase)
+                Dim item = TryCast(MyBase.SelectedItem, ListItemBase)
                 If item IsNot Nothing Then Return item.Text
                 Return If(SelectedIndex < 0, Nothing, SelectedValue)
             End Get
