@@ -134,7 +134,7 @@ Public Class SampleDataTests
             If Not screen.IsDisposed Then screen.Dispose()
             Call New HtsJigyoshoInfoInyoBusinessLogic().SetData(screen.UserContext, original)
         End Try
-        Assert.Equal({"処理を行いました。"}, messages)
+        Assert.Equal({"事業所情報の引用が完了しました。"}, messages)
     End Sub
 
     ''' <summary>
@@ -189,7 +189,9 @@ Public Class SampleDataTests
 
     ''' <summary>
     ''' Menu 24: every page of the tree is shown and finds its form's output setting and its page-1 row (a missing one is
-    ''' reported as "...レコードが作成されていません。").
+    ''' reported as "...レコードが作成されていません。"), with no error; text typed in two pages (13(1)'s first line, and the first
+    ''' line of 7(3), whose page is that of the office prefecture chosen in its combo: Tokyo, page 14) is saved when the
+    ''' screen closes. The typed text and the page added are taken back afterwards.
     ''' </summary>
     <Fact>
     Public Sub WordProcessorInput_EveryPageFindsItsOutputSettingAndItsFirstPage()
@@ -197,9 +199,21 @@ Public Class SampleDataTests
         Dim screen As New frmHtsWordProcessorInput()
         Dim watcher As Timer = AnswerDialogs(screen, messages)
         Dim shown As New List(Of String)
+        Dim typed As New Dictionary(Of String, String) From {{"frmHtsWB13x01", "txtNo01"}, {"frmHtsWC07x03", "txtNo01_M1_Col2"}}
         Dim pages As Integer
+        Dim saved As New List(Of String)
+        Dim query = Function(sql As String) As Object
+                        Using con As New SqlConnection(ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString)
+                            con.Open()
+                            Using cmd As New SqlCommand(sql, con)
+                                cmd.Parameters.AddWithValue("@JimushoID", screen.UserContext.JimushoID)
+                                cmd.Parameters.AddWithValue("@NaibuID", screen.UserContext.Komonsaki.NaibuID)
+                                Return cmd.ExecuteScalar()
+                            End Using
+                        End Using
+                    End Function
+        screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
         Try
-            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
             screen.Show()
             Pump(20)
             Dim tree As Object = screen.Controls.Find("treBase", True).Single()
@@ -215,16 +229,32 @@ Public Class SampleDataTests
             For Each node As Object In nodes.Where(Function(n) CStr(n.Key).StartsWith("frmHtsW"))
                 tree.ActiveNode = node
                 Pump(10)
-                shown.Add(screen.CurrentPage.GetType().Name)
+                Dim page As Object = screen.CurrentPage
+                shown.Add(page.GetType().Name)
+                If typed.ContainsKey(page.GetType().Name) Then
+                    Dim box As Control = CType(Member(page, typed(page.GetType().Name)), Control)
+                    box.Focus()
+                    Pump(2)
+                    box.Text = "入力" & page.GetType().Name
+                    Pump(2)
+                End If
             Next
+            screen.Close()
+            Pump(30)
+            Assert.True(screen.IsDisposed)
+            saved.Add(CStr(query("SELECT No01 FROM M_HtsWB13x01x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber = 1")))
+            saved.Add(CStr(query("SELECT No01_M1_Col2 FROM M_HtsWC07x03x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber = 14 AND TodofukenCode = '13'")))
         Finally
             watcher.Stop()
-            screen.Dispose()
+            If Not screen.IsDisposed Then screen.Dispose()
+            query("UPDATE M_HtsWB13x01x2025 SET No01 = NULL WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber = 1")
+            query("DELETE FROM M_HtsWC07x03x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber <> 1")
         End Try
         ' The list of forms and one page for each of the 16 forms, each shown when picked.
         Assert.Equal(17, pages)
         Assert.Equal(pages, shown.Distinct().Count())
-        Assert.DoesNotContain(messages, Function(m) m.Contains("レコードが作成されていません"))
+        Assert.Empty(messages)
+        Assert.Equal({"入力frmHtsWB13x01", "入力frmHtsWC07x03"}, saved)
     End Sub
 
     ''' <summary>
