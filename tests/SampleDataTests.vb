@@ -139,8 +139,8 @@ Public Class SampleDataTests
 
     ''' <summary>
     ''' Menu 22: two lines, each given its measure with F2 from the office's guide (the first and the second measure) and an
-    ''' amount, are saved when the screen closes, each with its measure's law, clause and schedule. The lines are removed
-    ''' afterwards.
+    ''' amount, are saved when the screen closes, each with its measure's number (its five digits: 00277), law, clause and
+    ''' schedule. The lines are removed afterwards.
     ''' </summary>
     <Fact>
     Public Sub AppliedMeasures_SavesTwoLinesEachWithItsMeasureChosenFromTheGuide()
@@ -176,15 +176,15 @@ Public Class SampleDataTests
             Pump(30)
             Assert.True(screen.IsDisposed)
             Dim saved As DataTable = New HtsTekiyogakuMeisaiMeisaiDac().SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0)
-            Assert.Equal({"第42条の4第1項|別表六(九)|100000", "第42条の12の5第3項|別表六(十七)|200000"},
-                         saved.Rows.Cast(Of DataRow)().OrderBy(Function(r) CInt(r("MeisaiID"))).Select(Function(r) "第" & r("TekiyojokoJo") & "条" & r("TekiyojokoJoKo") & "第" & r("TekiyoJokoKo") & "項|" & r("BeppyoNumber") & "|" & CDec(r("Tekiyogaku")).ToString("0")))
+            Assert.Equal({"00277|第42条の4第1項|別表六(九)|100000", "00168|第42条の12の5第3項|別表六(十七)|200000"},
+                         saved.Rows.Cast(Of DataRow)().OrderBy(Function(r) CInt(r("MeisaiID"))).Select(Function(r) r("KubunNumber") & "|第" & r("TekiyojokoJo") & "条" & r("TekiyojokoJoKo") & "第" & r("TekiyoJokoKo") & "項|" & r("BeppyoNumber") & "|" & CDec(r("Tekiyogaku")).ToString("0")))
         Finally
             watcher.Stop()
             If Not screen.IsDisposed Then screen.Dispose()
             Call New HtsTekiyogakuMeisaiMeisaiDac().DeleteInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID)
         End Try
         ' The only question is the one for the industry number left empty.
-        Assert.Equal({"処理を続けます。よろしいですか？"}, messages)
+        Assert.Equal({"適用額明細書の業種番号が入力されていません。入力に戻りますか？"}, messages)
     End Sub
 
     ''' <summary>
