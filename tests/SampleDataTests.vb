@@ -189,9 +189,9 @@ Public Class SampleDataTests
 
     ''' <summary>
     ''' Menu 24: every page of the tree is shown and finds its form's output setting and its page-1 row (a missing one is
-    ''' reported as "...レコードが作成されていません。"), with no error; text typed in two pages (13(1)'s first line, and the first
-    ''' line of 7(3), whose page is that of the office prefecture chosen in its combo: Tokyo, page 14) is saved when the
-    ''' screen closes. The typed text and the page added are taken back afterwards.
+    ''' reported as "...レコードが作成されていません。"), with no error; two pages set to be made (する) and given text (13(1)'s
+    ''' first line, and the first line of 7(3), whose page is that of the office prefecture chosen in its combo: Tokyo, page
+    ''' 14) are saved so when the screen closes. The text, the page added and the settings are taken back afterwards.
     ''' </summary>
     <Fact>
     Public Sub WordProcessorInput_EveryPageFindsItsOutputSettingAndItsFirstPage()
@@ -232,7 +232,12 @@ Public Class SampleDataTests
                 Dim page As Object = screen.CurrentPage
                 shown.Add(page.GetType().Name)
                 If typed.ContainsKey(page.GetType().Name) Then
+                    ' The page's fields open once its form is set to be made (作成・出力 する).
+                    Dim make As Object = Member(page, "cboChohyoOutput")
+                    make.Focus()
+                    make.Value = "する"
                     Dim box As Control = CType(Member(page, typed(page.GetType().Name)), Control)
+                    Assert.True(box.Enabled)
                     box.Focus()
                     Pump(2)
                     box.Text = "入力" & page.GetType().Name
@@ -244,17 +249,19 @@ Public Class SampleDataTests
             Assert.True(screen.IsDisposed)
             saved.Add(CStr(query("SELECT No01 FROM M_HtsWB13x01x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber = 1")))
             saved.Add(CStr(query("SELECT No01_M1_Col2 FROM M_HtsWC07x03x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber = 14 AND TodofukenCode = '13'")))
+            saved.Add(CStr(query("SELECT COUNT(*) FROM M_HtsWordProcessorOutputInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND OutputKbn = '1' AND ReportClassName IN ('HtsWB13x01Edit', 'HtsWC07x03Edit')")))
         Finally
             watcher.Stop()
             If Not screen.IsDisposed Then screen.Dispose()
             query("UPDATE M_HtsWB13x01x2025 SET No01 = NULL WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber = 1")
             query("DELETE FROM M_HtsWC07x03x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber <> 1")
+            query("UPDATE M_HtsWordProcessorOutputInfo2025 SET OutputKbn = '0' WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ReportClassName IN ('HtsWB13x01Edit', 'HtsWC07x03Edit')")
         End Try
         ' The list of forms and one page for each of the 16 forms, each shown when picked.
         Assert.Equal(17, pages)
         Assert.Equal(pages, shown.Distinct().Count())
         Assert.Empty(messages)
-        Assert.Equal({"入力frmHtsWB13x01", "入力frmHtsWC07x03"}, saved)
+        Assert.Equal({"入力frmHtsWB13x01", "入力frmHtsWC07x03", "2"}, saved)
     End Sub
 
     ''' <summary>
