@@ -14,7 +14,7 @@ Imports Jalnorex.Pap05.Hts.UI2025
 Public Class SampleDataTests
     Implements IDisposable
 
-    Private Const RateChanged As String = "税率が変更されました。"
+    Private Const RateChanged As String = "第六号様式の税率が変更されました。"
 
     ''' <summary>Before and after each test no screen is open, so the client's exclusive locks that this process still holds
     ''' were left by screens disposed without closing (here or in other tests): they are given back, as closing would.</summary>
