@@ -14,7 +14,7 @@ Imports Jalnorex.Pap05.Hts.UI2025
 Public Class SampleDataTests
     Implements IDisposable
 
-    Private Const RateChanged As String = "税率が変更されました。"
+    Private Const RateChanged As String = "第六号様式の税率が変更されました。"
 
     ''' <summary>Before and after each test no screen is open, so the client's exclusive locks that this process still holds
     ''' were left by screens disposed without closing (here or in other tests): they are given back, as closing would.</summary>
@@ -134,13 +134,13 @@ Public Class SampleDataTests
             If Not screen.IsDisposed Then screen.Dispose()
             Call New HtsJigyoshoInfoInyoBusinessLogic().SetData(screen.UserContext, original)
         End Try
-        Assert.Equal({"処理を行いました。"}, messages)
+        Assert.Equal({"事業所情報の引用が完了しました。"}, messages)
     End Sub
 
     ''' <summary>
     ''' Menu 22: two lines, each given its measure with F2 from the office's guide (the first and the second measure) and an
-    ''' amount, are saved when the screen closes, each with its measure's law, clause and schedule. The lines are removed
-    ''' afterwards.
+    ''' amount, are saved when the screen closes, each with its measure's number (its five digits: 00277), law, clause and
+    ''' schedule. The lines are removed afterwards.
     ''' </summary>
     <Fact>
     Public Sub AppliedMeasures_SavesTwoLinesEachWithItsMeasureChosenFromTheGuide()
@@ -176,20 +176,22 @@ Public Class SampleDataTests
             Pump(30)
             Assert.True(screen.IsDisposed)
             Dim saved As DataTable = New HtsTekiyogakuMeisaiMeisaiDac().SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0)
-            Assert.Equal({"第42条の4第1項|別表六(九)|100000", "第42条の12の5第3項|別表六(十七)|200000"},
-                         saved.Rows.Cast(Of DataRow)().OrderBy(Function(r) CInt(r("MeisaiID"))).Select(Function(r) "第" & r("TekiyojokoJo") & "条" & r("TekiyojokoJoKo") & "第" & r("TekiyoJokoKo") & "項|" & r("BeppyoNumber") & "|" & CDec(r("Tekiyogaku")).ToString("0")))
+            Assert.Equal({"00277|第42条の4第1項|別表六(九)|100000", "00168|第42条の12の5第3項|別表六(十七)|200000"},
+                         saved.Rows.Cast(Of DataRow)().OrderBy(Function(r) CInt(r("MeisaiID"))).Select(Function(r) r("KubunNumber") & "|第" & r("TekiyojokoJo") & "条" & r("TekiyojokoJoKo") & "第" & r("TekiyoJokoKo") & "項|" & r("BeppyoNumber") & "|" & CDec(r("Tekiyogaku")).ToString("0")))
         Finally
             watcher.Stop()
             If Not screen.IsDisposed Then screen.Dispose()
             Call New HtsTekiyogakuMeisaiMeisaiDac().DeleteInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID)
         End Try
         ' The only question is the one for the industry number left empty.
-        Assert.Equal({"処理を続けます。よろしいですか？"}, messages)
+        Assert.Equal({"適用額明細書の業種番号が入力されていません。入力に戻りますか？"}, messages)
     End Sub
 
     ''' <summary>
     ''' Menu 24: every page of the tree is shown and finds its form's output setting and its page-1 row (a missing one is
-    ''' reported as "...レコードが作成されていません。").
+    ''' reported as "...レコードが作成されていません。"), with no error; two pages set to be made (する) and given text (13(1)'s
+    ''' first line, and the first line of 7(3), whose page is that of the office prefecture chosen in its combo: Tokyo, page
+    ''' 14) are saved so when the screen closes. The text, the page added and the settings are taken back afterwards.
     ''' </summary>
     <Fact>
     Public Sub WordProcessorInput_EveryPageFindsItsOutputSettingAndItsFirstPage()
@@ -197,9 +199,21 @@ Public Class SampleDataTests
         Dim screen As New frmHtsWordProcessorInput()
         Dim watcher As Timer = AnswerDialogs(screen, messages)
         Dim shown As New List(Of String)
+        Dim typed As New Dictionary(Of String, String) From {{"frmHtsWB13x01", "txtNo01"}, {"frmHtsWC07x03", "txtNo01_M1_Col2"}}
         Dim pages As Integer
+        Dim saved As New List(Of String)
+        Dim query = Function(sql As String) As Object
+                        Using con As New SqlConnection(ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString)
+                            con.Open()
+                            Using cmd As New SqlCommand(sql, con)
+                                cmd.Parameters.AddWithValue("@JimushoID", screen.UserContext.JimushoID)
+                                cmd.Parameters.AddWithValue("@NaibuID", screen.UserContext.Komonsaki.NaibuID)
+                                Return cmd.ExecuteScalar()
+                            End Using
+                        End Using
+                    End Function
+        screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
         Try
-            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
             screen.Show()
             Pump(20)
             Dim tree As Object = screen.Controls.Find("treBase", True).Single()
@@ -215,16 +229,39 @@ Public Class SampleDataTests
             For Each node As Object In nodes.Where(Function(n) CStr(n.Key).StartsWith("frmHtsW"))
                 tree.ActiveNode = node
                 Pump(10)
-                shown.Add(screen.CurrentPage.GetType().Name)
+                Dim page As Object = screen.CurrentPage
+                shown.Add(page.GetType().Name)
+                If typed.ContainsKey(page.GetType().Name) Then
+                    ' The page's fields open once its form is set to be made (作成・出力 する).
+                    Dim make As Object = Member(page, "cboChohyoOutput")
+                    make.Focus()
+                    make.Value = "する"
+                    Dim box As Control = CType(Member(page, typed(page.GetType().Name)), Control)
+                    Assert.True(box.Enabled)
+                    box.Focus()
+                    Pump(2)
+                    box.Text = "入力" & page.GetType().Name
+                    Pump(2)
+                End If
             Next
+            screen.Close()
+            Pump(30)
+            Assert.True(screen.IsDisposed)
+            saved.Add(CStr(query("SELECT No01 FROM M_HtsWB13x01x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber = 1")))
+            saved.Add(CStr(query("SELECT No01_M1_Col2 FROM M_HtsWC07x03x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber = 14 AND TodofukenCode = '13'")))
+            saved.Add(CStr(query("SELECT COUNT(*) FROM M_HtsWordProcessorOutputInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND OutputKbn = '1' AND ReportClassName IN ('HtsWB13x01Edit', 'HtsWC07x03Edit')")))
         Finally
             watcher.Stop()
-            screen.Dispose()
+            If Not screen.IsDisposed Then screen.Dispose()
+            query("UPDATE M_HtsWB13x01x2025 SET No01 = NULL WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber = 1")
+            query("DELETE FROM M_HtsWC07x03x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND PageNumber <> 1")
+            query("UPDATE M_HtsWordProcessorOutputInfo2025 SET OutputKbn = '0' WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ReportClassName IN ('HtsWB13x01Edit', 'HtsWC07x03Edit')")
         End Try
         ' The list of forms and one page for each of the 16 forms, each shown when picked.
         Assert.Equal(17, pages)
         Assert.Equal(pages, shown.Distinct().Count())
-        Assert.DoesNotContain(messages, Function(m) m.Contains("レコードが作成されていません"))
+        Assert.Empty(messages)
+        Assert.Equal({"入力frmHtsWB13x01", "入力frmHtsWC07x03", "2"}, saved)
     End Sub
 
     ''' <summary>
