@@ -124,7 +124,8 @@ Namespace GrapeCity.Win.ElTabelle.Editors
     End Class
 
     ''' <summary>Mask cell; the value is the text typed. Format (from the layout) is the text with a "_" at each place to type:
-    ''' an empty cell shows it, typed text fills its places in order and keeps its other characters.</summary>
+    ''' an empty cell shows it, typed text fills its places in order and keeps its other characters. A value a page sets
+    ''' with only the places' characters (a zip code "1234567" in "___-____") shows in the places, as typed text does.</summary>
     <Serializable()>
     Public Class MaskEditor
         Inherits Editor
@@ -133,6 +134,8 @@ Namespace GrapeCity.Win.ElTabelle.Editors
 
         Public Overrides Function DisplayText(value As Object) As String
             Dim s = MyBase.DisplayText(value)
+            Dim placed As Object = Nothing
+            If s <> "" AndAlso s.Length < Format.Length AndAlso TryParse(s, placed) AndAlso placed IsNot Nothing Then Return CStr(placed)
             Return If(s = "", Format, s)
         End Function
 
