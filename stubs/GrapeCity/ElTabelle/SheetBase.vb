@@ -588,6 +588,17 @@ Namespace GrapeCity.Win.ElTabelle
             Return True
         End Function
 
+        ''' <summary>An arrow key's move: to the nearest cell that way that can be activated (a layout's headings and blanks
+        ''' can't); none, the active cell stays.</summary>
+        Private Sub MoveBy(dc As Integer, dr As Integer, status As MoveStatus)
+            Dim c = ActiveCol + dc, r = ActiveRow + dr
+            While c >= 0 AndAlso r >= 0 AndAlso c < ColumnCount AndAlso r < RowCount
+                Dim d = DataAt(c, r, False)
+                If (d Is Nothing OrElse d.CanActivate) AndAlso ColumnAt(c).Width > 0 Then MoveTo(c, r, status) : Return
+                c += dc : r += dr
+            End While
+        End Sub
+
         ''' <summary>Next (or previous) cell that can be activated, row by row; False at the end of the sheet.</summary>
         Friend Function MoveNext(forward As Boolean) As Boolean
             Dim c = ActiveCol, r = ActiveRow
@@ -680,10 +691,10 @@ Namespace GrapeCity.Win.ElTabelle
             MyBase.OnKeyDown(e)
             If e.Handled Then Return
             Select Case e.KeyCode
-                Case Keys.Left : MoveTo(ActiveCol - 1, ActiveRow, MoveStatus.PrevCell)
-                Case Keys.Right : MoveTo(ActiveCol + 1, ActiveRow, MoveStatus.NextCell)
-                Case Keys.Up : MoveTo(ActiveCol, ActiveRow - 1, MoveStatus.PrevCell)
-                Case Keys.Down : MoveTo(ActiveCol, ActiveRow + 1, MoveStatus.NextCell)
+                Case Keys.Left : MoveBy(-1, 0, MoveStatus.PrevCell)
+                Case Keys.Right : MoveBy(1, 0, MoveStatus.NextCell)
+                Case Keys.Up : MoveBy(0, -1, MoveStatus.PrevCell)
+                Case Keys.Down : MoveBy(0, 1, MoveStatus.NextCell)
                 Case Keys.F2 : BeginEdit(Nothing)
                 Case Keys.Delete
                     If CanEdit(ActiveCol, ActiveRow) Then SetValue(ActiveCol, ActiveRow, Nothing, True)
