@@ -30,10 +30,14 @@ Public Class SheetLayoutTests
 
     ''' <summary>Answers every window opened over the screen: the check-result window "no, do not re-check", the others closed
     ''' or, with accept, given their default answer (a screen that asks before it closes then closes).</summary>
-    Private Shared Function AnswerDialogs(ByVal screen As Form, Optional ByVal accept As Boolean = False) As Timer
+    Private Shared Function AnswerDialogs(ByVal screen As Form, Optional ByVal accept As Boolean = False, Optional ByVal seen As List(Of String) = Nothing) As Timer
         Dim watcher As New Timer With {.Interval = 200}
         AddHandler watcher.Tick, Sub()
                                       For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
+                                          If seen IsNot Nothing Then
+                                              Dim text As Reflection.FieldInfo = other.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                              seen.Add(If(text Is Nothing, other.Text, CStr(text.GetValue(other))))
+                                          End If
                                           Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
                                           If no.Length > 0 Then
                                               CType(no(0), IButtonControl).PerformClick()
@@ -212,6 +216,55 @@ Public Class SheetLayoutTests
         Finally
             watcher.Stop()
             If Not menu22.IsDisposed Then menu22.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Presses a key on a sheet, as the keyboard does when the sheet has the focus.</summary>
+    Private Shared Sub PressKey(ByVal sheet As Control, ByVal key As Keys)
+        Dim onKeyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        onKeyDown.Invoke(sheet, {New KeyEventArgs(key)})
+        Pump(2)
+    End Sub
+
+    ''' <summary>
+    ''' The cells whose editor the pages' key handling reads: Escape on schedule 4's item-guide cell (the guide open on it)
+    ''' closes the guide, and Left and Right on the zip-code cell of menu 51's prefecture payment slip (its common page given
+    ''' a return kind and "no due date") show no error.
+    ''' </summary>
+    <Fact>
+    Public Sub GuideAndZipCells_TakeTheirKeys()
+        OnReturnInputPage("frmHtsB04", Sub(page)
+                                           Dim sheet As Object = Member(page, "shtKasan")
+                                           ' A click on the second row's guide cell (the sheet shows no headers) opens the item guide on it.
+                                           ClickCell(CType(sheet, Control), CInt(sheet.Columns(0).Width) \ 2, CInt(sheet.Rows(0).Height) * 3 \ 2)
+                                           Pump(5)
+                                           Assert.Equal(1, CInt(sheet.ActivePosition.Row))
+                                           Assert.Same(sheet, Member(page, "KasanItemGuide").TargetWorkSheet)
+                                           PressKey(CType(sheet, Control), Keys.Escape)
+                                       End Sub)
+        Dim screen As New frmHtsNofushoOutput()
+        Dim messages As New List(Of String)
+        Dim watcher As Timer = AnswerDialogs(screen, True, messages)
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Member(screen.CurrentPage, "optNofuShinkokuKbn2").Checked = True
+            Member(screen.CurrentPage, "chkNokigenNyuryokushinai").Checked = True
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            tree.ActiveNode = tree.GetNodeByKey("frmHtsNofushoDofukenKakuteiInput")
+            Pump(20)
+            Dim sheet As Object = Member(screen.CurrentPage, "shtNofusho")
+            sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(3, 25)
+            PressKey(CType(sheet, Control), Keys.Left)
+            PressKey(CType(sheet, Control), Keys.Right)
+            Pump(20)
+            Assert.Empty(messages)
+            screen.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
         End Try
     End Sub
 
