@@ -227,21 +227,23 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>
-    ''' The cells whose editor the pages' key handling reads: Escape on schedule 4's item-guide cell (the guide open on it)
-    ''' closes the guide, and Left and Right on the zip-code cell of menu 51's prefecture payment slip (its common page given
+    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 4, 5(1) and 15 (the guide
+    ''' open on it) closes the guide, and Left and Right on the zip-code cell of menu 51's prefecture payment slip (its common page given
     ''' a return kind and "no due date") show no error.
     ''' </summary>
     <Fact>
     Public Sub GuideAndZipCells_TakeTheirKeys()
-        OnReturnInputPage("frmHtsB04", Sub(page)
-                                           Dim sheet As Object = Member(page, "shtKasan")
-                                           ' A click on the second row's guide cell (the sheet shows no headers) opens the item guide on it.
-                                           ClickCell(CType(sheet, Control), CInt(sheet.Columns(0).Width) \ 2, CInt(sheet.Rows(0).Height) * 3 \ 2)
-                                           Pump(5)
-                                           Assert.Equal(1, CInt(sheet.ActivePosition.Row))
-                                           Assert.Same(sheet, Member(page, "KasanItemGuide").TargetWorkSheet)
-                                           PressKey(CType(sheet, Control), Keys.Escape)
-                                       End Sub)
+        For Each guideCell In {Tuple.Create("frmHtsB04", "shtKasan", "KasanItemGuide"), Tuple.Create("frmHtsB05x01", "shtRiekiTsumitateKeisanMeisaisho", "guiKubun"), Tuple.Create("frmHtsB15", "shtKosaihiMeisai", "guiKamoku")}
+            OnReturnInputPage(guideCell.Item1, Sub(page)
+                                                   Dim sheet As Object = Member(page, guideCell.Item2)
+                                                   ' A click on the second row's guide cell (the sheets show no headers) opens the guide on it.
+                                                   ClickCell(CType(sheet, Control), CInt(sheet.Columns(0).Width) \ 2, CInt(sheet.Rows(0).Height) * 3 \ 2)
+                                                   Pump(5)
+                                                   Assert.Equal(1, CInt(sheet.ActivePosition.Row))
+                                                   Assert.Same(sheet, Member(page, guideCell.Item3).TargetWorkSheet)
+                                                   PressKey(CType(sheet, Control), Keys.Escape)
+                                               End Sub)
+        Next
         Dim screen As New frmHtsNofushoOutput()
         Dim messages As New List(Of String)
         Dim watcher As Timer = AnswerDialogs(screen, True, messages)
