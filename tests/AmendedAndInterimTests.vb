@@ -14,13 +14,6 @@ Imports Jalnorex.Pap05.Hts.UI2025
 <Collection("Database")>
 Public Class AmendedAndInterimTests
 
-    Private Shared Sub Pump(ByVal times As Integer)
-        For i As Integer = 1 To times
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-    End Sub
-
     Private Shared Function MessageText(ByVal window As Form) As String
         Dim text As Reflection.FieldInfo = window.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Return If(text Is Nothing, window.Text, CStr(text.GetValue(window)))

@@ -15,13 +15,6 @@ Imports Jalnorex.Pap05.Hts.UI2025
 <Collection("Database")>
 Public Class FrameworkScreenTests
 
-    Private Shared Sub Pump(ByVal times As Integer)
-        For i As Integer = 1 To times
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-    End Sub
-
     ''' <summary>Every 100 ms, hands each window open over screen (newest last) to answer, which closes what it leaves alone.</summary>
     Private Shared Function Watch(ByVal screen As Form, ByVal answer As Action(Of Form)) As Timer
         Dim watcher As New Timer With {.Interval = 100}
