@@ -227,19 +227,23 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>
-    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 4, 5(1) and 15 (the guide
+    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1) and 15 (the guide
     ''' open on it) closes the guide, and Left and Right on the zip-code cell of menu 51's prefecture payment slip (its common page given
     ''' a return kind and "no due date") show no error.
     ''' </summary>
     <Fact>
     Public Sub GuideAndZipCells_TakeTheirKeys()
-        For Each guideCell In {Tuple.Create("frmHtsB04", "shtKasan", "KasanItemGuide"), Tuple.Create("frmHtsB05x01", "shtRiekiTsumitateKeisanMeisaisho", "guiKubun"), Tuple.Create("frmHtsB15", "shtKosaihiMeisai", "guiKamoku")}
+        For Each guideCell In {Tuple.Create("frmHtsB04", "shtKasan", "KasanItemGuide", 0, 1), Tuple.Create("frmHtsB05x01", "shtRiekiTsumitateKeisanMeisaisho", "guiKubun", 0, 1), Tuple.Create("frmHtsB15", "shtKosaihiMeisai", "guiKamoku", 0, 1),
+                               Tuple.Create("frmHtsB02", "shtKabushikimMeisai", "guiTsudukigara", 5, 2)}
             OnReturnInputPage(guideCell.Item1, Sub(page)
                                                    Dim sheet As Object = Member(page, guideCell.Item2)
-                                                   ' A click on the second row's guide cell (the sheets show no headers) opens the guide on it.
-                                                   ClickCell(CType(sheet, Control), CInt(sheet.Columns(0).Width) \ 2, CInt(sheet.Rows(0).Height) * 3 \ 2)
+                                                   ' A click on the guide cell (the sheets show no headers) opens the guide on it.
+                                                   Dim x = CInt(sheet.Columns(guideCell.Item4).Width) \ 2, y = CInt(sheet.Rows(guideCell.Item5).Height) \ 2
+                                                   For c = 0 To guideCell.Item4 - 1 : x += CInt(sheet.Columns(c).Width) : Next
+                                                   For r = 0 To guideCell.Item5 - 1 : y += CInt(sheet.Rows(r).Height) : Next
+                                                   ClickCell(CType(sheet, Control), x, y)
                                                    Pump(5)
-                                                   Assert.Equal(1, CInt(sheet.ActivePosition.Row))
+                                                   Assert.Equal(guideCell.Item5, CInt(sheet.ActivePosition.Row))
                                                    Assert.Same(sheet, Member(page, guideCell.Item3).TargetWorkSheet)
                                                    PressKey(CType(sheet, Control), Keys.Escape)
                                                End Sub)
