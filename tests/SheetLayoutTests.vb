@@ -227,7 +227,7 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>
-    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1), 6(4), 14(6) and 15 (the guide
+    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1), 6(4), 14(6), 15 and disaster losses (the guide
     ''' open on it) closes the guide, and Left and Right on the zip-code cell of menu 51's prefecture payment slip (its common page given
     ''' a return kind and "no due date") show no error.
     ''' </summary>
@@ -236,7 +236,8 @@ Public Class SheetLayoutTests
         For Each guideCell In {Tuple.Create("frmHtsB04", "shtKasan", "KasanItemGuide", 0, 1), Tuple.Create("frmHtsB05x01", "shtRiekiTsumitateKeisanMeisaisho", "guiKubun", 0, 1), Tuple.Create("frmHtsB15", "shtKosaihiMeisai", "guiKamoku", 0, 1),
                                Tuple.Create("frmHtsB02", "shtKabushikimMeisai", "guiTsudukigara", 5, 2),
                                Tuple.Create("frmHtsB14x06", "shtSonEkiChosei", "guiShurui", 0, 2),
-                               Tuple.Create("frmHtsB06x04", "shtMeisai", "guiShotokuShurui", 8, 2)}
+                               Tuple.Create("frmHtsB06x04", "shtMeisai", "guiShotokuShurui", 8, 2),
+                               Tuple.Create("frmHtsSaigaiSonshitsu", "shtSaigaiSonshitsuMeisai", "guiShurui", 1, 1)}
             OnReturnInputPage(guideCell.Item1, Sub(page)
                                                    Dim sheet As Object = Member(page, guideCell.Item2)
                                                    ' A click on the guide cell (the sheets show no headers) opens the guide on it.
