@@ -8,26 +8,6 @@ Imports Jalnorex.Pap05.Hts.UI2025
 <Collection("Database")>
 Public Class SheetLayoutTests
 
-    Private Shared Function Member(ByVal target As Object, ByVal name As String) As Object
-        Dim t As Type = target.GetType()
-        While t IsNot Nothing
-            Const flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly
-            Dim f = t.GetField(name, flags)
-            If f IsNot Nothing Then Return f.GetValue(target)
-            Dim p = t.GetProperty(name, flags)
-            If p IsNot Nothing Then Return p.GetValue(target)
-            t = t.BaseType
-        End While
-        Throw New MissingMemberException(name)
-    End Function
-
-    Private Shared Sub Pump(ByVal times As Integer)
-        For i As Integer = 1 To times
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-    End Sub
-
     ''' <summary>Answers every window opened over the screen: the check-result window "no, do not re-check", the others closed
     ''' or, with accept, given their default answer (a screen that asks before it closes then closes).</summary>
     Private Shared Function AnswerDialogs(ByVal screen As Form, Optional ByVal accept As Boolean = False, Optional ByVal seen As List(Of String) = Nothing) As Timer
