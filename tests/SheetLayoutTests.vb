@@ -207,7 +207,7 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>
-    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1), 6(4), 14(6), 15 and disaster losses (the guide
+    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1), 6(4), 6(15), 14(6), 15 and disaster losses (the guide
     ''' open on it) closes the guide, and Left and Right on the zip-code cell of menu 51's prefecture payment slip (its common page given
     ''' a return kind and "no due date") show no error.
     ''' </summary>
@@ -217,6 +217,7 @@ Public Class SheetLayoutTests
                                Tuple.Create("frmHtsB02", "shtKabushikimMeisai", "guiTsudukigara", 5, 2),
                                Tuple.Create("frmHtsB14x06", "shtSonEkiChosei", "guiShurui", 0, 2),
                                Tuple.Create("frmHtsB06x04", "shtMeisai", "guiShotokuShurui", 8, 2),
+                               Tuple.Create("frmHtsB06x15", "shtMeisai", "guiShurui", 8, 2),
                                Tuple.Create("frmHtsSaigaiSonshitsu", "shtSaigaiSonshitsuMeisai", "guiShurui", 1, 1)}
             OnReturnInputPage(guideCell.Item1, Sub(page)
                                                    Dim sheet As Object = Member(page, guideCell.Item2)
