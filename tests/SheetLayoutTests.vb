@@ -95,6 +95,32 @@ Public Class SheetLayoutTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Schedule 6(15): the first asset's cost typed shows in the form's format, and with its 75% mark ticked is kept when the
+    ''' page is left, its revised cost worked out (75%, rounded down) and shown so when the page is back; the asset is then
+    ''' taken off again, so that the return closes as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule6x15_TakesAnAssetsCostAndKeepsItWhenLeft()
+        OnReturnInputPage("frmHtsB06x15", Sub(page)
+                                              Dim sheet As Object = Member(page, "shtMeisai")
+                                              sheet(8, 7).Text = "1234567"
+                                              Assert.Equal("1,234,567", CStr(sheet(8, 7).Text))
+                                              sheet(8, 9).Value = True
+                                              Dim tree As Object = CType(page, Control).FindForm().Controls.Find("treBase", True).Single()
+                                              tree.ActiveNode = tree.GetNodeByKey("frmHtsB15")
+                                              Pump(20)
+                                              Dim asset As Object = Member(page, "ShinkokushoInputData").HtsB06x15MeisaiData.M_HtsB06x15Meisai(0)
+                                              Assert.Equal({1234567D, 925925D}, {CDec(asset.ShutokuGaku), CDec(asset.KaiteiShutokuGaku)})
+                                              Assert.True(CBool(asset.KaiteiShutokuGakuKbn))
+                                              tree.ActiveNode = tree.GetNodeByKey("frmHtsB06x15")
+                                              Pump(20)
+                                              Assert.Equal("925,925", CStr(sheet(8, 10).Text))
+                                              sheet(8, 7).Value = Nothing
+                                              sheet(8, 9).Value = Nothing
+                                          End Sub)
+    End Sub
+
     ''' <summary>Clicks a sheet's cell with the left button, as a user does.</summary>
     Private Shared Sub ClickCell(ByVal sheet As Control, ByVal x As Integer, ByVal y As Integer)
         Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
