@@ -170,7 +170,7 @@ Namespace GrapeCity.Win.ElTabelle
                     CancelEdit()
                 Case "StartEdit"
                     BeginEdit(Nothing)
-                Case "NextCell", "MoveNext", "Next", "Tab", "Enter", "MoveToNextCell", "NextCellWithWrap"
+                Case "NextCell", "MoveNext", "Next", "Tab", "Enter", "MoveToNextCell", "NextCellWithWrap", "TabOut"
                     MoveNext(True)
                 Case "PrevCell", "PreviousCell", "MovePrev", "MovePrevious", "Priv", "ShiftTab", "ShiftEnter", "MoveToPreviousCell", "PreviousCellWithWrap"
                     MoveNext(False)
@@ -624,7 +624,7 @@ Namespace GrapeCity.Win.ElTabelle
             Select Case action.ToString()
                 Case "ChangeLastEdit" : CommitEdit()
                 Case "CancelEdit" : CancelEdit()
-                Case "Right", "RightCellOrFirstNextRow", "NextCellBySpreadSheetCompatibility" : MoveNext(True)
+                Case "Right", "RightCellOrFirstNextRow", "NextCellBySpreadSheetCompatibility", "TabOut" : MoveNext(True)
                 Case "LeftCell", "PreviousCellBySpreadSheetCompatibility" : MoveNext(False)
                 Case "Down", "NextRow", "MoveNextRow" : MoveTo(ActiveCol, ActiveRow + 1, MoveStatus.NextCell)
                 Case "Up", "PreviousRow", "MovePreviousRow" : MoveTo(ActiveCol, ActiveRow - 1, MoveStatus.PrevCell)
