@@ -56,9 +56,9 @@ Namespace Pap05.Framework.UI
             RaiseEvent OverWriteCheckedChanged(position)
         End Sub
 
-        Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+        Protected Overrides Function ProcessMoveKey(ByVal keyData As Keys) As Boolean
             If (keyData = Keys.Tab OrElse keyData = (Keys.Tab Or Keys.Shift)) AndAlso Not Controller.IsMoveOnTab AndAlso Not Controller.IsCellMoveOnTab Then Return True
-            Return MyBase.ProcessDialogKey(keyData)
+            Return MyBase.ProcessMoveKey(keyData)
         End Function
 
     End Class

@@ -93,7 +93,7 @@ Namespace Pap05.Framework.UI
             RaiseEvent OverWriteCheckedChanged(position)
         End Sub
 
-        Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+        Protected Overrides Function ProcessMoveKey(ByVal keyData As Keys) As Boolean
             Select Case keyData
                 Case Keys.Enter, Keys.Enter Or Keys.Shift
                     Return MoveByEnter((keyData And Keys.Shift) <> Keys.Shift)
@@ -101,7 +101,7 @@ Namespace Pap05.Framework.UI
                     If Controller.IsCellMoveOnTab Then Return MoveByEnter((keyData And Keys.Shift) <> Keys.Shift)
                     If Not Controller.IsMoveOnTab Then Return True
             End Select
-            Return MyBase.ProcessDialogKey(keyData)
+            Return MyBase.ProcessMoveKey(keyData)
         End Function
 
         ''' <summary>Moves to the next (previous) cell that can be entered; past the last one the focus leaves when IsFocusMoveOnEnter.</summary>

@@ -164,20 +164,28 @@ Namespace GrapeCity.Win.ElTabelle
         ''' <summary>Does what a key of the sheet does: edit commits and cancels, moves to the next or previous cell.</summary>
         Public Sub KeyAction(action As KeyAction)
             Select Case action.ToString()
-                Case "ChangeLastEdit", "EndEdit", "CommitEditing", "StopEdit", "ExitEdit", "EndEditMode", "ExitCellEdit"
+                Case "ChangeLastEdit", "EndEdit", "CommitEditing", "StopEdit", "ExitEdit", "EndEditMode", "ExitCellEdit", "LeaveCell", "ExitCell", "EditMoveFocus"
                     CommitEdit()
                 Case "CancelEdit", "CancelCurrentCell", "CancelMode", "CancelEditing", "Escape", "Cancel"
                     CancelEdit()
                 Case "StartEdit"
                     BeginEdit(Nothing)
-                Case "NextCell", "MoveNext", "Next", "Tab", "Enter", "MoveToNextCell", "NextCellWithWrap", "TabOut"
+                Case "NextCell", "MoveNext", "Next", "Tab", "Enter", "MoveToNextCell", "NextCellWithWrap", "TabOut", "NextCellNoSelect", "ActiveCellNextTab", "EnterAction", "EnterKey"
                     MoveNext(True)
-                Case "PrevCell", "PreviousCell", "MovePrev", "MovePrevious", "Priv", "ShiftTab", "ShiftEnter", "MoveToPreviousCell", "PreviousCellWithWrap"
+                Case "PrevCell", "PreviousCell", "MovePrev", "MovePrevious", "Priv", "ShiftTab", "ShiftEnter", "MoveToPreviousCell", "PreviousCellWithWrap", "PrevCellNoSelect", "ActiveCellPrev", "ShiftEnterAction"
                     MoveNext(False)
                 Case "CellDown", "MoveDown", "Down", "DownCell"
                     MoveTo(ActiveCol, ActiveRow + 1, MoveStatus.NextCell)
                 Case "CellUp", "MoveUp", "Up", "UpCell"
                     MoveTo(ActiveCol, ActiveRow - 1, MoveStatus.PrevCell)
+                Case "NextRow", "NextRowWrap", "VerticalNext", "CellEditEndMoveDown", "CursorMoveDown"
+                    MoveBy(0, 1, MoveStatus.NextCell)
+                Case "PreviousRow", "PreviousRowWrap", "VerticalPrevious", "CursorMoveUp"
+                    MoveBy(0, -1, MoveStatus.PrevCell)
+                Case "Right", "RightCell", "MoveRight", "NextCol", "NextColumnWrap", "TabRight"
+                    MoveBy(1, 0, MoveStatus.NextCell)
+                Case "Left", "LeftCell", "MoveLeft", "PrevCol", "PreviousColumn", "PreviousColumnWrap", "TabLeft"
+                    MoveBy(-1, 0, MoveStatus.PrevCell)
                 Case "FirstRow", "CtrlHome"
                     MoveTo(0, 0, MoveStatus.PrevCell)
                 Case "LastCell", "ControlEnd", "MoveLast"
@@ -622,8 +630,11 @@ Namespace GrapeCity.Win.ElTabelle
 
         Public Sub KeyAction(action As MKeyAction)
             Select Case action.ToString()
-                Case "ChangeLastEdit" : CommitEdit()
-                Case "CancelEdit" : CancelEdit()
+                Case "ChangeLastEdit", "EndEdit", "Enter", "EditMoveFocus", "LeaveCell" : CommitEdit()
+                Case "CancelEdit", "Cancel" : CancelEdit()
+                Case "NextCell", "NextCellWithWrap" : MoveNext(True)
+                Case "PrevCell", "PreviousCellWithWrap" : MoveNext(False)
+                Case "PrevColumn" : MoveBy(-1, 0, MoveStatus.PrevCell)
                 Case "Right", "RightCellOrFirstNextRow", "NextCellBySpreadSheetCompatibility", "TabOut" : MoveNext(True)
                 Case "LeftCell", "PreviousCellBySpreadSheetCompatibility" : MoveNext(False)
                 Case "Down", "NextRow", "MoveNextRow" : MoveTo(ActiveCol, ActiveRow + 1, MoveStatus.NextCell)

@@ -590,7 +590,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         ''' <summary>An arrow key's move: to the nearest cell that way that can be activated (a layout's headings and blanks
         ''' can't); none, the active cell stays.</summary>
-        Private Sub MoveBy(dc As Integer, dr As Integer, status As MoveStatus)
+        Friend Sub MoveBy(dc As Integer, dr As Integer, status As MoveStatus)
             Dim c = ActiveCol + dc, r = ActiveRow + dr
             While c >= 0 AndAlso r >= 0 AndAlso c < ColumnCount AndAlso r < RowCount
                 Dim d = DataAt(c, r, False)
@@ -677,14 +677,23 @@ Namespace GrapeCity.Win.ElTabelle
             Return MyBase.IsInputKey(keyData)
         End Function
 
-        ''' <summary>Enter and Tab (with Shift: backwards) commit the edit and move to the next cell; past the last cell the focus leaves the sheet.</summary>
+        ''' <summary>Enter and Tab (with Shift: backwards) are raised as KeyDown first, as on the library's sheet; a handler that
+        ''' sets Handled keeps the sheet's own move (ProcessMoveKey).</summary>
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             Select Case keyData
                 Case Keys.Enter, Keys.Tab, Keys.Enter Or Keys.Shift, Keys.Tab Or Keys.Shift
-                    If Not CommitEdit() Then Return True
-                    If MoveNext((keyData And Keys.Shift) <> Keys.Shift) Then Return True
+                    Dim e As New KeyEventArgs(keyData)
+                    OnKeyDown(e)
+                    If e.Handled OrElse ProcessMoveKey(keyData) Then Return True
             End Select
             Return MyBase.ProcessDialogKey(keyData)
+        End Function
+
+        ''' <summary>The sheet's own move on Enter and Tab: commit the edit and move to the next cell; past the last cell
+        ''' (False) the focus leaves the sheet.</summary>
+        Protected Overridable Function ProcessMoveKey(keyData As Keys) As Boolean
+            If Not CommitEdit() Then Return True
+            Return MoveNext((keyData And Keys.Shift) <> Keys.Shift)
         End Function
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
