@@ -454,7 +454,8 @@ Namespace GrapeCity.Win.ElTabelle
 
 #Region "Block operations"
 
-        ''' <summary>Empties the cells of the block; the Format-like modes take back the cell types and colours instead of the values.</summary>
+        ''' <summary>Empties the cells of the block; the Format-like modes take back the colours instead of the values. A cell keeps its
+        ''' type: the pages clear a sheet with All and then type into, copy or cast its cells' editors.</summary>
         Friend Sub ClearBlock(left As Integer, top As Integer, right As Integer, bottom As Integer, mode As DataTransferMode)
             For r = top To Math.Min(bottom, RowCount - 1)
                 For c = left To Math.Min(right, ColumnCount - 1)
@@ -462,7 +463,7 @@ Namespace GrapeCity.Win.ElTabelle
                     If d Is Nothing Then Continue For
                     If CopiesValue(mode) Then d.Value = Nothing
                     If CopiesFormat(mode) Then
-                        d.Editor = Nothing : d.BackColor = Color.Empty : d.ForeColor = Color.Empty
+                        d.BackColor = Color.Empty : d.ForeColor = Color.Empty
                     End If
                 Next
             Next
