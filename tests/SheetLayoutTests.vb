@@ -207,7 +207,7 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>
-    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1), 6(4), 14(6), 15 and disaster losses (the guide
+    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1), 6(4), 14(6), 15, disaster losses and the disaster-loss deduction (the guide
     ''' open on it) closes the guide, and Left and Right on the zip-code cell of menu 51's prefecture payment slip (its common page given
     ''' a return kind and "no due date") show no error.
     ''' </summary>
@@ -217,7 +217,8 @@ Public Class SheetLayoutTests
                                Tuple.Create("frmHtsB02", "shtKabushikimMeisai", "guiTsudukigara", 5, 2),
                                Tuple.Create("frmHtsB14x06", "shtSonEkiChosei", "guiShurui", 0, 2),
                                Tuple.Create("frmHtsB06x04", "shtMeisai", "guiShotokuShurui", 8, 2),
-                               Tuple.Create("frmHtsSaigaiSonshitsu", "shtSaigaiSonshitsuMeisai", "guiShurui", 1, 1)}
+                               Tuple.Create("frmHtsSaigaiSonshitsu", "shtSaigaiSonshitsuMeisai", "guiShurui", 1, 1),
+                               Tuple.Create("frmHtsSaigaiSonkin", "shtSaigaiSonkinMeisai", "guiShurui", 8, 0)}
             OnReturnInputPage(guideCell.Item1, Sub(page)
                                                    Dim sheet As Object = Member(page, guideCell.Item2)
                                                    ' A click on the guide cell (the sheets show no headers) opens the guide on it.
@@ -225,6 +226,8 @@ Public Class SheetLayoutTests
                                                    For c = 0 To guideCell.Item4 - 1 : x += CInt(sheet.Columns(c).Width) : Next
                                                    For r = 0 To guideCell.Item5 - 1 : y += CInt(sheet.Rows(r).Height) : Next
                                                    ClickCell(CType(sheet, Control), x, y)
+                                                   ' The disaster-loss deduction page opens it when editing starts (F2).
+                                                   If guideCell.Item1 = "frmHtsSaigaiSonkin" Then PressKey(CType(sheet, Control), Keys.F2)
                                                    Pump(5)
                                                    Assert.Equal(guideCell.Item5, CInt(sheet.ActivePosition.Row))
                                                    Assert.Same(sheet, Member(page, guideCell.Item3).TargetWorkSheet)
