@@ -217,6 +217,7 @@ Public Class SheetLayoutTests
                                Tuple.Create("frmHtsB02", "shtKabushikimMeisai", "guiTsudukigara", 5, 2),
                                Tuple.Create("frmHtsB14x06", "shtSonEkiChosei", "guiShurui", 0, 2),
                                Tuple.Create("frmHtsB06x04", "shtMeisai", "guiShotokuShurui", 8, 2),
+                               Tuple.Create("frmHtsB06x23", "shtMeisai", "guiShurui", 8, 4),
                                Tuple.Create("frmHtsSaigaiSonshitsu", "shtSaigaiSonshitsuMeisai", "guiShurui", 1, 1)}
             OnReturnInputPage(guideCell.Item1, Sub(page)
                                                    Dim sheet As Object = Member(page, guideCell.Item2)
