@@ -233,7 +233,7 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>
-    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1), 6(4), 6(15), 14(6), 15, disaster losses and the disaster-loss deduction (the guide
+    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1), 6(4), 6(15), 6(23), 14(6), 15, disaster losses and the disaster-loss deduction (the guide
     ''' open on it) closes the guide, and Left and Right on the zip-code cell of menu 51's prefecture payment slip (its common page given
     ''' a return kind and "no due date") show no error.
     ''' </summary>
@@ -244,6 +244,7 @@ Public Class SheetLayoutTests
                                Tuple.Create("frmHtsB14x06", "shtSonEkiChosei", "guiShurui", 0, 2),
                                Tuple.Create("frmHtsB06x04", "shtMeisai", "guiShotokuShurui", 8, 2),
                                Tuple.Create("frmHtsB06x15", "shtMeisai", "guiShurui", 8, 2),
+                               Tuple.Create("frmHtsB06x23", "shtMeisai", "guiShurui", 8, 4),
                                Tuple.Create("frmHtsSaigaiSonshitsu", "shtSaigaiSonshitsuMeisai", "guiShurui", 1, 1),
                                Tuple.Create("frmHtsSaigaiSonkin", "shtSaigaiSonkinMeisai", "guiShurui", 8, 0)}
             OnReturnInputPage(guideCell.Item1, Sub(page)
