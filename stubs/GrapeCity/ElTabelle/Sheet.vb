@@ -178,7 +178,7 @@ Namespace GrapeCity.Win.ElTabelle
                     MoveTo(ActiveCol, ActiveRow + 1, MoveStatus.NextCell)
                 Case "CellUp", "MoveUp", "Up", "UpCell"
                     MoveTo(ActiveCol, ActiveRow - 1, MoveStatus.PrevCell)
-                Case "NextRow", "NextRowWrap", "VerticalNext", "CellEditEndMoveDown", "CursorMoveDown"
+                Case "NextRow", "NextRowWrap", "VerticalNext", "CursorMoveDown"
                     MoveBy(0, 1, MoveStatus.NextCell)
                 Case "PreviousRow", "PreviousRowWrap", "VerticalPrevious", "CursorMoveUp"
                     MoveBy(0, -1, MoveStatus.PrevCell)
