@@ -169,6 +169,33 @@ Namespace GrapeCity.Win.ElTabelle.Editors
         End Function
     End Class
 
+    ''' <summary>Date cell: the value is a Date, shown in Format (a date pattern, "yyyy/MM/dd" unless the layout gives
+    ''' another); typed text is a date in that pattern, its eight digits alone ("20240401") or a date as the culture writes it.</summary>
+    <Serializable()>
+    Public Class DateEditor
+        Inherits Editor
+
+        Public Property Format As String = "yyyy/MM/dd"
+
+        Public Overrides Function DisplayText(value As Object) As String
+            If TypeOf value Is Date Then Return CDate(value).ToString(Format, CultureInfo.InvariantCulture)
+            Return MyBase.DisplayText(value)
+        End Function
+
+        Public Overrides Function TryParse(text As String, ByRef value As Object) As Boolean
+            Dim t = text.Trim()
+            If t = "" Then
+                value = Nothing
+                Return True
+            End If
+            Dim d As Date
+            If Not Date.TryParseExact(t, {Format, "yyyyMMdd"}, CultureInfo.InvariantCulture, DateTimeStyles.None, d) AndAlso
+               Not Date.TryParse(t, CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then Return False
+            value = d.Date
+            Return True
+        End Function
+    End Class
+
     ''' <summary>Check box cell: the value is True or False, toggled by Space.</summary>
     <Serializable()>
     Public Class CheckBoxEditor

@@ -24,9 +24,10 @@ Namespace GrapeCity.Win.ElTabelle
     ''' Cell c r  [cell settings]
     ''' </code>
     ''' c and r are an index or a span "a-b", "a-b/step" taking every step-th. Cell settings: [Value=text] [Lock] [NoActivate]
-    ''' [Editor=Text|Number|Mask|CheckBox|Combo|Label] and the editor's own: MaxLength=n, ReadOnly; Number: Format=digits,
+    ''' [Editor=Text|Number|Mask|Date|CheckBox|Combo|Label] and the editor's own: MaxLength=n, ReadOnly; Number: Format=digits,
     ''' DisplayFormat=digits, Min=n, Max=n, Negative=prefix, Zero=text; Mask: Format=text with "_" at each place
-    ''' to type (an empty cell shows it); Combo: Items=value:text|value:text, Editable. Values with blanks go in double quotes.
+    ''' to type (an empty cell shows it); Date: Format=date pattern (yyyy/MM/dd unless given), the value a Date;
+    ''' Combo: Items=value:text|value:text, Editable. Values with blanks go in double quotes.
     ''' A column's editor is also the one of the rows a page adds. Every cell a statement names gets an editor of its own; a statement that names an editor sets the cell anew (open to
     ''' typing unless it says Lock or NoActivate), so a layout may first lock a block and then open its input cells.
     ''' </summary>
@@ -186,6 +187,10 @@ Namespace GrapeCity.Win.ElTabelle
                     Dim me1 As New Editors.MaskEditor()
                     If s.ContainsKey("format") Then me1.Format = s("format")
                     e = me1
+                Case "date"
+                    Dim de As New Editors.DateEditor()
+                    If s.ContainsKey("format") Then de.Format = s("format")
+                    e = de
                 Case "checkbox"
                     e = New Editors.CheckBoxEditor()
                 Case "combo"
