@@ -519,13 +519,13 @@ Partial Public Class frmHtsB16x04
         Try
 
 
+            ' Read before the NextCell key action: every target cell below is the guide's column (its
+            ' code cell) or the name cell right of it, whatever cell the key action moves to.
+            Dim ps As GrapeCity.Win.ElTabelle.Position = shtGenkaShokyaku.ActivePosition
+
             '現在シートがフォーカスを持っていればフォーカスを渡さない(Enteredセルが動かないため)
             '手動でキーアクション処理を行い疑似的にフォーカス移動を行う
             shtGenkaShokyaku.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.NextCell)
-
-            ' Read after the NextCell key action, so every target cell below is an offset from the
-            ' cell the cursor moved to, not from the cell the guide was opened on.
-            Dim ps As GrapeCity.Win.ElTabelle.Position = shtGenkaShokyaku.ActivePosition
 
             'ガイドクローズ情報を取得する
             Dim GuideResult As HtsGuideObserver.GuideResult = Me.guiShuruiObserver.GetGuideCloseInfo(SelectData, IsOKClose)
@@ -592,11 +592,11 @@ Partial Public Class frmHtsB16x04
                                      ByVal IsOKClose As Boolean) Handles guiKouzou.GuideClose
         Try
 
+            Dim ps As GrapeCity.Win.ElTabelle.Position = shtGenkaShokyaku.ActivePosition
+
             '現在シートがフォーカスを持っていればフォーカスを渡さない(Enteredセルが動かないため)
             '手動でキーアクション処理を行い疑似的にフォーカス移動を行う
             shtGenkaShokyaku.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.NextCell)
-
-            Dim ps As GrapeCity.Win.ElTabelle.Position = shtGenkaShokyaku.ActivePosition
 
 
             'ガイドクローズ情報を取得する
