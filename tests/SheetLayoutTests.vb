@@ -95,6 +95,90 @@ Public Class SheetLayoutTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Schedule 16(4): a lease asset typed in the first block (its kind's name, an old lease's kind, the contract date, the
+    ''' fiscal year and an amount) shows its dates and amount in their format, keeps the name when Escape closes the kind's guide
+    ''' on the cell beside it, is saved when the return input closes and shows again when the page is reopened.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule16x4_TakesALeaseAssetWithItsDatesAndSavesIt()
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04MeisaiDac()
+        Dim totalsDac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04Dac()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim before As DataSet = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
+        Dim totalsBefore As DataSet = totalsDac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
+        Try
+            OnReturnInputPage("frmHtsB16x04", Sub(page)
+                                                  Dim sheet As Object = Member(page, "shtGenkaShokyaku")
+                                                  sheet(1, 4).Text = "複合機"
+                                                  Dim y = CInt(sheet.Rows(4).Height) \ 2
+                                                  For r = 0 To 3 : y += CInt(sheet.Rows(r).Height) : Next
+                                                  ClickCell(CType(sheet, Control), CInt(sheet.Columns(0).Width) \ 2, y)
+                                                  PressKey(CType(sheet, Control), Keys.Escape)
+                                                  Assert.Equal("複合機", CStr(sheet(1, 4).Text))
+                                                  sheet(0, 3).Text = "1"
+                                                  sheet(0, 7).Text = "20240401"
+                                                  sheet(0, 15).Text = "2024/04/01"
+                                                  sheet(0, 16).Text = "2025/03/31"
+                                                  sheet(0, 17).Text = "1200000"
+                                                  Assert.Equal("2024/04/01", CStr(sheet(0, 7).Text))
+                                                  Assert.Equal("1,200,000", CStr(sheet(0, 17).Text))
+                                              End Sub)
+            Dim saved As DataRow = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("複合機", CStr(saved("ShisanShurui")))
+            Assert.Equal(#4/1/2024#, CDate(saved("KeiyakuDate")))
+            Assert.Equal(#4/1/2024#, CDate(saved("KyuLeaseJigyoNendoFrom")))
+            Assert.Equal(#3/31/2025#, CDate(saved("KyuLeaseJigyoNendoTo")))
+            Assert.Equal(1200000D, CDec(saved("KyuLeaseShutokuGakuSoto")))
+            OnReturnInputPage("frmHtsB16x04", Sub(page)
+                                                  Dim sheet As Object = Member(page, "shtGenkaShokyaku")
+                                                  Assert.Equal("2025/03/31", CStr(sheet(0, 16).Text))
+                                                  Assert.Equal("1,200,000", CStr(sheet(0, 17).Text))
+                                              End Sub)
+        Finally
+            dac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            dac.InsertInfo(before, UserID:="user01")
+            totalsDac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            totalsDac.InsertInfo(totalsBefore, UserID:="user01")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Schedule 16(4): an old lease's fiscal year that ends before it starts keeps the user on the page, on the year's end,
+    ''' with the date message, when another page is chosen in the tree.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule16x4_KeepsTheUserOnAFiscalYearEndingBeforeItStarts()
+        Dim screen As New frmHtsShinkokushoInput()
+        Dim messages As New List(Of String)
+        Dim watcher As Timer = AnswerDialogs(screen, False, messages)
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            tree.ActiveNode = tree.GetNodeByKey("frmHtsB16x04")
+            Pump(20)
+            Dim sheet As Object = Member(screen.CurrentPage, "shtGenkaShokyaku")
+            sheet(0, 3).Text = "1"
+            sheet(0, 15).Text = "2025/04/01"
+            sheet(0, 16).Text = "2024/03/31"
+            tree.ActiveNode = tree.GetNodeByKey("frmHtsB16x02")
+            Pump(20)
+            Assert.Equal("frmHtsB16x04", screen.CurrentPage.GetType().Name)
+            Assert.Equal(New GrapeCity.Win.ElTabelle.Position(0, 16), sheet.ActivePosition)
+            Assert.NotEmpty(messages)
+            sheet(0, 3).Value = Nothing
+            sheet(0, 15).Value = Nothing
+            sheet(0, 16).Value = Nothing
+            screen.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
+        End Try
+    End Sub
+
     ''' <summary>Clicks a sheet's cell with the left button, as a user does.</summary>
     Private Shared Sub ClickCell(ByVal sheet As Control, ByVal x As Integer, ByVal y As Integer)
         Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -207,7 +291,7 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>
-    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1), 6(4), 14(6), 15 and disaster losses (the guide
+    ''' The cells whose editor the pages' key handling reads: Escape on the guide cell of schedules 2, 4, 5(1), 6(4), 14(6), 15, 16(4) and disaster losses (the guide
     ''' open on it) closes the guide, and Left and Right on the zip-code cell of menu 51's prefecture payment slip (its common page given
     ''' a return kind and "no due date") show no error.
     ''' </summary>
@@ -216,6 +300,7 @@ Public Class SheetLayoutTests
         For Each guideCell In {Tuple.Create("frmHtsB04", "shtKasan", "KasanItemGuide", 0, 1), Tuple.Create("frmHtsB05x01", "shtRiekiTsumitateKeisanMeisaisho", "guiKubun", 0, 1), Tuple.Create("frmHtsB15", "shtKosaihiMeisai", "guiKamoku", 0, 1),
                                Tuple.Create("frmHtsB02", "shtKabushikimMeisai", "guiTsudukigara", 5, 2),
                                Tuple.Create("frmHtsB14x06", "shtSonEkiChosei", "guiShurui", 0, 2),
+                               Tuple.Create("frmHtsB16x04", "shtGenkaShokyaku", "guiShurui", 0, 4),
                                Tuple.Create("frmHtsB06x04", "shtMeisai", "guiShotokuShurui", 8, 2),
                                Tuple.Create("frmHtsSaigaiSonshitsu", "shtSaigaiSonshitsuMeisai", "guiShurui", 1, 1)}
             OnReturnInputPage(guideCell.Item1, Sub(page)
