@@ -126,7 +126,7 @@ Namespace Pap05.Framework.UI
                     Return True
                 End If
             Loop While Not Me(col, row).CanActivate OrElse Me.Columns(col).Hidden
-            Me.ActivePosition = New Position(col, row)
+            MoveToCell(col, row, forward)
             Return True
         End Function
 

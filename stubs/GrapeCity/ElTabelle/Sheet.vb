@@ -182,10 +182,13 @@ Namespace GrapeCity.Win.ElTabelle
                     MoveBy(0, 1, MoveStatus.NextCell)
                 Case "PreviousRow", "PreviousRowWrap", "VerticalPrevious", "CursorMoveUp"
                     MoveBy(0, -1, MoveStatus.PrevCell)
-                Case "Right", "RightCell", "MoveRight", "NextCol", "NextColumnWrap", "TabRight"
+                Case "Right", "RightCell", "NextCol", "NextColumnWrap", "TabRight"
                     MoveBy(1, 0, MoveStatus.NextCell)
-                Case "Left", "LeftCell", "MoveLeft", "PrevCol", "PreviousColumn", "PreviousColumnWrap", "TabLeft"
+                Case "Left", "LeftCell", "PrevCol", "PreviousColumn", "PreviousColumnWrap", "TabLeft"
                     MoveBy(-1, 0, MoveStatus.PrevCell)
+                Case "MoveRight", "MoveLeft"
+                    ' Enter's own move and back (16(4) takes them on Enter and Shift+Enter, and on Down and Up in a mask cell).
+                    ProcessMoveKey(If(action.ToString() = "MoveRight", Keys.Enter, Keys.Enter Or Keys.Shift))
                 Case "FirstRow", "CtrlHome"
                     MoveTo(0, 0, MoveStatus.PrevCell)
                 Case "LastCell", "ControlEnd", "MoveLast"

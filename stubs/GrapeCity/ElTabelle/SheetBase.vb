@@ -697,6 +697,11 @@ Namespace GrapeCity.Win.ElTabelle
             Return MoveNext((keyData And Keys.Shift) <> Keys.Shift)
         End Function
 
+        ''' <summary>A key's move to (col, row): LeaveCell (which may keep the active cell) and EnteredCell are raised.</summary>
+        Protected Function MoveToCell(col As Integer, row As Integer, forward As Boolean) As Boolean
+            Return MoveTo(col, row, If(forward, MoveStatus.NextCell, MoveStatus.PrevCell))
+        End Function
+
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If e.Handled Then Return
