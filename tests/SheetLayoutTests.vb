@@ -170,6 +170,40 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>
+    ''' Schedule 16(4): Enter follows the page's own moves, down the asset's block: after the lease's kind (0, a lease of before
+    ''' 2008) it opens the old lease's amounts, and after the first of them it works out the totals beside the sheet.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule16x4_EnterMovesDownTheBlockAndWorksOutTheTotals()
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04MeisaiDac()
+        Dim totalsDac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04Dac()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim before As DataSet = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
+        Dim totalsBefore As DataSet = totalsDac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
+        Try
+            OnReturnInputPage("frmHtsB16x04", Sub(page)
+                                                  Dim sheet As Object = Member(page, "shtGenkaShokyaku")
+                                                  For Each item In {Tuple.Create(3, "0", 4), Tuple.Create(9, "1500000", 10)}
+                                                      Dim y = CInt(sheet.Rows(item.Item1).Height) \ 2
+                                                      For r = 0 To item.Item1 - 1 : y += CInt(sheet.Rows(r).Height) : Next
+                                                      ClickCell(CType(sheet, Control), CInt(sheet.Columns(0).Width) \ 2, y)
+                                                      ' Typed as a user types: the first key opens the cell's edit box, the others go into it.
+                                                      GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {New KeyPressEventArgs(item.Item2(0))})
+                                                      CType(sheet, Control).Controls.OfType(Of TextBox)().Single(Function(box) box.Visible).Text = item.Item2
+                                                      PressKey(CType(sheet, Control), Keys.Enter)
+                                                      Assert.Equal(New GrapeCity.Win.ElTabelle.Position(0, item.Item3), sheet.ActivePosition)
+                                                  Next
+                                                  Assert.Equal("1,500,000", CStr(Member(page, "shtGenkaShokyakuGokei")(0, 9).Text))
+                                              End Sub)
+        Finally
+            dac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            dac.InsertInfo(before, UserID:="user01")
+            totalsDac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            totalsDac.InsertInfo(totalsBefore, UserID:="user01")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Schedule 16(4): an old lease's fiscal year that ends before it starts keeps the user on the page, on the year's end,
     ''' with the date message, when another page is chosen in the tree.
     ''' </summary>
@@ -309,10 +343,13 @@ Public Class SheetLayoutTests
         End Try
     End Sub
 
-    ''' <summary>Presses a key on a sheet, as the keyboard does when the sheet has the focus.</summary>
+    ''' <summary>Presses a key on a sheet, as the keyboard does when the sheet has the focus (Enter and Tab come as dialog keys).</summary>
     Private Shared Sub PressKey(ByVal sheet As Control, ByVal key As Keys)
-        Dim onKeyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        onKeyDown.Invoke(sheet, {New KeyEventArgs(key)})
+        If key = Keys.Enter OrElse key = Keys.Tab Then
+            GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {key})
+        Else
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {New KeyEventArgs(key)})
+        End If
         Pump(2)
     End Sub
 
