@@ -129,17 +129,12 @@ Public Class SheetLayoutTests
     <Fact>
     Public Sub Schedule16x4_TakesALeaseAssetWithItsDatesAndSavesIt()
         Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04MeisaiDac()
-        Dim totalsDac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04Dac()
         Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
-        Dim before As DataSet = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
-        Dim totalsBefore As DataSet = totalsDac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
-        Try
+        KeepingLeaseTables(Sub()
             OnReturnInputPage("frmHtsB16x04", Sub(page)
                                                   Dim sheet As Object = Member(page, "shtGenkaShokyaku")
                                                   sheet(1, 4).Text = "複合機"
-                                                  Dim y = CInt(sheet.Rows(4).Height) \ 2
-                                                  For r = 0 To 3 : y += CInt(sheet.Rows(r).Height) : Next
-                                                  ClickCell(CType(sheet, Control), CInt(sheet.Columns(0).Width) \ 2, y)
+                                                  ClickCellAt(sheet, 0, 4)
                                                   PressKey(CType(sheet, Control), Keys.Escape)
                                                   Assert.Equal("複合機", CStr(sheet(1, 4).Text))
                                                   sheet(0, 3).Text = "1"
@@ -161,12 +156,7 @@ Public Class SheetLayoutTests
                                                   Assert.Equal("2025/03/31", CStr(sheet(0, 16).Text))
                                                   Assert.Equal("1,200,000", CStr(sheet(0, 17).Text))
                                               End Sub)
-        Finally
-            dac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
-            dac.InsertInfo(before, UserID:="user01")
-            totalsDac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
-            totalsDac.InsertInfo(totalsBefore, UserID:="user01")
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -175,18 +165,11 @@ Public Class SheetLayoutTests
     ''' </summary>
     <Fact>
     Public Sub Schedule16x4_EnterMovesDownTheBlockAndWorksOutTheTotals()
-        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04MeisaiDac()
-        Dim totalsDac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04Dac()
-        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
-        Dim before As DataSet = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
-        Dim totalsBefore As DataSet = totalsDac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
-        Try
+        KeepingLeaseTables(Sub()
             OnReturnInputPage("frmHtsB16x04", Sub(page)
                                                   Dim sheet As Object = Member(page, "shtGenkaShokyaku")
                                                   For Each item In {Tuple.Create(3, "0", 4), Tuple.Create(9, "1500000", 10)}
-                                                      Dim y = CInt(sheet.Rows(item.Item1).Height) \ 2
-                                                      For r = 0 To item.Item1 - 1 : y += CInt(sheet.Rows(r).Height) : Next
-                                                      ClickCell(CType(sheet, Control), CInt(sheet.Columns(0).Width) \ 2, y)
+                                                      ClickCellAt(sheet, 0, item.Item1)
                                                       ' Typed as a user types: the first key opens the cell's edit box, the others go into it.
                                                       GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {New KeyPressEventArgs(item.Item2(0))})
                                                       CType(sheet, Control).Controls.OfType(Of TextBox)().Single(Function(box) box.Visible).Text = item.Item2
@@ -195,6 +178,18 @@ Public Class SheetLayoutTests
                                                   Next
                                                   Assert.Equal("1,500,000", CStr(Member(page, "shtGenkaShokyakuGokei")(0, 9).Text))
                                               End Sub)
+        End Sub)
+    End Sub
+
+    ''' <summary>Runs work, then puts schedule 16(4)'s two tables of the sample client back as they were.</summary>
+    Private Shared Sub KeepingLeaseTables(ByVal work As Action)
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04MeisaiDac()
+        Dim totalsDac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04Dac()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim before As DataSet = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
+        Dim totalsBefore As DataSet = totalsDac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
+        Try
+            work()
         Finally
             dac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
             dac.InsertInfo(before, UserID:="user01")
@@ -244,6 +239,14 @@ Public Class SheetLayoutTests
         Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         onMouseDown.Invoke(sheet, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
         Pump(2)
+    End Sub
+
+    ''' <summary>Clicks the middle of a sheet's cell (the sheets show no headers, none scrolled).</summary>
+    Private Shared Sub ClickCellAt(ByVal sheet As Object, ByVal column As Integer, ByVal row As Integer)
+        Dim x = CInt(sheet.Columns(column).Width) \ 2, y = CInt(sheet.Rows(row).Height) \ 2
+        For c = 0 To column - 1 : x += CInt(sheet.Columns(c).Width) : Next
+        For r = 0 To row - 1 : y += CInt(sheet.Rows(r).Height) : Next
+        ClickCell(CType(sheet, Control), x, y)
     End Sub
 
     ''' <summary>
@@ -372,10 +375,7 @@ Public Class SheetLayoutTests
             OnReturnInputPage(guideCell.Item1, Sub(page)
                                                    Dim sheet As Object = Member(page, guideCell.Item2)
                                                    ' A click on the guide cell (the sheets show no headers) opens the guide on it.
-                                                   Dim x = CInt(sheet.Columns(guideCell.Item4).Width) \ 2, y = CInt(sheet.Rows(guideCell.Item5).Height) \ 2
-                                                   For c = 0 To guideCell.Item4 - 1 : x += CInt(sheet.Columns(c).Width) : Next
-                                                   For r = 0 To guideCell.Item5 - 1 : y += CInt(sheet.Rows(r).Height) : Next
-                                                   ClickCell(CType(sheet, Control), x, y)
+                                                   ClickCellAt(sheet, guideCell.Item4, guideCell.Item5)
                                                    ' The disaster-loss deduction page opens it when editing starts (F2).
                                                    If guideCell.Item1 = "frmHtsSaigaiSonkin" Then PressKey(CType(sheet, Control), Keys.F2)
                                                    Pump(5)
