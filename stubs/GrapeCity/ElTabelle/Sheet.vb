@@ -139,12 +139,8 @@ Namespace GrapeCity.Win.ElTabelle
                 Next
                 For Each kv In value.Columns
                     If kv.Key >= MaxColumns Then Continue For
-                    Dim col = Columns(kv.Key)
-                    If kv.Value.Width >= 0 Then col.Width = kv.Value.Width
-                    col.Hidden = kv.Value.Hidden : col.Lock = kv.Value.Lock
-                    If kv.Value.Editor IsNot Nothing Then col.Editor = kv.Value.Editor.CopyOf()
-                    If kv.Value.Caption IsNot Nothing Then col.Caption = kv.Value.Caption
-                    If kv.Value.AlignHorizontal IsNot Nothing Then col.AlignHorizontal = CType([Enum].Parse(GetType(AlignHorizontal), kv.Value.AlignHorizontal, True), AlignHorizontal)
+                    kv.Value.ApplyTo(Columns(kv.Key))
+                    If kv.Value.Editor IsNot Nothing Then Columns(kv.Key).Editor = kv.Value.Editor.CopyOf()
                 Next
                 For Each kv In value.RowHeights
                     If kv.Key < MaxRows Then Rows(kv.Key).Height = kv.Value
@@ -500,11 +496,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Template = _template
                 For Each kv In value.Columns
                     If kv.Key >= MaxColumns Then Continue For
-                    Dim col = ColumnAt(kv.Key)
-                    If kv.Value.Width >= 0 Then col.Width = kv.Value.Width
-                    col.Hidden = kv.Value.Hidden : col.Lock = kv.Value.Lock
-                    If kv.Value.Caption IsNot Nothing Then col.Caption = kv.Value.Caption
-                    If kv.Value.AlignHorizontal IsNot Nothing Then col.AlignHorizontal = CType([Enum].Parse(GetType(AlignHorizontal), kv.Value.AlignHorizontal, True), AlignHorizontal)
+                    kv.Value.ApplyTo(ColumnAt(kv.Key))
                 Next
             End Set
         End Property

@@ -714,16 +714,20 @@ Namespace GrapeCity.Win.ElTabelle
                 Case Keys.Delete
                     If CanEdit(ActiveCol, ActiveRow) Then SetValue(ActiveCol, ActiveRow, Nothing, True)
                 Case Keys.Space
-                    If TypeOf EffectiveEditor(ActiveCol, ActiveRow) Is Editors.CheckBoxEditor AndAlso CanEdit(ActiveCol, ActiveRow) Then
-                        Dim v = DataAt(ActiveCol, ActiveRow, False)?.Value
-                        SetValue(ActiveCol, ActiveRow, Not (v IsNot Nothing AndAlso CBool(v)), True)
-                        e.SuppressKeyPress = True
-                    End If
+                    If ToggleCheckBox(ActiveCol, ActiveRow) Then e.SuppressKeyPress = True
                 Case Else
                     Return
             End Select
             e.Handled = True
         End Sub
+
+        ''' <summary>Ticks a check box cell that can be edited, or takes its tick off; False when the cell is no such cell.</summary>
+        Private Function ToggleCheckBox(c As Integer, r As Integer) As Boolean
+            If Not (TypeOf EffectiveEditor(c, r) Is Editors.CheckBoxEditor AndAlso CanEdit(c, r)) Then Return False
+            Dim v = DataAt(c, r, False)?.Value
+            SetValue(c, r, Not (v IsNot Nothing AndAlso CBool(v)), True)
+            Return True
+        End Function
 
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
@@ -740,10 +744,7 @@ Namespace GrapeCity.Win.ElTabelle
             If HitTest(e.Location, c, r) Then
                 If MoveTo(c, r, MoveStatus.MouseClick) Then
                     ' A click on a check box ticks it or takes the tick off, as Space does.
-                    If TypeOf EffectiveEditor(c, r) Is Editors.CheckBoxEditor AndAlso CanEdit(c, r) Then
-                        Dim v = DataAt(c, r, False)?.Value
-                        SetValue(c, r, Not (v IsNot Nothing AndAlso CBool(v)), True)
-                    End If
+                    ToggleCheckBox(c, r)
                     OnCellClicked(c, r, False)
                 End If
             End If

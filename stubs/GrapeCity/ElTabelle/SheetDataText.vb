@@ -12,6 +12,14 @@ Namespace GrapeCity.Win.ElTabelle
         Public Caption As String
         Public AlignHorizontal As String
         Public Editor As Editors.Editor
+
+        ''' <summary>Gives a sheet's column this layout's width, hidden, lock, caption and alignment.</summary>
+        Friend Sub ApplyTo(col As Column)
+            If Width >= 0 Then col.Width = Width
+            col.Hidden = Hidden : col.Lock = Lock
+            If Caption IsNot Nothing Then col.Caption = Caption
+            If AlignHorizontal IsNot Nothing Then col.AlignHorizontal = CType([Enum].Parse(GetType(AlignHorizontal), AlignHorizontal, True), AlignHorizontal)
+        End Sub
     End Class
 
     ''' <summary>
