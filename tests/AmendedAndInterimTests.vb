@@ -14,11 +14,6 @@ Imports Jalnorex.Pap05.Hts.UI2025
 <Collection("Database")>
 Public Class AmendedAndInterimTests
 
-    Private Shared Function MessageText(ByVal window As Form) As String
-        Dim text As Reflection.FieldInfo = window.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Return If(text Is Nothing, window.Text, CStr(text.GetValue(window)))
-    End Function
-
     ''' <summary>
     ''' Every 200 ms: the job's screen, once open, gets its F10; a message window over it is noted and answered Yes
     ''' (a question) or closed; one over the menu before the job's screen opens (the menu's notices) is closed. A job screen

@@ -19,8 +19,7 @@ Public Class EntryScreenTests
         Dim watcher As New Timer With {.Interval = 200}
         AddHandler watcher.Tick, Sub()
                                       For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
-                                          Dim text As Reflection.FieldInfo = other.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                          Dim message As String = If(text Is Nothing, other.Text, CStr(text.GetValue(other)))
+                                          Dim message As String = MessageText(other)
                                           messages.Add(message)
                                           Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
                                           If no.Length > 0 Then

@@ -84,8 +84,7 @@ Public Class ReturnInputTests
         Dim current As String = ""
         Dim errors As New List(Of String)
         Dim watcher As Timer = AnswerDialogs(screen, Sub(other)
-                                                        Dim text As Reflection.FieldInfo = other.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                                        Dim message As String = If(text Is Nothing, other.Text, CStr(text.GetValue(other)))
+                                                        Dim message As String = MessageText(other)
                                                         If message.Contains("InnerException") Then errors.Add(current & ": " & message)
                                                     End Sub)
         Dim shown As New List(Of String)

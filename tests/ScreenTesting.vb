@@ -17,6 +17,12 @@ Friend Module ScreenTesting
         Throw New MissingMemberException(name)
     End Function
 
+    ''' <summary>The text of a message box the program shows; of another window, its title.</summary>
+    Friend Function MessageText(ByVal window As Form) As String
+        Dim text As Reflection.FieldInfo = window.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(text Is Nothing, window.Text, CStr(text.GetValue(window)))
+    End Function
+
     ''' <summary>Lets the screens handle their messages for about times x 10 ms.</summary>
     Friend Sub Pump(ByVal times As Integer)
         For i As Integer = 1 To times

@@ -14,10 +14,7 @@ Public Class SheetLayoutTests
         Dim watcher As New Timer With {.Interval = 200}
         AddHandler watcher.Tick, Sub()
                                       For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
-                                          If seen IsNot Nothing Then
-                                              Dim text As Reflection.FieldInfo = other.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                              seen.Add(If(text Is Nothing, other.Text, CStr(text.GetValue(other))))
-                                          End If
+                                          If seen IsNot Nothing Then seen.Add(MessageText(other))
                                           Dim no As Control() = other.Controls.Find("btnTotalChkCancel", True)
                                           If no.Length > 0 Then
                                               CType(no(0), IButtonControl).PerformClick()
