@@ -180,6 +180,8 @@ Namespace GrapeCity.Win.ElTabelle
     <TypeConverter(GetType(TemplateDataConverter))>
     Public Class TemplateData
         Inherits Template
+        Friend ColumnHeadersVisible As Boolean
+        Friend RowHeadersVisible As Boolean
     End Class
 
     <Serializable()>

@@ -498,6 +498,8 @@ Namespace GrapeCity.Win.ElTabelle
                     If kv.Key >= MaxColumns Then Continue For
                     kv.Value.ApplyTo(ColumnAt(kv.Key))
                 Next
+                If value.ColumnHeadersVisible Then ColumnHeaders.Visible = True
+                If value.RowHeadersVisible Then RowHeaders.Visible = True
             End Set
         End Property
 

@@ -165,9 +165,10 @@ Namespace GrapeCity.Win.ElTabelle
             If lockCell AndAlso s.ContainsKey("lock") Then cd.Lock = True
         End Sub
 
-        ''' <summary>The layout of one record of a multi-row sheet: Size gives its columns and rows, cells their types.</summary>
+        ''' <summary>The layout of one record of a multi-row sheet: Size gives its columns and rows, cells their types, Headers its header bands.</summary>
         Friend Shared Function ToTemplate(d As SheetData) As TemplateData
-            Dim t As New TemplateData With {.MaxColumns = d.MaxColumns, .MaxRows = Math.Max(1, d.MaxRows)}
+            Dim t As New TemplateData With {.MaxColumns = d.MaxColumns, .MaxRows = Math.Max(1, d.MaxRows),
+                                            .ColumnHeadersVisible = d.ColumnHeadersVisible, .RowHeadersVisible = d.RowHeadersVisible}
             For Each kv In d.Cells
                 If kv.Value.Editor IsNot Nothing Then t.SetEditor(kv.Key, kv.Value.Editor)
             Next
