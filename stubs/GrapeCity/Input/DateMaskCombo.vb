@@ -281,6 +281,18 @@ Namespace GrapeCity.Win.Input
             End Set
         End Property
 
+        ''' <summary>The text shown; empty text clears the selection, as the combo does (menu 03 blanks the prefecture of an
+        ''' office without one so; the list box kept the item picked before).</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(v As String)
+                If String.IsNullOrEmpty(v) Then SelectedIndex = -1
+                MyBase.Text = v
+            End Set
+        End Property
+
         ''' <summary>Index of the first item whose value is exactly the string: the screens look their stored codes up ("0", "1").</summary>
         Public Overloads Function FindStringExact(s As String) As Integer
             Return FindStringExact(s, -1, TargetMember.Value)
