@@ -25,10 +25,11 @@ VALUES ('0001', 'Hts', 2025, '37.1.0', 'user01', '2025-04-01');
 -- menu finds nothing to convert (and has no conversion or rate-update notice left to show); a fiscal year
 -- of 12 months; an ordinary company (HojinKbn '0') filing its final return (ShinkokuKbn '0'),
 -- on the ordinary business form (JigyoYoshikiKbn '0', as the 2022 conversion sets it), no electricity or gas supply;
+-- a non-manufacturing business (Gyoshukbn 1, menu 01's 非製造業, as the return input's default row sets it);
 -- business tax apportioned by employees (TekiyoJigyoBunkatsuKijunKbn '0', as the return input's default row sets it)
 -- and external-standard taxation judged automatically (GaikeiKazeiAutoKbn '1', as the 2025 conversion sets it)
-INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, HiChushoHojinKbn, SeisanHojinKbn, JigyoNendoTsukiRoundUp, ConvertFlg, ConvertFlg2, DateIkoUmuKbn, AutoCreateZeiritsuHenkoFlg, GyoseikuErrorFlg, JigyoYoshikiKbn, DenkiKyokyuGyoKbn, TekiyoJigyoBunkatsuKijunKbn, GaikeiKazeiAutoKbn, GaikeiKazeiKbn, ZenkiGaikeiKazeiKbn, UpdateVersion, LastUpdateUserID, LastUpdateTime)
-VALUES ('0001', 1, '0', '0', '0', '0', 12, 0, 1, 0, 1, 0, '0', 0, '0', '1', 0, 0, '20250901', 'user01', '2025-04-01');
+INSERT INTO M_HtsBasicInfo2025 (JimushoID, NaibuID, HojinKbn, ShinkokuKbn, HiChushoHojinKbn, SeisanHojinKbn, JigyoNendoTsukiRoundUp, ConvertFlg, ConvertFlg2, DateIkoUmuKbn, AutoCreateZeiritsuHenkoFlg, GyoseikuErrorFlg, JigyoYoshikiKbn, DenkiKyokyuGyoKbn, Gyoshukbn, TekiyoJigyoBunkatsuKijunKbn, GaikeiKazeiAutoKbn, GaikeiKazeiKbn, ZenkiGaikeiKazeiKbn, UpdateVersion, LastUpdateUserID, LastUpdateTime)
+VALUES ('0001', 1, '0', '0', '0', '0', 12, 0, 1, 0, 1, 0, '0', 0, 1, '0', '1', 0, 0, '20250901', 'user01', '2025-04-01');
 
 -- The local-tax forms take their tax bases from the corporate-tax return (HojinKojinRendoKbn 1, menu 01's page 帳表別設定)
 INSERT INTO M_HtsBeppyoRelation2025 (JimushoID, NaibuID, HojinKojinRendoKbn, TreePageOrderKbn, ShotokuCalcStyleKbn, LastUpdateUserID, LastUpdateTime)
