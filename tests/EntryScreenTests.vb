@@ -60,9 +60,10 @@ Public Class EntryScreenTests
 
     ''' <summary>
     ''' Menu 03 (frmHtsJigyoshoInfoEntry) opens without a message (its designer's list settings raise no change events
-    ''' before the screen has loaded); a second office typed into the free row, its municipality picked from the list the
-    ''' prefecture fills (千代田区), is taken by the confirm button (the editors move on to the next, empty record), and
-    ''' closing saves it, once, with that municipality's code.
+    ''' before the screen has loaded); its free row shows no prefecture (the office before it is in 東京都) and its sheet
+    ''' hides the office's key (cells 6 to 8); a second office typed into the free row, its prefecture picked and its
+    ''' municipality picked from the list the prefecture fills (千代田区), is taken by the confirm button (the editors move
+    ''' on to the next, empty record), and closing saves it, once, with that municipality's code.
     ''' The office is then deleted again through the screen (F8) and the screen closed, as the sample client had it.
     ''' </summary>
     <Fact>
@@ -72,6 +73,7 @@ Public Class EntryScreenTests
         Dim watcher As Timer = AnswerDialogs(Nothing, messages)
         Dim screen As frmHtsJigyoshoInfoEntry = Nothing
         Dim opened As New List(Of String)
+        Dim freePrefecture As String = Nothing, keyWidth As Integer = -1
         ' The return as it was: each close recalculates it for the changed offices and saves it (form 6's rates left empty,
         ' which the tests after this one read), so it is put back through the program's own save once the office is gone.
         Dim returnGW As New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsTyukankakuteiikoBusinessLogicGW()
@@ -83,7 +85,11 @@ Public Class EntryScreenTests
             Pump(20)
             opened.AddRange(messages)
             PickOfficeRow(screen, 1)
+            Dim prefecture As Control = CType(Member(screen, "cboTodoufuken"), Control)
+            freePrefecture = prefecture.Text
+            keyWidth = Enumerable.Range(6, 3).Sum(Function(c) CInt(Member(screen, "shtJigyoshoInfo").GetColumnWidth(c)))
             CType(Member(screen, "txtJigyoshoName"), Control).Text = "第二営業所"
+            prefecture.Text = "東京都"
             Dim municipality As JalnorexComboEditor = CType(Member(screen, "cboShichoson"), JalnorexComboEditor)
             municipality.SelectedIndex = municipality.FindStringExact("千代田区", -1, GrapeCity.Win.Input.TargetMember.ValueMember)
             CType(Member(screen, "txtAddress"), Control).Text = "見本町三丁目3番3号"
@@ -102,6 +108,8 @@ Public Class EntryScreenTests
         End Try
 
         Assert.Empty(opened)
+        Assert.Equal("", freePrefecture)
+        Assert.Equal(0, keyWidth)
         Assert.True(screen.IsDisposed)
         Assert.DoesNotContain(messages, Function(m) m.Contains("エラー") OrElse m.Contains("Exception"))
         Dim saved As DataTable = Query("SELECT Shichoson, ShichosonCode, Shurui FROM M_HtsJigyoshoInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND JigyoshoName = @Name",
