@@ -271,6 +271,7 @@ Namespace GrapeCity.Win.ElTabelle
         Private ReadOnly vScroll As New VScrollBar() With {.Visible = False}
         Private _redraw As Boolean = True
         Private editingCell As Editors.Editor
+        Private leavingCell As Boolean
 
         Friend ActiveCol As Integer
         Friend ActiveRow As Integer
@@ -578,14 +579,23 @@ Namespace GrapeCity.Win.ElTabelle
             row = Math.Max(0, Math.Min(row, RowCount - 1))
             If Not CommitEdit() Then Return False
             If col = ActiveCol AndAlso row = ActiveRow Then Return True
-            If Not OnLeavingCell(ActiveCol, ActiveRow, col, row, status) Then Return False
+            ' A move the page's own LeaveCell handler makes (16(1) and 16(2) read their sheets after a KeyAction move) raises no events anew.
+            Dim nested = leavingCell
+            If Not nested Then
+                leavingCell = True
+                Try
+                    If Not OnLeavingCell(ActiveCol, ActiveRow, col, row, status) Then Return False
+                Finally
+                    leavingCell = False
+                End Try
+            End If
             col = Math.Max(0, Math.Min(col, ColumnCount - 1))
             row = Math.Max(0, Math.Min(row, RowCount - 1))
             ActiveCol = col
             ActiveRow = row
             EnsureVisible()
             Invalidate()
-            OnEnteredCell()
+            If Not nested Then OnEnteredCell()
             Return True
         End Function
 
