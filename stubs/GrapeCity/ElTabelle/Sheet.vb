@@ -166,7 +166,7 @@ Namespace GrapeCity.Win.ElTabelle
                     CancelEdit()
                 Case "StartEdit"
                     BeginEdit(Nothing)
-                Case "NextCell", "MoveNext", "Next", "Tab", "Enter", "MoveToNextCell", "NextCellWithWrap", "TabOut", "NextCellNoSelect", "ActiveCellNextTab", "EnterAction", "EnterKey"
+                Case "NextCell", "MoveNext", "Next", "Tab", "Enter", "MoveToNextCell", "NextCellWithWrap", "TabOut", "NextCellNoSelect", "ActiveCellNextTab", "SelectNextSheet", "EnterAction", "EnterKey"
                     MoveNext(True)
                 Case "PrevCell", "PreviousCell", "MovePrev", "MovePrevious", "Priv", "ShiftTab", "ShiftEnter", "MoveToPreviousCell", "PreviousCellWithWrap", "PrevCellNoSelect", "ActiveCellPrev", "ShiftEnterAction"
                     MoveNext(False)
