@@ -64,7 +64,7 @@ INSERT INTO M_HtsB06x15x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTi
 INSERT INTO M_HtsB06x23x2025 (JimushoID, NaibuID, HojinTokiKojoLimitBunshi, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsB06x24f1x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB06x24x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
-INSERT INTO M_HtsB07x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
+INSERT INTO M_HtsB07x01x2025 (JimushoID, NaibuID, KessonkinSonkinSannyuKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 'user01', '2025-04-01');
 INSERT INTO M_HtsB07x03x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB07x04x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
 INSERT INTO M_HtsB08x01x2025 (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 'user01', '2025-04-01');
