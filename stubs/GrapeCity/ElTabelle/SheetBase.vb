@@ -579,23 +579,22 @@ Namespace GrapeCity.Win.ElTabelle
             row = Math.Max(0, Math.Min(row, RowCount - 1))
             If Not CommitEdit() Then Return False
             If col = ActiveCol AndAlso row = ActiveRow Then Return True
-            ' A move the page's own LeaveCell handler makes (16(1) and 16(2) read their sheets after a KeyAction move) raises no events anew.
-            Dim nested = leavingCell
-            If Not nested Then
-                leavingCell = True
-                Try
-                    If Not OnLeavingCell(ActiveCol, ActiveRow, col, row, status) Then Return False
-                Finally
-                    leavingCell = False
-                End Try
-            End If
+            ' While the sheet's own LeaveCell handler runs, its move is under way: a move the page makes there (16(1) and 16(2) commit
+            ' the typed cell by a KeyAction move before they read their sheets) is not made and raises no LeaveCell anew.
+            If leavingCell Then Return False
+            leavingCell = True
+            Try
+                If Not OnLeavingCell(ActiveCol, ActiveRow, col, row, status) Then Return False
+            Finally
+                leavingCell = False
+            End Try
             col = Math.Max(0, Math.Min(col, ColumnCount - 1))
             row = Math.Max(0, Math.Min(row, RowCount - 1))
             ActiveCol = col
             ActiveRow = row
             EnsureVisible()
             Invalidate()
-            If Not nested Then OnEnteredCell()
+            OnEnteredCell()
             Return True
         End Function
 
