@@ -55,41 +55,47 @@ Public Class SheetLayoutTests
 
     ''' <summary>
     ''' Schedule 7(1): its sheet of losses carried forward has ten years of two rows; two blue-return losses typed (era, year,
-    ''' month, day of the year's start and end, the mark and the amount) are saved when the return input closes, each as a detail of its year.
+    ''' month, day of the year's start and end, the mark and the amount; Tab on the mark moves to the amount) are saved when the
+    ''' return input closes, each as a detail of its year, and with the sample client's 7(1) as it is (no choice of forms ticked)
+    ''' are deducted from schedule 4's income, up to that income, and so from schedule 1's income and tax.
     ''' </summary>
     <Fact>
     Public Sub Schedule7x1_TakesTwoLossesCarriedForwardAndSavesThem()
         Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB07x01MeisaiDac()
-        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
-        Dim before As DataSet = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
-        Dim screen As frmHtsShinkokushoInput = Nothing
-        Try
-            screen = OnReturnInputPage("frmHtsB07x01", Sub(page)
-                                                           Dim sheet As Object = Member(page, "shtSonkinSannyu")
-                                                           Assert.Equal(20, CInt(sheet.MaxRows))
-                                                           Dim typeYear = Sub(row As Integer, year As Integer, month As Integer, day As Integer)
-                                                                              sheet(0, row).Value = "R"
-                                                                              sheet(1, row).Text = year.ToString()
-                                                                              sheet(3, row).Text = month.ToString()
-                                                                              sheet(5, row).Text = day.ToString()
-                                                                          End Sub
-                                                           typeYear(0, 5, 4, 1) : typeYear(1, 6, 3, 31)
-                                                           sheet(7, 0).Value = True
-                                                           sheet(8, 0).Text = "1,200,000"
-                                                           typeYear(2, 6, 4, 1) : typeYear(3, 7, 3, 31)
-                                                           sheet(7, 2).Value = True
-                                                           sheet(8, 2).Text = "350000"
-                                                           sheet.Modified = True
-                                                       End Sub)
+        Dim b04Dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB04Dac()
+        Dim b01Dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB01Dac()
+        KeepingTables({dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsB07x01Dac(), b04Dac, b01Dac}, Sub()
+            Dim screen = OnReturnInputPage("frmHtsB07x01", Sub(page)
+                                                               Dim sheet As Object = Member(page, "shtSonkinSannyu")
+                                                               Assert.Equal(20, CInt(sheet.MaxRows))
+                                                               Dim typeYear = Sub(row As Integer, year As Integer, month As Integer, day As Integer)
+                                                                                  sheet(0, row).Value = "R"
+                                                                                  sheet(1, row).Text = year.ToString()
+                                                                                  sheet(3, row).Text = month.ToString()
+                                                                                  sheet(5, row).Text = day.ToString()
+                                                                              End Sub
+                                                               typeYear(0, 5, 4, 1) : typeYear(1, 6, 3, 31)
+                                                               sheet(7, 0).Value = True
+                                                               sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(7, 0)
+                                                               PressKey(CType(sheet, Control), Keys.Tab)
+                                                               Assert.Equal(New GrapeCity.Win.ElTabelle.Position(8, 0), sheet.ActivePosition)
+                                                               sheet(8, 0).Text = "1,200,000"
+                                                               typeYear(2, 6, 4, 1) : typeYear(3, 7, 3, 31)
+                                                               sheet(7, 2).Value = True
+                                                               sheet(8, 2).Text = "350000"
+                                                               sheet.Modified = True
+                                                           End Sub)
             Dim saved As DataTable = dac.SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0)
             Dim losses = saved.Rows.Cast(Of DataRow)().Where(Function(r) Not IsDBNull(r("AoiroSaigaiKessonAoiro")) AndAlso CBool(r("AoiroSaigaiKessonAoiro"))).OrderBy(Function(r) CInt(r("MeisaiID"))).ToList()
             Assert.Equal({1200000D, 350000D}, losses.Select(Function(r) CDec(r("AoiroSaigaiKojoMisaiAoiro"))))
             Assert.Equal({#4/1/2023#, #4/1/2024#}, losses.Select(Function(r) CDate(r("JigyoNendoDateFrom"))))
             Assert.Equal({#3/31/2024#, #3/31/2025#}, losses.Select(Function(r) CDate(r("JigyoNendoDateTo"))))
-        Finally
-            dac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
-            dac.InsertInfo(before, UserID:="user01")
-        End Try
+            Dim b04 As DataRow = b04Dac.SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0).Rows(0)
+            Dim b01 As DataRow = b01Dac.SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0).Rows(0)
+            Dim income As Decimal = CDec(b04("KessonKinSashihikiTotalSogaku"))
+            Assert.InRange(income, 1D, 1550000D)
+            Assert.Equal({income, 0D, 0D, 0D}, {CDec(b04("KessonKinTokiKojogakuSogaku")), CDec(b04("ShotokuKingakuSogaku")), CDec(b01("ShotokuGaku")), CDec(b01("HojinZei"))})
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -127,7 +133,7 @@ Public Class SheetLayoutTests
     Public Sub Schedule16x4_TakesALeaseAssetWithItsDatesAndSavesIt()
         Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04MeisaiDac()
         Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
-        KeepingLeaseTables(Sub()
+        KeepingTables({dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04Dac()}, Sub()
             OnReturnInputPage("frmHtsB16x04", Sub(page)
                                                   Dim sheet As Object = Member(page, "shtGenkaShokyaku")
                                                   sheet(1, 4).Text = "複合機"
@@ -162,15 +168,11 @@ Public Class SheetLayoutTests
     ''' </summary>
     <Fact>
     Public Sub Schedule16x4_EnterMovesDownTheBlockAndWorksOutTheTotals()
-        KeepingLeaseTables(Sub()
+        KeepingTables({New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04MeisaiDac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04Dac()}, Sub()
             OnReturnInputPage("frmHtsB16x04", Sub(page)
                                                   Dim sheet As Object = Member(page, "shtGenkaShokyaku")
                                                   For Each item In {Tuple.Create(3, "0", 4), Tuple.Create(9, "1500000", 10)}
-                                                      ClickCellAt(sheet, 0, item.Item1)
-                                                      ' Typed as a user types: the first key opens the cell's edit box, the others go into it.
-                                                      GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {New KeyPressEventArgs(item.Item2(0))})
-                                                      CType(sheet, Control).Controls.OfType(Of TextBox)().Single(Function(box) box.Visible).Text = item.Item2
-                                                      PressKey(CType(sheet, Control), Keys.Enter)
+                                                      TypeIntoCell(sheet, 0, item.Item1, item.Item2, Keys.Enter)
                                                       Assert.Equal(New GrapeCity.Win.ElTabelle.Position(0, item.Item3), sheet.ActivePosition)
                                                   Next
                                                   Assert.Equal("1,500,000", CStr(Member(page, "shtGenkaShokyakuGokei")(0, 9).Text))
@@ -178,21 +180,48 @@ Public Class SheetLayoutTests
         End Sub)
     End Sub
 
-    ''' <summary>Runs work, then puts schedule 16(4)'s two tables of the sample client back as they were.</summary>
-    Private Shared Sub KeepingLeaseTables(ByVal work As Action)
-        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04MeisaiDac()
-        Dim totalsDac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x04Dac()
+    ''' <summary>Runs work, then puts the sample client's tables of the given Dacs back as they were.</summary>
+    Private Shared Sub KeepingTables(ByVal dacs As Jalnorex.Pap05.Hts.DataAccess2025.IHtsDac(), ByVal work As Action)
         Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
-        Dim before As DataSet = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
-        Dim totalsBefore As DataSet = totalsDac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
+        Dim before As List(Of DataSet) = dacs.Select(Function(dac) dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)).ToList()
         Try
             work()
         Finally
-            dac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
-            dac.InsertInfo(before, UserID:="user01")
-            totalsDac.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
-            totalsDac.InsertInfo(totalsBefore, UserID:="user01")
+            For i = 0 To dacs.Length - 1
+                dacs(i).DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+                dacs(i).InsertInfo(before(i), UserID:="user01")
+            Next
         End Try
+    End Sub
+
+    ''' <summary>Clicks a sheet's cell and types text into it as a user types (the first key opens the cell's edit box, the others
+    ''' go into it), then presses key.</summary>
+    Private Shared Sub TypeIntoCell(ByVal sheet As Object, ByVal column As Integer, ByVal row As Integer, ByVal text As String, ByVal key As Keys)
+        ClickCellAt(sheet, column, row)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {New KeyPressEventArgs(text(0))})
+        CType(sheet, Control).Controls.OfType(Of TextBox)().Single(Function(box) box.Visible).Text = text
+        PressKey(CType(sheet, Control), key)
+    End Sub
+
+    ''' <summary>
+    ''' Schedule 16(2): an asset typed in the first block, its detail and its cost each left with Tab (on which the page works out
+    ''' the schedule, reading its sheet), is saved when the return input closes and shown when the page is reopened.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule16x2_KeepsATypedAssetWhenLeft()
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x02MeisaiDac()
+        KeepingTables({dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x02Dac()}, Sub()
+            Dim screen = OnReturnInputPage("frmHtsB16x02", Sub(page)
+                                                               TypeIntoCell(Member(page, "shtGenkaShokyaku"), 0, 5, "Lathe", Keys.Tab)
+                                                               TypeIntoCell(Member(page, "shtGenkaShokyaku"), 0, 11, "1000000", Keys.Tab)
+                                                           End Sub)
+            Dim saved As DataRow = dac.SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0).Select("MeisaiID = 0").Single()
+            Assert.Equal({"Lathe", "1000000"}, {CStr(saved("ShisanSaimoku")), CDec(saved("ShutokuGaku")).ToString("0")})
+            OnReturnInputPage("frmHtsB16x02", Sub(page)
+                                                  Dim sheet As Object = Member(page, "shtGenkaShokyaku")
+                                                  Assert.Equal({"Lathe", "1,000,000"}, {CStr(sheet(0, 5).Text), CStr(sheet(0, 11).Text)})
+                                              End Sub)
+        End Sub)
     End Sub
 
     ''' <summary>
