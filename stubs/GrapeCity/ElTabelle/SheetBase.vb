@@ -271,6 +271,7 @@ Namespace GrapeCity.Win.ElTabelle
         Private ReadOnly vScroll As New VScrollBar() With {.Visible = False}
         Private _redraw As Boolean = True
         Private editingCell As Editors.Editor
+        Private leavingCell As Boolean
 
         Friend ActiveCol As Integer
         Friend ActiveRow As Integer
@@ -578,7 +579,15 @@ Namespace GrapeCity.Win.ElTabelle
             row = Math.Max(0, Math.Min(row, RowCount - 1))
             If Not CommitEdit() Then Return False
             If col = ActiveCol AndAlso row = ActiveRow Then Return True
-            If Not OnLeavingCell(ActiveCol, ActiveRow, col, row, status) Then Return False
+            ' While the sheet's own LeaveCell handler runs, its move is under way: a move the page makes there (16(1) and 16(2) commit
+            ' the typed cell by a KeyAction move before they read their sheets) is not made and raises no LeaveCell anew.
+            If leavingCell Then Return False
+            leavingCell = True
+            Try
+                If Not OnLeavingCell(ActiveCol, ActiveRow, col, row, status) Then Return False
+            Finally
+                leavingCell = False
+            End Try
             col = Math.Max(0, Math.Min(col, ColumnCount - 1))
             row = Math.Max(0, Math.Min(row, RowCount - 1))
             ActiveCol = col
