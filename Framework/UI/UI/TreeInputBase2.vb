@@ -192,8 +192,9 @@ Namespace Pap05.Framework.UI
                 Return Nothing
             End If
             page = DirectCast(Activator.CreateInstance(pageType), TreePageBase2)
-            ' The page fills the page area but keeps at least the size its designer gave it: a larger page scrolls inside the area.
-            page.MinimumSize = page.Size
+            ' The page fills the page area but keeps at least the size its designer gave it, and the width of a child that
+            ' reaches past it (menu 23's panel, whose scroll bar lies there): a larger page scrolls inside the area.
+            page.MinimumSize = New Size(page.Controls.Cast(Of Control)().Aggregate(page.Width, Function(w, c) System.Math.Max(w, c.Right)), page.Height)
             page.Dock = DockStyle.Fill
             page.Visible = False
             pnlBaseApp.Controls.Add(page)
