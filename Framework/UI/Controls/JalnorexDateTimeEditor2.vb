@@ -244,7 +244,7 @@ Namespace Pap05.Framework.UI
 
     End Class
 
-    ''' <summary>The era date lists with set widths (CmbEraWidth, CmbNumWidth) and button width.</summary>
+    ''' <summary>The era date lists with set widths: each list's text (CmbEraWidth, CmbNumWidth) and its button (ButtonWidth).</summary>
     Public Class JalnorexDateTimeEditor3
         Inherits JalnorexDateTimeEditor2
 
@@ -257,13 +257,13 @@ Namespace Pap05.Framework.UI
 
         Protected Overrides ReadOnly Property EraWidth As Integer
             Get
-                Return CmbEraWidth
+                Return If(CmbEraWidth > 0, CmbEraWidth + ButtonWidth, 0)
             End Get
         End Property
 
         Protected Overrides ReadOnly Property NumberWidth As Integer
             Get
-                Return CmbNumWidth
+                Return If(CmbNumWidth > 0, CmbNumWidth + ButtonWidth, 0)
             End Get
         End Property
 
