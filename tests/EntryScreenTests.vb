@@ -8,7 +8,7 @@ Imports Jalnorex.Pap05.Hts.UI2025
 
 ''' <summary>
 ''' Entry screens as a user drives them, for the sample client of the settings: menu 03's offices, menu 24's header,
-''' schedule 4's item guide, menu 42's submission date.
+''' schedule 4's item guide, menu 42's submission date, menu 23's list of tax payable.
 ''' </summary>
 <Collection("Database")>
 Public Class EntryScreenTests
@@ -349,6 +349,47 @@ Public Class EntryScreenTests
         Assert.DoesNotContain(messages, Function(m) m.Contains("エラー") OrElse m.Contains("Exception"))
         Assert.Equal("", shown)
         Assert.Null(value)
+    End Sub
+
+    ''' <summary>
+    ''' Menu 23 (frmHtsNoufuListInput): the page area scrolled to its right shows the scroll bar of the list's panel
+    ''' (pnlNofuZeigakuItiran2, opened scrolled down to the consumption tax); that bar moved to its top brings the
+    ''' corporation-tax row into view, and the expected payment typed there (txtHojinzei4) is saved on close.
+    ''' </summary>
+    <Fact>
+    Public Sub TaxPayableList_CorporationTaxRowReachedByThePanelsBarIsSaved()
+        Dim messages As New List(Of String)
+        Dim screen As New frmHtsNoufuListInput()
+        Dim watcher As Timer = AnswerDialogs(screen, messages)
+        Dim barShown As Boolean, rowShown As Boolean
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Dim area As ScrollableControl = CType(Member(screen, "pnlBaseApp"), ScrollableControl)
+            Dim page As Control = CType(screen.CurrentPage, Control)
+            Dim panel As ScrollableControl = CType(Member(page, "pnlNofuZeigakuItiran2"), ScrollableControl)
+            area.AutoScrollPosition = New Drawing.Point(area.DisplayRectangle.Width, 0)
+            Pump(2)
+            barShown = panel.VerticalScroll.Visible AndAlso page.Left + panel.Right <= area.ClientSize.Width
+            panel.VerticalScroll.Value = panel.VerticalScroll.Minimum
+            Pump(2)
+            Dim box As Control = CType(Member(page, "txtHojinzei4"), Control)
+            rowShown = box.Top >= 0 AndAlso box.Bottom <= panel.ClientSize.Height
+            box.Focus()
+            Member(page, "txtHojinzei4").Value = 50000D
+            screen.Close()
+            Pump(20)
+        Finally
+            If Not screen.IsDisposed Then screen.Close() : Pump(20)
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
+        End Try
+
+        Assert.True(barShown)
+        Assert.True(rowShown)
+        Assert.Empty(messages)
+        Assert.Equal(50000D, CDec(Query("SELECT MikomiNofu FROM M_HtsNoufuListMeisai2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND MeisaiID = '01'", screen.UserContext).Rows(0)(0)))
     End Sub
 
     ''' <summary>DateUtil.ToChristianEra: an era date that exists is its Western date; one that does not (day 31 of a

@@ -208,8 +208,8 @@ Public Class FrameworkScreenTests
     End Sub
 
     ''' <summary>
-    ''' The return input (menu 21) at its size of 1016x696 shows schedule 1's page at the size its designer gave it, and the page
-    ''' area scrolls both ways to the page's right and bottom edges.
+    ''' The return input (menu 21) at its size of 1016x696 shows schedule 1's page at the size its designer gave it (wider where a
+    ''' child reaches past it), and the page area scrolls both ways to the page's right and bottom edges.
     ''' </summary>
     <Fact>
     Public Sub ReturnInput_APageLargerThanThePageArea_ScrollsInsideIt()
@@ -227,7 +227,8 @@ Public Class FrameworkScreenTests
             Dim area As Panel = CType(screen.Controls.Find("pnlBaseApp", True).Single(), Panel)
             Dim designed As Drawing.Size = CType(Activator.CreateInstance(page.GetType()), Control).Size
             Assert.True(designed.Width > area.ClientSize.Width AndAlso designed.Height > area.ClientSize.Height, "schedule 1 is larger than the page area")
-            Assert.Equal(designed, page.Size)
+            Assert.Equal(designed.Height, page.Height)
+            Assert.True(page.Width >= designed.Width)
             Assert.True(area.HorizontalScroll.Visible AndAlso area.VerticalScroll.Visible)
             area.AutoScrollPosition = New Drawing.Point(designed.Width, designed.Height)
             Pump(2)
