@@ -6745,6 +6745,11 @@ CREATE TABLE M_HtsJigyoshoInfo2025 (
     JigyoBunkatsuKijunTotal DECIMAL(19,4) NULL,
     RowVersion TIMESTAMP NOT NULL,
     MeisaiID INT NULL,
+    BunkatsuNooSaki INT NULL,
+    Fuka INT NULL,
+    Hojinzeiwari DECIMAL(19,4) NULL,
+    Tokubetsuku DECIMAL(19,4) NULL,
+    TokubetsuJiminZei INT NULL,
     PRIMARY KEY (JimushoID, NaibuID, JigyoshoNumber)
 );
 

@@ -136,6 +136,70 @@ Public Class EntryScreenTests
     End Sub
 
     ''' <summary>
+    ''' Menu 03 takes a second office in 大阪府 大阪市 (6 of the 12 months, 8 staff: 4 for each tax), and its close recalculates
+    ''' the return: form 6's rows of 東京都 and 大阪府 get their split bases from the offices' staff (10 and 4; Tokyo's corporate
+    ''' levy under its special wards) and their rates from the rate masters, and the business tax's income is split between
+    ''' them by those bases. The office is deleted again and the return put back.
+    ''' </summary>
+    <Fact>
+    Public Sub OfficeScreen_SecondPrefectureSplitsForm6ByStaffAtTheMastersRates()
+        Dim messages As New List(Of String)
+        Dim watcher As Timer = AnswerDialogs(Nothing, messages)
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim returnGW As New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsTyukankakuteiikoBusinessLogicGW()
+        Dim returnData = returnGW.GetData(context)
+        Dim form6 As DataTable
+        Try
+            Dim screen As New frmHtsJigyoshoInfoEntry() With {.UserContext = context}
+            screen.Show()
+            Pump(20)
+            PickOfficeRow(screen, 1)
+            CType(Member(screen, "txtJigyoshoName"), Control).Text = "大阪支店"
+            Dim prefecture As JalnorexComboEditor = CType(Member(screen, "cboTodoufuken"), JalnorexComboEditor)
+            prefecture.SelectedIndex = prefecture.FindStringExact("大阪府", -1, GrapeCity.Win.Input.TargetMember.ValueMember)
+            Dim municipality As JalnorexComboEditor = CType(Member(screen, "cboShichoson"), JalnorexComboEditor)
+            municipality.SelectedIndex = municipality.FindStringExact("大阪市", -1, GrapeCity.Win.Input.TargetMember.ValueMember)
+            CType(Member(screen, "txtAddress"), Control).Text = "見本町一丁目1番"
+            Member(screen, "txtTsukisu").Value = 6D
+            ' Typed as a user types it: leaving the box works out the staff of each tax.
+            Dim staff As Object = Member(screen, "txtJugyoshasu")
+            staff.Focus()
+            Pump(2)
+            staff.Value = 8D
+            staff.Modified = True
+            CType(Member(screen, "txtAddress"), Control).Focus()
+            Pump(5)
+            CType(Member(screen, "btnAffirmation"), IButtonControl).PerformClick()
+            Pump(5)
+            screen.Close()
+            Pump(20)
+            form6 = Query("SELECT * FROM M_HtsC06x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID ORDER BY TodofukenCode", context)
+            Dim again As New frmHtsJigyoshoInfoEntry() With {.UserContext = context}
+            again.Show()
+            Pump(20)
+            PickOfficeRow(again, 1)
+            CType(Member(again, "uclBaseFunction"), JalnorexFunctionControl).PerformKey(8, False)
+            Pump(5)
+            again.Close()
+            Pump(20)
+        Finally
+            watcher.Stop()
+            returnGW.SetData(context, returnData)
+        End Try
+
+        Assert.DoesNotContain(messages, Function(m) m.Contains("エラー") OrElse m.Contains("Exception"))
+        Assert.Equal({"13", "27"}, form6.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("TodofukenCode"))))
+        Dim tokyo As DataRow = form6.Rows(0), osaka As DataRow = form6.Rows(1)
+        Assert.Equal({10D, 0D, 10D, 4D, 4D, 0D}, {tokyo("BunkatsuKijunJigyoZei"), tokyo("BunkatsuKijunHojinzeiwari"), tokyo("BunkatsuKijunTokubetsuku"),
+                                               osaka("BunkatsuKijunJigyoZei"), osaka("BunkatsuKijunHojinzeiwari"), osaka("BunkatsuKijunTokubetsuku")}.Select(Function(v) CDec(v)))
+        Assert.Equal(7D, CDec(tokyo("TokyoSpecialKazeiRitsu")))
+        Assert.Equal(1D, CDec(osaka("HojinZeiwariRitsu")))
+        For Each prefectureRow As DataRow In form6.Rows
+            Assert.Equal({3.5D, 5.3D, 7D}, {"Shotokuwari400UnderZeiRitsu", "Shotokuwari800UnderZeiRitsu", "Shotokuwari800OverZeiRitsu"}.Select(Function(c) CDec(prefectureRow(c))))
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Menu 24 (frmHtsWordProcessorInput): schedule 9(1)'s page shows its stored output choice in the header (しない for
     ''' "0", the page's input shut), takes する, keeps it when the page is left and picked again, and closing saves "1".
     ''' The master rows the screen reads (the output row of each page's form, the page's first page) are added where the

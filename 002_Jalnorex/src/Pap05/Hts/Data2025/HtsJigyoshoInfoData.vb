@@ -78,6 +78,15 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("JigyoBunkatsuKijunTotalDown", GetType(Decimal))
                 Me.Columns.Add("JigyoBunkatsuKijunTotal", GetType(Decimal))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
+                ' The office's split information, as the closing's SetBunkatsuKijun reads it (the closing's sort works it
+                ' out): its payment destination (3: prefecture and municipality) and levy (1) kinds, its staff for the
+                ' prefectural tax's corporate levy and for Tokyo's special wards, its kind in Tokyo (2: special ward, 1:
+                ' municipality). The row's property Tokubetsuku is not this column: it is the ward flag 007 reads.
+                Me.Columns.Add("BunkatsuNooSaki", GetType(Integer))
+                Me.Columns.Add("Fuka", GetType(Integer))
+                Me.Columns.Add("Hojinzeiwari", GetType(Decimal))
+                Me.Columns.Add("Tokubetsuku", GetType(Decimal))
+                Me.Columns.Add("TokubetsuJiminZei", GetType(Integer))
                 Me.SetPrimaryKey("JimushoID", "NaibuID", "JigyoshoNumber")
             End Sub
 

@@ -29,7 +29,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             ' and Fuka 1. A DBNull in any of these columns throws, because Field(Of T) does not
             ' accept null for value types.
             Dim shikuHoninQuery = From htsJigyoshoInfoData In ds.Tables("M_HtsJigyoshoInfo") _
-                                  Where htsJigyoshoInfoData.Field(Of String)("Todoufuken") = todofukenCode _
+                                  Where Left(htsJigyoshoInfoData.Field(Of String)("ShichosonCode"), 2) = todofukenCode _
                                     AndAlso htsJigyoshoInfoData.Field(Of Boolean)("ShuJigyoshoKbn") _
                                     AndAlso htsJigyoshoInfoData.Field(Of Integer)("BunkatsuNooSaki") = 3 _
                                     AndAlso htsJigyoshoInfoData.Field(Of Integer)("Fuka") = 1
@@ -71,7 +71,7 @@ Namespace Pap05.Hts.BusinessLogic2025
 
                 '東京の場合の特別区を算出
                 Dim tokyoKusHoninQuery = From htsJigyoshoInfoData In ds.Tables("M_HtsJigyoshoInfo") _
-                                     Where htsJigyoshoInfoData.Field(Of String)("Todoufuken") = todofukenCode _
+                                     Where Left(htsJigyoshoInfoData.Field(Of String)("ShichosonCode"), 2) = todofukenCode _
                                         AndAlso htsJigyoshoInfoData.Field(Of Boolean)("ShuJigyoshoKbn") _
                                         AndAlso htsJigyoshoInfoData.Field(Of Integer)("BunkatsuNooSaki") = 3 _
                                         AndAlso htsJigyoshoInfoData.Field(Of Integer)("Fuka") = 1 _
@@ -91,7 +91,7 @@ Namespace Pap05.Hts.BusinessLogic2025
                 row.Item("BunkatsuKijunTokubetsuku") = tokubetsuku
 
                 Dim shichosonQuery = From htsJigyoshoInfoData In ds.Tables("M_HtsJigyoshoInfo") _
-                                     Where htsJigyoshoInfoData.Field(Of String)("Todoufuken") = todofukenCode _
+                                     Where Left(htsJigyoshoInfoData.Field(Of String)("ShichosonCode"), 2) = todofukenCode _
                                         AndAlso htsJigyoshoInfoData.Field(Of Boolean)("ShuJigyoshoKbn") _
                                         AndAlso htsJigyoshoInfoData.Field(Of Integer)("BunkatsuNooSaki") = 3 _
                                         AndAlso htsJigyoshoInfoData.Field(Of Integer)("Fuka") = 1 _

@@ -416,6 +416,12 @@ Partial Public Class HtsJigyoshoInfoClosingLogic
             If NullReplace.NStr(drv("Tel")) = "" Then
                 drv("Tel") = DBNull.Value
             End If
+            ' 分割情報：道府県・市町村へ分割納付(3)、賦課(1)、住民税の従業者数が法人税割の基準、東京都は特別区(2)・市町村(1)
+            drv("BunkatsuNooSaki") = 3
+            drv("Fuka") = 1
+            drv("Hojinzeiwari") = NullReplace.NDec(drv("Juminzei"))
+            drv("Tokubetsuku") = NullReplace.NDec(drv("Juminzei"))
+            drv("TokubetsuJiminZei") = If(Left(NullReplace.NStr(drv("ShichosonCode")), 3) = "131", 2, 1)
             nr = ds.Tables("M_HtsJigyoshoInfo").NewRow
             'データコピー
             nr = makeRowFromViewRow(nr, ds.Tables("M_HtsJigyoshoInfo").Columns, drv)
