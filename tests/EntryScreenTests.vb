@@ -72,8 +72,8 @@ Public Class EntryScreenTests
         Dim watcher As Timer = AnswerDialogs(Nothing, messages)
         Dim screen As frmHtsJigyoshoInfoEntry = Nothing
         Dim opened As New List(Of String)
-        ' The return as it was: each close recalculates it for the changed offices and saves it (form 6's rates left empty,
-        ' which the tests after this one read), so it is put back through the program's own save once the office is gone.
+        ' The return as it was: each close recalculates it for the changed offices and saves it (form 6's split bases and
+        ' figures, which the tests after this one read), so it is put back through the program's own save once the office is gone.
         Dim returnGW As New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsTyukankakuteiikoBusinessLogicGW()
         Dim returnData = returnGW.GetData(HtsStart.CreateUserContext(ConfigurationManager.AppSettings))
         Try
@@ -139,7 +139,8 @@ Public Class EntryScreenTests
     ''' Menu 03 takes a second office in 大阪府 大阪市 (6 of the 12 months, 8 staff: 4 for each tax), and its close recalculates
     ''' the return: form 6's rows of 東京都 and 大阪府 get their split bases from the offices' staff (10 and 4; Tokyo's corporate
     ''' levy under its special wards) and their rates from the rate masters, and the business tax's income is split between
-    ''' them by those bases. The office is deleted again and the return put back.
+    ''' them by those bases; Osaka city's form 20 gets the standard per capita (50,000, the smallest class). The office is
+    ''' deleted again and the return put back.
     ''' </summary>
     <Fact>
     Public Sub OfficeScreen_SecondPrefectureSplitsForm6ByStaffAtTheMastersRates()
@@ -148,7 +149,7 @@ Public Class EntryScreenTests
         Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
         Dim returnGW As New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsTyukankakuteiikoBusinessLogicGW()
         Dim returnData = returnGW.GetData(context)
-        Dim form6 As DataTable
+        Dim form6 As DataTable, form20 As DataTable
         Try
             Dim screen As New frmHtsJigyoshoInfoEntry() With {.UserContext = context}
             screen.Show()
@@ -174,6 +175,7 @@ Public Class EntryScreenTests
             screen.Close()
             Pump(20)
             form6 = Query("SELECT * FROM M_HtsC06x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID ORDER BY TodofukenCode", context)
+            form20 = Query("SELECT ShikuchosonCode, KintoGaku FROM M_HtsC20Meisai2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", context)
             Dim again As New frmHtsJigyoshoInfoEntry() With {.UserContext = context}
             again.Show()
             Pump(20)
@@ -197,6 +199,7 @@ Public Class EntryScreenTests
         For Each prefectureRow As DataRow In form6.Rows
             Assert.Equal({3.5D, 5.3D, 7D}, {"Shotokuwari400UnderZeiRitsu", "Shotokuwari800UnderZeiRitsu", "Shotokuwari800OverZeiRitsu"}.Select(Function(c) CDec(prefectureRow(c))))
         Next
+        Assert.Equal({"271004", "50000"}, {CStr(form20.Rows(0)(0)), CDec(form20.Rows(0)(1)).ToString("0")})
     End Sub
 
     ''' <summary>
