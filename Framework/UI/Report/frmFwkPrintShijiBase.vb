@@ -202,8 +202,9 @@ Namespace Pap05.Framework.Report.Engine
         End Property
 
         ''' <summary>
-        ''' Lists the forms of infos (replacing the list, or adding to it when append). A form is listed once: one already
-        ''' listed keeps its row and the copies typed there.
+        ''' Lists the forms of infos (replacing the list, or adding to it when append). Added to the list, a form is listed
+        ''' once: one already listed keeps its row and the copies typed there. A list replaced takes every info, as form 6's and
+        ''' form 20's own output list a form of one edit class per prefecture or municipality.
         ''' </summary>
         Public Sub GetReportList(ByVal infos As PrintShijiManualSettingInfo(), ByVal append As Boolean)
             If Not append Then
@@ -211,7 +212,7 @@ Namespace Pap05.Framework.Report.Engine
                 m_Hidden.Clear()
             End If
             For Each info As PrintShijiManualSettingInfo In infos
-                If FindRow(info.ClassNameOmote) >= 0 Then Continue For
+                If append AndAlso FindRow(info.ClassNameOmote) >= 0 Then Continue For
                 Dim row As Integer = shtReportList.MaxRows
                 shtReportList.MaxRows = row + 1
                 shtReportList(ColKey, row).Value = info.ClassNameOmote
