@@ -171,6 +171,7 @@ Namespace GrapeCity.Win.ElTabelle
         Friend RowHeights As New Dictionary(Of Integer, Integer)
         Friend RowLocks As New HashSet(Of Integer)
         Friend RowCaptions As New Dictionary(Of Integer, String)
+        Friend RowHeaderWidths As Integer()
         Friend ColumnHeadersVisible As Boolean
         Friend RowHeadersVisible As Boolean
     End Class
@@ -197,6 +198,8 @@ Namespace GrapeCity.Win.ElTabelle
         Public Border As Borders
         Public BorderColor As Color
         Public AlignHorizontal As Object
+        ''' <summary>Columns the cell covers from its own on (a layout's Span): its text and edit box run over the cells to its right.</summary>
+        Public Span As Integer = 1
 
         Public Function Copy() As CellData
             Return DirectCast(MemberwiseClone(), CellData)

@@ -135,7 +135,7 @@ Namespace GrapeCity.Win.ElTabelle
                     Dim target = DataAt(CInt(kv.Key And &HFFFFF), CInt(kv.Key >> 20), True)
                     Dim src = kv.Value
                     target.Value = src.Value : target.Editor = src.Editor?.CopyOf() : target.Lock = src.Lock : target.CanActivate = src.CanActivate
-                    target.BackColor = src.BackColor : target.ForeColor = src.ForeColor
+                    target.BackColor = src.BackColor : target.ForeColor = src.ForeColor : target.Span = src.Span
                 Next
                 For Each kv In value.Columns
                     If kv.Key >= MaxColumns Then Continue For
@@ -149,8 +149,12 @@ Namespace GrapeCity.Win.ElTabelle
                     If r < MaxRows Then Rows(r).Lock = True
                 Next
                 For Each kv In value.RowCaptions
-                    If kv.Key < MaxRows Then RowHeaders(kv.Key).Caption = kv.Value
+                    Dim parts = kv.Value.Split("|"c)
+                    For i = 0 To parts.Length - 1
+                        If kv.Key < MaxRows Then RowHeaders(kv.Key, i).Caption = parts(i)
+                    Next
                 Next
+                If value.RowHeaderWidths IsNot Nothing Then RowHeaders.Widths = value.RowHeaderWidths
                 If value.ColumnHeadersVisible Then ColumnHeaders.Visible = True
                 If value.RowHeadersVisible Then RowHeaders.Visible = True
                 Invalidate()

@@ -233,6 +233,8 @@ Namespace GrapeCity.Win.ElTabelle
         Public Property AllowResize As DirectionMode
         Public Property MaxMHeaders As Integer
         Public Property MaxMFooters As Integer
+        ''' <summary>Widths of a row header's columns (a layout's headings may take several: caption (row, column)).</summary>
+        Friend Property Widths As Integer() = {36}
 
         Default Public ReadOnly Property Item(index As Integer) As HeaderCell
             Get
@@ -488,7 +490,7 @@ Namespace GrapeCity.Win.ElTabelle
                     target.Editor = t.Item3.Editor : target.Lock = t.Item3.Lock : target.CanActivate = t.Item3.CanActivate
                     target.Enabled = t.Item3.Enabled : target.Font = t.Item3.Font
                     target.BackColor = t.Item3.BackColor : target.ForeColor = t.Item3.ForeColor
-                    target.Border = t.Item3.Border : target.BorderColor = t.Item3.BorderColor
+                    target.Border = t.Item3.Border : target.BorderColor = t.Item3.BorderColor : target.Span = t.Item3.Span
                 End If
             Next
             Invalidate()
@@ -805,7 +807,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private ReadOnly Property HeaderWidth As Integer
             Get
-                Return If(RowHeaders.Visible, 36, 0)
+                Return If(RowHeaders.Visible, RowHeaders.Widths.Sum(), 0)
             End Get
         End Property
 
@@ -818,7 +820,25 @@ Namespace GrapeCity.Win.ElTabelle
             For r = FirstRow To row - 1
                 y += rowList(r).Height
             Next
-            Return New Rectangle(x, y, columnList(col).Width, rowList(row).Height)
+            Return New Rectangle(x, y, SpanWidth(col, SpanOf(col, row)), rowList(row).Height)
+        End Function
+
+        ''' <summary>Columns the cell covers (1 unless the layout gives it a span).</summary>
+        Private Function SpanOf(col As Integer, row As Integer) As Integer
+            Dim d = DataAt(col, row, False)
+            Return If(d Is Nothing, 1, Math.Max(1, Math.Min(d.Span, ColumnCount - col)))
+        End Function
+
+        Private Function SpanWidth(col As Integer, count As Integer) As Integer
+            Return Enumerable.Range(col, count).Sum(Function(c) columnList(c).Width)
+        End Function
+
+        ''' <summary>The cell whose span covers (col, row), else col itself.</summary>
+        Private Function SpanAnchor(col As Integer, row As Integer) As Integer
+            For a = col - 1 To 0 Step -1
+                If a + SpanOf(a, row) > col Then Return a
+            Next
+            Return col
         End Function
 
         Private Function HitTest(p As Point, ByRef col As Integer, ByRef row As Integer) As Boolean
@@ -832,6 +852,7 @@ Namespace GrapeCity.Win.ElTabelle
                 If p.Y >= y AndAlso p.Y < y + rowList(r).Height Then row = r : Exit For
                 y += rowList(r).Height
             Next
+            If col >= 0 AndAlso row >= 0 Then col = SpanAnchor(col, row)
             Return col >= 0 AndAlso row >= 0
         End Function
 
@@ -900,17 +921,27 @@ Namespace GrapeCity.Win.ElTabelle
                 Dim x = HeaderWidth
                 Dim h = rowList(r).Height
                 If RowHeaders.Visible Then
-                    Dim hr As New Rectangle(0, y, HeaderWidth, h)
-                    g.FillRectangle(SystemBrushes.Control, hr)
-                    g.DrawRectangle(SystemPens.ControlDark, hr)
-                    TextRenderer.DrawText(g, RowCaption(r), Font, hr, SystemColors.ControlText, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+                    Dim hx = 0
+                    For i = 0 To RowHeaders.Widths.Length - 1
+                        Dim hr As New Rectangle(hx, y, RowHeaders.Widths(i), h)
+                        g.FillRectangle(SystemBrushes.Control, hr)
+                        g.DrawRectangle(SystemPens.ControlDark, hr)
+                        ' One column: the row's caption or number, centred; several (a layout's headings): each column's caption.
+                        If RowHeaders.Widths.Length = 1 Then
+                            TextRenderer.DrawText(g, RowCaption(r), Font, hr, SystemColors.ControlText, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+                        Else
+                            TextRenderer.DrawText(g, RowHeaders(r, i).Caption, Font, Rectangle.Inflate(hr, -2, 0), SystemColors.ControlText, TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis Or If(i = 0, TextFormatFlags.HorizontalCenter, TextFormatFlags.Left))
+                        End If
+                        hx += RowHeaders.Widths(i)
+                    Next
                 End If
-                For c = FirstCol To ColumnCount - 1
-                    If x > ClientSize.Width Then Exit For
-                    Dim w = columnList(c).Width
+                Dim c = FirstCol
+                While c < ColumnCount AndAlso x <= ClientSize.Width
+                    Dim n = SpanOf(c, r)
+                    Dim w = SpanWidth(c, n)
                     If w > 0 Then PaintCell(g, gridPen, c, r, New Rectangle(x, y, w, h))
-                    x += w
-                Next
+                    x += w : c += n
+                End While
                 y += h
             Next
             gridPen.Dispose()

@@ -26,12 +26,14 @@ Namespace GrapeCity.Win.ElTabelle
     ''' Reads a sheet's layout, one statement a line (blank lines and lines starting with ' are skipped):
     ''' <code>
     ''' Size columns rows
-    ''' Headers Column|Row|None         (which header bands show; none unless named)
+    ''' Headers Column|Row[=w,w...]|None (which header bands show; none unless named; Row=w,w gives the row header columns'
+    '''                                  widths, a fixed band of headings left of column 0)
     ''' Column c  [Width=n] [Hidden] [Lock] [Caption=text] [Align=Left|Center|Right] [cell settings]
-    ''' Row r     [Height=n] [Lock] [Caption=text] [cell settings]
+    ''' Row r     [Height=n] [Lock] [Caption=text|text...] [cell settings]   (one caption a row header column)
     ''' Cell c r  [cell settings]
     ''' </code>
-    ''' c and r are an index or a span "a-b", "a-b/step" taking every step-th. Cell settings: [Value=text] [Lock] [NoActivate]
+    ''' c and r are an index or a span "a-b", "a-b/step" taking every step-th. Cell settings: [Value=text] [Lock] [NoActivate] [Span=n]
+    ''' (the cell covers n columns from its own on; a layout locks the ones it covers)
     ''' [Editor=Text|Number|Mask|Date|CheckBox|Combo|Label] and the editor's own: MaxLength=n, ReadOnly; Number: Format=digits,
     ''' DisplayFormat=digits, Min=n, Max=n, Negative=prefix, Zero=text; Mask: Format=text with "_" at each place
     ''' to type (an empty cell shows it); Date: Format=date pattern (yyyy/MM/dd unless given), the value a Date;
@@ -65,8 +67,10 @@ Namespace GrapeCity.Win.ElTabelle
                             d.MaxColumns = CInt(t(1)) : d.MaxRows = CInt(t(2))
                         Case "headers"
                             For Each h In t.Skip(1)
-                                If h.Equals("Column", StringComparison.OrdinalIgnoreCase) Then d.ColumnHeadersVisible = True
-                                If h.Equals("Row", StringComparison.OrdinalIgnoreCase) Then d.RowHeadersVisible = True
+                                Dim p = h.Split("="c)
+                                If p(0).Equals("Column", StringComparison.OrdinalIgnoreCase) Then d.ColumnHeadersVisible = True
+                                If p(0).Equals("Row", StringComparison.OrdinalIgnoreCase) Then d.RowHeadersVisible = True
+                                If p(0).Equals("Row", StringComparison.OrdinalIgnoreCase) AndAlso p.Length > 1 Then d.RowHeaderWidths = p(1).Split(","c).Select(AddressOf Integer.Parse).ToArray()
                             Next
                         Case "column"
                             Dim s = Settings(t, 2)
@@ -150,7 +154,7 @@ Namespace GrapeCity.Win.ElTabelle
         End Function
 
         Private Shared Sub ApplyCell(d As SheetData, c As Integer, r As Integer, s As Dictionary(Of String, String), lockCell As Boolean)
-            Dim needed = s.ContainsKey("editor") OrElse s.ContainsKey("value") OrElse s.ContainsKey("noactivate") OrElse (lockCell AndAlso s.ContainsKey("lock"))
+            Dim needed = s.ContainsKey("editor") OrElse s.ContainsKey("value") OrElse s.ContainsKey("noactivate") OrElse s.ContainsKey("span") OrElse (lockCell AndAlso s.ContainsKey("lock"))
             If Not needed Then Return
             Dim key = CLng(r) << 20 Or c
             Dim cd As CellData = Nothing
@@ -161,6 +165,7 @@ Namespace GrapeCity.Win.ElTabelle
                 cd.Lock = False
             End If
             If s.ContainsKey("value") Then cd.Value = s("value")
+            If s.ContainsKey("span") Then cd.Span = CInt(s("span"))
             If s.ContainsKey("noactivate") Then cd.CanActivate = False
             If lockCell AndAlso s.ContainsKey("lock") Then cd.Lock = True
         End Sub
