@@ -101,6 +101,10 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
+        Protected Overrides Sub OnScrolled()
+            RaiseEvent Scroll(Me, EventArgs.Empty)
+        End Sub
+
         Public ReadOnly Property BottomRight As Position
             Get
                 Dim c = FirstCol, r = FirstRow
@@ -616,6 +620,10 @@ Namespace GrapeCity.Win.ElTabelle
                 RaiseEvent Scroll(Me, EventArgs.Empty)
             End Set
         End Property
+
+        Protected Overrides Sub OnScrolled()
+            RaiseEvent Scroll(Me, EventArgs.Empty)
+        End Sub
 
         Public ReadOnly Property BottomRight As MPosition
             Get

@@ -317,9 +317,11 @@ Namespace GrapeCity.Win.ElTabelle
             AddHandler editBox.KeyDown, AddressOf EditBoxKeyDown
             AddHandler editBox.Leave, Sub() CommitEdit()
             AddHandler vScroll.ValueChanged, Sub()
+                                                 Dim moved = FirstRow <> vScroll.Value
                                                  FirstRow = vScroll.Value
                                                  PlaceEditBox()
                                                  Invalidate()
+                                                 If moved Then OnScrolled()
                                              End Sub
         End Sub
 
@@ -867,6 +869,7 @@ Namespace GrapeCity.Win.ElTabelle
         End Function
 
         Friend Sub EnsureVisible()
+            Dim top = FirstRow
             If ActiveRow < FirstRow Then FirstRow = ActiveRow
             While ActiveRow >= FirstRow + VisibleRowCount() AndAlso FirstRow < ActiveRow
                 FirstRow += 1
@@ -876,6 +879,12 @@ Namespace GrapeCity.Win.ElTabelle
                 FirstCol += 1
             End While
             SyncScrollBar()
+            If FirstRow <> top Then OnScrolled()
+        End Sub
+
+        ''' <summary>After the user's scroll bar or a move of the active cell scrolled the rows (Scroll in the sheets, as TopLeft
+        ''' raises it: the pages keep a sheet of totals beside on the same rows).</summary>
+        Protected Overridable Sub OnScrolled()
         End Sub
 
         Friend Sub LayoutChanged()
