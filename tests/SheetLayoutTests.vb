@@ -308,7 +308,8 @@ Public Class SheetLayoutTests
 
     ''' <summary>
     ''' Amounts show in their forms' format: schedule 15's sample accounts with thousands separators and no decimals (a typed
-    ''' amount of 0 blank), and schedule 5(1)'s and menu 22's typed amounts likewise; 5(1)'s rows' sort flag hidden.
+    ''' amount of 0 blank), and schedule 5(1)'s, 16(1)'s and 16(2)'s (the first asset's cost, beside its heading: the form's
+    ''' line 7) and menu 22's typed amounts likewise; 5(1)'s rows' sort flag hidden.
     ''' </summary>
     <Fact>
     Public Sub Amounts_ShowInTheirFormsFormat()
@@ -324,6 +325,15 @@ Public Class SheetLayoutTests
                                               Assert.Equal("1,234,567", CStr(sheet(3, 0).Text))
                                               sheet(3, 0).Text = ""
                                           End Sub)
+        For Each cost In {Tuple.Create("frmHtsB16x01", 12), Tuple.Create("frmHtsB16x02", 11)}
+            OnReturnInputPage(cost.Item1, Sub(page)
+                                              Dim sheet As Object = Member(page, "shtGenkaShokyaku")
+                                              Assert.Equal({"7", "取得価額又は製作価額"}, {CStr(sheet.RowHeaders(cost.Item2, 0).Caption), CStr(sheet.RowHeaders(cost.Item2, 1).Caption)})
+                                              sheet(0, cost.Item2).Text = "1234567"
+                                              Assert.Equal("1,234,567", CStr(sheet(0, cost.Item2).Text))
+                                              sheet(0, cost.Item2).Text = ""
+                                          End Sub)
+        Next
         Dim menu22 As New frmHtsTekiyogakumeisaiInput()
         Dim watcher As Timer = AnswerDialogs(menu22, True)
         Try
