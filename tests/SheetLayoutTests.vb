@@ -267,12 +267,10 @@ Public Class SheetLayoutTests
         Pump(2)
     End Sub
 
-    ''' <summary>Clicks the middle of a sheet's cell (the sheets show no headers, none scrolled).</summary>
+    ''' <summary>Clicks the middle of a sheet's cell where the sheet draws it (beside its row headings, under its column headings).</summary>
     Private Shared Sub ClickCellAt(ByVal sheet As Object, ByVal column As Integer, ByVal row As Integer)
-        Dim x = CInt(sheet.Columns(column).Width) \ 2, y = CInt(sheet.Rows(row).Height) \ 2
-        For c = 0 To column - 1 : x += CInt(sheet.Columns(c).Width) : Next
-        For r = 0 To row - 1 : y += CInt(sheet.Rows(r).Height) : Next
-        ClickCell(CType(sheet, Control), x, y)
+        Dim bounds = CType(sheet.GetType().GetMethod("CellBounds", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {column, row}), Drawing.Rectangle)
+        ClickCell(CType(sheet, Control), bounds.X + bounds.Width \ 2, bounds.Y + bounds.Height \ 2)
     End Sub
 
     ''' <summary>
