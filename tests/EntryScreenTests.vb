@@ -147,8 +147,8 @@ Public Class EntryScreenTests
     ''' Menu 03 takes a second office in 大阪府 大阪市 (6 of the 12 months, 8 staff: 4 for each tax), and its close recalculates
     ''' the return: form 6's rows of 東京都 and 大阪府 get their split bases from the offices' staff (10 and 4; Tokyo's corporate
     ''' levy under its special wards) and their rates from the rate masters, and the business tax's income is split between
-    ''' them by those bases; Osaka city's form 20 gets the standard per capita (50,000, the smallest class). The office is
-    ''' deleted again and the return put back.
+    ''' them by those bases; Osaka city's form 20 gets the standard per capita (50,000, the smallest class), and menu 33
+    ''' prints that form. The office is deleted again and the return put back.
     ''' </summary>
     <Fact>
     Public Sub OfficeScreen_SecondPrefectureSplitsForm6ByStaffAtTheMastersRates()
@@ -157,7 +157,7 @@ Public Class EntryScreenTests
         Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
         Dim returnGW As New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsTyukankakuteiikoBusinessLogicGW()
         Dim returnData = returnGW.GetData(context)
-        Dim form6 As DataTable, form20 As DataTable
+        Dim form6 As DataTable, form20 As DataTable, printed As String()
         Try
             Dim screen As New frmHtsJigyoshoInfoEntry() With {.UserContext = context}
             screen.Show()
@@ -184,6 +184,8 @@ Public Class EntryScreenTests
             Pump(20)
             form6 = Query("SELECT * FROM M_HtsC06x2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID ORDER BY TodofukenCode", context)
             form20 = Query("SELECT ShikuchosonCode, KintoGaku FROM M_HtsC20Meisai2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", context)
+            ' Menu 33 prints every form it lists, form 20 of the Osaka office's city among them.
+            printed = OutputScreenTests.PrintThroughScreen(New frmHtsShinkokushoChihoOutput(), Nothing).Select(Function(page) page(1)).Distinct().ToArray()
             Dim again As New frmHtsJigyoshoInfoEntry() With {.UserContext = context}
             again.Show()
             Pump(20)
@@ -208,6 +210,7 @@ Public Class EntryScreenTests
             Assert.Equal({3.5D, 5.3D, 7D}, {"Shotokuwari400UnderZeiRitsu", "Shotokuwari800UnderZeiRitsu", "Shotokuwari800OverZeiRitsu"}.Select(Function(c) CDec(prefectureRow(c))))
         Next
         Assert.Equal({"271004", "50000"}, {CStr(form20.Rows(0)(0)), CDec(form20.Rows(0)(1)).ToString("0")})
+        Assert.Contains("HtsC20Edit", printed)
     End Sub
 
     ''' <summary>

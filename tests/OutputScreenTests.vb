@@ -116,7 +116,7 @@ Public Class OutputScreenTests
     ''' other copies), PDF, and presses F9. No window may come up from then on but those prepare answers. Returns the pages of
     ''' the written file, each as its words after the form ID and the edit class: {form ID, edit class, words...}.
     ''' </summary>
-    Private Shared Function PrintThroughScreen(ByVal screen As frmFwkPrintShijiBase, ByVal prepare As Action(Of frmFwkPrintShijiBase)) As List(Of String())
+    Friend Shared Function PrintThroughScreen(ByVal screen As frmFwkPrintShijiBase, ByVal prepare As Action(Of frmFwkPrintShijiBase)) As List(Of String())
         Dim messages As New List(Of String)
         Dim printing As Boolean = False
         Dim watcher As New Timer With {.Interval = 200}

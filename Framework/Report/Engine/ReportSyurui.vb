@@ -197,7 +197,8 @@ Namespace Pap05.Framework.Report.Engine
     ''' How a job prints. 1 is 印刷, the printing of the forms (what a preview shows too), as the print-order screens'
     ''' フォーム印刷 gives it: the names the edit classes give that print case share it (PDF forms included; the return
     ''' form's NormalYoushikiPrint, its form printed whole; the local-tax form 6's 標準用紙; the OCR forms' Hyouji and
-    ''' Midhen, their frames printed with the figures). The screens' ダイレクト印刷, the figures alone printed onto
+    ''' Midhen, their frames printed with the figures; URA, with which form 20 opens its form and schedule 4's
+    ''' reasons choose their layers). The screens' ダイレクト印刷, the figures alone printed onto
     ''' pre-printed (OCR) forms, is Direct, and the names of that case share it (the return form's JRPrint, the
     ''' OCR forms' Ocr and Touhen). 縮小 and Shukusho name Syukusho, ＰＤＦ names Pdf; every other kind has a value
     ''' of its own.
@@ -277,7 +278,7 @@ Namespace Pap05.Framework.Report.Engine
         Edit = 67
         納税者控用 = 68
         JYOHOU = 70
-        URA = 71
+        URA = Print
         Hyou = 72
         Houkokusyo = 73
         SyuturyokuZumiHyou = 74
