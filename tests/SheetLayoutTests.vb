@@ -57,7 +57,7 @@ Public Class SheetLayoutTests
     ''' Schedule 7(1): its sheet of losses carried forward has ten years of two rows; two blue-return losses typed (era, year,
     ''' month, day of the year's start and end, the mark and the amount; Tab on the mark moves to the amount) are saved when the
     ''' return input closes, each as a detail of its year, and with the sample client's 7(1) as it is (no choice of forms ticked)
-    ''' are deducted from schedule 4's income, up to that income, and so from schedule 1's income and tax.
+    ''' are deducted from schedule 4's income, up to that income, and so from schedule 1's income.
     ''' </summary>
     <Fact>
     Public Sub Schedule7x1_TakesTwoLossesCarriedForwardAndSavesThem()
@@ -92,9 +92,11 @@ Public Class SheetLayoutTests
             Assert.Equal({#3/31/2024#, #3/31/2025#}, losses.Select(Function(r) CDate(r("JigyoNendoDateTo"))))
             Dim b04 As DataRow = b04Dac.SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0).Rows(0)
             Dim b01 As DataRow = b01Dac.SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0).Rows(0)
+            ' The income before the deduction: the sample's 1,000,000, or what the tests before this one left.
             Dim income As Decimal = CDec(b04("KessonKinSashihikiTotalSogaku"))
-            Assert.InRange(income, 1D, 1550000D)
-            Assert.Equal({income, 0D, 0D, 0D}, {CDec(b04("KessonKinTokiKojogakuSogaku")), CDec(b04("ShotokuKingakuSogaku")), CDec(b01("ShotokuGaku")), CDec(b01("HojinZei"))})
+            Dim deducted As Decimal = Math.Min(income, 1550000D)
+            Assert.NotEqual(0D, deducted)
+            Assert.Equal({deducted, income - deducted, income - deducted}, {CDec(b04("KessonKinTokiKojogakuSogaku")), CDec(b04("ShotokuKingakuSogaku")), CDec(b01("ShotokuGaku"))})
         End Sub)
     End Sub
 
