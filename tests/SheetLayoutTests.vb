@@ -55,9 +55,10 @@ Public Class SheetLayoutTests
 
     ''' <summary>
     ''' Schedule 7(1): its sheet of losses carried forward has ten years of two rows; two blue-return losses typed (era, year,
-    ''' month, day of the year's start and end, the mark and the amount; Tab on the mark moves to the amount) are saved when the
-    ''' return input closes, each as a detail of its year, and with the sample client's 7(1) as it is (no choice of forms ticked)
-    ''' are deducted from schedule 4's income, up to that income, and so from schedule 1's income.
+    ''' month, day of the year's start and end, the mark and the amount; Tab on the mark moves to the amount, Shift+Tab on a year's
+    ''' first cell to the year before's last) are saved when the return input closes, each as a detail of its year, and with
+    ''' the sample client's 7(1) as it is (no choice of forms ticked) are deducted from schedule 4's income, up to that income,
+    ''' and so from schedule 1's income.
     ''' </summary>
     <Fact>
     Public Sub Schedule7x1_TakesTwoLossesCarriedForwardAndSavesThem()
@@ -79,6 +80,10 @@ Public Class SheetLayoutTests
                                                                sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(7, 0)
                                                                PressKey(CType(sheet, Control), Keys.Tab)
                                                                Assert.Equal(New GrapeCity.Win.ElTabelle.Position(8, 0), sheet.ActivePosition)
+                                                               ' Shift+Tab on a later year's first cell goes back to the last cell of the year before.
+                                                               sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(0, 2)
+                                                               PressKey(CType(sheet, Control), Keys.Tab Or Keys.Shift)
+                                                               Assert.Equal(New GrapeCity.Win.ElTabelle.Position(10, 1), sheet.ActivePosition)
                                                                sheet(8, 0).Text = "1,200,000"
                                                                typeYear(2, 6, 4, 1) : typeYear(3, 7, 3, 31)
                                                                sheet(7, 2).Value = True

@@ -197,6 +197,9 @@ Namespace GrapeCity.Win.ElTabelle
                     MoveTo(0, 0, MoveStatus.PrevCell)
                 Case "LastCell", "ControlEnd", "MoveLast"
                     MoveTo(ColumnCount - 1, RowCount - 1, MoveStatus.NextCell)
+                Case "SelectLastCellInPreviousRow"
+                    ' 7(1)'s Shift+Tab from a row's first cell.
+                    MoveTo(ColumnCount - 1, ActiveRow - 1, MoveStatus.PrevCell)
             End Select
         End Sub
 
