@@ -17,7 +17,6 @@ Namespace GrapeCity.Win.ElTabelle
         Public Event EnterEdit As EventHandler(Of EnterEditEventArgs)
         Public Event LeaveEdit As EventHandler(Of LeaveEditEventArgs)
         Public Event BlockSelected As EventHandler(Of BlockSelectedEventArgs)
-        Public Event Scroll As EventHandler
 
         Public Property ViewMode As ViewMode
         Public Property EditState As Boolean
@@ -97,13 +96,9 @@ Namespace GrapeCity.Win.ElTabelle
                 FirstCol = value.Column
                 FirstRow = value.Row
                 LayoutChanged()
-                RaiseEvent Scroll(Me, EventArgs.Empty)
+                OnScrolled()
             End Set
         End Property
-
-        Protected Overrides Sub OnScrolled()
-            RaiseEvent Scroll(Me, EventArgs.Empty)
-        End Sub
 
         Public ReadOnly Property BottomRight As Position
             Get
@@ -153,9 +148,10 @@ Namespace GrapeCity.Win.ElTabelle
                     If r < MaxRows Then Rows(r).Lock = True
                 Next
                 For Each kv In value.RowCaptions
+                    If kv.Key >= MaxRows Then Continue For
                     Dim parts = kv.Value.Split("|"c)
                     For i = 0 To parts.Length - 1
-                        If kv.Key < MaxRows Then RowHeaders(kv.Key, i).Caption = parts(i)
+                        RowHeaders(kv.Key, i).Caption = parts(i)
                     Next
                 Next
                 If value.RowHeaderWidths IsNot Nothing Then RowHeaders.Widths = value.RowHeaderWidths
@@ -463,7 +459,6 @@ Namespace GrapeCity.Win.ElTabelle
         Public Event CellDoubleClick As EventHandler(Of MClickEventArgs)
         Public Event ValueChanged As EventHandler
         Public Event EnterEdit As EventHandler(Of EnterEditEventArgs)
-        Public Event Scroll As EventHandler
 
         Public Property ViewMode As MViewMode
 
@@ -622,13 +617,9 @@ Namespace GrapeCity.Win.ElTabelle
                 FirstCol = value.Column
                 FirstRow = Flat(value)
                 LayoutChanged()
-                RaiseEvent Scroll(Me, EventArgs.Empty)
+                OnScrolled()
             End Set
         End Property
-
-        Protected Overrides Sub OnScrolled()
-            RaiseEvent Scroll(Me, EventArgs.Empty)
-        End Sub
 
         Public ReadOnly Property BottomRight As MPosition
             Get

@@ -891,9 +891,12 @@ Namespace GrapeCity.Win.ElTabelle
             If FirstRow <> top Then OnScrolled()
         End Sub
 
-        ''' <summary>After the user's scroll bar or a move of the active cell scrolled the rows (Scroll in the sheets, as TopLeft
-        ''' raises it: the pages keep a sheet of totals beside on the same rows).</summary>
-        Protected Overridable Sub OnScrolled()
+        ''' <summary>Raised when the shown cells scroll: by the user's scroll bar, a move of the active cell or TopLeft (the pages
+        ''' keep a sheet of totals beside on the same rows).</summary>
+        Public Event Scroll As EventHandler
+
+        Protected Sub OnScrolled()
+            RaiseEvent Scroll(Me, EventArgs.Empty)
         End Sub
 
         Friend Sub LayoutChanged()

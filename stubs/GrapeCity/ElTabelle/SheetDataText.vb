@@ -69,8 +69,10 @@ Namespace GrapeCity.Win.ElTabelle
                             For Each h In t.Skip(1)
                                 Dim p = h.Split("="c)
                                 If p(0).Equals("Column", StringComparison.OrdinalIgnoreCase) Then d.ColumnHeadersVisible = True
-                                If p(0).Equals("Row", StringComparison.OrdinalIgnoreCase) Then d.RowHeadersVisible = True
-                                If p(0).Equals("Row", StringComparison.OrdinalIgnoreCase) AndAlso p.Length > 1 Then d.RowHeaderWidths = p(1).Split(","c).Select(AddressOf Integer.Parse).ToArray()
+                                If p(0).Equals("Row", StringComparison.OrdinalIgnoreCase) Then
+                                    d.RowHeadersVisible = True
+                                    If p.Length > 1 Then d.RowHeaderWidths = p(1).Split(","c).Select(AddressOf Integer.Parse).ToArray()
+                                End If
                             Next
                         Case "column"
                             Dim s = Settings(t, 2)
