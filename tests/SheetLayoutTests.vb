@@ -387,9 +387,9 @@ Public Class SheetLayoutTests
         End Try
     End Sub
 
-    ''' <summary>Presses a key on a sheet, as the keyboard does when the sheet has the focus (Enter and Tab come as dialog keys).</summary>
+    ''' <summary>Presses a key on a sheet, as the keyboard does when the sheet has the focus (Enter and Tab, with Shift or not, come as dialog keys).</summary>
     Private Shared Sub PressKey(ByVal sheet As Control, ByVal key As Keys)
-        If key = Keys.Enter OrElse key = Keys.Tab Then
+        If (key And Keys.KeyCode) = Keys.Enter OrElse (key And Keys.KeyCode) = Keys.Tab Then
             GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {key})
         Else
             GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {New KeyEventArgs(key)})
@@ -415,7 +415,7 @@ Public Class SheetLayoutTests
                                Tuple.Create("frmHtsSaigaiSonkin", "shtSaigaiSonkinMeisai", "guiShurui", 8, 0)}
             OnReturnInputPage(guideCell.Item1, Sub(page)
                                                    Dim sheet As Object = Member(page, guideCell.Item2)
-                                                   ' A click on the guide cell (the sheets show no headers) opens the guide on it.
+                                                   ' A click on the guide cell opens the guide on it.
                                                    ClickCellAt(sheet, guideCell.Item4, guideCell.Item5)
                                                    ' The disaster-loss deduction page opens it when editing starts (F2).
                                                    If guideCell.Item1 = "frmHtsSaigaiSonkin" Then PressKey(CType(sheet, Control), Keys.F2)
