@@ -90,7 +90,16 @@ Namespace GrapeCity.Win.ElTabelle.Editors
         Inherits Editor
 
         Public Property Format As NumberFormat = New NumberFormat("#########0", "", "", "-", "", "", "")
+        Private _displayFormat As NumberFormat
+        ''' <summary>The format shown; the edit Format where none is given, as the control's own is never Nothing (pages read its Digit).</summary>
         Public Property DisplayFormat As NumberFormat
+            Get
+                Return If(_displayFormat, Format)
+            End Get
+            Set(value As NumberFormat)
+                _displayFormat = value
+            End Set
+        End Property
         Public Property MaxValue As Decimal = 999999999999D
         Public Property MinValue As Decimal = -999999999999D
 
