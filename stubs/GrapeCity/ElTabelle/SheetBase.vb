@@ -812,7 +812,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private ReadOnly Property HeaderHeight As Integer
             Get
-                Return If(ColumnHeaders.Visible, 20, 0)
+                Return If(ColumnHeaders.Visible, 20 + 17 * columnList.Select(Function(c) c.Caption.Split(ChrW(10)).Length - 1).DefaultIfEmpty(0).Max(), 0) ' captions of n lines: a band n lines high
             End Get
         End Property
 

@@ -17,7 +17,7 @@ Namespace GrapeCity.Win.ElTabelle
         Friend Sub ApplyTo(col As Column)
             If Width >= 0 Then col.Width = Width
             col.Hidden = Hidden : col.Lock = Lock
-            If Caption IsNot Nothing Then col.Caption = Caption
+            If Caption IsNot Nothing Then col.Caption = Caption.Replace("|", vbCrLf) ' "a|b": a caption of two lines (a|b|c three)
             If AlignHorizontal IsNot Nothing Then col.AlignHorizontal = CType([Enum].Parse(GetType(AlignHorizontal), AlignHorizontal, True), AlignHorizontal)
         End Sub
     End Class
@@ -28,7 +28,7 @@ Namespace GrapeCity.Win.ElTabelle
     ''' Size columns rows
     ''' Headers Column|Row[=w,w...]|None (which header bands show; none unless named; Row=w,w gives the row header columns'
     '''                                  widths, a fixed band of headings left of column 0)
-    ''' Column c  [Width=n] [Hidden] [Lock] [Caption=text] [Align=Left|Center|Right] [cell settings]
+    ''' Column c  [Width=n] [Hidden] [Lock] [Caption=text|text... (one line each)] [Align=Left|Center|Right] [cell settings]
     ''' Row r     [Height=n] [Lock] [Caption=text|text...] [cell settings]   (one caption a row header column)
     ''' Cell c r  [cell settings]
     ''' </code>
