@@ -240,10 +240,10 @@ Namespace GrapeCity.Win.ElTabelle
             Next
         End Sub
 
-        ''' <summary>The blocks the user selected: the active cell, or its whole row for BlocksType.Row.</summary>
+        ''' <summary>The blocks the user selected: the block set as CellRange (全て選択), else the active cell, or its whole row for BlocksType.Row.</summary>
         Public Function GetBlocks(type As BlocksType) As Range()
-            If type.ToString() = "Row" Then Return {New Range(0, ActiveRow, Math.Max(0, ColumnCount - 1), ActiveRow)}
             If _cellRange IsNot Nothing Then Return {_cellRange}
+            If type.ToString() = "Row" Then Return {New Range(0, ActiveRow, Math.Max(0, ColumnCount - 1), ActiveRow)}
             Return {New Range(ActiveCol, ActiveRow, ActiveCol, ActiveRow)}
         End Function
 
@@ -323,6 +323,9 @@ Namespace GrapeCity.Win.ElTabelle
             If isDouble Then
                 RaiseEvent CellDoubleClick(Me, New ClickEventArgs(New Position(col, row)))
             Else
+                ' A click selects the cell clicked as the block, in place of a block set before (全て選択's CellRange).
+                _cellRange = Nothing
+                RaiseEvent BlockSelected(Me, New BlockSelectedEventArgs(New Range(col, row, col, row)))
                 RaiseEvent CellClick(Me, New ClickEventArgs(New Position(col, row)))
             End If
         End Sub
