@@ -478,7 +478,7 @@ Public Class frmHtsWordProcessorReportList
             If shtList.MaxRows > 1 Then
                 ' サンプル行をコピー可能な形式にする
                 Dim row1Height As Integer = shtList.Rows(0).Height
-                Dim sampleRange As New Range(1, 0, shtList.Columns.Count - 1, 0, RangeStyle.Style)
+                Dim sampleRange As New Range(0, 0, shtList.Columns.Count - 1, 0, RangeStyle.Style)
 
                 ' 2行目以降に書式をコピー
                 For i As Integer = 1 To rowCount - 1
