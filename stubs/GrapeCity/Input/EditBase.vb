@@ -167,9 +167,9 @@ Namespace GrapeCity.Win.Input
         End Function
 
         Private Function ExitByKey(key As ExitKeys, forward As Boolean) As Boolean
+            OnKeyExit(New KeyExitEventArgs(key)) ' before the move, as Tab raises it (menu 22's guide reads the typed code on it)
             Dim container As Control = If(CType(FindForm(), Control), Parent)
-            If container IsNot Nothing Then container.SelectNextControl(Me, forward, True, True, True)
-            OnKeyExit(New KeyExitEventArgs(key))
+            If container IsNot Nothing AndAlso ContainsFocus Then container.SelectNextControl(Me, forward, True, True, True) ' unless its handler moved on
             Return True
         End Function
     End Class
