@@ -947,11 +947,12 @@ Namespace GrapeCity.Win.ElTabelle
                         Dim hr As New Rectangle(hx, y, RowHeaders.Widths(i), h)
                         g.FillRectangle(SystemBrushes.Control, hr)
                         g.DrawRectangle(SystemPens.ControlDark, hr)
-                        ' One column: the row's caption or number, centred; several (a layout's headings): each column's caption.
+                        ' One column: the row's caption or number, centred; several (a layout's headings): each column's caption,
+                        ' wrapped where the row has the height of two lines.
                         If RowHeaders.Widths.Length = 1 Then
                             TextRenderer.DrawText(g, RowCaption(r), Font, hr, SystemColors.ControlText, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
                         Else
-                            TextRenderer.DrawText(g, RowHeaders(r, i).Caption, Font, Rectangle.Inflate(hr, -2, 0), SystemColors.ControlText, TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis Or If(i = 0, TextFormatFlags.HorizontalCenter, TextFormatFlags.Left))
+                            TextRenderer.DrawText(g, RowHeaders(r, i).Caption, Font, Rectangle.Inflate(hr, -2, 0), SystemColors.ControlText, TextFormatFlags.VerticalCenter Or If(h >= 2 * Font.Height, TextFormatFlags.WordBreak, TextFormatFlags.SingleLine) Or TextFormatFlags.EndEllipsis Or If(i = 0, TextFormatFlags.HorizontalCenter, TextFormatFlags.Left))
                         End If
                         hx += RowHeaders.Widths(i)
                     Next
