@@ -111,10 +111,10 @@ Partial Public Class frmHtsC07x02
 #Region "定数"
 
     ''' <summary>
-    ''' This is a field, not a Const, so it holds 0 until code assigns it. Any use before that
-    ''' assignment sees 0.
+    ''' The offices the sheet shows at least (two rows each), as SetMeisaiSheetMaxRowCount's
+    ''' example has it; nothing assigns it elsewhere, and at 0 the sheet had no rows without offices.
     ''' </summary>
-    Private MinimumDisplaySheetRowCount As Integer
+    Private MinimumDisplaySheetRowCount As Integer = 5
 
 #End Region
 
