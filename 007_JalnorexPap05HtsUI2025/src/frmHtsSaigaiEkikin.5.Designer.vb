@@ -28,9 +28,7 @@ Partial Class frmHtsSaigaiEkikin
         Me.lblFrmTitle = New Jalnorex.Pap05.Framework.UI.JalnorexLabel()
         Me.gpbKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexGroupBox()
         Me.lblKoteiGuide = New Jalnorex.Pap05.Framework.UI.JalnorexTransparentLabel()
-        Me.dgdSaigaiEkikinMeisai.SuspendLayout()
         CType(Me.shtSaigaiEkikinMeisai, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.pnlMain.SuspendLayout()
         CType(Me.chkLastTorikuzushiNendoKbn, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtKimatsuSaigaiTokubetsuZandaka, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtTokiEkikinSannyuGaku, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -47,8 +45,6 @@ Partial Class frmHtsSaigaiEkikin
         CType(Me.txtHokenkinHotenGaku, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtTorikuzushiGaku, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.gpbKoteiGuide, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.gpbKoteiGuide.SuspendLayout()
-        Me.SuspendLayout()
         '
         'JalnorexLine28
         '
