@@ -9628,7 +9628,7 @@ CREATE TABLE M_HtsB06x12Meisai2x2025 (
     NaibuID INT NULL,
     MeisaiID INT NULL,
     SohoGaitoKbn NVARCHAR(255) NULL,
-    TokubetsuShikenKenkyuhiNaiyo DECIMAL(19,4) NULL,
+    TokubetsuShikenKenkyuhiNaiyo NVARCHAR(255) NULL,
     TokubetsuShikenKenkyuhiGaku DECIMAL(19,4) NULL,
     RowVersion TIMESTAMP NOT NULL,
     LastUpdateUserID NVARCHAR(80) NULL,

@@ -30,7 +30,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("NaibuID", GetType(Integer))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
                 Me.Columns.Add("SohoGaitoKbn", GetType(String))
-                Me.Columns.Add("TokubetsuShikenKenkyuhiNaiyo", GetType(Decimal))
+                Me.Columns.Add("TokubetsuShikenKenkyuhiNaiyo", GetType(String))
                 Me.Columns.Add("TokubetsuShikenKenkyuhiGaku", GetType(Decimal))
                 Me.Columns.Add("RowVersion", GetType(Byte()))
                 Me.Columns.Add("LastUpdateUserID", GetType(String))
@@ -100,11 +100,11 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
-            Public Property TokubetsuShikenKenkyuhiNaiyo() As Decimal
+            Public Property TokubetsuShikenKenkyuhiNaiyo() As String
                 Get
-                    Return NDec(Me("TokubetsuShikenKenkyuhiNaiyo"))
+                    Return NStr(Me("TokubetsuShikenKenkyuhiNaiyo"))
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("TokubetsuShikenKenkyuhiNaiyo") = value
                 End Set
             End Property
