@@ -1571,7 +1571,7 @@ CREATE TABLE M_HtsB05x01fMeisai2025 (
     JimushoID NVARCHAR(10) NULL,
     NaibuID INT NULL,
     MeisaiID INT NULL,
-    KabuShurui DECIMAL(19,4) NULL,
+    KabuShurui NVARCHAR(255) NULL,
     KishuShihon DECIMAL(19,4) NULL,
     TokiGensho DECIMAL(19,4) NULL,
     TokiZoka DECIMAL(19,4) NULL,

@@ -31,7 +31,7 @@ Namespace Pap05.Hts.Data2025
                 Me.Columns.Add("JimushoID", GetType(String))
                 Me.Columns.Add("NaibuID", GetType(Integer))
                 Me.Columns.Add("MeisaiID", GetType(Integer))
-                Me.Columns.Add("KabuShurui", GetType(Decimal))
+                Me.Columns.Add("KabuShurui", GetType(String))
                 Me.Columns.Add("KishuShihon", GetType(Decimal))
                 Me.Columns.Add("TokiGensho", GetType(Decimal))
                 Me.Columns.Add("TokiZoka", GetType(Decimal))
@@ -145,11 +145,11 @@ Namespace Pap05.Hts.Data2025
                 End Set
             End Property
 
-            Public Property KabuShurui() As Decimal
+            Public Property KabuShurui() As String
                 Get
-                    Return NDec(Me("KabuShurui"))
+                    Return NStr(Me("KabuShurui"))
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("KabuShurui") = value
                 End Set
             End Property
