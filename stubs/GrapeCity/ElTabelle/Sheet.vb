@@ -347,6 +347,9 @@ Namespace GrapeCity.Win.ElTabelle
         Private ReadOnly editors As New Dictionary(Of Long, Editors.Editor)
         ''' <summary>Widths, hidden and locked columns of a layout.</summary>
         Friend ReadOnly Columns As New Dictionary(Of Integer, ColumnData)
+        ''' <summary>Lock, NoActivate, value and span of a layout's cells, and its rows' heights: each record takes them.</summary>
+        Friend ReadOnly CellSettings As New Dictionary(Of Long, CellData)
+        Friend ReadOnly RowHeights As New Dictionary(Of Integer, Integer)
 
         Public Property MaxColumns As Integer
         Public Property MaxRows As Integer = 1
@@ -502,7 +505,16 @@ Namespace GrapeCity.Win.ElTabelle
                         If e IsNot Nothing Then _template.SetEditor(CLng(r) << 20 Or c, e.CopyOf())
                     Next
                 Next
+                For Each kv In value.CellSettings
+                    _template.CellSettings(kv.Key) = kv.Value.Copy()
+                Next
+                For Each kv In value.RowHeights
+                    _template.RowHeights(kv.Key) = kv.Value
+                Next
                 Template = _template
+                For r = 0 To RowCount - 1
+                    RowAt(r).Height = TemplateRowHeight(r)
+                Next
                 For Each kv In value.Columns
                     If kv.Key >= MaxColumns Then Continue For
                     kv.Value.ApplyTo(ColumnAt(kv.Key))
@@ -643,8 +655,8 @@ Namespace GrapeCity.Win.ElTabelle
                 Case "PrevColumn" : MoveBy(-1, 0, MoveStatus.PrevCell)
                 Case "Right", "RightCellOrFirstNextRow", "NextCellBySpreadSheetCompatibility", "TabOut" : MoveNext(True)
                 Case "LeftCell", "PreviousCellBySpreadSheetCompatibility" : MoveNext(False)
-                Case "Down", "NextRow", "MoveNextRow" : MoveTo(ActiveCol, ActiveRow + 1, MoveStatus.NextCell)
-                Case "Up", "PreviousRow", "MovePreviousRow" : MoveTo(ActiveCol, ActiveRow - 1, MoveStatus.PrevCell)
+                Case "Down", "NextRow", "MoveNextRow" : MoveBy(0, 1, MoveStatus.NextCell) ' over cells that can't be activated (a layout's blanks)
+                Case "Up", "PreviousRow", "MovePreviousRow" : MoveBy(0, -1, MoveStatus.PrevCell)
                 Case "MRowDown" : MoveTo(ActiveCol, ActiveRow + RowsPerRecord, MoveStatus.NextCell)
                 Case "CellContentsClear" : ActiveCell.Value = Nothing
             End Select
@@ -700,6 +712,17 @@ Namespace GrapeCity.Win.ElTabelle
 
         Friend Overrides Function TemplateEditor(col As Integer, row As Integer) As Editors.Editor
             Return _template.EditorAt(col, row Mod RowsPerRecord)
+        End Function
+
+        Friend Overrides Function TemplateCell(col As Integer, row As Integer) As CellData
+            Dim d As CellData = Nothing
+            _template.CellSettings.TryGetValue(CLng(row Mod RowsPerRecord) << 20 Or col, d)
+            Return d
+        End Function
+
+        Friend Overrides Function TemplateRowHeight(row As Integer) As Integer
+            Dim h As Integer
+            Return If(_template.RowHeights.TryGetValue(row Mod RowsPerRecord, h), h, 20)
         End Function
     End Class
 

@@ -351,7 +351,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Sub SetRowCount(count As Integer)
             While rowList.Count < count
-                rowList.Add(New Row(Me))
+                rowList.Add(New Row(Me) With {.Height = TemplateRowHeight(rowList.Count)})
             End While
             If rowList.Count > count Then rowList.RemoveRange(count, rowList.Count - count)
             ActiveRow = Math.Max(0, Math.Min(ActiveRow, count - 1))
@@ -393,8 +393,9 @@ Namespace GrapeCity.Win.ElTabelle
 
         Friend Function DataAt(col As Integer, row As Integer, create As Boolean) As CellData
             Dim d As CellData = Nothing
-            If Not cells.TryGetValue(Key(col, row), d) AndAlso create Then
-                d = New CellData()
+            If Not cells.TryGetValue(Key(col, row), d) Then d = TemplateCell(col, row)?.Copy()
+            If Not cells.ContainsKey(Key(col, row)) AndAlso (create OrElse d IsNot Nothing) Then
+                If d Is Nothing Then d = New CellData()
                 cells(Key(col, row)) = d
             End If
             Return d
@@ -416,6 +417,16 @@ Namespace GrapeCity.Win.ElTabelle
         ''' <summary>Cell type the layout of a record gives the cell, if any.</summary>
         Friend Overridable Function TemplateEditor(col As Integer, row As Integer) As Editors.Editor
             Return Nothing
+        End Function
+
+        ''' <summary>Lock, NoActivate, value and span the layout of a record gives the cell, if any (the cell takes a copy).</summary>
+        Friend Overridable Function TemplateCell(col As Integer, row As Integer) As CellData
+            Return Nothing
+        End Function
+
+        ''' <summary>Height the layout of a record gives a new row.</summary>
+        Friend Overridable Function TemplateRowHeight(row As Integer) As Integer
+            Return 20
         End Function
 
         Friend Function IsLocked(col As Integer, row As Integer) As Boolean
@@ -466,7 +477,7 @@ Namespace GrapeCity.Win.ElTabelle
                 For c = left To Math.Min(right, ColumnCount - 1)
                     Dim d = DataAt(c, r, False)
                     If d Is Nothing Then Continue For
-                    If CopiesValue(mode) Then d.Value = Nothing
+                    If CopiesValue(mode) Then d.Value = TemplateCell(c, r)?.Value ' a record's cells go back to its layout's values
                     If CopiesFormat(mode) Then
                         d.BackColor = Color.Empty : d.ForeColor = Color.Empty
                     End If

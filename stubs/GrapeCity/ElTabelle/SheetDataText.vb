@@ -40,6 +40,8 @@ Namespace GrapeCity.Win.ElTabelle
     ''' Combo: Items=value:text|value:text, Editable. Values with blanks go in double quotes.
     ''' A column's editor is also the one of the rows a page adds. Every cell a statement names gets an editor of its own; a statement that names an editor sets the cell anew (open to
     ''' typing unless it says Lock or NoActivate), so a layout may first lock a block and then open its input cells.
+    ''' A multi-row sheet's layout (TemplateData) is one record's: every record gets its columns, its rows' heights and its cells'
+    ''' editors, values, Lock, NoActivate and Span (a Row's Lock and Caption and Headers Row's widths it does not take).
     ''' </summary>
     Public Class SheetDataConverter
         Inherits TypeConverter
@@ -172,12 +174,18 @@ Namespace GrapeCity.Win.ElTabelle
             If lockCell AndAlso s.ContainsKey("lock") Then cd.Lock = True
         End Sub
 
-        ''' <summary>The layout of one record of a multi-row sheet: Size gives its columns and rows, cells their types, Headers its header bands.</summary>
+        ''' <summary>The layout of one record of a multi-row sheet: Size gives its columns and rows, Headers its header bands, Column its
+        ''' columns, Row its rows' heights, Cell (and Row, Column) its cells' types, values, Lock, NoActivate and Span; every record gets them.</summary>
         Friend Shared Function ToTemplate(d As SheetData) As TemplateData
             Dim t As New TemplateData With {.MaxColumns = d.MaxColumns, .MaxRows = Math.Max(1, d.MaxRows),
                                             .ColumnHeadersVisible = d.ColumnHeadersVisible, .RowHeadersVisible = d.RowHeadersVisible}
             For Each kv In d.Cells
                 If kv.Value.Editor IsNot Nothing Then t.SetEditor(kv.Key, kv.Value.Editor)
+                Dim cd = kv.Value.Copy() : cd.Editor = Nothing
+                If cd.Lock OrElse Not cd.CanActivate OrElse cd.Value IsNot Nothing OrElse cd.Span <> 1 Then t.CellSettings(kv.Key) = cd
+            Next
+            For Each kv In d.RowHeights
+                t.RowHeights(kv.Key) = kv.Value
             Next
             For Each kv In d.Columns
                 t.Columns(kv.Key) = kv.Value
