@@ -393,10 +393,10 @@ Namespace GrapeCity.Win.ElTabelle
 
         Friend Function DataAt(col As Integer, row As Integer, create As Boolean) As CellData
             Dim d As CellData = Nothing
-            If Not cells.TryGetValue(Key(col, row), d) Then d = TemplateCell(col, row)?.Copy()
-            If Not cells.ContainsKey(Key(col, row)) AndAlso (create OrElse d IsNot Nothing) Then
-                If d Is Nothing Then d = New CellData()
-                cells(Key(col, row)) = d
+            If Not cells.TryGetValue(Key(col, row), d) Then
+                d = TemplateCell(col, row)?.Copy() ' a record's cell starts as its layout has it
+                If d Is Nothing AndAlso create Then d = New CellData()
+                If d IsNot Nothing Then cells(Key(col, row)) = d
             End If
             Return d
         End Function
