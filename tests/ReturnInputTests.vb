@@ -131,51 +131,48 @@ Public Class ReturnInputTests
     Public Sub Schedule6x3Appendix1_SumsTwoOfficesIntoLine28AndSavesThem()
         Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
         Dim dacs As Jalnorex.Pap05.Hts.DataAccess2025.IHtsDac() = {New Jalnorex.Pap05.Hts.DataAccess2025.HtsB06x03fx01Dac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsB06x03fx01MeisaiDac()}
-        Dim before As List(Of DataSet) = dacs.Select(Function(dac) dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)).ToList()
-        Dim screen As New frmHtsShinkokushoInput()
-        Dim watcher As Timer = AnswerDialogs(screen, Sub(other)
-                                                        End Sub)
-        Try
-            screen.UserContext = context
-            screen.Show()
-            Pump(20)
-            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
-            tree.ActiveNode = tree.GetNodeByKey("frmHtsB06x03fx01")
-            Pump(20)
-            Dim page As Object = screen.CurrentPage
-            For Each line In {Tuple.Create("txtHojinzeiKojoGendogaku", 1000000D), Tuple.Create("txtTotalKimatsuJugyoshaSu", 10D)}
-                Member(page, line.Item1).IsOverWrite = True
-                Member(page, line.Item1).Value = line.Item2
-            Next
-            Dim sheet As Object = Member(page, "shtKojoGendogakuMeisaisho")
-            CType(sheet, Control).Focus()
-            For Each office In {Tuple.Create(0, {"Head office", "Tokyo", "7", "1", "6"}), Tuple.Create(1, {"Osaka office", "Osaka", "3", "1.5", "6.25"})}
-                sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(0, office.Item1)
-                For Each typed In office.Item2
-                    GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {New KeyPressEventArgs(typed(0))})
-                    CType(sheet, Control).Controls.OfType(Of TextBox)().Single(Function(box) box.Visible).Text = typed
-                    GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {Keys.Tab})
-                    Pump(2)
+        SheetLayoutTests.KeepingTables(dacs, Sub()
+            Dim screen As New frmHtsShinkokushoInput()
+            Dim watcher As Timer = AnswerDialogs(screen, Sub(other)
+                                                            End Sub)
+            Try
+                screen.UserContext = context
+                screen.Show()
+                Pump(20)
+                Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+                tree.ActiveNode = tree.GetNodeByKey("frmHtsB06x03fx01")
+                Pump(20)
+                Dim page As Object = screen.CurrentPage
+                For Each line In {Tuple.Create("txtHojinzeiKojoGendogaku", 1000000D), Tuple.Create("txtTotalKimatsuJugyoshaSu", 10D)}
+                    Member(page, line.Item1).IsOverWrite = True
+                    Member(page, line.Item1).Value = line.Item2
                 Next
-            Next
-            Assert.Equal({"1.50", "6.250", "7,000", "4,500", "42,000", "18,750"}, {sheet(4, 1).Text, sheet(5, 1).Text, sheet(6, 0).Text, sheet(6, 1).Text, sheet(7, 0).Text, sheet(7, 1).Text})
-            Assert.Equal({11500D, 60750D}, {CDec(Member(page, "txtTotalDofukenZei").Value), CDec(Member(page, "txtTotalShichosonZei").Value)})
-            screen.Close()
-            Pump(20)
-            Assert.True(screen.IsDisposed)
-            Dim saved As DataRow = dacs(0).SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Rows(0)
-            Assert.Equal({11500D, 60750D}, {CDec(saved("TotalDofukenZei")), CDec(saved("TotalShichosonZei"))})
-            Dim offices As DataRow() = dacs(1).SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Select("", "MeisaiID")
-            Assert.Equal({"Head office", "Osaka office"}, offices.Select(Function(r) CStr(r("JigyoshoName"))))
-        Finally
-            If Not screen.IsDisposed Then screen.Close() : Pump(20)
-            watcher.Stop()
-            If Not screen.IsDisposed Then screen.Dispose()
-            For i = 0 To dacs.Length - 1
-                dacs(i).DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
-                dacs(i).InsertInfo(before(i), UserID:="user01")
-            Next
-        End Try
+                Dim sheet As Object = Member(page, "shtKojoGendogakuMeisaisho")
+                CType(sheet, Control).Focus()
+                For Each office In {Tuple.Create(0, {"Head office", "Tokyo", "7", "1", "6"}), Tuple.Create(1, {"Osaka office", "Osaka", "3", "1.5", "6.25"})}
+                    sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(0, office.Item1)
+                    For Each typed In office.Item2
+                        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {New KeyPressEventArgs(typed(0))})
+                        CType(sheet, Control).Controls.OfType(Of TextBox)().Single(Function(box) box.Visible).Text = typed
+                        GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {Keys.Tab})
+                        Pump(2)
+                    Next
+                Next
+                Assert.Equal({"1.50", "6.250", "7,000", "4,500", "42,000", "18,750"}, {sheet(4, 1).Text, sheet(5, 1).Text, sheet(6, 0).Text, sheet(6, 1).Text, sheet(7, 0).Text, sheet(7, 1).Text})
+                Assert.Equal({11500D, 60750D}, {CDec(Member(page, "txtTotalDofukenZei").Value), CDec(Member(page, "txtTotalShichosonZei").Value)})
+                screen.Close()
+                Pump(20)
+                Assert.True(screen.IsDisposed)
+                Dim saved As DataRow = dacs(0).SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Rows(0)
+                Assert.Equal({11500D, 60750D}, {CDec(saved("TotalDofukenZei")), CDec(saved("TotalShichosonZei"))})
+                Dim offices As DataRow() = dacs(1).SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Select("", "MeisaiID")
+                Assert.Equal({"Head office", "Osaka office"}, offices.Select(Function(r) CStr(r("JigyoshoName"))))
+            Finally
+                If Not screen.IsDisposed Then screen.Close() : Pump(20)
+                watcher.Stop()
+                If Not screen.IsDisposed Then screen.Dispose()
+            End Try
+        End Sub)
     End Sub
 
 End Class

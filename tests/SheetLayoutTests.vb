@@ -188,7 +188,7 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>Runs work, then puts the sample client's tables of the given Dacs back as they were.</summary>
-    Private Shared Sub KeepingTables(ByVal dacs As Jalnorex.Pap05.Hts.DataAccess2025.IHtsDac(), ByVal work As Action)
+    Friend Shared Sub KeepingTables(ByVal dacs As Jalnorex.Pap05.Hts.DataAccess2025.IHtsDac(), ByVal work As Action)
         Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
         Dim before As List(Of DataSet) = dacs.Select(Function(dac) dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)).ToList()
         Try
