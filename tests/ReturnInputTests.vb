@@ -152,10 +152,7 @@ Public Class ReturnInputTests
                 For Each office In {Tuple.Create(0, {"Head office", "Tokyo", "7", "1", "6"}), Tuple.Create(1, {"Osaka office", "Osaka", "3", "1.5", "6.25"})}
                     sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(0, office.Item1)
                     For Each typed In office.Item2
-                        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {New KeyPressEventArgs(typed(0))})
-                        CType(sheet, Control).Controls.OfType(Of TextBox)().Single(Function(box) box.Visible).Text = typed
-                        GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {Keys.Tab})
-                        Pump(2)
+                        SheetLayoutTests.TypeIntoActiveCell(sheet, typed, Keys.Tab)
                     Next
                 Next
                 Assert.Equal({"1.50", "6.250", "7,000", "4,500", "42,000", "18,750"}, {sheet(4, 1).Text, sheet(5, 1).Text, sheet(6, 0).Text, sheet(6, 1).Text, sheet(7, 0).Text, sheet(7, 1).Text})

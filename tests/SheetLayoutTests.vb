@@ -205,6 +205,11 @@ Public Class SheetLayoutTests
     ''' go into it), then presses key.</summary>
     Private Shared Sub TypeIntoCell(ByVal sheet As Object, ByVal column As Integer, ByVal row As Integer, ByVal text As String, ByVal key As Keys)
         ClickCellAt(sheet, column, row)
+        TypeIntoActiveCell(sheet, text, key)
+    End Sub
+
+    ''' <summary>Types text into a sheet's active cell as a user types, then presses key.</summary>
+    Friend Shared Sub TypeIntoActiveCell(ByVal sheet As Object, ByVal text As String, ByVal key As Keys)
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {New KeyPressEventArgs(text(0))})
         CType(sheet, Control).Controls.OfType(Of TextBox)().Single(Function(box) box.Visible).Text = text
         PressKey(CType(sheet, Control), key)
