@@ -292,12 +292,15 @@ Namespace GrapeCity.Win.Input
             End If
         End Sub
 
+        ''' <summary>The text to edit: the value without separators; empty for no value, and for 0 where Format shows nothing for 0.</summary>
         Private Function EditText() As String
-            If Not _value.HasValue Then Return ""
+            If Not _value.HasValue OrElse _value.Value = 0D AndAlso _format.Format(0D) = "" Then Return ""
             Return _value.Value.ToString("0." & New String("#"c, Math.Max(1, _format.DecimalDigits)), CultureInfo.InvariantCulture).TrimEnd("."c)
         End Function
 
+        ''' <summary>Reads the typed text into Value; a text still as its value shows it leaves the value (0 shown as nothing stays 0).</summary>
         Private Sub CommitText()
+            If MyBase.Text = EditText() Then Return
             Dim t = MyBase.Text.Replace(",", "").Trim()
             Dim v As Decimal
             Dim parsed As Decimal?
@@ -320,6 +323,15 @@ Namespace GrapeCity.Win.Input
                 SetTextSilently(EditText())
             End If
             MyBase.OnEnter(e)
+        End Sub
+
+        ''' <summary>Made editable while it has the focus (a result box's F5), it takes typing from then on as if entered so.</summary>
+        Protected Overrides Sub OnReadOnlyChanged(e As EventArgs)
+            If Not [ReadOnly] AndAlso Focused AndAlso Not editing Then
+                editing = True
+                SetTextSilently(EditText())
+            End If
+            MyBase.OnReadOnlyChanged(e)
         End Sub
 
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
