@@ -196,7 +196,8 @@ Namespace Pap05.Framework.Report.Engine
     ''' <summary>
     ''' How a job prints. 1 is 印刷, the printing of the forms (what a preview shows too), as the print-order screens'
     ''' フォーム印刷 gives it: the names the edit classes give that print case share it (PDF forms included; the return
-    ''' form's NormalYoushikiPrint, its form printed whole; the local-tax form 6's 標準用紙; the OCR forms' Hyouji and
+    ''' form's NormalYoushikiPrint, its form printed whole; the local-tax form 6's 標準用紙; the tree pages' F9 preview's
+    ''' SyukeiHyou; the OCR forms' Hyouji and
     ''' Midhen, their frames printed with the figures; URA, with which form 20 opens its form and schedule 4's
     ''' reasons choose their layers). The screens' ダイレクト印刷, the figures alone printed onto
     ''' pre-printed (OCR) forms, is Direct, and the names of that case share it (the return form's JRPrint, the
@@ -343,11 +344,11 @@ Namespace Pap05.Framework.Report.Engine
         LaserNormal = 137
         F10 = 138
         Report = 139
-        SyukeiHyou = 140
         縮小 = Syukusho
         Shukusho = Syukusho
         ＰＤＦ = Pdf
         標準用紙 = Print
+        SyukeiHyou = Print
         Hyouji = Print
         Midhen = Print
         Direct = JRPrint
