@@ -172,4 +172,42 @@ Public Class ReturnInputTests
         End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Schedule 1 (frmHtsB01): line 3 (法人税額の特別控除額), a worked-out figure, entered, F5 (上書切替) and 12345 typed into it as a
+    ''' user types, then left: the page's data holds 12345. F5 again gives the line its worked-out figure back before the return
+    ''' input closes, so the sample client's return is saved as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule1Line3_TakesAFigureTypedRightAfterF5()
+        SheetLayoutTests.OnReturnInputPage("frmHtsB01", Sub(page)
+            Dim box As TextBox = Member(page, "txtHojinZeiSpecialKojo")
+            Dim functionKeys As Object = Member(page, "UclBaseFunction")
+            box.Focus()
+            Pump(2)
+            functionKeys.PerformKey(5, False)
+            box.SelectedText = "12345"
+            Member(page, "txtKazeiTochiRiekiGaku").Focus()
+            Pump(5)
+            Assert.Equal(12345D, CDec(Member(page, "ShinkokushoInputData").HtsB01Data.M_HtsB01(0)("HojinZeiSpecialKojo")))
+            box.Focus()
+            Pump(2)
+            functionKeys.PerformKey(5, False)
+        End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Schedule 1's page previewed with F9 (プレビュー): the first window that opens (not an error) is the preview of the job
+    ''' it wrote, schedule 1's form (CORHT100).
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule1Page_F9PreviewsItsForm()
+        Dim seen As New List(Of String)
+        SheetLayoutTests.OnReturnInputPage("frmHtsB01", Sub(page) Member(page, "UclBaseFunction").PerformKey(9, False), seen)
+        Dim preview As String = seen.First()
+        Assert.Matches("^印刷プレビュー - .*_HtsB01Edit\.pdf$", preview)
+        Using pdf As UglyToad.PdfPig.PdfDocument = UglyToad.PdfPig.PdfDocument.Open(preview.Substring("印刷プレビュー - ".Length))
+            Assert.Equal("CORHT100", pdf.GetPage(1).GetWords().First().Text)
+        End Using
+    End Sub
+
 End Class

@@ -30,10 +30,10 @@ Public Class SheetLayoutTests
     End Function
 
     ''' <summary>Opens the return input (menu 21) on the page of the tree's node key, runs work on the page, then closes the
-    ''' screen (which saves the page).</summary>
-    Private Shared Function OnReturnInputPage(ByVal key As String, ByVal work As Action(Of Object)) As frmHtsShinkokushoInput
+    ''' screen (which saves the page). The windows opened over it are answered, their texts added to seen where given.</summary>
+    Friend Shared Function OnReturnInputPage(ByVal key As String, ByVal work As Action(Of Object), Optional ByVal seen As List(Of String) = Nothing) As frmHtsShinkokushoInput
         Dim screen As New frmHtsShinkokushoInput()
-        Dim watcher As Timer = AnswerDialogs(screen)
+        Dim watcher As Timer = AnswerDialogs(screen, seen:=seen)
         Try
             screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
             screen.Show()
