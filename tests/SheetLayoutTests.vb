@@ -456,4 +456,56 @@ Public Class SheetLayoutTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Schedule 4's first added row (shtKasan, below line 9), worked as a user works it: its code cell clicked opens the item
+    ''' guide; 1 typed and Enter give the row the guide's first item and put the cursor in its amount (column 4), where 5000 typed
+    ''' and Enter reach the row and line 11 (小計); code 2 and Tab on the next row give it the second item. The worked-out total
+    ''' (column 3) takes no figure.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule4AddedItems_TakeTheirNamesByCodeAndTheirAmountsAfter()
+        KeepingTables({New Jalnorex.Pap05.Hts.DataAccess2025.HtsB04Dac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsB04KasanMeisaiDac()}, Sub()
+            OnReturnInputPage("frmHtsB04", Sub(page)
+                                               Dim sheet As Object = Member(page, "shtKasan")
+                                               Dim before As Decimal = CDec(Member(page, "txtKasanShokei1").Value)
+                                               ClickCellAt(sheet, 0, 0)
+                                               TypeIntoActiveCell(sheet, "1", Keys.Enter)
+                                               Assert.Equal("貸倒引当金繰入限度超過額", CStr(sheet(1, 0).Text))
+                                               Assert.Equal(New GrapeCity.Win.ElTabelle.Position(4, 0), sheet.ActivePosition)
+                                               Assert.Null(Member(Member(page, "KasanItemGuide"), "m_Window"))
+                                               TypeIntoActiveCell(sheet, "5000", Keys.Enter)
+                                               Pump(5)
+                                               Assert.Equal(5000D, CDec(sheet(4, 0).Value))
+                                               Assert.Equal(before + 5000D, CDec(Member(page, "txtKasanShokei1").Value))
+                                               TypeIntoCell(sheet, 0, 1, "2", Keys.Tab)
+                                               Assert.Equal("賞与引当金繰入額", CStr(sheet(1, 1).Text))
+                                               Assert.Equal(New GrapeCity.Win.ElTabelle.Position(4, 1), sheet.ActivePosition)
+                                               Assert.False(CBool(sheet.GetType().GetMethod("CanEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {3, 0})))
+                                           End Sub)
+        End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Schedule 6(4): a kind of income typed in the first detail's name cell and added with Insert on its code cell's guide is
+    ''' offered by the guide of the second detail, and saved with the return.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule6x4_GuideItemAddedWithInsertIsOfferedAndSaved()
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.CmmKomokuGuideDac()
+        KeepingTables({dac}, Sub()
+            Dim screen = OnReturnInputPage("frmHtsB06x04", Sub(page)
+                                                               Dim sheet As Object = Member(page, "shtMeisai")
+                                                               TypeIntoCell(sheet, 9, 2, "Royalty", Keys.Tab)
+                                                               ClickCellAt(sheet, 8, 2)
+                                                               PressKey(CType(sheet, Control), Keys.Insert)
+                                                               ClickCellAt(sheet, 16, 2)
+                                                               Dim list As ListView = Member(Member(page, "guiShotokuShurui"), "m_List")
+                                                               Assert.Contains("Royalty", list.Items.Cast(Of ListViewItem)().Select(Function(item) item.SubItems(1).Text))
+                                                               PressKey(CType(sheet, Control), Keys.Escape)
+                                                           End Sub)
+            Dim saved As DataTable = dac.SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0)
+            Assert.Contains(saved.Rows.Cast(Of DataRow)(), Function(row) CInt(row("KomokuGuideNumber")) = 16 AndAlso CStr(row("GuideItem")) = "Royalty")
+        End Sub)
+    End Sub
+
 End Class

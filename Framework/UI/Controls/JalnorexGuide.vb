@@ -12,6 +12,9 @@ Namespace Pap05.Framework.UI
     ''' narrowed, NarrowCode, NarrowName). Picking a row (Enter, double-click) closes it with GuideClose(row, True);
     ''' Escape, in the list or in the target that keeps the focus while the guide shows, closes it with GuideClose(a row
     ''' with no code, False), whose Code the pages' close handlers read (HtsGuideObserver: "closed by ESC, target focused"). With IsAddGuide the typed text may be added as a new row (AddGuide).
+    ''' On a sheet's cell, Enter or Tab (with Shift: back) in the cell closes it as a choice, after the observer's own key
+    ''' handling: the row whose code was typed in the cell, else the one highlighted, else a row with no code; leaving the
+    ''' cell or the sheet otherwise, or the sheet's page, closes it with no choice.
     ''' </summary>
     Public Class JalnorexGuide
         Inherits Component
@@ -54,6 +57,9 @@ Namespace Pap05.Framework.UI
         Private m_Window As Form
         Private m_List As ListView
         Private m_Target As Control
+        Private m_Focused As Control
+        Private m_Sheet As JalnorexSheetEx
+        Private m_MRowSheet As JalnorexMultiRowSheetEx
 
         Public Sub New()
         End Sub
@@ -108,10 +114,24 @@ Namespace Pap05.Framework.UI
             m_Window.Controls.Add(m_List)
             m_Window.Location = PlaceNear()
             Dim owner As Form = If(ParentForm, If(TargetControl IsNot Nothing, TargetControl.FindForm(), Nothing))
+            m_Target = If(TargetControl, If(CType(TargetWorkSheet, Control), TargetMRowSheet))
+            m_Focused = ActiveIn(If(owner, If(m_Target Is Nothing, Nothing, m_Target.FindForm())))
+            If m_Focused IsNot Nothing AndAlso m_Focused IsNot m_Target AndAlso Not m_Target.Contains(m_Focused) Then m_Focused = Nothing
             m_Window.Show(owner)
             If m_List.Items.Count > 0 Then m_List.Items(0).Selected = True
-            m_Target = If(TargetControl, If(CType(TargetWorkSheet, Control), TargetMRowSheet))
-            If m_Target IsNot Nothing Then AddHandler m_Target.KeyDown, AddressOf Target_KeyDown
+            If m_Target Is Nothing Then Return
+            AddHandler m_Target.KeyDown, AddressOf Target_KeyDown
+            AddHandler m_Target.VisibleChanged, AddressOf Target_VisibleChanged
+            AddHandler m_Target.Disposed, AddressOf Target_Disposed
+            If TargetControl Is Nothing Then
+                AddHandler m_Target.Leave, AddressOf Sheet_Leave
+                m_Sheet = TargetWorkSheet
+                m_MRowSheet = If(m_Sheet Is Nothing, TargetMRowSheet, Nothing)
+                If m_Sheet IsNot Nothing Then AddHandler m_Sheet.LeaveCell, AddressOf Sheet_LeaveCell
+                If m_MRowSheet IsNot Nothing Then AddHandler m_MRowSheet.LeaveCell, AddressOf MRowSheet_LeaveCell
+            End If
+            ' The target keeps the focus while the guide shows (showing the window took it).
+            If m_Focused IsNot Nothing Then ReturnFocus()
         End Sub
 
         ''' <summary>Adds row (an entry the user just added) to the list shown.</summary>
@@ -127,8 +147,18 @@ Namespace Pap05.Framework.UI
         ''' <summary>Closes the guide without a choice.</summary>
         Public Sub DeleteGuide()
             If m_Window Is Nothing Then Return
-            If m_Target IsNot Nothing Then RemoveHandler m_Target.KeyDown, AddressOf Target_KeyDown
+            If m_Target IsNot Nothing Then
+                RemoveHandler m_Target.KeyDown, AddressOf Target_KeyDown
+                RemoveHandler m_Target.VisibleChanged, AddressOf Target_VisibleChanged
+                RemoveHandler m_Target.Disposed, AddressOf Target_Disposed
+                RemoveHandler m_Target.Leave, AddressOf Sheet_Leave
+            End If
+            If m_Sheet IsNot Nothing Then RemoveHandler m_Sheet.LeaveCell, AddressOf Sheet_LeaveCell
+            If m_MRowSheet IsNot Nothing Then RemoveHandler m_MRowSheet.LeaveCell, AddressOf MRowSheet_LeaveCell
             m_Target = Nothing
+            m_Focused = Nothing
+            m_Sheet = Nothing
+            m_MRowSheet = Nothing
             m_Window.Dispose()
             m_Window = Nothing
             m_List = Nothing
@@ -149,12 +179,16 @@ Namespace Pap05.Framework.UI
                 Case Keys.Enter
                     Pick()
                 Case Keys.Escape
+                    If sender Is m_Window Then ReturnFocus()
                     DeleteGuide()
                     RaiseEvent GuideClose(New GuideRowData(), False)
                 Case Keys.Insert
                     If IsAddGuide AndAlso TargetControl IsNot Nothing AndAlso TargetControl.Text <> String.Empty Then
                         Dim added As New GuideRowData With {.Name = TargetControl.Text}
                         RaiseEvent AddGuide(TargetControl.Text, added)
+                    ElseIf IsAddGuide AndAlso TargetControl Is Nothing Then
+                        ' On a sheet the page reads what to add from its own cells.
+                        RaiseEvent AddGuide(TargetCellText(), New GuideRowData With {.Name = TargetCellText()})
                     End If
                 Case Else
                     Return
@@ -162,16 +196,99 @@ Namespace Pap05.Framework.UI
             e.Handled = True
         End Sub
 
-        ''' <summary>Escape in the target closes the guide as Escape in the list does.</summary>
+        ''' <summary>Escape in the target closes the guide as Escape in the list does, Insert adds as there. In a sheet's target cell
+        ''' Enter and Tab (the observer's handler, before this one, has kept the cell) close it as a choice.</summary>
         Private Sub Target_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-            If e.KeyCode = Keys.Escape Then Window_KeyDown(sender, e)
+            Select Case e.KeyCode
+                Case Keys.Escape, Keys.Insert
+                    Window_KeyDown(sender, e)
+                Case Keys.Enter, Keys.Tab
+                    If TargetControl IsNot Nothing OrElse Not OnTargetCell() Then Return
+                    Dim typed As String = TargetCellText().Trim()
+                    Dim picked As GuideRowData = Nothing
+                    For Each item As ListViewItem In m_List.Items
+                        If typed <> String.Empty AndAlso DirectCast(item.Tag, GuideRowData).Code = typed Then picked = DirectCast(item.Tag, GuideRowData)
+                    Next
+                    If picked Is Nothing AndAlso typed = String.Empty AndAlso m_List.SelectedItems.Count > 0 Then picked = DirectCast(m_List.SelectedItems(0).Tag, GuideRowData)
+                    DeleteGuide()
+                    RaiseEvent GuideClose(If(picked, New GuideRowData()), True)
+                    e.Handled = True
+            End Select
         End Sub
 
         Private Sub Pick()
             If m_List Is Nothing OrElse m_List.SelectedItems.Count = 0 Then Return
             Dim picked As GuideRowData = DirectCast(m_List.SelectedItems(0).Tag, GuideRowData)
+            ReturnFocus()
             DeleteGuide()
             RaiseEvent GuideClose(picked, True)
+        End Sub
+
+        ''' <summary>Closes the guide with no choice: the target's cell, sheet or page was left.</summary>
+        Private Sub CloseWithoutChoice()
+            If m_Window Is Nothing Then Return
+            DeleteGuide()
+            RaiseEvent GuideClose(New GuideRowData(), False)
+        End Sub
+
+        ''' <summary>Gives the target (or the edit box in it that had the focus) the focus back from the guide's window.</summary>
+        Private Sub ReturnFocus()
+            If m_Target Is Nothing OrElse m_Target.IsDisposed OrElse Not m_Target.Visible Then Return
+            If m_Focused IsNot Nothing AndAlso m_Focused.Visible Then m_Focused.Focus() Else m_Target.Focus()
+        End Sub
+
+        ''' <summary>The control of container that is active (the form's active control, within the active control of a container).</summary>
+        Private Shared Function ActiveIn(ByVal container As ContainerControl) As Control
+            Dim active As Control = If(container Is Nothing, Nothing, container.ActiveControl)
+            While TypeOf active Is ContainerControl AndAlso DirectCast(active, ContainerControl).ActiveControl IsNot Nothing
+                active = DirectCast(active, ContainerControl).ActiveControl
+            End While
+            Return active
+        End Function
+
+        ''' <summary>The sheet's active cell is the guide's target cell.</summary>
+        Private Function OnTargetCell() As Boolean
+            If m_Sheet IsNot Nothing Then
+                Return m_Sheet.ActivePosition.Column = TargetWorkSheetPosition.Column AndAlso m_Sheet.ActivePosition.Row = TargetWorkSheetPosition.Row
+            End If
+            Return m_MRowSheet IsNot Nothing AndAlso m_MRowSheet.ActivePosition.MRow = TargetMRowSheetPosition.MRow AndAlso
+                   m_MRowSheet.ActivePosition.Column = TargetMRowSheetPosition.Column AndAlso m_MRowSheet.ActivePosition.Row = TargetMRowSheetPosition.Row
+        End Function
+
+        ''' <summary>The text of the target cell.</summary>
+        Private Function TargetCellText() As String
+            Dim text As String = Nothing
+            If m_Sheet IsNot Nothing Then text = m_Sheet(TargetWorkSheetPosition).Text
+            If m_MRowSheet IsNot Nothing Then text = m_MRowSheet(TargetMRowSheetPosition).Text
+            Return If(text, String.Empty)
+        End Function
+
+        ''' <summary>A move out of the target cell (LeaveCell's handlers before this one have told the observer how) closes the guide.</summary>
+        Private Sub Sheet_LeaveCell(ByVal sender As Object, ByVal e As LeaveCellEventArgs)
+            If e.NewPosition.Column <> TargetWorkSheetPosition.Column OrElse e.NewPosition.Row <> TargetWorkSheetPosition.Row Then CloseWithoutChoice()
+        End Sub
+
+        Private Sub MRowSheet_LeaveCell(ByVal sender As Object, ByVal e As MLeaveCellEventArgs)
+            If e.NewPosition.MRow <> TargetMRowSheetPosition.MRow OrElse e.NewPosition.Column <> TargetMRowSheetPosition.Column OrElse
+               e.NewPosition.Row <> TargetMRowSheetPosition.Row Then CloseWithoutChoice()
+        End Sub
+
+        ''' <summary>The focus went from the sheet to another control of its form: once it has arrived there, the guide closes.</summary>
+        Private Sub Sheet_Leave(ByVal sender As Object, ByVal e As EventArgs)
+            Dim sheet As Control = DirectCast(sender, Control)
+            If Not sheet.IsHandleCreated Then Return
+            sheet.BeginInvoke(New MethodInvoker(Sub()
+                                                    If m_Target Is sheet AndAlso Not sheet.ContainsFocus Then CloseWithoutChoice()
+                                                End Sub))
+        End Sub
+
+        ''' <summary>The target's page was hidden (another page, the input closed): the guide closes with it.</summary>
+        Private Sub Target_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs)
+            If Not DirectCast(sender, Control).Visible Then CloseWithoutChoice()
+        End Sub
+
+        Private Sub Target_Disposed(ByVal sender As Object, ByVal e As EventArgs)
+            DeleteGuide()
         End Sub
 
         ''' <summary>The screen position beside the target that GuidePosition asks for.</summary>

@@ -112,29 +112,32 @@ Namespace GrapeCity.Win.ElTabelle
         [NormalEnter] = 105
     End Enum
 
+    ''' <summary>How the active cell was moved, as LeaveCell tells it: 99 by the mouse, 2 back (Shift+Tab, Shift+Enter, left and
+    ''' up), 3 on (Tab, Enter, right and down), a record's wrap on its own. The pages compare the numbers and the names, each name
+    ''' of a way sharing its number.</summary>
     Public Enum MoveStatus
-        [MouseClick] = 0
-        [PrevCell] = 1
-        [NextCell] = 2
-        [Mouse] = 3
-        [ShiftTab] = 4
-        [Tab] = 5
-        [ClickMove] = 6
-        [PreviousMove] = 7
-        [NextMove] = 8
-        [MoveToPrevious] = 9
-        [MoveToNext] = 10
-        [PreviousCell] = 11
-        [BackTab] = 12
-        [Click] = 13
-        [Prev] = 14
-        [MoveStatusMouseClick] = 15
-        [MoveStatusPrevCell] = 16
-        [MoveStatusNextCell] = 17
-        [ByMouse] = 18
-        [ByShiftTabOrShiftEnter] = 19
-        [ByTabOrEnter] = 20
-        [Next] = 21
+        [MouseClick] = 99
+        [Mouse] = 99
+        [Click] = 99
+        [ClickMove] = 99
+        [ByMouse] = 99
+        [MoveStatusMouseClick] = 99
+        [PrevCell] = 2
+        [PreviousCell] = 2
+        [ShiftTab] = 2
+        [BackTab] = 2
+        [Prev] = 2
+        [PreviousMove] = 2
+        [MoveToPrevious] = 2
+        [MoveStatusPrevCell] = 2
+        [ByShiftTabOrShiftEnter] = 2
+        [NextCell] = 3
+        [Tab] = 3
+        [Next] = 3
+        [NextMove] = 3
+        [MoveToNext] = 3
+        [MoveStatusNextCell] = 3
+        [ByTabOrEnter] = 3
         [HorizontalWrap] = 22
         [HorizontalWrapReverse] = 23
     End Enum

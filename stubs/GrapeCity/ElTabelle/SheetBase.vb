@@ -274,6 +274,7 @@ Namespace GrapeCity.Win.ElTabelle
         Private _redraw As Boolean = True
         Private editingCell As Editors.Editor
         Private leavingCell As Boolean
+        Private leavingFromEdit As Boolean
 
         Friend ActiveCol As Integer
         Friend ActiveRow As Integer
@@ -592,19 +593,24 @@ Namespace GrapeCity.Win.ElTabelle
             If ColumnCount = 0 OrElse RowCount = 0 Then Return False
             col = Math.Max(0, Math.Min(col, ColumnCount - 1))
             row = Math.Max(0, Math.Min(row, RowCount - 1))
+            Dim fromEdit = editBox.Focused
             If Not CommitEdit() Then Return False
             If col = ActiveCol AndAlso row = ActiveRow Then Return True
             ' While the sheet's own LeaveCell handler runs, its move is under way: a move the page makes there (16(1) and 16(2) commit
             ' the typed cell by a KeyAction move before they read their sheets) is not made and raises no LeaveCell anew.
             If leavingCell Then Return False
             leavingCell = True
+            leavingFromEdit = fromEdit
             Try
                 If Not OnLeavingCell(ActiveCol, ActiveRow, col, row, status) Then Return False
             Finally
                 leavingCell = False
+                leavingFromEdit = False
             End Try
             col = Math.Max(0, Math.Min(col, ColumnCount - 1))
             row = Math.Max(0, Math.Min(row, RowCount - 1))
+            ' LeaveCell kept the active cell (a guide's key close): it was neither left nor is it entered anew.
+            If col = ActiveCol AndAlso row = ActiveRow Then Return True
             ActiveCol = col
             ActiveRow = row
             EnsureVisible()
@@ -672,10 +678,11 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Private Sub EndEdit()
+            Dim hadFocus = editBox.Focused
             editingCell.EditBox = Nothing
             editingCell = Nothing
             editBox.Visible = False
-            If ContainsFocus Then Focus()
+            If hadFocus OrElse ContainsFocus Then Focus()
             OnLeftEdit(ActiveCol, ActiveRow)
         End Sub
 
@@ -792,6 +799,14 @@ Namespace GrapeCity.Win.ElTabelle
             CommitEdit()
             MyBase.OnLeave(e)
         End Sub
+
+        ''' <summary>The sheet itself holds the focus. While a key's move out of a cell being edited asks LeaveCell, the cell's edit box
+        ''' still counts as holding it, as a mouse click's move does not (the click gives the sheet the focus first).</summary>
+        Public Shadows ReadOnly Property Focused As Boolean
+            Get
+                Return MyBase.Focused AndAlso Not leavingFromEdit
+            End Get
+        End Property
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
