@@ -457,10 +457,10 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>
-    ''' Schedule 4's first added row (shtKasan, below line 9), worked as a user works it: its code cell clicked opens the item
-    ''' guide; 1 typed and Enter give the row the guide's first item and put the cursor in its amount (column 4), where 5000 typed
-    ''' and Enter reach the row and line 11 (小計); code 2 and Tab on the next row give it the second item. The worked-out total
-    ''' (column 3) takes no figure.
+    ''' Schedule 4's added rows (shtKasan, below line 9), worked as a user works them: the second row's code cell clicked opens the
+    ''' item guide; 1 typed and Enter give the row the guide's first item and put the cursor in its amount (column 4), where 5000
+    ''' typed and Enter reach the row and line 11 (小計); code 2 and Tab on the next row give it the second item. The worked-out
+    ''' total (column 3) takes no figure. The page shown again holds the two items in its first rows, once each.
     ''' </summary>
     <Fact>
     Public Sub Schedule4AddedItems_TakeTheirNamesByCodeAndTheirAmountsAfter()
@@ -468,19 +468,27 @@ Public Class SheetLayoutTests
             OnReturnInputPage("frmHtsB04", Sub(page)
                                                Dim sheet As Object = Member(page, "shtKasan")
                                                Dim before As Decimal = CDec(Member(page, "txtKasanShokei1").Value)
-                                               ClickCellAt(sheet, 0, 0)
+                                               ClickCellAt(sheet, 0, 1)
                                                TypeIntoActiveCell(sheet, "1", Keys.Enter)
-                                               Assert.Equal("貸倒引当金繰入限度超過額", CStr(sheet(1, 0).Text))
-                                               Assert.Equal(New GrapeCity.Win.ElTabelle.Position(4, 0), sheet.ActivePosition)
+                                               Assert.Equal("貸倒引当金繰入限度超過額", CStr(sheet(1, 1).Text))
+                                               Assert.Equal(New GrapeCity.Win.ElTabelle.Position(4, 1), sheet.ActivePosition)
                                                Assert.Null(Member(Member(page, "KasanItemGuide"), "m_Window"))
                                                TypeIntoActiveCell(sheet, "5000", Keys.Enter)
                                                Pump(5)
-                                               Assert.Equal(5000D, CDec(sheet(4, 0).Value))
+                                               Assert.Equal(5000D, CDec(sheet(4, 1).Value))
                                                Assert.Equal(before + 5000D, CDec(Member(page, "txtKasanShokei1").Value))
-                                               TypeIntoCell(sheet, 0, 1, "2", Keys.Tab)
-                                               Assert.Equal("賞与引当金繰入額", CStr(sheet(1, 1).Text))
-                                               Assert.Equal(New GrapeCity.Win.ElTabelle.Position(4, 1), sheet.ActivePosition)
-                                               Assert.False(CBool(sheet.GetType().GetMethod("CanEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {3, 0})))
+                                               TypeIntoCell(sheet, 0, 2, "2", Keys.Tab)
+                                               Assert.Equal("賞与引当金繰入額", CStr(sheet(1, 2).Text))
+                                               Assert.Equal(New GrapeCity.Win.ElTabelle.Position(4, 2), sheet.ActivePosition)
+                                               Assert.False(CBool(sheet.GetType().GetMethod("CanEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sheet, {3, 1})))
+                                               Dim screen As frmHtsShinkokushoInput = CType(CType(page, Control).FindForm(), frmHtsShinkokushoInput)
+                                               Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+                                               tree.ActiveNode = tree.GetNodeByKey("frmHtsB01")
+                                               Pump(20)
+                                               tree.ActiveNode = tree.GetNodeByKey("frmHtsB04")
+                                               Pump(20)
+                                               sheet = Member(screen.CurrentPage, "shtKasan")
+                                               Assert.Equal({"貸倒引当金繰入限度超過額", "賞与引当金繰入額", ""}, Enumerable.Range(0, 3).Select(Function(row) CStr(If(sheet(1, row).Text, ""))).ToArray())
                                            End Sub)
         End Sub)
     End Sub

@@ -513,12 +513,12 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private Shared Function CopiesValue(mode As DataTransferMode) As Boolean
             Dim name = mode.ToString()
-            Return Not (name.StartsWith("Format") OrElse name = "Style")
+            Return Not ((name.StartsWith("Format") AndAlso name <> "Formatted") OrElse name = "Style")
         End Function
 
         Private Shared Function CopiesFormat(mode As DataTransferMode) As Boolean
             Dim name = mode.ToString()
-            Return Not (name.StartsWith("Value") OrElse name.StartsWith("Data") OrElse name = "Text" OrElse name = "Cells" OrElse name = "CellContents" OrElse name.StartsWith("Formula"))
+            Return Not (name.StartsWith("Value") OrElse name.StartsWith("Data") OrElse name = "Text" OrElse name = "Cells" OrElse name = "CellContents" OrElse name = "Formatted" OrElse name.StartsWith("Formula"))
         End Function
 
         Friend Sub InsertRowAt(row As Integer)
