@@ -516,4 +516,26 @@ Public Class SheetLayoutTests
         End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Schedule 16(1): Tab on the first asset's 種類 code cell, its guide open (and empty), closes the guide and puts the cursor
+    ''' in the name cell; a click on another cell while the second asset's guide shows closes it and leaves the cursor there.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule16x1_KindGuideClosesByTabToTheNameAndByAClickWhereClicked()
+        OnReturnInputPage("frmHtsB16x01", Sub(page)
+                                              Dim sheet As Object = Member(page, "shtGenkaShokyaku")
+                                              Dim guide As Object = Member(page, "guiShurui")
+                                              ClickCellAt(sheet, 0, 4)
+                                              Assert.NotNull(Member(guide, "m_Window"))
+                                              PressKey(CType(sheet, Control), Keys.Tab)
+                                              Assert.Equal(New GrapeCity.Win.ElTabelle.Position(1, 4), sheet.ActivePosition)
+                                              Assert.Null(Member(guide, "m_Window"))
+                                              ClickCellAt(sheet, 7, 4)
+                                              Assert.NotNull(Member(guide, "m_Window"))
+                                              ClickCellAt(sheet, 8, 4)
+                                              Assert.Equal(New GrapeCity.Win.ElTabelle.Position(8, 4), sheet.ActivePosition)
+                                              Assert.Null(Member(guide, "m_Window"))
+                                          End Sub)
+    End Sub
+
 End Class

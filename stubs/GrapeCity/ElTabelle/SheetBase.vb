@@ -274,7 +274,8 @@ Namespace GrapeCity.Win.ElTabelle
         Private _redraw As Boolean = True
         Private editingCell As Editors.Editor
         Private leavingCell As Boolean
-        Private leavingFromEdit As Boolean
+        Private leavingByKey As Boolean
+        Private keysHandled As Integer
 
         Friend ActiveCol As Integer
         Friend ActiveRow As Integer
@@ -593,19 +594,19 @@ Namespace GrapeCity.Win.ElTabelle
             If ColumnCount = 0 OrElse RowCount = 0 Then Return False
             col = Math.Max(0, Math.Min(col, ColumnCount - 1))
             row = Math.Max(0, Math.Min(row, RowCount - 1))
-            Dim fromEdit = editBox.Focused
+            Dim byKey = keysHandled > 0 OrElse editBox.Focused
             If Not CommitEdit() Then Return False
             If col = ActiveCol AndAlso row = ActiveRow Then Return True
             ' While the sheet's own LeaveCell handler runs, its move is under way: a move the page makes there (16(1) and 16(2) commit
             ' the typed cell by a KeyAction move before they read their sheets) is not made and raises no LeaveCell anew.
             If leavingCell Then Return False
             leavingCell = True
-            leavingFromEdit = fromEdit
+            leavingByKey = byKey
             Try
                 If Not OnLeavingCell(ActiveCol, ActiveRow, col, row, status) Then Return False
             Finally
                 leavingCell = False
-                leavingFromEdit = False
+                leavingByKey = False
             End Try
             col = Math.Max(0, Math.Min(col, ColumnCount - 1))
             row = Math.Max(0, Math.Min(row, RowCount - 1))
@@ -715,8 +716,13 @@ Namespace GrapeCity.Win.ElTabelle
             Select Case keyData
                 Case Keys.Enter, Keys.Tab, Keys.Enter Or Keys.Shift, Keys.Tab Or Keys.Shift
                     Dim e As New KeyEventArgs(keyData)
-                    OnKeyDown(e)
-                    If e.Handled OrElse ProcessMoveKey(keyData) Then Return True
+                    keysHandled += 1
+                    Try
+                        OnKeyDown(e)
+                        If e.Handled OrElse ProcessMoveKey(keyData) Then Return True
+                    Finally
+                        keysHandled -= 1
+                    End Try
             End Select
             Return MyBase.ProcessDialogKey(keyData)
         End Function
@@ -734,6 +740,15 @@ Namespace GrapeCity.Win.ElTabelle
         End Function
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            keysHandled += 1
+            Try
+                KeyDownMoves(e)
+            Finally
+                keysHandled -= 1
+            End Try
+        End Sub
+
+        Private Sub KeyDownMoves(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If e.Handled Then Return
             Select Case e.KeyCode
@@ -800,11 +815,11 @@ Namespace GrapeCity.Win.ElTabelle
             MyBase.OnLeave(e)
         End Sub
 
-        ''' <summary>The sheet itself holds the focus. While a key's move out of a cell being edited asks LeaveCell, the cell's edit box
-        ''' still counts as holding it, as a mouse click's move does not (the click gives the sheet the focus first).</summary>
+        ''' <summary>The sheet itself holds the focus. While a key's move (the sheet's key handlers' and a typed cell's) asks LeaveCell,
+        ''' the cell's editor counts as holding the keyboard; a mouse click's move gives the sheet the focus first.</summary>
         Public Shadows ReadOnly Property Focused As Boolean
             Get
-                Return MyBase.Focused AndAlso Not leavingFromEdit
+                Return MyBase.Focused AndAlso Not leavingByKey
             End Get
         End Property
 
