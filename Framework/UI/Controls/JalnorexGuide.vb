@@ -115,7 +115,8 @@ Namespace Pap05.Framework.UI
             m_Window.Location = PlaceNear()
             Dim owner As Form = If(ParentForm, If(TargetControl IsNot Nothing, TargetControl.FindForm(), Nothing))
             m_Target = If(TargetControl, If(CType(TargetWorkSheet, Control), TargetMRowSheet))
-            m_Focused = ActiveIn(If(owner, If(m_Target Is Nothing, Nothing, m_Target.FindForm())))
+            ' On a sheet the focus stays where it is in the target (the cell or its edit box) while the guide shows.
+            m_Focused = If(TargetControl Is Nothing AndAlso m_Target IsNot Nothing, ActiveIn(If(owner, m_Target.FindForm())), Nothing)
             If m_Focused IsNot Nothing AndAlso m_Focused IsNot m_Target AndAlso Not m_Target.Contains(m_Focused) Then m_Focused = Nothing
             m_Window.Show(owner)
             If m_List.Items.Count > 0 Then m_List.Items(0).Selected = True
@@ -123,14 +124,14 @@ Namespace Pap05.Framework.UI
             AddHandler m_Target.KeyDown, AddressOf Target_KeyDown
             AddHandler m_Target.VisibleChanged, AddressOf Target_VisibleChanged
             AddHandler m_Target.Disposed, AddressOf Target_Disposed
+            AddHandler m_Target.Leave, AddressOf Target_Leave
             If TargetControl Is Nothing Then
-                AddHandler m_Target.Leave, AddressOf Sheet_Leave
                 m_Sheet = TargetWorkSheet
                 m_MRowSheet = If(m_Sheet Is Nothing, TargetMRowSheet, Nothing)
                 If m_Sheet IsNot Nothing Then AddHandler m_Sheet.LeaveCell, AddressOf Sheet_LeaveCell
                 If m_MRowSheet IsNot Nothing Then AddHandler m_MRowSheet.LeaveCell, AddressOf MRowSheet_LeaveCell
             End If
-            ' The target keeps the focus while the guide shows (showing the window took it).
+            ' Showing the window took the focus.
             If m_Focused IsNot Nothing Then ReturnFocus()
         End Sub
 
@@ -151,7 +152,7 @@ Namespace Pap05.Framework.UI
                 RemoveHandler m_Target.KeyDown, AddressOf Target_KeyDown
                 RemoveHandler m_Target.VisibleChanged, AddressOf Target_VisibleChanged
                 RemoveHandler m_Target.Disposed, AddressOf Target_Disposed
-                RemoveHandler m_Target.Leave, AddressOf Sheet_Leave
+                RemoveHandler m_Target.Leave, AddressOf Target_Leave
             End If
             If m_Sheet IsNot Nothing Then RemoveHandler m_Sheet.LeaveCell, AddressOf Sheet_LeaveCell
             If m_MRowSheet IsNot Nothing Then RemoveHandler m_MRowSheet.LeaveCell, AddressOf MRowSheet_LeaveCell
@@ -196,15 +197,15 @@ Namespace Pap05.Framework.UI
             e.Handled = True
         End Sub
 
-        ''' <summary>Escape in the target closes the guide as Escape in the list does, Insert adds as there. In a sheet's target cell
-        ''' Enter and Tab (the observer's handler, before this one, has kept the cell) close it as a choice.</summary>
+        ''' <summary>Escape in the target closes the guide as Escape in the list does, Insert adds as there. Enter and Tab in the target
+        ''' (in a sheet's target cell, which the observer's handler before this one has kept) close it as a choice.</summary>
         Private Sub Target_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
             Select Case e.KeyCode
                 Case Keys.Escape, Keys.Insert
                     Window_KeyDown(sender, e)
                 Case Keys.Enter, Keys.Tab
-                    If TargetControl IsNot Nothing OrElse Not OnTargetCell() Then Return
-                    Dim typed As String = TargetCellText().Trim()
+                    If TargetControl Is Nothing AndAlso Not OnTargetCell() Then Return
+                    Dim typed As String = If(TargetControl Is Nothing, TargetCellText(), TargetControl.Text).Trim()
                     Dim picked As GuideRowData = Nothing
                     For Each item As ListViewItem In m_List.Items
                         If typed <> String.Empty AndAlso DirectCast(item.Tag, GuideRowData).Code = typed Then picked = DirectCast(item.Tag, GuideRowData)
@@ -273,13 +274,14 @@ Namespace Pap05.Framework.UI
                e.NewPosition.Row <> TargetMRowSheetPosition.Row Then CloseWithoutChoice()
         End Sub
 
-        ''' <summary>The focus went from the sheet to another control of its form: once it has arrived there, the guide closes.</summary>
-        Private Sub Sheet_Leave(ByVal sender As Object, ByVal e As EventArgs)
-            Dim sheet As Control = DirectCast(sender, Control)
-            If Not sheet.IsHandleCreated Then Return
-            sheet.BeginInvoke(New MethodInvoker(Sub()
-                                                    If m_Target Is sheet AndAlso Not sheet.ContainsFocus Then CloseWithoutChoice()
-                                                End Sub))
+        ''' <summary>The focus went from the target to another control of its form: once it has arrived there (not in the guide), the
+        ''' guide closes.</summary>
+        Private Sub Target_Leave(ByVal sender As Object, ByVal e As EventArgs)
+            Dim target As Control = DirectCast(sender, Control)
+            If Not target.IsHandleCreated Then Return
+            target.BeginInvoke(New MethodInvoker(Sub()
+                                                     If m_Target Is target AndAlso Not target.ContainsFocus AndAlso Not m_Window.ContainsFocus Then CloseWithoutChoice()
+                                                 End Sub))
         End Sub
 
         ''' <summary>The target's page was hidden (another page, the input closed): the guide closes with it.</summary>
