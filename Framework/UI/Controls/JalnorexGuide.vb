@@ -12,9 +12,9 @@ Namespace Pap05.Framework.UI
     ''' narrowed, NarrowCode, NarrowName). Picking a row (Enter, double-click) closes it with GuideClose(row, True);
     ''' Escape, in the list or in the target that keeps the focus while the guide shows, closes it with GuideClose(a row
     ''' with no code, False), whose Code the pages' close handlers read (HtsGuideObserver: "closed by ESC, target focused"). With IsAddGuide the typed text may be added as a new row (AddGuide).
-    ''' On a sheet's cell, Enter or Tab (with Shift: back) in the cell closes it as a choice, after the observer's own key
-    ''' handling: the row whose code was typed in the cell, else the one highlighted, else a row with no code; leaving the
-    ''' cell or the sheet otherwise, or the sheet's page, closes it with no choice.
+    ''' Enter or Tab (with Shift: back) in the target (on a sheet, in its cell) closes it as a choice, after the observer's own
+    ''' key handling: the row whose code was typed there, else the one highlighted, else a row with no code; leaving the target
+    ''' (on a sheet, its cell) otherwise, or the target's page, closes it with no choice.
     ''' </summary>
     Public Class JalnorexGuide
         Inherits Component
