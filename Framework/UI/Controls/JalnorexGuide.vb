@@ -112,9 +112,9 @@ Namespace Pap05.Framework.UI
             AddHandler m_List.DoubleClick, Sub(sender, e) Pick()
             AddHandler m_Window.KeyDown, AddressOf Window_KeyDown
             m_Window.Controls.Add(m_List)
+            m_Target = If(TargetControl, If(CType(TargetWorkSheet, Control), TargetMRowSheet))
             m_Window.Location = PlaceNear()
             Dim owner As Form = If(ParentForm, If(TargetControl IsNot Nothing, TargetControl.FindForm(), Nothing))
-            m_Target = If(TargetControl, If(CType(TargetWorkSheet, Control), TargetMRowSheet))
             ' On a sheet the focus stays where it is in the target (the cell or its edit box) while the guide shows.
             m_Focused = If(TargetControl Is Nothing AndAlso m_Target IsNot Nothing, ActiveIn(If(owner, m_Target.FindForm())), Nothing)
             If m_Focused IsNot Nothing AndAlso m_Focused IsNot m_Target AndAlso Not m_Target.Contains(m_Focused) Then m_Focused = Nothing
@@ -189,7 +189,8 @@ Namespace Pap05.Framework.UI
                         RaiseEvent AddGuide(TargetControl.Text, added)
                     ElseIf IsAddGuide AndAlso TargetControl Is Nothing Then
                         ' On a sheet the page reads what to add from its own cells.
-                        RaiseEvent AddGuide(TargetCellText(), New GuideRowData With {.Name = TargetCellText()})
+                        Dim text As String = TargetCellText()
+                        RaiseEvent AddGuide(text, New GuideRowData With {.Name = text})
                     End If
                 Case Else
                     Return
@@ -210,7 +211,7 @@ Namespace Pap05.Framework.UI
                     For Each item As ListViewItem In m_List.Items
                         If typed <> String.Empty AndAlso DirectCast(item.Tag, GuideRowData).Code = typed Then picked = DirectCast(item.Tag, GuideRowData)
                     Next
-                    If picked Is Nothing AndAlso typed = String.Empty AndAlso m_List.SelectedItems.Count > 0 Then picked = DirectCast(m_List.SelectedItems(0).Tag, GuideRowData)
+                    If picked Is Nothing AndAlso typed = String.Empty Then picked = SelectedRow()
                     DeleteGuide()
                     RaiseEvent GuideClose(If(picked, New GuideRowData()), True)
                     e.Handled = True
@@ -218,12 +219,18 @@ Namespace Pap05.Framework.UI
         End Sub
 
         Private Sub Pick()
-            If m_List Is Nothing OrElse m_List.SelectedItems.Count = 0 Then Return
-            Dim picked As GuideRowData = DirectCast(m_List.SelectedItems(0).Tag, GuideRowData)
+            Dim picked As GuideRowData = SelectedRow()
+            If picked Is Nothing Then Return
             ReturnFocus()
             DeleteGuide()
             RaiseEvent GuideClose(picked, True)
         End Sub
+
+        ''' <summary>The row highlighted in the list; Nothing with none.</summary>
+        Private Function SelectedRow() As GuideRowData
+            If m_List Is Nothing OrElse m_List.SelectedItems.Count = 0 Then Return Nothing
+            Return DirectCast(m_List.SelectedItems(0).Tag, GuideRowData)
+        End Function
 
         ''' <summary>Closes the guide with no choice: the target's cell, sheet or page was left.</summary>
         Private Sub CloseWithoutChoice()
@@ -295,7 +302,7 @@ Namespace Pap05.Framework.UI
 
         ''' <summary>The screen position beside the target that GuidePosition asks for.</summary>
         Private Function PlaceNear() As Point
-            Dim target As Control = If(TargetControl, If(CType(TargetWorkSheet, Control), TargetMRowSheet))
+            Dim target As Control = m_Target
             If target Is Nothing Then Return Cursor.Position
             Dim bounds As Rectangle = target.RectangleToScreen(target.ClientRectangle)
             Dim name As String = GuidePosition.ToString().ToUpperInvariant()
