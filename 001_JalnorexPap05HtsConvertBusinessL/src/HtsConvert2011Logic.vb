@@ -803,6 +803,7 @@ Imports System.Data.SqlClient
                 End If
             End If
 
+            jigyoshoAddress = Nothing
             shitenAddress = String.Format("Todoufuken = '{0}'", convertRow("TodofukenName"))
             ' The branch address comes from the office in the same prefecture (matched by
             ' name) with the lowest JigyoshoNumber.
@@ -884,6 +885,7 @@ Imports System.Data.SqlClient
 
             ' C20 finds its branch office by municipality code (ShikuchosonCode against
             ' ShichosonCode), not by prefecture name as C06 and Y07 do.
+            jigyoshoAddress = Nothing
             shitenAddress = String.Format("ShichosonCode = '{0}'", convertRow("ShikuchosonCode"))
             foundRows = convertConditionData.Tables("M_HtsJigyoshoInfo2010").Select(shitenAddress, "JigyoshoNumber")
 
@@ -959,6 +961,7 @@ Imports System.Data.SqlClient
 
             ' Y07 uses the same prefecture-name lookup as C06. It writes to the columns
             ' spelled SheitenAddress.
+            jigyoshoAddress = Nothing
             shitenAddress = String.Format("Todoufuken = '{0}'", convertRow("TodofukenName"))
             foundRows = convertConditionData.Tables("M_HtsJigyoshoInfo2010").Select(shitenAddress, "JigyoshoNumber")
 
@@ -1030,6 +1033,7 @@ Imports System.Data.SqlClient
             End If
 
             ' Same municipality-code lookup and 48 limit as M_HtsC20Meisai2010.
+            jigyoshoAddress = Nothing
             shitenAddress = String.Format("ShichosonCode = '{0}'", convertRow("ShikuchosonCode"))
             foundRows = convertConditionData.Tables("M_HtsJigyoshoInfo2010").Select(shitenAddress, "JigyoshoNumber")
 
