@@ -76,11 +76,15 @@ Imports System.Data.SqlClient
         'version23.1.0 => version23.1.xへのバージョンアップ処理
         originalDataFrom4To5 = New DataSet()
         ' Each step runs only when IsRevisionCheck passes for its revision and updateVersion
-        ' differs from that step's own stamp. The steps run in a fixed order, each taking the
-        ' previous step's output, so later steps always see tables and columns added earlier.
+        ' is neither that step's own stamp nor a later step's. The steps run in a fixed order,
+        ' each taking the previous step's output, so later steps always see tables and columns
+        ' added earlier.
         ' updateVersion must not be Nothing, because Equals is called on it.
         If IsRevisionCheck(userContext, HtsConvert2011Logic.Revision23_1) AndAlso _
-           Not updateVersion.Equals(HtsConvert2011Logic.ConvertedVersion23_1) Then
+           Not updateVersion.Equals(HtsConvert2011Logic.ConvertedVersion23_1) AndAlso _
+           Not updateVersion.Equals(HtsConvert2011Logic.ConvertedVersion23_2) AndAlso _
+           Not updateVersion.Equals(HtsConvert2011Logic.ConvertedVersion23_3) AndAlso _
+           Me.RequireConvert(updateVersion) Then
             ' The first step reads the caller's originalData and returns a new DataSet. When
             ' the step is skipped, the Else branch passes the same instance on, so later steps
             ' may build on the caller's own object.
@@ -93,14 +97,17 @@ Imports System.Data.SqlClient
 
         'version23.1.x => version23.2.xへのバージョンアップ処理
         If IsRevisionCheck(userContext, HtsConvert2011Logic.Revision23_2) AndAlso _
-           Not updateVersion.Equals(HtsConvert2011Logic.ConvertedVersion23_2) Then
+           Not updateVersion.Equals(HtsConvert2011Logic.ConvertedVersion23_2) AndAlso _
+           Not updateVersion.Equals(HtsConvert2011Logic.ConvertedVersion23_3) AndAlso _
+           Me.RequireConvert(updateVersion) Then
             originalDataFrom4To5 = Me.ConvertFrom2To3(userContext, convertKbn, originalDataFrom4To5, connection, transaction)
             convertControleted = True
         End If
 
         'version23.2.x => version23.3.xへのバージョンアップ処理
         If IsRevisionCheck(userContext, HtsConvert2011Logic.Revision23_3) AndAlso _
-           Not updateVersion.Equals(HtsConvert2011Logic.ConvertedVersion23_3) Then
+           Not updateVersion.Equals(HtsConvert2011Logic.ConvertedVersion23_3) AndAlso _
+           Me.RequireConvert(updateVersion) Then
             originalDataFrom4To5 = Me.ConvertFrom3To4(userContext, convertKbn, originalDataFrom4To5, connection, transaction)
             convertControleted = True
         End If

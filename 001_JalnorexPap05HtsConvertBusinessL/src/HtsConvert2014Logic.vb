@@ -70,12 +70,13 @@ Imports Jalnorex.Pap05.Hts.Convert.BusinessLogic.HtsConvertBase
         Dim convertedData As New DataSet
 
         ' Stage 1→2 runs only when the user passes the Revision26_1 check and the incoming
-        ' data is not already marked ConvertedVersion26_1. This path calls ConvertFrom1To2
+        ' data is not already marked ConvertedVersion26_1 or ConvertedVersion. This path calls ConvertFrom1To2
         ' directly, not MatchTablesFrom1To2. So no columns or tables are added here, only
         ' values set on what the incoming tables hold. In particular, ConvertHtsB06x21From1To2
         ' adds its row only if M_HtsB06x21x2014 is already in the set.
         If IsRevisionCheck(userContext, Revision26_1) _
-           AndAlso Not updateVersion.Equals(ConvertedVersion26_1) Then
+           AndAlso Not updateVersion.Equals(ConvertedVersion26_1) _
+           AndAlso RequireConvert(updateVersion) Then
             convertedData = ConvertFrom1To2(userContext, convertKbn, originalData,
                                             connection, transaction)
             hasTransaction = True
