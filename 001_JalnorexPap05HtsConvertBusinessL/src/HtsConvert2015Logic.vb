@@ -1381,13 +1381,13 @@ Public Class HtsConvert2015Logic
         AddTableHtsB06x18f.Columns.Add("HikakuKyuyoJigyonendoFrom2", GetType(Date)) '事業年度　その２　事業年度　自
         AddTableHtsB06x18f.Columns.Add("HikakuKyuyoJigyonendoTo2", GetType(Date))   '事業年度　その２　事業年度　至
         AddTableHtsB06x18f.Columns.Add("HikakuKyuyoKyuyoShikyugaku2", GetType(Decimal))
-        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoKoreiKyuyoShikyugaku2")
-        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoSashihiki2")
-        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoJigyonendoTsukisu2")    '事業年度　その２　月数
-        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoKaiteiKyuyoShikyugaku2")
-        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoKaiteiKyuyoShikyugakuKei")
-        AddTableHtsB06x18f.Columns.Add("TekiyoNenndo1YearKyuyoShikyugaku")
-        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoShikyugakuCmp")
+        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoKoreiKyuyoShikyugaku2", GetType(Decimal))
+        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoSashihiki2", GetType(Decimal))
+        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoJigyonendoTsukisu2", GetType(Integer))    '事業年度　その２　月数
+        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoKaiteiKyuyoShikyugaku2", GetType(Decimal))
+        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoKaiteiKyuyoShikyugakuKei", GetType(Decimal))
+        AddTableHtsB06x18f.Columns.Add("TekiyoNenndo1YearKyuyoShikyugaku", GetType(Decimal))
+        AddTableHtsB06x18f.Columns.Add("HikakuKyuyoShikyugakuCmp", GetType(Decimal))
 
         AddTableHtsB06x18f.Columns.Add("RowVersion", GetType(Byte()))              'タイムスタンプ
         AddTableHtsB06x18f.Columns.Add("LastUpdateUserID", GetType(String))        '最終更新者ID
