@@ -74,10 +74,11 @@ Public Class HtsConvert2018Logic
         Dim ConvertedDs As New DataSet
 
 
-        ' Stage one runs only when the Revision30_1 check passes and the stored stamp is not
-        ' exactly ConvertedVersion30_1. The comparison is ordinal and case-sensitive. A
-        ' Nothing updateVersion raises NullReferenceException here.
-        If Me.IsRevisionCheck(userContext, Revision30_1) AndAlso Not updateVersion.Equals(ConvertedVersion30_1) Then
+        ' Stage one runs only when the Revision30_1 check passes and the stored stamp is
+        ' neither ConvertedVersion30_1 nor ConvertedVersion. The comparison is ordinal and
+        ' case-sensitive. A Nothing updateVersion raises NullReferenceException here.
+        If Me.IsRevisionCheck(userContext, Revision30_1) AndAlso Not updateVersion.Equals(ConvertedVersion30_1) _
+            AndAlso Not updateVersion.Equals(ConvertedVersion) Then
             ' 平成30年の1回目のコンバート
             ConvertedDs = ConvertFrom1To2(userContext, convertKbn, originalData, connection, transaction)
             RequireUpdate = True
