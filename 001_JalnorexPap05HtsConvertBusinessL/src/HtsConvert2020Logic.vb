@@ -9,7 +9,7 @@ Public Class HtsConvert2020Logic
 #Region "Constant"
     ''' <summary>
     ''' Stamp written to UpdateVersion of M_HtsBasicInfo2020 by step 2. RequireConvert2nd skips
-    ''' step 2 only when the stored stamp equals this string exactly.
+    ''' step 2 when the stored stamp equals this string or ConvertedVersionLatest exactly.
     ''' </summary>
     Private Const ConvertedVersion2nd As String = "20200801"
     Private Const ConvertedVersion3rd As String = "20200901"
@@ -97,8 +97,8 @@ Public Class HtsConvert2020Logic
 
     ''' <summary>
     ''' Applies this year's later revisions to data already in the 2020 layout. Each step runs
-    ''' only when IsRevisionCheck passes for its revision and the stored stamp differs from that
-    ''' step's stamp. updateVersion is read once from the caller, so the stamp step 2 writes
+    ''' only when IsRevisionCheck passes for its revision and the stored stamp shows that step
+    ''' has not yet run. updateVersion is read once from the caller, so the stamp step 2 writes
     ''' does not change the step 3 decision. Example: "20200601" with both revisions passing
     ''' runs step 2, then step 3, and ends stamped "20200901"; "20200801" skips step 2 and runs
     ''' only step 3. This path calls the data steps without ReDefineTableFrom1To2 or
@@ -149,11 +149,11 @@ Public Class HtsConvert2020Logic
     End Function
 
     ''' <summary>
-    ''' True for every stamp other than "20200801", including "20200601" written by the base
-    ''' conversion.
+    ''' True for every stamp other than "20200801" and the final stamp, including "20200601"
+    ''' written by the base conversion.
     ''' </summary>
     Private Function RequireConvert2nd(ByVal updateVersion As String) As Boolean
-        Return Not updateVersion.Equals(ConvertedVersion2nd)
+        Return Not (updateVersion.Equals(ConvertedVersion2nd) OrElse updateVersion.Equals(ConvertedVersionLatest))
     End Function
 
     ''' <summary>
@@ -302,10 +302,12 @@ Public Class HtsConvert2020Logic
             result = ReDefineTableFrom2To3(result)
         End If
 
-        ' Unlike step 2, no row count gates this call. Every call stamps "20200901", sets
-        ' SashihikiShutokuGakuKbn to False on every row, and appends two output info rows plus
-        ' one default row to each of the two new report tables.
-        result = ConvertFrom2To3(userContext, result)
+        ' As with step 2, step 3 data is filled only when M_HtsWC07x03x2020 is empty. Each fill
+        ' stamps "20200901", sets SashihikiShutokuGakuKbn to False on every row, and appends two
+        ' output info rows plus one default row to each of the two new report tables.
+        If result.Tables("M_HtsWC07x03x2020").Rows.Count = 0 Then
+            result = ConvertFrom2To3(userContext, result)
+        End If
 
         Return result
     End Function
