@@ -301,9 +301,11 @@ Partial Public Class HtsConvert2022Logic
             Dim Col As KeyValuePair(Of String, String) = Column
             '¬ïªÌXV
             '20200429 Ì±ì Ü
-            Dim row As DataRow = (From row2 In table Where row2.Item("ReportClassName").ToString = Col.Key).First
+            Dim row As DataRow = (From row2 In table Where row2.Item("ReportClassName").ToString = Col.Key).FirstOrDefault
 
-            SetValue(row, "ReportClassName", Col.Value)
+            If row IsNot Nothing Then
+                SetValue(row, "ReportClassName", Col.Value)
+            End If
         Next
 
         Return table

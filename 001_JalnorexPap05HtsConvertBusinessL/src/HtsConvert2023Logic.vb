@@ -947,11 +947,12 @@ Public Class HtsConvert2023Logic
             }
 
         For Each pair As KeyValuePair(Of String, String) In renameReportClassNames
-            ' First throws InvalidOperationException if no row has ReportClassName
-            ' HtsWB06x25Edit. At least one such row must exist, and only the first match is
-            ' renamed.
-            Dim targetRow As DataRow = orgTbl.Select().Where(Function(r) NStr(r("ReportClassName")).Equals(pair.Key)).First
-            SetValue(targetRow, "ReportClassName", pair.Value)
+            ' When no row has ReportClassName HtsWB06x25Edit the rename is skipped. Only the
+            ' first match is renamed.
+            Dim targetRow As DataRow = orgTbl.Select().Where(Function(r) NStr(r("ReportClassName")).Equals(pair.Key)).FirstOrDefault
+            If targetRow IsNot Nothing Then
+                SetValue(targetRow, "ReportClassName", pair.Value)
+            End If
         Next
 
         Return orgTbl

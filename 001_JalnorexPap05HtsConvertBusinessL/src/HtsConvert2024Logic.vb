@@ -718,9 +718,11 @@ Public Class HtsConvert2024Logic
         For Each keyPair As KeyValuePair(Of String, String) In addReportCollection
             'ReportClassNameの置換対象を取得
             targetRow = (From row As DataRow In convertedTable
-                         Where NStr(row("ReportClassName")).Equals(keyPair.Key)).First
+                         Where NStr(row("ReportClassName")).Equals(keyPair.Key)).FirstOrDefault
             'ReportClassNameを置換
-            SetValue(targetRow, "ReportClassName", keyPair.Value)
+            If targetRow IsNot Nothing Then
+                SetValue(targetRow, "ReportClassName", keyPair.Value)
+            End If
         Next
 
         '追加したテーブルに対応する帳票クラス名を追加

@@ -610,11 +610,13 @@ Public Class HtsConvert2025Logic
                     }
 
         For Each chg In changedOutputFormat
-            ' First raises InvalidOperationException when no row has the old ReportClassName, and
-            ' only the first matching row is changed. This pairs with the M_HtsWB10x05x2024 entry
-            ' in m_renameTableList20250601.
-            Dim updateRow As DataRow = convertedTable.Select.Where(Function(r) NStr(r.Item("ReportClassName")).Equals(chg.Key)).First
-            SetValue(updateRow, "ReportClassName", chg.Value)
+            ' When no row has the old ReportClassName the change is skipped, and only the first
+            ' matching row is changed. This pairs with the M_HtsWB10x05x2024 entry in
+            ' m_renameTableList20250601.
+            Dim updateRow As DataRow = convertedTable.Select.Where(Function(r) NStr(r.Item("ReportClassName")).Equals(chg.Key)).FirstOrDefault
+            If updateRow IsNot Nothing Then
+                SetValue(updateRow, "ReportClassName", chg.Value)
+            End If
         Next
 
         Return convertedTable
