@@ -49,13 +49,13 @@ Public Class HtsConvertControlLogic
             ' The rows that remain are committed to Unchanged before conversion starts.
             targetData.AcceptChanges()
 
-            ' The body runs before the test, so at least one step always executes. Each step
+            ' The test runs before the body, so no step executes when already at the target. Each step
             ' advances one year: from 2022 to 2024, it runs 2022→2023 and then 2023→2024.
-            Do
+            Do While (Not currentVersion >= toVersion)
                 targetData = HtsConvertBase.CreateInstance(currentVersion).Convert(userContext, targetData, convertKbn, connection, transaction, currentVersion)
                 'コンバート後のバージョンに更新
                 currentVersion = currentVersion + 1
-            Loop While (Not currentVersion >= toVersion)
+            Loop
 
             Return targetData
 
