@@ -114,9 +114,10 @@ Partial Public Class HtsOrderConvertLogic
             ' shift after each insert applies in that order.
             addRows = addRows.OrderBy(Function(p) p(1)).ToList()
 
-            ' After each insert, any row whose CustomOrder exceeds column 2 moves up by column
-            ' 3 plus one. For example, HojinSaigaiKampuSeikyu has offset 2, so those rows move
-            ' up by 3.
+            ' When the refund request row is hidden, after each insert, any row whose CustomOrder
+            ' exceeds column 2 moves up by column 3 plus one. For example, HojinSaigaiKampuSeikyu
+            ' has offset 2, so those rows move up by 3. When it is shown, every other row at or
+            ' above the new row's CustomOrder moves up by one.
             For Each addRow In addRows
                 beforeRow = newData.Tables("M_HtsTreePageOrder").NewRow()
 
@@ -138,10 +139,17 @@ Partial Public Class HtsOrderConvertLogic
                 beforeRow("ToolTip") = addRow(6)
                 newData.Tables("M_HtsTreePageOrder").Rows.Add(beforeRow)
 
-                '還付請求書を表示している場合、以降のカスタム並び順を3増やす
-                newData.Tables("M_HtsTreePageOrder").AsEnumerable() _
-                    .Where(Function(x) x("CustomOrder") > NullReplace.NInt(addRow(2))) _
-                    .ToList().ForEach(Sub(x) x("CustomOrder") = NullReplace.NInt(x("CustomOrder")) + CInt(addRow(3) + 1))
+                '還付請求書を表示している場合は追加した行以降のカスタム並び順を1増やす
+                If Not flgDisplayKbn Then
+                    newData.Tables("M_HtsTreePageOrder").AsEnumerable() _
+                        .Where(Function(x) x("CustomOrder") > NullReplace.NInt(addRow(2))) _
+                        .ToList().ForEach(Sub(x) x("CustomOrder") = NullReplace.NInt(x("CustomOrder")) + CInt(addRow(3) + 1))
+                Else
+                    Dim newCustomOrder As Integer = NullReplace.NInt(beforeRow("CustomOrder"))
+                    newData.Tables("M_HtsTreePageOrder").AsEnumerable() _
+                        .Where(Function(x) x IsNot beforeRow AndAlso NullReplace.NInt(x("CustomOrder")) >= newCustomOrder) _
+                        .ToList().ForEach(Sub(x) x("CustomOrder") = NullReplace.NInt(x("CustomOrder")) + 1)
+                End If
             Next
         End If
 
