@@ -208,10 +208,10 @@ Namespace Global.Jalnorex.Pap05.Hts.Convert.BusinessLogic
                 End If
 
                 ' 別表六(六)付表より前にあるなら入れ替える。
-                If BesshiB06x6KbnCustomOrder <= BesshiB06x13CustomOrder Then
+                If BesshiB06x6KbnDisplayKbn AndAlso BesshiB06x6KbnCustomOrder <= BesshiB06x13CustomOrder Then
                     BesshiB06x13CustomOrder -= 1
                 End If
-                If BesshiB06x6KbnCustomOrder <= BesshiB11x03KbnCustomOrder Then
+                If BesshiB06x6KbnDisplayKbn AndAlso BesshiB06x6KbnCustomOrder <= BesshiB11x03KbnCustomOrder Then
                     BesshiB11x03KbnCustomOrder -= 1
                 End If
 
@@ -228,7 +228,7 @@ Namespace Global.Jalnorex.Pap05.Hts.Convert.BusinessLogic
                 End If
 
                 ' 別表六（十三）イ、ロ又はハより前にあるなら入れ替える。
-                If BesshiB06x13CustomOrder <= BesshiB11x03KbnCustomOrder Then
+                If BesshiB06x13DisplayKbn AndAlso BesshiB06x13CustomOrder <= BesshiB11x03KbnCustomOrder Then
                     BesshiB11x03KbnCustomOrder -= 1
                 End If
 
