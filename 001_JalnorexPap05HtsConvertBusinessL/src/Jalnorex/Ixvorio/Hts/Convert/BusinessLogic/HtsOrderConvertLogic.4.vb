@@ -532,8 +532,8 @@ Namespace Global.Jalnorex.Pap05.Hts.Convert.BusinessLogic
                     updatedData.Tables("M_HtsTreePageOrder").Rows(idxRow).Item("ReleaseVersion") = 2
                 Next
             Else
-                ' Clone copies the tables and columns of originalData but no rows.
-                updatedData = originalData.Clone()
+                ' Copy copies the tables, columns and rows of originalData.
+                updatedData = originalData.Copy()
 
                 '更新する帳票（連結済フラグを有してた帳票）は、連結済フラグがない帳票の下に連結済部分を表示する
                 '連結済だけを表示の上でカスタムソートが連結済フラグのある様式のカスタムソートの下にあることで
@@ -546,7 +546,7 @@ Namespace Global.Jalnorex.Pap05.Hts.Convert.BusinessLogic
                 '連結済フラグがない場合の更新を行いつつ、同時に連結済フラグがある場合のソートの順番を決める
                 '連結済フラグなしの部分に対する処理中に連結済フラグありのソート順を決め終わるため、
                 'カスタムソートのソートキーを壊しても各々が保持する値を用いるため影響がない
-                Dim dataRowsShowRenketuzumiGoTopSorted As List(Of DataRow) = (From row In originalData.Tables("M_HtsTreePageOrder")
+                Dim dataRowsShowRenketuzumiGoTopSorted As List(Of DataRow) = (From row In updatedData.Tables("M_HtsTreePageOrder")
                                                                               Where (row.Field(Of Integer)("DisplayKbn") = 1 Or row.Field(Of Integer)("DisplayKbn") = 4) And
                                                                                     row.Field(Of Integer)("HtsTypeID") = ConstClass.HTS_TYPE_ID_HOJIN And
                                                                                     row.Field(Of Integer)("ReleaseVersion") = 1 And
@@ -571,6 +571,9 @@ Namespace Global.Jalnorex.Pap05.Hts.Convert.BusinessLogic
                                                                'pageOrderRowを連結フラグの値に合わせて表示・非表示を設定する
                                                                row("DisplayKbn") = 2
                                                            End Sub)
+                For idxRow = 0 To updatedData.Tables("M_HtsTreePageOrder").Rows.Count - 1
+                    updatedData.Tables("M_HtsTreePageOrder").Rows(idxRow).Item("ReleaseVersion") = 2
+                Next
                 ' AcceptChanges marks the rows Unchanged. After this, RowState no longer shows the
                 ' edits made above.
                 updatedData.AcceptChanges()
