@@ -1101,9 +1101,10 @@ Public Class HtsB07x03Data
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As HtsB07x03Data = New HtsB07x03Data()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            ' The first particle accepts zero or more elements from any namespace; MaxOccurs set
-            ' to Decimal.MaxValue means unbounded. Lax processing validates only elements whose
-            ' declaration is known.
+            ' The first particle accepts zero or more elements from the XML Schema namespace;
+            ' MaxOccurs set to Decimal.MaxValue means unbounded. Lax processing validates only
+            ' elements whose declaration is known.
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax

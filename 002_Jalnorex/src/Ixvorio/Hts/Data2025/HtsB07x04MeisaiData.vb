@@ -704,6 +704,7 @@ Public Class HtsB07x04MeisaiData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As HtsB07x04MeisaiData = New HtsB07x04MeisaiData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' The first wildcard allows any number of elements, from 0 up to unbounded, and they
             ' are validated laxly.
             any1.MinOccurs = New Decimal(0)

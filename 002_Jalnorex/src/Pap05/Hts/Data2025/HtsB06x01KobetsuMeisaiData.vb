@@ -797,6 +797,7 @@ Public Class HtsB06x01KobetsuMeisaiData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As HtsB06x01KobetsuMeisaiData = New HtsB06x01KobetsuMeisaiData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' Zero to unbounded elements of any kind may precede the diffgram, and they are
             ' validated laxly.
             any1.MinOccurs = New Decimal(0)

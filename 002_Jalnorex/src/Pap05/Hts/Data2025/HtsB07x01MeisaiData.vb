@@ -899,6 +899,7 @@ Partial Public Class HtsB07x01MeisaiData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As HtsB07x01MeisaiData = New HtsB07x01MeisaiData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' The first wildcard accepts any number of elements, including none, and validates
             ' them laxly.
             any1.MinOccurs = New Decimal(0)

@@ -738,6 +738,7 @@ Public Class HtsC06x02x05MeisaiData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
             Dim ds As HtsC06x02x05MeisaiData = New HtsC06x02x05MeisaiData
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' First particle: any number of elements, zero to unbounded, processed laxly.
             ' Decimal.MaxValue stands for an unbounded MaxOccurs.
             any1.MinOccurs = New Decimal(0)

@@ -108,6 +108,7 @@ Namespace Pap05.Hts.Data2025
                 ' serializable schema.
                 Dim ds As HtsC06x04x03Data = New HtsC06x04x03Data()
                 Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
                 ' MinOccurs 0 with MaxOccurs Decimal.MaxValue lets any number of elements appear,
                 ' including none. Lax processing validates only the elements for which a schema is
                 ' known.

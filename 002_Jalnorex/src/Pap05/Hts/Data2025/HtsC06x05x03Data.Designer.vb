@@ -955,6 +955,7 @@ Public Class HtsC06x05x03Data
             Dim sequence As XmlSchemaSequence = New XmlSchemaSequence()
             Dim ds As HtsC06x05x03Data = New HtsC06x05x03Data()
             Dim any1 As XmlSchemaAny = New XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = XmlSchemaContentProcessing.Lax

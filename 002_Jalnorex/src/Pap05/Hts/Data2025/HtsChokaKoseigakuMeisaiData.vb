@@ -91,6 +91,7 @@ Partial Public Class HtsChokaKoseigakuMeisaiData
             ' The first wildcard accepts any number of elements, zero included. Lax processing
             ' validates them only where a matching schema is known.
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax

@@ -741,7 +741,8 @@ Partial Public Class HtsSaigaiEkikinMeisaiData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As HtsSaigaiEkikinMeisaiData = New HtsSaigaiEkikinMeisaiData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            ' The first wildcard accepts zero or more elements from any namespace and validates
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            ' The first wildcard accepts zero or more elements from the XML Schema namespace and validates
             ' them laxly.
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue

@@ -931,7 +931,8 @@ Public Class HtsSaigaiSonkinMeisaiData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As HtsSaigaiSonkinMeisaiData = New HtsSaigaiSonkinMeisaiData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            ' Zero or more elements from any namespace, validated laxly.
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            ' Zero or more elements from the XML Schema namespace, validated laxly.
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax

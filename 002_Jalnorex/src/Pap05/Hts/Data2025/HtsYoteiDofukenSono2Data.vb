@@ -45,8 +45,9 @@ Partial Public Class HtsYoteiDofukenSono2Data
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As HtsYoteiDofukenSono2Data = New HtsYoteiDofukenSono2Data()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' Zero to Decimal.MaxValue occurrences, processed laxly, so any number of elements
-            ' from any namespace may come before the diffgram.
+            ' from the XML Schema namespace may come before the diffgram.
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
