@@ -793,6 +793,7 @@ Public Class HtsC07x02x02Data
             ' A throwaway data set is built only to get the shared schema and namespace.
             Dim ds As HtsC07x02x02Data = New HtsC07x02x02Data()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' The first wildcard allows any number of elements, including none, and validates them
             ' only where a definition is known (Lax).
             any1.MinOccurs = New Decimal(0)
