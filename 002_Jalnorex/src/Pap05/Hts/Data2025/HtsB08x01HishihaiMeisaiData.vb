@@ -770,8 +770,9 @@ Public Class HtsB08x01HishihaiMeisaiData
             ' instance takes part.
             Dim ds As HtsB08x01HishihaiMeisaiData = New HtsB08x01HishihaiMeisaiData
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
-            ' The first wildcard accepts zero or more elements from any namespace. Lax means they
-            ' are validated only where a schema is known.
+            ' The first wildcard accepts zero or more elements from the XML Schema namespace, which
+            ' carry the inline schema. Lax means they are validated only where a schema is known.
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
