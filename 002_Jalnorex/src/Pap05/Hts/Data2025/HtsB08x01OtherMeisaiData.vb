@@ -735,7 +735,8 @@ Namespace Pap05.Hts.Data2025
                 Dim sequence As System.Xml.Schema.XmlSchemaSequence = New System.Xml.Schema.XmlSchemaSequence()
                 Dim ds As HtsB08x01OtherMeisaiData = New HtsB08x01OtherMeisaiData()
                 Dim any1 As System.Xml.Schema.XmlSchemaAny = New System.Xml.Schema.XmlSchemaAny()
-                ' Any number of elements in any namespace are accepted here and processed laxly.
+                ' Any number of elements in the XML Schema namespace are accepted here and processed laxly.
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
                 any1.MinOccurs = New Decimal(0)
                 any1.MaxOccurs = Decimal.MaxValue
                 any1.ProcessContents = System.Xml.Schema.XmlSchemaContentProcessing.Lax
