@@ -79,6 +79,7 @@ Namespace Pap05.Hts.Data2025
             End If
             Me.m_CmmKomonsakiJigyoshoInfoData.Dispose()
             Me.M_HtsJigyoshoInfoData.Dispose()
+            Me.M_HtsC06x05x03MeisaiData.Dispose()
             Me.HtsBasicInfoData.Dispose()
         End Sub
 
