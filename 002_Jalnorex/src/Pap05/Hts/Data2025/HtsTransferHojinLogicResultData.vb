@@ -3298,6 +3298,7 @@ Namespace Pap05.Hts.Data2025
             mHtsC06x05x04UketoriMeisaiData.Dispose()
             mHtsC06x05x05Data.Dispose()
             mHtsC06x05x05UketoriMeisaiData.Dispose()
+            mHtsC06x05x05ShiharaiMeisaiData.Dispose()
             Me.HtsC06x05x06x03Data.Dispose()
             Me.HtsC06x06Data.Dispose()
             Me.HtsC06x06ShunyuMeisaiData.Dispose()
@@ -3617,6 +3618,7 @@ Namespace Pap05.Hts.Data2025
             ' breaks loading of sets built before the change. If a name is absent, ds.Tables
             ' returns Nothing and Merge rejects it with an exception. Holders above that line have
             ' already been reloaded, and those below keep their previous rows.
+            mCmmKomonsakiInfoData.Clear()
             mCmmKomonsakiInfoData.Merge(ds.Tables(mCmmKomonsakiInfoData.M_CmmKomonsakiInfo.TableName))
             ' Clear removes every row from all tables of the holder and keeps its schema. The
             ' Merge that follows then replaces the content instead of adding to it. Without Clear,
