@@ -9,8 +9,8 @@ Imports Jalnorex.Pap05.Hts.Data2025
 
 Namespace Pap05.Hts.DataAccess2025
 ''' <summary>
-''' Follows the same pattern as the other form classes. The differences are that DeleteInfo writes
-''' its SQL by hand and the load DataSet is untyped.
+''' Follows the same pattern as the other form classes. The difference is that DeleteInfo writes
+''' its SQL by hand.
 ''' </summary>
 <ClassVersionAttribute("11.3.0")> Public Class HtsB06x09Dac
     Inherits DacBase
@@ -71,11 +71,10 @@ Namespace Pap05.Hts.DataAccess2025
     ''' <returns>データセット</returns>
     ''' <remarks></remarks>
     Private Function GetStrongTypeDataSet() As DataSet
-        ' This is a plain DataSet with one empty table, not HtsB06x09Data, and CaseSensitive stays
-        ' at its default of False. The table must be named "M_HtsB06x09" because InsertInfo reads
-        ' that same name.
-        Dim dsStrongTypeHts As New DataSet
-        dsStrongTypeHts.Tables.Add("M_HtsB06x09")
+        ' This is the typed HtsB06x09Data with CaseSensitive set to True. Its table is named
+        ' "M_HtsB06x09", the same name that InsertInfo reads.
+        Dim dsStrongTypeHts As New HtsB06x09Data
+        dsStrongTypeHts.CaseSensitive = True
 
         Return dsStrongTypeHts
 
