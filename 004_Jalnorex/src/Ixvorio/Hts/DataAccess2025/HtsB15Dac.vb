@@ -26,7 +26,7 @@ Namespace Pap05.Hts.DataAccess2025
         ''' <remarks></remarks>
         Public ReadOnly Property TypeDataSetId() As String Implements IHtsDac.TypeDataSetId
             Get
-                ' This is a literal string. GetHtsB15x does not create a typed dataset.
+                ' This is a literal string. GetHtsB15x creates the typed dataset of this name.
                 Return "HtsB15Data"
             End Get
         End Property
@@ -79,11 +79,8 @@ Namespace Pap05.Hts.DataAccess2025
         ''' <returns>データセット</returns>
         ''' <remarks></remarks>
         Private Function GetHtsB15x() As DataSet
-            ' This is an untyped DataSet with one empty table named M_HtsB15 and no columns
-            ' defined here. CaseSensitive keeps the DataSet default of False, unlike the typed
-            ' datasets of the B14 classes.
-            Dim ds As New DataSet
-            ds.Tables.Add("M_HtsB15")
+            ' This is the typed dataset HtsB15Data, with its schema, as reported by TypeDataSetId.
+            Dim ds As New HtsB15Data
             Return ds
         End Function
 
