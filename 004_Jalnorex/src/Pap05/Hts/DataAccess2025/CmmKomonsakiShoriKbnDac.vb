@@ -5,8 +5,8 @@ Imports Jalnorex.Pap05.Framework.Library.Attribute
 Namespace Pap05.Hts.DataAccess2025
 ''' <summary>
 ''' Reads, deletes and inserts one client's subsystem processing rows, keyed by JimushoID and
-''' NaibuID. SelectInfo returns only the 'Hts' subsystem, while DeleteInfo removes the rows of every
-''' subsystem.
+''' NaibuID. SelectInfo returns only the 'Hts' subsystem, and DeleteInfo likewise removes only the
+''' rows of that subsystem.
 ''' </summary>
 <ClassVersionAttribute("11.3.0")> _
 Public Class CmmKomonsakiShoriKbnDac
@@ -124,9 +124,9 @@ Public Class CmmKomonsakiShoriKbnDac
         Dim params As New DacBase.ParameterCollection
         sql = ""
         sql += "DELETE FROM M_CmmKomonsakiShoriKbn "
-        ' Unlike SelectSQL, there is no SubSystemID filter here, so rows of every subsystem for
-        ' the client are removed.
-        sql &= "WHERE (JimushoID = @JimushoID) AND (NaibuID = @NaibuID) "
+        ' As in SelectSQL, only the 'Hts' rows of the client are removed; other subsystems'
+        ' rows are kept.
+        sql &= "WHERE (JimushoID = @JimushoID) AND (NaibuID = @NaibuID) AND (SubSystemID = 'Hts') "
         params.Add("@JimushoID", JimushoID)
         params.Add("@NaibuID", NaibuID)
         If con Is Nothing Then
