@@ -129,9 +129,9 @@ Namespace Pap05.Hts.DataAccess2025
             buf.Append("RowVersion, LastUpdateUserID, LastUpdateTime ")
             buf.Append("FROM  M_HtsB07x03Meisai%NENDO% ")
             buf.Append("WHERE (JimushoID = @JimushoID) AND (NaibuID = @NaibuID) ")
-            ' Both sort keys are fixed by the WHERE clause, so SQL Server decides the order of
-            ' detail rows within one result.
-            buf.Append("ORDER BY JimushoID, NaibuID")
+            ' The first two sort keys are fixed by the WHERE clause, so MeisaiID decides the order
+            ' of detail rows within one result.
+            buf.Append("ORDER BY JimushoID, NaibuID, MeisaiID")
             Return buf.ToString
         End Function
 
