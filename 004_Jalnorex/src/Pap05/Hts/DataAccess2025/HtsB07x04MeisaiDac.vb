@@ -127,9 +127,9 @@ Namespace Pap05.Hts.DataAccess2025
             buf.Append("RowVersion, LastUpdateUserID, LastUpdateTime ")
             buf.Append("FROM  M_HtsB07x04Meisai%NENDO% ")
             buf.Append("WHERE (JimushoID = @JimushoID) AND (NaibuID = @NaibuID) ")
-            ' The WHERE clause fixes both sort keys, so SQL Server decides the order of detail
+            ' The WHERE clause fixes the first two sort keys, so MeisaiID sets the order of detail
             ' rows within one result.
-            buf.Append("ORDER BY JimushoID, NaibuID")
+            buf.Append("ORDER BY JimushoID, NaibuID, MeisaiID")
             Return buf.ToString
         End Function
 
