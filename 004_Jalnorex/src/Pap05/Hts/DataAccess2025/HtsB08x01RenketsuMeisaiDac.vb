@@ -102,9 +102,9 @@ Namespace Pap05.Hts.DataAccess2025
             ' %NENDO% stays in the name; the fiscal-year table is not chosen in this class.
             sql.Append("FROM  M_HtsB08x01RenketsuMeisai%NENDO% ")
             sql.Append("WHERE (JimushoID = @JimushoID) AND (NaibuID = @NaibuID) ")
-            ' Orders by record only. Rows inside one record have no ORDER BY key and come back in
-            ' whatever order the server returns.
-            sql.Append("ORDER BY JimushoID, NaibuID")
+            ' Orders by record, then by detail ID so rows inside one record come back in a
+            ' stable order.
+            sql.Append("ORDER BY JimushoID, NaibuID, MeisaiID")
 
             Return sql.ToString
         End Function
