@@ -118,6 +118,7 @@ Namespace Pap05.Hts.DataAccess2025
 
                     ' Commit runs only after every table has been deleted and reinserted.
                     trans.Commit()
+                    Return resultData
                 Catch ex As Exception
                     ' Rolling back before rethrowing keeps none of the deletes or inserts done so
                     ' far.

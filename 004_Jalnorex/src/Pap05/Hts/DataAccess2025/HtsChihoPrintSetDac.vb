@@ -111,6 +111,7 @@ Namespace Pap05.Hts.DataAccess2025
                         DeleteInsertDataEach(HtsGetResult, New HtsBasicInfoDac(), userContext, con, trans)
 
                         trans.Commit()
+                        Return HtsGetResult
 
                     Catch ex As Exception
                         ' Rollback comes before wrapping the exception, so the stored rows survive

@@ -102,6 +102,7 @@ Public Class HtsJigyoshoInfoEntryMainDac
 
                     ' Commit runs only after the last DAC has succeeded.
                     trans.Commit()
+                    Return resultData
                 Catch ex As Exception
                     ' Any failure undoes every DAC already written, and the error is passed on.
                     trans.Rollback()

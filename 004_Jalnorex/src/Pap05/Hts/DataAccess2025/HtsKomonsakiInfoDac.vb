@@ -112,6 +112,7 @@ Namespace Pap05.Hts.DataAccess2025
 
 					' トランザクションコミット
 					trans.Commit()
+					Return HtsKomonsakiInfoResult
 
 					'
 				Catch ex As System.Exception

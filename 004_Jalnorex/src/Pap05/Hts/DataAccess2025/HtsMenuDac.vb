@@ -112,6 +112,7 @@ Namespace Pap05.Hts.DataAccess2025
 
 					' トランザクションコミット
 					trans.Commit()
+					Return KusInputResult
 
 					'
 				Catch ex As System.Exception

@@ -480,6 +480,7 @@ Namespace Pap05.Hts.DataAccess2025
                     ' Commit runs only after every form has been deleted and re-inserted, so a
                     ' save replaces either all forms or none.
                     dbTransaction.Commit()
+                    Return HtsNoufuListInputResult
 
                 Catch ex As Exception
                     ' The rollback undoes every delete and insert made so far, including those of

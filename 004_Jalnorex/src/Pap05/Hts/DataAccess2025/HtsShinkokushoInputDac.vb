@@ -643,6 +643,7 @@ Namespace Pap05.Hts.DataAccess2025
 					' Commit is reached only after every dataset has been deleted and reinserted
 					' without an exception.
 					trans.Commit()
+					Return htsGetResult
 				Catch ex As Exception
 					' Any exception from the saves undoes all of them and is rethrown as
 					' Pap05DBException, with the original kept as the inner exception.

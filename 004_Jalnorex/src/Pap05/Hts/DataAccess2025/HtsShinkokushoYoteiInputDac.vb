@@ -211,9 +211,8 @@ Namespace Pap05.Hts.DataAccess2025
                     'トランザクションをコミット
                     transaction.Commit()
 
-                    ' On success the function returns Nothing; the passed-in result is not
-                    ' returned, and every other path throws.
-                    Exit Function
+                    ' On success the passed-in result is returned; every other path throws.
+                    Return HtsShinkokushoYoteiInputResult
 
                 Catch pEx As Exception
                     'トランザクションのロールバック

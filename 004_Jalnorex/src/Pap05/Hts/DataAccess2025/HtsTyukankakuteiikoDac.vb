@@ -545,6 +545,7 @@ Namespace Pap05.Hts.DataAccess2025
                     ' re-inserted. An exception from any one table skips it and rolls back all the
                     ' tables already done, so none of the replacements from this call remain.
                     trans.Commit()
+                    Return HtsGetResult
                 Catch ex As System.Exception
                     ' Rollback undoes the deletes and inserts of every table handled so far in
                     ' this call. The error is then wrapped so callers see a single exception type,
