@@ -294,9 +294,9 @@ Namespace Pap05.Hts.DataAccess2025
       sb.Append("KojoMisaiGaku, TokiKojoGaku, YokukiKurikoshiGaku, RowVersion, LastUpdateUserID, LastUpdateTime ")
       sb.Append("FROM  M_HtsC06x02x05Meisai%NENDO% ")
       sb.Append("WHERE (JimushoID = @JimushoID) AND (NaibuID = @NaibuID) ")
-      ' Both ORDER BY keys are fixed by the WHERE clause, so detail rows come back in no set
-      ' order. A caller that needs MeisaiID or fiscal-year order must sort the rows itself.
-      sb.Append("ORDER BY JimushoID, NaibuID")
+      ' The first two ORDER BY keys are fixed by the WHERE clause, so detail rows come back in
+      ' MeisaiID order. A caller that needs fiscal-year order must sort the rows itself.
+      sb.Append("ORDER BY JimushoID, NaibuID, MeisaiID")
       Return sb.ToString
     End Function
 
