@@ -80,14 +80,14 @@ Namespace Pap05.Hts.DataAccess2025
             sbsql.Append(wsql)
             ' Hani '0' rows are matched on @StartYmd, while Hani '1' rows below are matched on
             ' @EndYmd.
-            sbsql.Append("WHERE Hani = '0'")
+            sbsql.Append("WHERE JimushoID = @JimushoID AND Hani = '0'")
             ' A row is valid from StartYmd through EndYmd inclusive. A NULL EndYmd is replaced by
             ' the far-future value in the CASE, so the row stays valid from StartYmd on.
             sbsql.Append("  AND (StartYmd <= @StartYmd AND @StartYmd <= (CASE WHEN EndYmd IS NULL THEN '9999-12-31' ELSE EndYmd END)) ")
             ' Each half takes a different Hani, so UNION ALL cannot yield the same row twice.
             sbsql.Append(" UNION ALL ")
             sbsql.Append(wsql)
-            sbsql.Append("WHERE Hani = '1'")
+            sbsql.Append("WHERE JimushoID = @JimushoID AND Hani = '1'")
             sbsql.Append("  AND (StartYmd <= @EndYmd AND @EndYmd <= (CASE WHEN EndYmd IS NULL THEN '9999-12-31' ELSE EndYmd END)) ")
 
             ' This ORDER BY sorts the whole union, not only the second half.
