@@ -170,6 +170,7 @@ Namespace Pap05.Hts.DataAccess2025
 			End Try
 
 			'
+			Return HtsJigyoshoInfoInyoResult
 		End Function
 		'[MOD 2014/04/18 End] 
 
