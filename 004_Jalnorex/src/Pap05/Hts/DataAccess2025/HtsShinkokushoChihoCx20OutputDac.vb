@@ -122,6 +122,7 @@ Namespace Pap05.Hts.DataAccess2025
                         DeleteInsertDataEach(OutputResult, New HtsChihoBasicInfoDac, userContext, con, trans)
                         DeleteInsertDataEach(OutputResult, New HtsJigyoshoInfoDac, userContext, con, trans)
                         trans.Commit()
+                        DeleteInsertData = OutputResult
                     Catch ex As Exception
                         ' The original exception is rethrown without wrapping in Pap05DBException,
                         ' unlike SaveBusu.
