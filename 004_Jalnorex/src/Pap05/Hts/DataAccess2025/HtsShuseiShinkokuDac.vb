@@ -81,11 +81,14 @@ Namespace Pap05.Hts.DataAccess2025
                     ds = ExecSelect(con, trans, sql, param, AddressOf ComGetDataConverter)
                 End If
                 If ds IsNot Nothing Then
-                    ' With no matching row, Rows(0) throws and the empty Catch leaves iDataVersion
-                    ' at 0. So 0 means both "no version recorded" and any failed read.
-                    iDataVersion = CInt(ds.Tables(0).Rows(0)(0))
+                    ' With no matching row, or a NULL version, iDataVersion stays 0, so 0 means
+                    ' "no version recorded"; a failed read is passed on.
+                    If ds.Tables(0).Rows.Count > 0 AndAlso Not IsDBNull(ds.Tables(0).Rows(0)(0)) Then
+                        iDataVersion = CInt(ds.Tables(0).Rows(0)(0))
+                    End If
                 End If
             Catch ex As Exception
+                Throw
             End Try
 
             Return iDataVersion
@@ -128,10 +131,13 @@ Namespace Pap05.Hts.DataAccess2025
                 End If
                 If ds IsNot Nothing Then
                     ' A missing row leaves False, the same as a stored False. A NULL flag also
-                    ' ends in False, because CBool on DBNull throws into the Catch.
-                    bCookie = CBool(ds.Tables(0).Rows(0)(0))
+                    ' ends in False.
+                    If ds.Tables(0).Rows.Count > 0 AndAlso Not IsDBNull(ds.Tables(0).Rows(0)(0)) Then
+                        bCookie = CBool(ds.Tables(0).Rows(0)(0))
+                    End If
                 End If
             Catch ex As Exception
+                Throw
             End Try
 
             Return bCookie
@@ -207,6 +213,7 @@ Namespace Pap05.Hts.DataAccess2025
                 Else
                     MyBase.ExecInsert(ds, "GetDataTable", TableName, con, trans)
                 End If
+                Return fromdt.Rows.Count
 
             Catch ex As Exception
 
@@ -267,7 +274,8 @@ Namespace Pap05.Hts.DataAccess2025
             End If
 
             '上記で取得したデータを挿入する
-            CmmKomonsakiInfoDac.InsertAllFieldInfo(reads, con, trans, DataVersion)
+            IResult = CmmKomonsakiInfoDac.InsertAllFieldInfo(reads, con, trans, DataVersion)
+            Return IResult
 
         End Function
 
@@ -313,6 +321,7 @@ Namespace Pap05.Hts.DataAccess2025
             Else
                 IResult = ExecUpdate(con, trans, sql, pc, DataVersion)
             End If
+            Return IResult
 
         End Function
 
@@ -366,6 +375,7 @@ Namespace Pap05.Hts.DataAccess2025
             Else
                 IResult = ExecUpdate(con, trans, sql2, pc, DataVersion)
             End If
+            Return IResult
 
         End Function
 
@@ -420,6 +430,7 @@ Namespace Pap05.Hts.DataAccess2025
             Else
                 IResult = ExecUpdate(con, trans, sql2, pc, DataVersion)
             End If
+            Return IResult
 
         End Function
 
@@ -469,6 +480,7 @@ Namespace Pap05.Hts.DataAccess2025
             Else
                 IResult = ExecUpdate(con, trans, sql, pc, DataVersion)
             End If
+            Return IResult
 
         End Function
 
@@ -520,6 +532,7 @@ Namespace Pap05.Hts.DataAccess2025
             Else
                 IResult = ExecUpdate(con, trans, sql, pc, DataVersion)
             End If
+            Return IResult
 
         End Function
 
@@ -562,6 +575,7 @@ Namespace Pap05.Hts.DataAccess2025
             Else
                 IResult = ExecUpdate(con, trans, sql2, pc, DataVersion)
             End If
+            Return IResult
 
         End Function
 
@@ -605,6 +619,7 @@ Namespace Pap05.Hts.DataAccess2025
             Else
                 IResult = ExecUpdate(con, trans, sql2, pc, DataVersion)
             End If
+            Return IResult
 
         End Function
 
