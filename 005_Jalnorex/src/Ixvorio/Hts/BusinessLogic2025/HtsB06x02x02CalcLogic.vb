@@ -19,14 +19,14 @@ Namespace Pap05.Hts.BusinessLogic2025
             Dim row As System.Data.DataRow = ds.Tables("M_HtsB06x02x02").Rows(0)
 
             ' When the flag is set, the entered amount is kept. Otherwise it is taken from row 0
-            ' of M_HtsB06x04, which must then have a row.
+            ' of M_HtsB06x04, or is 0 when that table has no row.
             If Not NullReplace.NBool(row("NofuKojoForeignHojinZeiKbn")) Then
                 '納付 1年目 所得計算上等の控除金額
-                row("NofuKojoForeignHojinZei") = NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("NofuKojoForeignHojinZeigaku"))
+                row("NofuKojoForeignHojinZei") = If(ds.Tables("M_HtsB06x04").Rows.Count > 0, NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("NofuKojoForeignHojinZeigaku")), 0D)
             End If
 
             If Not NullReplace.NBool(row("MinashiKojoForeignHojinZeiKbn")) Then
-                row("MinashiKojoForeignHojinZei") = NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("MinashiKojoForeignHojinZeigaku"))
+                row("MinashiKojoForeignHojinZei") = If(ds.Tables("M_HtsB06x04").Rows.Count > 0, NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("MinashiKojoForeignHojinZeigaku")), 0D)
             End If
 
             ' TokiNofu1 leaves out SpecialKojoForeignHojinZei, but TokiNofu2 includes it through
@@ -36,8 +36,13 @@ Namespace Pap05.Hts.BusinessLogic2025
             row("MinashiKojoForeignHojinZeiTotal") = NullReplace.NDec(row("MinashiKojoForeignHojinZei")) + NullReplace.NDec(row("MinashiRishiKojoForeignHojinZei"))
             row("TokiNofu2") = NullReplace.NDec(row("NofuKojoForeignHojinZeiTotal")) + NullReplace.NDec(row("MinashiKojoForeignHojinZeiTotal"))
 
-            row("TokiGengakuNofuGengaku") = NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("GengakuNofuKojoForeignHojinZeigaku"))
-            row("TokiGengakuMinashiGengaku") = NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("GengakuMinashiKojoForeignHojinZeigaku"))
+            If ds.Tables("M_HtsB06x04").Rows.Count > 0 Then
+                row("TokiGengakuNofuGengaku") = NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("GengakuNofuKojoForeignHojinZeigaku"))
+                row("TokiGengakuMinashiGengaku") = NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("GengakuMinashiKojoForeignHojinZeigaku"))
+            Else
+                row("TokiGengakuNofuGengaku") = 0D
+                row("TokiGengakuMinashiGengaku") = 0D
+            End If
             row("TokiGengakuTotal") = NullReplace.NDec(row("TokiGengakuNofuGengaku")) + NullReplace.NDec(row("TokiGengakuMinashiGengaku")) + NullReplace.NDec(row("TokiGengakuSpecialGengaku"))
             ' Reductions from the four prior periods, added below to the current period's
             ' reductions.
