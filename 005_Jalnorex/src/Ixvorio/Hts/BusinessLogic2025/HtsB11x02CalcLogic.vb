@@ -99,6 +99,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             If NDec(dr("BaibaiUriageDaka")) = 0 Then
                 dr("BaibaiRiekiRitsu") = 0D
             ElseIf NDec(dr("BaibaiSashihikiRieki")) > NDec(dr("BaibaiUriageDaka")) Then
+                BaibaiRiekiRitsu = 1
                 dr("BaibaiRiekiRitsu") = 1D
             Else
                 BaibaiRiekiRitsu = Math.Divide(NDec(dr("BaibaiSashihikiRieki")),
