@@ -842,7 +842,7 @@ Namespace Pap05.Hts.BusinessLogic2025
                                     If NDec(ds.Tables("M_HtsChihoBasicInfo").Rows(0)("KazeiStandardZeigaku")) = 0 Then
                                         KazeiStandardRitsu = 0
                                     Else
-                                        KazeiStandardRitsu = Math.RoundDown(Math.Divide(NDec(ds.Tables("M_HtsChihoBasicInfo").Rows(0)("KazeiStandardShitohitokuZeigaku")), NDec(ds.Tables("M_HtsChihoBasicInfo").Rows(0)("KazeiStandardZeigaku")), 10), 0)
+                                        KazeiStandardRitsu = Math.Divide(NDec(ds.Tables("M_HtsChihoBasicInfo").Rows(0)("KazeiStandardShitohitokuZeigaku")), NDec(ds.Tables("M_HtsChihoBasicInfo").Rows(0)("KazeiStandardZeigaku")), 10)
                                     End If
 
                                     Dim KazeiStandardHojinZeiwariGaku As Decimal
