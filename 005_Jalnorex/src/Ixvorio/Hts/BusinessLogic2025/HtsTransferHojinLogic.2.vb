@@ -256,9 +256,8 @@ Namespace Pap05.Hts.BusinessLogic2025
                          )) _
                      Then
                         ' A non-qualifying entity always gets a null Hojin2KishuMinouZeiKampu. Its
-                        ' Hojin2KishuMinouZei is set to KakuteiHojinZei + ChihoKakuteiHojinZei
-                        ' only when HojinChukanKimatsuMinouZei is zero or below. With a positive
-                        ' value no branch matches and the field keeps the value it had.
+                        ' Hojin2KishuMinouZei is set to KakuteiHojinZei + ChihoKakuteiHojinZei,
+                        ' plus HojinChukanKimatsuMinouZei when that is above zero.
                         b05x02Row.SetHojin2KishuMinouZeiKampuNull()
                     End If
 
@@ -319,6 +318,8 @@ Namespace Pap05.Hts.BusinessLogic2025
                     Then
                         ' No.100起因
                         b05x02Row.Hojin2KishuMinouZei = b01Row.KakuteiHojinZei + b01Row.ChihoKakuteiHojinZei ' No.243
+                    Else
+                        b05x02Row.Hojin2KishuMinouZei = b01Row.KakuteiHojinZei + b01Row.ChihoKakuteiHojinZei + b05x02Row.HojinChukanKimatsuMinouZei
                     End If
                 End If
             End If
