@@ -87,10 +87,12 @@ Partial Public Class HtsTransferHojinLogic
         Dim rowK01 As HtsB01Data.M_HtsB01Row = transData.HtsB01Data.M_HtsB01(0)
         Dim rowKS As HtsSaigaiKampuSeikyuData.M_HtsSaigaiKampuSeikyuRow = transData.HtsSaigaiKampuSeikyuData.M_HtsSaigaiKampuSeikyu(0)
         transData.HtsSaigaiKampuSeikyuData.M_HtsSaigaiKampuSeikyu.RemoveM_HtsSaigaiKampuSeikyuRow(rowKS)
-        ' After the removal, index 0 holds what was the second row, so this call needs at least
-        ' two rows on entry. That row becomes detail 0 and the new row below becomes detail 1.
-        rowKS = transData.HtsSaigaiKampuSeikyuData.M_HtsSaigaiKampuSeikyu(0)
-        rowKS.MeisaiID = 0
+        ' After the removal, index 0 holds what was the second row, if there was one. That row
+        ' becomes detail 0 and the new row below becomes detail 1.
+        If transData.HtsSaigaiKampuSeikyuData.M_HtsSaigaiKampuSeikyu.Count > 0 Then
+            rowKS = transData.HtsSaigaiKampuSeikyuData.M_HtsSaigaiKampuSeikyu(0)
+            rowKS.MeisaiID = 0
+        End If
         ' The new row starts with the flag off. Its next-period income and tax stay unset unless
         ' B01 income is positive.
         Dim rowKSNew As HtsSaigaiKampuSeikyuData.M_HtsSaigaiKampuSeikyuRow = transData.HtsSaigaiKampuSeikyuData.M_HtsSaigaiKampuSeikyu.NewM_HtsSaigaiKampuSeikyuRow()
