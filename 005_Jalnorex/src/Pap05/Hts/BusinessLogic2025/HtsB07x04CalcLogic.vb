@@ -204,9 +204,9 @@ Public Class HtsB07x04CalcLogic
             dr07x04("ShotokuSashihikiTotal") = NDec(ds.Tables("M_HtsB04").Rows(0)("KessonKinSashihikiTotalSogaku")) - NDec(ds.Tables("M_HtsB07x01").Rows(0)("TokiKojoGakuTotal"))
         End If
 
-        ' This branch tests for "1", while the flag above tests for "0". A value that is neither
-        ' keeps the detail rows filled but takes the non-dissolution branch below.
-        If NStr(dr07x04("MinjiKaisanKbn")) = "1" Then '解散事業年度の場合
+        ' This branch tests for "not 0", as the flag above does, so the detail rows and the deduction
+        ' always follow the same rule.
+        If NStr(dr07x04("MinjiKaisanKbn")) <> "0" Then '解散事業年度の場合
             ' The deduction is the smaller of the carry-forward limit and ⑩. For example, a limit
             ' of 300 and ⑩ of 400 gives 300. On a tie the limit is taken.
             If NDec(dr07x04("SashihikiKessonGaku")) > NDec(dr07x04("ShotokuSashihikiTotal")) Then '当期控除額⑪
