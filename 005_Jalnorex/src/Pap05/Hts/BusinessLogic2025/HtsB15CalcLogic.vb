@@ -50,6 +50,7 @@ Public Class HtsB15CalcLogic
         ' on the header and every line, so the half share below comes out zero.
         If UserContext.Komonsaki.FromJigyoNendo <= DateValue("2014/03/31") Then
             current("KosaihiSettaiInshokuGaku") = DBNull.Value
+            current("KojoTaishoGaiSettaiInshokuGaku") = DBNull.Value
             For i As Integer = 0 To currentMeisai.Rows.Count - 1
                 currentMeisai.Rows(i)("KosaihiSettaiInshokuGaku") = DBNull.Value
             Next
