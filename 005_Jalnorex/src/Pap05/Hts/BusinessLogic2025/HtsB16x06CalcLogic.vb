@@ -71,8 +71,8 @@ Public Class HtsB16x06CalcLogic
                     ' left by earlier periods. Example: 1,000,000 spent over 60 months, 48 months
                     ' done and 800,000 taken, 12 months now gives 200,000.
                     Dim TokiNenSum As Decimal = NDec(dtKinto.Rows(i)("TokiTsuki")) + NDec(dtKinto.Rows(i)("ZenkiShokyakuTuki"))
-                    '当期償却月＋前期償却月＝償却月の場合
-                    If TokiNenSum = NDec(dtKinto.Rows(i)("ShokyakuTsuki")) Then
+                    '当期償却月＋前期償却月≧償却月の場合
+                    If TokiNenSum = NDec(dtKinto.Rows(i)("ShokyakuTsuki")) OrElse (NDec(dtKinto.Rows(i)("ShokyakuTsuki")) > 0 AndAlso TokiNenSum > NDec(dtKinto.Rows(i)("ShokyakuTsuki"))) Then
                         dtKinto.Rows(i)("TokiShokyakuLimit") = NDec(dtKinto.Rows(i)("ShishutsuGaku")) - NDec(dtKinto.Rows(i)("ZenkiShokyakuGaku"))
                     ElseIf NDec(dtKinto.Rows(i)("ShokyakuTsuki")) = 0 Then
                         '償却月０　→　0
@@ -190,6 +190,19 @@ Public Class HtsB16x06CalcLogic
                 IchijiTokiShokyakuTotal = IchijiTokiShokyakuTotal + NDec(dtIchiji.Rows(i)("TokiShokyakuGaku"))        '当期損金経理額
                 IchijiKimatsuChoboTotal = IchijiKimatsuChoboTotal + NDec(dtIchiji.Rows(i)("KimatsuChoboGaku"))       '期末帳簿価額
             End If
+        Next
+
+        '均等償却明細より多い一時償却明細の行
+        For i = dtKinto.Rows.Count To dtIchiji.Rows.Count - 1
+            dtIchiji.Rows(i)("KimatsuChoboGaku") = NDec(dtIchiji.Rows(i)("ShishutsuGaku")) - NDec(dtIchiji.Rows(i)("ZenkiShokyakuGakuSoto")) - NDec(dtIchiji.Rows(i)("ZenkiShokyakuGaku")) - NDec(dtIchiji.Rows(i)("TokiShokyakuGaku"))
+            If NDec(dtIchiji.Rows(i)("KimatsuChoboGaku")) < 0 Then
+                dtIchiji.Rows(i)("KimatsuChoboGaku") = 0
+            End If
+            IchijiShishutsuTotal = IchijiShishutsuTotal + NDec(dtIchiji.Rows(i)("ShishutsuGaku"))   '支出
+            IchijiZenkiShokyakuTotalSoto = IchijiZenkiShokyakuTotalSoto + NDec(dtIchiji.Rows(i)("ZenkiShokyakuGakuSoto"))   '(6)前期繰越益金算入の償却超過額
+            IchijiZenkiShokyakuTotal = IchijiZenkiShokyakuTotal + NDec(dtIchiji.Rows(i)("ZenkiShokyakuGaku"))     '(7)前期以前からの繰越額
+            IchijiTokiShokyakuTotal = IchijiTokiShokyakuTotal + NDec(dtIchiji.Rows(i)("TokiShokyakuGaku"))        '当期損金経理額
+            IchijiKimatsuChoboTotal = IchijiKimatsuChoboTotal + NDec(dtIchiji.Rows(i)("KimatsuChoboGaku"))       '期末帳簿価額
         Next
 
         row("KintoShishutsuTotal") = dShishutsu
