@@ -830,6 +830,8 @@ Namespace Pap05.Hts.BusinessLogic2025
             row("KoyoshaKyuyoGaku") = DBNull.Value
             row("KoyoshaHikakkuKyuyoGaku") = DBNull.Value
             row("KoyoshaKyuyoShikyuZokaGaku") = DBNull.Value
+            row("KoyoshaKyuyoShikyuZokaRate") = DBNull.Value
+            row("KoyoshaKyuyoShikyuZokaRateKbn") = False
             row("ChoseiKoyoshaKyuyoGaku") = DBNull.Value
             row("ChoseiHikakuKoyoshaKyuyoGaku") = DBNull.Value
             row("ChoseiKoyoshaKyuyoShikyuZokaGaku") = DBNull.Value
