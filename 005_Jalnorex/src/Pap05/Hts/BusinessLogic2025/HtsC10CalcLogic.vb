@@ -266,11 +266,11 @@ Public Class HtsC10CalcLogic
                 ds = CalcClear(UserContext, ds, 0)
 
             End If
+
+
+            '金額を1000で割る
+            ds = divide1000(UserContext, ds, 0)
         End If
-
-
-        '金額を1000で割る
-        ds = divide1000(UserContext, ds, 0)
 
         Return ds
 
@@ -1161,9 +1161,9 @@ Public Class HtsC10CalcLogic
                 '3号以外
                 ds = CalcClear(UserContext, ds, 1)
             End If
+            '金額を1000で割る
+            ds = divide1000(UserContext, ds, 1)
         End If
-        '金額を1000で割る
-        ds = divide1000(UserContext, ds, 1)
 
         Return ds
 
