@@ -189,7 +189,7 @@ Namespace Pap05.Hts.BusinessLogic2025
 						' zero.
 						htsIryoHojinKeisansho("ShakaihokenShotokuKingaku") = 0
 					Else
-						If NDec(htsIryoHojinKeisansho("IryohokengyoShokuKingaku")) = 0 Then
+						If NDec(htsIryoHojinKeisansho("SonotaShotokuKingaku")) = 0 AndAlso NDec(htsIryoHojinKeisansho("TochiJoto")) = 0 Then
 							' Income is split by the insurance share of revenue. For example,
 							' 1,000,000 × 600,000 / 800,000 = 750,000.
 							htsIryoHojinKeisansho("ShakaihokenShotokuKingaku") = (NDec(htsIryoHojinKeisansho("SoShotokuKingaku")) * NDec(htsIryoHojinKeisansho("ShakaihokenIryoShunyu"))) / NDec(htsIryoHojinKeisansho("IryohokengyoSoShunyu"))
@@ -344,7 +344,7 @@ Namespace Pap05.Hts.BusinessLogic2025
 					If NDec(htsIryoHojinKeisansho("IryohokengyoSoShunyu")) = 0 Then
 						htsIryoHojinKeisansho("ShakaihokenShotokuKingaku") = 0
 					Else
-						If NDec(htsIryoHojinKeisansho("IryohokengyoShokuKingaku")) = 0 Then
+						If NDec(htsIryoHojinKeisansho("SonotaShotokuKingaku")) = 0 AndAlso NDec(htsIryoHojinKeisansho("TochiJoto")) = 0 Then
 							htsIryoHojinKeisansho("ShakaihokenShotokuKingaku") = (NDec(htsIryoHojinKeisansho("SoShotokuKingaku")) * NDec(htsIryoHojinKeisansho("ShakaihokenIryoShunyu"))) / NDec(htsIryoHojinKeisansho("IryohokengyoSoShunyu"))
 						Else
 							' For example, 850,000 × 600,000 / 800,000 = 637,500.
