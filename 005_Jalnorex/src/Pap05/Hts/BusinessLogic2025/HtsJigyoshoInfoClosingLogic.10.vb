@@ -332,6 +332,9 @@ Partial Public Class HtsJigyoshoInfoClosingLogic
       Code = Left(NStr(dataRows(i).Item("ShichosonCode")), 2)
 
       If Code.Equals("13") Then
+        tmpRowHead.Clear()
+        tmpRowTokyoTokubetsu = Nothing
+        tmpRowTokyoNot = Nothing
 
         Do
           '最初の行を特別区または特別区以外の行として採用
