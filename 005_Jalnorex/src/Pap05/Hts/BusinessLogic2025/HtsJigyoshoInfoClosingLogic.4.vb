@@ -230,7 +230,7 @@ Partial Public Class HtsJigyoshoInfoClosingLogic
                     rowToAdd("D3FukakachiKazeiGaku") = DBNull.Value
                     rowToAdd("D3FukakachiZeiRitsu") = DBNull.Value
                     rowToAdd("D3FukakachiZeiRitsuKbn") = False
-                    rowToAdd("D3FukakachiZeiGaku") = False
+                    rowToAdd("D3FukakachiZeiGaku") = DBNull.Value
                     rowToAdd("D3ShihonSogaku") = DBNull.Value
                     rowToAdd("D3ShihonKazeiGaku") = DBNull.Value
                     rowToAdd("D3ShihonZeiRitsu") = DBNull.Value
