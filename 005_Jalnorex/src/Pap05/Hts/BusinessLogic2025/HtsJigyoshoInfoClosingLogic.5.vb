@@ -105,10 +105,12 @@ Partial Public Class HtsJigyoshoInfoClosingLogic
 
                     ret.Tables("M_HtsC06x14").Rows.Add(Row_add)
                 Else
-                    ' An existing row keeps its values. Only the sort and the mark are set.
-                    dv(0).Item("sort") = NInt(dr.Item("JigyoshoNumber"))
-                    dv(0).Item("delkbn") = "U"
-                    dv(0).EndEdit()
+                    ' An existing row keeps its values. Only the sort and the mark are set, once.
+                    If IsDBNull(dv(0).Item("delkbn")) Then
+                        dv(0).Item("sort") = NInt(dr.Item("JigyoshoNumber"))
+                        dv(0).Item("delkbn") = "U"
+                        dv(0).EndEdit()
+                    End If
                 End If
             End If
         Next
