@@ -60,13 +60,21 @@ Namespace Pap05.Hts.BusinessLogic2025
                     If idx = 2 Then
                         ' dv still carries the filter for this municipality, so dv(0) is the row
                         ' just inserted or updated.
-                        dv(0).Item("JigyoshoName2") = NStr(dr("JigyoshoName"))
-                        dv(0).Item("JigyoshoAddress2") = NStr(dr("Address"))
+                        If NBool(dv(0).Item("JigyoshoName2Kbn")) = False Then
+                            dv(0).Item("JigyoshoName2") = NStr(dr("JigyoshoName"))
+                        End If
+                        If NBool(dv(0).Item("JigyoshoAddress2Kbn")) = False Then
+                            dv(0).Item("JigyoshoAddress2") = NStr(dr("Address"))
+                        End If
                         dv(0).Item("JigyoshoName2JigyosyoRendo") = NStr(dr("JigyoshoName"))
                         dv(0).Item("JigyoshoAddress2JigyosyoRendo") = NStr(dr("Address"))
                     ElseIf idx = 3 Then
-                        dv(0).Item("JigyoshoName2") = "その他"
-                        dv(0).Item("JigyoshoAddress2") = DBNull.Value
+                        If NBool(dv(0).Item("JigyoshoName2Kbn")) = False Then
+                            dv(0).Item("JigyoshoName2") = "その他"
+                        End If
+                        If NBool(dv(0).Item("JigyoshoAddress2Kbn")) = False Then
+                            dv(0).Item("JigyoshoAddress2") = DBNull.Value
+                        End If
                         dv(0).Item("JigyoshoName2JigyosyoRendo") = "その他"
                         dv(0).Item("JigyoshoAddress2JigyosyoRendo") = DBNull.Value
                     End If
