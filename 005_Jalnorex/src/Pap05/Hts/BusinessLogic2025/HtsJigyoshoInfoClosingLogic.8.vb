@@ -71,15 +71,23 @@ Namespace Pap05.Hts.BusinessLogic2025
                         ' dv is still filtered to this municipality from when its first office was
                         ' met. Edits here do not touch the filter columns, so Item(0) stays the
                         ' same row.
-                        dv.Item(0).Item("JimushoJigyoushoName2") = NullReplace.NStr(r_jimusho("JigyoshoName"))
-                        dv.Item(0).Item("JimushoJigyoushoAddress2") = NullReplace.NStr(r_jimusho("Address"))
+                        If NullReplace.NBool(dv.Item(0).Item("JimushoJigyoushoName2Kbn")) = False Then
+                            dv.Item(0).Item("JimushoJigyoushoName2") = NullReplace.NStr(r_jimusho("JigyoshoName"))
+                        End If
+                        If NullReplace.NBool(dv.Item(0).Item("JimushoJigyoushoAddress2Kbn")) = False Then
+                            dv.Item(0).Item("JimushoJigyoushoAddress2") = NullReplace.NStr(r_jimusho("Address"))
+                        End If
 
                         dv.Item(0).Item("JimushoJigyoushoName2JigyosyoRendo") = NullReplace.NStr(r_jimusho("JigyoshoName"))
                         dv.Item(0).Item("JimushoJigyoushoAddress2JigyosyoRendo") = NullReplace.NStr(r_jimusho("Address"))
 
                     ElseIf tareKazuSuri = 3 Then
-                        dv.Item(0).Item("JimushoJigyoushoName2") = "その他"
-                        dv.Item(0).Item("JimushoJigyoushoAddress2") = DBNull.Value
+                        If NullReplace.NBool(dv.Item(0).Item("JimushoJigyoushoName2Kbn")) = False Then
+                            dv.Item(0).Item("JimushoJigyoushoName2") = "その他"
+                        End If
+                        If NullReplace.NBool(dv.Item(0).Item("JimushoJigyoushoAddress2Kbn")) = False Then
+                            dv.Item(0).Item("JimushoJigyoushoAddress2") = DBNull.Value
+                        End If
 
                         dv.Item(0).Item("JimushoJigyoushoName2JigyosyoRendo") = "その他"
                         dv.Item(0).Item("JimushoJigyoushoAddress2JigyosyoRendo") = DBNull.Value
