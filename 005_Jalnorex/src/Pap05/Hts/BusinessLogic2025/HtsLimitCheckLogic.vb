@@ -254,7 +254,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             If Not ds.Tables("M_HtsYoteiDofukenSono2") Is Nothing AndAlso Not ds.Tables("M_HtsYoteiDofukenSono2").Rows.Count = 0 Then ds = DatasetLimitCheck(usercontext, ds, "M_HtsYoteiDofukenSono2", 13)
             If Not ds.Tables("M_HtsYoteiDofukenSono2Jiyo") Is Nothing AndAlso Not ds.Tables("M_HtsYoteiDofukenSono2Jiyo").Rows.Count = 0 Then ds = HtsYoteiDofukenSono2JiyoLimitCheck(usercontext, ds)
             If Not ds.Tables("M_HtsC20x03") Is Nothing AndAlso Not ds.Tables("M_HtsC20x03").Rows.Count = 0 Then ds = HtsC20x03LimitCheck(usercontext, ds)
-            If Not ds.Tables("M_HtsC20x03xMeisai") Is Nothing AndAlso Not ds.Tables("M_HtsC20x03xMeisai").Rows.Count = 0 Then ds = HtsC20x03xMeisaiLimitCheck(usercontext, ds)
+            If Not ds.Tables("M_HtsC20x03Meisai") Is Nothing AndAlso Not ds.Tables("M_HtsC20x03Meisai").Rows.Count = 0 Then ds = HtsC20x03xMeisaiLimitCheck(usercontext, ds)
             If Not ds.Tables("M_HtsC10xSeizo") Is Nothing AndAlso Not ds.Tables("M_HtsC10xSeizo").Rows.Count = 0 Then ds = HtsC10xSeizoLimitCheck(usercontext, ds)
             If Not ds.Tables("M_HtsC10xHiSeizo") Is Nothing AndAlso Not ds.Tables("M_HtsC10xHiSeizo").Rows.Count = 0 Then ds = HtsC10xHiSeizoLimitCheck(usercontext, ds)
             If Not ds.Tables("M_HtsC22x02Meisai") Is Nothing AndAlso Not ds.Tables("M_HtsC22x02Meisai").Rows.Count = 0 Then ds = HtsC22x02MeisaiLimitCheck(usercontext, ds)
