@@ -299,6 +299,8 @@ Namespace Pap05.Hts.BusinessLogic2025
                     drv("SashihikiNofuUp") = kakuteiHojinZei - NDec(drv("MikomiNofu"))
                     drv("SashihikiNofuDown") = 0
                 End If
+                '本税_中間納付額(既納額控除後）
+                drv("RaikiyoteiNofu") = 0
 
             ElseIf ((suKojinHojin <> "0" AndAlso suKojinHojin <> "4") OrElse _
                     (suKojinHojin = "1" AndAlso NBool(ds.Tables("M_HtsBasicInfo").Rows(0)("KoekiHojinIppanShadanKbn")) = False AndAlso _
