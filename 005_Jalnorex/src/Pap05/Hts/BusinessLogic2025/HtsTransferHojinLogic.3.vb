@@ -646,7 +646,8 @@ Partial Public Class HtsTransferHojinLogic
         If 0 = transdata.HtsB06x24Data.M_HtsB06x24.Count Then Exit Sub
 
         Dim drHtsB06x24 As HtsB06x24Data.M_HtsB06x24Row = transdata.HtsB06x24Data.M_HtsB06x24(0)
-        Dim drHtsB06x07 As HtsB06x07Data.M_HtsB06x07Row = transdata.HtsB06x07Data.M_HtsB06x07(0)
+        Dim drHtsB06x07 As HtsB06x07Data.M_HtsB06x07Row = Nothing
+        If 0 < transdata.HtsB06x07Data.M_HtsB06x07.Count Then drHtsB06x07 = transdata.HtsB06x07Data.M_HtsB06x07(0)
 
         With drHtsB06x24
             .KoyoshaKyuyoShikyuZokaRateKbn = False
