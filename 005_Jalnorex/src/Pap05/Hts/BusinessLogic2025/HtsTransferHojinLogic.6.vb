@@ -84,7 +84,7 @@ Namespace Pap05.Hts.BusinessLogic2025
                 'ロジックにより計算する項目をクリア
                 meisairow.ZenkiShokyakuGaku = meisairow.ZenkiShokyakuGaku + meisairow.TokiShokyakuGaku
                 meisairow.SetTokiShokyakuGakuNull()
-                Dim KimatsuChoboGaku As Decimal = meisairow.ShishutsuGaku - meisairow.ZenkiShokyakuGakuSoto - meisairow.ZenkiShokyakuGaku - meisairow.TokiShokyakuGaku
+                Dim KimatsuChoboGaku As Decimal = meisairow.ShishutsuGaku - meisairow.ZenkiShokyakuGakuSoto - meisairow.ZenkiShokyakuGaku
                 ' The period-end book balance is never stored below zero. A negative result is
                 ' saved as 0.
                 If KimatsuChoboGaku < 0 Then KimatsuChoboGaku = 0
