@@ -213,7 +213,13 @@ Namespace Pap05.Hts.BusinessLogic2025
             ' KiKojoGaku and then emptied: 300,000 already deducted plus 100,000 this period
             ' leaves KiKojoGaku at 400,000 and TokiKojoGaku null.
             For Each dMeisai In transdata.HtsC06x02x05MeisaiData.M_HtsC06x02x05Meisai
-                dMeisai.KiKojoGaku += dMeisai.TokiKojoGaku
+                If Not dMeisai.IsTokiKojoGakuNull Then
+                    If dMeisai.IsKiKojoGakuNull Then
+                        dMeisai.KiKojoGaku = dMeisai.TokiKojoGaku
+                    Else
+                        dMeisai.KiKojoGaku += dMeisai.TokiKojoGaku
+                    End If
+                End If
                 dMeisai.SetTokiKojoGakuNull()
             Next
             ' Slot 0 is emptied first so it can receive the carried row below.
