@@ -163,17 +163,17 @@ Namespace Pap05.Hts.BusinessLogic2025
         toki.JigyoNendoDateFrom = JigyoNendoFrom
         toki.JigyoNendoDateTo = JigyoNendoTo
 
-        ' First throws InvalidOperationException when no M_HtsC06x09 row has a positive
-        ' current-year carryforward, so at least one such row must exist. The same row feeds both
+        ' FirstOrDefault gives Nothing when no M_HtsC06x09 row has a positive current-year
+        ' carryforward, and both flags are then off. The same row feeds both
         ' zei codes. These amounts must be read before ClearHtsC06x09 nulls them.
         Dim jimuQuery As Global.Jalnorex.Pap05.Hts.Data2025.HtsC06x09Data.M_HtsC06x09Row = (From c In transdata.HtsC06x09Data.M_HtsC06x09 _
                         Where _
                         c.ToukibunYokukiKurikoshiGaku > 0 _
                         Or _
-                        c.ToukibunSaigaiYokukiKurikoshiGaku > 0).First
+                        c.ToukibunSaigaiYokukiKurikoshiGaku > 0).FirstOrDefault
 
-        If 0 < jimuQuery.ToukibunYokukiKurikoshiGaku _
-           OrElse 0 < jimuQuery.ToukibunSaigaiYokukiKurikoshiGaku Then
+        If Not jimuQuery Is Nothing AndAlso (0 < jimuQuery.ToukibunYokukiKurikoshiGaku _
+           OrElse 0 < jimuQuery.ToukibunSaigaiYokukiKurikoshiGaku) Then
           ' TokiKbn "1" marks a loss and "2" a disaster loss. Any other value leaves both flags
           ' off.
           Select Case jimuQuery.TokiKbn
@@ -192,7 +192,11 @@ Namespace Pap05.Hts.BusinessLogic2025
           toki.SaigaiSonshitsuKin = False
         End If
         ' Loss and disaster loss are summed whatever TokiKbn says, so 300 + 200 gives 500.
-        toki.NKojoMisaiKessonGaku = jimuQuery.ToukibunYokukiKurikoshiGaku + jimuQuery.ToukibunSaigaiYokukiKurikoshiGaku
+        If jimuQuery Is Nothing Then
+          toki.SetKojoMisaiKessonGakuNull()
+        Else
+          toki.NKojoMisaiKessonGaku = jimuQuery.ToukibunYokukiKurikoshiGaku + jimuQuery.ToukibunSaigaiYokukiKurikoshiGaku
+        End If
 
       Next
 
