@@ -204,6 +204,7 @@ Namespace Pap05.Hts.BusinessLogic2025
                 Dim tempftjn As Date = user.Komonsaki.FromJigyoNendo
                 Dim tempttjn As Date = user.Komonsaki.ToJigyoNendo
 
+                Try
                 lContext = user
                 'ロジックの対象被転記年度をTransData.Komonsaki.NaibuIDでなく、DBに今決算期（次期）のレコードがない状態でも計算仕様に従った計算がされるようにする
                 lContext.Komonsaki.NaibuID = newID
@@ -239,9 +240,11 @@ Namespace Pap05.Hts.BusinessLogic2025
 
                 ' Restores the saved values, so the caller's context leaves with its original ID
                 ' and dates.
+                Finally
                 user.Komonsaki.NaibuID = tempNaibuID
                 user.Komonsaki.FromJigyoNendo = tempftjn
                 user.Komonsaki.ToJigyoNendo = tempttjn
+                End Try
 
                 '移行後データを登録する
                 Dim insertDac As New HtsTransferHojinLogicDac
