@@ -381,7 +381,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                         dr("TodofukenCode") = ds.Tables("M_HtsYoteiDofuken").Rows(i)("TodofukenCode")
                         dr("KakuteiToukiHojinZeiwariChukanGaku") = NullReplace.NDec(ds.Tables("M_HtsYoteiDofuken").Rows(i)("TominzeiNoufuHojinzei"))
                         dr("KintowariKakuteiKintowariChukanGaku") = NullReplace.NDec(ds.Tables("M_HtsYoteiDofuken").Rows(i)("TominzeiKintowariKingaku"))
-                        dr("KakuteiToukiJigyoZeiChukanGaku") = NullReplace.NDec(ds.Tables("M_HtsYoteiDofuken").Rows(i)("ZennenShotokuTotal"))
+                        dr("KakuteiToukiJigyoZeiChukanGaku") = NullReplace.NDec(ds.Tables("M_HtsYoteiDofuken").Rows(i)("ShotokuWarigaku")) +
+                                                               NullReplace.NDec(ds.Tables("M_HtsYoteiDofuken").Rows(i)("FukakachiWarigaku")) +
+                                                               NullReplace.NDec(ds.Tables("M_HtsYoteiDofuken").Rows(i)("ShihonWarigaku")) +
+                                                               NullReplace.NDec(ds.Tables("M_HtsYoteiDofuken").Rows(i)("ShunyuWarigaku"))
 
                         dr("LastUpdateUserID") = UserContext.User.UserID
                         dr("LastUpdateTime") = Now
