@@ -101,7 +101,7 @@ Namespace Pap05.Hts.BusinessLogic2025
 				Dim zeiritsuValues As New Dictionary(Of String, Object)
 				' The adjusted employee-count rate always comes from the base "00"
 				' corporation-tax-share row, not from a prefecture row.
-				zeiritsuValues.Add("HoseigoJugyoshaSuCalcRitsu", NDec(hojinStandardRow.Item("Zeiritsu")))
+				zeiritsuValues.Add("HoseigoJugyoshaSuCalcRitsu", If(hojinStandardRow Is Nothing, DBNull.Value, CObj(NDec(hojinStandardRow.Item("Zeiritsu")))))
 				SetZeiritsu(c07Row, zeiritsuValues)
 			End If
 
@@ -240,7 +240,7 @@ Namespace Pap05.Hts.BusinessLogic2025
 			If isYotei = False Then
 				Dim c20Row As DataRow = ds.Tables("M_HtsC20x04x02").Rows(0)
 				Dim zeiritsuValues As New Dictionary(Of String, Object)
-				zeiritsuValues.Add("HoseigoJugyoshaSuCalcRitsu", NDec(hojinStandardRow.Item("Zeiritsu")))
+				zeiritsuValues.Add("HoseigoJugyoshaSuCalcRitsu", If(hojinStandardRow Is Nothing, DBNull.Value, CObj(NDec(hojinStandardRow.Item("Zeiritsu")))))
 				SetZeiritsu(c20Row, zeiritsuValues)
 			End If
 
