@@ -56,17 +56,17 @@ Namespace Pap05.Hts.Report2025
                 htsBasic.M_HtsBasicInfo.AddM_HtsBasicInfoRow(basicRow)
             End If
             '第6号の5様式2の情報がなければ作成
-            If 0 = c06x05x02.M_HtsC06x05x02.Count() Then
-                ' This is a placeholder so that row (0) exists. Only index 0 is created, not index
-                ' 1.
+            Do While c06x05x02.M_HtsC06x05x02.Count() <= gyouBan
+                ' This is a placeholder so that the row at index gyouBan exists. Rows are added up
+                ' to and including that index.
                 Dim c06x05x02Row As HtsC06x05x02Data.M_HtsC06x05x02Row = c06x05x02.M_HtsC06x05x02.NewM_HtsC06x05x02Row
                 c06x05x02Row.JimushoID = UserContext.JimushoID
                 c06x05x02Row.NaibuID = UserContext.Komonsaki.NaibuID
                 c06x05x02.M_HtsC06x05x02.AddM_HtsC06x05x02Row(c06x05x02Row)
-            End If
+            Loop
 
             ' gyouBan is used as a row index into M_HtsC06x05x02, so the data must hold a row at
-            ' that index. The placeholder above adds only one row, at index 0.
+            ' that index. The placeholders above add rows up to that index.
             Me.EditDataSetC06x05x02(Report, common, c06, c06x05x02, htsBasic, info, JigyoshoInfo, gyouBan)
 
             ' The data sets are disposed only after the edit call returns, because that call reads

@@ -55,9 +55,9 @@ Namespace Pap05.Hts.Report2025
                 HtsBasicInfo.M_HtsBasicInfo.AddM_HtsBasicInfoRow(newRow)
             End If
 
-            ' The placeholder supplies only row 0. Printing gyouBan 1 still needs a second row in
-            ' M_HtsC06x05x02x02 from the data, or the (gyouBan) lookups fail.
-            If 0 = c06x05x02x02.M_HtsC06x05x02x02.Count Then
+            ' Placeholder rows are added up to and including index gyouBan, so the (gyouBan)
+            ' lookups find a row.
+            Do While c06x05x02x02.M_HtsC06x05x02x02.Count <= gyouBan
                 Dim newRow As HtsC06x05x02x02Data.M_HtsC06x05x02x02Row = c06x05x02x02.M_HtsC06x05x02x02.NewM_HtsC06x05x02x02Row()
                 '自動採番項目
 
@@ -65,7 +65,7 @@ Namespace Pap05.Hts.Report2025
                 newRow.NaibuID = UserContext.Komonsaki.NaibuID
 
                 c06x05x02x02.M_HtsC06x05x02x02.AddM_HtsC06x05x02x02Row(newRow)
-            End If
+            Loop
 
             EditDataSetC06x05x02x02(Report, commonInfoData, c06, c06x05x02x02, HtsBasicInfo, info, JigyoshoInfo, gyouBan)
 
