@@ -246,7 +246,7 @@ Namespace Pap05.Hts.Report2025
         Private Function IsOutGakuLength(ByVal limitMaxVal As Decimal, ByVal limitMinVal As Decimal, ByVal rowHts02meisai As HtsB02MeisaiData) As Boolean
             For i As Integer = 0 To rowHts02meisai.M_HtsB02Meisai.Count - 1
                 With rowHts02meisai.M_HtsB02Meisai(i)
-                    If (limitMaxVal < .HiShihaiHojinShusshiKingaku) OrElse (.HiShihaiHojinGiketsukenSu < limitMinVal) Then
+                    If (limitMaxVal < .HiShihaiHojinShusshiKingaku) OrElse (.HiShihaiHojinShusshiKingaku < limitMinVal) Then
                         Return True
                     End If
                     If (limitMaxVal < .HiShihaiHojinGiketsukenSu) OrElse (.HiShihaiHojinGiketsukenSu < limitMinVal) Then
