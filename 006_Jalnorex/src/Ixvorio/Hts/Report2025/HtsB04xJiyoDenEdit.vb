@@ -124,15 +124,15 @@ Public Class HtsB04xJiyoDenEdit
                     '加算側印字
                     nextKasanCode = OutPutPageB04KasanDetail(Report, info, nextKasanCode)
                 Else
-                    ' When this side is not printed, its counter still advances by one per page,
-                    ' so the loop's exit test can be reached.
-                    nextKasanCode = nextKasanCode + 1
+                    ' When this side is not printed, its counter moves past the last row, so
+                    ' only the other side keeps the loop going.
+                    nextKasanCode = B04Kasan.M_HtsB04KasanMeisai.Count + 1
                 End If
                 If JiyoGensan = True Then
                     '減算側印字
                     nextGensanCode = OutPutPageB04GensanDetail(Report, info, nextGensanCode)
                 Else
-                    nextGensanCode = nextGensanCode + 1
+                    nextGensanCode = B04Gensan.M_HtsB04GenzanMeisai.Count + 1
                 End If
                 SetLayer(Report)
 

@@ -169,15 +169,15 @@ Namespace Pap05.Hts.Report2025
                         ' page resumes from it.
                         kasanCount = OutPutPageB04KasanDetail(Report, info, kasanCount)
                     Else
-                        ' With the column hidden, the number still moves on by one per page, so
-                        ' this side's loop condition can eventually fail.
-                        kasanCount += 1
+                        ' With the column hidden, the number moves past the last record, so
+                        ' this side's loop condition fails at once.
+                        kasanCount = htsB04KasanMeisai.M_HtsB04KasanMeisai.Count + 1
                     End If
                     '減算欄
                     If JiyoGensan Then
                         gensanCount = OutPutPageB04GensanDetail(Report, info, gensanCount)
                     Else
-                        gensanCount += 1
+                        gensanCount = htsB04GensanMeisai.M_HtsB04GenzanMeisai.Count + 1
                     End If
                     'レイヤー設定
                     SetLayer(Report, layerFlag)
