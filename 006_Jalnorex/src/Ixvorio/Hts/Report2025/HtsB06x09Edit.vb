@@ -56,6 +56,11 @@ Public Class HtsB06x09Edit
 
             End Select
 
+            If fOpen = True Then
+                Report.FormClose()
+                fOpen = False
+            End If
+
         Catch ex As Exception
             ' Close the form only if it was opened, then rethrow so the caller sees the failure.
             If fOpen = True Then
