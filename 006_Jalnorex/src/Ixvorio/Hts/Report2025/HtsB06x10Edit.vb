@@ -7,7 +7,7 @@ Public Class HtsB06x10Edit
 
     ''' <summary>
     ''' Only the normal print type sets layers, position and data and then closes the form. The
-    ''' reduced and PDF cases do nothing after the open.
+    ''' reduced and PDF cases only close the form after the open.
     ''' </summary>
     Public Overrides Sub OutputEdit(ByVal Report As EngineBase, ByVal info As OutputInfoItem)
 
@@ -41,6 +41,10 @@ Public Class HtsB06x10Edit
                     bInit = False
 
             End Select
+            If bInit Then
+                Report.FormClose()
+                bInit = False
+            End If
         Catch ex As Exception
 
             '例外が発生した時
@@ -63,13 +67,26 @@ Public Class HtsB06x10Edit
 
         htsBasic.Merge(info.Data.Tables("M_HtsBasicInfo"))
         choseiKaitei.Merge(info.Data.Tables("M_HtsB06x10"))
-        ' Only the first M_HtsB06x10 row is used. An empty table makes this line throw, and
-        ' OutputEdit then closes the form and rethrows.
-        meisai = choseiKaitei.M_HtsB06x10(0)
 
         ReportText(report, "FromJigyoNendo", HtsReportCommon.CreateDateString(UserContext.Komonsaki.FromJigyoNendo, True, False))
         ReportText(report, "ToJigyoNendo", HtsReportCommon.CreateDateString(UserContext.Komonsaki.ToJigyoNendo, True, False))
         ReportText(report, "KomonsakiName", UserContext.Komonsaki.Name)
+
+        ' Only the first M_HtsB06x10 row is used. With no saved rows an empty row stands in, so
+        ' the figures stay blank and the rest of the form is still written.
+        If htsBasic.M_HtsBasicInfo.Count = 0 Then
+            Dim base_ As HtsBasicInfoData.M_HtsBasicInfoRow = htsBasic.M_HtsBasicInfo.NewM_HtsBasicInfoRow()
+            base_.JimushoID = UserContext.JimushoID
+            base_.NaibuID = UserContext.Komonsaki.NaibuID
+            htsBasic.M_HtsBasicInfo.AddM_HtsBasicInfoRow(base_)
+        End If
+        If choseiKaitei.M_HtsB06x10.Count = 0 Then
+            Dim base As HtsB06x10Data.M_HtsB06x10Row = choseiKaitei.M_HtsB06x10.NewM_HtsB06x10Row()
+            base.JimushoID = UserContext.JimushoID
+            base.NaibuID = UserContext.Komonsaki.NaibuID
+            choseiKaitei.M_HtsB06x10.AddM_HtsB06x10Row(base)
+        End If
+        meisai = choseiKaitei.M_HtsB06x10(0)
 
 
         ReportText(report, "ShikenKenkyuhi", HtsReportCommon.NRSetFormat(htsBasic.M_HtsBasicInfo(0).NShikenKenkyuhi, DEFAULT_DISP_FORMAT, 19, True))
