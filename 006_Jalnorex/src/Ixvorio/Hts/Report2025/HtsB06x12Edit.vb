@@ -39,10 +39,11 @@ Namespace Pap05.Hts.Report2025
                         '一般データセット2
                         EditDataSetMeisai2(Report, info)
 
-                        '書式定義クローズ
-                        Report.FormClose()
-                        IsOpenFrom = False
                 End Select
+
+                '書式定義クローズ
+                Report.FormClose()
+                IsOpenFrom = False
             Catch ex As Exception
                 ' The flag is cleared after a normal FormClose, so the catch closes the form only
                 ' when the failure came after FormOpen and before that close.
