@@ -230,7 +230,7 @@ Namespace Pap05.Hts.Report2025
             EditDataSetMeisai(Report, meisai, meisaiGyouBan, meisaiCount)
 
             komonsaki.Dispose()
-            meisai.Dispose()
+            chohyo.Dispose()
             meisai.Dispose()
 
         End Sub
