@@ -36,6 +36,12 @@ Public Class HtsB11x01Edit
         htsBasic.Merge(info.Data.Tables("M_HtsBasicInfo"))
         b11x01.Merge(info.Data.Tables("M_HtsB11x01"))
         b11x01Meisai.Merge(info.Data.Tables("M_HtsB11x01Meisai"))
+        If 0 = b11x01.M_HtsB11x01.Count Then
+            Dim rowHtsB11x01 As HtsB11x01Data.M_HtsB11x01Row = b11x01.M_HtsB11x01.NewM_HtsB11x01Row
+            rowHtsB11x01.JimushoID = UserContext.JimushoID
+            rowHtsB11x01.NaibuID = UserContext.Komonsaki.NaibuID
+            b11x01.M_HtsB11x01.AddM_HtsB11x01Row(rowHtsB11x01)
+        End If
         ' With no detail rows, a placeholder row is added so one blank page still prints with the
         ' header.
         If 0 = b11x01Meisai.M_HtsB11x01Meisai.Count Then
@@ -111,6 +117,9 @@ Public Class HtsB11x01Edit
         If (IsmeisaiGakuLength(limitMaxVal, limitMinVal, meisai)) Then
             Return True
         End If
+        If (IsmeisaiTotalLength(limitMaxVal, limitMinVal, dataB11x01.M_HtsB11x01.Item(0))) Then
+            Return True
+        End If
     End Function
 
     ''' <summary>
@@ -142,7 +151,7 @@ Public Class HtsB11x01Edit
                     If (limitMaxVal < .OtherMikomiGaku) OrElse (.OtherMikomiGaku < limitMinVal) Then
                         Return True
                     End If
-                    If (limitMaxVal < .OtherHoshoMikomiGaku) OrElse (.OtherHoshoMikomiGaku < limitMinVal) Then
+                    If (limitMaxVal < .TampokenMikomiGaku) OrElse (.TampokenMikomiGaku < limitMinVal) Then
                         Return True
                     End If
                     If (limitMaxVal < .MikomiTotal) OrElse (.MikomiTotal < limitMinVal) Then
