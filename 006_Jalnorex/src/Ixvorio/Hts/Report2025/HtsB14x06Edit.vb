@@ -76,6 +76,12 @@ Public Class HtsB14x06Edit
                         formopen = False
 
                 End Select
+                If formopen Then
+                    'フォームクローズ
+                    Report.FormClose()
+                    formopen = False
+                    gokeiOutputKbn = True
+                End If
             End While
         Catch ex As Exception
             ' Closing the open form before rethrowing keeps the engine from being left with a
@@ -86,6 +92,8 @@ Public Class HtsB14x06Edit
             End If
             Throw ex
         Finally
+            chohyoData.Clear()
+            chohyoDataMeisai.Clear()
             DirectCast(chohyoData, System.ComponentModel.IComponent).Dispose()
             DirectCast(chohyoDataMeisai, System.ComponentModel.IComponent).Dispose()
             ' Reset so the next call starts again from the first detail row and prints the totals
