@@ -660,9 +660,11 @@ Namespace Pap05.Hts.Report2025
                     '地方税納税地区分が前年のまま設定（貼付用）の場合、事務所所在地を出力する
                     If htsChiho.M_HtsChihoBasicInfo(0).AddressOutputKbn = "0" Then
                         '事務所マスター取得
-                        Dim hts As DataRow = htsjigyosho.M_HtsJigyoshoInfo.AsEnumerable().Where(Function(r) NullReplace.NStr(r("ShichosonCode")).Substring(0, 2) = NullReplace.NStr(tmp.TodofukenCode)).FirstOrDefault
-                        report.Text("WA-C000-001-SYOZAICHI1", NullReplace.NStr(hts("Todoufuken")) & NullReplace.NStr(hts("Shichoson")) & NullReplace.NStr(hts("Address")))
-                        report.Text("WR-TEL-02", NullReplace.NStr(hts("Tel")))
+                        Dim hts As DataRow = htsjigyosho.M_HtsJigyoshoInfo.AsEnumerable().Where(Function(r) Strings.Left(NullReplace.NStr(r("ShichosonCode")), 2) = NullReplace.NStr(tmp.TodofukenCode)).FirstOrDefault
+                        If hts IsNot Nothing Then
+                            report.Text("WA-C000-001-SYOZAICHI1", NullReplace.NStr(hts("Todoufuken")) & NullReplace.NStr(hts("Shichoson")) & NullReplace.NStr(hts("Address")))
+                            report.Text("WR-TEL-02", NullReplace.NStr(hts("Tel")))
+                        End If
                     Else
                         report.Text("WA-C000-001-SYOZAICHI1", tmp.NShitenAddress)
                         If NullReplace.NBool(tmp.NTelKbn) = False Then
@@ -913,7 +915,7 @@ Namespace Pap05.Hts.Report2025
                     ' OCR output skips the length test and always uses the normal field. Otherwise
                     ' the limit is 14 bytes, which is 7 full-width characters, and a longer name
                     ' goes to the "-F" field.
-                    If ocrDHFlg OrElse By.GetByteCount(NullReplace.NStr(tmp.NKampuKinyuBankName)) <= 14 Then '６２　OCRの場合は14でチェックする
+                    If ocrDHFlg OrElse By.GetByteCount(NullReplace.NStr(If(NullReplace.NBool(tmp.NKampuKinyuBankNameKbn) = False, htsChiho.M_HtsChihoBasicInfo(0).NKampuKinyuBankName, tmp.NKampuKinyuBankName))) <= 14 Then '６２　OCRの場合は14でチェックする
 
                         If NullReplace.NBool(tmp.NKampuKinyuBankNameKbn) = False Then
                             report.Text("WA-C000-000-G-NAME", htsChiho.M_HtsChihoBasicInfo(0).NKampuKinyuBankName)
@@ -929,7 +931,7 @@ Namespace Pap05.Hts.Report2025
                         End If
                     End If
 
-                    If ocrDHFlg OrElse By.GetByteCount(NullReplace.NStr(tmp.NKampuKinyuShitenName)) <= 14 Then
+                    If ocrDHFlg OrElse By.GetByteCount(NullReplace.NStr(If(NullReplace.NBool(tmp.NKampuKinyuShitenNameKbn) = False, htsChiho.M_HtsChihoBasicInfo(0).NKampuKinyuShitenName, tmp.NKampuKinyuShitenName))) <= 14 Then
                         If NullReplace.NBool(tmp.NKampuKinyuShitenNameKbn) = False Then
                             report.Text("WA-C000-000-G-SHITEN", htsChiho.M_HtsChihoBasicInfo(0).NKampuKinyuShitenName)
                         Else
