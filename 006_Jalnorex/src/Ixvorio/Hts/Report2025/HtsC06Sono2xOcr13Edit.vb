@@ -48,7 +48,7 @@ Namespace Pap05.Hts.Report2025
                     ' is closed before the next matching row opens another.
                     Try
                         'フォームのオープン
-                        If Not customInfo.YoshikiKbn Then
+                        If customInfo Is Nothing OrElse Not customInfo.YoshikiKbn Then
                             report.FormOpen("HTC6B000Sono2_2", False)
                         Else
                             report.FormOpen("HTC6B000Sono2_7", False)
