@@ -47,7 +47,7 @@ Namespace Pap05.Hts.Report2025
                     ' paired for every printed row.
                     Try
                         'フォームのオープン
-                        If Not customInfo.YoshikiKbn Then
+                        If customInfo Is Nothing OrElse Not customInfo.YoshikiKbn Then
                             report.FormOpen("HTC6B000Sono2_2", False)
                         Else
                             report.FormOpen("HTC6B000Sono2_7", False)
