@@ -296,8 +296,7 @@ Namespace Pap05.Hts.Report2025
                     Else
 
                         Select Case ReportCommonInfo.Instance.PrintSyurui
-                            Case PrintSyurui.UD両方印刷
-                            Case PrintSyurui.UD上段印刷
+                            Case PrintSyurui.UD両方印刷, PrintSyurui.UD上段印刷
                                 ' The OCR submission copy uses its own form. Every other kind uses
                                 ' HTC65220_3.
                                 If info.ReportSyurui = ReportSyurui.提出用OCR Then
