@@ -332,8 +332,8 @@ Namespace Pap05.Hts.Report2025
         ''' <param name="ds">単票データセット</param>
         ''' <remarks></remarks>
         Private Function IsShukushoLayer(ByVal ds As DataSet) As Boolean
-            ' Reads the tables from the data set directly and adds no placeholder row, unlike
-            ' EditDataSet, so the header table must already hold a row for index (0) below.
+            ' Reads the tables from the data set directly. An empty header table gets an empty
+            ' row, so only the detail rows can choose the reduced layout.
             Dim zenki As New HtsC06x05x02x04Data
             Dim meisaiToki As New HtsC06x05x02x04ToukiMeisaiData
             Dim meisaiZenki As New HtsC06x05x02x04ZenkiMeisaiData
@@ -346,6 +346,10 @@ Namespace Pap05.Hts.Report2025
             zenki.Merge(ds.Tables("M_HtsC06x05x02x04"))
             meisaiToki.Merge(ds.Tables("M_HtsC06x05x02x04ToukiMeisai"))
             meisaiZenki.Merge(ds.Tables("M_HtsC06x05x02x04ZenkiMeisai"))
+
+            If zenki.M_HtsC06x05x02x04.Count = 0 Then
+                zenki.M_HtsC06x05x02x04.AddM_HtsC06x05x02x04Row(zenki.M_HtsC06x05x02x04.NewM_HtsC06x05x02x04Row)
+            End If
 
             Return IsOutGakuLengthOther(Max, _
                                        Min, _
