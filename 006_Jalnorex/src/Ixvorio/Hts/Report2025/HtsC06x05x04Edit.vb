@@ -211,9 +211,10 @@ Public Class HtsC06x05x04Edit
         End Select
 
         'その他
-        report.Text("WA-C060-054-S-RISI-KEI", HtsReportCommon.NRSetFormat(c06x05x04.M_HtsC06x05x04(gyouBan).NShiharaiRishiTotal, "############0", 15, True))
-        report.Text("WA-C060-054-U-RISI-KEI", HtsReportCommon.NRSetFormat(c06x05x04.M_HtsC06x05x04(gyouBan).NUketoriRishiTotal, "############0", 15, True))
-        report.Text("WA-C060-054-J-RISI", HtsReportCommon.NRSetFormat(c06x05x04.M_HtsC06x05x04(gyouBan).NSashihikiRishiTotal, "############0", 15, True))
+        Dim totalRow As Data2025.HtsC06x05x04Data.M_HtsC06x05x04Row = CType(c06x05x04.M_HtsC06x05x04.Select("JigyoYoshikiKbn = '" + gyouBan.ToString + "'")(0), Data2025.HtsC06x05x04Data.M_HtsC06x05x04Row)
+        report.Text("WA-C060-054-S-RISI-KEI", HtsReportCommon.NRSetFormat(totalRow.NShiharaiRishiTotal, "############0", 15, True))
+        report.Text("WA-C060-054-U-RISI-KEI", HtsReportCommon.NRSetFormat(totalRow.NUketoriRishiTotal, "############0", 15, True))
+        report.Text("WA-C060-054-J-RISI", HtsReportCommon.NRSetFormat(totalRow.NSashihikiRishiTotal, "############0", 15, True))
 
         'e-Tax対応 2014/10/28
         If Framework.Report.Engine.ReportCommonInfo.Instance.Etax Then
@@ -263,6 +264,7 @@ Public Class HtsC06x05x04Edit
 
         ' Reading row 0 requires M_HtsBasicInfo to hold at least one row. The fallback row added
         ' in EditDataSet does not exist yet at this point.
+        If 0 < kyotaku.M_HtsBasicInfo.Count Then
         Select Case kyotaku.M_HtsBasicInfo(0).JigyoYoshikiKbn
             Case "0"
                 loopEd = 0
@@ -278,9 +280,10 @@ Public Class HtsC06x05x04Edit
                     loopSt = 0
                 End If
         End Select
+        End If
 
         ' Each pass opens, fills and closes one form page for a single form type. gyouBan is both
-        ' the JigyoYoshikiKbn value and the row position used for totals.
+        ' the JigyoYoshikiKbn value used to select the detail rows and the totals row.
         For gyouBan As Integer = loopSt To loopEd
             Try
                 '見出し
