@@ -248,12 +248,12 @@ Namespace Pap05.Hts.Report2025
                 Case ReportSyurui.TeishutsuYou
                     ReportText(report, "WR-YOUTO", "提出用") '提出用
             End Select
-            ' Totals are read by row position gyouBan, not through the JigyoYoshikiKbn filter used
-            ' for the detail rows. The row at position 0 must therefore be the "0" row and the one
-            ' at position 1 the "1" row, and gyouBan 1 needs at least two rows.
-            ReportText(report, "WA-C060-055-S-C-KEI", HtsReportCommon.NRSetFormat(c06x05x05.M_HtsC06x05x05(gyouBan).ShiharaiChinshakuTotal, "############0", 15, True))
-            ReportText(report, "WA-C060-055-U-C-KEI", HtsReportCommon.NRSetFormat(c06x05x05.M_HtsC06x05x05(gyouBan).UketoriChinshakuTotal, "############0", 15, True))
-            ReportText(report, "WA-C060-055-J-CHINSYAKU", HtsReportCommon.NRSetFormat(c06x05x05.M_HtsC06x05x05(gyouBan).SashihikiChinshakuTotal, "############0", 15, True))
+            ' Totals are read from the row whose JigyoYoshikiKbn matches gyouBan, the same filter
+            ' used for the detail rows. EditDataSet adds that row when it is missing.
+            Dim totalRow As HtsC06x05x05Data.M_HtsC06x05x05Row = CType(c06x05x05.M_HtsC06x05x05.Select("JigyoYoshikiKbn = '" & gyouBan.ToString() & "'")(0), HtsC06x05x05Data.M_HtsC06x05x05Row)
+            ReportText(report, "WA-C060-055-S-C-KEI", HtsReportCommon.NRSetFormat(totalRow.ShiharaiChinshakuTotal, "############0", 15, True))
+            ReportText(report, "WA-C060-055-U-C-KEI", HtsReportCommon.NRSetFormat(totalRow.UketoriChinshakuTotal, "############0", 15, True))
+            ReportText(report, "WA-C060-055-J-CHINSYAKU", HtsReportCommon.NRSetFormat(totalRow.SashihikiChinshakuTotal, "############0", 15, True))
 
             '2017/11 250 エ e-Tax対応
             If (ReportCommonInfo.Instance.Etax) Then
@@ -286,13 +286,13 @@ Namespace Pap05.Hts.Report2025
             ' on line i+1.
             c06x05x05Shiharai.Merge(ds.Tables("M_HtsC06x05x05ShiharaiMeisai").Select("JigyoYoshikiKbn = '" & gyouBan.ToString() & "'"))  '明細テーブルのデータをマージ
             c06x05x05Uketori.Merge(ds.Tables("M_HtsC06x05x05UketoriMeisai").Select("JigyoYoshikiKbn = '" & gyouBan.ToString() & "'"))  '明細テーブルのデータをマージ
-            ' Rows 0 to 9 of both filtered tables are checked, and Or evaluates both sides on
-            ' every pass. Each table therefore needs at least ten rows for this gyouBan. The first
+            ' Rows 0 to 9 of both filtered tables are checked; positions beyond a table's row
+            ' count are skipped for that side. The first
             ' over-long address on either side selects the reduced-print layers.
             For i = 0 To 9
                 '各項目の文字数チェック()
-                If Me.IsShiharaiLength(LimitMaxVal, c06x05x05Shiharai.M_HtsC06x05x05ShiharaiMeisai(i)) _
-                    Or Me.IsUketoriLength(LimitMaxVal, c06x05x05Uketori.M_HtsC06x05x05UketoriMeisai(i)) Then
+                If (i < c06x05x05Shiharai.M_HtsC06x05x05ShiharaiMeisai.Count AndAlso Me.IsShiharaiLength(LimitMaxVal, c06x05x05Shiharai.M_HtsC06x05x05ShiharaiMeisai(i))) _
+                    OrElse (i < c06x05x05Uketori.M_HtsC06x05x05UketoriMeisai.Count AndAlso Me.IsUketoriLength(LimitMaxVal, c06x05x05Uketori.M_HtsC06x05x05UketoriMeisai(i))) Then
                     Return True
                 End If
             Next
