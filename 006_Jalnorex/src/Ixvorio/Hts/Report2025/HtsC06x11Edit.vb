@@ -56,6 +56,7 @@ Namespace Pap05.Hts.Report2025
                         Else
                             report.FormOpen("HTC61100_3_Dai3Go", False)
                         End If
+                        formCreatedFlag = True
                         report.LayerSet("A,B")
                     Else
                         ' The paper path uses one form for both variants. Layers A and B are shown
