@@ -281,19 +281,16 @@ Namespace Pap05.Hts.Report2025
                 '年400万円以下
                 cutNumeric(c06x14Data.Nen400ikaShotokuwari, 1000)
                 '税率(年400万円以下)
-                cutNumeric(c06x14Data.Nen400ikaZeiritsu, 1000)
                 '基準法人税額(年400万円以下)
                 cutNumeric(c06x14Data.Nen400ikaKijunhojin, 1000)
                 '年800万円以下
                 cutNumeric(c06x14Data.Nen800ikaShotokuwari, 1000)
                 '税率(年800万円以下)
-                cutNumeric(c06x14Data.Nen800ikaZeiritsu, 1000)
                 '基準法人税額(年800万円以下)
                 cutNumeric(c06x14Data.Nen800ikaKijunhojin, 1000)
                 '年800万円超
                 cutNumeric(c06x14Data.Nen800ChoShotokuwari, 1000)
                 '税率(年800万円超)
-                cutNumeric(c06x14Data.Nen800ChoZeiritsu, 1000)
                 '基準法人税額(年800万円超)
                 cutNumeric(c06x14Data.Nen800ChoKijunhojin, 1000)
                 '所得等の金額　合計
@@ -305,7 +302,6 @@ Namespace Pap05.Hts.Report2025
                 '軽減完了所得割額
                 cutNumeric(c06x14Data.KeigenShotokuwari, 1000)
                 '軽減完了税率
-                cutNumeric(c06x14Data.KeigenZeiritsu, 1000)
                 '軽減完了標準法人税額
                 cutNumeric(c06x14Data.KeigenKijunhojin, 1000)
                 '事業税の収入金額
@@ -314,7 +310,6 @@ Namespace Pap05.Hts.Report2025
                 '収入割額
                 cutNumeric(c06x14Data.ShunyugakuShunyuwari, 1000)
                 '税率
-                cutNumeric(c06x14Data.ShunyugakuZeiritsu, 1000)
                 '基準法人税額
                 cutNumeric(c06x14Data.ShunyugakuKijunhojin, 1000)
             End If
