@@ -77,7 +77,7 @@ Namespace Pap05.Hts.Report2025
                     Try
                         Select Case ReportCommonInfo.Instance.PrintSyurui
                             Case Framework.Report.Engine.PrintSyurui.Ocr
-                                If customInfo.YoshikiKbn = False Then
+                                If customInfo Is Nothing OrElse customInfo.YoshikiKbn = False Then
                                     Report.FormOpen("HTC6A000_4", False)
                                 Else
                                     Report.FormOpen("HTC6A000_7", False)
@@ -87,7 +87,7 @@ Namespace Pap05.Hts.Report2025
                                 ' colour Ikankaisyuu and Houkokusyo set no layer.
                                 Report.LayerSet("A,I")
                             Case Framework.Report.Engine.PrintSyurui.Hyouji
-                                If customInfo.YoshikiKbn = False Then
+                                If customInfo Is Nothing OrElse customInfo.YoshikiKbn = False Then
                                     Report.FormOpen("HTC6B000_6", False)
                                 Else
                                     Report.FormOpen("HTC6B000_7", False)
