@@ -91,7 +91,7 @@ Namespace Pap05.Hts.Report2025
                                 ' YoshikiKbn picks the layout: False opens the _4 form and True
                                 ' opens the _7 form. The screen branch follows the same rule with
                                 ' _6 and _7.
-                                If customInfo.YoshikiKbn = False Then
+                                If customInfo Is Nothing OrElse customInfo.YoshikiKbn = False Then
                                     Report.FormOpen("HTC6A000_4", False)
                                 Else
                                     Report.FormOpen("HTC6A000_7", False)
@@ -100,7 +100,7 @@ Namespace Pap05.Hts.Report2025
                                 ' OCR output always uses layers A and I, whatever the copy type.
                                 Report.LayerSet("A,I")
                             Case Framework.Report.Engine.PrintSyurui.Hyouji
-                                If customInfo.YoshikiKbn = False Then
+                                If customInfo Is Nothing OrElse customInfo.YoshikiKbn = False Then
                                     Report.FormOpen("HTC6B000_6", False)
                                 Else
                                     Report.FormOpen("HTC6B000_7", False)
