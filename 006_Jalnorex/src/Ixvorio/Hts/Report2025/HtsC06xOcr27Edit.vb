@@ -87,7 +87,7 @@ Namespace Pap05.Hts.Report2025
             ' and I, whatever the colour or purpose.
             Select Case ReportCommonInfo.Instance.PrintSyurui
               Case PrintSyurui.Touhen
-                If customInfo.YoshikiKbn = False Then
+                If customInfo Is Nothing OrElse customInfo.YoshikiKbn = False Then
                   Report.FormOpen("HTC6A000_4", False)
                 Else
                   Report.FormOpen("HTC6A000_7", False)
@@ -95,7 +95,7 @@ Namespace Pap05.Hts.Report2025
                 Report.LayerSet("A,I")
               Case PrintSyurui.Midhen
                 ' プレモニ
-                If customInfo.YoshikiKbn = False Then
+                If customInfo Is Nothing OrElse customInfo.YoshikiKbn = False Then
                   Report.FormOpen("HTC6B000_6", False)
                 Else
                   Report.FormOpen("HTC6B000_7", False)
@@ -231,11 +231,11 @@ Namespace Pap05.Hts.Report2025
       ' 提出書印字項目
       ' --- 書類の種別に応じた項目印字
       Select Case info.ReportSyurui
-        ' Simuration prints "提出用", Teishutsu prints "控用", and every other purpose prints "提出用写".
+        ' Simuration and Teishutsu print "提出用", and every other purpose prints "提出用写".
         Case ReportSyurui.Simuration
           Report.Text("WR-YOUTO", "提出用")
         Case ReportSyurui.Teishutsu
-          Report.Text("WR-YOUTO", "控用")
+          Report.Text("WR-YOUTO", "提出用")
         Case Else
           Report.Text("WR-YOUTO", "提出用写")
       End Select
