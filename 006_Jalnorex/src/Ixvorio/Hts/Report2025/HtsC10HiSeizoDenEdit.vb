@@ -214,9 +214,9 @@ Public Class HtsC10HiSeizoDenEdit
                         ReportText(Report, "WR-YOUTO", "事務所控用")
                 End Select
 
-                ' The returned row count becomes the start position that IsShukushoLayer checks on
-                ' the next pass.
-                detailIndex = OutPutPageC10HiSeizoMeisaiDetail(Report, detailIndex, jisgyoYoshikiKbnGyou, denkiKyokyuGyoKbn)
+                ' Each form's rows are checked by IsShukushoLayer from position 0, so the returned
+                ' row count is not carried to the next pass.
+                Call OutPutPageC10HiSeizoMeisaiDetail(Report, detailIndex, jisgyoYoshikiKbnGyou, denkiKyokyuGyoKbn)
                 ' Totals come from the M_HtsC10 row at position gyouBan, not from summing the
                 ' detail rows printed above.
                 Call OutoutGokeiRow(Report, info, jisgyoYoshikiKbnGyou, denkiKyokyuGyoKbn)
@@ -654,10 +654,12 @@ Public Class HtsC10HiSeizoDenEdit
         End If
 
         If 0 = c10.M_HtsC10.Count Then
-            Dim newRow As HtsC10Data.M_HtsC10Row = c10.M_HtsC10.NewM_HtsC10Row
-            newRow.JimushoID = UserContext.JimushoID
-            newRow.NaibuID = UserContext.Komonsaki.NaibuID
-            c10.M_HtsC10.AddM_HtsC10Row(newRow)
+            Do While c10.M_HtsC10.Count < 2
+                Dim newRow As HtsC10Data.M_HtsC10Row = c10.M_HtsC10.NewM_HtsC10Row
+                newRow.JimushoID = UserContext.JimushoID
+                newRow.NaibuID = UserContext.Komonsaki.NaibuID
+                c10.M_HtsC10.AddM_HtsC10Row(newRow)
+            Loop
         End If
 
         If 0 = C10HiSeizo.M_HtsC10xHiSeizo.Count Then
@@ -697,7 +699,7 @@ Public Class HtsC10HiSeizoDenEdit
 
 
         ' A new local structure. Fields not set below stay at Decimal zero, so a detail row prints
-        ' only the two division-basis amounts and the head count.
+        ' only the two division-basis amounts, the head count and the standard amount.
         Dim Calc As calcData
 
         Calc.den_chiho = NullReplace.NStr(rowMeisai.Item("ShikuchosonCode"))
@@ -705,6 +707,7 @@ Public Class HtsC10HiSeizoDenEdit
         Calc.jigyoBunkatsuKijunUp = NullReplace.NDec(rowMeisai.Item("JigyoBunkatsuKijunUp"))
         Calc.jigyoBunkatsuKijunDown = NullReplace.NDec(rowMeisai.Item("JigyoBunkatsuKijunDown"))
         Calc.dofukenBunkatsuKijunNin = NullReplace.NDec(rowMeisai.Item("DofukenBunkatsuKijunNin"))
+        Calc.dofukenBunkatsuStandard = NullReplace.NDec(rowMeisai.Item("DofukenBunkatsuStandard"))
 
         OutShokeiRow_2(report, detailid, Calc, gyouBan, denkiKyokyuGyoKbn)
 
@@ -824,7 +827,7 @@ Public Class HtsC10HiSeizoDenEdit
         End If
 
         'ｘ第 38 号様式
-        ReportText(report, "WA-C060-000-KAZEI-38-JU((" & detailid.ToString("0000") & ")", HtsReportCommon.NRSetFormat(Calc.jigyoShotoku800OverUp, "##,###,###", 10, False))
+        ReportText(report, "WA-C060-000-KAZEI-38-JU(" & detailid.ToString("0000") & ")", HtsReportCommon.NRSetFormat(Calc.jigyoShotoku800OverUp, "##,###,###", 10, False))
         ReportText(report, "WA-C060-000-KAZEI-38-JI(" & detailid.ToString("0000") & ")", HtsReportCommon.NRSetFormat(Calc.jigyoShotoku800OverDown, "##,###,###", 10, False))
         ReportText(report, "WA-C060-000-KAZEI-38(" & detailid.ToString("0000") & ")", HtsReportCommon.NRSetFormat(Calc.jigyoShotoku800OverTotal, "##,###,###", 10, False))
 
