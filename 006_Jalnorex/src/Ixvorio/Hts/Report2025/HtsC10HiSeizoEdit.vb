@@ -535,7 +535,7 @@ Namespace Pap05.Hts.Report2025
                 End If
             Else
                 ' A subtotal row with a null name gets a single space in the name field.
-                ReportText(report, "WA-C000-001-JI-MEI(" & detailid.ToString("00"), " ")
+                ReportText(report, "WA-C000-001-JI-MEI(" & detailid.ToString("00") & ")", " ")
             End If
             '住所
             If Not rowMeisai.IsJigyoshoNameNull Then
@@ -584,7 +584,7 @@ Namespace Pap05.Hts.Report2025
                 ReportText(report, "WA-C060-000-KAZEI-37(" & detailid.ToString("00") & ")", HtsReportCommon.NRSetFormat(rowMeisai.NJigyoShotokuTotal, "##,###,###", 10, False))
             End If
 
-            ReportText(report, "WA-C060-000-KAZEI-38-JU((" & detailid.ToString("00") & ")", HtsReportCommon.NRSetFormat(rowMeisai.NJigyoShotoku800OverUp, "##,###,###", 10, False))
+            ReportText(report, "WA-C060-000-KAZEI-38-JU(" & detailid.ToString("00") & ")", HtsReportCommon.NRSetFormat(rowMeisai.NJigyoShotoku800OverUp, "##,###,###", 10, False))
             ReportText(report, "WA-C060-000-KAZEI-38-JI(" & detailid.ToString("00") & ")", HtsReportCommon.NRSetFormat(rowMeisai.NJigyoShotoku800OverDown, "##,###,###", 10, False))
             ReportText(report, "WA-C060-000-KAZEI-38(" & detailid.ToString("00") & ")", HtsReportCommon.NRSetFormat(rowMeisai.NJigyoShotoku800OverTotal, "##,###,###", 10, False))
 
