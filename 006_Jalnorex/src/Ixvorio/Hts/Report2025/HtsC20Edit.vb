@@ -856,7 +856,8 @@ Namespace Pap05.Hts.Report2025
 
 			End With
 
-			' No placeholder row is added for this table, so it must contain a row for the client.
+			' No placeholder row is added for this table, so these fields are printed only when it has a row.
+			If 0 < htsB05x01.M_HtsB05x01.Count Then
 			With htsB05x01.M_HtsB05x01(0)
 				report.Text("WA-B000-000-SHIHONKIN", HtsReportCommon.NRSetFormat(.NShihonShusshiSashihikiTsumitate, "#############", 15, True))	'資本金等の額
 				' A zero Shihonkin selects the N-prefixed value and a pattern without a forced
@@ -867,6 +868,7 @@ Namespace Pap05.Hts.Report2025
 					report.Text("WA-B000-000-SHIHON-ETC", HtsReportCommon.NRSetFormat(.ShihonSashihikiTsumitate, "#,###,###,###,##0", 15, True))	 '資本金等の額の計算に関する明細書(差引計)
 				End If
 			End With
+			End If
 
 			'資本金(B05-1)
 			report.Text("KimatsuShihonGassan", HtsReportCommon.NRSetFormat(htsBasic.M_HtsBasicInfo(0).NKimatsuShihonGassan, "#############", 15, True))
