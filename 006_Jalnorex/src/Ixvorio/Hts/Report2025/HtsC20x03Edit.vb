@@ -612,7 +612,7 @@ Public Class HtsC20x03Edit
 
 
                 '事務所・事業所名称２
-                If Not NullReplace.NBool(.Item("JimushoJigyoushoAddress2Kbn")) Then
+                If Not NullReplace.NBool(.Item("JimushoJigyoushoName2Kbn")) Then
                     Text23 = NullReplace.NStr(.Item("JimushoJigyoushoName2JigyosyoRendo"))
                 Else
                     Text23 = NullReplace.NStr(.Item("JimushoJigyoushoName2"))
@@ -1132,7 +1132,7 @@ Public Class HtsC20x03Edit
 
         ' When PrintKbn is False, all three items print and the stored settings are ignored. The
         ' flags are fields, so both paths reset all three on every call.
-        If CustomInfo.PrintKbn = False Then '帳票編集区分が指定されない場合は印字有
+        If CustomInfo Is Nothing OrElse CustomInfo.PrintKbn = False Then '帳票編集区分が指定されない場合は印字有
 
             PrintKanyoZeirishiName = True
             printJimushoName = True
