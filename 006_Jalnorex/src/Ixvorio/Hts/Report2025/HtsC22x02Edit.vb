@@ -110,10 +110,12 @@ Namespace Pap05.Hts.Report2025
                 Call Report.Text("WR-MOJI", "次頁へつづく")
 
             Finally
-                C22Meisai.Dispose()
                 Report.FormClose()
             End Try
         End While
+
+        C22Meisai.Dispose()
+        C22Meisai = New HtsC22x02MeisaiData
 
         '[2017.3.15]法令改正対応_依存税額出力順序変更 end
     End Sub
