@@ -556,11 +556,13 @@ Public Class HtsEtaxDataControl
 
         Dim SaigaiKampuKingaku As Decimal = 0
         If 0 < reportData.HtsPrintResultClass.HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu.Count Then
-            ' Rows 0 and 1 are both read whenever the table has any row, so this table is
-            ' expected to hold two rows. For example, refund amounts 300 and -100 give 200,
-            ' which lists the disaster refund forms.
-            SaigaiKampuKingaku = NDec(reportData.HtsPrintResultClass.HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu(0).KampuKingaku) + _
-                                 NDec(reportData.HtsPrintResultClass.HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu(1).KampuKingaku)
+            ' Row 0 is read whenever the table has any row, and row 1 when it exists. For
+            ' example, refund amounts 300 and -100 give 200, which lists the disaster refund
+            ' forms.
+            SaigaiKampuKingaku = NDec(reportData.HtsPrintResultClass.HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu(0).KampuKingaku)
+            If 1 < reportData.HtsPrintResultClass.HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu.Count Then
+                SaigaiKampuKingaku += NDec(reportData.HtsPrintResultClass.HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu(1).KampuKingaku)
+            End If
         End If
 
         Dim isHtsFuhyo As Boolean = False

@@ -773,11 +773,14 @@ Namespace Pap05.Hts.Report2025
 
                     'HtsSaigaiKampuSeikyuResultData
                     If .HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu.Count > 0 Then
-                        ' When this table has any row at all, rows 0 and 1 are both read, so in
-                        ' that case it must hold at least two rows. The two refund amounts are
-                        ' added before the test. For example, 50,000 and -50,000 give 0, which
-                        ' keeps both disaster refund forms out.
-                        KampuTotal = NullReplace.NDec(.HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu(0).KampuKingaku) + NullReplace.NDec(.HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu(1).KampuKingaku)
+                        ' When this table has any row at all, row 0 is read, and row 1 is read
+                        ' when it exists. The two refund amounts are added before the test. For
+                        ' example, 50,000 and -50,000 give 0, which keeps both disaster refund
+                        ' forms out.
+                        KampuTotal = NullReplace.NDec(.HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu(0).KampuKingaku)
+                        If .HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu.Count > 1 Then
+                            KampuTotal += NullReplace.NDec(.HtsSaigaiKampuSeikyuResultData.M_HtsSaigaiKampuSeikyu(1).KampuKingaku)
+                        End If
                     End If
 
                     ' For the corporate selector, B01, B01Jiyo, B04, B05x01 and B05x02 always
