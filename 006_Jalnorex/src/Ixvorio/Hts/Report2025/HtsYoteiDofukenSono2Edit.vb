@@ -262,9 +262,11 @@ Namespace Pap05.Hts.Report2025
                         ' prefecture code. ShichosonCode must therefore hold at least two
                         ' characters, or Substring throws.
                         Dim mJigyosho = (From r In htsjigyosho.M_HtsJigyoshoInfo Where NullReplace.NStr(r.Item("ShichosonCode")).Substring(0, 2) = NullReplace.NStr(UserRow.Item("TodofukenCode"))).FirstOrDefault
-                        Report.Text("WA-C000-001-SYOZAICHI", NullReplace.NStr(mJigyosho("Todoufuken")) _
-                                    + NullReplace.NStr(mJigyosho("Shichoson")) _
-                                    + NullReplace.NStr(mJigyosho("Address")))
+                        If mJigyosho IsNot Nothing Then
+                            Report.Text("WA-C000-001-SYOZAICHI", NullReplace.NStr(mJigyosho("Todoufuken")) _
+                                        + NullReplace.NStr(mJigyosho("Shichoson")) _
+                                        + NullReplace.NStr(mJigyosho("Address")))
+                        End If
                     Else
                         Report.Text("WA-C000-001-SYOZAICHI", NullReplace.NStr(UserRow.Item("SheitenAddress")))  '所在地
                     End If
@@ -335,7 +337,9 @@ Namespace Pap05.Hts.Report2025
                     If HontenflgUID = False Then
                         If addressOutputKbn = False Then
                             Dim mJigyosho = (From r In htsjigyosho.M_HtsJigyoshoInfo Where NullReplace.NStr(r.Item("ShichosonCode")).Substring(0, 2) = NullReplace.NStr(UserRow.Item("TodofukenCode"))).FirstOrDefault
-                            Report.Text("WR-TEL-02", NullReplace.NStr(mJigyosho.Item("Tel")))
+                            If mJigyosho IsNot Nothing Then
+                                Report.Text("WR-TEL-02", NullReplace.NStr(mJigyosho.Item("Tel")))
+                            End If
                         Else
                             ' The parts are joined with hyphens even when empty, so three blank
                             ' parts print as "--".
