@@ -164,8 +164,12 @@ Namespace Pap05.Hts.Report2025
             Dim hojinName As String
             ' When HojinNameKbn is false, the client name from the first row of M_CmmKomonsakiInfo
             ' is printed. Otherwise the name entered for this prefecture row is printed.
-            If Not NullReplace.NBool(ds.Tables("M_HtsYoteiDofukenSono2").Rows(currentPage)("HojinNameKbn")) Then
-                hojinName = NullReplace.NStr(ds.Tables("M_CmmKomonsakiInfo").Rows(0)("KomonsakiName"))
+            If currentPage >= ds.Tables("M_HtsYoteiDofukenSono2").Rows.Count OrElse Not NullReplace.NBool(ds.Tables("M_HtsYoteiDofukenSono2").Rows(currentPage)("HojinNameKbn")) Then
+                If ds.Tables("M_CmmKomonsakiInfo").Rows.Count > 0 Then
+                    hojinName = NullReplace.NStr(ds.Tables("M_CmmKomonsakiInfo").Rows(0)("KomonsakiName"))
+                Else
+                    hojinName = String.Empty
+                End If
             Else
                 hojinName = NullReplace.NStr((ds.Tables("M_HtsYoteiDofukenSono2").Rows(currentPage)("HojinName")))
             End If
@@ -252,10 +256,12 @@ Namespace Pap05.Hts.Report2025
                 Dim denShinkokuShu As String = String.Empty
                 ' ShinkokuKbn "0" means interim and "1" means amended interim. Any other value
                 ' prints a blank return type.
+                If ds.Tables("M_HtsBasicInfo").Rows.Count > 0 Then
                 If NullReplace.NStr(ds.Tables("M_HtsBasicInfo").Rows(0)("ShinkokuKbn")).Equals("0") Then
                     denShinkokuShu = "予定"
                 ElseIf NullReplace.NStr(ds.Tables("M_HtsBasicInfo").Rows(0)("ShinkokuKbn")).Equals("1") Then
                     denShinkokuShu = "修正予定"
+                End If
                 End If
                 Report.Text("DEN-SHINKOKU-SHU", denShinkokuShu)
                 '②事業年度(自)
@@ -316,8 +322,6 @@ Namespace Pap05.Hts.Report2025
                     Else
                         retJigyoNendo(0) = jigyoNedoList.Era
                     End If
-
-                End If
                 ' The first year of an era prints as "元" rather than the digit 1.
                 If jigyoNedoList.Year = 1 Then
                     retJigyoNendo(1) += "元"
@@ -329,6 +333,7 @@ Namespace Pap05.Hts.Report2025
                 retJigyoNendo(2) = jigyoNedoList.Month.ToString(formatStr)
                 retJigyoNendo(3) = jigyoNedoList.Day.ToString(formatStr)
 
+                End If
             End If
             Return retJigyoNendo.ToList()
         End Function
