@@ -163,9 +163,9 @@ Namespace Pap05.Hts.Report2025
 
             Dim InputData As Jalnorex.Pap05.Hts.Data2025.HtsC06x05x03x02Data.M_HtsC06x05x03x02Row
 
-            ' The row is taken by position, not by JigyoYoshikiKbn. The table must hold at least
-            ' gyouBan + 1 rows, in gyouBan order.
-            InputData = c06x05x03x02.M_HtsC06x05x03x02(gyouBan)
+            ' The row is taken by JigyoYoshikiKbn, so its position in the table does not matter.
+            ' CheckDataSet makes sure a row exists for this gyouBan.
+            InputData = CType(c06x05x03x02.M_HtsC06x05x03x02.Select("JigyoYoshikiKbn = '" & gyouBan.ToString & "'")(0), Jalnorex.Pap05.Hts.Data2025.HtsC06x05x03x02Data.M_HtsC06x05x03x02Row)
 
             ' The two payment totals end their format in 0, so a zero total still shows a digit.
             ' The remuneration total and the row amounts do not.
@@ -304,8 +304,7 @@ Namespace Pap05.Hts.Report2025
                         Report.LayerSet("A,B")
                     Else
                         Select Case Jalnorex.Pap05.Framework.Report.Engine.ReportCommonInfo.Instance.PrintSyurui
-                            Case Jalnorex.Pap05.Framework.Report.Engine.PrintSyurui.Gozen
-                            Case Jalnorex.Pap05.Framework.Report.Engine.PrintSyurui.Gogo
+                            Case Jalnorex.Pap05.Framework.Report.Engine.PrintSyurui.Gozen, Jalnorex.Pap05.Framework.Report.Engine.PrintSyurui.Gogo
                                 Report.FormOpen("HTC65320_2", False)
                                 Report.LayerSet("A,B")
                         End Select
