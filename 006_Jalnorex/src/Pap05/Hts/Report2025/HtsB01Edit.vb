@@ -778,9 +778,10 @@ Public Class HtsB01Edit : Inherits EditBase
 
             Dim encodingSJIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
             Dim koza() As Byte
-            ' The whole account number is converted to Shift_JIS bytes here, before the null check
-            ' below.
-            koza = encodingSJIS.GetBytes(htscommon.M_HtsB010Common(0).KampuKinyuKozaNumber)
+            ' The whole account number is converted to Shift_JIS bytes here when it is not null.
+            If Not htscommon.M_HtsB010Common(0).IsKampuKinyuKozaNumberNull Then
+                koza = encodingSJIS.GetBytes(htscommon.M_HtsB010Common(0).KampuKinyuKozaNumber)
+            End If
 
             '口座番号
             If Not htscommon.M_HtsB010Common(0).IsKampuKinyuKozaNumberNull Then
@@ -1010,9 +1011,12 @@ Public Class HtsB01Edit : Inherits EditBase
 
         If htsBasic.M_HtsBasicInfo(0).ShinkokuKbn = "2" Then
 
-            ' The -H or -R era marks for the interim period are set from the dates before the null
-            ' checks. The null branches below then hide both marks again.
-            If htsBasic.M_HtsBasicInfo(0).ChukanCalcDateFrom < DateValue("2019/05/01") Then
+            ' The -H or -R era marks for the interim period are set from the dates, or hidden when
+            ' a date is null. The null branches below then hide both marks again.
+            If htsBasic.M_HtsBasicInfo(0).IsChukanCalcDateFromNull Then
+                report.Visible("WA-B000-000-C-ZGG-H", False)
+                report.Visible("WA-B000-000-C-ZGG-R", False)
+            ElseIf htsBasic.M_HtsBasicInfo(0).ChukanCalcDateFrom < DateValue("2019/05/01") Then
 
 
                 report.Visible("WA-B000-000-C-ZGG-H", True)
@@ -1055,7 +1059,10 @@ Public Class HtsB01Edit : Inherits EditBase
             End If
 
             '中間申告計算期間終了（和暦）
-            If htsBasic.M_HtsBasicInfo(0).ChukanCalcDateTo < DateValue("2019/05/01") Then
+            If htsBasic.M_HtsBasicInfo(0).IsChukanCalcDateToNull Then
+                report.Visible("WA-B000-000-C-IGG-H", False)
+                report.Visible("WA-B000-000-C-IGG-R", False)
+            ElseIf htsBasic.M_HtsBasicInfo(0).ChukanCalcDateTo < DateValue("2019/05/01") Then
 
 
                 report.Visible("WA-B000-000-C-IGG-H", True)
