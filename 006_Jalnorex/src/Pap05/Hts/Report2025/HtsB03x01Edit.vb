@@ -156,7 +156,7 @@ Namespace Pap05.Hts.Report2025
 			report.Text("HojinZeiTotal", HtsReportCommon.NRSetFormat(row.NHojinZeiTotal, "#,###,###,###,##0", 19, False))
 
 			' 他の法人の中間申告分の還付法人税額(控除税額加算額)
-			report.Text("OtherHojinChoboGenzangaku", HtsReportCommon.NRSetFormat(row.OtherHojinChoboGenzangaku, "#,###,###,###,###", 19, True))
+			report.Text("OtherHojinChoboGenzangaku", HtsReportCommon.NRSetFormat(row.NOtherHojinChoboGenzangaku, "#,###,###,###,###", 19, True))
 
 			report.Text("TokiRyuhoKin", HtsReportCommon.NRSetFormat(row.NTokiRyuhoKin, "#,###,###,###,###", 19, True))
 
