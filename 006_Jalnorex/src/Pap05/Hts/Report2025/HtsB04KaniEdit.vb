@@ -238,17 +238,17 @@ Namespace Pap05.Hts.Report2025
                 b04KaniKasanCnt = b04KasanData.M_HtsB04KasanMeisai.Count
             Else
                 ' With next-sheet subtotals on, the fifth addition line shows the subtotal instead
-                ' of a detail row. So only detail rows 0 to 3 are checked, whatever count the
-                ' table holds.
-                b04KaniKasanCnt = B04KaniMaxKasanCnt - 1
+                ' of a detail row. So at most detail rows 0 to 3 are checked, limited by the
+                ' count the table holds.
+                b04KaniKasanCnt = Math.Min(B04KaniMaxKasanCnt - 1, b04KasanData.M_HtsB04KasanMeisai.Count)
             End If
 
             If JiyoGensan = False Then
                 b04KaniGensanCnt = b04GenzanData.M_HtsB04GenzanMeisai.Count
             Else
-                ' Same rule as for additions: with next-sheet subtotals on, only deduction detail
-                ' rows 0 to 3 are checked.
-                b04KaniGensanCnt = B04KaniMaxGensanCnt - 1
+                ' Same rule as for additions: with next-sheet subtotals on, at most deduction
+                ' detail rows 0 to 3 are checked.
+                b04KaniGensanCnt = Math.Min(B04KaniMaxGensanCnt - 1, b04GenzanData.M_HtsB04GenzanMeisai.Count)
             End If
 
             '加算明細欄
