@@ -785,13 +785,13 @@ Public Class HtsB05x01DenEdit
 
         Dim maxLength As Integer
         ' meisaiID ends at the number of copied detail rows minus one, and the page count is
-        ' worked from it. For example, 45 copied rows leave meisaiID at 44, and RoundUp(44 / 19)
+        ' worked from meisaiID + 1. For example, 45 copied rows leave meisaiID at 44, and RoundUp(45 / 19)
         ' gives 3 pages; no copied rows leave -1, which takes the one-page branch.
-        If meisaiID <= PageRowCount Then
+        If meisaiID + 1 <= PageRowCount Then
             maxLength = 1
         Else
             ' 最大長を設定
-            maxLength = CInt(Framework.Library.Math.RoundUp(ConvertDecimal(meisaiID) / 19, 0))
+            maxLength = CInt(Framework.Library.Math.RoundUp(ConvertDecimal(meisaiID + 1) / 19, 0))
         End If
 
         b05x01Meisai.Dispose()
