@@ -174,8 +174,8 @@ Namespace Pap05.Hts.Report2025
         Private Function IsOutGakuLengthOther(ByVal limitMaxVal As Decimal, ByVal limitMinVal As Decimal, _
                                          ByVal rowHts05x01 As HtsB05x01Data.M_HtsB05x01Row, _
                                          ByVal rowHts05x01Meisai As HtsB05x01MeisaiData.M_HtsB05x01MeisaiDataTable) As Boolean
-            ' Only the 利益準備金 期首, 期中減少 and 期中増加 amounts are compared. The first one outside the
-            ' range returns True straight away.
+            ' The 利益準備金 期首, 期中減少 and 期中増加 amounts and every detail row amount are compared.
+            ' The first one outside the range returns True straight away.
             With rowHts05x01
                 '利益準備金の処理（期首積立金）
                 If limitMaxVal < .RiekiReserveKishuTsumitate OrElse _
@@ -193,6 +193,18 @@ Namespace Pap05.Hts.Report2025
                     Return True
                 End If
             End With
+
+            '明細の処理
+            For Each meisaiRow As HtsB05x01MeisaiData.M_HtsB05x01MeisaiRow In rowHts05x01Meisai
+                With meisaiRow
+                    For Each gaku As Decimal In New Decimal() {ConvertDecimal(.NKishuTsumitate), ConvertDecimal(.NKichuGensho), _
+                                                               ConvertDecimal(.NKichuZoka), ConvertDecimal(.NSashihikiTsumitate)}
+                        If limitMaxVal < gaku OrElse gaku < limitMinVal Then
+                            Return True
+                        End If
+                    Next
+                End With
+            Next
 
             Return False
         End Function
