@@ -306,7 +306,7 @@ Namespace Pap05.Hts.Report2025
                 'CheckB05x02（他）
                 If limitMaxVal < .DofukenChukanKimatsuMinouZei OrElse limitMinVal > .DofukenChukanKimatsuMinouZei Then Return True
                 If limitMaxVal < .DofukenTotalSonkinKeiriNofu OrElse limitMinVal > .DofukenTotalSonkinKeiriNofu Then Return True
-                If limitMaxVal < .Hojin1KishuMinouZeiKampu OrElse limitMinVal > .Hojin1KishuMinouZeiKampu Then Return True
+                If limitMaxVal < .DofukenKakuteiKimatsuMinouNoufuZei OrElse limitMinVal > .DofukenKakuteiKimatsuMinouNoufuZei Then Return True
             End With
         End Function
 
