@@ -77,6 +77,12 @@ Public Class HtsB06x06fEdit
 
                 End Select
 
+                ' Closes the form for modes that did not close it above.
+                If newformflg Then
+                    report.FormClose()
+                    newformflg = False
+                End If
+
             Catch ex As Exception
                 ' Closes the form only if it is still open, then passes the exception on to the
                 ' caller.
