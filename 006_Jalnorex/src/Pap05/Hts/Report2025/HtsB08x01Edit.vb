@@ -104,6 +104,9 @@ Namespace Pap05.Hts.Report2025
                     Select Case ReportCommonInfo.Instance.PrintSyurui
                         Case PrintSyurui.SokujiKakutei  'リアル 帳票起動種類
                             ' リアルの場合の処理
+                            Report.FormClose()
+                            sent = False
+                            Exit While
 
                         Case PrintSyurui.PrePrint       'プレ帳票 帳票起動種類
                             ' The layer is chosen once, on the first page, from all header and
@@ -134,6 +137,12 @@ Namespace Pap05.Hts.Report2025
                             ' the zero-based page index, both for the row offset and for the
                             ' first-page-only fields.
                             outputCount = outputCount + 1
+
+                        Case Else
+                            ' Any other kind draws no page either, so the loop ends here too.
+                            Report.FormClose()
+                            sent = False
+                            Exit While
                     End Select
 
                 End While
