@@ -437,20 +437,22 @@ Public Class HtsB14x02DenEdit
         End Sub
 
         ''' <summary>
-        ''' Adds a row holding only JimushoID and NaibuID to each of the four tables that is empty,
+        ''' Adds a row holding only JimushoID and NaibuID to each of the five tables that is empty,
         ''' then merges it back into ds so later reads of row (0) succeed. OutputEdit has already
         ''' split the detail rows into shitei, tokutei and other before this runs, so the detail
-        ''' placeholder added here never reaches them. No placeholder is added for M_HtsB05x01.
+        ''' placeholder added here never reaches them.
         ''' </summary>
         Private Sub CheckDataSet(ByVal ds As DataSet)
             Dim common As New CmmKomonsakiInfoData
             Dim htsBasic As New HtsBasicInfoData
             Dim b14x02 As New HtsB14x02Data
             Dim meisai As New HtsB14x02MeisaiData
+            Dim b05 As New HtsB05x01Data
             common.Merge(ds.Tables("M_CmmKomonsakiInfo"))
             htsBasic.Merge(ds.Tables("M_HtsBasicInfo"))
             b14x02.Merge(ds.Tables("M_HtsB14x02"))
             meisai.Merge(ds.Tables("M_HtsB14x02Meisai"))
+            b05.Merge(ds.Tables("M_HtsB05x01"))
             If 0 = common.M_CmmKomonsakiInfo.Count Then
                 Dim row As CmmKomonsakiInfoData.M_CmmKomonsakiInfoRow = common.M_CmmKomonsakiInfo.NewM_CmmKomonsakiInfoRow
                 row.JimushoID = UserContext.JimushoID
@@ -477,15 +479,24 @@ Public Class HtsB14x02DenEdit
                 meisai.M_HtsB14x02Meisai.AddM_HtsB14x02MeisaiRow(row)
             End If
 
+            If 0 = b05.M_HtsB05x01.Count Then
+                Dim row As HtsB05x01Data.M_HtsB05x01Row = b05.M_HtsB05x01.NewM_HtsB05x01Row
+                row.JimushoID = UserContext.JimushoID
+                row.NaibuID = UserContext.Komonsaki.NaibuID
+                b05.M_HtsB05x01.AddM_HtsB05x01Row(row)
+            End If
+
             ds.Merge(common.M_CmmKomonsakiInfo)
             ds.Merge(htsBasic.M_HtsBasicInfo)
             ds.Merge(b14x02.M_HtsB14x02)
             ds.Merge(meisai.M_HtsB14x02Meisai)
+            ds.Merge(b05.M_HtsB05x01)
 
             common.Dispose()
             htsBasic.Dispose()
             b14x02.Dispose()
             meisai.Dispose()
+            b05.Dispose()
         End Sub
 
         ''' <summary>
@@ -610,12 +621,12 @@ Public Class HtsB14x02DenEdit
             Dim b05x01Row As HtsB05x01Data.M_HtsB05x01Row = b05x01.M_HtsB05x01(0)
 
             ' masterData is True when all four capital amounts on B-05-01 are zero. In that case
-            ' fields 10, 11 and 12 are not written and stay blank. Row (0) of b05x01 must already
-            ' exist in info.Data.
-            If CDec(b05x01Row.NShihonShusshiSashihikiTsumitate) = 0 _
-                AndAlso CDec(b05x01Row.NShihonReserveSashihikiTsumitate) = 0 _
-                AndAlso CDec(b05x01Row.NShihonSashihikiTsumitate1) = 0 _
-                AndAlso CDec(b05x01Row.NShihonSashihikiTsumitate2) = 0 Then
+            ' fields 10, 11 and 12 are not written and stay blank. CheckDataSet supplies row (0)
+            ' when B-05-01 has none, and a null amount counts as zero.
+            If NDec(b05x01Row.NShihonShusshiSashihikiTsumitate) = 0 _
+                AndAlso NDec(b05x01Row.NShihonReserveSashihikiTsumitate) = 0 _
+                AndAlso NDec(b05x01Row.NShihonSashihikiTsumitate1) = 0 _
+                AndAlso NDec(b05x01Row.NShihonSashihikiTsumitate2) = 0 Then
 
                 masterData = True
 

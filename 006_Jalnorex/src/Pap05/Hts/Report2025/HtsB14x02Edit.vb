@@ -375,12 +375,14 @@ Namespace Pap05.Hts.Report2025
             Dim tableHtsBasicInfo As New HtsBasicInfoData
             Dim tableHtsB14 As New HtsB14x02Data
             Dim tableHtsB14Meisai As New HtsB14x02MeisaiData
+            Dim tableHtsB05 As New HtsB05x01Data
 
 
             tableCmmKomonsakiInfo.Merge(ds.Tables("M_CmmKomonsakiInfo"))
             tableHtsBasicInfo.Merge(ds.Tables("M_HtsBasicInfo"))
             tableHtsB14.Merge(ds.Tables("M_HtsB14x02"))
             tableHtsB14Meisai.Merge(ds.Tables("M_HtsB14x02Meisai"))
+            tableHtsB05.Merge(ds.Tables("M_HtsB05x01"))
 
             ' An empty table gets one row holding only the office ID and internal ID from
             ' UserContext, so row 0 exists for every printing step.
@@ -418,6 +420,13 @@ Namespace Pap05.Hts.Report2025
                 tableHtsB14Meisai.M_HtsB14x02Meisai.AddM_HtsB14x02MeisaiRow(row)
             End If
 
+            If tableHtsB05.M_HtsB05x01.Count = 0 Then
+                Dim row As HtsB05x01Data.M_HtsB05x01Row
+                row = tableHtsB05.M_HtsB05x01.NewM_HtsB05x01Row
+                row.JimushoID = UserContext.JimushoID
+                row.NaibuID = UserContext.Komonsaki.NaibuID
+                tableHtsB05.M_HtsB05x01.AddM_HtsB05x01Row(row)
+            End If
 
             ' The placeholder rows are merged back into the caller's DataSet, so the later steps
             ' that read info.Data find them there.
@@ -425,12 +434,14 @@ Namespace Pap05.Hts.Report2025
             ds.Merge(tableHtsBasicInfo.M_HtsBasicInfo)
             ds.Merge(tableHtsB14.M_HtsB14x02)
             ds.Merge(tableHtsB14Meisai.M_HtsB14x02Meisai)
+            ds.Merge(tableHtsB05.M_HtsB05x01)
 
             ' Only the local copies are disposed. The rows merged into ds stay there.
             tableCmmKomonsakiInfo.Dispose()
             tableHtsBasicInfo.Dispose()
             tableHtsB14.Dispose()
             tableHtsB14Meisai.Dispose()
+            tableHtsB05.Dispose()
 
         End Sub
 
@@ -604,8 +615,8 @@ Namespace Pap05.Hts.Report2025
                 report.Visible("OtherShishutsumaeShotokuPercentGakuDelLineRight-U", .OtherShishutsumaeShotokuPercentGakuDelLineKbn2)
 
                 blnShihonSashihikiZero = False
-                ' Row 0 of b05x01 must exist here. CheckDataSet adds no placeholder row for
-                ' M_HtsB05x01.
+                ' Row 0 of b05x01 exists here: CheckDataSet adds a placeholder row when
+                ' M_HtsB05x01 has none.
                 With b05x01.M_HtsB05x01(0)
                     If .ShihonShusshiSashihikiTsumitate = 0 _
                     AndAlso .ShihonReserveSashihikiTsumitate = 0 _
