@@ -178,6 +178,7 @@ Namespace Pap05.Hts.Report2025
                 htsBasic.Dispose()
                 htsB05x01.Dispose()
                 c06sono2.Dispose()
+                htsjigyosho.Dispose()
                 htsChiho.Dispose()
                 seimokuData.Dispose()
                 kanriData.Dispose()
@@ -517,12 +518,14 @@ Namespace Pap05.Hts.Report2025
                     If htsChiho.M_HtsChihoBasicInfo(0).AddressOutputKbn = "0" Then
                         ' The first office whose ShichosonCode starts with the row's two-character
                         ' prefecture code supplies the branch address and phone. A ShichosonCode
-                        ' shorter than two characters makes Substring throw, and if no office
-                        ' matches, jigyoshoRow is Nothing.
-                        Dim jigyoshoRow As DataRow = htsjigyosho.M_HtsJigyoshoInfo.AsEnumerable().Where(Function(r) NStr(r("ShichosonCode")).Substring(0, 2) = NStr(c06Sono2Row.TodofukenCode)).FirstOrDefault()
+                        ' shorter than two characters never matches, and if no office matches,
+                        ' nothing is printed.
+                        Dim jigyoshoRow As DataRow = htsjigyosho.M_HtsJigyoshoInfo.AsEnumerable().Where(Function(r) NStr(r("ShichosonCode")).Length >= 2 AndAlso NStr(r("ShichosonCode")).Substring(0, 2) = NStr(c06Sono2Row.TodofukenCode)).FirstOrDefault()
 
-                        report.Text("WA-C000-001-SYOZAICHI", NStr(jigyoshoRow("Todoufuken")) & NStr(jigyoshoRow("Shichoson")) & NStr(jigyoshoRow("Address")))
-                        report.Text("WR-TEL-02", NStr(jigyoshoRow("Tel")))
+                        If Not jigyoshoRow Is Nothing Then
+                            report.Text("WA-C000-001-SYOZAICHI", NStr(jigyoshoRow("Todoufuken")) & NStr(jigyoshoRow("Shichoson")) & NStr(jigyoshoRow("Address")))
+                            report.Text("WR-TEL-02", NStr(jigyoshoRow("Tel")))
+                        End If
                     Else
                         report.Text("WA-C000-001-SYOZAICHI", c06Sono2Row.ShitenAddress)
                         If Not c06Sono2Row.TelKbn Then
@@ -1331,7 +1334,7 @@ Namespace Pap05.Hts.Report2025
                     ' OCR always uses the normal field. On paper, a bank name of up to 14
                     ' Shift_JIS bytes (7 full-width characters) also uses it, and longer names go
                     ' to the "-F" field.
-                    If ocrDHFlg OrElse encodingfromsharp.GetByteCount(c06Sono2Row.KampuKinyuBankName) <= 14 Then
+                    If ocrDHFlg OrElse encodingfromsharp.GetByteCount(If(c06Sono2Row.KampuKinyuBankNameKbn, c06Sono2Row.KampuKinyuBankName, houjinRow.KampuKinyuBankName)) <= 14 Then
                         '銀行名称が14byte以内の場合
                         If Not c06Sono2Row.KampuKinyuBankNameKbn Then
                             report.Text("WA-C000-000-G-NAME", houjinRow.KampuKinyuBankName)
@@ -1347,7 +1350,7 @@ Namespace Pap05.Hts.Report2025
                     End If
 
                     ' Same 14-byte rule for the branch name.
-                    If ocrDHFlg OrElse encodingfromsharp.GetByteCount(c06Sono2Row.KampuKinyuShitenName) <= 14 Then
+                    If ocrDHFlg OrElse encodingfromsharp.GetByteCount(If(c06Sono2Row.KampuKinyuShitenNameKbn, c06Sono2Row.KampuKinyuShitenName, houjinRow.KampuKinyuShitenName)) <= 14 Then
                         '支店名称が14byte以内の場合
                         If Not c06Sono2Row.KampuKinyuShitenNameKbn Then
                             report.Text("WA-C000-000-G-SHITEN", houjinRow.KampuKinyuShitenName)
