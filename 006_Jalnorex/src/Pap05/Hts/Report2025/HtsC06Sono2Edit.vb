@@ -271,6 +271,13 @@ Namespace Pap05.Hts.Report2025
                 htsB010.M_HtsB010Common.AddM_HtsB010CommonRow(htsB010CommonData)
             End If
 
+            If htsB05x01.M_HtsB05x01.Count = 0 Then
+                Dim htsB05x01Data As HtsB05x01Data.M_HtsB05x01Row = htsB05x01.M_HtsB05x01.NewM_HtsB05x01Row
+                htsB05x01Data.JimushoID = UserContext.JimushoID
+                htsB05x01Data.NaibuID = UserContext.Komonsaki.NaibuID
+                htsB05x01.M_HtsB05x01.AddM_HtsB05x01Row(htsB05x01Data)
+            End If
+
             If htsBasic.M_HtsBasicInfo.Count = 0 Then
                 Dim htsBasicInfoData As HtsBasicInfoData.M_HtsBasicInfoRow = htsBasic.M_HtsBasicInfo.NewM_HtsBasicInfoRow
                 htsBasicInfoData.JimushoID = UserContext.JimushoID
@@ -367,8 +374,7 @@ Namespace Pap05.Hts.Report2025
             End If
 
             ' Every lookup at index 0 depends on EditDataSet having added a placeholder row to an
-            ' empty table. M_HtsB05x01 gets no placeholder, so the input must already contain a
-            ' row for it.
+            ' empty table.
             cmnInfoRow = common.M_CmmKomonsakiInfo(0)
             common2Row = htsB05x01.M_HtsB05x01(0)
             basicRow = htsBasic.M_HtsBasicInfo(0)

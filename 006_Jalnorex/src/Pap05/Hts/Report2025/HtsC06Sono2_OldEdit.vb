@@ -220,8 +220,7 @@ Namespace Pap05.Hts.Report2025
             common.Merge(info.Data.Tables("M_CmmKomonsakiInfo")) '共通事項データセット
             cmmKeiriTantosha.Merge(info.Data.Tables("M_CmmKomonsakiKeiriTantosha")) '共通事項（経理担当者）テーブル
             htsB010.Merge(info.Data.Tables("M_HtsB010Common")) 'ヘッダー（年度等）データセット
-            ' No placeholder row is added for M_HtsB05x01, so the caller must supply at least one
-            ' row or Item(0) throws in EditDataSetC06sono2.
+            ' A placeholder row is added below for M_HtsB05x01 when no row is supplied.
             htsB05x01.Merge(info.Data.Tables("M_HtsB05x01")) 'データセット
             htsBasic.Merge(info.Data.Tables("M_HtsBasicInfo")) '法人基本情報
             c06sono2.Merge(info.Data.Tables("M_HtsC06Sono2")) 'データセット
@@ -267,6 +266,14 @@ Namespace Pap05.Hts.Report2025
                 r.JimushoID = UserContext.JimushoID
                 r.NaibuID = UserContext.Komonsaki.NaibuID
                 htsB010.M_HtsB010Common.AddM_HtsB010CommonRow(r)
+            End If
+
+            If 0 = htsB05x01.M_HtsB05x01.Count Then
+                Dim r As HtsB05x01Data.M_HtsB05x01Row
+                r = htsB05x01.M_HtsB05x01.NewM_HtsB05x01Row
+                r.JimushoID = UserContext.JimushoID
+                r.NaibuID = UserContext.Komonsaki.NaibuID
+                htsB05x01.M_HtsB05x01.AddM_HtsB05x01Row(r)
             End If
 
             If 0 = htsBasic.M_HtsBasicInfo.Count Then
@@ -1054,7 +1061,7 @@ Namespace Pap05.Hts.Report2025
                     End If
                 Else
                     'e-Tax以外の帳票出力
-                    If ocrDHFlg OrElse encode.GetByteCount(mhtsc06sono.KampuKinyuBankName) <= 14 Then
+                    If ocrDHFlg OrElse encode.GetByteCount(If(mhtsc06sono.KampuKinyuBankNameKbn, mhtsc06sono.KampuKinyuBankName, mc.KampuKinyuBankName)) <= 14 Then
                         If mhtsc06sono.KampuKinyuBankNameKbn = False Then
                             report.Text("WA-C000-000-G-NAME", mc.KampuKinyuBankName)
                         Else
@@ -1067,7 +1074,7 @@ Namespace Pap05.Hts.Report2025
                             report.Text("WA-C000-000-G-NAME-F", mhtsc06sono.KampuKinyuBankName)
                         End If
                     End If
-                    If ocrDHFlg OrElse encode.GetByteCount(mhtsc06sono.KampuKinyuShitenName) <= 14 Then
+                    If ocrDHFlg OrElse encode.GetByteCount(If(mhtsc06sono.KampuKinyuShitenNameKbn, mhtsc06sono.KampuKinyuShitenName, mc.KampuKinyuShitenName)) <= 14 Then
                         If mhtsc06sono.KampuKinyuShitenNameKbn = False Then
                             report.Text("WA-C000-000-G-SHITEN", mc.KampuKinyuShitenName)
                         Else

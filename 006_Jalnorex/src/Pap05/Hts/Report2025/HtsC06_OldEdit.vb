@@ -170,6 +170,13 @@ Namespace Pap05.Hts.Report2025
                 htsB010.M_HtsB010Common.AddM_HtsB010CommonRow(m_HtsB010Common)
             End If
             '↑↑2007.07.20
+            Dim m_HtsB05x01 As HtsB05x01Data.M_HtsB05x01Row
+            If 0 = htsB05x01.M_HtsB05x01.Count Then
+                m_HtsB05x01 = htsB05x01.M_HtsB05x01.NewM_HtsB05x01Row()
+                m_HtsB05x01.JimushoID = UserContext.JimushoID
+                m_HtsB05x01.NaibuID = UserContext.Komonsaki.NaibuID
+                htsB05x01.M_HtsB05x01.AddM_HtsB05x01Row(m_HtsB05x01)
+            End If
             '↓↓2007.05.16
             Dim m_HtsBasicInfo As HtsBasicInfoData.M_HtsBasicInfoRow
             If 0 = htsBasic.M_HtsBasicInfo.Count Then
