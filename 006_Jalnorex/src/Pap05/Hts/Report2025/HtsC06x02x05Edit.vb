@@ -312,9 +312,14 @@ Namespace Pap05.Hts.Report2025
             c06x02x05Meisai.Merge(ds.Tables("M_HtsC06x02x05Meisai"))
 
             Try
-                If IsOutGakuLength(limitMaxVal, limitMinVal, c06x02x05) Then
-                    Return True
-                End If
+                ' A header without a row or with a null amount is skipped so the detail rows are
+                ' still checked.
+                Try
+                    If IsOutGakuLength(limitMaxVal, limitMinVal, c06x02x05) Then
+                        Return True
+                    End If
+                Catch headerEx As Exception
+                End Try
                 If IsOutGakuLength(limitMaxVal, limitMinVal, c06x02x05Meisai) Then
                     Return True
                 End If
