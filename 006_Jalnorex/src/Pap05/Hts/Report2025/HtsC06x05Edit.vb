@@ -92,6 +92,7 @@ Namespace Pap05.Hts.Report2025
             htsBasic.Dispose()
             htsChihoBasic.Dispose()
             c06x05.Dispose()
+            c06x09.Dispose()
             c06x11.Dispose()
             c06.Dispose()
             JigyoshoInfo.Dispose()
