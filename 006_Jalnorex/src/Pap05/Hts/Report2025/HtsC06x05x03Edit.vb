@@ -27,8 +27,8 @@ Public Class HtsC06x05x03Edit
         Private Const ClassName As String = "HtsC06x05x03Edit"
 
         ''' <summary>
-        ''' Form type to print, 0 or 1. It is used both as the JigyoYoshikiKbn value in row filters
-        ''' and as the row index into the header table, so it must be set before OutputEdit.
+        ''' Form type to print, 0 or 1. It is used as the JigyoYoshikiKbn value in row filters,
+        ''' so it must be set before OutputEdit.
         ''' </summary>
         Public gyouBan As Integer = 0
 
@@ -47,20 +47,20 @@ Public Class HtsC06x05x03Edit
 #End Region
 
         ''' <summary>
-        ''' CheckDataSet runs before anything is written so that every later lookup by (0) or
-        ''' (gyouBan) finds a row, even when the tables arrive empty.
+        ''' CheckDataSet runs before anything is read or written so that every later lookup by (0)
+        ''' or by form type finds a row, even when the tables arrive empty.
         ''' </summary>
         Public Overrides Sub OutputEdit( _
          ByVal Report As EngineBase, _
          ByVal info As OutputInfoItem _
      )
 
+            'ブランクのDataSetをEditDataSetに渡すと、EditDataSetではキー項目を設定する
+            CheckDataSet(info.Data, gyouBan)
+
             Dim hb As New HtsBasicInfoData
             hb.Merge(info.Data.Tables("M_HtsBasicInfo"))
             Dim flagKoshinShobun As Boolean = Not (hb.M_HtsBasicInfo(0).ChihoYoshikiSelectKbn)
-
-            'ブランクのDataSetをEditDataSetに渡すと、EditDataSetではキー項目を設定する
-            CheckDataSet(info.Data, gyouBan)
             ' FormClose runs in every print mode, including preview, where this method opens no
             ' form itself.
             Try
@@ -232,8 +232,7 @@ Public Class HtsC06x05x03Edit
         Private Sub EditDataSetC06x05x03(ByVal report As EngineBase, _
             ByVal common As CmmKomonsakiInfoData, ByVal c06x05x03 As HtsC06x05x03Data, ByVal htsBasic As HtsBasicInfoData, ByVal info As OutputInfoItem, ByVal gyouBan As Integer)
             ' gyouBan 0 shows the 1go marker and 1 shows the 3go marker; any other value shows
-            ' neither. The header row is later taken by position (gyouBan), not by key, so the
-            ' table must hold type 0 at index 0 and type 1 at index 1.
+            ' neither. The header row is later taken by its JigyoYoshikiKbn value (gyouBan).
             report.Visible("JigyoYoshiki-1go", gyouBan = 0)
             report.Visible("JigyoYoshiki-3go", gyouBan = 1)
 
@@ -276,7 +275,7 @@ Public Class HtsC06x05x03Edit
 
 
             'EditDataSetメソッドでFiguresクラスをレポートに転写するために必要
-            With c06x05x03.M_HtsC06x05x03(gyouBan)
+            With CType(c06x05x03.M_HtsC06x05x03.Select("JigyoYoshikiKbn = '" + gyouBan.ToString() + "'")(0), HtsC06x05x03Data.M_HtsC06x05x03Row)
                 '02.給与総額の計
                 ReportText(report, "WA-C060-053-SYOKEI", HtsReportCommon.NRSetFormat(.KyuyoSubShokei, "#,###,###,###,##0", 19, True))
                 '02.給与総額の計(注①)
