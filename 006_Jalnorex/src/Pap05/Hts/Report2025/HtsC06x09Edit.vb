@@ -43,7 +43,8 @@ Namespace Pap05.Hts.Report2025
       b07x01.Merge(info.Data.Tables("M_HtsB07x01"))                  'ＨＴＳB07x01情報
       b07x01meisai.Merge(info.Data.Tables("M_HtsB07x01Meisai"))       '損失申告書Meisai読込み
 
-      ' Each empty table gets one row keyed to the current office and client. Later steps index
+      ' Each empty table gets a row keyed to the current office and client (the C06x09 table one
+      ' per row number up to gyouBan). Later steps index
       ' row 0 (and gyouBan) without checking Count, so this keeps those reads from failing on a
       ' client with no saved data.
       If common.M_CmmKomonsakiInfo.Count = 0 Then '顧問先情報マスタ
@@ -62,13 +63,13 @@ Namespace Pap05.Hts.Report2025
         htsBasicInfo.M_HtsBasicInfo.AddM_HtsBasicInfoRow(htsBasicInfo_row)
       End If
 
-      If c06x09.M_HtsC06x09.Count = 0 Then                        'ＨＴＳC06x09情報マスタ
+      Do While c06x09.M_HtsC06x09.Count <= gyouBan                'ＨＴＳC06x09情報マスタ
         Dim c06x09_row As HtsC06x09Data.M_HtsC06x09Row
         c06x09_row = c06x09.M_HtsC06x09.NewM_HtsC06x09Row
         c06x09_row.JimushoID = UserContext.JimushoID
         c06x09_row.NaibuID = UserContext.Komonsaki.NaibuID
         c06x09.M_HtsC06x09.AddM_HtsC06x09Row(c06x09_row)
-      End If
+      Loop
 
       If c06x09meisai.M_HtsC06x09Meisai.Count = 0 Then            '繰戻所得計算書Meisaiマスタ
         Dim c06x09meisai_row As HtsC06x09MeisaiData.M_HtsC06x09MeisaiRow
