@@ -100,10 +100,9 @@ Namespace Pap05.Hts.Report2025
                                 'C,D,Eレイヤの場合はいくら金額が大きくなっても出力
                                 Report.LayerSet("C,D,E")
                         End Select
-                        ' Page_ID is 0 on the first pass. Later passes receive the row counter
-                        ' returned by the previous pass's detail output and use it as the first
-                        ' row index to check.
-                        If IsShukushoLayer(info.Data, Page_ID, SeizoRows, gyouBan) Then
+                        ' SeizoRows holds only this form's rows, so the check always starts at
+                        ' row index 0.
+                        If IsShukushoLayer(info.Data, 0, SeizoRows, gyouBan) Then
                             Report.LayerSet("C,D,E")
                         End If
                     End If
