@@ -130,6 +130,12 @@ Public Class HtsC20DenEdit
             row.NaibuID = UserContext.Komonsaki.NaibuID
             htsB010Common.M_HtsB010Common.AddM_HtsB010CommonRow(row)
         End If
+        If htsB05x01.M_HtsB05x01.Count = 0 Then
+            Dim row = htsB05x01.M_HtsB05x01.NewM_HtsB05x01Row
+            row.JimushoID = UserContext.JimushoID
+            row.NaibuID = UserContext.Komonsaki.NaibuID
+            htsB05x01.M_HtsB05x01.AddM_HtsB05x01Row(row)
+        End If
     End Sub
 
     ''' <summary>
