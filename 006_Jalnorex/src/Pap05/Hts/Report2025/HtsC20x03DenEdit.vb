@@ -253,12 +253,14 @@ Namespace Pap05.Hts.Report2025
                     If ReportCommonInfo.Instance.Etax AndAlso Not ShitenAddressOutputFlg Then
                         If Not AddressOutputKbn Then
                             ' This takes the first office row whose ShichosonCode matches the
-                            ' page's municipality. A matching row must exist, because dr.Item is
-                            ' read on the next line. Because the member datasets are merged again
+                            ' page's municipality. When no row matches, the phone is left empty.
+                            ' Because the member datasets are merged again
                             ' on every page, a repeated row does not change which row is found
                             ' first.
                             dr = htsjigyosho.M_HtsJigyoshoInfo.AsEnumerable().Where(Function(t) NStr(t("ShichosonCode")) = NStr(.Item("ShikuchosonCode"))).FirstOrDefault
-                            Report.Text("WR-TEL-02", NStr(dr.Item("Tel")))
+                            If dr IsNot Nothing Then
+                                Report.Text("WR-TEL-02", NStr(dr.Item("Tel")))
+                            End If
 
                         Else
                             Report.Text("WR-TEL-02", ShitenTel)
@@ -349,7 +351,9 @@ Namespace Pap05.Hts.Report2025
                             dr = htsjigyosho.M_HtsJigyoshoInfo.AsEnumerable().Where(Function(t) NStr(t("ShichosonCode")) = NStr(.Item("ShikuchosonCode"))).FirstOrDefault
                             ' The office address is built from prefecture, municipality and street
                             ' address concatenated with no separators.
-                            Report.Text("WA-C000-001-SYOZAICHI", NStr(dr.Item("Todoufuken")) & NStr(dr.Item("Shichoson")) & NStr(dr.Item("Address")))
+                            If dr IsNot Nothing Then
+                                Report.Text("WA-C000-001-SYOZAICHI", NStr(dr.Item("Todoufuken")) & NStr(dr.Item("Shichoson")) & NStr(dr.Item("Address")))
+                            End If
                         Else
                             Report.Text("WA-C000-001-SYOZAICHI", Address)
                         End If
@@ -849,10 +853,10 @@ Namespace Pap05.Hts.Report2025
             End If
 
             ' A ShinkokuKbn of "0" prints 予定 and "1" prints 修正予定. Any other value leaves the field
-            ' empty. This line reads Rows(0) even when M_HtsBasicInfo has no rows.
-            If NStr(ds.Tables("M_HtsBasicInfo").Rows(0).Item("ShinkokuKbn")) = "0" Then
+            ' empty. The field is also left empty when M_HtsBasicInfo has no rows.
+            If ds.Tables("M_HtsBasicInfo").Rows.Count > 0 AndAlso NStr(ds.Tables("M_HtsBasicInfo").Rows(0).Item("ShinkokuKbn")) = "0" Then
                 Report.Text("DEN-SHINKOKU-SHU", "予定")
-            ElseIf NStr(ds.Tables("M_HtsBasicInfo").Rows(0).Item("ShinkokuKbn")) = "1" Then
+            ElseIf ds.Tables("M_HtsBasicInfo").Rows.Count > 0 AndAlso NStr(ds.Tables("M_HtsBasicInfo").Rows(0).Item("ShinkokuKbn")) = "1" Then
                 Report.Text("DEN-SHINKOKU-SHU", "修正予定")
             End If
             ' This writes the Western date as yyyyMMdd: the year is right-aligned to 4 digits, and
@@ -904,7 +908,7 @@ Namespace Pap05.Hts.Report2025
             ' When PrintKbn is off, the tax accountant name and phone are always printed and the
             ' item settings are ignored. When it is on, the settings decide, with outKbn as the
             ' default.
-            If Not (CustomInfo.PrintKbn) Then
+            If CustomInfo Is Nothing OrElse Not (CustomInfo.PrintKbn) Then
                 PrintKanyoZeirishiName = True
                 PrintKanyoZeirishiTel = True
             Else
