@@ -198,7 +198,7 @@ Namespace Pap05.Hts.Report2025
 
                 telParts = temp
             Else
-                For index = 0 To temp.Length - 1
+                For index = 0 To Math.Min(temp.Length, telParts.Length) - 1
                     telParts(index) = temp(index)
                 Next
             End If
