@@ -353,7 +353,7 @@ Namespace Pap05.Hts.Report2025
                                 ' A true NokigenNyuryokushinai flag leaves the due date blank.
                                 If Not NBool(.Item("NokigenNyuryokushinai")) Then
                                     Dim TargetKeyNfoshoNokigen As String = "Nokigen(0" & (j + 1).ToString & ")"
-                                    Dim NofushoNokigenText As Object
+                                    Dim NofushoNokigenText As Object = DBNull.Value
                                     ' Categories 0 and 1 share the interim due date, 2 uses the
                                     ' final one, and 3 to 5 share the amended one. 6 uses the
                                     ' other date.
