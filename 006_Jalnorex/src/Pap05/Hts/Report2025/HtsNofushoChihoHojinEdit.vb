@@ -207,11 +207,11 @@ Namespace Pap05.Hts.Report2025
                 '納期等 ※1(自)
                 If Not common.IsChihoNofushoFromNokiNull() Then
                     With dtUtil.ToJapaneseEra(common.ChihoNofushoFromNoki)
-                        SetText(report, "NofushoFromNokiGG", .Era, "")
+                        SetText(report, "NofushoFromNokiGG", .Era, "Hojin")
                         'フレーム両端揃え
-                        SetText(report, "NofushoFromNokiYY", .Year.ToString("00"), "")
+                        SetText(report, "NofushoFromNokiYY", .Year.ToString("00"), "Hojin")
                         ' The month and day of the start date go to the "Hojin" objects. The era
-                        ' and year are written without a suffix.
+                        ' and year go to the "Hojin" objects too.
                         SetText(report, "NofushoFromNokiMM", .Month.ToString("00"), "Hojin")
                         SetText(report, "NofushoFromNokiDD", .Day.ToString("00"), "Hojin")
 
