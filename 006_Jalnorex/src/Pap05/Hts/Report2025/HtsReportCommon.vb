@@ -861,7 +861,7 @@ Namespace Pap05.Hts.Report2025
                     '提出先情報が存在しない場合はデータを編集する必要なし
                     If Not eltaxCode = "" Then
                         '一件を超える場合、エラーなのでデータをクリアする
-                        If i >= 1 Then
+                        If retDs.Tables(0).Rows.Count >= 1 Then
                             ' Clear drops the rows but keeps the columns. A further named match
                             ' therefore returns an empty table of the same shape, not a partial
                             ' list.
@@ -870,12 +870,12 @@ Namespace Pap05.Hts.Report2025
                         End If
 
                         retDs.Tables(0).Rows.Add(retDs.Tables(0).NewRow)
-                        retDs.Tables(0).Rows(i)("NarrowName") = ""
-                        retDs.Tables(0).Rows(i)("Code") = NullReplace.NStr(rowData("ChihoKokyoCode"))
-                        retDs.Tables(0).Rows(i)("Name") = eltaxCode
+                        retDs.Tables(0).Rows(0)("NarrowName") = ""
+                        retDs.Tables(0).Rows(0)("Code") = NullReplace.NStr(rowData("ChihoKokyoCode"))
+                        retDs.Tables(0).Rows(0)("Name") = eltaxCode
                         ' NarrowCode holds the tax office code, Code the local government code and
                         ' Name the office name. NarrowName is always empty.
-                        retDs.Tables(0).Rows(i)("NarrowCode") = NullReplace.NStr(rowData("ZeimuJimushoCode"))
+                        retDs.Tables(0).Rows(0)("NarrowCode") = NullReplace.NStr(rowData("ZeimuJimushoCode"))
                     End If
                     rowData = Nothing
                 Next
