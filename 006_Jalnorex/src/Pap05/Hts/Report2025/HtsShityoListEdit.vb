@@ -40,7 +40,7 @@ Namespace Pap05.Hts.Report2025
                 '最大ページ数取得
                 MaxPage = GetMaxPage(Data)
 
-                ' Reached when a table is missing or all four are empty. One form prints with
+                ' Reached when a table is missing or the data cannot fill a page. One form prints with
                 ' layers and positioning but no data, and EditDataSet is skipped because it reads
                 ' Rows(0) of these tables.
                 If MaxPage = 0 Then
@@ -402,7 +402,8 @@ Namespace Pap05.Hts.Report2025
         End Sub
 
         ''' <summary>
-        ''' Page count: 0 when any of the four tables is missing or when all four are empty.
+        ''' Page count: 0 when any of the four tables is missing, when the advisor info is empty,
+        ''' or when the basic info is empty while both list tables have rows.
         ''' Otherwise it is the detail row count divided by 8, rounded up, with a minimum of 1. For
         ''' example, 0 rows gives 1 page, 8 gives 1, 9 gives 2 and 17 gives 3.
         ''' </summary>
@@ -414,12 +415,12 @@ Namespace Pap05.Hts.Report2025
                 Return 0
             End If
 
-            ' This returns 0 only when all four tables are empty, so one empty table on its own
-            ' still yields at least one page.
-            If data.Tables("M_CmmKomonsakiInfo").Rows.Count < 1 And _
-               data.Tables("M_HtsBasicInfo").Rows.Count < 1 And _
-               data.Tables("M_HtsShityoList").Rows.Count < 1 And _
-               data.Tables("M_HtsShityoListMeisai").Rows.Count < 1 Then
+            ' EditDataSet reads row 0 of the advisor info always, and of the basic info when both
+            ' list tables have rows, so those cases yield no data page.
+            If data.Tables("M_CmmKomonsakiInfo").Rows.Count < 1 Or _
+               (data.Tables("M_HtsBasicInfo").Rows.Count < 1 And _
+               data.Tables("M_HtsShityoList").Rows.Count > 0 And _
+               data.Tables("M_HtsShityoListMeisai").Rows.Count > 0) Then
                 Return 0
             End If
             Dim cntMeisai As Integer = data.Tables("M_HtsShityoListMeisai").Rows.Count
