@@ -114,7 +114,7 @@ Namespace Pap05.Hts.Report2025
                         ' HojinNameKbn false prints the client name from M_CmmKomonsakiInfo. True
                         ' prints the record's own HojinName.
                         If Not NBool(.Item("HojinNameKbn")) Then
-                            komonsakiName = NStr(o.Tables("M_CmmKomonsakiInfo").Rows(0).Item("KomonsakiName"))
+                            If o.Tables("M_CmmKomonsakiInfo").Rows.Count > 0 Then komonsakiName = NStr(o.Tables("M_CmmKomonsakiInfo").Rows(0).Item("KomonsakiName"))
                         Else
                             komonsakiName = NStr(.Item("HojinName"))
                         End If
@@ -219,10 +219,12 @@ Namespace Pap05.Hts.Report2025
                         ' ToJigyoNendo. Otherwise they come from the entered NofuNendoEra and
                         ' NofuNendo.
                         If Not NBool(.Item("NofuNendoKbn")) Then
-                            Dim cd1 As JapaneseEra = dataUtil.ToJapaneseEra(CDate(o.Tables("M_CmmKomonsakiInfo").Rows(0).Item("ToJigyoNendo")))
-                            If Not IsNothing(cd1) Then
-                                strDate = cd1.Era
-                                strNendo = RSetFormat(cd1.Year, "00", 2)
+                            If o.Tables("M_CmmKomonsakiInfo").Rows.Count > 0 Then
+                                Dim cd1 As JapaneseEra = dataUtil.ToJapaneseEra(CDate(o.Tables("M_CmmKomonsakiInfo").Rows(0).Item("ToJigyoNendo")))
+                                If Not IsNothing(cd1) Then
+                                    strDate = cd1.Era
+                                    strNendo = RSetFormat(cd1.Year, "00", 2)
+                                End If
                             End If
                         Else
                             strDate = HtsReportCommon.ConvertEraNumbertToEra(NInt(.Item("NofuNendoEra")))
@@ -290,7 +292,7 @@ Namespace Pap05.Hts.Report2025
                                     obj = .Item("NokigenOther")
                             End Select
 
-                            If Not IsDBNull(obj) Then
+                            If Not IsDBNull(obj) AndAlso Not IsNothing(obj) Then
                                 cd1 = dataUtil.ToJapaneseEra(CDate(obj))
                                 If Not IsNothing(cd1) Then
                                     ' Due date format is the first character of the era name, then
