@@ -65,8 +65,8 @@ Partial Public Class frmHtsC06x05x02
 
             '選択ノードに対応した画面の最初の表示の場合
             If Not Me.ShinkokushoInputData Is Nothing AndAlso _
-                Not Me.ShinkokushoInputData.HtsC06x05x02Data Is Nothing OrElse _
-                Not Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo Is Nothing OrElse _
+                Not Me.ShinkokushoInputData.HtsC06x05x02Data Is Nothing AndAlso _
+                Not Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo Is Nothing AndAlso _
                 Not Me.ShinkokushoInputData.HtsBeppyoRelationData.M_HtsBeppyoRelation Is Nothing Then
 
                 ' True makes the single-year amount show the stored value even when it is
@@ -401,10 +401,12 @@ Partial Public Class frmHtsC06x05x02
         ' recalculation.
         Me.IsSettingData = True
 
-        'データ設定
-        Call Me.SetData06x05x02x(isPageSelect)
-
-        Me.IsSettingData = False
+        Try
+            'データ設定
+            Call Me.SetData06x05x02x(isPageSelect)
+        Finally
+            Me.IsSettingData = False
+        End Try
     End Sub
 
     ''' <summary>
