@@ -139,6 +139,7 @@ Partial Class frmHtsC06x05x02x03
         Me.txtKojoTotal.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
         Me.txtKojoTotal.MinValue = New Decimal(New Integer() {1215752191, 23, 0, -2147483648})
         Me.txtKojoTotal.Name = "txtKojoTotal"
+        Me.txtKojoTotal.ReadOnly = True
         Me.txtKojoTotal.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.Calculate, GrapeCity.Win.Input.KeyActions.Calculate, GrapeCity.Win.Input.KeyActions.Calculate, GrapeCity.Win.Input.KeyActions.Calculate, GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
         Me.txtKojoTotal.Size = New System.Drawing.Size(130, 21)
         Me.txtKojoTotal.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
