@@ -192,10 +192,12 @@ Partial Public Class frmHtsC06x05x02x03
     ' recalculates or reads half-filled controls while the screen is being refreshed.
     Me.IsSettingData = True
 
-    '別票HTS-様式C06x05x02x03値設定
-    Call Me.SetDataC06x05x02x03()
-
-    Me.IsSettingData = False
+    Try
+      '別票HTS-様式C06x05x02x03値設定
+      Call Me.SetDataC06x05x02x03()
+    Finally
+      Me.IsSettingData = False
+    End Try
   End Sub
 
   ''' <summary>
