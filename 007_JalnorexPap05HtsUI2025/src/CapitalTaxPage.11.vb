@@ -40,7 +40,11 @@ Partial Public Class frmHtsC06
         ' The raw Text is cut when it is over the limit. Otherwise the value goes through
         ' GetNValue like the other fields.
         If 30 < Encoding.GetEncoding("Shift_JIS").GetByteCount(strZeimushoName) Then
-            mHtsC06Row.NTeishutsuKenzeiName = enc.GetString(abusString, 0, 30)
+            Dim strCutName As String = strZeimushoName
+            Do While 30 < enc.GetByteCount(strCutName)
+                strCutName = strCutName.Substring(0, strCutName.Length - 1)
+            Loop
+            mHtsC06Row.NTeishutsuKenzeiName = strCutName
         Else
             mHtsC06Row.NTeishutsuKenzeiName = HtsCommon.GetNValue(txtHeadZeiJimusho)
         End If

@@ -43,12 +43,15 @@ Partial Public Class frmHtsC06Sono2
 
             ' The limit of 30 is counted in Shift_JIS bytes, not characters. A full-width
             ' character takes two bytes, so 15 kanji already fill it. For example, 16 kanji make
-            ' 32 bytes, which is over 30, so only the first 30 bytes are decoded back into the
-            ' name.
+            ' 32 bytes, which is over 30, so the name keeps the whole characters that fit in 30
+            ' bytes.
             If 30 < System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(sjisStr) Then
-                ' This path stores the decoded string directly rather than passing it through
+                ' This path stores the cut string directly rather than passing it through
                 ' GetNValue, unlike the branch for 30 bytes or fewer.
-                .NTeishutsuKenzeiName = eShiftJIS.GetString(bytes, 0, 30)
+                Do While 30 < eShiftJIS.GetByteCount(sjisStr)
+                    sjisStr = sjisStr.Substring(0, sjisStr.Length - 1)
+                Loop
+                .NTeishutsuKenzeiName = sjisStr
             Else
                 .NTeishutsuKenzeiName = GetNValue(txtHeadZeiJimusho)
             End If

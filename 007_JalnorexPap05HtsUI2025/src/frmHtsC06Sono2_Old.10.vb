@@ -36,10 +36,13 @@ Partial Public Class frmHtsC06Sono2_Old
             Dim byteArray() As Byte = shiftJis.GetBytes(zeiJimushoText)
             Dim byteCount As Integer = Encoding.GetEncoding("Shift_JIS").GetByteCount(zeiJimushoText)
 
-            ' The cut value is decoded straight from the bytes and does not pass through
-            ' GetNValue. A name within the limit is read from the control as usual.
+            ' The cut value keeps the whole characters that fit in 30 bytes and does not pass
+            ' through GetNValue. A name within the limit is read from the control as usual.
             If byteCount > 30 Then
-                .NTeishutsuKenzeiName = shiftJis.GetString(byteArray, 0, 30)
+                Do While 30 < shiftJis.GetByteCount(zeiJimushoText)
+                    zeiJimushoText = zeiJimushoText.Substring(0, zeiJimushoText.Length - 1)
+                Loop
+                .NTeishutsuKenzeiName = zeiJimushoText
             Else
                 .NTeishutsuKenzeiName = HtsCommon.GetNValue(Me.txtHeadZeiJimusho)
             End If

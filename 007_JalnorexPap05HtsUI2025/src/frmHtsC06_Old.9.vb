@@ -55,11 +55,15 @@ Partial Public Class frmHtsC06_Old
             ' two. Counting characters would let full-width names exceed the field.
             encd = System.Text.Encoding.GetEncoding("Shift_JIS")
             byteJimusho = encd.GetBytes(strWork)
-            ' A tax office name longer than 30 Shift_JIS bytes is cut to its first 30 bytes.
+            ' A tax office name longer than 30 Shift_JIS bytes is cut to the whole characters
+            ' that fit in 30 bytes.
             ' For example, 20 full-width characters take 40 bytes, so 15 characters are kept.
             ' The cut value is stored as-is, without going through GetNValue.
             If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(strWork) > 30 Then
-                strName = encd.GetString(byteJimusho, 0, 30)
+                strName = strWork
+                Do While 30 < encd.GetByteCount(strName)
+                    strName = strName.Substring(0, strName.Length - 1)
+                Loop
                 .NTeishutsuKenzeiName = strName
             Else
                 .NTeishutsuKenzeiName = HtsCommon.GetNValue(Me.txtHeadZeiJimusho)
