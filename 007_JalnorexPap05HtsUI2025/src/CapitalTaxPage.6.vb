@@ -275,7 +275,9 @@ Partial Public Class frmHtsC06
         ' after the save.
         Try
             'チェック処理
-            PageCheck()
+            If PageCheck() Then
+                Return True
+            End If
             '計算処理
             CalcControlHtsC06()
             '機能制御
