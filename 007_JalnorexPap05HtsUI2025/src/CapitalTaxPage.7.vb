@@ -236,6 +236,8 @@ Partial Public Class frmHtsC06
         Catch ex As Exception
             Dim msg As String = ex.Message
             Call UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(msg, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        Finally
+            form.Dispose()
         End Try
     End Sub
 #End Region
