@@ -79,7 +79,7 @@ Partial Public Class frmHtsC06
     Private Sub txtHonjinZei08_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHonjinZei08.Validated
         If txtHonjinZei08.Modified Then
             CalcBeppyoHtsC06()
-            txtKingaku18.Modified = False
+            txtHonjinZei08.Modified = False
         End If
     End Sub
 
