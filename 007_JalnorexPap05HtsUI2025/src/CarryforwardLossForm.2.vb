@@ -209,9 +209,10 @@ Partial Public Class frmHtsC06x11
 
             '「F9:ダイアログ」を表示する
             SetF9KeyEnable()
-            isPageAfterSelect = False
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+        Finally
+            isPageAfterSelect = False
         End Try
     End Sub
 
@@ -311,17 +312,18 @@ Partial Public Class frmHtsC06x11
         ' these programmatic value changes. Without it, each assignment could start another
         ' calculation.
         IsSettingData = True
+        Try
+            'C06-11
+            ShowMainSectionData()
 
-        'C06-11
-        ShowMainSectionData()
+            'C06-11明細
+            SetDataC06x11Meisai()
 
-        'C06-11明細
-        SetDataC06x11Meisai()
-
-        'B07-04
-        SetDataB07x04()
-
-        IsSettingData = False
+            'B07-04
+            SetDataB07x04()
+        Finally
+            IsSettingData = False
+        End Try
     End Sub
 
 
