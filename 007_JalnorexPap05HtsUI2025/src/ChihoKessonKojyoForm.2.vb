@@ -513,9 +513,10 @@ Partial Public Class frmHtsC06x09
                 optKessonkinSonkinSannyuKbn3.Select()
             End If
 
-            isPageAfterSelect = False
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        Finally
+            isPageAfterSelect = False
         End Try
     End Sub
 
@@ -639,14 +640,16 @@ Partial Public Class frmHtsC06x09
         'データをセットする
         IsSettingData = True
 
-        ' Every Set call runs with IsSettingData True, so no change handler recalculates partway
-        ' through the load.
-        SetDataC06x09xMeisai()
-        SetDataC06x09x()
-        SetDataB07x01Meisai()
-        SetDataB07x01()
-
-        IsSettingData = False
+        Try
+            ' Every Set call runs with IsSettingData True, so no change handler recalculates partway
+            ' through the load.
+            SetDataC06x09xMeisai()
+            SetDataC06x09x()
+            SetDataB07x01Meisai()
+            SetDataB07x01()
+        Finally
+            IsSettingData = False
+        End Try
     End Sub
 
     ''' <summary>
