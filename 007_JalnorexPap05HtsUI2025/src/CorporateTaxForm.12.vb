@@ -291,7 +291,7 @@ Partial Public Class frmHtsC20
                 .NJigyoshoAddress2 = HtsCommon.GetNValue(txtJimuJigyoShozaiti2)
             End If
             ' 翌期中間申告の要否
-            .NYokukiChukanShinkokuYouhi = (CType(cboYokukiTyukanShinkokuYohi.SelectedItem, GrapeCity.Win.Input.ListItemBase).Value Is "1")
+            .NYokukiChukanShinkokuYouhi = (cboYokukiTyukanShinkokuYohi.SelectedItem IsNot Nothing AndAlso "1".Equals(CType(cboYokukiTyukanShinkokuYohi.SelectedItem, GrapeCity.Win.Input.ListItemBase).Value))
             ' The override flag follows the combo box's own state, separate from the chosen value.
             .NYokukiChukanShinkokuYouhiKbn = Me.cboYokukiTyukanShinkokuYohi.IsOverWrite
 
@@ -350,7 +350,7 @@ Partial Public Class frmHtsC20
             End If
 
             ' 納税地電話番号
-            If DateValue("2025/04/01") <= UserContext.Komonsaki.FromJigyoNendo AndAlso ShinkokushoInputData.HtsChihoBasicInfoData.M_HtsChihoBasicInfo.Item(0).AddressOutputKbn = "0" Then
+            If DateValue("2025/04/01") <= UserContext.Komonsaki.FromJigyoNendo AndAlso 0 < ShinkokushoInputData.HtsChihoBasicInfoData.M_HtsChihoBasicInfo.Count AndAlso ShinkokushoInputData.HtsChihoBasicInfoData.M_HtsChihoBasicInfo.Item(0).AddressOutputKbn = "0" Then
 
             Else
                 ' The phone number is saved as three parts: area code, exchange and subscriber
