@@ -59,7 +59,7 @@ Partial Public Class frmHtsC20
             dataRow = ShinkokushoInputData.CmmKomonsakiKeiriTantoshaData.M_CmmKomonsakiKeiriTantosha.NewM_CmmKomonsakiKeiriTantoshaRow()
             dataRow.JimushoID = UserContext.JimushoID
             dataRow.NaibuID = UserContext.Komonsaki.NaibuID
-            dataRow.KeiriTantoshaID = ShinkokushoInputData.CmmKomonsakiKeiriTantoshaData.M_CmmKomonsakiKeiriTantosha.Item(0).KeiriTantoshaID
+            dataRow.KeiriTantoshaID = 0
         Else
             dataRow = ShinkokushoInputData.CmmKomonsakiKeiriTantoshaData.M_CmmKomonsakiKeiriTantosha.Item(0)
         End If
