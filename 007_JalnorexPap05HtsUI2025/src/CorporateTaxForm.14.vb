@@ -165,8 +165,10 @@ Partial Public Class frmHtsC20
 
             '都道府県名取得
             nowShikutyouson.KenName = HtsC20MeisaiData.M_HtsC20Meisai(nowShikutyouson.EditRow).TodofukenName
+            rtnFlg = True
         End If
 
+        Return rtnFlg
     End Function
 
     '----ADD 2012/07/10 Redmine#32259----S
