@@ -244,7 +244,7 @@ Partial Public Class frmHtsC20
 
                 ' The codes are backfilled before SetData so the filled values are the ones shown
                 ' on screen.
-                If ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.Count > 0 Then
+                If ShinkokushoInputData.HtsC20MeisaiData IsNot Nothing AndAlso ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.Count > 0 Then
                     With ShinkokushoInputData.HtsC20MeisaiData
                         Dim row As Integer
                         For row = 0 To .M_HtsC20Meisai.Count - 1
