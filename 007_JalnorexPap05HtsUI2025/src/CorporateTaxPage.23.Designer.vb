@@ -124,7 +124,7 @@ Partial Public Class frmHtsB05x02
         Me.JalnorexLine141.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.JalnorexLine141.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         Me.JalnorexLine141.LineWidth = 2
-        Me.JalnorexLine141.Location = New System.Drawing.Point(1, 1500)
+        Me.JalnorexLine141.Location = New System.Drawing.Point(1, 66)
         Me.JalnorexLine141.Name = "JalnorexLine141"
         Me.JalnorexLine141.Size = New System.Drawing.Size(822, 2)
         Me.JalnorexLine141.TabIndex = 926
