@@ -219,6 +219,7 @@ Partial Public Class frmHtsB05x02
         Me.txtEntaiKin2_6.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
         Me.txtEntaiKin2_6.TabIndex = 722
         Me.txtEntaiKin2_6.TabStop = False
+        Me.txtEntaiKin2_6.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
         Me.txtEntaiKin2_6.TextVAlign = GrapeCity.Win.Input.AlignVertical.Bottom
         Me.txtEntaiKin2_6.Value = Nothing
         '
