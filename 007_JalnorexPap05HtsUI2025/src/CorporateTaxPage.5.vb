@@ -75,6 +75,7 @@ Partial Public Class frmHtsB05x02
         Me.txtDofukenNendo1_2Kin6.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
         Me.txtDofukenNendo1_2Kin6.TabIndex = 330
         Me.txtDofukenNendo1_2Kin6.TabStop = False
+        Me.txtDofukenNendo1_2Kin6.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
         Me.txtDofukenNendo1_2Kin6.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
         Me.txtDofukenNendo1_2Kin6.Value = Nothing
         Me.txtDofukenNendo1_2Kin4.CalculateValue = 0D
