@@ -103,7 +103,9 @@ Partial Public Class frmHtsB05x02
 			End If
 			' The server calculation runs here, before leaving the page, so the next page reads
 			' recalculated values.
-			PageSave()
+			If PageSave() Then
+				Return True
+			End If
 			' The F8 label and enable state set in PageAfterSelect are kept only when the move
 			' came from F12. Otherwise they are cleared so they do not carry over to the next
 			' page.
@@ -118,6 +120,7 @@ Partial Public Class frmHtsB05x02
 			Return False
 		Catch ex As Exception
 			Framework.UI.UIUtil.ShowErrorMessage(ex.Message, ex, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand, False)
+			Return True
 		End Try
 
 	End Function
@@ -419,6 +422,7 @@ Partial Public Class frmHtsB05x02
 
 		Catch ex As Exception
 			Framework.UI.UIUtil.ShowErrorMessage(ex.Message, ex, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand, False)
+			Return True
 		End Try
 	End Function
 #End Region
