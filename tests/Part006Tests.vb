@@ -78,6 +78,43 @@ Public Class Part006Tests
         Assert.DoesNotContain(lines, Function(line) line.StartsWith("No05"))
     End Sub
 
+    ''' <summary>
+    ''' Schedule 14(2) as e-filing writes it (HtsB14x02DenEdit), for a client that gave a designated donation and saved no
+    ''' schedule 5(1): the form Corhte20 is written with the donation, and the capital lines 10 to 12, which schedule 5(1)'s
+    ''' capital amounts decide, stay blank.
+    ''' </summary>
+    <Fact>
+    Public Sub DonationScheduleIsFiledWithoutACapitalSchedule()
+        Dim user As UserContextData = Client()
+        Dim reportData As New DataSet()
+        reportData.Tables.Add(New Jalnorex.Pap05.Hts.Data2025.CmmKomonsakiInfoData().M_CmmKomonsakiInfo.Clone())
+        reportData.Tables.Add(New Jalnorex.Pap05.Hts.Data2025.HtsBasicInfoData().M_HtsBasicInfo.Clone())
+        reportData.Tables.Add(New Jalnorex.Pap05.Hts.Data2025.HtsB14x02Data().M_HtsB14x02.Clone())
+        reportData.Tables.Add(New Jalnorex.Pap05.Hts.Data2025.HtsB14x02MeisaiData().M_HtsB14x02Meisai.Clone())
+        reportData.Tables.Add(New Jalnorex.Pap05.Hts.Data2025.HtsB05x01Data().M_HtsB05x01.Clone())
+        Dim donation As DataRow = reportData.Tables("M_HtsB14x02Meisai").NewRow()
+        donation("JimushoID") = user.JimushoID
+        donation("NaibuID") = user.Komonsaki.NaibuID
+        donation("MeisaiID") = 1
+        donation("MeisaiKbn") = "0"
+        donation("ShiteiKifusakiOrJutakushaName") = "RedCross"
+        donation("KifuGaku") = 50000D
+        reportData.Tables("M_HtsB14x02Meisai").Rows.Add(donation)
+        Dim jobs As New OutputInfoCollection()
+        jobs.Add(user, "HtsB14x02DenEdit", 1, ReportSyurui.None, reportData, Nothing)
+
+        Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "output")
+        Dim before As New HashSet(Of String)(If(Directory.Exists(folder), Directory.GetFiles(folder), New String() {}))
+        Call New ReportController().ReportStart(user, jobs)
+
+        Dim written As String = Directory.GetFiles(folder, "*_0001_1_HtsB14x02DenEdit.pdf").Single(Function(file) Not before.Contains(file))
+        Dim lines As List(Of String) = PageLines(written)
+        Assert.StartsWith("Corhte20", lines(0))
+        Assert.Contains("WA-B140-020-S-KIFUSAKI(01) RedCross", lines)
+        Assert.Contains("WA-B140-020-41(01) 50,000", lines)
+        Assert.DoesNotContain(lines, Function(line) line.StartsWith("WA-B140-020-10"))
+    End Sub
+
     ''' <summary>An entry whose edit class no part holds stops the job with the engine's exception.</summary>
     <Fact>
     Public Sub UnknownEditClassIsReported()
