@@ -115,6 +115,49 @@ Public Class Part006Tests
         Assert.DoesNotContain(lines, Function(line) line.StartsWith("WA-B140-020-10"))
     End Sub
 
+    ''' <summary>
+    ''' Form 6-5-4 (HtsC06x05x04Edit) e-filed for an electricity supplier, whose saved figures hold only its form 3 (第三号様式)
+    ''' row: the form 3 page is written, with the interest totals of that row.
+    ''' </summary>
+    <Fact>
+    Public Sub ElectricitySuppliersForm3TotalsAreWritten()
+        Dim user As UserContextData = Client()
+        Dim basic As New Jalnorex.Pap05.Hts.Data2025.HtsBasicInfoData()
+        Dim basicRow = basic.M_HtsBasicInfo.NewM_HtsBasicInfoRow()
+        basicRow.JimushoID = user.JimushoID
+        basicRow.NaibuID = user.Komonsaki.NaibuID
+        basicRow.JigyoYoshikiKbn = "1"
+        basicRow.DenkiKyokyuGyoKbn = True
+        basic.M_HtsBasicInfo.AddM_HtsBasicInfoRow(basicRow)
+        Dim totals As New Jalnorex.Pap05.Hts.Data2025.HtsC06x05x04Data()
+        Dim totalRow = totals.M_HtsC06x05x04.NewM_HtsC06x05x04Row()
+        totalRow.JimushoID = user.JimushoID
+        totalRow.NaibuID = user.Komonsaki.NaibuID
+        totalRow.JigyoYoshikiKbn = "1"
+        totalRow("ShiharaiRishiTotal") = 500000D
+        totals.M_HtsC06x05x04.AddM_HtsC06x05x04Row(totalRow)
+        Dim reportData As New DataSet()
+        reportData.Tables.Add(basic.M_HtsBasicInfo.Copy())
+        reportData.Tables.Add(totals.M_HtsC06x05x04.Copy())
+        reportData.Tables.Add(New Jalnorex.Pap05.Hts.Data2025.CmmKomonsakiInfoData().M_CmmKomonsakiInfo.Clone())
+        reportData.Tables.Add(New Jalnorex.Pap05.Hts.Data2025.HtsC06x05x04ShiharaiMeisaiData().M_HtsC06x05x04ShiharaiMeisai.Clone())
+        reportData.Tables.Add(New Jalnorex.Pap05.Hts.Data2025.HtsC06x05x04UketoriMeisaiData().M_HtsC06x05x04UketoriMeisai.Clone())
+        reportData.Tables.Add(New Jalnorex.Pap05.Hts.Data2025.HtsC06Data().M_HtsC06.Clone())
+        reportData.Tables.Add(New Jalnorex.Pap05.Hts.Data2025.HtsJigyoshoInfoData().M_HtsJigyoshoInfo.Clone())
+        Dim jobs As New OutputInfoCollection()
+        jobs.Add(user, "HtsC06x05x04Edit", 1, ReportSyurui.Teishutsu, reportData, Nothing)
+
+        Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "output")
+        Dim before As New HashSet(Of String)(If(Directory.Exists(folder), Directory.GetFiles(folder), New String() {}))
+        Call New ReportController().ReportStart(user, OutputSyurui.UserOuputStorage, PrintSyurui.Etax, False, jobs, True, False)
+
+        Dim written As String = Directory.GetFiles(folder, "*_0001_1_HtsC06x05x04Edit.pdf").Single(Function(file) Not before.Contains(file))
+        Dim lines As List(Of String) = PageLines(written)
+        Assert.Equal("HTC65400_2_Dai3Go layers: A,B position: HtsC06x05x04Edit", lines(0))
+        Assert.Equal(1, lines.Where(Function(line) line.StartsWith("HTC65400_2")).Count())
+        Assert.Contains("WA-C060-054-S-RISI-KEI 500000", lines)
+    End Sub
+
     ''' <summary>An entry whose edit class no part holds stops the job with the engine's exception.</summary>
     <Fact>
     Public Sub UnknownEditClassIsReported()
