@@ -173,6 +173,24 @@ Public Class ReturnInputTests
     End Sub
 
     ''' <summary>
+    ''' Form 6 (frmHtsC06): a filing office name of 31 Shift_JIS bytes ("A" and fifteen full-width characters) typed into its box:
+    ''' closing the return input saves it cut to the 30 bytes the form holds, as whole characters ("A" and fourteen), with no
+    ''' half character at its end. The sample client's form 6 is put back afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub Form6FilingOfficeName_IsCutToWholeCharactersWhenSaved()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06Dac()
+        SheetLayoutTests.KeepingTables({dac}, Sub()
+            SheetLayoutTests.OnReturnInputPage("frmHtsC06", Sub(page)
+                                                                Member(page, "txtHeadZeiJimusho").Text = "A" & New String("東"c, 15)
+                                                            End Sub)
+            Dim names = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) If(IsDBNull(r("TeishutsuKenzeiName")), "", CStr(r("TeishutsuKenzeiName"))))
+            Assert.Contains("A" & New String("東"c, 14), names)
+        End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Schedule 1 (frmHtsB01): line 3 (法人税額の特別控除額), a worked-out figure, entered, F5 (上書切替) and 12345 typed into it as a
     ''' user types, then left: the page's data holds 12345. F5 again gives the line its worked-out figure back before the return
     ''' input closes, so the sample client's return is saved as it was.
