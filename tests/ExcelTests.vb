@@ -54,6 +54,41 @@ Public Class ExcelTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The export and import offer the forms of the signed-in office's map only: a map row another office keeps for the
+    ''' same form is not among them.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportAndImport_OfferOnlyTheOfficesOwnFormMap()
+        Dim userContext As New UserContextData() With {.JimushoID = "0001", .SubSystemID = "Hts", .SubSystemVersion = 2025}
+        userContext.User.UserID = "user01"
+        userContext.Komonsaki.NaibuID = 1
+        userContext.Komonsaki.KomonsakiID = "000001"
+        userContext.Komonsaki.FromJigyoNendo = #4/1/2025#
+        userContext.Komonsaki.ToJigyoNendo = #3/31/2026#
+        Execute("INSERT INTO M_HtsExcelHojinBeppyoMap2025 (JimushoID, BeppyoID, YoshikiVersion, FormatKbn, StartYmd, EndYmd, Hani, YoshikiID, BeppyoName, BeppyoRyakuName, RowFrom, ColumnTo, TokubetsuShoriKbn, LastUpdateUserID, LastUpdateTime) " &
+                "VALUES ('0002', 1500, '1.0', '法人税', '2024-04-01', NULL, '0', '別表十五', '別表十五 交際費等の明細', '交際費等', 3, 6, 0, 'user02', '2025-04-01')")
+        Try
+            Dim exportData As HtsExcelExportResultData = New HtsExcelIOBusinessLogicGW().GetExportSetteingOutputData(userContext)
+            Dim importData As HtsExcelImportResultData = New HtsExcelIOBusinessLogicGW().GetImportSettingCalcData(userContext)
+            For Each maps As HtsExcelHojinBeppyoMapData In {exportData.ExcelHojinBeppyoMapData, importData.ExcelHojinBeppyoMapData}
+                Assert.NotEmpty(maps.M_HtsExcelHojinBeppyoMap)
+                Assert.All(maps.M_HtsExcelHojinBeppyoMap, Sub(r) Assert.Equal("0001", r.JimushoID))
+                Assert.Single(maps.M_HtsExcelHojinBeppyoMap.Where(Function(r) r.BeppyoID = 1500))
+            Next
+        Finally
+            Execute("DELETE FROM M_HtsExcelHojinBeppyoMap2025 WHERE JimushoID = '0002'")
+        End Try
+    End Sub
+
+    Private Shared Sub Execute(ByVal sql As String)
+        Using connection As SqlClient.SqlConnection = Jalnorex.Pap05.Framework.DataAccess.Connection.Create("Pap05DB"),
+              command As New SqlClient.SqlCommand(sql, connection)
+            connection.Open()
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
     ''' <summary>A schedule's detail rows as the mapped fields' values (amounts without trailing zeros).</summary>
     Private Shared Function Mapped(ByVal rows As IEnumerable(Of DataRow), ByVal fields As String()) As String()
         Return rows.Select(Function(r) String.Join("|", fields.Select(Function(f) If(TypeOf r(f) Is Decimal, CDec(r(f)).ToString("0.####"), Convert.ToString(r(f)))))).ToArray()
