@@ -35,16 +35,10 @@ Partial Public Class frmHtsC06
         Dim strZeimushoName As String = txtHeadZeiJimusho.Text
         ' The filing office name is capped at 30 Shift_JIS bytes. Full-width characters take 2
         ' bytes each, so a 20-character name of 40 bytes keeps its first 15 characters.
-        Dim enc As Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
-        Dim abusString As Byte() = enc.GetBytes(strZeimushoName)
         ' The raw Text is cut when it is over the limit. Otherwise the value goes through
         ' GetNValue like the other fields.
         If 30 < Encoding.GetEncoding("Shift_JIS").GetByteCount(strZeimushoName) Then
-            Dim strCutName As String = strZeimushoName
-            Do While 30 < enc.GetByteCount(strCutName)
-                strCutName = strCutName.Substring(0, strCutName.Length - 1)
-            Loop
-            mHtsC06Row.NTeishutsuKenzeiName = strCutName
+            mHtsC06Row.NTeishutsuKenzeiName = Jalnorex.Pap05.Framework.Library.Strings.MidB(strZeimushoName, 1, 30)
         Else
             mHtsC06Row.NTeishutsuKenzeiName = HtsCommon.GetNValue(txtHeadZeiJimusho)
         End If

@@ -38,8 +38,6 @@ Partial Public Class frmHtsC06Sono2
             '1バイト目の文字コードで30文字を指定するコード
             Dim sjisStr As String = txtHeadZeiJimusho.Text
             'Shift_JISに変換した時に、1バイトだった時は文字数にしか反応しない
-            Dim eShiftJIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
-            Dim bytes As Byte() = eShiftJIS.GetBytes(sjisStr)
 
             ' The limit of 30 is counted in Shift_JIS bytes, not characters. A full-width
             ' character takes two bytes, so 15 kanji already fill it. For example, 16 kanji make
@@ -48,10 +46,7 @@ Partial Public Class frmHtsC06Sono2
             If 30 < System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(sjisStr) Then
                 ' This path stores the cut string directly rather than passing it through
                 ' GetNValue, unlike the branch for 30 bytes or fewer.
-                Do While 30 < eShiftJIS.GetByteCount(sjisStr)
-                    sjisStr = sjisStr.Substring(0, sjisStr.Length - 1)
-                Loop
-                .NTeishutsuKenzeiName = sjisStr
+                .NTeishutsuKenzeiName = Jalnorex.Pap05.Framework.Library.Strings.MidB(sjisStr, 1, 30)
             Else
                 .NTeishutsuKenzeiName = GetNValue(txtHeadZeiJimusho)
             End If

@@ -32,17 +32,12 @@ Partial Public Class frmHtsC06Sono2_Old
             Dim zeiJimushoText As String = Me.txtHeadZeiJimusho.Text
             ' The tax office name is limited to 30 Shift_JIS bytes. A full-width character takes 2
             ' bytes, so 16 full-width characters (32 bytes) are cut to the first 15.
-            Dim shiftJis As Encoding = Encoding.GetEncoding("Shift_JIS")
-            Dim byteArray() As Byte = shiftJis.GetBytes(zeiJimushoText)
             Dim byteCount As Integer = Encoding.GetEncoding("Shift_JIS").GetByteCount(zeiJimushoText)
 
             ' The cut value keeps the whole characters that fit in 30 bytes and does not pass
             ' through GetNValue. A name within the limit is read from the control as usual.
             If byteCount > 30 Then
-                Do While 30 < shiftJis.GetByteCount(zeiJimushoText)
-                    zeiJimushoText = zeiJimushoText.Substring(0, zeiJimushoText.Length - 1)
-                Loop
-                .NTeishutsuKenzeiName = zeiJimushoText
+                .NTeishutsuKenzeiName = Jalnorex.Pap05.Framework.Library.Strings.MidB(zeiJimushoText, 1, 30)
             Else
                 .NTeishutsuKenzeiName = HtsCommon.GetNValue(Me.txtHeadZeiJimusho)
             End If

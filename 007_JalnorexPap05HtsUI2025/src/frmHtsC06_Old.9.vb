@@ -32,12 +32,9 @@ Partial Public Class frmHtsC06_Old
         '----------------------------------------------
         '入力データをDataSetに格納
         '----------------------------------------------
-        Dim encd As System.Text.Encoding
         Dim strJigyoKbn As String
         Dim strNendoKbn As String
         Dim strWork As String
-        Dim strName As String
-        Dim byteJimusho As Byte()
         ' ヘッダにバインドされている表示用データを取得
         With ShinkokushoInputData.HtsC06Data.M_HtsC06(nowToDoFuKen.editRow)
             ' A selection is required here. SelectedItem is Nothing when no item is chosen,
@@ -53,18 +50,12 @@ Partial Public Class frmHtsC06_Old
             strWork = Me.txtHeadZeiJimusho.Text
             ' Shift_JIS is used so the limit counts bytes, where a full-width character takes
             ' two. Counting characters would let full-width names exceed the field.
-            encd = System.Text.Encoding.GetEncoding("Shift_JIS")
-            byteJimusho = encd.GetBytes(strWork)
             ' A tax office name longer than 30 Shift_JIS bytes is cut to the whole characters
             ' that fit in 30 bytes.
             ' For example, 20 full-width characters take 40 bytes, so 15 characters are kept.
             ' The cut value is stored as-is, without going through GetNValue.
             If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(strWork) > 30 Then
-                strName = strWork
-                Do While 30 < encd.GetByteCount(strName)
-                    strName = strName.Substring(0, strName.Length - 1)
-                Loop
-                .NTeishutsuKenzeiName = strName
+                .NTeishutsuKenzeiName = Jalnorex.Pap05.Framework.Library.Strings.MidB(strWork, 1, 30)
             Else
                 .NTeishutsuKenzeiName = HtsCommon.GetNValue(Me.txtHeadZeiJimusho)
             End If
