@@ -149,16 +149,6 @@ Public Class HtsB16x06CalcLogic
                 dtKinto.Rows(i)("SashihikiYokukiKurikoshiGaku") = 0
             End If
 
-            '期末帳簿価額=支出額−前期以前償却益金算入額（・別表十六記載分）−前期以前償却損金経理額−当期償却損金経理額
-            If dtIchiji.Rows.Count > i Then
-                ' Example: 500 spent minus 100, 200 and 150 already taken gives 50. A result below
-                ' 0 becomes 0.
-                dtIchiji.Rows(i)("KimatsuChoboGaku") = NDec(dtIchiji.Rows(i)("ShishutsuGaku")) - NDec(dtIchiji.Rows(i)("ZenkiShokyakuGakuSoto")) - NDec(dtIchiji.Rows(i)("ZenkiShokyakuGaku")) - NDec(dtIchiji.Rows(i)("TokiShokyakuGaku"))
-                If NDec(dtIchiji.Rows(i)("KimatsuChoboGaku")) < 0 Then
-                    dtIchiji.Rows(i)("KimatsuChoboGaku") = 0
-                End If
-            End If
-
             '均等償却明細の行計集計
             dShishutsu = dShishutsu + NDec(dtKinto.Rows(i)("ShishutsuGaku"))                                        '支出額
             dTokiShokyakuLimit = dTokiShokyakuLimit + NDec(dtKinto.Rows(i)("TokiShokyakuLimit"))                  '当期償却限度額
@@ -181,23 +171,19 @@ Public Class HtsB16x06CalcLogic
             dYokukiKurikoshiFusokuGakuZenki = dYokukiKurikoshiFusokuGakuZenki + NDec(dtKinto.Rows(i)("YokukiKurikoshiFusokuGakuZenki"))    '★(59の②)のうち前期以前から繰り越された分
             dYokukiKurikoshiFusokuGakuToki = dYokukiKurikoshiFusokuGakuToki + NDec(dtKinto.Rows(i)("YokukiKurikoshiFusokuGakuToki"))    '★(59の②)のうち当期発生分
             dGappeiShokyakuFusokuGaku = dGappeiShokyakuFusokuGaku + NDec(dtKinto.Rows(i)("GappeiShokyakuFusokuGaku"))    '合併等事業年度の償却不足額
-
-            '一時償却明細の行計集計
-            If dtIchiji.Rows.Count > i Then
-                IchijiShishutsuTotal = IchijiShishutsuTotal + NDec(dtIchiji.Rows(i)("ShishutsuGaku"))   '支出
-                IchijiZenkiShokyakuTotalSoto = IchijiZenkiShokyakuTotalSoto + NDec(dtIchiji.Rows(i)("ZenkiShokyakuGakuSoto"))   '(6)前期繰越益金算入の償却超過額
-                IchijiZenkiShokyakuTotal = IchijiZenkiShokyakuTotal + NDec(dtIchiji.Rows(i)("ZenkiShokyakuGaku"))     '(7)前期以前からの繰越額
-                IchijiTokiShokyakuTotal = IchijiTokiShokyakuTotal + NDec(dtIchiji.Rows(i)("TokiShokyakuGaku"))        '当期損金経理額
-                IchijiKimatsuChoboTotal = IchijiKimatsuChoboTotal + NDec(dtIchiji.Rows(i)("KimatsuChoboGaku"))       '期末帳簿価額
-            End If
         Next
 
-        '均等償却明細より多い一時償却明細の行
-        For i = dtKinto.Rows.Count To dtIchiji.Rows.Count - 1
+        ' Every lump-sum row, however many equal-amortization rows there are.
+        For i = 0 To dtIchiji.Rows.Count - 1
+            '期末帳簿価額=支出額−前期以前償却益金算入額（・別表十六記載分）−前期以前償却損金経理額−当期償却損金経理額
+            ' Example: 500 spent minus 100, 200 and 150 already taken gives 50. A result below
+            ' 0 becomes 0.
             dtIchiji.Rows(i)("KimatsuChoboGaku") = NDec(dtIchiji.Rows(i)("ShishutsuGaku")) - NDec(dtIchiji.Rows(i)("ZenkiShokyakuGakuSoto")) - NDec(dtIchiji.Rows(i)("ZenkiShokyakuGaku")) - NDec(dtIchiji.Rows(i)("TokiShokyakuGaku"))
             If NDec(dtIchiji.Rows(i)("KimatsuChoboGaku")) < 0 Then
                 dtIchiji.Rows(i)("KimatsuChoboGaku") = 0
             End If
+
+            '一時償却明細の行計集計
             IchijiShishutsuTotal = IchijiShishutsuTotal + NDec(dtIchiji.Rows(i)("ShishutsuGaku"))   '支出
             IchijiZenkiShokyakuTotalSoto = IchijiZenkiShokyakuTotalSoto + NDec(dtIchiji.Rows(i)("ZenkiShokyakuGakuSoto"))   '(6)前期繰越益金算入の償却超過額
             IchijiZenkiShokyakuTotal = IchijiZenkiShokyakuTotal + NDec(dtIchiji.Rows(i)("ZenkiShokyakuGaku"))     '(7)前期以前からの繰越額
