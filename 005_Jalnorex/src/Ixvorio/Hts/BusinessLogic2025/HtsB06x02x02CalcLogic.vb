@@ -17,16 +17,17 @@ Namespace Pap05.Hts.BusinessLogic2025
 
         Public Function Calc(ByVal UserContext As Framework.Data.UserContextData, ByVal ds As System.Data.DataSet) As System.Data.DataSet
             Dim row As System.Data.DataRow = ds.Tables("M_HtsB06x02x02").Rows(0)
+            Dim b06x04Amount As Func(Of String, Decimal) = Function(column) If(ds.Tables("M_HtsB06x04").Rows.Count > 0, NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)(column)), 0D)
 
             ' When the flag is set, the entered amount is kept. Otherwise it is taken from row 0
             ' of M_HtsB06x04, or is 0 when that table has no row.
             If Not NullReplace.NBool(row("NofuKojoForeignHojinZeiKbn")) Then
                 '納付 1年目 所得計算上等の控除金額
-                row("NofuKojoForeignHojinZei") = If(ds.Tables("M_HtsB06x04").Rows.Count > 0, NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("NofuKojoForeignHojinZeigaku")), 0D)
+                row("NofuKojoForeignHojinZei") = b06x04Amount("NofuKojoForeignHojinZeigaku")
             End If
 
             If Not NullReplace.NBool(row("MinashiKojoForeignHojinZeiKbn")) Then
-                row("MinashiKojoForeignHojinZei") = If(ds.Tables("M_HtsB06x04").Rows.Count > 0, NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("MinashiKojoForeignHojinZeigaku")), 0D)
+                row("MinashiKojoForeignHojinZei") = b06x04Amount("MinashiKojoForeignHojinZeigaku")
             End If
 
             ' TokiNofu1 leaves out SpecialKojoForeignHojinZei, but TokiNofu2 includes it through
@@ -36,13 +37,8 @@ Namespace Pap05.Hts.BusinessLogic2025
             row("MinashiKojoForeignHojinZeiTotal") = NullReplace.NDec(row("MinashiKojoForeignHojinZei")) + NullReplace.NDec(row("MinashiRishiKojoForeignHojinZei"))
             row("TokiNofu2") = NullReplace.NDec(row("NofuKojoForeignHojinZeiTotal")) + NullReplace.NDec(row("MinashiKojoForeignHojinZeiTotal"))
 
-            If ds.Tables("M_HtsB06x04").Rows.Count > 0 Then
-                row("TokiGengakuNofuGengaku") = NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("GengakuNofuKojoForeignHojinZeigaku"))
-                row("TokiGengakuMinashiGengaku") = NullReplace.NDec(ds.Tables("M_HtsB06x04").Rows(0)("GengakuMinashiKojoForeignHojinZeigaku"))
-            Else
-                row("TokiGengakuNofuGengaku") = 0D
-                row("TokiGengakuMinashiGengaku") = 0D
-            End If
+            row("TokiGengakuNofuGengaku") = b06x04Amount("GengakuNofuKojoForeignHojinZeigaku")
+            row("TokiGengakuMinashiGengaku") = b06x04Amount("GengakuMinashiKojoForeignHojinZeigaku")
             row("TokiGengakuTotal") = NullReplace.NDec(row("TokiGengakuNofuGengaku")) + NullReplace.NDec(row("TokiGengakuMinashiGengaku")) + NullReplace.NDec(row("TokiGengakuSpecialGengaku"))
             ' Reductions from the four prior periods, added below to the current period's
             ' reductions.
