@@ -34,6 +34,14 @@ Public Class Part006Tests
         End Using
     End Function
 
+    ''' <summary>The lines of the file that start writes for the edit class, the one file of it that was not in the output folder before.</summary>
+    Private Shared Function WrittenLines(ByVal editClass As String, ByVal start As Action) As List(Of String)
+        Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "output")
+        Dim before As New HashSet(Of String)(If(Directory.Exists(folder), Directory.GetFiles(folder), New String() {}))
+        start()
+        Return PageLines(Directory.GetFiles(folder, "*_0001_1_" & editClass & ".pdf").Single(Function(file) Not before.Contains(file)))
+    End Function
+
     ''' <summary>
     ''' A page of the word-processor schedule WB13(1), saved for the client and read back, is printed as its
     ''' page previews it (one entry of HtsWB13x01Edit): the form WORHTD10 is written with the client's figures
@@ -64,12 +72,7 @@ Public Class Part006Tests
         Dim jobs As New OutputInfoCollection()
         jobs.Add(user, "HtsWB13x01Edit", 1, ReportSyurui.PageReport, reportData, Nothing)
 
-        Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "output")
-        Dim before As New HashSet(Of String)(If(Directory.Exists(folder), Directory.GetFiles(folder), New String() {}))
-        Call New ReportController().ReportStart(user, OutputSyurui.UserOuputStorage, PrintSyurui.PreView, False, jobs, False, False)
-
-        Dim written As String = Directory.GetFiles(folder, "*_0001_1_HtsWB13x01Edit.pdf").Single(Function(file) Not before.Contains(file))
-        Dim lines As List(Of String) = PageLines(written)
+        Dim lines As List(Of String) = WrittenLines("HtsWB13x01Edit", Sub() Call New ReportController().ReportStart(user, OutputSyurui.UserOuputStorage, PrintSyurui.PreView, False, jobs, False, False))
         Assert.Equal("WORHTD10 layers: A,B position: HtsWB13x01Edit", lines(0))
         Assert.Contains("KomonsakiName Sample Trading", lines)
         Assert.Contains("No01 ABC-1", lines)
@@ -103,12 +106,7 @@ Public Class Part006Tests
         Dim jobs As New OutputInfoCollection()
         jobs.Add(user, "HtsB14x02DenEdit", 1, ReportSyurui.None, reportData, Nothing)
 
-        Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "output")
-        Dim before As New HashSet(Of String)(If(Directory.Exists(folder), Directory.GetFiles(folder), New String() {}))
-        Call New ReportController().ReportStart(user, jobs)
-
-        Dim written As String = Directory.GetFiles(folder, "*_0001_1_HtsB14x02DenEdit.pdf").Single(Function(file) Not before.Contains(file))
-        Dim lines As List(Of String) = PageLines(written)
+        Dim lines As List(Of String) = WrittenLines("HtsB14x02DenEdit", Sub() Call New ReportController().ReportStart(user, jobs))
         Assert.StartsWith("Corhte20", lines(0))
         Assert.Contains("WA-B140-020-S-KIFUSAKI(01) RedCross", lines)
         Assert.Contains("WA-B140-020-41(01) 50,000", lines)
@@ -147,12 +145,7 @@ Public Class Part006Tests
         Dim jobs As New OutputInfoCollection()
         jobs.Add(user, "HtsC06x05x04Edit", 1, ReportSyurui.Teishutsu, reportData, Nothing)
 
-        Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "output")
-        Dim before As New HashSet(Of String)(If(Directory.Exists(folder), Directory.GetFiles(folder), New String() {}))
-        Call New ReportController().ReportStart(user, OutputSyurui.UserOuputStorage, PrintSyurui.Etax, False, jobs, True, False)
-
-        Dim written As String = Directory.GetFiles(folder, "*_0001_1_HtsC06x05x04Edit.pdf").Single(Function(file) Not before.Contains(file))
-        Dim lines As List(Of String) = PageLines(written)
+        Dim lines As List(Of String) = WrittenLines("HtsC06x05x04Edit", Sub() Call New ReportController().ReportStart(user, OutputSyurui.UserOuputStorage, PrintSyurui.Etax, False, jobs, True, False))
         Assert.Equal("HTC65400_2_Dai3Go layers: A,B position: HtsC06x05x04Edit", lines(0))
         Assert.Equal(1, lines.Where(Function(line) line.StartsWith("HTC65400_2")).Count())
         Assert.Contains("WA-C060-054-S-RISI-KEI 500000", lines)
