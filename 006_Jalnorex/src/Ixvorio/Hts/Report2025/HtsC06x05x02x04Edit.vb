@@ -348,7 +348,10 @@ Namespace Pap05.Hts.Report2025
             meisaiZenki.Merge(ds.Tables("M_HtsC06x05x02x04ZenkiMeisai"))
 
             If zenki.M_HtsC06x05x02x04.Count = 0 Then
-                zenki.M_HtsC06x05x02x04.AddM_HtsC06x05x02x04Row(zenki.M_HtsC06x05x02x04.NewM_HtsC06x05x02x04Row)
+                Dim emptyRow As HtsC06x05x02x04Data.M_HtsC06x05x02x04Row = zenki.M_HtsC06x05x02x04.NewM_HtsC06x05x02x04Row
+                emptyRow.JimushoID = UserContext.JimushoID
+                emptyRow.NaibuID = UserContext.Komonsaki.NaibuID
+                zenki.M_HtsC06x05x02x04.AddM_HtsC06x05x02x04Row(emptyRow)
             End If
 
             Return IsOutGakuLengthOther(Max, _

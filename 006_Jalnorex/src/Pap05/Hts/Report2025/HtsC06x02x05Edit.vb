@@ -312,14 +312,11 @@ Namespace Pap05.Hts.Report2025
             c06x02x05Meisai.Merge(ds.Tables("M_HtsC06x02x05Meisai"))
 
             Try
-                ' A header without a row or with a null amount is skipped so the detail rows are
-                ' still checked.
-                Try
-                    If IsOutGakuLength(limitMaxVal, limitMinVal, c06x02x05) Then
-                        Return True
-                    End If
-                Catch headerEx As Exception
-                End Try
+                ' A header without a row is skipped (a null amount reads as 0), so the detail rows
+                ' are still checked.
+                If c06x02x05.M_HtsC06x02x05.Count > 0 AndAlso IsOutGakuLength(limitMaxVal, limitMinVal, c06x02x05) Then
+                    Return True
+                End If
                 If IsOutGakuLength(limitMaxVal, limitMinVal, c06x02x05Meisai) Then
                     Return True
                 End If
