@@ -62,6 +62,7 @@ Namespace Pap05.Hts.Report2025
                 Dim c06x05x02Row As HtsC06x05x02Data.M_HtsC06x05x02Row = c06x05x02.M_HtsC06x05x02.NewM_HtsC06x05x02Row
                 c06x05x02Row.JimushoID = UserContext.JimushoID
                 c06x05x02Row.NaibuID = UserContext.Komonsaki.NaibuID
+                c06x05x02Row.JigyoYoshikiKbn = c06x05x02.M_HtsC06x05x02.Count.ToString()
                 c06x05x02.M_HtsC06x05x02.AddM_HtsC06x05x02Row(c06x05x02Row)
             Loop
 

@@ -63,6 +63,7 @@ Namespace Pap05.Hts.Report2025
 
                 newRow.JimushoID = UserContext.JimushoID
                 newRow.NaibuID = UserContext.Komonsaki.NaibuID
+                newRow.JigyoYoshikiKbn = c06x05x02x02.M_HtsC06x05x02x02.Count.ToString()
 
                 c06x05x02x02.M_HtsC06x05x02x02.AddM_HtsC06x05x02x02Row(newRow)
             Loop

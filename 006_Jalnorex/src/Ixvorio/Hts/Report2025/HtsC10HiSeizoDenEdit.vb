@@ -658,6 +658,7 @@ Public Class HtsC10HiSeizoDenEdit
                 Dim newRow As HtsC10Data.M_HtsC10Row = c10.M_HtsC10.NewM_HtsC10Row
                 newRow.JimushoID = UserContext.JimushoID
                 newRow.NaibuID = UserContext.Komonsaki.NaibuID
+                newRow.JigyoYoshikiKbn = c10.M_HtsC10.Count.ToString()
                 c10.M_HtsC10.AddM_HtsC10Row(newRow)
             Loop
         End If

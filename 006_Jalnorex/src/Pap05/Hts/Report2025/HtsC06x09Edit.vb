@@ -68,6 +68,7 @@ Namespace Pap05.Hts.Report2025
         c06x09_row = c06x09.M_HtsC06x09.NewM_HtsC06x09Row
         c06x09_row.JimushoID = UserContext.JimushoID
         c06x09_row.NaibuID = UserContext.Komonsaki.NaibuID
+        c06x09_row.JigyoYoshikiKbn = c06x09.M_HtsC06x09.Count.ToString()
         c06x09.M_HtsC06x09.AddM_HtsC06x09Row(c06x09_row)
       Loop
 
