@@ -133,15 +133,14 @@ Partial Public Class frmHtsB01
             Me.txtRangaiUnderUp_5.DBValue = Me.txtRangaiUnderUp_5.Text _
                 & Space(6 - sjis.GetByteCount(Me.txtRangaiUnderUp_5.Text))
 
-            ' Joins the displayed Text values, not the padded DBValue strings, so the stored
-            ' string has no fixed field positions. For example, "AB" and "C" give "ABC". The
-            ' padding above affects only each control's DBValue.
+            ' Joins the padded DBValue strings, so the stored string keeps its fixed field
+            ' positions.
             .RangaiUnderUp = _
-                Me.txtRangaiUnderUp_1.Text _
-                & Me.txtRangaiUnderUp_2.Text _
-                & Me.txtRangaiUnderUp_3.Text _
-                & Me.txtRangaiUnderUp_4.Text _
-                & Me.txtRangaiUnderUp_5.Text
+                CStr(Me.txtRangaiUnderUp_1.DBValue) _
+                & CStr(Me.txtRangaiUnderUp_2.DBValue) _
+                & CStr(Me.txtRangaiUnderUp_3.DBValue) _
+                & CStr(Me.txtRangaiUnderUp_4.DBValue) _
+                & CStr(Me.txtRangaiUnderUp_5.DBValue)
 
 
             ' Uses the same widths as the upper row (13, 10, 4, 4, 6). Change both rows together,
@@ -157,13 +156,13 @@ Partial Public Class frmHtsB01
             Me.txtRangaiUnderDown_5.DBValue = Me.txtRangaiUnderDown_5.Text _
                 & Space(6 - sjis.GetByteCount(Me.txtRangaiUnderDown_5.Text))
 
-            ' Like the upper row, this joins the unpadded Text values of the five fields.
+            ' Like the upper row, this joins the padded DBValue strings of the five fields.
             .RangaiUnderDown = _
-                Me.txtRangaiUnderDown_1.Text _
-                & Me.txtRangaiUnderDown_2.Text _
-                & Me.txtRangaiUnderDown_3.Text _
-                & Me.txtRangaiUnderDown_4.Text _
-                & Me.txtRangaiUnderDown_5.Text
+                CStr(Me.txtRangaiUnderDown_1.DBValue) _
+                & CStr(Me.txtRangaiUnderDown_2.DBValue) _
+                & CStr(Me.txtRangaiUnderDown_3.DBValue) _
+                & CStr(Me.txtRangaiUnderDown_4.DBValue) _
+                & CStr(Me.txtRangaiUnderDown_5.DBValue)
 
 
             .HtsJimushoNameKbn = Me.txtJimushoName.IsOverWrite
