@@ -279,12 +279,14 @@ Partial Public Class frmHtsB03x01
         ' while controls are filled.
         Me.IsSettingData = True
 
-        'データバインディング
-        Call Me.SetDataB03x01(isPageSelect)
+        Try
+            'データバインディング
+            Call Me.SetDataB03x01(isPageSelect)
 
-        Call Me.SetDataBasic()
-
-        Me.IsSettingData = False
+            Call Me.SetDataBasic()
+        Finally
+            Me.IsSettingData = False
+        End Try
 
     End Sub
 
