@@ -85,6 +85,7 @@ Partial Public Class frmHtsB16x02
                 Me.SheetRedrawChange(True)
             End If
         Catch ex As Exception
+            Me.SheetRedrawChange(True)
             Dim message As String = ex.Message
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(message, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         Finally
@@ -435,9 +436,12 @@ Partial Public Class frmHtsB16x02
         ' IsSettingData is True during the load, which makes the change and scroll handlers skip
         ' their work.
         Me.IsSettingData = True
-        Me.SetDataB16x02()
-        Me.SetDataB16x02Meisai(isPageSelect)
-        Me.IsSettingData = False
+        Try
+            Me.SetDataB16x02()
+            Me.SetDataB16x02Meisai(isPageSelect)
+        Finally
+            Me.IsSettingData = False
+        End Try
     End Sub
 
 End Class
