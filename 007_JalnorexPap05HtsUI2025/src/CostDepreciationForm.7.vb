@@ -241,10 +241,10 @@ Partial Public Class frmHtsB16x02
                 With B16x02MeisaiData.M_HtsB16x02Meisai(rowIndex)
                     If IsBlankMeisai(B16x02MeisaiData.M_HtsB16x02Meisai(rowIndex), False) Then
                         B16x02MeisaiData.M_HtsB16x02Meisai.RemoveM_HtsB16x02MeisaiRow(B16x02MeisaiData.M_HtsB16x02Meisai(rowIndex))
-                        ' Count is read after the removal, so it is already one smaller here.
-                        If Not isDeletedBlankMeisai AndAlso rowIndex <> B16x02MeisaiData.M_HtsB16x02Meisai.Count - 1 Then
-                            isDeletedBlankMeisai = True
-                        End If
+                        ' Any removal, in the middle or at the end, has the rows renumbered below:
+                        ' a middle one leaves a gap, and the rows the page pads the list with take
+                        ' IDs from MaxMeisaiID + 1, so the first of them may start above 0.
+                        isDeletedBlankMeisai = True
                     End If
                 End With
             Next
