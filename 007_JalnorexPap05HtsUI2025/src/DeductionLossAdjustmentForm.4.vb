@@ -263,6 +263,7 @@ Partial Public Class frmHtsB07x03
                     ' [(5) 差し引き控除未済欠損金額の計]にフォーカスを移動
                     txtSaiseiShotokuSashihikiTotal.Focus()
                 End If
+                Return True
             Else
                 ' Any other key on the button gets the normal dialog-key processing.
                 Return MyBase.ProcessDialogKey(keyData)
