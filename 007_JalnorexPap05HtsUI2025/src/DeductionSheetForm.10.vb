@@ -297,8 +297,8 @@ Partial Public Class frmHtsB04
             ' characters count 8 bytes and are cut to the first 6 bytes, leaving 3 characters. The
             ' cell text is replaced as well, so the grid shows the value that is saved.
             If Encoding.GetEncoding("Shift_JIS").GetByteCount(tmpStr) > 6 Then
-                shtKasan(5, i).Text = sjisEnc.GetString(sjisBytes, 0, 6)
-                tmpRow.NKasanMeisaiShagaiKbn = sjisEnc.GetString(sjisBytes, 0, 6)
+                shtKasan(5, i).Text = CutSjisText(tmpStr, 6)
+                tmpRow.NKasanMeisaiShagaiKbn = CutSjisText(tmpStr, 6)
             Else
                 tmpRow.NKasanMeisaiShagaiKbn = shtKasan(5, i).Text
             End If
@@ -378,8 +378,8 @@ Partial Public Class frmHtsB04
             ' Same 6-byte Shift_JIS limit as the addition sheet. A text over 6 bytes is cut in
             ' both the grid cell and the data row so that they match.
             If Encoding.GetEncoding("Shift_JIS").GetByteCount(tmpStr) > 6 Then
-                shtGensan(5, i).Text = sjisEnc.GetString(sjisBytes, 0, 6)
-                tmpRow.NGenzanMeisaiShagaiKbn = sjisEnc.GetString(sjisBytes, 0, 6)
+                shtGensan(5, i).Text = CutSjisText(tmpStr, 6)
+                tmpRow.NGenzanMeisaiShagaiKbn = CutSjisText(tmpStr, 6)
             Else
                 tmpRow.NGenzanMeisaiShagaiKbn = shtGensan(5, i).Text
             End If
@@ -410,6 +410,18 @@ Partial Public Class frmHtsB04
 
         Return False
 
+    End Function
+
+    ''' <summary>
+    ''' Shift_JISのバイト数以内で文字単位に切り詰める
+    ''' </summary>
+    Private Function CutSjisText(src As String, maxBytes As Integer) As String
+        Dim enc As Encoding = Encoding.GetEncoding("Shift_JIS")
+        Dim cnt As Integer = src.Length
+        Do While cnt > 0 AndAlso enc.GetByteCount(src.Substring(0, cnt)) > maxBytes
+            cnt -= 1
+        Loop
+        Return src.Substring(0, cnt)
     End Function
 
 #End Region
