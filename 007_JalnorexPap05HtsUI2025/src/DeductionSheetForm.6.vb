@@ -173,9 +173,9 @@ Partial Public Class frmHtsB04
         Next intLoop1
         '消去された行の番号を敬意得るため上段から再採番
         For i = 0 To Me.ShinkokushoInputData.HtsB04KasanMeisaiData.M_HtsB04KasanMeisai.Count - 1
-            ' IDs become i - 1, so three remaining rows get -1, 0 and 1. An empty table leaves
-            ' both loops idle.
-            Me.ShinkokushoInputData.HtsB04KasanMeisaiData.M_HtsB04KasanMeisai(i).KasanMeisaiID = i - 1
+            ' IDs become i, so three remaining rows get 0, 1 and 2, as GetData numbers them. An
+            ' empty table leaves both loops idle.
+            Me.ShinkokushoInputData.HtsB04KasanMeisaiData.M_HtsB04KasanMeisai(i).KasanMeisaiID = i
         Next i
         '下段から消去し、整合性が取れなくなるのを防ぐ
         For intLoop2 = Me.ShinkokushoInputData.HtsB04GenzanMeisaiData.M_HtsB04GenzanMeisai.Count - 1 To 0 Step -1
@@ -187,8 +187,8 @@ Partial Public Class frmHtsB04
         Next intLoop2
         '消去された行の番号を敬意得るため上段から再採番
         For j = 0 To Me.ShinkokushoInputData.HtsB04GenzanMeisaiData.M_HtsB04GenzanMeisai.Count - 1
-            ' Same numbering as the addition grid: four remaining rows get -1, 0, 1, 2.
-            Me.ShinkokushoInputData.HtsB04GenzanMeisaiData.M_HtsB04GenzanMeisai(j).GenzanMeisaiID = j - 1
+            ' Same numbering as the addition grid: four remaining rows get 0, 1, 2, 3.
+            Me.ShinkokushoInputData.HtsB04GenzanMeisaiData.M_HtsB04GenzanMeisai(j).GenzanMeisaiID = j
         Next j
         'FISCAL_SERVICE_CLASS 2015/06/02 複数税目対応 End
     End Function
