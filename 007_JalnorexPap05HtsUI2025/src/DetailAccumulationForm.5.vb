@@ -680,11 +680,11 @@ Partial Public Class frmHtsB05x01
                 lblMinoHojinzei5.Visible = True
             End If
 
-            ' AndAlso binds tighter than OrElse, so this reads as (ShinkokushoInputData and
-            ' HtsB05x01Data both present) OrElse (HtsB05x01MeisaiData present). A page with
+            ' This reads as ShinkokushoInputData present AndAlso (HtsB05x01Data present
+            ' OrElse HtsB05x01MeisaiData present). A page with
             ' only detail data still gets the full calculation and display.
-            If Not ShinkokushoInputData Is Nothing AndAlso Not ShinkokushoInputData.HtsB05x01Data Is Nothing OrElse _
-            ShinkokushoInputData.HtsB05x01MeisaiData IsNot Nothing Then
+            If Not ShinkokushoInputData Is Nothing AndAlso (Not ShinkokushoInputData.HtsB05x01Data Is Nothing OrElse _
+            ShinkokushoInputData.HtsB05x01MeisaiData IsNot Nothing) Then
 
                 ' The full calculation runs before SetData, so the page opens with figures
                 ' derived from the current data rather than the stored ones.
