@@ -130,7 +130,7 @@ Partial Class frmHtsB05x01
         Me.txtMinoHojinzei1.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.txtMinoHojinzei1.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.txtMinoHojinzei1.DisabledForeColor = System.Drawing.Color.Black
-        Me.txtMinoHojinzei1.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("###,###,###,##0", "", "", "", "", "", "")
+        Me.txtMinoHojinzei1.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("###,###,###,##0", "", "", "-", "", "", "")
         Me.txtMinoHojinzei1.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.FromRightEdge, False, GrapeCity.Win.Input.Visibility.Default, System.Windows.Forms.FlatStyle.System)
         Me.txtMinoHojinzei1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.5!)
         Me.txtMinoHojinzei1.Format = New GrapeCity.Win.Input.NumberFormat("###,###,###,##0", "", "", "-", "", "", "")
