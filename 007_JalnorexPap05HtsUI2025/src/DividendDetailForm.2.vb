@@ -50,6 +50,7 @@ Partial Public Class frmHtsB08x01
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex))
+            Return True
         End Try
 
     End Function
