@@ -484,6 +484,11 @@ Partial Public Class frmHtsB08x01
         Finally
             ' 処理区分(印字ボタン押下ファンクション)
             isFunctionShoriKbn = False
+            ' 退避列が残っている場合は除く
+            If columnInyoSetKbnHishihai.Table IsNot Nothing Then columnInyoSetKbnHishihai.Table.Columns.Remove(columnInyoSetKbnHishihai)
+            If columnInyoSetKbnOther.Table IsNot Nothing Then columnInyoSetKbnOther.Table.Columns.Remove(columnInyoSetKbnOther)
+            If columnInyoSetKbnKankei.Table IsNot Nothing Then columnInyoSetKbnKankei.Table.Columns.Remove(columnInyoSetKbnKankei)
+            If columnInyoSetKbnRenketsu.Table IsNot Nothing Then columnInyoSetKbnRenketsu.Table.Columns.Remove(columnInyoSetKbnRenketsu)
         End Try
     End Sub
 #End Region
