@@ -31,8 +31,8 @@ Partial Public Class frmHtsB15
             shtKosaihiMeisaiClear()
 
             ' 行が明細データよりも少ない場合は行数設定
-            If shtKosaihiMeisai.MaxRows < ShinkokushoInputData.HtsB15Data.M_HtsB15.Count Then
-                shtKosaihiMeisai.MaxRows = ShinkokushoInputData.HtsB15Data.M_HtsB15.Count
+            If shtKosaihiMeisai.MaxRows < ShinkokushoInputData.HtsB15MeisaiData.M_HtsB15Meisai.Count + 1 Then
+                shtKosaihiMeisai.MaxRows = ShinkokushoInputData.HtsB15MeisaiData.M_HtsB15Meisai.Count + 1
                 shtKosaihiMeisai.Controller.InitCell()
             End If
 
