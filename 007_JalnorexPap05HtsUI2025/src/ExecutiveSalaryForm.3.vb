@@ -139,10 +139,13 @@ Partial Public Class frmHtsC06x05x03
         ' therefore cannot write a half-filled form back into the data.
         Me.IsSettingData = True
 
-        SetDataHtsC06x05x03()
-        SetDataHtsC06x05x03Meisai(isPageSelect)
-
-        Me.IsSettingData = False
+        Try
+            SetDataHtsC06x05x03()
+            SetDataHtsC06x05x03Meisai(isPageSelect)
+        Finally
+            dgdYakuinShiyoninKyuyo.Redraw = True
+            Me.IsSettingData = False
+        End Try
 
     End Sub
 
@@ -152,12 +155,17 @@ Partial Public Class frmHtsC06x05x03
     ''' <remarks></remarks>
     Private Sub SetDataHtsC06x05x03()
 
-        If Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.Count > 0 Then
+        Dim drArr() As DataRow = Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'")
+        ' A form type with no row yet shows an empty row (not added to the table), so the fields
+        ' do not keep the other type's values, which GetData would then save under this type.
+        If drArr.Length = 0 Then
+            drArr = New DataRow() {Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.NewM_HtsC06x05x03Row}
+        End If
+        If drArr.Length > 0 Then
 
-            ' The totals row is picked by position, not by its JigyoYoshikiKbn column. Row 0
-            ' must hold combo item 0 and row 1 must hold item 1. An editRow past the last row
-            ' fails here.
-            Dim HtsC06x05x03Row As HtsC06x05x03Data.M_HtsC06x05x03Row = Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.Item(nowJigyoYoshikiKbn.editRow)
+            ' The totals row is picked by its JigyoYoshikiKbn column, which matches the combo
+            ' index as text.
+            Dim HtsC06x05x03Row As HtsC06x05x03Data.M_HtsC06x05x03Row = DirectCast(drArr(0), HtsC06x05x03Data.M_HtsC06x05x03Row)
 
             ' Subtotals, totals and labour-dispatch figures are only shown here.
             ' GetDataHtsC06x05x03 never reads them back, so their stored values are left as
@@ -271,15 +279,16 @@ Partial Public Class frmHtsC06x05x03
     ''' <remarks></remarks>
     Private Sub GetDataHtsC06x05x03()
         Dim HtsC06x05x03Row As HtsC06x05x03Data.M_HtsC06x05x03Row
-        ' On an empty table a new row is built, but it is added only after its fields are
-        ' filled. Nothing in between adds rows, so the check at the end sees the same count.
-        If 0 = Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.Count Then
+        ' When no row has this JigyoYoshikiKbn, a new row is built, but it is added only after
+        ' its fields are filled.
+        Dim drArr() As DataRow = Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'")
+        If 0 = drArr.Length Then
             HtsC06x05x03Row = Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.NewM_HtsC06x05x03Row
             HtsC06x05x03Row.JimushoID = UserContext.JimushoID
             HtsC06x05x03Row.NaibuID = UserContext.Komonsaki.NaibuID
             HtsC06x05x03Row.JigyoYoshikiKbn = nowJigyoYoshikiKbn.editRow.ToString
         Else
-            HtsC06x05x03Row = Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.Item(nowJigyoYoshikiKbn.editRow)
+            HtsC06x05x03Row = DirectCast(drArr(0), HtsC06x05x03Data.M_HtsC06x05x03Row)
         End If
 
         ' Only the fields a user types are read back. The derived totals shown in
@@ -303,7 +312,7 @@ Partial Public Class frmHtsC06x05x03
         HtsC06x05x03Row.NKigyoNenkinKobetsuHaraiGaku = GetNValue(Me.txtKigyoNenkinKobetsuHaraiGaku)
         HtsC06x05x03Row.NKigyoNenkinKakoSaimuHaraiGaku = GetNValue(Me.txtKigyoNenkinKakoSaimuHaraiGaku)
 
-        If 0 = Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.Count Then
+        If 0 = drArr.Length Then
             Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.AddM_HtsC06x05x03Row(HtsC06x05x03Row)
         End If
 
@@ -387,8 +396,8 @@ Partial Public Class frmHtsC06x05x03
             End If
         End With
 
-        ' This index serves as both the totals row position and the detail rows'
-        ' JigyoYoshikiKbn text.
+        ' This index serves as the JigyoYoshikiKbn text of both the totals row and the detail
+        ' rows.
         nowJigyoYoshikiKbn.editRow = Me.cboJigyoYoshikiKbn.SelectedIndex
 
     End Sub
