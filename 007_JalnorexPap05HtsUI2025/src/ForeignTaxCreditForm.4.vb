@@ -314,7 +314,7 @@ Partial Public Class frmHtsC07x02
             Next
 
             ' 行追加を行ったセルをロック
-            For rowIndex As Integer = (MinimumDisplaySheetRowCount * 2) To (MinimumDisplaySheetRowCount * 2) + 1
+            For rowIndex As Integer = (MinimumDisplaySheetRowCount * 2) To (shtMeisai.MaxRows - 1)
                 Dim textEditor As TextEditor = CType(shtMeisai(0, rowIndex).Editor, TextEditor)
                 textEditor.ReadOnly = True
                 shtMeisai(0, rowIndex).CanActivate = False
