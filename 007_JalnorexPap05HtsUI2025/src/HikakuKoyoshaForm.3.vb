@@ -116,6 +116,7 @@ Partial Public Class frmHtsB06x24f1
             ' Exceptions are shown to the user rather than propagated, so a failure here does not
             ' close the form.
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            Return True
         End Try
 
     End Function
