@@ -514,11 +514,13 @@ Partial Public Class frmHtsB06x11
         messageInfoData = errMessageLogic.GetMessageInfo(UserContext, "Hts_Err_Date", "", "", "", "", "", "")
 
 
-        ' Clears marks left on the sales period dates by an earlier check.
+        ' Clears marks left on the sales and adjustment period dates by an earlier check.
         For i = 0 To 5
 
             txtUriageJigyoNendoFrom(i).ClearError()
             txtUriageJigyoNendoTo(i).ClearError()
+            txtChoseiJigyoNendoFrom(i).ClearError()
+            txtChoseiJigyoNendoTo(i).ClearError()
 
         Next
 
