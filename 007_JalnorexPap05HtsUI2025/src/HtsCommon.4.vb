@@ -127,7 +127,7 @@ Partial Public Class HtsCommon
 
         Dim row As Integer = -1
         ' 空白行を取得する
-        For _row As Integer = 0 To lastrow
+        For _row As Integer = 0 To lastrow Step span
             If IsBlankRow(shtEx, _row, span) Then
                 row = _row
                 Exit For
@@ -144,9 +144,9 @@ Partial Public Class HtsCommon
 
         Dim row As Integer = shtEx.ActivePosition.Row
         ' Inserting pushes rows down into the last group, so this refuses when that group holds
-        ' input. Nothing returned as an Integer is 0.
+        ' input, and returns -1.
         If row = lastrow - 1 OrElse Not IsBlankRow(shtEx, lastrow, span) Then
-            Return Nothing
+            Return -1
         End If
         ' 項目の調整
 
@@ -154,9 +154,9 @@ Partial Public Class HtsCommon
         shtEx.Redraw = False
 
         Dim activRow As Integer = shtEx.ActivePosition.Row
-        ' Rows activRow to lastrow-span move down by span; the last group is blank, so nothing is
-        ' overwritten. For example, with span 2, lastrow 8 and active row 2, rows 2–6 move to 4–8.
-        shtEx.Move(New Range(0, activRow, shtEx.MaxColumns - 1, lastrow - span), New Position(0, activRow + span), DataTransferMode.Move)
+        ' Rows activRow to lastrow-1 move down by span; the last group is blank, so nothing is
+        ' overwritten. For example, with span 2, lastrow 8 and active row 2, rows 2–7 move to 4–9.
+        shtEx.Move(New Range(0, activRow, shtEx.MaxColumns - 1, lastrow - 1), New Position(0, activRow + span), DataTransferMode.Move)
 
         shtEx.Redraw = True
         shtEx.KeyAction(KeyAction.EditMoveFocus)
@@ -175,8 +175,8 @@ Partial Public Class HtsCommon
         Dim row As Integer = shtEx.ActivePosition.Row
 
         ' Rows below the deleted group move up onto it. For example, with span 2, lastrow 8 and
-        ' row 2, rows 4–8 move to 2–6.
-        shtEx.Move(New Range(0, row + span, shtEx.MaxColumns - 1, lastrow), New Position(0, row), DataTransferMode.Move)
+        ' row 2, rows 4–9 move to 2–7.
+        shtEx.Move(New Range(0, row + span, shtEx.MaxColumns - 1, lastrow + span - 1), New Position(0, row), DataTransferMode.Move)
 
         shtEx.Redraw = True
         shtEx.KeyAction(KeyAction.EditMoveFocus)
@@ -317,9 +317,9 @@ Partial Public Class HtsCommon
         SheetEditStrat(page, shtEx)
 
         ' 項目のコピー
-        Dim col As Integer = shtEx.MaxColumns - span
+        Dim col As Integer = shtEx.MaxColumns - 1
         ' The group above the cursor is copied down onto the cursor's group. This assumes row is
-        ' the first row of a group, and the column range ends at MaxColumns-span.
+        ' the first row of a group, and the column range ends at MaxColumns-1.
         shtEx.Copy(New Range(0, row - span, col, row - 1), New Position(0, row), DataTransferMode.Move)
 
         ' Copying into the last group adds a formatted empty group below it.
@@ -341,28 +341,30 @@ Partial Public Class HtsCommon
 
 
     ''' <summary>
-    ''' Only the given row is checked. Cells that are labels, cannot be activated or are locked are
+    ''' Rows row to row+span-1 are checked. Cells that are labels, cannot be activated or are locked are
     ''' skipped. For other non-number cells, any non-Nothing Value counts as input, even empty text,
     ''' unlike IsBlankColumn.
     ''' </summary>
     Private Shared Function IsBlankRow(shtEx As Framework.UI.JalnorexSheetEx, row As Integer, span As Integer) As Boolean
         ' 項目の設定
-        For _col = 0 To shtEx.MaxColumns - 1
-            If TypeOf shtEx(_col, row).Editor Is LabelEditor = False AndAlso
-               shtEx(_col, row).CanActivate AndAlso
-               shtEx(_col, row).Lock = False Then
-                If TypeOf shtEx(_col, row).Editor Is NumberEditor = False Then
-                    If shtEx(_col, row).Value IsNot Nothing Then
-                        Return False
-                    End If
-                Else
-                    If shtEx(_col, row).Value IsNot Nothing AndAlso
-                       CType(shtEx(_col, row).Value, Decimal) <> 0 Then
-                        Return False
+        For _row = row To row + span - 1
+            For _col = 0 To shtEx.MaxColumns - 1
+                If TypeOf shtEx(_col, _row).Editor Is LabelEditor = False AndAlso
+                   shtEx(_col, _row).CanActivate AndAlso
+                   shtEx(_col, _row).Lock = False Then
+                    If TypeOf shtEx(_col, _row).Editor Is NumberEditor = False Then
+                        If shtEx(_col, _row).Value IsNot Nothing Then
+                            Return False
+                        End If
+                    Else
+                        If shtEx(_col, _row).Value IsNot Nothing AndAlso
+                           CType(shtEx(_col, _row).Value, Decimal) <> 0 Then
+                            Return False
+                        End If
                     End If
                 End If
-            End If
 
+            Next
         Next
 
         Return True
@@ -413,6 +415,8 @@ Partial Public Class HtsCommon
 
         ' The last record must be blank because the shift below overwrites it.
         If row = maxrow OrElse IsBlankMRow(dgdEx, maxrow) = False Then
+            dgdEx.KeyAction(MKeyAction.EditMoveFocus)
+            dgdEx.Redraw = True
             Return -1
         End If
 
