@@ -383,7 +383,7 @@ Partial Public Class HtsCommon
             If 0 < name.Length Then
 
                 'コードの採番
-                Dim id As Integer = CreateKomokuGuideDataSet(komokuguidedata, kguidenum).Tables(0).Rows.Count + 1
+                Dim id As Integer = GetNewKomokuGuideNumber(komokuguidedata, kguidenum)
                 guidedata.Code = id.ToString
                 guidedata.Name = name
             Else
@@ -403,10 +403,10 @@ Partial Public Class HtsCommon
                 .AddM_CmmKomokuGuideRow(KomokuGuideRow)
             End With
 
+            guide.AddGuideRow(guidedata)
+
         Catch ex As Exception
             Throw ex
-        Finally
-            guide.AddGuideRow(guidedata)
         End Try
 
     End Sub
