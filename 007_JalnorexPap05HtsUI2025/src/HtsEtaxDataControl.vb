@@ -898,9 +898,9 @@ Public Class HtsEtaxDataControl
                 gaitoMeisai.Add("HtsTeikiyogakumeisaiEdit")
             End If
 
-            ' In every branch, reportData.HtsPrintResultClass is disposed before the list is
-            ' returned.
-            reportData.HtsPrintResultClass.Dispose()
+            ' Unless isDataMake is set, reportData.HtsPrintResultClass is disposed in every
+            ' branch before the list is returned.
+            If Not isDataMake Then reportData.HtsPrintResultClass.Dispose()
             Return CType(gaitoMeisai.ToArray(GetType(String)), String())
 
         ElseIf isKampuSeikyu = True Then
@@ -965,7 +965,7 @@ Public Class HtsEtaxDataControl
                 End If
             End If
 
-            reportData.HtsPrintResultClass.Dispose()
+            If Not isDataMake Then reportData.HtsPrintResultClass.Dispose()
             Return CType(gaitoMeisai.ToArray(GetType(String)), String())
 
         ElseIf isHtsFuhyo = True Then
@@ -973,7 +973,7 @@ Public Class HtsEtaxDataControl
             ' This branch always returns an empty list. EtaxDataMake then starts no report,
             ' because it requires at least one class name.
             Dim gaitoMeisai As New ArrayList
-            reportData.HtsPrintResultClass.Dispose()
+            If Not isDataMake Then reportData.HtsPrintResultClass.Dispose()
             Return CType(gaitoMeisai.ToArray(GetType(String)), String())
 
         ElseIf isHts2 = True Then
@@ -993,7 +993,7 @@ Public Class HtsEtaxDataControl
                 gaitoMeisai.Add("HtsSaigaiEkikinEdit")
             End If
 
-            reportData.HtsPrintResultClass.Dispose()
+            If Not isDataMake Then reportData.HtsPrintResultClass.Dispose()
 
             Return CType(gaitoMeisai.ToArray(GetType(String)), String())
 
@@ -1007,7 +1007,7 @@ Public Class HtsEtaxDataControl
                 gaitoMeisai.Add("HtsSaigaiKessonEdit")
             End If
 
-            reportData.HtsPrintResultClass.Dispose()
+            If Not isDataMake Then reportData.HtsPrintResultClass.Dispose()
 
             Return CType(gaitoMeisai.ToArray(GetType(String)), String())
 
