@@ -232,9 +232,11 @@ Public Class HtsExcelExportImportUtil
             SetExportData(workFilePath, outputYoshikiKeyList, sheetNameList, sourceData)
 
             System.IO.File.Move(workFilePath, filePath)
-        Catch
-            ' The chosen path is still returned after a failure here.
+        Catch ex As Exception
+            ' An empty path tells the caller that nothing was created.
             UIUtil.ShowMessage(userContext, "Cmm_FileHaitaWrn", "", "", "", "", "", "")
+            Logger.Instance.WriteLine(LogLevel.Error, "{0}", ex.ToString)
+            filePath = String.Empty
         Finally
             ' The progress dialog is closed on every path, including a failure.
             CloseProgress(calledForm)
@@ -383,7 +385,7 @@ Public Class HtsExcelExportImportUtil
         ' 2.取得したシート名をアンダーバーで分割し，[0]に"法人税"，[1]に"別表4"，[2]以降にユーザー定義部が入っていることを検証する
         For Each sheetNameText As String In allSheetNameList
             ' SheetIndex is 1-based and counts only the visible sheets that GetExcelSheetName
-            ' returned. ReadImportFile later opens the sheet by this index.
+            ' returned. ReadImportFile later opens the sheet by its name.
             Dim userDefinedRow As DataRow = sheetNameVerifyResult.NewRow
             userDefinedRow("SheetIndex") = sheetIndex
             userDefinedRow("SheetName") = sheetNameText
@@ -1510,8 +1512,8 @@ Public Class HtsExcelExportImportUtil
                     Dim hasRowError As Boolean = False
                     Dim meisaiID As Integer = 0
 
-                    ' SheetIndex is the visible-sheet position that VerifySheetName recorded.
-                    workSheet = sheets.Item(sheetIndex)
+                    ' The sheet is opened by the name that VerifySheetName recorded.
+                    workSheet = sheets.Item(sheetName)
 
                     ' ヘッダー部分のチェック
                     Dim headerRowCount As Integer = rowFrom - 1
@@ -1808,6 +1810,7 @@ Public Class HtsExcelExportImportUtil
                                 FukusuMeisaiTableList.Add(tableName, fukusuMeisaiKeyValue)
                             End If
                         End If
+                        ReleaseComObject(Of xlsApp.Worksheet)(workSheet)
                     End If
                 Next verifyRow
             Finally

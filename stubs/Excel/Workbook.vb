@@ -76,6 +76,13 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
+        ''' <summary>The worksheet of the given name.</summary>
+        Default Public ReadOnly Property Item(ByVal name As String) As Worksheet
+            Get
+                Return New Worksheet(_workbook, _workbook.Book.Worksheet(name))
+            End Get
+        End Property
+
         ''' <summary>The worksheets as they were when the loop began, so a loop may delete them.</summary>
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return _workbook.Book.Worksheets.Select(Function(sheet) New Worksheet(_workbook, sheet)).ToList().GetEnumerator()
