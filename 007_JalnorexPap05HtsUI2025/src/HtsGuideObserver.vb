@@ -297,13 +297,15 @@ Public Class HtsGuideObserver
             'Enterキー、Tabキー、Shift+Tabキーでのフォーカス移動を管理 
             isKeyNextControl = True
             ' GetNextControl searches the tab order inside the control's parent container only.
-            control.Parent.GetNextControl(control, True).Focus()
+            Dim nextControl As Control = control.Parent.GetNextControl(control, True)
+            If nextControl IsNot Nothing Then nextControl.Focus()
             e.Handled = True
 
         ElseIf (e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Tab) AndAlso e.Shift = True Then
             'Enterキー、Tabキー、Shift+Tabキーでのフォーカス移動を管理 
             isKeyPrevControl = True
-            control.Parent.GetNextControl(control, False).Focus()
+            Dim prevControl As Control = control.Parent.GetNextControl(control, False)
+            If prevControl IsNot Nothing Then prevControl.Focus()
             e.Handled = True
         End If
 
@@ -327,13 +329,15 @@ Public Class HtsGuideObserver
         If (e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Tab) AndAlso e.Shift = False Then
             'Enterキー、Tabキー、Shift+Tabキーでのフォーカス移動を管理 
             isKeyNextControl = True
-            control.Parent.GetNextControl(control, True).Focus()
+            Dim nextControl As Control = control.Parent.GetNextControl(control, True)
+            If nextControl IsNot Nothing Then nextControl.Focus()
             e.Handled = True
 
         ElseIf (e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Tab) AndAlso e.Shift = True Then
             'Enterキー、Tabキー、Shift+Tabキーでのフォーカス移動を管理 
             isKeyPrevControl = True
-            control.Parent.GetNextControl(control, False).Focus()
+            Dim prevControl As Control = control.Parent.GetNextControl(control, False)
+            If prevControl IsNot Nothing Then prevControl.Focus()
             e.Handled = True
         End If
     End Sub
