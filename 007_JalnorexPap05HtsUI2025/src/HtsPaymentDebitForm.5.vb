@@ -99,8 +99,16 @@ Partial Public Class frmHtsC06x05x04
         Dim row As Data2025.HtsC06x05x04ShiharaiMeisaiData.M_HtsC06x05x04ShiharaiMeisaiRow
 
         ' Rows are sorted by MeisaiID so the nth row fills control n+1. For example, MeisaiID 3
-        ' goes to the controls ending in 04. Control names go only up to 10. With no matching rows
-        ' the controls are left unchanged, not cleared.
+        ' goes to the controls ending in 04. Control names go only up to 10. All ten lines are
+        ' cleared first, so with no matching rows the controls are left empty.
+        For idx As Integer = 0 To 9
+            Me.txtShiharaiKbn(idx).Text = ""
+            Me.txtKariName(idx).Text = ""
+            Me.txtKariAdr(idx).Text = ""
+            Me.txtShiharaiRishi(idx).Text = ""
+            Me.txtKariireKin(idx).Text = ""
+            Me.txtShiharaiBiko(idx).Text = ""
+        Next
         If Not ((ShinkokushoInputData.HtsC06x05x04ShiharaiMeisaiData.M_HtsC06x05x04ShiharaiMeisai.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'", "MeisaiID").Length = 0)) Then
             Dim dr() As DataRow = ShinkokushoInputData.HtsC06x05x04ShiharaiMeisaiData.M_HtsC06x05x04ShiharaiMeisai.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'", "MeisaiID")
             For idx As Integer = 0 To dr.Length - 1
@@ -125,6 +133,14 @@ Partial Public Class frmHtsC06x05x04
     Private Sub SetDataC06x05x04UketoriMeisai()
         Dim editrow As Integer = 0
         Dim row As Data2025.HtsC06x05x04UketoriMeisaiData.M_HtsC06x05x04UketoriMeisaiRow
+        For idx As Integer = 0 To 9
+            Me.txtUkeKbn(idx).Text = ""
+            Me.txtKashiName(idx).Text = ""
+            Me.txtKashiAdr(idx).Text = ""
+            Me.txtUkeRishi(idx).Text = ""
+            Me.txtKashiKin(idx).Text = ""
+            Me.txtKashiBiko(idx).Text = ""
+        Next
         If Not ((ShinkokushoInputData.HtsC06x05x04UketoriMeisaiData.M_HtsC06x05x04UketoriMeisai.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'", "MeisaiID").Length = 0)) Then
             Dim dr() As DataRow = ShinkokushoInputData.HtsC06x05x04UketoriMeisaiData.M_HtsC06x05x04UketoriMeisai.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'", "MeisaiID")
             For idx As Integer = 0 To dr.Length - 1
@@ -279,9 +295,8 @@ Partial Public Class frmHtsC06x05x04
             row.NNaibuID = UserContext.Komonsaki.NaibuID
             row.JigyoYoshikiKbn = nowJigyoYoshikiKbn.editRow.ToString
         Else
-            ' Picks the existing row by position, so the table's row order must match the category
-            ' index. For example, category 1 must be the table's second row.
-            row = ShinkokushoInputData.HtsC06x05x04Data.M_HtsC06x05x04(nowJigyoYoshikiKbn.editRow)
+            ' Picks the existing row whose JigyoYoshikiKbn matches the category key.
+            row = CType(ShinkokushoInputData.HtsC06x05x04Data.M_HtsC06x05x04.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'")(0), Data2025.HtsC06x05x04Data.M_HtsC06x05x04Row)
         End If
 
         ' Same test as above. It is still empty only when a new row was built, so an existing row

@@ -203,6 +203,17 @@ Partial Public Class frmHtsC06x05x05
     Private Sub SetDataC06x05x05ShiharaiMeisai()
         Dim index As Integer = 0
 
+        ' All ten lines are cleared first, so a type without rows shows empty lines.
+        For i As Integer = 0 To 9
+            HtsCommon.SetNValue(Me.txtShiYoto(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtShiYotoAdr(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtKashiName(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtKashiAdr(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtShiharaiFrom(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtShiharaiTo(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtShiharaiChinshaku(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtShiharaiBiko(i), DBNull.Value)
+        Next
         ' Rows of the current type in MeisaiID order. Row n goes to the controls with suffix n+1,
         ' matching the IDs 0 to 9 that GetData writes.
         If Me.ShinkokushoInputData.HtsC06x05x05ShiharaiMeisaiData.M_HtsC06x05x05ShiharaiMeisai.Select("JigyoYoshikiKbn = '" & Me.nowJigyoYoshikiKbn.editRow.ToString() & "'", "MeisaiID").Length > 0 Then
@@ -230,6 +241,17 @@ Partial Public Class frmHtsC06x05x05
 
         Dim index As Integer = 0
 
+        ' All ten lines are cleared first, as for the payments.
+        For i As Integer = 0 To 9
+            HtsCommon.SetNValue(Me.txtUkeYoto(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtUkeYotoAdr(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtKariName(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtKariAdr(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtUketoriFrom(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtUketoriTo(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtUketoriKin(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtUketoriBiko(i), DBNull.Value)
+        Next
         If Me.ShinkokushoInputData.HtsC06x05x05UketoriMeisaiData.M_HtsC06x05x05UketoriMeisai.Select("JigyoYoshikiKbn = '" & Me.nowJigyoYoshikiKbn.editRow.ToString() & "'", "MeisaiID").Length > 0 Then
 
             For Each pcRow As HtsC06x05x05UketoriMeisaiData.M_HtsC06x05x05UketoriMeisaiRow In Me.ShinkokushoInputData.HtsC06x05x05UketoriMeisaiData.M_HtsC06x05x05UketoriMeisai.Select("JigyoYoshikiKbn = '" & Me.nowJigyoYoshikiKbn.editRow.ToString() & "'", "MeisaiID")
