@@ -57,7 +57,7 @@ Partial Public Class frmHtsB06x01_2
             If PageCheck() Then Return True
 
             'ページ保存
-            PageSave()
+            If PageSave() Then Return True
 
             ' Date errors on shtSonota1 are cleared at its active position after the save.
             DateClearErrorBySheet(shtSonota1, True, shtSonota1.ActivePosition)
@@ -96,7 +96,7 @@ Partial Public Class frmHtsB06x01_2
     ' ページ保存
     '----------------------------------------------
     Protected Overrides Function PageSave() As Boolean
-        ' Nothing is returned, so callers always get False, even after an exception.
+        ' Returns True after an exception; otherwise False.
         Try
 
             'データ取得
@@ -110,6 +110,7 @@ Partial Public Class frmHtsB06x01_2
 
         Catch ex As Exception
             Call UIUtil.ShowErrorMessage(ex.Message, ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            Return True
         End Try
     End Function
 
