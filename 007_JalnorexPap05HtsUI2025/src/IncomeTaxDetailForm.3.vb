@@ -189,6 +189,9 @@ Partial Public Class frmHtsB06x01_2
                     intNeedonRowCount = KambenDefultRows
                 End If
 
+                ' 処理中区分をTrueに設定する
+                isFunctionShoriKbn = True
+
                 ' フレキシブル行削除処理
                 Dim intRemoveRow As Integer = DeleteFlexibleRow(shtSheet, intNeedonRowCount)
 
