@@ -112,11 +112,11 @@ Partial Public Class frmHtsB06x01_2
                 canActivateAddCol = sht.Controller.IsCellWriteOnly(New Position(KanbenCol.SashihikiGamponTsukiwari, currentRow - 2))
                 sht.Controller.SetCellWriteOnly(New Position(KanbenCol.SashihikiGamponTsukiwari, currentRow), canActivateAddCol)
             ElseIf sht.Name.Equals(shtKobetsuHo1.Name) Then
-                If Not sht.Controller.IsResultCell(New Position(KanbenCol.ShoyuKikanRate, currentRow)) Then
-                    sht.Controller.SetResultCell(New Position(KanbenCol.ShoyuKikanRate, currentRow), True)
+                If Not sht.Controller.IsResultCell(New Position(KobetsuCol.KojoShotokuZei, currentRow)) Then
+                    sht.Controller.SetResultCell(New Position(KobetsuCol.KojoShotokuZei, currentRow), True)
                 End If
-                canActivateAddCol = sht.Controller.IsCellWriteOnly(New Position(KanbenCol.ShoyuKikanRate, currentRow - 2))
-                sht.Controller.SetCellWriteOnly(New Position(KanbenCol.ShoyuKikanRate, currentRow), canActivateAddCol)
+                canActivateAddCol = sht.Controller.IsCellWriteOnly(New Position(KobetsuCol.KojoShotokuZei, currentRow - 2))
+                sht.Controller.SetCellWriteOnly(New Position(KobetsuCol.KojoShotokuZei, currentRow), canActivateAddCol)
             End If
 
             '最終行の場合は行を追加
@@ -147,11 +147,11 @@ Partial Public Class frmHtsB06x01_2
                     sht.Controller.SetCellWriteOnly(New Position(KanbenCol.SashihikiGamponTsukiwari, sht.MaxRows - 2), False)
 
                 ElseIf sht.Name.Equals(shtKobetsuHo1.Name) Then
-                    '所有期間率
-                    If Not sht.Controller.IsResultCell(New Position(KanbenCol.ShoyuKikanRate, sht.MaxRows - 2)) Then
-                        sht.Controller.SetResultCell(New Position(KanbenCol.ShoyuKikanRate, sht.MaxRows - 2), True)
+                    '控除を受ける所得税額
+                    If Not sht.Controller.IsResultCell(New Position(KobetsuCol.KojoShotokuZei, sht.MaxRows - 2)) Then
+                        sht.Controller.SetResultCell(New Position(KobetsuCol.KojoShotokuZei, sht.MaxRows - 2), True)
                     End If
-                    sht.Controller.SetCellWriteOnly(New Position(KanbenCol.ShoyuKikanRate, sht.MaxRows - 2), False)
+                    sht.Controller.SetCellWriteOnly(New Position(KobetsuCol.KojoShotokuZei, sht.MaxRows - 2), False)
 
                 End If
             End If
