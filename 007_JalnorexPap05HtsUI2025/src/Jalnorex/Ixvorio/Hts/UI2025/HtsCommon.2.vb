@@ -492,7 +492,7 @@ Partial Public Class HtsCommon
         ' insert and delete routines.
         Dim col As Integer = shtEx.ActivePosition.Column
         ' Column 0 has no previous group and returns -1 without copying.
-        If col = 0 Then Return -1
+        If col < span Then Return -1
 
         If lastcol = -1 Then lastcol = shtEx.MaxColumns - 1
 
