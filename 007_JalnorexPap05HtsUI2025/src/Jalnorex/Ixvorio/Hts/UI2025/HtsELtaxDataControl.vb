@@ -355,7 +355,7 @@ Namespace Global.Jalnorex.Pap05.Hts.UI2025
 
                     End If
                     Dim JigyoBunkatsuKijunKbn As String = ""
-                    If reportData.HtsPrintResultClass.HtsChihoBasicInfoResultData.M_HtsChihoBasicInfo.Count <> 0 Then
+                    If reportData.HtsPrintResultClass.HtsBasicInfoResultData.M_HtsBasicInfo.Count <> 0 Then
                         JigyoBunkatsuKijunKbn = NullReplace.NStr(reportData.HtsPrintResultClass.HtsBasicInfoResultData.M_HtsBasicInfo(0).TekiyoJigyoBunkatsuKijunKbn)
                     End If
 
@@ -1777,9 +1777,10 @@ Namespace Global.Jalnorex.Pap05.Hts.UI2025
             Dim beppyoNamesList = New List(Of String)
 
             If ShinkokuKbn = False Then
-                ' M_HtsBasicInfo(0) is read without a count check, so a base-info row is required.
+                ' Without a base-info row the Sono2 form is compared, as in output selection.
                 ' "1" here is the same value as JigyoYoshikiKbn6goSono2.
-                If reportResultData.HtsPrintResultClass.HtsBasicInfoResultData.M_HtsBasicInfo(0).JigyoYoshikiKbn = "1" Then
+                If reportResultData.HtsPrintResultClass.HtsBasicInfoResultData.M_HtsBasicInfo.Count = 0 _
+                    OrElse reportResultData.HtsPrintResultClass.HtsBasicInfoResultData.M_HtsBasicInfo(0).JigyoYoshikiKbn = "1" Then
                     If HtsCommon.HasDifferenceHtsC06Sono2(Me.m_BackupDataC06Sono2, reportResultData.HtsPrintResultClass.HtsC06Sono2ResultData) Then
                         beppyoNamesList.Add("第六号様式")
                     End If
