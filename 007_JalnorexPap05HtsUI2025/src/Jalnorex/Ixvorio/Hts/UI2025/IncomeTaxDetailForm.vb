@@ -247,6 +247,7 @@ Partial Public Class frmHtsB06x01_2
             OrElse pos.Column = 3 _
             OrElse pos.Column = 4 _
             OrElse pos.Column = 5 _
+            OrElse pos.Column = 6 _
             OrElse pos.Column = 7 Then
                 If sheet.Modified Then
                     '何かしら編集が行われていればグリッド列計算
