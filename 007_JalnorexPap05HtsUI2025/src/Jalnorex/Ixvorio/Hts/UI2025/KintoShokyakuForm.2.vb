@@ -445,8 +445,11 @@ Partial Public Class frmHtsB16x06_2
                 Me.SetData(True)
             End If
 
-            If 0 < ShinkokushoInputData.HtsB16x06KintoMeisaiData.M_HtsB16x06KintoMeisai.Count OrElse
-                0 < ShinkokushoInputData.HtsB16x06IchijiMeisaiData.M_HtsB16x06IchijiMeisai.Count Then
+            If ShinkokushoInputData IsNot Nothing AndAlso
+                ((ShinkokushoInputData.HtsB16x06KintoMeisaiData IsNot Nothing AndAlso
+                0 < ShinkokushoInputData.HtsB16x06KintoMeisaiData.M_HtsB16x06KintoMeisai.Count) OrElse
+                (ShinkokushoInputData.HtsB16x06IchijiMeisaiData IsNot Nothing AndAlso
+                0 < ShinkokushoInputData.HtsB16x06IchijiMeisaiData.M_HtsB16x06IchijiMeisai.Count)) Then
 
                 ' When CheckData fails, the cursor starts on row 3 instead of row 1.
                 If CheckData(Me.ShinkokushoInputData) = False Then  '2020.03.03
