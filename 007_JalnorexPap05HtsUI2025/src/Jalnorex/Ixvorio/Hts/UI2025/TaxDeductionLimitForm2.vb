@@ -68,6 +68,7 @@ Partial Public Class frmHtsB10x08
         Catch ex As Exception
 
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex))
+            Return True
 
         End Try
 
@@ -116,6 +117,7 @@ Partial Public Class frmHtsB10x08
             Return False
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex))
+            Return True
         End Try
     End Function
 
