@@ -120,7 +120,7 @@ Public Class frmHtsKaisanSeisan
                     'Enable設定
                     Me.gpbKaisanSeisanKbn.Enabled = True
                     'No.344 ラジオボタンチェック時
-                    optSeisan_CheckedChanged(Me.optKaisan, New System.EventArgs())
+                    optSeisan_CheckedChanged(If(Me.optSeisan.Checked, Me.optSeisan, If(Me.optNormal.Checked, Me.optNormal, Me.optKaisan)), New System.EventArgs())
                 End If
 
                 SetVisible()
