@@ -42,14 +42,15 @@ Partial Public Class frmHtsPreviewMenu
             ' The tooltip for btnHtsB04 is set here, not in Load, because it depends on the
             ' calculation style. Setting it on each confirmation keeps the tooltip in step with
             ' the current value.
-            Dim tip As New System.Windows.Forms.ToolTip
+            Static tip As New System.Windows.Forms.ToolTip
+            tip.RemoveAll()
             ' Only the first row of M_HtsBeppyoRelation is read. The value "0" selects the title
             ' of the standard form.
             If ShinkokushoInputData.HtsBeppyoRelationData.M_HtsBeppyoRelation.Item(0).ShotokuCalcStyleKbn = "0" Then
                 tip.SetToolTip(btnHtsB04, "別四 所得の金額の計算に関する明細書")
             Else
-                ' Only "1" selects the simplified form's title. Any other value sets no tooltip on
-                ' this new ToolTip instance.
+                ' Only "1" selects the simplified form's title. Any other value leaves the tooltip
+                ' cleared.
                 If ShinkokushoInputData.HtsBeppyoRelationData.M_HtsBeppyoRelation.Item(0).ShotokuCalcStyleKbn = "1" Then
                     tip.SetToolTip(btnHtsB04, "別四(簡易様式)　所得の金額の計算に関する明細書(簡易様式)")
                 End If
