@@ -244,7 +244,7 @@ Partial Public Class frmHtsB16x06_2
         shtKintoShokyaku.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.StartEdit)
 
         '残りの列をクリアする(デフォルトは３列分)
-        For col As Integer = ShinkokushoInputData.HtsB16x06KintoMeisaiData.M_HtsB16x06KintoMeisai.Count * 5 To 10 Step 1
+        For col As Integer = ShinkokushoInputData.HtsB16x06KintoMeisaiData.M_HtsB16x06KintoMeisai.Count * 5 To 10 Step 4 + 1
             Call ChangeMeisaiSetting(col, System.DBNull.Value)
 
         Next
