@@ -107,7 +107,7 @@ Partial Public Class frmHtsB16x06_2
 
             rowB16x06KintoMeisai.NTokiKirisuteFusokuGaku = HtsCommon.GetNValue(Me.shtKintoShokyaku, New Position(col, 26))
 
-            rowB16x06KintoMeisai.NGappeiShokyakuFusokuGaku = HtsCommon.GetNValue(Me.shtKintoShokyaku, New Position(col, 28))
+            rowB16x06KintoMeisai.NTokiShokyakuLimitGakuTotal = HtsCommon.GetNValue(Me.shtKintoShokyaku, New Position(col, 17))
 
             rowB16x06KintoMeisai.NSashihikiYokukiKurikoshiGaku = HtsCommon.GetNValue(Me.shtKintoShokyaku, New Position(col, 29))
 
