@@ -49,8 +49,8 @@ Partial Public Class frmHtsB11x01x02
             End With
         End With
 
-        ' This needs M_HtsB11x01x02(0) to exist, because the restricted branch writes ShoriKbn
-        ' into that row.
+        ' The restricted branch writes ShoriKbn into M_HtsB11x01x02(0) only when that row
+        ' exists.
         SetShoriKbn()
 
         '科目
@@ -306,7 +306,7 @@ Partial Public Class frmHtsB11x01x02
                 ' is replaced by the only allowed method.
                 Me.cboShoriKbn.SelectedIndex = 1
                 cboShoriKbn.Enabled = False
-                ShinkokushoInputData.HtsB11x01x02Data.M_HtsB11x01x02(0).ShoriKbn = "1"
+                If ShinkokushoInputData.HtsB11x01x02Data.M_HtsB11x01x02.Count > 0 Then ShinkokushoInputData.HtsB11x01x02Data.M_HtsB11x01x02(0).ShoriKbn = "1"
 
             Else
                 comboItem.Content = "法定繰入率"
