@@ -123,9 +123,11 @@ Partial Public Class frmHtsB11x01x02
                 Return
             End If
 
-            ' Only a change into the overwritten state recalculates here. Changing back does
-            ' not.
+            ' A change into the overwritten state and a change back both recalculate here.
             If UIUtil.GetResultTextState(Me.txtKuriireLimitGaku) = UIUtil.TextState.Over Then
+                ' 別表の再計算
+                Me.CalcBeppyoHtsB11x01x02()
+            Else
                 ' 別表の再計算
                 Me.CalcBeppyoHtsB11x01x02()
             End If
