@@ -407,9 +407,11 @@ Partial Public Class frmHtsC06x05x05
     Private Sub GetHeaderData()
         Dim pcRow As HtsC06x05x05Data.M_HtsC06x05x05Row
 
-        ' A header row is created only when the table is empty. Otherwise the row at position
-        ' editRow is used, not a row found by JigyoYoshikiKbn.
-        If Me.ShinkokushoInputData.HtsC06x05x05Data.M_HtsC06x05x05.Count = 0 Then
+        Dim hdrRows As System.Data.DataRow() = Me.ShinkokushoInputData.HtsC06x05x05Data.M_HtsC06x05x05.Select("JigyoYoshikiKbn = '" & Me.nowJigyoYoshikiKbn.editRow.ToString() & "'")
+
+        ' A header row is created only when the current type has none. Otherwise the row found
+        ' by JigyoYoshikiKbn is used.
+        If hdrRows.Length = 0 Then
             pcRow = Me.ShinkokushoInputData.HtsC06x05x05Data.M_HtsC06x05x05.NewM_HtsC06x05x05Row
 
             '事務所ＩＤ
@@ -421,11 +423,11 @@ Partial Public Class frmHtsC06x05x05
         Else
             ' Only a new row gets IDs and type written here. An existing row gets no field from
             ' this method.
-            pcRow = Me.ShinkokushoInputData.HtsC06x05x05Data.M_HtsC06x05x05.Item(nowJigyoYoshikiKbn.editRow)
+            pcRow = DirectCast(hdrRows(0), HtsC06x05x05Data.M_HtsC06x05x05Row)
         End If
 
-        If Me.ShinkokushoInputData.HtsC06x05x05Data.M_HtsC06x05x05.Count = 0 Then
-            ' Count is still 0 here because the row has not been added yet. It is added once its
+        If hdrRows.Length = 0 Then
+            ' The new row has not been added yet. It is added once its
             ' key fields are set.
             Me.ShinkokushoInputData.HtsC06x05x05Data.M_HtsC06x05x05.AddM_HtsC06x05x05Row(pcRow)
         End If
