@@ -224,7 +224,7 @@ Partial Public Class frmHtsB14x02
             Me.SetSohoGaitoEnable()
 
             Me.dgdKifukinKoekiShintakuShisyutsukinMeisai.Select()
-        Catch ex As Pap05Exception
+        Catch ex As System.Exception
             Dim msgText As String = ex.Message
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(msgText, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         Finally
