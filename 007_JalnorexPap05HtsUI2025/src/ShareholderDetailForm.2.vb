@@ -75,7 +75,7 @@ Partial Public Class frmHtsB02
             HtsCommon.DeleteFlexibleRow(Me, Me.shtKabushikimMeisai, 2, 26)
 
             '番号採番
-            For i As Integer = 0 To Me.shtKabushikimMeisai.MaxRows - 1 Step 1
+            For i As Integer = 0 To Me.shtKabushikimMeisai.MaxRows - 1 Step 2
                 Me.shtKabushikimMeisai(0, i).Text = (i / 2 + 1).ToString
             Next
 
@@ -111,7 +111,7 @@ Partial Public Class frmHtsB02
             FormController.Instance.ShowDialog(form, Me.TreeBase, inputData)
 
             ' データ設定
-            If (Me.ShinkokushoInputData Is Nothing OrElse Me.ShinkokushoInputData.HtsB02Data Is Nothing) AndAlso (Me.ShinkokushoInputData.HtsB02MeisaiData Is Nothing) Then
+            If Me.ShinkokushoInputData Is Nothing OrElse Me.ShinkokushoInputData.HtsB02Data Is Nothing Then
                 ' データがない場合他行コピーしない。
                 Exit Sub
             End If
