@@ -393,9 +393,9 @@ Partial Public Class frmHtsY20x03
 
         Try
             ' Checks the state of Me.ActiveControl, not the control that raised the event. A
-            ' recalculation runs only when the focused field is in manual entry and a municipality
+            ' recalculation runs only when the focused field is not in manual entry and a municipality
             ' is selected.
-            If cboShikuTyoson.SelectedIndex <> -1 AndAlso UIUtil.GetResultTextState(Me.ActiveControl) = Global.Jalnorex.Pap05.Framework.UI.UIUtil.TextState.OverWrite Then
+            If cboShikuTyoson.SelectedIndex <> -1 AndAlso UIUtil.GetResultTextState(Me.ActiveControl) <> Global.Jalnorex.Pap05.Framework.UI.UIUtil.TextState.OverWrite Then
                 CalcClass(True)
             End If
         Catch ex As Exception
