@@ -70,7 +70,7 @@ Partial Class frmHtsY20x03
 		'JalnorexLine88
 		'
 		Me.JalnorexLine88.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizon
-		Me.JalnorexLine88.Location = New System.Drawing.Point(0, 114)
+		Me.JalnorexLine88.Location = New System.Drawing.Point(0, 111)
 		Me.JalnorexLine88.Name = "JalnorexLine88"
 		Me.JalnorexLine88.Size = New System.Drawing.Size(372, 1)
 		Me.JalnorexLine88.TabIndex = 1928
