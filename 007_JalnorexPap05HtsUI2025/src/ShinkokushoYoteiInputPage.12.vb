@@ -593,9 +593,10 @@ Partial Public Class frmHtsY20x03
             Else
                 '2013 Mod Start 011
                 If tblHtsBasicInfo(0).IsZenkiShisanOverNull Then
-                    ' A null ZenkiShisanOver is written back as 0 in the row. The editor's
-                    ' value is not touched in this branch.
+                    ' A null ZenkiShisanOver is written back as 0 in the row. The editor is
+                    ' cleared, as it is for zero.
                     tblHtsBasicInfo(0).ZenkiShisanOver = 0
+                    txtShihonShutsushiKingaku1.Value = Nothing
                 ElseIf tblHtsBasicInfo(0).ZenkiShisanOver = 0 Then
                     txtShihonShutsushiKingaku1.Value = Nothing
                 Else
