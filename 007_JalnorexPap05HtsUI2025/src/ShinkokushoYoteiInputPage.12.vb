@@ -534,6 +534,8 @@ Partial Public Class frmHtsY20x03
 
                     rows = dt.Select(sel)
 
+                    ' If no office matches, the number is left empty, not kept from an earlier display.
+                    txtTelNo.DBValue = ""
                     For Each row In rows
                         '出力上の所在地(住所2以降) JIGYOSHO_AD1 
                         If dtC20x03.ShitenAddressJigyosyoRendo = Strings.MidB2(NullReplace.NStr(row.Item("Todoufuken")).TrimEnd() + NullReplace.NStr(row.Item("Shichoson")).TrimEnd() + NullReplace.NStr(row.Item("Address")), 1, 48).Value Then

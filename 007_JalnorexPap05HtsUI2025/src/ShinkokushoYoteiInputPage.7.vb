@@ -420,8 +420,8 @@ Partial Public Class frmHtsY20x03
                     ' joined with the first two trimmed at the end, agree with the stored
                     ' linked branch address over the first 6 * 8 = 48 positions taken by
                     ' MidB2. Only the first match supplies the phone number. If no row
-                    ' matches, txtTelNo keeps the text it already had, which may come from the
-                    ' previously selected municipality.
+                    ' matches, txtTelNo is left empty.
+                    txtTelNo.DBValue = ""
                     For Each row As DataRow In htsc20x03Row
                         '事業所（連動）をテキスト欄に反映
                         If htsc20x03Rows.ShitenAddressJigyosyoRendo = MidB2(NStr(row.Item("Todoufuken")).TrimEnd + NStr(row.Item("Shichoson")).TrimEnd + NStr(row.Item("Address")), 1, 6 * 8).Value Then
@@ -930,7 +930,7 @@ Partial Public Class frmHtsY20x03
                 txtHojinName.IsOverWrite = False
             Else
 
-                If htsc20x03Rows.IsHojinFuriganaNull Then
+                If htsc20x03Rows.IsHojinNameNull Then
                     htsc20x03Rows.HojinName = m_CmmKomonsakiInfoData(0).KomonsakiName  ' 2022 オンライン化対応(DE-0022_1)に伴う疎通確認 No.1(1).xls No.504対応
                 End If
 
