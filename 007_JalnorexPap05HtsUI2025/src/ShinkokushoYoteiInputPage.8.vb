@@ -59,6 +59,7 @@ Partial Public Class frmHtsY20x03
                     CType(UIUtil.FindControl(Me, "txtShiteiTsukisu" + (index + 1).ToString), JalnorexNumericEditor).Value = Nothing
                     CType(UIUtil.FindControl(Me, "txtShiteiJugyoshaSu" + (index + 1).ToString), JalnorexNumericEditor).Value = Nothing
                     CType(UIUtil.FindControl(Me, "txtShiteiKintoWarigaku" + (index + 1).ToString), JalnorexResultNumericEditor).Value = Nothing
+                    CType(UIUtil.FindControl(Me, "txtShiteiKintoWarigaku" + (index + 1).ToString), JalnorexResultNumericEditor).IsOverWrite = False
                     Continue For
                 End If
 
@@ -96,7 +97,7 @@ Partial Public Class frmHtsY20x03
                 End If
                 Dim txtchk1 As JalnorexResultNumericEditor = CType(UIUtil.FindControl(Me, "txtShiteiKintoWarigaku" + (index + 1).ToString), JalnorexResultNumericEditor)
                 ' The stored overwrite flag is applied only for rows that exist. A missing row
-                ' leaves the control's flag unchanged.
+                ' clears the control's flag.
                 txtchk1.IsOverWrite = obj.KintowariGakuKbn
 
             Next
@@ -110,8 +111,8 @@ Partial Public Class frmHtsY20x03
     Protected Overrides Function PageBeforeSelect() As Boolean
 
         ' Returning True keeps the user on this page and False lets the page change. An
-        ' exception shows a general error and still returns False, so the page change goes
-        ' ahead without a save.
+        ' exception shows a general error and returns True, so the user stays on this
+        ' page.
         Try
             'データチェック
             '入力されたデータに誤りがあれば画面遷移せず
@@ -132,7 +133,7 @@ Partial Public Class frmHtsY20x03
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面の処理でエラーが発生しました。", MessageBoxButtons.OK, MessageBoxIcon.Error, False)
-            Return False
+            Return True
 
         End Try
 
@@ -183,7 +184,7 @@ Partial Public Class frmHtsY20x03
             If Me.cboShikuTyoson.SelectedIndex = -1 Then
                 msgInfo = msgLogic.GetMessageInfo(Me.UserContext, "Hts_Err_ShichosonErr", "", "", "", "", "", "")
                 UIUtil.ShowErrorMessage(msgInfo.MessageContents, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
-                Return True
+                Return False
             End If
         End If
 
@@ -331,6 +332,8 @@ Partial Public Class frmHtsY20x03
 
         ' 計算処理
         CalcClass(False)
+
+        Return True
 
     End Function
 
