@@ -244,6 +244,7 @@ Partial Public Class frmHtsB01Jiyo
             Return hasCheckError
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex))
+            Return True
         Finally
             ' The flag is cleared in Finally so that Validated recalculation resumes even if the
             ' check or save throws.
