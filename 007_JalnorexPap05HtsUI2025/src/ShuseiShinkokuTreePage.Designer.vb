@@ -288,7 +288,7 @@ Partial Public Class frmHtsB01Jiyo
         Me.linSub3Bottom.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.linSub3Bottom.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.HORIZONAL
         Me.linSub3Bottom.LineWidth = 2
-        Me.linSub3Bottom.Location = New System.Drawing.Point(-6, 25273)
+        Me.linSub3Bottom.Location = New System.Drawing.Point(1, 916)
         Me.linSub3Bottom.Name = "linSub3Bottom"
         Me.linSub3Bottom.Size = New System.Drawing.Size(823, 2)
         Me.linSub3Bottom.TabIndex = 470
