@@ -229,6 +229,7 @@ Partial Public Class frmHtsB16x10
             Return isError
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return True
         Finally
             Me.m_isPageBeforeSelect = False
         End Try
