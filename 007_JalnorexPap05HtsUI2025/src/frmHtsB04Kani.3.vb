@@ -149,7 +149,7 @@ Partial Public Class frmHtsB04Kani
         ' Renumber only after blank rows are gone, so the IDs follow the order of the remaining
         ' rows.
         For i As Integer = 0 To ShinkokushoInputData.HtsB04KasanMeisaiData.M_HtsB04KasanMeisai.Count - 1
-            ShinkokushoInputData.HtsB04KasanMeisaiData.M_HtsB04KasanMeisai(i).KasanMeisaiID = i - 1
+            ShinkokushoInputData.HtsB04KasanMeisaiData.M_HtsB04KasanMeisai(i).KasanMeisaiID = i
         Next
 
         '空行削除
@@ -160,7 +160,7 @@ Partial Public Class frmHtsB04Kani
             End If
         Next
         For i As Integer = 0 To ShinkokushoInputData.HtsB04GenzanMeisaiData.M_HtsB04GenzanMeisai.Count - 1
-            ShinkokushoInputData.HtsB04GenzanMeisaiData.M_HtsB04GenzanMeisai(i).GenzanMeisaiID = i - 1
+            ShinkokushoInputData.HtsB04GenzanMeisaiData.M_HtsB04GenzanMeisai(i).GenzanMeisaiID = i
         Next
     End Function
 
