@@ -445,7 +445,7 @@ Partial Public Class frmHtsB04Kani
                         Dim newRow As Integer = HtsCommon.InsertFlexibleRow(Me, shtGensan, 1)
 
                         If IsTenkiRow(0, True) Then
-                            If Not IsTenkiRow(shtGensan.MaxRows - 1, False) Then
+                            If Not IsTenkiRow(shtGensan.MaxRows - 1, True) Then
 
                                 For column As Integer = 0 To shtKasan.Columns.Count - 1
                                     Select Case column
