@@ -370,9 +370,9 @@ Partial Public Class frmHtsB04Kani
                     ' dataset both receive the same cut text.
                     If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(str) > 6 Then
                         '画面に6バイトにカットした文字列をセット
-                        Me.shtKasan(5, idxRow).Text = rs.GetString(byt, 0, 6)
+                        Me.shtKasan(5, idxRow).Text = CutShiftJisBytes(str, 6)
                         'データセットの書込対象項目に6バイトにカットした文字列を格納する
-                        .NKasanMeisaiShagaiKbn = rs.GetString(byt, 0, 6)
+                        .NKasanMeisaiShagaiKbn = CutShiftJisBytes(str, 6)
                     Else
                         'データセットの書込対象項目に画面をそのままセット
                         .NKasanMeisaiShagaiKbn = Me.shtKasan(5, idxRow).Text
@@ -483,9 +483,9 @@ Partial Public Class frmHtsB04Kani
                     ' written back to the grid so the screen matches what is stored.
                     If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(str) > 6 Then
                         '画面に6バイトにカットした文字列をセット
-                        Me.shtGensan(5, idxRow).Text = rs.GetString(byt, 0, 6)
+                        Me.shtGensan(5, idxRow).Text = CutShiftJisBytes(str, 6)
                         'データセットの書込対象項目に6バイトにカットした文字列を格納する
-                        .NGenzanMeisaiShagaiKbn = rs.GetString(byt, 0, 6)
+                        .NGenzanMeisaiShagaiKbn = CutShiftJisBytes(str, 6)
                     Else
                         'データセットの書込対象項目に画面をそのままセット
                         .NGenzanMeisaiShagaiKbn = Me.shtGensan(5, idxRow).Text
@@ -512,6 +512,18 @@ Partial Public Class frmHtsB04Kani
 
     Private Function IsBlankRowGensan(ByVal row As Integer) As Boolean
         Return (Me.shtGensan(1, row).Value Is Nothing)
+    End Function
+
+    ''' <summary>
+    ''' Shift_JISで指定バイト数以内に収まるよう、文字単位で文字列を切り詰める。
+    ''' </summary>
+    Private Function CutShiftJisBytes(ByVal str As String, ByVal maxBytes As Integer) As String
+        Dim rs As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
+        Dim len As Integer = str.Length
+        Do While len > 0 AndAlso rs.GetByteCount(str.Substring(0, len)) > maxBytes
+            len -= 1
+        Loop
+        Return str.Substring(0, len)
     End Function
 
 
