@@ -59,7 +59,7 @@ Public Class frmHtsB05x01f
 
             '画面制御データを更新する
             If (Not ShinkokushoInputData Is Nothing AndAlso _
-                Not ShinkokushoInputData.HtsB05x01fData Is Nothing) OrElse _
+                Not ShinkokushoInputData.HtsB05x01fData Is Nothing) AndAlso _
                Not ShinkokushoInputData.HtsB05x01fMeisaiData Is Nothing Then
                 '計算情報を更新
                 shtHtsB05x01xFuhyo.Redraw = False
