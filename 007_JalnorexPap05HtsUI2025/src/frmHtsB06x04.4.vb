@@ -126,14 +126,14 @@ Partial Public Class frmHtsB06x04
                             shtMeisai.ActivePosition = New Position(GetMeisaiStartIndex(objActivePos.Column) + 1, 34)
 
                         Case 36
-                            ' Row 36 is the last stop in a detail block. Moving on adds eight
+                            ' Row 36 is the last stop in a detail block. Moving on adds seven
                             ' columns to reach row 1 of the next block. When that would pass
                             ' MaxColumns - 1, focus leaves the sheet for the next control. For
-                            ' example, column 9 goes to column 17 when MaxColumns is at least 18.
-                            If (objActivePos.Column + 8) > (shtMeisai.MaxColumns - 1) Then
+                            ' example, column 9 goes to column 16 when MaxColumns is at least 17.
+                            If (objActivePos.Column + 7) > (shtMeisai.MaxColumns - 1) Then
                                 SelectNextControl(shtMeisai, True, True, True, True)
                             Else
-                                shtMeisai.ActivePosition = New Position(objActivePos.Column + 8, 1)
+                                shtMeisai.ActivePosition = New Position(objActivePos.Column + 7, 1)
                             End If
 
                         Case Else
