@@ -1342,7 +1342,7 @@ Partial Public Class frmHtsB11x01
             For i As Integer = 4 To shtSonekiSannyu.MaxColumns - 1
 
                 '・５列目以降をコピー
-                Dim copyrange As Range = New Range(0, 0, 1, shtSonekiSannyu.MaxRows - 1)
+                Dim copyrange As Range = New Range(0, 0, 0, shtSonekiSannyu.MaxRows - 1)
                 ' Contents were cleared above, so the copies carry cell settings only. Values come
                 ' from the data loop in SetDataHtsB11x01Meisai.
                 shtSonekiSannyu.Copy(copyrange, New Position(i, 0), DataTransferMode.Cell)
