@@ -58,6 +58,7 @@ Partial Public Class frmHtsB11x02
                 '計算終了処理
                 HtsCommon.SetCalcData(ds, ShinkokushoInputData)
                 ds = calcLogic.CalcBeppyo(UserContext, HtsCommon.ToDataSetShinkokushoData(ShinkokushoInputData))
+                HtsCommon.SetCalcData(ds, ShinkokushoInputData)
                 SetData()
             End If
 
@@ -362,6 +363,7 @@ Partial Public Class frmHtsB11x02
 
             '項目値のみ変動に伴って再計算が必要な項目をイベントハンドラーを発生させないように再度計算
             ds = calcLogic.CalcBeppyo(UserContext, HtsCommon.ToDataSetShinkokushoData(ShinkokushoInputData))
+            HtsCommon.SetCalcData(ds, ShinkokushoInputData)
 
             SetData()
 
