@@ -1555,7 +1555,7 @@ Public Class frmHtsB14x06
                 If IsBlankMeisai(rowMeisai) Then
                     MeisaiData.M_HtsB14x06Meisai.RemoveM_HtsB14x06MeisaiRow(rowMeisai)
                     If Not isExistsBlankMeisai Then
-                        If i <> MeisaiData.M_HtsB14x06Meisai.Count - 1 Then
+                        If i <> MeisaiData.M_HtsB14x06Meisai.Count Then
                             isExistsBlankMeisai = True
                         End If
                     End If
