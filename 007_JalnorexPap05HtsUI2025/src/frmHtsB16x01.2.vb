@@ -73,9 +73,9 @@ Partial Public Class frmHtsB16x01
     ''' </history>
     Private ReadOnly Property SelectB16x01MeisaiRow() As HtsB16x01MeisaiData.M_HtsB16x01MeisaiRow
         Get
-            ' Row index is dataIndex plus ActivePosition.Column \ MaxColumns using integer
-            ' division. A sum outside the table makes the typed table indexer throw.
-            Return ShinkokushoInputData.HtsB16x01MeisaiData.M_HtsB16x01Meisai(dataIndex + (shtGenkaShokyaku.ActivePosition.Column \ shtGenkaShokyaku.MaxColumns))
+            ' Row index is dataIndex plus ActivePosition.Column \ 7 (seven columns per block)
+            ' using integer division. A sum outside the table makes the typed table indexer throw.
+            Return ShinkokushoInputData.HtsB16x01MeisaiData.M_HtsB16x01Meisai(dataIndex + (shtGenkaShokyaku.ActivePosition.Column \ 7))
         End Get
     End Property
 
