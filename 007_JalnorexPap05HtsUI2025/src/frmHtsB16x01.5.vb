@@ -328,7 +328,7 @@ Partial Public Class frmHtsB16x01
                         End Select
 
                         ' 工種
-                        Me.shtGenkaShokyaku.ActivePosition = New Position(cellPosition.Column, 41)
+                        Me.shtGenkaShokyaku.ActivePosition = New Position(Me.shtGenkaShokyaku.ActivePosition.Column, 41)
                         Me.SheetRedrawChange(True)
 
                     Case 44, 45
