@@ -215,7 +215,7 @@ Partial Public Class frmHtsB16x01
                     If Not IsDeleteFlag Then
                         ' The flag is only ever set, never cleared, and it alone decides whether
                         ' the remaining rows are rebuilt and renumbered below.
-                        If rowIDX <> B16x01MeisaiData.M_HtsB16x01Meisai.Count - 1 Then
+                        If rowIDX <> B16x01MeisaiData.M_HtsB16x01Meisai.Count Then
                             IsDeleteFlag = True
                         End If
                     End If
