@@ -388,9 +388,10 @@ Partial Public Class frmHtsB16x04
 
         Catch oExcept As Exception
 
-            ' After the message the function returns False, the Boolean default, the same value as
-            ' a normal successful save.
+            ' After the message the function returns True, the same value as a failed PageCheck,
+            ' so the page move does not go on.
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(oExcept.Message, oExcept), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand, False)
+            Return True
 
         End Try
 
