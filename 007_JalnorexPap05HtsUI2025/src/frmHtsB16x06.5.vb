@@ -113,9 +113,8 @@ Partial Public Class frmHtsB16x06
     ''' recalculation.
     ''' </summary>
     Private Function IsCalcCallNeed(ByVal col As Integer, ByVal row As Integer) As Boolean
-        ' An empty mode cell falls to the Total branch here, while GetInputMethodKbn treats an
-        ' empty cell as Meisai.
-        If 0 < shtKintoShokyaku.Item(col, 1).Text.Length AndAlso CType(shtKintoShokyaku.Item(col, 1).Value, Integer) = CType(frmHtsB16x06.InputMethodKbn.Meisai, Integer) Then
+        ' An empty mode cell counts as Meisai here, as it does in GetInputMethodKbn.
+        If shtKintoShokyaku.Item(col, 1).Text.Length = 0 OrElse CType(shtKintoShokyaku.Item(col, 1).Value, Integer) = CType(frmHtsB16x06.InputMethodKbn.Meisai, Integer) Then
             ' In detail mode rows 12 and 13 are excluded; rows 1 to 3, 17, 19 and 24 never trigger
             ' recalculation in either mode.
             If row = CType(frmHtsB16x06.MeisaiRow.rowShishutsuGengo, Integer) _
