@@ -152,11 +152,11 @@ Public Class frmHtsB16x07
                 End If
 
 
-                ' Going backward from the very first cell leaves the sheet, and the structure
+                ' Going backward from the very first cell leaves the sheet, and the type
                 ' guide observer is told of the Shift key.
                 If intRow = 1 AndAlso intColumn = 0 AndAlso e.Shift Then
                     baseCategories.SelectNextControl(sht, False, True, True, True)
-                    guiKouzouObserver.Notify(HtsGuideObserver.NotifyShurui.ShiftEnterOrTabKeyDown)
+                    guiShuruiObserver.Notify(HtsGuideObserver.NotifyShurui.ShiftEnterOrTabKeyDown)
                     e.Handled = True
                     Exit Sub
                 ElseIf intRow = 3 AndAlso e.Shift Then
