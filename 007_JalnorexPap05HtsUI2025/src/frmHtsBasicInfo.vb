@@ -182,6 +182,7 @@ Partial Public Class frmHtsBasicInfo
             Return
         End If
         Dim result As DialogResult
+        Dim saving As Boolean = False
         Try
 
             ' Exit Try skips saving, but the Finally block still releases the lock.
@@ -226,6 +227,7 @@ Partial Public Class frmHtsBasicInfo
                 End If
 
                 If result = DialogResult.OK OrElse tTransFlag Then
+                    saving = True
                     ' Both resets compare the load snapshot against the live values, so they must
                     ' run before the data is recalculated and saved.
                     ResetTsukisu()
@@ -255,12 +257,17 @@ Partial Public Class frmHtsBasicInfo
             End If
 
         Catch ex As Exception
-            ' The error is only reported; e.Cancel is not set, so the form still closes and the
-            ' edits are not saved.
+            ' The error is reported; when saving was under way the close is cancelled so the
+            ' edits stay on screen.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            If saving Then
+                e.Cancel = True
+            End If
         Finally
             '排他解放
-            ExclusionRelease()
+            If Not e.Cancel Then
+                ExclusionRelease()
+            End If
         End Try
     End Sub
 #End Region
