@@ -849,9 +849,13 @@ Public Class frmHtsBasicInfoEntry
                 End If
             End If
 
+            If Not flg Then
+                Return False
+            End If
+
             'データベースに更新します。
             HtsBasicInfoEntryLogiGW = New HtsBasicInfoEntryBusinessLogicGW()
-            ' B01 is written on every call, whatever the date check above decided.
+            ' B01 is written whenever the date check above passed.
             HtsBasicInfoEntryLogiGW.HtsB01DataLogic(UserContext, Me.HtsBasicInfoData)
 
             '（次のいずれかに該当する）
