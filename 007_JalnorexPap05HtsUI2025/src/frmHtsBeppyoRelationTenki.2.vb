@@ -79,7 +79,7 @@ Partial Public Class frmHtsBeppyoRelationTenki
     ''' <returns>正常：false、異常：true</returns>
     Protected Overrides Function PageBeforeSelect() As Boolean
         ' An exception from PageCheck or UpdateData is reported and the function then returns
-        ' False, so the page change still goes ahead.
+        ' True, so the user stays on this page.
         Try
             ' PageCheck runs before UpdateData so that input it rejects is never written;
             ' returning True keeps the user on this page.
@@ -91,6 +91,7 @@ Partial Public Class frmHtsBeppyoRelationTenki
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面の処理でエラーが発生しました。", MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            Return True
         End Try
     End Function
 
