@@ -25,12 +25,12 @@ Partial Public Class frmHtsBeppyoRelationTenki
     ''' </summary>
     Private Sub UpdateData()
         ' Count is read before any row is added, so the loop starts at the first missing position.
-        ' With 10 rows, MeisaiID 11 to 17 are looked up and created if absent. With 17 or more
+        ' With 10 rows, MeisaiID 11 to 21 are looked up and created if absent. With 21 or more
         ' rows nothing is added.
         Dim Count As Integer = TblHtsBeppyoAutoTenki.M_HtsBeppyoAutoTenki.Count
-        If TblHtsBeppyoAutoTenki.M_HtsBeppyoAutoTenki.Count < 17 Then
+        If TblHtsBeppyoAutoTenki.M_HtsBeppyoAutoTenki.Count < 21 Then
 
-            For i = Count To 16
+            For i = Count To 20
 
                 ' Looking the key up first stops a second row with the same JimushoID, NaibuID and
                 ' MeisaiID from being added.
