@@ -159,8 +159,7 @@ Public Class frmHtsC06RitsuHyojiTokyo
             Dim targetRowDatas() As CmmZeiritsuTokubetsukuKintoData.M_CmmZeiritsuTokubetsukuKintoRow = Nothing
             Dim rowData As CmmZeiritsuTokubetsukuKintoData.M_CmmZeiritsuTokubetsukuKintoRow = Nothing
             ' Five tiers, indexes 0 to 4, hold one capital band each. A MeisaiID with more than
-            ' five rows would overrun this array. The array is reused across MeisaiIDs, not
-            ' recreated.
+            ' five rows would overrun this array. The array is recreated for each MeisaiID.
             Dim arrBindData(4)() As Object
             Dim rowDataIndex As Integer
             Dim objMeisaiId As Integer = 0
@@ -172,6 +171,7 @@ Public Class frmHtsC06RitsuHyojiTokyo
                                                           ToArray()
 
                 ' Tier numbering restarts for each MeisaiID.
+                ReDim arrBindData(4)
                 rowDataIndex = 0
                 For Each rowData In targetRowDatas
 
