@@ -227,7 +227,7 @@ Public Class frmHtsC06RitsuInyo
         If 0 = ShinkokushoInputData.HtsC06Data.M_HtsC06.Count Then
             C06Row = ShinkokushoInputData.HtsC06Data.M_HtsC06.NewM_HtsC06Row()
             C06Row.JimushoID = Me.UserContext.JimushoID
-            C06Row.TodofukenCode = CStr(ShinkokushoInputData.Code)
+            C06Row.TodofukenCode = ShinkokushoInputData.Code.ToString("00")
         Else
             ' Existing rows are matched on the trimmed prefecture name. If several match, the
             ' last one wins.
@@ -236,6 +236,11 @@ Public Class frmHtsC06RitsuInyo
                     C06Row = ShinkokushoInputData.HtsC06Data.M_HtsC06.Item(Count)
                 End If
             Next
+        End If
+        If C06Row Is Nothing Then
+            C06Row = ShinkokushoInputData.HtsC06Data.M_HtsC06.NewM_HtsC06Row()
+            C06Row.JimushoID = Me.UserContext.JimushoID
+            C06Row.TodofukenCode = ShinkokushoInputData.Code.ToString("00")
         End If
         With C06Row
             .NHojinZeiwariRitsu = RowZeiritsu.NHojinzeiwari
@@ -277,7 +282,7 @@ Public Class frmHtsC06RitsuInyo
             End If
 
         ElseIf sHojinKbn = "2" OrElse sHojinKbn = "3" OrElse sHojinKbn = "4" Then
-            If ShinkokushoInputData.HtsZeiritsuJigyoData.M_HtsZeiritsuJigyo.Count > 0 Then
+            If Not RowJigyoZeiritsu Is Nothing Then
                 With C06Row
                     .NShotokuwari400UnderZeiRitsu = RowJigyoZeiritsu.NZeiritsu1
                     .NShotokuwari800UnderZeiRitsu = RowJigyoZeiritsu.NZeiritsu2
@@ -290,7 +295,7 @@ Public Class frmHtsC06RitsuInyo
             ((sSeisanHojinKbn <> "2" AndAlso sHojinKbn = "0" AndAlso dNShihonkin <= 100000000) OrElse
             (sSeisanHojinKbn = "2" AndAlso sHojinKbn = "0" AndAlso dNKaisanShihonkin <= 100000000) OrElse
             (sHojinKbn = "0" AndAlso bIppanShadanKbn)) Then
-            If ShinkokushoInputData.HtsZeiritsuJigyoData.M_HtsZeiritsuJigyo.Count > 0 Then
+            If Not RowJigyoZeiritsu Is Nothing Then
                 With C06Row
                     .NShotokuwari400UnderZeiRitsu = RowJigyoZeiritsu.NZeiritsu3
                     .NShotokuwari800UnderZeiRitsu = RowJigyoZeiritsu.NZeiritsu4
@@ -303,7 +308,7 @@ Public Class frmHtsC06RitsuInyo
 
         ' A row found by the loop is already in the table and was edited in place. Only a
         ' newly built row is added.
-        If 0 = ShinkokushoInputData.HtsC06Data.M_HtsC06.Count Then
+        If C06Row.RowState = System.Data.DataRowState.Detached Then
             ShinkokushoInputData.HtsC06Data.M_HtsC06.AddM_HtsC06Row(C06Row)
         End If
         C06Row = Nothing
