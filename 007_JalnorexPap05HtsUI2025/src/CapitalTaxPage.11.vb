@@ -191,7 +191,7 @@ Partial Public Class frmHtsC06
         mHtsC06Row.NKampuKinyuYokinNameKbn = txtKampuKinyuYokinName.IsOverWrite
         mHtsC06Row.NKampuKinyuKozaNumber = HtsCommon.GetNValue(txtKampuKinyuKozaNumber)
         mHtsC06Row.NKampuKinyuKozaNumberKbn = txtKampuKinyuKozaNumber.IsOverWrite
-        mHtsC06Row.NYokukiChukanShinkokuYouhi = (CType(cboYokuChukan.SelectedItem, ListItemBase).Value Is "1")
+        mHtsC06Row.NYokukiChukanShinkokuYouhi = "1".Equals(CType(cboYokuChukan.SelectedItem, ListItemBase).Value)
         mHtsC06Row.NYokukiChukanShinkokuYouhiKbn = cboYokuChukan.IsOverWrite
         mHtsC06Row.NKanyoZeirishiName = HtsCommon.GetNValue(txtZeirishiName)
         mHtsC06Row.NKanyoZeirishiNameKbn = txtZeirishiName.IsOverWrite

@@ -82,10 +82,10 @@ Partial Public Class frmHtsC06Sono2
             '　市内局番
             '　市外局番
             '　番号
-            If ShinkokushoInputData.HtsChihoBasicInfoData.M_HtsChihoBasicInfo(0).AddressOutputKbn = "1" Then
+            If ShinkokushoInputData.HtsChihoBasicInfoData.M_HtsChihoBasicInfo.Count > 0 AndAlso ShinkokushoInputData.HtsChihoBasicInfoData.M_HtsChihoBasicInfo(0).AddressOutputKbn = "1" Then
                 ' The three phone parts and their flag are written only when the address output
-                ' kind in the first local basic info row is "1". For any other value the row keeps
-                ' its earlier phone data.
+                ' kind in the first local basic info row is "1". For any other value, or with no
+                ' such row, the row keeps its earlier phone data.
                 .NTelShigai = txtHeadTel.Tel1
                 .NTelShinai = txtHeadTel.Tel2
                 .NTelBango = txtHeadTel.Tel3
@@ -454,7 +454,7 @@ Partial Public Class frmHtsC06Sono2
             .NKampuKinyuKozaNumber = GetNValue(txtKampuKinyuKozaNumber)
             .NKampuKinyuKozaNumberKbn = txtKampuKinyuKozaNumber.IsOverWrite
             '　予備　特殊事情に係る事項
-            .NYokukiChukanShinkokuYouhi = (cboYokuChukan.SelectedItem.Value Is "1")
+            .NYokukiChukanShinkokuYouhi = "1".Equals(cboYokuChukan.SelectedItem.Value)
             ' The flag comes from the combo box itself, not from its selected item.
             .NYokukiChukanShinkokuYouhiKbn = cboYokuChukan.IsOverWrite
 
