@@ -424,6 +424,8 @@ Partial Public Class frmHtsC06Sono2
         Catch ex As Exception
             Dim message As String = ex.Message
             ShowErrorMessage(GetErrorMessage(message, ex))
+        Finally
+            frmHtsChihoShihonkinto.Dispose()
         End Try
 
     End Sub
