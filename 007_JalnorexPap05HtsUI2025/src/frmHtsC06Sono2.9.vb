@@ -354,14 +354,14 @@ Partial Public Class frmHtsC06Sono2
             End If
             '仮計算対応
             If UIUtil.GetResultTextState(txtD1NofuJigyoZeiFukakachiGaku) = UIUtil.TextState.ResultReadOnly OrElse UIUtil.GetResultTextState(txtD1NofuJigyoZeiFukakachiGaku) = UIUtil.TextState.ReadOnly Then
-                HtsCommon.SetNValue(txtD1NofuJigyoZeiFukakachiGaku, .D1NofuJigyoZeiFukakachiGakuKbn)
+                HtsCommon.SetNValue(txtD1NofuJigyoZeiFukakachiGaku, .ND1NofuJigyoZeiFukakachiGaku)
             Else
                 SetResultTextStateChk(txtD1NofuJigyoZeiFukakachiGaku, .D1NofuJigyoZeiFukakachiGakuKbn)
                 SettxtD1NofuJigyoZeiFukakachiGaku()
             End If
             '仮計算対応
             If UIUtil.GetResultTextState(txtD1NofuJigyoZeiShihonGaku) = UIUtil.TextState.ResultReadOnly OrElse UIUtil.GetResultTextState(txtD1NofuJigyoZeiShihonGaku) = UIUtil.TextState.ReadOnly Then
-                HtsCommon.SetNValue(txtD1NofuJigyoZeiShihonGaku, .D1NofuJigyoZeiShihonGakuKbn)
+                HtsCommon.SetNValue(txtD1NofuJigyoZeiShihonGaku, .ND1NofuJigyoZeiShihonGaku)
             Else
                 SetResultTextStateChk(txtD1NofuJigyoZeiShihonGaku, .D1NofuJigyoZeiShihonGakuKbn)
                 SettxtD1NofuJigyoZeiShihonGaku()
@@ -375,14 +375,14 @@ Partial Public Class frmHtsC06Sono2
             End If
             '仮計算対応
             If UIUtil.GetResultTextState(txtD3NofuJigyoZeiFukakachiGaku) = UIUtil.TextState.ResultReadOnly OrElse UIUtil.GetResultTextState(txtD3NofuJigyoZeiFukakachiGaku) = UIUtil.TextState.ReadOnly Then
-                HtsCommon.SetNValue(txtD3NofuJigyoZeiFukakachiGaku, .D3NofuJigyoZeiFukakachiGakuKbn)
+                HtsCommon.SetNValue(txtD3NofuJigyoZeiFukakachiGaku, .ND3NofuJigyoZeiFukakachiGaku)
             Else
                 SetResultTextStateChk(txtD3NofuJigyoZeiFukakachiGaku, .D3NofuJigyoZeiFukakachiGakuKbn)
                 SettxtD3NofuJigyoZeiFukakachiGaku()
             End If
             '仮計算対応
             If UIUtil.GetResultTextState(txtD3NofuJigyoZeiShihonGaku) = UIUtil.TextState.ResultReadOnly OrElse UIUtil.GetResultTextState(txtD3NofuJigyoZeiShihonGaku) = UIUtil.TextState.ReadOnly Then
-                HtsCommon.SetNValue(txtD3NofuJigyoZeiShihonGaku, .D3NofuJigyoZeiShihonGakuKbn)
+                HtsCommon.SetNValue(txtD3NofuJigyoZeiShihonGaku, .ND3NofuJigyoZeiShihonGaku)
             Else
                 SetResultTextStateChk(txtD3NofuJigyoZeiShihonGaku, .D3NofuJigyoZeiShihonGakuKbn)
                 SettxtD3NofuJigyoZeiShihonGaku()
