@@ -522,7 +522,7 @@ Partial Public Class frmHtsC06Sono2_Old
             '変更があった場合のみ処理
             If txtHojinZeiwariRitsu.Modified Then
                 CalcBeppyoHtsC06Sono2()
-                txtKintowariNenGaku.Modified = False
+                txtHojinZeiwariRitsu.Modified = False
             End If
         Catch ex As Exception
             'エラーログ出力
