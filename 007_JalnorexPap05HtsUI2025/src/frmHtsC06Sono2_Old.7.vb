@@ -275,14 +275,14 @@ Partial Public Class frmHtsC06Sono2_Old
         End If
 
         If (UIUtil.GetResultTextState(txtD1NofuJigyoZeiFukakachiGaku) = UIUtil.TextState.Completion OrElse UIUtil.GetResultTextState(txtD1NofuJigyoZeiFukakachiGaku) = UIUtil.TextState.Override) Then
-            SetNValue(txtD1NofuJigyoZeiFukakachiGaku, dr.D1NofuJigyoZeiFukakachiGakuKbn)
+            SetNValue(txtD1NofuJigyoZeiFukakachiGaku, dr.ND1NofuJigyoZeiFukakachiGaku)
         Else
             SetResultTextStateChk(txtD1NofuJigyoZeiFukakachiGaku, dr.D1NofuJigyoZeiFukakachiGakuKbn)
             Me.SettxtD1NofuJigyoZeiFukakachiGaku()
         End If
 
         If (UIUtil.GetResultTextState(txtD1NofuJigyoZeiShihonGaku) = UIUtil.TextState.Completion OrElse UIUtil.GetResultTextState(txtD1NofuJigyoZeiShihonGaku) = UIUtil.TextState.Override) Then
-            SetNValue(txtD1NofuJigyoZeiShihonGaku, dr.D1NofuJigyoZeiShihonGakuKbn)
+            SetNValue(txtD1NofuJigyoZeiShihonGaku, dr.ND1NofuJigyoZeiShihonGaku)
         Else
             SetResultTextStateChk(txtD1NofuJigyoZeiShihonGaku, dr.D1NofuJigyoZeiShihonGakuKbn)
             Me.SettxtD1NofuJigyoZeiShihonGaku()
@@ -296,14 +296,14 @@ Partial Public Class frmHtsC06Sono2_Old
         End If
 
         If (UIUtil.GetResultTextState(txtD3NofuJigyoZeiFukakachiGaku) = UIUtil.TextState.Completion OrElse UIUtil.GetResultTextState(txtD3NofuJigyoZeiFukakachiGaku) = UIUtil.TextState.Override) Then
-            SetNValue(txtD3NofuJigyoZeiFukakachiGaku, dr.D3NofuJigyoZeiFukakachiGakuKbn)
+            SetNValue(txtD3NofuJigyoZeiFukakachiGaku, dr.ND3NofuJigyoZeiFukakachiGaku)
         Else
             SetResultTextStateChk(txtD3NofuJigyoZeiFukakachiGaku, dr.D3NofuJigyoZeiFukakachiGakuKbn)
             Me.SettxtD3NofuJigyoZeiFukakachiGaku()
         End If
 
         If (UIUtil.GetResultTextState(txtD3NofuJigyoZeiShihonGaku) = UIUtil.TextState.Completion OrElse UIUtil.GetResultTextState(txtD3NofuJigyoZeiShihonGaku) = UIUtil.TextState.Override) Then
-            SetNValue(txtD3NofuJigyoZeiShihonGaku, dr.D3NofuJigyoZeiShihonGakuKbn)
+            SetNValue(txtD3NofuJigyoZeiShihonGaku, dr.ND3NofuJigyoZeiShihonGaku)
         Else
             SetResultTextStateChk(txtD3NofuJigyoZeiShihonGaku, dr.D3NofuJigyoZeiShihonGakuKbn)
             Me.SettxtD3NofuJigyoZeiShihonGaku()
