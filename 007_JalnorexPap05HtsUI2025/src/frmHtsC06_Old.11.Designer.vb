@@ -331,7 +331,7 @@ Partial Public Class frmHtsC06_Old
         Me.JalnorexLine143.Size = New System.Drawing.Size(1, 58)
         Me.JalnorexLine143.TabIndex = 3206
         Me.JalnorexLine143.TabStop = False
-        Me.JalnorexLine39.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Tbl_h_Dotted
+        Me.JalnorexLine39.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Tbl_v
         Me.JalnorexLine39.Location = New System.Drawing.Point(504, 376)
         Me.JalnorexLine39.Name = "JalnorexLine39"
         Me.JalnorexLine39.Size = New System.Drawing.Size(5, 1231)
