@@ -150,12 +150,12 @@ Partial Public Class frmHtsC06Sono2
     ''' <returns>選択を解除する場合はTrue、選択を解除しない場合はFalse。</returns>
     Protected Overrides Function PageBeforeSelect() As Boolean
 
-        ' The order is check, disable, save, then block F9. If PageCheck throws, the save and the
-        ' rest are skipped.
+        ' The order is check, disable, save, then block F9. If PageCheck fails (True) the page
+        ' stays; if it throws, the save and the rest are skipped.
         Try
 
             'ページのチェック処理
-            PageCheck()
+            If PageCheck() Then Return True
 
             DisabledFunction()
 

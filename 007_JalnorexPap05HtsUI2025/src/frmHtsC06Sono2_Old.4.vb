@@ -122,14 +122,14 @@ Partial Public Class frmHtsC06Sono2_Old
 #Region "PageBeforeSelect"
 
     ''' <summary>
-    ''' Leaving the page checks, disables functions and saves in that order; an exception is shown
-    ''' but does not stop the page change.
+    ''' Leaving the page checks, disables functions and saves in that order; a failed check keeps
+    ''' the page, an exception is shown but does not stop the page change.
     ''' </summary>
     Protected Overrides Function PageBeforeSelect() As Boolean
         Try
 
             'エラーリスト情報をセットする
-            PageCheck()
+            If PageCheck() Then Return True
             'ファンクション制御
             DisabledFunction()
             '画面→データ

@@ -103,7 +103,7 @@ Partial Public Class frmHtsC06_Old
             Me.txtKingaku19a.TabStop = True
         Else
             SetResultTextState(Me.txtKingaku19a, UIUtil.TextState.ToHankaku)
-            Me.txtKingaku19a.TabStop = True
+            Me.txtKingaku19a.TabStop = False
         End If
 
         '２－１．納税地の所轄税務署長に納付する利子税額の計算
@@ -249,13 +249,14 @@ Partial Public Class frmHtsC06_Old
             isPageAfterSelect = False
 
         Catch ex As Exception
+            isPageAfterSelect = False
             ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         End Try
     End Sub
 
     Protected Overrides Function PageBeforeSelect() As Boolean
         Try
-            PageCheck()
+            If PageCheck() Then Return True
 
             '計算処理(仕方がない)
             CalcControlHtsC06()
