@@ -283,9 +283,13 @@ Partial Public Class frmHtsC06x05
                         If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).JigyoYoshikiKbn.Equals("1") AndAlso _
                                 Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).DenkiKyokyuGyoKbn = True Then
 
-                            ' This indexes the row chosen by nowJigyoYoshikiKbn.editRow, so that
-                            ' row must already be set when the page is selected.
-                            HtsCommon.SetResultStateKbn(Me.txt01ShotokuKobetsuShotoku, Me.ShinkokushoInputData.HtsC06x05Data.M_HtsC06x05(nowJigyoYoshikiKbn.editRow).ShotokuGakuKbn Xor ret, False, False)
+                            ' This indexes the row chosen by nowJigyoYoshikiKbn.editRow. With no row
+                            ' to read, True is passed instead, as for the three editors below.
+                            If 0 < Me.ShinkokushoInputData.HtsC06x05Data.M_HtsC06x05.Count AndAlso 0 <= nowJigyoYoshikiKbn.editRow Then
+                                HtsCommon.SetResultStateKbn(Me.txt01ShotokuKobetsuShotoku, Me.ShinkokushoInputData.HtsC06x05Data.M_HtsC06x05(nowJigyoYoshikiKbn.editRow).ShotokuGakuKbn Xor ret, False, False)
+                            Else
+                                HtsCommon.SetResultStateKbn(Me.txt01ShotokuKobetsuShotoku, True, False, False)
+                            End If
 
                             UIUtil.SetEnable(Me.txt02SonkinKobetsuKizokusonKingaku, True, UIUtil.TextState.Enable)
 
@@ -395,6 +399,8 @@ Partial Public Class frmHtsC06x05
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+        Finally
+            Me.isPageAfterSelect = False
         End Try
     End Sub
 
@@ -423,10 +429,11 @@ Partial Public Class frmHtsC06x05
         ' While this flag is set, the change handlers do not recalculate, so loading values cannot
         ' trigger calculations.
         IsSettingData = True
-
-        SetDataC06x05x(isPageSelect)
-
-        IsSettingData = False
+        Try
+            SetDataC06x05x(isPageSelect)
+        Finally
+            IsSettingData = False
+        End Try
     End Sub
 
 End Class
