@@ -228,9 +228,9 @@ Partial Public Class frmHtsC06x05
             If Not UIUtil.TextState.Etched = UIUtil.GetResultTextState(Me.txt20KobutsuShotoku) Then
                 .NHikazeiSaikutsuShotokuGaku = HtsCommon.GetNValue(Me.txt20KobutsuShotoku)
             End If
-            ' For this field the flag comes straight from IsOverWrite. Unlike the flags for txt25,
-            ' txt26 and txt17, no text-state check later replaces it.
-            .HikazeiIryoShotokuGakuKbn = Me.txt21ShakaiHokenIryoShotoku.IsOverWrite
+            ' For this field the flag follows the text state, as the flags for txt25, txt26 and
+            ' txt17 do. Manual stores False, and Auto or Etched stores True.
+            .HikazeiIryoShotokuGakuKbn = Not (UIUtil.TextState.Manual = UIUtil.GetResultTextState(Me.txt21ShakaiHokenIryoShotoku))
             .NHikazeiIryoShotokuGaku = HtsCommon.GetNValue(Me.txt21ShakaiHokenIryoShotoku)
             .NHikazeiNogyoShotokuGaku = HtsCommon.GetNValue(Me.txt22NojiKumiaiHojinShotoku)
             If Not UIUtil.TextState.Etched = UIUtil.GetResultTextState(Me.txt23Shokei) Then
