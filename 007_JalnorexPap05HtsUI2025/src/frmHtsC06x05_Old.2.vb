@@ -421,8 +421,12 @@ Partial Public Class frmHtsC06x05_Old
                         If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).JigyoYoshikiKbn.Equals("1") AndAlso
                            ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).DenkiKyokyuGyoKbn = True Then
                             ' Xor True inverts the stored flag: a ShotokuGakuKbn of True is passed
-                            ' as False. editRow must index an existing row of M_HtsC06x05.
-                            HtsCommon.SetResultStateKbn(txt01ShotokuKobetsuShotoku, ShinkokushoInputData.HtsC06x05Data.M_HtsC06x05(nowJigyoYoshikiKbn.editRow).ShotokuGakuKbn Xor True, False, False)
+                            ' as False. With no row to read, True is passed instead.
+                            If 0 < ShinkokushoInputData.HtsC06x05Data.M_HtsC06x05.Count AndAlso 0 <= nowJigyoYoshikiKbn.editRow Then
+                                HtsCommon.SetResultStateKbn(txt01ShotokuKobetsuShotoku, ShinkokushoInputData.HtsC06x05Data.M_HtsC06x05(nowJigyoYoshikiKbn.editRow).ShotokuGakuKbn Xor True, False, False)
+                            Else
+                                HtsCommon.SetResultStateKbn(txt01ShotokuKobetsuShotoku, True, False, False)
+                            End If
 
                             UIUtil.SetEnable(txt02SonkinKobetsuKizokusonKingaku, True, UIUtil.TextState.Normal)
 
@@ -520,6 +524,7 @@ Partial Public Class frmHtsC06x05_Old
             Me.isPageAfterSelect = False
 
         Catch ex As Exception
+            Me.isPageAfterSelect = False
             Dim sMessage As String = ex.Message
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(sMessage, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         End Try
@@ -559,11 +564,12 @@ Partial Public Class frmHtsC06x05_Old
         ' While this flag is True, the OverWriteCheckedChanged handlers exit, so filling the
         ' controls does not start a recalculation.
         Me.IsSettingData = True
-
-        'データモデルの内容を画面表示する
-        Me.SetDataC06x05x(isPageSelect)
-
-        Me.IsSettingData = False
+        Try
+            'データモデルの内容を画面表示する
+            Me.SetDataC06x05x(isPageSelect)
+        Finally
+            Me.IsSettingData = False
+        End Try
 
     End Sub
 
