@@ -290,7 +290,7 @@ Partial Public Class frmHtsC06x05_Old
 
             End If
             '21
-            .HikazeiIryoShotokuGakuKbn = txt21ShakaiHokenIryoShotoku.IsOverWrite
+            .HikazeiIryoShotokuGakuKbn = (UIUtil.GetResultTextState(txt21ShakaiHokenIryoShotoku) <> UIUtil.TextState.Input)
             .NHikazeiIryoShotokuGaku = HtsCommon.GetNValue(txt21ShakaiHokenIryoShotoku)
 
             .NHikazeiNogyoShotokuGaku = HtsCommon.GetNValue(txt22NojiKumiaiHojinShotoku)
