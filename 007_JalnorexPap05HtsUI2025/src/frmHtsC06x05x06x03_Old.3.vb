@@ -149,6 +149,7 @@ Partial Public Class frmHtsC06x05x06x03_Old
         Catch ex As Exception
             ShowErrorMessage(GetErrorMessage(ex.Message, ex))
         Finally
+            isPageAfterSelect = False
         End Try
     End Sub
 
