@@ -331,7 +331,7 @@ Partial Class frmHtsC06x05x06x03_Old
         lblHikakuKoyoAnteiJoseiKingakuYen.Size = New System.Drawing.Size(21, 17)
         lblHikakuKoyoAnteiJoseiKingakuYen.TabIndex = 2354
         lblHikakuKoyoAnteiJoseiKingakuYen.Text = "円"
-        JalnorexLine19.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Vertical
+        JalnorexLine19.LineType = Jalnorex.Pap05.Framework.UI.JalnorexLine.LineTypes.Horizontal
         JalnorexLine19.Location = New System.Drawing.Point(663, 53)
         JalnorexLine19.Name = "JalnorexLine19"
         JalnorexLine19.Size = New System.Drawing.Size(151, 1)
