@@ -259,7 +259,9 @@ Partial Public Class frmHtsC06x14
     '処理内容
     '発生するイベントを格納
     Protected Overrides Function PageBeforeSelect() As Boolean
-        PageCheck()
+        If PageCheck() Then
+            Return True
+        End If
         PageSave()
 
         SetF9KeyDisable()
