@@ -262,12 +262,12 @@ Public Class frmHtsC20RitsuInyo
 
         Dim row As HtsC20MeisaiData.M_HtsC20MeisaiRow
         Dim i As Integer
-        ' A new row is added only after its values are set, so the Count check further down is
-        ' still 0 for that row.
+        ' A new row is added only after its values are set, so it is still detached when the
+        ' check further down runs.
         If ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.Count = 0 Then
             row = ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.NewM_HtsC20MeisaiRow
             row.JimushoID = UserContext.JimushoID
-            row.ShikuchosonCode = ShinkokushoInputData.Code
+            row.ShikuchosonCode = ShinkokushoInputData.Code.ToString("000000")
         Else
             For i = 0 To ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.Count - 1
                 ' Codes are compared after trimming; if several rows match, the last one is used.
@@ -275,6 +275,11 @@ Public Class frmHtsC20RitsuInyo
                     row = ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai(i)
                 End If
             Next
+            If row Is Nothing Then
+                row = ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.NewM_HtsC20MeisaiRow
+                row.JimushoID = UserContext.JimushoID
+                row.ShikuchosonCode = ShinkokushoInputData.Code.ToString("000000")
+            End If
         End If
 
 
@@ -291,7 +296,7 @@ Public Class frmHtsC20RitsuInyo
 
         End With
 
-        If ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.Count = 0 Then
+        If row.RowState = System.Data.DataRowState.Detached Then
             ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.AddM_HtsC20MeisaiRow(row)
         End If
 
