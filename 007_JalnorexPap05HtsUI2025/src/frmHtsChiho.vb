@@ -511,10 +511,11 @@ Public Class frmHtsChiho
                 Case CStr(Bunkatsu.Kidounoentyou)
                     optTekiyoJigyoBunkatsuKijunKbn3.Checked = True
                 Case Else
-                    ' An unknown apportionment basis ends the load here. Industry class, units,
-                    ' the size-based test and the capital fields keep whatever the controls showed
-                    ' before.
-                    Exit Sub
+                    ' An unknown apportionment basis leaves no basis option selected, and the
+                    ' rest of the fields are still loaded below.
+                    optTekiyoJigyoBunkatsuKijunKbn0.Checked = False
+                    optTekiyoJigyoBunkatsuKijunKbn1.Checked = False
+                    optTekiyoJigyoBunkatsuKijunKbn3.Checked = False
             End Select
 
             '製造業
