@@ -90,10 +90,13 @@ Partial Public Class frmHtsChihoShihonkinto
     Private Sub SetData()
         ' 値をセット中フラグをON
         isSettingData = True
-        '値のセット
-        SetDataChihoShihonkinto() '別表5(1)
-        '値セット中フラグをOFF
-        isSettingData = False
+        Try
+            '値のセット
+            SetDataChihoShihonkinto() '別表5(1)
+        Finally
+            '値セット中フラグをOFF
+            isSettingData = False
+        End Try
     End Sub
 
     ''' <summary>
