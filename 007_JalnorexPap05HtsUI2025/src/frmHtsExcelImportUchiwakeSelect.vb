@@ -332,9 +332,11 @@ Public Class frmHtsExcelImportUchiwakeSelect
                 Exit For
             End If
         Next
-        ' Focus always lands on the SelectCheck column of the row that was found.
-        Me.shtList.ActivePosition = New GrapeCity.Win.ElTabelle.Position(ListColumnIndex.SelectCheck, row)
-        Me.shtList.Select()
+        ' Focus lands on the SelectCheck column of the row that was found, if any.
+        If row < Me.shtList.MaxRows Then
+            Me.shtList.ActivePosition = New GrapeCity.Win.ElTabelle.Position(ListColumnIndex.SelectCheck, row)
+            Me.shtList.Select()
+        End If
     End Sub
 
     ''' <summary>
@@ -348,8 +350,10 @@ Public Class frmHtsExcelImportUchiwakeSelect
                 Exit For
             End If
         Next
-        Me.shtList.ActivePosition = New GrapeCity.Win.ElTabelle.Position(ListColumnIndex.SelectCheck, row)
-        Me.shtList.Select()
+        If row >= 0 Then
+            Me.shtList.ActivePosition = New GrapeCity.Win.ElTabelle.Position(ListColumnIndex.SelectCheck, row)
+            Me.shtList.Select()
+        End If
     End Sub
 
     ''' <summary>
