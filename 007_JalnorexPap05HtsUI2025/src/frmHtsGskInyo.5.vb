@@ -483,12 +483,18 @@ Partial Public Class frmHtsGskInyo
             Loop
         End If
 
-        ' Requires header row 0. It exists only if at least one source row had "1" in
-        ' ZeihoMeisaiTypeKbn or ShohoMeisaiTypeKbn. The two totals then overwrite whatever the
-        ' header held before.
+        ' Header row 0 is created here when no source row had "1" in ZeihoMeisaiTypeKbn or
+        ' ShohoMeisaiTypeKbn, so the two totals always have a row to land on. They overwrite
+        ' whatever the header held before.
         Dim Record As Jalnorex.Pap05.Hts.Data2025.HtsB16x06Data.M_HtsB16x06Row
 
         '全表で共通
+        If ShinkokushoInputData.HtsB16x06Data.M_HtsB16x06.Count = 0 Then
+            Record = ShinkokushoInputData.HtsB16x06Data.M_HtsB16x06.NewM_HtsB16x06Row()
+            Record.JimushoID = UserContext.JimushoID
+            Record.NaibuID = UserContext.Komonsaki.NaibuID
+            ShinkokushoInputData.HtsB16x06Data.M_HtsB16x06.AddM_HtsB16x06Row(Record)
+        End If
         Record = ShinkokushoInputData.HtsB16x06Data.M_HtsB16x06(0)
 
         '一時差異等　金銭債権　本事業年度の課税標準額算出　差引償却超過額の合計
