@@ -424,13 +424,13 @@ Partial Public Class frmHtsJigyoshoInfoEntry
                 DisabledFunctionCopy()
             End If
 
-            Me.uclBaseFunction.F8Enabled = True
-            Me.shtJigyoshoInfo.Redraw = True
             Me.shtJigyoshoInfo.KeyAction(GrapeCity.Win.ElTabelle.MKeyAction.Enter)
 
         Catch ex As Pap05Exception
             UIUtil.ShowErrorMessage("ファンクションキー押下時の処理でエラーが発生しました。", MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         Finally
+            Me.uclBaseFunction.F8Enabled = True
+            Me.shtJigyoshoInfo.Redraw = True
             DeleteFlag = False
         End Try
     End Sub
