@@ -26,6 +26,8 @@ Partial Public Class frmHtsJigyoshoInfoEntry
     Private Sub frmHtsJigyoshoInfoEntry_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         '排他エラーの場合、Closeイベントの処理を行わない
         If IsExclusionError = True Then Exit Sub
+        ' Set once the offices are saved: an error before that cancels the close so the edits are kept.
+        Dim isSaved As Boolean = False
         Try
             isClosing = True
             ' Focus moves to the confirm button first so pending combo Leave events run now.
@@ -152,6 +154,7 @@ Partial Public Class frmHtsJigyoshoInfoEntry
                         End If
                         UpdateCurRow()
                         GW.SetData(UserContext, HtsJigyoshoInfoEntryResult)
+                        isSaved = True
                     End Using
                     ' This ward path saves and returns. The difference check, recalculation and
                     ' info message below are not run on it.
@@ -160,6 +163,7 @@ Partial Public Class frmHtsJigyoshoInfoEntry
             End If
             UpdateCurRow()
             GW.SetData(UserContext, HtsJigyoshoInfoEntryResult)
+            isSaved = True
             ' Recalculation and the info message happen only when the offices differ from the
             ' backup taken earlier. The save has already been done by then.
             If HasDifferenceHtsJigyoshoInfo(m_BackupDataJigyoshoInfo, HtsJigyoshoInfoEntryResult.HtsJigyoshoInfoData) Then
@@ -168,10 +172,11 @@ Partial Public Class frmHtsJigyoshoInfoEntry
             End If
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If Not isSaved Then e.Cancel = True
         Finally
             ' The lock is released only when the form really closes. A cancelled close keeps it
-            ' while editing goes on. If an exception is caught without e.Cancel set, the lock is
-            ' still released and the form closes.
+            ' while editing goes on. An exception caught before the save cancels the close, so
+            ' the lock is kept and the edits stay on screen.
             If Not e.Cancel Then
                 ExclusionRelease()
             End If
