@@ -257,8 +257,8 @@ Partial Public Class frmHtsJigyoshoInfoEntry
             Return GetShikuchosonName
         End If
 
-        ' Returns Nothing, not an empty list, when the prefecture has no municipalities.
-        Return Nothing
+        ' Returns an empty list when the prefecture has no municipalities.
+        Return GetShikuchosonName
     End Function
 
     Private Function FindShichosonByCode(ShichosonCode As String) As String
@@ -493,7 +493,11 @@ Partial Public Class frmHtsJigyoshoInfoEntry
         For Each d As HtsJigyoshoInfoData.M_HtsJigyoshoInfoRow In ds1.M_HtsJigyoshoInfo
             ' Rows are paired by the three-part key. Each column is converted the same way on
             ' both sides, so only the converted values are compared.
-            tmpData = CType(ds2.M_HtsJigyoshoInfo.Select(String.Format("JimushoID = '{0}' and NaibuID = {1} and JigyoshoNumber = {2}", NStr(d("JimushoID")), NInt(d("NaibuID")), NInt(d("JigyoshoNumber"))))(0), HtsJigyoshoInfoData.M_HtsJigyoshoInfoRow)
+            Dim matchRows() As DataRow = ds2.M_HtsJigyoshoInfo.Select(String.Format("JimushoID = '{0}' and NaibuID = {1} and JigyoshoNumber = {2}", NStr(d("JimushoID")), NInt(d("NaibuID")), NInt(d("JigyoshoNumber"))))
+            If matchRows.Length = 0 Then
+                Return True
+            End If
+            tmpData = CType(matchRows(0), HtsJigyoshoInfoData.M_HtsJigyoshoInfoRow)
             If tmpData Is Nothing Then
                 Return True
             End If
