@@ -437,8 +437,9 @@ Imports Jalnorex.Pap05.Hts.UI.ServiceGateway2025
             '法人地方事業所テーブルを更新
             logic.SetData(UserContext, HtsJigyoshoInfoInyoData)
         Catch ex As Exception
-            ' Errors stop here with a message and are not passed on to the caller.
-            UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            ' Errors are passed on to the caller, whose handler shows the message, so the
+            ' finished message, the OK flag and the close are skipped.
+            Throw New Pap05Exception("画面を閉じる時の処理でエラーが発生しました。", ex)
         End Try
     End Sub
 
