@@ -240,11 +240,11 @@ Public Class frmHtsKabunushiInyo
 
         ' 仮キーを作成
         With Me.ShinkokushoInputData.HtsB02MeisaiData.M_HtsB02Meisai
-            ' These are temporary expression columns that sort blank ranks as 10, after ranks 1 to
-            ' 9. Sorting on the raw columns would place the nulls differently.
-            Dim column01 As New DataColumn("sortJuniKabushikiSu", GetType(System.Int32), "ISNULL(JuniKabushikiSu,10)")
+            ' These are temporary expression columns that sort blank ranks as NullInteger, after
+            ' every rank. Sorting on the raw columns would place the nulls differently.
+            Dim column01 As New DataColumn("sortJuniKabushikiSu", GetType(System.Int32), "ISNULL(JuniKabushikiSu," & NullInteger.ToString() & ")")
             .Columns.Add(column01)
-            Dim column02 As New DataColumn("sortJuniGiketsukenSu", GetType(System.Int32), "ISNULL(JuniGiketsukenSu,10)")
+            Dim column02 As New DataColumn("sortJuniGiketsukenSu", GetType(System.Int32), "ISNULL(JuniGiketsukenSu," & NullInteger.ToString() & ")")
             .Columns.Add(column02)
             Dim JuniKabushikiSu As String = String.Format("{0},{1}", column01.ColumnName, column02.ColumnName)
             ' Select returns every row, ordered by share-count rank and then by voting-rights
@@ -290,9 +290,10 @@ Public Class frmHtsKabunushiInyo
                 End If
             Next
 
-            ' New MeisaiIDs start at the original row count + 1. For example, 5 existing rows give
-            ' iCount 4, so new IDs are 6, 7 and so on.
-            insertNo = iCount + 2
+            ' New MeisaiIDs start at the original row count + 1, or after the highest existing ID
+            ' if that is larger. For example, 5 existing rows with IDs 1 to 5 give new IDs 6, 7
+            ' and so on.
+            insertNo = System.Math.Max(iCount + 2, Me.GetNextMeisaiID())
             'データ挿入
             For i As Integer = 0 To nCount
                 Dim kabunushiRow As Hts.Data2025.CmmKomonsakiKabunushiDozokuData.M_CmmKomonsakiKabunushiDozokuRow = _
@@ -355,7 +356,7 @@ Public Class frmHtsKabunushiInyo
                     Me.ShinkokushoInputData.HtsB02MeisaiData.M_HtsB02Meisai.RemoveM_HtsB02MeisaiRow(Old_m_HtsB02MeisaiRow)
                 End If
             Next
-            insertNo = iCount + 2
+            insertNo = System.Math.Max(iCount + 2, Me.GetNextMeisaiID())
             'データ挿入
             For i As Integer = 0 To nCount
                 Dim kabunushiRow As Hts.Data2025.CmmKomonsakiKabunushiDozokuData.M_CmmKomonsakiKabunushiDozokuRow = _
@@ -398,7 +399,7 @@ Public Class frmHtsKabunushiInyo
             Next
         Else
             '全て
-            insertNo = iCount + 2
+            insertNo = System.Math.Max(iCount + 2, Me.GetNextMeisaiID())
             'データ挿入
             For i As Integer = 0 To nCount
                 Dim kabunushiRow As Hts.Data2025.CmmKomonsakiKabunushiDozokuData.M_CmmKomonsakiKabunushiDozokuRow = _
@@ -593,6 +594,15 @@ Public Class frmHtsKabunushiInyo
 
         Return True
 
+    End Function
+
+    Private Function GetNextMeisaiID() As Integer
+        Dim maxId As Integer = 0
+        For Each row As HtsB02MeisaiData.M_HtsB02MeisaiRow In Me.ShinkokushoInputData.HtsB02MeisaiData.M_HtsB02Meisai
+            Dim id As Integer = Me.ConvertInteger(row.NMeisaiID)
+            If id > maxId Then maxId = id
+        Next
+        Return maxId + 1
     End Function
 
     Private Function ConvertInteger(ByVal objectInteger As Object) As Integer
