@@ -1673,12 +1673,21 @@ Partial Public Class frmHtsMenu
 
     Private Function OpenWordProcessorInputForm() As Boolean
         ' At most one word-processor input screen is allowed. The flag is set before opening and
-        ' cleared only through ChildFormClosed.
+        ' cleared through ChildFormClosed, or at once when the screen does not open.
         If Me.HasOpenedWordProcessorInput Then
             Return False
         Else
             Me.HasOpenedWordProcessorInput = True
-            Return MyBase.NextFormOpen(Me.btnHtsWordProcessorInput.FormID, Nothing)
+            Try
+                Dim opened As Boolean = MyBase.NextFormOpen(Me.btnHtsWordProcessorInput.FormID, Nothing)
+                If Not opened Then
+                    Me.HasOpenedWordProcessorInput = False
+                End If
+                Return opened
+            Catch
+                Me.HasOpenedWordProcessorInput = False
+                Throw
+            End Try
         End If
     End Function
 
