@@ -138,8 +138,9 @@ Partial Public Class frmHtsNofushoChihoHojinZeiInput
     Protected Overrides Function PageCheck() As Boolean
         'チェック
 
+        ' The base check returns True on an error, this page False: an error keeps the page.
         If MyBase.PageCheck() Then
-            Return True
+            Return False
         End If
 
         'マスク空白対応
