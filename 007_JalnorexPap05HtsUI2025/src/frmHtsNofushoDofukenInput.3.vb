@@ -484,9 +484,9 @@ Partial Public Class frmHtsNofushoDofukenInput
             b010CommonRow.NofushoHonzeiKingaku = txtNofushoHonzeiKingaku.Value
         End If
         If UIUtil.GetResultTextState(Me.txtNofushoHonzeiKingaku) = UIUtil.TextState.Overwrite Then
-            b010CommonRow.NofushoHonzeiKingakuKbn = False
-        Else
             b010CommonRow.NofushoHonzeiKingakuKbn = True
+        Else
+            b010CommonRow.NofushoHonzeiKingakuKbn = False
         End If
         '住民納付額
         If txtNofushoJukazeiKingaku.Value Is Nothing Then
