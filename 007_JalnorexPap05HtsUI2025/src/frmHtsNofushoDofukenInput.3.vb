@@ -448,7 +448,8 @@ Partial Public Class frmHtsNofushoDofukenInput
     Protected Overrides Function PageBeforeSelect() As Boolean
 
         Try
-            If Not PageCheck() Then
+            ' PageCheck returns True when the page has an error.
+            If PageCheck() Then
                 Return True
             End If
 

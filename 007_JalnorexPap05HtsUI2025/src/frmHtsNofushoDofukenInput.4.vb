@@ -261,7 +261,7 @@ Partial Public Class frmHtsNofushoDofukenInput
                 txtNofushoFromNoki.Focus()
                 ' Reached only when exactly one date is entered; both empty falls through to the
                 ' success path without an error.
-                Return False
+                Return True
             End If
         Else
             ''納期自、納期至の両方が入力済みの場合
@@ -283,7 +283,7 @@ Partial Public Class frmHtsNofushoDofukenInput
                 txtNofushoFromNoki.Focus()
                 ' Both fields keep the error colour set above, because ClearError runs only on the
                 ' success path. Focus goes to the From field whichever date is at fault.
-                Return False
+                Return True
 
             End If
 
@@ -293,7 +293,7 @@ Partial Public Class frmHtsNofushoDofukenInput
         Me.txtNofushoFromNoki.ClearError()
 
         ' Reached when both dates are empty or From is not later than To.
-        Return True
+        Return False
     End Function
 
 #End Region
