@@ -989,12 +989,12 @@ Partial Public Class frmHtsNofushoDofukenInput
             M_HtsSaigaiSonshitsuMeisaiRow.ItemArray = CType(outputds.Tables("M_HtsSaigaiSonshitsuMeisai").Rows(i), HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisaiRow).ItemArray
             HtsNofushoOutputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Rows.Add(M_HtsSaigaiSonshitsuMeisaiRow)
         Next
-        HtsNofushoOutputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Clear()
+        HtsNofushoOutputData.HtsSaigaiEkikinData.M_HtsSaigaiEkikin.Clear()
 
-        For i = 0 To outputds.Tables("M_HtsSaigaiSonshitsuMeisai").Rows.Count - 1
-            Dim M_HtsSaigaiSonshitsuMeisaiRow As HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisaiRow = HtsNofushoOutputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.NewM_HtsSaigaiSonshitsuMeisaiRow()
-            M_HtsSaigaiSonshitsuMeisaiRow.ItemArray = CType(outputds.Tables("M_HtsSaigaiSonshitsuMeisai").Rows(i), HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisaiRow).ItemArray
-            HtsNofushoOutputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Rows.Add(M_HtsSaigaiSonshitsuMeisaiRow)
+        For i = 0 To outputds.Tables("M_HtsSaigaiEkikin").Rows.Count - 1
+            Dim M_HtsSaigaiEkikinRow As HtsSaigaiEkikinData.M_HtsSaigaiEkikinRow = HtsNofushoOutputData.HtsSaigaiEkikinData.M_HtsSaigaiEkikin.NewM_HtsSaigaiEkikinRow()
+            M_HtsSaigaiEkikinRow.ItemArray = CType(outputds.Tables("M_HtsSaigaiEkikin").Rows(i), HtsSaigaiEkikinData.M_HtsSaigaiEkikinRow).ItemArray
+            HtsNofushoOutputData.HtsSaigaiEkikinData.M_HtsSaigaiEkikin.Rows.Add(M_HtsSaigaiEkikinRow)
         Next
         HtsNofushoOutputData.HtsSaigaiEkikinMeisaiData.M_HtsSaigaiEkikinMeisai.Clear()
 
