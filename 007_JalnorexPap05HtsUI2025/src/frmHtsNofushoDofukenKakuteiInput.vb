@@ -555,7 +555,7 @@ Public Class frmHtsNofushoDofukenKakuteiInput
 
             objPos = New Position(objColPos, 11)
 
-            If IsDBNull(GetC06BooleanValue(i, "NofuJigyoFukakatiwariKbn")) Then
+            If IsDBNull(GetC06ObjectValue(i, "NofuJigyoFukakatiwariKbn")) Then
                 SetC06Value(i, "NofuJigyoFukakatiwariKbn", False)
             End If
 
