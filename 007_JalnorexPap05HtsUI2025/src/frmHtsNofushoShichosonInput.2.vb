@@ -287,7 +287,11 @@ Partial Public Class frmHtsNofushoShichosonInput
                 UpdateNumCellPos = New Position(((i + 1) * 2), 7)
                 If shtNofushoShichoson.Controller.IsCellWriteOnly(UpdateNumCellPos) = False Then
                     .NofuHojinzeiKbn = False
-                    .NofuHojinzei = shtNofushoShichoson(((i + 1) * 2), 7).Value
+                    If IsDBNull(shtNofushoShichoson(((i + 1) * 2), 7).Value) = True Then
+                        .SetNofuHojinzeiNull()
+                    Else
+                        .NofuHojinzei = shtNofushoShichoson(((i + 1) * 2), 7).Value
+                    End If
 
 
                 Else
@@ -304,7 +308,11 @@ Partial Public Class frmHtsNofushoShichosonInput
                 If shtNofushoShichoson.Controller.IsCellWriteOnly(UpdateNumCellPos) = False Then
 
                     .NofuKintowariKbn = False
-                    .NofuKintowari = shtNofushoShichoson(((i + 1) * 2), 8).Value
+                    If IsDBNull(shtNofushoShichoson(((i + 1) * 2), 8).Value) = True Then
+                        .SetNofuKintowariNull()
+                    Else
+                        .NofuKintowari = shtNofushoShichoson(((i + 1) * 2), 8).Value
+                    End If
 
                 Else
 
