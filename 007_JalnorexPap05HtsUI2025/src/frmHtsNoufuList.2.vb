@@ -44,6 +44,9 @@ Partial Public Class frmHtsNoufuList
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        If disposing Then
+            pen.Dispose()
+        End If
         ' Runs last so the base form releases its own resources only after this form's components
         ' are gone.
         MyBase.Dispose(disposing)
