@@ -13,6 +13,9 @@ Partial Public Class frmHtsNoufuList
 
     'チェックエディッタの外枠の色
 
+    '固定ガイドに設定したフォント
+    Private _koteiGuideFont As Font
+
 #End Region
 
 #Region "初期処理"
@@ -95,7 +98,10 @@ Partial Public Class frmHtsNoufuList
             Dim UclHtsFixGuideData As HtsFixGuideData = _HtsFixGuideLogicGW.GetGuideData(Me.UserContext, Me.Name)
             Me.lblKoteiGuide.Text = UclHtsFixGuideData.GetGuideinfo(Me.Name)
             ' The guide font is rebuilt from the common settings each time the page is selected.
-            Me.lblKoteiGuide.Font = New Font(HtsCommon.GetKoteiGuideFontFamily(), HtsCommon.GetKoteiGuideFontSize())
+            Dim prevKoteiGuideFont As Font = _koteiGuideFont
+            _koteiGuideFont = New Font(HtsCommon.GetKoteiGuideFontFamily(), HtsCommon.GetKoteiGuideFontSize())
+            Me.lblKoteiGuide.Font = _koteiGuideFont
+            If prevKoteiGuideFont IsNot Nothing Then prevKoteiGuideFont.Dispose()
 
             ' Calculation runs before SetData so the controls show recalculated values when the
             ' page opens.
@@ -389,8 +395,9 @@ Partial Public Class frmHtsNoufuList
         Try
             If Me.ActiveControl Is sender Then
                 ' This draws a 9 by 9 outline 2 pixels in from the left, roughly centred
-                ' vertically. For example, a clip height of 20 gives a top of 10 - 5 = 5.
-                e.Graphics.DrawRectangle(pen, e.ClipRectangle.Left + 2, CInt(e.ClipRectangle.Height / 2) - 5, 9, 9)
+                ' vertically. For example, a control height of 20 gives a top of 10 - 5 = 5.
+                Dim chkBounds As Rectangle = DirectCast(sender, Control).ClientRectangle
+                e.Graphics.DrawRectangle(pen, chkBounds.Left + 2, CInt(chkBounds.Height / 2) - 5, 9, 9)
             End If
         Catch ex As Exception
             UIUtil.ShowErrorMessage(ex.Message, ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
