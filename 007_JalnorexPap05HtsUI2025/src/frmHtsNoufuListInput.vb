@@ -157,10 +157,14 @@ Partial Public Class frmHtsNoufuListInput
             logic.SetData(Me.UserContext, Me.HtsNoufuListInputData)
 
         Catch ex As Exception
-            Framework.UI.UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            e.Cancel = True
+            Framework.UI.UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex,
+                                            MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         Finally
             progressDialog.Dispose()
-            Me.ExclusionRelease()
+            If Not e.Cancel Then
+                Me.ExclusionRelease()
+            End If
         End Try
     End Sub
 
