@@ -22,7 +22,7 @@ Public Class frmHtsNoufuListTreeInputBase
     ''' </summary>
     Protected exParam As Data.ExclusionResultData.ExclusionParameters   '排他情報
     ''' <summary>
-    ''' Set to True only when registration is refused, before the form closes.
+    ''' Set to True only when registration is refused or fails, before the form closes.
     ''' </summary>
     Protected IsExclusionError As Boolean = False   '排他エラーフラグ
     Private m_HtsNoufuListInputData As HtsNoufuListInputResultData
@@ -160,6 +160,9 @@ Public Class frmHtsNoufuListTreeInputBase
             rtn = ExclusionController.ExclusionRegister(Me.UserContext, Me.exParam, Data.ExclusionResultData.ExclusionLevel.Medium, False)
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面の処理でエラーが発生しました。", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error, False)
+            Me.IsExclusionError = True
+            Me.CloseMe()
+            Exit Sub
         End Try
 
         ' The method returns normally whether or not the lock was granted. Callers must check
