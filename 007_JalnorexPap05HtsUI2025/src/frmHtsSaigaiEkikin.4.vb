@@ -327,12 +327,10 @@ Partial Public Class frmHtsSaigaiEkikin
             ' load from causing a recalculation.
             If Me.IsSettingData = True Then Exit Sub
 
-            ' The state is read from ActiveControl because the handler gets no sender. The
-            ' schedule is recalculated only when the editor switches into overwritten mode.
-            If UIUtil.GetResultTextState(Me.ActiveControl) = UIUtil.TextState.OverWritten Then
-                ' 別表再計算
-                Me.CalcBeppyo()
-            End If
+            ' The schedule is recalculated whichever mode the editor switches into, so a
+            ' switch back to the calculated amount shows it recalculated.
+            ' 別表再計算
+            Me.CalcBeppyo()
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         End Try
