@@ -39,7 +39,7 @@ Partial Public Class frmHtsSaigaiEkikin
                 For i = 40 To Me.shtSaigaiEkikinMeisai.MaxColumns - 1 Step 8
                     ' New blocks take their layout from the first item block (columns 8 to 15),
                     ' and their widths from columns 0 to 7.
-                    Me.shtSaigaiEkikinMeisai.Copy(New Range(8, 0, 15, Me.shtSaigaiEkikinMeisai.MaxRows - 1), New Position(i, 0), DataTransferMode.Values)
+                    Me.shtSaigaiEkikinMeisai.Copy(New Range(8, 0, 15, Me.shtSaigaiEkikinMeisai.MaxRows - 1), New Position(i, 0), DataTransferMode.All)
                     For j = 0 To 7
                         Me.shtSaigaiEkikinMeisai.Columns(i + j).Width = Me.shtSaigaiEkikinMeisai.Columns(j).Width
                     Next
