@@ -41,7 +41,7 @@ Partial Public Class frmHtsSaigaiKesson
     ''' <summary>ページを離れる前の処理</summary>
     Protected Overrides Function PageSave() As Boolean
         ' GetData runs before the calculation because the calculation reads ShinkokushoInputData,
-        ' not the controls. Errors are shown here and the function returns False.
+        ' not the controls. Errors are shown here and the function returns True.
         Try
             '画面のコントロールに入力された値をDataSetのテーブルへ反映
             GetData()
@@ -49,6 +49,7 @@ Partial Public Class frmHtsSaigaiKesson
             CalcControlHtsSaigaiKesson()
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            Return True
         End Try
     End Function
 
@@ -61,7 +62,7 @@ Partial Public Class frmHtsSaigaiKesson
             If PageCheck() Then Return True
 
             '保存
-            PageSave()
+            If PageSave() Then Return True
 
             'F9ボタンを非活性にする
             SetF9KeyDisable()
