@@ -128,8 +128,8 @@ Partial Public Class frmHtsSaigaiSonkin
             shtSaigaiSonkinMeisai.Copy(New Range(8, 0, 15, shtSaigaiSonkinMeisai.MaxRows - 1), New Position(shtSaigaiSonkinMeisai.MaxColumns - 8, 0), DataTransferMode.All)
             '追加した月列の幅を、ひとつ前の月列の幅と同じにする
             For i As Integer = 0 To 7
-                ' Widths are taken from columns 0-7, not from the block just before the new one.
-                shtSaigaiSonkinMeisai.Columns(shtSaigaiSonkinMeisai.MaxColumns - 8 + i).Width = shtSaigaiSonkinMeisai.Columns(i).Width
+                ' Widths are taken from the block just before the new one.
+                shtSaigaiSonkinMeisai.Columns(shtSaigaiSonkinMeisai.MaxColumns - 8 + i).Width = shtSaigaiSonkinMeisai.Columns(shtSaigaiSonkinMeisai.MaxColumns - 16 + i).Width
             Next
             'セルの初期化
             shtSaigaiSonkinMeisai.Controller.InitCell()
