@@ -667,7 +667,7 @@ Partial Public Class frmHtsSaigaiSonshitsu
                     0, _
                     0, _
                     Me.shtSaigaiSonshitsuMeisai.MaxColumns - 1, _
-                    1), _
+                    0), _
                 New GrapeCity.Win.ElTabelle.Position( _
                     0, _
                     RowCount _
