@@ -508,7 +508,9 @@ Partial Public Class frmHtsShinkokushoChihoOutput
 
         '特定株式超過率TokuteiKabuChoboRate
         Dim TokuteiKabuChoboRate As Decimal
-        TokuteiKabuChoboRate = NullReplace.NDec(reportData.HtsPrintResultClass.HtsC06x05x02x04ResultData.M_HtsC06x05x02x04(0).TokuteiKabuChoboRate)
+        If reportData.HtsPrintResultClass.HtsC06x05x02x04ResultData.M_HtsC06x05x02x04.Count <> 0 Then
+            TokuteiKabuChoboRate = NullReplace.NDec(reportData.HtsPrintResultClass.HtsC06x05x02x04ResultData.M_HtsC06x05x02x04(0).TokuteiKabuChoboRate)
+        End If
 
 
         Dim SeireiDofukenTekiyoUmu As Boolean = False
