@@ -994,17 +994,16 @@ Partial Public Class frmHtsShinkokushoChihoOutput
 
             ' This repeats the outer test, so inside this branch it always holds.
             If reportData.HtsPrintResultClass.HtsJigyoshoInfoResultData.M_HtsJigyoshoInfo.Count <> 0 Then
-                ' This indexes M_HtsC06x05 by position, not by the JigyoYoshikiKbn filter used
-                ' above. It therefore needs at least one row when TeishutsuKbn is "0" and at
-                ' least two when it is "1". Row 0 and row 1 are taken to be the two business
-                ' formats only because of their position in the table.
-                If strTeishutsuKbn = "0" AndAlso reportData.HtsPrintResultClass.HtsC06x05ResultData.M_HtsC06x05(0).IryoHojinShotokuKeisanSakuseiKbn Then
+                ' For TeishutsuKbn "0" this reads the first M_HtsC06x05 row when one exists.
+                ' For "1" the two business formats are found by the JigyoYoshikiKbn filter
+                ' used above, and a missing row counts as not asking for the sheet.
+                If strTeishutsuKbn = "0" AndAlso reportData.HtsPrintResultClass.HtsC06x05ResultData.M_HtsC06x05.Count <> 0 AndAlso reportData.HtsPrintResultClass.HtsC06x05ResultData.M_HtsC06x05(0).IryoHojinShotokuKeisanSakuseiKbn Then
                     groupcds.Add("HtsIryoHojinShotoku")
                 End If
                 If strTeishutsuKbn = "1" Then
-                    ' For electricity-supply companies only the second row's flag counts. The
-                    ' first row's flag is ignored here.
-                    If IsDenki AndAlso reportData.HtsPrintResultClass.HtsC06x05ResultData.M_HtsC06x05(1).IryoHojinShotokuKeisanSakuseiKbn Then
+                    ' For electricity-supply companies only the kbn '1' row's flag counts. The
+                    ' kbn '0' row's flag is ignored here.
+                    If IsDenki AndAlso IsIryoHojinShotokuSakusei("1") Then
                         groupcds.Add("HtsIryoHojinShotoku")
                     End If
                     ' For all other companies the sheet is added if either row asks for it. A
@@ -1012,7 +1011,7 @@ Partial Public Class frmHtsShinkokushoChihoOutput
                     ' because IsDenki decides which one runs, so the group is added at most
                     ' once in this block.
                     If Not IsDenki Then
-                        If reportData.HtsPrintResultClass.HtsC06x05ResultData.M_HtsC06x05(0).IryoHojinShotokuKeisanSakuseiKbn OrElse reportData.HtsPrintResultClass.HtsC06x05ResultData.M_HtsC06x05(1).IryoHojinShotokuKeisanSakuseiKbn Then
+                        If IsIryoHojinShotokuSakusei("0") OrElse IsIryoHojinShotokuSakusei("1") Then
                             groupcds.Add("HtsIryoHojinShotoku")
                         End If
                     End If
@@ -1050,6 +1049,11 @@ Partial Public Class frmHtsShinkokushoChihoOutput
         GetReportList(CType(groupcds.ToArray(GetType(String)), String()), True)
 
     End Sub
+
+    Private Function IsIryoHojinShotokuSakusei(ByVal strKbn As String) As Boolean
+        Dim dr As DataRow() = reportData.HtsPrintResultClass.HtsC06x05ResultData.M_HtsC06x05.Select(String.Format("JigyoYoshikiKbn = '{0}'", strKbn))
+        Return dr.Length > 0 AndAlso NullReplace.NBool(dr(0)("IryoHojinShotokuKeisanSakuseiKbn"))
+    End Function
 
 #End Region
 
