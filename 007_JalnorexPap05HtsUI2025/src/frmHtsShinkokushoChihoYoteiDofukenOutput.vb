@@ -262,7 +262,7 @@ Public Class frmHtsShinkokushoChihoYoteiDofukenOutput
             Next
         End If
 
-        If PrintShijiManualInfos.Length = 0 Then
+        If PrintShijiManualInfos Is Nothing OrElse PrintShijiManualInfos.Length = 0 Then
             Return
         End If
 
