@@ -1019,8 +1019,8 @@ Public Class frmHtsShinkokushoHojinOutput
         Dim bokaShisanGaku2 As Decimal = Nothing
         Dim bokaShisanGaku3 As Decimal = Nothing
         Dim zaisanTyouseki As Decimal = Nothing
-        ' These three flags are read from basic info, but only when a B14x09 row exists. Without
-        ' one, ippanShadan stays False, and that also affects the refund form further down.
+        ' These three flags are read from basic info whenever a basic-info row exists. ippanShadan
+        ' also affects the refund form further down.
         Dim koekiKoekiShadan As Boolean = Nothing '法人情報　公益法人 AND 公益社団
         Dim koekiIppanShadan As Boolean = Nothing '法人情報　公益法人 AND 一般社団
         Dim ippanShadan As Boolean = Nothing '法人情報　普通法人 AND 一般社団
@@ -1030,6 +1030,8 @@ Public Class frmHtsShinkokushoHojinOutput
             bokaShisanGaku2 = Library.NullReplace.NDec(Me.reportData.HtsPrintResultClass.HtsB14x09ResultData.M_HtsB14x09(0).BokaShisanGaku2)
             zaisanTyouseki = Library.NullReplace.NDec(Me.reportData.HtsPrintResultClass.HtsB14x09ResultData.M_HtsB14x09(0).ToshoChoseiZaisanzangaku)
             bokaShisanGaku3 = Me.reportData.HtsPrintResultClass.HtsB14x09ResultData.M_HtsB14x09(0).BokaShisanGaku3
+        End If
+        If 0 <> Me.reportData.HtsPrintResultClass.HtsBasicInfoResultData.M_HtsBasicInfo.Count Then
             '公益法人情報
             koekiKoekiShadan = Library.NullReplace.NBool(Me.reportData.HtsPrintResultClass.HtsBasicInfoResultData.M_HtsBasicInfo(0).KoekiHojinKoekiShadanKbn)
             koekiIppanShadan = Library.NullReplace.NBool(Me.reportData.HtsPrintResultClass.HtsBasicInfoResultData.M_HtsBasicInfo(0).KoekiHojinIppanShadanKbn)
