@@ -183,6 +183,8 @@ Public Class frmHtsShinkokushoInput
     Private Sub frmHtsShinkokushoInput_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' After an exclusion error at load, the form closes with no checks and no save.
         If Me.IsExclusionError Then Exit Sub
+        ' Set once the return is saved: an error before that cancels the close so the edits are kept.
+        Dim isSaved As Boolean = False
         Try
             '別表へ画面がopenしていたら閉じれない
             If Me.isTekiyogakumeisaiInputOpen Then
@@ -239,6 +241,7 @@ Public Class frmHtsShinkokushoInput
                 Dim HtsShinkokushoSet As Hts.UI.ServiceGateway2025.HtsShinkokushoInputBusinessLogicGW
                 HtsShinkokushoSet = New Hts.UI.ServiceGateway2025.HtsShinkokushoInputBusinessLogicGW
                 HtsShinkokushoSet.SetData(Me.UserContext, Me.ShinkokushoInputData)
+                isSaved = True
             Finally
                 ProgressDialog.Dispose()
             End Try
@@ -363,8 +366,11 @@ Public Class frmHtsShinkokushoInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex))
+            If Not isSaved Then e.Cancel = True
         Finally
-            Me.ExclusionRelease()
+            If Not e.Cancel Then
+                Me.ExclusionRelease()
+            End If
 
             ' PageCloseAfter must pair with PageClose. It is skipped when the detail window
             ' was already open before the close, because the close then stopped before
