@@ -227,6 +227,7 @@ Partial Public Class frmHtsShinkokushoYoteiInput
             'ページの終了時処理
             If DirectCast(Me.CurrentPage, frmHtsShinkokushoYoteiInputTreePageBase).PageClose() = True Then
                 e.Cancel = True
+                Exit Sub
             End If
 
             '補正計算実行・上限チェック追加
@@ -273,7 +274,9 @@ Partial Public Class frmHtsShinkokushoYoteiInput
             'ページの終了時処理
             DirectCast(Me.CurrentPage, frmHtsShinkokushoYoteiInputTreePageBase).PageCloseAfter(e.Cancel)
 
-            ExclusionRelease()
+            If Not e.Cancel Then
+                ExclusionRelease()
+            End If
 
         End Try
 
