@@ -87,6 +87,8 @@ Partial Public Class frmHtsShityoList
         'データセットの更新（作成）
         UpdateHtsShityoListMeisai(txtMeisaiNo.Text)
 
+        Return True
+
     End Function
 
     ''' <summary>
