@@ -1125,12 +1125,12 @@ Partial Public Class frmHtsShityoList
             HtsNoufuListInputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Rows.Add(drHtsSaigaiSonshitsuMeisai)
         Next
 
-        HtsNoufuListInputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Clear()
-        Dim drHtsSaigaiShitsuMeisai As HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisaiRow
-        For i = 0 To ds_Result.Tables("M_HtsSaigaiSonshitsuMeisai").Rows.Count - 1
-            drHtsSaigaiSonshitsuMeisai = HtsNoufuListInputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.NewM_HtsSaigaiSonshitsuMeisaiRow
-            drHtsSaigaiSonshitsuMeisai.ItemArray = ds_Result.Tables("M_HtsSaigaiSonshitsuMeisai").Rows(i).ItemArray
-            HtsNoufuListInputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Rows.Add(drHtsSaigaiSonshitsuMeisai)
+        HtsNoufuListInputData.HtsSaigaiEkikinData.M_HtsSaigaiEkikin.Clear()
+        Dim drHtsSaigaiEkikin As HtsSaigaiEkikinData.M_HtsSaigaiEkikinRow
+        For i = 0 To ds_Result.Tables("M_HtsSaigaiEkikin").Rows.Count - 1
+            drHtsSaigaiEkikin = HtsNoufuListInputData.HtsSaigaiEkikinData.M_HtsSaigaiEkikin.NewM_HtsSaigaiEkikinRow
+            drHtsSaigaiEkikin.ItemArray = ds_Result.Tables("M_HtsSaigaiEkikin").Rows(i).ItemArray
+            HtsNoufuListInputData.HtsSaigaiEkikinData.M_HtsSaigaiEkikin.Rows.Add(drHtsSaigaiEkikin)
         Next
 
         HtsNoufuListInputData.HtsSaigaiEkikinMeisaiData.M_HtsSaigaiEkikinMeisai.Clear()
