@@ -56,6 +56,7 @@ Public Class frmHtsShuseiShinkoku
 
 	Private Sub JalnorexFunctionControl1_F10KeyDown() Handles JalnorexFunctionControl1.F10KeyDown
 
+		Dim pd As JalnorexProgressDialog = Nothing
 		Try
 			'申告者情報取得
 			Dim KomonsakiID As String = shuseiGW.GetKomonsakiID(UserContext)
@@ -121,7 +122,7 @@ Public Class frmHtsShuseiShinkoku
 						End If
 
 
-						Dim pd As JalnorexProgressDialog = New JalnorexProgressDialog
+						pd = New JalnorexProgressDialog
 						pd.Title = "処理中"
 						pd.Message = "ただ今、処理をおこなっています。　　　　しばらくお待ちください. . ."
 						pd.UseWaitMessage = True
@@ -153,6 +154,9 @@ Public Class frmHtsShuseiShinkoku
 			End If
 
 		Catch ex As Exception
+			If IsNothing(pd) = False Then
+				pd.Dispose()
+			End If
 			' On any failure the error is shown and the screen stays open.
 			Dim message As String = ex.Message
 			UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(message, ex), _
