@@ -212,7 +212,8 @@ Public Class frmHtsTekiyogakuGyoshuGuide
             If Not e.Cancel Then
                 Me.displayControl = Nothing
                 Me.openerControl = Nothing
-                Me.m_HtsKomokuGuide.Dispose()
+                Me.parentFunction = Nothing
+                If Me.m_HtsKomokuGuide IsNot Nothing Then Me.m_HtsKomokuGuide.Dispose()
                 Me.IsOKClose = False
             End If
         End Try
