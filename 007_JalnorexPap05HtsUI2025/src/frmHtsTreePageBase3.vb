@@ -1377,9 +1377,9 @@ Public Class frmHtsTreePageBase3
 
             ' Detach while the page is not shown, so combo changes made meanwhile do not save into
             ' or add rows to the table.
-            If DisplayCombo = DisplayComboKbn.Todofuken Then
+            If Not (saveResult) AndAlso DisplayCombo = DisplayComboKbn.Todofuken Then
                 RemoveHandler cboTodofukenCode.SelectedIndexChanged, AddressOf cbo_SelectedIndexChanged
-            ElseIf DisplayCombo = DisplayComboKbn.Shichoson Then
+            ElseIf Not (saveResult) AndAlso DisplayCombo = DisplayComboKbn.Shichoson Then
                 RemoveHandler cboShikuchosonCode.SelectedIndexChanged, AddressOf cbo_SelectedIndexChanged
             End If
 
@@ -1387,6 +1387,7 @@ Public Class frmHtsTreePageBase3
         Catch ex As Exception
             Dim strError As String = ex.Message
             UIUtil.ShowErrorMessage(GetErrorMessage(strError, ex), MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            Return True
         End Try
     End Function
 
