@@ -83,11 +83,16 @@ Public Class frmHtsWordProcessorInput
                 Exit Sub
             End If
             '終了処理
-            Call SaveDBData()
+            Try
+                Call SaveDBData()
+            Catch
+                e.Cancel = True
+                Throw
+            End Try
 
         Catch ex As Exception
-            ' If saving throws, the error is only shown and e.Cancel stays False, so the form
-            ' closes without the data being stored.
+            ' If saving throws, e.Cancel is already True, so the error is shown and the form
+            ' stays open with the data kept.
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         End Try
     End Sub
