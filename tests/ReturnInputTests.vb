@@ -228,4 +228,30 @@ Public Class ReturnInputTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Schedule 4 (frmHtsB04): two additions typed into its sheet of details (each item's name and retained amount): closing the
+    ''' return input shows no error and saves them numbered 0 and 1, as the page's other paths number details, and every saved
+    ''' detail's number follows on from 0. The sample client's tables are put back afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule4Additions_AreSavedNumberedFrom0()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB04KasanMeisaiDac()
+        SheetLayoutTests.KeepingTables({dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsB04Dac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsB01Dac()}, Sub()
+            Dim seen As New List(Of String)
+            SheetLayoutTests.OnReturnInputPage("frmHtsB04", Sub(page)
+                                                                Dim sheet As Object = Member(page, "shtKasan")
+                                                                sheet(1, 0).Value = "Fines"
+                                                                sheet(4, 0).Value = 1000D
+                                                                sheet(1, 1).Value = "Donations"
+                                                                sheet(4, 1).Value = 2000D
+                                                            End Sub, seen)
+            Assert.DoesNotContain(seen, Function(message) message.Contains("InnerException"))
+            Dim saved As DataRow() = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Select("", "KasanMeisaiID")
+            Dim typed As DataRow() = saved.Where(Function(r) {"Fines", "Donations"}.Contains(CStr(r("KasanMeisaiKbn")))).ToArray()
+            Assert.Equal({0, 1}, typed.Select(Function(r) CInt(r("KasanMeisaiID"))))
+            Assert.Equal(Enumerable.Range(0, saved.Length), saved.Select(Function(r) CInt(r("KasanMeisaiID"))))
+        End Sub)
+    End Sub
+
 End Class

@@ -237,6 +237,46 @@ Public Class SheetLayoutTests
     End Sub
 
     ''' <summary>
+    ''' Schedule 16(2): assets typed in the first and the third block, the second left blank: closing the return input saves the
+    ''' two assets numbered 0 and 1, with no gap where the blank one was.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule16x2_NumbersTheAssetsWithoutTheBlankBetweenThem()
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x02MeisaiDac()
+        KeepingTables({dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsB16x02Dac()}, Sub()
+            Dim screen = OnReturnInputPage("frmHtsB16x02", Sub(page)
+                                                               TypeIntoCell(Member(page, "shtGenkaShokyaku"), 0, 5, "Lathe", Keys.Tab)
+                                                               TypeIntoCell(Member(page, "shtGenkaShokyaku"), 14, 5, "Press", Keys.Tab)
+                                                           End Sub)
+            Dim saved As DataRow() = dac.SelectInfo(screen.UserContext.JimushoID, screen.UserContext.Komonsaki.NaibuID).Tables(0).Select("", "MeisaiID")
+            Assert.Equal({"0 Lathe", "1 Press"}, saved.Select(Function(r) CInt(r("MeisaiID")) & " " & CStr(r("ShisanSaimoku"))))
+        End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Schedule 2 (frmHtsB02): the thirteenth (last) shareholder's other votes typed into its pair's second row, the only figure
+    ''' of the pair, then a shareholder inserted at the top with F7 (行挿入): the sheet grows by a pair and the votes move down
+    ''' with their shareholder to the fourteenth pair's second row.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule2_InsertKeepsTheLastShareholdersSecondRow()
+        KeepingTables({New Jalnorex.Pap05.Hts.DataAccess2025.HtsB02Dac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsB02MeisaiDac()}, Sub()
+            OnReturnInputPage("frmHtsB02", Sub(page)
+                                               Dim sheet As Object = Member(page, "shtKabushikimMeisai")
+                                               Assert.Equal(26, CInt(sheet.MaxRows))
+                                               sheet(10, 25).Value = 500D
+                                               CType(sheet, Control).Focus()
+                                               Pump(2)
+                                               sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(1, 0)
+                                               Member(page, "UclBaseFunction").PerformKey(7, False)
+                                               Pump(5)
+                                               Assert.Equal(28, CInt(sheet.MaxRows))
+                                               Assert.Equal(500D, CDec(sheet(10, 27).Value))
+                                           End Sub)
+        End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Schedule 16(4): an old lease's fiscal year that ends before it starts keeps the user on the page, on the year's end,
     ''' with the date message, when another page is chosen in the tree.
     ''' </summary>
