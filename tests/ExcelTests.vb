@@ -81,6 +81,39 @@ Public Class ExcelTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A workbook exported for schedule 15 (交際費等) with a hidden sheet put before its sheet, as a user may keep notes: the
+    ''' import lists the visible sheet only, and reads that sheet (not the hidden one) without an error, giving back the
+    ''' exported details.
+    ''' </summary>
+    <Fact>
+    Public Sub Import_ReadsTheListedSheetOfAWorkbookWithAHiddenSheetBeforeIt()
+        Dim userContext As UserContextData = HtsStart.CreateUserContext(System.Configuration.ConfigurationManager.AppSettings)
+        Dim exportData As HtsExcelExportResultData = New HtsExcelIOBusinessLogicGW().GetExportSetteingOutputData(userContext)
+        Dim map = exportData.ExcelHojinBeppyoMapData.M_HtsExcelHojinBeppyoMap.First(Function(r) r.BeppyoID = 1500)
+        File.Delete(Path.Combine(New Jalnorex.Pap05.Framework.UI.ServiceGateway.FwkFolderSettingLogicGW().GetFolderPath(userContext, "ExportFolderPath"), userContext.Komonsaki.KomonsakiID, "法人税別表明細.xlsx"))
+        Using screen As New Form()
+            screen.Show()
+            Dim filePath As String = AnsweringDialogs(screen, Function() HtsExcelExportImportUtil.CreateExportFile(userContext, New Dictionary(Of Integer, String) From {{map.BeppyoID, map.YoshikiVersion}}, exportData, screen))
+            Try
+                Using book As New ClosedXML.Excel.XLWorkbook(filePath)
+                    book.Worksheets.Add("メモ", 1).Visibility = ClosedXML.Excel.XLWorksheetVisibility.Hidden
+                    book.Save()
+                End Using
+                Dim importData As HtsExcelImportResultData = New HtsExcelIOBusinessLogicGW().GetImportSettingCalcData(userContext)
+                importData.ImportFilePath = filePath
+                Assert.True(HtsExcelExportImportUtil.VerifySheetName(importData))
+                Assert.Equal(1, importData.SheetNameVerifyResultData.Rows.Count)
+                importData.SheetNameVerifyResultData.Rows(0)("Selected") = True
+                Assert.True(HtsExcelExportImportUtil.ReadImportFile(userContext, importData, screen))
+                Dim fields As String() = exportData.ExcelIOSetteiData.M_HtsExcelIOSettei.Where(Function(s) s.BeppyoID = map.BeppyoID AndAlso s.YoshikiVersion = map.YoshikiVersion AndAlso Not s.IsFieldNameNull).Select(Function(s) s.FieldName).ToArray()
+                Assert.Equal(Mapped(exportData.GetShinkokushoMeisaiTableCopyData(map.BeppyoID, map.YoshikiVersion).Rows.Cast(Of DataRow)(), fields), Mapped(importData.ShinkokushoInputData.HtsB15MeisaiData.Tables(0).Rows.Cast(Of DataRow)(), fields))
+            Finally
+                File.Delete(filePath)
+            End Try
+        End Using
+    End Sub
+
     Private Shared Sub Execute(ByVal sql As String)
         Using connection As SqlClient.SqlConnection = Jalnorex.Pap05.Framework.DataAccess.Connection.Create("Pap05DB"),
               command As New SqlClient.SqlCommand(sql, connection)

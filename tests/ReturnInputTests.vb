@@ -254,4 +254,41 @@ Public Class ReturnInputTests
         End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Form 6's 5-4 (frmHtsC06x05x04, shown with the basic info's external-standard taxation set on, GaikeiKazeiAutoKbn '3'): a
+    ''' lender typed on line 1 of the first business kind (所得等課税事業), then the second kind (電気供給業), which has no lines,
+    ''' chosen: line 1 shows empty, and closing the return input saves no lender under the second kind. The sample client's
+    ''' tables and basic info are put back afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub Form6x5x4_ShowsAKindWithoutLinesEmptyAndSavesNothingUnderIt()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x04ShiharaiMeisaiDac()
+        Dim setAutoKbn = Function(kind As Object) As Object
+                             Using connection As New System.Data.SqlClient.SqlConnection(ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString),
+                                   command As New System.Data.SqlClient.SqlCommand("SELECT GaikeiKazeiAutoKbn FROM M_HtsBasicInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID; UPDATE M_HtsBasicInfo2025 SET GaikeiKazeiAutoKbn = @Kind WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", connection)
+                                 connection.Open()
+                                 command.Parameters.AddWithValue("@JimushoID", context.JimushoID)
+                                 command.Parameters.AddWithValue("@NaibuID", context.Komonsaki.NaibuID)
+                                 command.Parameters.AddWithValue("@Kind", kind)
+                                 Return command.ExecuteScalar()
+                             End Using
+                         End Function
+        Dim original As Object = setAutoKbn("3")
+        Try
+            SheetLayoutTests.KeepingTables({dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x04Dac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x04UketoriMeisaiDac()}, Sub()
+                SheetLayoutTests.OnReturnInputPage("frmHtsC06x05x04", Sub(page)
+                                                                          Member(page, "txtKariName01").Text = "First bank"
+                                                                          Member(page, "cboJigyoYoshikiKbn").SelectedIndex = 1
+                                                                          Pump(5)
+                                                                          Assert.Equal("", CStr(Member(page, "txtKariName01").Text))
+                                                                      End Sub)
+                Dim names = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Select("JigyoYoshikiKbn = '1'").Select(Function(r) If(IsDBNull(r("KariireName")), "", CStr(r("KariireName"))))
+                Assert.DoesNotContain("First bank", names)
+            End Sub)
+        Finally
+            setAutoKbn(original)
+        End Try
+    End Sub
+
 End Class
