@@ -291,4 +291,38 @@ Public Class ReturnInputTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Schedule 4's simple form (frmHtsB04Kani, in the tree of a client whose ShotokuCalcStyleKbn is "1"): two added items typed
+    ''' with the mark of their outside amount (column 5), the first "A" and three full-width characters (7 Shift_JIS bytes):
+    ''' closing the return input shows no error and saves both items in their order, the first mark cut to the 6 bytes the
+    ''' mark holds as whole characters ("A" and two), with no half character at its end. The sample client's tables are put
+    ''' back afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule4SimpleFormMark_IsCutToWholeCharactersAndBothItemsAreSaved()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim relation As New Jalnorex.Pap05.Hts.DataAccess2025.HtsBeppyoRelationDac()
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB04KasanMeisaiDac()
+        SheetLayoutTests.KeepingTables({relation, dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsB04Dac()}, Sub()
+            Dim stored As DataSet = relation.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            stored.Tables(0).Rows(0)("ShotokuCalcStyleKbn") = "1"
+            relation.DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            relation.InsertInfo(stored, UserID:="user01")
+            Dim seen As New List(Of String)
+            SheetLayoutTests.OnReturnInputPage("frmHtsB04Kani", Sub(page)
+                Dim sheet As Object = Member(page, "shtKasan")
+                sheet(1, 0).Text = "交際費等の損金不算入額"
+                sheet(3, 0).Value = 1000D
+                sheet(5, 0).Text = "A" & New String("東"c, 3)
+                sheet(1, 1).Text = "役員給与の損金不算入額"
+                sheet(3, 1).Value = 2000D
+                sheet(5, 1).Text = "B"
+            End Sub, seen)
+            Assert.DoesNotContain(seen, Function(message) message.Contains("InnerException"))
+            Dim saved = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Rows.Cast(Of DataRow)().ToList()
+            Assert.Equal({"交際費等の損金不算入額", "役員給与の損金不算入額"}, saved.Select(Function(r) CStr(r("KasanMeisaiKbn"))).ToArray())
+            Assert.Equal({"A" & New String("東"c, 2), "B"}, saved.Select(Function(r) CStr(r("KasanMeisaiShagaiKbn"))).ToArray())
+        End Sub)
+    End Sub
+
 End Class
