@@ -162,6 +162,41 @@ Public Class FrameworkScreenTests
     End Sub
 
     ''' <summary>
+    ''' Menu 01 for a client whose saved return is interim without its interim period: closing basic info is refused by its page
+    ''' (the period's date message, closed), so the screen stays open and still holds the client's lock of basic info. The lock
+    ''' and the sample client's filing kind are put back afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub BasicInfo_CloseRefusedByThePage_KeepsTheLock()
+        Dim context As UserContextData = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim screen As New frmHtsBasicInfo()
+        Dim messages As New List(Of String)
+        Dim watcher As Timer = Watch(screen, Sub(other)
+                                                 messages.Add(MessageText(other))
+                                                 other.Close()
+                                             End Sub)
+        Dim controller As New ExclusionController()
+        Dim lock As ExclusionResultData.ExclusionParameters = Nothing
+        Try
+            SetFilingKind(context, "2", DBNull.Value, DBNull.Value)
+            screen.UserContext = context
+            screen.Show()
+            Pump(20)
+            lock = CType(Member(screen, "exParam"), ExclusionResultData.ExclusionParameters)
+            screen.Close()
+            Pump(10)
+            Assert.False(screen.IsDisposed)
+            Assert.NotEmpty(messages)
+            Assert.False(controller.ExclusionCheck(context, lock, ExclusionResultData.ExclusionLevel.None, False).CheckResult)
+        Finally
+            watcher.Stop()
+            If lock.ExclusionGuid IsNot Nothing Then controller.ExclusionRelease(context, lock, True)
+            If Not screen.IsDisposed Then screen.Dispose()
+            SetFilingKind(context, "0", DBNull.Value, DBNull.Value)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The return input's check window (frmHtsKenzan, opened by IsSagaku as the return input does when its check finds a
     ''' difference) shows its two buttons inside the window with nothing over them, and "no" answers No; the menu keeps the
     ''' base header and key bar its designer lays out around.
