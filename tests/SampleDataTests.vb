@@ -91,6 +91,40 @@ Public Class SampleDataTests
     End Sub
 
     ''' <summary>
+    ''' Menu 01, page 別表自動転記 (frmHtsBeppyoRelationTenki) for a client with no transfer settings yet (their table empty, as
+    ''' for a new client; the page shows its presets): leaving the page for 別表関連 writes its lines into the table, 21 rows,
+    ''' the last one its 23rd line, with no error.
+    ''' </summary>
+    <Fact>
+    Public Sub BasicInfoTransferPage_WritesAllItsLinesForAClientWithoutSettings()
+        Dim messages As New List(Of String)
+        Dim screen As New frmHtsBasicInfo()
+        Dim watcher As Timer = AnswerDialogs(screen, messages)
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Dim table As DataTable = Member(screen, "HtsBasicInfoData").HtsBeppyoAutoTenkiData.M_HtsBeppyoAutoTenki
+            table.Clear()
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            tree.ActiveNode = tree.GetNodeByKey("BeppyoRelationTenki")
+            Pump(20)
+            Dim page As Object = screen.CurrentPage
+            Assert.Equal("frmHtsBeppyoRelationTenki", page.GetType().Name)
+            Dim last As Boolean = Member(page, "chkTenkiKbn23").Checked
+            tree.ActiveNode = tree.GetNodeByKey("BeppyoRelation")
+            Pump(20)
+            Assert.Equal("frmHtsBeppyoRelation", screen.CurrentPage.GetType().Name)
+            Assert.Equal(21, table.Rows.Count)
+            Assert.Equal(last, CBool(table.Rows(20)("TenkiKbn")))
+        Finally
+            watcher.Stop()
+            screen.Dispose()
+        End Try
+        Assert.Empty(messages)
+    End Sub
+
+    ''' <summary>
     ''' Menu 02: the client master's two offices are listed, and F10 cites them: the saved office list holds the head office
     ''' in Chiyoda and the branch in Yokohama. The office list is put back afterwards.
     ''' </summary>
