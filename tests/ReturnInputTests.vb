@@ -325,4 +325,55 @@ Public Class ReturnInputTests
         End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Schedule 2's shareholder citation (frmHtsKabunushiInyo, its SF9), with five shareholders of the client whose ranks in
+    ''' the client's list run 4, 5, 1, 2, 3: cited first as the top three, overwriting (their rows take the list's positions,
+    ''' 2 to 4, as IDs), then all of them, adding: each F10 closes the dialog without an error, and schedule 2 holds every
+    ''' shareholder once, under five different IDs.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule2ShareholderCitation_TopThreeThenAllAddsEachShareholderOnce()
+        Dim messages As New List(Of String)
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim holder As New HtsShinkokushoInputDataHolder With {.ShinkokushoInputData = New Jalnorex.Pap05.Hts.Data2025.HtsShinkokushoInputData()}
+        Dim shareholders = holder.ShinkokushoInputData.CmmKomonsakiKabunushiDozokuData.M_CmmKomonsakiKabunushiDozoku
+        Dim ranks As Integer() = {4, 5, 1, 2, 3}
+        For i As Integer = 0 To ranks.Length - 1
+            Dim row = shareholders.NewM_CmmKomonsakiKabunushiDozokuRow()
+            row("JimushoID") = context.JimushoID
+            row("NaibuID") = context.Komonsaki.NaibuID
+            row("KabunushiCode") = "00" & (i + 1).ToString()
+            row("KabunushiOrder") = ranks(i)
+            row("KabunushiName") = "株主" & (i + 1).ToString()
+            row("Kabusu") = 100D * (5 - i)
+            shareholders.Rows.Add(row)
+        Next
+        Dim cite = Sub(choices As String())
+                       Dim dialog As New frmHtsKabunushiInyo()
+                       Dim watcher As Timer = AnswerDialogs(dialog, Sub(other) messages.Add(MessageText(other)))
+                       Try
+                           dialog.UserContext = context
+                           dialog.DataHolder = holder
+                           dialog.Show()
+                           Pump(20)
+                           For Each choice In choices
+                               CType(Member(dialog, choice), RadioButton).Checked = True
+                           Next
+                           Member(dialog, "uclBaseFunction").PerformKey(10, False)
+                           Pump(20)
+                           Assert.True(dialog.IsDisposed)
+                       Finally
+                           watcher.Stop()
+                           If Not dialog.IsDisposed Then dialog.Dispose()
+                       End Try
+                   End Sub
+        cite({"optUwagakiInyo", "optJoi3imade"})
+        cite({"optTsuikaInyo", "optAll"})
+
+        Assert.Empty(messages)
+        Dim cited = holder.ShinkokushoInputData.HtsB02MeisaiData.M_HtsB02Meisai.Rows.Cast(Of DataRow)()
+        Assert.Equal({"001", "002", "003", "004", "005"}, cited.Select(Function(r) CStr(r("KabunushiCode"))).OrderBy(Function(c) c))
+        Assert.Equal(5, cited.Select(Function(r) CInt(r("MeisaiID"))).Distinct().Count())
+    End Sub
+
 End Class
