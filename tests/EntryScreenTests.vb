@@ -430,6 +430,49 @@ Public Class EntryScreenTests
     End Sub
 
     ''' <summary>
+    ''' Menu 41: a close taken back (Yes to the closing question on the rates form 6-3 lacks for the sample client) leaves the
+    ''' screen open and the client's lock held, as a later close (No) gives it back.
+    ''' </summary>
+    <Fact>
+    Public Sub EstimatedReturn_CloseTakenBackKeepsTheLock()
+        Dim messages As New List(Of String)
+        Dim screen As New frmHtsShinkokushoYoteiInput()
+        Dim answer As DialogResult = DialogResult.Yes
+        Dim watcher As New Timer With {.Interval = 200}
+        AddHandler watcher.Tick, Sub()
+                                      For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot screen AndAlso f.Modal).ToList()
+                                          messages.Add(MessageText(other))
+                                          other.DialogResult = answer
+                                      Next
+                                  End Sub
+        Dim stillOpen As Boolean, heldOpen As Boolean, heldClosed As Boolean = True
+        watcher.Start()
+        Try
+            screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+            screen.Show()
+            Pump(20)
+            Dim lock As Jalnorex.Pap05.Framework.Data.ExclusionResultData.ExclusionParameters = CType(Member(screen, "exParam"), Jalnorex.Pap05.Framework.Data.ExclusionResultData.ExclusionParameters)
+            screen.Close()
+            Pump(20)
+            stillOpen = Not screen.IsDisposed AndAlso screen.Visible
+            heldOpen = Not New ExclusionController().ExclusionCheck(screen.UserContext, lock, Jalnorex.Pap05.Framework.Data.ExclusionResultData.ExclusionLevel.None, False).CheckResult
+            answer = DialogResult.No
+            screen.Close()
+            Pump(20)
+            heldClosed = Not New ExclusionController().ExclusionCheck(screen.UserContext, lock, Jalnorex.Pap05.Framework.Data.ExclusionResultData.ExclusionLevel.None, False).CheckResult
+        Finally
+            If Not screen.IsDisposed Then answer = DialogResult.No : screen.Close() : Pump(20)
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
+        End Try
+
+        Assert.Contains(messages, Function(m) m.Contains("税率が入力されていない行があります"))
+        Assert.True(stillOpen)
+        Assert.True(heldOpen)
+        Assert.False(heldClosed)
+    End Sub
+
+    ''' <summary>
     ''' Menu 23 (frmHtsNoufuListInput): the page area scrolled to its right shows the scroll bar of the list's panel
     ''' (pnlNofuZeigakuItiran2, opened scrolled down to the consumption tax); that bar moved to its top brings the
     ''' corporation-tax row into view, and the expected payment typed there (txtHojinzei4) is saved on close.
