@@ -290,15 +290,13 @@ Partial Public Class frmHtsB04
             tmpRow.NKasanMeisaiRyuho = HtsCommon.GetNValue(shtKasan, New Position(4, i))  '加算項目内訳_留保所得金額
             '加算項目内訳_社外流出科目区分
             Dim tmpStr As String = shtKasan(5, i).Text
-            Dim sjisEnc As Encoding = Encoding.GetEncoding("Shift_JIS")
-            Dim sjisBytes() As Byte = sjisEnc.GetBytes(tmpStr)
             ' Shift_JIS stores full-width characters in 2 bytes, so the outflow category text is
             ' limited to 3 full-width or 6 half-width characters. For example, 4 full-width
             ' characters count 8 bytes and are cut to the first 6 bytes, leaving 3 characters. The
             ' cell text is replaced as well, so the grid shows the value that is saved.
             If Encoding.GetEncoding("Shift_JIS").GetByteCount(tmpStr) > 6 Then
-                shtKasan(5, i).Text = CutSjisText(tmpStr, 6)
-                tmpRow.NKasanMeisaiShagaiKbn = CutSjisText(tmpStr, 6)
+                shtKasan(5, i).Text = Jalnorex.Pap05.Framework.Library.Strings.MidB(tmpStr, 1, 6)
+                tmpRow.NKasanMeisaiShagaiKbn = Jalnorex.Pap05.Framework.Library.Strings.MidB(tmpStr, 1, 6)
             Else
                 tmpRow.NKasanMeisaiShagaiKbn = shtKasan(5, i).Text
             End If
@@ -373,13 +371,11 @@ Partial Public Class frmHtsB04
             tmpRow.NGenzanMeisaiRyuho = HtsCommon.GetNValue(shtGensan, New Position(4, i))  '減算項目内訳_留保所得金額
             '減算項目内訳_社外流出科目区分
             Dim tmpStr As String = shtGensan(5, i).Text
-            Dim sjisEnc As Encoding = Encoding.GetEncoding("Shift_JIS")
-            Dim sjisBytes() As Byte = sjisEnc.GetBytes(tmpStr)
             ' Same 6-byte Shift_JIS limit as the addition sheet. A text over 6 bytes is cut in
             ' both the grid cell and the data row so that they match.
             If Encoding.GetEncoding("Shift_JIS").GetByteCount(tmpStr) > 6 Then
-                shtGensan(5, i).Text = CutSjisText(tmpStr, 6)
-                tmpRow.NGenzanMeisaiShagaiKbn = CutSjisText(tmpStr, 6)
+                shtGensan(5, i).Text = Jalnorex.Pap05.Framework.Library.Strings.MidB(tmpStr, 1, 6)
+                tmpRow.NGenzanMeisaiShagaiKbn = Jalnorex.Pap05.Framework.Library.Strings.MidB(tmpStr, 1, 6)
             Else
                 tmpRow.NGenzanMeisaiShagaiKbn = shtGensan(5, i).Text
             End If
@@ -410,18 +406,6 @@ Partial Public Class frmHtsB04
 
         Return False
 
-    End Function
-
-    ''' <summary>
-    ''' Shift_JISのバイト数以内で文字単位に切り詰める
-    ''' </summary>
-    Private Function CutSjisText(src As String, maxBytes As Integer) As String
-        Dim enc As Encoding = Encoding.GetEncoding("Shift_JIS")
-        Dim cnt As Integer = src.Length
-        Do While cnt > 0 AndAlso enc.GetByteCount(src.Substring(0, cnt)) > maxBytes
-            cnt -= 1
-        Loop
-        Return src.Substring(0, cnt)
     End Function
 
 #End Region

@@ -360,19 +360,15 @@ Partial Public Class frmHtsB04Kani
                     '画面の区分の文字列を取得する。
                     str = Me.shtKasan(5, idxRow).Text
 
-                    Dim rs As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
-                    '文字列をバイト配列にする
-                    Dim byt() As Byte = rs.GetBytes(str)
-
                     ' The limit is counted in Shift_JIS bytes, not characters. A full-width
                     ' character takes two bytes, so a four-character full-width entry (8
                     ' bytes) is cut to its first three characters. The screen cell and the
                     ' dataset both receive the same cut text.
                     If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(str) > 6 Then
                         '画面に6バイトにカットした文字列をセット
-                        Me.shtKasan(5, idxRow).Text = CutShiftJisBytes(str, 6)
+                        Me.shtKasan(5, idxRow).Text = Jalnorex.Pap05.Framework.Library.Strings.MidB(str, 1, 6)
                         'データセットの書込対象項目に6バイトにカットした文字列を格納する
-                        .NKasanMeisaiShagaiKbn = CutShiftJisBytes(str, 6)
+                        .NKasanMeisaiShagaiKbn = Jalnorex.Pap05.Framework.Library.Strings.MidB(str, 1, 6)
                     Else
                         'データセットの書込対象項目に画面をそのままセット
                         .NKasanMeisaiShagaiKbn = Me.shtKasan(5, idxRow).Text
@@ -475,17 +471,13 @@ Partial Public Class frmHtsB04Kani
                     '画面の区分の文字列を取得する。
                     str = Me.shtGensan(5, idxRow).Text
 
-                    Dim rs As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
-                    '文字列をバイト配列にする
-                    Dim byt() As Byte = rs.GetBytes(str)
-
                     ' Same 6-byte Shift_JIS limit as the addition grid. The cut text is
                     ' written back to the grid so the screen matches what is stored.
                     If System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(str) > 6 Then
                         '画面に6バイトにカットした文字列をセット
-                        Me.shtGensan(5, idxRow).Text = CutShiftJisBytes(str, 6)
+                        Me.shtGensan(5, idxRow).Text = Jalnorex.Pap05.Framework.Library.Strings.MidB(str, 1, 6)
                         'データセットの書込対象項目に6バイトにカットした文字列を格納する
-                        .NGenzanMeisaiShagaiKbn = CutShiftJisBytes(str, 6)
+                        .NGenzanMeisaiShagaiKbn = Jalnorex.Pap05.Framework.Library.Strings.MidB(str, 1, 6)
                     Else
                         'データセットの書込対象項目に画面をそのままセット
                         .NGenzanMeisaiShagaiKbn = Me.shtGensan(5, idxRow).Text
@@ -512,18 +504,6 @@ Partial Public Class frmHtsB04Kani
 
     Private Function IsBlankRowGensan(ByVal row As Integer) As Boolean
         Return (Me.shtGensan(1, row).Value Is Nothing)
-    End Function
-
-    ''' <summary>
-    ''' Shift_JISで指定バイト数以内に収まるよう、文字単位で文字列を切り詰める。
-    ''' </summary>
-    Private Function CutShiftJisBytes(ByVal str As String, ByVal maxBytes As Integer) As String
-        Dim rs As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
-        Dim len As Integer = str.Length
-        Do While len > 0 AndAlso rs.GetByteCount(str.Substring(0, len)) > maxBytes
-            len -= 1
-        Loop
-        Return str.Substring(0, len)
     End Function
 
 
