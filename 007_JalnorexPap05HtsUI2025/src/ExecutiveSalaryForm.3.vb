@@ -156,52 +156,44 @@ Partial Public Class frmHtsC06x05x03
     Private Sub SetDataHtsC06x05x03()
 
         Dim drArr() As DataRow = Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'")
-        ' A form type with no row yet shows an empty row (not added to the table), so the fields
-        ' do not keep the other type's values, which GetData would then save under this type.
-        If drArr.Length = 0 Then
-            drArr = New DataRow() {Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.NewM_HtsC06x05x03Row}
-        End If
-        If drArr.Length > 0 Then
+        ' The totals row is picked by its JigyoYoshikiKbn column, which matches the combo index as text.
+        ' A form type with no row yet shows an empty row (not added to the table), so the fields do not
+        ' keep the other type's values, which GetData would then save under this type.
+        Dim HtsC06x05x03Row As HtsC06x05x03Data.M_HtsC06x05x03Row = If(drArr.Length > 0, DirectCast(drArr(0), HtsC06x05x03Data.M_HtsC06x05x03Row), Me.ShinkokushoInputData.HtsC06x05x03Data.M_HtsC06x05x03.NewM_HtsC06x05x03Row)
 
-            ' The totals row is picked by its JigyoYoshikiKbn column, which matches the combo
-            ' index as text.
-            Dim HtsC06x05x03Row As HtsC06x05x03Data.M_HtsC06x05x03Row = DirectCast(drArr(0), HtsC06x05x03Data.M_HtsC06x05x03Row)
-
-            ' Subtotals, totals and labour-dispatch figures are only shown here.
-            ' GetDataHtsC06x05x03 never reads them back, so their stored values are left as
-            ' they are.
-            SetNValue(Me.txtKyuyoSubShokei, HtsC06x05x03Row.NKyuyoSubShokei)
-            SetNValue(Me.txtKyuyoKagenzanGaku, HtsC06x05x03Row.NKyuyoKagenzanGaku)
-            SetNValue(Me.txtKyuyoSubTotal, HtsC06x05x03Row.NKyuyoSubTotal)
-            SetNValue(Me.txtBiko, HtsC06x05x03Row.NBiko)
-            SetNValue(Me.txtTaishokuKyosaiGaku, HtsC06x05x03Row.NTaishokuKyosaiGaku)
-            SetNValue(Me.txtKakuteiKyufuKigyoNenkinGaku, HtsC06x05x03Row.NKakuteiKyufuKigyoNenkinGaku)
-            SetNValue(Me.txtKigyoNenkinGaku, HtsC06x05x03Row.NKigyoNenkinGaku)
-            SetNValue(Me.txtKojinNenkinGaku, HtsC06x05x03Row.NKojinNenkinGaku)
-            SetNValue(Me.txtKinroKyufuShintakuGaku, HtsC06x05x03Row.NKinroKyufuShintakuGaku)
-            SetNValue(Me.txtKinroKikinShintakuGaku, HtsC06x05x03Row.NKinroKikinShintakuGaku)
-            SetNValue(Me.txtKoseiKikinFutanGaku, HtsC06x05x03Row.NKoseiKikinFutanGaku)
-            SetNValue(Me.txtKoseiKikinSogaku, HtsC06x05x03Row.NKoseiKikinSogaku)
-            SetNValue(Me.txtKoseiKikinDaikoGaku, HtsC06x05x03Row.NKoseiKikinDaikoGaku)
-            SetNValue(Me.txtTekikakuTaishokuNennkinGaku, HtsC06x05x03Row.NTekikakuTaishokuNennkinGaku)
-            SetNValue(Me.txtKakekinTotal, HtsC06x05x03Row.NKakekinTotal)
-            SetNValue(Me.txtKoseiKikinHaraiGaku, HtsC06x05x03Row.NKoseiKikinHaraiGaku)
-            SetNValue(Me.txtKakuteiKyufuKigyoNenkinHaraiGaku, HtsC06x05x03Row.NKakuteiKyufuKigyoNenkinHaraiGaku)
-            SetNValue(Me.txtTekikakuNenkinHaraiGaku, HtsC06x05x03Row.NTekikakuNenkinHaraiGaku)
-            SetNValue(Me.txtTokuteiTaishokuKyosaiHaraiGaku, HtsC06x05x03Row.NTokuteiTaishokuKyosaiHaraiGaku)
-            SetNValue(Me.txtTekikakuNenkinRyuhoIkanGaku, HtsC06x05x03Row.NTekikakuNenkinRyuhoIkanGaku)
-            SetNValue(Me.txtKigyoNenkinKobetsuHaraiGaku, HtsC06x05x03Row.NKigyoNenkinKobetsuHaraiGaku)
-            SetNValue(Me.txtKigyoNenkinKakoSaimuHaraiGaku, HtsC06x05x03Row.NKigyoNenkinKakoSaimuHaraiGaku)
-            SetNValue(Me.txtHaraiTotal, HtsC06x05x03Row.NHaraiTotal)
-            SetNValue(Me.txtSashihikiTotal, HtsC06x05x03Row.NSashihikiTotal)
-            SetNValue(Me.txtRodoHakenmotoShiharaiTotal, HtsC06x05x03Row.NRodoHakenmotoShiharaiTotal)
-            SetNValue(Me.txtRodoHakenmotoShiharaiPercentGaku, HtsC06x05x03Row.NRodoHakenmotoShiharaiPercentGaku)
-            SetNValue(Me.txtRodoshaShiharaiTotal, HtsC06x05x03Row.NRodoshaShiharaiTotal)
-            SetNValue(Me.txtRodoHakensakiShiharaiTotal, HtsC06x05x03Row.NRodoHakensakiShiharaiTotal)
-            SetNValue(Me.txtRodoHakensakiShiharaiPercentGaku, HtsC06x05x03Row.NRodoHakensakiShiharaiPercentGaku)
-            SetNValue(Me.txtHoshuKyuyoTotal, HtsC06x05x03Row.NHoshuKyuyoTotal)
-
-        End If
+        ' Subtotals, totals and labour-dispatch figures are only shown here.
+        ' GetDataHtsC06x05x03 never reads them back, so their stored values are left as
+        ' they are.
+        SetNValue(Me.txtKyuyoSubShokei, HtsC06x05x03Row.NKyuyoSubShokei)
+        SetNValue(Me.txtKyuyoKagenzanGaku, HtsC06x05x03Row.NKyuyoKagenzanGaku)
+        SetNValue(Me.txtKyuyoSubTotal, HtsC06x05x03Row.NKyuyoSubTotal)
+        SetNValue(Me.txtBiko, HtsC06x05x03Row.NBiko)
+        SetNValue(Me.txtTaishokuKyosaiGaku, HtsC06x05x03Row.NTaishokuKyosaiGaku)
+        SetNValue(Me.txtKakuteiKyufuKigyoNenkinGaku, HtsC06x05x03Row.NKakuteiKyufuKigyoNenkinGaku)
+        SetNValue(Me.txtKigyoNenkinGaku, HtsC06x05x03Row.NKigyoNenkinGaku)
+        SetNValue(Me.txtKojinNenkinGaku, HtsC06x05x03Row.NKojinNenkinGaku)
+        SetNValue(Me.txtKinroKyufuShintakuGaku, HtsC06x05x03Row.NKinroKyufuShintakuGaku)
+        SetNValue(Me.txtKinroKikinShintakuGaku, HtsC06x05x03Row.NKinroKikinShintakuGaku)
+        SetNValue(Me.txtKoseiKikinFutanGaku, HtsC06x05x03Row.NKoseiKikinFutanGaku)
+        SetNValue(Me.txtKoseiKikinSogaku, HtsC06x05x03Row.NKoseiKikinSogaku)
+        SetNValue(Me.txtKoseiKikinDaikoGaku, HtsC06x05x03Row.NKoseiKikinDaikoGaku)
+        SetNValue(Me.txtTekikakuTaishokuNennkinGaku, HtsC06x05x03Row.NTekikakuTaishokuNennkinGaku)
+        SetNValue(Me.txtKakekinTotal, HtsC06x05x03Row.NKakekinTotal)
+        SetNValue(Me.txtKoseiKikinHaraiGaku, HtsC06x05x03Row.NKoseiKikinHaraiGaku)
+        SetNValue(Me.txtKakuteiKyufuKigyoNenkinHaraiGaku, HtsC06x05x03Row.NKakuteiKyufuKigyoNenkinHaraiGaku)
+        SetNValue(Me.txtTekikakuNenkinHaraiGaku, HtsC06x05x03Row.NTekikakuNenkinHaraiGaku)
+        SetNValue(Me.txtTokuteiTaishokuKyosaiHaraiGaku, HtsC06x05x03Row.NTokuteiTaishokuKyosaiHaraiGaku)
+        SetNValue(Me.txtTekikakuNenkinRyuhoIkanGaku, HtsC06x05x03Row.NTekikakuNenkinRyuhoIkanGaku)
+        SetNValue(Me.txtKigyoNenkinKobetsuHaraiGaku, HtsC06x05x03Row.NKigyoNenkinKobetsuHaraiGaku)
+        SetNValue(Me.txtKigyoNenkinKakoSaimuHaraiGaku, HtsC06x05x03Row.NKigyoNenkinKakoSaimuHaraiGaku)
+        SetNValue(Me.txtHaraiTotal, HtsC06x05x03Row.NHaraiTotal)
+        SetNValue(Me.txtSashihikiTotal, HtsC06x05x03Row.NSashihikiTotal)
+        SetNValue(Me.txtRodoHakenmotoShiharaiTotal, HtsC06x05x03Row.NRodoHakenmotoShiharaiTotal)
+        SetNValue(Me.txtRodoHakenmotoShiharaiPercentGaku, HtsC06x05x03Row.NRodoHakenmotoShiharaiPercentGaku)
+        SetNValue(Me.txtRodoshaShiharaiTotal, HtsC06x05x03Row.NRodoshaShiharaiTotal)
+        SetNValue(Me.txtRodoHakensakiShiharaiTotal, HtsC06x05x03Row.NRodoHakensakiShiharaiTotal)
+        SetNValue(Me.txtRodoHakensakiShiharaiPercentGaku, HtsC06x05x03Row.NRodoHakensakiShiharaiPercentGaku)
+        SetNValue(Me.txtHoshuKyuyoTotal, HtsC06x05x03Row.NHoshuKyuyoTotal)
 
     End Sub
 
