@@ -124,13 +124,8 @@ Partial Public Class frmHtsB11x01x02
             End If
 
             ' A change into the overwritten state and a change back both recalculate here.
-            If UIUtil.GetResultTextState(Me.txtKuriireLimitGaku) = UIUtil.TextState.Over Then
-                ' 別表の再計算
-                Me.CalcBeppyoHtsB11x01x02()
-            Else
-                ' 別表の再計算
-                Me.CalcBeppyoHtsB11x01x02()
-            End If
+            ' 別表の再計算
+            Me.CalcBeppyoHtsB11x01x02()
 
         Catch ex As Exception
             Dim msg As String = ex.Message
