@@ -171,7 +171,7 @@ Partial Public Class frmHtsYoteiDofuken
 
 
             '初年度または合併以外の時、初期表示する
-            If IsDBNull(TblCmmKomonsakiInfo.Item(0).Shihonkin) Then
+            If TblCmmKomonsakiInfo.Item(0).IsShihonkinNull() Then
 
                 ' This field always mirrors the client master capital, even when
                 ' txtHeadShihonKingaku1 shows the override.
@@ -187,7 +187,7 @@ Partial Public Class frmHtsYoteiDofuken
 
             End If
 
-            If IsDBNull(TblHtsBasicInfo.Item(0).ZenkiShisanUnder) Then
+            If TblHtsBasicInfo.Item(0).IsZenkiShisanUnderNull() Then
 
                 txtHeadZenKimatsuShihonKingaku2.Value = Nothing
 

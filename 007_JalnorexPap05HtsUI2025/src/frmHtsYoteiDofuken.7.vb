@@ -899,7 +899,7 @@ Partial Public Class frmHtsYoteiDofuken
                     End If
                     ' In this field a zero capital shows as "0", unlike txtHeadShihonKingaku1
                     ' above, where zero empties the field.
-                    If IsDBNull(TblCmmKomonsakiInfo(0).Shihonkin) Then
+                    If TblCmmKomonsakiInfo(0).IsShihonkinNull() Then
                         txtHeadZenKimatsuShihonKingaku1.Value = Nothing
                     Else
                         If TblCmmKomonsakiInfo(0).Shihonkin = 0 Then
@@ -909,7 +909,7 @@ Partial Public Class frmHtsYoteiDofuken
                         End If
                     End If
 
-                    If IsDBNull(TblHtsBasicInfo(0).ZenkiShisanUnder) Then
+                    If TblHtsBasicInfo(0).IsZenkiShisanUnderNull() Then
                         txtHeadZenKimatsuShihonKingaku2.Value = Nothing
                     Else
                         If TblHtsBasicInfo(0).ZenkiShisanUnder = 0 Then
