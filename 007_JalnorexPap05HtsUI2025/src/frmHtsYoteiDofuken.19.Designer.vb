@@ -611,7 +611,7 @@ Partial Public Class frmHtsYoteiDofuken
         Me.lblJigyoZei.Size = New System.Drawing.Size(82, 45)
         Me.lblJigyoZei.TabIndex = 1704
         Me.lblJigyoZei.Text = "道 府 県 民 税" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "事  　業　  税" &
-    "特別法人事業税"
+    Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "特別法人事業税"
         '
         'JalnorexLine20
         '
