@@ -211,6 +211,8 @@ Partial Public Class frmHtsYoteiDofuken
                             Else
                                 txtChihohouzinZenzigyouneTsuki.Text = CDec(TblHtsYoteiDofukenData(i).ZenTsukisu).ToString
                             End If
+                        Else
+                            txtChihohouzinZenzigyouneTsuki.Value = Nothing
                         End If
                     Else
                         txtChihohouzinZenzigyouneTsuki.Value = Nothing
@@ -398,6 +400,8 @@ Partial Public Class frmHtsYoteiDofuken
                         Else
                             txtShotokuKingakuKazeihyoujun.Value = DecimalUtil.CutDecimal(TblHtsYoteiDofukenData(i).ShotokuKingakuKazei)
                         End If
+                    Else
+                        txtShotokuKingakuKazeihyoujun.Value = Nothing
                     End If
 
                     If Not TblHtsYoteiDofukenData(i).IsShotokuKingakuZeigakuNull Then
@@ -406,6 +410,8 @@ Partial Public Class frmHtsYoteiDofuken
                         Else
                             txtShotokuKingakuZeigaku.Value = DecimalUtil.CutDecimal(TblHtsYoteiDofukenData(i).ShotokuKingakuZeigaku)
                         End If
+                    Else
+                        txtShotokuKingakuZeigaku.Value = Nothing
                     End If
 
                     '20151006 追加
