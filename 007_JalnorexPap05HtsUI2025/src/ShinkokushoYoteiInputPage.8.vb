@@ -163,8 +163,9 @@ Partial Public Class frmHtsY20x03
     Protected Overrides Function PageCheck() As Boolean
 
         'エラーチェック
+        ' The base check returns True on an error, this page False: an error keeps the page.
         If MyBase.PageCheck() Then
-            Return True
+            Return False
         End If
 
         ' メッセージクラス初期化

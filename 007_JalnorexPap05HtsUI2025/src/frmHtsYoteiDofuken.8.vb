@@ -20,9 +20,9 @@ Partial Public Class frmHtsYoteiDofuken
             ''エラーなし
             Return False
         Catch ex As Exception
-            ' After an exception the function ends without Return, so it gives False, which the
-            ' caller reads as no error.
+            ' After an exception the function returns True, so the caller stays on the page.
             UIUtil.ShowErrorMessage("画面の処理でエラーが発生しました。")
+            Return True
         End Try
     End Function
 
@@ -38,8 +38,8 @@ Partial Public Class frmHtsYoteiDofuken
     End Sub
 
     Protected Overrides Function PageCheck() As Boolean
-        ' When the base check returns True, this page's own checks are skipped.
-        If MyBase.PageCheck() = True Then Return True
+        ' The base check returns True on an error, this page False: an error keeps the page.
+        If MyBase.PageCheck() Then Return False
 
         ''妥当性確認
         'コントロールの妥当性チェックを実行する前に必要な処理があればここで行う。
@@ -57,7 +57,7 @@ Partial Public Class frmHtsYoteiDofuken
         If cboToDoFuKen.SelectedIndex = -1 Then
             message = mw.GetMessageInfo(UserContext, "Hts_Err_TodofukenErr", "", "", "", "", "", "")
             UIUtil.ShowErrorMessage(message.MessageContents, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
-            Return True
+            Return False
         End If
 
         ' Both dates empty is allowed; exactly one filled is an error.
