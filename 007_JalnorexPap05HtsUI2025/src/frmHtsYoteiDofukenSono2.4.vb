@@ -93,7 +93,7 @@ Partial Public Class frmHtsYoteiDofukenSono2
     ''' <remarks></remarks>
     Protected Overrides Function PageBeforeSelect() As Boolean
         ' A failed PageCheck returns True without saving. Only a passing check saves and disables
-        ' F7/F9. If an exception is shown, the function ends with its default value False.
+        ' F7/F9. An exception is shown and returns True, so the page stays.
         Try
             ' チェック
             If Not Me.PageCheck Then
@@ -112,6 +112,7 @@ Partial Public Class frmHtsYoteiDofukenSono2
         Catch ex As Exception
             Dim mesage As String = ex.Message
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(mesage, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            Return True
         End Try
     End Function
 
@@ -215,9 +216,9 @@ Partial Public Class frmHtsYoteiDofukenSono2
 
         'エラー項目クリア
         If MyBase.PageCheck Then
-            ' When the base check returns True, this returns at once, without clearing error
-            ' fields or running the prefecture and date checks.
-            Return True
+            ' The base check returns True on an error, this page False: an error keeps the page,
+            ' without clearing error fields or running the prefecture and date checks.
+            Return False
         End If
 
         ' Error marks from an earlier check are cleared before any new check runs.
@@ -238,7 +239,7 @@ Partial Public Class frmHtsYoteiDofukenSono2
                 ' With items present, a blank combo text stops the check here, before the date
                 ' check.
                 HtsCommon.ShowGetErrorMessage(UserContext, "Hts_Err_TodofukenErr")
-                Return True
+                Return False
 
             End If
 
