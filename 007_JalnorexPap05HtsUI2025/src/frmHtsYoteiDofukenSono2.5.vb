@@ -22,6 +22,7 @@ Partial Public Class frmHtsYoteiDofukenSono2
 
             ' An empty prefecture text also ends the fill before any control is written.
             If cboToDoFuKen.Text.Equals("") Then
+                IsSettingData = False
                 Return
             End If
 
@@ -240,7 +241,7 @@ Partial Public Class frmHtsYoteiDofukenSono2
             SetResultTextData(txtKanyoZeirishiTel, data.KanyoZeirishiTelKbn)
 
         End If
-        ' Cleared only when the fill runs to the end of the method.
+        ' Cleared when the fill runs to the end of the method.
         IsSettingData = False
     End Sub
 #End Region
