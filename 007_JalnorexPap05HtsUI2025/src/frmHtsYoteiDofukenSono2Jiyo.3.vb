@@ -52,8 +52,7 @@ Partial Public Class frmHtsYoteiDofukenSono2Jiyo
             '画面チェック処理
             If Not PageCheck() Then
                 ' When the check fails, the data is not saved, the F9 key stays as it is, and True
-                ' is returned. An exception ends in the Catch and the function returns the default
-                ' False.
+                ' is returned. An exception ends in the Catch, which returns True as well.
                 Return True
             End If
 
@@ -66,6 +65,7 @@ Partial Public Class frmHtsYoteiDofukenSono2Jiyo
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            Return True
         End Try
     End Function
 
@@ -115,8 +115,9 @@ Partial Public Class frmHtsYoteiDofukenSono2Jiyo
     ''' <remarks></remarks>
     Protected Overrides Function PageCheck() As Boolean
 
+        ' The base check returns True on an error, this page False: an error keeps the page.
         If MyBase.PageCheck Then
-            Return True
+            Return False
         End If
 
         'エラー項目を初期化
@@ -129,7 +130,7 @@ Partial Public Class frmHtsYoteiDofukenSono2Jiyo
         ' selection is not reported.
         If (0 < cboToDoFuKen.Items.Count AndAlso Trim(cboToDoFuKen.Text) = "") Then
             HtsCommon.ShowGetErrorMessage(UserContext, "Hts_Err_TodofukenErr")
-            Return True
+            Return False
         End If
 
         Return True
