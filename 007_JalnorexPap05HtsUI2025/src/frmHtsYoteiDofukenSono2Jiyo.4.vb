@@ -19,7 +19,7 @@ Partial Public Class frmHtsYoteiDofukenSono2Jiyo
         ' PreIndex is the row position in M_HtsYoteiDofukenSono2Jiyo for the prefecture on screen;
         ' -1 means no row is chosen, and the controls keep whatever they held.
         If PreIndex <> -1 Then
-            If cboToDoFuKen.Text.Equals("") Then Exit Sub
+            If cboToDoFuKen.Text.Equals("") Then IsSettingData = False : Exit Sub
             If cboToDoFuKen.Text Is Nothing Then Exit Sub
 
             Dim row As HtsYoteiDofukenSono2JiyoData.M_HtsYoteiDofukenSono2JiyoRow
