@@ -249,13 +249,12 @@ Public Class frmHtsNofushoDofukenKakuteiInput
     End Sub
 
     ''' <summary>
-    ''' Keeps the prefecture sheet's top row equal to the totals sheet's, with the column fixed at
-    ''' 1.
+    ''' Keeps the prefecture sheet's top row equal to the totals sheet's, and keeps its column.
     ''' </summary>
     Private Sub shtNofushoGokei_Scroll(sender As Object, e As System.EventArgs) Handles shtNofushoGokei.Scroll
 
         Try
-            shtNofusho.TopLeft = New Position(1, shtNofushoGokei.TopLeft.Row)
+            shtNofusho.TopLeft = New Position(shtNofusho.TopLeft.Column, shtNofushoGokei.TopLeft.Row)
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
@@ -967,13 +966,14 @@ Public Class frmHtsNofushoDofukenKakuteiInput
             FormController.Instance.ShowDialog(New frmHtsNofushoDofukenKakuteiOutput, TreeBase, HtsReportDataHolder)
 
             ' After the modal dialog closes, the prefectural data is fetched again. SetDataToSheet
-            ' reads its totals from this reloaded table, and PageBeforeSelect hands it back to
-            ' HtsNofushoOutputData.
+            ' reads its totals from this reloaded table, and HtsNofushoOutputData is given the same
+            ' table, so the recalculation and the sheet use one table.
             Dim objLogicGW As New HtsChihoPrintSetBusinessLogicGW
 
             Dim DataHolder As HtsChihoPrintSetData = objLogicGW.GetData(UserContext)
 
             TblHtsChihoBasicInfo = DataHolder.HtsChihoBasicInfoData
+            HtsNofushoOutputData.HtsChihoBasicInfoData = TblHtsChihoBasicInfo
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("ファンクションキー押下時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)

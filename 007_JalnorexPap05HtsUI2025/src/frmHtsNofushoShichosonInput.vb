@@ -520,6 +520,7 @@ Partial Public Class frmHtsNofushoShichosonInput
 			Dim getData As HtsChihoPrintSetData
 			getData = bizGateway.GetData(UserContext)
 			Me.tblHtsChihoBasicInfo = getData.HtsChihoBasicInfoData
+			HtsNofushoOutputData.HtsChihoBasicInfoData = Me.tblHtsChihoBasicInfo
 
 		Catch ex As Exception
 			ShowErrorMessage("ファンクションキー押下時の処理でエラーが発生しました。", MessageBoxButtons.OK, MessageBoxIcon.Hand, False)

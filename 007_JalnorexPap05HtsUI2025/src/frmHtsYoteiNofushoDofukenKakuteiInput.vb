@@ -510,8 +510,8 @@ Public Class frmHtsYoteiNofushoDofukenKakuteiInput
     End Sub
     Private Sub shtNofushoGokei_Scroll(sender As Object, e As EventArgs) Handles shtNofushoGokei.Scroll
         Try
-            ' Scrolling the totals sheet also moves shtNofusho horizontally to column 1.
-            shtNofusho.TopLeft = New Position(1, shtNofushoGokei.TopLeft.Row)
+            ' Scrolling the totals sheet moves shtNofusho to the same row and keeps its column.
+            shtNofusho.TopLeft = New Position(shtNofusho.TopLeft.Column, shtNofushoGokei.TopLeft.Row)
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面の処理でエラーが発生しました。", ex)
@@ -626,14 +626,15 @@ Public Class frmHtsYoteiNofushoDofukenKakuteiInput
             FormController.Instance.ShowDialog(New frmHtsYoteiNofushoDofukenKakuteiOutput(), TreeBase, sheetData)
 
             ' After the dialog, the print settings are read again and tblHtsChihoBasicInfo is
-            ' replaced with that result. HtsNofushoOutputData keeps the table assigned before the
-            ' dialog until PageBeforeSelect hands tblHtsChihoBasicInfo back.
+            ' replaced with that result. HtsNofushoOutputData is given the same table, so the
+            ' recalculation and the sheet use one table.
             Dim HtsChihoPrintSetService As HtsChihoPrintSetBusinessLogicGW
             Dim HtsChihoPrintSet As HtsChihoPrintSetData
             HtsChihoPrintSetService = New HtsChihoPrintSetBusinessLogicGW
             HtsChihoPrintSet = HtsChihoPrintSetService.GetData(UserContext)
 
             tblHtsChihoBasicInfo = HtsChihoPrintSet.HtsChihoBasicInfoData
+            HtsNofushoOutputData.HtsChihoBasicInfoData = tblHtsChihoBasicInfo
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("ファンクションキー押下時の処理でエラーが発生しました。", ex)

@@ -609,10 +609,11 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
             '地方公共団体データを格納
             Dim businessLogic As New HtsChihoPrintSetBusinessLogicGW()
             ' tblHtsChihoBasicInfo is replaced by a fresh read from the service after the dialog;
-            ' HtsNofushoOutputData receives it on the next PageBeforeSelect.
+            ' HtsNofushoOutputData receives it at once, so the recalculation and the sheet use one table.
             Dim ResultData As HtsChihoPrintSetData = businessLogic.GetData(Me.UserContext)
             'データの受け渡し（地方公共団体データ）
             tblHtsChihoBasicInfo = ResultData.HtsChihoBasicInfoData
+            HtsNofushoOutputData.HtsChihoBasicInfoData = tblHtsChihoBasicInfo
         Catch ue As Exception
             UIUtil.ShowErrorMessage("ファンクションキー押下時の処理でエラーが発生しました。")
         End Try
