@@ -331,7 +331,7 @@ Public Class frmHtsNofushoDofukenKakuteiOutput
                 If (.NofuAddressKbn = "1") Then
                     optHonshaNozeichi.Checked = False
                     optHonshaJigyosho.Checked = True
-                    optHonshaNozeichi.Checked = False
+                    optShisha.Checked = False
                     optShishaHonsha.Checked = False
                 Else
 

@@ -380,7 +380,7 @@ Imports GrapeCity.Win.ElTabelle
             ElseIf row.NofuAddressKbn = "1" Then
                 Me.optHonshaNozeichi.Checked = False
                 Me.optHonshaJigyosho.Checked = True
-                Me.optHonshaNozeichi.Checked = False
+                Me.optShisha.Checked = False
                 Me.optShishaHonsha.Checked = False
             ElseIf row.NofuAddressKbn = "2" Then
                 Me.optHonshaNozeichi.Checked = False

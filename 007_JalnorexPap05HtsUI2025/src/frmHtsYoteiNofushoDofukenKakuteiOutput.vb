@@ -354,7 +354,7 @@ Partial Public Class frmHtsYoteiNofushoDofukenKakuteiOutput
             ElseIf "1" = hcbRow.NofuAddressKbn Then
                 optHonshaNozeichi.Checked = False
                 optHonshaJigyosho.Checked = True
-                optHonshaNozeichi.Checked = False
+                optShisha.Checked = False
                 optShishaHonsha.Checked = False
             ElseIf "2" = hcbRow.NofuAddressKbn Then
                 optHonshaNozeichi.Checked = False

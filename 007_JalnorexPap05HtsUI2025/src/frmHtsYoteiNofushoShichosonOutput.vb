@@ -387,7 +387,7 @@ Public Class frmHtsYoteiNofushoShichosonOutput
             ElseIf data.NofuAddressKbn = "1" Then
                 optHonshaNozeichi.Checked = False
                 optHonshaJigyosho.Checked = True
-                optHonshaNozeichi.Checked = False
+                optShisha.Checked = False
                 optShishaHonsha.Checked = False
             ElseIf data.NofuAddressKbn = "2" Then
                 optHonshaNozeichi.Checked = False
