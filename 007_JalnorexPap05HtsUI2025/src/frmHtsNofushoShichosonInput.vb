@@ -145,14 +145,14 @@ Partial Public Class frmHtsNofushoShichosonInput
 		End If
 
 		' Tab from the confirm button wraps to the first cell. Shift+Tab or Shift+Enter wraps
-		' to row 15 of the last column.
+		' to row 15 of the last record, which starts at MaxColumns - 2.
 		If Me.ActiveControl.Name = btnAffirmation.Name Then
 			If keyData = Keys.Tab Then
 				Me.shtNofushoShichoson.ActivePosition = New Position(2, 1)
 				Me.shtNofushoShichoson.Focus()
 				Return True
 			ElseIf keyData = (Keys.Tab Or Keys.Shift) OrElse keyData = (Keys.Return Or Keys.Shift) Then
-				Me.shtNofushoShichoson.ActivePosition = New Position(Me.shtNofushoShichoson.MaxColumns - 1, 15)
+				Me.shtNofushoShichoson.ActivePosition = New Position(Me.shtNofushoShichoson.MaxColumns - 2, 15)
 				' The file-level comment says the lookup guide drops leading zeros from the
 				' code, so the code cell is emptied before the selection is applied.
 				Me.shtNofushoShichoson.Focus()

@@ -160,7 +160,7 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
             If keyData = (Keys.LButton Or Keys.Back Or Keys.Shift) _
             OrElse keyData = (Keys.LButton Or Keys.MButton Or Keys.Back Or Keys.Shift) Then
 
-                shtYoteiNofushoShichoson.ActivePosition = New Position(shtYoteiNofushoShichoson.MaxColumns - 1, 15)
+                shtYoteiNofushoShichoson.ActivePosition = New Position(shtYoteiNofushoShichoson.MaxColumns - 2, 15)
                 shtYoteiNofushoShichoson.Focus()
                 Return True
             End If
@@ -584,7 +584,7 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
         Try
             '画面を開くときのカーソル設定に戻す
             If 0 < tblHtsC20x03x.M_HtsC20x03.Count Then
-                shtYoteiNofushoShichoson.ActivePosition = New Position(2, 3)
+                shtYoteiNofushoShichoson.ActivePosition = New Position(2, 1)
             End If
 
             'lblTitleにカーソルを移動
