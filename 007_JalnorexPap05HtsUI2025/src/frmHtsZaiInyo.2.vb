@@ -143,6 +143,7 @@ Partial Public Class frmHtsZaiInyo
       End If
 
     Catch ex As Exception
+      Me.isLoadError = True
       UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
@@ -230,6 +231,12 @@ Partial Public Class frmHtsZaiInyo
             Return
           End If
 
+          If ReadIniFile() = False Then
+            Me.isLoadError = True
+            Me.CloseMe()
+            Return
+          End If
+
           ExecFlag = True
         Else
           Me.CloseMe()
@@ -312,7 +319,7 @@ Partial Public Class frmHtsZaiInyo
 
     ' （租税特別措置法）貸倒損失に係る勘定科目
     If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).KashidaoreInyoKbn = True Then
-      cboKosaihiKanjoKamokuInyo.Checked = True
+      cboKashidaoreKanjoInyo.Checked = True
     Else
       cboKashidaoreKanjoNotInyo.Checked = True
     End If
