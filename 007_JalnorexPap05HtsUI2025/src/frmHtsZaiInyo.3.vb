@@ -116,20 +116,20 @@ Partial Public Class frmHtsZaiInyo
         Dim Str As String
         Dim StrArray As String()
         Try
-            Dim reader As System.IO.StreamReader
             ' Encoding.Default is the system ANSI code page.
-            reader = New System.IO.StreamReader(file, System.Text.Encoding.Default)
-            ' Every line overwrites both dates, so the last line in the file wins. An empty
-            ' file leaves the previous values. Each field is yyyymmdd, so "20240401" becomes
-            ' "2024/04/01" before parsing.
-            Do While reader.Peek() <> -1
-                Str = reader.ReadLine
-                StrArray = Str.Split(vbTab)
-                m_FromJigyoNendo = Date.Parse(Mid(StrArray(0), 1, 4) + "/" + Mid(StrArray(0), 5, 2) + "/" + Mid(StrArray(0), 7, 2))
-                m_ToJigyoNendo = Date.Parse(Mid(StrArray(1), 1, 4) + "/" + Mid(StrArray(1), 5, 2) + "/" + Mid(StrArray(1), 7, 2))
-            Loop
+            Using reader As New System.IO.StreamReader(file, System.Text.Encoding.Default)
+                ' Every line overwrites both dates, so the last line in the file wins. An empty
+                ' file leaves the previous values. Each field is yyyymmdd, so "20240401" becomes
+                ' "2024/04/01" before parsing.
+                Do While reader.Peek() <> -1
+                    Str = reader.ReadLine
+                    StrArray = Str.Split(vbTab)
+                    m_FromJigyoNendo = Date.Parse(Mid(StrArray(0), 1, 4) + "/" + Mid(StrArray(0), 5, 2) + "/" + Mid(StrArray(0), 7, 2))
+                    m_ToJigyoNendo = Date.Parse(Mid(StrArray(1), 1, 4) + "/" + Mid(StrArray(1), 5, 2) + "/" + Mid(StrArray(1), 7, 2))
+                Loop
 
-            reader.Close()
+                reader.Close()
+            End Using
 
             Return True
         Catch ex As Exception
