@@ -578,4 +578,65 @@ Public Class SheetLayoutTests
                                           End Sub)
     End Sub
 
+    ''' <summary>Opens menu 51 (frmHtsNofushoOutput) with its common page given the return kind of option (optNofuShinkokuKbn1 予定,
+    ''' 2 確定) and "no due date", runs work on the slip page of the tree's node key, then closes the screen. The sample
+    ''' client's basic info, local basic info and estimated prefecture slips are put back afterwards.</summary>
+    Private Shared Sub OnPaymentSlipPage(ByVal kind As String, ByVal key As String, ByVal work As Action(Of Object))
+        KeepingTables({New Jalnorex.Pap05.Hts.DataAccess2025.HtsBasicInfoDac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsChihoBasicInfoDac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsYoteiDofukenDac()}, Sub()
+            Dim screen As New frmHtsNofushoOutput()
+            Dim watcher As Timer = AnswerDialogs(screen, True)
+            Try
+                screen.UserContext = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+                screen.Show()
+                Pump(20)
+                Member(screen.CurrentPage, kind).Checked = True
+                Member(screen.CurrentPage, "chkNokigenNyuryokushinai").Checked = True
+                Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+                tree.ActiveNode = tree.GetNodeByKey(key)
+                Pump(20)
+                Assert.Equal(key, screen.CurrentPage.GetType().Name)
+                work(screen.CurrentPage)
+            Finally
+                If Not screen.IsDisposed Then screen.Close() : Pump(20)
+                watcher.Stop()
+                If Not screen.IsDisposed Then screen.Dispose()
+            End Try
+        End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Menu 51's prefecture payment slips, final and estimated: the slip sheet scrolled to the right, then the sheet of totals
+    ''' beside it scrolled down (as by its bar), keeps its column and takes the totals' row.
+    ''' </summary>
+    <Fact>
+    Public Sub PrefectureSlips_KeepTheirColumnWhenTheTotalsScrollDown()
+        For Each slip In {Tuple.Create("optNofuShinkokuKbn2", "frmHtsNofushoDofukenKakuteiInput"), Tuple.Create("optNofuShinkokuKbn1", "frmHtsYoteiNofushoDofukenKakuteiInput")}
+            OnPaymentSlipPage(slip.Item1, slip.Item2, Sub(page)
+                                                          Dim sheet As Object = Member(page, "shtNofusho")
+                                                          sheet.TopLeft = New GrapeCity.Win.ElTabelle.Position(3, 0)
+                                                          Member(page, "shtNofushoGokei").TopLeft = New GrapeCity.Win.ElTabelle.Position(0, 5)
+                                                          Pump(2)
+                                                          Assert.Equal(New GrapeCity.Win.ElTabelle.Position(3, 5), sheet.TopLeft)
+                                                      End Sub)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Menu 51's prefecture payment slips, final and estimated: printed with F9 (the print dialog closed), then an arrears
+    ''' amount (延滞金) typed and its cell left by a click on another (on which the page works the slips out again): the sheet
+    ''' of totals beside shows the amount.
+    ''' </summary>
+    <Fact>
+    Public Sub PrefectureSlips_TotalsFollowAnAmountTypedAfterPrinting()
+        For Each slip In {Tuple.Create("optNofuShinkokuKbn2", "frmHtsNofushoDofukenKakuteiInput"), Tuple.Create("optNofuShinkokuKbn1", "frmHtsYoteiNofushoDofukenKakuteiInput")}
+            OnPaymentSlipPage(slip.Item1, slip.Item2, Sub(page)
+                                                          Dim sheet As Object = Member(page, "shtNofusho")
+                                                          Member(page, "UclBaseFunction").PerformKey(9, False)
+                                                          Pump(20)
+                                                          TypeIntoCell(sheet, 3, 8, "12345", Keys.Enter)
+                                                          ClickCellAt(sheet, 3, 11)
+                                                          Assert.Equal("12,345", CStr(Member(page, "shtNofushoGokei")(0, 8).Text))
+                                                      End Sub)
+        Next
+    End Sub
 End Class
