@@ -222,21 +222,15 @@ Public Class frmHtsC06RitsuInyo
     ''' <remarks></remarks>
     Private Sub GetDataC06RitsuInyo()
         Dim C06Row As Hts.Data2025.HtsC06Data.M_HtsC06Row = Nothing
-        ' With no form-6 row, a new row is built and keyed by office ID and prefecture code.
-        ' It is added to the table only after all rates are set.
-        If 0 = ShinkokushoInputData.HtsC06Data.M_HtsC06.Count Then
-            C06Row = ShinkokushoInputData.HtsC06Data.M_HtsC06.NewM_HtsC06Row()
-            C06Row.JimushoID = Me.UserContext.JimushoID
-            C06Row.TodofukenCode = ShinkokushoInputData.Code.ToString("00")
-        Else
-            ' Existing rows are matched on the trimmed prefecture name. If several match, the
-            ' last one wins.
-            For Count As Integer = 0 To ShinkokushoInputData.HtsC06Data.M_HtsC06.Count - 1
-                If Trim(ShinkokushoInputData.HtsC06Data.M_HtsC06.Item(Count).TodofukenName) = Trim(RowZeiritsu.TodofukenName) Then
-                    C06Row = ShinkokushoInputData.HtsC06Data.M_HtsC06.Item(Count)
-                End If
-            Next
-        End If
+        ' Existing rows are matched on the trimmed prefecture name. If several match, the
+        ' last one wins.
+        For Count As Integer = 0 To ShinkokushoInputData.HtsC06Data.M_HtsC06.Count - 1
+            If Trim(ShinkokushoInputData.HtsC06Data.M_HtsC06.Item(Count).TodofukenName) = Trim(RowZeiritsu.TodofukenName) Then
+                C06Row = ShinkokushoInputData.HtsC06Data.M_HtsC06.Item(Count)
+            End If
+        Next
+        ' With no form-6 row of the prefecture (or none at all), a new row is built and keyed by
+        ' office ID and prefecture code. It is added to the table only after all rates are set.
         If C06Row Is Nothing Then
             C06Row = ShinkokushoInputData.HtsC06Data.M_HtsC06.NewM_HtsC06Row()
             C06Row.JimushoID = Me.UserContext.JimushoID

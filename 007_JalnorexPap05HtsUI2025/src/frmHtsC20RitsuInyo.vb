@@ -264,22 +264,17 @@ Public Class frmHtsC20RitsuInyo
         Dim i As Integer
         ' A new row is added only after its values are set, so it is still detached when the
         ' check further down runs.
-        If ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.Count = 0 Then
+        For i = 0 To ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.Count - 1
+            ' Codes are compared after trimming; if several rows match, the last one is used.
+            If Trim(ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai(i).ShikuchosonCode) = Trim(RowZeiritsu.ShikuchosonCode) Then
+                row = ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai(i)
+            End If
+        Next
+        ' With no row of the municipality (or none at all), a new row is built.
+        If row Is Nothing Then
             row = ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.NewM_HtsC20MeisaiRow
             row.JimushoID = UserContext.JimushoID
             row.ShikuchosonCode = ShinkokushoInputData.Code.ToString("000000")
-        Else
-            For i = 0 To ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.Count - 1
-                ' Codes are compared after trimming; if several rows match, the last one is used.
-                If Trim(ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai(i).ShikuchosonCode) = Trim(RowZeiritsu.ShikuchosonCode) Then
-                    row = ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai(i)
-                End If
-            Next
-            If row Is Nothing Then
-                row = ShinkokushoInputData.HtsC20MeisaiData.M_HtsC20Meisai.NewM_HtsC20MeisaiRow
-                row.JimushoID = UserContext.JimushoID
-                row.ShikuchosonCode = ShinkokushoInputData.Code.ToString("000000")
-            End If
         End If
 
 

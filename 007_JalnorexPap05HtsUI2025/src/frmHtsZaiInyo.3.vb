@@ -127,8 +127,6 @@ Partial Public Class frmHtsZaiInyo
                     m_FromJigyoNendo = Date.Parse(Mid(StrArray(0), 1, 4) + "/" + Mid(StrArray(0), 5, 2) + "/" + Mid(StrArray(0), 7, 2))
                     m_ToJigyoNendo = Date.Parse(Mid(StrArray(1), 1, 4) + "/" + Mid(StrArray(1), 5, 2) + "/" + Mid(StrArray(1), 7, 2))
                 Loop
-
-                reader.Close()
             End Using
 
             Return True
