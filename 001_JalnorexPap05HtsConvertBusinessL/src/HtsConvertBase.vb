@@ -65,7 +65,7 @@ Public MustInherit Class HtsConvertBase
                 ' The new column starts with no values, which is what lets DataType be set
                 ' here. Any data the old column held is dropped, and the column moves to the
                 ' end of the column order.
-                .Item(columnName).DataType = DirectCast(columnList(columnName), System.Type)
+                .Item(columnName).DataType = columnList(columnName)
             End With
         Next
     End Sub

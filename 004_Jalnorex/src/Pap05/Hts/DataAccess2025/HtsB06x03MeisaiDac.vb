@@ -78,7 +78,7 @@ Namespace Pap05.Hts.DataAccess2025
     Private Function GetHtsB06x03MeisaiSet() As DataSet
         Dim dsHtsB06x03Meisai As New HtsB06x03MeisaiData
         ' Case sensitivity is set on this table only, so "a" and "A" are different keys in it.
-        CType(dsHtsB06x03Meisai.M_HtsB06x03Meisai, DataTable).CaseSensitive = True
+        dsHtsB06x03Meisai.M_HtsB06x03Meisai.CaseSensitive = True
 
         Return dsHtsB06x03Meisai
 

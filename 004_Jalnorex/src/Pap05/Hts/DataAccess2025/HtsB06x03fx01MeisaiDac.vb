@@ -78,7 +78,7 @@ Namespace Pap05.Hts.DataAccess2025
     Private Function GetHtsB06x03fx01MeisaiSet() As DataSet
         Dim dsHtsB06x03fx01Meisai As New HtsB06x03fx01MeisaiData
         ' Case sensitivity is set on this table only, so "a" and "A" are different keys in it.
-        CType(dsHtsB06x03fx01Meisai.M_HtsB06x03fx01Meisai, DataTable).CaseSensitive = True
+        dsHtsB06x03fx01Meisai.M_HtsB06x03fx01Meisai.CaseSensitive = True
 
         Return dsHtsB06x03fx01Meisai
 

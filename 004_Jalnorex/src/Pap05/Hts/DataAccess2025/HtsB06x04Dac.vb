@@ -79,7 +79,7 @@ Namespace Pap05.Hts.DataAccess2025
         Dim dsHtsB06x04 As New HtsB06x04Data
         ' Case sensitivity is set on this one table only, not on the whole DataSet, so "a" and "A"
         ' are distinct keys in it.
-        CType(dsHtsB06x04.M_HtsB06x04, DataTable).CaseSensitive = True
+        dsHtsB06x04.M_HtsB06x04.CaseSensitive = True
 
         Return dsHtsB06x04
 

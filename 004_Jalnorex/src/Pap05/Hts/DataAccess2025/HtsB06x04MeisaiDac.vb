@@ -78,7 +78,7 @@ Namespace Pap05.Hts.DataAccess2025
     Private Function GetHtsB06x04MeisaiSet() As DataSet
         Dim dsHtsB06x04Meisai As New HtsB06x04MeisaiData
         ' Case sensitivity is set on this table only, so "a" and "A" are different keys in it.
-        CType(dsHtsB06x04Meisai.M_HtsB06x04Meisai, DataTable).CaseSensitive = True
+        dsHtsB06x04Meisai.M_HtsB06x04Meisai.CaseSensitive = True
 
         Return dsHtsB06x04Meisai
 

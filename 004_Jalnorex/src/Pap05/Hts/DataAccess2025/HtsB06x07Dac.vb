@@ -84,7 +84,7 @@ Public Class HtsB06x07Dac
         Dim dsHts As New HtsB06x07Data
         ' Set on the DataSet so string comparisons in its tables treat case as significant. For
         ' example, "a" and "A" count as different keys in Select, Find and unique constraints.
-        CType(dsHts, DataSet).CaseSensitive = True
+        dsHts.CaseSensitive = True
 
         Return dsHts
 

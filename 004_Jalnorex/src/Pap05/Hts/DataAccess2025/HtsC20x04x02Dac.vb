@@ -58,7 +58,7 @@ Namespace Pap05.Hts.DataAccess2025
             Dim ds As New HtsC20x04x02Data()
             ds.M_HtsC20x04x02.CaseSensitive = True
 
-            Return CType(ds, DataSet)
+            Return ds
         End Function
 
         ''' <summary>

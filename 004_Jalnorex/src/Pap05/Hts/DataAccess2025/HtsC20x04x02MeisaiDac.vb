@@ -56,7 +56,7 @@ Namespace Pap05.Hts.DataAccess2025
             ' case-sensitive.
             ds.M_HtsC20x04x02Meisai.CaseSensitive = True
 
-            Return CType(ds, DataSet)
+            Return ds
         End Function
 
         ''' <summary>
