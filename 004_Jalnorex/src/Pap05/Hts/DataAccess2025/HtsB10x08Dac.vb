@@ -44,8 +44,7 @@ Namespace Pap05.Hts.DataAccess2025
         ''' テーブルの構造を定義したデータセットを返す
         ''' </summary>
         Private Function GetHtsDs() As DataSet
-            Dim ds As HtsB10x08Data = New HtsB10x08Data()
-            Return ds
+            Return New HtsB10x08Data()
         End Function
 
         ''' <summary>

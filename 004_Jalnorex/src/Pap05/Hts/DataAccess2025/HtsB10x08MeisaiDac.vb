@@ -44,8 +44,7 @@ Namespace Pap05.Hts.DataAccess2025
         ''' </summary>
         Private Function GetHtsMeisaiDs() As DataSet
             ' SelectSQL also calls this to get its column list.
-            Dim ds As HtsB10x08MeisaiData = New HtsB10x08MeisaiData()
-            Return ds
+            Return New HtsB10x08MeisaiData()
         End Function
 
         ''' <summary>

@@ -65,8 +65,7 @@ Namespace Pap05.Hts.DataAccess2025
         Private Function GetStrongTypeDataSet() As DataSet
             ' A fresh, empty typed DataSet is built on every call. SelectSQL and ExecSelect each
             ' get their own instance.
-            Dim ds As HtsSaigaiSonkinData = New HtsSaigaiSonkinData()
-            Return ds
+            Return New HtsSaigaiSonkinData()
         End Function
 
         ''' <summary>
@@ -214,8 +213,7 @@ Namespace Pap05.Hts.DataAccess2025
         ''' </summary>
         Private Function GetStrongTypeDataSet() As DataSet
             ' A new empty typed DataSet is created for every call.
-            Dim ds As HtsSaigaiSonkinMeisaiData = New HtsSaigaiSonkinMeisaiData()
-            Return ds
+            Return New HtsSaigaiSonkinMeisaiData()
         End Function
 
         ''' <summary>

@@ -61,8 +61,7 @@ Namespace Pap05.Hts.DataAccess2025
         ''' </summary>
         Private Function GetStrongTypeDataSet() As DataSet
             ' A fresh empty typed DataSet is created per call.
-            Dim ds As HtsSaigaiSonshitsuData = New HtsSaigaiSonshitsuData()
-            Return ds
+            Return New HtsSaigaiSonshitsuData()
         End Function
 
         ''' <summary>
@@ -204,8 +203,7 @@ Namespace Pap05.Hts.DataAccess2025
         ''' </summary>
         Private Function GetStrongTypeDataSet() As DataSet
             ' A new empty typed DataSet is created for every call.
-            Dim ds As HtsSaigaiSonshitsuMeisaiData = New HtsSaigaiSonshitsuMeisaiData()
-            Return ds
+            Return New HtsSaigaiSonshitsuMeisaiData()
         End Function
 
         ''' <summary>

@@ -42,8 +42,7 @@ Namespace Pap05.Hts.DataAccess2025
         ''' A new instance is built on every call, so each read fills its own empty DataSet.
         ''' </summary>
         Private Function GetStrongTypeDataSet() As System.Data.DataSet
-            Dim ds As System.Data.DataSet = New D.HtsWB06x05x02Data
-            Return ds
+            Return New D.HtsWB06x05x02Data
         End Function
 
         Public Function InsertInfo(ByVal ds As System.Data.DataSet, Optional ByVal con As SqlClient.SqlConnection = Nothing, Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, Optional ByVal dataVersion As Integer = 0, Optional ByVal userId As String = "") As Integer Implements IHtsDac.InsertInfo

@@ -25,8 +25,7 @@ Public Class HtsWB06x22Dac
         End Get
     End Property
     Private Function GetStrongTypeDataSet() As System.Data.DataSet
-        Dim ds As System.Data.DataSet = New Jalnorex.Pap05.Hts.Data2025.HtsWB06x22Data
-        Return ds
+        Return New Jalnorex.Pap05.Hts.Data2025.HtsWB06x22Data
     End Function
     Public Function SelectInfo(ByVal jimushoID As String, ByVal naibuID As Integer, Optional ByVal con As SqlClient.SqlConnection = Nothing, Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, Optional ByVal dataVersion As Integer = 0) As System.Data.DataSet Implements IHtsDac.SelectInfo
         ' SelectSQL has already corrected the name. This second pass finds no

@@ -40,8 +40,7 @@ Namespace Pap05.Hts.DataAccess2025
         ''' A new instance is built per call, so every read gets an empty DataSet.
         ''' </summary>
         Private Function GetStrongTypeDataSet() As System.Data.DataSet
-            Dim ds As System.Data.DataSet = New D.HtsWB09x01Data
-            Return ds
+            Return New D.HtsWB09x01Data
         End Function
 
         Public Function InsertInfo(ByVal ds As System.Data.DataSet, Optional ByVal con As SqlClient.SqlConnection = Nothing, Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, Optional ByVal dataVersion As Integer = 0, Optional ByVal userId As String = "") As Integer Implements IHtsDac.InsertInfo

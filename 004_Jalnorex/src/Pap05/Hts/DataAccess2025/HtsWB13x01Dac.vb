@@ -40,8 +40,7 @@ Namespace Pap05.Hts.DataAccess2025
         ''' Each call returns a new instance, so reads never share a DataSet.
         ''' </summary>
         Private Function GetStrongTypeDataSet() As System.Data.DataSet
-            Dim ds As System.Data.DataSet = New D.HtsWB13x01Data
-            Return ds
+            Return New D.HtsWB13x01Data
         End Function
 
         Public Function InsertInfo(ByVal ds As System.Data.DataSet, Optional ByVal con As SqlClient.SqlConnection = Nothing, Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, Optional ByVal dataVersion As Integer = 0, Optional ByVal userId As String = "") As Integer Implements IHtsDac.InsertInfo
