@@ -549,9 +549,7 @@ Public Class HtsConvert2020Logic
     ''' already be in the set.
     ''' </summary>
     Private Function ConvertFrom1To2(ByVal userContext As UserContextData, ByVal originalData As DataSet) As DataSet
-        Dim result As DataSet
-        result = ConvertDataFrom1To2(userContext, originalData)
-        Return result
+        Return ConvertDataFrom1To2(userContext, originalData)
     End Function
 
     ''' <summary>
@@ -2264,9 +2262,7 @@ Public Class HtsConvert2020Logic
     ''' in the set.
     ''' </summary>
     Private Function ConvertFrom2To3(ByVal userContext As UserContextData, ByVal originalData As DataSet) As DataSet
-        Dim result As DataSet
-        result = ConvertDataFrom2To3(userContext, originalData)
-        Return result
+        Return ConvertDataFrom2To3(userContext, originalData)
     End Function
 
 

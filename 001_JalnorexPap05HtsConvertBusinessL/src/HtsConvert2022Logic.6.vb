@@ -450,8 +450,7 @@ Partial Public Class HtsConvert2022Logic
    Private Function ConvertFrom1To2(userContext As UserContextData, originalData As DataSet) As DataSet
       ' This only delegates to ConvertDataFrom1To2. No tables are added or removed in this
       ' path.
-      Dim convertedData As DataSet = ConvertDataFrom1To2(userContext, originalData)
-      Return convertedData
+      Return ConvertDataFrom1To2(userContext, originalData)
    End Function
    Private Function ConvertDataFrom1To2(ByVal userContext As UserContextData, originalData As DataSet) As DataSet
       Dim convertedData As DataSet = New DataSet()

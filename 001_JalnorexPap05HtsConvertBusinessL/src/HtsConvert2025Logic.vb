@@ -975,9 +975,7 @@ Public Class HtsConvert2025Logic
     ''' <remarks></remarks>
     Private Function ConvertFrom1To2(ByVal userContext As UserContextData, _
                                       ByVal originalData As DataSet) As DataSet
-        Dim convertTable As DataSet
-        convertTable = ConvertDataFrom1To2(userContext, originalData)
-        Return convertTable
+        Return ConvertDataFrom1To2(userContext, originalData)
     End Function
 
     ''' <summary>
