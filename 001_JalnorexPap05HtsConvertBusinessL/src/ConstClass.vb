@@ -1,5 +1,4 @@
 ''' <summary>Values of the tree-page order that the conversions compare against.</summary>
-''' <remarks>No file of the product holds this class; written from its callers in HtsOrderConvertLogic.</remarks>
 Friend NotInheritable Class ConstClass
 
     ''' <summary>HtsTypeID of the corporate-tax (法人税) pages of the tree</summary>

@@ -8,8 +8,7 @@ Imports Jalnorex.Pap05.Framework.Data
 '''     2008(H20)年版のHts情報を2009(H21)年版に変換するクラス
 ''' </summary>
 ''' <remarks>
-''' No file of the product holds this step; what it does is what its callers need of it: the
-''' year step renames every 2008 table to its 2009 name (HtsConvertBase.CreateInstance(2008)),
+''' The year step renames every 2008 table to its 2009 name (HtsConvertBase.CreateInstance(2008)),
 ''' and the in-year step stamps the 2009 data with the version "20091001" that
 ''' HtsConvert2010Logic checks before it converts on.
 ''' </remarks>

@@ -1,6 +1,5 @@
 ''' <summary>
-''' The MeisaiIDs of tree pages that the order conversions look up by name. No file of the
-''' product holds them; written from the callers (HtsOrderConvertLogic.6.vb).
+''' The MeisaiIDs of tree pages that the order conversions look up by name.
 ''' </summary>
 Partial Public Class HtsOrderConvertLogic
 
