@@ -28,7 +28,7 @@ Public Class HtsExcelExportResultData
 
         ' A non-null FukusuMeisaiFieldName marks a form with several rows per dataset. Only rows
         ' for this form's key value are taken.
-        If CBool(If(mapRow.IsFukusuMeisaiFieldNameNull, 0, 1)) Then
+        If Not mapRow.IsFukusuMeisaiFieldNameNull Then
             '複数行データ
             rtnTable = tmpData.Tables(0).Clone
             Dim tmpFmfieldName As String = mapRow.FukusuMeisaiFieldName
