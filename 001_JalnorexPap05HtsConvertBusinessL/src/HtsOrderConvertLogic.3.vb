@@ -279,8 +279,8 @@ Partial Public Class HtsOrderConvertLogic
         Dim tmpFlag38 As Boolean = False
         Dim tmpFlag80 As Boolean = False
 
-        Dim flagi As Integer
-        Dim flags As String
+        Dim rowIndex As Integer
+        Dim groupName As String
 
         Dim i As Integer '順序
         Dim tmpCustomOrder As Integer = 0
@@ -310,17 +310,17 @@ Partial Public Class HtsOrderConvertLogic
             For Each v_row In selectRows
 
                 '不要グループは追加をしない
-                flags = NStr(v_row.Item("GroupName"))
+                groupName = NStr(v_row.Item("GroupName"))
 
                 ' These three groups are dropped. HojinB06x07 and HojinB06x08 are dropped too, but
                 ' their display flag and order are kept for HojinB06x06.
-                If flags = "HojinB06x19" Then               '新規別10・17項追加（自動取込み）
-                ElseIf flags = "FukkoHojinB01" Then         '新規別1項復興特別所得税額（別表追加）
-                ElseIf flags = "FukkoHojinB02" Then         '新規別2項復興特別所得税額に関する控除超過額（別表追加）
-                ElseIf flags = "HojinB06x07" Then              '試験研究費総額（運用が異なるため順序自動設定はしない）
+                If groupName = "HojinB06x19" Then               '新規別10・17項追加（自動取込み）
+                ElseIf groupName = "FukkoHojinB01" Then         '新規別1項復興特別所得税額（別表追加）
+                ElseIf groupName = "FukkoHojinB02" Then         '新規別2項復興特別所得税額に関する控除超過額（別表追加）
+                ElseIf groupName = "HojinB06x07" Then              '試験研究費総額（運用が異なるため順序自動設定はしない）
                     tmpFlag37 = NBool(v_row.Item("DisplayKbn"))
                     tmpOrder37 = NInt(v_row.Item("CustomOrder"))
-                ElseIf flags = "HojinB06x08" Then              '中小企業技術基盤強化法（運用が異なるため順序自動設定はしない）
+                ElseIf groupName = "HojinB06x08" Then              '中小企業技術基盤強化法（運用が異なるため順序自動設定はしない）
                     tmpFlag38 = NBool(v_row.Item("DisplayKbn"))
                     tmpOrder38 = NInt(v_row.Item("CustomOrder"))
                 Else
@@ -367,16 +367,16 @@ Partial Public Class HtsOrderConvertLogic
                     End If
 
                     '○変更項目
-                    flags = NStr(insRow.Item("GroupName"))
+                    groupName = NStr(insRow.Item("GroupName"))
 
                     ' Each row passes this chain once and is matched on its old name, so no row is
                     ' renamed twice. The targets HojinB06x07, HojinB06x08 and HojinB06x19 reuse
                     ' names whose old rows were dropped above, so no GroupName is duplicated.
-                    If flags = "HojinB06x02" Then               '外国税額に関する明細書
+                    If groupName = "HojinB06x02" Then               '外国税額に関する明細書
                         insRow.Item("GroupName") = "HojinB06x05x02"
                         insRow.Item("DisplayGroupName") = "別表六(五の二)"
                         insRow.Item("ToolTip") = "別六(五の二) 外国税額の控除に関する明細書"
-                    ElseIf flags = "HojinB06x06" Then           '試験研究費等（当項目所得税別表と連動）
+                    ElseIf groupName = "HojinB06x06" Then           '試験研究費等（当項目所得税別表と連動）
                         insRow.Item("ToolTip") = "別六(六) 試験研究費の総額に係る法人税額の特別控除又は中小企業者等が試験研究を行った場合の法人税額の特別控除及び特別試験研究費の額に係る法人税額の特別控除に関する明細書"
 
                         ' HojinB06x07 and HojinB06x08 were dropped above. If either was shown,
@@ -395,60 +395,60 @@ Partial Public Class HtsOrderConvertLogic
                             End If
 
                         End If
-                    ElseIf flags = "HojinB06x09" Then           '試験研究費増加額等に係る法人税額の特別控除-大法人
+                    ElseIf groupName = "HojinB06x09" Then           '試験研究費増加額等に係る法人税額の特別控除-大法人
                         insRow.Item("GroupName") = "HojinB06x07"
                         insRow.Item("DisplayGroupName") = "別表六(七)"
                         insRow.Item("ToolTip") = "別六(七) 試験研究費の増加額等に係る法人税額の特別控除に関する明細書"
-                    ElseIf flags = "HojinB06x10" Then           '試験研究の場合の法人税額の特別控除△
+                    ElseIf groupName = "HojinB06x10" Then           '試験研究の場合の法人税額の特別控除△
                         insRow.Item("GroupName") = "HojinB06x08"
                         insRow.Item("DisplayGroupName") = "別表六(八)"
                         insRow.Item("ToolTip") = "別六(八) 試験研究の特別控除における平均売上金額、比較試験研究費等の額の計算に関する明細書"
-                    ElseIf flags = "HojinB06x12" Then           '中小企業者等が機械等を取得した場合△
+                    ElseIf groupName = "HojinB06x12" Then           '中小企業者等が機械等を取得した場合△
                         insRow.Item("GroupName") = "HojinB06x10"
                         insRow.Item("DisplayGroupName") = "別表六(十)"
                         insRow.Item("ToolTip") = "別六(十) 中小企業者等が機械等を取得した場合の法人税額の特別控除に関する明細書"
-                    ElseIf flags = "HojinB06x18" Then           '雇用者の数が増加した場合又は特定の地域において雇用者の数が増加した場合
+                    ElseIf groupName = "HojinB06x18" Then           '雇用者の数が増加した場合又は特定の地域において雇用者の数が増加した場合
                         insRow.Item("GroupName") = "HojinB06x16"
                         insRow.Item("DisplayGroupName") = "別表六(十六)"
                         insRow.Item("ToolTip") = "別六(十六) 雇用者の数が増加した場合又は特定の地域において雇用者の数が増加した場合の法人税額の特別控除に関する明細書"
-                    ElseIf flags = "HojinB06x18f" Then          '雇用者の数が増加した場合又は特定の地域において雇用者の数が増加した場合
+                    ElseIf groupName = "HojinB06x18f" Then          '雇用者の数が増加した場合又は特定の地域において雇用者の数が増加した場合
                         insRow.Item("GroupName") = "HojinB06x16f"
                         insRow.Item("DisplayGroupName") = "別表六(十六)付表"
                         insRow.Item("ToolTip") = "別六(十六)付表 基準雇用者数等、給与等支給額及び比較給与等支給額の計算に関する明細書"
-                    ElseIf flags = "HojinB06x20" Then           '特定中小企業者等が経営改善設備を取得した場合△
+                    ElseIf groupName = "HojinB06x20" Then           '特定中小企業者等が経営改善設備を取得した場合△
                         insRow.Item("GroupName") = "HojinB06x18"
                         insRow.Item("DisplayGroupName") = "別表六(十八)"
                         insRow.Item("ToolTip") = "別六(十八) 特定中小企業者等が経営改善設備を取得した場合の法人税額の特別控除に関する明細書"
-                    ElseIf flags = "HojinB06x21" Then           '雇用者給与等支給額が増加した場合△
+                    ElseIf groupName = "HojinB06x21" Then           '雇用者給与等支給額が増加した場合△
                         insRow.Item("GroupName") = "HojinB06x19"
                         insRow.Item("DisplayGroupName") = "別表六(十九)"
                         insRow.Item("ToolTip") = "別六(十九) 雇用者給与等支給額が増加した場合の法人税額の特別控除に関する明細書"
-                    ElseIf flags = "HojinB06x22" Then           '生産性向上設備等を取得した場合
+                    ElseIf groupName = "HojinB06x22" Then           '生産性向上設備等を取得した場合
                         insRow.Item("GroupName") = "HojinB06x20"
                         insRow.Item("DisplayGroupName") = "別表六(二十)"
                         insRow.Item("ToolTip") = "別六(二十) 生産性向上設備等を取得した場合の法人税額の特別控除に関する明細書"
-                    ElseIf flags = "HojinB06x25" Then           '法人税の額から控除される特別控除額
+                    ElseIf groupName = "HojinB06x25" Then           '法人税の額から控除される特別控除額
                         insRow.Item("GroupName") = "HojinB06x23"
                         insRow.Item("DisplayGroupName") = "別表六(二十三)"
                         insRow.Item("ToolTip") = "別六(二十三) 法人税の額から控除される特別控除額に関する明細書"
-                    ElseIf flags = "HojinB06x25f" Then          '前期繰越分に係る調整前法人税額超過構成額に関する明細書
+                    ElseIf groupName = "HojinB06x25f" Then          '前期繰越分に係る調整前法人税額超過構成額に関する明細書
                         insRow.Item("GroupName") = "HojinB06x23f"
                         insRow.Item("DisplayGroupName") = "別表六(二十三)付表"
                         insRow.Item("ToolTip") = "別六(二十三)付表 前期繰越分に係る調整前法人税額超過構成額に関する明細書"
-                    ElseIf flags = "HojinB08x01f" Then          '受取配当等の額の明細　△法人税別表と対応
+                    ElseIf groupName = "HojinB08x01f" Then          '受取配当等の額の明細　△法人税別表と対応
                         insRow.Item("DisplayGroupName") = "別表八(一)明細"
                         insRow.Item("ToolTip") = "別八(一)明細 受取配当等の額の明細"
-                    ElseIf flags = "HojinB10x06" Then           '社会保険診療報酬に係る損金算入、農地所有適格法人の肉用牛の売却に係る所得又は連結所得の特別控除及び特定の基金に対する負担金等の損金算入に関する明細書
+                    ElseIf groupName = "HojinB10x06" Then           '社会保険診療報酬に係る損金算入、農地所有適格法人の肉用牛の売却に係る所得又は連結所得の特別控除及び特定の基金に対する負担金等の損金算入に関する明細書
                         insRow.Item("ToolTip") = "別十(六) 社会保険診療報酬に係る損金算入、農地所有適格法人の肉用牛の売却に係る所得又は連結所得の特別控除及び特定の基金に対する負担金等の損金算入に関する明細書"
-                    ElseIf flags = "HojinB14x04" Then           '完全支配関係がある法人の間の取引の損益の調整に関する明細書
+                    ElseIf groupName = "HojinB14x04" Then           '完全支配関係がある法人の間の取引の損益の調整に関する明細書
                         insRow.Item("GroupName") = "HojinB14x05"
                         insRow.Item("DisplayGroupName") = "別表十四(五)"
                         insRow.Item("ToolTip") = "別十四(五) 完全支配関係がある法人の間の取引の損益の調整に関する明細書"
-                    ElseIf flags = "HojinB14x07" Then           '公益法人等が普通法人に移行する場合等の益金又は損金の額に算入される退職給与負債調整勘定及び引当金勘定の金額に関する明細書
+                    ElseIf groupName = "HojinB14x07" Then           '公益法人等が普通法人に移行する場合等の益金又は損金の額に算入される退職給与負債調整勘定及び引当金勘定の金額に関する明細書
                         insRow.Item("GroupName") = "HojinB14x08"
                         insRow.Item("DisplayGroupName") = "別表十四(八)"
                         insRow.Item("ToolTip") = "別十四(八) 公益法人等が普通法人に移行する場合等の益金又は損金算入等に関する明細書"
-                    ElseIf flags = "Chiho06x02x03" Then         '所得対象別内訳
+                    ElseIf groupName = "Chiho06x02x03" Then         '所得対象別内訳
                         tmpFlag80 = NBool(insRow.Item("DisplayKbn"))
                     End If
 
@@ -463,8 +463,8 @@ Partial Public Class HtsOrderConvertLogic
             ' Shown rows are renumbered 1..n in their current order. This closes the gaps left by
             ' dropped rows and settles the order HojinB06x06 took over. Hidden rows keep their old
             ' CustomOrder. This must run before Chiho06x02x03's CustomOrder is read below.
-            For flagi = 0 To selectRows.Length - 1
-                selectRows(flagi).Item("CustomOrder") = flagi + 1
+            For rowIndex = 0 To selectRows.Length - 1
+                selectRows(rowIndex).Item("CustomOrder") = rowIndex + 1
             Next
 
             insRow = updateData.Tables("M_HtsTreePageOrder").NewRow
