@@ -2057,8 +2057,8 @@ Public Class HtsConvert2021Logic
         Dim u2019Nendo As DateTime = userContext.Komonsaki.FromJigyoNendo.AddYears(-1)
         Dim ikoTable As New DataTable()
         Dim ikoRow As DataRow
-        Dim kosanni As New List(Of Integer)
-        Dim service As Integer
+        Dim ikoSlots As New List(Of Integer)
+        Dim slot As Integer
         Dim i As Integer
         Dim maxJigyoNendoFrom As Integer
 
@@ -2076,7 +2076,7 @@ Public Class HtsConvert2021Logic
             ikoRow = b06x24Table.Rows(0)
             If ikoRow($"HikakuKyoikuJigyoNendoFrom{i}") IsNot DBNull.Value Then
                 If u2019Nendo <= CDate(ikoRow($"HikakuKyoikuJigyoNendoFrom{i}")) Then
-                    kosanni.Add(i)
+                    ikoSlots.Add(i)
                     If maxJigyoNendoFrom = 0 OrElse CDate(ikoRow($"HikakuKyoikuJigyoNendoFrom{maxJigyoNendoFrom}")) < CDate(ikoRow($"HikakuKyoikuJigyoNendoFrom{i}")) Then
                         maxJigyoNendoFrom = i
                     End If
@@ -2090,34 +2090,34 @@ Public Class HtsConvert2021Logic
         ' Three or four qualifying periods are folded into exactly two rows. The result
         ' therefore always fits the two period slot groups (suffix 1 and 2) of
         ' M_HtsB06x27x2021, and the loop that reads ikoTable never produces a suffix 3.
-        If kosanni.Count <= 2 Then
+        If ikoSlots.Count <= 2 Then
             ' With zero, one or two qualifying periods, each is copied as its own row in slot
             ' order, DBNull amounts included. With zero periods ikoTable stays empty.
-            For Each service In kosanni
+            For Each slot In ikoSlots
                 ikoRow = ikoTable.NewRow()
-                ikoRow("JigyoNendoFrom") = b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoFrom{service}")
-                ikoRow("JigyoNendoTo") = b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoTo{service}")
-                ikoRow("KyoikuKyoikuKunrenhi") = b06x24Table.Rows(0)($"HikakuKyoikuKyoikuKunrenhi{service}")
-                ikoRow("JigyoTsukisu") = b06x24Table.Rows(0)($"HikakuKyoikuJigyoTsukisu{service}")
+                ikoRow("JigyoNendoFrom") = b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoFrom{slot}")
+                ikoRow("JigyoNendoTo") = b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoTo{slot}")
+                ikoRow("KyoikuKyoikuKunrenhi") = b06x24Table.Rows(0)($"HikakuKyoikuKyoikuKunrenhi{slot}")
+                ikoRow("JigyoTsukisu") = b06x24Table.Rows(0)($"HikakuKyoikuJigyoTsukisu{slot}")
                 ikoTable.Rows.Add(ikoRow)
             Next
         Else
             ' その他の事業年度（from、to、教育訓練費、月数を加算）
             ikoRow = ikoTable.NewRow()
-            For Each service In kosanni
-                If service <> maxJigyoNendoFrom Then
+            For Each slot In ikoSlots
+                If slot <> maxJigyoNendoFrom Then
                     ' For the first merged slot the new row's fields are still DBNull, so that
                     ' slot's dates are taken as they are. Later slots only widen the range, to
                     ' the earliest start and the latest end. Every merged slot must have an
                     ' end date, because CDate throws InvalidCastException on DBNull.
-                    If ikoRow("JigyoNendoFrom") Is DBNull.Value OrElse CDate(b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoFrom{service}")) < CDate(ikoRow("JigyoNendoFrom")) Then
-                        ikoRow("JigyoNendoFrom") = b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoFrom{service}")
+                    If ikoRow("JigyoNendoFrom") Is DBNull.Value OrElse CDate(b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoFrom{slot}")) < CDate(ikoRow("JigyoNendoFrom")) Then
+                        ikoRow("JigyoNendoFrom") = b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoFrom{slot}")
                     End If
-                    If ikoRow("JigyoNendoTo") Is DBNull.Value OrElse CDate(ikoRow("JigyoNendoTo")) < CDate(b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoTo{service}")) Then
-                        ikoRow("JigyoNendoTo") = b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoTo{service}")
+                    If ikoRow("JigyoNendoTo") Is DBNull.Value OrElse CDate(ikoRow("JigyoNendoTo")) < CDate(b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoTo{slot}")) Then
+                        ikoRow("JigyoNendoTo") = b06x24Table.Rows(0)($"HikakuKyoikuJigyoNendoTo{slot}")
                     End If
-                    ikoRow("KyoikuKyoikuKunrenhi") = NDec(ikoRow("KyoikuKyoikuKunrenhi")) + NDec(b06x24Table.Rows(0)($"HikakuKyoikuKyoikuKunrenhi{service}"))
-                    ikoRow("JigyoTsukisu") = NInt(ikoRow("JigyoTsukisu")) + NInt(b06x24Table.Rows(0)($"HikakuKyoikuJigyoTsukisu{service}"))
+                    ikoRow("KyoikuKyoikuKunrenhi") = NDec(ikoRow("KyoikuKyoikuKunrenhi")) + NDec(b06x24Table.Rows(0)($"HikakuKyoikuKyoikuKunrenhi{slot}"))
+                    ikoRow("JigyoTsukisu") = NInt(ikoRow("JigyoTsukisu")) + NInt(b06x24Table.Rows(0)($"HikakuKyoikuJigyoTsukisu{slot}"))
                 End If
             Next
             ikoTable.Rows.Add(ikoRow)
