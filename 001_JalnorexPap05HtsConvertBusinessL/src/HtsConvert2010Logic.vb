@@ -119,10 +119,10 @@ Public Class HtsConvert2010Logic
             ' and hold at least one row. If the table is missing, Tables(name) returns Nothing
             ' and the access throws. Data below "20091001" is first run through the 2009
             ' conversion, with CurrentVersion passed as its version.
-            Dim cp As New HtsConvert2009Logic
+            Dim convert2009Logic As New HtsConvert2009Logic
             ' Only the local parameter is replaced, and the caller's DataSet reference is
             ' unchanged. The loop below walks the DataSet that the 2009 conversion returned.
-            originalData = cp.Convert(userContext, originalData, convertKbn, connection, transaction, CurrentVersion)
+            originalData = convert2009Logic.Convert(userContext, originalData, convertKbn, connection, transaction, CurrentVersion)
         End If
 
         '全てのテーブルに対してループ

@@ -122,10 +122,10 @@ Public Class HtsConvert2024Logic
             ' converter, up to CurrentVersion. This way every table below starts from the 2023
             ' layout. Only row 0 of M_HtsBasicInfo2023 is read, so that table must exist and hold
             ' at least one row.
-            Dim ihc As New HtsConvert2023Logic
+            Dim convert2023Logic As New HtsConvert2023Logic
             ' This rebinds only the local parameter; the caller's DataSet reference is left as it
             ' was. The loop below reads the set returned by the 2023 converter.
-            originalData = ihc.Convert(userContext, originalData, convertKbn, connection, transaction, CurrentVersion)
+            originalData = convert2023Logic.Convert(userContext, originalData, convertKbn, connection, transaction, CurrentVersion)
         End If
 
         Dim ConvertaedTable As DataTable = Nothing
@@ -1572,7 +1572,7 @@ Public Class HtsConvert2024Logic
         ' This is taken from the source set before the loop, not from the converted copy. The
         ' B06x24 step reads only KimatsujugyoinSu, which the B06x07 step does not change, so the
         ' order of the tables in the set does not affect the result.
-        Dim tortokucho As DataTable = originalData.Tables("M_HtsB06x07x2024")
+        Dim b06x07Table As DataTable = originalData.Tables("M_HtsB06x07x2024")
         Dim newTable As DataTable = Nothing
         Dim addColumnInfo As Dictionary(Of String, String) = Nothing
 
@@ -1586,7 +1586,7 @@ Public Class HtsConvert2024Logic
                 Case "M_HtsB06x07x2024"
                     newTable = ConvertDataHtsB06x07From1To2(userContext, newTable)
                 Case "M_HtsB06x24x2024"
-                    newTable = ConvertDataHtsB06x24From1To2(userContext, newTable, tortokucho)
+                    newTable = ConvertDataHtsB06x24From1To2(userContext, newTable, b06x07Table)
 
                 Case "M_HtsB06x24f1Meisai2024"
                     newTable = ConvertDataHtsB06x24f1MeisaiFrom1To2(userContext, newTable)
