@@ -644,7 +644,7 @@ Public Class HtsConvert2012Logic
             ' ChushoKigyoKbn is also True. For example, a row flagged True for a client
             ' without the flag gets False.
             If NBool(convertRow.Item("TokiBasicHojinZeiKbn")) = True AndAlso _
-                Not chushokigyokbn = False Then
+                chushokigyokbn Then
                 SetValue(convertRow, "ChushoKigyoTokiBasicHojinZeiKbn", True)
             Else
                 SetValue(convertRow, "ChushoKigyoTokiBasicHojinZeiKbn", False)

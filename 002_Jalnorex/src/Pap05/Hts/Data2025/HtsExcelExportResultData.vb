@@ -57,7 +57,7 @@ Public Class HtsExcelExportResultData
 
         page = GetShinkokushoMeisaiTableCopyData(beppyoID, yoshikiVersion)
         ' For multi-row forms this counts only rows that match the key, not the whole table.
-        rtnCheck = ((0 < page.Rows.Count))
+        rtnCheck = (0 < page.Rows.Count)
 
         Return rtnCheck
     End Function
