@@ -1211,12 +1211,12 @@ Public Class HtsConvert2017Logic
         ' 明細区分"0"のレコードを削除
         Dim i As Integer
         ' The loop runs backwards so that RemoveAt does not shift the next row into the
-        ' current index and skip it. It removes rows whose MeisaiKbn is "0", the value
-        ' HojinKbnFutsu holds. The filter must run before MeisaiKbn is dropped below.
+        ' current index and skip it. It removes rows whose MeisaiKbn is "0".
+        ' The filter must run before MeisaiKbn is dropped below.
         For i = ConvertHtsB06x01KobetsuMeisai.Rows.Count - 1 To 0 Step -1
             With ConvertHtsB06x01KobetsuMeisai.Rows(i)
                 Dim meisaiKbn As String = NStr(.Item("MeisaiKbn"))
-                If meisaiKbn = HojinKbnFutsu Then
+                If meisaiKbn = "0" Then
                     ConvertHtsB06x01KobetsuMeisai.Rows.RemoveAt(i)
                 End If
             End With
@@ -1256,7 +1256,7 @@ Public Class HtsConvert2017Logic
         For i = ConvertHtsB06x01KambenMeisai.Rows.Count - 1 To 0 Step -1
             With ConvertHtsB06x01KambenMeisai.Rows(i)
                 Dim meisaiKbn As String = NStr(.Item("MeisaiKbn"))
-                If meisaiKbn = HojinKbnFutsu Then
+                If meisaiKbn = "0" Then
                     ConvertHtsB06x01KambenMeisai.Rows.RemoveAt(i)
                 End If
             End With
@@ -1288,7 +1288,7 @@ Public Class HtsConvert2017Logic
         For i = ConvertHtsB06x01OtherMeisai.Rows.Count - 1 To 0 Step -1
             With ConvertHtsB06x01OtherMeisai.Rows(i)
                 Dim meisaiKbn As String = NStr(.Item("MeisaiKbn"))
-                If meisaiKbn = HojinKbnFutsu Then
+                If meisaiKbn = "0" Then
                     ConvertHtsB06x01OtherMeisai.Rows.RemoveAt(i)
                 End If
             End With
