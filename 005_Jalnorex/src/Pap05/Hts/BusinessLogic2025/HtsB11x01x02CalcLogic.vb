@@ -233,11 +233,11 @@ Namespace Pap05.Hts.BusinessLogic2025
             If NStr(dr("ShoriKbn")) = "0" Then
                 ' HoteiKuriireRitsu is per mille. For example, 10,000,000 × 10 / 1000 gives
                 ' 100,000.
-                dr("KuriireLimitGaku") = CType(Math.RoundDown( _
-                                    NDec(dr("KojogoKimatsuIkkatsuChoboTotal")) * NDec(dr("HoteiKuriireRitsu")) / 1000, 0), Decimal)
+                dr("KuriireLimitGaku") = Math.RoundDown( _
+                                    NDec(dr("KojogoKimatsuIkkatsuChoboTotal")) * NDec(dr("HoteiKuriireRitsu")) / 1000, 0)
             Else
-                dr("KuriireLimitGaku") = CType(Math.RoundDown( _
-                                NDec(dr("KimatsuIkkatsuChoboTotal")) * NDec(dr("KuriireKashidaoreJissekiRitsu")), 0), Decimal)
+                dr("KuriireLimitGaku") = Math.RoundDown( _
+                                NDec(dr("KimatsuIkkatsuChoboTotal")) * NDec(dr("KuriireKashidaoreJissekiRitsu")), 0)
             End If
         End If
 

@@ -329,14 +329,14 @@ Partial Public Class HtsJigyoshoInfoClosingLogic
             ' get these values, but sort1 already separates them.
             If sortKey1.Equals("13") Then
                 If flg131 Then
-                    If Left(CStr(NullReplace.NStr(dr("ShichosonCode"))), 3) = "131" Then
+                    If Left(NullReplace.NStr(dr("ShichosonCode")), 3) = "131" Then
                         dr("sort2") = 1
                     Else
                         'H27.8テスト540
                         dr("sort2") = 9
                     End If
                 Else
-                    If Left(CStr(NullReplace.NStr(dr("ShichosonCode"))), 3) = "131" Then
+                    If Left(NullReplace.NStr(dr("ShichosonCode")), 3) = "131" Then
                         dr("sort2") = 1
                     Else
                         dr("sort2") = 0

@@ -78,10 +78,10 @@ Namespace Pap05.Hts.BusinessLogic2025
 
             If hojinKbn Then
                 meisyo = b010CommonData.M_HtsB010Common.Item(0).HojinzeiShinkokusho
-                bKbn = CBool(b010CommonData.M_HtsB010Common.Item(0).HojinzeiShinkokushoKbn)
+                bKbn = b010CommonData.M_HtsB010Common.Item(0).HojinzeiShinkokushoKbn
             Else
                 meisyo = b010CommonData.M_HtsB010Common.Item(0).ChihoHojinzeiShinkokusho
-                bKbn = CBool(b010CommonData.M_HtsB010Common.Item(0).ChihoHojinzeiShinkokushoKbn)
+                bKbn = b010CommonData.M_HtsB010Common.Item(0).ChihoHojinzeiShinkokushoKbn
             End If
 
             If bKbn = False Then
@@ -108,7 +108,7 @@ Namespace Pap05.Hts.BusinessLogic2025
                         If hojinKbn = False Then
                             ' 地方税申告書の場合
 
-                            Dim dteFrom As Date = CDate(UserContext.Komonsaki.FromJigyoNendo)
+                            Dim dteFrom As Date = UserContext.Komonsaki.FromJigyoNendo
                             Dim dteFrom2 As Date = DateValue("2015/09/30")
 
                             ' 事業年度終了日が2015年9月30以前の場合 

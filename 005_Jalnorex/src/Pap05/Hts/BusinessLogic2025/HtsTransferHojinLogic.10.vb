@@ -26,7 +26,7 @@ Partial Public Class HtsTransferHojinLogic
         ' pFrom is the new year's month count, rounded down with TsukisuCalcDown.
         fromDate = TsukisuUtil.JigyoNendoCalc(Me.Komon.ToJigyoNendo, 12).FromJigyoNendo
         toDate = TsukisuUtil.JigyoNendoCalc(Me.Komon.ToJigyoNendo, 12).ToJigyoNendo
-        pFrom = CInt(TsukisuUtil.TsukisuCalcDown(fromDate, toDate))
+        pFrom = TsukisuUtil.TsukisuCalcDown(fromDate, toDate)
 
         ' This category is read only from the first basic-info row and is used only when
         ' KbnTransferShijiHojin is True.
@@ -518,7 +518,7 @@ Partial Public Class HtsTransferHojinLogic
         toDate = TsukisuUtil.JigyoNendoCalc(Me.Komon.ToJigyoNendo, 12).ToJigyoNendo
         ' This table rounds the month count up with TsukisuCalcUp. The caps table uses
         ' TsukisuCalcDown for the same period.
-        pTsuki = CInt(TsukisuUtil.TsukisuCalcUp(fromDate, toDate))
+        pTsuki = TsukisuUtil.TsukisuCalcUp(fromDate, toDate)
 
         ' An empty table is left untouched and no rows are created. The month count above is
         ' worked out even in that case.

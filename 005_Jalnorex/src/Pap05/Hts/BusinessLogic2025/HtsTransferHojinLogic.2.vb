@@ -398,8 +398,8 @@ Partial Public Class HtsTransferHojinLogic
             ' Each matching row is moved into row 0 and emptied. When several rows match, each
             ' later one overwrites row 0 again.
             If Not dr.IsJigyoNendoFromNull AndAlso _
-                Still07JigyoNendoFrom3 <= CDate(dr.JigyoNendoFrom) AndAlso _
-                CDate(dr.JigyoNendoFrom) < Still07JigyoNendoFrom2 Then
+                Still07JigyoNendoFrom3 <= dr.JigyoNendoFrom AndAlso _
+                dr.JigyoNendoFrom < Still07JigyoNendoFrom2 Then
                 '２事業年度前のｿｰｽdrをＤＢへ
                 MoveB06x03MeisaiRow(dr, drTo)
                 ido2 = True

@@ -143,7 +143,7 @@ Partial Public Class HtsTransferHojinLogic
         chukanTo = nendo.ToJigyoNendo
         ' Month count between the From and To of the period JigyoNendoCalc returns for
         ' Komon.ToJigyoNendo with 12 months.
-        jigyoNendoTsuki = CInt(TsukisuCalcDown(chukanFrom, chukanTo))
+        jigyoNendoTsuki = TsukisuCalcDown(chukanFrom, chukanTo)
 
         ' True only when the new period starts between 2014/10/01 and 2015/03/31, both ends
         ' inclusive.

@@ -169,7 +169,7 @@ Namespace Pap05.Hts.BusinessLogic2025
 
                 ' Needs at least one basic-info row for the old ID. Indexing an empty table
                 ' throws, and the error is rethrown below.
-                JigyoNendoTsukiRoundUp = CInt(mBeforeTransData.HtsBasicInfoData.M_HtsBasicInfo(0).JigyoNendoTsukiRoundUp)
+                JigyoNendoTsukiRoundUp = mBeforeTransData.HtsBasicInfoData.M_HtsBasicInfo(0).JigyoNendoTsukiRoundUp
 
                 ' The new ID must already have client-info and processing-category rows, because
                 ' CreatUserContextData reads row 0 of each.
