@@ -822,7 +822,7 @@ Namespace Pap05.Hts.Report2025
 
 
             ' Only an empty table is padded, so a real row is never duplicated or overwritten.
-            If CInt(0) = common.M_CmmKomonsakiInfo.Count Then
+            If 0 = common.M_CmmKomonsakiInfo.Count Then
                 Dim prmRow As CmmKomonsakiInfoData.M_CmmKomonsakiInfoRow
                 prmRow = common.M_CmmKomonsakiInfo.NewM_CmmKomonsakiInfoRow
                 prmRow.JimushoID = UserContext.JimushoID
@@ -830,7 +830,7 @@ Namespace Pap05.Hts.Report2025
                 common.M_CmmKomonsakiInfo.AddM_CmmKomonsakiInfoRow(prmRow)
             End If
 
-            If CInt(0) = b04.M_HtsB04.Count Then
+            If 0 = b04.M_HtsB04.Count Then
                 Dim prmRow As HtsB04Data.M_HtsB04Row
                 prmRow = b04.M_HtsB04.NewM_HtsB04Row
                 prmRow.JimushoID = UserContext.JimushoID
@@ -838,7 +838,7 @@ Namespace Pap05.Hts.Report2025
                 b04.M_HtsB04.AddM_HtsB04Row(prmRow)
             End If
 
-            If CInt(0) = b04KasanMeisai.M_HtsB04KasanMeisai.Count Then
+            If 0 = b04KasanMeisai.M_HtsB04KasanMeisai.Count Then
                 Dim prmRow As HtsB04KasanMeisaiData.M_HtsB04KasanMeisaiRow
                 prmRow = b04KasanMeisai.M_HtsB04KasanMeisai.NewM_HtsB04KasanMeisaiRow
                 prmRow.JimushoID = UserContext.JimushoID
@@ -848,7 +848,7 @@ Namespace Pap05.Hts.Report2025
                 b04KasanMeisai.M_HtsB04KasanMeisai.AddM_HtsB04KasanMeisaiRow(prmRow)
             End If
 
-            If CInt(0) = b04GenzanMeisai.M_HtsB04GenzanMeisai.Count Then
+            If 0 = b04GenzanMeisai.M_HtsB04GenzanMeisai.Count Then
                 Dim prmRow As HtsB04GenzanMeisaiData.M_HtsB04GenzanMeisaiRow
                 prmRow = b04GenzanMeisai.M_HtsB04GenzanMeisai.NewM_HtsB04GenzanMeisaiRow
                 prmRow.JimushoID = UserContext.JimushoID

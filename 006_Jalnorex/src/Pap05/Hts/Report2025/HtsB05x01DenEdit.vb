@@ -797,7 +797,7 @@ Public Class HtsB05x01DenEdit
         b05x01Meisai.Dispose()
         beppyo.Dispose()
 
-        Return CInt(maxLength)
+        Return maxLength
 
     End Function
 

@@ -45,7 +45,7 @@ Namespace Pap05.Hts.Report2025
         Dim meisaiIdx As Integer = 0
         ' Page 1 starts at index 0. Page 2 starts at 24 because page 1 gave its last slot to the
         ' subtotal. Page 3 starts at 49.
-        If page > 1 Then meisaiIdx = CInt((page - 1) * DetailMaxCount) - 1
+        If page > 1 Then meisaiIdx = (page - 1) * DetailMaxCount - 1
         For idx As Integer = 1 To DetailMaxCount
             row = Nothing
             ' The subtotal goes into slot 25 of page 1 when more pages follow, and into the first

@@ -78,9 +78,9 @@ Namespace Pap05.Hts.Report2025
 
             ' Only the first row of each table is used. An empty table makes the (0) index throw
             ' before anything is printed.
-            Dim f1HyojiRow As HtsB06x24f1Data.M_HtsB06x24f1Row = CType(data.M_HtsB06x24f1(0), HtsB06x24f1Data.M_HtsB06x24f1Row)
-            Dim eREndHyojiMRow As HtsB06x07Data.M_HtsB06x07Row = CType(data1.M_HtsB06x07(0), HtsB06x07Data.M_HtsB06x07Row)
-            Dim eRenewalHyojiRow As HtsB06x24Data.M_HtsB06x24Row = CType(data2.M_HtsB06x24(0), HtsB06x24Data.M_HtsB06x24Row)
+            Dim f1HyojiRow As HtsB06x24f1Data.M_HtsB06x24f1Row = data.M_HtsB06x24f1(0)
+            Dim eREndHyojiMRow As HtsB06x07Data.M_HtsB06x07Row = data1.M_HtsB06x07(0)
+            Dim eRenewalHyojiRow As HtsB06x24Data.M_HtsB06x24Row = data2.M_HtsB06x24(0)
 
             Dim bIRow As HtsBasicInfoData.M_HtsBasicInfoRow = bIData.M_HtsBasicInfo(0)
 

@@ -401,26 +401,26 @@ Public Class HtsB11x01Edit
                     Me.ReportText(report, "WR-B111-010-04-GY(" & pageCount.ToString("00") & ")", HtsReportCommon.CreateDateStringYmd(.NHasseiJiki, "gy"))
                     Me.ReportText(report, "WA-B111-010-04-MM(" & pageCount.ToString("00") & ")", HtsReportCommon.CreateDateStringYmd(.NHasseiJiki, "m"))
                     Me.ReportText(report, "WA-B111-010-04-DD(" & pageCount.ToString("00") & ")", HtsReportCommon.CreateDateStringYmd(.NHasseiJiki, "d"))
-                    Me.ReportText(report, "WA-B111-010-05(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NTokiKuriireGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-06(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKobetsuGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-07(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKobetsu5YearsGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-08(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NTampokenMikomiGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-09(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NOtherHoshoMikomiGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-10(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NOtherMikomiGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-11(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NMikomiTotal, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-12(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NSaikenJogaiGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-13(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NSashihikiSaikenGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-14(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKuriireLimit9611Gaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-15(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKuriireLimit9612Gaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-16(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKuriireLimit9613Gaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-17(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKuriireLimit9614Gaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-19(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKuriireLimitChokaGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-20(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKashidaoreTotalKasanGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-21(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NZenkiKobetsuGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-22(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NZenkiKobetsuUrikakeGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-23(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NZenkiKobetsuUrikakeTokiKashidaoreGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-24(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NZenkiKobetsuUrikakeTokiTaishoGaku, CStr("#,###,###,###,###"), 19, True))
-                    Me.ReportText(report, "WA-B111-010-25(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NSelectGaku23Or24, CStr("#,###,###,###,###"), 19, True))
+                    Me.ReportText(report, "WA-B111-010-05(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NTokiKuriireGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-06(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKobetsuGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-07(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKobetsu5YearsGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-08(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NTampokenMikomiGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-09(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NOtherHoshoMikomiGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-10(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NOtherMikomiGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-11(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NMikomiTotal, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-12(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NSaikenJogaiGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-13(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NSashihikiSaikenGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-14(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKuriireLimit9611Gaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-15(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKuriireLimit9612Gaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-16(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKuriireLimit9613Gaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-17(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKuriireLimit9614Gaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-19(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKuriireLimitChokaGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-20(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NKashidaoreTotalKasanGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-21(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NZenkiKobetsuGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-22(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NZenkiKobetsuUrikakeGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-23(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NZenkiKobetsuUrikakeTokiKashidaoreGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-24(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NZenkiKobetsuUrikakeTokiTaishoGaku, "#,###,###,###,###", 19, True))
+                    Me.ReportText(report, "WA-B111-010-25(" & pageCount.ToString("00") & ")", HtsReportCommon.NRSetFormat(.NSelectGaku23Or24, "#,###,###,###,###", 19, True))
                 End With
             End If
         Next
@@ -442,44 +442,44 @@ Public Class HtsB11x01Edit
             'Ⅰ　　20bit 徴収決定等をした額に関する事項
             '①時期区分A_B111-010-05-20
             Me.ReportText(report, "WA-B111-010-05(09)", HtsReportCommon.NRSetFormat(. _
-            NTokiKuriireTotal, CStr("#,###,###,###,###"), 19, True))
+            NTokiKuriireTotal, "#,###,###,###,###", 19, True))
             '②徴収年度A_B111-010-06-20
             Me.ReportText(report, "WA-B111-010-06(09)", HtsReportCommon.NRSetFormat(. _
-            NKobetsuTotal, CStr("#,###,###,###,###"), 19, True))
+            NKobetsuTotal, "#,###,###,###,###", 19, True))
 
             'Ⅲ 各種免除等の決定額　⑪9611A_B111-010-14-99
             Me.ReportText(report, "WA-B111-010-14(09)", HtsReportCommon.NRSetFormat(. _
-            NKuriireLimit9611Total, CStr("#,###,###,###,###"), 19, True))
+            NKuriireLimit9611Total, "#,###,###,###,###", 19, True))
             '⑫9612A_B111-010-15-99
             Me.ReportText(report, "WA-B111-010-15(09)", HtsReportCommon.NRSetFormat(. _
-            NKuriireLimit9612Total, CStr("#,###,###,###,###"), 19, True))
+            NKuriireLimit9612Total, "#,###,###,###,###", 19, True))
             '⑬9613A_B111-010-16-99
             Me.ReportText(report, "WA-B111-010-16(09)", HtsReportCommon.NRSetFormat(. _
-            NKuriireLimit9613Total, CStr("#,###,###,###,###"), 19, True))
+            NKuriireLimit9613Total, "#,###,###,###,###", 19, True))
             '⑭9614A_B111-010-17-99
             Me.ReportText(report, "WA-B111-010-17(09)", HtsReportCommon.NRSetFormat(. _
-            NKuriireLimit9614Total, CStr("#,###,###,###,###"), 19, True))
+            NKuriireLimit9614Total, "#,###,###,###,###", 19, True))
             '⑯徴収決定等を取り消す額 貴庁控除額  A_B111-010-19-99
             Me.ReportText(report, "WA-B111-010-19(09)", HtsReportCommon.NRSetFormat(. _
-            NKuriireLimitChokaTotal, CStr("#,###,###,###,###"), 19, True))
+            NKuriireLimitChokaTotal, "#,###,###,###,###", 19, True))
             '⑰加算金に係る延滞金  A_B111-010-20-99
             Me.ReportText(report, "WA-B111-010-20(09)", HtsReportCommon.NRSetFormat(. _
-            NKashidaoreTotalKasanTotal, CStr("#,###,###,###,###"), 19, True))
+            NKashidaoreTotalKasanTotal, "#,###,###,###,###", 19, True))
             'Ⅴ　前期分少額徴収猶予　18 前期分少額納付 繰延額及び期限までの納付額 A_B111-010-21-20
             Me.ReportText(report, "WA-B111-010-21(09)", HtsReportCommon.NRSetFormat(. _
-            NZenkiKobetsuTotal, CStr("#,###,###,###,###"), 19, True))
+            NZenkiKobetsuTotal, "#,###,###,###,###", 19, True))
             '20 猶予することができる額 20 猶予できる額 A_B111-010-22-20
             Me.ReportText(report, "WA-B111-010-22(09)", HtsReportCommon.NRSetFormat(. _
-            NZenkiKobetsuUrikakeTotal, CStr("#,###,###,###,###"), 19, True))
+            NZenkiKobetsuUrikakeTotal, "#,###,###,###,###", 19, True))
             '22 前期分 猶予額のうち特例猶予不許可等があった場合取り消す額の貴庁控除額      A_B111-010-23-20
             Me.ReportText(report, "WA-B111-010-23(09)", HtsReportCommon.NRSetFormat(. _
-            NZenkiKobetsuUrikakeTokiKashidaoreTotal, CStr("#,###,###,###,###"), 19, True))
+            NZenkiKobetsuUrikakeTokiKashidaoreTotal, "#,###,###,###,###", 19, True))
             ' 22の残額 前期分 猶予額のうち特例猶予不許可等があった場合取り消す額の貴局控除対象額 A_B111-010-24-20
             Me.ReportText(report, "WA-B111-010-24(09)", HtsReportCommon.NRSetFormat(. _
-            NZenkiKobetsuUrikakeTokiTaishoTotal, CStr("#,###,###,###,###"), 19, True))
+            NZenkiKobetsuUrikakeTokiTaishoTotal, "#,###,###,###,###", 19, True))
             'Ⅶ　02と23と24のSELECTLは24に含まれ23とは重ならない
             Me.ReportText(report, "WA-B111-010-25(09)", HtsReportCommon.NRSetFormat(. _
-            NSelect23Or24Total, CStr("#,###,###,###,###"), 19, True))
+            NSelect23Or24Total, "#,###,###,###,###", 19, True))
 
         End With
     End Sub

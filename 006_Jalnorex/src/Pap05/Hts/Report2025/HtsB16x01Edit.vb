@@ -650,7 +650,7 @@ Namespace Pap05.Hts.Report2025
 
                 ' The 内 mark is written only for a non-zero amount, and it is written as empty
                 ' otherwise.
-                If CDec(b16x01MeisaiRow.SashihikiShutokuGakuUchi) <> 0 Then
+                If b16x01MeisaiRow.SashihikiShutokuGakuUchi <> 0 Then
                     ReportText(report, "SashihikiShutokuGakuUchi_Moji(" & edabanKaunto.ToString("00") & ")", "内")
                 Else
                     ReportText(report, "SashihikiShutokuGakuUchi_Moji(" & edabanKaunto.ToString("00") & ")", String.Empty)
@@ -720,7 +720,7 @@ Namespace Pap05.Hts.Report2025
 
                 ' Unlike the acquisition mark above, this mark is only ever written for a non-zero
                 ' amount and never written as empty.
-                If CDec(b16x01MeisaiRow.ZenkiFusokuGakuUchi) <> 0 Then
+                If b16x01MeisaiRow.ZenkiFusokuGakuUchi <> 0 Then
                     ReportText(report, "ZenkiFusokuGakuUchiMoji(" & edabanKaunto.ToString("00") & ")", "内")
                 End If
 
@@ -798,7 +798,7 @@ Namespace Pap05.Hts.Report2025
                     If b16x01MeisaiRow.IsJyogyoDateNull OrElse b16x01MeisaiRow.JyogyoDate <= Date.Parse("2007/03/31") Then
 
                         '残存価額 18
-                        If 0 < CDec(b16x01MeisaiRow.ShutokuGaku) Then
+                        If 0 < b16x01MeisaiRow.ShutokuGaku Then
                             ' With a positive acquisition amount, the pattern ends in 0. In .NET
                             ' custom numeric formats that placeholder forces a digit, so a zero
                             ' residual still shows a figure. The all-# pattern in the other branch
@@ -809,7 +809,7 @@ Namespace Pap05.Hts.Report2025
                         End If
 
                         '償却率
-                        If CDec(b16x01MeisaiRow.KyuSanshutsuGaku2) = 0 Then '20090302 
+                        If b16x01MeisaiRow.KyuSanshutsuGaku2 = 0 Then '20090302 
                             ReportText(report, "WA-B160-010-RITU-20(" & edabanKaunto.ToString("00") & ")", HtsReportCommon.NRSetFormat(b16x01MeisaiRow.NKyuShokyakuRitsu, "0.000", 5, False))
                         End If
                     ElseIf Date.Parse("2007/04/01") <= b16x01MeisaiRow.JyogyoDate Then
@@ -869,7 +869,7 @@ Namespace Pap05.Hts.Report2025
 
             '圧縮積立金額 7
             ReportText(report, "WA-B160-010-08(" & cnt.ToString("00") & ")", HtsReportCommon.NRSetFormat(b16x01.M_HtsB16x01(0).NAsshukuTsumitateGaku, "#,###,###,###,###", 19, True))
-            If CDec(b16x01.M_HtsB16x01(0).SashihikiShutokuGakuUchi) <> 0 Then
+            If b16x01.M_HtsB16x01(0).SashihikiShutokuGakuUchi <> 0 Then
                 ReportText(report, "SashihikiShutokuGakuUchi_Moji(" & cnt.ToString("00") & ")", "内")
             Else
                 ReportText(report, "SashihikiShutokuGakuUchi_Moji(" & cnt.ToString("00") & ")", String.Empty)
@@ -928,7 +928,7 @@ Namespace Pap05.Hts.Report2025
 
             ReportText(report, "WA-B160-010-32(" & cnt.ToString("00") & ")", HtsReportCommon.NRSetFormat(b16x01.M_HtsB16x01(0).NSpecialShokyakuLimit, "#,###,###,###,###", 19, True))
 
-            If CDec(b16x01.M_HtsB16x01(0).ZenkiFusokuGakuUchi) <> 0 Then
+            If b16x01.M_HtsB16x01(0).ZenkiFusokuGakuUchi <> 0 Then
                 ReportText(report, "ZenkiFusokuGakuUchiMoji(" & cnt.ToString("00") & ")", "内")
             End If
 

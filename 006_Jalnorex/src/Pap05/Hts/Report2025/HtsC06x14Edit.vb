@@ -438,7 +438,7 @@ Namespace Pap05.Hts.Report2025
                 ' Only "0" reads the C06 table; any other value reads C06Sono2. In either case
                 ' only the first row with ChohyoSakuseiKbn = 1 for that prefecture name is used.
                 If htsBasicInfo.M_HtsBasicInfo(0).JigyoYoshikiKbn = "0" Then
-                    Dim RowList As DataRow() = CType(Me.c06.M_HtsC06, HtsC06Data.M_HtsC06DataTable).Select(SearchString)
+                    Dim RowList As DataRow() = Me.c06.M_HtsC06.Select(SearchString)
                     If 0 < RowList.Length Then
                         Dim RowC06 As HtsC06Data.M_HtsC06Row = DirectCast(RowList(0), HtsC06Data.M_HtsC06Row)
                         If SearchArray.IndexOf(RowC06.TodofukenCode) < 0 Then
@@ -446,7 +446,7 @@ Namespace Pap05.Hts.Report2025
                         End If
                     End If
                 Else
-                    Dim RowList As DataRow() = CType(Me.c06Sono2.M_HtsC06Sono2, HtsC06Sono2Data.M_HtsC06Sono2DataTable).Select(SearchString)
+                    Dim RowList As DataRow() = Me.c06Sono2.M_HtsC06Sono2.Select(SearchString)
                     If 0 < RowList.Length Then
                         Dim RowC06 As HtsC06Sono2Data.M_HtsC06Sono2Row = DirectCast(RowList(0), HtsC06Sono2Data.M_HtsC06Sono2Row)
                         If SearchArray.IndexOf(RowC06.TodofukenCode) < 0 Then
@@ -466,7 +466,7 @@ Namespace Pap05.Hts.Report2025
                 End If
 
                 Dim SearchString = String.Format("TodofukenCode = '{0}'", SearchArray.Item(i))
-                Dim targetRowHysKous() As DataRow = DirectCast(Me.c06x14.M_HtsC06x14, HtsC06x14Data.M_HtsC06x14DataTable).Select(SearchString)
+                Dim targetRowHysKous() As DataRow = Me.c06x14.M_HtsC06x14.Select(SearchString)
                 Dim rowTargetPrnInfo As HtsC06x14Data.M_HtsC06x14Row
 
                 ' A prefecture code with no C06x14 row prints no form.

@@ -255,7 +255,7 @@ Public Class HtsC10HiSeizoDenEdit
         End If
 
         ' 先頭データから都道府県名を取得する
-        Dim Old_todofukenCode As String = CStr(NullReplace.NStr(C10xHiSeizoView.Item(0).Item("TodofukenCode")))
+        Dim Old_todofukenCode As String = NullReplace.NStr(C10xHiSeizoView.Item(0).Item("TodofukenCode"))
         Dim Old_todofukuname As String = gw.GetTodofukenName(UserContext, Old_todofukenCode)
         ' 先頭データから政令都市リストを取得する)
         Dim TodofukenSeireiCityInfoList As DataSet = gw.GetSeireiCityList(UserContext, Old_todofukenCode)
@@ -287,7 +287,7 @@ Public Class HtsC10HiSeizoDenEdit
             '-----------------------------
             ' キーブレイクがあるかどうか
             '-----------------------------
-            Dim Current_ShikuchosonCode As String = CStr(NullReplace.NStr(dr("ShikuchosonCode")))
+            Dim Current_ShikuchosonCode As String = NullReplace.NStr(dr("ShikuchosonCode"))
             ' The name is needed because designated cities are matched by the start of the
             ' municipality name, not by code.
             Dim Current_ShikuchosonName As String = gw.GetShikuchosonName(UserContext, Current_ShikuchosonCode)

@@ -725,7 +725,7 @@ Namespace Pap05.Hts.Report2025
             report.Visible("JigyoYoshiki-3go", gyouBan = 1)
             report.Visible("JigyoYoshiki-3go-S", gyouBan = 1)
             ' The C10 row is chosen by gyouBan, so row 0 is form 0 and row 1 is form 1.
-            Dim c10row = DirectCast(c10.M_HtsC10(gyouBan), HtsC10Data.M_HtsC10Row)
+            Dim c10row = c10.M_HtsC10(gyouBan)
             ' The income amounts belong to form 0 only. Form 1 leaves these fields blank.
             If gyouBan = 0 Then
                 '法第七十二条の二十第一項に規定する所得のほかに法第七十二条の二十第一項に規定する所得＿(Shotoku400UnderGaku)
@@ -748,7 +748,7 @@ Namespace Pap05.Hts.Report2025
             ReportText(report, "Shunyukingaku", HtsReportCommon.NRSetFormat(c10row.Shunyukingaku, "#,###,###,###,###", 19, True))
             c10row = Nothing
 
-            Dim chihoRow = DirectCast(htsChiho.M_HtsChihoBasicInfo(0), HtsChihoBasicInfoData.M_HtsChihoBasicInfoRow)
+            Dim chihoRow = htsChiho.M_HtsChihoBasicInfo(0)
             ' Same grouping: the header's tax-base fields print for form 0, or for form 1 with
             ' electricity supply.
             If gyouBan = 0 OrElse gyouBan = 1 AndAlso denkiKyokyuGyoKbn Then
@@ -771,7 +771,7 @@ Namespace Pap05.Hts.Report2025
             chihoRow = Nothing
 
 
-            Dim basicRow = DirectCast(htsBasic.M_HtsBasicInfo(0), HtsBasicInfoData.M_HtsBasicInfoRow)
+            Dim basicRow = htsBasic.M_HtsBasicInfo(0)
             ' Value "0" shows both circle 01 and circle 03. "1" shows only 02, "3" only 04, and
             ' any other value shows none.
             If NStr(basicRow.TekiyoJigyoBunkatsuKijunKbn) = "0" Then

@@ -78,7 +78,7 @@ Public Class HtsC10SeizoEdit : Inherits EditBase
             End If
             ' Rows are taken for the current gyouBan in MeisaiID order. This order fixes both the
             ' page breaks and where subtotal rows fall.
-            Dim rowsC10Seizo() As HtsC10xSeizoData.M_HtsC10xSeizoRow = DirectCast(Me.C10Seizo.M_HtsC10xSeizo, HtsC10xSeizoData.M_HtsC10xSeizoDataTable).Select("JigyoYoshikiKbn = '" & gyouBan.ToString & "'", "MeisaiID")
+            Dim rowsC10Seizo() As HtsC10xSeizoData.M_HtsC10xSeizoRow = Me.C10Seizo.M_HtsC10xSeizo.Select("JigyoYoshikiKbn = '" & gyouBan.ToString & "'", "MeisaiID")
             curPage = 0
 
             ' curPage holds the index of the next row to print, not a page number. Each pass of

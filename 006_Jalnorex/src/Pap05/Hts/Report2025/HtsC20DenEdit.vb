@@ -288,7 +288,7 @@ Public Class HtsC20DenEdit
                     ' NullReferenceException. At least one office row must exist for the
                     ' municipality.
                     Dim row2 As DataRow = (From row1 As DataRow In htsjigyosho.M_HtsJigyoshoInfo _
-                           Where CType(NullReplace.NStr(row1("ShichosonCode")), String) = NullReplace.NStr(.ShikuchosonCode) _
+                           Where NullReplace.NStr(row1("ShichosonCode")) = NullReplace.NStr(.ShikuchosonCode) _
                            Select row1).FirstOrDefault
 
                     report.Text("WA-C000-001-SYOZAICHI", NullReplace.NStr(row2.Item("Todoufuken")) +
@@ -345,7 +345,7 @@ Public Class HtsC20DenEdit
                     ' Same lookup as for the address. A matching office row must exist, or
                     ' row2.Item throws.
                     Dim row2 As DataRow = (From row1 As DataRow In htsjigyosho.M_HtsJigyoshoInfo _
-                           Where CType(NullReplace.NStr(row1("ShichosonCode")), String) = NullReplace.NStr(.ShikuchosonCode) _
+                           Where NullReplace.NStr(row1("ShichosonCode")) = NullReplace.NStr(.ShikuchosonCode) _
                            Select row1).FirstOrDefault
 
                     '電話番号
@@ -788,7 +788,7 @@ Public Class HtsC20DenEdit
                     ' a revision date, and code "0" prints neither.
                     If (Not .IsShinkokuKisoEraNull) Then
                         '国税確定～作成年月日（元号）
-                        kisokoseieralist = HtsReportCommon.ConvertEraNumbertToEra(CType(NullReplace.NInt(.NShinkokuKisoEra), Integer))
+                        kisokoseieralist = HtsReportCommon.ConvertEraNumbertToEra(NullReplace.NInt(.NShinkokuKisoEra))
                     End If
                     '国税確定～作成年月日（年）
                     report.Text("ShinkokuKisoKoseiDate-Year", HtsReportCommon.NRSetFormat(.NShinkokuKisoYear, "##", 2, True))
@@ -820,7 +820,7 @@ Public Class HtsC20DenEdit
                     If (.ShinkokuKisoKbn = "1") Then
                         If (Not .IsShinkokuKisoEraNull) Then
                             '国税確定～修正確定報告書作成年月日（元号）
-                            kisoshuseieralist = HtsReportCommon.ConvertEraNumbertToEra(CType(NullReplace.NInt(.NShinkokuKisoEra), Integer))
+                            kisoshuseieralist = HtsReportCommon.ConvertEraNumbertToEra(NullReplace.NInt(.NShinkokuKisoEra))
                         End If
                         '国税確定～修正確定報告書作成年月日(年)
                         report.Text("ShinkokuKisoShuseiDate-Year", HtsReportCommon.NRSetFormat(.NShinkokuKisoYear, "##", 2, True))

@@ -397,7 +397,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-01", jituzigyo)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ZennenHojinWarigaku")) * -1), Decimal).ToString("#########00")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ZennenHojinWarigaku")) * -1).ToString("#########00")
                         Report.Text("WA-D203-000-01", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -409,7 +409,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-02", bufKakuteiHojinzeiGaku)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("YoteiShinkokuZeigaku")) * -1), Decimal).ToString("#########00")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("YoteiShinkokuZeigaku")) * -1).ToString("#########00")
                         Report.Text("WA-D203-000-02", BufMeisaiHojinzeiGaku)
                     End If
                     '前年修正法人税額
@@ -419,7 +419,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-03", bufZennenHojinzeiGaku)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ShuseiShinkokuHojinzeiGaku")) * -1), Decimal).ToString("#########00")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ShuseiShinkokuHojinzeiGaku")) * -1).ToString("#########00")
                         Report.Text("WA-D203-000-03", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -430,7 +430,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-04", bufZennenHojinzeiGaku2)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("HojinzeiGaku")) * -1), Decimal).ToString("#########00")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("HojinzeiGaku")) * -1).ToString("#########00")
                         Report.Text("WA-D203-000-04", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -448,7 +448,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-06-1", KintoWarigakuKingaku)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("KintoWarigakuKingaku")) * -1), Decimal).ToString("##,###,###,###")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("KintoWarigakuKingaku")) * -1).ToString("##,###,###,###")
                         Report.Text("WA-D203-000-06-1", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -459,7 +459,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-06", KintoWarigakuKingakuTekiyou)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("KintoWarigakuKingakuTekiyou")) * -1), Decimal).ToString("#########00")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("KintoWarigakuKingakuTekiyou")) * -1).ToString("#########00")
                         Report.Text("WA-D203-000-06", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -470,7 +470,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-07", Shichousonminzei)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("Shichousonminzei")) * -1), Decimal).ToString("#########00")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("Shichousonminzei")) * -1).ToString("#########00")
                         Report.Text("WA-D203-000-07", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -498,7 +498,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D00C-000-KINTO-YOTEI", ZennenMeisaiHojinzeiGaku)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ZennenMeisaiHojinzeiGakuKakko")) * -1), Decimal).ToString("##########")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ZennenMeisaiHojinzeiGakuKakko")) * -1).ToString("##########")
                         Report.Text("WA-D00C-000-KINTO-YOTEI", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -509,7 +509,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D00C-000-HOJN-YOTEI", ZenkiMeisuiHojinzeiGakuYotei)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ZennenMeisaiHojinzeiGaku")) * -1), Decimal).ToString("#########0")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ZennenMeisaiHojinzeiGaku")) * -1).ToString("#########0")
                         Report.Text("WA-D00C-000-HOJN-YOTEI", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -521,7 +521,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-10", ZennenMeisaiHojinWarigaku)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ZennenMeisaiHojinWarigaku")) * -1), Decimal).ToString("##########")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ZennenMeisaiHojinWarigaku")) * -1).ToString("##########")
                         Report.Text("WA-D203-000-10", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -538,7 +538,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-11", ZennenMeisaiGaikokuKojo)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ZennenMeisaiGaikokuKojo")) * -1), Decimal).ToString("##########")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ZennenMeisaiGaikokuKojo")) * -1).ToString("##########")
                         Report.Text("WA-D203-000-11", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -549,7 +549,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-12", ZennenMeisaiKasouKeiriKojo)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ZennenMeisaiKasouKeiriKojo")) * -1), Decimal).ToString("##########")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ZennenMeisaiKasouKeiriKojo")) * -1).ToString("##########")
                         Report.Text("WA-D203-000-12", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -560,7 +560,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-13", ZennenMeisaiSozeiJouyaku)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ZennenMeisaiSozeiJouyaku")) * -1), Decimal).ToString("##########")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ZennenMeisaiSozeiJouyaku")) * -1).ToString("##########")
                         Report.Text("WA-D203-000-13", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -571,7 +571,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-14", ZennenMeisaiNoufuHojinzei)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ZennenMeisaiNoufuHojinzei")) * -1), Decimal).ToString("##########")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ZennenMeisaiNoufuHojinzei")) * -1).ToString("##########")
                         Report.Text("WA-D203-000-14", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -582,7 +582,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-15", ZennenMeisaiShitoHitokukin)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ZennenMeisaiShitoHitokukin")) * -1), Decimal).ToString("##########")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ZennenMeisaiShitoHitokukin")) * -1).ToString("##########")
                         Report.Text("WA-D203-000-15", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -593,7 +593,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D203-000-16", ZennenMeisaiSashihikiHojinzei)
                     Else
                         Dim BufMeisaiHojinzeiGaku As String
-                        BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("ZennenMeisaiSashihikiHojinzei")) * -1), Decimal).ToString("##########")
+                        BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("ZennenMeisaiSashihikiHojinzei")) * -1).ToString("##########")
                         Report.Text("WA-D203-000-16", BufMeisaiHojinzeiGaku)
                     End If
 
@@ -689,7 +689,7 @@ Namespace Pap05.Hts.Report2025
                                 Report.Text(Key, Kintowari)
                             Else
                                 Dim BufMeisaiHojinzeiGaku As String
-                                BufMeisaiHojinzeiGaku = "△" & CType((NDec(.Item("KintowariGaku")) * -1), Decimal).ToString("####00")
+                                BufMeisaiHojinzeiGaku = "△" & (NDec(.Item("KintowariGaku")) * -1).ToString("####00")
                                 Report.Text(Key, BufMeisaiHojinzeiGaku)
                             End If
 
@@ -795,7 +795,7 @@ Namespace Pap05.Hts.Report2025
                         Dim BufZenkiShisanOver As String
                         ' The negative branch uses the plain ToString without a format, so the
                         ' decimal keeps its stored scale and is not padded to 15 characters.
-                        BufZenkiShisanOver = "△" & CType((NDec(.Item("ZenkiShisanOver")) * -1), Decimal).ToString
+                        BufZenkiShisanOver = "△" & (NDec(.Item("ZenkiShisanOver")) * -1).ToString
                         Report.Text("WA-D170-000-SINKOKU-ZEN", BufZenkiShisanOver)
                     End If
 
@@ -804,7 +804,7 @@ Namespace Pap05.Hts.Report2025
                         Report.Text("WA-D000-000-SHIHONKIN", Shihonkin)
                     Else
                         Dim BufShihonkin As String
-                        BufShihonkin = "△" & CType((NDec(.Item("ZenkiShisanUnder")) * -1), Decimal).ToString
+                        BufShihonkin = "△" & (NDec(.Item("ZenkiShisanUnder")) * -1).ToString
                         Report.Text("WA-D000-000-SHIHONKIN", BufShihonkin)
                     End If
                     Report.Text("ZenKimatsuShihonGassan", HtsReportCommon.NRSetFormat(.Item("ZenKimatsuShihonGassan"), "#############", 15, True))

@@ -913,7 +913,7 @@ Public Class HtsC20x03Edit
             With ReportDataSet.Tables("M_CmmKomonsakiInfo").Rows(0)
                 ' The corporate-number field is filled only for fiscal years starting on or after
                 ' this cutoff.
-                If DateValue(CStr("2016/1/1")) <= UserContext.Komonsaki.FromJigyoNendo Then
+                If DateValue("2016/1/1") <= UserContext.Komonsaki.FromJigyoNendo Then
                     Report.Text("HojinNumber", NullReplace.NStr(.Item("HojinNumber")))
                 End If
 
