@@ -127,27 +127,27 @@ Public Class HtsB14x02CalcLogic
             If NBool(Meisai1("KoekiShishutsumaeShotokuPercentGakuKbn")) = False Then
                 If NBool(Meisai1("KoekiShishutsumaeShotokuPercentKbn")) Then
                     ' The percent flag selects 50%. Otherwise 20% is used.
-                    Dim xxx1 As Decimal = (NDec(Meisai1("KoekiShishutsumaeShotokuGaku")) * 50) / 100
+                    Dim percentGaku As Decimal = (NDec(Meisai1("KoekiShishutsumaeShotokuGaku")) * 50) / 100
                     If NStr(ds.Tables("M_HtsBasicInfo").Rows(0)("HojinKbn")) = "1" AndAlso _
                         NBool(ds.Tables("M_HtsBasicInfo").Rows(0)("KoekiHojinKoekiShadanKbn")) = True Then '' 特例計算
-                        Meisai1("KoekiShishutsumaeShotokuPercentGaku") = Math.RoundDown(xxx1, 0)
+                        Meisai1("KoekiShishutsumaeShotokuPercentGaku") = Math.RoundDown(percentGaku, 0)
                     Else
                         ' Outside the special case, the 50% amount is raised to a floor of
                         ' 166666.66666666666666666666667 times the months, rounded down. With 12
                         ' months the floor is 2,000,000, so a base of 1,000,000 gives 2,000,000
                         ' rather than 500,000.
-                        If xxx1 < Math.RoundDown(166666.66666666666666666666667D * NDec(ds.Tables("M_HtsBasicInfo").Rows(0)("JigyoNendoTsukiRoundDown")), 0) Then
+                        If percentGaku < Math.RoundDown(166666.66666666666666666666667D * NDec(ds.Tables("M_HtsBasicInfo").Rows(0)("JigyoNendoTsukiRoundDown")), 0) Then
                             Meisai1("KoekiShishutsumaeShotokuPercentGaku") = Math.RoundDown(166666.66666666666666666666667D * NDec(ds.Tables("M_HtsBasicInfo").Rows(0)("JigyoNendoTsukiRoundDown")), 0)
                         Else
                             '' 普通計算
-                            Meisai1("KoekiShishutsumaeShotokuPercentGaku") = Math.RoundDown(xxx1, 0)
+                            Meisai1("KoekiShishutsumaeShotokuPercentGaku") = Math.RoundDown(percentGaku, 0)
                         End If
                     End If
 
                 Else
                     If NBool(Meisai1("KoekiShishutsumaeShotokuPercentKbn")) = False Then
-                        Dim xx1 As Decimal = (NDec(Meisai1("KoekiShishutsumaeShotokuGaku")) * 20) / 100
-                        Meisai1("KoekiShishutsumaeShotokuPercentGaku") = Math.RoundDown(xx1, 0)
+                        Dim percentGaku As Decimal = (NDec(Meisai1("KoekiShishutsumaeShotokuGaku")) * 20) / 100
+                        Meisai1("KoekiShishutsumaeShotokuPercentGaku") = Math.RoundDown(percentGaku, 0)
                     End If
                 End If
             End If

@@ -865,12 +865,12 @@ Namespace Pap05.Hts.Report2025
         ''' </summary>
         Private Function CreateDataStringYearMonth(ByVal dt As Object) As String
             Dim da As New DateUtil
-            Dim aaa As JapaneseEra = New JapaneseEra
-            aaa = da.ToJapaneseEra(CDate(dt))
-            If aaa.Year = 1 Then
-                Return String.Format("{0}元年{1}月", aaa.Era, RSet(aaa.Month.ToString("##"), 2))
+            Dim wareki As JapaneseEra = New JapaneseEra
+            wareki = da.ToJapaneseEra(CDate(dt))
+            If wareki.Year = 1 Then
+                Return String.Format("{0}元年{1}月", wareki.Era, RSet(wareki.Month.ToString("##"), 2))
             Else
-                Return String.Format("{0}{1}年{2}月", aaa.Era, RSet(aaa.Year.ToString("##"), 2), RSet(aaa.Month.ToString("##"), 2))
+                Return String.Format("{0}{1}年{2}月", wareki.Era, RSet(wareki.Year.ToString("##"), 2), RSet(wareki.Month.ToString("##"), 2))
             End If
 
         End Function
@@ -882,12 +882,12 @@ Namespace Pap05.Hts.Report2025
         ''' </summary>
         Private Function CreateDataStringYearMonthDay(ByVal dt As Object) As String
             Dim da As New DateUtil
-            Dim aaa As JapaneseEra = New JapaneseEra
-            aaa = da.ToJapaneseEra(CDate(dt))
-            If aaa.Year = 1 Then
-                Return String.Format("{0}元年{1}月{2}日", aaa.Era, RSet(aaa.Month.ToString("##"), 2), RSet(aaa.Day.ToString("##"), 2))
+            Dim wareki As JapaneseEra = New JapaneseEra
+            wareki = da.ToJapaneseEra(CDate(dt))
+            If wareki.Year = 1 Then
+                Return String.Format("{0}元年{1}月{2}日", wareki.Era, RSet(wareki.Month.ToString("##"), 2), RSet(wareki.Day.ToString("##"), 2))
             Else
-                Return String.Format("{0}{1}年{2}月{3}日", aaa.Era, RSet(aaa.Year.ToString("##"), 2), RSet(aaa.Month.ToString("##"), 2), RSet(aaa.Day.ToString("##"), 2))
+                Return String.Format("{0}{1}年{2}月{3}日", wareki.Era, RSet(wareki.Year.ToString("##"), 2), RSet(wareki.Month.ToString("##"), 2), RSet(wareki.Day.ToString("##"), 2))
             End If
 
         End Function
