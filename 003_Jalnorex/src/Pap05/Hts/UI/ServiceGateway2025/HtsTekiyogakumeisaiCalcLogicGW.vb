@@ -22,8 +22,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
             ' The operation is named by a string literal that the compiler never checks, so
             ' renaming this method does not rename the request. DirectCast throws
             ' InvalidCastException for a non-DataSet result and passes Nothing through unchanged.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "CalcControl", New Object() {ds}), DataSet)
-            Return res
+            Return DirectCast(Invoke(userContext, "CalcControl", New Object() {ds}), DataSet)
 
         End Function
 
@@ -36,9 +35,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
         Public Function CalcBeppyo(ByVal userContext As UserContextData, ByVal ds As DataSet) As DataSet
 
             ' The input DataSet is the only element of the argument array.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "CalcBeppyo", New Object() {ds}), DataSet)
-
-            Return res
+            Return DirectCast(Invoke(userContext, "CalcBeppyo", New Object() {ds}), DataSet)
 
         End Function
 
@@ -52,9 +49,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
 
             ' Same contract as CalcControl: one DataSet goes in, and a DataSet or Nothing comes
             ' out.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "Calc", New Object() {ds}), DataSet)
-
-            Return res
+            Return DirectCast(Invoke(userContext, "Calc", New Object() {ds}), DataSet)
 
         End Function
 

@@ -22,8 +22,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
             ' The string literal names the operation and is not checked by the compiler, so
             ' renaming this method does not change it. A non-DataSet result makes DirectCast
             ' throw, and Nothing is passed back as Nothing.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "CalcControl", New Object() {ds}), DataSet)
-            Return res
+            Return DirectCast(Invoke(userContext, "CalcControl", New Object() {ds}), DataSet)
 
         End Function
 
@@ -36,9 +35,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
         Public Function CalcBeppyo(ByVal userContext As UserContextData, ByVal ds As DataSet) As DataSet
 
             ' The input DataSet is the only element of the argument array.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "CalcBeppyo", New Object() {ds}), DataSet)
-
-            Return res
+            Return DirectCast(Invoke(userContext, "CalcBeppyo", New Object() {ds}), DataSet)
 
         End Function
 
@@ -51,9 +48,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
         Public Function Calc(ByVal userContext As UserContextData, ByVal ds As DataSet) As DataSet
 
             ' Same contract as CalcControl: one DataSet in, a DataSet or Nothing out.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "Calc", New Object() {ds}), DataSet)
-
-            Return res
+            Return DirectCast(Invoke(userContext, "Calc", New Object() {ds}), DataSet)
 
         End Function
 

@@ -21,9 +21,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
 
             ' The DataSet is the sole argument. DirectCast throws for a non-DataSet result and
             ' returns Nothing unchanged.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "Calc", New Object() {ds}), DataSet)
-
-            Return res
+            Return DirectCast(Invoke(userContext, "Calc", New Object() {ds}), DataSet)
 
         End Function
 

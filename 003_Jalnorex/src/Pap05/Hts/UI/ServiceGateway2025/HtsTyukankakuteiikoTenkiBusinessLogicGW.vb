@@ -21,9 +21,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
 
             ' Tyukankakuteiiko follows ds in the positional argument array and is boxed as a
             ' Boolean. A non-DataSet result makes DirectCast throw.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "TyukankakuteiikoTenki", New Object() {ds, Tyukankakuteiiko}), DataSet)
-
-            Return res
+            Return DirectCast(Invoke(userContext, "TyukankakuteiikoTenki", New Object() {ds, Tyukankakuteiiko}), DataSet)
 
         End Function
 

@@ -21,9 +21,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
 
             ' The DataSet is the only argument. A non-DataSet result makes DirectCast throw, and
             ' Nothing is returned unchanged.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "ZaiInyo", New Object() {ds}), DataSet)
-
-            Return res
+            Return DirectCast(Invoke(userContext, "ZaiInyo", New Object() {ds}), DataSet)
 
         End Function
 

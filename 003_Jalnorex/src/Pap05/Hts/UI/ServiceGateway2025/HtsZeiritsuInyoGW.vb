@@ -21,9 +21,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
 
             ' isYotei follows ds as the second positional argument and is boxed into the Object
             ' array. Without a ByVal keyword it still defaults to ByVal.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "TodofukenZeiritsuInyo", New Object() {ds, isYotei}), DataSet)
-
-            Return res
+            Return DirectCast(Invoke(userContext, "TodofukenZeiritsuInyo", New Object() {ds, isYotei}), DataSet)
 
         End Function
 
@@ -35,9 +33,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
         ''' <returns>DataSet</returns>
         Public Function TokubetsukuZeiritsuInyo(ByVal userContext As UserContextData, ByVal ds As DataSet, isYotei As Boolean) As DataSet
 
-            Dim res As DataSet = DirectCast(Invoke(userContext, "TokubetsukuZeiritsuInyo", New Object() {ds, isYotei}), DataSet)
-
-            Return res
+            Return DirectCast(Invoke(userContext, "TokubetsukuZeiritsuInyo", New Object() {ds, isYotei}), DataSet)
 
         End Function
 
@@ -51,9 +47,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
 
             ' Same ds-then-isYotei order as the other two rate methods. A non-DataSet result makes
             ' DirectCast throw.
-            Dim res As DataSet = DirectCast(Invoke(userContext, "ShichosonZeiritsuInyo", New Object() {ds, isYotei}), DataSet)
-
-            Return res
+            Return DirectCast(Invoke(userContext, "ShichosonZeiritsuInyo", New Object() {ds, isYotei}), DataSet)
 
         End Function
 
@@ -66,9 +60,7 @@ Namespace Pap05.Hts.UI.ServiceGateway2025
 
             ' DirectCast does not convert element types. Any array other than Decimal() throws
             ' InvalidCastException, while Nothing comes back as Nothing.
-            Dim res As Decimal() = DirectCast(Invoke(userContext, "GetTokyoSpecialZeiritsuList", New Object() {ds}), Decimal())
-
-            Return res
+            Return DirectCast(Invoke(userContext, "GetTokyoSpecialZeiritsuList", New Object() {ds}), Decimal())
 
         End Function
 
