@@ -24,9 +24,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             ' A new DAC is created per call and no connection or transaction is passed, so each
             ' read stands alone.
             Dim GetDac As New HtsChihoPrintSetDac
-            Dim result As HtsChihoPrintSetData = GetDac.SelectData(userContext)
-
-            Return result
+            Return GetDac.SelectData(userContext)
 
         End Function
 

@@ -15,9 +15,7 @@ Namespace Pap05.Hts.BusinessLogic2025
         Public Function GetGroupData(ByVal userContext As UserContextData) As HtsIkkatsuPrintOutData
 
             Dim GetDac As New HtsIkkatsuPrintOutDac
-            Dim result As HtsIkkatsuPrintOutData = GetDac.SelectGroupData(userContext)
-
-            Return result
+            Return GetDac.SelectGroupData(userContext)
 
         End Function
 
@@ -28,9 +26,7 @@ Namespace Pap05.Hts.BusinessLogic2025
         Public Function GetData(ByVal userContext As UserContextData) As HtsReportResultData
 
             Dim GetDac As New HtsIkkatsuPrintOutDac
-            Dim result As HtsReportResultData = GetDac.SelectData(userContext)
-
-            Return result
+            Return GetDac.SelectData(userContext)
 
         End Function
 

@@ -27,9 +27,7 @@ Namespace Pap05.Hts.BusinessLogic2025
       '書類単位のデータの取得
       Dim dac As New HtsNoufuListInputDac
 
-      Dim resultData = dac.SelectData(userContext)
-
-      Return resultData
+      Return dac.SelectData(userContext)
     End Function
 
     ''' <summary>

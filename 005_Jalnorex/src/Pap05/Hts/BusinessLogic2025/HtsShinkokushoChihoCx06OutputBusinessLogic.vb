@@ -39,8 +39,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             ' it.
             Dim dac As HtsShinkokushoChihoCx06OutputDac = New HtsShinkokushoChihoCx06OutputDac()
             ' The result comes back from the data-access object unchanged.
-            Dim outputResultData As HtsShinkokushoChihoCx06OutputResultData = dac.SelectData(userContext)
-            Return outputResultData
+            Return dac.SelectData(userContext)
         End Function
 
         ''' -----------------------------------------------------------------------------

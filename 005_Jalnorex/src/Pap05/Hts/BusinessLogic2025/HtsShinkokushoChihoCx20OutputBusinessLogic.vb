@@ -37,9 +37,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             ' A new data-access object is made on each call, and the selected data is returned
             ' unchanged.
             Dim dac As HtsShinkokushoChihoCx20OutputDac = New HtsShinkokushoChihoCx20OutputDac()
-            Dim outputResultData As HtsShinkokushoChihoCx20OutputResultData = dac.SelectData(userContext)
-
-            Return outputResultData
+            Return dac.SelectData(userContext)
         End Function
 
         ''' -----------------------------------------------------------------------------

@@ -35,8 +35,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             ' The DAC result is returned as is. EditData turns it into the print tables, so
             ' GetData does not.
             Dim dac As HtsShinkokushoChihoOutputDac = New HtsShinkokushoChihoOutputDac()
-            Dim outputResultData As HtsReportResultData = dac.SelectData(userContext)
-            Return outputResultData
+            Return dac.SelectData(userContext)
         End Function
 
         ''' -----------------------------------------------------------------------------

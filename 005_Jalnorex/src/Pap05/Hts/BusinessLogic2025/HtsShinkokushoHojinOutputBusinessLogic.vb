@@ -20,8 +20,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             ' Nothing is filtered or reshaped here, so changes to what GetData returns belong in
             ' the DAC.
             Dim omoteDac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsShinkokushoHojinOutputDac
-            Dim omoteData As Jalnorex.Pap05.Hts.Data2025.HtsReportResultData = omoteDac.SelectData(userContext)
-            Return omoteData
+            Return omoteDac.SelectData(userContext)
         End Function
 
         ''' <summary>SetBasicInfoDataHtsBasicInfoテーブルにデータを保存する</summary>

@@ -23,8 +23,7 @@ Namespace Pap05.Hts.BusinessLogic2025
 
             '各テーブルからデータを取得する
             Dim dac As New HtsShinkokushoYoteiInputDac()
-            Dim resultData As HtsShinkokushoYoteiInputResultData = dac.SelectData(userContext)
-            Return resultData
+            Return dac.SelectData(userContext)
         End Function
 
         ''' <summary>

@@ -29,9 +29,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             ' A new data access object is made on each call, so nothing is held between calls.
             Dim dac As New HtsTyukankakuteiikoDac
 
-            Dim data As HtsTyukankakuteiikoData = dac.SelectData(userContext)
-
-            Return data
+            Return dac.SelectData(userContext)
 
         End Function
 

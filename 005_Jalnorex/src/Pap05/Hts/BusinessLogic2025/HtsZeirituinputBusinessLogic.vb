@@ -17,8 +17,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             ' A new data-access object is created on each call, so no instance is shared between
             ' calls.
             Dim dac As New HtsZeirituinputDac
-            Dim result As HtsZeirituinputResultData = dac.SelectData(userContext)
-            Return result
+            Return dac.SelectData(userContext)
 
         End Function
 
