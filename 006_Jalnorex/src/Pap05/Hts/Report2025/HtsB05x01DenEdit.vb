@@ -791,7 +791,7 @@ Public Class HtsB05x01DenEdit
             maxLength = 1
         Else
             ' 最大長を設定
-            maxLength = CInt(Framework.Library.Math.RoundUp(ConvertDecimal(meisaiID + 1) / 19, 0))
+            maxLength = CInt(Framework.Library.Math.RoundUp(ConvertDecimal(meisaiID + 1) / PageRowCount, 0))
         End If
 
         b05x01Meisai.Dispose()

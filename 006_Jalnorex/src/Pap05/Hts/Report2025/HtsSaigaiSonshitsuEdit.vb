@@ -14,8 +14,7 @@ Public Class HtsSaigaiSonshitsuEdit
     Private Const TableNameMeisai As String = "M_HtsSaigaiSonshitsuMeisai"
     Private Const FormID As String = "CorHtsSaigaiSonshitsu"
     ''' <summary>
-    ''' Rows per page. The page count below divides by the literal 12, which must stay equal to this
-    ''' value.
+    ''' Rows per page.
     ''' </summary>
     Private Const ColumnsPerPage As Integer = 12
 
@@ -37,7 +36,7 @@ Public Class HtsSaigaiSonshitsuEdit
         Dim Layer As String
         ' Twelve rows per page, rounded up. For example, 25 rows give 25 / 12 ≈ 2.08, which makes
         ' 3 pages, and the last page holds one row.
-        Dim pageCount As Integer = CInt(Math.RoundUp(Decimal.Divide(New Decimal(SaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Count), New Decimal(12)), 0))
+        Dim pageCount As Integer = CInt(Math.RoundUp(Decimal.Divide(New Decimal(SaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Count), New Decimal(ColumnsPerPage)), 0))
         ' With no rows, one page is still printed so the header and totals appear.
         If pageCount = 0 Then
             pageCount = 1
