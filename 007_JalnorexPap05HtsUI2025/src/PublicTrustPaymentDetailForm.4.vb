@@ -80,7 +80,7 @@ Partial Public Class frmHtsB14x02
         Try
             ' Delete on the era column clears the value itself, before the shared key handling
             ' below.
-            If Me.dgdKifukinKoekiShintakuShisyutsukinMeisai.ActivePosition.Column = 1 Then
+            If Me.dgdKifukinKoekiShintakuShisyutsukinMeisai.ActivePosition.Column = MeisaiColIndex.ShishutsuDateEra Then
                 If e.KeyCode = Keys.Delete Then
                     Me.dgdKifukinKoekiShintakuShisyutsukinMeisai.ActiveCell.Value = Nothing
                 End If
@@ -130,7 +130,7 @@ Partial Public Class frmHtsB14x02
             ' Modified is then reset so the same edit is not added up twice.
             With Me.dgdKifukinKoekiShintakuShisyutsukinMeisai
                 '総額を集計する。
-                If Me.dgdKifukinKoekiShintakuShisyutsukinMeisai.ActivePosition.Column = 12 Then
+                If Me.dgdKifukinKoekiShintakuShisyutsukinMeisai.ActivePosition.Column = MeisaiColIndex.KifuGaku Then
                     ' Redraw is False while the sheet is being edited in bulk, and no
                     ' recalculation runs then.
                     If .Redraw = True AndAlso .Modified Then   '変更されてる場合
@@ -180,7 +180,7 @@ Partial Public Class frmHtsB14x02
             DisabledFunction()   ''F6キー押下不可
             With Me.dgdKifukinKoekiShintakuShisyutsukinMeisai
                 '総額を集計する。
-                If .ActivePosition.Column = 12 Then
+                If .ActivePosition.Column = MeisaiColIndex.KifuGaku Then
                     ' Same rule as on leaving the sheet: recalculate only once per change from
                     ' column 12 and only while Redraw is on.
                     If .Redraw = True AndAlso .Modified Then   '変更されてる場合

@@ -42,19 +42,19 @@ Partial Public Class frmHtsB14x02
             For mrow As Integer = 0 To ShinkokushoInputData.HtsB14x02MeisaiData.M_HtsB14x02Meisai.Count - 1
                 With ShinkokushoInputData.HtsB14x02MeisaiData.M_HtsB14x02Meisai(mrow)
                     ' 明細区分
-                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, 0, 0), .NMeisaiKbn)
+                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, MeisaiColIndex.MeisaiKbn, 0), .NMeisaiKbn)
                     ' 特定寄付金指定寄付日、試験研究準備金(分担方式)支出日
-                    HtsCommon.SetNDateValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, .NShiteiKifuOrShishutsuDate, mrow, 1, 2, 4, 6, 0)
+                    HtsCommon.SetNDateValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, .NShiteiKifuOrShishutsuDate, mrow, MeisaiColIndex.ShishutsuDateEra, MeisaiColIndex.ShishutsuDateEraYear, MeisaiColIndex.ShishutsuDateEraMonth, MeisaiColIndex.ShishutsuDateEraDay, 0)
                     ' 指定寄付先、受託者の名称
-                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, 8, 0), .NShiteiKifusakiOrJutakushaName)
+                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, MeisaiColIndex.ShiteiKifusakiOrJutakushaName, 0), .NShiteiKifusakiOrJutakushaName)
                     ' 措置法40条の4該当区分
-                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, 9, 0), .NSohoGaitoKbn)
+                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, MeisaiColIndex.SohoGaitoKbn, 0), .NSohoGaitoKbn)
                     ' 指定寄付先、受託者の所在地
-                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, 10, 0), .NShiteiAddress)
+                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, MeisaiColIndex.ShiteiAddress, 0), .NShiteiAddress)
                     ' 特殊関係寄付金指定学校等法人名又は特定公益信託の名称
-                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, 11, 0), .NShiteiShitoOrShintakuName)
+                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, MeisaiColIndex.ShiteiShitoOrShintakuName, 0), .NShiteiShitoOrShintakuName)
                     ' 寄付金額
-                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, 12, 0), .NKifuGaku)
+                    HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(mrow, MeisaiColIndex.KifuGaku, 0), .NKifuGaku)
                 End With
             Next mrow
 
@@ -190,28 +190,28 @@ Partial Public Class frmHtsB14x02
                 row.MeisaiID = m
 
                 ' 明細区分
-                If dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(i, 0, 0).Text.Length = 0 Then
+                If dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(i, MeisaiColIndex.MeisaiKbn, 0).Text.Length = 0 Then
                     If isPageSelect Then
                         row.MeisaiKbn = "2"
                     Else
                         row.SetMeisaiKbnNull()
                     End If
                 Else
-                    row.NMeisaiKbn = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, 0, 0))
+                    row.NMeisaiKbn = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, MeisaiColIndex.MeisaiKbn, 0))
                 End If
 
                 ' 特定寄付金指定寄付日、試験研究準備金(分担方式)支出日
-                row.NShiteiKifuOrShishutsuDate = HtsCommon.GetNDateValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, i, 1, 2, 4, 6, 0)
+                row.NShiteiKifuOrShishutsuDate = HtsCommon.GetNDateValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, i, MeisaiColIndex.ShishutsuDateEra, MeisaiColIndex.ShishutsuDateEraYear, MeisaiColIndex.ShishutsuDateEraMonth, MeisaiColIndex.ShishutsuDateEraDay, 0)
                 ' 指定寄付先、受託者の名称
-                row.NShiteiKifusakiOrJutakushaName = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, 8, 0))
+                row.NShiteiKifusakiOrJutakushaName = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, MeisaiColIndex.ShiteiKifusakiOrJutakushaName, 0))
                 ' 措置法40条の4該当区分
-                row.NSohoGaitoKbn = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, 9, 0))
+                row.NSohoGaitoKbn = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, MeisaiColIndex.SohoGaitoKbn, 0))
                 ' 指定寄付先、受託者の所在地
-                row.NShiteiAddress = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, 10, 0))
+                row.NShiteiAddress = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, MeisaiColIndex.ShiteiAddress, 0))
                 ' 特殊関係寄付金指定学校等法人名又は特定公益信託の名称
-                row.NShiteiShitoOrShintakuName = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, 11, 0))
+                row.NShiteiShitoOrShintakuName = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, MeisaiColIndex.ShiteiShitoOrShintakuName, 0))
                 ' 寄付金額
-                row.NKifuGaku = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, 12, 0))
+                row.NKifuGaku = HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New GrapeCity.Win.ElTabelle.MPosition(i, MeisaiColIndex.KifuGaku, 0))
 
                 ShinkokushoInputData.HtsB14x02MeisaiData.M_HtsB14x02Meisai.AddM_HtsB14x02MeisaiRow(row)
 
@@ -230,13 +230,13 @@ Partial Public Class frmHtsB14x02
         ' Nothing, the date reads as DBNull, column 9 is false and the amount in column 12 is
         ' zero. A row whose only entry is an amount of 0 is therefore blank, while a set
         ' column 9 makes it non-blank.
-        If (dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, 0, 0).Value Is Nothing) AndAlso _
-                HtsCommon.GetNDateValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, mrow, 1, 2, 4, 6, 0) Is DBNull.Value AndAlso _
-                (dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, 8, 0).Value Is Nothing) AndAlso _
-                (Not NullReplace.NBool(dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, 9, 0).Value)) AndAlso _
-                (dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, 10, 0).Value Is Nothing) AndAlso _
-                (dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, 11, 0).Value Is Nothing) AndAlso _
-                (NullReplace.NDec(dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, 12, 0).Value) = 0) Then
+        If (dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, MeisaiColIndex.MeisaiKbn, 0).Value Is Nothing) AndAlso _
+                HtsCommon.GetNDateValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, mrow, MeisaiColIndex.ShishutsuDateEra, MeisaiColIndex.ShishutsuDateEraYear, MeisaiColIndex.ShishutsuDateEraMonth, MeisaiColIndex.ShishutsuDateEraDay, 0) Is DBNull.Value AndAlso _
+                (dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, MeisaiColIndex.ShiteiKifusakiOrJutakushaName, 0).Value Is Nothing) AndAlso _
+                (Not NullReplace.NBool(dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, MeisaiColIndex.SohoGaitoKbn, 0).Value)) AndAlso _
+                (dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, MeisaiColIndex.ShiteiAddress, 0).Value Is Nothing) AndAlso _
+                (dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, MeisaiColIndex.ShiteiShitoOrShintakuName, 0).Value Is Nothing) AndAlso _
+                (NullReplace.NDec(dgdKifukinKoekiShintakuShisyutsukinMeisai.Item(mrow, MeisaiColIndex.KifuGaku, 0).Value) = 0) Then
             Return True
         End If
 

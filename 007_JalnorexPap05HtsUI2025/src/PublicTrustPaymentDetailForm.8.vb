@@ -80,9 +80,9 @@ Partial Public Class frmHtsB14x02
 
 			For ii As Integer = 0 To .MaxMRows - 1
 				' Column 9 is SohoGaitoKbn; the type code is read from column 0, MeisaiKbn.
-				ePos = New MPosition(ii, 9, 0)
+				ePos = New MPosition(ii, MeisaiColIndex.SohoGaitoKbn, 0)
 				'相手先の種類コードを取得する
-				strSoho = NullReplace.NStr(HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New MPosition(ii, 0, 0)))
+				strSoho = NullReplace.NStr(HtsCommon.GetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, New MPosition(ii, MeisaiColIndex.MeisaiKbn, 0)))
 				' Capture whether the flag cell was already enabled before changing it. The flag
 				' is set to True only when the cell becomes newly enabled and cleared only when it
 				' was enabled, so rerunning this keeps a value the user already chose.
@@ -118,7 +118,7 @@ Partial Public Class frmHtsB14x02
 	Private Sub dgdKifukinKoekiShintakuShisyutsukinMeisai_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles dgdKifukinKoekiShintakuShisyutsukinMeisai.KeyPress
 		Try
 			' Column 1 is ShishutsuDateEra; only that column takes era key input.
-			If dgdKifukinKoekiShintakuShisyutsukinMeisai.ActivePosition.Column = 1 Then
+			If dgdKifukinKoekiShintakuShisyutsukinMeisai.ActivePosition.Column = MeisaiColIndex.ShishutsuDateEra Then
 				e.Handled = HtsCommon.SheetEraKeyPress(dgdKifukinKoekiShintakuShisyutsukinMeisai, e)
 			End If
 
