@@ -621,15 +621,15 @@ Partial Public Class frmHtsY06x04x03
         Try
             ' Every control listed in Handles must be a JalnorexResultNumericEditor. Any other
             ' sender type throws InvalidCastException, which the catch below reports.
-            Dim ErAnps As JalnorexResultNumericEditor = DirectCast(sender, JalnorexResultNumericEditor)
+            Dim resultNumericEditor As JalnorexResultNumericEditor = DirectCast(sender, JalnorexResultNumericEditor)
             ' This is one shared handler for the Calc fields, with the same rule as the per-field
             ' handlers: recalculate only on a real user edit.
-            If ErAnps.Modified Then
+            If resultNumericEditor.Modified Then
                 '別表Ⅳ(3)へ
                 CalcBeppyoHtsY06x04x03()
                 ' The flag is cleared only after a successful calculation, so a failed run is
                 ' retried on the next focus loss.
-                ErAnps.Modified = False
+                resultNumericEditor.Modified = False
             End If
         Catch ex As System.Exception
             ' The error is shown and swallowed, and focus moves on with the field still marked as

@@ -67,7 +67,7 @@ Partial Public Class frmHtsB14x02
 	Private Sub SetSohoGaitoEnable()
 
 		Dim strSoho As String = ""
-		Dim eLock As Boolean = False
+		Dim wasEnabled As Boolean = False
 
 		Dim ePos As MPosition
 
@@ -86,7 +86,7 @@ Partial Public Class frmHtsB14x02
 				' Capture whether the flag cell was already enabled before changing it. The flag
 				' is set to True only when the cell becomes newly enabled and cleared only when it
 				' was enabled, so rerunning this keeps a value the user already chose.
-				eLock = dgdKifukinKoekiShintakuShisyutsukinMeisai(ePos).CanActivate
+				wasEnabled = dgdKifukinKoekiShintakuShisyutsukinMeisai(ePos).CanActivate
 				If strSoho = "1" Then
 					' Protect must be off for the Lock change to apply, then is turned back on.
 					.Protect = False
@@ -94,13 +94,13 @@ Partial Public Class frmHtsB14x02
 					.Protect = True
 					dgdKifukinKoekiShintakuShisyutsukinMeisai(ePos).CanActivate = True
 					If Not IsSettingData Then
-						If Not eLock Then
+						If Not wasEnabled Then
 							HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, ePos, True)
 						End If
 					End If
 				Else
 					If Not IsSettingData Then
-						If eLock Then
+						If wasEnabled Then
 							HtsCommon.SetNValue(dgdKifukinKoekiShintakuShisyutsukinMeisai, ePos, False)
 						End If
 					End If

@@ -161,10 +161,10 @@ Partial Public Class frmHtsB06x06
         ' the returned DataSet is written back. Unlike CalcBeppyo, this method does not call
         ' GetData first. The service therefore sees only what ShinkokushoInputData already holds,
         ' and the caller must gather the screen values beforehand if they are needed.
-        Dim hS As DataSet = New HtsB06x06CalcLogicGW().CalcControl(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(Me.ShinkokushoInputData))
-        HtsCommon.SetCalcData(hS, Me.ShinkokushoInputData)
+        Dim ds As DataSet = New HtsB06x06CalcLogicGW().CalcControl(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(Me.ShinkokushoInputData))
+        HtsCommon.SetCalcData(ds, Me.ShinkokushoInputData)
         ' The result set is disposed only after SetCalcData has finished reading from it.
-        hS.Dispose()
+        ds.Dispose()
 
     End Sub
 
@@ -187,16 +187,16 @@ Partial Public Class frmHtsB06x06
 
         ' A new gateway object is created for each call. No gateway state carries over between
         ' calculations.
-        Dim hS As DataSet = New HtsB06x06CalcLogicGW().CalcBeppyo(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(Me.ShinkokushoInputData))
-        HtsCommon.SetCalcData(hS, Me.ShinkokushoInputData)
+        Dim ds As DataSet = New HtsB06x06CalcLogicGW().CalcBeppyo(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(Me.ShinkokushoInputData))
+        HtsCommon.SetCalcData(ds, Me.ShinkokushoInputData)
 
         ' SetData runs only after SetCalcData has stored the service results. This lets the
         ' editors show the recalculated amounts rather than the values that were sent.
         SetData()
 
-        ' hS is not used after SetCalcData. It is disposed last, once the screen has been
+        ' ds is not used after SetCalcData. It is disposed last, once the screen has been
         ' refreshed.
-        hS.Dispose()
+        ds.Dispose()
 
     End Sub
 
