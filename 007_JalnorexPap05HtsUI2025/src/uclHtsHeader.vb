@@ -15,9 +15,9 @@ Public Class uclHtsHeader
     ''' These fields keep the last loaded values. A null column or an empty table leaves the earlier
     ''' value in place, or Nothing and False on the first load.
     ''' </summary>
-    Private Shinkoku As String
-    Private Aoiro As String
-    Private Bunri As Boolean
+    Private HojinKbn As String
+    Private ShinkokuKbn As String
+    Private AoiroShinkokuKbn As Boolean
 
     Public Sub Load_control(ByVal head_JimushoID As String, ByVal head_userID As String, ByVal head_Password As String, ByVal head_Version As Integer, ByVal head_NaibuID As Integer)
         Try
@@ -42,15 +42,15 @@ Public Class uclHtsHeader
             If (uclHtsHeaderbase.M_HtsBasicInfo.Count > 0 And uclHtsHeadertantou.M_CmmKomonsakiInfo.Count > 0) Then
 
                 If (Not uclHtsHeaderbaseDt(0).IsHojinKbnNull()) Then
-                    Shinkoku = uclHtsHeaderbaseDt(0).HojinKbn
+                    HojinKbn = uclHtsHeaderbaseDt(0).HojinKbn
                 End If
 
                 If (Not uclHtsHeaderbaseDt(0).IsShinkokuKbnNull()) Then
-                    Aoiro = uclHtsHeaderbaseDt(0).ShinkokuKbn
+                    ShinkokuKbn = uclHtsHeaderbaseDt(0).ShinkokuKbn
                 End If
 
                 If (Not uclHtsHeadertantouDt(0).IsAoiroShinkokuKbnNull()) Then
-                    Bunri = uclHtsHeadertantouDt(0).AoiroShinkokuKbn
+                    AoiroShinkokuKbn = uclHtsHeadertantouDt(0).AoiroShinkokuKbn
                 End If
 
             End If
@@ -58,7 +58,7 @@ Public Class uclHtsHeader
             ' Runs even when no row was found, using whatever the fields hold. CInt turns a
             ' Nothing code string into 0, which shows the normal corporation and final return
             ' labels.
-            SetHeaderData(Shinkoku, Aoiro, Bunri)
+            SetHeaderData(HojinKbn, ShinkokuKbn, AoiroShinkokuKbn)
         Catch ex As Exception
             ' Any failure here, including one from SetHeaderData, is rethrown wrapped, with the
             ' original exception kept as the inner exception.
