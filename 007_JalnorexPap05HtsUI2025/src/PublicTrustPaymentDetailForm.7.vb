@@ -167,7 +167,6 @@ Partial Public Class frmHtsB14x02
         dgdKifukinKoekiShintakuShisyutsukinMeisai.KeyAction(GrapeCity.Win.ElTabelle.MKeyAction.Right)
 
         Dim i As Integer
-        Dim maxMRosIDx As Integer = ShinkokushoInputData.HtsB14x02MeisaiData.M_HtsB14x02Meisai.Count - 1
         Dim row As HtsB14x02MeisaiData.M_HtsB14x02MeisaiRow
         Dim m As Integer
 
