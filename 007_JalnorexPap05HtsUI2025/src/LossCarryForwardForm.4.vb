@@ -74,7 +74,7 @@ Partial Public Class frmHtsB11x01x02
             End If
 
             'スクロールバーを初期状態（上端）に戻す
-            Me.pnlHtsHojinKashidaoreSonSannyuIkkatsu.AutoScrollPosition = New Point(0, 0)
+            Me.pnlHtsHojinKashidaoreSonSannyuIkkatsu.AutoScrollPosition = New Point(0, ScrollTop)
             Me.txtToukiKuriireGaku.Select()
 
             'F9ボタン活性化
@@ -288,7 +288,7 @@ Partial Public Class frmHtsB11x01x02
 
         Else
             ' 資本金1億円超または非中小法人の場合は実績による場合のみ
-            If shihonkin >= 100000001 OrElse (shihonkin <= 100000000 AndAlso "1".Equals(ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HiChushoHojinKbn)) Then
+            If shihonkin >= 100000001 OrElse (shihonkin <= 100000000 AndAlso HiChushoHojin.Equals(ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HiChushoHojinKbn)) Then
                 ' This applies when capital is 100,000,001 or more, or when capital is at most
                 ' 100,000,000 and HiChushoHojinKbn is "1". A disabled blank entry keeps value
                 ' 0 at index 0, so "実績による場合" stays at index 1 and the index-to-value mapping

@@ -393,7 +393,7 @@ L_Escape:
     Private Sub SetScrollTop(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtToukiKuriireGaku.Enter, txtBefore3YearsJigyoNendo.Enter, txtBefore3YearsKashidaoreSonshitsuNi.Enter, txtBefore3YearsKashidaoreSonshitsuRo.Enter, txtBefore3YearsKimatsuIkkatsuChoboTotal.Enter, txtBefore3YearsKashidaoreSonshitsuI.Enter
         ' The fields listed on this handler bring the panel back to the top when they get
         ' focus.
-        Me.pnlHtsHojinKashidaoreSonSannyuIkkatsu.AutoScrollPosition = New Point(0, 0)
+        Me.pnlHtsHojinKashidaoreSonSannyuIkkatsu.AutoScrollPosition = New Point(0, ScrollTop)
     End Sub
 
     ''' <summary>
