@@ -73,7 +73,7 @@ Partial Public Class frmHtsB16x06_2
 
             ' KubunNumberSub is indexed by detail position, so col 10 uses index 2. The list needs
             ' an entry for every detail, or this line throws.
-            rowB16x06KintoMeisai.NKubunNumberSub = KubunNumberSub((col \ 5))
+            rowB16x06KintoMeisai.NKubunNumberSub = KubunNumberSub(col \ 5)
 
             rowB16x06KintoMeisai.NTekiyoJo = HtsCommon.GetNValue(Me.shtKintoShokyaku, New Position(col, 12))
 

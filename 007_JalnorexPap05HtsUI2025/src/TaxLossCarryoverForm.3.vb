@@ -347,7 +347,7 @@ Partial Public Class frmHtsB16x10
                     Next
                     ' 金額コントロール
                     For Each columnName In Me.TargetColumnNameBase4NumericEditor
-                        HtsCommon.SetNValue(DirectCast(UIUtil.FindControl(Me.pnlShisanSonkinSanyu, (String.Format("txt{0}{1}", columnName, postFix))), JalnorexNumericEditor), rowMeisai(0).Item(columnName))
+                        HtsCommon.SetNValue(DirectCast(UIUtil.FindControl(Me.pnlShisanSonkinSanyu, String.Format("txt{0}{1}", columnName, postFix)), JalnorexNumericEditor), rowMeisai(0).Item(columnName))
                     Next
                     ' 入力項目コントロール
                     For Each columnName In Me.TargetColumnNameBase4ResultNumericEditor
@@ -408,7 +408,7 @@ Partial Public Class frmHtsB16x10
             Next
             ' 金額コントロール
             For Each columnName As String In Me.TargetColumnNameBase4NumericEditor
-                targetNumericControl = DirectCast(UIUtil.FindControl(Me.pnlShisanSonkinSanyu, (String.Format("txt{0}{1}", columnName, postFix))), JalnorexNumericEditor)
+                targetNumericControl = DirectCast(UIUtil.FindControl(Me.pnlShisanSonkinSanyu, String.Format("txt{0}{1}", columnName, postFix)), JalnorexNumericEditor)
                 ' Read-only amounts are computed values. They are not copied back, so Calculate
                 ' stays the only source for them.
                 If Not targetNumericControl.ReadOnly Then
