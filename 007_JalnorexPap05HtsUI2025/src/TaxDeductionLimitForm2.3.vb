@@ -292,14 +292,14 @@ Partial Public Class frmHtsB10x08
         ' The block is chosen from the active cell, not from newPos, so the date checked is the
         ' one in the block being left. The year is passed as the relative offset 2, while the
         ' other date columns are absolute.
-        retCode = HtsCommon.ValidDate(shtTokuteiKikin, startIndex, startIndex + 2, startIndex + 4, startIndex + 6, {ColumnIndexDate.Year}, shtTokuteiKikin.MaxColumns, isLeaveCell, New GrapeCity.Win.ElTabelle.MPosition(newPos.Row, newPos.Column, 0))
+        retCode = HtsCommon.ValidDate(shtTokuteiKikin, ColumnIndexDate.Era + startIndex, ColumnIndexDate.Year + startIndex, ColumnIndexDate.Month + startIndex, ColumnIndexDate.Day + startIndex, {ColumnIndexDate.Year}, shtTokuteiKikin.MaxColumns, isLeaveCell, New GrapeCity.Win.ElTabelle.MPosition(newPos.Row, newPos.Column, 0))
         Return retCode
     End Function
 
     Private Sub DateClearErrorBySheet(ByVal isPageSelect As Boolean, ByVal pos As GrapeCity.Win.ElTabelle.Position)
         ' Here the block comes from pos, not the active cell.
         Dim startIndex = GetMeisaiStartIndex(pos.Column)
-        Call HtsCommon.DateClearError(shtTokuteiKikin, startIndex, startIndex + 2, startIndex + 4, startIndex + 6, {ColumnIndexDate.Year}, shtTokuteiKikin.MaxColumns, isPageSelect, New GrapeCity.Win.ElTabelle.MPosition(pos.Row, pos.Column, 0))
+        Call HtsCommon.DateClearError(shtTokuteiKikin, ColumnIndexDate.Era + startIndex, ColumnIndexDate.Year + startIndex, ColumnIndexDate.Month + startIndex, ColumnIndexDate.Day + startIndex, {ColumnIndexDate.Year}, shtTokuteiKikin.MaxColumns, isPageSelect, New GrapeCity.Win.ElTabelle.MPosition(pos.Row, pos.Column, 0))
     End Sub
 #End Region
 
