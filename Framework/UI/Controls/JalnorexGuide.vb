@@ -138,7 +138,7 @@ Namespace Pap05.Framework.UI
         ''' <summary>Adds row (an entry the user just added) to the list shown.</summary>
         Public Sub AddGuideRow(ByVal row As GuideRowData)
             If m_List Is Nothing OrElse row Is Nothing Then Return
-            Dim item As New ListViewItem(If(row.Code Is Nothing, String.Empty, CStr(row.Code)))
+            Dim item As New ListViewItem(If(row.Code Is Nothing, String.Empty, row.Code))
             item.SubItems.Add(row.Name)
             If IsViewConnect Then item.SubItems.Add(row.NarrowName)
             item.Tag = row

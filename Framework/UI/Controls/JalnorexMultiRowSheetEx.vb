@@ -138,7 +138,7 @@ Namespace Pap05.Framework.UI
 
         ''' <summary>Shows the cell's full text as a tool tip under it.</summary>
         Public Sub ShowTip(ByVal position As MPosition)
-            Dim text As String = CStr(If(m_Sheet(position).Text, String.Empty))
+            Dim text As String = If(m_Sheet(position).Text, String.Empty)
             If text = String.Empty Then Return
             Call New System.Windows.Forms.ToolTip().Show(text, m_Sheet, m_Sheet.PointToClient(System.Windows.Forms.Cursor.Position), 3000)
         End Sub

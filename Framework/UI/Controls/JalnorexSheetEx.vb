@@ -247,7 +247,7 @@ Namespace Pap05.Framework.UI
 
         ''' <summary>Shows the cell's full text as a tool tip under it.</summary>
         Public Sub ShowTip(ByVal position As Position)
-            Dim text As String = CStr(If(m_Sheet(position).Text, String.Empty))
+            Dim text As String = If(m_Sheet(position).Text, String.Empty)
             If text = String.Empty Then Return
             Dim tip As New ToolTip()
             tip.Show(text, m_Sheet, m_Sheet.PointToClient(Cursor.Position), 3000)
