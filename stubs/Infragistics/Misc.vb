@@ -29,7 +29,7 @@ Namespace Infragistics.Win.Misc
                     e.Graphics.FillRectangle(b, ClientRectangle)
                 End Using
             End If
-            Dim img = TryCast(Appearance.ImageBackground, Image)
+            Dim img = Appearance.ImageBackground
             If img IsNot Nothing Then e.Graphics.DrawImage(img, ClientRectangle)
             Dim textArea = Rectangle.Inflate(ClientRectangle, -Padding.Width, -Padding.Height)
             TextRenderer.DrawText(e.Graphics, Text, Font, textArea, PaintForeColor(), Appearance.TextFlags())

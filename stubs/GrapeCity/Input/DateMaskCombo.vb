@@ -327,7 +327,7 @@ Namespace GrapeCity.Win.Input
             Dim action As KeyActions
             If DroppedDown OrElse Not ShortcutsEnabled OrElse Shortcuts Is Nothing OrElse Not Shortcuts.Find(keyData, action) OrElse
                (action <> KeyActions.NextControl AndAlso action <> KeyActions.PreviousControl) Then Return False
-            Dim container As Control = If(CType(FindForm(), Control), Parent)
+            Dim container As Control = If(FindForm(), Parent)
             If container IsNot Nothing Then container.SelectNextControl(Me, action = KeyActions.NextControl, True, True, True)
             RaiseEvent KeyExit(Me, New KeyExitEventArgs(If((keyData And Keys.Shift) = Keys.Shift, ExitKeys.ShiftEnter, ExitKeys.Enter)))
             Return True

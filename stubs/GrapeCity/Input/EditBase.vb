@@ -168,7 +168,7 @@ Namespace GrapeCity.Win.Input
 
         Private Function ExitByKey(key As ExitKeys, forward As Boolean) As Boolean
             OnKeyExit(New KeyExitEventArgs(key)) ' before the move, as Tab raises it (menu 22's guide reads the typed code on it)
-            Dim container As Control = If(CType(FindForm(), Control), Parent)
+            Dim container As Control = If(FindForm(), Parent)
             If container IsNot Nothing AndAlso ContainsFocus Then container.SelectNextControl(Me, forward, True, True, True) ' unless its handler moved on
             Return True
         End Function
@@ -286,7 +286,7 @@ Namespace GrapeCity.Win.Input
             If editing Then
                 SetTextSilently(EditText())
             Else
-                Dim fmt As NumberFormat = If(CType(_displayFormat, NumberFormat), _format)
+                Dim fmt As NumberFormat = If(_displayFormat, _format)
                 SetTextSilently(fmt.Format(_value))
                 If NegativeColor <> Color.Empty AndAlso _value.HasValue AndAlso _value.Value < 0D Then ForeColor = NegativeColor
             End If
