@@ -351,7 +351,7 @@ Public Class EntryScreenTests
             For Each key As String In {"frmHtsB01", "frmHtsB05x01", "frmHtsB07x01"}
                 tree.ActiveNode = tree.GetNodeByKey(key)
                 Pump(10)
-                Dim page As Control = CType(screen.CurrentPage, Control)
+                Dim page As Control = screen.CurrentPage
                 Dim button As Control = CType(Member(page, "btnAffirmation"), Control)
                 covered.AddRange(page.Controls.Cast(Of Control)().Where(Function(c) c IsNot button AndAlso c.Visible AndAlso c.Bounds.IntersectsWith(button.Bounds)).Select(Function(c) key & "." & c.Name))
             Next
@@ -488,7 +488,7 @@ Public Class EntryScreenTests
             screen.Show()
             Pump(20)
             Dim area As ScrollableControl = CType(Member(screen, "pnlBaseApp"), ScrollableControl)
-            Dim page As Control = CType(screen.CurrentPage, Control)
+            Dim page As Control = screen.CurrentPage
             Dim panel As ScrollableControl = CType(Member(page, "pnlNofuZeigakuItiran2"), ScrollableControl)
             area.AutoScrollPosition = New Drawing.Point(area.DisplayRectangle.Width, 0)
             Pump(2)
