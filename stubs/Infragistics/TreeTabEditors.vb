@@ -410,7 +410,7 @@ Namespace Infragistics.Win.UltraWinEditors
             End Get
             Set(value As ScaleImage)
                 _scaleImage = value
-                SizeMode = If(value = CType(0, ScaleImage), PictureBoxSizeMode.Normal, PictureBoxSizeMode.Zoom)
+                SizeMode = If(value = ScaleImage.None, PictureBoxSizeMode.Normal, PictureBoxSizeMode.Zoom)
             End Set
         End Property
     End Class
