@@ -1,4 +1,4 @@
-' Stand-in for the enumerations of the GrapeCity input control library, written from the values its callers use.
+' Stand-in for the enumerations of the GrapeCity input control library.
 ' Only the names the callers write exist; the numbers that designers cast (CType(n, ...)) keep the meaning the callers show.
 
 Namespace GrapeCity.Win.Input
