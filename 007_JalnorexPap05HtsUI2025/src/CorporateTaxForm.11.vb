@@ -270,7 +270,7 @@ Partial Public Class frmHtsC20
 
         ' SelectedIndex is -1 when no municipality is chosen. In that case nothing is read back,
         ' because the office rows depend on the selected municipality.
-        If Not CType(Me.cboShichosonName, Framework.UI.JalnorexComboEditor).SelectedIndex < 0 Then
+        If Not Me.cboShichosonName.SelectedIndex < 0 Then
 
             '表・明細単位に行う
             Call GetDataHtsC20Meisai()

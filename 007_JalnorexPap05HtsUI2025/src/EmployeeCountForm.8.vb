@@ -88,7 +88,7 @@ Partial Public Class frmHtsC06x04x03
             Dim temp1 As Decimal = Fix(CDec(esmNumeric) / 100)
             Dim temp2 As Decimal = temp1 * 100
 
-            HtsCommon.SetNValue(esmText, CType(temp2, Decimal))
+            HtsCommon.SetNValue(esmText, temp2)
         End If
 
     End Sub

@@ -232,7 +232,7 @@ Public Class HtsEtaxDataControl
 
         If (reportData.HtsPrintResultClass.HtsKomokuGuide.M_HtsKomokuGuide.Rows.Count <> 0) Then
             Dim data As HtsShinkokushoInputData = New HtsShinkokushoInputData
-            data.HtsKomokuGuide = CType(reportData.HtsPrintResultClass.HtsKomokuGuide, HtsKomokuGuideData)
+            data.HtsKomokuGuide = reportData.HtsPrintResultClass.HtsKomokuGuide
         End If
         Dim whereGuide As String = String.Format("KomokuGuideNumber = {0} AND GuideNumber = {1}", 2, 2)
         Dim guideResultRows() As HtsKomokuGuideData.M_HtsKomokuGuideRow = _

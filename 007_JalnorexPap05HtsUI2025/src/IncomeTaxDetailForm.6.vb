@@ -241,7 +241,7 @@ Partial Public Class frmHtsB06x01_2
         If Not isFunctionShoriKbn Then
             ' Only the active row is checked. The date columns 2, 3, 5 and 7 must match those in
             ' DateClearErrorBySheet and IsBlankRow.
-            retErrorRow = HtsCommon.ValidDate(sht, 2, 3, 5, 7, New Integer() {CType(sht.ActivePosition, Position).Row}, sht.MaxColumns, isLeaveCell, New MPosition(newPos.Row, newPos.Column, 0))
+            retErrorRow = HtsCommon.ValidDate(sht, 2, 3, 5, 7, New Integer() {sht.ActivePosition.Row}, sht.MaxColumns, isLeaveCell, New MPosition(newPos.Row, newPos.Column, 0))
         End If
 
         Return retErrorRow
@@ -260,7 +260,7 @@ Partial Public Class frmHtsB06x01_2
                                       ByVal isPageSelect As Boolean, _
                                       ByVal pos As Position)
 
-        HtsCommon.DateClearError(sht, 2, 3, 5, 7, New Integer() {CType(sht.ActivePosition, Position).Row}, sht.MaxColumns, isPageSelect, New MPosition(pos.Row, pos.Column, 0))
+        HtsCommon.DateClearError(sht, 2, 3, 5, 7, New Integer() {sht.ActivePosition.Row}, sht.MaxColumns, isPageSelect, New MPosition(pos.Row, pos.Column, 0))
 
     End Sub
 #End Region
