@@ -377,16 +377,16 @@ Partial Public Class frmHtsB08x01
             ' The marker column is one DataColumn instance, and a DataColumn can belong to
             ' only one table at a time. It must be removed from this copy before the next run
             ' adds it to a new copy, or Columns.Add throws.
-            DirectCast(tempHishihai.M_HtsB08x01HishihaiMeisai, DataTable).Columns.Add(columnInyoSetKbnHishihai)
+            tempHishihai.M_HtsB08x01HishihaiMeisai.Columns.Add(columnInyoSetKbnHishihai)
             ' CaseSensitive makes string comparisons on this copy distinguish letter case, so
             ' "ABC" and "abc" count as different values.
-            DirectCast(tempHishihai.M_HtsB08x01HishihaiMeisai, DataTable).CaseSensitive = True
+            tempHishihai.M_HtsB08x01HishihaiMeisai.CaseSensitive = True
             ' 第六表の一 【Ⅱ 上場株式等以外の株式の譲渡又は取得】.【1 金融機関からの借入れ等がない状態で 譲渡した場合】
-            inyoKbnRows = CType(DirectCast(kobetsuData.M_HtsB06x01KobetsuMeisai, DataTable).Select("InyoKbn = '4'", B06x01Sort), HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow())
+            inyoKbnRows = CType(kobetsuData.M_HtsB06x01KobetsuMeisai.Select("InyoKbn = '4'", B06x01Sort), HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow())
             ' InyoKbn chooses the target section: '4' goes to Ⅱ, '3' to Ⅲ, '2' to Ⅳ and '1' to
             ' Ⅴ. Rows come from both the Kobetsu and the Kamben tables, each sorted by
             ' MeisaiID.
-            inyoKbnRows2 = CType(DirectCast(kambenData.M_HtsB06x01KambenMeisai, DataTable).Select("InyoKbn = '4'", B06x01Sort), HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisaiRow())
+            inyoKbnRows2 = CType(kambenData.M_HtsB06x01KambenMeisai.Select("InyoKbn = '4'", B06x01Sort), HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisaiRow())
             ' Kobetsu rows go in before Kamben rows. Within a section the copied order is
             ' every Kobetsu row by MeisaiID, then every Kamben row by MeisaiID.
             For Each kbnRow As HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow In inyoKbnRows
@@ -396,7 +396,7 @@ Partial Public Class frmHtsB08x01
                 InyoDataHishihaiMeisai(tempHishihai, kbnRow.MeigaraName, kbnRow.ShunyuKin)
             Next
             ' 退避を除く
-            DirectCast(tempHishihai.M_HtsB08x01HishihaiMeisai, DataTable).Columns.Remove(columnInyoSetKbnHishihai)
+            tempHishihai.M_HtsB08x01HishihaiMeisai.Columns.Remove(columnInyoSetKbnHishihai)
             ' The copy replaces the stored section only after the marker column is removed, so
             ' the stored table never carries it. Sections are replaced one at a time: if a
             ' later section throws, the earlier ones stay replaced and the rest keep their old
@@ -407,11 +407,11 @@ Partial Public Class frmHtsB08x01
             Me.GetDataOtherMeisai(True)
             ' 退避
             Dim tempOther As HtsB08x01OtherMeisaiData = DirectCast(ShinkokushoInputData.HtsB08x01OtherMeisaiData.Copy(), HtsB08x01OtherMeisaiData)
-            DirectCast(tempOther.M_HtsB08x01OtherMeisai, DataTable).Columns.Add(columnInyoSetKbnOther)
-            DirectCast(tempOther.M_HtsB08x01OtherMeisai, DataTable).CaseSensitive = True
+            tempOther.M_HtsB08x01OtherMeisai.Columns.Add(columnInyoSetKbnOther)
+            tempOther.M_HtsB08x01OtherMeisai.CaseSensitive = True
             ' 第六表の一 【Ⅲ 店頭売買登録銘柄の株式等の譲渡又は取得】.【1 金融機関からの借入れ等がない状態で 譲渡した場合】
-            inyoKbnRows = CType(DirectCast(kobetsuData.M_HtsB06x01KobetsuMeisai, DataTable).Select("InyoKbn = '3'", B06x01Sort), HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow())
-            inyoKbnRows2 = CType(DirectCast(kambenData.M_HtsB06x01KambenMeisai, DataTable).Select("InyoKbn = '3'", B06x01Sort), HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisaiRow())
+            inyoKbnRows = CType(kobetsuData.M_HtsB06x01KobetsuMeisai.Select("InyoKbn = '3'", B06x01Sort), HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow())
+            inyoKbnRows2 = CType(kambenData.M_HtsB06x01KambenMeisai.Select("InyoKbn = '3'", B06x01Sort), HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisaiRow())
             For Each kbnRow As HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow In inyoKbnRows
                 InyoDataOtherMeisai(tempOther, kbnRow.MeigaraName, kbnRow.ShunyuKin)
             Next
@@ -419,18 +419,18 @@ Partial Public Class frmHtsB08x01
                 InyoDataOtherMeisai(tempOther, kbnRow.MeigaraName, kbnRow.ShunyuKin)
             Next
             ' 退避を除く
-            DirectCast(tempOther.M_HtsB08x01OtherMeisai, DataTable).Columns.Remove(columnInyoSetKbnOther)
+            tempOther.M_HtsB08x01OtherMeisai.Columns.Remove(columnInyoSetKbnOther)
             ShinkokushoInputData.HtsB08x01OtherMeisaiData = tempOther
 
             ' 一覧表示
             Me.GetDataKankeiMeisai(True)
             ' 退避
             Dim tempKankei As HtsB08x01KankeiMeisaiData = DirectCast(ShinkokushoInputData.HtsB08x01KankeiMeisaiData.Copy(), HtsB08x01KankeiMeisaiData)
-            DirectCast(tempKankei.M_HtsB08x01KankeiMeisai, DataTable).Columns.Add(columnInyoSetKbnKankei)
-            DirectCast(tempKankei.M_HtsB08x01KankeiMeisai, DataTable).CaseSensitive = True
+            tempKankei.M_HtsB08x01KankeiMeisai.Columns.Add(columnInyoSetKbnKankei)
+            tempKankei.M_HtsB08x01KankeiMeisai.CaseSensitive = True
             ' 第六表の一 【Ⅳ 発行法人に質権を設定した上で譲渡した場合等】.【1 金融機関からの借入れ等がない状態で 譲渡した場合】
-            inyoKbnRows = CType(DirectCast(kobetsuData.M_HtsB06x01KobetsuMeisai, DataTable).Select("InyoKbn = '2'", B06x01Sort), HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow())
-            inyoKbnRows2 = CType(DirectCast(kambenData.M_HtsB06x01KambenMeisai, DataTable).Select("InyoKbn = '2'", B06x01Sort), HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisaiRow())
+            inyoKbnRows = CType(kobetsuData.M_HtsB06x01KobetsuMeisai.Select("InyoKbn = '2'", B06x01Sort), HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow())
+            inyoKbnRows2 = CType(kambenData.M_HtsB06x01KambenMeisai.Select("InyoKbn = '2'", B06x01Sort), HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisaiRow())
             For Each kbnRow As HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow In inyoKbnRows
                 InyoDataKankeiMeisai(tempKankei, kbnRow.MeigaraName, kbnRow.ShunyuKin)
             Next
@@ -438,18 +438,18 @@ Partial Public Class frmHtsB08x01
                 InyoDataKankeiMeisai(tempKankei, kbnRow.MeigaraName, kbnRow.ShunyuKin)
             Next
             ' 退避を除く
-            DirectCast(tempKankei.M_HtsB08x01KankeiMeisai, DataTable).Columns.Remove(columnInyoSetKbnKankei)
+            tempKankei.M_HtsB08x01KankeiMeisai.Columns.Remove(columnInyoSetKbnKankei)
             ShinkokushoInputData.HtsB08x01KankeiMeisaiData = tempKankei
 
             ' 一覧表示
             Me.GetDataRenketsuMeisai(True)
             ' 退避
             Dim tempRenketsu As HtsB08x01RenketsuMeisaiData = DirectCast(ShinkokushoInputData.HtsB08x01RenketsuMeisaiData.Copy(), HtsB08x01RenketsuMeisaiData)
-            DirectCast(tempRenketsu.M_HtsB08x01RenketsuMeisai, DataTable).Columns.Add(columnInyoSetKbnRenketsu)
-            DirectCast(tempRenketsu.M_HtsB08x01RenketsuMeisai, DataTable).CaseSensitive = True
+            tempRenketsu.M_HtsB08x01RenketsuMeisai.Columns.Add(columnInyoSetKbnRenketsu)
+            tempRenketsu.M_HtsB08x01RenketsuMeisai.CaseSensitive = True
             ' 第六表の一 【Ⅴ 連結法人に株式等を譲渡した場合】.【1 金融機関からの借入れ等がない状態で 譲渡した場合】
-            inyoKbnRows = CType(DirectCast(kobetsuData.M_HtsB06x01KobetsuMeisai, DataTable).Select("InyoKbn = '1'", B06x01Sort), HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow())
-            inyoKbnRows2 = CType(DirectCast(kambenData.M_HtsB06x01KambenMeisai, DataTable).Select("InyoKbn = '1'", B06x01Sort), HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisaiRow())
+            inyoKbnRows = CType(kobetsuData.M_HtsB06x01KobetsuMeisai.Select("InyoKbn = '1'", B06x01Sort), HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow())
+            inyoKbnRows2 = CType(kambenData.M_HtsB06x01KambenMeisai.Select("InyoKbn = '1'", B06x01Sort), HtsB06x01KambenMeisaiData.M_HtsB06x01KambenMeisaiRow())
             For Each kbnRow As HtsB06x01KobetsuMeisaiData.M_HtsB06x01KobetsuMeisaiRow In inyoKbnRows
                 InyoDataRenketsuMeisai(tempRenketsu, kbnRow.MeigaraName, kbnRow.ShunyuKin)
             Next
@@ -457,7 +457,7 @@ Partial Public Class frmHtsB08x01
                 InyoDataRenketsuMeisai(tempRenketsu, kbnRow.MeigaraName, kbnRow.ShunyuKin)
             Next
             ' 退避を除く
-            DirectCast(tempRenketsu.M_HtsB08x01RenketsuMeisai, DataTable).Columns.Remove(columnInyoSetKbnRenketsu)
+            tempRenketsu.M_HtsB08x01RenketsuMeisai.Columns.Remove(columnInyoSetKbnRenketsu)
             ' All four sections are stored before the calculation because its request is built
             ' from the whole ShinkokushoInputData. The results are then written back and
             ' redisplayed.
