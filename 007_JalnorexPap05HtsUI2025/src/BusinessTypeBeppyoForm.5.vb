@@ -279,7 +279,7 @@ Partial Public Class frmHtsC06x05x03x02
     Private Sub CalcBeppyoHtsC06x05x03x02()
 
         '別表作成像用W/F連携用ローカル変数定義
-        Dim b_VrbList As New HtsC06x05x03x02CalcLogicGW '算出ロジック用クラス
+        Dim calcLogicGW As New HtsC06x05x03x02CalcLogicGW '算出ロジック用クラス
 
         '作成WF連携処理
         GetData(False)
@@ -291,7 +291,7 @@ Partial Public Class frmHtsC06x05x03x02
         inputds = New DataSet
 
         '別表作成用W/F連携用パラメータ設定処理
-        inputds = b_VrbList.CalcBeppyo(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(ShinkokushoInputData))
+        inputds = calcLogicGW.CalcBeppyo(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(ShinkokushoInputData))
 
         'W/Fの出力ﾃﾞｰﾀをDataBind要のﾌﾟﾛﾊﾟﾃｨに再設定する。
         HtsCommon.SetCalcData(inputds, ShinkokushoInputData)
@@ -304,7 +304,7 @@ Partial Public Class frmHtsC06x05x03x02
         ' The DataSet disposed above is the one returned by the gateway, not the instance created
         ' before the call.
         inputds = Nothing
-        b_VrbList = Nothing
+        calcLogicGW = Nothing
 
     End Sub
 
@@ -314,7 +314,7 @@ Partial Public Class frmHtsC06x05x03x02
     Private Sub CalcControlHtsC06x05x03x02()
 
         '別表作成像用W/F連携用ローカル変数定義
-        Dim b_VrbList As New HtsC06x05x03x02CalcLogicGW '算出ロジック用クラス
+        Dim calcLogicGW As New HtsC06x05x03x02CalcLogicGW '算出ロジック用クラス
 
         ' Unlike the appendix calculation, this neither reads the screen first nor redisplays
         ' afterwards. It works on ShinkokushoInputData as currently held and only updates that
@@ -323,7 +323,7 @@ Partial Public Class frmHtsC06x05x03x02
         inputds = New DataSet
 
         '連動処理用W/F連携用パラメータ設定処理
-        inputds = b_VrbList.CalcControl(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(ShinkokushoInputData))
+        inputds = calcLogicGW.CalcControl(Me.UserContext, HtsCommon.ToDataSetShinkokushoData(ShinkokushoInputData))
 
         'W/Fの出力ﾃﾞｰﾀをDataBind要のﾌﾟﾛﾊﾟﾃｨに再設定する。
         HtsCommon.SetCalcData(inputds, ShinkokushoInputData)
@@ -331,7 +331,7 @@ Partial Public Class frmHtsC06x05x03x02
         '片付け
         inputds.Dispose()
         inputds = Nothing
-        b_VrbList = Nothing
+        calcLogicGW = Nothing
     End Sub
 
 #End Region

@@ -214,9 +214,9 @@ Partial Public Class HtsCommon
     ''' <remarks></remarks>
     Friend Shared Sub ShowGetErrorMessage(ByVal uContext As UserContextData, ByVal idMessage As String)
         Dim mInfo As New MessageInfoData
-        Dim mcalc As New FwkMessageInfoLogicGW
+        Dim msgLogic As New FwkMessageInfoLogicGW
         ' Only the message ID is passed; the six extra arguments are always empty.
-        mInfo = mcalc.GetMessageInfo(uContext, idMessage, "", "", "", "", "", "")
+        mInfo = msgLogic.GetMessageInfo(uContext, idMessage, "", "", "", "", "", "")
         If mInfo Is Nothing Then
             UIUtil.ShowErrorMessage("メッセージが登録されていません。'" & idMessage & "'を登録してください", MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         Else
@@ -231,8 +231,8 @@ Partial Public Class HtsCommon
     ''' <remarks></remarks>
     Friend Shared Sub ShowGetWarningMessage(ByVal uContext As UserContextData, ByVal idMessage As String)
         Dim mInfo As New MessageInfoData
-        Dim mcalc As New FwkMessageInfoLogicGW
-        mInfo = mcalc.GetMessageInfo(uContext, idMessage, "", "", "", "", "", "")
+        Dim msgLogic As New FwkMessageInfoLogicGW
+        mInfo = msgLogic.GetMessageInfo(uContext, idMessage, "", "", "", "", "", "")
         If mInfo Is Nothing Then
             ' When the ID is not registered, an error box naming the ID is shown instead of a
             ' warning. The same applies to the information and confirmation routines.
@@ -249,8 +249,8 @@ Partial Public Class HtsCommon
     ''' <remarks></remarks>
     Friend Shared Sub ShowGetInfomationMessage(ByVal uContext As UserContextData, ByVal idMessage As String)
         Dim mInfo As New MessageInfoData
-        Dim mcalc As New FwkMessageInfoLogicGW
-        mInfo = mcalc.GetMessageInfo(uContext, idMessage, "", "", "", "", "", "")
+        Dim msgLogic As New FwkMessageInfoLogicGW
+        mInfo = msgLogic.GetMessageInfo(uContext, idMessage, "", "", "", "", "", "")
         If mInfo Is Nothing Then
             UIUtil.ShowErrorMessage("メッセージが登録されていません。'" & idMessage & "'を登録してください", MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         Else
@@ -266,8 +266,8 @@ Partial Public Class HtsCommon
     ''' <remarks></remarks>
     Friend Shared Function ShowGetConfirmMessage(ByVal uContext As UserContextData, ByVal idMessage As String) As DialogResult
         Dim mInfo As New MessageInfoData
-        Dim mcalc As New FwkMessageInfoLogicGW
-        mInfo = mcalc.GetMessageInfo(uContext, idMessage, "", "", "", "", "", "")
+        Dim msgLogic As New FwkMessageInfoLogicGW
+        mInfo = msgLogic.GetMessageInfo(uContext, idMessage, "", "", "", "", "", "")
         If mInfo Is Nothing Then
             UIUtil.ShowErrorMessage("メッセージが登録されていません。'" & idMessage & "'を登録してください", MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         Else

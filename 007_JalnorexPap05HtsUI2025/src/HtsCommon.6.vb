@@ -334,14 +334,14 @@ Partial Public Class HtsCommon
     ''' <returns>地域再生支援法設定がある場合、値、無い場合、DBNullを返します。</returns>
     Friend Shared Function GetChiikiSaiseiShikobi(ByVal shinkokushoData As HtsShinkokushoInputData, ByVal komokuGuideNumber As Integer, ByVal guideNumber As Integer) As Object
 
-        Dim auery As String
+        Dim query As String
         ' Both numbers are integers, so they go into the filter expression without quoting.
-        auery = String.Format("KomokuGuideNumber = {0} AND GuideNumber = {1}", komokuGuideNumber, guideNumber)
+        query = String.Format("KomokuGuideNumber = {0} AND GuideNumber = {1}", komokuGuideNumber, guideNumber)
 
         Dim guideRow() As HtsKomokuGuideData.M_HtsKomokuGuideRow
 
         '目次番号とガイダンス番号から検索
-        guideRow = CType(shinkokushoData.HtsKomokuGuide.M_HtsKomokuGuide.Select(auery), HtsKomokuGuideData.M_HtsKomokuGuideRow())
+        guideRow = CType(shinkokushoData.HtsKomokuGuide.M_HtsKomokuGuide.Select(query), HtsKomokuGuideData.M_HtsKomokuGuideRow())
 
         '該当設定なし
         If 0 = guideRow.Length Then
