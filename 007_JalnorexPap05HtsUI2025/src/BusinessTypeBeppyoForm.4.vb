@@ -306,7 +306,7 @@ Partial Public Class frmHtsC06x05x03x02
         End If
 
         '追加
-        If ((0 = ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.Count)) Then
+        If (0 = ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.Count) Then
             ' The count is still zero here because the new row has not been added yet, so this
             ' condition repeats the creation test above. The keys are filled before the row is
             ' added.
