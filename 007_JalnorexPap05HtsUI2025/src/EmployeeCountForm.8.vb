@@ -85,10 +85,9 @@ Partial Public Class frmHtsC06x04x03
         Else
             ' Fix truncates toward zero, so the cut always moves toward zero: 1234 becomes 1200,
             ' and -150 becomes -100.
-            Dim temp1 As Decimal = Fix(CDec(esmNumeric) / 100)
-            Dim temp2 As Decimal = temp1 * 100
+            Dim hundreds As Decimal = Fix(CDec(esmNumeric) / 100)
 
-            HtsCommon.SetNValue(esmText, temp2)
+            HtsCommon.SetNValue(esmText, hundreds * 100)
         End If
 
     End Sub
