@@ -451,7 +451,7 @@ Partial Public Class frmHtsC06x02x05
             HtsCommon.SetNValue(txtSubTotalYokukiKurikoshiGaku, row.NSubTotalYokukiKurikoshiGaku)
             ' The cast makes the call bind to the JalnorexNumericEditor form of SetNValue.
             ' GetDataC06x02x05x reads the value back with the same cast.
-            HtsCommon.SetNValue(DirectCast(txtTokiKojoKampuHojinZei, JalnorexNumericEditor), row.NTokiKojoKampuHojinZei)
+            HtsCommon.SetNValue(txtTokiKojoKampuHojinZei, row.NTokiKojoKampuHojinZei)
             HtsCommon.SetNValue(txtTokiKojoMisaiGaku, row.NTokiKojoMisaiGaku)
             HtsCommon.SetNValue(txtTokiKojoTokiKojoGaku, row.NTokiKojoGaku)
             HtsCommon.SetNValue(txtTokiYokukiKurikoshiGaku, row.NTokiYokukiKurikoshiGaku)
@@ -634,7 +634,7 @@ Partial Public Class frmHtsC06x02x05
         End If
 
         '当期控除還付法人税額
-        row.NTokiKojoKampuHojinZei = HtsCommon.GetNValue(DirectCast(txtTokiKojoKampuHojinZei, JalnorexNumericEditor))
+        row.NTokiKojoKampuHojinZei = HtsCommon.GetNValue(txtTokiKojoKampuHojinZei)
         ' The overwrite flag is stored with the value, and setUwagakiMode reads it back to choose
         ' the field state on the next display.
         row.TokiKojoKampuHojinZeiKbn = txtTokiKojoKampuHojinZei.IsOverWrite

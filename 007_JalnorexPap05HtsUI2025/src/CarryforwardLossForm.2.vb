@@ -352,7 +352,7 @@ Partial Public Class frmHtsC06x11
         ' 差し引き所得
         txtRiekiTotal.DBValue = data.NRiekiTotal
         ' 繰越欠損金額
-        CType(txtKurikoshiKessonGaku, JalnorexNumericEditor).DBValue = data.NKurikoshiKessonGaku
+        txtKurikoshiKessonGaku.DBValue = data.NKurikoshiKessonGaku
         ' 上書切替
         If Not UIUtil.GetResultTextState(txtKurikoshiKessonGaku).Equals(UIUtil.TextState.ReadOnly) Then
             ' Setting IsOverWrite raises OverWriteCheckedChanged. IsSettingData, set by

@@ -86,7 +86,7 @@ Partial Public Class frmHtsC06x11
         End If
 
         ' 繰越欠損金額（H列/1）
-        rowLatest.NKurikoshiKessonGaku = DirectCast(txtKurikoshiKessonGaku, JalnorexNumericEditor).DBValue
+        rowLatest.NKurikoshiKessonGaku = txtKurikoshiKessonGaku.DBValue
         ' The overwrite flag is saved with the amount so the two are stored together.
         rowLatest.KurikoshiKessonGakuKbn = txtKurikoshiKessonGaku.IsOverWrite
         ' 債務免除による欠損金額（H列/10）

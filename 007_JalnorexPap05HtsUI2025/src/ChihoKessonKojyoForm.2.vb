@@ -69,7 +69,7 @@ Partial Public Class frmHtsC06x09
             Dim listValueData() = {"100", "50"}
             Dim listDisplayData() = {"0", "4"}
             For i = 0 To listValueData.Length - 1
-                DirectCast(cboShotokuKojoGendoGaku, Combo).Items.Add(New ComboItem(0, Nothing, listValueData(i), Nothing, listDisplayData(i)))
+                cboShotokuKojoGendoGaku.Items.Add(New ComboItem(0, Nothing, listValueData(i), Nothing, listDisplayData(i)))
             Next
 
             ' Set to -1 before the combo is filled, so the SelectedIndexChanged raised while
@@ -454,9 +454,9 @@ Partial Public Class frmHtsC06x09
             ' The combo also has its spin toggled and its dropdown closed. IsOverWrite is flipped
             ' last, so the change handler sees the new flag and recalculates only when overwrite
             ' is turned off.
-            Case DirectCast(cboShotokuKojoGendoGaku, Combo).Focused
-                DirectCast(cboShotokuKojoGendoGaku, Combo).Spin.Enabled = Not DirectCast(cboShotokuKojoGendoGaku, Combo).Spin.Enabled
-                DirectCast(cboShotokuKojoGendoGaku, Combo).DroppedDown = False
+            Case cboShotokuKojoGendoGaku.Focused
+                cboShotokuKojoGendoGaku.Spin.Enabled = Not cboShotokuKojoGendoGaku.Spin.Enabled
+                cboShotokuKojoGendoGaku.DroppedDown = False
                 cboShotokuKojoGendoGaku.IsOverWrite = Not cboShotokuKojoGendoGaku.IsOverWrite
 
 
@@ -668,8 +668,8 @@ Partial Public Class frmHtsC06x09
         ' MeisaiID is. When no row matches, nothing on the panel is changed here.
         For Each row In ShinkokushoInputData.HtsC06x09MeisaiData.M_HtsC06x09Meisai.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'", "MeisaiID")
             With row
-                DirectCast(chkKessonKingaku(index), JalnorexCheckEditor).Checked = .KessonKingakuTou
-                DirectCast(chkSaigaiKingaku(index), JalnorexCheckEditor).Checked = .SaigaiSonshitsuKin
+                chkKessonKingaku(index).Checked = .KessonKingakuTou
+                chkSaigaiKingaku(index).Checked = .SaigaiSonshitsuKin
                 HtsCommon.SetNValue(txtKessonKingaku(index), .NKojoMisaiKessonGaku)
 
                 ' IsRendoCheck is True only when ToukiKojoGakuKbn is True and NToukiKojoGakuKbn is

@@ -179,7 +179,7 @@ Partial Public Class frmHtsC20
     End Sub
     Private Sub SetCboShichosonName()
         ' Items are added in M_HtsC20Meisai row order, so the combo index matches the row index.
-        CType(cboShichosonName, GrapeCity.Win.Input.Combo).Items.Clear()
+        cboShichosonName.Items.Clear()
         With ShinkokushoInputData.HtsC20MeisaiData
             For i As Integer = 0 To .M_HtsC20Meisai.Count - 1
                 If 0 < .M_HtsC20Meisai.Count Then

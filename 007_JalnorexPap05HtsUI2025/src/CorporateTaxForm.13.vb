@@ -65,7 +65,7 @@ Partial Public Class frmHtsC20
         End If
 
         With dataRow
-            .NKeiriTantoshaName = HtsCommon.GetNValue(CType(txtKeiriSekininshaName, JalnorexTextEditor))
+            .NKeiriTantoshaName = HtsCommon.GetNValue(txtKeiriSekininshaName)
         End With
 
         ' Same pattern as above: a newly created row is only attached after its fields are filled,
@@ -139,7 +139,7 @@ Partial Public Class frmHtsC20
                     .NTsuki = HtsCommon.GetNValue(Me.txtGetsusu(i))
                     .NJugyosha = HtsCommon.GetNValue(Me.txtJugyoinsu(i))
                     txt = Me.txtKintoWarigaku(i)
-                    .NKintowariGaku = HtsCommon.GetNValue(CType(txt, JalnorexNumericEditor))
+                    .NKintowariGaku = HtsCommon.GetNValue(txt)
                     ' The overwrite state of the amount is saved together with the amount itself
                     ' in NKintowariGakuKbn.
                     .NKintowariGakuKbn = txt.IsOverWrite
@@ -170,7 +170,7 @@ Partial Public Class frmHtsC20
                     .NTsuki = HtsCommon.GetNValue(Me.txtGetsusu(k))
                     .NJugyosha = HtsCommon.GetNValue(Me.txtJugyoinsu(k))
                     txt = Me.txtKintoWarigaku(k)
-                    .NKintowariGaku = HtsCommon.GetNValue(CType(txt, JalnorexNumericEditor))
+                    .NKintowariGaku = HtsCommon.GetNValue(txt)
                     .NKintowariGakuKbn = txt.IsOverWrite
                 End With
                 ShinkokushoInputData.HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisai.AddM_HtsC20JigyoshoMeisaiRow(dataRow)
@@ -343,7 +343,7 @@ Partial Public Class frmHtsC20
                 Case txtJimuJigyoShozaiti2.Focused
                     txtJimuJigyoShozaiti2.IsOverWrite = Not txtJimuJigyoShozaiti2.IsOverWrite
 
-                Case CType(cboYokukiTyukanShinkokuYohi, GrapeCity.Win.Input.Combo).Focused
+                Case cboYokukiTyukanShinkokuYohi.Focused
                     cboYokukiTyukanShinkokuYohi.IsOverWrite = Not cboYokukiTyukanShinkokuYohi.IsOverWrite
 
                 Case txtGinko.Focused

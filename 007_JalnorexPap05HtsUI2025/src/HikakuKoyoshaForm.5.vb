@@ -30,9 +30,9 @@ Partial Public Class frmHtsB06x24f1
         data.NHikakuKoyoshaZenJigyoTsuki = txtHikakuKoyoshaZenJigyoTsukiBunbo.DBValue
         ' The amount and its IsOverWrite flag are saved as a pair. Keep the two assignments
         ' together if either one changes.
-        data.NHikakuKoyoshaCalcKyuyoGaku = CType(txtHikakuKoyoshaCalcKyuyoGaku, JalnorexNumericEditor).DBValue
+        data.NHikakuKoyoshaCalcKyuyoGaku = txtHikakuKoyoshaCalcKyuyoGaku.DBValue
         data.NHikakuKoyoshaCalcKyuyoGakuKbn = txtHikakuKoyoshaCalcKyuyoGaku.IsOverWrite
-        data.NHikakuKoyoshaCalcChoseiKyuyoGaku = CType(txtHikakuKoyoshaCalcChoseiKyuyoGaku, JalnorexNumericEditor).DBValue
+        data.NHikakuKoyoshaCalcChoseiKyuyoGaku = txtHikakuKoyoshaCalcChoseiKyuyoGaku.DBValue
         data.NHikakuKoyoshaCalcChoseiKyuyoGakuKbn = txtHikakuKoyoshaCalcChoseiKyuyoGaku.IsOverWrite
         ' Pairs with SetEnabled, which disables this section when TekiyoKbn2 is "2". Skipping
         ' these assignments then keeps whatever HtsB06x07 already holds instead of copying values
@@ -53,7 +53,7 @@ Partial Public Class frmHtsB06x24f1
             htsB06x07.NTokuteiKoyoAnteiJoseiGaku = txtTokuteiKoyoAnteiJoseiGaku.DBValue
             htsB06x07.NTokuteiKikanJigyoNendoTsukisu = txtTokuteiKikanJigyoNendoTsukisu.DBValue
             ' Same value-and-flag pairing as the comparison salary fields above.
-            htsB06x07.NZenJigyoNendoKeizokuKoyoshaHikakuKyuyoShikyuGaku = CType(txtZenJigyoNendoKeizokuKoyoshaHikakuKyuyoShikyuGaku, JalnorexNumericEditor).DBValue
+            htsB06x07.NZenJigyoNendoKeizokuKoyoshaHikakuKyuyoShikyuGaku = txtZenJigyoNendoKeizokuKoyoshaHikakuKyuyoShikyuGaku.DBValue
             htsB06x07.NZenJigyoNendoKeizokuKoyoshaHikakuKyuyoShikyuGakuKbn = txtZenJigyoNendoKeizokuKoyoshaHikakuKyuyoShikyuGaku.IsOverWrite
         End If
         data.NHikakuKyoikuJigyoNendoFrom1 = txtHikakuKyoikuJigyoNendoFrom1.DBValue
