@@ -143,16 +143,16 @@ Partial Public Class HtsCommon
         ' These calls pass the source table without Copy. Merge only reads it and imports its
         ' rows, so the source stays in its owner unchanged, the same as for the copied tables.
         ' Merged rows keep their RowState, including Deleted.
-        dataSet.Merge(CType(nofushoData.HtsB06x02Data.M_HtsB06x02, DataTable))
-        dataSet.Merge(CType(nofushoData.HtsB06x02KasanMeisaiData.M_HtsB06x02KasanMeisai, DataTable))
-        dataSet.Merge(CType(nofushoData.HtsB06x02GenzanMeisaiData.M_HtsB06x02GenzanMeisai, DataTable))
-        dataSet.Merge(CType(nofushoData.HtsB06x02x02Data.M_HtsB06x02x02, DataTable))
-        dataSet.Merge(CType(nofushoData.HtsB06x03Data.M_HtsB06x03, DataTable))
-        dataSet.Merge(CType(nofushoData.HtsB06x03MeisaiData.M_HtsB06x03Meisai, DataTable))
-        dataSet.Merge(CType(nofushoData.HtsB06x03fx01Data.M_HtsB06x03fx01, DataTable))
-        dataSet.Merge(CType(nofushoData.HtsB06x03fx01MeisaiData.M_HtsB06x03fx01Meisai, DataTable))
-        dataSet.Merge(CType(nofushoData.HtsB06x04Data.M_HtsB06x04, DataTable))
-        dataSet.Merge(CType(nofushoData.HtsB06x04MeisaiData.M_HtsB06x04Meisai, DataTable))
+        dataSet.Merge(nofushoData.HtsB06x02Data.M_HtsB06x02)
+        dataSet.Merge(nofushoData.HtsB06x02KasanMeisaiData.M_HtsB06x02KasanMeisai)
+        dataSet.Merge(nofushoData.HtsB06x02GenzanMeisaiData.M_HtsB06x02GenzanMeisai)
+        dataSet.Merge(nofushoData.HtsB06x02x02Data.M_HtsB06x02x02)
+        dataSet.Merge(nofushoData.HtsB06x03Data.M_HtsB06x03)
+        dataSet.Merge(nofushoData.HtsB06x03MeisaiData.M_HtsB06x03Meisai)
+        dataSet.Merge(nofushoData.HtsB06x03fx01Data.M_HtsB06x03fx01)
+        dataSet.Merge(nofushoData.HtsB06x03fx01MeisaiData.M_HtsB06x03fx01Meisai)
+        dataSet.Merge(nofushoData.HtsB06x04Data.M_HtsB06x04)
+        dataSet.Merge(nofushoData.HtsB06x04MeisaiData.M_HtsB06x04Meisai)
         dataSet.Merge(nofushoData.HtsB06x07Data.M_HtsB06x07.Copy)
         dataSet.Merge(nofushoData.HtsB06x09xData.M_HtsB06x09.Copy)
         dataSet.Merge(nofushoData.HtsB06x10Data.M_HtsB06x10.Copy)
@@ -162,7 +162,7 @@ Partial Public Class HtsCommon
         dataSet.Merge(nofushoData.HtsB06x12Data.M_HtsB06x12.Copy)
         ' Passed without Copy like the B06x02 to B06x04 tables above. Merge leaves the source
         ' table unchanged.
-        dataSet.Merge(CType(nofushoData.HtsB06x12Meisai2Data.M_HtsB06x12Meisai2, DataTable))
+        dataSet.Merge(nofushoData.HtsB06x12Meisai2Data.M_HtsB06x12Meisai2)
         dataSet.Merge(nofushoData.HtsB06x15Data.M_HtsB06x15.Copy)
         dataSet.Merge(nofushoData.HtsB06x15MeisaiData.M_HtsB06x15Meisai.Copy)
         dataSet.Merge(nofushoData.HtsB06x23Data.M_HtsB06x23.Copy)
