@@ -1032,12 +1032,9 @@ Public Class HtsEtaxDataControl
 
         '計算を行なう
         Dim allCalcLogicGw As New HtsAllCalcLogicGW
-        Dim calcDataSet As DataSet
         ' The input object is converted to a DataSet before calculation. The returned DataSet
         ' is what both public methods merge the word processor items into.
-        calcDataSet = allCalcLogicGw.CalcControl(usercontext, HtsCommon.ToDataSetShinkokushoData(inputData))
-
-        Return calcDataSet
+        Return allCalcLogicGw.CalcControl(usercontext, HtsCommon.ToDataSetShinkokushoData(inputData))
 
     End Function
 
