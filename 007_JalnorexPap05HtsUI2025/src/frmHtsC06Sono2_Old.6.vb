@@ -29,9 +29,9 @@ Partial Public Class frmHtsC06Sono2_Old
             ' after the calculation, so leaving the field again without an edit does not
             ' recalculate. If the calculation throws, Modified stays True and the next validation
             ' tries again.
-            If DirectCast(Me.txtSozeiJoyakuKoujogaku, JalnorexNumericEditor).Modified Then
+            If Me.txtSozeiJoyakuKoujogaku.Modified Then
                 Call Me.CalcBeppyoHtsC06Sono2()
-                DirectCast(Me.txtSozeiJoyakuKoujogaku, JalnorexNumericEditor).Modified = False
+                Me.txtSozeiJoyakuKoujogaku.Modified = False
             End If
         Catch ex As Exception
             ' Errors are shown in a message box instead of escaping the event handler.
@@ -52,9 +52,9 @@ Partial Public Class frmHtsC06Sono2_Old
     Private Sub txtMikomiNofuGaku_Validated(sender As Object, e As System.EventArgs) _
                                          Handles txtMikomiNofuGaku.Validated
         Try
-            If DirectCast(Me.txtMikomiNofuGaku, JalnorexNumericEditor).Modified Then
+            If Me.txtMikomiNofuGaku.Modified Then
                 Call Me.CalcBeppyoHtsC06Sono2()
-                DirectCast(Me.txtMikomiNofuGaku, JalnorexNumericEditor).Modified = False
+                Me.txtMikomiNofuGaku.Modified = False
             End If
         Catch ex As Exception
             Call UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
@@ -74,9 +74,9 @@ Partial Public Class frmHtsC06Sono2_Old
     Private Sub txtKanpuchukanNofuGaku_Validated(sender As Object, e As System.EventArgs) _
                                            Handles txtKanpuchukanNofuGaku.Validated
         Try
-            If DirectCast(Me.txtKanpuchukanNofuGaku, JalnorexNumericEditor).Modified Then
+            If Me.txtKanpuchukanNofuGaku.Modified Then
                 Call Me.CalcBeppyoHtsC06Sono2()
-                DirectCast(Me.txtKanpuchukanNofuGaku, JalnorexNumericEditor).Modified = False
+                Me.txtKanpuchukanNofuGaku.Modified = False
             End If
         Catch ex As Exception
             Call UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)

@@ -329,45 +329,45 @@ Partial Public Class frmHtsC06x05
                         Me.txt02SonkinKobetsuKizokusonKingaku.Format = _
                                 ConvertKingakuFormat(Me.txt02SonkinKobetsuKizokusonKingaku.Format, BeppyoRelation.HojinKojinRendoKbn)
 
-                        DirectCast(Me.txt02SonkinKobetsuKizokusonKingaku, Number).DisplayFormat = _
-                                ConvertKingakuFormat(DirectCast(Me.txt02SonkinKobetsuKizokusonKingaku, Number).DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
+                        Me.txt02SonkinKobetsuKizokusonKingaku.DisplayFormat = _
+                                ConvertKingakuFormat(Me.txt02SonkinKobetsuKizokusonKingaku.DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
 
                         Me.txt09GaikokuJigyoGaikokuHojinzei.Format = _
                                 ConvertKingakuFormat(Me.txt09GaikokuJigyoGaikokuHojinzei.Format, False)
 
-                        DirectCast(Me.txt09GaikokuJigyoGaikokuHojinzei, Number).DisplayFormat = _
-                                ConvertKingakuFormat(DirectCast(Me.txt09GaikokuJigyoGaikokuHojinzei, Number).DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
+                        Me.txt09GaikokuJigyoGaikokuHojinzei.DisplayFormat = _
+                                ConvertKingakuFormat(Me.txt09GaikokuJigyoGaikokuHojinzei.DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
                     End If
 
                     Me.txt06ItenShisanJodoRieki.Format = _
                             ConvertKingakuFormat(Me.txt06ItenShisanJodoRieki.Format, BeppyoRelation.HojinKojinRendoKbn)
 
-                    DirectCast(Me.txt06ItenShisanJodoRieki, Number).DisplayFormat = _
-                            ConvertKingakuFormat(DirectCast(Me.txt06ItenShisanJodoRieki, Number).DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
+                    Me.txt06ItenShisanJodoRieki.DisplayFormat = _
+                            ConvertKingakuFormat(Me.txt06ItenShisanJodoRieki.DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
 
                     Me.txt14HitekikakugoItenshisanJodoSonshitsu.Format = _
                             ConvertKingakuFormat(Me.txt14HitekikakugoItenshisanJodoSonshitsu.Format, BeppyoRelation.HojinKojinRendoKbn)
 
-                    DirectCast(Me.txt14HitekikakugoItenshisanJodoSonshitsu, Number).DisplayFormat = _
-                            ConvertKingakuFormat(DirectCast(Me.txt14HitekikakugoItenshisanJodoSonshitsu, Number).DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
+                    Me.txt14HitekikakugoItenshisanJodoSonshitsu.DisplayFormat = _
+                            ConvertKingakuFormat(Me.txt14HitekikakugoItenshisanJodoSonshitsu.DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
 
                     Me.txtShinKoshoTankoSpecialKojo.Format = _
                             ConvertKingakuFormat(Me.txtShinKoshoTankoSpecialKojo.Format, BeppyoRelation.HojinKojinRendoKbn)
 
-                    DirectCast(Me.txtShinKoshoTankoSpecialKojo, Number).DisplayFormat = _
-                            ConvertKingakuFormat(DirectCast(Me.txtShinKoshoTankoSpecialKojo, Number).DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
+                    Me.txtShinKoshoTankoSpecialKojo.DisplayFormat = _
+                            ConvertKingakuFormat(Me.txtShinKoshoTankoSpecialKojo.DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
 
                     Me.txtNogyoJumbiKinAndNoyochiAsshukuSonkinsannyu.Format = _
                             ConvertKingakuFormat(Me.txtNogyoJumbiKinAndNoyochiAsshukuSonkinsannyu.Format, BeppyoRelation.HojinKojinRendoKbn)
 
-                    DirectCast(Me.txtNogyoJumbiKinAndNoyochiAsshukuSonkinsannyu, Number).DisplayFormat = _
-                            ConvertKingakuFormat(DirectCast(Me.txtNogyoJumbiKinAndNoyochiAsshukuSonkinsannyu, Number).DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
+                    Me.txtNogyoJumbiKinAndNoyochiAsshukuSonkinsannyu.DisplayFormat = _
+                            ConvertKingakuFormat(Me.txtNogyoJumbiKinAndNoyochiAsshukuSonkinsannyu.DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
 
                     Me.txtPatentJotoSpecialKojoSogaku.Format = _
                             ConvertKingakuFormat(Me.txtPatentJotoSpecialKojoSogaku.Format, BeppyoRelation.HojinKojinRendoKbn)
 
-                    DirectCast(Me.txtPatentJotoSpecialKojoSogaku, Number).DisplayFormat = _
-                            ConvertKingakuFormat(DirectCast(Me.txtPatentJotoSpecialKojoSogaku, Number).DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
+                    Me.txtPatentJotoSpecialKojoSogaku.DisplayFormat = _
+                            ConvertKingakuFormat(Me.txtPatentJotoSpecialKojoSogaku.DisplayFormat, BeppyoRelation.HojinKojinRendoKbn)
                 End If
 
                 ' With no C06x05 row, the three editors get True, the same value an unset stored

@@ -469,25 +469,25 @@ Partial Public Class frmHtsC06x05_Old
                         ' Format and DisplayFormat are converted in pairs. Converting only one
                         ' would make the amount look different while editing and while displayed.
                         Me.txt02SonkinKobetsuKizokusonKingaku.Format = Me.ConvertKingakuFormat(Me.txt02SonkinKobetsuKizokusonKingaku.Format, htsBeppyoRelationRow.HojinKojinRendoKbn)
-                        DirectCast(Me.txt02SonkinKobetsuKizokusonKingaku, GrapeCity.Win.Input.Number).DisplayFormat = Me.ConvertKingakuFormat(DirectCast(Me.txt02SonkinKobetsuKizokusonKingaku, GrapeCity.Win.Input.Number).DisplayFormat, htsBeppyoRelationRow.HojinKojinRendoKbn)
+                        Me.txt02SonkinKobetsuKizokusonKingaku.DisplayFormat = Me.ConvertKingakuFormat(Me.txt02SonkinKobetsuKizokusonKingaku.DisplayFormat, htsBeppyoRelationRow.HojinKojinRendoKbn)
 
                         'Foreign tax
                         Me.txt09GaikokuJigyoGaikokuHojinzei.Format = Me.ConvertKingakuFormat(Me.txt09GaikokuJigyoGaikokuHojinzei.Format, False)
                         ' The Format of txt09 is always converted with False; only its
                         ' DisplayFormat follows HojinKojinRendoKbn.
-                        DirectCast(Me.txt09GaikokuJigyoGaikokuHojinzei, GrapeCity.Win.Input.Number).DisplayFormat = Me.ConvertKingakuFormat(DirectCast(Me.txt09GaikokuJigyoGaikokuHojinzei, GrapeCity.Win.Input.Number).DisplayFormat, htsBeppyoRelationRow.HojinKojinRendoKbn)
+                        Me.txt09GaikokuJigyoGaikokuHojinzei.DisplayFormat = Me.ConvertKingakuFormat(Me.txt09GaikokuJigyoGaikokuHojinzei.DisplayFormat, htsBeppyoRelationRow.HojinKojinRendoKbn)
                     End If
 
                     'Gain
                     Me.txt06ItenShisanJodoRieki.Format = Me.ConvertKingakuFormat(Me.txt06ItenShisanJodoRieki.Format, htsBeppyoRelationRow.HojinKojinRendoKbn)
-                    DirectCast(Me.txt06ItenShisanJodoRieki, GrapeCity.Win.Input.Number).DisplayFormat = Me.ConvertKingakuFormat(DirectCast(Me.txt06ItenShisanJodoRieki, GrapeCity.Win.Input.Number).DisplayFormat, htsBeppyoRelationRow.HojinKojinRendoKbn)
+                    Me.txt06ItenShisanJodoRieki.DisplayFormat = Me.ConvertKingakuFormat(Me.txt06ItenShisanJodoRieki.DisplayFormat, htsBeppyoRelationRow.HojinKojinRendoKbn)
 
                     'Specified loss
                     Me.txt14HitekikakugoItenshisanJodoSonshitsu.Format = Me.ConvertKingakuFormat(Me.txt14HitekikakugoItenshisanJodoSonshitsu.Format, htsBeppyoRelationRow.HojinKojinRendoKbn)
-                    DirectCast(Me.txt14HitekikakugoItenshisanJodoSonshitsu, GrapeCity.Win.Input.Number).DisplayFormat = Me.ConvertKingakuFormat(DirectCast(Me.txt14HitekikakugoItenshisanJodoSonshitsu, GrapeCity.Win.Input.Number).DisplayFormat, htsBeppyoRelationRow.HojinKojinRendoKbn)
+                    Me.txt14HitekikakugoItenshisanJodoSonshitsu.DisplayFormat = Me.ConvertKingakuFormat(Me.txt14HitekikakugoItenshisanJodoSonshitsu.DisplayFormat, htsBeppyoRelationRow.HojinKojinRendoKbn)
 
                     Me.txtShinKoshoTankoSpecialKojo.Format = Me.ConvertKingakuFormat(Me.txtShinKoshoTankoSpecialKojo.Format, htsBeppyoRelationRow.HojinKojinRendoKbn)
-                    DirectCast(Me.txtShinKoshoTankoSpecialKojo, GrapeCity.Win.Input.Number).DisplayFormat = Me.ConvertKingakuFormat(DirectCast(Me.txtShinKoshoTankoSpecialKojo, GrapeCity.Win.Input.Number).DisplayFormat, htsBeppyoRelationRow.HojinKojinRendoKbn)
+                    Me.txtShinKoshoTankoSpecialKojo.DisplayFormat = Me.ConvertKingakuFormat(Me.txtShinKoshoTankoSpecialKojo.DisplayFormat, htsBeppyoRelationRow.HojinKojinRendoKbn)
 
                     htsBeppyoRelationRow = Nothing
 
