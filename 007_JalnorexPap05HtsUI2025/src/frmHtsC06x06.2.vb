@@ -323,18 +323,18 @@ Partial Public Class frmHtsC06x06
     Private Sub GetDataC06x06()
         Dim row As HtsC06x06Data.M_HtsC06x06Row = ShinkokushoInputData.HtsC06x06Data.M_HtsC06x06(0)
 
-        row.NShunyuSubTotal = CType(Me.txtShunyuSubTotal.DBValue, Object)
-        row.NKojoSubTotal = CType(Me.txtKojoSubTotal.DBValue, Object)
-        row.NSashihikiTotal = CType(Me.txtSashihikiTotal.DBValue, Object)
-        row.NFusoku9Jo8KoKojogaku = CType(Me.txtFusoku9Jo8KoKojogaku.DBValue, Object)
-        row.NFusoku9Jo8KoKojogakuShunyuKingakuOnly = CType(Me.txtFusoku9Jo8KoKojogakuShunyuKingakuOnly.DBValue, Object)
-        row.NFusoku9Jo10KoKojogaku = CType(Me.txtFusoku9Jo10KoKojogaku.DBValue, Object)
-        row.NFusoku9Jo19KoKojogaku = CType(Me.txtFusoku9Jo19KoKojogaku.DBValue, Object)
-        row.NFusoku9Jo20KoKojogaku = CType(Me.txtFusoku9Jo20KoKojogaku.DBValue, Object)
-        row.NFusoku9Jo21KoKojogaku = CType(Me.txtFusoku9Jo21KoKojogaku.DBValue, Object)
-        row.NFusoku9Jo22KoKojogaku = CType(Me.txtFusoku9Jo22KoKojogaku.DBValue, Object)
-        row.NFusoku9Jo24KoKojogaku = CType(Me.txtFusoku9Jo24KoKojogaku.DBValue, Object)
-        row.NKojoTotal = CType(Me.txtKojoTotal.DBValue, Object)
+        row.NShunyuSubTotal = Me.txtShunyuSubTotal.DBValue
+        row.NKojoSubTotal = Me.txtKojoSubTotal.DBValue
+        row.NSashihikiTotal = Me.txtSashihikiTotal.DBValue
+        row.NFusoku9Jo8KoKojogaku = Me.txtFusoku9Jo8KoKojogaku.DBValue
+        row.NFusoku9Jo8KoKojogakuShunyuKingakuOnly = Me.txtFusoku9Jo8KoKojogakuShunyuKingakuOnly.DBValue
+        row.NFusoku9Jo10KoKojogaku = Me.txtFusoku9Jo10KoKojogaku.DBValue
+        row.NFusoku9Jo19KoKojogaku = Me.txtFusoku9Jo19KoKojogaku.DBValue
+        row.NFusoku9Jo20KoKojogaku = Me.txtFusoku9Jo20KoKojogaku.DBValue
+        row.NFusoku9Jo21KoKojogaku = Me.txtFusoku9Jo21KoKojogaku.DBValue
+        row.NFusoku9Jo22KoKojogaku = Me.txtFusoku9Jo22KoKojogaku.DBValue
+        row.NFusoku9Jo24KoKojogaku = Me.txtFusoku9Jo24KoKojogaku.DBValue
+        row.NKojoTotal = Me.txtKojoTotal.DBValue
 
         row = Nothing
     End Sub

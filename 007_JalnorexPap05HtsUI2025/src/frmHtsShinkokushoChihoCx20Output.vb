@@ -179,7 +179,7 @@ Public Class frmHtsShinkokushoChihoCx20Output
             End With
 
             '印刷リストのシートを取得
-            Dim ReportListSheet As JalnorexSheet = CType(Me.ReportListSheet, JalnorexSheet)
+            Dim ReportListSheet As JalnorexSheet = Me.ReportListSheet
 
             'データ宣言
             Dim HtsC20MeisaiData As New HtsC20MeisaiData
@@ -401,7 +401,7 @@ Public Class frmHtsShinkokushoChihoCx20Output
 
             'データセットの内容にあわせ、追加で表示する
             If .M_HtsChihoOutputSettei.Rows.Count > 0 Then
-                Dim listSheet As JalnorexSheet = CType(ReportListSheet, JalnorexSheet)
+                Dim listSheet As JalnorexSheet = ReportListSheet
                 'INDEXからリストにADD
                 For row As Integer = 0 To listSheet.Rows.Count - 1
 
@@ -449,7 +449,7 @@ Public Class frmHtsShinkokushoChihoCx20Output
         Dim map As New HtsShinkokushoChihoCx20OutputBusinessLogicGW()
         Dim afterMap As HtsShinkokushoChihoCx20OutputResultData = map.GetData(UserContext)
 
-        Dim ReportListSheet As JalnorexSheet = CType(Me.ReportListSheet, JalnorexSheet)
+        Dim ReportListSheet As JalnorexSheet = Me.ReportListSheet
 
         Dim afterData As New HtsShinkokushoChihoCx20OutputResultData
         Dim etcReportHydokeFind As Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow()
