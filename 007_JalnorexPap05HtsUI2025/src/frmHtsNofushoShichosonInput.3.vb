@@ -669,26 +669,26 @@ Partial Public Class frmHtsNofushoShichosonInput
 			' HTS第20号様式共通クリア
 			HtsNofushoOutputData.HtsC20MeisaiData.M_HtsC20Meisai.Clear()
 			' HTS第20号様式明細出力データ設定
-			Dim t986Meese_Master As Integer
+			Dim tc20_meisai_master As Integer
 			' An empty result clears all form-20 common detail rows locally. No previous rows
 			' are kept as a fallback.
-			For t986Meese_Master = 0 To prmOutputData.Tables("M_HtsC20Meisai").Rows.Count - 1
-				Dim t986r As HtsC20MeisaiData.M_HtsC20MeisaiRow
-				t986r = HtsNofushoOutputData.HtsC20MeisaiData.M_HtsC20Meisai.NewM_HtsC20MeisaiRow()
-				t986r.ItemArray = CType(prmOutputData.Tables("M_HtsC20Meisai").Rows(t986Meese_Master), HtsC20MeisaiData.M_HtsC20MeisaiRow).ItemArray
-				HtsNofushoOutputData.HtsC20MeisaiData.M_HtsC20Meisai.Rows.Add(t986r)
+			For tc20_meisai_master = 0 To prmOutputData.Tables("M_HtsC20Meisai").Rows.Count - 1
+				Dim tr_c20_meisai As HtsC20MeisaiData.M_HtsC20MeisaiRow
+				tr_c20_meisai = HtsNofushoOutputData.HtsC20MeisaiData.M_HtsC20Meisai.NewM_HtsC20MeisaiRow()
+				tr_c20_meisai.ItemArray = CType(prmOutputData.Tables("M_HtsC20Meisai").Rows(tc20_meisai_master), HtsC20MeisaiData.M_HtsC20MeisaiRow).ItemArray
+				HtsNofushoOutputData.HtsC20MeisaiData.M_HtsC20Meisai.Rows.Add(tr_c20_meisai)
 			Next
 
 
 			' HTS第20号様式別表クリア
 			HtsNofushoOutputData.HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisai.Clear()
 			' HTS第20号様式別表出力データ設定
-			Dim t986_J_Meese_Master As Integer
-			For t986_J_Meese_Master = 0 To prmOutputData.Tables("M_HtsC20JigyoshoMeisai").Rows.Count - 1
-				Dim t986Silver_j_r As HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisaiRow
-				t986Silver_j_r = HtsNofushoOutputData.HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisai.NewM_HtsC20JigyoshoMeisaiRow()
-				t986Silver_j_r.ItemArray = CType(prmOutputData.Tables("M_HtsC20JigyoshoMeisai").Rows(t986_J_Meese_Master), HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisaiRow).ItemArray
-				HtsNofushoOutputData.HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisai.Rows.Add(t986Silver_j_r)
+			Dim tc20_jigyosho_meisai_master As Integer
+			For tc20_jigyosho_meisai_master = 0 To prmOutputData.Tables("M_HtsC20JigyoshoMeisai").Rows.Count - 1
+				Dim tr_c20_jigyosho_meisai As HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisaiRow
+				tr_c20_jigyosho_meisai = HtsNofushoOutputData.HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisai.NewM_HtsC20JigyoshoMeisaiRow()
+				tr_c20_jigyosho_meisai.ItemArray = CType(prmOutputData.Tables("M_HtsC20JigyoshoMeisai").Rows(tc20_jigyosho_meisai_master), HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisaiRow).ItemArray
+				HtsNofushoOutputData.HtsC20JigyoshoMeisaiData.M_HtsC20JigyoshoMeisai.Rows.Add(tr_c20_jigyosho_meisai)
 			Next
 
 			' HTS第22号様式（二）クリア
@@ -803,12 +803,12 @@ Partial Public Class frmHtsNofushoShichosonInput
 			HtsNofushoOutputData.HtsC20x04x02MeisaiData.M_HtsC20x04x02Meisai.Clear()
 
 			' HTS第20号（x04x02）明細出力データ設定
-			Dim t_c20x04x02meese_master As Integer
-			For t_c20x04x02meese_master = 0 To prmOutputData.Tables("M_HtsC20x04x02Meisai").Rows.Count - 1
-				Dim t_c20x04x02meise_r As HtsC20x04x02MeisaiData.M_HtsC20x04x02MeisaiRow
-				t_c20x04x02meise_r = HtsNofushoOutputData.HtsC20x04x02MeisaiData.M_HtsC20x04x02Meisai.NewM_HtsC20x04x02MeisaiRow()
-				t_c20x04x02meise_r.ItemArray = CType(prmOutputData.Tables("M_HtsC20x04x02Meisai").Rows(t_c20x04x02meese_master), HtsC20x04x02MeisaiData.M_HtsC20x04x02MeisaiRow).ItemArray
-				HtsNofushoOutputData.HtsC20x04x02MeisaiData.M_HtsC20x04x02Meisai.Rows.Add(t_c20x04x02meise_r)
+			Dim t_c20x04x02meisai_master As Integer
+			For t_c20x04x02meisai_master = 0 To prmOutputData.Tables("M_HtsC20x04x02Meisai").Rows.Count - 1
+				Dim r_c20x04x02meisai As HtsC20x04x02MeisaiData.M_HtsC20x04x02MeisaiRow
+				r_c20x04x02meisai = HtsNofushoOutputData.HtsC20x04x02MeisaiData.M_HtsC20x04x02Meisai.NewM_HtsC20x04x02MeisaiRow()
+				r_c20x04x02meisai.ItemArray = CType(prmOutputData.Tables("M_HtsC20x04x02Meisai").Rows(t_c20x04x02meisai_master), HtsC20x04x02MeisaiData.M_HtsC20x04x02MeisaiRow).ItemArray
+				HtsNofushoOutputData.HtsC20x04x02MeisaiData.M_HtsC20x04x02Meisai.Rows.Add(r_c20x04x02meisai)
 			Next
 
 			' HTS予導第６号様式別表第四（三）
