@@ -96,16 +96,16 @@ Partial Public Class frmHtsB06x04
                     StatusControl.IsOverWrite = Not StatusControl.IsOverWrite
                 Case TypeOf Me.ActiveControl Is JalnorexSheetEx                                   'シートコントロール
 
-                    Dim UChell As JalnorexSheetEx
+                    Dim activeSheet As JalnorexSheetEx
                     Dim CActPos As Position
                     Dim IsReadOnlyCell As Boolean
-                    UChell = DirectCast(Me.ActiveControl, JalnorexSheetEx)
-                    CActPos = UChell.ActivePosition
+                    activeSheet = DirectCast(Me.ActiveControl, JalnorexSheetEx)
+                    CActPos = activeSheet.ActivePosition
                     ' Reads the active cell's write-only flag; the next line stores its inverse,
                     ' so each F5 press toggles it.
-                    IsReadOnlyCell = UChell.Controller.IsCellWriteOnly(New Position(CActPos.Column, CActPos.Row))
+                    IsReadOnlyCell = activeSheet.Controller.IsCellWriteOnly(New Position(CActPos.Column, CActPos.Row))
 
-                    UChell.Controller.SetCellWriteOnly(New Position(CActPos.Column, CActPos.Row), Not IsReadOnlyCell)
+                    activeSheet.Controller.SetCellWriteOnly(New Position(CActPos.Column, CActPos.Row), Not IsReadOnlyCell)
 
             End Select
 

@@ -463,10 +463,10 @@ Partial Public Class frmHtsC06Sono2
         ' With no rows the combo stays empty, and the handlers that check SelectedIndex see
         ' -1.
         If ShinkokushoInputData.HtsC06Sono2Data.M_HtsC06Sono2.Count > 0 Then
-            Dim viewNmzt As Integer
+            Dim i As Integer
             With ShinkokushoInputData.HtsC06Sono2Data
-                For viewNmzt = 0 To .M_HtsC06Sono2.Count - 1
-                    cboToDoFuKen.Items.Add(.M_HtsC06Sono2(viewNmzt).TodofukenName)
+                For i = 0 To .M_HtsC06Sono2.Count - 1
+                    cboToDoFuKen.Items.Add(.M_HtsC06Sono2(i).TodofukenName)
                 Next
             End With
         End If

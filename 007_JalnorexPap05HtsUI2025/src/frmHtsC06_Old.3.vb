@@ -398,14 +398,14 @@ Partial Public Class frmHtsC06_Old
             Case Else
                 ' TryCast gives Nothing for controls that are not JalnorexResultNumericEditor, so
                 ' those controls always reach the F5 setup below.
-                Dim ester As Framework.UI.JalnorexResultNumericEditor = TryCast(Me.ActiveControl, Framework.UI.JalnorexResultNumericEditor)
+                Dim resultEditor As Framework.UI.JalnorexResultNumericEditor = TryCast(Me.ActiveControl, Framework.UI.JalnorexResultNumericEditor)
 
-                If ester IsNot Nothing Then
+                If resultEditor IsNot Nothing Then
                     ' txtZeigaku25 and txtZeigaku27 also get no F5 when their TabStop is off,
                     ' whatever their result state.
-                    If New String() {"txtZeigaku25", "txtZeigaku27"}.Contains(ester.Name) AndAlso Not ester.TabStop Then Exit Sub
+                    If New String() {"txtZeigaku25", "txtZeigaku27"}.Contains(resultEditor.Name) AndAlso Not resultEditor.TabStop Then Exit Sub
 
-                    Dim state As UIUtil.TextState = GetResultTextState(ester)
+                    Dim state As UIUtil.TextState = GetResultTextState(resultEditor)
                     If UIUtil.TextState.ToHankaku.Equals(state) Then Exit Sub
                     If UIUtil.TextState.Enabled.Equals(state) Then Exit Sub
                 End If

@@ -84,8 +84,8 @@ Partial Public Class frmHtsC06_Old
         End If
         ' The destination name shown is derived from the codes chosen above, not read back from
         ' the row.
-        Dim eltaxGanri As String = HtsGuideObserver.GetEltaxTeishutsusakiName(Me.ShinkokushoInputData.DssELtaxZeimuJimushoData, Me.ZeimokuKbn, selectedTeishutsusaki.chihoKokyoCode, selectedTeishutsusaki.zeimuJimushoCode)
-        Me.txtEltaxTeishutsusaki.Text = eltaxGanri
+        Dim eltaxTeishutsusakiName As String = HtsGuideObserver.GetEltaxTeishutsusakiName(Me.ShinkokushoInputData.DssELtaxZeimuJimushoData, Me.ZeimokuKbn, selectedTeishutsusaki.chihoKokyoCode, selectedTeishutsusaki.zeimuJimushoCode)
+        Me.txtEltaxTeishutsusaki.Text = eltaxTeishutsusakiName
 
         ' Each SetResultTextStateChk call comes before its Settxt call. The setter then sees the
         ' auto-reflect state taken from the row's Kbn flag.

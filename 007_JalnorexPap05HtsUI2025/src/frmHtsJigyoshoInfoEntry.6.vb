@@ -307,11 +307,11 @@ Partial Public Class frmHtsJigyoshoInfoEntry
     ''' </summary>
     Private Function SetShuJigyosho(TodofukenCode As String) As Integer
         Dim mIndex As Integer = -1
-        Dim SalceCol As String = String.Format("ShuJigyoshoKbn = 'True' AND ShichosonCode LIKE '{0}%'", TodofukenCode)
+        Dim ShuJigyoshoSelectCol As String = String.Format("ShuJigyoshoKbn = 'True' AND ShichosonCode LIKE '{0}%'", TodofukenCode)
         Dim Data() As HtsJigyoshoInfoData.M_HtsJigyoshoInfoRow = Nothing
         Dim SelectCol As String = String.Format("ShichosonCode LIKE '{0}%'", TodofukenCode)
 
-        Data = (TblHtsJigyoshoInfo.M_HtsJigyoshoInfo).Select(SalceCol)
+        Data = (TblHtsJigyoshoInfo.M_HtsJigyoshoInfo).Select(ShuJigyoshoSelectCol)
         If Data.Length > 0 Then
             Return mIndex
         End If

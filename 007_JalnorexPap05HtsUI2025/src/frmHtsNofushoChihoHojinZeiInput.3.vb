@@ -263,7 +263,7 @@ Partial Public Class frmHtsNofushoChihoHojinZeiInput
     ''' <remarks></remarks>
     Private Sub SetData()
 
-        Dim TsukikKatookyuDataRow As HtsB010CommonData.M_HtsB010CommonRow
+        Dim b010CommonRow As HtsB010CommonData.M_HtsB010CommonRow
         Dim HtsBasicInfoDataRow As HtsBasicInfoData.M_HtsBasicInfoRow
         Dim KomonsakiInfoDataRow As CmmKomonsakiInfoData.M_CmmKomonsakiInfoRow
 
@@ -272,94 +272,94 @@ Partial Public Class frmHtsNofushoChihoHojinZeiInput
         '基本情報
         HtsBasicInfoDataRow = HtsNofushoOutputData.HtsBasicInfoData.M_HtsBasicInfo(0)
         '申告書データと利子税等計算データの行データを取得
-        TsukikKatookyuDataRow = HtsNofushoOutputData.HtsB010CommonData.M_HtsB010Common(0)
+        b010CommonRow = HtsNofushoOutputData.HtsB010CommonData.M_HtsB010Common(0)
 
         ' Raised while the controls are filled from the row rather than edited by the user. Reset
         ' at the end of SetData.
         isSettingData = True
 
-        SetNValue(txtChihoNofushoNofushoNumber, TsukikKatookyuDataRow.NChihoNofushoNofushoNumber)
+        SetNValue(txtChihoNofushoNofushoNumber, b010CommonRow.NChihoNofushoNofushoNumber)
 
         '年度
         SetNValue(txtNendo, HtsBasicInfoDataRow.NNofuNendo)
 
         '税目番号
-        SetNValue(txtChihoNofushoZeimokuNumber, TsukikKatookyuDataRow.NChihoNofushoZeimokuNumber)
+        SetNValue(txtChihoNofushoZeimokuNumber, b010CommonRow.NChihoNofushoZeimokuNumber)
 
         '提出先税務所名称
-        If Not TsukikKatookyuDataRow.ChihoNofushoZeimushoNameKbn Then
+        If Not b010CommonRow.ChihoNofushoZeimushoNameKbn Then
             SetNValue(txtChihoNofushoZeimushoName, KomonsakiInfoDataRow.NTeishutsusakiZeimushoName)
         Else
-            SetNValue(txtChihoNofushoZeimushoName, TsukikKatookyuDataRow.NChihoNofushoZeimushoName)
+            SetNValue(txtChihoNofushoZeimushoName, b010CommonRow.NChihoNofushoZeimushoName)
         End If
-        txtChihoNofushoZeimushoName.IsOverWrite = TsukikKatookyuDataRow.ChihoNofushoZeimushoNameKbn
+        txtChihoNofushoZeimushoName.IsOverWrite = b010CommonRow.ChihoNofushoZeimushoNameKbn
 
         '提出先税務所番号
-        txtChihoNofushoZeimushoNumber.IsOverWrite = TsukikKatookyuDataRow.ChihoNofushoZeimushoNumberKbn
-        If Not TsukikKatookyuDataRow.ChihoNofushoZeimushoNumberKbn Then
+        txtChihoNofushoZeimushoNumber.IsOverWrite = b010CommonRow.ChihoNofushoZeimushoNumberKbn
+        If Not b010CommonRow.ChihoNofushoZeimushoNumberKbn Then
             SetInyoZeimushoNumber()
         Else
-            SetNValue(txtChihoNofushoZeimushoNumber, TsukikKatookyuDataRow.NChihoNofushoZeimushoNumber)
+            SetNValue(txtChihoNofushoZeimushoNumber, b010CommonRow.NChihoNofushoZeimushoNumber)
         End If
         '整理番号
-        If Not TsukikKatookyuDataRow.ChihoNofushoSeiriNumberKbn Then
+        If Not b010CommonRow.ChihoNofushoSeiriNumberKbn Then
             SetNValue(txtChihoNofushoSeiriNumber, KomonsakiInfoDataRow.NSeiriCode)
         Else
-            SetNValue(txtChihoNofushoSeiriNumber, TsukikKatookyuDataRow.NChihoNofushoSeiriNumber)
+            SetNValue(txtChihoNofushoSeiriNumber, b010CommonRow.NChihoNofushoSeiriNumber)
         End If
-        txtChihoNofushoSeiriNumber.IsOverWrite = TsukikKatookyuDataRow.ChihoNofushoSeiriNumberKbn
+        txtChihoNofushoSeiriNumber.IsOverWrite = b010CommonRow.ChihoNofushoSeiriNumberKbn
 
         '税目名
-        SetNValue(txtChihoNofushoZeimokuName, TsukikKatookyuDataRow.NChihoNofushoZeimokuName)
+        SetNValue(txtChihoNofushoZeimokuName, b010CommonRow.NChihoNofushoZeimokuName)
 
         '電話番号
-        If Not TsukikKatookyuDataRow.ChihoNofushoTelKbn Then
+        If Not b010CommonRow.ChihoNofushoTelKbn Then
             SetNValue(txtChihoNofushoTel, KomonsakiInfoDataRow.NTel1)
         Else
-            SetNValue(txtChihoNofushoTel, TsukikKatookyuDataRow.NChihoNofushoTel)
+            SetNValue(txtChihoNofushoTel, b010CommonRow.NChihoNofushoTel)
         End If
-        txtChihoNofushoTel.IsOverWrite = TsukikKatookyuDataRow.ChihoNofushoTelKbn
+        txtChihoNofushoTel.IsOverWrite = b010CommonRow.ChihoNofushoTelKbn
 
         '申告者(納税者)_郵便番号_住所フリガナ_住所１
-        If Not TsukikKatookyuDataRow.ChihoNofushoAddressKbn Then
+        If Not b010CommonRow.ChihoNofushoAddressKbn Then
             SetNValue(txtChihoNofushoAddress1, KomonsakiInfoDataRow.NAddress1)
             SetNValue(txtChihoNofushoAddress2, KomonsakiInfoDataRow.NAddress2)
         Else
-            SetNValue(txtChihoNofushoAddress1, TsukikKatookyuDataRow.NChihoNofushoAddress1)
-            SetNValue(txtChihoNofushoAddress2, TsukikKatookyuDataRow.NChihoNofushoAddress2)
+            SetNValue(txtChihoNofushoAddress1, b010CommonRow.NChihoNofushoAddress1)
+            SetNValue(txtChihoNofushoAddress2, b010CommonRow.NChihoNofushoAddress2)
         End If
         ' Both address lines share one flag. GetData reads it back from Address1 only, so the two
         ' must stay in step.
-        txtChihoNofushoAddress1.IsOverWrite = TsukikKatookyuDataRow.ChihoNofushoAddressKbn
-        txtChihoNofushoAddress2.IsOverWrite = TsukikKatookyuDataRow.ChihoNofushoAddressKbn
+        txtChihoNofushoAddress1.IsOverWrite = b010CommonRow.ChihoNofushoAddressKbn
+        txtChihoNofushoAddress2.IsOverWrite = b010CommonRow.ChihoNofushoAddressKbn
 
         '申告者(納税者)_氏名又は名称
-        If Not TsukikKatookyuDataRow.ChihoNofushoNameKbn Then
+        If Not b010CommonRow.ChihoNofushoNameKbn Then
             SetNValue(txtChihoNofushoName, KomonsakiInfoDataRow.NKomonsakiName)
         Else
-            SetNValue(txtChihoNofushoName, TsukikKatookyuDataRow.NChihoNofushoName)
+            SetNValue(txtChihoNofushoName, b010CommonRow.NChihoNofushoName)
         End If
-        txtChihoNofushoName.IsOverWrite = TsukikKatookyuDataRow.ChihoNofushoNameKbn
+        txtChihoNofushoName.IsOverWrite = b010CommonRow.ChihoNofushoNameKbn
 
         '申告者(納税者)_氏名又は名称フリガナ
-        If Not TsukikKatookyuDataRow.ChihoNofushoFuriganaKbn Then
+        If Not b010CommonRow.ChihoNofushoFuriganaKbn Then
             SetNValue(txtChihoNofushoFurigana, KomonsakiInfoDataRow.NKomonsakiNameFurigana)
         Else
-            SetNValue(txtChihoNofushoFurigana, TsukikKatookyuDataRow.NChihoNofushoFurigana)
+            SetNValue(txtChihoNofushoFurigana, b010CommonRow.NChihoNofushoFurigana)
         End If
-        txtChihoNofushoFurigana.IsOverWrite = TsukikKatookyuDataRow.ChihoNofushoFuriganaKbn
+        txtChihoNofushoFurigana.IsOverWrite = b010CommonRow.ChihoNofushoFuriganaKbn
 
         '本税額
-        SetNValue(txtChihoNofushoHonzeiKingaku, TsukikKatookyuDataRow.NChihoNofushoHonzeiKingaku)
+        SetNValue(txtChihoNofushoHonzeiKingaku, b010CommonRow.NChihoNofushoHonzeiKingaku)
         ' The amount always comes from the row, with no master fallback. Only the override flag is
         ' restored.
-        txtChihoNofushoHonzeiKingaku.IsOverWrite = TsukikKatookyuDataRow.ChihoNofushoHonzeiKingakuKbn
+        txtChihoNofushoHonzeiKingaku.IsOverWrite = b010CommonRow.ChihoNofushoHonzeiKingakuKbn
 
         '重加算税額
-        SetNValue(txtChihoNofushoJukazeiKingaku, TsukikKatookyuDataRow.NChihoNofushoJukazeiKingaku)
+        SetNValue(txtChihoNofushoJukazeiKingaku, b010CommonRow.NChihoNofushoJukazeiKingaku)
         ' Codes 0 to 3 map to the four options. GetData writes the same codes back, so both
         ' mappings must change together. Any other code leaves the options as they were.
-        Select Case TsukikKatookyuDataRow.ChihoNofushoKasanzeiGaitoKbn
+        Select Case b010CommonRow.ChihoNofushoKasanzeiGaitoKbn
             Case "0"
                 optGaitoNashi.Checked = True
             Case "1"
@@ -369,22 +369,22 @@ Partial Public Class frmHtsNofushoChihoHojinZeiInput
             Case "3"
                 optKashoshinkoku.Checked = True
         End Select
-        SetNValue(txtChihoNofushoKasanzeiZeigaku, TsukikKatookyuDataRow.NChihoNofushoKasanzeiZeigaku)
+        SetNValue(txtChihoNofushoKasanzeiZeigaku, b010CommonRow.NChihoNofushoKasanzeiZeigaku)
 
         '利子税額
-        SetNValue(txtChihoNofushoRishigaku, TsukikKatookyuDataRow.NChihoNofushoRishigaku)
+        SetNValue(txtChihoNofushoRishigaku, b010CommonRow.NChihoNofushoRishigaku)
 
         '延滞税額
-        SetNValue(txtChihoNofushoEntaigaku, TsukikKatookyuDataRow.NChihoNofushoEntaigaku)
+        SetNValue(txtChihoNofushoEntaigaku, b010CommonRow.NChihoNofushoEntaigaku)
 
         '合計税額
-        SetNValue(txtChihoNofushoGokeigaku, TsukikKatookyuDataRow.NChihoNofushoGokeigaku)
+        SetNValue(txtChihoNofushoGokeigaku, b010CommonRow.NChihoNofushoGokeigaku)
 
         '課税期間(自)
-        SetNValue(txtChihoNofushoFromNoki, TsukikKatookyuDataRow.NChihoNofushoFromNoki)
+        SetNValue(txtChihoNofushoFromNoki, b010CommonRow.NChihoNofushoFromNoki)
 
         '課税期間(至)
-        SetNValue(txtChihoNofushoToNoki, TsukikKatookyuDataRow.NChihoNofushoToNoki)
+        SetNValue(txtChihoNofushoToNoki, b010CommonRow.NChihoNofushoToNoki)
 
         '納付区分
         optChukan.Checked = False
@@ -422,83 +422,83 @@ Partial Public Class frmHtsNofushoChihoHojinZeiInput
     ''' <remarks></remarks>
     Private Sub GetData()
 
-        Dim TsukikKatookyuDataRow As HtsB010CommonData.M_HtsB010CommonRow
+        Dim b010CommonRow As HtsB010CommonData.M_HtsB010CommonRow
         Dim HtsBasicInfoDataRow As HtsBasicInfoData.M_HtsBasicInfoRow
 
         '基本情報
         HtsBasicInfoDataRow = HtsNofushoOutputData.HtsBasicInfoData.M_HtsBasicInfo(0)
         '申告書データと利子税等計算データの行データを取得
-        TsukikKatookyuDataRow = HtsNofushoOutputData.HtsB010CommonData.M_HtsB010Common(0)
+        b010CommonRow = HtsNofushoOutputData.HtsB010CommonData.M_HtsB010Common(0)
 
-        TsukikKatookyuDataRow.NChihoNofushoNofushoNumber = GetNValue(txtChihoNofushoNofushoNumber)
+        b010CommonRow.NChihoNofushoNofushoNumber = GetNValue(txtChihoNofushoNofushoNumber)
         '税目番号
-        TsukikKatookyuDataRow.NChihoNofushoZeimokuNumber = GetNValue(txtChihoNofushoZeimokuNumber)
+        b010CommonRow.NChihoNofushoZeimokuNumber = GetNValue(txtChihoNofushoZeimokuNumber)
 
         '提出先税務所名称
-        TsukikKatookyuDataRow.NChihoNofushoZeimushoName = GetNValue(txtChihoNofushoZeimushoName)
-        TsukikKatookyuDataRow.ChihoNofushoZeimushoNameKbn = txtChihoNofushoZeimushoName.IsOverWrite
+        b010CommonRow.NChihoNofushoZeimushoName = GetNValue(txtChihoNofushoZeimushoName)
+        b010CommonRow.ChihoNofushoZeimushoNameKbn = txtChihoNofushoZeimushoName.IsOverWrite
 
         '提出先税務所番号
-        TsukikKatookyuDataRow.NChihoNofushoZeimushoNumber = GetNValue(txtChihoNofushoZeimushoNumber)
-        TsukikKatookyuDataRow.ChihoNofushoZeimushoNumberKbn = txtChihoNofushoZeimushoNumber.IsOverWrite
+        b010CommonRow.NChihoNofushoZeimushoNumber = GetNValue(txtChihoNofushoZeimushoNumber)
+        b010CommonRow.ChihoNofushoZeimushoNumberKbn = txtChihoNofushoZeimushoNumber.IsOverWrite
 
         '整理番号
-        TsukikKatookyuDataRow.NChihoNofushoSeiriNumber = GetNValue(txtChihoNofushoSeiriNumber)
-        TsukikKatookyuDataRow.ChihoNofushoSeiriNumberKbn = txtChihoNofushoSeiriNumber.IsOverWrite
+        b010CommonRow.NChihoNofushoSeiriNumber = GetNValue(txtChihoNofushoSeiriNumber)
+        b010CommonRow.ChihoNofushoSeiriNumberKbn = txtChihoNofushoSeiriNumber.IsOverWrite
 
         '税目名
-        TsukikKatookyuDataRow.NChihoNofushoZeimokuName = GetNValue(txtChihoNofushoZeimokuName)
+        b010CommonRow.NChihoNofushoZeimokuName = GetNValue(txtChihoNofushoZeimokuName)
 
         '電話番号
-        TsukikKatookyuDataRow.NChihoNofushoTel = txtChihoNofushoTel.DBValue
-        TsukikKatookyuDataRow.ChihoNofushoTelKbn = txtChihoNofushoTel.IsOverWrite
+        b010CommonRow.NChihoNofushoTel = txtChihoNofushoTel.DBValue
+        b010CommonRow.ChihoNofushoTelKbn = txtChihoNofushoTel.IsOverWrite
 
         '申告者(納税者)_郵便番号_住所フリガナ_住所１
-        TsukikKatookyuDataRow.NChihoNofushoAddress1 = GetNValue(txtChihoNofushoAddress1)
-        TsukikKatookyuDataRow.NChihoNofushoAddress2 = GetNValue(txtChihoNofushoAddress2)
+        b010CommonRow.NChihoNofushoAddress1 = GetNValue(txtChihoNofushoAddress1)
+        b010CommonRow.NChihoNofushoAddress2 = GetNValue(txtChihoNofushoAddress2)
         ' The flag from Address1 stands for both address lines, matching how SetData sets them
         ' together.
-        TsukikKatookyuDataRow.ChihoNofushoAddressKbn = txtChihoNofushoAddress1.IsOverWrite
+        b010CommonRow.ChihoNofushoAddressKbn = txtChihoNofushoAddress1.IsOverWrite
 
         '申告者(納税者)_氏名又は名称
-        TsukikKatookyuDataRow.NChihoNofushoName = GetNValue(txtChihoNofushoName)
-        TsukikKatookyuDataRow.ChihoNofushoNameKbn = txtChihoNofushoName.IsOverWrite
+        b010CommonRow.NChihoNofushoName = GetNValue(txtChihoNofushoName)
+        b010CommonRow.ChihoNofushoNameKbn = txtChihoNofushoName.IsOverWrite
 
         '申告者(納税者)_氏名又は名称フリガナ
-        TsukikKatookyuDataRow.NChihoNofushoFurigana = GetNValue(txtChihoNofushoFurigana)
-        TsukikKatookyuDataRow.ChihoNofushoFuriganaKbn = txtChihoNofushoFurigana.IsOverWrite
+        b010CommonRow.NChihoNofushoFurigana = GetNValue(txtChihoNofushoFurigana)
+        b010CommonRow.ChihoNofushoFuriganaKbn = txtChihoNofushoFurigana.IsOverWrite
 
         '本税額
-        TsukikKatookyuDataRow.NChihoNofushoHonzeiKingaku = GetNValue(txtChihoNofushoHonzeiKingaku)
-        TsukikKatookyuDataRow.ChihoNofushoHonzeiKingakuKbn = txtChihoNofushoHonzeiKingaku.IsOverWrite
+        b010CommonRow.NChihoNofushoHonzeiKingaku = GetNValue(txtChihoNofushoHonzeiKingaku)
+        b010CommonRow.ChihoNofushoHonzeiKingakuKbn = txtChihoNofushoHonzeiKingaku.IsOverWrite
 
         '重加算税額
-        TsukikKatookyuDataRow.NChihoNofushoJukazeiKingaku = GetNValue(txtChihoNofushoJukazeiKingaku)
+        b010CommonRow.NChihoNofushoJukazeiKingaku = GetNValue(txtChihoNofushoJukazeiKingaku)
         ' The first checked option wins. If none is checked, the stored code keeps its previous
         ' value.
         Select Case True
             Case optGaitoNashi.Checked
-                TsukikKatookyuDataRow.ChihoNofushoKasanzeiGaitoKbn = "0"
+                b010CommonRow.ChihoNofushoKasanzeiGaitoKbn = "0"
             Case optFunofu.Checked
-                TsukikKatookyuDataRow.ChihoNofushoKasanzeiGaitoKbn = "1"
+                b010CommonRow.ChihoNofushoKasanzeiGaitoKbn = "1"
             Case optMushinkoku.Checked
-                TsukikKatookyuDataRow.ChihoNofushoKasanzeiGaitoKbn = "2"
+                b010CommonRow.ChihoNofushoKasanzeiGaitoKbn = "2"
             Case optKashoshinkoku.Checked
-                TsukikKatookyuDataRow.ChihoNofushoKasanzeiGaitoKbn = "3"
+                b010CommonRow.ChihoNofushoKasanzeiGaitoKbn = "3"
         End Select
-        TsukikKatookyuDataRow.NChihoNofushoKasanzeiZeigaku = GetNValue(txtChihoNofushoKasanzeiZeigaku)
+        b010CommonRow.NChihoNofushoKasanzeiZeigaku = GetNValue(txtChihoNofushoKasanzeiZeigaku)
 
         '利子税額
-        TsukikKatookyuDataRow.NChihoNofushoRishigaku = GetNValue(txtChihoNofushoRishigaku)
+        b010CommonRow.NChihoNofushoRishigaku = GetNValue(txtChihoNofushoRishigaku)
 
         '延滞税額
-        TsukikKatookyuDataRow.NChihoNofushoEntaigaku = GetNValue(txtChihoNofushoEntaigaku)
+        b010CommonRow.NChihoNofushoEntaigaku = GetNValue(txtChihoNofushoEntaigaku)
 
         '課税期間(自)
-        TsukikKatookyuDataRow.NChihoNofushoFromNoki = GetNValue(txtChihoNofushoFromNoki)
+        b010CommonRow.NChihoNofushoFromNoki = GetNValue(txtChihoNofushoFromNoki)
 
         '課税期間(至)
-        TsukikKatookyuDataRow.NChihoNofushoToNoki = GetNValue(txtChihoNofushoToNoki)
+        b010CommonRow.NChihoNofushoToNoki = GetNValue(txtChihoNofushoToNoki)
 
         '納付区分
         Select Case True

@@ -311,7 +311,7 @@ Public Class frmHtsShinkokushoChihoCx20Output
         Dim map As New HtsShinkokushoChihoCx20OutputBusinessLogicGW()
         Dim afterMap As HtsShinkokushoChihoCx20OutputResultData = map.GetData(UserContext)
         'データを取得
-        Dim dtE01UnukeMei As Hts.Data2025.HtsC20MeisaiData.M_HtsC20MeisaiRow() = CType(ReportDataHolder.HtsC20MeisaiData.M_HtsC20Meisai.Select("", "ShikuchosonCode ASC"), HtsC20MeisaiData.M_HtsC20MeisaiRow())
+        Dim c20MeisaiRows As Hts.Data2025.HtsC20MeisaiData.M_HtsC20MeisaiRow() = CType(ReportDataHolder.HtsC20MeisaiData.M_HtsC20Meisai.Select("", "ShikuchosonCode ASC"), HtsC20MeisaiData.M_HtsC20MeisaiRow())
 
         Dim msb As New System.Text.StringBuilder
 
@@ -320,10 +320,10 @@ Public Class frmHtsShinkokushoChihoCx20Output
         With afterMap.HtsChihoOutputSetteiData
             Dim tmpTodofuken As String = ""
             Dim mPrintShijiManualSettingInfo() As PrintShijiManualSettingInfo = Nothing
-            Dim etcReportHydokeFind As Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow()
+            Dim settingRows As Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow()
 
             '非表示のリストの設定＆リスト作る為の条件指定
-            For Each dr As Hts.Data2025.HtsC20MeisaiData.M_HtsC20MeisaiRow In dtE01UnukeMei
+            For Each dr As Hts.Data2025.HtsC20MeisaiData.M_HtsC20MeisaiRow In c20MeisaiRows
                 Dim _PrintShijiManualSettingInfo As New PrintShijiManualSettingInfo()
 
                 ' Rows are sorted by ShikuchosonCode, so one prefecture's towns are contiguous.
@@ -378,12 +378,12 @@ Public Class frmHtsShinkokushoChihoCx20Output
                 msb.Append(")")
 
                 ' The filter finds saved rows for this group whose town is no longer in the list.
-                etcReportHydokeFind = CType(.M_HtsChihoOutputSettei.Select(msb.ToString()), Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow())
+                settingRows = CType(.M_HtsChihoOutputSettei.Select(msb.ToString()), Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow())
 
                 '2.上記該当データ（ヒモ付き登録済みの）は一旦削除
-                If etcReportHydokeFind.Length > 0 Then
-                    For cntfind As Integer = 0 To etcReportHydokeFind.Length - 1
-                        .M_HtsChihoOutputSettei.RemoveM_HtsChihoOutputSetteiRow(etcReportHydokeFind(cntfind))
+                If settingRows.Length > 0 Then
+                    For cntfind As Integer = 0 To settingRows.Length - 1
+                        .M_HtsChihoOutputSettei.RemoveM_HtsChihoOutputSetteiRow(settingRows(cntfind))
                     Next
                     ' Stale rows are deleted and MeisaiID is renumbered from 1 across all
                     ' remaining rows of every group, then the cleaned set is saved at once.
@@ -406,15 +406,15 @@ Public Class frmHtsShinkokushoChihoCx20Output
                 For row As Integer = 0 To listSheet.Rows.Count - 1
 
                     ' １行目のアウトプット情報取得
-                    etcReportHydokeFind = CType(.M_HtsChihoOutputSettei.Select("GroupCode = 'HtsChihoC20' AND ShikuchosonCode = '" & NullReplace.NStr(ShikuchosonCodes.Item(row)) & "'"), Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow())
+                    settingRows = CType(.M_HtsChihoOutputSettei.Select("GroupCode = 'HtsChihoC20' AND ShikuchosonCode = '" & NullReplace.NStr(ShikuchosonCodes.Item(row)) & "'"), Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow())
 
-                    If etcReportHydokeFind.Length > 0 Then
+                    If settingRows.Length > 0 Then
                         ' 部数の設定
-                        listSheet(4, row).Value = etcReportHydokeFind(0).TeishutsuBusu
-                        listSheet(6, row).Value = etcReportHydokeFind(0).Etc1Busu
-                        listSheet(7, row).Value = etcReportHydokeFind(0).Etc2Busu
-                        listSheet(8, row).Value = etcReportHydokeFind(0).HikaeBusu
-                        listSheet(9, row).Value = etcReportHydokeFind(0).JimushoHikaeBusu
+                        listSheet(4, row).Value = settingRows(0).TeishutsuBusu
+                        listSheet(6, row).Value = settingRows(0).Etc1Busu
+                        listSheet(7, row).Value = settingRows(0).Etc2Busu
+                        listSheet(8, row).Value = settingRows(0).HikaeBusu
+                        listSheet(9, row).Value = settingRows(0).JimushoHikaeBusu
                     End If
                 Next
             End If
@@ -452,7 +452,7 @@ Public Class frmHtsShinkokushoChihoCx20Output
         Dim ReportListSheet As JalnorexSheet = Me.ReportListSheet
 
         Dim afterData As New HtsShinkokushoChihoCx20OutputResultData
-        Dim etcReportHydokeFind As Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow()
+        Dim settingRows As Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow()
         Dim addRowData As Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow
         Dim MeisaiIDCount As Integer = 1
 
@@ -462,10 +462,10 @@ Public Class frmHtsShinkokushoChihoCx20Output
         If afterMap.HtsChihoOutputSetteiData.M_HtsChihoOutputSettei.Rows.Count > 0 Then
             ' Rows of other groups are carried over first and renumbered from 1 in their MeisaiID
             ' order. For example, three such rows take 1 to 3 and this screen's rows start at 4.
-            etcReportHydokeFind = CType(afterMap.HtsChihoOutputSetteiData.M_HtsChihoOutputSettei.Select("NOT GroupCode='HtsChihoC20'", "MeisaiID ASC"), Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow())
-            For AftercntFin As Integer = 0 To etcReportHydokeFind.Length - 1
+            settingRows = CType(afterMap.HtsChihoOutputSetteiData.M_HtsChihoOutputSettei.Select("NOT GroupCode='HtsChihoC20'", "MeisaiID ASC"), Hts.Data2025.HtsChihoOutputSetteiData.M_HtsChihoOutputSetteiRow())
+            For AftercntFin As Integer = 0 To settingRows.Length - 1
                 addRowData = afterData.HtsChihoOutputSetteiData.M_HtsChihoOutputSettei.NewM_HtsChihoOutputSetteiRow
-                addRowData.ItemArray = etcReportHydokeFind(AftercntFin).ItemArray
+                addRowData.ItemArray = settingRows(AftercntFin).ItemArray
                 addRowData.MeisaiID = MeisaiIDCount
                 afterData.HtsChihoOutputSetteiData.M_HtsChihoOutputSettei.AddM_HtsChihoOutputSetteiRow(addRowData)
                 MeisaiIDCount += 1

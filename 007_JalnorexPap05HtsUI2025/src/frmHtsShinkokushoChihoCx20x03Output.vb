@@ -454,13 +454,13 @@ Public Class frmHtsShinkokushoChihoCx20x03Output
                         columndata.Merge(dHtsChihoBasicInfoData)
 
                         ' The code was read from this same table at load, so at least one row is
-                        ' expected; aaa(0) would throw otherwise.
-                        Dim aaa As HtsC20x03Data.M_HtsC20x03Row() = CType(dHtsC20x03Data.M_HtsC20x03.Select("ShikuchosonCode='" & NullReplace.NStr(ShikuchosonCodes(unyoOutputSheet_Row)) & "'"), HtsC20x03Data.M_HtsC20x03Row())
+                        ' expected; c20x03Rows(0) would throw otherwise.
+                        Dim c20x03Rows As HtsC20x03Data.M_HtsC20x03Row() = CType(dHtsC20x03Data.M_HtsC20x03.Select("ShikuchosonCode='" & NullReplace.NStr(ShikuchosonCodes(unyoOutputSheet_Row)) & "'"), HtsC20x03Data.M_HtsC20x03Row())
 
                         'データセットに申告書の初期データをマージ
                         Dim newdr1 As DataRow
                         newdr1 = tmpHtsC20x03xData.M_HtsC20x03.NewRow
-                        newdr1.ItemArray = CType(aaa(0), HtsC20x03Data.M_HtsC20x03Row).ItemArray
+                        newdr1.ItemArray = CType(c20x03Rows(0), HtsC20x03Data.M_HtsC20x03Row).ItemArray
                         tmpHtsC20x03xData.M_HtsC20x03.Rows.Add(newdr1)
 
                         columndata.Merge(tmpHtsC20x03xData)

@@ -33,7 +33,7 @@ Partial Public Class frmHtsZaiInyo
 #Region "Method"
 
     Protected Sub ExclusionRegist()
-        Dim Tex As ExclusionController = New ExclusionController
+        Dim exController As ExclusionController = New ExclusionController
         Dim msg As New MessageInfoData
         Dim FLG As ServiceGateway.FwkMessageInfoLogicGW = New ServiceGateway.FwkMessageInfoLogicGW
 
@@ -54,7 +54,7 @@ Partial Public Class frmHtsZaiInyo
         Try
             ' The lock is taken at Read level. A failure inside the call is rethrown wrapped, so
             ' the form never runs without a result.
-            result = Tex.ExclusionRegister(UserContext, exParam, ExclusionResultData.ExclusionLevel.Read, False)
+            result = exController.ExclusionRegister(UserContext, exParam, ExclusionResultData.ExclusionLevel.Read, False)
         Catch ex As Exception
             Throw New Pap05Exception("排他制御でエラーが発生しました。", ex)
         End Try
@@ -71,12 +71,12 @@ Partial Public Class frmHtsZaiInyo
     End Sub
 
     Protected Sub ExclusionRelease()
-        Dim Tex As ExclusionController = New ExclusionController
+        Dim exController As ExclusionController = New ExclusionController
         Dim Result As ExclusionResultData
         ' Release runs only when the check at level None returns False.
-        Result = Tex.ExclusionCheck(UserContext, exParam, ExclusionResultData.ExclusionLevel.None, False)
+        Result = exController.ExclusionCheck(UserContext, exParam, ExclusionResultData.ExclusionLevel.None, False)
         If Result.CheckResult = False Then
-            Dim ExpResult As Boolean = Tex.ExclusionRelease(UserContext, exParam, True)
+            Dim ExpResult As Boolean = exController.ExclusionRelease(UserContext, exParam, True)
         End If
     End Sub
 
