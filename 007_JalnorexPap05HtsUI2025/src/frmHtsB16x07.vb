@@ -301,7 +301,7 @@ Public Class frmHtsB16x07
             IsInsertColumn = True
 
             GetData(False)   '表示中の値を保持
-            Dim intCol As Integer = HtsCommon.InsertColumn(CType(Me, Jalnorex.Pap05.Hts.UI2025.frmHtsTreePageBase), shtGenkaShokyaku, 2)
+            Dim intCol As Integer = HtsCommon.InsertColumn(Me, shtGenkaShokyaku, 2)
             If -1 < intCol Then
                 Me.shtGenkaShokyaku.Redraw = False
                 ReWriteColNumber(intCol)    '挿入された列番号を再表示する

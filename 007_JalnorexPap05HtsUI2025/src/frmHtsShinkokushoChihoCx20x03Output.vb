@@ -460,7 +460,7 @@ Public Class frmHtsShinkokushoChihoCx20x03Output
                         'データセットに申告書の初期データをマージ
                         Dim newdr1 As DataRow
                         newdr1 = tmpHtsC20x03xData.M_HtsC20x03.NewRow
-                        newdr1.ItemArray = CType(c20x03Rows(0), HtsC20x03Data.M_HtsC20x03Row).ItemArray
+                        newdr1.ItemArray = c20x03Rows(0).ItemArray
                         tmpHtsC20x03xData.M_HtsC20x03.Rows.Add(newdr1)
 
                         columndata.Merge(tmpHtsC20x03xData)

@@ -148,7 +148,7 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
                 ' The character at index 3 is dropped before trimming, so "123-4567" becomes
                 ' "1234567" and "123-____" becomes "123". Values of three characters or fewer are
                 ' kept unchanged.
-                If CType(row.NofuTorimatomeZipCode, String).Length > 3 Then
+                If row.NofuTorimatomeZipCode.Length > 3 Then
                     Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 14).Value = row.NofuTorimatomeZipCode.Remove(3, 1).Trim("_"c).Trim("-"c)
                 Else
                     Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 14).Value = row.NofuTorimatomeZipCode
