@@ -149,8 +149,7 @@ Partial Public Class frmHtsB06x04
     ''' </summary>
     Private Function GetMeisaiStartIndex(ByVal colIndex As Integer) As Integer
         ' Rounds down to the block start, so 21 gives 16 and any column below 8 gives 0.
-        Dim tMeisaiColIndex As Integer = colIndex - (colIndex Mod 8)
-        Return tMeisaiColIndex
+        Return colIndex - (colIndex Mod 8)
     End Function
 
     ''' <summary>計算しますか？確認メッセージを表示するべきかを判定する追加仕様</summary>
