@@ -37,10 +37,10 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
         For r As Integer = y To Me.tblHtsC20x03x.M_HtsC20x03.Rows.Count - 1
             Dim row As HtsC20x03Data.M_HtsC20x03Row = Me.tblHtsC20x03x.M_HtsC20x03(r)
 
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 0).Value = row.TodofukenName
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 0).Value = row.TodofukenName
 
             Dim pos As Position
-            pos = New Position(((r) + 1) * 2, 1)
+            pos = New Position((r + 1) * 2, 1)
             Me.shtYoteiNofushoShichoson.Controller.SetResultCell(pos, True)
             ' The write-only state of this cell is the only carrier of NofuShichosonNameKbn until
             ' SetSheetToData reads it back. When it is off, the ShichosonName is shown; when it is
@@ -54,7 +54,7 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
                 Me.shtYoteiNofushoShichoson.Controller.SetCellWriteOnly(pos, True)
             End If
 
-            pos = New Position(((r) + 1) * 2, 2)
+            pos = New Position((r + 1) * 2, 2)
             Me.shtYoteiNofushoShichoson.Controller.SetResultCell(pos, True)
             If Not row.NofuShikuchosonCodeKbn Then
                 Me.shtYoteiNofushoShichoson.SetDBValue(pos, row.ShikuchosonCode.TrimEnd(), False, False, "オーバーフローが発生しました。")
@@ -65,14 +65,14 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
             End If
 
             'Ｅ列
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 3).Value = row.NofuKozaNumber
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 3).ImeMode = System.Windows.Forms.ImeMode.Disable
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 3).Value = row.NofuKozaNumber
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 3).ImeMode = System.Windows.Forms.ImeMode.Disable
             'Ｆ列
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 4).Value = row.NofuKanyusya
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 4).Value = row.NofuKanyusya
             'Ｇ列
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 5).Value = row.NofuShoriJiko
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 5).Value = row.NofuShoriJiko
             'Ｈ列
-            pos = New Position(((r) + 1) * 2, 6)
+            pos = New Position((r + 1) * 2, 6)
             If Not Me.shtYoteiNofushoShichoson.Controller.IsResultCell(pos) Then
                 Me.shtYoteiNofushoShichoson.Controller.SetResultCell(pos, True)
             End If
@@ -85,7 +85,7 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
             End If
 
             'Ｉ列
-            pos = New Position(((r) + 1) * 2, 7)
+            pos = New Position((r + 1) * 2, 7)
             If IsDBNull(row.NofuHojinzeiKbn) Then
                 row.NofuHojinzeiKbn = False
             End If
@@ -98,15 +98,15 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
                 ' saved later, differs.
                 Me.shtYoteiNofushoShichoson(pos.Column, pos.Row).Value = DecimalUtil.CutDecimal(row.NofuHojinzei, 99999999999D, -99999999999D)
                 Me.shtYoteiNofushoShichoson.Controller.SetCellWriteOnly(pos, False)
-                Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 7).ImeMode = System.Windows.Forms.ImeMode.Disable
+                Me.shtYoteiNofushoShichoson((r + 1) * 2, 7).ImeMode = System.Windows.Forms.ImeMode.Disable
             Else
                 Me.shtYoteiNofushoShichoson(pos.Column, pos.Row).Value = DecimalUtil.CutDecimal(row.NofuHojinzei, 99999999999D, -99999999999D)
                 Me.shtYoteiNofushoShichoson.Controller.SetCellWriteOnly(pos, True)
-                Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 7).ImeMode = System.Windows.Forms.ImeMode.Disable
+                Me.shtYoteiNofushoShichoson((r + 1) * 2, 7).ImeMode = System.Windows.Forms.ImeMode.Disable
             End If
 
             'Ｊ列
-            pos = New Position(((r) + 1) * 2, 8)
+            pos = New Position((r + 1) * 2, 8)
             If IsDBNull(row.NofuKintowariKbn) Then
                 row.NofuKintowariKbn = False
             End If
@@ -117,56 +117,56 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
             If Not row.NofuKintowariKbn Then
                 Me.shtYoteiNofushoShichoson(pos.Column, pos.Row).Value = DecimalUtil.CutDecimal(row.NofuKintowari, 99999999999D, -99999999999D)
                 Me.shtYoteiNofushoShichoson.Controller.SetCellWriteOnly(pos, False)
-                Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 8).ImeMode = System.Windows.Forms.ImeMode.Disable
+                Me.shtYoteiNofushoShichoson((r + 1) * 2, 8).ImeMode = System.Windows.Forms.ImeMode.Disable
             Else
                 Me.shtYoteiNofushoShichoson(pos.Column, pos.Row).Value = DecimalUtil.CutDecimal(row.NofuKintowari, 99999999999D, -99999999999D)
                 Me.shtYoteiNofushoShichoson.Controller.SetCellWriteOnly(pos, True)
-                Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 8).ImeMode = System.Windows.Forms.ImeMode.Disable
+                Me.shtYoteiNofushoShichoson((r + 1) * 2, 8).ImeMode = System.Windows.Forms.ImeMode.Disable
             End If
 
             'Ｋ列
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 9).Value = DecimalUtil.CutDecimal(row.NofuChienkin, 99999999999D, -99999999999D)
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 9).ImeMode = System.Windows.Forms.ImeMode.Disable
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 9).Value = DecimalUtil.CutDecimal(row.NofuChienkin, 99999999999D, -99999999999D)
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 9).ImeMode = System.Windows.Forms.ImeMode.Disable
 
             'Ｌ列
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 10).Value = row.NofuKingaku
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 10).Value = row.NofuKingaku
             'Ｍ列
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 11).Value = DecimalUtil.CutDecimal(row.NofuTotal, 99999999999D, -99999999999D)
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 11).ImeMode = System.Windows.Forms.ImeMode.Disable
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 11).Value = DecimalUtil.CutDecimal(row.NofuTotal, 99999999999D, -99999999999D)
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 11).ImeMode = System.Windows.Forms.ImeMode.Disable
 
             '電帳法用金融機関コード
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 12).Value = 0
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 12).BackColor = Color.LemonChiffon
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 12).Value = 0
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 12).BackColor = Color.LemonChiffon
             'Ｎ列
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2 + 1, 12).Value = row.NofuBankName
+            Me.shtYoteiNofushoShichoson((r + 1) * 2 + 1, 12).Value = row.NofuBankName
             'O列
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 13).Value = row.NofuShitenName
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 13).Value = row.NofuShitenName
             'P列
             If IsDBNull(row.NofuTorimatomeZipCode) Then
-                Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 14).Value = ""
+                Me.shtYoteiNofushoShichoson((r + 1) * 2, 14).Value = ""
             Else
                 ' The character at index 3 is dropped before trimming, so "123-4567" becomes
                 ' "1234567" and "123-____" becomes "123". Values of three characters or fewer are
                 ' kept unchanged.
                 If row.NofuTorimatomeZipCode.Length > 3 Then
-                    Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 14).Value = row.NofuTorimatomeZipCode.Remove(3, 1).Trim("_"c).Trim("-"c)
+                    Me.shtYoteiNofushoShichoson((r + 1) * 2, 14).Value = row.NofuTorimatomeZipCode.Remove(3, 1).Trim("_"c).Trim("-"c)
                 Else
-                    Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 14).Value = row.NofuTorimatomeZipCode
+                    Me.shtYoteiNofushoShichoson((r + 1) * 2, 14).Value = row.NofuTorimatomeZipCode
                 End If
 
             End If
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 14).ImeMode = System.Windows.Forms.ImeMode.Disable
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 14).ImeMode = System.Windows.Forms.ImeMode.Disable
 
             'Q列
             Dim di As New GrapeCity.Win.ElTabelle.Editors.TextEditor()
             ' The cell must already carry a TextEditor, or CType throws. The editor is adjusted
             ' and then reassigned to the cell.
-            di = CType(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 15).Editor, GrapeCity.Win.ElTabelle.Editors.TextEditor)
+            di = CType(Me.shtYoteiNofushoShichoson((r + 1) * 2, 15).Editor, GrapeCity.Win.ElTabelle.Editors.TextEditor)
             di.MaxLength = 42
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 15).Editor = di
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 15).Editor = di
             ' The load uses StrCrLfEdit(…, 20) and the save uses strNoCrLfEdit, so change both
             ' together to keep the text round-tripping.
-            Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 15).Value = StrCrLfEdit(row.NofuTorimatome, 20)
+            Me.shtYoteiNofushoShichoson((r + 1) * 2, 15).Value = StrCrLfEdit(row.NofuTorimatome, 20)
         Next
 
         ' The totals come from HtsNofushoOutputData, not from tblHtsC20x03x. Index 0 must exist
@@ -230,13 +230,13 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
             Dim pos As Position
 
             ' Blank text is saved as null rather than as an empty string.
-            If Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 0).Text.Equals("") Then
+            If Me.shtYoteiNofushoShichoson((r + 1) * 2, 0).Text.Equals("") Then
                 row.SetTodofukenNameNull()
             Else
-                row.TodofukenName = Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 0).Text
+                row.TodofukenName = Me.shtYoteiNofushoShichoson((r + 1) * 2, 0).Text
             End If
 
-            pos = New Position(((r) + 1) * 2, 1)
+            pos = New Position((r + 1) * 2, 1)
             row.NNofuShichosonName = Me.shtYoteiNofushoShichoson.GetDBValue(pos)
             ' The Kbn flags come only from the cells' write-only state set in SetDataToSheet, so
             ' changing how that state is set changes what is saved.
@@ -245,7 +245,7 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
             Else
                 row.NofuShichosonNameKbn = True
             End If
-            pos = New Position(((r) + 1) * 2, 2)
+            pos = New Position((r + 1) * 2, 2)
             row.NNofuShikuchosonCode = Me.shtYoteiNofushoShichoson.GetDBValue(pos)
             If Not Me.shtYoteiNofushoShichoson.Controller.IsCellWriteOnly(pos) Then
                 row.NofuShikuchosonCodeKbn = False
@@ -253,75 +253,75 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
                 row.NofuShikuchosonCodeKbn = True
             End If
             'Ｅ列
-            row.NofuKozaNumber = Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 3).Text
+            row.NofuKozaNumber = Me.shtYoteiNofushoShichoson((r + 1) * 2, 3).Text
             'Ｆ列
-            row.NofuKanyusya = Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 4).Text
+            row.NofuKanyusya = Me.shtYoteiNofushoShichoson((r + 1) * 2, 4).Text
             'Ｇ列
-            row.NofuShoriJiko = Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 5).Text
+            row.NofuShoriJiko = Me.shtYoteiNofushoShichoson((r + 1) * 2, 5).Text
             'Ｈ列
-            pos = New Position(((r) + 1) * 2, 6)
+            pos = New Position((r + 1) * 2, 6)
             If Not Me.shtYoteiNofushoShichoson.Controller.IsCellWriteOnly(pos) Then
                 row.NofuKanriNumberKbn = False
             Else
                 row.NofuKanriNumberKbn = True
                 ' NofuKanriNumber is overwritten only when the cell is write-only. Otherwise the
                 ' cell holds HojinNumber from the load, and the stored value is left as it was.
-                row.NofuKanriNumber = NullReplace.NStr(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 6).Value)
+                row.NofuKanriNumber = NullReplace.NStr(Me.shtYoteiNofushoShichoson((r + 1) * 2, 6).Value)
             End If
 
             'Ｉ列
-            pos = New Position(((r) + 1) * 2, 7)
+            pos = New Position((r + 1) * 2, 7)
             ' NofuHojinzei is written back only while the cell is write-only, and a DBNull cell
             ' sets the field to null. Row 8 follows the same rule for NofuKintowari.
             If Not Me.shtYoteiNofushoShichoson.Controller.IsCellWriteOnly(pos) Then
                 row.NofuHojinzeiKbn = False
             Else
                 row.NofuHojinzeiKbn = True
-                If IsDBNull(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 7).Value) Then
+                If IsDBNull(Me.shtYoteiNofushoShichoson((r + 1) * 2, 7).Value) Then
                     row.SetNofuHojinzeiNull()
                 Else
-                    row.NofuHojinzei = CType(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 7).Value, Decimal)
+                    row.NofuHojinzei = CType(Me.shtYoteiNofushoShichoson((r + 1) * 2, 7).Value, Decimal)
                 End If
             End If
             'Ｊ列
-            pos = New Position(((r) + 1) * 2, 8)
+            pos = New Position((r + 1) * 2, 8)
             If Not Me.shtYoteiNofushoShichoson.Controller.IsCellWriteOnly(pos) Then
                 row.NofuKintowariKbn = False
             Else
                 row.NofuKintowariKbn = True
-                If IsDBNull(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 8).Value) Then
+                If IsDBNull(Me.shtYoteiNofushoShichoson((r + 1) * 2, 8).Value) Then
                     row.SetNofuKintowariNull()
                 Else
-                    row.NofuKintowari = CType(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 8).Value, Decimal)
+                    row.NofuKintowari = CType(Me.shtYoteiNofushoShichoson((r + 1) * 2, 8).Value, Decimal)
                 End If
             End If
             'Ｋ列
-            If IsDBNull(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 9).Value) Then
+            If IsDBNull(Me.shtYoteiNofushoShichoson((r + 1) * 2, 9).Value) Then
                 row.SetNofuChienkinNull()
             Else
-                row.NofuChienkin = CType(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 9).Value, Decimal)
+                row.NofuChienkin = CType(Me.shtYoteiNofushoShichoson((r + 1) * 2, 9).Value, Decimal)
             End If
 
             'Ｌ列
-            If IsDBNull(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 10).Value) Then
+            If IsDBNull(Me.shtYoteiNofushoShichoson((r + 1) * 2, 10).Value) Then
                 row.SetNofuKingakuNull()
             Else
-                row.NofuKingaku = CType(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 10).Value, Decimal)
+                row.NofuKingaku = CType(Me.shtYoteiNofushoShichoson((r + 1) * 2, 10).Value, Decimal)
             End If
             'Ｍ列
-            If IsDBNull(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 11).Value) Then
+            If IsDBNull(Me.shtYoteiNofushoShichoson((r + 1) * 2, 11).Value) Then
                 row.SetNofuTotalNull()
             Else
-                row.NofuTotal = CType(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 11).Value, Decimal)
+                row.NofuTotal = CType(Me.shtYoteiNofushoShichoson((r + 1) * 2, 11).Value, Decimal)
             End If
             'Ｎ列
-            row.NofuBankName = Me.shtYoteiNofushoShichoson(((r) + 1) * 2 + 1, 12).Text
+            row.NofuBankName = Me.shtYoteiNofushoShichoson((r + 1) * 2 + 1, 12).Text
             'Ｏ列
-            row.NofuShitenName = Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 13).Text
+            row.NofuShitenName = Me.shtYoteiNofushoShichoson((r + 1) * 2, 13).Text
             'Ｐ列
-            row.NofuTorimatomeZipCode = Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 14).Text
+            row.NofuTorimatomeZipCode = Me.shtYoteiNofushoShichoson((r + 1) * 2, 14).Text
             'Ｑ列
-            row.NofuTorimatome = strNoCrLfEdit(Me.shtYoteiNofushoShichoson(((r) + 1) * 2, 15).Text)
+            row.NofuTorimatome = strNoCrLfEdit(Me.shtYoteiNofushoShichoson((r + 1) * 2, 15).Text)
 
         Next
 
