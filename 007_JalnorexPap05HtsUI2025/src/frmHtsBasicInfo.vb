@@ -98,21 +98,21 @@ Partial Public Class frmHtsBasicInfo
 
             ' Copy makes a separate table, so later edits to the live data do not reach the
             ' snapshot used for change detection at close.
-            Dim cnvBasicInfo As DataTable = DirectCast(Me.HtsBasicInfoData.HtsBasicInfoData.M_HtsBasicInfo, DataTable).Copy()
+            Dim cnvBasicInfo As DataTable = Me.HtsBasicInfoData.HtsBasicInfoData.M_HtsBasicInfo.Copy()
             ' The name is set so the snapshot can be found through HtsBase_DataSet.Tables, which
             ' the close-time checks rely on.
             cnvBasicInfo.TableName = "M_HtsBasicInfo"
 
-            Dim cnvCmmKomonsakiInfo As DataTable = DirectCast(Me.HtsBasicInfoData.CmmKomonsakiInfo.M_CmmKomonsakiInfo, DataTable).Copy()
+            Dim cnvCmmKomonsakiInfo As DataTable = Me.HtsBasicInfoData.CmmKomonsakiInfo.M_CmmKomonsakiInfo.Copy()
             cnvCmmKomonsakiInfo.TableName = "M_CmmKomonsakiInfo"
 
-            Dim cnvHtsBeppyoAutoTenki As DataTable = DirectCast(Me.HtsBasicInfoData.HtsBeppyoAutoTenkiData.M_HtsBeppyoAutoTenki, DataTable).Copy()
+            Dim cnvHtsBeppyoAutoTenki As DataTable = Me.HtsBasicInfoData.HtsBeppyoAutoTenkiData.M_HtsBeppyoAutoTenki.Copy()
             cnvHtsBeppyoAutoTenki.TableName = "M_HtsBeppyoAutoTenki"
 
-            Dim cnvHtsBeppyoRelation As DataTable = DirectCast(Me.HtsBasicInfoData.HtsBeppyoRelationData.M_HtsBeppyoRelation, DataTable).Copy()
+            Dim cnvHtsBeppyoRelation As DataTable = Me.HtsBasicInfoData.HtsBeppyoRelationData.M_HtsBeppyoRelation.Copy()
             cnvHtsBeppyoRelation.TableName = "M_HtsBeppyoRelation"
 
-            Dim cnvHtsB010Common As DataTable = DirectCast(Me.HtsBasicInfoData.HtsB010CommonData.M_HtsB010Common, DataTable).Copy()
+            Dim cnvHtsB010Common As DataTable = Me.HtsBasicInfoData.HtsB010CommonData.M_HtsB010Common.Copy()
             cnvHtsB010Common.TableName = "M_HtsB010Common"
 
             Me.HtsBase_DataSet.Merge(cnvBasicInfo)
@@ -283,19 +283,19 @@ Partial Public Class frmHtsBasicInfo
         ' Returns at the first table that differs; the snapshot must contain every table named
         ' below.
         Dim table As DataTable
-        table = DirectCast(HtsBasicInfoData.HtsBasicInfoData.M_HtsBasicInfo, DataTable)
+        table = HtsBasicInfoData.HtsBasicInfoData.M_HtsBasicInfo
         If CheckUpdateNonEdit(table, Me.HtsBase_DataSet.Tables("M_HtsBasicInfo")) = True Then Return True
 
-        table = DirectCast(HtsBasicInfoData.CmmKomonsakiInfo.M_CmmKomonsakiInfo, DataTable)
+        table = HtsBasicInfoData.CmmKomonsakiInfo.M_CmmKomonsakiInfo
         If CheckUpdateNonEdit(table, Me.HtsBase_DataSet.Tables("M_CmmKomonsakiInfo")) = True Then Return True
 
-        table = DirectCast(HtsBasicInfoData.HtsBeppyoAutoTenkiData.M_HtsBeppyoAutoTenki, DataTable)
+        table = HtsBasicInfoData.HtsBeppyoAutoTenkiData.M_HtsBeppyoAutoTenki
         If CheckUpdateNonEdit(table, Me.HtsBase_DataSet.Tables("M_HtsBeppyoAutoTenki")) = True Then Return True
 
-        table = DirectCast(HtsBasicInfoData.HtsBeppyoRelationData.M_HtsBeppyoRelation, DataTable)
+        table = HtsBasicInfoData.HtsBeppyoRelationData.M_HtsBeppyoRelation
         If CheckUpdateNonEdit(table, Me.HtsBase_DataSet.Tables("M_HtsBeppyoRelation")) = True Then Return True
 
-        table = DirectCast(HtsBasicInfoData.HtsB010CommonData.M_HtsB010Common, DataTable)
+        table = HtsBasicInfoData.HtsB010CommonData.M_HtsB010Common
         If CheckUpdateNonEdit(table, Me.HtsBase_DataSet.Tables("M_HtsB010Common")) = True Then Return True
 
 

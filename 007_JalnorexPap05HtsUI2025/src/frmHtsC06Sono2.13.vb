@@ -250,7 +250,7 @@ Partial Public Class frmHtsC06Sono2
         filter.Append("'")
         filter.Append(cboToDoFuKen.Text)
         filter.Append("'")
-        selectedTodofukenData = CType(ShinkokushoInputData.HtsC06Sono2Data.M_HtsC06Sono2, DataTable).Select(filter.ToString)
+        selectedTodofukenData = ShinkokushoInputData.HtsC06Sono2Data.M_HtsC06Sono2.Select(filter.ToString)
         If 0 < selectedTodofukenData.Length Then
             filter.Remove(0, filter.Length)
             filter.Append("TodofukenCode = ")
@@ -260,7 +260,7 @@ Partial Public Class frmHtsC06Sono2
             filter.Append(" AND ShikuchosonName = ")
             ' An empty ShikuchosonName selects the prefecture-level entity, not a municipality.
             filter.Append("''")
-            selectedDssELtaxChihoKokyoData = CType(ShinkokushoInputData.DssELtaxChihoKokyoData.M_DssELtaxChihoKokyo, DataTable).Select(filter.ToString)
+            selectedDssELtaxChihoKokyoData = ShinkokushoInputData.DssELtaxChihoKokyoData.M_DssELtaxChihoKokyo.Select(filter.ToString)
             If 0 < selectedDssELtaxChihoKokyoData.Length Then
                 filter.Remove(0, filter.Length)
                 filter.Append("ChihoKokyoCode = ")
@@ -268,7 +268,7 @@ Partial Public Class frmHtsC06Sono2
                 filter.Append(selectedDssELtaxChihoKokyoData(0)("ChihoKokyoCode"))
                 filter.Append("'")
                 filter.Append(" AND ZeimokuKbn = '" & ZeimokuKbn & "'") '2022 税目区分追加に伴う改修
-                selectedDssELtaxZeimuJimushoData = CType(ShinkokushoInputData.DssELtaxZeimuJimushoData.M_DssELtaxZeimuJimusho, DataTable).Select(filter.ToString, "ZeimuJimushoCode ASC")
+                selectedDssELtaxZeimuJimushoData = ShinkokushoInputData.DssELtaxZeimuJimushoData.M_DssELtaxZeimuJimusho.Select(filter.ToString, "ZeimuJimushoCode ASC")
                 For i As Integer = 0 To selectedDssELtaxZeimuJimushoData.Length - 1
                     ' The table starts empty, so Rows(i) is the row just added and keeps the
                     ' ZeimuJimushoCode ascending order.

@@ -682,9 +682,9 @@ Partial Public Class frmHtsPreviewMenu
                 ' The table searched depends on JigyoYoshikiKbn: "0" uses M_HtsC06, anything else
                 ' uses M_HtsC06Sono2. This is the same split as btnHtsC06x06 above.
                 If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).JigyoYoshikiKbn.Equals("0") Then
-                    filteringRow1 = CType(ShinkokushoInputData.HtsC06Data.M_HtsC06, DataTable).Select(sakuseikbn1)
+                    filteringRow1 = ShinkokushoInputData.HtsC06Data.M_HtsC06.Select(sakuseikbn1)
                 Else
-                    filteringRow1 = CType(ShinkokushoInputData.HtsC06Sono2Data.M_HtsC06Sono2, DataTable).Select(sakuseikbn1)
+                    filteringRow1 = ShinkokushoInputData.HtsC06Sono2Data.M_HtsC06Sono2.Select(sakuseikbn1)
                 End If
 
                 ' At least one row with ChohyoSakuseiKbn = 1 is needed to enable btnHtsC06x14.

@@ -685,11 +685,11 @@ Public Class frmHtsShinkokushoYoteiOutput
 
         ' DataSet.Copy gives independent snapshots. These serve as the "before" side for
         ' CheckZeiritsuChange, so later calculation does not alter them.
-        m_BackupDataYoteiDofuken = CType(CType(iData.HtsYoteiDofukenData, DataSet).Copy(), Jalnorex.Pap05.Hts.Data2025.HtsYoteiDofukenData)
-        m_BackupDataYoteiDofukenSono2 = CType(CType(iData.HtsYoteiDofukenSono2Data, DataSet).Copy(), Jalnorex.Pap05.Hts.Data2025.HtsYoteiDofukenSono2Data)
-        m_BackupDataY06x04x03 = CType(CType(iData.HtsY06x04x03Data, DataSet).Copy(), Jalnorex.Pap05.Hts.Data2025.HtsY06x04x03Data)
-        m_BackupDataC20x03 = CType(CType(iData.HtsC20x03Data, DataSet).Copy(), Jalnorex.Pap05.Hts.Data2025.HtsC20x03Data)
-        m_BackupDataC20x03Meisai = CType(CType(iData.HtsC20x03MeisaiData, DataSet).Copy(), Jalnorex.Pap05.Hts.Data2025.HtsC20x03MeisaiData)
+        m_BackupDataYoteiDofuken = CType(iData.HtsYoteiDofukenData.Copy(), Jalnorex.Pap05.Hts.Data2025.HtsYoteiDofukenData)
+        m_BackupDataYoteiDofukenSono2 = CType(iData.HtsYoteiDofukenSono2Data.Copy(), Jalnorex.Pap05.Hts.Data2025.HtsYoteiDofukenSono2Data)
+        m_BackupDataY06x04x03 = CType(iData.HtsY06x04x03Data.Copy(), Jalnorex.Pap05.Hts.Data2025.HtsY06x04x03Data)
+        m_BackupDataC20x03 = CType(iData.HtsC20x03Data.Copy(), Jalnorex.Pap05.Hts.Data2025.HtsC20x03Data)
+        m_BackupDataC20x03Meisai = CType(iData.HtsC20x03MeisaiData.Copy(), Jalnorex.Pap05.Hts.Data2025.HtsC20x03MeisaiData)
         '全計算ロジックを呼ぶ
         Dim oLimitCheckLogicGW As New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsLimitCheckLogicGW
         ' Each calculation receives the previous step's output. The order must remain: fourth
@@ -721,7 +721,7 @@ Public Class frmHtsShinkokushoYoteiOutput
     Friend Sub BackupY06x04x03Data()
         ' Replaces the baseline for the fourth schedule three with a copy of the current
         ' resultData.
-        m_BackupDataY06x04x03 = CType(CType(resultData.HtsY06x04x03Data, DataSet).Copy(), Jalnorex.Pap05.Hts.Data2025.HtsY06x04x03Data)
+        m_BackupDataY06x04x03 = CType(resultData.HtsY06x04x03Data.Copy(), Jalnorex.Pap05.Hts.Data2025.HtsY06x04x03Data)
     End Sub
 
     '/// <summary>
@@ -730,7 +730,7 @@ Public Class frmHtsShinkokushoYoteiOutput
     '/// <remarks></remarks>
     Friend Sub BackupYoteiDofukenData()
         ' Replaces the sixth-form-three baseline with a copy of the current resultData.
-        m_BackupDataYoteiDofuken = CType(CType(resultData.HtsYoteiDofukenData, DataSet).Copy(), Jalnorex.Pap05.Hts.Data2025.HtsYoteiDofukenData)
+        m_BackupDataYoteiDofuken = CType(resultData.HtsYoteiDofukenData.Copy(), Jalnorex.Pap05.Hts.Data2025.HtsYoteiDofukenData)
     End Sub
 
     ''' <summary>
@@ -738,8 +738,8 @@ Public Class frmHtsShinkokushoYoteiOutput
     ''' table and detail table together.
     ''' </summary>
     Friend Sub BackupC20x03Data()
-        m_BackupDataC20x03 = CType(CType(resultData.HtsC20x03xData, DataSet).Copy(), Jalnorex.Pap05.Hts.Data2025.HtsC20x03Data)
-        m_BackupDataC20x03Meisai = CType(CType(resultData.HtsC20x03xMeisaiData, DataSet).Copy(), Jalnorex.Pap05.Hts.Data2025.HtsC20x03MeisaiData)
+        m_BackupDataC20x03 = CType(resultData.HtsC20x03xData.Copy(), Jalnorex.Pap05.Hts.Data2025.HtsC20x03Data)
+        m_BackupDataC20x03Meisai = CType(resultData.HtsC20x03xMeisaiData.Copy(), Jalnorex.Pap05.Hts.Data2025.HtsC20x03MeisaiData)
     End Sub
 
     ''' <summary>

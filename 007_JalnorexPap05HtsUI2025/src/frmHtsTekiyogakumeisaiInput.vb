@@ -1817,7 +1817,7 @@ Public Class frmHtsTekiyogakumeisaiInput
                 Dim upMeisai As HtsTekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisaiRow = Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(upIndex)
                 upMeisai.MeisaiID = upMeisai.MeisaiID + 1
             Next
-            CType(Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai, DataTable).Rows.InsertAt(newMeisai, newIndex)
+            Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai.Rows.InsertAt(newMeisai, newIndex)
         End If
 
         ' MaxMeisaiID grows by one on every call, whichever path was taken.
