@@ -1272,15 +1272,15 @@ Public Class frmHtsBasicInfoEntry
 
                         Case ShinkokuKbn.Kakuteisinkoku
                             If optShinkokuKbn1.Checked Then
-                                Dim ruleBrekcode As Integer
+                                Dim messageResult As Integer
 
                                 ' The result is tested against 11, 12, 13 and 0. A result of
                                 ' 12 falls through to the recalculation below. The other three
                                 ' leave the handler, and so does any value not listed.
-                                ruleBrekcode = CInt(UIUtil.ShowMessage2(UserContext, "Hts_Msg_KakuteiToShusei"))
+                                messageResult = CInt(UIUtil.ShowMessage2(UserContext, "Hts_Msg_KakuteiToShusei"))
 
 
-                                Select Case ruleBrekcode
+                                Select Case messageResult
 
                                     Case 11
                                         '修正申告
@@ -1429,7 +1429,7 @@ Public Class frmHtsBasicInfoEntry
     Private Function YearCheck() As Boolean
 
         Dim message As New MessageInfoData()
-        Dim FArmeWorkGw As New FwkMessageInfoLogicGW()
+        Dim messageInfoGw As New FwkMessageInfoLogicGW()
 
         ' When both interim dates are given but either month count is blank, the period
         ' produced no count. Reversed dates and a period over 12 months both clear the counts
@@ -1438,7 +1438,7 @@ Public Class frmHtsBasicInfoEntry
 
             If txtJigyoNendoTsukiRoundUp.Text = "" Or _
                txtJigyoNendoTsukiRoundDown.Text = "" Then
-                message = FArmeWorkGw.GetMessageInfo(UserContext, "Hts_Err_Date")
+                message = messageInfoGw.GetMessageInfo(UserContext, "Hts_Err_Date")
                 If UIUtil.ShowErrorMessage(message.MessageContents) = Windows.Forms.DialogResult.OK Then
                     Return False
                 End If

@@ -477,7 +477,7 @@ Public Class frmHtsShinkokushoChihoCx06Output
 
                 '入力した値を西暦値に変換します(日付チェックなし)
                 Dim DateUtil As New DateUtil
-                Dim themeDate As Date
+                Dim teishutsuDate As Date
 
                 Me.txtTeishutsuGengo.ClearError()
                 Me.txtTeishutsuYear.ClearError()
@@ -497,7 +497,7 @@ Public Class frmHtsShinkokushoChihoCx06Output
                         setNenndo = Me.txtTeishutsuYear.CalculateValue
                         setTsuki = Me.txtTeishutsuMonth.CalculateValue
                         setHi = Me.txtTeishutsuDay.CalculateValue
-                        themeDate = DateUtil.ToChristianEra(setGengo, setNenndo, setTsuki, setHi)
+                        teishutsuDate = DateUtil.ToChristianEra(setGengo, setNenndo, setTsuki, setHi)
                     Catch ex As InvalidCastException
                         Exit Try
                     Catch ex As FormatException
