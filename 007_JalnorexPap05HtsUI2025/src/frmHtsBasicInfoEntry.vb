@@ -364,7 +364,7 @@ Public Class frmHtsBasicInfoEntry
                     ' Pads the era year to three characters so the dates line up. For example,
                     ' year 5 becomes "  5" and year 18 becomes " 18". Month and day are not
                     ' padded.
-                    If (NianNUM) < 10 Then
+                    If NianNUM < 10 Then
                         NianStr = "  " + NianNUM.ToString()
                     Else
                         NianStr = " " + NianNUM.ToString()
@@ -381,7 +381,7 @@ Public Class frmHtsBasicInfoEntry
                     YueStr = numDiNian.Month.ToString
                     RiStr = numDiNian.Day.ToString()
 
-                    If (NianNUM) < 10 Then
+                    If NianNUM < 10 Then
                         NianStr = "  " + NianNUM.ToString()
                     Else
                         NianStr = " " + NianNUM.ToString()

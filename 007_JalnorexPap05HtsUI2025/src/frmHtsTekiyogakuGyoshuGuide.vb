@@ -361,7 +361,7 @@ Public Class frmHtsTekiyogakuGyoshuGuide
                         ' above in the same pair, not to the previous column.
                         Case MeisaiColumnIndex.GyoshuNumber1
                             '業種番号１→業種名１（サブセル方向）
-                            If (before.Row) <> 0 Then
+                            If before.Row <> 0 Then
                                 Me.shtTekiyogakuGyoshuGuide.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnIndex.GyoshuName1, before.Row - 1)
                             End If
                         Case MeisaiColumnIndex.GyoshuName1
@@ -369,7 +369,7 @@ Public Class frmHtsTekiyogakuGyoshuGuide
                             Me.shtTekiyogakuGyoshuGuide.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.Priv)
                         Case MeisaiColumnIndex.GyoshuNumber2
                             '業種番号２→業種名２（サブセル方向）
-                            If (before.Row) <> 0 Then
+                            If before.Row <> 0 Then
                                 Me.shtTekiyogakuGyoshuGuide.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnIndex.GyoshuName2, before.Row - 1)
                             End If
                         Case MeisaiColumnIndex.GyoshuName2
