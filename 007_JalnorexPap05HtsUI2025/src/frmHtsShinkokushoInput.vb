@@ -991,12 +991,7 @@ Public Class frmHtsShinkokushoInput
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function CheckDataSet(ByVal setData As HtsShinkokushoInputData) As HtsShinkokushoInputData
-        Dim resultData As HtsShinkokushoInputData = setData
-
-        resultData = CheckDataSetHtsBasicInfo(setData)
-
-
-        Return resultData
+        Return CheckDataSetHtsBasicInfo(setData)
     End Function
 
     Private Function CheckDataSetHtsBasicInfo(ByVal setData As HtsShinkokushoInputData) As HtsShinkokushoInputData

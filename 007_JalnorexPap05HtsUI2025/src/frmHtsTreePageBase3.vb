@@ -1511,9 +1511,7 @@ Public Class frmHtsTreePageBase3
     Friend Function PageClose() As Boolean
         ' Closing uses the same save and validation path as leaving the page. True means
         ' validation failed.
-        Dim result As Boolean = Me.PageBeforeSelect()
-
-        Return result
+        Return Me.PageBeforeSelect()
 
     End Function
 

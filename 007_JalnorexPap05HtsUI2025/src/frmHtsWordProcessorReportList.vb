@@ -570,9 +570,7 @@ Public Class frmHtsWordProcessorReportList
         ' If an exception is caught, the function falls through and returns False, the default
         ' Boolean. Per the contract above, False lets the page move on, and nothing is saved.
         Try
-            Dim pageSaveResult As Boolean = Me.PageSave()
-
-            Return pageSaveResult
+            Return Me.PageSave()
         Catch ex As Exception
             UIUtil.ShowErrorMessage(GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -173,9 +173,7 @@ Partial Public Class frmHtsYoteiNofushoShichosonInput
         Dim cr_lf As String = vbCrLf
 
         ' Only CRLF pairs are removed, so a lone CR or LF stays in the text.
-        Dim tmp_str As String = str.Replace(cr_lf, "")
-
-        Return tmp_str
+        Return str.Replace(cr_lf, "")
 
     End Function
 
