@@ -77,8 +77,8 @@ Partial Public Class frmHtsB06x04
       ' 7 and gets the shared era combo editor in its first column on the Nen, Tsuki and Hi
       ' rows. This assumes MaxColumns is a multiple of 8, otherwise idx1 + idx2 runs past the
       ' last column.
-      For idx1 = 0 To shtMeisai.MaxColumns - 1 Step 8
-        For idx2 = 0 To 8 - 1
+      For idx1 = 0 To shtMeisai.MaxColumns - 1 Step MeisaiColumnCount
+        For idx2 = 0 To MeisaiColumnCount - 1
           shtMeisai.Columns(idx1 + idx2).Width = shtMeisai.Columns(idx2).Width
         Next
         '年月日のコンボボックス設定
@@ -121,7 +121,7 @@ Partial Public Class frmHtsB06x04
 
       ' Starting at 1 with Step 8 targets the second column of every entry block. Only the six
       ' yen-converted amount rows switch state, and the other rows keep their state.
-      For i = 1 To shtMeisai.MaxColumns - 1 Step 8
+      For i = 1 To shtMeisai.MaxColumns - 1 Step MeisaiColumnCount
         For Each rowIndex As MeisaiSheetRow In {MeisaiSheetRow.KojoTaishoForeignNofuUp,
                                                 MeisaiSheetRow.KojoTaishoForeignMinashiUp,
                                                 MeisaiSheetRow.ForeignIdoNofuZogenKingakuCalc1Up,
@@ -151,7 +151,7 @@ Partial Public Class frmHtsB06x04
       ' Guide rows open a lookup guide only in the first column of an entry block (Column Mod 8
       ' = 0).
       If ((shtMeisai.ActivePosition.Row = MeisaiSheetRow.ShotokuShurui) OrElse (shtMeisai.ActivePosition.Row = MeisaiSheetRow.Zeishumoku) OrElse (shtMeisai.ActivePosition.Row = MeisaiSheetRow.TsukaTani)) _
-              AndAlso (shtMeisai.ActivePosition.Column Mod 8 = 0) Then
+              AndAlso (shtMeisai.ActivePosition.Column Mod MeisaiColumnCount = 0) Then
         SetFunctionButtonGuide(True)
         Select Case shtMeisai.ActivePosition.Row
           Case MeisaiSheetRow.ShotokuShurui
@@ -194,7 +194,7 @@ Partial Public Class frmHtsB06x04
     Try
 
       If ((shtMeisai.ActivePosition.Row = MeisaiSheetRow.ShotokuShurui) OrElse (shtMeisai.ActivePosition.Row = MeisaiSheetRow.Zeishumoku) OrElse (shtMeisai.ActivePosition.Row = MeisaiSheetRow.TsukaTani)) Then
-        If (shtMeisai.ActivePosition.Column Mod 8 = 0) Then
+        If (shtMeisai.ActivePosition.Column Mod MeisaiColumnCount = 0) Then
           SetFunctionButtonGuide(True)
           Select Case shtMeisai.ActivePosition.Row
             Case MeisaiSheetRow.ShotokuShurui
@@ -308,7 +308,7 @@ Partial Public Class frmHtsB06x04
       OldPos = shtMeisai.ActivePosition
 
       If ((shtMeisai.ActivePosition.Row = MeisaiSheetRow.ShotokuShurui) OrElse (shtMeisai.ActivePosition.Row = MeisaiSheetRow.Zeishumoku) OrElse (shtMeisai.ActivePosition.Row = MeisaiSheetRow.TsukaTani)) _
-              AndAlso (shtMeisai.ActivePosition.Column Mod 8 = 0) Then
+              AndAlso (shtMeisai.ActivePosition.Column Mod MeisaiColumnCount = 0) Then
         SetFunctionButtonGuide(False)
         Select Case shtMeisai.ActivePosition.Row
           Case MeisaiSheetRow.ShotokuShurui
@@ -420,7 +420,7 @@ Partial Public Class frmHtsB06x04
            e.Position.Row = MeisaiSheetRow.Hi Then
           '20150204 ADD END
 
-          Select Case e.Position.Column Mod 8
+          Select Case e.Position.Column Mod MeisaiColumnCount
             ' The date fields sit at fixed offsets inside a block: year at +2, month at +4 and
             ' day at +6, with the era at +0. For example, column 14 has Mod 8 = 6, so the day
             ' handler gets era 8, year 10 and month 12.

@@ -53,24 +53,24 @@ Partial Public Class frmHtsB06x04
                             shtMeisai.ActivePosition = New Position(objActivePos.Column, 2)
 
                         Case 2
-                            If objActivePos.Column Mod 8 = 0 Then
+                            If objActivePos.Column Mod MeisaiColumnCount = 0 Then
                                 ' A zero remainder returns before Handled is set, so the sheet
                                 ' moves on by its default Tab or Enter behaviour. Rows 3 and 9
                                 ' follow the same rule in both directions.
                                 Return
-                            ElseIf objActivePos.Column Mod 8 = 1 Then
+                            ElseIf objActivePos.Column Mod MeisaiColumnCount = 1 Then
                                 shtMeisai.ActivePosition = New Position(GetMeisaiStartIndex(objActivePos.Column), 3)
                             End If
 
                         Case 3
-                            If objActivePos.Column Mod 8 = 0 Then
+                            If objActivePos.Column Mod MeisaiColumnCount = 0 Then
                                 Return
-                            ElseIf objActivePos.Column Mod 8 = 1 Then
+                            ElseIf objActivePos.Column Mod MeisaiColumnCount = 1 Then
                                 shtMeisai.ActivePosition = New Position(GetMeisaiStartIndex(objActivePos.Column), 4)
                             End If
 
                         Case 4
-                            Select Case objActivePos.Column Mod 8
+                            Select Case objActivePos.Column Mod MeisaiColumnCount
                                 Case 0, 2, 4
                                     shtMeisai.KeyAction(CType(3, GrapeCity.Win.ElTabelle.KeyAction))
                                 Case 6
@@ -84,7 +84,7 @@ Partial Public Class frmHtsB06x04
                             shtMeisai.ActivePosition = New Position(objActivePos.Column, 6)
 
                         Case 6
-                            Select Case objActivePos.Column Mod 8
+                            Select Case objActivePos.Column Mod MeisaiColumnCount
                                 Case 0, 2, 4
                                     shtMeisai.KeyAction(CType(3, GrapeCity.Win.ElTabelle.KeyAction))
                                 Case 6
@@ -95,7 +95,7 @@ Partial Public Class frmHtsB06x04
                             End Select
 
                         Case 7
-                            Select Case objActivePos.Column Mod 8
+                            Select Case objActivePos.Column Mod MeisaiColumnCount
                                 Case 0, 2, 4
                                     shtMeisai.KeyAction(CType(3, GrapeCity.Win.ElTabelle.KeyAction))
                                 Case 6
@@ -107,9 +107,9 @@ Partial Public Class frmHtsB06x04
                             shtMeisai.ActivePosition = New Position(objActivePos.Column, 9)
 
                         Case 9
-                            If objActivePos.Column Mod 8 = 0 Then
+                            If objActivePos.Column Mod MeisaiColumnCount = 0 Then
                                 Return
-                            ElseIf objActivePos.Column Mod 8 = 1 Then
+                            ElseIf objActivePos.Column Mod MeisaiColumnCount = 1 Then
                                 shtMeisai.KeyAction(CType(7, GrapeCity.Win.ElTabelle.KeyAction))
                             End If
 
@@ -157,21 +157,21 @@ Partial Public Class frmHtsB06x04
                             End If
 
                         Case 2
-                            If objActivePos.Column Mod 8 = 0 Then
+                            If objActivePos.Column Mod MeisaiColumnCount = 0 Then
                                 Return
-                            ElseIf objActivePos.Column Mod 8 = 1 Then
+                            ElseIf objActivePos.Column Mod MeisaiColumnCount = 1 Then
                                 shtMeisai.KeyAction(CType(2, GrapeCity.Win.ElTabelle.KeyAction))
                             End If
 
                         Case 3
-                            If objActivePos.Column Mod 8 = 0 Then
+                            If objActivePos.Column Mod MeisaiColumnCount = 0 Then
                                 Return
-                            ElseIf objActivePos.Column Mod 8 = 1 Then
+                            ElseIf objActivePos.Column Mod MeisaiColumnCount = 1 Then
                                 shtMeisai.KeyAction(CType(2, GrapeCity.Win.ElTabelle.KeyAction))
                             End If
 
                         Case 4
-                            Select Case objActivePos.Column Mod 8
+                            Select Case objActivePos.Column Mod MeisaiColumnCount
                                 Case 0
                                     ' Going back from a zero remainder on row 4 moves one column
                                     ' right to row 3, for example from column 8 to column 9. Row
@@ -188,7 +188,7 @@ Partial Public Class frmHtsB06x04
                             shtMeisai.ActivePosition = New Position(objActivePos.Column + 6, 4)
 
                         Case 6
-                            Select Case objActivePos.Column Mod 8
+                            Select Case objActivePos.Column Mod MeisaiColumnCount
                                 Case 0
                                     shtMeisai.KeyAction(CType(6, GrapeCity.Win.ElTabelle.KeyAction))
                                 Case 2, 4, 6
@@ -197,7 +197,7 @@ Partial Public Class frmHtsB06x04
                             End Select
 
                         Case 7
-                            Select Case objActivePos.Column Mod 8
+                            Select Case objActivePos.Column Mod MeisaiColumnCount
                                 Case 0
                                     shtMeisai.ActivePosition = New Position(objActivePos.Column + 6, 6)
                                 Case 2, 4, 6
@@ -209,9 +209,9 @@ Partial Public Class frmHtsB06x04
                             shtMeisai.ActivePosition = New Position(objActivePos.Column + 6, 7)
 
                         Case 9
-                            If objActivePos.Column Mod 8 = 0 Then
+                            If objActivePos.Column Mod MeisaiColumnCount = 0 Then
                                 Return
-                            ElseIf objActivePos.Column Mod 8 = 1 Then
+                            ElseIf objActivePos.Column Mod MeisaiColumnCount = 1 Then
                                 shtMeisai.KeyAction(CType(2, GrapeCity.Win.ElTabelle.KeyAction))
                             End If
 
@@ -268,9 +268,9 @@ Partial Public Class frmHtsB06x04
 
                 Select Case objActivePos.Row
                     Case 3
-                        If objActivePos.Column Mod 8 = 0 Then
+                        If objActivePos.Column Mod MeisaiColumnCount = 0 Then
                             Return
-                        ElseIf objActivePos.Column Mod 8 = 1 Then
+                        ElseIf objActivePos.Column Mod MeisaiColumnCount = 1 Then
                             '前年・当年区分項目へ遷移
                             shtMeisai.ActivePosition = New Position(GetMeisaiStartIndex(objActivePos.Column), 4)
                         End If
@@ -301,7 +301,7 @@ Partial Public Class frmHtsB06x04
                     ' Delete, because Handled is not set for it.
                     Case 4, 6, 7
 
-                        Select Case objActivePos.Column Mod 8
+                        Select Case objActivePos.Column Mod MeisaiColumnCount
 
                             Case 0
                                 '消去
@@ -337,7 +337,7 @@ Partial Public Class frmHtsB06x04
 
                 ' Only the zero remainder of rows 4, 6 and 7 is checked.
                 ' HtsCommon.SheetEraKeyPress decides whether the character is dropped.
-                If shtMeisai.ActivePosition.Column Mod 8 = 0 Then
+                If shtMeisai.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                     e.Handled = HtsCommon.SheetEraKeyPress(shtMeisai, e)
                 End If
 

@@ -37,7 +37,7 @@ Partial Public Class frmHtsB06x04
             ' copies formats into the blocks at 48 and 56.
             shtMeisai.MaxColumns = (cnt + 1) * 8
             '1表から空列をコピー
-            For i As Integer = 48 To shtMeisai.MaxColumns - 1 Step 8
+            For i As Integer = 48 To shtMeisai.MaxColumns - 1 Step MeisaiColumnCount
                 ' Only formats are copied from the first entry block (columns 8-15), so the new
                 ' blocks start empty.
                 shtMeisai.Copy(New Range(8, 0, 15, shtMeisai.MaxRows - 1), New Position(i, 0), DataTransferMode.Formats)
@@ -56,7 +56,7 @@ Partial Public Class frmHtsB06x04
         shtMeisai.Controller.InitCell()
 
         '収入金額
-        For i = 0 To shtMeisai.MaxColumns - 1 Step 8
+        For i = 0 To shtMeisai.MaxColumns - 1 Step MeisaiColumnCount
             ' Rows 12, 18 and 23 are reset to normal text in every block, including block 0.
             UIUtil.SetResultTextStateEX(shtMeisai, New Position(i, 12), UIUtil.TextState.Normal)
             UIUtil.SetResultTextStateEX(shtMeisai, New Position(i, 18), UIUtil.TextState.Normal)
@@ -133,7 +133,7 @@ Partial Public Class frmHtsB06x04
 
             Dim i As Integer
             Dim j As Integer
-            For i = 8 To shtMeisai.MaxColumns - 1 Step 8
+            For i = 8 To shtMeisai.MaxColumns - 1 Step MeisaiColumnCount
                 ' An existing blank entry block is reused. Exit Try skips adding a column, and
                 ' Finally still clears the function-key flag.
                 If IsBlankMeisai(i) Then

@@ -15,7 +15,7 @@ Partial Public Class frmHtsB06x04
         ' Index into the saved detail rows, advanced only when a column takes a saved state or is
         ' the deleted one.
         Dim iMeisaiCount As Integer = 0
-        For idx As Integer = 8 To Me.shtMeisai.MaxColumns - 1 Step 8
+        For idx As Integer = 8 To Me.shtMeisai.MaxColumns - 1 Step MeisaiColumnCount
             ' On add, the new column gets linked marks and uses no saved detail, so later columns
             ' read the saved detail one place to the left. For example, adding at column 16 makes
             ' column 24 show saved detail 1.
@@ -136,7 +136,7 @@ Partial Public Class frmHtsB06x04
     Private Sub SetColumnNumber()
         Dim tKaishuKaisu As Integer = 1
 
-        For idx As Integer = 8 To Me.shtMeisai.MaxColumns - 1 Step 8
+        For idx As Integer = 8 To Me.shtMeisai.MaxColumns - 1 Step MeisaiColumnCount
             ' Row 0 of each block shows a 1-based number, so columns 8, 16 and 24 get "1", "2" and
             ' "3".
             Me.shtMeisai(idx, 0).Text = tKaishuKaisu.ToString
@@ -149,7 +149,7 @@ Partial Public Class frmHtsB06x04
     ''' </summary>
     Private Function GetMeisaiStartIndex(ByVal colIndex As Integer) As Integer
         ' Rounds down to the block start, so 21 gives 16 and any column below 8 gives 0.
-        Return colIndex - (colIndex Mod 8)
+        Return colIndex - (colIndex Mod MeisaiColumnCount)
     End Function
 
     ''' <summary>計算しますか？確認メッセージを表示するべきかを判定する追加仕様</summary>

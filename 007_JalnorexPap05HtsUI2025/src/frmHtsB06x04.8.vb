@@ -306,7 +306,7 @@ Partial Public Class frmHtsB06x04
             Dim intMeisaiId As Integer = 0
 
             ' １列目にセットする内容を調べる
-            For pos As Integer = 8 To .MaxColumns - 1 Step 8
+            For pos As Integer = 8 To .MaxColumns - 1 Step MeisaiColumnCount
 
                 ' 空白の列は読み飛ばす
                 If isPageSelect = True AndAlso IsBlankMeisai(pos) Then Continue For
