@@ -73,7 +73,7 @@ Partial Public Class frmHtsB16x04
     ''' </summary>
     Protected Overrides Function PageCheck() As Boolean
         Try
-            For i As Integer = 0 To Me.shtGenkaShokyaku.MaxColumns - 1 Step 5
+            For i As Integer = 0 To Me.shtGenkaShokyaku.MaxColumns - 1 Step MeisaiColumnCount
 
                 ' The two dates must be filled as a pair. An entry with neither date passes.
                 If Me.GetSheetDBValue(i, 16) Is DBNull.Value AndAlso _
@@ -315,7 +315,7 @@ Partial Public Class frmHtsB16x04
                 ' In rows 4 and 5, the first column of an entry (column Mod 5 = 0) keeps the
                 ' sheet's default key handling.
                 If shtSheet.ActivePosition.Row = 4 OrElse shtSheet.ActivePosition.Row = 5 Then
-                    If shtSheet.ActivePosition.Column Mod 5 = 0 Then
+                    If shtSheet.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                         Exit Sub
                     End If
                 End If
@@ -323,7 +323,7 @@ Partial Public Class frmHtsB16x04
                     ' Moving forward from the second column of rows 4 and 5 steps back one
                     ' column. For the Total input method it also skips five rows (row 4 to 9),
                     ' otherwise one row (row 4 to 5).
-                    If shtSheet.ActivePosition.Column Mod 5 = 1 AndAlso Not e.Shift Then
+                    If shtSheet.ActivePosition.Column Mod MeisaiColumnCount = 1 AndAlso Not e.Shift Then
                         If Me.GetInputMethodKbn(shtSheet.ActivePosition.Column) = frmHtsB16x04.InputMethodKbn.Total Then
                             shtSheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(shtSheet.ActivePosition.Column - 1, shtSheet.ActivePosition.Row + 5)
                             GoTo lblholdEnd
@@ -334,7 +334,7 @@ Partial Public Class frmHtsB16x04
 
                 End If
                 If shtSheet.ActivePosition.Row = 4 OrElse shtSheet.ActivePosition.Row = 5 Then
-                    If shtSheet.ActivePosition.Column Mod 5 = 1 AndAlso e.Shift Then
+                    If shtSheet.ActivePosition.Column Mod MeisaiColumnCount = 1 AndAlso e.Shift Then
                         shtSheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(shtSheet.ActivePosition.Column - 1, shtSheet.ActivePosition.Row)
                         GoTo lblholdEnd
                     End If

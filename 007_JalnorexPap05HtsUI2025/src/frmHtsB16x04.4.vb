@@ -57,16 +57,16 @@ Partial Public Class frmHtsB16x04
                 ' fixed, every block after the insert point shifts right by one, and the state of
                 ' the last block is dropped.
                 If maxColumnCount < shtGenkaShokyaku.MaxColumns Then
-                    Me.sheetMeisaiStateList.Insert(insertColumnNum \ 5, MeisaiState.Add)
+                    Me.sheetMeisaiStateList.Insert(insertColumnNum \ MeisaiColumnCount, MeisaiState.Add)
                 Else
                     ' Walks from the end downward so each entry is copied one slot right before it
                     ' is overwritten. With 4 entries and an insert at block 1, entry 3 takes entry
                     ' 2, entry 2 takes entry 1, then entry 1 becomes Add.
-                    For i As Integer = Me.sheetMeisaiStateList.Count - 1 To (insertColumnNum \ 5) + 1 Step -1
+                    For i As Integer = Me.sheetMeisaiStateList.Count - 1 To (insertColumnNum \ MeisaiColumnCount) + 1 Step -1
                         Me.sheetMeisaiStateList(i) = Me.sheetMeisaiStateList(i - 1)
                     Next i
 
-                    Me.sheetMeisaiStateList(insertColumnNum \ 5) = MeisaiState.Add
+                    Me.sheetMeisaiStateList(insertColumnNum \ MeisaiColumnCount) = MeisaiState.Add
                 End If
                 shtGenkaShokyaku.Redraw = True
             End If
@@ -114,7 +114,7 @@ Partial Public Class frmHtsB16x04
 
                 ' The entry is overwritten rather than removed, so the list length does not shrink
                 ' on delete.
-                Me.sheetMeisaiStateList(oldActiveColumn \ 5) = MeisaiState.Delete
+                Me.sheetMeisaiStateList(oldActiveColumn \ MeisaiColumnCount) = MeisaiState.Delete
             End If
             ' Recalculates even when DeleteColumn returned -1 and nothing was removed.
             CalcBeppyoHtsB16x04()
@@ -237,7 +237,7 @@ Partial Public Class frmHtsB16x04
             EnabledFunction()
 
             '区分ガイドを表示する処理
-            If shtGenkaShokyaku.ActivePosition.Column Mod 5 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
                 '-----------------------------------------------------------------------
                 ' ガイドをアクティブにする
                 '-----------------------------------------------------------------------
@@ -259,7 +259,7 @@ Partial Public Class frmHtsB16x04
                 Me.guiShuruiObserver.ShowGuide(guideResultData)
 
             '区分ガイドを表示する処理
-            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod 5 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 5 Then
+            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 5 Then
                 '-----------------------------------------------------------------------
                 ' ガイドをアクティブにする
                 '-----------------------------------------------------------------------
@@ -308,14 +308,14 @@ Partial Public Class frmHtsB16x04
             DisabledFunction()
             ' Leaving from row 4 or 5 of a block's first column returns early, so the row 35
             ' result check below is not reached.
-            If shtGenkaShokyaku.ActivePosition.Column Mod 5 = 0 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                 If shtGenkaShokyaku.ActivePosition.Row = 4 Then
 
                     Me.DisabledFunctionGuide()
                     Exit Sub
                 End If
             End If
-            If shtGenkaShokyaku.ActivePosition.Column Mod 5 = 0 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
 
                 If shtGenkaShokyaku.ActivePosition.Row = 5 Then
 
@@ -351,7 +351,7 @@ Partial Public Class frmHtsB16x04
 
 
             '区分ガイドを表示する処理
-            If shtGenkaShokyaku.ActivePosition.Column Mod 5 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
 
                 '-----------------------------------------------------------------------
                 ' ガイドをアクティブにする
@@ -374,7 +374,7 @@ Partial Public Class frmHtsB16x04
                 Me.guiShuruiObserver.ShowGuide(guideResultData)
 
             '区分ガイドを表示する処理
-            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod 5 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 5 Then
+            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 5 Then
 
                 '-----------------------------------------------------------------------
                 ' ガイドをアクティブにする
@@ -434,7 +434,7 @@ Partial Public Class frmHtsB16x04
             ' 行1() 行5項目予備があるのでかつ設定している場合、
             ' ガイドを表示するためのイベント通知を行う
             '---------------------------------------------------------------------------
-            If shtGenkaShokyaku.ActivePosition.Column Mod 5 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
 
                 Me.DisabledFunctionGuide()
 
@@ -457,7 +457,7 @@ Partial Public Class frmHtsB16x04
             ' 行2() 行5項目予備があるのでかつ設定している場合、
             ' ガイドを表示するためのイベント通知を行う
             '---------------------------------------------------------------------------
-            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod 5 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 5 Then
+            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 5 Then
 
                 Me.DisabledFunctionGuide()
 

@@ -240,7 +240,7 @@ Partial Public Class frmHtsB16x04
                 ' Each detail record takes a band of five sheet units starting at i * 5. For
                 ' example, the third record (i = 2) starts at 10. Asset type and structure go one
                 ' past the band start.
-                rowIdx = i * 5
+                rowIdx = i * MeisaiColumnCount
 
                 'シート初期不動変動計算の設定
                 SetKingakuFormat(Me.shtGenkaShokyaku, New Position(rowIdx, 31), Not b16x04meisai.InputMethodKbn)

@@ -48,7 +48,7 @@ Partial Public Class frmHtsB16x04
 
         ' Each asset occupies a block of 5 grid columns and the grid rows hold its fields, so
         ' block n starts at column n * 5. For example, column 10 is the third asset.
-        For iCol As Integer = 0 To shtGenkaShokyaku.MaxColumns - 1 Step 5
+        For iCol As Integer = 0 To shtGenkaShokyaku.MaxColumns - 1 Step MeisaiColumnCount
 
             rowIns = ShinkokushoInputData.HtsB16x04MeisaiData.M_HtsB16x04Meisai.NewM_HtsB16x04MeisaiRow()
 
@@ -403,7 +403,7 @@ Partial Public Class frmHtsB16x04
     Private Function GetInputMethodKbn(col As Integer) As InputMethodKbn
         ' Any column inside a block is mapped to the block's first column, where row 1 holds the
         ' input method. For example, column 7 becomes 5.
-        col -= col Mod 5
+        col -= col Mod MeisaiColumnCount
 
         ' An empty cell counts the same as 0 (detail input). This matches ChangeMeisaiSetting,
         ' which treats DBNull and 0 alike.
@@ -421,7 +421,7 @@ Partial Public Class frmHtsB16x04
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function GetLeaseKbn(col As Integer) As LeaseKbn
-        col -= col Mod 5
+        col -= col Mod MeisaiColumnCount
 
         ' An empty lease cell is handled like value 2. Values 0 and 1 select the two older lease
         ' kinds.
@@ -445,15 +445,15 @@ Partial Public Class frmHtsB16x04
     Private Sub ReWriteColNumber(ByVal col As Integer)
         'シート再描画停止中なら再描画OFF
         Dim redrow As Boolean = shtGenkaShokyaku.Redraw
-        col -= col Mod 5
+        col -= col Mod MeisaiColumnCount
         If (redrow) Then
             shtGenkaShokyaku.Redraw = False
         End If
         '列番号「'1」「'2」のセット
-        For iCol As Integer = col To shtGenkaShokyaku.MaxColumns - 1 Step 5
+        For iCol As Integer = col To shtGenkaShokyaku.MaxColumns - 1 Step MeisaiColumnCount
 
             ' The label is the 1-based block number. For example, column 10 shows 3.
-            shtGenkaShokyaku(iCol, 0).Value = iCol \ 5 + 1
+            shtGenkaShokyaku(iCol, 0).Value = iCol \ MeisaiColumnCount + 1
         Next
         '再描画OFF後であれば再描画ON
         If redrow <> shtGenkaShokyaku.Redraw Then
@@ -515,9 +515,9 @@ Partial Public Class frmHtsB16x04
 
         ' Visits every block start up to MaxColumns - 5. insertcol must itself be a block start,
         ' or no block matches the equality branch.
-        For col As Integer = 0 To shtGenkaShokyaku.MaxColumns - 5 Step 5
+        For col As Integer = 0 To shtGenkaShokyaku.MaxColumns - MeisaiColumnCount Step MeisaiColumnCount
             '列に紐付くmeisaiid
-            meisaiid = col \ 5
+            meisaiid = col \ MeisaiColumnCount
 
             ' The table is still in pre-insert order here. With insertcol 5, block 0 reads row 0,
             ' block 5 reads nothing, and block 10 reads row 1.
@@ -543,9 +543,9 @@ Partial Public Class frmHtsB16x04
 
         Dim meisaiid As Integer
 
-        For col As Integer = 0 To shtGenkaShokyaku.MaxColumns - 5 Step 5
+        For col As Integer = 0 To shtGenkaShokyaku.MaxColumns - MeisaiColumnCount Step MeisaiColumnCount
             '列に紐付くmeisaiid
-            meisaiid = col \ 5
+            meisaiid = col \ MeisaiColumnCount
 
             ' The deleted block and every later one read the next row, because the table still
             ' holds the deleted entry. With 3 rows and deletecol 5, block 5 reads row 2, and block
@@ -573,7 +573,7 @@ Partial Public Class frmHtsB16x04
 
     Private Sub InitResultCell()
         ' Every block's row 35 is reset, one call per 5-column block.
-        For i As Integer = 0 To shtGenkaShokyaku.MaxColumns - 1 Step 5
+        For i As Integer = 0 To shtGenkaShokyaku.MaxColumns - 1 Step MeisaiColumnCount
             SetResultCell(i, 35)
 
         Next

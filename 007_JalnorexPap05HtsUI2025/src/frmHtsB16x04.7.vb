@@ -22,16 +22,16 @@ Partial Public Class frmHtsB16x04
         ' Each lease item takes a block of 5 columns. The base 15 columns hold 3 items, and the
         ' sheet only grows, never shrinks. For example, 4 items need 20 columns, so the loop below
         ' formats columns 15 to 19.
-        If Me.shtGenkaShokyaku.MaxColumns < ShinkokushoInputData.HtsB16x04MeisaiData.M_HtsB16x04Meisai.Count * 5 Then
+        If Me.shtGenkaShokyaku.MaxColumns < ShinkokushoInputData.HtsB16x04MeisaiData.M_HtsB16x04Meisai.Count * MeisaiColumnCount Then
 
             'シートの列数を現在のデータの行数分に設定
-            Me.shtGenkaShokyaku.MaxColumns = ShinkokushoInputData.HtsB16x04MeisaiData.M_HtsB16x04Meisai.Count * 5
+            Me.shtGenkaShokyaku.MaxColumns = ShinkokushoInputData.HtsB16x04MeisaiData.M_HtsB16x04Meisai.Count * MeisaiColumnCount
 
             'セルの再表示がうまくいかないので強制的に更新
             AffermButton.Focus()
 
             '列の幅をコピーする
-            For i As Integer = 15 To Me.shtGenkaShokyaku.MaxColumns - 1 Step 5
+            For i As Integer = 15 To Me.shtGenkaShokyaku.MaxColumns - 1 Step MeisaiColumnCount
                 ' Only the formats of the first block (columns 0 to 4, all rows) are copied, not
                 ' values. Widths are then set column by column to match that block.
                 Me.shtGenkaShokyaku.Copy(New GrapeCity.Win.ElTabelle.Range(0, 0, 4, Me.shtGenkaShokyaku.MaxRows - 1), New GrapeCity.Win.ElTabelle.Position(i, 0), GrapeCity.Win.ElTabelle.DataTransferMode.Format)
@@ -62,7 +62,7 @@ Partial Public Class frmHtsB16x04
         sheetMeisaiStateList = New ArrayList
         ' There is one state entry per 5-column block, using integer division. For example, 20
         ' columns give entries 0 to 3, and every entry starts as Exist.
-        For i As Integer = 0 To Me.shtGenkaShokyaku.MaxColumns \ 5 - 1
+        For i As Integer = 0 To Me.shtGenkaShokyaku.MaxColumns \ MeisaiColumnCount - 1
             sheetMeisaiStateList.Add(MeisaiState.Exist)
         Next
 
