@@ -75,7 +75,7 @@ Partial Public Class frmHtsB16x01
         Get
             ' Row index is dataIndex plus ActivePosition.Column \ 7 (seven columns per block)
             ' using integer division. A sum outside the table makes the typed table indexer throw.
-            Return ShinkokushoInputData.HtsB16x01MeisaiData.M_HtsB16x01Meisai(dataIndex + (shtGenkaShokyaku.ActivePosition.Column \ 7))
+            Return ShinkokushoInputData.HtsB16x01MeisaiData.M_HtsB16x01Meisai(dataIndex + (shtGenkaShokyaku.ActivePosition.Column \ MeisaiColumnCount))
         End Get
     End Property
 
@@ -443,7 +443,7 @@ Partial Public Class frmHtsB16x01
             shtGenkaShokyaku.TopLeft = New Position(shtGenkaShokyaku.TopLeft.Column, 0)
 
             '処理後のアクティブセルの位置を指定
-            shtGenkaShokyaku.ActivePosition = New Position((insertRowIndex - dataIndex) * 7, 1)
+            shtGenkaShokyaku.ActivePosition = New Position((insertRowIndex - dataIndex) * MeisaiColumnCount, 1)
 
             SheetRedrawChange(True)
 
@@ -501,7 +501,7 @@ Partial Public Class frmHtsB16x01
             Me.isFunctionShoriKbn = True
 
             '挿入行数を求める
-            insertRowCount = dataIndex + (orgPos.Column \ 7)
+            insertRowCount = dataIndex + (orgPos.Column \ MeisaiColumnCount)
 
             '最後のデータ行が空欄の場合、その行を削除する
             If insertRowCount <> lastDataRowIndex AndAlso _
@@ -585,7 +585,7 @@ Partial Public Class frmHtsB16x01
 
 
             '削除行を求める
-            deleteRowIndex = dataIndex + (orgPos.Column \ 7)
+            deleteRowIndex = dataIndex + (orgPos.Column \ MeisaiColumnCount)
 
             '行を削除する
             DeleteHtsB16x01MeisaiRow(deleteRowIndex)

@@ -38,7 +38,7 @@ Partial Public Class frmHtsB16x01
             Call Me.EnabledFunction()
 
             '「種類」の場合
-            If shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                 If shtGenkaShokyaku.ActivePosition.Row = 4 Then
                     '計算書ボタンは活性化する
                     Call Me.EnabledFunctionGuide()
@@ -62,7 +62,7 @@ Partial Public Class frmHtsB16x01
             End If
 
             '「構造」の場合
-            If shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                 ' The structure pick-list uses the same column rule on row 5.
                 If shtGenkaShokyaku.ActivePosition.Row = 5 Then
                     '計算書ボタンは活性化する
@@ -146,7 +146,7 @@ EnabledEnd:
             Call Me.DisabledFunction()
 
             '「種類」の場合
-            If shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                 If shtGenkaShokyaku.ActivePosition.Row = 4 Then
                     '計算書ボタンは非活性化する
                     Call Me.DisabledFunctionGuide()
@@ -157,7 +157,7 @@ EnabledEnd:
             End If
 
             '「住宅の構造」の場合
-            If shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                 If shtGenkaShokyaku.ActivePosition.Row = 5 Then
                     '計算書ボタンは非活性化する
                     Call Me.DisabledFunctionGuide()
@@ -207,7 +207,7 @@ EnabledEnd:
         ' that case.
         Try
             '「種類」の場合
-            If shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                 If shtGenkaShokyaku.ActivePosition.Row = 4 Then
                     '計算書ボタンは活性化する
                     Call Me.EnabledFunctionGuide()
@@ -226,7 +226,7 @@ EnabledEnd:
             End If
 
             '「構造」の場合
-            If shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                 If shtGenkaShokyaku.ActivePosition.Row = 5 Then
                     '計算書ボタンは活性化する
                     Call Me.EnabledFunctionGuide()
@@ -302,7 +302,7 @@ EnabledEnd:
             Dim toshiTekiyo As Object
 
             '「種類」の場合
-            If activePos.Column Mod 7 = 0 AndAlso activePos.Row = 4 Then
+            If activePos.Column Mod MeisaiColumnCount = 0 AndAlso activePos.Row = 4 Then
                 '計算書ボタンは非活性化する
                 Call Me.DisabledFunctionGuide()
 
@@ -316,7 +316,7 @@ EnabledEnd:
                 End If
 
                 '「住宅の構造」の場合
-            ElseIf activePos.Column Mod 7 = 0 AndAlso activePos.Row = 5 Then
+            ElseIf activePos.Column Mod MeisaiColumnCount = 0 AndAlso activePos.Row = 5 Then
                 '計算書ボタンは非活性化する
                 Call Me.DisabledFunctionGuide()
 
@@ -427,7 +427,7 @@ EnabledEnd:
         Dim hasTekiyo As Boolean
         Dim tekiyoRow As Integer
         Try
-            If shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                 If shtGenkaShokyaku.ActivePosition.Row = 42 Then
                     'セルの上にマウスカーソルを移動させた後、クリックして下さい。適用例の入力支援が表示されます。
                     hasTekiyo = CallTekiyogakuJokoGuide()

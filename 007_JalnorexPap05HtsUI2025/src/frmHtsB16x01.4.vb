@@ -56,7 +56,7 @@ Partial Public Class frmHtsB16x01
                     ' the year, 3 the month and 5 the day. Each handler gets the block's first
                     ' column plus the part columns before it. For example, day column 12
                     ' passes 7, 8 (year) and 10 (month).
-                    Select Case e.Position.Column Mod 7
+                    Select Case e.Position.Column Mod MeisaiColumnCount
                         Case 1
                             ' 年月日の年のセル
                             SheetYearTextChanged(shtGenkaShokyaku, e.Position.Column - 1)

@@ -45,7 +45,7 @@ Partial Public Class frmHtsB16x01
 
                         Case 4
                             '入力種類区分、前月残、当月発生、累計、当期末残
-                            Select Case cellPosition.Column Mod 7
+                            Select Case cellPosition.Column Mod MeisaiColumnCount
                                 Case 0
                                     Return
                                 Case 1
@@ -64,10 +64,10 @@ Partial Public Class frmHtsB16x01
 
                         Case 5
                             '単位、異動数量、異動金額、価額
-                            If cellPosition.Column Mod 7 = 0 Then
+                            If cellPosition.Column Mod MeisaiColumnCount = 0 Then
                                 Return
                             End If
-                            If cellPosition.Column Mod 7 = 1 Then
+                            If cellPosition.Column Mod MeisaiColumnCount = 1 Then
                                 '繰り越し区分で終わる場合
                                 Me.shtGenkaShokyaku.KeyAction(ElTabelle.KeyAction.NextRow)
                             End If
@@ -79,7 +79,7 @@ Partial Public Class frmHtsB16x01
 
                         Case 7
                             ' 単価
-                            Select Case cellPosition.Column Mod 7
+                            Select Case cellPosition.Column Mod MeisaiColumnCount
 
                                 Case 0, 1, 3
                                     Me.shtGenkaShokyaku.KeyAction(ElTabelle.KeyAction.NextCell)
@@ -92,7 +92,7 @@ Partial Public Class frmHtsB16x01
 
                         Case 8
                             ' 前月残、当月発生、累計
-                            Select Case cellPosition.Column Mod 7
+                            Select Case cellPosition.Column Mod MeisaiColumnCount
                                 Case 0, 1, 3
                                     Me.shtGenkaShokyaku.KeyAction(ElTabelle.KeyAction.NextCell)
                                 Case 5
@@ -102,7 +102,7 @@ Partial Public Class frmHtsB16x01
 
                         Case 41
                             ' 伝票日付、部門、工種、コード、補、備考、資財、数量
-                            If Me.GetCellState(dataIndex + cellPosition.Column \ 7, 43) = frmHtsB16x01.CellState.Syudo Then
+                            If Me.GetCellState(dataIndex + cellPosition.Column \ MeisaiColumnCount, 43) = frmHtsB16x01.CellState.Syudo Then
                                 '資財が入力されている場合、数量へ
                                 Me.shtGenkaShokyaku.ActivePosition = New Position(cellPosition.Column, 43)
                             Else
@@ -112,7 +112,7 @@ Partial Public Class frmHtsB16x01
 
                         Case 43
                             ' 資財、数量
-                            Select Case cellPosition.Column Mod 7
+                            Select Case cellPosition.Column Mod MeisaiColumnCount
 
                                 Case 0, 2
                                     ' 規格、異動の場合
@@ -192,7 +192,7 @@ Partial Public Class frmHtsB16x01
 
                         Case 4, 5
                             '入力種類区分、前月残、当月発生、累計、当期末残
-                            Select Case cellPosition.Column Mod 7
+                            Select Case cellPosition.Column Mod MeisaiColumnCount
 
                                 Case 0
                                     Return
@@ -208,7 +208,7 @@ Partial Public Class frmHtsB16x01
 
                         Case 7
                             ' 単価
-                            Select Case cellPosition.Column Mod 7
+                            Select Case cellPosition.Column Mod MeisaiColumnCount
                                 Case 0
                                     Me.shtGenkaShokyaku.KeyAction(ElTabelle.KeyAction.PreviousRow)
                                 Case 1, 3, 5
@@ -220,7 +220,7 @@ Partial Public Class frmHtsB16x01
 
                         Case 8
                             ' 単価
-                            Select Case cellPosition.Column Mod 7
+                            Select Case cellPosition.Column Mod MeisaiColumnCount
                                 Case 0
                                     ' This reverses the Tab step from row 7: column + 5 goes from
                                     ' the block start back to position 5 on row 7.
@@ -252,7 +252,7 @@ Partial Public Class frmHtsB16x01
 
                         Case 43
                             ' 伝票数量、部門
-                            Select Case cellPosition.Column Mod 7
+                            Select Case cellPosition.Column Mod MeisaiColumnCount
 
                                 Case 0
                                     ' 部門の場合
@@ -265,7 +265,7 @@ Partial Public Class frmHtsB16x01
 
                         Case 44, 45
                             ' 伝票日付、部門、工種、コード、補、備考、資財、数量
-                            If Me.GetCellState(dataIndex + cellPosition.Column \ 7, 43) = frmHtsB16x01.CellState.Syudo Then
+                            If Me.GetCellState(dataIndex + cellPosition.Column \ MeisaiColumnCount, 43) = frmHtsB16x01.CellState.Syudo Then
                                 '資財が入力されている場合、数量へ
                                 Me.shtGenkaShokyaku.ActivePosition = New Position(cellPosition.Column + 4, 43)
                             Else
@@ -319,7 +319,7 @@ Partial Public Class frmHtsB16x01
                     Case 43
                         ' 伝票数量、指示数量
                         Me.SheetRedrawChange(False)
-                        Select Case cellPosition.Column Mod 7
+                        Select Case cellPosition.Column Mod MeisaiColumnCount
 
                             Case 2
                                 Me.shtGenkaShokyaku.ActivePosition = New Position(cellPosition.Column - 2, 43)
@@ -332,7 +332,7 @@ Partial Public Class frmHtsB16x01
                         Me.SheetRedrawChange(True)
 
                     Case 44, 45
-                        If Me.GetCellState(dataIndex + cellPosition.Column \ 7, 43) = frmHtsB16x01.CellState.Syudo Then
+                        If Me.GetCellState(dataIndex + cellPosition.Column \ MeisaiColumnCount, 43) = frmHtsB16x01.CellState.Syudo Then
                             ' 資財が入力されている場合、資財へ
                             Me.shtGenkaShokyaku.ActivePosition = New Position(cellPosition.Column, 43)
                         Else
@@ -357,7 +357,7 @@ Partial Public Class frmHtsB16x01
 
                     Case 41
                         ' 伝票日付、部門、工種、コード、補、備考、資財、数量
-                        If Me.GetCellState(dataIndex + cellPosition.Column \ 7, 43) = frmHtsB16x01.CellState.Syudo Then
+                        If Me.GetCellState(dataIndex + cellPosition.Column \ MeisaiColumnCount, 43) = frmHtsB16x01.CellState.Syudo Then
                             Me.shtGenkaShokyaku.ActivePosition = New Position(cellPosition.Column, 43)
                         Else
                             Me.shtGenkaShokyaku.ActivePosition = New Position(cellPosition.Column, 45)
@@ -369,7 +369,7 @@ Partial Public Class frmHtsB16x01
 
                     Case 45
                         ' 資財、数量
-                        If Me.GetCellState(dataIndex + cellPosition.Column \ 7, 46) = frmHtsB16x01.CellState.Syudo Then
+                        If Me.GetCellState(dataIndex + cellPosition.Column \ MeisaiColumnCount, 46) = frmHtsB16x01.CellState.Syudo Then
                             ' 資財の場合
                             Me.shtGenkaShokyaku.ActivePosition = New Position(cellPosition.Column, 46)
                         Else
@@ -392,13 +392,13 @@ Partial Public Class frmHtsB16x01
                     ' move; all others search the other items.
                     Case 4, 5
                         ' 入力種類区分、前月残、当月発生、累計、当期末残
-                        If cellPosition.Column Mod 7 = 1 Then
+                        If cellPosition.Column Mod MeisaiColumnCount = 1 Then
                             Return
                         End If
 
                     Case 7, 8
                         '品種・単価・前月残・当月発生・繰り越し区分
-                        Select Case cellPosition.Column Mod 7
+                        Select Case cellPosition.Column Mod MeisaiColumnCount
                             Case 1, 3, 5
                                 Return
                             Case Else
@@ -406,7 +406,7 @@ Partial Public Class frmHtsB16x01
 
                     Case 43
                         'コード
-                        Select Case cellPosition.Column Mod 7
+                        Select Case cellPosition.Column Mod MeisaiColumnCount
                             Case 2, 4
                                 Return
                         End Select
@@ -418,7 +418,7 @@ Partial Public Class frmHtsB16x01
                 ' The search starts at the item just left of the active block. With dataIndex 5
                 ' and column 9, 9 \ 7 = 1 gives item 6 and a start of 5. At dataIndex 0 in block 0
                 ' the start is -1 and the loop does not run.
-                index = dataIndex + cellPosition.Column \ 7 - 1
+                index = dataIndex + cellPosition.Column \ MeisaiColumnCount - 1
 
                 For i As Integer = index To 0 Step -1
 
@@ -482,13 +482,13 @@ Partial Public Class frmHtsB16x01
                     ' move; all others search the other items.
                     Case 4, 5
                         ' 入力種類区分、前月残、当月発生、累計、当期末残
-                        If cellPosition.Column Mod 7 = 0 Then
+                        If cellPosition.Column Mod MeisaiColumnCount = 0 Then
                             Return
                         End If
 
                     Case 7, 8
                         '品種・単価
-                        Select Case cellPosition.Column Mod 7
+                        Select Case cellPosition.Column Mod MeisaiColumnCount
                             Case 0, 1, 3
                                 Return
                             Case 2
@@ -497,7 +497,7 @@ Partial Public Class frmHtsB16x01
 
                     Case 43
                         'コード
-                        Select Case cellPosition.Column Mod 7
+                        Select Case cellPosition.Column Mod MeisaiColumnCount
                             Case 0, 2
                                 Return
                             Case Else
@@ -506,7 +506,7 @@ Partial Public Class frmHtsB16x01
                 End Select
 
                 ' 右方向のデータ検索開始インデックス
-                Dim index As Integer = dataIndex + cellPosition.Column \ 7 + 1
+                Dim index As Integer = dataIndex + cellPosition.Column \ MeisaiColumnCount + 1
 
                 ' The search ends at the last data item. If no entered item lies to the right, the
                 ' key is left to the sheet.
@@ -547,7 +547,7 @@ Partial Public Class frmHtsB16x01
                 '削除キーを押下された場合
                 Select Case cellPosition.Row
                     Case 7, 8
-                        Select Case cellPosition.Column Mod 7
+                        Select Case cellPosition.Column Mod MeisaiColumnCount
                             Case 0
                                 Me.shtGenkaShokyaku.KeyAction(ElTabelle.KeyAction.SelectNone)
                                 ' In these columns Delete clears the value directly after the

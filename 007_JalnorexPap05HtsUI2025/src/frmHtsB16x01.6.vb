@@ -92,7 +92,7 @@ Partial Public Class frmHtsB16x01
             (p1.Row = 8) Then
                 'Row8及びRow9のみ
 
-                If p1.Column Mod 7 = 0 Then
+                If p1.Column Mod MeisaiColumnCount = 0 Then
                     '期間の最初の列のみ
 
                     'Deleteキーの処理
@@ -156,7 +156,7 @@ Partial Public Class frmHtsB16x01
             dataIndex = hsbGenkaShokyaku.Value
             If (CheckUsuallyField(activePosition.Row) = False) Then
                 'その他の列でない場合
-                Dim eraIndex As Integer = dataIndex + (activePosition.Column \ 7)
+                Dim eraIndex As Integer = dataIndex + (activePosition.Column \ MeisaiColumnCount)
                 Dim state = GetCellState(eraIndex, activePosition.Row)
                 ' In the new group the same row may be read-only or greyed out. The first row
                 ' below it in state Syudo or RendoUwagaki becomes the target. If none is

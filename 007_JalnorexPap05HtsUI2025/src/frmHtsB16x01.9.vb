@@ -221,7 +221,7 @@ Partial Public Class frmHtsB16x01
     Private Function GetInputMethodKbn(ByVal col As Integer) As InputMethodKbn
         ' Each detail takes a block of 7 columns, and row 1 of the block's first column holds
         ' the input method. For example, col 16 becomes 14.
-        col -= col Mod 7
+        col -= col Mod MeisaiColumnCount
         ' An empty cell or 0 gives Meisai and 1 gives Total. Any non-empty text must be
         ' numeric, or CInt throws.
         If shtGenkaShokyaku(col, 1).Text.Length = 0 OrElse CInt(shtGenkaShokyaku(col, 1).Value) = 0 Then
@@ -286,7 +286,7 @@ Partial Public Class frmHtsB16x01
     Private Sub InitResultCell()
         ' Only the first column of each 7-column block is marked. If MaxColumns is not a
         ' multiple of 7, the last partial block is still marked at its first column.
-        For col As Integer = 0 To shtGenkaShokyaku.MaxColumns - 1 Step 7
+        For col As Integer = 0 To shtGenkaShokyaku.MaxColumns - 1 Step MeisaiColumnCount
             SetResultCell(col, 9)
             SetResultCell(col, 15)
             SetResultCell(col, 24)
