@@ -590,10 +590,10 @@ Public Class frmHtsB14x06
                             Case MeisaiSheetRow.JotoShisanShurui
                                 '資産の種類のためガイド全体の入力が終わるまではタブで行を移動する必要がある
                                 '行位置は2段目を維持する
-                                If ActivePosition.Column Mod 2 = 0 Then
+                                If ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                                     'ガイドのコードセルなので、行移動は行わず終了
                                     Return
-                                ElseIf ActivePosition.Column Mod 2 = 1 Then
+                                ElseIf ActivePosition.Column Mod MeisaiColumnCount = 1 Then
                                     '次のcellへ(カーソルが右へ)
                                     shtSonEkiChosei.KeyAction(KeyAction.NextCellNoSelect)
                                 End If
@@ -605,10 +605,10 @@ Public Class frmHtsB14x06
 
                             Case MeisaiSheetRow.TokiChoseiJiyu
                                 '調整事由のためガイド全体の入力が終わるまではタブで行を移動する必要がある
-                                If ActivePosition.Column Mod 2 = 0 Then
+                                If ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                                     'ガイドのコードセルなので、行移動は行わず終了
                                     Return
-                                ElseIf ActivePosition.Column Mod 2 = 1 Then
+                                ElseIf ActivePosition.Column Mod MeisaiColumnCount = 1 Then
                                     '次のcellへ(カーソルが右へ)
                                     shtSonEkiChosei.KeyAction(KeyAction.NextCellNoSelect)
                                 End If
@@ -694,10 +694,10 @@ Public Class frmHtsB14x06
                                 'データ構造での幅に対して左端に列がある場合は幅を左端に移し(この処理ではY座標は0のまま)
                                 '同時にフォーカスを移し、Xだけスクロールした状態とする。
                                 shtSonEkiChosei.TopLeft = New Position(shtSonEkiChosei.TopLeft.Column, 0)
-                                If ActivePosition.Column Mod 2 = 0 Then
+                                If ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                                     'ガイドのコードセルなので、行移動は行わず終了
                                     Return
-                                ElseIf ActivePosition.Column Mod 2 = 1 Then
+                                ElseIf ActivePosition.Column Mod MeisaiColumnCount = 1 Then
                                     '前のcellへ(カーソルが左へ)
                                     shtSonEkiChosei.KeyAction(KeyAction.PrevCell)
                                 End If
@@ -708,10 +708,10 @@ Public Class frmHtsB14x06
                                 '資産の種類へ
                                 shtSonEkiChosei.ActivePosition = New Position(ActivePosition.Column + 1, MeisaiSheetRow.JotoShisanShurui)
                             Case MeisaiSheetRow.TokiChoseiJiyu
-                                If ActivePosition.Column Mod 2 = 0 Then
+                                If ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                                     'ガイドのコードセルなので、行移動は行わず終了
                                     Return
-                                ElseIf ActivePosition.Column Mod 2 = 1 Then
+                                ElseIf ActivePosition.Column Mod MeisaiColumnCount = 1 Then
                                     '前のcellへ(カーソルが左へ)
                                     shtSonEkiChosei.KeyAction(KeyAction.PrevCell)
                                 End If
@@ -755,7 +755,7 @@ Public Class frmHtsB14x06
                 Select Case ActivePosition.Row
                     Case MeisaiSheetRow.JotoShisanShurui, MeisaiSheetRow.TokiChoseiJiyu
                         'コードセルにいる場合、そのまま左移動
-                        If ActivePosition.Column Mod 2 = 1 Then
+                        If ActivePosition.Column Mod MeisaiColumnCount = 1 Then
                             Return
                         End If
                     Case Else
@@ -793,7 +793,7 @@ Public Class frmHtsB14x06
                 Select Case ActivePosition.Row
                     Case MeisaiSheetRow.JotoShisanShurui, MeisaiSheetRow.TokiChoseiJiyu
                         'コードセルにいる場合、そのまま右移動
-                        If ActivePosition.Column Mod 2 = 0 Then
+                        If ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                             Return
                         End If
                     Case Else
