@@ -603,7 +603,7 @@ Partial Public Class frmHtsB06x03fx01
             If i < DefaultRowsCount Then
                 ' Row 0 gets 3 and row 24 gets 27. Rows added beyond DefaultRowsCount are left
                 ' unnumbered.
-                shtKojoGendogakuMeisaisho(2, i).Value = 3 + i
+                shtKojoGendogakuMeisaisho(2, i).Value = SheetStartKoban + i
             Else
                 shtKojoGendogakuMeisaisho(2, i).Value = Nothing
             End If
