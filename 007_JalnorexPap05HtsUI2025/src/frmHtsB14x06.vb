@@ -1177,8 +1177,8 @@ Public Class frmHtsB14x06
             DeleteMeisaiRow(MeisaiIndex)
             ' This pads the list back to three rows, so each of the three displayed columns always
             ' has a row behind it. Example: 2 rows left gives one new row at index 2.
-            If MeisaiData.M_HtsB14x06Meisai.Count < 3 Then
-                For i As Integer = MeisaiData.M_HtsB14x06Meisai.Count To 2
+            If MeisaiData.M_HtsB14x06Meisai.Count < MaxDisplayCount Then
+                For i As Integer = MeisaiData.M_HtsB14x06Meisai.Count To MaxDisplayCount - 1
                     CreateNewMeisaiRow(i, MaxMeisaiID + 1)
                 Next
             End If
@@ -1422,7 +1422,7 @@ Public Class frmHtsB14x06
             End If
             ' This pads the list to three transactions. Example: one row with ID 0 gets rows with
             ' IDs 1 and 2; an empty list with MaxMeisaiID -1 starts at 0.
-            For i As Integer = MeisaiData.M_HtsB14x06Meisai.Count To 2
+            For i As Integer = MeisaiData.M_HtsB14x06Meisai.Count To MaxDisplayCount - 1
                 'データが存在しない場合行を作成する
                 CreateNewMeisaiRow(i, MaxMeisaiID + 1)
             Next i
