@@ -233,41 +233,41 @@ Partial Public Class frmHtsB16x04
         ' restored.
         If ShinkokushoInputData.HtsB16x04MeisaiData.M_HtsB16x04Meisai.Count > 0 Then
 
-            Dim rowIdx As Integer = 0
+            Dim colIdx As Integer = 0
 
             For i As Integer = 0 To ShinkokushoInputData.HtsB16x04MeisaiData.M_HtsB16x04Meisai.Count - 1
                 Dim b16x04meisai As HtsB16x04MeisaiData.M_HtsB16x04MeisaiRow = ShinkokushoInputData.HtsB16x04MeisaiData.M_HtsB16x04Meisai(i)
                 ' Each detail record takes a band of five sheet units starting at i * 5. For
                 ' example, the third record (i = 2) starts at 10. Asset type and structure go one
                 ' past the band start.
-                rowIdx = i * MeisaiColumnCount
+                colIdx = i * MeisaiColumnCount
 
                 'シート初期不動変動計算の設定
-                SetKingakuFormat(Me.shtGenkaShokyaku, New Position(rowIdx, 31), Not b16x04meisai.InputMethodKbn)
+                SetKingakuFormat(Me.shtGenkaShokyaku, New Position(colIdx, 31), Not b16x04meisai.InputMethodKbn)
                 ' The format flag is the inverse of InputMethodKbn, so a record with
                 ' InputMethodKbn True gets False here. These cells are formatted before any value
                 ' of the record is written.
-                SetKingakuFormat(Me.shtGenkaShokyaku, New Position(rowIdx, 35), Not b16x04meisai.InputMethodKbn)
-                SetKingakuFormat(Me.shtGenkaShokyaku, New Position(rowIdx, 37), Not b16x04meisai.InputMethodKbn)
-                SetKingakuFormat(Me.shtGenkaShokyaku, New Position(rowIdx, 38), Not b16x04meisai.InputMethodKbn)
-                SetKingakuFormat(Me.shtGenkaShokyaku, New Position(rowIdx, 43), Not b16x04meisai.InputMethodKbn)
+                SetKingakuFormat(Me.shtGenkaShokyaku, New Position(colIdx, 35), Not b16x04meisai.InputMethodKbn)
+                SetKingakuFormat(Me.shtGenkaShokyaku, New Position(colIdx, 37), Not b16x04meisai.InputMethodKbn)
+                SetKingakuFormat(Me.shtGenkaShokyaku, New Position(colIdx, 38), Not b16x04meisai.InputMethodKbn)
+                SetKingakuFormat(Me.shtGenkaShokyaku, New Position(colIdx, 43), Not b16x04meisai.InputMethodKbn)
 
                 'DBAUND計算に使用されていない項目
-                Me.SetSheetDBValue(rowIdx, 1, b16x04meisai.NInputMethodKbn)
-                Me.SetSheetDBValue(rowIdx, 2, b16x04meisai.NSanshutsuGakuRoundKbn)
-                Me.SetSheetDBValue(rowIdx, 3, b16x04meisai.NLeaseKbn)
-                Me.SetSheetDBValue(rowIdx + 1, 4, b16x04meisai.NShisanShurui)
-                Me.SetSheetDBValue(rowIdx + 1, 5, b16x04meisai.NShisanKouzou)
-                Me.SetSheetDBValue(rowIdx, 6, b16x04meisai.NShisanSaimoku)
-                Me.SetSheetDBValue(rowIdx, 7, b16x04meisai.NKeiyakuDate)
-                Me.SetSheetDBValue(rowIdx, 8, b16x04meisai.NTaishakuJyogyoDate)
+                Me.SetSheetDBValue(colIdx, 1, b16x04meisai.NInputMethodKbn)
+                Me.SetSheetDBValue(colIdx, 2, b16x04meisai.NSanshutsuGakuRoundKbn)
+                Me.SetSheetDBValue(colIdx, 3, b16x04meisai.NLeaseKbn)
+                Me.SetSheetDBValue(colIdx + 1, 4, b16x04meisai.NShisanShurui)
+                Me.SetSheetDBValue(colIdx + 1, 5, b16x04meisai.NShisanKouzou)
+                Me.SetSheetDBValue(colIdx, 6, b16x04meisai.NShisanSaimoku)
+                Me.SetSheetDBValue(colIdx, 7, b16x04meisai.NKeiyakuDate)
+                Me.SetSheetDBValue(colIdx, 8, b16x04meisai.NTaishakuJyogyoDate)
 
                 '(1) 別表八（六の二）付表二の(二十三)
-                Me.SetSheetDBValue(rowIdx, 9, b16x04meisai.NKyuKokugaiLeaseShutokuGakuSoto)
+                Me.SetSheetDBValue(colIdx, 9, b16x04meisai.NKyuKokugaiLeaseShutokuGakuSoto)
                 '(2) 別表八（六の二）付表二の(二十四)
-                Me.SetSheetDBValue(rowIdx, 10, b16x04meisai.NKyuKokugaiLeaseShutokuGaku)
+                Me.SetSheetDBValue(colIdx, 10, b16x04meisai.NKyuKokugaiLeaseShutokuGaku)
                 '(3) 別表八（六の二）付表二の(二十五)
-                Me.SetSheetDBValue(rowIdx, 11, b16x04meisai.NKyuKokugaiLeaseAsshukuTsumitateGaku)
+                Me.SetSheetDBValue(colIdx, 11, b16x04meisai.NKyuKokugaiLeaseAsshukuTsumitateGaku)
                 '(1)～(3)がすべて未入力または0なら(4)を表示しない
                 If Not b16x04meisai.IsInputMethodKbnNull AndAlso _
                    b16x04meisai.InputMethodKbn.Equals(True) AndAlso _
@@ -281,27 +281,27 @@ Partial Public Class frmHtsB16x04
                     ' In manual-input mode, when (1) to (3) are all null or zero, (4) is blanked
                     ' instead of showing the stored amount. An empty source group then does not
                     ' display a computed value.
-                    Me.shtGenkaShokyaku(rowIdx, 12).Text = ""
+                    Me.shtGenkaShokyaku(colIdx, 12).Text = ""
                 Else
                     '(4) (1)＋(2)－(3)
-                    Me.SetSheetDBValue(rowIdx, 12, b16x04meisai.NKyuKokugaiLeaseSashihikiShutokuGaku)
+                    Me.SetSheetDBValue(colIdx, 12, b16x04meisai.NKyuKokugaiLeaseSashihikiShutokuGaku)
                 End If
                 '(5) 別表八（六の二）付表二の(二十六)
-                Me.SetSheetDBValue(rowIdx, 13, b16x04meisai.NKyuKokugaiLeaseMitumoriZanzonGaku)
+                Me.SetSheetDBValue(colIdx, 13, b16x04meisai.NKyuKokugaiLeaseMitumoriZanzonGaku)
                 '(6) 別表八（六の二）付表二の(二十八)
-                Me.SetSheetDBValue(rowIdx, 14, b16x04meisai.NKyuKokugaiLeaseCalcBaseGaku)
+                Me.SetSheetDBValue(colIdx, 14, b16x04meisai.NKyuKokugaiLeaseCalcBaseGaku)
 
                 '事業年度
-                Me.SetSheetDBValue(rowIdx, 15, b16x04meisai.NKyuLeaseJigyoNendoFrom)
-                Me.SetSheetDBValue(rowIdx, 16, b16x04meisai.NKyuLeaseJigyoNendoTo)
+                Me.SetSheetDBValue(colIdx, 15, b16x04meisai.NKyuLeaseJigyoNendoFrom)
+                Me.SetSheetDBValue(colIdx, 16, b16x04meisai.NKyuLeaseJigyoNendoTo)
 
                 '　旧リース資産の額
                 '(7) 別表八（六の二）付表二の（十七）
-                Me.SetSheetDBValue(rowIdx, 17, b16x04meisai.NKyuLeaseShutokuGakuSoto)
+                Me.SetSheetDBValue(colIdx, 17, b16x04meisai.NKyuLeaseShutokuGakuSoto)
                 '(8) 別表八（六の二）付表二の（十八）
-                Me.SetSheetDBValue(rowIdx, 18, b16x04meisai.NKyuLeaseShutokuGaku)
+                Me.SetSheetDBValue(colIdx, 18, b16x04meisai.NKyuLeaseShutokuGaku)
                 '(9) 別表八（六の二）付表二の（十九）
-                Me.SetSheetDBValue(rowIdx, 19, b16x04meisai.NKyuLeaseJigyoNendoSonkinGaku)
+                Me.SetSheetDBValue(colIdx, 19, b16x04meisai.NKyuLeaseJigyoNendoSonkinGaku)
                 '(7)～(9)がすべて未入力または0なら(10)を表示しない
                 If Not b16x04meisai.IsInputMethodKbnNull AndAlso _
                    b16x04meisai.InputMethodKbn.Equals(True) AndAlso _
@@ -314,76 +314,76 @@ Partial Public Class frmHtsB16x04
 
                     ' Same rule as for (4): in manual-input mode, with (7) to (9) all null or
                     ' zero, (10) is left blank.
-                    Me.shtGenkaShokyaku(rowIdx, 20).Text = ""
+                    Me.shtGenkaShokyaku(colIdx, 20).Text = ""
                 Else
                     '(10) (7)＋(8)－(9)
-                    Me.SetSheetDBValue(rowIdx, 20, b16x04meisai.NKyuLeaseSashihikiShutokuGaku)
+                    Me.SetSheetDBValue(colIdx, 20, b16x04meisai.NKyuLeaseSashihikiShutokuGaku)
                 End If
                 '(11) 別表八（六の二）付表二の（二十）
-                Me.SetSheetDBValue(rowIdx, 21, b16x04meisai.NKyuLeaseZankaHoshoGaku)
+                Me.SetSheetDBValue(colIdx, 21, b16x04meisai.NKyuLeaseZankaHoshoGaku)
                 '(12) (10)と(11) のうち少ない金額
-                Me.SetSheetDBValue(rowIdx, 22, b16x04meisai.NKyuLeaseCalcBaseGaku)
+                Me.SetSheetDBValue(colIdx, 22, b16x04meisai.NKyuLeaseCalcBaseGaku)
 
                 'リース資産の額
                 '(13) 別表八（六の二）付表（一）の(十八)
-                Me.SetSheetDBValue(rowIdx, 23, b16x04meisai.NLeaseShutokuGakuSoto)
+                Me.SetSheetDBValue(colIdx, 23, b16x04meisai.NLeaseShutokuGakuSoto)
                 '(14) 別表八（六の二）付表（一）の(十九)
-                Me.SetSheetDBValue(rowIdx, 24, b16x04meisai.NLeaseShutokuGaku)
+                Me.SetSheetDBValue(colIdx, 24, b16x04meisai.NLeaseShutokuGaku)
                 '(15) 別表八（六の二）付表（一）の(二十)
-                Me.SetSheetDBValue(rowIdx, 25, b16x04meisai.NLeaseZankaHoshoGaku)
+                Me.SetSheetDBValue(colIdx, 25, b16x04meisai.NLeaseZankaHoshoGaku)
                 '(16) (14)と(15) のうち少ない金額
-                Me.SetSheetDBValue(rowIdx, 26, b16x04meisai.NLeaseCalcBaseGaku)
+                Me.SetSheetDBValue(colIdx, 26, b16x04meisai.NLeaseCalcBaseGaku)
 
                 '頭金等の額
                 '(18) 別表八（六の二）付表（二）の(二十二)のうち期末前払額
-                Me.SetSheetDBValue(rowIdx, 27, b16x04meisai.NChoboKimatsuChobo)
+                Me.SetSheetDBValue(colIdx, 27, b16x04meisai.NChoboKimatsuChobo)
                 '(19) 別表八（六の二）付表（二）の(二十二)のうち積立金
-                Me.SetSheetDBValue(rowIdx, 28, b16x04meisai.NChoboKimatsuTsumitate)
+                Me.SetSheetDBValue(colIdx, 28, b16x04meisai.NChoboKimatsuTsumitate)
                 '(20) 別表八（六の二）付表（二）の(二十四)
-                Me.SetSheetDBValue(rowIdx, 29, b16x04meisai.NChoboTsumitateTorikuzushi)
+                Me.SetSheetDBValue(colIdx, 29, b16x04meisai.NChoboTsumitateTorikuzushi)
                 '(21) 別表八（六の二）付表（二）の(二十五)
-                Me.SetSheetDBValue(rowIdx, 30, b16x04meisai.NChoboSashihikiChoboSoto)
+                Me.SetSheetDBValue(colIdx, 30, b16x04meisai.NChoboSashihikiChoboSoto)
                 '(22) (18)+(19)ー(20)+(21)の(17)に対する残額
-                Me.SetSheetDBValue(rowIdx, 31, b16x04meisai.NChoboSashihikiChobo)
+                Me.SetSheetDBValue(colIdx, 31, b16x04meisai.NChoboSashihikiChobo)
                 '(23) リース期間のうち旧定額法により償却限度額を計算する期間
-                Me.SetSheetDBValue(rowIdx, 32, b16x04meisai.NLeasePeriod1)
+                Me.SetSheetDBValue(colIdx, 32, b16x04meisai.NLeasePeriod1)
                 '(24) リース期間のうち定額法により償却限度額を計算する期間
-                Me.SetSheetDBValue(rowIdx, 33, b16x04meisai.NLeasePeriod2)
+                Me.SetSheetDBValue(colIdx, 33, b16x04meisai.NLeasePeriod2)
                 '(25) 特別償却後のリース期間（(23)、(24)を加算して年数を計算【調整額不採用】
-                Me.SetSheetDBValue(rowIdx, 34, b16x04meisai.NTokiLeasePeriod)
+                Me.SetSheetDBValue(colIdx, 34, b16x04meisai.NTokiLeasePeriod)
 
                 '償却額
                 '(26) 別表八（六の二）の(二十九)
-                Me.SetSheetDBValue(rowIdx, 35, b16x04meisai.NTokiNormalShokyakuLimit)
+                Me.SetSheetDBValue(colIdx, 35, b16x04meisai.NTokiNormalShokyakuLimit)
 
                 '(27) 別表八（六の二）の(十五)
-                Me.SetSheetDBValue(rowIdx, 36, b16x04meisai.NTokiShokyakuGaku)
+                Me.SetSheetDBValue(colIdx, 36, b16x04meisai.NTokiShokyakuGaku)
                 '(28) 別表八（六の二）の(三十一)
-                Me.SetSheetDBValue(rowIdx, 37, b16x04meisai.NSashihikiShokyakuGakuFusoku)
+                Me.SetSheetDBValue(colIdx, 37, b16x04meisai.NSashihikiShokyakuGakuFusoku)
                 '(29) 差引償却額の不足額
-                Me.SetSheetDBValue(rowIdx, 38, b16x04meisai.NSashihikiShokyakuGakuChoka)
+                Me.SetSheetDBValue(colIdx, 38, b16x04meisai.NSashihikiShokyakuGakuChoka)
 
                 '(30) 前期繰越額
-                Me.SetSheetDBValue(rowIdx, 39, b16x04meisai.NChokaZenkiKurikoshiGakuSoto)
+                Me.SetSheetDBValue(colIdx, 39, b16x04meisai.NChokaZenkiKurikoshiGakuSoto)
                 'DBAUND計算に使用されていない項目
                 '(30)のうち非適格合併に係る旧定額法の償却額　（内書）
-                Me.SetSheetDBValue(rowIdx, 40, b16x04meisai.NChokaZenkiKurikoshiGaku)
+                Me.SetSheetDBValue(colIdx, 40, b16x04meisai.NChokaZenkiKurikoshiGaku)
                 '(31) 当期償却額(28)と(29)のうち少ない金額
-                Me.SetSheetDBValue(rowIdx, 41, b16x04meisai.NChokaTokiNinyoFusokuGaku)
+                Me.SetSheetDBValue(colIdx, 41, b16x04meisai.NChokaTokiNinyoFusokuGaku)
                 '(32) (28)のうち(29)で償却しなかった金額
-                Me.SetSheetDBValue(rowIdx, 42, b16x04meisai.NChokaTokiNinyoTsumitateGaku)
+                Me.SetSheetDBValue(colIdx, 42, b16x04meisai.NChokaTokiNinyoTsumitateGaku)
                 '(33) (29)と(29)の計
-                Me.SetSheetDBValue(rowIdx, 43, b16x04meisai.NChokaYokukiKurikoshiGaku)
+                Me.SetSheetDBValue(colIdx, 43, b16x04meisai.NChokaYokukiKurikoshiGaku)
 
                 '備考
-                Me.SetSheetDBValue(rowIdx, 44, b16x04meisai.NTekiyo)
+                Me.SetSheetDBValue(colIdx, 44, b16x04meisai.NTekiyo)
 
                 ' This runs after every value of the record is written and before the overwrite
                 ' setting for column 35. The overwrite setting for that cell is therefore applied
                 ' after the input-method settings.
-                ChangeMeisaiSetting(rowIdx, b16x04meisai.NInputMethodKbn)
+                ChangeMeisaiSetting(colIdx, b16x04meisai.NInputMethodKbn)
                 'ADD 2021/03/02 特別控除の償却額の初期表示変更に伴う修正
-                Me.SetOverWriteCell(rowIdx, 35, b16x04meisai.TokiNormalShokyakuLimitKbn)
+                Me.SetOverWriteCell(colIdx, 35, b16x04meisai.TokiNormalShokyakuLimitKbn)
                 ' --- ここまで ---------------------------------------------
             Next
 
