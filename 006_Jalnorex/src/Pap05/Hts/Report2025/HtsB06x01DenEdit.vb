@@ -367,18 +367,18 @@ Namespace Pap05.Hts.Report2025
                         kazeiShotokuZei += kobetsuData.M_HtsB06x01KobetsuMeisai(i).KazeiShotokuZei
                         kojoShotokuZei += kobetsuData.M_HtsB06x01KobetsuMeisai(i).KojoShotokuZei
                     Next
-                    ReportText(report, "KobetsuMeigaraName(" & 5.ToString("0#") & ")", "別紙小計")
-                    ReportText(report, "KobetsuShunyuKin(" & 5.ToString("0#") & ")", HtsReportCommon.NRSetFormat(shunyuKin, "#,###,###,###,###", 19, False))
-                    ReportText(report, "KobetsuKazeiShotokuZei(" & 5.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kazeiShotokuZei, "#,###,###,###,###", 19, False))
+                    ReportText(report, "KobetsuMeigaraName(" & KobetsuCnt.ToString("0#") & ")", "別紙小計")
+                    ReportText(report, "KobetsuShunyuKin(" & KobetsuCnt.ToString("0#") & ")", HtsReportCommon.NRSetFormat(shunyuKin, "#,###,###,###,###", 19, False))
+                    ReportText(report, "KobetsuKazeiShotokuZei(" & KobetsuCnt.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kazeiShotokuZei, "#,###,###,###,###", 19, False))
                     ' The subtotal line has no months or rate, so those slots are cleared.
-                    ReportText(report, "KobetsuCalcBasicTsuki(" & 5.ToString("0#") & ")", "")
-                    ReportText(report, "KobetsuGamponShoyuTsuki(" & 5.ToString("0#") & ")", "")
-                    ReportText(report, "KobetsuShoyuKikanRate(" & 5.ToString("0#") & ")", "")
+                    ReportText(report, "KobetsuCalcBasicTsuki(" & KobetsuCnt.ToString("0#") & ")", "")
+                    ReportText(report, "KobetsuGamponShoyuTsuki(" & KobetsuCnt.ToString("0#") & ")", "")
+                    ReportText(report, "KobetsuShoyuKikanRate(" & KobetsuCnt.ToString("0#") & ")", "")
                     ' A zero withheld tax prints as 0 only when the subtotal income is positive.
                     If 0D < shunyuKin Then
-                        ReportText(report, "KobetsuKojoShotokuZei(" & 5.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kojoShotokuZei, "#,###,###,###,##0", 19, True))
+                        ReportText(report, "KobetsuKojoShotokuZei(" & KobetsuCnt.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kojoShotokuZei, "#,###,###,###,##0", 19, True))
                     Else
-                        ReportText(report, "KobetsuKojoShotokuZei(" & 5.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kojoShotokuZei, "#,###,###,###,###", 19, True))
+                        ReportText(report, "KobetsuKojoShotokuZei(" & KobetsuCnt.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kojoShotokuZei, "#,###,###,###,###", 19, True))
                     End If
                     ' Leaving before the increment keeps the index at the first row in the
                     ' subtotal (row 4). Page two restarts there and prints the rows the subtotal
@@ -449,23 +449,23 @@ Namespace Pap05.Hts.Report2025
                         kojoShotokuZei += kambenData.M_HtsB06x01KambenMeisai(i).KojoShotokuZei
                     Next
 
-                    ReportText(report, "KambenMeigaraName(" & 5.ToString("0#") & ")", "別紙小計")
+                    ReportText(report, "KambenMeigaraName(" & KambenCnt.ToString("0#") & ")", "別紙小計")
                     ' Share amounts use a width-11 format, narrower than the width-19 format of
                     ' the other lists.
-                    ReportText(report, "KambenShunyuKin(" & 5.ToString("0#") & ")", HtsReportCommon.NRSetFormat(shunyuKin, "###,###,###", 11, False))
-                    ReportText(report, "KambenKazeiShotokuZei(" & 5.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kazeiShotokuZei, "###,###,###", 11, False))
-                    ReportText(report, "KambenKimatsuGamponSu(" & 5.ToString("0#") & ")", "")
-                    ReportText(report, "KambenKojoShotokuZei(" & 5.ToString("0#") & ")", "")
-                    ReportText(report, "KambenSashihikiGamponTsukiwari(" & 5.ToString("0#") & ")", "")
-                    ReportText(report, "KambenShoyuKikanRate(" & 5.ToString("0#") & ")", "")
+                    ReportText(report, "KambenShunyuKin(" & KambenCnt.ToString("0#") & ")", HtsReportCommon.NRSetFormat(shunyuKin, "###,###,###", 11, False))
+                    ReportText(report, "KambenKazeiShotokuZei(" & KambenCnt.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kazeiShotokuZei, "###,###,###", 11, False))
+                    ReportText(report, "KambenKimatsuGamponSu(" & KambenCnt.ToString("0#") & ")", "")
+                    ReportText(report, "KambenKojoShotokuZei(" & KambenCnt.ToString("0#") & ")", "")
+                    ReportText(report, "KambenSashihikiGamponTsukiwari(" & KambenCnt.ToString("0#") & ")", "")
+                    ReportText(report, "KambenShoyuKikanRate(" & KambenCnt.ToString("0#") & ")", "")
 
                     '収入金額がある場合
                     If 0D < shunyuKin Then
                         ' The tax column for share rows is the unprefixed KojoShotokuZei(nn)
                         ' field.
-                        ReportText(report, "KojoShotokuZei(" & 5.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kojoShotokuZei, "#,###,###,###,##0", 19, True))
+                        ReportText(report, "KojoShotokuZei(" & KambenCnt.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kojoShotokuZei, "#,###,###,###,##0", 19, True))
                     Else
-                        ReportText(report, "KojoShotokuZei(" & 5.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kojoShotokuZei, "#,###,###,###,###", 19, True))
+                        ReportText(report, "KojoShotokuZei(" & KambenCnt.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kojoShotokuZei, "#,###,###,###,###", 19, True))
                     End If
 
                     Exit For
@@ -561,17 +561,17 @@ Namespace Pap05.Hts.Report2025
                     other += 1
                 End While
 
-                ReportText(report, "OtherHojinName(" & 5.ToString("0#") & ")", "別紙小計")
-                ReportText(report, "OtherAddress(" & 5.ToString("0#") & ")", "")
-                ReportText(report, "OtherShiharaiDate(" & 5.ToString("0#") & ")", "")
-                ReportText(report, "OtherShunyuKin(" & 5.ToString("0#") & ")", HtsReportCommon.NRSetFormat(shunyuKinShokei, "#,###,###,###,###", 19, False))
+                ReportText(report, "OtherHojinName(" & OtherCnt.ToString("0#") & ")", "別紙小計")
+                ReportText(report, "OtherAddress(" & OtherCnt.ToString("0#") & ")", "")
+                ReportText(report, "OtherShiharaiDate(" & OtherCnt.ToString("0#") & ")", "")
+                ReportText(report, "OtherShunyuKin(" & OtherCnt.ToString("0#") & ")", HtsReportCommon.NRSetFormat(shunyuKinShokei, "#,###,###,###,###", 19, False))
                 ' kojoShotokuZei here is the class field summed in OutputEdit. The Kobetsu and
                 ' Kamben functions have locals of the same name.
-                ReportText(report, "OtherKojoShotokuZei(" & 5.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kojoShotokuZei, "#,###,###,###,###", 19, True))
-                ReportText(report, "OtherSanko(" & 5.ToString("0#") & ")", "")
+                ReportText(report, "OtherKojoShotokuZei(" & OtherCnt.ToString("0#") & ")", HtsReportCommon.NRSetFormat(kojoShotokuZei, "#,###,###,###,###", 19, True))
+                ReportText(report, "OtherSanko(" & OtherCnt.ToString("0#") & ")", "")
             Else
                 ' Continuation pages and short lists: up to five rows from the current index.
-                While otherData.M_HtsB06x01OtherMeisai.Count > otherMeisaiID AndAlso 5 >= other
+                While otherData.M_HtsB06x01OtherMeisai.Count > otherMeisaiID AndAlso OtherCnt >= other
                     Dim drmO As HtsB06x01OtherMeisaiData.M_HtsB06x01OtherMeisaiRow
                     drmO = otherData.M_HtsB06x01OtherMeisai(otherMeisaiID)
                     ReportText(report, "OtherHojinName(" & other.ToString("0#") & ")", drmO.NHojinName)
