@@ -867,7 +867,7 @@ Namespace Pap05.Hts.BusinessLogic2025
                                         ' otherwise 6. Example: 400,000 times 3.7 over 12 is about
                                         ' 123,333 before RoundDown at -2 digits; with 6 it is
                                         ' 200,000.
-                                        bunbo = GetBunshi(UserContext, 10)
+                                        bunbo = GetBunshi(UserContext, ZeimokuKbn.HojinWarigakuShityo)
                                         Meisai.Rows(I)("HojinRaikiyoteiNofu") = Math.RoundDown(Math.Divide(SashihikiHojinZeiwariGaku * bunbo, NDec(ds.Tables("M_HtsBasicInfo").Rows(0)("JigyoNendoTsukiRoundUp")), 10), -2)
                                     End If
                                     If NDec(Meisai.Rows(I)("HojinRaikiyoteiNofu")) < 0 Then Meisai.Rows(I)("HojinRaikiyoteiNofu") = 0
@@ -1105,13 +1105,13 @@ Namespace Pap05.Hts.BusinessLogic2025
 
             If IsKeikasochi(userContext) Then
                 Select Case kbn
-                    Case 1
+                    Case ZeimokuKbn.Jigyozei
                         Return 6.3D
-                    Case 2
+                    Case ZeimokuKbn.ChihoHojin
                         Return 2.3D
-                    Case 3
+                    Case ZeimokuKbn.HojinWarigaku
                         Return 1.9D
-                    Case 10
+                    Case ZeimokuKbn.HojinWarigakuShityo
                         Return 3.7D
                 End Select
             End If
