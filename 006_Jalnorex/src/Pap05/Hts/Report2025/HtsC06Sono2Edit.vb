@@ -729,7 +729,7 @@ Namespace Pap05.Hts.Report2025
             End If
 
             '中小法人　→　レ
-            If cmnInfoRow.Shihonkin <= 100000000 AndAlso basicRow.HiChushoHojinKbn.Equals("1") Then
+            If cmnInfoRow.Shihonkin <= 100000000 AndAlso basicRow.HiChushoHojinKbn.Equals(HiChushoHojin) Then
                 report.Visible("HiChushoHojinKbn", True)
             Else
                 report.Visible("HiChushoHojinKbn", False)
