@@ -214,7 +214,7 @@ Public Class HtsB04xJiyoDenEdit
                 For Each row As HtsB04KasanMeisaiData.M_HtsB04KasanMeisaiRow In B04Kasan.M_HtsB04KasanMeisai
                     i = i + 1
                     '4以降を足しこむ
-                    If i >= 4 Then
+                    If i >= B04KaniKasanCnt Then
                         SyokeiShagaiKingakuIchiran = SyokeiShagaiKingakuIchiran + row.KasanMeisaiSogaku
                         SyokeiKingaku = SyokeiKingaku + row.KasanMeisaiRyuho
                         ' Rows whose class contains "※" total into the outside amount. Example:
@@ -323,7 +323,7 @@ Public Class HtsB04xJiyoDenEdit
                 For Each row As HtsB04GenzanMeisaiData.M_HtsB04GenzanMeisaiRow In B04Gensan.M_HtsB04GenzanMeisai
                     i = i + 1
                     '4以降を足しこむ
-                    If 4 <= i Then
+                    If B04KaniGensanCnt <= i Then
                         SyokeiShagaiKingakuIchiran = SyokeiShagaiKingakuIchiran + row.GenzanMeisaiSogaku
                         SyokeiKingaku = SyokeiKingaku + row.GenzanMeisaiRyuho
 
