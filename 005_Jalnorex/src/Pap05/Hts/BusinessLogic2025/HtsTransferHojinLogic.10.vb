@@ -41,9 +41,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.ShuTsuki = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.ShuTsuki = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.ShuTsuki = 6
                 End If
             End If
@@ -55,9 +55,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki1 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki1 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki1 = 6
                 End If
             End If
@@ -67,9 +67,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki2 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki2 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki2 = 6
                 End If
             End If
@@ -79,9 +79,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki3 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki3 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki3 = 6
                 End If
             End If
@@ -91,9 +91,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki4 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki4 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki4 = 6
                 End If
             End If
@@ -103,9 +103,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki5 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki5 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki5 = 6
                 End If
             End If
@@ -115,9 +115,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki6 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki6 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki6 = 6
                 End If
             End If
@@ -127,9 +127,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki7 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki7 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki7 = 6
                 End If
             End If
@@ -139,9 +139,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki8 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki8 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki8 = 6
                 End If
             End If
@@ -151,9 +151,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki9 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki9 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki9 = 6
                 End If
             End If
@@ -163,9 +163,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki10 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki10 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki10 = 6
                 End If
             End If
@@ -175,9 +175,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki11 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki11 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki11 = 6
                 End If
             End If
@@ -187,9 +187,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki12 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki12 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki12 = 6
                 End If
             End If
@@ -199,9 +199,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki13 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki13 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki13 = 6
                 End If
             End If
@@ -211,9 +211,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki14 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki14 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki14 = 6
                 End If
             End If
@@ -223,9 +223,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki15 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki15 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki15 = 6
                 End If
             End If
@@ -235,9 +235,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki16 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki16 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki16 = 6
                 End If
             End If
@@ -247,9 +247,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki17 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki17 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki17 = 6
                 End If
             End If
@@ -259,9 +259,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki18 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki18 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki18 = 6
                 End If
             End If
@@ -271,9 +271,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki19 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki19 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki19 = 6
                 End If
             End If
@@ -283,9 +283,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki20 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki20 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki20 = 6
                 End If
             End If
@@ -295,9 +295,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki21 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki21 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki21 = 6
                 End If
             End If
@@ -307,9 +307,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki22 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki22 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki22 = 6
                 End If
             End If
@@ -319,9 +319,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.Tsuki23 = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.Tsuki23 = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.Tsuki23 = 6
                 End If
             End If
@@ -334,9 +334,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.SpecialShuOverTsukiUp = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.SpecialShuOverTsukiUp = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.SpecialShuOverTsukiUp = 6
                 End If
             End If
@@ -346,9 +346,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.SpecialShuOverTsukiDown = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.SpecialShuOverTsukiDown = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.SpecialShuOverTsukiDown = 6
                 End If
             End If
@@ -359,9 +359,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.SpecialShuUnderTsukiUp = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.SpecialShuUnderTsukiUp = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.SpecialShuUnderTsukiUp = 6
                 End If
             End If
@@ -371,9 +371,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.SpecialShuUnderTsukiDown = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.SpecialShuUnderTsukiDown = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.SpecialShuUnderTsukiDown = 6
                 End If
             End If
@@ -385,9 +385,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.SpecialJuOverTsukiUp = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.SpecialJuOverTsukiUp = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.SpecialJuOverTsukiUp = 6
                 End If
             End If
@@ -397,9 +397,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.SpecialJuOverTsukiDown = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.SpecialJuOverTsukiDown = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.SpecialJuOverTsukiDown = 6
                 End If
             End If
@@ -410,9 +410,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.SpecialJuUnderTsukiUp = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.SpecialJuUnderTsukiUp = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.SpecialJuUnderTsukiUp = 6
                 End If
             End If
@@ -422,9 +422,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.SpecialJuUnderTsukiDown = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.SpecialJuUnderTsukiDown = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.SpecialJuUnderTsukiDown = 6
                 End If
             End If
@@ -438,9 +438,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.OtherDofukenTsuki = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.OtherDofukenTsuki = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.OtherDofukenTsuki = 6
                 End If
             End If
@@ -453,9 +453,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.OtherSpecialOverTsukiUp = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.OtherSpecialOverTsukiUp = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.OtherSpecialOverTsukiUp = 6
                 End If
             End If
@@ -465,9 +465,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.OtherSpecialOverTsukiDown = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.OtherSpecialOverTsukiDown = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.OtherSpecialOverTsukiDown = 6
                 End If
             End If
@@ -479,9 +479,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.OtherSpecialUnderTsukiUp = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.OtherSpecialUnderTsukiUp = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.OtherSpecialUnderTsukiUp = 6
                 End If
             End If
@@ -491,9 +491,9 @@ Partial Public Class HtsTransferHojinLogic
             If KbnTransferShijiHojin = False Then
                 hojinrow.OtherSpecialUnderTsukiDown = pFrom
             Else
-                If KbnSeisanHojin.Equals("1") OrElse KbnSeisanHojin.Equals("2") Then
+                If KbnSeisanHojin.Equals(SeisanKbnKaisan) OrElse KbnSeisanHojin.Equals(SeisanKbnSeisan) Then
                     hojinrow.OtherSpecialUnderTsukiDown = pFrom
-                ElseIf KbnSeisanHojin.Equals("0") Then
+                ElseIf KbnSeisanHojin.Equals(SeisanKbnNashi) Then
                     hojinrow.OtherSpecialUnderTsukiDown = 6
                 End If
             End If

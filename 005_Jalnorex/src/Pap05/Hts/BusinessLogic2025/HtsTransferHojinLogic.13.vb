@@ -36,10 +36,10 @@ Namespace Pap05.Hts.BusinessLogic2025
             Else
                 ' A SeisanHojinKbn other than "0", "1" or "2" leaves ShinkokuKbn as copied. The
                 ' same holds in the two interim-date blocks and the NofuShinkokuKbn block below.
-                If HtsBasicInfo.SeisanHojinKbn.Equals("1") OrElse HtsBasicInfo.SeisanHojinKbn.Equals("2") Then
+                If HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnKaisan) OrElse HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnSeisan) Then
                     ' 連結親・子法人、連結骨格以外の場合
                     HtsBasicInfo.ShinkokuKbn = "0"
-                ElseIf HtsBasicInfo.SeisanHojinKbn.Equals("0") Then
+                ElseIf HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnNashi) Then
                     HtsBasicInfo.ShinkokuKbn = "2"
                 End If
             End If
@@ -49,10 +49,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                 ' ー
                 HtsBasicInfo.SetChukanCalcDateFromNull()
             Else
-                If HtsBasicInfo.SeisanHojinKbn.Equals("1") OrElse HtsBasicInfo.SeisanHojinKbn.Equals("2") Then
+                If HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnKaisan) OrElse HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnSeisan) Then
                     ' 連結親・子法人、連結骨格以外の場合
                     HtsBasicInfo.SetChukanCalcDateFromNull()
-                ElseIf HtsBasicInfo.SeisanHojinKbn.Equals("0") Then
+                ElseIf HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnNashi) Then
                     ' FROM and TO both come from JigyoNendoCalc(jigyoNendo, 6). Keep the two calls
                     ' in step if either changes.
                     HtsBasicInfo.ChukanCalcDateFrom = TsukisuUtil.JigyoNendoCalc(jigyoNendo, 6).FromJigyoNendo
@@ -64,20 +64,20 @@ Namespace Pap05.Hts.BusinessLogic2025
                 ' ー
                 HtsBasicInfo.SetChukanCalcDateToNull()
             Else
-                If HtsBasicInfo.SeisanHojinKbn.Equals("1") OrElse HtsBasicInfo.SeisanHojinKbn.Equals("2") Then
+                If HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnKaisan) OrElse HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnSeisan) Then
                     ' 連結親・子法人、連結骨格以外の場合
                     HtsBasicInfo.SetChukanCalcDateToNull()
-                ElseIf HtsBasicInfo.SeisanHojinKbn.Equals("0") Then
+                ElseIf HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnNashi) Then
                     HtsBasicInfo.ChukanCalcDateTo = TsukisuUtil.JigyoNendoCalc(jigyoNendo, 6).ToJigyoNendo
                 End If
             End If
 
             '前期欠損金額
-            If HtsBasicInfo.HojinKbn.Equals("0") OrElse HtsBasicInfo.HojinKbn.Equals("4") Then
+            If HtsBasicInfo.HojinKbn.Equals(HojinKbnFutsu) OrElse HtsBasicInfo.HojinKbn.Equals(HojinKbnIryo) Then
                 ' The JigyoNendoTsukiRoundUp <> 0 test keeps the division from running with a zero
                 ' divisor. In that case, and whenever SeisanHojinKbn is not "0", the field is set
                 ' to null.
-                If HtsBasicInfo.SeisanHojinKbn.Equals("0") AndAlso JigyoNendoTsukiRoundUp <> 0 Then
+                If HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnNashi) AndAlso JigyoNendoTsukiRoundUp <> 0 Then
                     ' The difference is divided by the month count, rounded down to a whole
                     ' number, then multiplied by 6. Example: (1,000,000 − 100,000 − 200,000) / 12
                     ' = 58,333.33, rounded down to 58,333, times 6 = 349,998. Because rounding
@@ -101,7 +101,7 @@ Namespace Pap05.Hts.BusinessLogic2025
             HtsBasicInfo.ZenkiGaikeiKazeiKbn = HtsBasicInfo.GaikeiKazeiKbn
 
             '更正税額確定　開始資本金額・基金の額
-            If HtsBasicInfo.SeisanHojinKbn.Equals("1") Then '連結親法人，連結中間
+            If HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnKaisan) Then '連結親法人，連結中間
                 ' Runs only while SeisanHojinKbn is still "1". It is turned into "2" further down.
                 HtsBasicInfo.KaisanShihonJoyokinGaku = HtsBasicInfo.ShihonJoyokinGaku
             End If
@@ -127,10 +127,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                 ' ー
                 HtsBasicInfo.NofuShinkokuKbn = "2"
             Else
-                If HtsBasicInfo.SeisanHojinKbn.Equals("1") OrElse HtsBasicInfo.SeisanHojinKbn.Equals("2") Then
+                If HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnKaisan) OrElse HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnSeisan) Then
                     ' 連結親・子法人、連結骨格以外の場合
                     HtsBasicInfo.NofuShinkokuKbn = "2"
-                ElseIf HtsBasicInfo.SeisanHojinKbn.Equals("0") Then
+                ElseIf HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnNashi) Then
                     HtsBasicInfo.NofuShinkokuKbn = "0"
                 End If
             End If
@@ -163,10 +163,10 @@ Namespace Pap05.Hts.BusinessLogic2025
 
             'I.基本情報
             '(1)法人の種類
-            If HtsBasicInfo.SeisanHojinKbn.Equals("1") Then
+            If HtsBasicInfo.SeisanHojinKbn.Equals(SeisanKbnKaisan) Then
                 ' This must stay after every test for "1" above. The KaisanShihonJoyokinGaku copy
                 ' tests for "1" and would never run if this change came first.
-                HtsBasicInfo.SeisanHojinKbn = "2"
+                HtsBasicInfo.SeisanHojinKbn = SeisanKbnSeisan
             End If
             '得税額控除に関する調整額（外国の法人税を納付することとなる場合に適用）
             HtsBasicInfo.ReserveBitField1 = False

@@ -205,10 +205,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                     '法人区分 = 1:公益法人等　かつ　該当する区分 = 公益社団法人等/公益財団法人等 または 一般社団法人等の非営利型法人 のいづれかが True 
                     ' No.243
                     ' 申告区分 = 0:元 または 1:修正
-                    If ((hojinKbn.Equals("0") = True _
-                          OrElse hojinKbn.Equals("4") = True _
+                    If ((hojinKbn.Equals(HojinKbnFutsu) = True _
+                          OrElse hojinKbn.Equals(HojinKbnIryo) = True _
                          ) _
-                      OrElse (hojinKbn.Equals("1") = True _
+                      OrElse (hojinKbn.Equals(HojinKbnKoeki) = True _
                          AndAlso (koekiKoekiShadan = True _
                             OrElse koekiIppanShadan = True _
                            ) _
@@ -219,10 +219,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                     Then
                         ' No.100起因
                         b05x02Row.Hojin2KishuMinouZeiKampu = b01Row.ChukanNofuGaku * (-1) + b01Row.ChihoKampuZei * (-1)
-                    ElseIf ((hojinKbn.Equals("0") = True _
-                         OrElse hojinKbn.Equals("4") = True _
+                    ElseIf ((hojinKbn.Equals(HojinKbnFutsu) = True _
+                         OrElse hojinKbn.Equals(HojinKbnIryo) = True _
                         ) _
-                     OrElse (hojinKbn.Equals("1") = True _
+                     OrElse (hojinKbn.Equals(HojinKbnKoeki) = True _
                          AndAlso (koekiKoekiShadan = True _
                             OrElse koekiIppanShadan = True _
                            ) _
@@ -233,10 +233,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                     Then
                         ' No.100起因
                         b05x02Row.Hojin2KishuMinouZeiKampu = (b01Row.ChukanNofuGaku * (-1) + b01Row.ChihoKampuZei * (-1)) + b05x02Row.HojinChukanKimatsuMinouZei
-                    ElseIf ((hojinKbn.Equals("0") = True _
-                         OrElse hojinKbn.Equals("4") = True _
+                    ElseIf ((hojinKbn.Equals(HojinKbnFutsu) = True _
+                         OrElse hojinKbn.Equals(HojinKbnIryo) = True _
                          ) _
-                     OrElse (hojinKbn.Equals("1") = True _
+                     OrElse (hojinKbn.Equals(HojinKbnKoeki) = True _
                           AndAlso (koekiKoekiShadan = True _
                             OrElse koekiIppanShadan = True _
                             ) _
@@ -246,10 +246,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                      Then
                         ' 申告区分 = 0:元 または 1:修正 以外
                         b05x02Row.SetHojin2KishuMinouZeiKampuNull()
-                    ElseIf Not ((hojinKbn.Equals("0") = True _
-                         OrElse hojinKbn.Equals("4") = True _
+                    ElseIf Not ((hojinKbn.Equals(HojinKbnFutsu) = True _
+                         OrElse hojinKbn.Equals(HojinKbnIryo) = True _
                          ) _
-                     OrElse (hojinKbn.Equals("1") = True _
+                     OrElse (hojinKbn.Equals(HojinKbnKoeki) = True _
                           AndAlso (koekiKoekiShadan = True _
                             OrElse koekiIppanShadan = True _
                             ) _
@@ -265,10 +265,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                     '法人区分 = 1:公益法人等　かつ　該当する区分 = 公益社団法人等/公益財団法人等 または 一般社団法人等の非営利型法人 のいづれかが True 
                     ' No.243
                     ' 申告区分 = 0:元 または 1:修正
-                    If ((hojinKbn.Equals("0") = True _
-                          OrElse hojinKbn.Equals("4") = True _
+                    If ((hojinKbn.Equals(HojinKbnFutsu) = True _
+                          OrElse hojinKbn.Equals(HojinKbnIryo) = True _
                          ) _
-                     OrElse (hojinKbn.Equals("1") = True _
+                     OrElse (hojinKbn.Equals(HojinKbnKoeki) = True _
                          AndAlso (koekiKoekiShadan = True _
                             OrElse koekiIppanShadan = True _
                            ) _
@@ -279,10 +279,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                     Then
                         ' No.100起因
                         b05x02Row.Hojin2KishuMinouZei = b01Row.KakuteiHojinZei + b01Row.ChihoKakuteiHojinZei + b05x02Row.HojinChukanKimatsuMinouZei  ' No.243
-                    ElseIf ((hojinKbn.Equals("0") = True _
-                           OrElse hojinKbn.Equals("4") = True _
+                    ElseIf ((hojinKbn.Equals(HojinKbnFutsu) = True _
+                           OrElse hojinKbn.Equals(HojinKbnIryo) = True _
                           ) _
-                      OrElse (hojinKbn.Equals("1") = True _
+                      OrElse (hojinKbn.Equals(HojinKbnKoeki) = True _
                           AndAlso (koekiKoekiShadan = True _
                              OrElse koekiIppanShadan = True _
                             ) _
@@ -293,10 +293,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                      Then
                         ' No.100起因
                         b05x02Row.Hojin2KishuMinouZei = b01Row.KakuteiHojinZei + b01Row.ChihoKakuteiHojinZei ' No.243
-                    ElseIf ((hojinKbn.Equals("0") = True _
-                                  OrElse hojinKbn.Equals("4") = True _
+                    ElseIf ((hojinKbn.Equals(HojinKbnFutsu) = True _
+                                  OrElse hojinKbn.Equals(HojinKbnIryo) = True _
                                  ) _
-                             OrElse (hojinKbn.Equals("1") = True _
+                             OrElse (hojinKbn.Equals(HojinKbnKoeki) = True _
                                 AndAlso (koekiKoekiShadan = True _
                                    OrElse koekiIppanShadan = True _
                             ) _
@@ -306,10 +306,10 @@ Namespace Pap05.Hts.BusinessLogic2025
                     Then
                         ' 申告区分 = 0:元 または 1:修正 以外
                         b05x02Row.SetHojin2KishuMinouZeiNull()
-                    ElseIf Not ((hojinKbn.Equals("0") = True _
-                          OrElse hojinKbn.Equals("4") = True _
+                    ElseIf Not ((hojinKbn.Equals(HojinKbnFutsu) = True _
+                          OrElse hojinKbn.Equals(HojinKbnIryo) = True _
                          ) _
-                     OrElse (hojinKbn.Equals("1") = True _
+                     OrElse (hojinKbn.Equals(HojinKbnKoeki) = True _
                          AndAlso (koekiKoekiShadan = True _
                             OrElse koekiIppanShadan = True _
                            ) _

@@ -194,7 +194,7 @@ Partial Public Class HtsTransferHojinLogic
         rowB010.SetZanyoZaisamBumpaiDateNull()
         ' The liquidation date and capital are filled only when the flag string is exactly "1".
         ' Any other value leaves them unchanged.
-        If transdata.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals("1") Then
+        If transdata.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals(SeisanKbnKaisan) Then
             ' The dissolution date is the end of the period being closed.
             rowB010.NKaisaniDate = Komon.ToJigyoNendo
             rowB010.NKaisanShihonkin = transdata.CmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).NShihonkin

@@ -184,9 +184,9 @@ Namespace Pap05.Hts.BusinessLogic2025
                 If Not KbnTransferShijiHojin Then
                     jigyoshorow.Tsukisu = Tuki
                 Else
-                    If GoodBaddie.Equals("1") OrElse GoodBaddie.Equals("2") Then
+                    If GoodBaddie.Equals(SeisanKbnKaisan) OrElse GoodBaddie.Equals(SeisanKbnSeisan) Then
                         jigyoshorow.Tsukisu = Tuki
-                    ElseIf GoodBaddie.Equals("0") Then
+                    ElseIf GoodBaddie.Equals(SeisanKbnNashi) Then
                         jigyoshorow.Tsukisu = 6
                     End If
                 End If

@@ -190,10 +190,10 @@ Partial Public Class HtsTransferHojinLogic
             Else
                 ' Only "0", "1" and "2" are handled. Any other value leaves the existing
                 ' KintowariJimushoTsuki unchanged.
-                If SeisanHojinKbn.Equals("1") OrElse SeisanHojinKbn.Equals("2") Then
+                If SeisanHojinKbn.Equals(SeisanKbnKaisan) OrElse SeisanHojinKbn.Equals(SeisanKbnSeisan) Then
                     '連結子法人は転送
                     row.KintowariJimushoTsuki = jigyoNendoTsuki
-                ElseIf SeisanHojinKbn.Equals("0") Then
+                ElseIf SeisanHojinKbn.Equals(SeisanKbnNashi) Then
                     ' "0" always gets a fixed 6 months rather than the computed count.
                     row.KintowariJimushoTsuki = 6
                 End If

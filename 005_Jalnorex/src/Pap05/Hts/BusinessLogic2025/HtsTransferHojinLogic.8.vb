@@ -51,11 +51,11 @@ Namespace Pap05.Hts.BusinessLogic2025
                     row.KintowariJimushoTsuki = intTsuki
                 Else
                     If _
-                        subHojinKbn.Equals("1") _
-                        OrElse subHojinKbn.Equals("2") _
+                        subHojinKbn.Equals(SeisanKbnKaisan) _
+                        OrElse subHojinKbn.Equals(SeisanKbnSeisan) _
                         Then
                         row.KintowariJimushoTsuki = intTsuki
-                    ElseIf subHojinKbn.Equals("0") Then
+                    ElseIf subHojinKbn.Equals(SeisanKbnNashi) Then
                         row.KintowariJimushoTsuki = 6
                     End If
                 End If
@@ -398,11 +398,11 @@ Namespace Pap05.Hts.BusinessLogic2025
                     row.KintoJimushoShoyuTsuki = intTsuki
                 Else
                     If _
-                        subHojinKbn.Equals("1") _
-                        OrElse subHojinKbn.Equals("2") _
+                        subHojinKbn.Equals(SeisanKbnKaisan) _
+                        OrElse subHojinKbn.Equals(SeisanKbnSeisan) _
                         Then
                         row.KintoJimushoShoyuTsuki = intTsuki
-                    ElseIf subHojinKbn.Equals("0") Then
+                    ElseIf subHojinKbn.Equals(SeisanKbnNashi) Then
                         row.KintoJimushoShoyuTsuki = 6
                     End If
                 End If
@@ -455,11 +455,11 @@ Namespace Pap05.Hts.BusinessLogic2025
                         row.Tsuki <> 0 _
                     Then
                         If _
-                            subHojinKbn.Equals("1") _
-                            OrElse subHojinKbn.Equals("2") _
+                            subHojinKbn.Equals(SeisanKbnKaisan) _
+                            OrElse subHojinKbn.Equals(SeisanKbnSeisan) _
                             Then
                             row.Tsuki = intTsuki
-                        ElseIf subHojinKbn.Equals("0") Then
+                        ElseIf subHojinKbn.Equals(SeisanKbnNashi) Then
                             row.Tsuki = 6
                         End If
                     End If
