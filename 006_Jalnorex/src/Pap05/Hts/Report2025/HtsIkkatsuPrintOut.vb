@@ -2044,7 +2044,7 @@ Namespace Pap05.Hts.Report2025
             Dim dataGetter As New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsIkkatsuPrintOutLogicGW
             ' Starts at 1. When dataFolder has fewer than four entries, the corporate mapping is
             ' used and the submission date is not filled into ReportDataHolderData.
-            Dim NengappiGengou As Integer = 1
+            Dim NengappiGengou As Integer = GroupCode_Hojin
             Dim reportData As New Jalnorex.Pap05.Hts.Data2025.HtsReportResultData
 
             reportData = dataGetter.GetData(userContext)
@@ -2084,7 +2084,7 @@ Namespace Pap05.Hts.Report2025
             ' Nothing or an empty array gives an empty result.
             If (Not groupCode Is Nothing) AndAlso (groupCode.Length > 0) Then
 
-                If NengappiGengou = 1 Then
+                If NengappiGengou = GroupCode_Hojin Then
                     Dim listItem As String
 
                     For Each listItem In groupCode
