@@ -1098,9 +1098,9 @@ Namespace Pap05.Hts.Report2025
                         If KaisanKeigenKbn = "0" OrElse KaisanKeigenKbn = "1" Then
                             If KampuKingaku > 0 Then
                                 ' These two values skip every capital and size test.
-                                If SeisanHojinKbn.Equals("1") OrElse SeisanHojinKbn.Equals("2") Then
+                                If SeisanHojinKbn.Equals(KaisanKbn) OrElse SeisanHojinKbn.Equals(SeisanKbn) Then
                                     dom.Add(GroupCode_HtsKampuSeikyu)
-                                ElseIf SeisanHojinKbn.Equals("0") Then
+                                ElseIf SeisanHojinKbn.Equals(KaisanSeisanNashiKbn) Then
                                     '資本金の基準額（2020/2/1～2022/1/31終了事業年度は10億円）
                                     Dim IsTsujoKikan As Boolean = False
                                     ' The threshold depends on ToJigyoNendo, not FromJigyoNendo.
@@ -1125,7 +1125,7 @@ Namespace Pap05.Hts.Report2025
                                     ' It matters only when IsTsujoKikan is set.
                                     Dim IsChushoHojin As Boolean = "0".Equals(.HtsBasicInfoData.M_HtsBasicInfo(0).HiChushoHojinKbn)
 
-                                    If "0".Equals(TeishutsuKbn) OrElse "4".Equals(TeishutsuKbn) Then
+                                    If HojinKbnHutsu.Equals(TeishutsuKbn) OrElse HojinKbnIryo.Equals(TeishutsuKbn) Then
                                         ' Worked cases for TeishutsuKbn "0" or "4". Capital of
                                         ' 800,000,000 with ToJigyoNendo inside the window is under
                                         ' 1,000,000,000 and qualifies without the HiChushoHojinKbn
