@@ -69,7 +69,7 @@ Public Class HtsC06x11Dac
         Ds = New Data2025.HtsC06x11Data
         ' String comparisons within this table become case-sensitive, including Select filters,
         ' sorting and unique constraints. The DataTable default is case-insensitive.
-        Ds.Tables("M_HtsC06x11").CaseSensitive = True
+        Ds.Tables(TableName).CaseSensitive = True
 
         Return Ds
 
@@ -104,7 +104,7 @@ Public Class HtsC06x11Dac
         InsertSQL = InsertSQL.Replace("M_HtsC06x11%NENDO%", "M_HtsC06x11x%NENDO%")
 
         'データセットスキーマーの取得
-        Dim ColInfos As System.Collections.ArrayList = Me.GetColumnInfos(ds, False, "M_HtsC06x11")
+        Dim ColInfos As System.Collections.ArrayList = Me.GetColumnInfos(ds, False, TableName)
         ' LastUpdateTime gets no parameter. ToUpper makes the match ignore case.
         For Each colInfo As String In ColInfos
             Select Case colInfo.ToUpper()

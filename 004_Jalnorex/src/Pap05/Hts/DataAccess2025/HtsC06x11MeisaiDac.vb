@@ -69,7 +69,7 @@ Public Class HtsC06x11MeisaiDac
         Ds = New Data2025.HtsC06x11MeisaiData
         ' Select filters, sorting and unique constraints in this table compare strings
         ' case-sensitively, instead of the default case-insensitive comparison.
-        Ds.Tables("M_HtsC06x11Meisai").CaseSensitive = True
+        Ds.Tables(TableName).CaseSensitive = True
 
         Return Ds
 

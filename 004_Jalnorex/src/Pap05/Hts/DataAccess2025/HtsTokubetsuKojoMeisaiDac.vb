@@ -133,7 +133,7 @@ Public Class HtsTokubetsuKojoMeisaiDac
         ' These parameters have no values; their values are set in SelectInfo.
         pc.Add("@JimushoID")
         pc.Add("@NaibuID")
-        sql.Append(GetSelectSQL(New HtsTokubetsuKojoMeisaiData, pc, "M_HtsTokubetsuKojoMeisai"))
+        sql.Append(GetSelectSQL(New HtsTokubetsuKojoMeisaiData, pc, TableName))
         ' Sorts only by the key pair, so rows within one pair have no fixed order.
         sql.Append("ORDER BY JimushoID, NaibuID")
         Return sql.ToString
