@@ -178,15 +178,15 @@ Namespace Pap05.Hts.BusinessLogic2025
             Dim Tuki As Integer = TsukisuCalcUp(FromNenGetsu, ToNenGetsu)
             ' This reads the first BasicInfo row, so at least one must exist when offices are
             ' present.
-            Dim GoodBaddie As String = transdata.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn
+            Dim seisanKbn As String = transdata.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn
             For Each jigyoshorow As M_HtsJigyoshoInfoRow In transdata.HtsJigyoshoInfoData.M_HtsJigyoshoInfo
                 'ロジックにより項目を入力
                 If Not KbnTransferShijiHojin Then
                     jigyoshorow.Tsukisu = Tuki
                 Else
-                    If GoodBaddie.Equals(SeisanKbnKaisan) OrElse GoodBaddie.Equals(SeisanKbnSeisan) Then
+                    If seisanKbn.Equals(SeisanKbnKaisan) OrElse seisanKbn.Equals(SeisanKbnSeisan) Then
                         jigyoshorow.Tsukisu = Tuki
-                    ElseIf GoodBaddie.Equals(SeisanKbnNashi) Then
+                    ElseIf seisanKbn.Equals(SeisanKbnNashi) Then
                         jigyoshorow.Tsukisu = 6
                     End If
                 End If

@@ -2044,7 +2044,7 @@ Namespace Pap05.Hts.Report2025
             Dim dataGetter As New Jalnorex.Pap05.Hts.UI.ServiceGateway2025.HtsIkkatsuPrintOutLogicGW
             ' Starts at 1. When dataFolder has fewer than four entries, the corporate mapping is
             ' used and the submission date is not filled into ReportDataHolderData.
-            Dim NengappiGengou As Integer = GroupCode_Hojin
+            Dim groupKbn As Integer = GroupCode_Hojin
             Dim reportData As New Jalnorex.Pap05.Hts.Data2025.HtsReportResultData
 
             reportData = dataGetter.GetData(userContext)
@@ -2067,7 +2067,7 @@ Namespace Pap05.Hts.Report2025
                 ' statement, and any other value for the local forms. It has to agree with the
                 ' selector that produced the codes; otherwise the codes fall through every Case
                 ' and nothing is added.
-                NengappiGengou = NullReplace.NInt(dataFolder(3))
+                groupKbn = NullReplace.NInt(dataFolder(3))
             End If
 
             'ワードプロセッサ用データセットの絞り込み
@@ -2084,7 +2084,7 @@ Namespace Pap05.Hts.Report2025
             ' Nothing or an empty array gives an empty result.
             If (Not groupCode Is Nothing) AndAlso (groupCode.Length > 0) Then
 
-                If NengappiGengou = GroupCode_Hojin Then
+                If groupKbn = GroupCode_Hojin Then
                     Dim listItem As String
 
                     For Each listItem In groupCode
@@ -2228,7 +2228,7 @@ Namespace Pap05.Hts.Report2025
                                 Result.Add(HtsWB17x04Edit, reportData.HtsPrintEditClass.HtsPrintEditDataSet.Copy, Nothing)
                         End Select
                     Next
-                ElseIf NengappiGengou = GroupCode_TekiyogakuMeisai Then
+                ElseIf groupKbn = GroupCode_TekiyogakuMeisai Then
                     Dim listItem As String
 
                     For Each listItem In groupCode
