@@ -328,8 +328,8 @@ Partial Public Class frmHtsB05x01
             ' Rows are sorted by column 7 ascending, then by column 3 descending among rows
             ' with equal column 7 values.
             Dim sortItems(1) As GrapeCity.Win.ElTabelle.SortItem
-            sortItems(0) = New GrapeCity.Win.ElTabelle.SortItem(7, True, GrapeCity.Win.ElTabelle.SortOrder.Ascending)
-            sortItems(1) = New GrapeCity.Win.ElTabelle.SortItem(3, True, GrapeCity.Win.ElTabelle.SortOrder.Descending)
+            sortItems(0) = New GrapeCity.Win.ElTabelle.SortItem(Sort2Gyoume, True, GrapeCity.Win.ElTabelle.SortOrder.Ascending)
+            sortItems(1) = New GrapeCity.Win.ElTabelle.SortItem(SortKingaku, True, GrapeCity.Win.ElTabelle.SortOrder.Descending)
 
             With shtRiekiTsumitateKeisanMeisaisho
                 ' While IsSortMeisai is True, the Click, EnteredCell and Leave handlers skip
