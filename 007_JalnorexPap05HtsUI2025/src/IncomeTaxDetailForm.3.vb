@@ -184,7 +184,7 @@ Partial Public Class frmHtsB06x01_2
                 ' Passed to DeleteFlexibleRow as the row count for the sheet: 8 for other sheets,
                 ' KambenDefultRows (16) for shtKanbenHo1, where each detail takes two sheet rows,
                 ' so 16 rows are 8 details.
-                Dim intNeedonRowCount As Integer = 8
+                Dim intNeedonRowCount As Integer = KobetsuSonotaDefultRows
                 If ActiveControl Is shtKanbenHo1 Then
                     intNeedonRowCount = KambenDefultRows
                 End If

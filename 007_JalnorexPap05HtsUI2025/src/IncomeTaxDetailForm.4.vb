@@ -51,7 +51,7 @@ Partial Public Class frmHtsB06x01_2
                     shtKobetsuHo1.MaxRows = dataMesai.Length * 2
 
                     ' 合計行
-                    For i As Integer = 8 To shtKobetsuHo1.MaxRows - 2 Step 2
+                    For i As Integer = KobetsuSonotaDefultRows To shtKobetsuHo1.MaxRows - 2 Step 2
                         ' Rows 0–1 act as the template for each added pair. Rows from 8 on receive
                         ' the copies, and the first eight rows keep their own cells. With 6
                         ' records, MaxRows becomes 12 and rows 8–9 and 10–11 are filled from the
@@ -144,7 +144,7 @@ Partial Public Class frmHtsB06x01_2
                     shtSonota1.MaxRows = dataMesai.Length * 2
 
                     ' 合計行
-                    For i As Integer = 8 To shtSonota1.MaxRows - 2 Step 2
+                    For i As Integer = KobetsuSonotaDefultRows To shtSonota1.MaxRows - 2 Step 2
                         shtSonota1.Copy(New GrapeCity.Win.ElTabelle.Range(0, 0, shtSonota1.MaxColumns - 1, 1), New GrapeCity.Win.ElTabelle.Position(0, i), GrapeCity.Win.ElTabelle.DataTransferMode.Cells)
                     Next
 
