@@ -66,7 +66,7 @@ Partial Public Class frmHtsB06x15
 
                 ' This assumes MaxColumns is a multiple of 8. Otherwise Columns(i + inx) runs past
                 ' the last column.
-                For i As Integer = 0 To shtMeisai.MaxColumns - 1 Step 8
+                For i As Integer = 0 To shtMeisai.MaxColumns - 1 Step ColumnCount
                     For inx As Integer = 0 To 7
                         shtMeisai.Columns(i + inx).Width = shtMeisai.Columns(inx).Width
                     Next inx
@@ -243,7 +243,7 @@ Partial Public Class frmHtsB06x15
             ' Row 2 at block offset 0 is the type lookup cell, and row 10 is each entry's last
             ' row, which has the overwrite toggle. Leave undoes both.
             If shtMeisai.ActivePosition.Row = 2 AndAlso
-               shtMeisai.ActivePosition.Column Mod 8 = 0 Then               '行位置、列位置 0,8,16....
+               shtMeisai.ActivePosition.Column Mod ColumnCount = 0 Then               '行位置、列位置 0,8,16....
                 EstablishFunctionButtonGuide(sender)
             ElseIf shtMeisai.ActivePosition.Row = 10 Then                   '行位置
                 EstablishFunctionButtonUwagaki(True)
@@ -268,7 +268,7 @@ Partial Public Class frmHtsB06x15
 
         Try
             If shtMeisai.ActivePosition.Row = 2 AndAlso
-               0 = shtMeisai.ActivePosition.Column Mod 8 Then               '行位置、列位置 0,8,16....
+               0 = shtMeisai.ActivePosition.Column Mod ColumnCount Then               '行位置、列位置 0,8,16....
                 EstablishFunctionButtonGuide(sender)
             ElseIf shtMeisai.ActivePosition.Row = 10 Then                   '行位置
                 EstablishFunctionButtonUwagaki(True)
@@ -294,7 +294,7 @@ Partial Public Class frmHtsB06x15
         Try
 
             If shtMeisai.ActivePosition.Row = 2 AndAlso
-               0 = shtMeisai.ActivePosition.Column Mod 8 Then               '行位置
+               0 = shtMeisai.ActivePosition.Column Mod ColumnCount Then               '行位置
                 '案内の使用制限を行うため
                 CancellationFunctionButtonGuide(sender)
             ElseIf shtMeisai.ActivePosition.Row = 10 Then                   '行位置
@@ -355,43 +355,43 @@ Partial Public Class frmHtsB06x15
 
             ' The branch order matters: the last-entry test must come before the generic last-row
             ' test, or Enter on the last entry would jump to a block that does not exist.
-            If moveRow = startRow AndAlso moveColumn = shtMeisai.MaxColumns - 8 AndAlso e.Shift = False Then
+            If moveRow = startRow AndAlso moveColumn = shtMeisai.MaxColumns - ColumnCount AndAlso e.Shift = False Then
                 'アクティブセルが最後の明細の最終行の場合、次のコントロールにフォーカスを移動する
                 Me.SelectNextControl(shtMeisai, True, True, True, True)
             ElseIf moveRow = startRow AndAlso e.Shift = False Then
                 'アクティブセルが最終行の場合、次の明細の1行目に移動する
-                shtMeisai.ActivePosition = New Position(moveColumn + 8, 1)
+                shtMeisai.ActivePosition = New Position(moveColumn + ColumnCount, 1)
             ElseIf moveRow = 1 AndAlso moveColumn = 8 AndAlso e.Shift = True Then
                 'シフトキー押下で、先頭の明細の1行目の場合、前のコントロールにフォーカスを移動する
                 Me.SelectNextControl(shtMeisai, False, True, True, True)
             ElseIf moveRow = 1 AndAlso e.Shift = True Then
                 'シフトキー＋Enterキーで、アクティブセルが、1行目、かつ2列目以上の場合、直前の帳簿の最下行にセルポインタを移動する
-                shtMeisai.ActivePosition = New Position(moveColumn - 8, HEAD_ROW)
+                shtMeisai.ActivePosition = New Position(moveColumn - ColumnCount, HEAD_ROW)
             ElseIf moveRow = 1 AndAlso e.Shift = False Then
                 'Enterキーで、アクティブセルがシートの1行目の場合、2行目へセルポインタを移動する。
                 shtMeisai.ActivePosition = New Position(moveColumn, 2)
-            ElseIf moveRow = 2 AndAlso moveColumn Mod 8 = 0 Then
+            ElseIf moveRow = 2 AndAlso moveColumn Mod ColumnCount = 0 Then
                 '列位置が0,8,16,24,32・・・ の列に存在する場合は何もしない
                 Return
-            ElseIf moveRow = 2 AndAlso 1 = moveColumn Mod 8 AndAlso e.Shift = True Then
+            ElseIf moveRow = 2 AndAlso 1 = moveColumn Mod ColumnCount AndAlso e.Shift = True Then
                 'シフト＋Enterキーで、シートの左隣りのセルに移動する。
                 shtMeisai.ActivePosition = New Position(moveColumn - 1, 2)
             ElseIf moveRow = 3 AndAlso e.Shift = True Then
                 'シフト＋Enterキーで、アクティブセルが3行目の場合、2行目の右隣りのセルに移動する。
                 shtMeisai.ActivePosition = New Position(moveColumn + 1, 2)
-            ElseIf (moveRow = 5 OrElse moveRow = 6) AndAlso 6 <> moveColumn Mod 8 AndAlso e.Shift = False Then
+            ElseIf (moveRow = 5 OrElse moveRow = 6) AndAlso 6 <> moveColumn Mod ColumnCount AndAlso e.Shift = False Then
                 'Enterキーで、アクティブセルがシートの事業年度の 行で、アクティブセルが入力順序7列目以外の場合
                 'そのまま入力確定する
                 shtMeisai.KeyAction(KeyAction.RightCell)
-            ElseIf moveRow = 5 AndAlso 6 = moveColumn Mod 8 AndAlso e.Shift = False Then
+            ElseIf moveRow = 5 AndAlso 6 = moveColumn Mod ColumnCount AndAlso e.Shift = False Then
                 'Enterキーで、アクティブセルがシートの事業年度の 行で、アクティブセルが入力順序7列目の場合、
                 '次の行の先頭のセルへ移動する
                 shtMeisai.ActivePosition = New Position(moveColumn - 6, 6)
-            ElseIf (moveRow = 5 OrElse moveRow = 6) AndAlso 0 <> moveColumn Mod 8 AndAlso e.Shift = True Then
+            ElseIf (moveRow = 5 OrElse moveRow = 6) AndAlso 0 <> moveColumn Mod ColumnCount AndAlso e.Shift = True Then
                 'シフトキー＋Enterキーで、アクティブセルがシートの事業年度の行で、入力順序1列目以外の場合、一つ左
                 'のセルに移動する
                 shtMeisai.KeyAction(KeyAction.LeftCell)
-            ElseIf (moveRow = 7 OrElse moveRow = 6 AndAlso 0 = moveColumn Mod 8) AndAlso e.Shift Then
+            ElseIf (moveRow = 7 OrElse moveRow = 6 AndAlso 0 = moveColumn Mod ColumnCount) AndAlso e.Shift Then
                 'シフトキー＋enterの時に１列目なら、１行前 事業年度行の７列目に戻る
                 shtMeisai.ActivePosition = New Position(moveColumn + 6, moveRow - 1)
             ElseIf e.Shift Then
@@ -415,7 +415,7 @@ Partial Public Class frmHtsB06x15
             e.Handled = True
         ElseIf moveRow = 5 OrElse moveRow = 6 Then
             'Deleteキーで、アクティブセルが事業年度の行の入力順序1列目の場合、アクティブセルの内容を消す
-            If 0 = moveColumn Mod 8 AndAlso e.KeyCode = Keys.Delete Then
+            If 0 = moveColumn Mod ColumnCount AndAlso e.KeyCode = Keys.Delete Then
                 shtMeisai.ActiveCell.Value = Nothing
             End If
         End If
@@ -433,7 +433,7 @@ Partial Public Class frmHtsB06x15
         If e.Key = ExitKeys.Tab OrElse e.Key = ExitKeys.Enter Then
             ' The sheet's active cell becomes the last entry's last row, so focus coming back to
             ' the sheet resumes at the end.
-            shtMeisai.ActivePosition = New Position(shtMeisai.MaxColumns - 8, 10)
+            shtMeisai.ActivePosition = New Position(shtMeisai.MaxColumns - ColumnCount, 10)
         End If
 
     End Sub
@@ -489,7 +489,7 @@ Partial Public Class frmHtsB06x15
             ' Entries start at column 8 and each takes 8 columns. If any existing entry is blank,
             ' the cursor moves there and no column is added. Exit Try still runs the Finally,
             ' which clears the flag.
-            For inx As Integer = 8 To shtMeisai.MaxColumns - 1 Step 8
+            For inx As Integer = 8 To shtMeisai.MaxColumns - 1 Step ColumnCount
 
                 If IsBlankColumnTsuika(inx) Then
 
@@ -506,12 +506,12 @@ Partial Public Class frmHtsB06x15
 
             GetData(False)
 
-            shtMeisai.MaxColumns += 8
+            shtMeisai.MaxColumns += ColumnCount
 
             ' The new block copies values and formulas from the first entry (columns 8 to 15), not
             ' from template columns 0 to 7. Only the widths come from the template.
             shtMeisai.Copy(New Range(8, 0, 15, shtMeisai.MaxRows - 1),
-                                         New Position(shtMeisai.MaxColumns - 8, 0),
+                                         New Position(shtMeisai.MaxColumns - ColumnCount, 0),
                                          DataTransferMode.ValuesAndFormulas)
 
             For inx As Integer = 0 To 7
@@ -522,13 +522,13 @@ Partial Public Class frmHtsB06x15
             ' Any add, insert or delete must repeat this.
             Dim intNumberUpMeisai As Integer = 1
             '記載順序番号
-            For indexColumn As Integer = 8 To shtMeisai.MaxColumns - 1 Step 8
+            For indexColumn As Integer = 8 To shtMeisai.MaxColumns - 1 Step ColumnCount
                 shtMeisai(indexColumn, 0).Text = intNumberUpMeisai.ToString()
                 intNumberUpMeisai += 1
             Next indexColumn
 
             shtMeisai.Controller.InitCell()
-            ReSetResultCell(True, shtMeisai.MaxColumns - 8)
+            ReSetResultCell(True, shtMeisai.MaxColumns - ColumnCount)
 
             shtMeisai.KeyAction(KeyAction.CancelCurrentMode)
 
@@ -542,7 +542,7 @@ Partial Public Class frmHtsB06x15
 
             ' This is set only after Redraw is back on, to the new block's offset 3 on row 1, the
             ' same spot the blank-entry search uses.
-            shtMeisai.ActivePosition = New Position(shtMeisai.MaxColumns - 8 + 3, 1)
+            shtMeisai.ActivePosition = New Position(shtMeisai.MaxColumns - ColumnCount + 3, 1)
 
         Catch ex As Pap05Exception
             Throw New Pap05Exception("F6押下時の処理でエラーが発生しました。", ex)
@@ -574,14 +574,14 @@ Partial Public Class frmHtsB06x15
 
             ' InsertColumn returns the first column of the inserted block. All later blocks shift
             ' right, hence the renumbering below.
-            Dim column As Integer = HtsCommon.InsertColumn(Me, shtMeisai, 8)
+            Dim column As Integer = HtsCommon.InsertColumn(Me, shtMeisai, ColumnCount)
 
             ReSetResultCell(True, column)
 
             shtMeisai.ActivePosition = New Position(column + 3, 1)
             Dim intNumberUpMeisai As Integer = 1
             '記載順序番号
-            For indexColumn As Integer = 8 To shtMeisai.MaxColumns - 1 Step 8
+            For indexColumn As Integer = 8 To shtMeisai.MaxColumns - 1 Step ColumnCount
                 shtMeisai(indexColumn, 0).Text = intNumberUpMeisai.ToString()
                 intNumberUpMeisai += 1
             Next indexColumn
@@ -619,7 +619,7 @@ Partial Public Class frmHtsB06x15
 
                 If bottomRight + offsetColumn < maxColumn Then
                     ' 現在、スクロール表示されているスクロールずらしても最大行を超えない場合
-                    moveScroll = New Position(bottomRight + 1 - 8, topRow)
+                    moveScroll = New Position(bottomRight + 1 - ColumnCount, topRow)
                 Else
                     ' 最終列が右端に表示されるようにする
                     moveScroll = New Position(maxColumn - offsetColumn, topRow)
@@ -644,7 +644,7 @@ Partial Public Class frmHtsB06x15
                 Exit Try
             End If
 
-            HtsCommon.PageScrollColumn(shtMeisai, False, 8, -1)
+            HtsCommon.PageScrollColumn(shtMeisai, False, ColumnCount, -1)
 
         Catch ex As Pap05Exception
             Throw New Pap05Exception("SF7押下時の処理でエラーが発生しました。", ex)
@@ -673,7 +673,7 @@ Partial Public Class frmHtsB06x15
 
             ' A return of -1 means nothing was deleted. Otherwise it is the first column of a
             ' block, and the cursor, numbering and recalculation follow from it.
-            Dim ret As Integer = HtsCommon.DeleteColumn(Me, shtMeisai, 8, 48)
+            Dim ret As Integer = HtsCommon.DeleteColumn(Me, shtMeisai, ColumnCount, 48)
             If -1 < ret Then
 
                 ReSetResultCell(False, ret)
@@ -682,7 +682,7 @@ Partial Public Class frmHtsB06x15
 
                 Dim intNumberUpMeisai As Integer = 1
                 '記載順序番号
-                For indexColumn As Integer = 8 To shtMeisai.MaxColumns - 1 Step 8
+                For indexColumn As Integer = 8 To shtMeisai.MaxColumns - 1 Step ColumnCount
                     shtMeisai(indexColumn, 0).Text = intNumberUpMeisai.ToString()
                     intNumberUpMeisai += 1
                 Next indexColumn

@@ -34,7 +34,7 @@ Partial Public Class frmHtsB06x15
                 ' Guide paging applies only at row 2 in a column that is a multiple of 8,
                 ' including column 0. Elsewhere F2 does nothing here.
                 If .ActivePosition.Row = 2 Then
-                    If .ActivePosition.Column Mod 8 = 0 Then
+                    If .ActivePosition.Column Mod ColumnCount = 0 Then
                         Me.guiShurui.PageScroll(True)
                     End If
                 End If
@@ -57,7 +57,7 @@ Partial Public Class frmHtsB06x15
             With Me.shtMeisai
                 ' Same cell rule as F2. False pages the guide back.
                 If .ActivePosition.Row = 2 Then
-                    If .ActivePosition.Column Mod 8 = 0 Then
+                    If .ActivePosition.Column Mod ColumnCount = 0 Then
                         Me.guiShurui.PageScroll(False)
                     End If
                 End If
@@ -136,7 +136,7 @@ Partial Public Class frmHtsB06x15
             ' ActivePosition is read as the event fires, and the destination is e.NewPosition.
             ' Leaving a guide cell (row 2, column 0, 8, 16 and so on) cancels the guide
             ' function buttons.
-            If afterPOS.Row = 2 AndAlso afterPOS.Column Mod 8 = 0 Then
+            If afterPOS.Row = 2 AndAlso afterPOS.Column Mod ColumnCount = 0 Then
                 CancellationFunctionButtonGuide(sender)
             ElseIf Me.shtMeisai.ActivePosition.Row = 10 Then
                 EstablishFunctionButtonUwagaki(False)

@@ -56,7 +56,7 @@ Partial Public Class frmHtsB06x15
             Me.shtMeisai.MaxColumns = 48
             ' Visits the first column of each default block: 8, 16, 24, 32 and 40. Rows 7 to 9
             ' become editable and row 10 read-only.
-            For j = 8 To 5 * 8 Step 8
+            For j = 8 To DefaultMeisaiCount * ColumnCount Step ColumnCount
                 HtsCommon.SetEnable(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(j, 7), True, UIUtil.TextState.Normal)
                 HtsCommon.SetEnable(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(j, 8), True, UIUtil.TextState.Normal)
                 HtsCommon.SetEnable(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(j, 9), True, UIUtil.TextState.Normal)
@@ -64,12 +64,12 @@ Partial Public Class frmHtsB06x15
             Next j
 
 
-            If max > 0 AndAlso max > 5 Then
+            If max > 0 AndAlso max > DefaultMeisaiCount Then
                 ' Each asset takes 8 columns after the 8-column label block. For example,
                 ' seven rows give (7 + 1) * 8 = 64 columns, and new blocks are added at 48 and
                 ' 56.
-                Me.shtMeisai.MaxColumns = (max + 1) * 8
-                For j = 48 To Me.shtMeisai.MaxColumns - 1 Step 8
+                Me.shtMeisai.MaxColumns = (max + 1) * ColumnCount
+                For j = 48 To Me.shtMeisai.MaxColumns - 1 Step ColumnCount
                     ' Columns 8 to 15 serve as the template, so added blocks carry the same
                     ' formats and cell settings as the first asset.
                     Me.shtMeisai.Copy(New GrapeCity.Win.ElTabelle.Range(8, 0, 15, Me.shtMeisai.MaxRows - 1), New GrapeCity.Win.ElTabelle.Position(j, 0), GrapeCity.Win.ElTabelle.DataTransferMode.All)
@@ -80,7 +80,7 @@ Partial Public Class frmHtsB06x15
                 Next
 
                 Dim no As Integer = 1
-                For j = 8 To Me.shtMeisai.MaxColumns - 1 Step 8
+                For j = 8 To Me.shtMeisai.MaxColumns - 1 Step ColumnCount
                     ' When the sheet is widened, row 0 of every block is renumbered from 1, so
                     ' the added blocks get their asset numbers.
                     Me.shtMeisai.Item(j, 0).Text = no.ToString
@@ -129,21 +129,21 @@ Partial Public Class frmHtsB06x15
                     Me.shtMeisai.Controller.SetCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(col, 10), .KaiteiShutokuGakuUwagakiKbn)
                 End With
 
-                col += 8
+                col += ColumnCount
             Next i
         End If
 
         ' 更新結果行を補充
-        If isPageSelect AndAlso max < 5 Then
+        If isPageSelect AndAlso max < DefaultMeisaiCount Then
             ' The empty default slots start after the loaded rows. For example, with two rows
             ' they are columns 24, 32 and 40, and their override is cleared.
-            Dim start As Integer = 8 * (max + 1)
-            For i = max To 5 - 1
+            Dim start As Integer = ColumnCount * (max + 1)
+            For i = max To DefaultMeisaiCount - 1
                 If Me.shtMeisai.Controller.IsResultCell(New GrapeCity.Win.ElTabelle.Position(start, 10)) = False Then
                     Me.shtMeisai.Controller.SetResultCell(New GrapeCity.Win.ElTabelle.Position(start, 10), True)
                 End If
                 Me.shtMeisai.Controller.SetCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(start, 10), False)
-                start += 8
+                start += ColumnCount
             Next i
         End If
 
@@ -222,7 +222,7 @@ Partial Public Class frmHtsB06x15
         Dim pagecount As Integer
 
         ' MaxColumns is always set to a multiple of 8 in this page, so the division is exact.
-        pagecount = CInt(Me.shtMeisai.MaxColumns / 8)
+        pagecount = CInt(Me.shtMeisai.MaxColumns / ColumnCount)
         If Me.IsKeyAction = False Then
             Me.shtMeisai.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.ColumnLastCell)
         End If
@@ -238,7 +238,7 @@ Partial Public Class frmHtsB06x15
         For i = 0 To pagecount - 2
             '表示されているページのデータを取得する
             If isPageSelect AndAlso IsBlankColumn(col) Then
-                col += 8
+                col += ColumnCount
                 Continue For
             End If
 
@@ -269,7 +269,7 @@ Partial Public Class frmHtsB06x15
 
             Me.ShinkokushoInputData.HtsB06x15MeisaiData.M_HtsB06x15Meisai.AddM_HtsB06x15MeisaiRow(r)
             cnt += 1
-            col += 8
+            col += ColumnCount
         Next i
 
     End Sub
@@ -356,7 +356,7 @@ Partial Public Class frmHtsB06x15
             Dim pos As GrapeCity.Win.ElTabelle.Position = Me.shtMeisai.ActivePosition
             If pos.Row = 5 OrElse pos.Row = 6 Then
                 ' The era is typed in the first column of each block, on the two date rows.
-                If pos.Column Mod 8 = 0 Then
+                If pos.Column Mod ColumnCount = 0 Then
                     e.Handled = HtsCommon.SheetEraKeyPress(Me.shtMeisai, e)
                 End If
             End If
@@ -381,7 +381,7 @@ Partial Public Class frmHtsB06x15
             Select Case e.Name
                 Case GrapeCity.Win.ElTabelle.CellNotifyEvents.ValueChanged
                     If pos.Row = 5 OrElse pos.Row = 6 Then
-                        If pos.Column Mod 8 = 0 Then
+                        If pos.Column Mod ColumnCount = 0 Then
                             ' Writes the active cell's text back to the same position, so the
                             ' stored era matches what was typed.
                             Me.shtMeisai.Item(pos.Column, pos.Row).Text = Me.shtMeisai.ActiveCell.Text
@@ -392,7 +392,7 @@ Partial Public Class frmHtsB06x15
                     End If
                 Case GrapeCity.Win.ElTabelle.CellNotifyEvents.TextChanged
                     If pos.Row = 5 OrElse pos.Row = 6 Then
-                        Select Case pos.Column Mod 8
+                        Select Case pos.Column Mod ColumnCount
                             Case 2
                                 ' Each helper receives the columns to its left in the same
                                 ' block. For example, a day cell at column 14 passes era 8,
@@ -422,7 +422,7 @@ Partial Public Class frmHtsB06x15
             ' The offsets 0, 2, 4 and 6 are the era, year, month and day columns inside each
             ' 8-column block, and rows 5 and 6 hold the two dates. MPosition takes the row
             ' before the column, unlike Position.
-            ret = HtsCommon.ValidDate(Me.shtMeisai, 0, 2, 4, 6, New Integer() {5, 6}, 8, isLeaveCell, New GrapeCity.Win.ElTabelle.MPosition(newPos.Row, newPos.Column, 0))
+            ret = HtsCommon.ValidDate(Me.shtMeisai, 0, 2, 4, 6, New Integer() {5, 6}, ColumnCount, isLeaveCell, New GrapeCity.Win.ElTabelle.MPosition(newPos.Row, newPos.Column, 0))
         End If
 
         ' Recalculates only after a date check that returned -1 on a modified sheet. Resetting
@@ -435,7 +435,7 @@ Partial Public Class frmHtsB06x15
     End Function
 
     Private Sub DateClearErrorBySheet(ByVal isPageSelect As Boolean, ByVal pos As GrapeCity.Win.ElTabelle.Position)
-        HtsCommon.DateClearError(Me.shtMeisai, 0, 2, 4, 6, New Integer() {5, 6}, 8, isPageSelect, New GrapeCity.Win.ElTabelle.MPosition(pos.Row, pos.Column, 0))
+        HtsCommon.DateClearError(Me.shtMeisai, 0, 2, 4, 6, New Integer() {5, 6}, ColumnCount, isPageSelect, New GrapeCity.Win.ElTabelle.MPosition(pos.Row, pos.Column, 0))
     End Sub
 
 #End Region

@@ -94,7 +94,7 @@ Partial Public Class frmHtsB06x15
         Dim targetCount As Integer = 0
         ' Revised acquisition cost cells sit at every 8th column from column 8 (8, 16, 24 and
         ' so on), and targetCount walks the detail list in step with those columns.
-        For ColI As Integer = 8 To shtMeisai.MaxColumns - 1 Step 8
+        For ColI As Integer = 8 To shtMeisai.MaxColumns - 1 Step ColumnCount
             ' A just-added column has no stored item yet, so it is made a calculated cell that
             ' is not overwritten, and the list index does not advance for it.
             If isAddKbn AndAlso ColI = targetColIndex Then
