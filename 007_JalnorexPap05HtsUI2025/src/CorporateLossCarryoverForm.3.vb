@@ -194,7 +194,7 @@ Partial Public Class frmHtsB06x23
             ' The sheet repeats in blocks of 8 columns; for example, 24 columns gives blocks at 0,
             ' 8 and 16. Each block copies the widths of the first block. MaxColumns must be a
             ' multiple of 8, or Columns(ic + co) goes past the last column.
-            For ic = 0 To shtMeisai.MaxColumns - 1 Step 8
+            For ic = 0 To shtMeisai.MaxColumns - 1 Step ColumnCount
                 Dim co As Integer
                 For co = 0 To 7
                     shtMeisai.Columns(ic + co).Width = shtMeisai.Columns(co).Width
@@ -213,7 +213,7 @@ Partial Public Class frmHtsB06x23
         Try
             ' Row 4 in a block's first column shows the guide key, and row 11 shows F5. Leave
             ' cancels the same key.
-            If shtMeisai.ActivePosition.Row = 4 AndAlso shtMeisai.ActivePosition.Column Mod 8 = 0 Then
+            If shtMeisai.ActivePosition.Row = 4 AndAlso shtMeisai.ActivePosition.Column Mod ColumnCount = 0 Then
                 EstablishFunctionButtonGuide()
             ElseIf shtMeisai.ActivePosition.Row = 11 Then
                 EstablishFunctionF5Button()
@@ -230,7 +230,7 @@ Partial Public Class frmHtsB06x23
     Private Sub shtMeisai_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shtMeisai.Enter
         Try
             ' This makes the same key choice as EnteredCell, made when focus enters the sheet.
-            If shtMeisai.ActivePosition.Row = 4 AndAlso 0 = shtMeisai.ActivePosition.Column Mod 8 Then
+            If shtMeisai.ActivePosition.Row = 4 AndAlso 0 = shtMeisai.ActivePosition.Column Mod ColumnCount Then
                 EstablishFunctionButtonGuide()
             ElseIf shtMeisai.ActivePosition.Row = 11 Then
                 EstablishFunctionF5Button()
@@ -244,7 +244,7 @@ Partial Public Class frmHtsB06x23
 
     Private Sub shtMeisai_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shtMeisai.Leave
         Try
-            If shtMeisai.ActivePosition.Row = 4 AndAlso 0 = shtMeisai.ActivePosition.Column Mod 8 Then
+            If shtMeisai.ActivePosition.Row = 4 AndAlso 0 = shtMeisai.ActivePosition.Column Mod ColumnCount Then
                 CancellationFunctionButtonGuide()
             ElseIf shtMeisai.ActivePosition.Row = 11 Then
                 CancellationFunctionF5Button()

@@ -29,7 +29,7 @@ Partial Public Class frmHtsB06x23
             'ｺﾝﾄﾛｰﾙキー押している場合、処理を行わない
             If e.Control Then Return
             '終点セルのときは他コントロールにフォーカス移動
-            If rowIndex = 11 AndAlso columnIndex = Me.shtMeisai.MaxColumns - 8 AndAlso e.Shift = False Then
+            If rowIndex = 11 AndAlso columnIndex = Me.shtMeisai.MaxColumns - ColumnCount AndAlso e.Shift = False Then
                 ' Forward from row 11 of the last block (first column MaxColumns - 8) leaves the
                 ' sheet, not wrapping.
                 Me.SelectNextControl(Me.shtMeisai, True, True, True, True)
@@ -37,7 +37,7 @@ Partial Public Class frmHtsB06x23
             ElseIf rowIndex = 11 AndAlso e.Shift = False Then
                 ' Row 11 is the last row of a block, so forward goes to row 1 of the next block.
                 ' Example: column 16 becomes 24.
-                Me.shtMeisai.ActivePosition = New Position(columnIndex + 8, 1)
+                Me.shtMeisai.ActivePosition = New Position(columnIndex + ColumnCount, 1)
             ElseIf rowIndex = 1 AndAlso columnIndex = 8 AndAlso e.Shift = True Then
                 Me.SelectNextControl(Me.shtMeisai, False, True, True, True)
                 '1年目に前進の場合
@@ -47,7 +47,7 @@ Partial Public Class frmHtsB06x23
             ElseIf rowIndex = 1 AndAlso e.Shift = True Then
                 ' Column 8 row 1 with Shift is caught above, so this never goes left of the first
                 ' block.
-                Me.shtMeisai.ActivePosition = New Position(columnIndex - 8, 11)
+                Me.shtMeisai.ActivePosition = New Position(columnIndex - ColumnCount, 11)
                 '2行目、1年目の前進の場合
             ElseIf rowIndex = 2 AndAlso 1 = (columnIndex Mod COLUMN_TSUIKI_INDEX) AndAlso e.Shift = False Then
                 Me.shtMeisai.ActivePosition = New Position(columnIndex + 4, rowIndex)
@@ -134,7 +134,7 @@ Partial Public Class frmHtsB06x23
             Dim currentPosition As GrapeCity.Win.ElTabelle.Position = Me.shtMeisai.ActivePosition
             ' Leaving row 4 offset 0 or row 11 cancels the function-key guidance tied to those
             ' cells.
-            If currentPosition.Row = 4 AndAlso currentPosition.Column Mod 8 = 0 Then
+            If currentPosition.Row = 4 AndAlso currentPosition.Column Mod ColumnCount = 0 Then
                 CancellationFunctionButtonGuide()
             ElseIf currentPosition.Row = 11 Then
                 CancellationFunctionF5Button()
@@ -191,7 +191,7 @@ Partial Public Class frmHtsB06x23
             If currentPosition.Row = 7 OrElse currentPosition.Row = 8 Then
                 'HtsCommonのKeyPressイベントに処理を書いてしまうと、すべてのKeyPressに適用されてしまう。
                 'そのため、処理を行いたい部分のコントロールに対して処理を行う。
-                If currentPosition.Column Mod 8 = 0 Then e.Handled = HtsCommon.SheetEraKeyPress(Me.shtMeisai, e)
+                If currentPosition.Column Mod ColumnCount = 0 Then e.Handled = HtsCommon.SheetEraKeyPress(Me.shtMeisai, e)
             End If
 
         Catch ex As Exception
@@ -218,7 +218,7 @@ Partial Public Class frmHtsB06x23
 
                 Case CellNotifyEvents.Query
                     If currentPosition.Row = 1 OrElse
-                        ((currentPosition.Row = 7 OrElse currentPosition.Row = 8) AndAlso currentPosition.Column Mod 8 = 0) Then
+                        ((currentPosition.Row = 7 OrElse currentPosition.Row = 8) AndAlso currentPosition.Column Mod ColumnCount = 0) Then
                         ' Only row 1 and offset 0 of rows 7/8 write the editing text back into the
                         ' active cell.
                         Me.shtMeisai.Item(currentPosition.Column, currentPosition.Row).Text = Me.shtMeisai.ActiveCell.Text
@@ -230,7 +230,7 @@ Partial Public Class frmHtsB06x23
                         ' Offsets 2, 4 and 6 hold year, month and day. Each handler gets the
                         ' block-relative columns before it. Example: a day cell at column 22
                         ' passes 16, 18 and 20.
-                        Select Case currentPosition.Column Mod 8
+                        Select Case currentPosition.Column Mod ColumnCount
                             Case 2
                                 HtsCommon.SheetYearTextChanged(Me.shtMeisai, currentPosition.Column - 2)
                             Case 4
@@ -322,7 +322,7 @@ Partial Public Class frmHtsB06x23
             Dim column As Integer
             ' An empty period block reuses the first such block instead of adding one. The Exit
             ' Sub here still runs the Finally, which clears the function flag.
-            For column = 8 To Me.shtMeisai.MaxColumns - 1 Step 8
+            For column = 8 To Me.shtMeisai.MaxColumns - 1 Step ColumnCount
                 If IsBlankColumnTsuika(column) Then
                     Me.shtMeisai.ActivePosition = New Position(column, 1)
                     Exit Sub
@@ -342,9 +342,9 @@ Partial Public Class frmHtsB06x23
             GetData(False)
 
             '最終期の最終列数を変更（仮想セルの最大を設定）
-            Me.shtMeisai.MaxColumns = Me.shtMeisai.MaxColumns + 8
+            Me.shtMeisai.MaxColumns = Me.shtMeisai.MaxColumns + ColumnCount
             '１列コピー（次に２列目をコピー・・・と繰り返し）
-            Me.shtMeisai.Copy(New Range(8, 0, 15, Me.shtMeisai.MaxRows - 1), New Position(Me.shtMeisai.MaxColumns - 8, 0), DataTransferMode.InsRowCol)
+            Me.shtMeisai.Copy(New Range(8, 0, 15, Me.shtMeisai.MaxRows - 1), New Position(Me.shtMeisai.MaxColumns - ColumnCount, 0), DataTransferMode.InsRowCol)
 
             '列幅調整
             For i As Integer = 0 To 7
@@ -355,7 +355,7 @@ Partial Public Class frmHtsB06x23
 
             Dim inner As Integer = 1
             '1年目のヘッダーに設定
-            For column = 8 To Me.shtMeisai.MaxColumns - 1 Step 8
+            For column = 8 To Me.shtMeisai.MaxColumns - 1 Step ColumnCount
                 Me.shtMeisai.Item(column, 0).Text = inner.ToString
                 inner = inner + 1
             Next
@@ -364,7 +364,7 @@ Partial Public Class frmHtsB06x23
             'イニシャルセル
             Me.shtMeisai.Controller.InitCell()
 
-            ReSetResultCell(True, Me.shtMeisai.MaxColumns - 8)
+            ReSetResultCell(True, Me.shtMeisai.MaxColumns - ColumnCount)
 
             '２行目の入力モードを終了する
             Me.shtMeisai.KeyAction(KeyAction.EndEdit)
@@ -376,7 +376,7 @@ Partial Public Class frmHtsB06x23
             Me.shtMeisai.Redraw = True
 
             '入力項目にセルフォーカス移動
-            Me.shtMeisai.ActivePosition = New Position(Me.shtMeisai.MaxColumns - 8, 1)
+            Me.shtMeisai.ActivePosition = New Position(Me.shtMeisai.MaxColumns - ColumnCount, 1)
 
         Catch ex As Exception
             ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error, False)
@@ -404,7 +404,7 @@ Partial Public Class frmHtsB06x23
             GetData(False)
 
             '列挿入
-            Dim minColumn As Integer = HtsCommon.InsertColumn(Me, Me.shtMeisai, 8)
+            Dim minColumn As Integer = HtsCommon.InsertColumn(Me, Me.shtMeisai, ColumnCount)
             ' InsertColumn returns the first column of the inserted 8-column block. Result cells
             ' are reset from there.
             ReSetResultCell(True, minColumn)
@@ -414,7 +414,7 @@ Partial Public Class frmHtsB06x23
 
             'ヘッダーの期の番号表示
             Dim inner As Integer = 1
-            For column As Integer = 8 To Me.shtMeisai.MaxColumns - 1 Step 8
+            For column As Integer = 8 To Me.shtMeisai.MaxColumns - 1 Step ColumnCount
                 Me.shtMeisai.Item(column, 0).Text = inner.ToString
                 inner = inner + 1
             Next
@@ -446,7 +446,7 @@ Partial Public Class frmHtsB06x23
             ' The date errors for it are cleared afterwards.
             Dim pos As GrapeCity.Win.ElTabelle.Position = Me.shtMeisai.ActivePosition
             '列削除
-            Dim insertItem As Integer = HtsCommon.DeleteColumn(Me, Me.shtMeisai, 8, 48)
+            Dim insertItem As Integer = HtsCommon.DeleteColumn(Me, Me.shtMeisai, ColumnCount, 48)
 
             ' A result of -1 means nothing was deleted. Renumbering, error clearing and
             ' recalculation then all skip.
@@ -458,7 +458,7 @@ Partial Public Class frmHtsB06x23
 
                 'ヘッダーの期の番号表示
                 Dim inner As Integer = 1
-                For column As Integer = 8 To Me.shtMeisai.MaxColumns - 1 Step 8
+                For column As Integer = 8 To Me.shtMeisai.MaxColumns - 1 Step ColumnCount
                     Me.shtMeisai.Item(column, 0).Text = inner.ToString
                     inner = inner + 1
                 Next
@@ -490,7 +490,7 @@ Partial Public Class frmHtsB06x23
             ' Guidance paging only works on row 4 offset 0, the same cell whose guidance LeaveCell
             ' cancels.
             If Me.shtMeisai.ActivePosition.Row = 4 Then
-                If Me.shtMeisai.ActivePosition.Column Mod 8 = 0 Then
+                If Me.shtMeisai.ActivePosition.Column Mod ColumnCount = 0 Then
                     guiShurui.PageScroll(True)
                 End If
             End If
@@ -510,7 +510,7 @@ Partial Public Class frmHtsB06x23
             If FunctionControler.SF3Enabled = False Then Exit Sub
 
             If Me.shtMeisai.ActivePosition.Row = 4 Then
-                If Me.shtMeisai.ActivePosition.Column Mod 8 = 0 Then
+                If Me.shtMeisai.ActivePosition.Column Mod ColumnCount = 0 Then
                     guiShurui.PageScroll(False)
                 End If
             End If
@@ -548,7 +548,7 @@ Partial Public Class frmHtsB06x23
 
             If UclBaseFunction.SF7Enabled = False Then Exit Sub
 
-            HtsCommon.PageScrollColumn(Me.shtMeisai, False, 8, -1)
+            HtsCommon.PageScrollColumn(Me.shtMeisai, False, ColumnCount, -1)
 
         Catch ex As Exception
             ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error, False)

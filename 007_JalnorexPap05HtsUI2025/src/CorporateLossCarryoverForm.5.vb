@@ -83,7 +83,7 @@ Partial Public Class frmHtsB06x23
             ' default 48 columns that is column 40. Other exit keys keep their normal move.
             If e.Key = ExitKeys.Tab OrElse e.Key = ExitKeys.Enter Then
                 '次の追加ボタン列の同じ行にフォーカスを移動する
-                shtMeisai.ActivePosition = New Position(shtMeisai.MaxColumns - 8, 11)
+                shtMeisai.ActivePosition = New Position(shtMeisai.MaxColumns - ColumnCount, 11)
             End If
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex))
@@ -507,15 +507,15 @@ Partial Public Class frmHtsB06x23
             shtMeisai.MaxColumns = 48
 
             ' 明細行が追加された行を出力
-            If 0 < intMaxRow AndAlso intMaxRow > 5 Then
+            If 0 < intMaxRow AndAlso intMaxRow > DefaultMeisaiCount Then
                 ' Each detail record takes an 8-column block starting at column 8, so n
                 ' records need (n + 1) * 8 columns. For 7 records that is 64 columns.
-                shtMeisai.MaxColumns = (intMaxRow + 1) * 8   '列の最大数を計算して設定
+                shtMeisai.MaxColumns = (intMaxRow + 1) * ColumnCount   '列の最大数を計算して設定
                 Dim i As Integer
                 ' Blocks past the default width are cloned from the first detail block
                 ' (columns 8 to 15, all rows) with DataTransferMode.All. For 7 records the
                 ' copies land at columns 48 and 56.
-                For iCopy As Integer = 48 To shtMeisai.MaxColumns - 1 Step 8
+                For iCopy As Integer = 48 To shtMeisai.MaxColumns - 1 Step ColumnCount
                     shtMeisai.Copy( _
                         New Range(8, 0, 15, shtMeisai.MaxRows - 1), _
                         New Position(iCopy, 0), _
@@ -532,7 +532,7 @@ Partial Public Class frmHtsB06x23
                 ' Row 0 of every block from column 8 onward is renumbered 1, 2, 3 and so on.
                 ' Without this, cloned blocks would keep the header of the block they came
                 ' from. With 7 records, columns 8 to 56 show 1 to 7.
-                For i = 8 To shtMeisai.MaxColumns - 1 Step 8
+                For i = 8 To shtMeisai.MaxColumns - 1 Step ColumnCount
                     shtMeisai(i, 0).Text = iPage.ToString
                     iPage += 1
                 Next
@@ -591,14 +591,14 @@ Partial Public Class frmHtsB06x23
                 shtMeisai.Controller.SetCellWriteOnly(New Position(intRowstu, 11), M_HtsB06x23MeisaiRow.KaiteiShutokuGakuKbn)
 
                 M_HtsB06x23MeisaiRow = Nothing
-                intRowstu = intRowstu + 8
+                intRowstu = intRowstu + ColumnCount
 
             Next
         End If
 
         ' 追加列は入力可能とする
-        If isPageSelect AndAlso intMaxRow < 5 Then
-            Dim intPosColumn As Integer = 8 * (intMaxRow + 1)
+        If isPageSelect AndAlso intMaxRow < DefaultMeisaiCount Then
+            Dim intPosColumn As Integer = ColumnCount * (intMaxRow + 1)
             For intRowIndex As Integer = intMaxRow To 4
                 ' 過年度未設定の場合、WriteOnlyは解除する
                 If Not shtMeisai.Controller.IsResultCell(New Position(intPosColumn, 11)) Then
@@ -607,7 +607,7 @@ Partial Public Class frmHtsB06x23
 
                 ' 追加行は入力可能
                 shtMeisai.Controller.SetCellWriteOnly(New Position(intPosColumn, 11), False)
-                intPosColumn = intPosColumn + 8
+                intPosColumn = intPosColumn + ColumnCount
             Next
         End If
 

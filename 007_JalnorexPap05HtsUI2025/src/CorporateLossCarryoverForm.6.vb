@@ -80,7 +80,7 @@ Partial Public Class frmHtsB06x23
         ' Each detail occupies 8 grid columns and the block at column 0 is never read, so
         ' MaxColumns 40 gives columnSpan 5 and four details at columns 8, 16, 24 and 32.
         ' MaxColumns is expected to be a multiple of 8.
-        Dim columnSpan As Integer = CInt(shtMeisai.MaxColumns / 8)
+        Dim columnSpan As Integer = CInt(shtMeisai.MaxColumns / ColumnCount)
 
         ' 明細情報を、明細保持情報へ設定
         Me.ShinkokushoInputData.HtsB06x23MeisaiData.M_HtsB06x23Meisai.Clear()
@@ -117,7 +117,7 @@ Partial Public Class frmHtsB06x23
                 Me.ShinkokushoInputData.HtsB06x23MeisaiData.M_HtsB06x23Meisai.AddM_HtsB06x23MeisaiRow(meisaiRow)
                 meisaiIndex += 1
             End If
-            column += 8
+            column += ColumnCount
         Next
     End Sub
 
@@ -234,7 +234,7 @@ Partial Public Class frmHtsB06x23
                MeisaiColIndex.ShutokuDateMonth,
                MeisaiColIndex.ShutokuDateDay,
                {MeisaiRowIndex.ShutokuDate, MeisaiRowIndex.ShiteiJigyoDate},
-               8,
+               ColumnCount,
                isLeaveCell, New MPosition(newPos.Row, newPos.Column, 0))
         End If
         ' Only a -1 result on a modified sheet triggers recalculation. Resetting Modified stops it
@@ -254,7 +254,7 @@ Partial Public Class frmHtsB06x23
                                     MeisaiColIndex.ShutokuDateMonth,
                                     MeisaiColIndex.ShutokuDateDay,
                                     {MeisaiRowIndex.ShutokuDate, MeisaiRowIndex.ShiteiJigyoDate},
-                                    8,
+                                    ColumnCount,
                                     isPageSelect, New MPosition(pos.Row, pos.Column, 0))
     End Sub
 
@@ -265,7 +265,7 @@ Partial Public Class frmHtsB06x23
     Private Sub ReSetResultCell(ByVal isAddKbn As Boolean, ByVal targetColIndex As Integer)
         Dim dataRowIndex As Integer = 0
 
-        For column As Integer = 8 To shtMeisai.MaxColumns - 1 Step 8
+        For column As Integer = 8 To shtMeisai.MaxColumns - 1 Step ColumnCount
             ' A newly inserted block uses no saved row and starts with write-only off.
             If isAddKbn AndAlso column = targetColIndex Then
                 If Not shtMeisai.Controller.IsResultCell(New Position(column, MeisaiRowIndex.KaiteiShutokuGaku)) Then
