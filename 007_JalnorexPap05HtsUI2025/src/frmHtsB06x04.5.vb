@@ -32,7 +32,7 @@ Partial Public Class frmHtsB06x04
         shtMeisai.MaxColumns = 48
 
         '入力済み列数に応じて列を追加する
-        If cnt > 5 Then
+        If cnt > DefaultMeisaiCount Then
             ' One block per entry plus block 0; e.g. 7 entries give 64 columns, and the loop below
             ' copies formats into the blocks at 48 and 56.
             shtMeisai.MaxColumns = (cnt + 1) * 8
