@@ -53,7 +53,7 @@ Partial Public Class frmHtsB16x01
 
         ' The maximum is the row count less 3. With 5 detail rows it is 2, giving positions 0
         ' to 2.
-        Dim scrbarMax As Integer = B16x01MeisaiData.M_HtsB16x01Meisai.Count - 3
+        Dim scrbarMax As Integer = B16x01MeisaiData.M_HtsB16x01Meisai.Count - MaxDisplayCount
         ' With 3 rows or fewer, the maximum is pinned to 0 and the bar is disabled instead of
         ' being given a negative maximum.
         If scrbarMax > 0 Then

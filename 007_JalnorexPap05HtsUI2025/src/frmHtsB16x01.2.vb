@@ -591,11 +591,11 @@ Partial Public Class frmHtsB16x01
             DeleteHtsB16x01MeisaiRow(deleteRowIndex)
 
             '最後に空行を付け加える
-            If Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count < 3 Then
+            If Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count < MaxDisplayCount Then
                 ' Pads the list back to three details, one per block on screen, so that
                 ' dataIndex = Count - 3 below never goes negative. For example, deleting one
                 ' of three leaves 2, and the loop runs once with i = 2 and ID MaxMeisaiID + 1.
-                For i As Integer = Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count To 2
+                For i As Integer = Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count To MaxDisplayCount - 1
                     CreateNewHtsB16x01MeisaiRow(i, Me.MaxMeisaiID + 1)
                 Next
             End If
@@ -634,8 +634,8 @@ Partial Public Class frmHtsB16x01
             ' Pulls the window back when it would run past the last detail. For example, 5
             ' details with dataIndex 3 give 4 < 6, so dataIndex becomes 2 and blocks 2 to 4
             ' are shown.
-            If Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count - 1 < dataIndex + 3 Then
-                dataIndex = Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count - 3
+            If Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count - 1 < dataIndex + MaxDisplayCount Then
+                dataIndex = Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count - MaxDisplayCount
             End If
 
             ' Header values are written before the detail blocks. Both calls run while

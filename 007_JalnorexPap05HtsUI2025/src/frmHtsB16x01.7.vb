@@ -45,7 +45,7 @@ Partial Public Class frmHtsB16x01
                     Me.B16x01MeisaiData.M_HtsB16x01Meisai(Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count - 1).MeisaiID
             End If
             '3行未満の場合、行追加をする
-            For i As Integer = Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count To 2
+            For i As Integer = Me.B16x01MeisaiData.M_HtsB16x01Meisai.Count To MaxDisplayCount - 1
                 ' Every padding row in this loop is passed MaxMeisaiID + 1, as read here.
                 CreateNewHtsB16x01MeisaiRow(i, Me.MaxMeisaiID + 1)
             Next
@@ -62,7 +62,7 @@ Partial Public Class frmHtsB16x01
         SheetRow = 0
         ' Exactly three items are shown, starting at dataIndex. For example, dataIndex = 4 puts
         ' items 5, 6 and 7 into the blocks at sheet rows 0, 7 and 14.
-        For i As Integer = dataIndex To dataIndex + 3 - 1
+        For i As Integer = dataIndex To dataIndex + MaxDisplayCount - 1
             ' The item number is written even when no data exists at index i, so all three blocks
             ' are always numbered 1-based.
             Me.SetSheetDBValue(SheetRow, 0, i + 1)
