@@ -341,7 +341,7 @@ Partial Public Class frmHtsB16x02
             shtGenkaShokyaku.SetDBValue(New Position(pos.Column + 1, 47), row.NKubunNumber, False, False, "オーバーフローが発生しました。")
 
             '条項(節)の設定
-            KubunNumberSub(shtGenkaShokyaku.ActivePosition.Column \ 7) = row.NKubunNumberSub
+            KubunNumberSub(shtGenkaShokyaku.ActivePosition.Column \ MeisaiColumnCount) = row.NKubunNumberSub
 
             '第○条
             If Not row.TekiyojokoJo.Equals(String.Empty) Then
@@ -395,9 +395,9 @@ Partial Public Class frmHtsB16x02
         ' Ranges are checked in order, so any column below 7, including a negative one, maps to
         ' the first block.
         Select Case col
-            Case Is < 7
+            Case Is < MeisaiColumnStartIndex.Meisai2
                 Return MeisaiColumnStartIndex.Meisai1
-            Case Is < 14
+            Case Is < MeisaiColumnStartIndex.Meisai3
                 Return MeisaiColumnStartIndex.Meisai2
             Case Is < shtGenkaShokyaku.MaxColumns
                 Return MeisaiColumnStartIndex.Meisai3

@@ -559,7 +559,7 @@ Partial Public Class frmHtsB16x02
         ' Three is subtracted from the row count to give the scroll maximum. For example, 5 detail
         ' rows give a maximum of 2. With 3 or fewer rows, including an empty table, the result is
         ' 0 or negative, so the bar is set to 0 and disabled.
-        meisaisu = Me.B16x02MeisaiData.M_HtsB16x02Meisai.Count - 3
+        meisaisu = Me.B16x02MeisaiData.M_HtsB16x02Meisai.Count - MaxDisplayCount
 
         If 0 < meisaisu Then
             hsbGenkaShokyaku.Maximum = meisaisu

@@ -267,7 +267,7 @@ Partial Public Class frmHtsB16x02
                     ' Each date in rows 6 and 7 is a 7-column block: the era combo sits at
                     ' remainder 0, the year at 1, the month at 3 and the day at 5. For example, a
                     ' day typed in column 12 (12 Mod 7 = 5) passes columns 7, 8 and 10.
-                    Select Case e.Position.Column Mod 7
+                    Select Case e.Position.Column Mod MeisaiColumnCount
                         Case 1
                             '年度
                             HtsCommon.SheetYearTextChanged(shtGenkaShokyaku, e.Position.Column - 1)

@@ -38,10 +38,10 @@ Partial Public Class frmHtsB16x02
                                 End If
                                 shtGenkaShokyaku.KeyAction(KeyAction.NextCell)
                             Case 3
-                                If activePos.Column Mod 7 = 0 Then
+                                If activePos.Column Mod MeisaiColumnCount = 0 Then
                                     '何もしない
                                     Exit Sub
-                                ElseIf activePos.Column Mod 7 = 1 Then
+                                ElseIf activePos.Column Mod MeisaiColumnCount = 1 Then
                                     ' From the second column of row 3, go to the first column of
                                     ' row 4 in the same block when that row can be entered. For
                                     ' example, column 8 goes to (7, 4).
@@ -52,16 +52,16 @@ Partial Public Class frmHtsB16x02
                                     End If
                                 End If
                             Case 4
-                                If activePos.Column Mod 7 = 0 Then
+                                If activePos.Column Mod MeisaiColumnCount = 0 Then
                                     '何もしない
                                     Exit Sub
-                                ElseIf activePos.Column Mod 7 = 1 Then
+                                ElseIf activePos.Column Mod MeisaiColumnCount = 1 Then
                                     shtGenkaShokyaku.KeyAction(KeyAction.NextCell)
                                 End If
                             Case 5
                                 shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 6)
                             Case 6
-                                Select Case activePos.Column Mod 7
+                                Select Case activePos.Column Mod MeisaiColumnCount
                                     Case 0, 1, 3
                                         shtGenkaShokyaku.KeyAction(KeyAction.NextRow)
                                     Case 5
@@ -74,7 +74,7 @@ Partial Public Class frmHtsB16x02
                                         '何もしない
                                 End Select
                             Case 7
-                                Select Case activePos.Column Mod 7
+                                Select Case activePos.Column Mod MeisaiColumnCount
                                     Case 0, 1, 3
                                         shtGenkaShokyaku.KeyAction(KeyAction.NextRow)
                                     Case 5
@@ -86,13 +86,13 @@ Partial Public Class frmHtsB16x02
                                 ' Row 48 is entered only when that year's row-48 state is Syudo;
                                 ' otherwise it is skipped to row 50. Shift+Tab, Up and Down use
                                 ' the same check.
-                                If GetCellState(dataIndex + activePos.Column \ 7, 48) = CellState.Syudo Then
+                                If GetCellState(dataIndex + activePos.Column \ MeisaiColumnCount, 48) = CellState.Syudo Then
                                     shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 48)
                                 Else
                                     shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 50)
                                 End If
                             Case 48
-                                Select Case activePos.Column Mod 7
+                                Select Case activePos.Column Mod MeisaiColumnCount
                                     Case 0, 2
                                         shtGenkaShokyaku.KeyAction(KeyAction.NextRow)
                                     Case 4
@@ -154,16 +154,16 @@ Partial Public Class frmHtsB16x02
                                 shtGenkaShokyaku.TopLeft = New Position(shtGenkaShokyaku.TopLeft.Column, 0)
                                 shtGenkaShokyaku.KeyAction(KeyAction.PreviousCell)
                             Case 3, 4
-                                If activePos.Column Mod 7 = 0 Then
+                                If activePos.Column Mod MeisaiColumnCount = 0 Then
                                     '何もしない
                                     Exit Sub
-                                ElseIf activePos.Column Mod 7 = 1 Then
+                                ElseIf activePos.Column Mod MeisaiColumnCount = 1 Then
                                     shtGenkaShokyaku.KeyAction(KeyAction.PreviousColumn)
                                 End If
                             Case 5
                                 shtGenkaShokyaku.ActivePosition = New Position(activePos.Column + 1, 4)
                             Case 6
-                                Select Case activePos.Column Mod 7
+                                Select Case activePos.Column Mod MeisaiColumnCount
                                     Case 0
                                         shtGenkaShokyaku.KeyAction(KeyAction.PreviousCell)
                                     Case 1, 3, 5
@@ -172,7 +172,7 @@ Partial Public Class frmHtsB16x02
                                         '何もしない
                                 End Select
                             Case 7
-                                Select Case activePos.Column Mod 7
+                                Select Case activePos.Column Mod MeisaiColumnCount
                                     Case 0
                                         shtGenkaShokyaku.ActivePosition = New Position(activePos.Column + 5, 6)
                                     Case 1, 3, 5
@@ -191,14 +191,14 @@ Partial Public Class frmHtsB16x02
                                     shtGenkaShokyaku.ActivePosition = New Position(activePos.Column + 1, 3)
                                 End If
                             Case 48
-                                Select Case activePos.Column Mod 7
+                                Select Case activePos.Column Mod MeisaiColumnCount
                                     Case 0
                                         shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 46)
                                     Case 2, 4
                                         shtGenkaShokyaku.KeyAction(KeyAction.PreviousColumn)
                                 End Select
                             Case 49, 50
-                                If GetCellState(dataIndex + activePos.Column \ 7, 48) = CellState.Syudo Then
+                                If GetCellState(dataIndex + activePos.Column \ MeisaiColumnCount, 48) = CellState.Syudo Then
                                     ' Back from rows 49 and 50 to row 48 (column + 4) only when
                                     ' row 48 is Syudo; otherwise to row 46.
                                     shtGenkaShokyaku.ActivePosition = New Position(activePos.Column + 4, 48)
@@ -241,7 +241,7 @@ Partial Public Class frmHtsB16x02
                         ' Redraw is held off around the two moves so only the final cell at row 46
                         ' is painted.
                         SheetRedrawChange(False)
-                        Select Case activePos.Column Mod 7
+                        Select Case activePos.Column Mod MeisaiColumnCount
                             Case 2
                                 shtGenkaShokyaku.ActivePosition = New Position(activePos.Column - 2, 48)
                             Case 4
@@ -250,7 +250,7 @@ Partial Public Class frmHtsB16x02
                         shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 46)
                         SheetRedrawChange(True)
                     Case 49, 50
-                        If GetCellState(dataIndex + activePos.Column \ 7, 48) = CellState.Syudo Then
+                        If GetCellState(dataIndex + activePos.Column \ MeisaiColumnCount, 48) = CellState.Syudo Then
                             shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 48)
                         Else
                             shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 46)
@@ -268,7 +268,7 @@ Partial Public Class frmHtsB16x02
                     Case 5
                         shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 6)
                     Case 46
-                        If GetCellState(dataIndex + activePos.Column \ 7, 48) = CellState.Syudo Then
+                        If GetCellState(dataIndex + activePos.Column \ MeisaiColumnCount, 48) = CellState.Syudo Then
                             shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 48)
                         Else
                             shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 50)
@@ -278,7 +278,7 @@ Partial Public Class frmHtsB16x02
                     Case 50
                         ' Same skip rule one step down: row 51 only when its state is Syudo,
                         ' otherwise row 53.
-                        If GetCellState(dataIndex + activePos.Column \ 7, 51) = CellState.Syudo Then
+                        If GetCellState(dataIndex + activePos.Column \ MeisaiColumnCount, 51) = CellState.Syudo Then
                             shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 51)
                         Else
                             shtGenkaShokyaku.ActivePosition = New Position(activePos.Column, 53)
@@ -297,16 +297,16 @@ Partial Public Class frmHtsB16x02
                     ' block keep the sheet's own Left movement. Only block edges search other
                     ' years.
                     Case 3, 4
-                        If activePos.Column Mod 7 = 1 Then
+                        If activePos.Column Mod MeisaiColumnCount = 1 Then
                             Exit Sub
                         End If
                     Case 6, 7
-                        Select Case activePos.Column Mod 7
+                        Select Case activePos.Column Mod MeisaiColumnCount
                             Case 1, 3, 5
                                 Exit Sub
                         End Select
                     Case 48
-                        Select Case activePos.Column Mod 7
+                        Select Case activePos.Column Mod MeisaiColumnCount
                             Case 2, 4
                                 Exit Sub
                         End Select
@@ -316,7 +316,7 @@ Partial Public Class frmHtsB16x02
                 ' RendoUwagaki. The year index is dataIndex + column \ 7. For example, dataIndex 5
                 ' and column 9 give year 6, so the search starts at 5. If no year matches,
                 ' e.Handled stays False and the sheet moves the cell itself.
-                For i = dataIndex + activePos.Column \ 7 - 1 To 0 Step -1
+                For i = dataIndex + activePos.Column \ MeisaiColumnCount - 1 To 0 Step -1
 
                     Select Case GetCellState(i, activePos.Row)
                         Case CellState.Syudo, CellState.RendoUwagaki
@@ -366,16 +366,16 @@ Partial Public Class frmHtsB16x02
                     ' Right-arrow counterpart of the Left checks: positions with an input cell to
                     ' the right in the same block are left to the sheet.
                     Case 3, 4
-                        If activePos.Column Mod 7 = 0 Then
+                        If activePos.Column Mod MeisaiColumnCount = 0 Then
                             Exit Sub
                         End If
                     Case 6, 7
-                        Select Case activePos.Column Mod 7
+                        Select Case activePos.Column Mod MeisaiColumnCount
                             Case 0, 1, 3
                                 Exit Sub
                         End Select
                     Case 48
-                        Select Case activePos.Column Mod 7
+                        Select Case activePos.Column Mod MeisaiColumnCount
                             Case 0, 2
                                 Exit Sub
                         End Select
@@ -385,7 +385,7 @@ Partial Public Class frmHtsB16x02
                 ' i - 2, so the found year lands in the third block, which starts at column 14.
                 ' For example, if i is 10, the scroll value becomes 8. A match inside the shown
                 ' range is left to the sheet.
-                For i = dataIndex + activePos.Column \ 7 + 1 To B16x02MeisaiData.M_HtsB16x02Meisai.Count - 1
+                For i = dataIndex + activePos.Column \ MeisaiColumnCount + 1 To B16x02MeisaiData.M_HtsB16x02Meisai.Count - 1
                     Select Case GetCellState(i, activePos.Row)
                         Case CellState.Syudo, CellState.RendoUwagaki
                             If dataIndex <= i AndAlso i <= dataIndex + 2 Then
@@ -415,7 +415,7 @@ Partial Public Class frmHtsB16x02
                 '内訳行
                 Select Case activePos.Row
                     Case 6, 7
-                        Select Case activePos.Column Mod 7
+                        Select Case activePos.Column Mod MeisaiColumnCount
                             Case 0
                                 ' The era cell of rows 6 and 7 is cleared through its drop-down
                                 ' rather than by the sheet's default Delete.
@@ -457,7 +457,7 @@ Partial Public Class frmHtsB16x02
             Dim activePosition As Position = shtGenkaShokyaku.ActivePosition
 
             If activePosition.Row = 6 OrElse activePosition.Row = 7 Then
-                Select Case activePosition.Column Mod 7
+                Select Case activePosition.Column Mod MeisaiColumnCount
                     Case 0
                         ' Era cells accept only the keys that SheetEraKeyPress lets through. Its
                         ' return value decides whether the key is dropped.

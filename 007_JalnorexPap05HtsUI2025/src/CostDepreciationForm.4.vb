@@ -71,7 +71,7 @@ Partial Public Class frmHtsB16x02
                     If (i <= (B16x02MeisaiData.M_HtsB16x02Meisai.Count - 1 - 2)) Then
                         BlankRowIndex = i
                     Else
-                        BlankRowIndex = B16x02MeisaiData.M_HtsB16x02Meisai.Count - 3
+                        BlankRowIndex = B16x02MeisaiData.M_HtsB16x02Meisai.Count - MaxDisplayCount
                     End If
                     BlankCol = i
                     isBlank = True
@@ -86,7 +86,7 @@ Partial Public Class frmHtsB16x02
 
 
                 '空白行を探す
-                BlankRowIndex = B16x02MeisaiData.M_HtsB16x02Meisai.Count - 3
+                BlankRowIndex = B16x02MeisaiData.M_HtsB16x02Meisai.Count - MaxDisplayCount
                 ' The row created just above is the last one in the list.
                 BlankCol = B16x02MeisaiData.M_HtsB16x02Meisai.Count - 1
                 ' The maximum has to cover the new column before the scroll to Count - 3
@@ -146,7 +146,7 @@ Partial Public Class frmHtsB16x02
             Dim ActivePosition As Position = shtGenkaShokyaku.ActivePosition
             ' List index of the active block. Example: scroll value 4 and sheet column 15 give
             ' 4 + 15 \ 7 = 6.
-            Dim Meisaiindex As Integer = hsbGenkaShokyaku.Value + CInt(ActivePosition.Column \ 7)
+            Dim Meisaiindex As Integer = hsbGenkaShokyaku.Value + CInt(ActivePosition.Column \ MeisaiColumnCount)
             Dim LastIndex As Integer = B16x02MeisaiData.M_HtsB16x02Meisai.Count - 1
 
             ' A blank trailing column is dropped only when the cursor is not on it. This keeps
@@ -212,16 +212,16 @@ Partial Public Class frmHtsB16x02
             ' clearing errors after the redraw.
             Dim ActivePosition As Position = shtGenkaShokyaku.ActivePosition
 
-            Dim DeleteIndex As Integer = hsbGenkaShokyaku.Value + CInt(ActivePosition.Column \ 7)
+            Dim DeleteIndex As Integer = hsbGenkaShokyaku.Value + CInt(ActivePosition.Column \ MeisaiColumnCount)
 
             '別表データの削除
             DeleteDataB16x02Meisai(DeleteIndex)
 
             '削除の結果データが不足する場合
-            If B16x02MeisaiData.M_HtsB16x02Meisai.Count < 3 Then
+            If B16x02MeisaiData.M_HtsB16x02Meisai.Count < MaxDisplayCount Then
                 ' Refills the list to at least three columns. The Count - 3 clamp in F6 needs
                 ' three. Example: if one column is left, new rows go in at indexes 1 and 2.
-                For i As Integer = B16x02MeisaiData.M_HtsB16x02Meisai.Count To 2
+                For i As Integer = B16x02MeisaiData.M_HtsB16x02Meisai.Count To MaxDisplayCount - 1
                     ' New columns take IDs above MaxMeisaiID.
                     CreateNewHtsB16x02MeisaiRow(i, MaxMeisaiID + 1)
                 Next
@@ -390,7 +390,7 @@ Partial Public Class frmHtsB16x02
     Private Sub shtGenkaShokyaku_Enter(sender As Object, e As System.EventArgs) Handles shtGenkaShokyaku.Enter
         Try
             'ファンクションキーフォーカス
-            If shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 3 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 3 Then
                 EnabledFunctionGuide()
 
                 '一覧検索画面を開く
@@ -403,7 +403,7 @@ Partial Public Class frmHtsB16x02
                 guiShurui.TargetWorkSheetPosition = shtGenkaShokyaku.ActivePosition
                 guiShuruiObserver.ShowGuide(resultList)
 
-            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
+            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
                 EnabledFunctionGuide()
 
                 '一覧検索画面を開く
@@ -469,11 +469,11 @@ Partial Public Class frmHtsB16x02
             DisabledFunction()
 
             'ファンクションキーフォーカス
-            If shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 3 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 3 Then
                 'ShiftFunctionキー一括処理
                 DisabledFunctionGuide()
 
-            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
+            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
                 'ShiftFunctionキー一括処理
                 DisabledFunctionGuide()
             ElseIf shtGenkaShokyaku.ActivePosition.Row = 8 _
@@ -516,7 +516,7 @@ Partial Public Class frmHtsB16x02
         Try
 
             'ファンクションキーフォーカス
-            If shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 3 Then
+            If shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 3 Then
                 EnabledFunctionGuide()
 
                 '一覧検索画面を開く
@@ -527,7 +527,7 @@ Partial Public Class frmHtsB16x02
                 guiShurui.TargetWorkSheetPosition = shtGenkaShokyaku.ActivePosition
                 guiShuruiObserver.ShowGuide(resultList)
 
-            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
+            ElseIf shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso shtGenkaShokyaku.ActivePosition.Row = 4 Then
                 EnabledFunctionGuide()
 
                 '一覧検索画面を開く

@@ -49,7 +49,7 @@ Partial Public Class frmHtsB16x02
                 '常に入力できる項目でない、セルがある時
                 If Not CheckUsuallyField(actPos.Row) Then
                     ' セルステータスを取得
-                    Dim edCellState = Me.GetCellState(dataIndex + actPos.Column \ 7, actPos.Row)
+                    Dim edCellState = Me.GetCellState(dataIndex + actPos.Column \ MeisaiColumnCount, actPos.Row)
 
                     '　編集不可セル（　セル背景色灰色　'「罫線＿入力項目_無色」）
                     If edCellState = CellState.RendoOnly OrElse edCellState = CellState.GrayOut Then
@@ -57,7 +57,7 @@ Partial Public Class frmHtsB16x02
                         ' search downward for the first row the user can type into. When none
                         ' exists, convPos keeps the original cell.
                         For row As Int32 = actPos.Row + 1 To Me.shtGenkaShokyaku.MaxRows - 1
-                            edCellState = Me.GetCellState(dataIndex + actPos.Column \ 7, row)
+                            edCellState = Me.GetCellState(dataIndex + actPos.Column \ MeisaiColumnCount, row)
                             'セルが主入力項目、連動入力項目（ユーザー入力可）背景色白
                             If edCellState = CellState.Syudo OrElse edCellState = CellState.RendoUwagaki Then
                                 convPos = New Position(actPos.Column, row)
@@ -107,7 +107,7 @@ Partial Public Class frmHtsB16x02
             DisabledFunction()
 
             '種類 7列目の場合
-            If Me.shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 AndAlso Me.shtGenkaShokyaku.ActivePosition.Row = 3 Then
+            If Me.shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 AndAlso Me.shtGenkaShokyaku.ActivePosition.Row = 3 Then
                 'ガイド関連の無効制御
                 DisabledFunctionGuide()
                 ' MoveStatus 99, 2 and 3 are passed to the observer as mouse click, previous cell
@@ -119,7 +119,7 @@ Partial Public Class frmHtsB16x02
                 ElseIf e.MoveStatus = 3 AndAlso Me.shtGenkaShokyaku.Focused Then
                     Me.guiShuruiObserver.Notify(HtsGuideObserver.NotifyShurui.NextCell)
                 End If
-            ElseIf cellPos.Column Mod 7 = 0 AndAlso cellPos.Row = 4 Then
+            ElseIf cellPos.Column Mod MeisaiColumnCount = 0 AndAlso cellPos.Row = 4 Then
                 'ガイド関連の無効制御
                 DisabledFunctionGuide()
                 'タイプ
@@ -191,7 +191,7 @@ Partial Public Class frmHtsB16x02
     Private Sub shtGenkaShokyaku_EnterEdit(sender As Object, e As EnterEditEventArgs) Handles shtGenkaShokyaku.EnterEdit
         Try
             '発生日のみの時
-            If Me.shtGenkaShokyaku.ActivePosition.Column Mod 7 = 0 Then
+            If Me.shtGenkaShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                 ' Row 47 is not edited directly. Entering it opens a guide, and the cursor moves
                 ' to row 50 when the guide returns True, otherwise to row 48.
                 If Me.shtGenkaShokyaku.ActivePosition.Row = 47 Then

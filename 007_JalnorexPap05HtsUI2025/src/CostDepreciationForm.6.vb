@@ -107,8 +107,8 @@ Partial Public Class frmHtsB16x02
 
             ' This always pads the list to at least three records, so every slot has a record
             ' behind it. Each placeholder gets the same ID argument, MaxMeisaiID + 1.
-            If B16x02MeisaiData.M_HtsB16x02Meisai.Count < 3 Then
-                For i As Integer = B16x02MeisaiData.M_HtsB16x02Meisai.Count To 2
+            If B16x02MeisaiData.M_HtsB16x02Meisai.Count < MaxDisplayCount Then
+                For i As Integer = B16x02MeisaiData.M_HtsB16x02Meisai.Count To MaxDisplayCount - 1
                     '最終行作成
                     CreateNewHtsB16x02MeisaiRow(i, MaxMeisaiID + 1)
                 Next
@@ -192,7 +192,7 @@ Partial Public Class frmHtsB16x02
                     ' Each asset takes seven sheet rows, so r \ 7 maps r = 0, 7 and 14 to
                     ' slots 0, 1 and 2. KubunNumberSub must hold at least three elements, and
                     ' this value is kept outside the sheet.
-                    KubunNumberSub(r \ 7) = .NKubunNumberSub
+                    KubunNumberSub(r \ MeisaiColumnCount) = .NKubunNumberSub
                     SetSheetDBValue(r, 48, .NTekiyoJo)
                     SetSheetDBValue(r + 2, 48, .NTekiyoJo2)
                     SetSheetDBValue(r + 4, 48, .NTekiyoKo)

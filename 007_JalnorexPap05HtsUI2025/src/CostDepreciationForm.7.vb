@@ -176,7 +176,7 @@ Partial Public Class frmHtsB16x02
                 .NKubunNumber = GetSheetDBValue(i + 1, 47)
                 ' i \ 7 turns the block start 0, 7 or 14 into 0, 1 or 2, so KubunNumberSub needs
                 ' at least three elements.
-                .NKubunNumberSub = KubunNumberSub(i \ 7)
+                .NKubunNumberSub = KubunNumberSub(i \ MeisaiColumnCount)
 
                 .NTekiyoJo = GetSheetDBValue(i, 48)
                 .NTekiyoJo2 = GetSheetDBValue(i + 2, 48)

@@ -440,7 +440,7 @@ Partial Public Class frmHtsB16x02
     ''' <returns>入力モードの列挙値</returns>
     Private Function GetInputMethodKbn(ByVal col As Integer) As InputMethodKbn
         '選択された列の一列目に入力モードが入力されている
-        col = col - (col Mod 7)
+        col = col - (col Mod MeisaiColumnCount)
 
         '一度も設定されていない列は明細を返す
         If shtGenkaShokyaku(col, 1).Text.Length = 0 OrElse
@@ -456,14 +456,14 @@ Partial Public Class frmHtsB16x02
     ''' </summary>
     Private Sub InitshtGenkaShokyaku()
         '全てのセットを呼ぶ
-        ChangeMeisaiSetting(0, DBNull.Value)
+        ChangeMeisaiSetting(MeisaiColumnStartIndex.Meisai1, DBNull.Value)
         ' These calls, together with the one for column 0, reset the visible blocks that start at
         ' columns 0, 7 and 14. A DBNull mode applies the Meisai layout.
-        ChangeMeisaiSetting(7, DBNull.Value)
-        ChangeMeisaiSetting(14, DBNull.Value)
+        ChangeMeisaiSetting(MeisaiColumnStartIndex.Meisai2, DBNull.Value)
+        ChangeMeisaiSetting(MeisaiColumnStartIndex.Meisai3, DBNull.Value)
 
         'スクロールバーの初期設定
-        hsbGenkaShokyaku.Maximum = ShinkokushoInputData.HtsB16x02MeisaiData.M_HtsB16x02Meisai.Count - 3
+        hsbGenkaShokyaku.Maximum = ShinkokushoInputData.HtsB16x02MeisaiData.M_HtsB16x02Meisai.Count - MaxDisplayCount
         ' Three asset blocks are visible at once, so the scroll range is the detail row count
         ' minus three. For example, five detail rows give a maximum of 2.
         hsbGenkaShokyaku.Minimum = 0
