@@ -91,14 +91,14 @@ Partial Public Class frmHtsB08x01
                     Dim row As Integer = i
 
                     'Ⅰ 1　連結子法人からの受取配当等、個別帰属額及び賦課金の額の計算明細
-                    HtsCommon.SetNValue(dgdRenketsuMeisai, New MPosition(row, 0, 0), .NRenketsuName)
-                    HtsCommon.SetNValue(dgdRenketsuMeisai, New MPosition(row, 1, 0), .NRenketsuAddress)
+                    HtsCommon.SetNValue(dgdRenketsuMeisai, New MPosition(row, RenketsuColumnIndex.Name, 0), .NRenketsuName)
+                    HtsCommon.SetNValue(dgdRenketsuMeisai, New MPosition(row, RenketsuColumnIndex.Address, 0), .NRenketsuAddress)
                     ' From and To share the same column arguments and differ only in the last one;
                     ' GetNDateValue uses the same arguments when reading, so both places must
                     ' change together.
                     HtsCommon.SetNDateValue(dgdRenketsuMeisai, .NRenketsuHaitoKeisanKikanFrom, row, 2, 3, 5, 7, 0)
                     HtsCommon.SetNDateValue(dgdRenketsuMeisai, .NRenketsuHaitoKeisanKikanTo, row, 2, 3, 5, 7, 1)
-                    HtsCommon.SetNValue(dgdRenketsuMeisai, New MPosition(row, 9, 0), .NRenketsuHaitoGaku)
+                    HtsCommon.SetNValue(dgdRenketsuMeisai, New MPosition(row, RenketsuColumnIndex.HaitoGaku, 0), .NRenketsuHaitoGaku)
 
                 End With
 
@@ -127,19 +127,19 @@ Partial Public Class frmHtsB08x01
                     Dim row As Integer = i
 
                     'Ⅱ 1　個別控除額の計算（その他株式に係る個別控除額）関係株式
-                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, 0, 0), .NKankeiName)
-                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, 1, 0), .NKankeiAddress)
+                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, KankeiColumnIndex.Name, 0), .NKankeiName)
+                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, KankeiColumnIndex.Address, 0), .NKankeiAddress)
                     HtsCommon.SetNDateValue(dgdKankeiMeisai, .NKankeiHoyuKikanFrom, row, 2, 3, 5, 7, 0)
                     HtsCommon.SetNDateValue(dgdKankeiMeisai, .NKankeiHoyuKikanTo, row, 2, 3, 5, 7, 1)
                     ' Trailing spaces are removed from the stored rate text before it is shown.
-                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, 9, 0), .KankeiHoyuRate.TrimEnd())
-                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, 10, 0), .NKankeiHaitoGaku)
-                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, 11, 0), .NKankeiEkiSannyuGaku)
-                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, 12, 0), .NKankeiEkiFusannyuGaku)
-                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, 13, 0), .NKankeiEkiFusannyuGakuHigaitoRate)
-                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, 14, 0), .NKankeiEkiFusannyuGakuRate)
-                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, 15, 0), .NKankeiRishiSotoGaku)
-                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, 16, 0), .NKankeiRishiKojoHaitoGaku)
+                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, KankeiColumnIndex.HoyuRate, 0), .KankeiHoyuRate.TrimEnd())
+                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, KankeiColumnIndex.HaitoGaku, 0), .NKankeiHaitoGaku)
+                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, KankeiColumnIndex.EkiSannyuGaku, 0), .NKankeiEkiSannyuGaku)
+                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, KankeiColumnIndex.EkiFusannyuGaku, 0), .NKankeiEkiFusannyuGaku)
+                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, KankeiColumnIndex.KankeiEkiFusannyuGakuHigaitoRate, 0), .NKankeiEkiFusannyuGakuHigaitoRate)
+                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, KankeiColumnIndex.KankeiEkiFusannyuGakuRate, 0), .NKankeiEkiFusannyuGakuRate)
+                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, KankeiColumnIndex.KankeiRishiSotoGaku, 0), .NKankeiRishiSotoGaku)
+                    HtsCommon.SetNValue(dgdKankeiMeisai, New MPosition(row, KankeiColumnIndex.KankeiRishiKojoHaitoGaku, 0), .NKankeiRishiKojoHaitoGaku)
 
                 End With
 
@@ -167,12 +167,12 @@ Partial Public Class frmHtsB08x01
                     Dim row As Integer = i
 
                     'Ⅱ 1　個別控除額の計算（その他株式に係る個別控除額）その他株式
-                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, 0, 0), .NOtherName)
-                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, 1, 0), .NOtherAddress)
-                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, 2, 0), .OtherHoyuRate.TrimEnd())
-                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, 3, 0), .NOtherHaitoGaku)
-                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, 4, 0), .NOtherEkiSannyuGaku)
-                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, 5, 0), .NOtherEkiFusannyuGaku)
+                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, OtherColumnIndex.Name, 0), .NOtherName)
+                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, OtherColumnIndex.Address, 0), .NOtherAddress)
+                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, OtherColumnIndex.HoyuRate, 0), .OtherHoyuRate.TrimEnd())
+                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, OtherColumnIndex.HaitoGaku, 0), .NOtherHaitoGaku)
+                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, OtherColumnIndex.EkiSannyuGaku, 0), .NOtherEkiSannyuGaku)
+                    HtsCommon.SetNValue(dgdOtherMeisai, New MPosition(row, OtherColumnIndex.EkiFusannyuGaku, 0), .NOtherEkiFusannyuGaku)
 
                 End With
 
@@ -199,13 +199,13 @@ Partial Public Class frmHtsB08x01
                     Dim row As Integer = i
 
                     'Ⅱ 1　個別控除額の計算（非支配目的株式等に係る個別控除額）
-                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, 0, 0), .NHishihaiName)
-                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, 1, 0), .NHishihaiAddress)
+                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, HishihaiColumnIndex.Name, 0), .NHishihaiName)
+                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, HishihaiColumnIndex.Address, 0), .NHishihaiAddress)
                     HtsCommon.SetNDateValue(dgdHishihaiMeisai, .NHishihaiKijunbi, row, 2, 3, 5, 7, 0)
-                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, 9, 0), .HishihaiHoyuRate.TrimEnd())
-                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, 10, 0), .NHishihaiHaitoGaku)
-                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, 11, 0), .NHishihaiEkiSannyuGaku)
-                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, 12, 0), .NHishihaiEkiFusannyuGaku)
+                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, HishihaiColumnIndex.HoyuRate, 0), .HishihaiHoyuRate.TrimEnd())
+                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, HishihaiColumnIndex.HaitoGaku, 0), .NHishihaiHaitoGaku)
+                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, HishihaiColumnIndex.EkiSannyuGaku, 0), .NHishihaiEkiSannyuGaku)
+                    HtsCommon.SetNValue(dgdHishihaiMeisai, New MPosition(row, HishihaiColumnIndex.EkiFusannyuGaku, 0), .NHishihaiEkiFusannyuGaku)
 
                 End With
 
@@ -355,11 +355,11 @@ Partial Public Class frmHtsB08x01
 
             With r
                 'Ⅰ 1　連結子法人からの受取配当等、個別帰属額及び賦課金の額の計算明細
-                .NRenketsuName = HtsCommon.GetNValue(dgdRenketsuMeisai, New MPosition(i, 0, 0))
-                .NRenketsuAddress = HtsCommon.GetNValue(dgdRenketsuMeisai, New MPosition(i, 1, 0))
+                .NRenketsuName = HtsCommon.GetNValue(dgdRenketsuMeisai, New MPosition(i, RenketsuColumnIndex.Name, 0))
+                .NRenketsuAddress = HtsCommon.GetNValue(dgdRenketsuMeisai, New MPosition(i, RenketsuColumnIndex.Address, 0))
                 .NRenketsuHaitoKeisanKikanFrom = HtsCommon.GetNDateValue(dgdRenketsuMeisai, i, 2, 3, 5, 7, 0)
                 .NRenketsuHaitoKeisanKikanTo = HtsCommon.GetNDateValue(dgdRenketsuMeisai, i, 2, 3, 5, 7, 1)
-                .NRenketsuHaitoGaku = HtsCommon.GetNValue(dgdRenketsuMeisai, New MPosition(i, 9, 0))
+                .NRenketsuHaitoGaku = HtsCommon.GetNValue(dgdRenketsuMeisai, New MPosition(i, RenketsuColumnIndex.HaitoGaku, 0))
             End With
 
             ShinkokushoInputData.HtsB08x01RenketsuMeisaiData.M_HtsB08x01RenketsuMeisai.AddM_HtsB08x01RenketsuMeisaiRow(r)

@@ -43,17 +43,17 @@ Partial Public Class frmHtsB08x01
             wRow.JimushoID = Me.UserContext.JimushoID
             wRow.NaibuID = Me.UserContext.Komonsaki.NaibuID
             wRow.MeisaiID = nMeisaiId
-            wRow.NKankeiName = HtsCommon.GetNValue(Me.dgdKankeiMeisai, New MPosition(i, 0, 0))
-            wRow.NKankeiAddress = HtsCommon.GetNValue(Me.dgdKankeiMeisai, New MPosition(i, 1, 0))
+            wRow.NKankeiName = HtsCommon.GetNValue(Me.dgdKankeiMeisai, New MPosition(i, KankeiColumnIndex.Name, 0))
+            wRow.NKankeiAddress = HtsCommon.GetNValue(Me.dgdKankeiMeisai, New MPosition(i, KankeiColumnIndex.Address, 0))
             ' From and To read the same era, year, month and day columns (2, 3, 5, 7) and
             ' differ only in the last argument, 0 versus 1. Columns 2, 3 and 5 must stay in
             ' step with GetPositionGengo, GetPositionYear and GetPositionMonth, which drive
             ' the date check and the error clearing.
             wRow.NKankeiHoyuKikanFrom = HtsCommon.GetNDateValue(Me.dgdKankeiMeisai, i, 2, 3, 5, 7, 0)
             wRow.NKankeiHoyuKikanTo = HtsCommon.GetNDateValue(Me.dgdKankeiMeisai, i, 2, 3, 5, 7, 1)
-            wRow.NKankeiHoyuRate = HtsCommon.GetNValue(Me.dgdKankeiMeisai, New MPosition(i, 9, 0))
-            wRow.NKankeiHaitoGaku = HtsCommon.GetNValue(Me.dgdKankeiMeisai, New MPosition(i, 10, 0))
-            wRow.NKankeiEkiSannyuGaku = HtsCommon.GetNValue(Me.dgdKankeiMeisai, New MPosition(i, 11, 0))
+            wRow.NKankeiHoyuRate = HtsCommon.GetNValue(Me.dgdKankeiMeisai, New MPosition(i, KankeiColumnIndex.HoyuRate, 0))
+            wRow.NKankeiHaitoGaku = HtsCommon.GetNValue(Me.dgdKankeiMeisai, New MPosition(i, KankeiColumnIndex.HaitoGaku, 0))
+            wRow.NKankeiEkiSannyuGaku = HtsCommon.GetNValue(Me.dgdKankeiMeisai, New MPosition(i, KankeiColumnIndex.EkiSannyuGaku, 0))
 
             '对象行 ADD
             Me.ShinkokushoInputData.HtsB08x01KankeiMeisaiData.M_HtsB08x01KankeiMeisai.AddM_HtsB08x01KankeiMeisaiRow(wRow)
@@ -98,11 +98,11 @@ Partial Public Class frmHtsB08x01
             wRow.JimushoID = Me.UserContext.JimushoID
             wRow.NaibuID = Me.UserContext.Komonsaki.NaibuID
             wRow.MeisaiID = nMeisaiId
-            wRow.NOtherName = HtsCommon.GetNValue(Me.dgdOtherMeisai, New MPosition(i, 0, 0))
-            wRow.NOtherAddress = HtsCommon.GetNValue(Me.dgdOtherMeisai, New MPosition(i, 1, 0))
-            wRow.NOtherHoyuRate = HtsCommon.GetNValue(Me.dgdOtherMeisai, New MPosition(i, 2, 0))
-            wRow.NOtherHaitoGaku = HtsCommon.GetNValue(Me.dgdOtherMeisai, New MPosition(i, 3, 0))
-            wRow.NOtherEkiSannyuGaku = HtsCommon.GetNValue(Me.dgdOtherMeisai, New MPosition(i, 4, 0))
+            wRow.NOtherName = HtsCommon.GetNValue(Me.dgdOtherMeisai, New MPosition(i, OtherColumnIndex.Name, 0))
+            wRow.NOtherAddress = HtsCommon.GetNValue(Me.dgdOtherMeisai, New MPosition(i, OtherColumnIndex.Address, 0))
+            wRow.NOtherHoyuRate = HtsCommon.GetNValue(Me.dgdOtherMeisai, New MPosition(i, OtherColumnIndex.HoyuRate, 0))
+            wRow.NOtherHaitoGaku = HtsCommon.GetNValue(Me.dgdOtherMeisai, New MPosition(i, OtherColumnIndex.HaitoGaku, 0))
+            wRow.NOtherEkiSannyuGaku = HtsCommon.GetNValue(Me.dgdOtherMeisai, New MPosition(i, OtherColumnIndex.EkiSannyuGaku, 0))
 
             '对象行 ADD
             Me.ShinkokushoInputData.HtsB08x01OtherMeisaiData.M_HtsB08x01OtherMeisai.AddM_HtsB08x01OtherMeisaiRow(wRow)
@@ -141,14 +141,14 @@ Partial Public Class frmHtsB08x01
             wRow.JimushoID = Me.UserContext.JimushoID
             wRow.NaibuID = Me.UserContext.Komonsaki.NaibuID
             wRow.MeisaiID = nMeisaiId
-            wRow.NHishihaiName = HtsCommon.GetNValue(Me.dgdHishihaiMeisai, New MPosition(i, 0, 0))
-            wRow.NHishihaiAddress = HtsCommon.GetNValue(Me.dgdHishihaiMeisai, New MPosition(i, 1, 0))
+            wRow.NHishihaiName = HtsCommon.GetNValue(Me.dgdHishihaiMeisai, New MPosition(i, HishihaiColumnIndex.Name, 0))
+            wRow.NHishihaiAddress = HtsCommon.GetNValue(Me.dgdHishihaiMeisai, New MPosition(i, HishihaiColumnIndex.Address, 0))
             ' This sheet has a single reference date, read from the same columns and with the
             ' same last argument 0 as the From date of the related-company sheet.
             wRow.NHishihaiKijunbi = HtsCommon.GetNDateValue(Me.dgdHishihaiMeisai, i, 2, 3, 5, 7, 0)
-            wRow.NHishihaiHoyuRate = HtsCommon.GetNValue(Me.dgdHishihaiMeisai, New MPosition(i, 9, 0))
-            wRow.NHishihaiHaitoGaku = HtsCommon.GetNValue(Me.dgdHishihaiMeisai, New MPosition(i, 10, 0))
-            wRow.NHishihaiEkiSannyuGaku = HtsCommon.GetNValue(Me.dgdHishihaiMeisai, New MPosition(i, 11, 0))
+            wRow.NHishihaiHoyuRate = HtsCommon.GetNValue(Me.dgdHishihaiMeisai, New MPosition(i, HishihaiColumnIndex.HoyuRate, 0))
+            wRow.NHishihaiHaitoGaku = HtsCommon.GetNValue(Me.dgdHishihaiMeisai, New MPosition(i, HishihaiColumnIndex.HaitoGaku, 0))
+            wRow.NHishihaiEkiSannyuGaku = HtsCommon.GetNValue(Me.dgdHishihaiMeisai, New MPosition(i, HishihaiColumnIndex.EkiSannyuGaku, 0))
 
             '对象行 ADD
             Me.ShinkokushoInputData.HtsB08x01HishihaiMeisaiData.M_HtsB08x01HishihaiMeisai.AddM_HtsB08x01HishihaiMeisaiRow(wRow)
@@ -174,13 +174,13 @@ Partial Public Class frmHtsB08x01
         Dim kijunnitoVal As Object
         Dim hoyurateVal As Decimal
 
-        kaishanameStr = NullReplace.NStr(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, 0, 0))).Trim
-        kaishaAdressStr = NullReplace.NStr(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, 1, 0))).Trim
+        kaishanameStr = NullReplace.NStr(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, RenketsuColumnIndex.Name, 0))).Trim
+        kaishaAdressStr = NullReplace.NStr(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, RenketsuColumnIndex.Address, 0))).Trim
         kijunFromVal = HtsCommon.GetNDateValue(dgdRenketsuMeisai, rowIndex, 2, 3, 5, 7, 0)
         kijunnitoVal = HtsCommon.GetNDateValue(dgdRenketsuMeisai, rowIndex, 2, 3, 5, 7, 1)
         ' On this sheet only the name, the address, both dates and the rate decide blankness;
         ' the columns after 9 are never looked at.
-        hoyurateVal = NullReplace.NDec(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, 9, 0)))
+        hoyurateVal = NullReplace.NDec(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, RenketsuColumnIndex.HaitoGaku, 0)))
 
         ' 必須項目が入っていない場合は、全て入っていない
         If kaishanameStr.Equals(String.Empty) AndAlso _
@@ -210,15 +210,15 @@ Partial Public Class frmHtsB08x01
         Dim haitogakuVal As Decimal '配当額
         Dim kaishahyotekigakuVal As Decimal '会社資産金額・適用額
 
-        kaishanameStr = NullReplace.NStr(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, 0, 0))).Trim
-        kaishaAdressStr = NullReplace.NStr(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, 1, 0))).Trim
+        kaishanameStr = NullReplace.NStr(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, KankeiColumnIndex.Name, 0))).Trim
+        kaishaAdressStr = NullReplace.NStr(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, KankeiColumnIndex.Address, 0))).Trim
         kijunFromVal = HtsCommon.GetNDateValue(dgdKankeiMeisai, rowIndex, 2, 3, 5, 7, 0)
         kijunnitoVal = HtsCommon.GetNDateValue(dgdKankeiMeisai, rowIndex, 2, 3, 5, 7, 1)
         ' The rate is read as text here, so an entered 0 keeps the row. IsBlankRowRenketsu
         ' reads its rate as a decimal, so on that sheet a 0 rate counts as empty.
-        hoyurateVal = NullReplace.NStr(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, 9, 0))).Trim
-        haitogakuVal = NullReplace.NDec(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, 10, 0)))
-        kaishahyotekigakuVal = NullReplace.NDec(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, 11, 0)))
+        hoyurateVal = NullReplace.NStr(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, KankeiColumnIndex.HoyuRate, 0))).Trim
+        haitogakuVal = NullReplace.NDec(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, KankeiColumnIndex.HaitoGaku, 0)))
+        kaishahyotekigakuVal = NullReplace.NDec(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, KankeiColumnIndex.EkiSannyuGaku, 0)))
 
         ' 必須項目が入っていない場合は、全て入っていない
         If kaishanameStr.Equals(String.Empty) AndAlso _
@@ -251,11 +251,11 @@ Partial Public Class frmHtsB08x01
         Dim haitogakuVal As Decimal '配当額
         Dim kaishahyotekigakuVal As Decimal '会社資産金額・適用額
 
-        kaishanameStr = NullReplace.NStr(Me.dgdOtherMeisai.GetDBValue(New MPosition(rowIndex, 0, 0))).Trim
-        kaishaAdressStr = NullReplace.NStr(Me.dgdOtherMeisai.GetDBValue(New MPosition(rowIndex, 1, 0))).Trim
-        hoyurateStr = NullReplace.NStr(Me.dgdOtherMeisai.GetDBValue(New MPosition(rowIndex, 2, 0))).Trim
-        haitogakuVal = NullReplace.NDec(Me.dgdOtherMeisai.GetDBValue(New MPosition(rowIndex, 3, 0)))
-        kaishahyotekigakuVal = NullReplace.NDec(Me.dgdOtherMeisai.GetDBValue(New MPosition(rowIndex, 4, 0)))
+        kaishanameStr = NullReplace.NStr(Me.dgdOtherMeisai.GetDBValue(New MPosition(rowIndex, OtherColumnIndex.Name, 0))).Trim
+        kaishaAdressStr = NullReplace.NStr(Me.dgdOtherMeisai.GetDBValue(New MPosition(rowIndex, OtherColumnIndex.Address, 0))).Trim
+        hoyurateStr = NullReplace.NStr(Me.dgdOtherMeisai.GetDBValue(New MPosition(rowIndex, OtherColumnIndex.HoyuRate, 0))).Trim
+        haitogakuVal = NullReplace.NDec(Me.dgdOtherMeisai.GetDBValue(New MPosition(rowIndex, OtherColumnIndex.HaitoGaku, 0)))
+        kaishahyotekigakuVal = NullReplace.NDec(Me.dgdOtherMeisai.GetDBValue(New MPosition(rowIndex, OtherColumnIndex.EkiSannyuGaku, 0)))
 
         ' 必須項目が入っていない場合は、全て入っていない
         If kaishanameStr.Equals(String.Empty) AndAlso _
@@ -284,12 +284,12 @@ Partial Public Class frmHtsB08x01
         Dim haitogakuVal As Decimal '配当額
         Dim kaishahyotekigakuVal As Decimal '会社資産金額・適用額
 
-        kaishanameStr = NullReplace.NStr(Me.dgdHishihaiMeisai.GetDBValue(New MPosition(rowIndex, 0, 0))).Trim
-        kaishaAdressStr = NullReplace.NStr(Me.dgdHishihaiMeisai.GetDBValue(New MPosition(rowIndex, 1, 0))).Trim
+        kaishanameStr = NullReplace.NStr(Me.dgdHishihaiMeisai.GetDBValue(New MPosition(rowIndex, HishihaiColumnIndex.Name, 0))).Trim
+        kaishaAdressStr = NullReplace.NStr(Me.dgdHishihaiMeisai.GetDBValue(New MPosition(rowIndex, HishihaiColumnIndex.Address, 0))).Trim
         kijunbiVal = HtsCommon.GetNDateValue(dgdHishihaiMeisai, rowIndex, 2, 3, 5, 7, 0)
-        hoyurateStr = NullReplace.NStr(Me.dgdHishihaiMeisai.GetDBValue(New MPosition(rowIndex, 9, 0))).Trim
-        haitogakuVal = NullReplace.NDec(Me.dgdHishihaiMeisai.GetDBValue(New MPosition(rowIndex, 10, 0)))
-        kaishahyotekigakuVal = NullReplace.NDec(Me.dgdHishihaiMeisai.GetDBValue(New MPosition(rowIndex, 11, 0)))
+        hoyurateStr = NullReplace.NStr(Me.dgdHishihaiMeisai.GetDBValue(New MPosition(rowIndex, HishihaiColumnIndex.HoyuRate, 0))).Trim
+        haitogakuVal = NullReplace.NDec(Me.dgdHishihaiMeisai.GetDBValue(New MPosition(rowIndex, HishihaiColumnIndex.HaitoGaku, 0)))
+        kaishahyotekigakuVal = NullReplace.NDec(Me.dgdHishihaiMeisai.GetDBValue(New MPosition(rowIndex, HishihaiColumnIndex.EkiSannyuGaku, 0)))
 
         ' 必須項目が入っていない場合は、全て入っていない
         If kaishanameStr.Equals(String.Empty) AndAlso _
