@@ -145,7 +145,7 @@ Public Class frmHtsAddressSelect
             '主たる事業所選択肢が無ければカーソル移動禁止
 
             If NowTodofuken <> JigyoshoDataHolder.HonshaTodofuken OrElse e.NewPosition.Row = 0 Then
-                If NullReplace.NStr(shtAddressSelect.GetNValue(New GrapeCity.Win.ElTabelle.Position(2, e.NewPosition.Row))) = "" Then
+                If NullReplace.NStr(shtAddressSelect.GetNValue(New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.Name, e.NewPosition.Row))) = "" Then
                     e.Cancel = True
                 End If
             Else
@@ -171,9 +171,9 @@ Public Class frmHtsAddressSelect
                 For i = 0 To shtAddressSelect.MaxRows - 1
 
                     If i = shtAddressSelect.ActivePosition.Row Then
-                        shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(1, i), 0)
+                        shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.ShuJigyosho, i), 0)
                     Else
-                        shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(1, i), DBNull.Value)
+                        shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.ShuJigyosho, i), DBNull.Value)
                     End If
                 Next
 
@@ -253,25 +253,25 @@ Public Class frmHtsAddressSelect
 
         '最大行数に合わせて枠内
         For i As Integer = 0 To Rows.Length - 1
-            shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(0, i), i + 1)
+            shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.Num, i), i + 1)
 
             ' If several rows are flagged, the last one becomes the active row; with none, row 0
             ' is active.
             If Rows(i).ShuJigyoshoKbn Then
-                shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(1, i), 0)
+                shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.ShuJigyosho, i), 0)
                 DefaultJigyosho = i
             Else
-                shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(1, i), DBNull.Value)
+                shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.ShuJigyosho, i), DBNull.Value)
             End If
 
-            shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(2, i), Rows(i).JigyoshoName)
-            shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(3, i), Rows(i).Shichoson & Rows(i).Address)
+            shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.Name, i), Rows(i).JigyoshoName)
+            shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.Address, i), Rows(i).Shichoson & Rows(i).Address)
         Next
 
         If Rows.Length < 10 Then
             For j As Integer = Rows.Length To 9
-                shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(0, j), j + 1)
-                shtAddressSelect(1, j).Enabled = False
+                shtAddressSelect.SetNValue(New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.Num, j), j + 1)
+                shtAddressSelect(AddressSelectCol.ShuJigyosho, j).Enabled = False
             Next
         End If
 
@@ -279,12 +279,12 @@ Public Class frmHtsAddressSelect
         If NowTodofuken = JigyoshoDataHolder.HonshaTodofuken Then
             ' In the head-office prefecture only row 0 can be marked.
             For j As Integer = 1 To shtAddressSelect.MaxRows - 1
-                shtAddressSelect(1, j).Enabled = False
+                shtAddressSelect(AddressSelectCol.ShuJigyosho, j).Enabled = False
             Next
         End If
 
         'デフォルト事業所
-        shtAddressSelect.ActivePosition = New GrapeCity.Win.ElTabelle.Position(1, DefaultJigyosho)
+        shtAddressSelect.ActivePosition = New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.ShuJigyosho, DefaultJigyosho)
 
         '破棄
         InputDatas = Nothing
@@ -310,7 +310,7 @@ Public Class frmHtsAddressSelect
         Rows = CType(InputDatas.M_HtsJigyoshoInfo.Select(Filter, "JigyoshoNumber ASC"), HtsJigyoshoInfoData.M_HtsJigyoshoInfoRow())
 
         For i = 0 To Rows.Length - 1
-            If NullReplace.NStr(shtAddressSelect.GetNValue(New GrapeCity.Win.ElTabelle.Position(1, i))) = "0" Then
+            If NullReplace.NStr(shtAddressSelect.GetNValue(New GrapeCity.Win.ElTabelle.Position(AddressSelectCol.ShuJigyosho, i))) = "0" Then
                 Rows(i).ShuJigyoshoKbn = True
             Else
                 Rows(i).ShuJigyoshoKbn = False
