@@ -96,7 +96,7 @@ Public Class frmHtsBasicInfoEntry
     Public Enum HojinKbn
         ''' <summary>
         ''' Stored in HojinKbn as the text of the value, "0" to "4", matching optHojinKbn0 to
-        ''' optHojinKbn4. UpdateData also tests "1" to "3" as literals.
+        ''' optHojinKbn4.
         ''' </summary>
         Futuuhoujin = 0         ''普通法人
         Kouekihoujin = 1        ''公益法人
@@ -875,11 +875,9 @@ Public Class frmHtsBasicInfoEntry
 
             '法人区分（公益、協同組合、特定の協同組合）または中間申告
             With TblHtsBasicInfo.M_HtsBasicInfo(0)
-                ' The literals match HojinKbn.Kouekihoujin, Kyoudoukumiai and
-                ' Tokuteinokyoudoukumiai. ShinkokuKbn "2" is SeisanKbn, the value written for
-                ' optShinkokuKbn2. Changing an enum value or a constant means changing these
-                ' literals too.
-                If .HojinKbn.Equals("1") OrElse .HojinKbn.Equals("2") OrElse .HojinKbn.Equals("3") OrElse .ShinkokuKbn.Equals("2") Then
+                ' HojinKbn is compared as the text of the enum value, as where the data is loaded.
+                ' SeisanKbn is the ShinkokuKbn value written for optShinkokuKbn2.
+                If .HojinKbn.Equals(CStr(HojinKbn.Kouekihoujin)) OrElse .HojinKbn.Equals(CStr(HojinKbn.Kyoudoukumiai)) OrElse .HojinKbn.Equals(CStr(HojinKbn.Tokuteinokyoudoukumiai)) OrElse .ShinkokuKbn.Equals(SeisanKbn) Then
                     ' As with B02, an empty B05x02 table is left untouched.
                     If TblHtsB05x02Data.M_HtsB05x02.Count <> 0 Then
                         'データベースに更新します。
