@@ -198,32 +198,32 @@ Partial Public Class frmHtsB07x01
             M_HtsB07x01MeisaiRow.MeisaiID = iMeisai
 
             '入力値【青色申告書】<19>/欠損金・災害損失金の生じた事業年度又は連結事業年度
-            M_HtsB07x01MeisaiRow.NJigyoNendoDateFrom = HtsCommon.GetNDateValue(shtSonkinSannyu, iRow, 0, 1, 3, 5)
-            M_HtsB07x01MeisaiRow.NAoiroSaigaiKessonAoiro = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(7, iRow))
+            M_HtsB07x01MeisaiRow.NJigyoNendoDateFrom = HtsCommon.GetNDateValue(shtSonkinSannyu, iRow, 0, COL.NO1, COL.NO3, COL.NO5)
+            M_HtsB07x01MeisaiRow.NAoiroSaigaiKessonAoiro = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(COL.NO7, iRow))
             '入力値【青色申告書】<19>/青色災害損失額➋
-            M_HtsB07x01MeisaiRow.NAoiroSaigaiKojoMisaiAoiro = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(8, iRow))
+            M_HtsB07x01MeisaiRow.NAoiroSaigaiKojoMisaiAoiro = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(COL.NO8, iRow))
             '入力値【青色申告書】<19>/青色災害損失額➋区分
-            M_HtsB07x01MeisaiRow.NAoiroSaigaiKojoMisaiAoiroKbn = shtSonkinSannyu.Controller.IsCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(8, iRow))
+            M_HtsB07x01MeisaiRow.NAoiroSaigaiKojoMisaiAoiroKbn = shtSonkinSannyu.Controller.IsCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(COL.NO8, iRow))
             '入力値【青色申告書】<19>/青色災害損失額➌
-            M_HtsB07x01MeisaiRow.NAoiroSaigaiTokiKojoGaku = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(9, iRow))
+            M_HtsB07x01MeisaiRow.NAoiroSaigaiTokiKojoGaku = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(COL.NO9, iRow))
             '入力値【青色申告書】<19>/青色災害損失額➌区分
-            M_HtsB07x01MeisaiRow.NAoiroSaigaiTokiKojoGakuKbn = shtSonkinSannyu.Controller.IsCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(9, iRow))
+            M_HtsB07x01MeisaiRow.NAoiroSaigaiTokiKojoGakuKbn = shtSonkinSannyu.Controller.IsCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(COL.NO9, iRow))
             '入力値【青色申告書】<19>/青色災害損失額➍
-            M_HtsB07x01MeisaiRow.NAoiroSaigaiYokukiKojoGaku = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(10, iRow))
+            M_HtsB07x01MeisaiRow.NAoiroSaigaiYokukiKojoGaku = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(COL.NO10, iRow))
             '入力値【青色申告書】<19>/青色災害損失額➍区分
-            M_HtsB07x01MeisaiRow.NAoiroSaigaiYokukiKojoGakuKbn = shtSonkinSannyu.Controller.IsCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(10, iRow))
+            M_HtsB07x01MeisaiRow.NAoiroSaigaiYokukiKojoGakuKbn = shtSonkinSannyu.Controller.IsCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(COL.NO10, iRow))
 
             ' The first row of a detail holds the From date and the aoiro amounts in columns 7 to
             ' 10. The second row holds the To date and the saigai amounts in columns 7 and 8. For
             ' example, detail 2 reads rows 4 and 5.
             iRow += 1
 
-            M_HtsB07x01MeisaiRow.NJigyoNendoDateTo = HtsCommon.GetNDateValue(shtSonkinSannyu, iRow, 0, 1, 3, 5)
-            M_HtsB07x01MeisaiRow.NAoiroSaigaiKessonSaigai = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(7, iRow))
+            M_HtsB07x01MeisaiRow.NJigyoNendoDateTo = HtsCommon.GetNDateValue(shtSonkinSannyu, iRow, 0, COL.NO1, COL.NO3, COL.NO5)
+            M_HtsB07x01MeisaiRow.NAoiroSaigaiKessonSaigai = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(COL.NO7, iRow))
             '入力値【青色申告書】<19>/青色災害損失額➋
-            M_HtsB07x01MeisaiRow.NAoiroSaigaiKojoMisaiSaigai = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(8, iRow))
+            M_HtsB07x01MeisaiRow.NAoiroSaigaiKojoMisaiSaigai = HtsCommon.GetNValue(shtSonkinSannyu, New GrapeCity.Win.ElTabelle.Position(COL.NO8, iRow))
             '入力値【青色申告書】<19>/青色災害損失額➋区分
-            M_HtsB07x01MeisaiRow.NAoiroSaigaiKojoMisaiSaigaiKbn = shtSonkinSannyu.Controller.IsCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(8, iRow))
+            M_HtsB07x01MeisaiRow.NAoiroSaigaiKojoMisaiSaigaiKbn = shtSonkinSannyu.Controller.IsCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(COL.NO8, iRow))
             ' The total captured before the clear goes back onto the rebuilt detail of the same
             ' index. Details that had no stored data get 0.
             M_HtsB07x01MeisaiRow.AoiroSaigaiKojoMisaiTotal = saigaiSonshitsuSoTotal(iMeisai)
