@@ -97,24 +97,24 @@ Partial Public Class frmHtsB06x15
 
             For i = 0 To max - 1
                 With Me.ShinkokushoInputData.HtsB06x15MeisaiData.M_HtsB06x15Meisai.Item(i)
-                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 1), .NJigyoShumoku)
+                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.JigyoShumoku), .NJigyoShumoku)
                     ' The asset type sits one column right of the block start. GetDataMeisai
                     ' reads it at the same offset.
-                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col + 1, 2), .NShisanShurui)
-                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 3), .NMachineName)
-                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 4), .NSaimoku)
+                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col + 1, MeisaiSheetRowIndex.ShisanShurui), .NShisanShurui)
+                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.MachineName), .NMachineName)
+                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.Saimoku), .NSaimoku)
 
-                    HtsCommon.SetNDateValue(Me.shtMeisai, .NShutokuDate, 5, col, col + 2, col + 4, col + 6)
-                    HtsCommon.SetNDateValue(Me.shtMeisai, .NJigyoDate, 6, col, col + 2, col + 4, col + 6)
+                    HtsCommon.SetNDateValue(Me.shtMeisai, .NShutokuDate, MeisaiSheetRowIndex.ShutokuDate, col, col + 2, col + 4, col + 6)
+                    HtsCommon.SetNDateValue(Me.shtMeisai, .NJigyoDate, MeisaiSheetRowIndex.JigyoDate, col, col + 2, col + 4, col + 6)
 
-                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 7), .NShutokuGaku)
-                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 8), .NAsshukuHikiateKin)
-                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 9), .NKaiteiShutokuGakuKbn)
+                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.ShutokuGaku), .NShutokuGaku)
+                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.AsshukuHikiateKin), .NAsshukuHikiateKin)
+                    HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.KaiteiShutokuGakuKbn), .NKaiteiShutokuGakuKbn)
                     ' IsBlankColumn reads row 7, which was just written above. So the revised
                     ' amount in row 10 is shown only when the acquisition amount is nonzero or
                     ' the user has overridden it.
                     If IsBlankColumn(col) = False OrElse .KaiteiShutokuGakuUwagakiKbn = True Then
-                        HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 10), .NKaiteiShutokuGaku)
+                        HtsCommon.SetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.KaiteiShutokuGaku), .NKaiteiShutokuGaku)
                     End If
 
                     HtsCommon.SetEnable(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 7), True, UIUtil.TextState.Normal)
@@ -249,16 +249,16 @@ Partial Public Class frmHtsB06x15
             ' MeisaiID counts only the rows actually saved, so skipped blank columns leave no
             ' gaps.
             r.MeisaiID = cnt
-            r.NJigyoShumoku = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 1))
-            r.NShisanShurui = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col + 1, 2))
-            r.NMachineName = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 3))
-            r.NSaimoku = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 4))
-            r.NShutokuDate = HtsCommon.GetNDateValue(Me.shtMeisai, 5, col, col + 2, col + 4, col + 6)
-            r.NJigyoDate = HtsCommon.GetNDateValue(Me.shtMeisai, 6, col, col + 2, col + 4, col + 6)
-            r.NShutokuGaku = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 7))
-            r.NAsshukuHikiateKin = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 8))
-            r.NKaiteiShutokuGakuKbn = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 9))
-            r.NKaiteiShutokuGaku = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, 10))
+            r.NJigyoShumoku = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.JigyoShumoku))
+            r.NShisanShurui = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col + 1, MeisaiSheetRowIndex.ShisanShurui))
+            r.NMachineName = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.MachineName))
+            r.NSaimoku = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.Saimoku))
+            r.NShutokuDate = HtsCommon.GetNDateValue(Me.shtMeisai, MeisaiSheetRowIndex.ShutokuDate, col, col + 2, col + 4, col + 6)
+            r.NJigyoDate = HtsCommon.GetNDateValue(Me.shtMeisai, MeisaiSheetRowIndex.JigyoDate, col, col + 2, col + 4, col + 6)
+            r.NShutokuGaku = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.ShutokuGaku))
+            r.NAsshukuHikiateKin = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.AsshukuHikiateKin))
+            r.NKaiteiShutokuGakuKbn = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.KaiteiShutokuGakuKbn))
+            r.NKaiteiShutokuGaku = HtsCommon.GetNValue(Me.shtMeisai, New GrapeCity.Win.ElTabelle.Position(col, MeisaiSheetRowIndex.KaiteiShutokuGaku))
             ' The write-only state of row 10 is the override marker. F5 toggles it, and it is
             ' saved here as KaiteiShutokuGakuUwagakiKbn.
             If Me.shtMeisai.Controller.IsCellWriteOnly(New GrapeCity.Win.ElTabelle.Position(col, 10)) Then
