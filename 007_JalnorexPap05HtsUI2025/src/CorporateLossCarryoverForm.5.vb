@@ -552,43 +552,43 @@ Partial Public Class frmHtsB06x23
             For intRowIndex = 0 To intMaxRow - 1
                 Dim M_HtsB06x23MeisaiRow As HtsB06x23MeisaiData.M_HtsB06x23MeisaiRow = ShinkokushoInputData.HtsB06x23MeisaiData.M_HtsB06x23Meisai(intRowIndex)
                 ' 租税特別措置法に規定する超短期所有土地等の土地重課額の計算の特例適用後短期譲渡所得金額 
-                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, 1), M_HtsB06x23MeisaiRow.NSochihoGaitogo)
+                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, MeisaiRowIndex.SochihoGaitogo), M_HtsB06x23MeisaiRow.NSochihoGaitogo)
                 ' 圏内に適用 
-                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu + 1, 2), M_HtsB06x23MeisaiRow.NKeieiKojoGaitoKbnKo)
+                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu + MeisaiColIndex.KeieiKojoGaitoKbnKo, MeisaiRowIndex.KeieiKojoGaitoKbn), M_HtsB06x23MeisaiRow.NKeieiKojoGaitoKbnKo)
                 ' 圏外に適用 
-                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu + 5, 2), M_HtsB06x23MeisaiRow.NKeieiKojoGaitoKbnGo)
+                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu + MeisaiColIndex.KeieiKojoGaitoKbnGo, MeisaiRowIndex.KeieiKojoGaitoKbn), M_HtsB06x23MeisaiRow.NKeieiKojoGaitoKbnGo)
                 ' 事業年度中に取得及び建設された土地 
-                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, 3), M_HtsB06x23MeisaiRow.NJigyoShumoku)
+                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, MeisaiRowIndex.JigyoShumoku), M_HtsB06x23MeisaiRow.NJigyoShumoku)
                 ' 所在地等 
-                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu + 1, 4), M_HtsB06x23MeisaiRow.NShisanShurui)
+                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu + MeisaiColIndex.ShisanShurui, MeisaiRowIndex.ShisanShurui), M_HtsB06x23MeisaiRow.NShisanShurui)
                 ' 種類 
-                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, 5), M_HtsB06x23MeisaiRow.NSetsubiShurui)
+                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, MeisaiRowIndex.SetsubiShurui), M_HtsB06x23MeisaiRow.NSetsubiShurui)
                 ' 在外所有資産に 
-                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, 6), M_HtsB06x23MeisaiRow.NSaimoku)
+                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, MeisaiRowIndex.Saimoku), M_HtsB06x23MeisaiRow.NSaimoku)
                 ' 取得年月日 
-                HtsCommon.SetNDateValue(shtMeisai, M_HtsB06x23MeisaiRow.NShutokuDate, 7, intRowstu, intRowstu + 2, intRowstu + 4, intRowstu + 6)
+                HtsCommon.SetNDateValue(shtMeisai, M_HtsB06x23MeisaiRow.NShutokuDate, MeisaiRowIndex.ShutokuDate, intRowstu, intRowstu + 2, intRowstu + 4, intRowstu + 6)
                 ' 指定年月日 
-                HtsCommon.SetNDateValue(shtMeisai, M_HtsB06x23MeisaiRow.NShiteiJigyoDate, 8, intRowstu, intRowstu + 2, intRowstu + 4, intRowstu + 6)
+                HtsCommon.SetNDateValue(shtMeisai, M_HtsB06x23MeisaiRow.NShiteiJigyoDate, MeisaiRowIndex.ShiteiJigyoDate, intRowstu, intRowstu + 2, intRowstu + 4, intRowstu + 6)
                 ' 取得価額 
-                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, 9), M_HtsB06x23MeisaiRow.NShutokugaku)
+                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, MeisaiRowIndex.ShutokuGaku), M_HtsB06x23MeisaiRow.NShutokugaku)
 
                 ' 圧縮積立額 
-                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, 10), M_HtsB06x23MeisaiRow.NAsshukuTsumitatekin)
+                HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, MeisaiRowIndex.AsshukuTsumitatekin), M_HtsB06x23MeisaiRow.NAsshukuTsumitatekin)
 
                 ' 取得価額が 0 以外 または 過年度に設定されている場合、値をコントロールに設定する
                 If NullReplace.NDec(M_HtsB06x23MeisaiRow.NShutokugaku) <> 0 OrElse M_HtsB06x23MeisaiRow.KaiteiShutokuGakuKbn Then
 
                     ' 取得価額の修正額 過年度チェックOFF
-                    HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, 11), M_HtsB06x23MeisaiRow.NKaiteiShutokuGaku)
+                    HtsCommon.SetNValue(shtMeisai, New Position(intRowstu, MeisaiRowIndex.KaiteiShutokuGaku), M_HtsB06x23MeisaiRow.NKaiteiShutokuGaku)
                 End If
 
                 ' 過年度未設定の場合、WriteOnlyは解除する
-                If Not shtMeisai.Controller.IsResultCell(New Position(intRowstu, 11)) Then
-                    shtMeisai.Controller.SetResultCell(New Position(intRowstu, 11), True)
+                If Not shtMeisai.Controller.IsResultCell(New Position(intRowstu, MeisaiRowIndex.KaiteiShutokuGaku)) Then
+                    shtMeisai.Controller.SetResultCell(New Position(intRowstu, MeisaiRowIndex.KaiteiShutokuGaku), True)
                 End If
 
                 ' 過年度チェックボックスON の場合、入力不可とする
-                shtMeisai.Controller.SetCellWriteOnly(New Position(intRowstu, 11), M_HtsB06x23MeisaiRow.KaiteiShutokuGakuKbn)
+                shtMeisai.Controller.SetCellWriteOnly(New Position(intRowstu, MeisaiRowIndex.KaiteiShutokuGaku), M_HtsB06x23MeisaiRow.KaiteiShutokuGakuKbn)
 
                 M_HtsB06x23MeisaiRow = Nothing
                 intRowstu = intRowstu + ColumnCount
@@ -601,12 +601,12 @@ Partial Public Class frmHtsB06x23
             Dim intPosColumn As Integer = ColumnCount * (intMaxRow + 1)
             For intRowIndex As Integer = intMaxRow To 4
                 ' 過年度未設定の場合、WriteOnlyは解除する
-                If Not shtMeisai.Controller.IsResultCell(New Position(intPosColumn, 11)) Then
-                    shtMeisai.Controller.SetResultCell(New Position(intPosColumn, 11), True)
+                If Not shtMeisai.Controller.IsResultCell(New Position(intPosColumn, MeisaiRowIndex.KaiteiShutokuGaku)) Then
+                    shtMeisai.Controller.SetResultCell(New Position(intPosColumn, MeisaiRowIndex.KaiteiShutokuGaku), True)
                 End If
 
                 ' 追加行は入力可能
-                shtMeisai.Controller.SetCellWriteOnly(New Position(intPosColumn, 11), False)
+                shtMeisai.Controller.SetCellWriteOnly(New Position(intPosColumn, MeisaiRowIndex.KaiteiShutokuGaku), False)
                 intPosColumn = intPosColumn + ColumnCount
             Next
         End If
