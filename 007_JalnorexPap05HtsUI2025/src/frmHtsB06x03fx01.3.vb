@@ -603,9 +603,9 @@ Partial Public Class frmHtsB06x03fx01
             If i < DefaultRowsCount Then
                 ' Row 0 gets 3 and row 24 gets 27. Rows added beyond DefaultRowsCount are left
                 ' unnumbered.
-                shtKojoGendogakuMeisaisho(2, i).Value = SheetStartKoban + i
+                shtKojoGendogakuMeisaisho(SheetColumnIndex.Koban, i).Value = SheetStartKoban + i
             Else
-                shtKojoGendogakuMeisaisho(2, i).Value = Nothing
+                shtKojoGendogakuMeisaisho(SheetColumnIndex.Koban, i).Value = Nothing
             End If
         Next
 
@@ -657,19 +657,19 @@ Partial Public Class frmHtsB06x03fx01
             For Each HtsB06x03fx01MeisaiDataRow In Me.ShinkokushoInputData.HtsB06x03fx01MeisaiData.M_HtsB06x03fx01Meisai
 
                 '事業者の名称
-                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(0, i), HtsB06x03fx01MeisaiDataRow.NJigyoshoName)
+                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.JigyoshoName, i), HtsB06x03fx01MeisaiDataRow.NJigyoshoName)
                 '事業所所在地
-                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(1, i), HtsB06x03fx01MeisaiDataRow.NAddress)
+                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.Address, i), HtsB06x03fx01MeisaiDataRow.NAddress)
                 '課税標準となる法人税額計算の基となった事業年度終了の日における従業者数
-                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(3, i), HtsB06x03fx01MeisaiDataRow.NKimatsuJugyoshaSu)
+                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.KimatsuJugyoshaSu, i), HtsB06x03fx01MeisaiDataRow.NKimatsuJugyoshaSu)
                 '税率（道府県）
-                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(4, i), HtsB06x03fx01MeisaiDataRow.NZeiritsuDofukenZei)
+                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.ZeiritsuDofukenZei, i), HtsB06x03fx01MeisaiDataRow.NZeiritsuDofukenZei)
                 '税率（市町村）
-                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(5, i), HtsB06x03fx01MeisaiDataRow.NZeiritsuShichosonZei)
+                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.ZeiritsuShichosonZei, i), HtsB06x03fx01MeisaiDataRow.NZeiritsuShichosonZei)
                 '控除限度額(都)(Ａ)
-                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(6, i), HtsB06x03fx01MeisaiDataRow.NKojoGendogakuDofukenZei)
+                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.KojoGendogakuDofukenZei, i), HtsB06x03fx01MeisaiDataRow.NKojoGendogakuDofukenZei)
                 '控除限度額(市町村)
-                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(7, i), HtsB06x03fx01MeisaiDataRow.NKojoGendogakuShichosonZei)
+                HtsCommon.SetNValue(shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.KojoGendogakuShichosonZei, i), HtsB06x03fx01MeisaiDataRow.NKojoGendogakuShichosonZei)
 
                 i += 1
             Next

@@ -68,19 +68,19 @@ Partial Public Class frmHtsB06x03fx01
                 kojoGendogakuMeisai.MeisaiID = meisaiID
 
                 ' 事業所名
-                kojoGendogakuMeisai.NJigyoshoName = HtsCommon.GetNValue(Me.shtKojoGendogakuMeisaisho, New Position(0, iRow))
+                kojoGendogakuMeisai.NJigyoshoName = HtsCommon.GetNValue(Me.shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.JigyoshoName, iRow))
 
                 ' 所在地
-                kojoGendogakuMeisai.NAddress = HtsCommon.GetNValue(Me.shtKojoGendogakuMeisaisho, New Position(1, iRow))
+                kojoGendogakuMeisai.NAddress = HtsCommon.GetNValue(Me.shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.Address, iRow))
 
                 ' 期末時点の従業者（使用人）数
-                kojoGendogakuMeisai.NKimatsuJugyoshaSu = HtsCommon.GetNValue(Me.shtKojoGendogakuMeisaisho, New Position(3, iRow))
+                kojoGendogakuMeisai.NKimatsuJugyoshaSu = HtsCommon.GetNValue(Me.shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.KimatsuJugyoshaSu, iRow))
 
                 ' 当該区域内の事業所に係る道府県税の所得割の額の計算の基礎となる標準税率による税率
-                kojoGendogakuMeisai.NZeiritsuDofukenZei = HtsCommon.GetNValue(Me.shtKojoGendogakuMeisaisho, New Position(4, iRow))
+                kojoGendogakuMeisai.NZeiritsuDofukenZei = HtsCommon.GetNValue(Me.shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.ZeiritsuDofukenZei, iRow))
 
                 ' 当該市町村内の事業所に係る市町村税の所得割の額の計算の基礎となる標準税率による税率
-                kojoGendogakuMeisai.NZeiritsuShichosonZei = HtsCommon.GetNValue(Me.shtKojoGendogakuMeisaisho, New Position(5, iRow))
+                kojoGendogakuMeisai.NZeiritsuShichosonZei = HtsCommon.GetNValue(Me.shtKojoGendogakuMeisaisho, New Position(SheetColumnIndex.ZeiritsuShichosonZei, iRow))
 
                 Me.ShinkokushoInputData.HtsB06x03fx01MeisaiData.M_HtsB06x03fx01Meisai.AddM_HtsB06x03fx01MeisaiRow(kojoGendogakuMeisai)
                 ' Only rows that are added move the counter on, so MeisaiID always runs 0..n-1
