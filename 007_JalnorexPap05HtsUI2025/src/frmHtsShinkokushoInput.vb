@@ -1460,7 +1460,7 @@ Public Class frmHtsShinkokushoInput
                     ' is the exception, and passes when its base is zero: the two Tokyo bases
                     ' together for "13", or BunkatsuKijunHojinzeiwari for other prefectures.
                     If .KintowariNenGaku = 0 AndAlso .KintowariNenKintowariGaku = 0 Then
-                        If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn.Equals("2") Then
+                        If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn.Equals(ShinkokuKbnChukan) Then
                             '中間申告の場合
                             If (.TodofukenCode.Equals("13") AndAlso ((.BunkatsuKijunTokubetsuku + .BunkatsuKijunShichoson) = 0)) OrElse
                                                                         (Not .TodofukenCode.Equals("13") AndAlso .BunkatsuKijunHojinzeiwari = 0) Then
@@ -1580,7 +1580,7 @@ Public Class frmHtsShinkokushoInput
                         End If
                     End If
                     If .KintowariNenGaku = 0 AndAlso .KintowariNenKintowariGaku = 0 Then
-                        If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn.Equals("2") Then
+                        If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn.Equals(ShinkokuKbnChukan) Then
                             '中間申告の場合
                             If (.TodofukenCode.Equals("13") AndAlso ((.BunkatsuKijunTokubetsuku + .BunkatsuKijunShichoson) = 0)) OrElse
                 (Not .TodofukenCode.Equals("13") AndAlso .BunkatsuKijunHojinzeiwari = 0) Then
@@ -1737,7 +1737,7 @@ Public Class frmHtsShinkokushoInput
                 ' Both per-capita amounts being zero counts as missing, except on an interim
                 ' return where the employee total is zero.
                 If .KintoGaku = 0 AndAlso .KintoTsukiwariGaku = 0 Then
-                    If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn.Equals("2") Then
+                    If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn.Equals(ShinkokuKbnChukan) Then
                         '中間申告の場合
                         If .ShichosonJugyoTotal <> 0 Then
                             Return True
