@@ -486,7 +486,7 @@ Partial Public Class frmHtsShinkokushoChihoOutput
         ' A JigyoYoshikiKbn of "0" reads the C06 rows, and any other value reads the C06Sono2
         ' rows. HyoujiFlg becomes True on the first row with ChohyoSakuseiKbn set and later
         ' decides whether 付表十一の二 is listed.
-        If JigyoYoshikiKbn = "0" Then
+        If JigyoYoshikiKbn = JigyoYoshikiKbn6go Then
 
             For Each dr As HtsC06Data.M_HtsC06Row In reportData.HtsPrintResultClass.HtsC06ResultData.M_HtsC06
                 '作成区分
@@ -527,7 +527,7 @@ Partial Public Class frmHtsShinkokushoChihoOutput
         Dim strList As New ArrayList
 
         '第六号様式
-        If JigyoYoshikiKbn = "0" Then
+        If JigyoYoshikiKbn = JigyoYoshikiKbn6go Then
             ' Years starting on or after the cutoff use the current 第六号様式 layout, and earlier
             ' years use the _Old layout. The same rule holds in the Sono2 branch.
             If DateValue("2025/04/01") <= UserContext.Komonsaki.FromJigyoNendo Then
@@ -582,7 +582,7 @@ Partial Public Class frmHtsShinkokushoChihoOutput
 
 
         '第六号様式付表六
-        If JigyoYoshikiKbn = "1" Then
+        If JigyoYoshikiKbn = JigyoYoshikiKbn6goSono2 Then
             strList.Add("HtsChihoC06x06")
         End If
 
@@ -693,14 +693,14 @@ Partial Public Class frmHtsShinkokushoChihoOutput
         ' nothing.
         If reportData.HtsPrintResultClass.HtsJigyoshoInfoResultData.M_HtsJigyoshoInfo.Count <> 0 Then
             '医療法人の場合の医療法人所得計算書
-            If JigyoYoshikiKbn = "0" Then
+            If JigyoYoshikiKbn = JigyoYoshikiKbn6go Then
 
                 If reportData.HtsPrintResultClass.HtsC06x05ResultData.M_HtsC06x05(0).IryoHojinShotokuKeisanSakuseiKbn = True Then
                     strList.Add("HtsIryoHojinShotoku")
                 End If
 
             End If
-            If JigyoYoshikiKbn = "1" Then
+            If JigyoYoshikiKbn = JigyoYoshikiKbn6goSono2 Then
 
                 If DenkiKyokyuGyoKbn = True AndAlso reportData.HtsPrintResultClass.HtsC06x05ResultData.M_HtsC06x05(1).IryoHojinShotokuKeisanSakuseiKbn = True Then
                     strList.Add("HtsIryoHojinShotoku")

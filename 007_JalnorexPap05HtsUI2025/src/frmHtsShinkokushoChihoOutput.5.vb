@@ -166,7 +166,7 @@ Partial Public Class frmHtsShinkokushoChihoOutput
 
         ' Assumes at least one basic info row. Kind "1" compares the Sono2 data, and any other
         ' kind compares the main C06 data.
-        If Me.reportData.HtsPrintResultClass.HtsBasicInfoResultData.M_HtsBasicInfo(0).JigyoYoshikiKbn = "1" Then
+        If Me.reportData.HtsPrintResultClass.HtsBasicInfoResultData.M_HtsBasicInfo(0).JigyoYoshikiKbn = JigyoYoshikiKbn6goSono2 Then
             If (HtsCommon.HasDifferenceHtsC06Sono2(Me.m_BackupDataC06Sono2, Me.reportData.HtsPrintResultClass.HtsC06Sono2ResultData)) Then
                 msgList.Add("第六号様式")
             End If
