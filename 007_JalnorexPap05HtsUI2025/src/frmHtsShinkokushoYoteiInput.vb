@@ -97,7 +97,7 @@ Partial Public Class frmHtsShinkokushoYoteiInput
 
             ' This compares against slot 0, so it reports forms whose values changed only because
             ' the load-time recalculation ran.
-            Dim beppyoName As String = Me.CheckZeiritsuChange(0)
+            Dim beppyoName As String = Me.CheckZeiritsuChange(BackupDataIndexLoad)
             If Not String.IsNullOrEmpty(beppyoName) Then
                 Dim msgParameter(0) As MessageParameter
                 msgParameter(0) = New MessageParameter
@@ -107,12 +107,12 @@ Partial Public Class frmHtsShinkokushoYoteiInput
             End If
 
             '変更前データのバックアップを生成する
-            Me.BackupY06x04x03Data(1)
+            Me.BackupY06x04x03Data(BackupDataIndexClose)
             ' This resets the close-time baseline to the recalculated state. Changes already
             ' reported on load are then not reported again on close.
-            Me.BackupYoteiDofukenData(1)
-            Me.BackupYoteiDofukenSono2Data(1)
-            Me.BackupC20x03Data(1)
+            Me.BackupYoteiDofukenData(BackupDataIndexClose)
+            Me.BackupYoteiDofukenSono2Data(BackupDataIndexClose)
+            Me.BackupC20x03Data(BackupDataIndexClose)
 
         Catch ex As Exception
             ' Exceptions are only shown, not rethrown. The form stays open with whatever steps had
@@ -254,7 +254,7 @@ Partial Public Class frmHtsShinkokushoYoteiInput
 
             ' This compares against slot 1, so only changes since the end of loading are listed,
             ' including those from the closing recalculation.
-            Dim beppyoName As String = Me.CheckZeiritsuChange(1)
+            Dim beppyoName As String = Me.CheckZeiritsuChange(BackupDataIndexClose)
             If Not String.IsNullOrEmpty(beppyoName) Then
                 Dim msgParameter(0) As MessageParameter
                 msgParameter(0) = New MessageParameter
@@ -313,7 +313,7 @@ Partial Public Class frmHtsShinkokushoYoteiInput
                 ChihozeiName = HtsC20x03Name
             Else
                 ' When both forms are missing rates, the result is "第六号の三様式、第二十号の三様式".
-                ChihozeiName = ChihozeiName + "、第二十号の三様式"
+                ChihozeiName = ChihozeiName + "、" + HtsC20x03Name
             End If
             bReturnValue = True
         End If
