@@ -966,22 +966,22 @@ Public Class frmHtsTekiyogakumeisaiInput
 
                 ' The data row and the visible cells are written separately; SetDBValue here
                 ' updates only the sheet.
-                dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, 0, 0), CreateSochihoNameTekiyojokoString(meisaiData), False, False, "オーバーフローが発生しました。")
+                dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, MeisaiColumnIndex.SochihoNameTekiyojoko, 0), CreateSochihoNameTekiyojokoString(meisaiData), False, False, "オーバーフローが発生しました。")
                 If Not meisaiData.IsKubunNumberNull Then
-                    dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, 1, 0), NullReplace.NDec(meisaiData.NKubunNumber), False, False, "オーバーフローが発生しました。")
+                    dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, MeisaiColumnIndex.KubunNumber, 0), NullReplace.NDec(meisaiData.NKubunNumber), False, False, "オーバーフローが発生しました。")
                 Else
-                    dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, 1, 0), DBNull.Value, False, False, "オーバーフローが発生しました。")
+                    dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, MeisaiColumnIndex.KubunNumber, 0), DBNull.Value, False, False, "オーバーフローが発生しました。")
                 End If
 
                 If meisaiData.TenkiKbn = False Then
-                    dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, 0, 1), meisaiData.BeppyoName, False, False, "オーバーフローが発生しました。")
+                    dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, MeisaiColumnIndex.BeppyoName, 1), meisaiData.BeppyoName, False, False, "オーバーフローが発生しました。")
                     ' The 「」 text is built only when the guide supplies a table number or an item;
                     ' otherwise the cell is cleared.
                     If tekiyogakuGuideData.BeppyoNumber.Equals(String.Empty) = False _
                             OrElse tekiyogakuGuideData.Koban.Equals(String.Empty) = False Then
-                        dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, 2, 1), String.Format("{0}「{1}」", meisaiData.BeppyoNumber, meisaiData.KobanName), False, False, "オーバーフローが発生しました。")
+                        dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, MeisaiColumnIndex.BeppyoNumberKobanName, 1), String.Format("{0}「{1}」", meisaiData.BeppyoNumber, meisaiData.KobanName), False, False, "オーバーフローが発生しました。")
                     Else
-                        dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, 2, 1), DBNull.Value, False, False, "オーバーフローが発生しました。")
+                        dgdTekiyogakumeisai.SetDBValue(New MPosition(targMPos.MRow, MeisaiColumnIndex.BeppyoNumberKobanName, 1), DBNull.Value, False, False, "オーバーフローが発生しました。")
                     End If
                 End If
 
@@ -991,7 +991,7 @@ Public Class frmHtsTekiyogakumeisaiInput
                 End If
 
                 'フォーカス変更
-                dgdTekiyogakumeisai.ActivePosition = New MPosition(targMPos.MRow, 2, 0)
+                dgdTekiyogakumeisai.ActivePosition = New MPosition(targMPos.MRow, MeisaiColumnIndex.Tekiyogaku, 0)
             End If
         Catch ex As Exception
             ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error, False)
@@ -1056,7 +1056,7 @@ Public Class frmHtsTekiyogakumeisaiInput
             End If
 
             ' フォーカスを追加行へ変更（スクロールで+1設定）
-            dgdTekiyogakumeisai.ActivePosition = New MPosition(newIndex, 1, 0)
+            dgdTekiyogakumeisai.ActivePosition = New MPosition(newIndex, MeisaiColumnIndex.KubunNumber, 0)
             ' When the view starts at a second sub-row, the top moves down one record.
             If 0 < dgdTekiyogakumeisai.TopLeft.Row Then
                 dgdTekiyogakumeisai.TopLeft = New MPosition(dgdTekiyogakumeisai.TopLeft.MRow + 1, 0, 0)
@@ -1117,7 +1117,7 @@ Public Class frmHtsTekiyogakumeisaiInput
             End If
 
             ' フォーカスを追加行へ変更（スクロールで+1設定）
-            dgdTekiyogakumeisai.ActivePosition = New MPosition(insertIndex, 1, 0)
+            dgdTekiyogakumeisai.ActivePosition = New MPosition(insertIndex, MeisaiColumnIndex.KubunNumber, 0)
             If 0 < dgdTekiyogakumeisai.TopLeft.Row Then
                 dgdTekiyogakumeisai.TopLeft = New MPosition(dgdTekiyogakumeisai.TopLeft.MRow + 1, 0, 0)
             End If
@@ -1176,7 +1176,7 @@ Public Class frmHtsTekiyogakumeisaiInput
             Me.ReSetSheetResultCell()
 
             ' フォーカスを削除行へ変更（スクロールで+1設定）
-            dgdTekiyogakumeisai.ActivePosition = New MPosition(deleteIndex, 1, 0)
+            dgdTekiyogakumeisai.ActivePosition = New MPosition(deleteIndex, MeisaiColumnIndex.KubunNumber, 0)
             If 0 < dgdTekiyogakumeisai.TopLeft.Row Then
                 dgdTekiyogakumeisai.TopLeft = New MPosition(dgdTekiyogakumeisai.TopLeft.MRow + 1, 1, 0)
             End If
@@ -1351,7 +1351,7 @@ Public Class frmHtsTekiyogakumeisaiInput
                 Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(targMPos.MRow).NTekiyogaku = Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(targMPos.MRow - 1).NTekiyogaku
 
                 ' フォーカスを追加行へ変更（スクロールで+1設定）
-                dgdTekiyogakumeisai.ActivePosition = New MPosition(newIndex, 1, 0)
+                dgdTekiyogakumeisai.ActivePosition = New MPosition(newIndex, MeisaiColumnIndex.KubunNumber, 0)
                 If 0 < dgdTekiyogakumeisai.TopLeft.Row Then
                     dgdTekiyogakumeisai.TopLeft = New MPosition(dgdTekiyogakumeisai.TopLeft.MRow + 1, 1, 0)
                 End If
@@ -1564,42 +1564,42 @@ Public Class frmHtsTekiyogakumeisaiInput
             meisaiData = Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(mRowIndex)
 
             ' 措置法名称・適用条項
-            dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, 0, 0), CreateSochihoNameTekiyojokoString(meisaiData), False, False, "オーバーフローが発生しました。")
+            dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, MeisaiColumnIndex.SochihoNameTekiyojoko, 0), CreateSochihoNameTekiyojokoString(meisaiData), False, False, "オーバーフローが発生しました。")
 
             ' 業種番号
             If Not meisaiData.IsKubunNumberNull Then
-                dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, 1, 0), NullReplace.NDec(meisaiData.NKubunNumber), False, False, "オーバーフローが発生しました。")
+                dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, MeisaiColumnIndex.KubunNumber, 0), NullReplace.NDec(meisaiData.NKubunNumber), False, False, "オーバーフローが発生しました。")
             Else
-                dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, 1, 0), DBNull.Value, False, False, "オーバーフローが発生しました。")
+                dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, MeisaiColumnIndex.KubunNumber, 0), DBNull.Value, False, False, "オーバーフローが発生しました。")
             End If
 
             ' 適用額
-            dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, 2, 0), meisaiData.NTekiyogaku, False, False, "オーバーフローが発生しました。")
+            dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, MeisaiColumnIndex.Tekiyogaku, 0), meisaiData.NTekiyogaku, False, False, "オーバーフローが発生しました。")
 
             ' 別表名称
-            dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, 0, 1), meisaiData.BeppyoName, False, False, "オーバーフローが発生しました。")
+            dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, MeisaiColumnIndex.BeppyoName, 1), meisaiData.BeppyoName, False, False, "オーバーフローが発生しました。")
 
             ' 別表番号＋項番名称
             If Not meisaiData.BeppyoNumber.Equals(String.Empty) OrElse _
                 Not meisaiData.KobanName.Equals(String.Empty) Then
                 ' Shown as BeppyoNumber「KobanName」; for example, "A" and "B" give A「B」. With both
                 ' empty, the cell is cleared.
-                dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, 2, 1), String.Format("{0}「{1}」", meisaiData.BeppyoNumber, meisaiData.KobanName), False, False, "オーバーフローが発生しました。")
+                dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, MeisaiColumnIndex.BeppyoNumberKobanName, 1), String.Format("{0}「{1}」", meisaiData.BeppyoNumber, meisaiData.KobanName), False, False, "オーバーフローが発生しました。")
             Else
-                dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, 2, 1), DBNull.Value, False, False, "オーバーフローが発生しました。")
+                dgdTekiyogakumeisai.SetDBValue(New MPosition(mRowIndex, MeisaiColumnIndex.BeppyoNumberKobanName, 1), DBNull.Value, False, False, "オーバーフローが発生しました。")
             End If
 
             ' TenkiKbn False records have plain entry cells in KubunNumber and Tekiyogaku.
             ' TenkiKbn True records have result cells whose override state comes from
             ' KubunNumberKbn and TekiyogakuKbn.
             If meisaiData.TenkiKbn = False Then
-                dgdTekiyogakumeisai.Controller.SetResultCell(New MPosition(mRowIndex, 1, 0), False)
-                dgdTekiyogakumeisai.Controller.SetResultCell(New MPosition(mRowIndex, 2, 0), False)
+                dgdTekiyogakumeisai.Controller.SetResultCell(New MPosition(mRowIndex, MeisaiColumnIndex.KubunNumber, 0), False)
+                dgdTekiyogakumeisai.Controller.SetResultCell(New MPosition(mRowIndex, MeisaiColumnIndex.Tekiyogaku, 0), False)
             Else
-                dgdTekiyogakumeisai.Controller.SetResultCell(New MPosition(mRowIndex, 1, 0), True)
-                dgdTekiyogakumeisai.Controller.SetCellWriteOnly(New MPosition(mRowIndex, 1, 0), meisaiData.KubunNumberKbn)
-                dgdTekiyogakumeisai.Controller.SetResultCell(New MPosition(mRowIndex, 2, 0), True)
-                dgdTekiyogakumeisai.Controller.SetCellWriteOnly(New MPosition(mRowIndex, 2, 0), meisaiData.TekiyogakuKbn)
+                dgdTekiyogakumeisai.Controller.SetResultCell(New MPosition(mRowIndex, MeisaiColumnIndex.KubunNumber, 0), True)
+                dgdTekiyogakumeisai.Controller.SetCellWriteOnly(New MPosition(mRowIndex, MeisaiColumnIndex.KubunNumber, 0), meisaiData.KubunNumberKbn)
+                dgdTekiyogakumeisai.Controller.SetResultCell(New MPosition(mRowIndex, MeisaiColumnIndex.Tekiyogaku, 0), True)
+                dgdTekiyogakumeisai.Controller.SetCellWriteOnly(New MPosition(mRowIndex, MeisaiColumnIndex.Tekiyogaku, 0), meisaiData.TekiyogakuKbn)
             End If
         Next
 
@@ -1669,16 +1669,16 @@ Public Class frmHtsTekiyogakumeisaiInput
 
             ' A KubunNumber that reads as 0, empty included, is stored as DBNull. Otherwise the
             ' cell's display Text is stored, not its DBValue.
-            If Not NullReplace.NDec(dgdTekiyogakumeisai.GetDBValue(New MPosition(mRowIndex, 1, 0))) = 0 Then
+            If Not NullReplace.NDec(dgdTekiyogakumeisai.GetDBValue(New MPosition(mRowIndex, MeisaiColumnIndex.KubunNumber, 0))) = 0 Then
                 ' 業種番号
-                meisaiData.KubunNumber = dgdTekiyogakumeisai.Item(New MPosition(mRowIndex, 1, 0)).Text
+                meisaiData.KubunNumber = dgdTekiyogakumeisai.Item(New MPosition(mRowIndex, MeisaiColumnIndex.KubunNumber, 0)).Text
             Else
                 ' 業種番号
                 meisaiData.NKubunNumber = DBNull.Value
             End If
 
             ' 適用額
-            meisaiData.NTekiyogaku = dgdTekiyogakumeisai.GetDBValue(New MPosition(mRowIndex, 2, 0))
+            meisaiData.NTekiyogaku = dgdTekiyogakumeisai.GetDBValue(New MPosition(mRowIndex, MeisaiColumnIndex.Tekiyogaku, 0))
 
             ' A missing TenkiKbn is treated as False.
             If meisaiData.IsTenkiKbnNull Then
@@ -1692,8 +1692,8 @@ Public Class frmHtsTekiyogakumeisaiInput
                 meisaiData.TekiyogakuKbn = False
             Else
                 ' 計上行の場合
-                meisaiData.KubunNumberKbn = dgdTekiyogakumeisai.Controller.IsCellWriteOnly(New MPosition(mRowIndex, 1, 0))
-                meisaiData.TekiyogakuKbn = dgdTekiyogakumeisai.Controller.IsCellWriteOnly(New MPosition(mRowIndex, 2, 0))
+                meisaiData.KubunNumberKbn = dgdTekiyogakumeisai.Controller.IsCellWriteOnly(New MPosition(mRowIndex, MeisaiColumnIndex.KubunNumber, 0))
+                meisaiData.TekiyogakuKbn = dgdTekiyogakumeisai.Controller.IsCellWriteOnly(New MPosition(mRowIndex, MeisaiColumnIndex.Tekiyogaku, 0))
             End If
         Next
 
@@ -2184,8 +2184,8 @@ Public Class frmHtsTekiyogakumeisaiInput
         ' Reads the sheet cells rather than the data rows, so it sees values GetData has not yet
         ' copied back. Null cells are skipped.
         For index As Integer = 0 To dgdTekiyogakumeisai.MaxMRows - 1
-            If IsDBNull(dgdTekiyogakumeisai.GetDBValue(New MPosition(index, 2, 0))) = False Then
-                If NullReplace.NDec(dgdTekiyogakumeisai.GetDBValue(New MPosition(index, 2, 0))) <> 0 Then
+            If IsDBNull(dgdTekiyogakumeisai.GetDBValue(New MPosition(index, MeisaiColumnIndex.Tekiyogaku, 0))) = False Then
+                If NullReplace.NDec(dgdTekiyogakumeisai.GetDBValue(New MPosition(index, MeisaiColumnIndex.Tekiyogaku, 0))) <> 0 Then
                     ret = True
                     Exit For
                 End If
