@@ -832,7 +832,7 @@ Public Class frmHtsTreePageBase3
         Dim enabledPrevious As Boolean = True
         Dim enabledNext As Boolean = True
 
-        If Me.CurrentPageNo = 1 Then
+        If Me.CurrentPageNo = MinPageCount Then
             'first page
             enabledPrevious = False
         End If
