@@ -91,7 +91,7 @@ Partial Public Class frmHtsB10x08
         ' all five rows.
         era = dateUtil.JapaneseEraInfoCollectionInfo(dateUtil.JapaneseEraInfoCollectionCount() - 1).Abbreviation()
 
-        For i As Integer = 0 To 4
+        For i As Integer = 0 To MaxDisplayCount - 1
             ' The detail table must hold at least five rows, or this index fails.
             targetRow = Me.ShinkokushoInputData.HtsB10x08MeisaiData.M_HtsB10x08Meisai(i)
 
@@ -169,7 +169,7 @@ Partial Public Class frmHtsB10x08
 
         Dim sheetColumn As Int32 = 0
 
-        For i As Integer = 0 To 4
+        For i As Integer = 0 To MaxDisplayCount - 1
             With ShinkokushoInputData.HtsB10x08MeisaiData.M_HtsB10x08Meisai(i)
                 .NTokuteiKikinHojinName = shtTokuteiKikin.GetDBValue(New GrapeCity.Win.ElTabelle.Position(sheetColumn, MeisaiSheetRow.HojinName))
                 .NTokuteiKikinName = shtTokuteiKikin.GetDBValue(New GrapeCity.Win.ElTabelle.Position(sheetColumn, MeisaiSheetRow.Name))
@@ -272,13 +272,13 @@ Partial Public Class frmHtsB10x08
         Dim startIndex As Int32
         Select Case col
             ' These limits must equal the MeisaiColumnStartIndex values.
-            Case Is < 9
+            Case Is < MeisaiColumnStartIndex.Meisai2
                 startIndex = MeisaiColumnStartIndex.Meisai1
-            Case Is < 18
+            Case Is < MeisaiColumnStartIndex.Meisai3
                 startIndex = MeisaiColumnStartIndex.Meisai2
-            Case Is < 27
+            Case Is < MeisaiColumnStartIndex.Meisai4
                 startIndex = MeisaiColumnStartIndex.Meisai3
-            Case Is < 36
+            Case Is < MeisaiColumnStartIndex.Meisai5
                 startIndex = MeisaiColumnStartIndex.Meisai4
             Case Is < shtTokuteiKikin.MaxColumns
                 startIndex = MeisaiColumnStartIndex.Meisai5

@@ -183,7 +183,7 @@ Partial Public Class frmHtsB10x08
             If keyData = (Keys.Shift Or Keys.Tab) OrElse keyData = (Keys.Shift Or Keys.Enter) Then
                 ' Shift+Tab or Shift+Enter on btnAffirmation goes back to row 5 of the block at
                 ' column 36, the last stop in the sheet's order.
-                Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(36, 5)
+                Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnStartIndex.Meisai5, 5)
                 Me.shtTokuteiKikin.Focus()
             Else
                 Return MyBase.ProcessDialogKey(keyData)
@@ -225,7 +225,7 @@ Partial Public Class frmHtsB10x08
             ' Each block gets the era combo at its first column on row 2 and a font change at its
             ' second column on row 3. One editor instance is shared by all blocks, and it is as
             ' wide as columns 0 and 1 together.
-            For i As Integer = 0 To Me.shtTokuteiKikin.MaxColumns - 1 Step 9
+            For i As Integer = 0 To Me.shtTokuteiKikin.MaxColumns - 1 Step MeisaiColumnCount
                 Me.shtTokuteiKikin(i, 2).Editor = cbEditor
                 Dim mincho As Font = Me.shtTokuteiKikin(i + 1, 3).Font
                 Me.shtTokuteiKikin(i + 1, 3).Font = New Font("ＭＳ ゴシック", mincho.Size, mincho.Style, mincho.Unit, mincho.GdiCharSet)
@@ -424,7 +424,7 @@ Partial Public Class frmHtsB10x08
                 If e.Position.Row = 2 Then
 
                     '入力に合わせて自動で前のコントロールにカーソルを飛ばすようにする
-                    Select Case e.Position.Column Mod 9
+                    Select Case e.Position.Column Mod MeisaiColumnCount
                         ' Row 2 holds each block's date at offsets 0 (era), 2 (year), 4 (month)
                         ' and 6 (day). The helpers receive the absolute columns of the earlier
                         ' parts; for a day typed at column 24 the call gets 18, 20 and 22.
@@ -492,7 +492,7 @@ Partial Public Class frmHtsB10x08
                         Case 2
                             '期間()
 
-                            Select Case activeP.Column Mod 9
+                            Select Case activeP.Column Mod MeisaiColumnCount
 
                                 Case 0, 2, 4
                                     '年号,年,月
@@ -518,27 +518,27 @@ Partial Public Class frmHtsB10x08
 
                             Select Case activeP.Column
 
-                                Case 0
+                                Case MeisaiColumnStartIndex.Meisai1
                                     '到達(1段増)
 
-                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(9, 0)
+                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnStartIndex.Meisai2, 0)
 
-                                Case 9
+                                Case MeisaiColumnStartIndex.Meisai2
                                     '到達(2段増)
 
-                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(18, 0)
+                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnStartIndex.Meisai3, 0)
 
-                                Case 18
+                                Case MeisaiColumnStartIndex.Meisai3
                                     '到達(3段増)
 
-                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(27, 0)
+                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnStartIndex.Meisai4, 0)
 
-                                Case 27
+                                Case MeisaiColumnStartIndex.Meisai4
                                     '到達(4段増)
 
-                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(36, 0)
+                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnStartIndex.Meisai5, 0)
 
-                                Case 36
+                                Case MeisaiColumnStartIndex.Meisai5
                                     '到達(5段増)
 
                                     Me.SelectNextControl(Me.shtTokuteiKikin, True, True, True, True)
@@ -565,30 +565,30 @@ Partial Public Class frmHtsB10x08
 
                             Select Case activeP.Column
 
-                                Case 0
+                                Case MeisaiColumnStartIndex.Meisai1
                                     '到達(1段戻る)
 
                                     Me.SelectNextControl(Me.shtTokuteiKikin, False, True, True, True)
 
-                                Case 9
+                                Case MeisaiColumnStartIndex.Meisai2
                                     '到達(2段戻る)
 
-                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(0, 5)
+                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnStartIndex.Meisai1, 5)
 
-                                Case 18
+                                Case MeisaiColumnStartIndex.Meisai3
                                     '到達(3段戻る)
 
-                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(9, 5)
+                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnStartIndex.Meisai2, 5)
 
-                                Case 27
+                                Case MeisaiColumnStartIndex.Meisai4
                                     '到達(4段戻る)
 
-                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(18, 5)
+                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnStartIndex.Meisai3, 5)
 
-                                Case 36
+                                Case MeisaiColumnStartIndex.Meisai5
                                     '到達(5段戻る)
 
-                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(27, 5)
+                                    Me.shtTokuteiKikin.ActivePosition = New GrapeCity.Win.ElTabelle.Position(MeisaiColumnStartIndex.Meisai4, 5)
 
                                 Case Else
                                     'エラー時の移動を行わない処理
@@ -597,7 +597,7 @@ Partial Public Class frmHtsB10x08
                         Case 2
                             '期間()
 
-                            Select Case activeP.Column Mod 9
+                            Select Case activeP.Column Mod MeisaiColumnCount
 
                                 ' From an era cell, Shift uses MoveLast rather than MovePrev.
                                 Case 0
@@ -699,7 +699,7 @@ Partial Public Class frmHtsB10x08
 
                     Case 2
                         '期間()
-                        Select Case activeP.Column Mod 9
+                        Select Case activeP.Column Mod MeisaiColumnCount
 
                             Case 0
                                 '年号
@@ -737,7 +737,7 @@ Partial Public Class frmHtsB10x08
             Dim activeP As GrapeCity.Win.ElTabelle.Position = Me.shtTokuteiKikin.ActivePosition
 
             If activeP.Row = 2 AndAlso
-                activeP.Column Mod 9 = 0 Then
+                activeP.Column Mod MeisaiColumnCount = 0 Then
                 '期間()
 
                 '年号
