@@ -95,16 +95,16 @@ Partial Public Class frmHtsB16x06_2
             shtKintoShokyaku.Clear(range, GrapeCity.Win.ElTabelle.DataTransferMode.Values)
 
             ' デフォルトは３列分のサイズ
-            shtKintoShokyaku.MaxColumns = 3 * 5
+            shtKintoShokyaku.MaxColumns = DefaultColumns * MeisaiColumnCount
 
             ' Each detail item takes a block of 5 sheet columns. Up to 3 items fit the default 15
             ' columns; for example, 5 items need 25 columns, with new blocks starting at columns
             ' 15 and 20.
-            If MaxDataCount > 3 Then
+            If MaxDataCount > DefaultColumns Then
                 ' 全部で入り切らない場合、列数を設定する。
 
                 '列数を設定する
-                shtKintoShokyaku.MaxColumns = MaxDataCount * 5
+                shtKintoShokyaku.MaxColumns = MaxDataCount * MeisaiColumnCount
 
                 AffermButton.Focus()
 
@@ -180,7 +180,7 @@ Partial Public Class frmHtsB16x06_2
             SetNValue(shtKintoShokyaku, New Position(SetMeisaiColumnsCount + 1, 11), M_HtsB16x06KintoMeisaiRow.NKubunNumber)       'K列   区分
             ' Block index is the start column divided by 5, for example column 10 gives entry 2.
             ' This value is kept in the list rather than in a cell.
-            KubunNumberSub.Item(SetMeisaiColumnsCount \ 5) = M_HtsB16x06KintoMeisaiRow.NKubunNumberSub
+            KubunNumberSub.Item(SetMeisaiColumnsCount \ MeisaiColumnCount) = M_HtsB16x06KintoMeisaiRow.NKubunNumberSub
             SetNValue(shtKintoShokyaku, New Position(SetMeisaiColumnsCount, 12), M_HtsB16x06KintoMeisaiRow.NTekiyoJo)             'L列  適用条  条
             ' Row 12 holds three values in one block, at offsets 0, 2 and 3.
             SetNValue(shtKintoShokyaku, New Position(SetMeisaiColumnsCount + 2, 12), M_HtsB16x06KintoMeisaiRow.NTekiyoJo2)         'L列  適用条     項
@@ -236,7 +236,7 @@ Partial Public Class frmHtsB16x06_2
 
             ' Moves to the next block; it must stay in step with the 5-column width used for the
             ' header copy and the result-cell marking.
-            SetMeisaiColumnsCount = SetMeisaiColumnsCount + 5
+            SetMeisaiColumnsCount = SetMeisaiColumnsCount + MeisaiColumnCount
 
         Next
 

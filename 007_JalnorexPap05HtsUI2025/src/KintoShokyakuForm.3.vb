@@ -30,7 +30,7 @@ Partial Public Class frmHtsB16x06_2
         ' Each detail takes a band of five grid columns, starting at columns 0, 5, 10 and so on.
         ' For example, with 15 columns maxMeisaiCol is 14, so col is 0, 5 and 10, giving three
         ' details.
-        For col As Integer = firstCol To maxMeisaiCol Step 5
+        For col As Integer = firstCol To maxMeisaiCol Step MeisaiColumnCount
 
             rowB16x06KintoMeisai = Me.ShinkokushoInputData.HtsB16x06KintoMeisaiData.M_HtsB16x06KintoMeisai.NewM_HtsB16x06KintoMeisaiRow
             rowB16x06KintoMeisai.JimushoID = UserContext.JimushoID
@@ -73,7 +73,7 @@ Partial Public Class frmHtsB16x06_2
 
             ' KubunNumberSub is indexed by detail position, so col 10 uses index 2. The list needs
             ' an entry for every detail, or this line throws.
-            rowB16x06KintoMeisai.NKubunNumberSub = KubunNumberSub(col \ 5)
+            rowB16x06KintoMeisai.NKubunNumberSub = KubunNumberSub(col \ MeisaiColumnCount)
 
             rowB16x06KintoMeisai.NTekiyoJo = HtsCommon.GetNValue(Me.shtKintoShokyaku, New Position(col, 12))
 

@@ -257,8 +257,8 @@ Partial Public Class frmHtsB16x06_2
         ' Each group is 5 columns wide, and only the group at col and those to its right are
         ' renumbered. Example: column 10 gets number 3. The numbers are whole only when col is a
         ' multiple of 5.
-        For i As Integer = col To shtKintoShokyaku.MaxColumns - 1 Step 5
-            shtKintoShokyaku(i, 0).Value = i / 5 + 1
+        For i As Integer = col To shtKintoShokyaku.MaxColumns - 1 Step MeisaiColumnCount
+            shtKintoShokyaku(i, 0).Value = i / MeisaiColumnCount + 1
         Next
         '再描画
         If blnBackRedrawValue <> shtKintoShokyaku.Redraw Then shtKintoShokyaku.Redraw = True
@@ -281,9 +281,9 @@ Partial Public Class frmHtsB16x06_2
         IsSettingData = True
         '各列の設定をシフト
 
-        For col As Integer = 0 To shtKintoShokyaku.MaxColumns - 1 Step 5
+        For col As Integer = 0 To shtKintoShokyaku.MaxColumns - 1 Step MeisaiColumnCount
             ' target is the group index, 0 for columns 0–4.
-            target = col \ 5
+            target = col \ MeisaiColumnCount
 
             ' Groups right of the inserted one take the detail before them. Example: insertcol 5,
             ' col 15 gives target 3 and detail 2. The inserted group gets -1, meaning it has no
@@ -315,8 +315,8 @@ Partial Public Class frmHtsB16x06_2
         IsSettingData = True
         '各列の設定をシフト
 
-        For col As Integer = 0 To shtKintoShokyaku.MaxColumns - 1 Step 5
-            target = col \ 5
+        For col As Integer = 0 To shtKintoShokyaku.MaxColumns - 1 Step MeisaiColumnCount
+            target = col \ MeisaiColumnCount
 
             ' The deleted group and every group to its right take the next detail id. Example:
             ' deletecol 5, col 15 gives detail 4. Groups to the left keep their own id.

@@ -374,7 +374,7 @@ Partial Public Class frmHtsB16x06_2
             ' Integer division maps the sheet column to an entry index, treating five columns
             ' as one entry (for example, columns 5 to 9 give index 1). KubunNumberSub must
             ' already hold that index, or the List indexer throws ArgumentOutOfRangeException.
-            KubunNumberSub(shtKintoShokyaku.ActivePosition.Column \ 5) = row.NKubunNumberSub
+            KubunNumberSub(shtKintoShokyaku.ActivePosition.Column \ MeisaiColumnCount) = row.NKubunNumberSub
 
             If row.TekiyojokoJo.Equals(String.Empty) = False Then
                 ' The clause parts go to row 12 (rowTekiyoJoKo) at offsets 0, +2 and +3 from

@@ -37,13 +37,13 @@ Partial Public Class frmHtsB16x06_2
                                         ' Shift+Tab on the first row of any group after the first
                                         ' goes to row MaxRows - 2 of the previous group, five
                                         ' columns to the left.
-                                        shtEx.ActivePosition = New Position(.ActivePosition.Column - 5, .MaxRows - 2)
+                                        shtEx.ActivePosition = New Position(.ActivePosition.Column - MeisaiColumnCount, .MaxRows - 2)
                                     End If
                                 Case 12
                                     ' Each detail group is 5 columns wide, and the position inside
                                     ' a group is Column Mod 5. Offsets 1 and 4 are left where they
                                     ' are.
-                                    Select Case .ActivePosition.Column Mod 5
+                                    Select Case .ActivePosition.Column Mod MeisaiColumnCount
                                         Case 0
                                             ' Row 11 is skipped; from the group's first column,
                                             ' Shift+Tab returns to row 10.
@@ -72,17 +72,17 @@ Partial Public Class frmHtsB16x06_2
                                 Case 36
                                     ' Tab leaves the sheet only from the last group; otherwise it
                                     ' goes to the first row of the next group.
-                                    If .ActivePosition.Column = shtEx.MaxColumns - 5 Then
+                                    If .ActivePosition.Column = shtEx.MaxColumns - MeisaiColumnCount Then
                                         'Shift+Tab以外の場合は
                                         MyBase.SelectNextControl(shtEx, True, True, True, True)
                                     Else
-                                        shtEx.ActivePosition = New Position(.ActivePosition.Column + 5, 1)
+                                        shtEx.ActivePosition = New Position(.ActivePosition.Column + MeisaiColumnCount, 1)
                                     End If
                                 Case 10
                                     ' Row 11 is skipped by keyboard movement from row 10.
                                     shtEx.ActivePosition = New Position(.ActivePosition.Column, 12)
                                 Case 12
-                                    Select Case .ActivePosition.Column Mod 5
+                                    Select Case .ActivePosition.Column Mod MeisaiColumnCount
                                         Case 0, 2
                                             shtEx.KeyAction(KeyAction.Down)
                                         Case 3
@@ -114,7 +114,7 @@ Partial Public Class frmHtsB16x06_2
                             shtKintoShokyaku.Redraw = False
                             ' Offsets 2 and 3 are first moved back to the group's first column, so
                             ' the final move lands on row 10 of that column.
-                            Select Case shtEx.ActivePosition.Column Mod 5
+                            Select Case shtEx.ActivePosition.Column Mod MeisaiColumnCount
                                 Case 2
                                     shtEx.ActivePosition = New Position(shtEx.ActivePosition.Column - 2, 12)
                                 Case 3
@@ -192,7 +192,7 @@ Partial Public Class frmHtsB16x06_2
             If FunctionControler.F7Enabled = False Then Exit Sub
             IsInsertColumn = True   '2019.09.04 現在の計算結果をデータにセットする時に一度もらう
             GetData(False)
-            Dim iColumn As Integer = InsertColumn(Me, shtKintoShokyaku, 5)
+            Dim iColumn As Integer = InsertColumn(Me, shtKintoShokyaku, MeisaiColumnCount)
             If -1 < iColumn Then
                 shtKintoShokyaku.Redraw = False
                 ReWriteColNumber(iColumn)
@@ -202,7 +202,7 @@ Partial Public Class frmHtsB16x06_2
                 ' KubunNumberSub holds one entry per 5-column detail group. The index is the group
                 ' number of the new active column, so this must come after ActivePosition is set
                 ' to iColumn.
-                KubunNumberSub.Insert(shtKintoShokyaku.ActivePosition.Column \ 5, DBNull.Value)
+                KubunNumberSub.Insert(shtKintoShokyaku.ActivePosition.Column \ MeisaiColumnCount, DBNull.Value)
                 shtKintoShokyaku.Redraw = True
             End If
 
@@ -219,17 +219,17 @@ Partial Public Class frmHtsB16x06_2
             ' The column is captured before DeleteColumn so the deleted group's index is still
             ' known for ReSetResultDeleteRow and KubunNumberSub.
             Dim column As Integer = shtKintoShokyaku.ActivePosition.Column
-            Dim index As Integer = DeleteColumn(Me, shtKintoShokyaku, 5, 15)
+            Dim index As Integer = DeleteColumn(Me, shtKintoShokyaku, MeisaiColumnCount, 15)
             If -1 < index Then
                 shtKintoShokyaku.Redraw = False
                 ReWriteColNumber(index)
                 shtKintoShokyaku.ActivePosition = New Position(index, 1)
                 ReSetResultDeleteRow(column)
-                KubunNumberSub.RemoveAt(column \ 5)
+                KubunNumberSub.RemoveAt(column \ MeisaiColumnCount)
                 ' KubunNumberSub always keeps at least three entries. For example, deleting one of
                 ' three detail groups leaves two, and one DBNull is appended to make three again.
-                If KubunNumberSub.Count < 3 Then
-                    While KubunNumberSub.Count < 3
+                If KubunNumberSub.Count < DefaultColumns Then
+                    While KubunNumberSub.Count < DefaultColumns
                         KubunNumberSub.Add(DBNull.Value)
                     End While
                 End If
@@ -364,7 +364,7 @@ Partial Public Class frmHtsB16x06_2
 
             ' Shift+Tab from the confirm button goes to row MaxRows - 2 of the last group, the
             ' reverse of Tab leaving the sheet from there.
-            shtKintoShokyaku.ActivePosition = New Position(shtKintoShokyaku.MaxColumns - 5, shtKintoShokyaku.MaxRows - 2)
+            shtKintoShokyaku.ActivePosition = New Position(shtKintoShokyaku.MaxColumns - MeisaiColumnCount, shtKintoShokyaku.MaxRows - 2)
             shtKintoShokyaku.Focus()
 
             Return True
@@ -377,7 +377,7 @@ Partial Public Class frmHtsB16x06_2
         Try
             SetScroll(shtKintoShokyaku.ActivePosition.Row)
 
-            If shtKintoShokyaku.ActivePosition.Column Mod 5 = 0 Then
+            If shtKintoShokyaku.ActivePosition.Column Mod MeisaiColumnCount = 0 Then
                 ' Editing row 11 at a group's first column opens the guide instead. The cursor
                 ' then moves to row 13 if the guide returned True, otherwise to row 12.
                 If shtKintoShokyaku.ActivePosition.Row = 11 Then

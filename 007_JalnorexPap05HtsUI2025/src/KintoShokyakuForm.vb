@@ -28,7 +28,7 @@ Partial Public Class frmHtsB16x06_2
 
             ' Row 10 in every fifth column starting at 0 is made a result cell. For example, with
             ' 12 columns this marks columns 0, 5 and 10.
-            For i As Integer = 0 To shtKintoShokyaku.MaxColumns - 1 Step 5
+            For i As Integer = 0 To shtKintoShokyaku.MaxColumns - 1 Step MeisaiColumnCount
                 ' Cells already marked as result cells are skipped, so running this again does not
                 ' set them twice.
                 If shtKintoShokyaku.Controller.IsResultCell(New Position(i, 10)) = False Then
