@@ -51,7 +51,7 @@ Partial Public Class frmHtsSaigaiEkikin
         End If
 
         'シート情報 入力規則チェック
-        Dim sheetChk As Integer = CInt(shtSaigaiEkikinMeisai.MaxColumns / 8)
+        Dim sheetChk As Integer = CInt(shtSaigaiEkikinMeisai.MaxColumns / ColumnCount)
         ' Each block is 8 columns wide. Relative to its first column, the era is at +0, the year
         ' at +2, the month at +4 and the day at +6. Row 4 holds the start date and row 5 the end
         ' date.
@@ -118,7 +118,7 @@ Partial Public Class frmHtsSaigaiEkikin
 
             End If
 
-            KaijogetsuReverseCellCol += 8
+            KaijogetsuReverseCellCol += ColumnCount
 
         Next
 
@@ -155,7 +155,7 @@ Partial Public Class frmHtsSaigaiEkikin
             If keyData = (Keys.Tab Or Keys.Shift) OrElse (keyData = (Keys.Enter Or Keys.Shift)) Then
                 ' Shift+Tab or Shift+Enter on the button goes back into the sheet at row 7, column
                 ' MaxColumns - 8 (32 for 40 columns). Returning True consumes the key.
-                shtSaigaiEkikinMeisai.ActivePosition = New Position(shtSaigaiEkikinMeisai.MaxColumns - 8, 7)
+                shtSaigaiEkikinMeisai.ActivePosition = New Position(shtSaigaiEkikinMeisai.MaxColumns - ColumnCount, 7)
                 Me.shtSaigaiEkikinMeisai.Focus()
             Else
                 Return MyBase.ProcessDialogKey(keyData)
@@ -219,7 +219,7 @@ Partial Public Class frmHtsSaigaiEkikin
 
             ' Every 8-column block copies its column widths from block 0 and gets the shared era
             ' combo in rows 4 and 5, including block 0.
-            For sheetChk = 0 To Me.shtSaigaiEkikinMeisai.MaxColumns - 1 Step 8
+            For sheetChk = 0 To Me.shtSaigaiEkikinMeisai.MaxColumns - 1 Step ColumnCount
 
                 For clmcnt As Integer = 0 To 7
                     Me.shtSaigaiEkikinMeisai.Columns(sheetChk + clmcnt).Width = Me.shtSaigaiEkikinMeisai.Columns(clmcnt).Width
@@ -257,7 +257,7 @@ Partial Public Class frmHtsSaigaiEkikin
                 Case CellNotifyEvents.CurrentCellChanged
 
                     If firstPos.Row = 4 OrElse firstPos.Row = 5 Then
-                        If firstPos.Column Mod 8 = 0 Then
+                        If firstPos.Column Mod ColumnCount = 0 Then
                             ' In the era column, the active cell's text is written back into the
                             ' same cell when the current cell changes.
                             shtSaigaiEkikinMeisai(firstPos.Column, firstPos.Row).Text = shtSaigaiEkikinMeisai.ActiveCell.Text
@@ -270,7 +270,7 @@ Partial Public Class frmHtsSaigaiEkikin
                         ' Each date part passes the columns of the parts before it. The year gets
                         ' the era column, the month gets era and year, and the day gets era, year
                         ' and month.
-                        Select Case firstPos.Column Mod 8
+                        Select Case firstPos.Column Mod ColumnCount
                             Case 2 : HtsCommon.SheetYearTextChanged(Me.shtSaigaiEkikinMeisai, firstPos.Column - 2)
                             Case 4 : HtsCommon.SheetMonthTextChanged(Me.shtSaigaiEkikinMeisai, firstPos.Column - 4, firstPos.Column - 2)
                             Case 6 : HtsCommon.SheetDayTextChanged(Me.shtSaigaiEkikinMeisai, firstPos.Column - 6, firstPos.Column - 4, firstPos.Column - 2)
@@ -311,27 +311,27 @@ Partial Public Class frmHtsSaigaiEkikin
                 ' With Ctrl held, Handled is never set, so the sheet's default handling applies.
                 If e.Control Then
                     Exit Sub
-                ElseIf row = 7 AndAlso col = .MaxColumns - 8 AndAlso Not e.Shift Then
+                ElseIf row = 7 AndAlso col = .MaxColumns - ColumnCount AndAlso Not e.Shift Then
                     '最後の開始日セル⇒次コントロールへ遷移
                     Me.SelectNextControl(Me.shtSaigaiEkikinMeisai, True, True, True, True)
                 ElseIf row = 7 AndAlso Not e.Shift Then
                     '最終行 ⇒ 最上部の次の開始日セル（１列）
-                    .ActivePosition = New Position(col + 8, 0)
+                    .ActivePosition = New Position(col + ColumnCount, 0)
 
                 ElseIf row = 0 AndAlso col = 8 AndAlso e.Shift Then
                     '最初の開始日セル⇒前コントロールへ遷移
                     Me.SelectNextControl(Me.shtSaigaiEkikinMeisai, False, True, True, True)
                 ElseIf row = 0 AndAlso e.Shift Then
                     '最上部 ⇒ 最終行の前の開始日セル（１列）
-                    .ActivePosition = New Position(col - 8, 7)
+                    .ActivePosition = New Position(col - ColumnCount, 7)
 
-                ElseIf (row = 4 OrElse row = 5) AndAlso 6 <> col Mod 8 AndAlso Not e.Shift Then
+                ElseIf (row = 4 OrElse row = 5) AndAlso 6 <> col Mod ColumnCount AndAlso Not e.Shift Then
                     .KeyAction(KeyAction.Enter)
-                ElseIf row = 4 AndAlso 6 = col Mod 8 AndAlso Not e.Shift Then
+                ElseIf row = 4 AndAlso 6 = col Mod ColumnCount AndAlso Not e.Shift Then
                     .ActivePosition = New Position(col - 6, 5)
-                ElseIf (row = 4 OrElse row = 5) AndAlso 0 <> col Mod 8 AndAlso e.Shift Then
+                ElseIf (row = 4 OrElse row = 5) AndAlso 0 <> col Mod ColumnCount AndAlso e.Shift Then
                     .KeyAction(KeyAction.UndoEnter)
-                ElseIf row = 6 OrElse row = 5 AndAlso 0 = col Mod 8 Then
+                ElseIf row = 6 OrElse row = 5 AndAlso 0 = col Mod ColumnCount Then
                     If e.Shift Then
                         .ActivePosition = New Position(col + 6, row - 1)
 
@@ -362,7 +362,7 @@ Partial Public Class frmHtsSaigaiEkikin
             ElseIf row = 4 OrElse row = 5 Then
                 ' Delete empties only the era cell. The year, month and day cells keep their own
                 ' key handling.
-                If 0 = col Mod 8 AndAlso e.KeyCode = Keys.Delete Then .ActiveCell.Value = Nothing
+                If 0 = col Mod ColumnCount AndAlso e.KeyCode = Keys.Delete Then .ActiveCell.Value = Nothing
             End If
 
         End With
@@ -373,7 +373,7 @@ Partial Public Class frmHtsSaigaiEkikin
             With Me.shtSaigaiEkikinMeisai
                 Dim firstPos As Position = .ActivePosition
                 If firstPos.Row = 4 OrElse firstPos.Row = 5 Then
-                    If firstPos.Column Mod 8 = 0 Then
+                    If firstPos.Column Mod ColumnCount = 0 Then
                         '年月日月選択設定
                         e.Handled = HtsCommon.SheetEraKeyPress(Me.shtSaigaiEkikinMeisai, e)
                     End If

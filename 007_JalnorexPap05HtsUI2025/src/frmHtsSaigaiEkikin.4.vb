@@ -31,7 +31,7 @@ Partial Public Class frmHtsSaigaiEkikin
             Dim targetColumn As Integer = 8
             ' Detail groups start at column 8 and repeat every 8 columns. Columns 0 to 7 are never
             ' checked, so the first blank group found is reused instead of adding another.
-            For i As Integer = targetColumn To Me.shtSaigaiEkikinMeisai.MaxColumns - 1 Step 8
+            For i As Integer = targetColumn To Me.shtSaigaiEkikinMeisai.MaxColumns - 1 Step ColumnCount
                 If Me.IsBlankColumnTsuika(i) Then
                     Me.shtSaigaiEkikinMeisai.ActivePosition = New Position(i, 0)
                     ' Leaving here still runs Finally, which clears isFunctionShoriKbn, and no
@@ -46,7 +46,7 @@ Partial Public Class frmHtsSaigaiEkikin
             Me.shtSaigaiEkikinMeisai.Redraw = False
 
             '明細の件数を取得する
-            Dim pageCount As Integer = Me.shtSaigaiEkikinMeisai.MaxColumns / 8
+            Dim pageCount As Integer = Me.shtSaigaiEkikinMeisai.MaxColumns / ColumnCount
             ' The sheet is assumed to be a whole number of 8-column groups. With 40 columns,
             ' pageCount is 5, and the loop clears groups starting at 8, 16, 24 and 32, which is
             ' every group except columns 0 to 7.
@@ -64,7 +64,7 @@ Partial Public Class frmHtsSaigaiEkikin
                 Me.shtSaigaiEkikinMeisai.Controller.ClearCellError(New Position(intColumn + 2, 5))
                 Me.shtSaigaiEkikinMeisai.Controller.ClearCellError(New Position(intColumn + 4, 5))
                 Me.shtSaigaiEkikinMeisai.Controller.ClearCellError(New Position(intColumn + 6, 5))
-                intColumn += 8
+                intColumn += ColumnCount
             Next
 
             ' The same key action is sent here and again after InitCell, so the new column group
@@ -72,10 +72,10 @@ Partial Public Class frmHtsSaigaiEkikin
             Me.shtSaigaiEkikinMeisai.KeyAction(CType(16, GrapeCity.Win.ElTabelle.KeyAction))
 
             '列の追加
-            Me.shtSaigaiEkikinMeisai.MaxColumns += 8
+            Me.shtSaigaiEkikinMeisai.MaxColumns += ColumnCount
             ' The first detail group (columns 8 to 15) is the copy source, so the new group takes
             ' its cell types, formats and contents, and InitCell then runs on the result.
-            Me.shtSaigaiEkikinMeisai.Copy(New Range(8, 0, 7 + 8, Me.shtSaigaiEkikinMeisai.MaxRows - 1), New Position(Me.shtSaigaiEkikinMeisai.MaxColumns - 8, 0), DataTransferMode.All)
+            Me.shtSaigaiEkikinMeisai.Copy(New Range(8, 0, 7 + 8, Me.shtSaigaiEkikinMeisai.MaxRows - 1), New Position(Me.shtSaigaiEkikinMeisai.MaxColumns - ColumnCount, 0), DataTransferMode.All)
 
             '明細列幅の調整
             For j As Integer = 0 To 7
@@ -94,7 +94,7 @@ Partial Public Class frmHtsSaigaiEkikin
             Me.shtSaigaiEkikinMeisai.Redraw = True
 
             '追加した明細列にカレントセルを移動する
-            Me.shtSaigaiEkikinMeisai.ActivePosition = New Position(Me.shtSaigaiEkikinMeisai.MaxColumns - 8, 0)
+            Me.shtSaigaiEkikinMeisai.ActivePosition = New Position(Me.shtSaigaiEkikinMeisai.MaxColumns - ColumnCount, 0)
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage(HtsCommon.GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
@@ -124,7 +124,7 @@ Partial Public Class frmHtsSaigaiEkikin
             '再描画を無効にする
             Me.shtSaigaiEkikinMeisai.Redraw = False
             '明細の件数を取得する
-            Dim pageCnt As Integer = Me.shtSaigaiEkikinMeisai.MaxColumns / 8
+            Dim pageCnt As Integer = Me.shtSaigaiEkikinMeisai.MaxColumns / ColumnCount
             Dim targetColumn As Integer = 8
             '各明細列のエラー情報をクリアする
             For i As Integer = 0 To pageCnt - 2
@@ -136,7 +136,7 @@ Partial Public Class frmHtsSaigaiEkikin
                 Me.shtSaigaiEkikinMeisai.Controller.ClearCellError(New Position(targetColumn + 2, 5))
                 Me.shtSaigaiEkikinMeisai.Controller.ClearCellError(New Position(targetColumn + 4, 5))
                 Me.shtSaigaiEkikinMeisai.Controller.ClearCellError(New Position(targetColumn + 6, 5))
-                targetColumn += 8
+                targetColumn += ColumnCount
             Next
             '再描画を有効にする
             Me.shtSaigaiEkikinMeisai.Redraw = True
@@ -179,7 +179,7 @@ Partial Public Class frmHtsSaigaiEkikin
             '再描画を無効にする
             Me.shtSaigaiEkikinMeisai.Redraw = False
             '明細の件数を取得する
-            Dim pageCount As Integer = Me.shtSaigaiEkikinMeisai.MaxColumns / 8
+            Dim pageCount As Integer = Me.shtSaigaiEkikinMeisai.MaxColumns / ColumnCount
             Dim intColumn As Integer = 8
             '各明細列のエラー情報をクリアする
             For i As Integer = 0 To pageCount - 2
@@ -191,7 +191,7 @@ Partial Public Class frmHtsSaigaiEkikin
                 Me.shtSaigaiEkikinMeisai.Controller.ClearCellError(New Position(intColumn + 2, 5))
                 Me.shtSaigaiEkikinMeisai.Controller.ClearCellError(New Position(intColumn + 4, 5))
                 Me.shtSaigaiEkikinMeisai.Controller.ClearCellError(New Position(intColumn + 6, 5))
-                intColumn += 8
+                intColumn += ColumnCount
             Next
             '再描画を有効にする
             Me.shtSaigaiEkikinMeisai.Redraw = True

@@ -35,8 +35,8 @@ Partial Public Class frmHtsSaigaiEkikin
             ' so the default 40 holds four items. Only from five items is the sheet widened; for
             ' example, 6 items give (6 + 1) * 8 = 56 columns.
             If 0 < count AndAlso 4 < count Then
-                Me.shtSaigaiEkikinMeisai.MaxColumns = (count + 1) * 8
-                For i = 40 To Me.shtSaigaiEkikinMeisai.MaxColumns - 1 Step 8
+                Me.shtSaigaiEkikinMeisai.MaxColumns = (count + 1) * ColumnCount
+                For i = 40 To Me.shtSaigaiEkikinMeisai.MaxColumns - 1 Step ColumnCount
                     ' New blocks take their layout from the first item block (columns 8 to 15),
                     ' and their widths from columns 0 to 7.
                     Me.shtSaigaiEkikinMeisai.Copy(New Range(8, 0, 15, Me.shtSaigaiEkikinMeisai.MaxRows - 1), New Position(i, 0), DataTransferMode.All)
@@ -65,7 +65,7 @@ Partial Public Class frmHtsSaigaiEkikin
                     SetNValue(Me.shtSaigaiEkikinMeisai, New Position(columnIndex, 6), .NShuzenHiyouKingaku)
                     SetNValue(Me.shtSaigaiEkikinMeisai, New Position(columnIndex, 7), .NToukiSonkinSannyuGaku)
                 End With
-                columnIndex += 8
+                columnIndex += ColumnCount
             Next
         End If
 
@@ -134,7 +134,7 @@ Partial Public Class frmHtsSaigaiEkikin
         Dim columnIndex As Integer
         ' The block count includes columns 0 to 7, so the loop stops one block early. For example,
         ' 40 columns give 5 blocks and 4 items.
-        Dim meisaiCount As Integer = CInt(Me.shtSaigaiEkikinMeisai.MaxColumns / 8)
+        Dim meisaiCount As Integer = CInt(Me.shtSaigaiEkikinMeisai.MaxColumns / ColumnCount)
         ' The table is rebuilt from the grid each time, and MeisaiID is renumbered from 0 over the
         ' columns kept, so skipped blanks leave no gaps.
         Me.ShinkokushoInputData.HtsSaigaiEkikinMeisaiData.M_HtsSaigaiEkikinMeisai.Clear()
@@ -167,7 +167,7 @@ Partial Public Class frmHtsSaigaiEkikin
                 meisaiID += 1
             End If
             '次の明細へ
-            columnIndex += 8
+            columnIndex += ColumnCount
         Next
     End Sub
     ''' <summary>
