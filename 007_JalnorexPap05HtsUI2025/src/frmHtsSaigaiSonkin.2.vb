@@ -112,7 +112,7 @@ Partial Public Class frmHtsSaigaiSonkin
                 ' The last block starts eight columns before MaxColumns, and row 13 is the final
                 ' input row of a block, so Shift+Tab or Shift+Enter from the confirm button lands
                 ' on the last field of the sheet.
-                shtSaigaiSonkinMeisai.ActivePosition = New GrapeCity.Win.ElTabelle.Position(shtSaigaiSonkinMeisai.MaxColumns - 8, 13)
+                shtSaigaiSonkinMeisai.ActivePosition = New GrapeCity.Win.ElTabelle.Position(shtSaigaiSonkinMeisai.MaxColumns - ColumnCount, 13)
                 shtSaigaiSonkinMeisai.Focus()
             Else
                 Return MyBase.ProcessDialogKey(keyData)
@@ -154,7 +154,7 @@ Partial Public Class frmHtsSaigaiSonkin
             Dim editor As SuperiorComboEditor = SheetEraComboBoxEditor(shtSaigaiSonkinMeisai.Columns(0).Width + shtSaigaiSonkinMeisai.Columns(1).Width)
 
             '１ブロック（８列）ずつ
-            For col As Integer = 0 To shtSaigaiSonkinMeisai.MaxColumns - 1 Step 8
+            For col As Integer = 0 To shtSaigaiSonkinMeisai.MaxColumns - 1 Step ColumnCount
                 '１ブロック分のセル（１列目から８列目）
                 For n As Integer = 0 To 7
                     ' Copies the widths of the first block onto every block; for the first block
@@ -189,7 +189,7 @@ Partial Public Class frmHtsSaigaiSonkin
             Select Case e.Name
                 Case GrapeCity.Win.ElTabelle.CellNotifyEvents.BeginEdit
                     '小口番号の入力制限データタイプを全セル設定後先頭セル以外で発生する場合があり小口番号セル以外の処理からスルーさせる
-                    If position.Row = 3 AndAlso position.Column Mod 8 = 0 Then
+                    If position.Row = 3 AndAlso position.Column Mod ColumnCount = 0 Then
                         '列幅を考慮したエラーメッセージ配置位置指定する為
                         shtSaigaiSonkinMeisai(position.Column, position.Row).Text = shtSaigaiSonkinMeisai.ActiveCell.Text
                     End If
@@ -198,7 +198,7 @@ Partial Public Class frmHtsSaigaiSonkin
                     ' each check is passed the columns of the parts entered before it.
                     If position.Row = 3 Then
                         '年月日間にカーソルが移った場合、前の入力可能項目に入力されている値の有効性を判断する
-                        Select Case position.Column Mod 8
+                        Select Case position.Column Mod ColumnCount
                             Case 2
                                 SheetYearTextChanged(shtSaigaiSonkinMeisai, position.Column - 2)     'JCITET-1582
                             Case 4
@@ -253,7 +253,7 @@ Partial Public Class frmHtsSaigaiSonkin
             If shtSaigaiSonkinMeisai.ActivePosition.Row = 0 Then
                 ' The first cell of row 0 in each block gets the guide buttons, only when the
                 ' guide is not already shown; Leave cancels them for the same cell.
-                If shtSaigaiSonkinMeisai.ActivePosition.Column Mod 8 = 0 AndAlso Not isDispGuiKbn Then
+                If shtSaigaiSonkinMeisai.ActivePosition.Column Mod ColumnCount = 0 AndAlso Not isDispGuiKbn Then
                     'プロジェクト情報シートのアクティブセルが開始期間
                     '機能ボタン/ガイドの設定
                     EstablishFunctionButtonGuide()
@@ -284,25 +284,25 @@ Partial Public Class frmHtsSaigaiSonkin
             ' Forward movement from row 13 leaves the block: in the last block focus goes to the
             ' next control, in any other block it jumps eight columns right to row 0 of the next
             ' block.
-            If row = 13 AndAlso column = shtSaigaiSonkinMeisai.MaxColumns - 8 AndAlso Not e.Shift Then
+            If row = 13 AndAlso column = shtSaigaiSonkinMeisai.MaxColumns - ColumnCount AndAlso Not e.Shift Then
                 'tabの場合のみ次のコントロールに移動 そのほかはシート内移動のため処理に回す
                 Me.SelectNextControl(shtSaigaiSonkinMeisai, True, True, True, True)
             ElseIf row = 13 AndAlso Not e.Shift Then
-                shtSaigaiSonkinMeisai.ActivePosition = New Position(column + 8, 0)
-            ElseIf row = 0 AndAlso column Mod 8 = 0 Then
+                shtSaigaiSonkinMeisai.ActivePosition = New Position(column + ColumnCount, 0)
+            ElseIf row = 0 AndAlso column Mod ColumnCount = 0 Then
                 ' Leaving e.Handled unset lets the sheet handle Enter or Tab on this cell itself.
                 Exit Sub
-            ElseIf row = 0 AndAlso column Mod 8 = 1 AndAlso e.Shift Then
+            ElseIf row = 0 AndAlso column Mod ColumnCount = 1 AndAlso e.Shift Then
                 shtSaigaiSonkinMeisai.ActivePosition = New Position(column - 1, 0)
             ElseIf row = 1 AndAlso e.Shift Then
                 ' Shift from row 1 goes to row 0 one column to the right, not straight up.
                 shtSaigaiSonkinMeisai.ActivePosition = New Position(column + 1, 0)
-            ElseIf row = 3 AndAlso column Mod 8 <> 6 AndAlso Not e.Shift Then
+            ElseIf row = 3 AndAlso column Mod ColumnCount <> 6 AndAlso Not e.Shift Then
                 ' In the date row the era, year and month cells step sideways; only the day cell
                 ' (offset 6) moves on to the next row, and only the era cell (offset 0) moves back
                 ' to the previous row with Shift.
                 shtSaigaiSonkinMeisai.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.NextColumnWrap)
-            ElseIf row = 3 AndAlso column Mod 8 <> 0 AndAlso e.Shift Then
+            ElseIf row = 3 AndAlso column Mod ColumnCount <> 0 AndAlso e.Shift Then
                 shtSaigaiSonkinMeisai.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.PreviousColumnWrap)
             ElseIf row = 4 AndAlso e.Shift Then
                 ' Shift from row 4 goes back to the day cell of the date row, six columns right of
@@ -324,7 +324,7 @@ Partial Public Class frmHtsSaigaiSonkin
         ElseIf (row = 2 AndAlso e.KeyCode = Keys.Down) Then
             shtSaigaiSonkinMeisai.ActivePosition = New Position(column, 3)
             e.Handled = True
-        ElseIf (row = 3 AndAlso column Mod 8 = 0 AndAlso e.KeyCode = Keys.Delete) Then
+        ElseIf (row = 3 AndAlso column Mod ColumnCount = 0 AndAlso e.KeyCode = Keys.Delete) Then
             'シートの入力制限に起因するDELボタンによる行クリアの対応
             shtSaigaiSonkinMeisai.ActiveCell.Value = Nothing
 
@@ -339,7 +339,7 @@ Partial Public Class frmHtsSaigaiSonkin
             Dim position As GrapeCity.Win.ElTabelle.Position
             position = shtSaigaiSonkinMeisai.ActivePosition
             '開始期間を列幅を考慮したエラーメッセージ配置位置指定するクラスにセット
-            If position.Row = 3 AndAlso position.Column Mod 8 = 0 Then
+            If position.Row = 3 AndAlso position.Column Mod ColumnCount = 0 Then
                 ' Era cell keystrokes go through SheetEraKeyPress, and its result decides whether
                 ' the key is swallowed.
                 e.Handled = SheetEraKeyPress(shtSaigaiSonkinMeisai, e)
@@ -353,7 +353,7 @@ Partial Public Class frmHtsSaigaiSonkin
     Private Sub shtSaigaiSonkinMeisai_Leave(sender As Object, e As EventArgs) Handles shtSaigaiSonkinMeisai.Leave
         Try
             If shtSaigaiSonkinMeisai.ActivePosition.Row = 0 Then
-                If shtSaigaiSonkinMeisai.ActivePosition.Column Mod 8 = 0 Then
+                If shtSaigaiSonkinMeisai.ActivePosition.Column Mod ColumnCount = 0 Then
                     'プロジェクト情報シートのアクティブセルが開始期間
                     '機能ボタン/ガイドの解除
                     CancellationFunctionButtonGuide()

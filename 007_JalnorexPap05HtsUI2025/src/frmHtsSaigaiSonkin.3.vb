@@ -24,7 +24,7 @@ Partial Public Class frmHtsSaigaiSonkin
 
             ' Leaving the guide cell in row 0 of any month block turns off the SF2/SF3 guide
             ' buttons.
-            If leaveCellPos.Row = 0 AndAlso leaveCellPos.Column Mod 8 = 0 Then
+            If leaveCellPos.Row = 0 AndAlso leaveCellPos.Column Mod ColumnCount = 0 Then
                 CancellationFunctionButtonGuide()
             End If
 
@@ -103,7 +103,7 @@ Partial Public Class frmHtsSaigaiSonkin
             Dim intTargetColNo As Integer  '処理対象カラムのカラム番号
 
             '別表：月列分ループ
-            For intTargetColNo = 8 To shtSaigaiSonkinMeisai.MaxColumns - 1 Step 8
+            For intTargetColNo = 8 To shtSaigaiSonkinMeisai.MaxColumns - 1 Step ColumnCount
                 '空白列の場合
                 If IsBlankColumnTsuika(intTargetColNo) Then
                     '再描画を再開
@@ -123,9 +123,9 @@ Partial Public Class frmHtsSaigaiSonkin
             Next
 
             'ここまで来てしまったら、表の最右端に列追加する
-            shtSaigaiSonkinMeisai.MaxColumns += 8
+            shtSaigaiSonkinMeisai.MaxColumns += ColumnCount
             '追加した月列に対し、保険区分に初期値を設定する
-            shtSaigaiSonkinMeisai.Copy(New Range(8, 0, 15, shtSaigaiSonkinMeisai.MaxRows - 1), New Position(shtSaigaiSonkinMeisai.MaxColumns - 8, 0), DataTransferMode.All)
+            shtSaigaiSonkinMeisai.Copy(New Range(8, 0, 15, shtSaigaiSonkinMeisai.MaxRows - 1), New Position(shtSaigaiSonkinMeisai.MaxColumns - ColumnCount, 0), DataTransferMode.All)
             '追加した月列の幅を、ひとつ前の月列の幅と同じにする
             For i As Integer = 0 To 7
                 ' Widths are taken from the block just before the new one.
@@ -142,8 +142,8 @@ Partial Public Class frmHtsSaigaiSonkin
             shtSaigaiSonkinMeisai.Select()
             '再描画を再開
             shtSaigaiSonkinMeisai.Redraw = True
-            shtSaigaiSonkinMeisai.ActivePosition = New Position(shtSaigaiSonkinMeisai.MaxColumns - 8 + 1, 0)
-            shtSaigaiSonkinMeisai.TopLeft = New Position(shtSaigaiSonkinMeisai.MaxColumns - 8, 0)
+            shtSaigaiSonkinMeisai.ActivePosition = New Position(shtSaigaiSonkinMeisai.MaxColumns - ColumnCount + 1, 0)
+            shtSaigaiSonkinMeisai.TopLeft = New Position(shtSaigaiSonkinMeisai.MaxColumns - ColumnCount, 0)
 
         Catch ex As Exception
             Dim strMsg As String = ex.Message
@@ -230,7 +230,7 @@ Partial Public Class frmHtsSaigaiSonkin
             '最左上の行の場合は次の項目へ
             If shtSaigaiSonkinMeisai.ActivePosition.Row = 0 Then
                 '列が保険区分の場合は「ページスクロール(次)」する
-                If shtSaigaiSonkinMeisai.ActivePosition.Column Mod 8 = 0 Then
+                If shtSaigaiSonkinMeisai.ActivePosition.Column Mod ColumnCount = 0 Then
                     ' Guide paging only applies on row 0 of a guide column. Anywhere else SF2 does
                     ' nothing.
                     guiShurui.PageScroll(True)
@@ -249,7 +249,7 @@ Partial Public Class frmHtsSaigaiSonkin
             '最左上の行の場合は前ページの最終ページへ
             If shtSaigaiSonkinMeisai.ActivePosition.Row = 0 Then
                 '列が保険区分の場合は「ページスクロール(前)」する
-                If shtSaigaiSonkinMeisai.ActivePosition.Column Mod 8 = 0 Then
+                If shtSaigaiSonkinMeisai.ActivePosition.Column Mod ColumnCount = 0 Then
                     ' Same rule as SF2: only row 0 of a guide column pages the guide backwards.
                     guiShurui.PageScroll(False)
                 End If
@@ -323,7 +323,7 @@ Partial Public Class frmHtsSaigaiSonkin
                             isPrevControlFocusKbn = True
                         Else
                             '向きを戻す
-                            .ActivePosition = New Position(focusedPosition.Column - 8, 13)
+                            .ActivePosition = New Position(focusedPosition.Column - ColumnCount, 13)
                         End If
                     Case HtsGuideObserver.FocusMethod.NameControl
                         '案内後退機能で案内表示した場合、フォーカス移動は行わない

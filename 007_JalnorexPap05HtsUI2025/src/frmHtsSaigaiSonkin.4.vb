@@ -41,9 +41,9 @@ Partial Public Class frmHtsSaigaiSonkin
             ' give MaxColumns 56, and the block at columns 8-15 is copied to columns 40 and 48.
             If 0 < isRowCount AndAlso 4 < isRowCount Then
 
-                Me.shtSaigaiSonkinMeisai.MaxColumns = (isRowCount + 1) * 8
+                Me.shtSaigaiSonkinMeisai.MaxColumns = (isRowCount + 1) * ColumnCount
 
-                For isRow = 40 To Me.shtSaigaiSonkinMeisai.MaxColumns - 1 Step 8
+                For isRow = 40 To Me.shtSaigaiSonkinMeisai.MaxColumns - 1 Step ColumnCount
 
                     Me.shtSaigaiSonkinMeisai.Copy(New Range(8, 0, 15, Me.shtSaigaiSonkinMeisai.MaxRows - 1), New Position(isRow, 0), DataTransferMode.InsertRowsWithBorders)
 
@@ -88,7 +88,7 @@ Partial Public Class frmHtsSaigaiSonkin
                     End If
                     dr2025 = Nothing
 
-                    i = i + 8
+                    i = i + ColumnCount
                 Next
         End If
 
@@ -139,7 +139,7 @@ Partial Public Class frmHtsSaigaiSonkin
         ' MaxColumns is always a multiple of 8 here, so the division is exact. The loop stops at
         ' count - 2 because one block is the leading one. For example, 40 columns give 5 blocks
         ' and 4 detail rows.
-        Dim isMaxRowCount As Integer = Me.shtSaigaiSonkinMeisai.MaxColumns / 8
+        Dim isMaxRowCount As Integer = Me.shtSaigaiSonkinMeisai.MaxColumns / ColumnCount
         Dim dr2025 As HtsSaigaiSonkinMeisaiData.M_HtsSaigaiSonkinMeisaiRow
         Dim isRowCount As Integer = 8
         Dim intListCount As Integer = 0
@@ -176,7 +176,7 @@ Partial Public Class frmHtsSaigaiSonkin
                 intListCount += 1
             End If
 
-            isRowCount += 8
+            isRowCount += ColumnCount
         Next
         dr2025 = Nothing
     End Sub
