@@ -650,10 +650,10 @@ Partial Public Class frmHtsSaigaiSonshitsu
         )
 
         '入力項目は最低4行
-        If Not Me.ShinkokushoInputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Count > 4 Then
+        If Not Me.ShinkokushoInputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Count > DefaultRowsCount Then
             ' The sheet always shows at least 4 rows. For example, 0 to 4 saved rows give 4 rows,
             ' and 7 saved rows give 7.
-            Me.shtSaigaiSonshitsuMeisai.MaxRows = 4
+            Me.shtSaigaiSonshitsuMeisai.MaxRows = DefaultRowsCount
         Else
             Me.shtSaigaiSonshitsuMeisai.MaxRows = _
                 Me.ShinkokushoInputData.HtsSaigaiSonshitsuMeisaiData.M_HtsSaigaiSonshitsuMeisai.Count
