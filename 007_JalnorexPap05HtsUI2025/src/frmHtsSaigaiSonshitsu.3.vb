@@ -149,7 +149,7 @@ Partial Public Class frmHtsSaigaiSonshitsu
         Try
             ' Column 1 is the kind column that drives the item guide, so the guide function
             ' buttons are set up only there.
-            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = 1 Then
+            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = SheetColumnIndex.ShisanShuruiGaido Then
                 Me.EstablishFunctionButtonGuide(sender)
             End If
             Me.EstablishFunctionButton(sender)
@@ -167,7 +167,7 @@ Partial Public Class frmHtsSaigaiSonshitsu
         Handles shtSaigaiSonshitsuMeisai.EnteredCell
 
         Try
-            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = 1 Then
+            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = SheetColumnIndex.ShisanShuruiGaido Then
                 Me.EstablishFunctionButtonGuide(sender)
             End If
             Me.EstablishFunctionButton(sender)
@@ -184,7 +184,7 @@ Partial Public Class frmHtsSaigaiSonshitsu
 
         Try
 
-            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = 1 Then
+            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = SheetColumnIndex.ShisanShuruiGaido Then
                 Me.CancellationFunctionButtonGuide(sender)
             End If
             Me.CancellationFunctionButton(sender)
@@ -195,12 +195,12 @@ Partial Public Class frmHtsSaigaiSonshitsu
             ' Only edits in columns 0, 3, 4, 5, 6 and 8 feed the schedule. Modified is reset after
             ' CalcBeppyo so one change causes one recalculation, whether it is caught here or in
             ' LeaveCell.
-            If WriteIndex.Column = 0 _
-            OrElse WriteIndex.Column = 3 _
-            OrElse WriteIndex.Column = 4 _
-            OrElse WriteIndex.Column = 5 _
-            OrElse WriteIndex.Column = 6 _
-            OrElse WriteIndex.Column = 8 _
+            If WriteIndex.Column = SheetColumnIndex.ShisanShuruiKbn _
+            OrElse WriteIndex.Column = SheetColumnIndex.SaigaiMaeChoboGaku _
+            OrElse WriteIndex.Column = SheetColumnIndex.ShisanMesshitsuGaku _
+            OrElse WriteIndex.Column = SheetColumnIndex.HigaiKaifukuHiyouGaku _
+            OrElse WriteIndex.Column = SheetColumnIndex.HigaiBoshiGaku _
+            OrElse WriteIndex.Column = SheetColumnIndex.HokenKinOrSongaiBaishoKinGaku _
             Then
                 If Me.shtSaigaiSonshitsuMeisai.Modified Then
                     Me.CalcBeppyo()
@@ -222,19 +222,19 @@ Partial Public Class frmHtsSaigaiSonshitsu
 
         Try
 
-            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = 1 Then
+            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = SheetColumnIndex.ShisanShuruiGaido Then
                 Me.CancellationFunctionButtonGuide(sender)
             End If
 
             Dim WriteIndex As GrapeCity.Win.ElTabelle.Position = Me.shtSaigaiSonshitsuMeisai.ActivePosition
 
 
-            If WriteIndex.Column = 0 _
-            OrElse WriteIndex.Column = 3 _
-            OrElse WriteIndex.Column = 4 _
-            OrElse WriteIndex.Column = 5 _
-            OrElse WriteIndex.Column = 6 _
-            OrElse WriteIndex.Column = 8 _
+            If WriteIndex.Column = SheetColumnIndex.ShisanShuruiKbn _
+            OrElse WriteIndex.Column = SheetColumnIndex.SaigaiMaeChoboGaku _
+            OrElse WriteIndex.Column = SheetColumnIndex.ShisanMesshitsuGaku _
+            OrElse WriteIndex.Column = SheetColumnIndex.HigaiKaifukuHiyouGaku _
+            OrElse WriteIndex.Column = SheetColumnIndex.HigaiBoshiGaku _
+            OrElse WriteIndex.Column = SheetColumnIndex.HokenKinOrSongaiBaishoKinGaku _
             Then
                 If Me.shtSaigaiSonshitsuMeisai.Modified Then
                     Me.CalcBeppyo()
@@ -350,7 +350,7 @@ Partial Public Class frmHtsSaigaiSonshitsu
                         End If
                     End If
 
-                    If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = 1 Then
+                    If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = SheetColumnIndex.ShisanShuruiGaido Then
                         'Function_Enterのあと入力ガイドから行を移すとタイミングによりnoをクリアしないため
                         'ここで処理する
                         Return
@@ -454,7 +454,7 @@ Partial Public Class frmHtsSaigaiSonshitsu
                 If ReturnValues.NameSelected Then
                     ' The chosen name goes into column 2 of the row that was active when the guide
                     ' closed.
-                    Me.shtSaigaiSonshitsuMeisai.Item(2, WriteIndex.Row).Text = SelectData.Name
+                    Me.shtSaigaiSonshitsuMeisai.Item(SheetColumnIndex.ShisanShurui, WriteIndex.Row).Text = SelectData.Name
                 End If
 
                 Select Case ReturnValues.FocusInfo
@@ -465,16 +465,16 @@ Partial Public Class frmHtsSaigaiSonshitsu
                         ' While an F6, F7 or F8 row operation is running, the handler sets the
                         ' cursor itself, so the guide must not move it to the name column.
                         If isFunctionShoriKbn = False Then
-                            Me.shtSaigaiSonshitsuMeisai.ActivePosition = New GrapeCity.Win.ElTabelle.Position(2, WriteIndex.Row)
+                            Me.shtSaigaiSonshitsuMeisai.ActivePosition = New GrapeCity.Win.ElTabelle.Position(SheetColumnIndex.ShisanShurui, WriteIndex.Row)
                         End If
 
                     Case HtsGuideObserver.FocusMethod.NextControl
                         ' With a chosen name, the cursor skips to column 3. With an empty name, it
                         ' stays on column 2 so the name can be typed.
                         If SelectData.Name <> "" Then
-                            Me.shtSaigaiSonshitsuMeisai.ActivePosition = New GrapeCity.Win.ElTabelle.Position(3, WriteIndex.Row)
+                            Me.shtSaigaiSonshitsuMeisai.ActivePosition = New GrapeCity.Win.ElTabelle.Position(SheetColumnIndex.SaigaiMaeChoboGaku, WriteIndex.Row)
                         ElseIf SelectData.Name = "" Then
-                            Me.shtSaigaiSonshitsuMeisai.ActivePosition = New GrapeCity.Win.ElTabelle.Position(2, WriteIndex.Row)
+                            Me.shtSaigaiSonshitsuMeisai.ActivePosition = New GrapeCity.Win.ElTabelle.Position(SheetColumnIndex.ShisanShurui, WriteIndex.Row)
                         End If
                     Case HtsGuideObserver.FocusMethod.MouseClick
 
@@ -581,7 +581,7 @@ Partial Public Class frmHtsSaigaiSonshitsu
             End If
 
             ' Guide paging only applies while the kind column is active.
-            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = 1 Then
+            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = SheetColumnIndex.ShisanShuruiGaido Then
                 Me.guiShurui.PageScroll(True)
             End If
 
@@ -600,7 +600,7 @@ Partial Public Class frmHtsSaigaiSonshitsu
                 Return
             End If
 
-            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = 1 Then
+            If Me.shtSaigaiSonshitsuMeisai.ActivePosition.Column = SheetColumnIndex.ShisanShuruiGaido Then
                 Me.guiShurui.PageScroll(False)
             End If
 
