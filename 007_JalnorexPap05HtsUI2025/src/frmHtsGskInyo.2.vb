@@ -94,13 +94,13 @@ Partial Public Class frmHtsGskInyo
             Me.txtHaniTo.DBValue = Me.UserContext.Komonsaki.ToJigyoNendo
             ' Stored style codes are "0", "1", "3" and "4"; any other value is shown as total by
             ' kind.
-            If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn.Equals("0") Then
+            If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn.Equals(InyoType0) Then
                 Me.optMeisai.Checked = True
-            ElseIf ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn.Equals("1") Then
+            ElseIf ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn.Equals(InyoType1) Then
                 Me.optTotalKind.Checked = True
-            ElseIf ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn.Equals("3") Then
+            ElseIf ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn.Equals(InyoType3) Then
                 Me.optTotalKindAndPeriod.Checked = True
-            ElseIf ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn.Equals("4") Then
+            ElseIf ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn.Equals(InyoType4) Then
                 Me.optTotalKindAndSpecialShisan.Checked = True
             Else
                 Me.optTotalKind.Checked = True
@@ -167,17 +167,17 @@ Partial Public Class frmHtsGskInyo
             ' } kurinobe
 
             If Me.optMeisai.Checked = True Then
-                ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn = "0"
+                ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn = InyoType0
             ElseIf Me.optTotalKind.Checked = True Then
-                ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn = "1"
+                ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn = InyoType1
             ElseIf Me.optTotalKindAndPeriod.Checked = True Then
-                ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn = "3"
+                ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn = InyoType3
             ElseIf Me.optTotalKindAndSpecialShisan.Checked = True Then
-                ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn = "4"
+                ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn = InyoType4
             Else
                 ' With no style option checked, "3" is saved, matching the style used when
                 ' fetching.
-                ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn = "3"
+                ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).B16InyoStyleKbn = InyoType3
             End If
 
             '値を設定
@@ -370,15 +370,15 @@ Partial Public Class frmHtsGskInyo
         ' saved.
         Dim InyoStyleKbn As String
         If Me.optMeisai.Checked = True Then
-            InyoStyleKbn = "0"
+            InyoStyleKbn = InyoType0
         ElseIf Me.optTotalKind.Checked = True Then
-            InyoStyleKbn = "1"
+            InyoStyleKbn = InyoType1
         ElseIf Me.optTotalKindAndPeriod.Checked = True Then
-            InyoStyleKbn = "3"
+            InyoStyleKbn = InyoType3
         ElseIf Me.optTotalKindAndSpecialShisan.Checked = True Then
-            InyoStyleKbn = "4"
+            InyoStyleKbn = InyoType4
         Else
-            InyoStyleKbn = "3"
+            InyoStyleKbn = InyoType3
         End If
 
         ' Sheets 16-1, 16-2, 16-7 and 16-8 are fetched without the style code; only the x19/x20
