@@ -459,7 +459,7 @@ Partial Public Class frmHtsPreviewMenu
             ' And binds tighter than Or here, so this reads (1 to HojinzeiMenuButtonNumberRangeTo)
             ' Or (ChihozeiMenuButtonNumberRangeFrom to 191). Both bounds are inclusive, and all
             ' comparisons are evaluated because And/Or do not short-circuit.
-            If 1 <= num And num <= HojinzeiMenuButtonNumberRangeTo Or ChihozeiMenuButtonNumberRangeFrom <= num And num <= 191 Then
+            If 1 <= num And num <= HojinzeiMenuButtonNumberRangeTo Or ChihozeiMenuButtonNumberRangeFrom <= num And num <= ChihozeiMenuButtonNumberRangeTo Then
                 'ボタンに設定された処理番号であれば
                 If HojinzeiMenuButtonNumberRangeWhileFrom < num And num < HojinzeiMenuButtonNumberRangeWhileTo Then
                     '繰り返し処理
@@ -469,7 +469,7 @@ Partial Public Class frmHtsPreviewMenu
                 ' following range check excludes 191 itself, so typing 191 still reaches
                 ' PerformClick.
                 If ChihozeiMenuButtonNumberRangeWhile <> num Then
-                    If (ChihozeiMenuButtonNumberRangeWhileFrom < num And num < 191) Then
+                    If (ChihozeiMenuButtonNumberRangeWhileFrom < num And num < ChihozeiMenuButtonNumberRangeWhileTo) Then
                         '繰り返し処理
                         Return
                     End If
@@ -566,9 +566,9 @@ Partial Public Class frmHtsPreviewMenu
 
             ' Equals is called on the value itself, so a Nothing SeisanHojinKbn throws
             ' NullReferenceException instead of reaching the branches.
-            If seisanHojinKbn.Equals("1") OrElse seisanHojinKbn.Equals("2") Then
+            If seisanHojinKbn.Equals(SeisanHojinKbnKaisan) OrElse seisanHojinKbn.Equals(SeisanHojinKbnSeisan) Then
                 btnKampuSeikyu.Enabled = True
-            ElseIf seisanHojinKbn.Equals("0") Then
+            ElseIf seisanHojinKbn.Equals(SeisanHojinKbnNashi) Then
                 ' Ordinary and medical corporations need either the capital check against the
                 ' fiscal year end or FutsuHojinIppanShadanKbn. Every other corporation type is
                 ' enabled without a check.
