@@ -20,7 +20,7 @@ Partial Public Class frmHtsChukanNofuGakuIkkatsuInput
 
             ' The flag stays False for any other HojinKbn, and whenever FutsuHojinIppanShadanKbn
             ' is True.
-            If .HtsBasicInfoData.M_HtsBasicInfo(0).HojinKbn.Equals("0") AndAlso Not .HtsBasicInfoData.M_HtsBasicInfo(0).FutsuHojinIppanShadanKbn Then
+            If .HtsBasicInfoData.M_HtsBasicInfo(0).HojinKbn.Equals(HojinKbnFutsu) AndAlso Not .HtsBasicInfoData.M_HtsBasicInfo(0).FutsuHojinIppanShadanKbn Then
 
                 ' For fiscal years starting on or after the fixed cutoff, the prior-term flag
                 ' alone decides the result, and the capital checks below are not consulted.
