@@ -45,7 +45,7 @@ Partial Public Class frmHtsC06_Old
 
         '修正申告区分(修正申告であればTrue)
         If Not ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo Is Nothing AndAlso _
-            "1".Equals(ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn) Then
+            ShinkokuKbnShusei.Equals(ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).ShinkokuKbn) Then
             syuseiSinkoku = True
         End If
 
@@ -56,7 +56,7 @@ Partial Public Class frmHtsC06_Old
         ' Only HojinKbn "0" keeps the interim capital and value-added amount fields and their
         ' labels usable. Every other kind disables them.
         If Not ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo Is Nothing AndAlso _
-                "0".Equals(HojinKbn) Then
+                HojinKbnHutsu.Equals(HojinKbn) Then
         Else
             Framework.UI.UIUtil.SetEnable(txtChukanFukakachiGaku, False, UIUtil.TextState.Enabled)
             Framework.UI.UIUtil.SetEnable(txtChukanShihonGaku, False, UIUtil.TextState.Enabled)
@@ -77,7 +77,7 @@ Partial Public Class frmHtsC06_Old
 
         '２－０２．納税地の所轄税務署長
         If (Not ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo Is Nothing AndAlso _
-                "0".Equals(HojinKbn)) OrElse "4".Equals(HojinKbn) Then
+                HojinKbnHutsu.Equals(HojinKbn)) OrElse HojinKbnIryo.Equals(HojinKbn) Then
             SetResultTextState(Me.txtKingaku13a, UIUtil.TextState.Enabled)
             Me.txtKingaku13a.TabStop = True
         Else
@@ -98,7 +98,7 @@ Partial Public Class frmHtsC06_Old
 
         '２－０６．納税地の所轄税務署長
         If (Not ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo Is Nothing AndAlso _
-                "0".Equals(HojinKbn)) OrElse "4".Equals(HojinKbn) Then
+                HojinKbnHutsu.Equals(HojinKbn)) OrElse HojinKbnIryo.Equals(HojinKbn) Then
             SetResultTextState(Me.txtKingaku19a, UIUtil.TextState.Enabled)
             Me.txtKingaku19a.TabStop = True
         Else
@@ -128,7 +128,7 @@ Partial Public Class frmHtsC06_Old
         '２－３．納税地の所轄税務署長に納付する延滞税額の計算
         '２－３－１　延滞税額（第二十六号様式別表五（二）の五十三の計。以下「別表五（二）」という。）
         If (Not ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo Is Nothing AndAlso _
-                "0".Equals(HojinKbn)) OrElse "4".Equals(HojinKbn) Then
+                HojinKbnHutsu.Equals(HojinKbn)) OrElse HojinKbnIryo.Equals(HojinKbn) Then
             ' For HojinKbn "0" or "4", txtZeigaku47b is enabled only when shinkokuKbn is "1". For
             ' any other filing type it keeps whatever state it already had, because this branch
             ' has no Else.
@@ -144,7 +144,7 @@ Partial Public Class frmHtsC06_Old
         '２－４．納税地の所轄税務署長に納付する過少申告加算税等の計算
         '２－４－１　過少申告加算税等
         If (Not ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo Is Nothing AndAlso _
-                "0".Equals(HojinKbn)) OrElse "4".Equals(HojinKbn) Then
+                HojinKbnHutsu.Equals(HojinKbn)) OrElse HojinKbnIryo.Equals(HojinKbn) Then
             ' For HojinKbn "0" or "4", txtZeigaku47a is locked only for shinkokuKbn "0" or "2".
             ' Other filing types leave it unchanged, while every other HojinKbn enables it below.
             If "0".Equals(shinkokuKbn) OrElse _

@@ -36,7 +36,7 @@ Partial Public Class frmHtsC06_Old
             Dim eraStr As String = String.Empty
             ' eraStr is filled only for ShinkokuKbn "1". Every other value, or an empty era name,
             ' falls through to the user's default era below.
-            If ShinkokuKbn = "1" Then
+            If ShinkokuKbn = ShinkokuKbnShusei Then
 
                 Dim dc As New DateUtil
                 eraStr = dc.GetEraName(NullReplace.NInt(MHtsChihoBasicInfo.NShinkokuKisoEra))
@@ -125,13 +125,13 @@ Partial Public Class frmHtsC06_Old
             Dim YokukiChukanFlag As Boolean = False
             ' The whole 要/否 decision runs only when SeisanHojinKbn is "0". For any other value the
             ' display is always 否. M_HtsBasicInfo must hold at least one row, or Item(0) throws.
-            If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals("0") Then
+            If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals(SeisanKbnNashi) Then
                 Dim IppanShadanFlag As Boolean = ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).FutsuHojinIppanShadanKbn
-                If ShinkokuKbn = "0" OrElse ShinkokuKbn = "1" Then
+                If ShinkokuKbn = ShinkokuKbnKakutei OrElse ShinkokuKbn = ShinkokuKbnShusei Then
                     ' An ordinary company whose capital exceeds 100,000,000 yen, and which is not
                     ' a general incorporated association, is always shown as 要. A capital of
                     ' 100,000,001 sets the flag here, while exactly 100,000,000 does not.
-                    If "0".Equals(ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HojinKbn) AndAlso 100000000 < ShinkokushoInputData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).Shihonkin AndAlso Not IppanShadanFlag Then
+                    If HojinKbnHutsu.Equals(ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HojinKbn) AndAlso 100000000 < ShinkokushoInputData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).Shihonkin AndAlso Not IppanShadanFlag Then
                         YokukiChukanFlag = True
                     ElseIf ShinkokushoInputData.HtsChihoBasicInfoData.M_HtsChihoBasicInfo(0).ShunyuGaku <> 0 Then
                         YokukiChukanFlag = True
@@ -165,7 +165,7 @@ Partial Public Class frmHtsC06_Old
             HtsCommon.SetNValue(txtKingaku04, MHtsChihoBasicInfo.NKazeiStandardKampuKojoGaku)
 
             '資本金1億以下かつ非中小法人等区分が「1」のときは「非中小法人等」を表示
-            If ShinkokushoInputData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).Shihonkin <= 100000000 AndAlso ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HiChushoHojinKbn.Equals("1") Then
+            If ShinkokushoInputData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).Shihonkin <= 100000000 AndAlso ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HiChushoHojinKbn.Equals(HiChushoHojin) Then
                 txtHiChushoHojinKbn.DBValue = HiChushoHojinString
             Else
                 txtHiChushoHojinKbn.DBValue = DBNull.Value
@@ -191,7 +191,7 @@ Partial Public Class frmHtsC06_Old
 
             ' The dissolution-time capital is shown and editable only for SeisanHojinKbn "2".
             ' Otherwise it is disabled and nulled.
-            If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals("2") Then
+            If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals(SeisanKbnSeisan) Then
                 'ラベルの表示・活性
                 UIUtil.SetEnable(lblHeadKaisanShihonKingaku1, True, UIUtil.TextState.All)
                 UIUtil.SetEnable(lblHeadKaisanShihonKingaku2, True, UIUtil.TextState.All)
@@ -211,7 +211,7 @@ Partial Public Class frmHtsC06_Old
 
             ' Any value other than "0" enables the dissolution date, so both "1" and "2" show it,
             ' but only "2" shows the dissolution capital above.
-            If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals("0") Then
+            If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals(SeisanKbnNashi) Then
                 'ラベルの表示・非活性
                 UIUtil.SetEnable(lbKaisaniDate, False, UIUtil.TextState.All)
                 '解散日の表示
