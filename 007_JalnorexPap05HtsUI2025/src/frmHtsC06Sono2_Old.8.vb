@@ -139,7 +139,7 @@ Partial Public Class frmHtsC06Sono2_Old
                 ' 100,000,000 and HiChushoHojinKbn is "1". For example, 100,000,000 shows it and
                 ' 100,000,001 clears it.
                 If ShinkokushoInputData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).Shihonkin <= 100000000 AndAlso
-                    ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HiChushoHojinKbn.Equals("1") Then
+                    ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HiChushoHojinKbn.Equals(HiChushoHojin) Then
                     '注意欄への出力が必要な場合出力
                     txtHiChushoHojinKbn.DBValue = HiChushoHojinString
                 Else
@@ -174,7 +174,7 @@ Partial Public Class frmHtsC06Sono2_Old
 
                 ' The interim-filing need is worked out only when SeisanHojinKbn is "0". For any
                 ' other value datePass stays False and the field always shows "否".
-                If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals("0") Then
+                If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals(SeisanKbnNashi) Then
                     '普通法人かつ一般社団法人以外の場合
                     Dim ippanShadanKbn As Boolean = ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).FutsuHojinIppanShadanKbn
 
@@ -183,7 +183,7 @@ Partial Public Class frmHtsC06Sono2_Old
                     ' FutsuHojinIppanShadanKbn needs an interim filing. The test is strict:
                     ' exactly 100,000,000 does not qualify here.
                     If (shinkokuKbn = "0" OrElse shinkokuKbn = "1") AndAlso
-                        "0".Equals(ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HojinKbn) AndAlso
+                        HojinKbnHutsu.Equals(ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HojinKbn) AndAlso
                         100000000 < ShinkokushoInputData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).Shihonkin AndAlso
                         ippanShadanKbn = False Then
 
@@ -230,7 +230,7 @@ Partial Public Class frmHtsC06Sono2_Old
                 SetNValue(txtKakuteiDate, .NKessanKakuteiDate)
                 ' SeisanHojinKbn "2" alone enables the dissolution capital amount. Every other
                 ' value disables it and stores DBNull.
-                If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals("2") Then
+                If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals(SeisanKbnSeisan) Then
                     UIUtil.SetEnable(lblHeadKaisanShihonKingaku1, True, UIUtil.TextState.None)
                     UIUtil.SetEnable(lblHeadKaisanShihonKingaku2, True, UIUtil.TextState.None)
                     UIUtil.SetEnable(lblHeadKaisanShihonKingaku3, True, UIUtil.TextState.None)
@@ -247,7 +247,7 @@ Partial Public Class frmHtsC06Sono2_Old
                 End If
 
                 '解散した場合の残余財産の最終分配又は引渡しの日
-                If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals("0") Then
+                If ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals(SeisanKbnNashi) Then
                     UIUtil.SetEnable(lbKaisaniDate, False, UIUtil.TextState.None)
                     txtKaisaniDate.Enabled = False
                     txtKaisaniDate.DBValue = DBNull.Value
