@@ -81,7 +81,7 @@ Partial Public Class frmHtsC06Sono2
 
                 ' Code "2" enables the dissolution capital fields and loads the amount.
                 ' Otherwise they are disabled, but any value already in the text box stays.
-                If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals("2") Then
+                If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals(SeisanKbnSeisan) Then
                     ' 精算区分が解散であった場合、項目を活性化
                     UIUtil.SetEnable(lblKaisanShihonShihonJoyokinGassanGaku1, True, UIUtil.TextState.None)
                     UIUtil.SetEnable(lblKaisanShihonShihonJoyokinGassanGaku2, True, UIUtil.TextState.None)
@@ -186,7 +186,7 @@ Partial Public Class frmHtsC06Sono2
                 HtsCommon.SetNValue(txtKimatsuShihonto, .NKimatsuShihonto)
 
                 ' 中小非関連法人区分
-                If Me.ShinkokushoInputData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).Shihonkin <= 100000000 AndAlso Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HiChushoHojinKbn.Equals("1") Then
+                If Me.ShinkokushoInputData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).Shihonkin <= 100000000 AndAlso Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).HiChushoHojinKbn.Equals(HiChushoHojin) Then
                     txtHiChushoHojinKbn.DBValue = HiChushoHojinString
                 Else
                     txtHiChushoHojinKbn.DBValue = DBNull.Value
@@ -241,7 +241,7 @@ Partial Public Class frmHtsC06Sono2
 
                 ' Only liquidation code "2" enables the dissolution capital field. Every other
                 ' code disables it and clears its value.
-                If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals("2") Then
+                If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals(SeisanKbnSeisan) Then
                     UIUtil.SetEnable(lblHeadKaisanShihonKingaku1, True, UIUtil.TextState.None)
                     UIUtil.SetEnable(lblHeadKaisanShihonKingaku3, True, UIUtil.TextState.None)
                     UIUtil.SetEnable(txtHeadKaisanShihonKingaku, True, UIUtil.TextState.Calc)
@@ -254,7 +254,7 @@ Partial Public Class frmHtsC06Sono2
                 End If
 
                 '精算区分が「0：継続企業」の場合は、入力項目を表示しない
-                If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals("0") Then
+                If Me.ShinkokushoInputData.HtsBasicInfoData.M_HtsBasicInfo(0).SeisanHojinKbn.Equals(SeisanKbnNashi) Then
                     UIUtil.SetEnable(lbKaisaniDate, False, UIUtil.TextState.None)
                     txtKaisaniDate.Enabled = False
                     txtKaisaniDate.DBValue = DBNull.Value
