@@ -474,13 +474,13 @@ Public Class frmHtsNofushoDofukenKakuteiInput
             ' Record 0 goes to column 3, record 1 to 5, and record 4 to 11.
             Dim objColPos As Integer = (i + 2) * 2 - 1
 
-            shtNofusho(objColPos, 0).Value = GetC06StringValue(i, "TodofukenName")
-            shtNofusho(objColPos, 1).Value = GetC06StringValue(i, "NofuTodofukenCode")
-            shtNofusho(objColPos, 2).Value = GetC06StringValue(i, "NofuKozaNumber")
-            shtNofusho(objColPos, 3).Value = GetC06StringValue(i, "NofuKanyusha")
-            shtNofusho(objColPos, 4).Value = GetC06StringValue(i, "NofuShoriJiko")
+            shtNofusho(objColPos, StrNofusho.TodofukenName).Value = GetC06StringValue(i, "TodofukenName")
+            shtNofusho(objColPos, StrNofusho.NofuTodofukenCode).Value = GetC06StringValue(i, "NofuTodofukenCode")
+            shtNofusho(objColPos, StrNofusho.NofuKozaNumber).Value = GetC06StringValue(i, "NofuKozaNumber")
+            shtNofusho(objColPos, StrNofusho.NofuKanyusha).Value = GetC06StringValue(i, "NofuKanyusha")
+            shtNofusho(objColPos, StrNofusho.NofuShoriJiko).Value = GetC06StringValue(i, "NofuShoriJiko")
 
-            Dim objPos As Position = New Position(objColPos, 5)
+            Dim objPos As Position = New Position(objColPos, StrNofusho.NofuKanriNumber)
 
 
             ' Row 5 is made a result cell once. Its write-only state then carries
@@ -495,7 +495,7 @@ Public Class frmHtsNofushoDofukenKakuteiInput
                 shtNofusho.Controller.SetCellWriteOnly(objPos, True)
             End If
 
-            objPos = New Position(objColPos, 6)
+            objPos = New Position(objColPos, StrNofusho.NofuHojinZeiwariGaku)
 
             ' A missing flag is stored as False before it is read, so a DBNull flag means
             ' calculated, not entered.
@@ -515,7 +515,7 @@ Public Class frmHtsNofushoDofukenKakuteiInput
                 shtNofusho.Controller.SetCellWriteOnly(objPos, True)
             End If
 
-            objPos = New Position(objColPos, 7)
+            objPos = New Position(objColPos, StrNofusho.NofudofuKintowari)
 
             If IsDBNull(GetC06ObjectValue(i, "NofudofuKintowariKbn")) Then
                 SetC06Value(i, "NofudofuKintowariKbn", False)
@@ -529,8 +529,8 @@ Public Class frmHtsNofushoDofukenKakuteiInput
                 shtNofusho.Controller.SetCellWriteOnly(objPos, True)
             End If
 
-            shtNofusho(objColPos, 8).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofudofuEntaikin"), 99999999999D, -99999999999D)
-            shtNofusho(objColPos, 9).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofudofuTotal"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.NofudofuEntaikin).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofudofuEntaikin"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.NofudofuTotal).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofudofuTotal"), 99999999999D, -99999999999D)
 
             ' NofuShinkokuKbn of the first basic-info row is set to an empty string when it is
             ' null. It is the same row for every record.
@@ -538,7 +538,7 @@ Public Class frmHtsNofushoDofukenKakuteiInput
                 TblHtsBasicInfo.M_HtsBasicInfo(0).NofuShinkokuKbn = ""
             End If
 
-            objPos = New Position(objColPos, 10)
+            objPos = New Position(objColPos, StrNofusho.NofuJigyoShotokuwari)
 
             If IsDBNull(GetC06ObjectValue(i, "NofuJigyoShotokuwariKbn")) Then
                 SetC06Value(i, "NofuJigyoShotokuwariKbn", False)
@@ -552,35 +552,35 @@ Public Class frmHtsNofushoDofukenKakuteiInput
                 shtNofusho.Controller.SetCellWriteOnly(objPos, True)
             End If
 
-            objPos = New Position(objColPos, 11)
+            objPos = New Position(objColPos, StrNofusho.NofuJigyoFukakatiwari)
 
             If IsDBNull(GetC06ObjectValue(i, "NofuJigyoFukakatiwariKbn")) Then
                 SetC06Value(i, "NofuJigyoFukakatiwariKbn", False)
             End If
 
             If Not shtNofusho.Controller.IsResultCell(objPos) Then shtNofusho.Controller.SetResultCell(objPos, True)
-            shtNofusho(objColPos, 11).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoFukakatiwari"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.NofuJigyoFukakatiwari).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoFukakatiwari"), 99999999999D, -99999999999D)
             If Not GetC06BooleanValue(i, "NofuJigyoFukakatiwariKbn") Then
                 shtNofusho.Controller.SetCellWriteOnly(objPos, False)
             Else
                 shtNofusho.Controller.SetCellWriteOnly(objPos, True)
             End If
 
-            objPos = New Position(objColPos, 12)
+            objPos = New Position(objColPos, StrNofusho.NofuJigyoShihonwari)
 
             If IsDBNull(GetC06ObjectValue(i, "NofuJigyoShihonwariKbn")) Then
                 SetC06Value(i, "NofuJigyoShihonwariKbn", False)
             End If
 
             If Not shtNofusho.Controller.IsResultCell(objPos) Then shtNofusho.Controller.SetResultCell(objPos, True)
-            shtNofusho(objColPos, 12).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoShihonwari"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.NofuJigyoShihonwari).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoShihonwari"), 99999999999D, -99999999999D)
             If Not GetC06BooleanValue(i, "NofuJigyoShihonwariKbn") Then
                 shtNofusho.Controller.SetCellWriteOnly(objPos, False)
             Else
                 shtNofusho.Controller.SetCellWriteOnly(objPos, True)
             End If
 
-            objPos = New Position(objColPos, 13)
+            objPos = New Position(objColPos, StrNofusho.NofuJigyoShunyuwari)
 
             If IsDBNull(GetC06ObjectValue(i, "NofuJigyoShunyuwariKbn")) Then
                 SetC06Value(i, "NofuJigyoShunyuwariKbn", False)
@@ -594,7 +594,7 @@ Public Class frmHtsNofushoDofukenKakuteiInput
                 shtNofusho.Controller.SetCellWriteOnly(objPos, True)
             End If
 
-            objPos = New Position(objColPos, 14)
+            objPos = New Position(objColPos, StrNofusho.NofuJigyoChihohojintokubetsu)
 
             If IsDBNull(GetC06ObjectValue(i, "NofuJigyoChihohojintokubetsuKbn")) Then
                 SetC06Value(i, "NofuJigyoChihohojintokubetsuKbn", False)
@@ -608,46 +608,46 @@ Public Class frmHtsNofushoDofukenKakuteiInput
                 shtNofusho.Controller.SetCellWriteOnly(objPos, True)
             End If
 
-            shtNofusho(objColPos, 15).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoChihohojintokubetsuTotal"), 99999999999D, -99999999999D)
-            shtNofusho(objColPos, 16).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoEntaikin"), 99999999999D, -99999999999D)
-            shtNofusho(objColPos, 17).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoKashoshinkokuKasan"), 99999999999D, -99999999999D)
-            shtNofusho(objColPos, 18).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoFushinkokuKasan"), 99999999999D, -99999999999D)
-            shtNofusho(objColPos, 19).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoJukasan"), 99999999999D, -99999999999D)
-            shtNofusho(objColPos, 20).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoTotal"), 99999999999D, -99999999999D)
-            shtNofusho(objColPos, 21).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "Total"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.NofuJigyoChihohojintokubetsuTotal).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoChihohojintokubetsuTotal"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.NofuJigyoEntaikin).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoEntaikin"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.NofuJigyoKashoshinkokuKasan).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoKashoshinkokuKasan"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.NofuJigyoFushinkokuKasan).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoFushinkokuKasan"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.NofuJigyoJukasan).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoJukasan"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.NofuJigyoTotal).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "NofuJigyoTotal"), 99999999999D, -99999999999D)
+            shtNofusho(objColPos, StrNofusho.Total).Value = DecimalUtil.CutDecimal(GetC06DecimalValue(i, "Total"), 99999999999D, -99999999999D)
 
             ' The editor limit is raised to 42 before the wrapped value is written. That is 40
             ' characters of text plus the CrLf added by strCrLfEdit. Row 26 gets the same
             ' treatment below.
             Dim CurrentEditor As New GrapeCity.Win.ElTabelle.Editors.TextEditor
-            CurrentEditor = CType(shtNofusho(objColPos, 22).Editor, GrapeCity.Win.ElTabelle.Editors.TextEditor)
+            CurrentEditor = CType(shtNofusho(objColPos, StrNofusho.KazeiJimusho).Editor, GrapeCity.Win.ElTabelle.Editors.TextEditor)
             CurrentEditor.MaxLength = 42
-            shtNofusho(objColPos, 22).Editor = CurrentEditor
+            shtNofusho(objColPos, StrNofusho.KazeiJimusho).Editor = CurrentEditor
 
-            shtNofusho(objColPos, 22).Value = strCrLfEdit(GetC06StringValue(i, "KazeiJimusho"), 20)
+            shtNofusho(objColPos, StrNofusho.KazeiJimusho).Value = strCrLfEdit(GetC06StringValue(i, "KazeiJimusho"), 20)
             ' Row 23 pairs a guide cell in the odd column with the bank name in the even one. The
             ' guide cell is reset to 0 on every load, and only the name is stored.
-            shtNofusho(objColPos, 23).Value = 0
+            shtNofusho(objColPos, StrNofusho.NofuBankName).Value = 0
             shtNofusho(objColPos + 1, 23).Value = GetC06StringValue(i, "NofuBankName")
-            shtNofusho(objColPos, 24).Value = GetC06StringValue(i, "NofuShitenName")
+            shtNofusho(objColPos, StrNofusho.NofuShitenName).Value = GetC06StringValue(i, "NofuShitenName")
 
             ' For the zip code, the character at index 3 is removed and underscores and hyphens
             ' are trimmed from both ends. "123-4567" becomes "1234567", and "123-____" becomes
             ' "123". Values of three characters or fewer are shown unchanged, and DBNull is shown
             ' as empty.
             If IsDBNull(GetC06ObjectValue(i, "NofuTorimatomeZipCode")) Then
-                shtNofusho(objColPos, 25).Value = ""
+                shtNofusho(objColPos, StrNofusho.NofuTorimatomeZipCode).Value = ""
             ElseIf GetC06StringValue(i, "NofuTorimatomeZipCode").Length > 3 Then
-                shtNofusho(objColPos, 25).Value = GetC06StringValue(i, "NofuTorimatomeZipCode").Remove(3, 1).Trim("_"c).Trim("-"c)
+                shtNofusho(objColPos, StrNofusho.NofuTorimatomeZipCode).Value = GetC06StringValue(i, "NofuTorimatomeZipCode").Remove(3, 1).Trim("_"c).Trim("-"c)
             Else
-                shtNofusho(objColPos, 25).Value = GetC06StringValue(i, "NofuTorimatomeZipCode")
+                shtNofusho(objColPos, StrNofusho.NofuTorimatomeZipCode).Value = GetC06StringValue(i, "NofuTorimatomeZipCode")
             End If
 
-            CurrentEditor = CType(shtNofusho(objColPos, 26).Editor, GrapeCity.Win.ElTabelle.Editors.TextEditor)
+            CurrentEditor = CType(shtNofusho(objColPos, StrNofusho.NofuTorimatome).Editor, GrapeCity.Win.ElTabelle.Editors.TextEditor)
             CurrentEditor.MaxLength = 42
-            shtNofusho(objColPos, 26).Editor = CurrentEditor
+            shtNofusho(objColPos, StrNofusho.NofuTorimatome).Editor = CurrentEditor
 
-            shtNofusho(objColPos, 26).Value = strCrLfEdit(GetC06StringValue(i, "NofuTorimatome"), 20)
+            shtNofusho(objColPos, StrNofusho.NofuTorimatome).Value = strCrLfEdit(GetC06StringValue(i, "NofuTorimatome"), 20)
 
         Next
 
@@ -698,23 +698,23 @@ Public Class frmHtsNofushoDofukenKakuteiInput
 
             ' An empty prefecture name or code is stored as DBNull. The three text rows below are
             ' stored as they are, empty string included.
-            If shtNofusho(objColPos, 0).Text.Equals("") Then
+            If shtNofusho(objColPos, StrNofusho.TodofukenName).Text.Equals("") Then
                 SetC06Value(i, "TodofukenName", DBNull.Value)
             Else
-                SetC06Value(i, "TodofukenName", shtNofusho(objColPos, 0).Text)
+                SetC06Value(i, "TodofukenName", shtNofusho(objColPos, StrNofusho.TodofukenName).Text)
             End If
 
-            If shtNofusho(objColPos, 1).Text.Equals("") Then
+            If shtNofusho(objColPos, StrNofusho.NofuTodofukenCode).Text.Equals("") Then
                 SetC06Value(i, "NofuTodofukenCode", DBNull.Value)
             Else
-                SetC06Value(i, "NofuTodofukenCode", shtNofusho(objColPos, 1).Text)
+                SetC06Value(i, "NofuTodofukenCode", shtNofusho(objColPos, StrNofusho.NofuTodofukenCode).Text)
             End If
 
-            SetC06Value(i, "NofuKozaNumber", shtNofusho(objColPos, 2).Text)
-            SetC06Value(i, "NofuKanyusha", shtNofusho(objColPos, 3).Text)
-            SetC06Value(i, "NofuShoriJiko", shtNofusho(objColPos, 4).Text)
+            SetC06Value(i, "NofuKozaNumber", shtNofusho(objColPos, StrNofusho.NofuKozaNumber).Text)
+            SetC06Value(i, "NofuKanyusha", shtNofusho(objColPos, StrNofusho.NofuKanyusha).Text)
+            SetC06Value(i, "NofuShoriJiko", shtNofusho(objColPos, StrNofusho.NofuShoriJiko).Text)
 
-            objPos = New Position(objColPos, 5)
+            objPos = New Position(objColPos, StrNofusho.NofuKanriNumber)
 
             ' The write-only state of row 5 is read back as NofuKanriNumberKbn. When it is off,
             ' only the flag is stored and NofuKanriNumber keeps its previous value. SetDataToSheet
@@ -724,10 +724,10 @@ Public Class frmHtsNofushoDofukenKakuteiInput
                 SetC06Value(i, "NofuKanriNumberKbn", False)
             Else
                 SetC06Value(i, "NofuKanriNumberKbn", True)
-                SetC06Value(i, "NofuKanriNumber", NullReplace.NStr(shtNofusho(objColPos, 5).Value))
+                SetC06Value(i, "NofuKanriNumber", NullReplace.NStr(shtNofusho(objColPos, StrNofusho.NofuKanriNumber).Value))
             End If
 
-            objPos = New Position(objColPos, 6)
+            objPos = New Position(objColPos, StrNofusho.NofuHojinZeiwariGaku)
 
             ' Every overridable amount row (6, 7 and 10 to 14) follows the same pattern. A
             ' calculated cell writes only Kbn = False and leaves the stored amount to the
@@ -741,14 +741,14 @@ Public Class frmHtsNofushoDofukenKakuteiInput
                 ' IsDBNull is False for Nothing, and CDec(Nothing) is 0. A cell whose Value is
                 ' Nothing is therefore stored as 0 rather than DBNull, here and in every amount
                 ' row below.
-                If IsDBNull(shtNofusho(objColPos, 6).Value) Then
+                If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuHojinZeiwariGaku).Value) Then
                     SetC06Value(i, "NofudofuHojinzei", DBNull.Value)
                 Else
-                    SetC06Value(i, "NofudofuHojinzei", CDec(shtNofusho(objColPos, 6).Value))
+                    SetC06Value(i, "NofudofuHojinzei", CDec(shtNofusho(objColPos, StrNofusho.NofuHojinZeiwariGaku).Value))
                 End If
             End If
 
-            objPos = New Position(objColPos, 7)
+            objPos = New Position(objColPos, StrNofusho.NofudofuKintowari)
 
             If Not shtNofusho.Controller.IsCellWriteOnly(objPos) Then
 
@@ -756,22 +756,22 @@ Public Class frmHtsNofushoDofukenKakuteiInput
             Else
                 SetC06Value(i, "NofudofuKintowariKbn", True)
 
-                If IsDBNull(shtNofusho(objColPos, 7).Value) Then
+                If IsDBNull(shtNofusho(objColPos, StrNofusho.NofudofuKintowari).Value) Then
                     SetC06Value(i, "NofudofuKintowari", DBNull.Value)
                 Else
-                    SetC06Value(i, "NofudofuKintowari", CDec(shtNofusho(objColPos, 7).Value))
+                    SetC06Value(i, "NofudofuKintowari", CDec(shtNofusho(objColPos, StrNofusho.NofudofuKintowari).Value))
                 End If
             End If
 
             ' Rows 8, 15 and 16 to 19 are always stored from the sheet. Rows 9, 20 and 21 are
             ' never read back, so those totals change only through the calculation.
-            If IsDBNull(shtNofusho(objColPos, 8).Value) Then
+            If IsDBNull(shtNofusho(objColPos, StrNofusho.NofudofuEntaikin).Value) Then
                 SetC06Value(i, "NofudofuEntaikin", DBNull.Value)
             Else
-                SetC06Value(i, "NofudofuEntaikin", CDec(shtNofusho(objColPos, 8).Value))
+                SetC06Value(i, "NofudofuEntaikin", CDec(shtNofusho(objColPos, StrNofusho.NofudofuEntaikin).Value))
             End If
 
-            objPos = New Position(objColPos, 10)
+            objPos = New Position(objColPos, StrNofusho.NofuJigyoShotokuwari)
 
             If Not shtNofusho.Controller.IsCellWriteOnly(objPos) Then
 
@@ -779,14 +779,14 @@ Public Class frmHtsNofushoDofukenKakuteiInput
             Else
                 SetC06Value(i, "NofuJigyoShotokuwariKbn", True)
 
-                If IsDBNull(shtNofusho(objColPos, 10).Value) Then
+                If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuJigyoShotokuwari).Value) Then
                     SetC06Value(i, "NofuJigyoShotokuwari", DBNull.Value)
                 Else
-                    SetC06Value(i, "NofuJigyoShotokuwari", CDec(shtNofusho(objColPos, 10).Value))
+                    SetC06Value(i, "NofuJigyoShotokuwari", CDec(shtNofusho(objColPos, StrNofusho.NofuJigyoShotokuwari).Value))
                 End If
             End If
 
-            objPos = New Position(objColPos, 11)
+            objPos = New Position(objColPos, StrNofusho.NofuJigyoFukakatiwari)
 
             If Not shtNofusho.Controller.IsCellWriteOnly(objPos) Then
 
@@ -794,14 +794,14 @@ Public Class frmHtsNofushoDofukenKakuteiInput
             Else
                 SetC06Value(i, "NofuJigyoFukakatiwariKbn", True)
 
-                If IsDBNull(shtNofusho(objColPos, 11).Value) Then
+                If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuJigyoFukakatiwari).Value) Then
                     SetC06Value(i, "NofuJigyoFukakatiwari", DBNull.Value)
                 Else
-                    SetC06Value(i, "NofuJigyoFukakatiwari", CDec(shtNofusho(objColPos, 11).Value))
+                    SetC06Value(i, "NofuJigyoFukakatiwari", CDec(shtNofusho(objColPos, StrNofusho.NofuJigyoFukakatiwari).Value))
                 End If
             End If
 
-            objPos = New Position(objColPos, 12)
+            objPos = New Position(objColPos, StrNofusho.NofuJigyoShihonwari)
 
             If Not shtNofusho.Controller.IsCellWriteOnly(objPos) Then
 
@@ -809,14 +809,14 @@ Public Class frmHtsNofushoDofukenKakuteiInput
             Else
                 SetC06Value(i, "NofuJigyoShihonwariKbn", True)
 
-                If IsDBNull(shtNofusho(objColPos, 12).Value) Then
+                If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuJigyoShihonwari).Value) Then
                     SetC06Value(i, "NofuJigyoShihonwari", DBNull.Value)
                 Else
-                    SetC06Value(i, "NofuJigyoShihonwari", CDec(shtNofusho(objColPos, 12).Value))
+                    SetC06Value(i, "NofuJigyoShihonwari", CDec(shtNofusho(objColPos, StrNofusho.NofuJigyoShihonwari).Value))
                 End If
             End If
 
-            objPos = New Position(objColPos, 13)
+            objPos = New Position(objColPos, StrNofusho.NofuJigyoShunyuwari)
 
             If Not shtNofusho.Controller.IsCellWriteOnly(objPos) Then
 
@@ -824,14 +824,14 @@ Public Class frmHtsNofushoDofukenKakuteiInput
             Else
                 SetC06Value(i, "NofuJigyoShunyuwariKbn", True)
 
-                If IsDBNull(shtNofusho(objColPos, 13).Value) Then
+                If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuJigyoShunyuwari).Value) Then
                     SetC06Value(i, "NofuJigyoShunyuwari", DBNull.Value)
                 Else
-                    SetC06Value(i, "NofuJigyoShunyuwari", CDec(shtNofusho(objColPos, 13).Value))
+                    SetC06Value(i, "NofuJigyoShunyuwari", CDec(shtNofusho(objColPos, StrNofusho.NofuJigyoShunyuwari).Value))
                 End If
             End If
 
-            objPos = New Position(objColPos, 14)
+            objPos = New Position(objColPos, StrNofusho.NofuJigyoChihohojintokubetsu)
 
             If Not shtNofusho.Controller.IsCellWriteOnly(objPos) Then
 
@@ -839,52 +839,52 @@ Public Class frmHtsNofushoDofukenKakuteiInput
             Else
                 SetC06Value(i, "NofuJigyoChihohojintokubetsuKbn", True)
 
-                If IsDBNull(shtNofusho(objColPos, 14).Value) Then
+                If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuJigyoChihohojintokubetsu).Value) Then
                     SetC06Value(i, "NofuJigyoChihohojintokubetsu", DBNull.Value)
                 Else
-                    SetC06Value(i, "NofuJigyoChihohojintokubetsu", CDec(shtNofusho(objColPos, 14).Value))
+                    SetC06Value(i, "NofuJigyoChihohojintokubetsu", CDec(shtNofusho(objColPos, StrNofusho.NofuJigyoChihohojintokubetsu).Value))
                 End If
             End If
 
-            If IsDBNull(shtNofusho(objColPos, 15).Value) Then
+            If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuJigyoChihohojintokubetsuTotal).Value) Then
                 SetC06Value(i, "NofuJigyoChihohojintokubetsuTotal", DBNull.Value)
             Else
-                SetC06Value(i, "NofuJigyoChihohojintokubetsuTotal", CDec(shtNofusho(objColPos, 15).Value))
+                SetC06Value(i, "NofuJigyoChihohojintokubetsuTotal", CDec(shtNofusho(objColPos, StrNofusho.NofuJigyoChihohojintokubetsuTotal).Value))
             End If
 
-            If IsDBNull(shtNofusho(objColPos, 16).Value) Then
+            If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuJigyoEntaikin).Value) Then
                 SetC06Value(i, "NofuJigyoEntaikin", DBNull.Value)
             Else
-                SetC06Value(i, "NofuJigyoEntaikin", CDec(shtNofusho(objColPos, 16).Value))
+                SetC06Value(i, "NofuJigyoEntaikin", CDec(shtNofusho(objColPos, StrNofusho.NofuJigyoEntaikin).Value))
             End If
 
-            If IsDBNull(shtNofusho(objColPos, 17).Value) Then
+            If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuJigyoKashoshinkokuKasan).Value) Then
                 SetC06Value(i, "NofuJigyoKashoshinkokuKasan", DBNull.Value)
             Else
-                SetC06Value(i, "NofuJigyoKashoshinkokuKasan", CDec(shtNofusho(objColPos, 17).Value))
+                SetC06Value(i, "NofuJigyoKashoshinkokuKasan", CDec(shtNofusho(objColPos, StrNofusho.NofuJigyoKashoshinkokuKasan).Value))
             End If
 
-            If IsDBNull(shtNofusho(objColPos, 18).Value) Then
+            If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuJigyoFushinkokuKasan).Value) Then
                 SetC06Value(i, "NofuJigyoFushinkokuKasan", DBNull.Value)
             Else
-                SetC06Value(i, "NofuJigyoFushinkokuKasan", CDec(shtNofusho(objColPos, 18).Value))
+                SetC06Value(i, "NofuJigyoFushinkokuKasan", CDec(shtNofusho(objColPos, StrNofusho.NofuJigyoFushinkokuKasan).Value))
             End If
 
-            If IsDBNull(shtNofusho(objColPos, 19).Value) Then
+            If IsDBNull(shtNofusho(objColPos, StrNofusho.NofuJigyoJukasan).Value) Then
                 SetC06Value(i, "NofuJigyoJukasan", DBNull.Value)
             Else
-                SetC06Value(i, "NofuJigyoJukasan", CDec(shtNofusho(objColPos, 19).Value))
+                SetC06Value(i, "NofuJigyoJukasan", CDec(shtNofusho(objColPos, StrNofusho.NofuJigyoJukasan).Value))
             End If
 
             ' The line breaks added for display are stripped before storing, so stored text never
             ' carries the CrLf from strCrLfEdit.
-            SetC06Value(i, "KazeiJimusho", strNoCrLfEdit(shtNofusho(objColPos, 22).Text))
+            SetC06Value(i, "KazeiJimusho", strNoCrLfEdit(shtNofusho(objColPos, StrNofusho.KazeiJimusho).Text))
             ' The bank name is taken from the second column of the pair. The first column of row
             ' 23 only opens the guide.
             SetC06Value(i, "NofuBankName", shtNofusho(objColPos + 1, 23).Text)
-            SetC06Value(i, "NofuShitenName", shtNofusho(objColPos, 24).Text)
-            SetC06Value(i, "NofuTorimatomeZipCode", shtNofusho(objColPos, 25).Text)
-            SetC06Value(i, "NofuTorimatome", strNoCrLfEdit(shtNofusho(objColPos, 26).Text))
+            SetC06Value(i, "NofuShitenName", shtNofusho(objColPos, StrNofusho.NofuShitenName).Text)
+            SetC06Value(i, "NofuTorimatomeZipCode", shtNofusho(objColPos, StrNofusho.NofuTorimatomeZipCode).Text)
+            SetC06Value(i, "NofuTorimatome", strNoCrLfEdit(shtNofusho(objColPos, StrNofusho.NofuTorimatome).Text))
         Next
 
     End Sub
