@@ -125,15 +125,15 @@ Partial Public Class frmHtsJigyoshoInfoEntry
         If mIndex = -1 Then
             With Me.shtJigyoshoInfo
                 intMRow = .ActivePosition.MRow
-                drwGetPk.JimushoID = .Item(intMRow, 6, 0).Value.ToString  '事務所ID
-                drwGetPk.NaibuID = CInt(.Item(intMRow, 7, 0).Value)  '内部ID
-                drwGetPk.JigyoshoNumber = CInt(.Item(intMRow, 8, 0).Value)  '事業所番号
+                drwGetPk.JimushoID = .Item(intMRow, JigyoshoInfoCol.JimushoID, 0).Value.ToString  '事務所ID
+                drwGetPk.NaibuID = CInt(.Item(intMRow, JigyoshoInfoCol.NaibuID, 0).Value)  '内部ID
+                drwGetPk.JigyoshoNumber = CInt(.Item(intMRow, JigyoshoInfoCol.Number, 0).Value)  '事業所番号
             End With
         Else
             With Me.shtJigyoshoInfo
-                drwGetPk.JimushoID = .Item(mIndex, 6, 0).Value.ToString  '事務所ID
-                drwGetPk.NaibuID = CInt(.Item(mIndex, 7, 0).Value)  '内部ID
-                drwGetPk.JigyoshoNumber = CInt(.Item(mIndex, 8, 0).Value)  '事業所番号
+                drwGetPk.JimushoID = .Item(mIndex, JigyoshoInfoCol.JimushoID, 0).Value.ToString  '事務所ID
+                drwGetPk.NaibuID = CInt(.Item(mIndex, JigyoshoInfoCol.NaibuID, 0).Value)  '内部ID
+                drwGetPk.JigyoshoNumber = CInt(.Item(mIndex, JigyoshoInfoCol.Number, 0).Value)  '事業所番号
             End With
         End If
 
@@ -286,53 +286,53 @@ Partial Public Class frmHtsJigyoshoInfoEntry
         With Me.shtJigyoshoInfo
 
             If drwHtsJigyoshoInfoRow.IsJigyoshoNameNull = False Then
-                .Item(mIndex, 0, 0).Value = drwHtsJigyoshoInfoRow.JigyoshoName
+                .Item(mIndex, JigyoshoInfoCol.Name, 0).Value = drwHtsJigyoshoInfoRow.JigyoshoName
             Else
-                .Item(mIndex, 0, 0).Value = ""
+                .Item(mIndex, JigyoshoInfoCol.Name, 0).Value = ""
             End If
 
             ' Column 1 shows "*" only for the principal office; Null counts as not principal.
             If drwHtsJigyoshoInfoRow.IsShuJigyoshoKbnNull = False Then
                 If drwHtsJigyoshoInfoRow.ShuJigyoshoKbn = True Then
-                    .Item(mIndex, 1, 0).Value = "*"
+                    .Item(mIndex, JigyoshoInfoCol.ShuJigyosho, 0).Value = "*"
                 Else
-                    .Item(mIndex, 1, 0).Value = ""
+                    .Item(mIndex, JigyoshoInfoCol.ShuJigyosho, 0).Value = ""
                 End If
             Else
-                .Item(mIndex, 1, 0).Value = ""
+                .Item(mIndex, JigyoshoInfoCol.ShuJigyosho, 0).Value = ""
             End If
 
             If drwHtsJigyoshoInfoRow.IsTodoufukenNull = False OrElse drwHtsJigyoshoInfoRow.IsShichosonNull = False OrElse _
                 drwHtsJigyoshoInfoRow.IsAddressNull = False Then
 
-                .Item(mIndex, 2, 0).Value = drwHtsJigyoshoInfoRow.Todoufuken.TrimEnd &
+                .Item(mIndex, JigyoshoInfoCol.Address, 0).Value = drwHtsJigyoshoInfoRow.Todoufuken.TrimEnd &
                                             drwHtsJigyoshoInfoRow.Shichoson.TrimEnd &
                                             drwHtsJigyoshoInfoRow.Address
             Else
-                .Item(mIndex, 2, 0).Value = ""
+                .Item(mIndex, JigyoshoInfoCol.Address, 0).Value = ""
             End If
 
             If drwHtsJigyoshoInfoRow.IsJigyozeiNull = False Then
-                .Item(mIndex, 3, 0).Value = drwHtsJigyoshoInfoRow.Jigyozei
+                .Item(mIndex, JigyoshoInfoCol.Jigyozei, 0).Value = drwHtsJigyoshoInfoRow.Jigyozei
             Else
-                .Item(mIndex, 3, 0).Value = Nothing
+                .Item(mIndex, JigyoshoInfoCol.Jigyozei, 0).Value = Nothing
             End If
 
             If drwHtsJigyoshoInfoRow.IsJigyoshosuNull = False Then
-                .Item(mIndex, 4, 0).Value = drwHtsJigyoshoInfoRow.Jigyoshosu
+                .Item(mIndex, JigyoshoInfoCol.Jigyoshosu, 0).Value = drwHtsJigyoshoInfoRow.Jigyoshosu
             Else
-                .Item(mIndex, 4, 0).Value = Nothing
+                .Item(mIndex, JigyoshoInfoCol.Jigyoshosu, 0).Value = Nothing
             End If
 
             If drwHtsJigyoshoInfoRow.IsJuminzeiNull = False Then
-                .Item(mIndex, 5, 0).Value = drwHtsJigyoshoInfoRow.Juminzei
+                .Item(mIndex, JigyoshoInfoCol.Juminzei, 0).Value = drwHtsJigyoshoInfoRow.Juminzei
             Else
-                .Item(mIndex, 5, 0).Value = Nothing
+                .Item(mIndex, JigyoshoInfoCol.Juminzei, 0).Value = Nothing
             End If
 
-            .Item(mIndex, 6, 0).Value = drwHtsJigyoshoInfoRow.JimushoID
-            .Item(mIndex, 7, 0).Value = drwHtsJigyoshoInfoRow.NaibuID
-            .Item(mIndex, 8, 0).Value = drwHtsJigyoshoInfoRow.JigyoshoNumber
+            .Item(mIndex, JigyoshoInfoCol.JimushoID, 0).Value = drwHtsJigyoshoInfoRow.JimushoID
+            .Item(mIndex, JigyoshoInfoCol.NaibuID, 0).Value = drwHtsJigyoshoInfoRow.NaibuID
+            .Item(mIndex, JigyoshoInfoCol.Number, 0).Value = drwHtsJigyoshoInfoRow.JigyoshoNumber
 
         End With
     End Sub
@@ -394,9 +394,9 @@ Partial Public Class frmHtsJigyoshoInfoEntry
 
             'キー項目を取得
             With Me.shtJigyoshoInfo
-                drwSetUpdateRow.JimushoID = .Item(intMRow, 6, 0).Value.ToString  '事務所ID
-                drwSetUpdateRow.NaibuID = CInt(.Item(intMRow, 7, 0).Value)  '内部ID
-                drwSetUpdateRow.JigyoshoNumber = CInt(.Item(intMRow, 8, 0).Value)  '事業所番号
+                drwSetUpdateRow.JimushoID = .Item(intMRow, JigyoshoInfoCol.JimushoID, 0).Value.ToString  '事務所ID
+                drwSetUpdateRow.NaibuID = CInt(.Item(intMRow, JigyoshoInfoCol.NaibuID, 0).Value)  '内部ID
+                drwSetUpdateRow.JigyoshoNumber = CInt(.Item(intMRow, JigyoshoInfoCol.Number, 0).Value)  '事業所番号
             End With
 
             With drwSetUpdateRow
@@ -598,9 +598,9 @@ Partial Public Class frmHtsJigyoshoInfoEntry
                                 ' matches.
                                 For ii As Integer = 0 To Me.shtJigyoshoInfo.MaxMRows - 1
                                     With Me.shtJigyoshoInfo
-                                        If NullReplace.NStr(.Item(ii, 6, 0).Value) = drwJigyoshoByStadd(0).JimushoID AndAlso _
-                                            NullReplace.NInt(.Item(ii, 7, 0).Value) = drwJigyoshoByStadd(0).NaibuID AndAlso _
-                                            NullReplace.NInt(.Item(ii, 8, 0).Value) = drwJigyoshoByStadd(0).JigyoshoNumber Then
+                                        If NullReplace.NStr(.Item(ii, JigyoshoInfoCol.JimushoID, 0).Value) = drwJigyoshoByStadd(0).JimushoID AndAlso _
+                                            NullReplace.NInt(.Item(ii, JigyoshoInfoCol.NaibuID, 0).Value) = drwJigyoshoByStadd(0).NaibuID AndAlso _
+                                            NullReplace.NInt(.Item(ii, JigyoshoInfoCol.Number, 0).Value) = drwJigyoshoByStadd(0).JigyoshoNumber Then
                                             intFindShuJigyoshoIndex = ii
                                         End If
                                     End With

@@ -295,7 +295,7 @@ Partial Public Class frmHtsJigyoshoInfoEntry
 
             ' 空白行にシーク
             For i As Integer = 0 To Maxrow
-                If Me.shtJigyoshoInfo(i, 0, 0).Text.Equals("") Then
+                If Me.shtJigyoshoInfo(i, JigyoshoInfoCol.Name, 0).Text.Equals("") Then
                     shtJigyoshoInfo.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(i, 0, 0)
                     Exit For
                 End If
@@ -476,10 +476,10 @@ Partial Public Class frmHtsJigyoshoInfoEntry
             For j As Integer = 0 To Me.shtJigyoshoInfo.MaxMRows - 1
                 ' The grid row is matched on the row's old number, so the grid must be updated
                 ' before RowTarget.JigyoshoNumber changes below.
-                If RowTarget.JimushoID = Me.shtJigyoshoInfo(j, 6, 0).Value.ToString() AndAlso _
-                    RowTarget.NaibuID = CInt(Me.shtJigyoshoInfo(j, 7, 0).Value) AndAlso _
-                    RowTarget.JigyoshoNumber = CInt(Me.shtJigyoshoInfo(j, 8, 0).Value) Then
-                    Me.shtJigyoshoInfo(j, 8, 0).Value = iJigyoshoNum
+                If RowTarget.JimushoID = Me.shtJigyoshoInfo(j, JigyoshoInfoCol.JimushoID, 0).Value.ToString() AndAlso _
+                    RowTarget.NaibuID = CInt(Me.shtJigyoshoInfo(j, JigyoshoInfoCol.NaibuID, 0).Value) AndAlso _
+                    RowTarget.JigyoshoNumber = CInt(Me.shtJigyoshoInfo(j, JigyoshoInfoCol.Number, 0).Value) Then
+                    Me.shtJigyoshoInfo(j, JigyoshoInfoCol.Number, 0).Value = iJigyoshoNum
                     Exit For
                 End If
             Next
@@ -515,9 +515,9 @@ Partial Public Class frmHtsJigyoshoInfoEntry
 
                     '前の同一市町村代表事業所の代表者フラグを解除する。
                     For j As Integer = 0 To Me.shtJigyoshoInfo.MaxMRows - 1
-                        If NullReplace.NStr(Me.shtJigyoshoInfo(j, 6, 0).Value) = res(0).JimushoID AndAlso _
-                            NullReplace.NInt(Me.shtJigyoshoInfo(j, 7, 0).Value) = res(0).NaibuID AndAlso _
-                            NullReplace.NInt(Me.shtJigyoshoInfo(j, 8, 0).Value) = res(0).JigyoshoNumber Then
+                        If NullReplace.NStr(Me.shtJigyoshoInfo(j, JigyoshoInfoCol.JimushoID, 0).Value) = res(0).JimushoID AndAlso _
+                            NullReplace.NInt(Me.shtJigyoshoInfo(j, JigyoshoInfoCol.NaibuID, 0).Value) = res(0).NaibuID AndAlso _
+                            NullReplace.NInt(Me.shtJigyoshoInfo(j, JigyoshoInfoCol.Number, 0).Value) = res(0).JigyoshoNumber Then
                             iShurei = j
                             Exit For
                         End If

@@ -190,7 +190,7 @@ Partial Public Class frmHtsJigyoshoInfoEntry
             'カラムタイトル追加
             CoulmNameAdd()
 
-            If shtJigyoshoInfo(mindex, 0, 0).Text.Equals("") = False Then
+            If shtJigyoshoInfo(mindex, JigyoshoInfoCol.Name, 0).Text.Equals("") = False Then
                 ' This replaces the position setCopyRow chose, moving to the row below the one
                 ' just overwritten.
                 shtJigyoshoInfo.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(mindex + 2, 0, 0)
@@ -455,10 +455,10 @@ Partial Public Class frmHtsJigyoshoInfoEntry
                 ' Columns 6, 7 and 8 hold the row's JimushoID, NaibuID and JigyoshoNumber. The
                 ' match uses the old number, so the grid cell must be renumbered before
                 ' rowTmp.JigyoshoNumber changes below; after that the row no longer matches.
-                If rowTmp.JimushoID = shtJigyoshoInfo(shtIndex, 6, 0).Value.ToString() AndAlso _
-                    rowTmp.NaibuID = CInt(shtJigyoshoInfo(shtIndex, 7, 0).Value) AndAlso _
-                    rowTmp.JigyoshoNumber = CInt(shtJigyoshoInfo(shtIndex, 8, 0).Value) Then
-                    shtJigyoshoInfo(shtIndex, 8, 0).Value = j
+                If rowTmp.JimushoID = shtJigyoshoInfo(shtIndex, JigyoshoInfoCol.JimushoID, 0).Value.ToString() AndAlso _
+                    rowTmp.NaibuID = CInt(shtJigyoshoInfo(shtIndex, JigyoshoInfoCol.NaibuID, 0).Value) AndAlso _
+                    rowTmp.JigyoshoNumber = CInt(shtJigyoshoInfo(shtIndex, JigyoshoInfoCol.Number, 0).Value) Then
+                    shtJigyoshoInfo(shtIndex, JigyoshoInfoCol.Number, 0).Value = j
                     Exit For
                 End If
             Next

@@ -65,7 +65,7 @@ Partial Public Class frmHtsJigyoshoInfoEntry
             If TblHtsJigyoshoInfo.M_HtsJigyoshoInfo.Rows.Count > 0 Then
                 For index As Integer = 0 To TblHtsJigyoshoInfo.M_HtsJigyoshoInfo.Rows.Count - 1
                     ' Rows whose first sheet cell is blank are skipped by every check below.
-                    If Not NullReplace.NStr(shtJigyoshoInfo(index, 0, 0).Text).Equals("") Then
+                    If Not NullReplace.NStr(shtJigyoshoInfo(index, JigyoshoInfoCol.Name, 0).Text).Equals("") Then
                         If index = 0 Then
                             ' The first office must have Shurui "0". Every later office must have
                             ' a Shurui that is neither "0" nor blank.
