@@ -440,11 +440,11 @@ Partial Public Class frmHtsB06x24
             ' changes no button, so the previous selection stays.
             If ShinkokushoInputData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).ChushoKigyoKbn = False AndAlso htsB06x07Row.KimatsujugyoinSu > 2000 Then
                 optTekiyoKbn20.Checked = True
-            ElseIf htsB06x24Row.TekiyoKbn2 = "0" Then
+            ElseIf htsB06x24Row.TekiyoKbn2 = Dai1ko Then
                 optTekiyoKbn20.Checked = True
-            ElseIf htsB06x24Row.TekiyoKbn2 = "1" Then
+            ElseIf htsB06x24Row.TekiyoKbn2 = Dai2ko Then
                 optTekiyoKbn21.Checked = True
-            ElseIf htsB06x24Row.TekiyoKbn2 = "2" Then
+            ElseIf htsB06x24Row.TekiyoKbn2 = Dai3ko Then
                 optTekiyoKbn22.Checked = True
             End If
 

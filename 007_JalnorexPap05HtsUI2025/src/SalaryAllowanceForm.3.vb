@@ -22,11 +22,11 @@ Partial Public Class frmHtsB06x24
         ' If no option is checked, TekiyoKbn2 keeps its previous value. Disabled options are still
         ' read through Checked.
         If optTekiyoKbn20.Checked = True Then
-            m.TekiyoKbn2 = "0"
+            m.TekiyoKbn2 = Dai1ko
         ElseIf optTekiyoKbn21.Checked = True Then
-            m.TekiyoKbn2 = "1"
+            m.TekiyoKbn2 = Dai2ko
         ElseIf optTekiyoKbn22.Checked = True Then
-            m.TekiyoKbn2 = "2"
+            m.TekiyoKbn2 = Dai3ko
         End If
 
         m.Dai1KuruminEruboshiRateGaitoKbn = chkDai1KuruminEruboshiRateGaitoKbn.Checked
