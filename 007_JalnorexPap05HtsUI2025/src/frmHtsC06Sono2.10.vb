@@ -354,7 +354,7 @@ Partial Public Class frmHtsC06Sono2
                 ' For example, "03-1234-5678" fills all three parts. "03-1234" sets only the
                 ' first two and leaves the third part at its earlier value. Pieces after the
                 ' third are ignored.
-                Dim telsplit() As String = nowjigyosyo.tel.Split("-"c)
+                Dim telsplit() As String = nowjigyosyo.tel.Split(Haifun)
                 If telsplit.Length > 0 Then
                     Me.ShinkokushoInputData.HtsC06Sono2Data.M_HtsC06Sono2(nowToDoFuKen.editRow).NTelShigai = GetBlankString(telsplit(0))
                 End If

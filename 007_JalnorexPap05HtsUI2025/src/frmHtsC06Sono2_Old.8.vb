@@ -339,7 +339,7 @@ Partial Public Class frmHtsC06Sono2_Old
                 ' This writes the shown number back into the edit row, split on "-".
                 ' "03-1234-5678" fills all three parts. "0312345678" sets only NTelShigai, and the
                 ' other two parts keep what they held.
-                Dim items() As String = nowjigyosyo.tel.Split("-"c)
+                Dim items() As String = nowjigyosyo.tel.Split(Haifun)
                 If items.Length > 0 Then
                     ShinkokushoInputData.HtsC06Sono2Data.M_HtsC06Sono2(nowToDoFuKen.editRow).NTelShigai() = GetBlankString(items(0))
                 End If

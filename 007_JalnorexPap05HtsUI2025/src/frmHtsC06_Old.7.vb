@@ -408,7 +408,7 @@ Partial Public Class frmHtsC06_Old
             ' saved parts match what is shown. For "03-1234-5678" the parts are "03", "1234" and
             ' "5678". A number with no hyphen fills only NTelShigai, parts past the third are
             ' ignored, and any part that is missing leaves its column as it was.
-            telParts = _currentBusinessOffice.tel.Split("-"c)
+            telParts = _currentBusinessOffice.tel.Split(Haifun)
             If telParts.Length > 0 Then
                 ShinkokushoInputData.HtsC06Data.M_HtsC06(nowToDoFuKen.editRow).NTelShigai = GetBlankString(telParts(0))
             End If
