@@ -433,14 +433,14 @@ Partial Public Class frmHtsJigyoList
 
         ' The totals go through CutDecimal with the same ±99,999,999,999 limits used for the grid
         ' cells.
-        HtsCommon.SetNValue(Me.txtGokei1, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiNenzei, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(Me.txtGokei2, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiTyukanNofu, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(Me.txtGokei3_1, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiShinkokuNofuUp, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(Me.txtGokei3_2, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiShinkokuNofuDown, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(Me.txtGokei4, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiMikomiNofu, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(Me.txtGokei5_1, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiSashihikiNofuUp, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(Me.txtGokei5_2, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiSashihikiNofuDown, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(Me.txtGokei6, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiRaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(Me.txtGokei1, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiNenzei, MaxValue, MinValue))
+        HtsCommon.SetNValue(Me.txtGokei2, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiTyukanNofu, MaxValue, MinValue))
+        HtsCommon.SetNValue(Me.txtGokei3_1, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiShinkokuNofuUp, MaxValue, MinValue))
+        HtsCommon.SetNValue(Me.txtGokei3_2, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiShinkokuNofuDown, MaxValue, MinValue))
+        HtsCommon.SetNValue(Me.txtGokei4, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiMikomiNofu, MaxValue, MinValue))
+        HtsCommon.SetNValue(Me.txtGokei5_1, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiSashihikiNofuUp, MaxValue, MinValue))
+        HtsCommon.SetNValue(Me.txtGokei5_2, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiSashihikiNofuDown, MaxValue, MinValue))
+        HtsCommon.SetNValue(Me.txtGokei6, DecimalUtil.CutDecimal(Me.JigyoListData.M_HtsJigyoList(0).GokeiRaikiyoteiNofu, MaxValue, MinValue))
 
     End Sub
 
@@ -465,14 +465,14 @@ Partial Public Class frmHtsJigyoList
 
             HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 0, 0), m_HtsJigyoListMeisaiRow.MeisaiID)
             HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 1, 0), m_HtsJigyoListMeisaiRow.TodofukenName)
-            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 2, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuNofuGaku, 99999999999D, -99999999999D))
-            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 3, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuChukanNofu, 99999999999D, -99999999999D))
-            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 4, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuShinkokuNofuUp, 99999999999D, -99999999999D))
-            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 4, 1), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuShinkokuNofuDown, 99999999999D, -99999999999D))
-            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 5, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuMikomiNofu, 99999999999D, -99999999999D))
-            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 6, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuSashihikiNofuUp, 99999999999D, -99999999999D))
-            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 6, 1), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuSashihikiNofuDown, 99999999999D, -99999999999D))
-            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 7, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuRaikiyoteiNofu, 99999999999D, -99999999999D))
+            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 2, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuNofuGaku, MaxValue, MinValue))
+            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 3, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuChukanNofu, MaxValue, MinValue))
+            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 4, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuShinkokuNofuUp, MaxValue, MinValue))
+            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 4, 1), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuShinkokuNofuDown, MaxValue, MinValue))
+            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 5, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuMikomiNofu, MaxValue, MinValue))
+            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 6, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuSashihikiNofuUp, MaxValue, MinValue))
+            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 6, 1), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuSashihikiNofuDown, MaxValue, MinValue))
+            HtsCommon.SetNValue(Me.dgdJigyozeiTodofukenminzeiUtiwake, New GrapeCity.Win.ElTabelle.MPosition(intGridMRowIndex, 7, 0), DecimalUtil.CutDecimal(m_HtsJigyoListMeisaiRow.JigyoDofuRaikiyoteiNofu, MaxValue, MinValue))
         Next
 
         Me.dgdJigyozeiTodofukenminzeiUtiwake.Redraw = True

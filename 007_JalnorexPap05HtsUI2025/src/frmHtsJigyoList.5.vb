@@ -38,22 +38,22 @@ Partial Public Class frmHtsJigyoList
         HtsCommon.SetNValue(txtMeisaiNo, meisaiRow.MeisaiID)
 
         '事業税納付額
-        HtsCommon.SetNValue(txtJigyozei1, DecimalUtil.CutDecimal(meisaiRow.JigyoNofuGaku, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei1, DecimalUtil.CutDecimal(meisaiRow.JigyoNofuGaku, MaxValue, MinValue))
 
         '事業税中間納付額
-        HtsCommon.SetNValue(txtJigyozei2, DecimalUtil.CutDecimal(meisaiRow.JigyoChukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei2, DecimalUtil.CutDecimal(meisaiRow.JigyoChukanNofu, MaxValue, MinValue))
 
         '事業税確定申告納付額（＋）
-        HtsCommon.SetNValue(txtJigyozei3, DecimalUtil.CutDecimal(meisaiRow.JigyoShinkokuNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei3, DecimalUtil.CutDecimal(meisaiRow.JigyoShinkokuNofuUp, MaxValue, MinValue))
 
         '事業税見込納付額
-        HtsCommon.SetNValue(txtJigyozei4, DecimalUtil.CutDecimal(meisaiRow.JigyoMikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei4, DecimalUtil.CutDecimal(meisaiRow.JigyoMikomiNofu, MaxValue, MinValue))
 
         '事業税差引納付額（＋）
-        HtsCommon.SetNValue(txtJigyozei5, DecimalUtil.CutDecimal(meisaiRow.JigyoSashihikiNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei5, DecimalUtil.CutDecimal(meisaiRow.JigyoSashihikiNofuUp, MaxValue, MinValue))
 
         '事業税来期予定納付額
-        HtsCommon.SetNValue(txtJigyozei6, DecimalUtil.CutDecimal(meisaiRow.JigyoRaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei6, DecimalUtil.CutDecimal(meisaiRow.JigyoRaikiyoteiNofu, MaxValue, MinValue))
 
         '事業税来期予定納付額金額変更フラグ
         OverWriteCheckedChangedFlag = False
@@ -65,22 +65,22 @@ Partial Public Class frmHtsJigyoList
         OverWriteCheckedChangedFlag = True
 
         '地方法人特別税納付額
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei1, DecimalUtil.CutDecimal(meisaiRow.ChihohojinNofuGaku, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei1, DecimalUtil.CutDecimal(meisaiRow.ChihohojinNofuGaku, MaxValue, MinValue))
 
         '地方法人特別税中間納付額
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei2, DecimalUtil.CutDecimal(meisaiRow.ChihohojinChukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei2, DecimalUtil.CutDecimal(meisaiRow.ChihohojinChukanNofu, MaxValue, MinValue))
 
         '地方法人特別税確定申告納付額（＋）
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei3, DecimalUtil.CutDecimal(meisaiRow.ChihohojinShinkokuNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei3, DecimalUtil.CutDecimal(meisaiRow.ChihohojinShinkokuNofuUp, MaxValue, MinValue))
 
         '地方法人特別税見込納付額
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei4, DecimalUtil.CutDecimal(meisaiRow.ChihohojinMikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei4, DecimalUtil.CutDecimal(meisaiRow.ChihohojinMikomiNofu, MaxValue, MinValue))
 
         '地方法人特別税差引納付額（＋）
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei5, DecimalUtil.CutDecimal(meisaiRow.ChihohojinSashihikiNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei5, DecimalUtil.CutDecimal(meisaiRow.ChihohojinSashihikiNofuUp, MaxValue, MinValue))
 
         '地方法人特別税来期予定納付額
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei6, DecimalUtil.CutDecimal(meisaiRow.ChihohojinRaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei6, DecimalUtil.CutDecimal(meisaiRow.ChihohojinRaikiyoteiNofu, MaxValue, MinValue))
 
         '地方法人特別税来期予定納付額金額変更フラグ
         OverWriteCheckedChangedFlag = False
@@ -90,16 +90,16 @@ Partial Public Class frmHtsJigyoList
         OverWriteCheckedChangedFlag = True
 
         '法人税納付額
-        HtsCommon.SetNValue(txtHojinzeiWarigaku1, DecimalUtil.CutDecimal(meisaiRow.HojinNofuGaku, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtHojinzeiWarigaku1, DecimalUtil.CutDecimal(meisaiRow.HojinNofuGaku, MaxValue, MinValue))
 
         '法人税中間納付額
-        HtsCommon.SetNValue(txtHojinzeiWarigaku2, DecimalUtil.CutDecimal(meisaiRow.HojinChukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtHojinzeiWarigaku2, DecimalUtil.CutDecimal(meisaiRow.HojinChukanNofu, MaxValue, MinValue))
 
         '法人税確定申告納付額（＋）
-        HtsCommon.SetNValue(txtHojinzeiWarigaku3, DecimalUtil.CutDecimal(meisaiRow.HojinShinkokuNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtHojinzeiWarigaku3, DecimalUtil.CutDecimal(meisaiRow.HojinShinkokuNofuUp, MaxValue, MinValue))
 
         '法人税来期予定納付額
-        HtsCommon.SetNValue(txtHojinzeiWarigaku6, DecimalUtil.CutDecimal(meisaiRow.HojinRaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtHojinzeiWarigaku6, DecimalUtil.CutDecimal(meisaiRow.HojinRaikiyoteiNofu, MaxValue, MinValue))
 
         '法人税来期予定納付額金額変更フラグ
         OverWriteCheckedChangedFlag = False
@@ -108,16 +108,16 @@ Partial Public Class frmHtsJigyoList
         OverWriteCheckedChangedFlag = True
 
         '均等割納付額
-        HtsCommon.SetNValue(txtKintoWarigaku1, DecimalUtil.CutDecimal(meisaiRow.KintoNofuGaku, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKintoWarigaku1, DecimalUtil.CutDecimal(meisaiRow.KintoNofuGaku, MaxValue, MinValue))
 
         '均等割中間納付額
-        HtsCommon.SetNValue(txtKintoWarigaku2, DecimalUtil.CutDecimal(meisaiRow.KintoChukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKintoWarigaku2, DecimalUtil.CutDecimal(meisaiRow.KintoChukanNofu, MaxValue, MinValue))
 
         '均等割確定申告納付額（＋）
-        HtsCommon.SetNValue(txtKintoWarigaku3, DecimalUtil.CutDecimal(meisaiRow.KintoShinkokuNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKintoWarigaku3, DecimalUtil.CutDecimal(meisaiRow.KintoShinkokuNofuUp, MaxValue, MinValue))
 
         '均等割来期予定納付額
-        HtsCommon.SetNValue(txtKintoWarigaku6, DecimalUtil.CutDecimal(meisaiRow.KintoRaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKintoWarigaku6, DecimalUtil.CutDecimal(meisaiRow.KintoRaikiyoteiNofu, MaxValue, MinValue))
 
         '均等割来期予定納付額金額変更フラグ
         OverWriteCheckedChangedFlag = False
@@ -127,55 +127,55 @@ Partial Public Class frmHtsJigyoList
         OverWriteCheckedChangedFlag = True
 
         '道府県民税納付額（法人税割）
-        HtsCommon.SetNValue(txtTodofukenminzei1, DecimalUtil.CutDecimal(meisaiRow.DofuNofuGaku, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTodofukenminzei1, DecimalUtil.CutDecimal(meisaiRow.DofuNofuGaku, MaxValue, MinValue))
 
         '道府県民税中間納付額（法人税割）
-        HtsCommon.SetNValue(txtTodofukenminzei2, DecimalUtil.CutDecimal(meisaiRow.DofuChukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTodofukenminzei2, DecimalUtil.CutDecimal(meisaiRow.DofuChukanNofu, MaxValue, MinValue))
 
         '道府県民税確定申告納付額アップ（法人税割（＋））
-        HtsCommon.SetNValue(txtTodofukenminzei3_1, DecimalUtil.CutDecimal(meisaiRow.DofuShinkokuNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTodofukenminzei3_1, DecimalUtil.CutDecimal(meisaiRow.DofuShinkokuNofuUp, MaxValue, MinValue))
 
         '道府県民税確定申告納付額ダウン（法人税割（－））
-        HtsCommon.SetNValue(txtTodofukenminzei3_2, DecimalUtil.CutDecimal(meisaiRow.DofuShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTodofukenminzei3_2, DecimalUtil.CutDecimal(meisaiRow.DofuShinkokuNofuDown, MaxValue, MinValue))
 
         '道府県民税見込納付額（法人税割）
-        HtsCommon.SetNValue(txtTodofukenminzei4, DecimalUtil.CutDecimal(meisaiRow.DofuMikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTodofukenminzei4, DecimalUtil.CutDecimal(meisaiRow.DofuMikomiNofu, MaxValue, MinValue))
 
         '道府県民税差引納付額アップ（法人税割（＋））
-        HtsCommon.SetNValue(txtTodofukenminzei5_1, DecimalUtil.CutDecimal(meisaiRow.DofuSashihikiNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTodofukenminzei5_1, DecimalUtil.CutDecimal(meisaiRow.DofuSashihikiNofuUp, MaxValue, MinValue))
 
         '道府県民税差引納付額ダウン（法人税割（－））
-        HtsCommon.SetNValue(txtTodofukenminzei5_2, DecimalUtil.CutDecimal(meisaiRow.DofuSashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTodofukenminzei5_2, DecimalUtil.CutDecimal(meisaiRow.DofuSashihikiNofuDown, MaxValue, MinValue))
 
         '道府県民税来期予定納付額（法人税割）
-        HtsCommon.SetNValue(txtTodofukenminzei6, DecimalUtil.CutDecimal(meisaiRow.DofuRaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTodofukenminzei6, DecimalUtil.CutDecimal(meisaiRow.DofuRaikiyoteiNofu, MaxValue, MinValue))
 
         '都道府県名
         HtsCommon.SetNValue(txtTodofukenMei, meisaiRow.TodofukenName)
 
         '事業税分道府県民税納付額計
-        HtsCommon.SetNValue(txtKei1, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuNofuGaku, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKei1, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuNofuGaku, MaxValue, MinValue))
 
         '事業税分道府県民税中間納付額計
-        HtsCommon.SetNValue(txtKei2, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuChukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKei2, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuChukanNofu, MaxValue, MinValue))
 
         '事業税分道府県民税確定申告納付額アップ計
-        HtsCommon.SetNValue(txtKei3_1, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuShinkokuNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKei3_1, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuShinkokuNofuUp, MaxValue, MinValue))
 
         '事業税分道府県民税確定申告納付額ダウン計
-        HtsCommon.SetNValue(txtKei3_2, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKei3_2, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuShinkokuNofuDown, MaxValue, MinValue))
 
         '事業税分道府県民税見込納付額計
-        HtsCommon.SetNValue(txtKei4, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuMikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKei4, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuMikomiNofu, MaxValue, MinValue))
 
         '事業税分道府県民税差引納付額アップ計
-        HtsCommon.SetNValue(txtKei5_1, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuSashihikiNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKei5_1, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuSashihikiNofuUp, MaxValue, MinValue))
 
         '事業税分道府県民税差引納付額ダウン計
-        HtsCommon.SetNValue(txtKei5_2, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuSashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKei5_2, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuSashihikiNofuDown, MaxValue, MinValue))
 
         '事業税分道府県民税来期予定納付額計
-        HtsCommon.SetNValue(txtKei6, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuRaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKei6, DecimalUtil.CutDecimal(meisaiRow.JigyoDofuRaikiyoteiNofu, MaxValue, MinValue))
 
     End Sub
 
