@@ -31,31 +31,31 @@ Partial Public Class frmHtsNoufuList
         ' Every amount that goes through CutDecimal in this method is passed the same limits,
         ' 99999999999D and -99999999999D, which is eleven digits either way. Rows 19, 20 and 21
         ' below hand their values to SetNValue directly.
-        HtsCommon.SetNValue(txtHojinzei1, DecimalUtil.CutDecimal(h_hojinzei_01.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtHojinzei1, DecimalUtil.CutDecimal(h_hojinzei_01.Nenzei, MaxValue, MinValue))
         '○法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtHojinzei2, DecimalUtil.CutDecimal(h_hojinzei_01.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtHojinzei2, DecimalUtil.CutDecimal(h_hojinzei_01.YoteichukanNofu, MaxValue, MinValue))
         '○法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtHojinzei3, DecimalUtil.CutDecimal(h_hojinzei_01.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtHojinzei3, DecimalUtil.CutDecimal(h_hojinzei_01.ShinkokuNofuDown, MaxValue, MinValue))
         '○法人4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtHojinzei4, DecimalUtil.CutDecimal(h_hojinzei_01.MikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtHojinzei4, DecimalUtil.CutDecimal(h_hojinzei_01.MikomiNofu, MaxValue, MinValue))
         '○法人5「差引納付額　税額」
-        HtsCommon.SetNValue(txtHojinzei5, DecimalUtil.CutDecimal(h_hojinzei_01.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtHojinzei5, DecimalUtil.CutDecimal(h_hojinzei_01.SashihikiNofuDown, MaxValue, MinValue))
         '○法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtHojinzei6, DecimalUtil.CutDecimal(h_hojinzei_01.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtHojinzei6, DecimalUtil.CutDecimal(h_hojinzei_01.RaikiyoteiNofu, MaxValue, MinValue))
 
         '○「所得税関係」
         Dim h_kojoShotokuzei_02 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "02")
         '♦控除所得税1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtKojoShotokuzei1, DecimalUtil.CutDecimal(h_kojoShotokuzei_02.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKojoShotokuzei1, DecimalUtil.CutDecimal(h_kojoShotokuzei_02.Nenzei, MaxValue, MinValue))
         '♦控除所得税2「現在納付額　税額」
-        HtsCommon.SetNValue(txtKojoShotokuzei2, DecimalUtil.CutDecimal(h_kojoShotokuzei_02.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKojoShotokuzei2, DecimalUtil.CutDecimal(h_kojoShotokuzei_02.YoteichukanNofu, MaxValue, MinValue))
         '♦控除所得税4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtKojoShotokuzei4, DecimalUtil.CutDecimal(h_kojoShotokuzei_02.ShinkokuNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKojoShotokuzei4, DecimalUtil.CutDecimal(h_kojoShotokuzei_02.ShinkokuNofuUp, MaxValue, MinValue))
         '♦控除所得税5-1「追加所得税　差引納付額　税額」
-        HtsCommon.SetNValue(txtKojoShotokuzei5_1, DecimalUtil.CutDecimal(h_kojoShotokuzei_02.SashihikiNofuUp, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKojoShotokuzei5_1, DecimalUtil.CutDecimal(h_kojoShotokuzei_02.SashihikiNofuUp, MaxValue, MinValue))
         '♦控除所得税5-2「その他の所得税　差引納付額　税額」
-        HtsCommon.SetNValue(txtKojoShotokuzei5_2, DecimalUtil.CutDecimal(h_kojoShotokuzei_02.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtKojoShotokuzei5_2, DecimalUtil.CutDecimal(h_kojoShotokuzei_02.SashihikiNofuDown, MaxValue, MinValue))
 
         ' A VB date literal reads month/day/year, and the comparison is strict. A fiscal year
         ' starting exactly on the literal's day is excluded, and one starting the next day is
@@ -159,61 +159,61 @@ Partial Public Class frmHtsNoufuList
         Dim h_jigyozei_03 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "03")
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtJigyozei1, DecimalUtil.CutDecimal(h_jigyozei_03.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei1, DecimalUtil.CutDecimal(h_jigyozei_03.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtJigyozei2, DecimalUtil.CutDecimal(h_jigyozei_03.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei2, DecimalUtil.CutDecimal(h_jigyozei_03.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtJigyozei3, DecimalUtil.CutDecimal(h_jigyozei_03.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei3, DecimalUtil.CutDecimal(h_jigyozei_03.ShinkokuNofuDown, MaxValue, MinValue))
         '法人4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtJigyozei4, DecimalUtil.CutDecimal(h_jigyozei_03.MikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei4, DecimalUtil.CutDecimal(h_jigyozei_03.MikomiNofu, MaxValue, MinValue))
         '法人5「差引納付額　税額」
-        HtsCommon.SetNValue(txtJigyozei5, DecimalUtil.CutDecimal(h_jigyozei_03.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei5, DecimalUtil.CutDecimal(h_jigyozei_03.SashihikiNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtJigyozei6, DecimalUtil.CutDecimal(h_jigyozei_03.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozei6, DecimalUtil.CutDecimal(h_jigyozei_03.RaikiyoteiNofu, MaxValue, MinValue))
 
         'C02 四 地方法人特別税 "00-04-金額"
         '16:地方法人特別税 "02-16-税額(予定中間納付额)"
         Dim h_chihohojintokubetsuzei_04 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "16")
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei1, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei1, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei2, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei2, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei3, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei3, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.ShinkokuNofuDown, MaxValue, MinValue))
         '法人4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei4, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.MikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei4, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.MikomiNofu, MaxValue, MinValue))
         '法人5「差引納付額　税額」
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei5, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei5, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.SashihikiNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtChihohojintokubetsuzei6, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtChihohojintokubetsuzei6, DecimalUtil.CutDecimal(h_chihohojintokubetsuzei_04.RaikiyoteiNofu, MaxValue, MinValue))
 
         '○道府県民税割額  "01-05-年額"
         Dim h_dofukenHojinzeiWarigaku_05 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "05")
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtDofukenHojinzeiWarigaku1, DecimalUtil.CutDecimal(h_dofukenHojinzeiWarigaku_05.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenHojinzeiWarigaku1, DecimalUtil.CutDecimal(h_dofukenHojinzeiWarigaku_05.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtDofukenHojinzeiWarigaku2, DecimalUtil.CutDecimal(h_dofukenHojinzeiWarigaku_05.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenHojinzeiWarigaku2, DecimalUtil.CutDecimal(h_dofukenHojinzeiWarigaku_05.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtDofukenHojinzeiWarigaku3, DecimalUtil.CutDecimal(h_dofukenHojinzeiWarigaku_05.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenHojinzeiWarigaku3, DecimalUtil.CutDecimal(h_dofukenHojinzeiWarigaku_05.ShinkokuNofuDown, MaxValue, MinValue))
         'o	法人4「未納額（複数延滞の場合は合算）　税額」 	              非表示とする
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtDofukenHojinzeiWarigaku6, DecimalUtil.CutDecimal(h_dofukenHojinzeiWarigaku_05.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenHojinzeiWarigaku6, DecimalUtil.CutDecimal(h_dofukenHojinzeiWarigaku_05.RaikiyoteiNofu, MaxValue, MinValue))
 
         Dim h_dofukenKintoWarigaku_06 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "06")
         ''○道府県民税均等割額  "01-06年額" 
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtDofukenKintoWarigaku1, DecimalUtil.CutDecimal(h_dofukenKintoWarigaku_06.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenKintoWarigaku1, DecimalUtil.CutDecimal(h_dofukenKintoWarigaku_06.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtDofukenKintoWarigaku2, DecimalUtil.CutDecimal(h_dofukenKintoWarigaku_06.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenKintoWarigaku2, DecimalUtil.CutDecimal(h_dofukenKintoWarigaku_06.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtDofukenKintoWarigaku3, DecimalUtil.CutDecimal(h_dofukenKintoWarigaku_06.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenKintoWarigaku3, DecimalUtil.CutDecimal(h_dofukenKintoWarigaku_06.ShinkokuNofuDown, MaxValue, MinValue))
         '法人4「未納額（複数延滞の場合は合算）　税額」
         '但し　03，06から欄を削除した場合 当欄も非表示とする
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtDofukenKintoWarigaku4, DecimalUtil.CutDecimal(h_dofukenKintoWarigaku_06.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenKintoWarigaku4, DecimalUtil.CutDecimal(h_dofukenKintoWarigaku_06.RaikiyoteiNofu, MaxValue, MinValue))
 
         ' Total rows 07, 08 and 11 show both the Up and Down amounts for the return and net
         ' columns, _1 for Up and _2 for Down. The single-tax rows show only Down.
@@ -221,96 +221,96 @@ Partial Public Class frmHtsNoufuList
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "07")
         '○道府県民税計
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtDofukenminzeiKei1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenminzeiKei1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtDofukenminzeiKei2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenminzeiKei2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtDofukenminzeiKei3_1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.ShinkokuNofuUp, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(txtDofukenminzeiKei3_2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenminzeiKei3_1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.ShinkokuNofuUp, MaxValue, MinValue))
+        HtsCommon.SetNValue(txtDofukenminzeiKei3_2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.ShinkokuNofuDown, MaxValue, MinValue))
         '法人4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtDofukenminzeiKei4, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.MikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenminzeiKei4, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.MikomiNofu, MaxValue, MinValue))
         '法人5「差引納付額　税額」
-        HtsCommon.SetNValue(txtDofukenminzeiKei5_1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.SashihikiNofuUp, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(txtDofukenminzeiKei5_2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenminzeiKei5_1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.SashihikiNofuUp, MaxValue, MinValue))
+        HtsCommon.SetNValue(txtDofukenminzeiKei5_2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.SashihikiNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtDofukenminzeiKei6, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtDofukenminzeiKei6, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_07.RaikiyoteiNofu, MaxValue, MinValue))
 
         '○事業税道府県民税計
         Dim jonai_Dofukenminzeikei_08 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "08")
         ' 法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei3_1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.ShinkokuNofuUp, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei3_2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei3_1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.ShinkokuNofuUp, MaxValue, MinValue))
+        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei3_2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.ShinkokuNofuDown, MaxValue, MinValue))
         '法人4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei4, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.MikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei4, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.MikomiNofu, MaxValue, MinValue))
         '法人5「差引納付額　税額」
-        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei5_1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.SashihikiNofuUp, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei5_2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei5_1, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.SashihikiNofuUp, MaxValue, MinValue))
+        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei5_2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.SashihikiNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei6_2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtJigyozeiDofukenminzeiKei6_2, DecimalUtil.CutDecimal(jonai_Dofukenminzeikei_08.RaikiyoteiNofu, MaxValue, MinValue))
 
         '○市町村民税法人税割額 "01-09-年額"
         Dim h_shityosonHojinzeiWarigaku_09 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "09")
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtShityosonHojinzeiWarigaku1, DecimalUtil.CutDecimal(h_shityosonHojinzeiWarigaku_09.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonHojinzeiWarigaku1, DecimalUtil.CutDecimal(h_shityosonHojinzeiWarigaku_09.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtShityosonHojinzeiWarigaku2, DecimalUtil.CutDecimal(h_shityosonHojinzeiWarigaku_09.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonHojinzeiWarigaku2, DecimalUtil.CutDecimal(h_shityosonHojinzeiWarigaku_09.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtShityosonHojinzeiWarigaku3, DecimalUtil.CutDecimal(h_shityosonHojinzeiWarigaku_09.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonHojinzeiWarigaku3, DecimalUtil.CutDecimal(h_shityosonHojinzeiWarigaku_09.ShinkokuNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtShityosonHojinzeiWarigaku6, DecimalUtil.CutDecimal(h_shityosonHojinzeiWarigaku_09.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonHojinzeiWarigaku6, DecimalUtil.CutDecimal(h_shityosonHojinzeiWarigaku_09.RaikiyoteiNofu, MaxValue, MinValue))
 
         '○市町村民税均等割額  "01-10-年額" 
         Dim h_shityosonKintoWarigaku_10 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "10")
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtShityosonKintoWarigaku1, DecimalUtil.CutDecimal(h_shityosonKintoWarigaku_10.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonKintoWarigaku1, DecimalUtil.CutDecimal(h_shityosonKintoWarigaku_10.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtShityosonKintoWarigaku2, DecimalUtil.CutDecimal(h_shityosonKintoWarigaku_10.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonKintoWarigaku2, DecimalUtil.CutDecimal(h_shityosonKintoWarigaku_10.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtShityosonKintoWarigaku3, DecimalUtil.CutDecimal(h_shityosonKintoWarigaku_10.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonKintoWarigaku3, DecimalUtil.CutDecimal(h_shityosonKintoWarigaku_10.ShinkokuNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtShityosonKintoWarigaku6, DecimalUtil.CutDecimal(h_shityosonKintoWarigaku_10.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonKintoWarigaku6, DecimalUtil.CutDecimal(h_shityosonKintoWarigaku_10.RaikiyoteiNofu, MaxValue, MinValue))
 
         '○法人市町村民税計  "01-11-年額" 
         Dim jonai_Shityosonminzeikei_11 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "11")
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtShityosonminzei1, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonminzei1, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtShityosonminzei2, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonminzei2, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtShityosonminzei3_1, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.ShinkokuNofuUp, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(txtShityosonminzei3_2, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonminzei3_1, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.ShinkokuNofuUp, MaxValue, MinValue))
+        HtsCommon.SetNValue(txtShityosonminzei3_2, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.ShinkokuNofuDown, MaxValue, MinValue))
         '法人4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtShityosonminzei4, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.MikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonminzei4, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.MikomiNofu, MaxValue, MinValue))
         '法人5「差引納付額　税額」
-        HtsCommon.SetNValue(txtShityosonminzei5_1, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.SashihikiNofuUp, 99999999999D, -99999999999D))
-        HtsCommon.SetNValue(txtShityosonminzei5_2, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonminzei5_1, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.SashihikiNofuUp, MaxValue, MinValue))
+        HtsCommon.SetNValue(txtShityosonminzei5_2, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.SashihikiNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtShityosonminzei6, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShityosonminzei6, DecimalUtil.CutDecimal(jonai_Shityosonminzeikei_11.RaikiyoteiNofu, MaxValue, MinValue))
 
         '■消費税関係
         '12:消費税(国税分) "00-12"
         Dim h_shohizei_12 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "12")
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtShohizei1, DecimalUtil.CutDecimal(h_shohizei_12.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizei1, DecimalUtil.CutDecimal(h_shohizei_12.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtShohizei2, DecimalUtil.CutDecimal(h_shohizei_12.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizei2, DecimalUtil.CutDecimal(h_shohizei_12.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtShohizei3, DecimalUtil.CutDecimal(h_shohizei_12.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizei3, DecimalUtil.CutDecimal(h_shohizei_12.ShinkokuNofuDown, MaxValue, MinValue))
         '法人4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtShohizei4, DecimalUtil.CutDecimal(h_shohizei_12.MikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizei4, DecimalUtil.CutDecimal(h_shohizei_12.MikomiNofu, MaxValue, MinValue))
         '法人5「差引納付額　税額」
-        HtsCommon.SetNValue(txtShohizei5, DecimalUtil.CutDecimal(h_shohizei_12.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizei5, DecimalUtil.CutDecimal(h_shohizei_12.SashihikiNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtShohizei6, DecimalUtil.CutDecimal(h_shohizei_12.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizei6, DecimalUtil.CutDecimal(h_shohizei_12.RaikiyoteiNofu, MaxValue, MinValue))
         ' Only consumption rows 12 and 13 carry a next-period flag. It is set without the
         ' UseOverWrite check used for box 6 of row 19 and box 3 of row 20.
         txtShohizei6.IsOverWrite = h_shohizei_12.RaikiyoteiNofuKbn
@@ -319,17 +319,17 @@ Partial Public Class frmHtsNoufuList
         Dim h_tihoShohizei_13 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "13")
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtTihoShohizei1, DecimalUtil.CutDecimal(h_tihoShohizei_13.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTihoShohizei1, DecimalUtil.CutDecimal(h_tihoShohizei_13.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtTihoShohizei2, DecimalUtil.CutDecimal(h_tihoShohizei_13.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTihoShohizei2, DecimalUtil.CutDecimal(h_tihoShohizei_13.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtTihoShohizei3, DecimalUtil.CutDecimal(h_tihoShohizei_13.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTihoShohizei3, DecimalUtil.CutDecimal(h_tihoShohizei_13.ShinkokuNofuDown, MaxValue, MinValue))
         '法人4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtTihoShohizei4, DecimalUtil.CutDecimal(h_tihoShohizei_13.MikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTihoShohizei4, DecimalUtil.CutDecimal(h_tihoShohizei_13.MikomiNofu, MaxValue, MinValue))
         '法人5「差引納付額　税額」
-        HtsCommon.SetNValue(txtTihoShohizei5, DecimalUtil.CutDecimal(h_tihoShohizei_13.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTihoShohizei5, DecimalUtil.CutDecimal(h_tihoShohizei_13.SashihikiNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtTihoShohizei6, DecimalUtil.CutDecimal(h_tihoShohizei_13.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtTihoShohizei6, DecimalUtil.CutDecimal(h_tihoShohizei_13.RaikiyoteiNofu, MaxValue, MinValue))
         ' The combined row 14 sets no flag, so its box 6 keeps whatever IsOverWrite it already
         ' had.
         txtTihoShohizei6.IsOverWrite = h_tihoShohizei_13.RaikiyoteiNofuKbn
@@ -338,33 +338,33 @@ Partial Public Class frmHtsNoufuList
         Dim h_shohizeiTou_14 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "14")
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtShohizeiTou1, DecimalUtil.CutDecimal(h_shohizeiTou_14.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizeiTou1, DecimalUtil.CutDecimal(h_shohizeiTou_14.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtShohizeiTou2, DecimalUtil.CutDecimal(h_shohizeiTou_14.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizeiTou2, DecimalUtil.CutDecimal(h_shohizeiTou_14.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtShohizeiTou3, DecimalUtil.CutDecimal(h_shohizeiTou_14.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizeiTou3, DecimalUtil.CutDecimal(h_shohizeiTou_14.ShinkokuNofuDown, MaxValue, MinValue))
         '法人4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtShohizeiTou4, DecimalUtil.CutDecimal(h_shohizeiTou_14.MikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizeiTou4, DecimalUtil.CutDecimal(h_shohizeiTou_14.MikomiNofu, MaxValue, MinValue))
         '法人5「差引納付額　税額」
-        HtsCommon.SetNValue(txtShohizeiTou5, DecimalUtil.CutDecimal(h_shohizeiTou_14.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizeiTou5, DecimalUtil.CutDecimal(h_shohizeiTou_14.SashihikiNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtShohizeiTou6, DecimalUtil.CutDecimal(h_shohizeiTou_14.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtShohizeiTou6, DecimalUtil.CutDecimal(h_shohizeiTou_14.RaikiyoteiNofu, MaxValue, MinValue))
 
         '■スペース金額
         Dim h_spaceKingaku_15 As HtsNoufuListMeisaiData.M_HtsNoufuListMeisaiRow =
             NoufuListMeisaiData.M_HtsNoufuListMeisai.FindByJimushoIDNaibuIDMeisaiID(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, "15")
         '法人1「前年決算済額　税額」
-        HtsCommon.SetNValue(txtSpaceKingaku1, DecimalUtil.CutDecimal(h_spaceKingaku_15.Nenzei, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtSpaceKingaku1, DecimalUtil.CutDecimal(h_spaceKingaku_15.Nenzei, MaxValue, MinValue))
         '法人2「予定中間納付額　税額」
-        HtsCommon.SetNValue(txtSpaceKingaku2, DecimalUtil.CutDecimal(h_spaceKingaku_15.YoteichukanNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtSpaceKingaku2, DecimalUtil.CutDecimal(h_spaceKingaku_15.YoteichukanNofu, MaxValue, MinValue))
         '法人3「確定（又は修正）申告税額」
-        HtsCommon.SetNValue(txtSpaceKingaku3, DecimalUtil.CutDecimal(h_spaceKingaku_15.ShinkokuNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtSpaceKingaku3, DecimalUtil.CutDecimal(h_spaceKingaku_15.ShinkokuNofuDown, MaxValue, MinValue))
         '法人4「未納額（複数延滞の場合は合算）　税額」
-        HtsCommon.SetNValue(txtSpaceKingaku4, DecimalUtil.CutDecimal(h_spaceKingaku_15.MikomiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtSpaceKingaku4, DecimalUtil.CutDecimal(h_spaceKingaku_15.MikomiNofu, MaxValue, MinValue))
         '法人5「差引納付額　税額」
-        HtsCommon.SetNValue(txtSpaceKingaku5, DecimalUtil.CutDecimal(h_spaceKingaku_15.SashihikiNofuDown, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtSpaceKingaku5, DecimalUtil.CutDecimal(h_spaceKingaku_15.SashihikiNofuDown, MaxValue, MinValue))
         '法人6「来期予定納付額　税額」
-        HtsCommon.SetNValue(txtSpaceKingaku6, DecimalUtil.CutDecimal(h_spaceKingaku_15.RaikiyoteiNofu, 99999999999D, -99999999999D))
+        HtsCommon.SetNValue(txtSpaceKingaku6, DecimalUtil.CutDecimal(h_spaceKingaku_15.RaikiyoteiNofu, MaxValue, MinValue))
 
     End Sub
 
