@@ -172,7 +172,7 @@ Partial Public Class frmHtsB08x01
         Dim kaishaAdressStr As String
         Dim kijunFromVal As Object
         Dim kijunnitoVal As Object
-        Dim hoyurateVal As Decimal
+        Dim haitogakuVal As Decimal
 
         kaishanameStr = NullReplace.NStr(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, RenketsuColumnIndex.Name, 0))).Trim
         kaishaAdressStr = NullReplace.NStr(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, RenketsuColumnIndex.Address, 0))).Trim
@@ -180,14 +180,14 @@ Partial Public Class frmHtsB08x01
         kijunnitoVal = HtsCommon.GetNDateValue(dgdRenketsuMeisai, rowIndex, 2, 3, 5, 7, 1)
         ' On this sheet only the name, the address, both dates and the rate decide blankness;
         ' the columns after 9 are never looked at.
-        hoyurateVal = NullReplace.NDec(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, RenketsuColumnIndex.HaitoGaku, 0)))
+        haitogakuVal = NullReplace.NDec(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, RenketsuColumnIndex.HaitoGaku, 0)))
 
         ' 必須項目が入っていない場合は、全て入っていない
         If kaishanameStr.Equals(String.Empty) AndAlso _
            kaishaAdressStr.Equals(String.Empty) AndAlso _
            kijunFromVal Is DBNull.Value AndAlso _
            kijunnitoVal Is DBNull.Value AndAlso _
-           hoyurateVal = 0 Then
+           haitogakuVal = 0 Then
             Return True
         End If
 

@@ -1918,20 +1918,20 @@ Public Class frmHtsTekiyogakumeisaiInput
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub ReSetSheetResultCell()
-        Dim beppyoNameMPos As MPosition
-        Dim BeppyoNumberKobanNameMPos As MPosition
+        Dim kubunNumberMPos As MPosition
+        Dim tekiyogakuMPos As MPosition
 
         ' Same rule as the per-record setup in SetDataTekiyogakuMeisaiMeisai: the cells at columns
         ' 1 and 2 of sub-row 0 are result cells only on TenkiKbn True rows, with override state
         ' from KubunNumberKbn and TekiyogakuKbn.
         For mRowIndex As Integer = 0 To dgdTekiyogakumeisai.MaxMRows - 1
-            beppyoNameMPos = New MPosition(mRowIndex, 1, 0)
-            BeppyoNumberKobanNameMPos = New MPosition(mRowIndex, 2, 0)
+            kubunNumberMPos = New MPosition(mRowIndex, MeisaiColumnIndex.KubunNumber, 0)
+            tekiyogakuMPos = New MPosition(mRowIndex, MeisaiColumnIndex.Tekiyogaku, 0)
 
-            dgdTekiyogakumeisai.Controller.SetResultCell(beppyoNameMPos, Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(mRowIndex).TenkiKbn)
-            dgdTekiyogakumeisai.Controller.SetCellWriteOnly(beppyoNameMPos, Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(mRowIndex).KubunNumberKbn)
-            dgdTekiyogakumeisai.Controller.SetResultCell(BeppyoNumberKobanNameMPos, Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(mRowIndex).TenkiKbn)
-            dgdTekiyogakumeisai.Controller.SetCellWriteOnly(BeppyoNumberKobanNameMPos, Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(mRowIndex).TekiyogakuKbn)
+            dgdTekiyogakumeisai.Controller.SetResultCell(kubunNumberMPos, Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(mRowIndex).TenkiKbn)
+            dgdTekiyogakumeisai.Controller.SetCellWriteOnly(kubunNumberMPos, Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(mRowIndex).KubunNumberKbn)
+            dgdTekiyogakumeisai.Controller.SetResultCell(tekiyogakuMPos, Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(mRowIndex).TenkiKbn)
+            dgdTekiyogakumeisai.Controller.SetCellWriteOnly(tekiyogakuMPos, Me.TekiyogakuMeisaiMeisaiData.M_HtsTekiyogakuMeisaiMeisai(mRowIndex).TekiyogakuKbn)
         Next
     End Sub
 
