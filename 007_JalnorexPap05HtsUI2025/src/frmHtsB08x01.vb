@@ -178,7 +178,7 @@ Partial Public Class frmHtsB08x01
         kaishaAdressStr = NullReplace.NStr(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, RenketsuColumnIndex.Address, 0))).Trim
         kijunFromVal = HtsCommon.GetNDateValue(dgdRenketsuMeisai, rowIndex, 2, 3, 5, 7, 0)
         kijunnitoVal = HtsCommon.GetNDateValue(dgdRenketsuMeisai, rowIndex, 2, 3, 5, 7, 1)
-        ' On this sheet only the name, the address, both dates and the rate decide blankness;
+        ' On this sheet only the name, the address, both dates and the dividend amount decide blankness;
         ' the columns after 9 are never looked at.
         haitogakuVal = NullReplace.NDec(Me.dgdRenketsuMeisai.GetDBValue(New MPosition(rowIndex, RenketsuColumnIndex.HaitoGaku, 0)))
 
@@ -215,7 +215,7 @@ Partial Public Class frmHtsB08x01
         kijunFromVal = HtsCommon.GetNDateValue(dgdKankeiMeisai, rowIndex, 2, 3, 5, 7, 0)
         kijunnitoVal = HtsCommon.GetNDateValue(dgdKankeiMeisai, rowIndex, 2, 3, 5, 7, 1)
         ' The rate is read as text here, so an entered 0 keeps the row. IsBlankRowRenketsu
-        ' reads its rate as a decimal, so on that sheet a 0 rate counts as empty.
+        ' reads its dividend amount as a decimal, so on that sheet a 0 amount counts as empty.
         hoyurateVal = NullReplace.NStr(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, KankeiColumnIndex.HoyuRate, 0))).Trim
         haitogakuVal = NullReplace.NDec(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, KankeiColumnIndex.HaitoGaku, 0)))
         kaishahyotekigakuVal = NullReplace.NDec(Me.dgdKankeiMeisai.GetDBValue(New MPosition(rowIndex, KankeiColumnIndex.EkiSannyuGaku, 0)))
