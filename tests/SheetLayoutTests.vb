@@ -578,6 +578,10 @@ Public Class SheetLayoutTests
                                           End Sub)
     End Sub
 
+    ''' <summary>Menu 51's prefecture payment slip pages, final and estimated: the common page's return kind option and the
+    ''' tree's node key of each.</summary>
+    Private Shared ReadOnly PrefectureSlipPages As Tuple(Of String, String)() = {Tuple.Create("optNofuShinkokuKbn2", "frmHtsNofushoDofukenKakuteiInput"), Tuple.Create("optNofuShinkokuKbn1", "frmHtsYoteiNofushoDofukenKakuteiInput")}
+
     ''' <summary>Opens menu 51 (frmHtsNofushoOutput) with its common page given the return kind of option (optNofuShinkokuKbn1 予定,
     ''' 2 確定) and "no due date", runs work on the slip page of the tree's node key, then closes the screen. The sample
     ''' client's basic info, local basic info and estimated prefecture slips are put back afterwards.</summary>
@@ -610,7 +614,7 @@ Public Class SheetLayoutTests
     ''' </summary>
     <Fact>
     Public Sub PrefectureSlips_KeepTheirColumnWhenTheTotalsScrollDown()
-        For Each slip In {Tuple.Create("optNofuShinkokuKbn2", "frmHtsNofushoDofukenKakuteiInput"), Tuple.Create("optNofuShinkokuKbn1", "frmHtsYoteiNofushoDofukenKakuteiInput")}
+        For Each slip In PrefectureSlipPages
             OnPaymentSlipPage(slip.Item1, slip.Item2, Sub(page)
                                                           Dim sheet As Object = Member(page, "shtNofusho")
                                                           sheet.TopLeft = New GrapeCity.Win.ElTabelle.Position(3, 0)
@@ -628,7 +632,7 @@ Public Class SheetLayoutTests
     ''' </summary>
     <Fact>
     Public Sub PrefectureSlips_TotalsFollowAnAmountTypedAfterPrinting()
-        For Each slip In {Tuple.Create("optNofuShinkokuKbn2", "frmHtsNofushoDofukenKakuteiInput"), Tuple.Create("optNofuShinkokuKbn1", "frmHtsYoteiNofushoDofukenKakuteiInput")}
+        For Each slip In PrefectureSlipPages
             OnPaymentSlipPage(slip.Item1, slip.Item2, Sub(page)
                                                           Dim sheet As Object = Member(page, "shtNofusho")
                                                           Member(page, "UclBaseFunction").PerformKey(9, False)
