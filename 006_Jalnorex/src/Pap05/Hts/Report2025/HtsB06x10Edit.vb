@@ -6,8 +6,8 @@ Public Class HtsB06x10Edit
     Inherits EditBase
 
     ''' <summary>
-    ''' Only the normal print type sets layers, position and data and then closes the form. The
-    ''' reduced and PDF cases only close the form after the open.
+    ''' Every print type sets position and data and then closes the form; only the normal print
+    ''' type sets the layers.
     ''' </summary>
     Public Overrides Sub OutputEdit(ByVal Report As EngineBase, ByVal info As OutputInfoItem)
 
@@ -33,14 +33,12 @@ Public Class HtsB06x10Edit
 
                 Case PrintSyurui.通常
                     Report.LayerSet("A,B,C")
-                    '位置補正
-                    PositionSetting(Report, info)
-
-                    EditDataSet(Report, info)
-                    Report.FormClose()
-                    bInit = False
 
             End Select
+            '位置補正
+            PositionSetting(Report, info)
+
+            EditDataSet(Report, info)
             If bInit Then
                 Report.FormClose()
                 bInit = False
