@@ -30,15 +30,12 @@ Namespace Pap05.Hts.Report2025
                 OK = True
                 'レイヤー設定
                 Select Case ReportCommonInfo.Instance.PrintSyurui
-                    ' Only real printing fills the form. Preview and every other print kind return
-                    ' right after FormOpen and write no fields.
+                    ' Every print kind fills the form; only real printing chooses the layers.
                     Case PrintSyurui.Print
                         'レイヤーの設定
                         Report.LayerSet("A,B")
                     Case PrintSyurui.Preview
-                        Exit Sub
                     Case Else
-                        Exit Sub
                 End Select
 
                 '出力サイズの設定
