@@ -55,6 +55,9 @@ Namespace Pap05.Hts.Report2025
 			Dim htsBasic As New HtsBasicInfoData
 			Dim b11x01x02 As New HtsB11x01x02Data
 			Dim b11x01x02meisai As New HtsB11x01x02MeisaiData
+			' Adds a placeholder row to each empty table in info.Data, before the copies below are
+			' made from it.
+			Me.CheckDataSet(info.Data)
 			common.Merge(info.Data.Tables("M_CmmKomonsakiInfo"))
 			htsBasic.Merge(info.Data.Tables("M_HtsBasicInfo"))
 			b11x01x02.Merge(info.Data.Tables("M_HtsB11x01x02"))
@@ -83,12 +86,6 @@ Namespace Pap05.Hts.Report2025
 				' FormClose sits in Finally, so each opened page is closed even if filling it
 				' throws.
 				Try
-					If pagecounter = 0 Then
-						' Runs once, before any page is filled. It adds a placeholder row to each
-						' empty table in info.Data.
-						Me.CheckDataSet(info.Data)
-					End If
-
 					Select Case ReportCommonInfo.Instance.PrintSyurui
 						' Only the report-version print with the designated format switches
 						' layers. The other print kinds keep the form's default layers.
