@@ -432,13 +432,15 @@ Namespace Pap05.Hts.Report2025
                 row.NaibuID = UserContext.Komonsaki.NaibuID
                 htsChiho.M_HtsChihoBasicInfo.AddM_HtsChihoBasicInfoRow(row)
             End If
-            ' Only one row is ever added here. The code indexes M_HtsC10 by gyouBan, so a pass
-            ' with gyouBan 1 needs the data to already hold a second row.
+            ' The code indexes M_HtsC10 by gyouBan, so a row is added for gyouBan 0 and for 1.
             If c10.M_HtsC10.Count = 0 Then
-                Dim row = c10.M_HtsC10.NewM_HtsC10Row()
-                row.JimushoID = UserContext.JimushoID
-                row.NaibuID = UserContext.Komonsaki.NaibuID
-                c10.M_HtsC10.AddM_HtsC10Row(row)
+                Do While c10.M_HtsC10.Count < 2
+                    Dim row = c10.M_HtsC10.NewM_HtsC10Row()
+                    row.JimushoID = UserContext.JimushoID
+                    row.NaibuID = UserContext.Komonsaki.NaibuID
+                    row.JigyoYoshikiKbn = c10.M_HtsC10.Count.ToString()
+                    c10.M_HtsC10.AddM_HtsC10Row(row)
+                Loop
             End If
             If C10HiSeizo.M_HtsC10xHiSeizo.Count = 0 Then
                 Dim row = C10HiSeizo.M_HtsC10xHiSeizo.NewM_HtsC10xHiSeizoRow()

@@ -523,10 +523,13 @@ Namespace Pap05.Hts.Report2025
             End If
 
             If 0 = HtsC10.M_HtsC10.Count Then
-                Dim r = HtsC10.M_HtsC10.NewM_HtsC10Row()
-                r.JimushoID = UserContext.JimushoID
-                r.NaibuID = UserContext.Komonsaki.NaibuID
-                HtsC10.M_HtsC10.AddM_HtsC10Row(r)
+                Do While HtsC10.M_HtsC10.Count < 2
+                    Dim r = HtsC10.M_HtsC10.NewM_HtsC10Row()
+                    r.JimushoID = UserContext.JimushoID
+                    r.NaibuID = UserContext.Komonsaki.NaibuID
+                    r.JigyoYoshikiKbn = HtsC10.M_HtsC10.Count.ToString()
+                    HtsC10.M_HtsC10.AddM_HtsC10Row(r)
+                Loop
             End If
 
             ' The placeholder detail row gets MeisaiID 0 and no ShikuchosonCode is set here. The

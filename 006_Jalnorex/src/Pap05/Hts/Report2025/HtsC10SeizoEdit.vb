@@ -364,8 +364,8 @@ Public Class HtsC10SeizoEdit : Inherits EditBase
         c10.Merge(ds.Tables("M_HtsC10"))
         Me.C10Seizo.Merge(ds.Tables("M_HtsC10xSeizo"))
 
-        ' Each empty table gets one row carrying only JimushoID and NaibuID, so the later reads of
-        ' row 0 do not fail on an empty table. These four tables are merged back into ds, while
+        ' Each empty table gets one row carrying only JimushoID and NaibuID (M_HtsC10 two, for
+        ' gyouBan 0 and 1), so the later reads of row 0 do not fail on an empty table. These four tables are merged back into ds, while
         ' M_HtsC10xSeizo stays only in C10Seizo.
         If 0 = common.M_CmmKomonsakiInfo.Count Then
             Dim common_row As CmmKomonsakiInfoData.M_CmmKomonsakiInfoRow
@@ -389,11 +389,14 @@ Public Class HtsC10SeizoEdit : Inherits EditBase
             htsChiho.M_HtsChihoBasicInfo.AddM_HtsChihoBasicInfoRow(htsChiho_row)
         End If
         If 0 = c10.M_HtsC10.Count Then
-            Dim c10_row As HtsC10Data.M_HtsC10Row
-            c10_row = c10.M_HtsC10.NewM_HtsC10Row
-            c10_row.JimushoID = UserContext.JimushoID
-            c10_row.NaibuID = UserContext.Komonsaki.NaibuID
-            c10.M_HtsC10.AddM_HtsC10Row(c10_row)
+            Do While c10.M_HtsC10.Count < 2
+                Dim c10_row As HtsC10Data.M_HtsC10Row
+                c10_row = c10.M_HtsC10.NewM_HtsC10Row
+                c10_row.JimushoID = UserContext.JimushoID
+                c10_row.NaibuID = UserContext.Komonsaki.NaibuID
+                c10_row.JigyoYoshikiKbn = c10.M_HtsC10.Count.ToString()
+                c10.M_HtsC10.AddM_HtsC10Row(c10_row)
+            Loop
         End If
         If 0 = Me.C10Seizo.M_HtsC10xSeizo.Count Then
             Dim c10Seizo_row As HtsC10xSeizoData.M_HtsC10xSeizoRow
@@ -553,8 +556,8 @@ Public Class HtsC10SeizoEdit : Inherits EditBase
 
         End With
         ' M_HtsC10 is read by position gyouBan, so it must hold the row for gyouBan 0 at index 0
-        ' and the row for gyouBan 1 at index 1. The placeholder added by CheckDataSet only
-        ' provides index 0.
+        ' and the row for gyouBan 1 at index 1. The placeholders added by CheckDataSet provide
+        ' both.
         With c10.M_HtsC10(gyouBan)
 
             '（４）合計行
