@@ -151,6 +151,47 @@ Public Class Part006Tests
         Assert.Contains("WA-C060-054-S-RISI-KEI 500000", lines)
     End Sub
 
+    ''' <summary>
+    ''' Forms of a client that saved little or nothing of them, printed in the print kind named: each is written with the
+    ''' client's name. The tables before the bar are given empty, those after it with a row holding only the client's keys (and 0
+    ''' in the columns that take no null).
+    ''' </summary>
+    <Theory>
+    <InlineData("HtsB06x10Edit", PrintSyurui.Normal, "M_HtsB06x10 M_HtsBasicInfo|")>
+    <InlineData("HtsB06x24f1Edit", PrintSyurui.Preview, "|M_HtsB06x07 M_HtsB06x24 M_HtsB06x24f1 M_HtsB06x24f1Meisai M_HtsBasicInfo")>
+    <InlineData("HtsB11x01x02DenEdit", PrintSyurui.Normal, "M_CmmKomonsakiInfo M_HtsB11x01x02 M_HtsB11x01x02Meisai M_HtsBasicInfo|")>
+    <InlineData("HtsC10SeizoDenEdit", PrintSyurui.Normal, "M_CmmKomonsakiInfo M_HtsB010Common M_HtsBasicInfo M_HtsC10 M_HtsChihoBasicInfo|M_HtsC10xSeizo")>
+    <InlineData("HtsC10SeizoEdit", PrintSyurui.Normal, "M_CmmKomonsakiInfo M_HtsB010Common M_HtsBasicInfo M_HtsC10 M_HtsChihoBasicInfo|M_HtsC10xSeizo")>
+    <InlineData("HtsC10HiSeizoEdit", PrintSyurui.Normal, "M_CmmKomonsakiInfo M_HtsB010Common M_HtsBasicInfo M_HtsC10 M_HtsChihoBasicInfo|M_HtsC10xHiSeizo")>
+    Public Sub SparselySavedFormIsWrittenWithTheClientsName(ByVal editClass As String, ByVal print As PrintSyurui, ByVal tables As String)
+        Dim user As UserContextData = Client()
+        Dim reportData As New DataSet()
+        Dim parts As String() = tables.Split("|"c)
+        For Each part As Integer In {0, 1}
+            For Each name As String In parts(part).Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                Dim typeName As String = "Jalnorex.Pap05.Hts.Data2025." & name.Substring(2) & "Data"
+                Dim typed As DataSet = CType(Activator.CreateInstance({GetType(Jalnorex.Pap05.Hts.Data2025.HtsBasicInfoData), GetType(Jalnorex.Pap05.Hts.Data2025.CmmKomonsakiInfoData)} _
+                    .Select(Function(known) known.Assembly.GetType(typeName)).First(Function(found) found IsNot Nothing)), DataSet)
+                Dim table As DataTable = typed.Tables(name).Clone()
+                reportData.Tables.Add(table)
+                If part = 1 Then
+                    Dim row As DataRow = table.NewRow()
+                    row("JimushoID") = user.JimushoID
+                    row("NaibuID") = user.Komonsaki.NaibuID
+                    For Each column As DataColumn In table.Columns
+                        If Not column.AllowDBNull AndAlso row.IsNull(column) Then row(column) = Convert.ChangeType(0, column.DataType)
+                    Next
+                    table.Rows.Add(row)
+                End If
+            Next
+        Next
+        Dim jobs As New OutputInfoCollection()
+        jobs.Add(user, editClass, 1, ReportSyurui.None, reportData, Nothing)
+
+        Dim lines As List(Of String) = WrittenLines(editClass, Sub() Call New ReportController().ReportStart(user, OutputSyurui.UserOuputStorage, print, False, jobs, False, False))
+        Assert.Contains(lines, Function(line) line.EndsWith(" Sample Trading"))
+    End Sub
+
     ''' <summary>An entry whose edit class no part holds stops the job with the engine's exception.</summary>
     <Fact>
     Public Sub UnknownEditClassIsReported()
