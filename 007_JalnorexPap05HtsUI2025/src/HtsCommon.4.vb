@@ -320,7 +320,7 @@ Partial Public Class HtsCommon
         Dim col As Integer = shtEx.MaxColumns - 1
         ' The group above the cursor is copied down onto the cursor's group. This assumes row is
         ' the first row of a group, and the column range ends at MaxColumns-1.
-        shtEx.Copy(New Range(0, row - span, col, row - 1), New Position(0, row), DataTransferMode.Move)
+        shtEx.Copy(New Range(0, row - span, col, row - 1), New Position(0, row), DataTransferMode.All)
 
         ' Copying into the last group adds a formatted empty group below it.
         If row = defultrows Then
