@@ -567,12 +567,13 @@ Public Class frmHtsWordProcessorReportList
     ''' </remarks>
     '''-------------------------------------------------------------------------------
     Protected Overrides Function PageBeforeSelect() As Boolean
-        ' If an exception is caught, the function falls through and returns False, the default
-        ' Boolean. Per the contract above, False lets the page move on, and nothing is saved.
+        ' If an exception is caught, the error is shown and True keeps the page, as a failed
+        ' check does.
         Try
             Return Me.PageSave()
         Catch ex As Exception
             UIUtil.ShowErrorMessage(GetErrorMessage(ex.Message, ex), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return True
         End Try
 
     End Function
