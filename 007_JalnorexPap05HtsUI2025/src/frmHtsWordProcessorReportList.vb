@@ -380,9 +380,9 @@ Public Class frmHtsWordProcessorReportList
 
         For rowLoopIndex As Integer = 0 To shtList.MaxRows - 1
 
-            ' Every row must hold a class name here, but ShowCurrentPageData fills this column
-            ' only for rows that found matching output info. A row with an empty cell has Nothing,
-            ' and ToString throws.
+            ' ShowCurrentPageData fills this column only for rows that found matching output info,
+            ' so a row with an empty cell has nothing to save and is skipped.
+            If shtList(ListColumnIndex.EditClassName, rowLoopIndex).Value Is Nothing Then Continue For
             Dim editClassName As String = shtList(ListColumnIndex.EditClassName, rowLoopIndex).Value.ToString
 
             ' First throws when no output row has this class name; loading uses FirstOrDefault for
