@@ -275,6 +275,10 @@ Partial Public Class frmHtsC06x05x05
 #Region "'支払額計、受取額計、（差引）賃借料"
 
     Private Sub SetTotalControls()
+        ' The three totals are cleared first, so a type without a header row shows them empty.
+        HtsCommon.SetNValue(Me.txtShiharaiChinshakuTotal, DBNull.Value)
+        HtsCommon.SetNValue(Me.txtUketoriKinTotal, DBNull.Value)
+        HtsCommon.SetNValue(Me.txtChinshakuCalc, DBNull.Value)
         '【該当行がある場合】
         If Me.ShinkokushoInputData.HtsC06x05x05Data.M_HtsC06x05x05.Select("JigyoYoshikiKbn = '" & Me.nowJigyoYoshikiKbn.editRow.ToString() & "'").Length > 0 Then
 
