@@ -165,11 +165,14 @@ Partial Public Class frmHtsC06x05x04
 
     ''' <summary>
     ''' One summary row per category is expected. If several match, the totals of the last one stay
-    ''' on screen.
+    ''' on screen. The totals are cleared first, so a category without a summary row shows them empty.
     ''' </summary>
     Private Sub SetDataC06x05x04()
         Dim editrow As Integer = 0
         Dim row As Data2025.HtsC06x05x04Data.M_HtsC06x05x04Row
+        HtsCommon.SetNValue(Me.txtShiharaiRishiTotal, DBNull.Value)
+        HtsCommon.SetNValue(Me.txtUkeRishiTatol, DBNull.Value)
+        HtsCommon.SetNValue(Me.txtCalcRishi, DBNull.Value)
         If Not ((ShinkokushoInputData.HtsC06x05x04Data.M_HtsC06x05x04.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'").Length = 0)) Then
             Dim dr() As DataRow = ShinkokushoInputData.HtsC06x05x04Data.M_HtsC06x05x04.Select("JigyoYoshikiKbn = '" & nowJigyoYoshikiKbn.editRow.ToString & "'")
             For idx As Integer = 0 To dr.Length - 1
