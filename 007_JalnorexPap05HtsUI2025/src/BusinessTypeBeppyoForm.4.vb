@@ -216,6 +216,15 @@ Partial Public Class frmHtsC06x05x03x02
         ' MeisaiID order fills the control with suffix n + 1, so the order of the rows decides
         ' which slot shows which entry.
         Dim rows As DataRow() = ShinkokushoInputData.HtsC06x05x03x02HihakenMeisaiData.M_HtsC06x05x03x02HihakenMeisai.Select("JigyoYoshikiKbn = '" & _currentBusinessType.editRow.ToString & "'", "MeisaiID")
+        ' All ten slots are cleared first, so a business type without rows shows empty slots.
+        For i As Integer = 1 To 10
+            HtsCommon.SetNValue(Me.txtHakenmotoName(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtHakenmotoAddress(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtHakenmotoShiharaiGaku(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtHakenmotoRodoNin(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtHakenmotoRodoTime(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtHakenmotoBiko2_(i), DBNull.Value)
+        Next
         For Each m_HtsC06x05x03x02HihakenMeisaiRow As HtsC06x05x03x02HihakenMeisaiData.M_HtsC06x05x03x02HihakenMeisaiRow In rows
 
             '日別・派遣先（被派遣者）名
@@ -231,8 +240,7 @@ Partial Public Class frmHtsC06x05x03x02
             '賃金の例示に記載されている額が異なる場合
             HtsCommon.SetNValue(Me.txtHakenmotoBiko2_(idx + 1), m_HtsC06x05x03x02HihakenMeisaiRow.NHakenmotoBiko2)
 
-            ' idx counts rows actually found. Slots with no matching row are not cleared here and
-            ' keep their previous contents.
+            ' idx counts rows actually found. Slots with no matching row stay as cleared above.
             idx = idx + 1
         Next
     End Sub
@@ -245,6 +253,16 @@ Partial Public Class frmHtsC06x05x03x02
         ' This uses the same filter and MeisaiID order as the dispatching-party list, so slot n +
         ' 1 always maps to the nth receiving-party row.
         Dim rows As DataRow() = ShinkokushoInputData.HtsC06x05x03x02HakenMeisaiData.M_HtsC06x05x03x02HakenMeisai.Select("JigyoYoshikiKbn = '" & _currentBusinessType.editRow.ToString & "'", "MeisaiID")
+        ' All ten slots are cleared first, as for the dispatching party.
+        For i As Integer = 1 To 10
+            HtsCommon.SetNValue(Me.txtHakensakiName(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtHakensakiAddress(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtHakensakiRodoHoshuKyuyoGaku(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtHakensakiShiharaiGaku(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtHakensakiRodoNin(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtHakensakiRodoTime(i), DBNull.Value)
+            HtsCommon.SetNValue(Me.txtBiko(i), DBNull.Value)
+        Next
         For Each m_HtsC06x05x03x02HakenMeisaiRow As HtsC06x05x03x02HakenMeisaiData.M_HtsC06x05x03x02HakenMeisaiRow In rows
 
             '日別・派遣先（被派遣者）名
