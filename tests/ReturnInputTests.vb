@@ -292,6 +292,42 @@ Public Class ReturnInputTests
     End Sub
 
     ''' <summary>
+    ''' Form 6's 5-3-2 (frmHtsC06x05x03x02), shown as 5-4 above: a dispatching party typed on line 1 of the first business kind,
+    ''' then the second kind, which has no lines, chosen: line 1 shows empty, and closing the return input saves no party under
+    ''' the second kind.
+    ''' </summary>
+    <Fact>
+    Public Sub Form6x5x3x2_ShowsAKindWithoutLinesEmptyAndSavesNothingUnderIt()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x03x02HihakenMeisaiDac()
+        Dim setAutoKbn = Function(kind As Object) As Object
+                             Using connection As New System.Data.SqlClient.SqlConnection(ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString),
+                                   command As New System.Data.SqlClient.SqlCommand("SELECT GaikeiKazeiAutoKbn FROM M_HtsBasicInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID; UPDATE M_HtsBasicInfo2025 SET GaikeiKazeiAutoKbn = @Kind WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", connection)
+                                 connection.Open()
+                                 command.Parameters.AddWithValue("@JimushoID", context.JimushoID)
+                                 command.Parameters.AddWithValue("@NaibuID", context.Komonsaki.NaibuID)
+                                 command.Parameters.AddWithValue("@Kind", kind)
+                                 Return command.ExecuteScalar()
+                             End Using
+                         End Function
+        Dim original As Object = setAutoKbn("3")
+        Try
+            SheetLayoutTests.KeepingTables({dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x03x02Dac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x03x02HakenMeisaiDac()}, Sub()
+                SheetLayoutTests.OnReturnInputPage("frmHtsC06x05x03x02", Sub(page)
+                                                                             Member(page, "txtHakenmotoName1").Text = "First agency"
+                                                                             Member(page, "BusinessTypeCombo").SelectedIndex = 1
+                                                                             Pump(5)
+                                                                             Assert.Equal("", CStr(Member(page, "txtHakenmotoName1").Text))
+                                                                         End Sub)
+                Dim names = dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Select("JigyoYoshikiKbn = '1'").Select(Function(r) If(IsDBNull(r("HakenmotoName")), "", CStr(r("HakenmotoName"))))
+                Assert.DoesNotContain("First agency", names)
+            End Sub)
+        Finally
+            setAutoKbn(original)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Schedule 4's simple form (frmHtsB04Kani, in the tree of a client whose ShotokuCalcStyleKbn is "1"): two added items typed
     ''' with the mark of their outside amount (column 5), the first "A" and three full-width characters (7 Shift_JIS bytes):
     ''' closing the return input shows no error and saves both items in their order, the first mark cut to the 6 bytes the
