@@ -255,6 +255,31 @@ Public Class ReturnInputTests
     End Sub
 
     ''' <summary>
+    ''' Schedule 4 (frmHtsB04): an addition typed on the first line, the cursor put on the second and Shift+F8 (行複写) pressed:
+    ''' closing the return input saves the item on both lines.
+    ''' </summary>
+    <Fact>
+    Public Sub Schedule4RowCopy_KeepsTheLineAndSavesItsCopy()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsB04KasanMeisaiDac()
+        SheetLayoutTests.KeepingTables({dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsB04Dac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsB01Dac()}, Sub()
+            Dim seen As New List(Of String)
+            SheetLayoutTests.OnReturnInputPage("frmHtsB04", Sub(page)
+                                                                Dim sheet As Object = Member(page, "shtKasan")
+                                                                sheet(1, 0).Value = "Fines"
+                                                                sheet(4, 0).Value = 1000D
+                                                                CType(sheet, Control).Focus()
+                                                                sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(1, 1)
+                                                                Pump(2)
+                                                                GetType(Form).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(CType(page, Control).FindForm(), {New Message(), Keys.F8 Or Keys.Shift})
+                                                                Pump(5)
+                                                            End Sub, seen)
+            Assert.DoesNotContain(seen, Function(message) message.Contains("InnerException"))
+            Assert.Equal(2, dac.SelectInfo(context.JimushoID, context.Komonsaki.NaibuID).Tables(0).Select("KasanMeisaiKbn = 'Fines'").Length)
+        End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Form 6's 5-4 (frmHtsC06x05x04, shown with the basic info's external-standard taxation set on, GaikeiKazeiAutoKbn '3'): a
     ''' lender typed on line 1 of the first business kind (所得等課税事業), then the second kind (電気供給業), which has no lines,
     ''' chosen: line 1 shows empty, and closing the return input saves no lender under the second kind. The sample client's
