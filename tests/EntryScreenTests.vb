@@ -286,6 +286,52 @@ Public Class EntryScreenTests
     End Sub
 
     ''' <summary>
+    ''' Menu 24's list of forms (frmHtsWordProcessorReportList), for a client whose output rows lack one form of the tree
+    ''' (HtsWB06x22Edit): schedule 6(5の2)'s form ticked in the list is saved as "1" when the screen closes, with no error
+    ''' window. The output rows are put back.
+    ''' </summary>
+    <Fact>
+    Public Sub WordProcessorReportList_SavesItsTicksWhenAFormHasNoOutputRow()
+        Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
+        Const Where As String = " WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ReportClassName = @Name"
+        Dim missing As DataTable = Query("SELECT OutputKbn FROM M_HtsWordProcessorOutputInfo2025" & Where, context, "@Name", "HtsWB06x22Edit")
+        Query("DELETE FROM M_HtsWordProcessorOutputInfo2025" & Where, context, "@Name", "HtsWB06x22Edit")
+        Dim original As Object = Query("SELECT OutputKbn FROM M_HtsWordProcessorOutputInfo2025" & Where, context, "@Name", "HtsWB06x05x02Edit").Rows(0)("OutputKbn")
+        Query("UPDATE M_HtsWordProcessorOutputInfo2025 SET OutputKbn = '0'" & Where, context, "@Name", "HtsWB06x05x02Edit")
+
+        Dim messages As New List(Of String)
+        Dim screen As New frmHtsWordProcessorInput()
+        Dim watcher As Timer = AnswerDialogs(screen, messages)
+        Dim saved As Object
+        Try
+            screen.UserContext = context
+            screen.Show()
+            Pump(20)
+            Dim tree As Object = screen.Controls.Find("treBase", True).Single()
+            tree.ActiveNode = tree.GetNodeByKey("frmHtsWordProcessorReportList")
+            Pump(10)
+            Dim sheet As Object = Member(screen.CurrentPage, "shtList")
+            For row As Integer = 0 To CInt(sheet.MaxRows) - 1
+                If CStr(sheet(2, row).Value) = "HtsWB06x05x02Edit" Then sheet(0, row).Value = True
+            Next
+            screen.Close()
+            Pump(20)
+        Finally
+            If Not screen.IsDisposed Then screen.Close() : Pump(20)
+            watcher.Stop()
+            If Not screen.IsDisposed Then screen.Dispose()
+            saved = Query("SELECT OutputKbn FROM M_HtsWordProcessorOutputInfo2025" & Where, context, "@Name", "HtsWB06x05x02Edit").Rows(0)("OutputKbn")
+            Query("UPDATE M_HtsWordProcessorOutputInfo2025 SET OutputKbn = @Kind" & Where, context, "@Name", "HtsWB06x05x02Edit", "@Kind", original)
+            For Each row As DataRow In missing.Rows
+                Query("INSERT INTO M_HtsWordProcessorOutputInfo2025 (JimushoID, NaibuID, ReportClassName, OutputKbn) VALUES (@JimushoID, @NaibuID, @Name, @Kind)", context, "@Name", "HtsWB06x22Edit", "@Kind", row("OutputKbn"))
+            Next
+        End Try
+
+        Assert.Empty(messages)
+        Assert.Equal("1", CStr(saved))
+    End Sub
+
+    ''' <summary>
     ''' Schedule 4 (frmHtsB04) in the return input: the item guide, which opens as the addition sheet (shtKasan) is entered
     ''' on its item column, closes on Escape in its list without an error window from the page's close handler.
     ''' </summary>
