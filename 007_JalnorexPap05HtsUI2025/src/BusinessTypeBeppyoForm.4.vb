@@ -194,9 +194,10 @@ Partial Public Class frmHtsC06x05x03x02
 
         ' The header row is the one whose JigyoYoshikiKbn matches the business-type combo index.
         ' With no such row, the totals are left as they are.
-        If (0 < ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.Select("JigyoYoshikiKbn = '" & _currentBusinessType.editRow.ToString & "'").Length) Then
+        Dim headerRows As DataRow() = ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.Select("JigyoYoshikiKbn = '" & _currentBusinessType.editRow.ToString & "'")
+        If (0 < headerRows.Length) Then
 
-            Dim m_HtsC06x05x03x02Row = CType(ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.Select("JigyoYoshikiKbn = '" & _currentBusinessType.editRow.ToString & "'")(0), HtsC06x05x03x02Data.M_HtsC06x05x03x02Row)
+            Dim m_HtsC06x05x03x02Row = CType(headerRows(0), HtsC06x05x03x02Data.M_HtsC06x05x03x02Row)
 
             ' The three totals are filled from stored values, not summed here. They show whatever
             ' the last calculation left in the header row.
@@ -310,8 +311,9 @@ Partial Public Class frmHtsC06x05x03x02
     '--------------------------------------------------------------------------------
     Private Sub GetDataHtsC06x05x03x02()
         Dim m_HtsC06x05x03x02Row As HtsC06x05x03x02Data.M_HtsC06x05x03x02Row
+        Dim headerRows As DataRow() = ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.Select("JigyoYoshikiKbn = '" & _currentBusinessType.editRow.ToString & "'")
         '新規作成
-        If (0 = ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.Select("JigyoYoshikiKbn = '" & _currentBusinessType.editRow.ToString & "'").Length) Then
+        If (0 = headerRows.Length) Then
             m_HtsC06x05x03x02Row = ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.NewM_HtsC06x05x03x02Row
             m_HtsC06x05x03x02Row.JimushoID = Me.UserContext.JimushoID
             m_HtsC06x05x03x02Row.NaibuID = Me.UserContext.Komonsaki.NaibuID
@@ -320,14 +322,13 @@ Partial Public Class frmHtsC06x05x03x02
         Else
             ' Controls are not read into the header row here. Its totals are set by the
             ' calculation step that PageSave runs afterwards.
-            m_HtsC06x05x03x02Row = CType(ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.Select("JigyoYoshikiKbn = '" & _currentBusinessType.editRow.ToString & "'")(0), HtsC06x05x03x02Data.M_HtsC06x05x03x02Row)
+            m_HtsC06x05x03x02Row = CType(headerRows(0), HtsC06x05x03x02Data.M_HtsC06x05x03x02Row)
         End If
 
         '追加
-        If (0 = ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.Select("JigyoYoshikiKbn = '" & _currentBusinessType.editRow.ToString & "'").Length) Then
-            ' No row of this business type is in the table yet because the new row has not been
-            ' added, so this condition repeats the creation test above. The keys are filled before
-            ' the row is added.
+        If (0 = headerRows.Length) Then
+            ' The same test as the creation above: the new row is added only now, after its keys
+            ' are filled.
             ShinkokushoInputData.HtsC06x05x03x02Data.M_HtsC06x05x03x02.AddM_HtsC06x05x03x02Row(m_HtsC06x05x03x02Row)
         End If
     End Sub
