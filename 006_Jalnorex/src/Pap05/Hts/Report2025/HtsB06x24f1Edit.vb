@@ -35,7 +35,6 @@ Namespace Pap05.Hts.Report2025
                         'レイヤーの設定
                         Report.LayerSet("A,B")
                     Case PrintSyurui.Preview
-                    Case Else
                 End Select
 
                 '出力サイズの設定

@@ -365,8 +365,8 @@ Public Class HtsC10SeizoEdit : Inherits EditBase
         Me.C10Seizo.Merge(ds.Tables("M_HtsC10xSeizo"))
 
         ' Each empty table gets one row carrying only JimushoID and NaibuID (M_HtsC10 two, for
-        ' gyouBan 0 and 1), so the later reads of row 0 do not fail on an empty table. These four tables are merged back into ds, while
-        ' M_HtsC10xSeizo stays only in C10Seizo.
+        ' gyouBan 0 and 1), so the later reads of row 0 do not fail on an empty table. These four
+        ' tables are merged back into ds, while M_HtsC10xSeizo stays only in C10Seizo.
         If 0 = common.M_CmmKomonsakiInfo.Count Then
             Dim common_row As CmmKomonsakiInfoData.M_CmmKomonsakiInfoRow
             common_row = common.M_CmmKomonsakiInfo.NewM_CmmKomonsakiInfoRow
