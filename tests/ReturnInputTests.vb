@@ -279,6 +279,18 @@ Public Class ReturnInputTests
         End Sub)
     End Sub
 
+    ''' <summary>Sets the client's GaikeiKazeiAutoKbn in its basic info and returns the one it had.</summary>
+    Private Shared Function SetGaikeiKazeiAutoKbn(ByVal context As Jalnorex.Pap05.Framework.Data.UserContextData, ByVal kind As Object) As Object
+        Using connection As New System.Data.SqlClient.SqlConnection(ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString),
+              command As New System.Data.SqlClient.SqlCommand("SELECT GaikeiKazeiAutoKbn FROM M_HtsBasicInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID; UPDATE M_HtsBasicInfo2025 SET GaikeiKazeiAutoKbn = @Kind WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", connection)
+            connection.Open()
+            command.Parameters.AddWithValue("@JimushoID", context.JimushoID)
+            command.Parameters.AddWithValue("@NaibuID", context.Komonsaki.NaibuID)
+            command.Parameters.AddWithValue("@Kind", kind)
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+
     ''' <summary>
     ''' Form 6's 5-4 (frmHtsC06x05x04, shown with the basic info's external-standard taxation set on, GaikeiKazeiAutoKbn '3'): a
     ''' lender typed on line 1 of the first business kind (所得等課税事業), then the second kind (電気供給業), which has no lines,
@@ -289,17 +301,7 @@ Public Class ReturnInputTests
     Public Sub Form6x5x4_ShowsAKindWithoutLinesEmptyAndSavesNothingUnderIt()
         Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
         Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x04ShiharaiMeisaiDac()
-        Dim setAutoKbn = Function(kind As Object) As Object
-                             Using connection As New System.Data.SqlClient.SqlConnection(ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString),
-                                   command As New System.Data.SqlClient.SqlCommand("SELECT GaikeiKazeiAutoKbn FROM M_HtsBasicInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID; UPDATE M_HtsBasicInfo2025 SET GaikeiKazeiAutoKbn = @Kind WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", connection)
-                                 connection.Open()
-                                 command.Parameters.AddWithValue("@JimushoID", context.JimushoID)
-                                 command.Parameters.AddWithValue("@NaibuID", context.Komonsaki.NaibuID)
-                                 command.Parameters.AddWithValue("@Kind", kind)
-                                 Return command.ExecuteScalar()
-                             End Using
-                         End Function
-        Dim original As Object = setAutoKbn("3")
+        Dim original As Object = SetGaikeiKazeiAutoKbn(context, "3")
         Try
             SheetLayoutTests.KeepingTables({dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x04Dac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x04UketoriMeisaiDac()}, Sub()
                 SheetLayoutTests.OnReturnInputPage("frmHtsC06x05x04", Sub(page)
@@ -312,7 +314,7 @@ Public Class ReturnInputTests
                 Assert.DoesNotContain("First bank", names)
             End Sub)
         Finally
-            setAutoKbn(original)
+            SetGaikeiKazeiAutoKbn(context, original)
         End Try
     End Sub
 
@@ -325,17 +327,7 @@ Public Class ReturnInputTests
     Public Sub Form6x5x3x2_ShowsAKindWithoutLinesEmptyAndSavesNothingUnderIt()
         Dim context = HtsStart.CreateUserContext(ConfigurationManager.AppSettings)
         Dim dac As New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x03x02HihakenMeisaiDac()
-        Dim setAutoKbn = Function(kind As Object) As Object
-                             Using connection As New System.Data.SqlClient.SqlConnection(ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString),
-                                   command As New System.Data.SqlClient.SqlCommand("SELECT GaikeiKazeiAutoKbn FROM M_HtsBasicInfo2025 WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID; UPDATE M_HtsBasicInfo2025 SET GaikeiKazeiAutoKbn = @Kind WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", connection)
-                                 connection.Open()
-                                 command.Parameters.AddWithValue("@JimushoID", context.JimushoID)
-                                 command.Parameters.AddWithValue("@NaibuID", context.Komonsaki.NaibuID)
-                                 command.Parameters.AddWithValue("@Kind", kind)
-                                 Return command.ExecuteScalar()
-                             End Using
-                         End Function
-        Dim original As Object = setAutoKbn("3")
+        Dim original As Object = SetGaikeiKazeiAutoKbn(context, "3")
         Try
             SheetLayoutTests.KeepingTables({dac, New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x03x02Dac(), New Jalnorex.Pap05.Hts.DataAccess2025.HtsC06x05x03x02HakenMeisaiDac()}, Sub()
                 SheetLayoutTests.OnReturnInputPage("frmHtsC06x05x03x02", Sub(page)
@@ -348,7 +340,7 @@ Public Class ReturnInputTests
                 Assert.DoesNotContain("First agency", names)
             End Sub)
         Finally
-            setAutoKbn(original)
+            SetGaikeiKazeiAutoKbn(context, original)
         End Try
     End Sub
 
